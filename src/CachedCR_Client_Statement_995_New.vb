@@ -1,0 +1,63 @@
+Option Strict Off
+Option Explicit On
+
+Imports CrystalDecisions
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.CrystalReports.Engine
+Imports System.ComponentModel
+
+<ToolboxBitmapAttribute(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")>
+Public Class CachedCR_Client_Statement_995_New
+    Inherits Component
+    Implements ICachedReport
+
+    ''' <summary>
+    ''' Builds a new report per call and hands it this component's site.
+    ''' </summary>
+    Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+        Dim report As CR_Client_Statement_995_New
+        report = New CR_Client_Statement_995_New
+        report.Site = MyBase.Site
+        CreateReport = report
+    End Function
+
+    ''' <summary>
+    ''' Nothing leaves the cache key to the library default; the request is never read.
+    ''' </summary>
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The setter discards its value, so caching cannot be switched off by assignment.
+    ''' </summary>
+    Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
+
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+        Get
+            Return False
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Always the shared default timeout; values assigned here are dropped.
+    ''' </summary>
+    Public Overridable Property CacheTimeOut() As TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+        Get
+
+            Return CachedReportConstants.DEFAULT_TIMEOUT
+        End Get
+        Set(ByVal value As TimeSpan)
+        End Set
+    End Property
+End Class

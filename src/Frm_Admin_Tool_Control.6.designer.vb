@@ -1,0 +1,53 @@
+Partial Class Frm_Admin_Tool_Control
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Diamond_PO_Virtual_Cost_Percentage As Button
+    Friend WithEvents T_Diamond_PO_Virtual_Cost_Percentage As TextBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents TG_Diamond_PO_Virtual_Cost As Toggle
+    Friend WithEvents Label18 As Label
+    Friend WithEvents ITalk_GroupBox3 As iTalk.iTalk_GroupBox
+    Friend WithEvents Button7 As Button
+    Friend WithEvents T_SLA_Production As TextBox
+    Friend WithEvents B_REPAIRS_SLA As Button
+    Friend WithEvents T_SLA_Repairs As TextBox
+    Friend WithEvents B_SLA_TYPE As Button
+    Friend WithEvents CB_SLA_TYPE As ComboBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents TG_Override_Selling_Price_Per_Gram As Toggle
+    Friend WithEvents Label21 As Label
+    Friend WithEvents B_Sales_Price_Per_Gram_at_Sales_Purity As Button
+    Friend WithEvents T_Sales_Price_Gram_Purity As TextBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents TG_Show_Weight_Gold_Sales_Invoice As Toggle
+    Friend WithEvents Label23 As Label
+    Friend WithEvents TG_Sales_Description_With_Color_Size As Toggle
+    Friend WithEvents Label24 As Label
+    Friend WithEvents TG_Group_Stones_Label_Certificate_By_Type As Toggle
+    Friend WithEvents Label25 As Label
+    Friend WithEvents TG_Gems_Purchase_Price_Per_Carat_Only As Toggle
+    Friend WithEvents Label26 As Label
+    Friend WithEvents TG_Dynamic_Print_Layouts As Toggle
+    Friend WithEvents Label27 As Label
+    Friend WithEvents TG_Group_Stones_Label_Certificate_By_Type_Only As Toggle
+    Friend WithEvents Label28 As Label
+    Friend WithEvents TG_TAX_Control_At_Sales_Order As Toggle
+    Friend WithEvents Label29 As Label
+    Friend WithEvents CB_DEFAULT_PRODUCTION_DESCRIPTION As ComboBox
+    Friend WithEvents Button5 As Button
+    Friend WithEvents TG_Production_IN_OUT_Auto_Print_Slip As Toggle
+    Friend WithEvents Label31 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents TG_Transfer_Branch_Auto_Add As Toggle
+    Friend WithEvents Label32 As Label
+    Friend WithEvents TG_Production_IN_OUT_Enable_Transfer_Between_Suppliers As Toggle
+    Friend WithEvents Label33 As Label
+    Friend WithEvents B_RV_995_Purity_Downlift_Value As Button
+    Friend WithEvents T_Client_RV_995_Purity_Downlift_Value As TextBox
+    Friend WithEvents TG_Sales_Gold_Set_Labor_Per_Gram As Toggle
+    Friend WithEvents Label34 As Label
+    Friend WithEvents TG_Group_Sales_By_Description As Toggle
+    Friend WithEvents Label35 As Label
+    Friend WithEvents TG_Sales_Gold_Set_Labor_Per_Gram_All As Toggle
+    Friend WithEvents Label37 As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class Frm_Admin_Tool_Control
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TG_Sell_Certified_Stones_Rap_Net_Price As Toggle
+    Friend WithEvents Label38 As Label
+    Friend WithEvents TG_Diamond_PO_Stone_Details_Cost_Control As Toggle
+    Friend WithEvents Label39 As Label
+    Friend WithEvents TG_Diamond_PO_Stone_Details_Cost_Control_Default As Toggle
+    Friend WithEvents Label41 As Label
+    Friend WithEvents TG_Group_Stones_By_Name As Toggle
+    Friend WithEvents Label42 As Label
+    Friend WithEvents TG_Weight_Before_Production_Loss_Control As Toggle
+    Friend WithEvents Label43 As Label
+    Friend WithEvents TG_LAYAWAY_MANAGEMENT As Toggle
+    Friend WithEvents Label44 As Label
+    Friend WithEvents ITalk_GroupBox4 As iTalk.iTalk_GroupBox
+    Friend WithEvents Label49 As Label
+    Friend WithEvents T_Gold_Purchase_Purity_22K As TextBox
+    Friend WithEvents Label47 As Label
+    Friend WithEvents T_Gold_Purchase_Purity_24K As TextBox
+    Friend WithEvents Label48 As Label
+    Friend WithEvents T_Gold_Purchase_Purity_21K As TextBox
+    Friend WithEvents Label46 As Label
+    Friend WithEvents T_Gold_Purchase_Purity_14K As TextBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Label45 As Label
+    Friend WithEvents T_Gold_Purchase_Purity_18K As TextBox
+    Friend WithEvents Label50 As Label
+    Friend WithEvents TG_Cash_Payment_Non_Zero_Balance As Toggle
+    Friend WithEvents Label51 As Label
+    Friend WithEvents TG_Sales_Discount_On_Total As Toggle
+    Friend WithEvents Label52 As Label
+    Friend WithEvents TG_Push_Item_To_Website As Toggle
+    Friend WithEvents Label53 As Label
+    Friend WithEvents TG_Skip_Sales_Margin_Profit_Money_Selling_Price As Toggle
+    Friend WithEvents Label54 As Label
+    Friend WithEvents TG_Diamond_PO_Stone_Details_Auto_Add As Toggle
+    Friend WithEvents TG_Apply_Grouping_On_Apprisal As Toggle
+    Friend WithEvents Label55 As Label
+    Friend WithEvents ITalk_GroupBox5 As iTalk.iTalk_GroupBox
+    Friend WithEvents Label56 As Label
+    Friend WithEvents TG_End_Day_Summary As Toggle
+    Friend WithEvents TG_End_Day_Dashboard As Toggle
+    Friend WithEvents TG_End_Day_Sales_Report As Toggle
+    Friend WithEvents TG_End_Day_Dates_References As Toggle
+    Friend WithEvents Label59 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents Label57 As Label
+    Friend WithEvents TG_LookUp_Suppliers_Show_Balances As Toggle
+    Friend WithEvents Label60 As Label
+    Friend WithEvents TG_Warehouse_Funds_View As Toggle
+    Friend WithEvents Label61 As Label
+    Friend WithEvents ITalk_GroupBox6 As iTalk.iTalk_GroupBox
+    Friend WithEvents T_Bday_SMS_Template As TextBox
+    Friend WithEvents Button8 As Button
+End Class

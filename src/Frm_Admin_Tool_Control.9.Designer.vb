@@ -1,0 +1,56 @@
+Partial Class Frm_Admin_Tool_Control
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TG_Show_Gold_Details_Data_Sheet As Toggle
+    Friend WithEvents Label84 As Label
+    Friend WithEvents TG_ProdMod2Convert995 As Toggle
+    Friend WithEvents T_Search As TextBox
+    Friend WithEvents B_Search As Button
+    Friend WithEvents Label85 As Label
+    Friend WithEvents TG_Item_Group_Mandatory As Toggle
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Label86 As Label
+    Friend WithEvents CB_Ceil As ComboBox
+    Friend WithEvents Label87 As Label
+    Friend WithEvents TG_Loyalty_Points As Toggle
+    Friend WithEvents TG_Show_Warehouse_Accounts As Toggle
+    Friend WithEvents Label88 As Label
+    Friend WithEvents Label89 As Label
+    Friend WithEvents TG_Inventory_Validation_Skip_Scanned_Item As Toggle
+    Friend WithEvents Button10 As Button
+    Friend WithEvents B_Gold_Ounce_Downlift As Button
+    Friend WithEvents T_Gold_Ounce_Downlift As TextBox
+    Friend WithEvents Label178 As Label
+    Friend WithEvents B_Gold_Ounce_Uplift As Button
+    Friend WithEvents T_Gold_Ounce_Uplift As TextBox
+    Friend WithEvents Label177 As Label
+    Friend WithEvents B_Gold_Ounce_Buying_Downlift As Button
+    Friend WithEvents T_Gold_Ounce_Buying_Downlift As TextBox
+    Friend WithEvents Label90 As Label
+    Friend WithEvents B_Gold_Ounce_Selling_Uplift As Button
+    Friend WithEvents T_Gold_Ounce_Selling_Uplift As TextBox
+    Friend WithEvents Label91 As Label
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Label92 As Label
+    Friend WithEvents TG_Print_RV_A4 As Toggle
+    Friend WithEvents CB_Include_Non_Fixed_Cost_Items As CheckBox
+    Friend WithEvents Label93 As Label
+    Friend WithEvents TG_Invoice_Year_Prefix As Toggle
+    Friend WithEvents Label94 As Label
+    Friend WithEvents Label95 As Label
+    Friend WithEvents TG_Whatsapp_Invoice As Toggle
+    Friend WithEvents TG_Whatsapp_Invoice_Automatic As Toggle
+    Friend WithEvents Label96 As Label
+    Friend WithEvents TG_Schedule_Sales_Message As Toggle
+    Friend WithEvents B_Schedule_Sales_Message_Days As Button
+    Friend WithEvents T_Schedule_Sales_Message_Days As TextBox
+    Friend WithEvents Label97 As Label
+    Friend WithEvents TG_Dashboard_Default_Warehouse_Auto As Toggle
+    Friend WithEvents Label98 As Label
+    Friend WithEvents TG_Gems_Sales_Grid_View As Toggle
+    Private WithEvents BP_SqlBrowser As Button
+    Private WithEvents BP_Firewall As Button
+    Private WithEvents BP_Antivirus As Button
+    Private WithEvents BP_EveryonePermissions As Button
+    Friend WithEvents BP_Refresh As Button
+End Class

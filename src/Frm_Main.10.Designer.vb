@@ -1,0 +1,52 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Client_Receipt_Voucher As System.Windows.Forms.Button
+    Friend WithEvents B_Cash_Management As System.Windows.Forms.Button
+    Friend WithEvents P3 As System.Windows.Forms.Panel
+    Friend WithEvents B_Other_Operations As System.Windows.Forms.Button
+    Friend WithEvents B_Remodels As System.Windows.Forms.Button
+    Friend WithEvents B_Gold_Purchase As System.Windows.Forms.Button
+    Friend WithEvents B_Production_Orders As System.Windows.Forms.Button
+    Friend WithEvents B_Repair_Orders As System.Windows.Forms.Button
+    Friend WithEvents P5 As System.Windows.Forms.Panel
+    Friend WithEvents P_Cost_Price As System.Windows.Forms.Panel
+    Friend WithEvents B_CLR As System.Windows.Forms.Button
+    Friend WithEvents T_Selling_Price As System.Windows.Forms.TextBox
+    Friend WithEvents L_Selling_Price_Main As System.Windows.Forms.Label
+    Friend WithEvents T_S_REF_NUMBER As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents P_Check_Status As System.Windows.Forms.Panel
+    Friend WithEvents B_Check_Selling_Price As System.Windows.Forms.Button
+    Friend WithEvents B_Chec_Order_Status As System.Windows.Forms.Button
+    Friend WithEvents B_Check_Status As System.Windows.Forms.Button
+    Friend WithEvents P4 As System.Windows.Forms.Panel
+    Friend WithEvents B_Special_Orders_Management As System.Windows.Forms.Button
+    Friend WithEvents B_Settings As System.Windows.Forms.Button
+    Friend WithEvents B_Polish As System.Windows.Forms.Button
+    Friend WithEvents B_Polish_Pending_Orders As System.Windows.Forms.Button
+    Friend WithEvents B_Factory_Operations As System.Windows.Forms.Button
+    Friend WithEvents L_Connection As System.Windows.Forms.Label
+    Friend WithEvents L_Pending_SMS As System.Windows.Forms.Label
+    Friend WithEvents L_Open_Orders As System.Windows.Forms.Label
+    Friend WithEvents T_CLOCK As System.Windows.Forms.TextBox
+    Friend WithEvents L_Birthday As System.Windows.Forms.Label
+    Friend WithEvents SwitchUserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Special_Order As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents B_Daily_Transactions As System.Windows.Forms.Button
+    Friend WithEvents PrintBarcodeReturnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Polish As ToolStripMenuItem
+    Friend WithEvents PolishOrdersToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RePrintPolishOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents OrderReturnToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RePrintReturnOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PolishReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PolishReturnsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator34 As ToolStripSeparator
+    Friend WithEvents ApplyDiscountToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Setup_Warehouses As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Dashboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BP_Dashboard As System.Windows.Forms.Button
+    Friend WithEvents MI_Revoke_Special_Order As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MI_File_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Change_Password As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogOutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Tools As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotePadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_HELP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents MI_Setup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_New_User As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_User_Maintenance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Accounts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Reports As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents T_Clock_Temp As System.Windows.Forms.TextBox
+    Friend WithEvents MI_Maintenance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Accounts_Other_Contacts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_SMS_EMAIL As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendSMSToAllClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SMSReportAndStatisticsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Daily_Management As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Start_Day As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Operations As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Operations_Expenses As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewExpensesEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Operations_Clients As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewReceiptVoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RePrintReceiptVoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Operations_Suppliers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewPaymentVoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RePrintPaymentVoucherToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Operations_Adjustments As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdjustmentNewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DailyRatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewClientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateClientInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SuppliersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewSupplierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateSupplierInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TIMER_Orders_Counter As System.Windows.Forms.Timer
+    Friend WithEvents ExpenseTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,55 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MI_Bank_Accounts As ToolStripMenuItem
+    Friend WithEvents StockReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientsToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents SuppliersToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ListOfSuppliersToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SupplierStatementToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ListOfClientsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientStatementToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Reports_Bank_Account_History As ToolStripMenuItem
+    Friend WithEvents AdjustmentsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As ToolStripSeparator
+    Friend WithEvents FundsManagementLogToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExpensesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As ToolStripSeparator
+    Friend WithEvents StockReportToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents BanksToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CardTypesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewPaymentVoucherToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As ToolStripSeparator
+    Friend WithEvents RePrintPaymentVoucherToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExpensePaymentNewPVToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As ToolStripSeparator
+    Friend WithEvents RePrintPVToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TypeOfServiceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As ToolStripSeparator
+    Friend WithEvents MI_Reports_Management_Reports As ToolStripMenuItem
+    Friend WithEvents SalesReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TB_Reports_Production_Repairs_Report As ToolStripMenuItem
+    Friend WithEvents TB_Reports_Gold_Purchase As ToolStripMenuItem
+    Friend WithEvents MI_Operations_Return_Order As ToolStripMenuItem
+    Friend WithEvents PrintersSetupToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReceivablesPayablesReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SetupClientGroupsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReProcessPendingSMSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents P_Order As Panel
+    Friend WithEvents L_O_Balance As Label
+    Friend WithEvents L_O_Status As Label
+    Friend WithEvents L_O_Client As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents T_O_Number As TextBox
+    Friend WithEvents L_O_Type As Label
+    Friend WithEvents L_O_Total As Label
+    Friend WithEvents L_O_Delivery_Status As Label
+    Friend WithEvents P_O_Delivery As Panel
+    Friend WithEvents L_O_D_Delivered_By As Label
+    Friend WithEvents L_O_D_Delivery_Time As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents T_O_D_Notes As TextBox
+    Friend WithEvents Label7 As Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents T_O_D_Delivered_To As TextBox
+    Friend WithEvents MI_Setup_Funds As ToolStripMenuItem
+    Friend WithEvents MI_Operations_Purchase_Order As ToolStripMenuItem
+    Friend WithEvents MI_New_Inv_Gold As ToolStripMenuItem
+    Friend WithEvents MI_New_Inv_Gems As ToolStripMenuItem
+    Friend WithEvents PurchaseOrderToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MI_Operations_Inventory_Maintenance As ToolStripMenuItem
+    Friend WithEvents MI_Inv_Maintenance_Gold As ToolStripMenuItem
+    Friend WithEvents MI_Inv_Maintenance_Gems As ToolStripMenuItem
+    Friend WithEvents MI_Operations_Sales_Order As ToolStripMenuItem
+    Friend WithEvents NewSalesOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReprintInvoiceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator23 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator24 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator25 As ToolStripSeparator
+    Friend WithEvents CreditCardsReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AdjustmentRCPVGoldPurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PB_Kitco As PictureBox
+    Friend WithEvents Kitco_Timer As Timer
+    Friend WithEvents PB_Kitco_Gold As PictureBox
+    Friend WithEvents OtherAccountsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewAccountToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents UpdateAccountInfromationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As ToolStripSeparator
+    Friend WithEvents ExpenseAccountsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ListOfAccountsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AccountsStatementToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As ToolStripSeparator
+    Friend WithEvents StonesInventoryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GoldPurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As ToolStripSeparator
+    Friend WithEvents DeleteExpenseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeletePurchaseFromSupplierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RevokeProductMaintenanceOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExpenseReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents B_O_Close As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents RevokeClientInvoiceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents MI_Inv_Maintenance_Diamonds_Predefined_Price As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents SendLogFileToSupportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StoneNameToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents InventoryAuditLogToolStripMenuItem As ToolStripMenuItem
+End Class

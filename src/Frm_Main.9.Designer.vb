@@ -1,0 +1,50 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MI_New_Inv_Diamonds As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClientDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents L_Soft_Name As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OrderManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Operations_Consignment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewOrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RePrintOrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OrderManagementToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ConsignmentActionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiamondStonesPrefixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Operations_Inventory_Validation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InventoryValidationResetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValidationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemainingItemsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmailManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Reports_Settings_Order As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Reports_Inventory_Consignment_Inventory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripConsignment As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Diamonds_Inv_By_Ounce As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents B_Cash As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Setup_Polish As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetupHeadersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetupServicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Reports_Polish As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetupServicesMappingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransferFromSupplierToSupplierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageOtherContactsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportFromCSVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BP_Finger_Print As Button
+    Friend WithEvents ToolStripSeparator33 As ToolStripSeparator
+    Friend WithEvents MI_Attendance As ToolStripMenuItem
+    Friend WithEvents AttendanceReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents P_Main As Panel
+    Friend WithEvents P1 As Panel
+    Friend WithEvents B_Sales_Orders As Button
+    Friend WithEvents P2 As Panel
+    Friend WithEvents B_Expense_Payment_Voucher As Button
+    Friend WithEvents B_Supplier_Payment_Voucher As Button
+    Friend WithEvents B_Client_Payment_Voucher As Button
+End Class

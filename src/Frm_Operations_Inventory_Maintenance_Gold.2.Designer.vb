@@ -1,0 +1,56 @@
+Partial Class Frm_Operations_Inventory_Maintenance_Gold
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label3 As Label
+    Friend WithEvents T_S_Barcode As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents CB_S_Category As ComboBox
+    Friend WithEvents T_S_Description As TextBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents BP_Upload_Image As Button
+    Friend WithEvents PB_Gallery1 As PictureBox
+    Friend WithEvents CB_Stock_Type As ComboBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents T_Margin_Profit_Percentage As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents CB_SIZE As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents CB_COLOR As ComboBox
+    Friend WithEvents T_Barcode As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents T_Labor_Selling_Price_USD As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents T_Labor_Cost_Price_Usd As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents T_Weight_Gold As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents T_Description As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents CB_Category As ComboBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents DG_Temp As DataGridView
+    Friend WithEvents DG As DataGridView
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents Column2 As DataGridViewImageColumn
+    Friend WithEvents Label11 As Label
+    Friend WithEvents T_QTY As TextBox
+    Friend WithEvents BP_Print_Barcode As Button
+    Friend WithEvents CB_Set_Pieces As ComboBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents T_Supplier_Name As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents T_New_Supplier_Name As TextBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents CB_Supplier_Adjustment As CheckBox
+    Friend WithEvents T_Loss_Percentage As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents T_Labor_Selling_Price_Fixed As TextBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents T_Labor_Cost_Price_Fixed As TextBox
+    Friend WithEvents Label23 As Label
+    Friend WithEvents CB_Item_Type As ComboBox
+    Friend WithEvents Label19 As Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Frm_Operations_Inventory_Maintenance_Production
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Search As Button
+    Friend WithEvents DG As DataGridView
+    Friend WithEvents T_S_Description As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents T_S_Barcode As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents CB_S_Category As ComboBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents BP_Print_Barcode As Button
+    Friend WithEvents T_QTY As TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents DG_Temp As DataGridView
+    Friend WithEvents CB_Stock_Type As ComboBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents T_Tagged_Weight_Gold As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents CB_Stock_Type2 As ComboBox
+    Friend WithEvents L_Stock_Type2 As Label
+    Friend WithEvents T_Tagged_Weight_Gold2 As TextBox
+    Friend WithEvents L_Tagged_Weight_Gold2 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents T_MD_Carat As ComboBox
+    Friend WithEvents Label35 As Label
+    Friend WithEvents T_OD_Carat As ComboBox
+    Friend WithEvents T_CS_Carat As ComboBox
+    Friend WithEvents Label85 As Label
+    Friend WithEvents T_CS_Stone_Count As TextBox
+    Friend WithEvents Label82 As Label
+    Friend WithEvents T_OD_Stone_Count As TextBox
+    Friend WithEvents Label74 As Label
+    Friend WithEvents T_MD_Stone_Count As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents T_P_Overall_Cost As TextBox
+    Friend WithEvents Label72 As Label
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents Label5 As Label
+    Friend WithEvents T_Total_Weight As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents CB_Fixed_Selling_Price As CheckBox
+    Friend WithEvents CB_Fixed_Cost_Price As CheckBox
+    Friend WithEvents T_Weight_Gold As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents T_Weight_Gold2 As TextBox
+    Friend WithEvents L_Weight_Gold2 As Label
+    Friend WithEvents BP_Capture_Image As Button
+    Friend WithEvents BP_Upload_Image As Button
+    Friend WithEvents T_Loss2 As TextBox
+    Friend WithEvents L_Loss2 As Label
+    Friend WithEvents T_Loss As TextBox
+    Friend WithEvents Label15 As Label
+End Class

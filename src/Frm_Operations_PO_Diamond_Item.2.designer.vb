@@ -1,0 +1,50 @@
+Partial Class Frm_Operations_PO_Diamond_Item
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents T_Loss_Percentage_B As TextBox
+    Friend WithEvents L_Loss_Percentage_B As Label
+    Friend WithEvents CB_Stock_Type_B As ComboBox
+    Friend WithEvents L_Stock_Type_B As Label
+    Friend WithEvents T_Weight_Gold_B As TextBox
+    Friend WithEvents L_Weight_Gold_B As Label
+    Friend WithEvents T_CS_Carat As TextBox
+    Friend WithEvents T_CS_Stone_Count As TextBox
+    Friend WithEvents L_CARAT_PART3 As Label
+    Friend WithEvents L_CS_Stone_Count As Label
+    Friend WithEvents T_OD_Carat As TextBox
+    Friend WithEvents T_OD_Stone_Count As TextBox
+    Friend WithEvents L_OD_Carat As Label
+    Friend WithEvents L_OD_Stone_Count As Label
+    Friend WithEvents T_MD_Carat As TextBox
+    Friend WithEvents T_MD_Stone_Count As TextBox
+    Friend WithEvents L_MD_Carat As Label
+    Friend WithEvents L_MD_Stone_Count As Label
+    Friend WithEvents B_Add As Button
+    Friend WithEvents B_Close As Button
+    Friend WithEvents CB_Fixed_Selling_Price As CheckBox
+    Friend WithEvents T_Total_Cost As TextBox
+    Friend WithEvents L_TOTAL_COST As Label
+    Friend WithEvents T_Total_Qty As TextBox
+    Friend WithEvents L_Total_Qty As Label
+    Friend WithEvents B_Save As Button
+    Friend WithEvents CB_Fixed_Cost_Price As CheckBox
+    Friend WithEvents T_P_Other1 As TextBox
+    Friend WithEvents L_O1 As Label
+    Friend WithEvents L_O2 As Label
+    Friend WithEvents T_P_Other2 As TextBox
+    Friend WithEvents T_P_Settings As TextBox
+    Friend WithEvents L_SETTINGS As Label
+    Friend WithEvents L_POLISH As Label
+    Friend WithEvents T_P_Polish As TextBox
+    Friend WithEvents T_CS_Price_Carat As TextBox
+    Friend WithEvents T_OD_Price_Carat As TextBox
+    Friend WithEvents T_MD_Price_Carat As TextBox
+    Friend WithEvents L_MD_Price_Carat As Label
+    Friend WithEvents CB_Prefix1 As ComboBox
+    Friend WithEvents L_Prefix1 As Label
+    Friend WithEvents CB_Prefix3 As ComboBox
+    Friend WithEvents L_PREFIX_3 As Label
+    Friend WithEvents CB_Prefix2 As ComboBox
+    Friend WithEvents T_Prefix2 As Label
+    Friend WithEvents BP_Import_Item As Button
+End Class

@@ -1,0 +1,67 @@
+Partial Class Frm_Operations_PO_Diamond_Item_Stone_Details
+
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label3 As Label
+    Friend WithEvents T_Barcode As TextBox
+    Friend WithEvents T_Description As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents T_Total_Service_Cost As TextBox
+    Friend WithEvents DG_Services As DataGridView
+    Friend WithEvents DataGridViewButtonColumn1 As DataGridViewButtonColumn
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents CB_O_Add_Cost As CheckBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents T_SERVICE_NOTES As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents BP_Load_Client As Button
+    Friend WithEvents T_Service_Supplier_Name As TextBox
+    Friend WithEvents L_Setting_Price_Per_Stone As Label
+    Friend WithEvents T_Setting_Price_Per_Stone As TextBox
+    Friend WithEvents CB_SERVICE_TYPE As ComboBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents T_Service_Cost As TextBox
+    Friend WithEvents T_Settings_Stones_Count As TextBox
+    Friend WithEvents L_Settings_Stones_Count As Label
+    Friend WithEvents B_Add_Service As Button
+    Friend WithEvents Label7 As Label
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents T_EQUIV_WEIGHT_GRAMS As TextBox
+    Friend WithEvents T_Total_Stones As TextBox
+    Friend WithEvents T_TOTAL_CARATS As TextBox
+    Friend WithEvents T_TOTAL_STONES_SELLING As TextBox
+    Friend WithEvents T_TOTAL_STONES_COST As TextBox
+    Friend WithEvents DG As DataGridView
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents CB_S_Add_Cost As CheckBox
+    Friend WithEvents Label26 As Label
+    Friend WithEvents BP_Load_Supp As Button
+    Friend WithEvents T_Supplier_Name_Stone_Details As TextBox
+    Friend WithEvents T_Total_Selling As TextBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents T_Selling_Price_Carat As TextBox
+    Friend WithEvents Label23 As Label
+    Friend WithEvents B_DELETE_ROW As Button
+    Friend WithEvents B_UPDATE_ROW As Button
+    Friend WithEvents BP_Carat_Import1 As Button
+    Friend WithEvents T_Total_Cost As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents T_Purchase_Price_Carat As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents CB_Approximate_Weight As CheckBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents T_Dimensions As TextBox
+    Friend WithEvents CB_Stone_Name As ComboBox
+    Friend WithEvents Label105 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents T_Stones_Count As TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class Frm_Operations_PO_Gems
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CB_Update_Total_SELLING As CheckBox
+    Friend WithEvents B_Cal_Discount As Button
+    Friend WithEvents T_Purchase_Price_Carat As TextBox
+    Friend WithEvents CB_Collection As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents B_Selling_Discount As Button
+    Friend WithEvents CB_Update_Total_Cost As CheckBox
+    Friend WithEvents T_Total_Cost_Price_CT As TextBox
+    Friend WithEvents L_Purchase_Amount_Per_Carat As Label
+    Friend WithEvents L_Disc_Selling As Label
+    Friend WithEvents T_Selling_Discount As TextBox
+    Friend WithEvents L_Selling_Amount_Per_Carat As Label
+    Friend WithEvents T_Selling_Price_Carat As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents L_Disc_Cost As Label
+    Friend WithEvents T_Purchase_Discount As TextBox
+    Friend WithEvents T_Total_Selling_Price_CT As TextBox
+    Friend WithEvents B_Search As Button
+    Friend WithEvents Label12 As Label
+    Friend WithEvents CB_Finish_Cut As ComboBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents CB_Finish_Symmetry As ComboBox
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents CB_Finish_Polish As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents CB_Shades As ComboBox
+    Friend WithEvents PB_Shape As PictureBox
+    Friend WithEvents T_Carat As TextBox
+    Friend WithEvents BP_Capture_Image As Button
+    Friend WithEvents CB_Certificate As CheckBox
+    Friend WithEvents BP_Upload_Image As Button
+    Friend WithEvents PB_Gallery1 As PictureBox
+    Friend WithEvents Label45 As Label
+    Friend WithEvents CB_PRINT As CheckBox
+    Friend WithEvents CB_Add_Cost_To_Supplier As CheckBox
+    Friend WithEvents BP_Refresh As Button
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents B_Existing_Barcode As Button
+    Friend WithEvents T_Equivalent_Cost_Secondary_Currency As TextBox
+    Friend WithEvents L_Equivalent_Cost_Secondary As Label
+    Friend WithEvents T_Stone_Size As TextBox
+    Friend WithEvents B_Save As Button
+    Friend WithEvents Column2 As DataGridViewImageColumn
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents T_Total_Selling_Price As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents DG As DataGridView
+    Friend WithEvents T_Total_Cost_Price As TextBox
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Button3 As Button
+End Class

@@ -1,0 +1,66 @@
+Partial Class Frm_Operations_Remodel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BP_Import As System.Windows.Forms.Button
+    Friend WithEvents TC_Production As System.Windows.Forms.TabControl
+    Friend WithEvents TP_Summary As System.Windows.Forms.TabPage
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents T_MO_Serial As System.Windows.Forms.TextBox
+    Friend WithEvents L_Warehouse As System.Windows.Forms.Label
+    Friend WithEvents CB_Warehouse As System.Windows.Forms.ComboBox
+    Friend WithEvents B_Close1 As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents B_Search_Remodel As System.Windows.Forms.Button
+    Friend WithEvents T_MO_Reference As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents T_Name_Mobile As System.Windows.Forms.TextBox
+    Friend WithEvents B_New_REMODEL As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents DG_Products As System.Windows.Forms.DataGridView
+    Friend WithEvents TP_Details As System.Windows.Forms.TabPage
+    Friend WithEvents B_Back As System.Windows.Forms.Button
+    Friend WithEvents B_Delete_Product As System.Windows.Forms.Button
+    Friend WithEvents P_Product As System.Windows.Forms.Panel
+    Friend WithEvents T_Serial_Number As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents P_Details As System.Windows.Forms.Panel
+    Friend WithEvents B_Create_Product As System.Windows.Forms.Button
+    Friend WithEvents BP_Load_Client As System.Windows.Forms.Button
+    Friend WithEvents BP_Capture_Image As System.Windows.Forms.Button
+    Friend WithEvents T_Client_Name As System.Windows.Forms.TextBox
+    Friend WithEvents PB_Gallery1 As System.Windows.Forms.PictureBox
+    Friend WithEvents T_Ref_Number As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents T_QTY As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents T_Description_Job As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TC_ROW_Materlia As System.Windows.Forms.TabControl
+    Friend WithEvents TP_Row_Material As System.Windows.Forms.TabPage
+    Friend WithEvents TP_Stones As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents RB_G_Stock_Material As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_G_Own_Material As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents RB_ST_Stock_Material As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_ST_Own_Material As System.Windows.Forms.RadioButton
+    Friend WithEvents DG_GOLD As System.Windows.Forms.DataGridView
+    Friend WithEvents B_Gold_Add As System.Windows.Forms.Button
+    Friend WithEvents BP_Gold_Import As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_Gold As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents T_Weight As System.Windows.Forms.TextBox
+    Friend WithEvents CB_Stock_Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents DG_Gems As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents BP_Gems_Import As System.Windows.Forms.Button
+    Friend WithEvents T_Cost_Price_Stones As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents CB_Approximate_Weight As System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class Frm_Operations_Repair_Order
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TP_Details As System.Windows.Forms.TabPage
+    Friend WithEvents P_Product As System.Windows.Forms.Panel
+    Friend WithEvents P_Product_Totals As System.Windows.Forms.Panel
+    Friend WithEvents DG_DROP As System.Windows.Forms.DataGridView
+    Friend WithEvents DG_Temp As System.Windows.Forms.DataGridView
+    Friend WithEvents T_Total_Selling_Price As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents T_Total_Cost_Price As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents T_Additional_Cost As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents T_Weight_Gold As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents T_Weight_Diamonds As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_Stones As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_Diamonds As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_Labor As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents CB_Product_Status As System.Windows.Forms.ComboBox
+    Friend WithEvents P_Product_Details As System.Windows.Forms.Panel
+    Friend WithEvents T_Item_Cost_Price As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents T_Supplier_Gold_24 As System.Windows.Forms.TextBox
+    Friend WithEvents L_Equiv_995 As System.Windows.Forms.Label
+    Friend WithEvents T_Supplier_USD As System.Windows.Forms.TextBox
+    Friend WithEvents L_AMT As System.Windows.Forms.Label
+    Friend WithEvents T_Weight_After As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents CB_Status As System.Windows.Forms.ComboBox
+    Friend WithEvents T_Weight_Before As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents DTP_Start_Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CB_Type_Of_Service As System.Windows.Forms.ComboBox
+    Friend WithEvents T_Supplier_Name As System.Windows.Forms.TextBox
+    Friend WithEvents DG_Product_Details As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewButtonColumn1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents P_Details As System.Windows.Forms.Panel
+    Friend WithEvents T_Client_Name As System.Windows.Forms.TextBox
+    Friend WithEvents PB_Gallery1 As System.Windows.Forms.PictureBox
+    Friend WithEvents T_Ref_Number As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents T_Description As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents T_QTY As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TC_Production As TabControl
+End Class

@@ -1,0 +1,61 @@
+Partial Class Frm_Operations_Repair_Order
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TP_Summary As System.Windows.Forms.TabPage
+    Friend WithEvents B_New As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents DG_Products As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents CB_Return As System.Windows.Forms.CheckBox
+    Friend WithEvents T_Supplier_Gold_18 As System.Windows.Forms.TextBox
+    Friend WithEvents L_Supp_18 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents T_Item_Selling_Price_USD As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents T_MO_ID_Filter As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents T_Name_Mobile As System.Windows.Forms.TextBox
+    Friend WithEvents BP_Capture_Image As System.Windows.Forms.Button
+    Friend WithEvents BP_Browse As System.Windows.Forms.Button
+    Friend WithEvents B_Close1 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents B_Delete_Product As System.Windows.Forms.Button
+    Friend WithEvents BP_Load_Client As System.Windows.Forms.Button
+    Friend WithEvents BP_Select As System.Windows.Forms.Button
+    Friend WithEvents CB_Send_SMS As System.Windows.Forms.CheckBox
+    Friend WithEvents T_Weight_Before2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents T_Estimated_Selling_Price As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents T_Deposit As System.Windows.Forms.TextBox
+    Friend WithEvents B_Cash_Deposit As System.Windows.Forms.Button
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents CB_Supplier As System.Windows.Forms.ComboBox
+    Friend WithEvents T_Serial_Number As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents L_Warehouse As System.Windows.Forms.Label
+    Friend WithEvents CB_Warehouse As System.Windows.Forms.ComboBox
+    Friend WithEvents B_Update_Status_Online As System.Windows.Forms.Button
+    Friend WithEvents CB_Status_Online As System.Windows.Forms.CheckBox
+    Friend WithEvents B_Post_Status As System.Windows.Forms.Button
+    Friend WithEvents DG_Status As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewButtonColumn2 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DTP_Expected_Delivery_Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents CB_SMS_Notification As System.Windows.Forms.CheckBox
+    Friend WithEvents CB_Email_Notification As System.Windows.Forms.CheckBox
+    Friend WithEvents PB_QR_CODE As System.Windows.Forms.PictureBox
+    Friend WithEvents P_CASH_DEPOSIT As System.Windows.Forms.Panel
+    Friend WithEvents P_RED_GREEN As System.Windows.Forms.Panel
+    Friend WithEvents B_Print_Receipt As System.Windows.Forms.Button
+    Friend WithEvents B_Save_Close As System.Windows.Forms.Button
+    Friend WithEvents P_SMS As System.Windows.Forms.Panel
+    Friend WithEvents RB_Total_Balance As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_Pickup As System.Windows.Forms.RadioButton
+    Friend WithEvents CB_Whatsapp_Notification As System.Windows.Forms.CheckBox
+    Friend WithEvents CB_Send_Whatsapp As System.Windows.Forms.CheckBox
+    Friend WithEvents CB_Category As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,101 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class Frm_Print_Client_Statement_With_Gold
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer()
+        Me.B_Email = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CrystalReportViewer1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.CrystalReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CrystalReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.CrystalReportViewer1.Margin = New System.Windows.Forms.Padding(4)
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(1164, 700)
+        Me.CrystalReportViewer1.TabIndex = 0
+        Me.CrystalReportViewer1.ToolPanelView = CrystalDecisions.Windows.Forms.ToolPanelViewType.None
+        '
+        'B_Email
+        '
+        Me.B_Email.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Email.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.B_Email.FlatAppearance.BorderSize = 0
+        Me.B_Email.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Email.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Email.ForeColor = System.Drawing.Color.White
+        Me.B_Email.Location = New System.Drawing.Point(624, 0)
+        Me.B_Email.BackColor = System.Drawing.Color.Gray
+        Me.B_Email.Margin = New System.Windows.Forms.Padding(4)
+        Me.B_Email.Name = "B_Email"
+        Me.B_Email.Size = New System.Drawing.Size(175, 49)
+        Me.B_Email.TabIndex = 18651
+        Me.B_Email.Text = "EMAIL STATEMENT"
+        Me.B_Email.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.B_Email.UseCompatibleTextRendering = True
+        Me.B_Email.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.Button1.FlatAppearance.BorderSize = 0
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(823, 0)
+        Me.Button1.BackColor = System.Drawing.Color.Gray
+        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(175, 49)
+        Me.Button1.TabIndex = 18653
+        Me.Button1.Text = "EXPORT TO PDF"
+        Me.Button1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.Button1.UseCompatibleTextRendering = True
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Frm_Print_Client_Statement_With_Gold
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1164, 700)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.B_Email)
+        Me.Controls.Add(Me.CrystalReportViewer1)
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "Frm_Print_Client_Statement_With_Gold"
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Print Client Statement With Gold"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents B_Email As Button
+    Friend WithEvents Button1 As Button
+End Class

@@ -1,0 +1,93 @@
+Imports System.Data.SqlClient
+Imports CrystalDecisions.CrystalReports.Engine
+Public Class Frm_Print_Daily_Summary
+
+    Dim sql As String
+    Dim con As SqlConnection
+    Dim cmd As SqlCommand
+    Dim adp As SqlDataAdapter
+    Private objDataView As DataView
+    Private objXrpFilter As New CR_End_Day_Summary
+    ''' <summary>
+    ''' Loading also exports and mails the report and then closes the form, so opening it is enough
+    ''' to send the daily summary.
+    ''' </summary>
+    Private Sub Frm_Print_Daily_Summary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
+        ControlCustomizer.LayoutConfigFromMain(Me)
+
+        con = New SqlConnection()
+        ' The connection string is whichever app setting comes first, so the order of entries in
+        ' the config file matters.
+        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Get(0)
+        Dim daMasterData As New SqlDataAdapter
+        Dim sql As New SqlDataAdapter
+        daMasterData.SelectCommand = New SqlClient.SqlCommand
+        daMasterData.SelectCommand.Connection = con
+
+        daMasterData.SelectCommand.CommandText = "select * from End_Day_Summary_Status
+                    where Operation_Day=@Operation_Day "
+        ' Only rows for the current operation day are loaded into the report.
+        daMasterData.SelectCommand.Parameters.AddWithValue("@Operation_Day", Frm_Main.Operation_Day)
+        Dim xtrasmalldataset = New DataSet3
+        ' Lets Fill load rows that break the typed DataSet3 constraints instead of throwing.
+        xtrasmalldataset.EnforceConstraints = False
+        daMasterData.Fill(xtrasmalldataset, "End_Day_Summary_Status")
+        objDataView = New DataView(xtrasmalldataset.Tables("End_Day_Summary_Status"))
+        objXrpFilter.SetDataSource(objDataView)
+        CrystalReportViewer1.ReportSource = objXrpFilter
+        Me.CrystalReportViewer1.Refresh()
+        CrystalReportViewer1.RefreshReport()
+        Send_Email()
+    End Sub
+    Sub Send_Email()
+        Dim destinationDir As String = "C:\Backoffice\End_Day_Summary_Report\"
+        If Not System.IO.Directory.Exists(destinationDir) Then System.IO.Directory.CreateDirectory(destinationDir)
+        ' Today has no time of day, so the name always ends in "000000" and every export on the
+        ' same day uses the same file name.
+        Dim file_name_date As String = Today.ToString("yyyyMMddHHmmss")
+        destinationDir = "C:\Backoffice\End_Day_Summary_Report\END_DAY_" & file_name_date & ".pdf"
+        Try
+            Dim CrDiskFileDestinationOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions()
+            Dim CrFormatTypeOptions As New CrystalDecisions.Shared.PdfRtfWordFormatOptions()
+            Dim CrExportOptions As CrystalDecisions.Shared.ExportOptions
+            CrDiskFileDestinationOptions.DiskFileName = destinationDir
+            CrExportOptions = objXrpFilter.ExportOptions
+            With CrExportOptions
+                .ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                .ExportFormatType = CrystalDecisions.Shared.ExportFormatType.PortableDocFormat
+                .DestinationOptions = CrDiskFileDestinationOptions
+                .FormatOptions = CrFormatTypeOptions
+            End With
+            objXrpFilter.Export()
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+        End Try
+        Dim subject As String = Frm_Main.Business_Name & " - End Day Summary Report"
+
+
+        sql = "Select Email from email_library "
+        cmd = New SqlCommand(sql, con)
+        adp = New SqlDataAdapter(cmd)
+
+        Dim dt = New DataTable()
+        ' Fill leaves a connection it finds open still open, so it is closed explicitly below.
+        con.Open()
+        adp.SelectCommand.ExecuteNonQuery()
+        adp.Fill(dt)
+        con.Close()
+
+        Dim i As Integer = 0
+        Try
+            ' An empty mailing list makes Rows(0) throw and the empty Catch ends the loop; the
+            ' first failed send also skips every later address.
+            Do
+                C_Send_Email.Fn_Send_Email("1", subject, "", destinationDir, dt.Rows(i).ItemArray(0).ToString)
+                i += 1
+            Loop Until i = dt.Rows.Count
+        Catch
+        End Try
+
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,170 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+
+Public Class Frm_Print_Expenses_Dynamic
+
+    Private objDataView As DataView
+    Private objXrpFilter As New ReportDocument
+    Dim con As SqlConnection
+    Public receiver As String
+    Public frm As String
+    Dim sql As String
+    Dim cmd As SqlCommand
+    Dim adp As SqlDataAdapter
+    Public WS_ID As String
+
+    Private Sub Frm_Print_Expenses_Dynamic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
+        ControlCustomizer.LayoutConfigFromMain(Me)
+        Cls_Other_Functions.ApplyHoverTranslations(Me)
+
+        con = New SqlConnection
+        ' This is the first appSettings entry by position, so reordering the config changes the
+        ' database used.
+        con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Item(0)
+
+        Dim criteria As String
+        Dim oDA As New SqlDataAdapter, oDADetails As New SqlDataAdapter
+        oDA.SelectCommand = New SqlCommand
+        oDA.SelectCommand.Connection = con
+
+        criteria = "select * from Z_Expenses "
+
+        oDA.SelectCommand.CommandText = criteria
+        Dim ds As DataSet2
+        ds = New DataSet2
+        oDA.Fill(ds, "Expenses")
+
+        objDataView = New DataView(ds.Tables("Expenses"))
+
+        ' The path is Location and Expense_Report joined with no separator, so Location must end
+        ' with a backslash. Only the first row is read.
+        objXrpFilter.Load(Frm_Main.ds_CrystalReports.Rows(0).Item("Location") + Frm_Main.ds_CrystalReports.Rows(0).Item("Expense_Report"))
+        objXrpFilter.SetDataSource(objDataView)
+        Me.CrystalReportViewer1.ReportSource = objXrpFilter
+        Me.CrystalReportViewer1.Refresh()
+        Me.CrystalReportViewer1.RefreshReport()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+
+        Export_Report()
+        ' The folder opens even when the export above failed.
+        System.Diagnostics.Process.Start("C:\Backoffice\Expenses_Report")
+
+    End Sub
+
+    Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
+
+        Send_Email()
+
+    End Sub
+
+    Public Sub Export_Report()
+        Dim dir As String
+        Dim buffer As String
+        dir = "C:\Backoffice\Expenses_Report\"
+
+        'If the directory Doesn't Exist, Create IT!!!
+        If Not System.IO.Directory.Exists(dir) Then
+            System.IO.Directory.CreateDirectory(dir)
+        End If
+
+        ' The 14-digit stamp comes only from Operation_Day. When it holds no time part, HHmmss
+        ' gives "000000", so every export on one operation day overwrites the same file.
+        buffer = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+
+        dir = "C:\Backoffice\Expenses_Report\Exp_" & buffer & ".pdf"
+
+        Try
+            Dim oExportOptions As ExportOptions
+            Dim oDiskOpt As New DiskFileDestinationOptions
+            Dim oDocOpt As New PdfRtfWordFormatOptions
+            oDiskOpt.DiskFileName = dir
+            oExportOptions = objXrpFilter.ExportOptions
+            With oExportOptions
+                .ExportDestinationType = ExportDestinationType.DiskFile
+                .ExportFormatType = ExportFormatType.PortableDocFormat
+                .DestinationOptions = oDiskOpt
+                .FormatOptions = oDocOpt
+            End With
+            objXrpFilter.Export()
+
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+        End Try
+    End Sub
+
+    Public Sub Send_Email()
+        Dim dir As String
+        Dim buffer As String
+        dir = "C:\Backoffice\Expenses_Report\"
+
+        'If the directory Doesn't Exist, Create IT!!!
+        If Not System.IO.Directory.Exists(dir) Then
+            System.IO.Directory.CreateDirectory(dir)
+        End If
+
+        buffer = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+
+        dir = "C:\Backoffice\Expenses_Report\Exp_" & buffer & ".pdf"
+
+        Try
+            Dim oExportOptions As ExportOptions
+            Dim oDiskOpt As New DiskFileDestinationOptions
+            Dim oDocOpt As New PdfRtfWordFormatOptions
+            oDiskOpt.DiskFileName = dir
+            oExportOptions = objXrpFilter.ExportOptions
+            With oExportOptions
+                .ExportDestinationType = ExportDestinationType.DiskFile
+                .ExportFormatType = ExportFormatType.PortableDocFormat
+                .DestinationOptions = oDiskOpt
+                .FormatOptions = oDocOpt
+            End With
+            ' A fresh export runs before mailing. If it fails, the message is shown and the mails
+            ' still go out with this path attached.
+            objXrpFilter.Export()
+
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+        End Try
+
+        ' sending E-mail 
+        Dim BODY As String = Frm_Main.Sender_ID + " - Expenses Report"
+        Dim e As Integer
+
+        sql = "Select Email from email_library "
+        cmd = New SqlCommand(sql, con)
+        adp = New SqlDataAdapter(cmd)
+        Dim dt As New DataTable
+        con.Open()
+        adp.SelectCommand.ExecuteNonQuery()
+        adp.Fill(dt)
+        con.Close()
+
+        e = 0
+
+        Try
+            ' The body runs before the count is checked, so with no addresses Rows(0) throws. The
+            ' empty Catch ends the loop, and a failed send skips every later address.
+            Do
+
+                Call C_Send_Email.Fn_Send_Email("1", BODY, "", dir, dt.Rows(e).ItemArray(0).ToString)
+
+                e += 1
+            Loop Until e = dt.Rows.Count
+
+        Catch ex As Exception
+
+        End Try
+
+        ' The form closes once mailing ends, whether or not any mail was sent.
+        Me.Close()
+
+    End Sub
+
+End Class

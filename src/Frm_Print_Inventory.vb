@@ -1,0 +1,626 @@
+Imports System.Data.SqlClient
+Imports System.Configuration
+Imports System.IO
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.CrystalReports.Engine
+
+
+''' <summary>
+''' Print preview for inventory reports. It holds one Crystal report object per layout, and all are
+''' filled from one query run in Load.
+''' </summary>
+Public Class Frm_Print_Inventory
+    Dim sql As String
+    Dim con As SqlConnection
+    Dim cmd As SqlCommand
+    Dim adp As SqlDataAdapter
+    Dim Line1, Line2, Line3, Line4, Line5, Line6 As String
+    Dim objDataView As DataView
+    Dim objXrpFilter As New CR_Inventory
+    Dim objXrpFilter1 As New CR_Inventory_No_Image
+    Dim objXrpFilter2 As New CR_Inventory_Catalog
+    Dim objXrpFilter2_DB As New CR_Inventory_Catalog_DB
+
+    Dim objXrpFilter4 As New CR_Inventory_Catalog_No_Price
+    Dim objXrpFilter4_DB As New CR_Inventory_Catalog_No_Price_DB
+    Dim objXrpFilter3 As New CR_Invoice_No_Image_Drarilin
+    Dim objXrpFilter5 As New CR_Inventory_Report_Gold
+    Dim objXrpFilter_Catalog_Images4 As New CR_Inventory_Catalog_Images4
+
+    Dim objXrpFilter_Catalog_Images4_Remarks As New CR_Inventory_Catalog_Images4_Remarks
+
+    Dim objXrpFilter_Catalog_PO As New CR_Inventory_Catalog_PO_New
+    Dim objXrpFilter_Catalog_ROW2 As New CR_Inventory_Catalog_2ROW
+    Dim objXrpFilter_Catalog_WS As New CR_Inventory_Catalog_WS
+    Dim objXrpFilter_Catalog_Customs As New CR_Inventory_Catalog_Customs
+    Dim objXrpFilter_Catalog_Lite As New CR_Catalog_Light
+    Dim objXrpFilter_Category As New CR_Inventory_Count_Category
+    Dim objXrpFilter_Catalog_ElriRex As New CR_Catalog_ElriRex
+
+    ''' <summary>
+    ''' Must be set before the form loads, because Load reads it to choose both the query and the
+    ''' report. Nothing or an unmatched value falls through to the plain query and CR_Inventory.
+    ''' </summary>
+    Public receiver As String
+
+    Private Sub Frm_Print_Inventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Call Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
+        Call ControlCustomizer.LayoutConfigFromMain(Me)
+        Call Cls_Other_Functions.ApplyHoverTranslations(Me)
+
+        con = New SqlConnection
+        Dim dtSch As SqlDataAdapter = New SqlDataAdapter()
+        Dim dtSchema As SqlDataAdapter = New SqlDataAdapter()
+
+        ' The connection string is taken by position as the first appSettings entry, so adding an
+        ' entry ahead of it changes the connection.
+        con.ConnectionString = ConfigurationManager.AppSettings.Get(0)
+
+        dtSch.SelectCommand = New SqlCommand()
+        dtSch.SelectCommand.Connection = con
+
+        If receiver = "Catalog Images4" Or receiver = "Catalog Images4 Remarks" Then
+            ' If(..., "") keeps a value on both parameters. A Nothing value passed to AddWithValue
+            ' is not sent, so the command fails for a missing parameter, and in SQL a NULL joined
+            ' with + turns the whole label NULL.
+            dtSch.SelectCommand.Parameters.AddWithValue("@TagDisplay", If(Frm_Main.Diamond_PO_Stones_Tag_Display, ""))
+            dtSch.SelectCommand.Parameters.AddWithValue("@TagPrefix", If(Frm_Main.Diamond_PO_Stones_Tag_Prefix, ""))
+            '--------------------------------------------Catalog Images3--------------------------------------
+            If Frm_Main.Group_Stones_By_Name.Trim = "1" Then
+                If Frm_Main.Diamond_PO_Stones_Tag_Show_Prefix = "1" Then
+                    ' Builds one summary label per stone group, such as abbreviation "RD", carat
+                    ' 1.25, @TagDisplay "ct", @TagPrefix "x" and 3 stones giving "RD 1.25 ct x3".
+                    ' CAST to char with no length gives char(30), so RTRIM strips the padding
+                    ' after the number.
+                    sql = "SELECT Temp.Abbreviation + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
+                        sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
+                    End If
+
+                    ' This variant filters stone rows on the Inv_ST_MID value held by the
+                    ' production maintenance form, not on each item's barcode, and groups by
+                    ' abbreviation only.
+                    dtSch.SelectCommand.Parameters.AddWithValue("@InvStMid", If(Frm_Operations_Inventory_Maintenance_Production.Inv_ST_MID, ""))
+                    ' Carat or Stones values that isnumeric rejects count as 0, so they add
+                    ' nothing to the sums instead of failing the float cast.
+                    sql += " 
+                        From
+                    (Select  SUM(CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END) as [Carat],
+                 SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(stones AS float) ELSE 0 END) as [Stones]
+                    , ISNULL(SS.Abbreviation,'')  as [Abbreviation]
+                		 FROM     Inventory_Stone_Details ID Left join Setup_Stone_Names SS On SS.Name = Id.Stone_Type       
+                        Where Inv_ST_MID =@InvStMid and ID.Delete_Flag ='0' 
+                        Group by Abbreviation
+                             ) as Temp
+                                Order by Temp.carat Desc "
+                Else
+                    ' Without the abbreviation prefix the groups are per Stone_Type, and the label
+                    ' starts with the carat total.
+                    sql = "SELECT RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
+                        sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
+                    End If
+
+                    sql += " 
+                        From
+                    (Select SUM(CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END) as [Carat], 
+                SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(Stones AS float) ELSE 0 END) as [Stones],
+                        Stone_Type
+                		 FROM     Inventory_Stone_Details ID
+                        Where ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+                        Group by Stone_Type  
+                        ) as Temp
+                       Order by Temp.carat Desc "
+                End If
+            ElseIf Frm_Main.Group_Stones_Label_Certificate_By_Type_Only.Trim = "0" Then
+                ' Reached only when stones are not grouped by name. Certificate_By_Type_Only = "0"
+                ' allows the clarity, color and certificate detail below, and any other value
+                ' falls to the last branch, which groups by abbreviation and cut prefix only.
+                If Frm_Main.Diamond_PO_Stones_Tag_Show_Prefix = "1" Then
+                    If Frm_Main.Barcode_Print_Cut_Prefix = "1" Then
+                        ' The cut prefix comes from Setup_Diamond_Cut and leads the label when
+                        ' Barcode_Print_Cut_Prefix is "1".
+                        sql = "SELECT Temp.Cut + ' ' + Temp.Abbreviation + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    Else
+                        sql = "SELECT Temp.Abbreviation + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    End If
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Specs = "1" Then
+                        sql += " + ' ' + Temp.Clarity + ' ' + Temp.Color "
+                    End If
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
+                        sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
+                    End If
+                    If Frm_Main.Group_Stones_Label_Certificate_By_Type.Trim = "1" Then
+                        ' One line per abbreviation, clarity, color, certificate and cut prefix,
+                        ' with carats and stones summed. The comma join on ID.Cut = SDC.Cut acts
+                        ' as an inner join, so stones whose cut has no Setup_Diamond_Cut row drop
+                        ' out. The left join to Setup_Stone_Names keeps stones without a name
+                        ' match, and ISNULL gives them an empty abbreviation.
+                        sql += " 
+                        From
+                    (Select  SUM(CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END) as [Carat],
+                Clarity ,Color, SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(stones AS float) ELSE 0 END) as [Stones]
+                    ,Certificate_Number, ISNULL(SS.Abbreviation,'')  as [Abbreviation],sdc.Prefix as [Cut]
+                		 FROM     Inventory_Stone_Details ID Left join Setup_Stone_Names SS On SS.Name = Id.Stone_Type, Setup_Diamond_Cut SDC       
+                        Where ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+                       and ID.Delete_Flag ='0' and ID.Cut=SDC.Cut
+                        Group by Abbreviation,Clarity,Color,Certificate_Number,sdc.Prefix
+                            ) as Temp
+                                
+                             Order by Temp.carat Desc "
+                    Else
+                        ' Each stone row stays separate here. The ORDER BY text is taken verbatim
+                        ' from Barcode_Print_Stone_Details_Order_By, so that setting must name
+                        ' columns of Temp.
+                        sql += " 
+                        From
+                    (Select  CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END as [Carat],
+                Clarity ,Color, CASE WHEN isnumeric(Stones) <> 0 THEN CAST(stones AS float) ELSE 0 END as [Stones]
+                    ,Certificate_Number, ISNULL(SS.Abbreviation,'')  as [Abbreviation],sdc.Prefix as [Cut],ID.ID
+                		 FROM     Inventory_Stone_Details ID Left join 
+                    Setup_Stone_Names SS On SS.Name = Id.Stone_Type  , Setup_Diamond_Cut SDC            
+                        Where ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+                        and ID.Delete_Flag ='0' and ID.Cut=SDC.Cut
+                                                       ) as Temp
+                            Order by  " & Frm_Main.Barcode_Print_Stone_Details_Order_By
+
+                    End If
+                Else
+                    ' Same grouping choices as above, but without the stone abbreviation in the
+                    ' label.
+                    If Frm_Main.Barcode_Print_Cut_Prefix = "1" Then
+                        sql = "SELECT Temp.Cut + ' '  + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    Else
+                        sql = "SELECT RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+                    End If
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Specs = "1" Then
+                        sql += " + ' ' + Temp.Clarity + ' ' + Temp.Color "
+                    End If
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
+                        sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
+                    End If
+                    If Frm_Main.Group_Stones_Label_Certificate_By_Type.Trim = "1" Then
+                        sql += " 
+                        From
+                    (Select SUM(CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END) as [Carat],Clarity ,Color, SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(Stones AS float) ELSE 0 END) as [Stones],
+                        Certificate_Number,Stone_Type,sdc.Prefix as [Cut]
+                		 FROM     Inventory_Stone_Details ID, Setup_Diamond_Cut SDC 
+                        Where                          ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+                         and ID.Delete_Flag ='0'  and ID.Cut=SDC.Cut
+                        Group by Stone_Type,Clarity,Color,Certificate_Number,sdc.Prefix 
+                                                           ) as Temp
+                       Order by Temp.carat Desc "
+                    Else
+                        sql += " 
+                        From
+                    (Select CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END as [Carat],Clarity ,Color,
+                CASE WHEN isnumeric(Stones) <> 0 THEN CAST(Stones AS float) ELSE 0 END as [Stones],
+                        Certificate_Number,Stone_Type,sdc.Prefix as [Cut],ID.ID
+                		 FROM     Inventory_Stone_Details ID, Setup_Diamond_Cut SDC 
+                        Where ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+                          and ID.Delete_Flag ='0'  and ID.Cut=SDC.Cut
+                       ) as Temp
+                                Order by  " & Frm_Main.Barcode_Print_Stone_Details_Order_By
+                    End If
+                End If
+            Else
+                ' Groups only by abbreviation and cut prefix, so clarity, color and certificate
+                ' are left out of the label.
+                If Frm_Main.Diamond_PO_Stones_Tag_Show_Prefix = "1" Then
+                    If Frm_Main.Barcode_Print_Cut_Prefix = "1" Then
+                        sql = "SELECT Temp.Cut + ' ' + Temp.Abbreviation + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    Else
+                        sql = "SELECT Temp.Abbreviation + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    End If
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
+                        sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
+                    End If
+                    sql += " 
+                        From
+                    (Select  SUM(CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END) as [Carat],
+                 SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(stones AS float) ELSE 0 END) as [Stones]
+                    , ISNULL(SS.Abbreviation,'')  as [Abbreviation],sdc.Prefix as [Cut]
+                		 FROM     Inventory_Stone_Details ID Left join Setup_Stone_Names SS On SS.Name = Id.Stone_Type , Setup_Diamond_Cut SDC     
+                        Where               ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+ and ID.Delete_Flag ='0'  and ID.Cut=SDC.Cut
+                        Group by Abbreviation,sdc.Prefix 
+                            ) as Temp
+                    Order by Temp.carat Desc "
+                Else
+                    If Frm_Main.Barcode_Print_Cut_Prefix = "1" Then
+                        sql = "SELECT Temp.Cut + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    Else
+                        sql = "SELECT RTRIM(cast(Temp.Carat as char)) + ' ' + @TagDisplay  "
+
+                    End If
+                    If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
+                        sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
+                    End If
+                    sql += " 
+                        From
+                    (Select SUM(CASE WHEN isnumeric(Carat) <> 0 THEN CAST(Carat AS float) ELSE 0 END) as [Carat], SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(Stones AS float) ELSE 0 END) as [Stones],
+                        Stone_Type,sdc.Prefix as [Cut] 
+                		 FROM     Inventory_Stone_Details ID , Setup_Diamond_Cut SDC     
+                        Where    ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
+ and ID.Delete_Flag ='0'  and ID.Cut=SDC.Cut
+                        Group by Stone_Type,sdc.Prefix
+                           ) as Temp
+                Order by Temp.carat Desc "
+                End If
+            End If
+
+            ' Pivots the item list into rows of four for the picture catalogue. ROW_NUMBER numbers
+            ' the items 1..n by ID, FLOOR((row_num - 1) / 4) puts each run of four into one output
+            ' row, and row_num % 4 picks the slot, with remainder 0 going to slot 4. For example,
+            ' items 5 to 8 give group 1, where 5 % 4 = 1 fills slot 1 and 8 % 4 = 0 fills slot 4.
+            ' MAX keeps the single non-null value per slot, so a last row with fewer than four
+            ' items leaves its trailing slots null. The stone text in sql is spliced in as the
+            ' derived table Temp, and Logo_Small is grouped so it can stay in the select list.
+            dtSch.SelectCommand.CommandText = "
+SELECT
+  Logo_Small,	
+  MAX(CASE WHEN row_num % 4 = 1 THEN [Barcode] END) AS Barcode1,
+  MAX(CASE WHEN row_num % 4 = 2 THEN [Barcode] END) AS Barcode2,
+  MAX(CASE WHEN row_num % 4 = 3 THEN [Barcode] END) AS Barcode3,
+  MAX(CASE WHEN row_num % 4 = 0 THEN [Barcode] END) AS Barcode4,
+  MAX(CASE WHEN row_num % 4 = 1 THEN [Description] END) AS Description1,
+  MAX(CASE WHEN row_num % 4 = 2 THEN [Description] END) AS Description2,
+  MAX(CASE WHEN row_num % 4 = 3 THEN [Description] END) AS Description3,
+  MAX(CASE WHEN row_num % 4 = 0 THEN [Description] END) AS Description4,
+  MAX(CASE WHEN row_num % 4 = 1 THEN CAST([Image_DB] AS VARBINARY(MAX)) END) AS Image1,
+  MAX(CASE WHEN row_num % 4 = 2 THEN CAST([Image_DB] AS VARBINARY(MAX)) END) AS Image2,
+  MAX(CASE WHEN row_num % 4 = 3 THEN CAST([Image_DB] AS VARBINARY(MAX)) END) AS Image3,
+  MAX(CASE WHEN row_num % 4 = 0 THEN CAST([Image_DB] AS VARBINARY(MAX)) END) AS Image4,
+  MAX(CASE WHEN row_num % 4 = 1 THEN [External_Ref_Number] END) AS External_Ref_Number1,
+  MAX(CASE WHEN row_num % 4 = 2 THEN [External_Ref_Number] END) AS External_Ref_Number2,
+  MAX(CASE WHEN row_num % 4 = 3 THEN [External_Ref_Number] END) AS External_Ref_Number3,
+  MAX(CASE WHEN row_num % 4 = 0 THEN [External_Ref_Number] END) AS External_Ref_Number4
+FROM (
+  SELECT 
+    [Logo_Small],
+    [Barcode],
+    [Description],
+    [Image_DB],
+     [External_Ref_Number],
+    ROW_NUMBER() OVER(ORDER BY ID) AS row_num
+  FROM 
+    [Z_Inventory],[Display], (" & sql & ") as Temp
+) AS subquery
+GROUP BY 
+  FLOOR((row_num - 1) / 4),Logo_Small
+
+                        "
+        Else
+            ' Display is comma-joined with no condition, so each inventory row appears once per
+            ' Display row.
+            dtSch.SelectCommand.CommandText = "select * from Z_Inventory,Display order by Barcode asc "
+        End If
+
+
+
+        Dim ds As New DataSet3
+        ' Fill opens and closes the connection itself when it is closed. The rows land in the
+        ' typed table named Z_Inventory, which the view below reads. For the Images4 reports that
+        ' table holds the four-per-row pivot, not one row per item.
+        dtSch.Fill(ds, "Z_Inventory")
+        objDataView = New DataView(ds.Tables("Z_Inventory"))
+        ' Every report object is bound to the same view, and only the one chosen below is shown.
+        objXrpFilter.SetDataSource(objDataView)
+        objXrpFilter1.SetDataSource(objDataView)
+        objXrpFilter2.SetDataSource(objDataView)
+        objXrpFilter2_DB.SetDataSource(objDataView)
+        objXrpFilter3.SetDataSource(objDataView)
+        objXrpFilter4.SetDataSource(objDataView)
+        objXrpFilter4_DB.SetDataSource(objDataView)
+        objXrpFilter5.SetDataSource(objDataView)
+        objXrpFilter_Catalog_PO.SetDataSource(objDataView)
+        objXrpFilter_Catalog_Images4.SetDataSource(objDataView)
+
+        objXrpFilter_Catalog_Images4_Remarks.SetDataSource(objDataView)
+
+        objXrpFilter_Catalog_ROW2.SetDataSource(objDataView)
+        objXrpFilter_Catalog_WS.SetDataSource(objDataView)
+        objXrpFilter_Catalog_Customs.SetDataSource(objDataView)
+        objXrpFilter_Catalog_Lite.SetDataSource(objDataView)
+
+        objXrpFilter_Catalog_ElriRex.SetDataSource(objDataView)
+
+        objXrpFilter_Category.SetDataSource(objDataView)
+
+        ' Exact string match on receiver. Any new report type needs a matching branch in
+        ' Button1_Click so that the export is the report on screen.
+        If receiver = "No Image" Then
+            If Frm_Main.Inventory_Report_Print_Template = "Drarilin" Then
+                CrystalReportViewer1.ReportSource = objXrpFilter3
+            Else
+                CrystalReportViewer1.ReportSource = objXrpFilter1
+            End If
+        ElseIf receiver = "Category" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Category
+        ElseIf receiver = "Catalog" Then
+            ' "DB" selects the layout that reads images stored in the database. Any other value
+            ' uses the file-image layout.
+            If Frm_Main.Images_Location = "DB" Then
+                CrystalReportViewer1.ReportSource = objXrpFilter2_DB
+            Else
+                CrystalReportViewer1.ReportSource = objXrpFilter2
+
+            End If
+
+        ElseIf receiver = "Gold Report" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter5
+        ElseIf receiver = "Catalog PO" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_PO
+        ElseIf receiver = "Catalog Images4" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_Images4
+
+        ElseIf receiver = "Catalog Images4 Remarks" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_Images4_Remarks
+
+        ElseIf receiver = "Catalog ROW2" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_ROW2
+        ElseIf receiver = "Catalog WS" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_WS
+        ElseIf receiver = "Catalog Customs" Then
+            CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_Customs
+        ElseIf receiver = "Catalog Lite" Then
+            ' Exact match on the configured business name switches to its own catalogue layout.
+            If Frm_Main.Business_Name = "ElriRex Jewelry" Then
+                CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_ElriRex
+            Else
+                CrystalReportViewer1.ReportSource = objXrpFilter_Catalog_Lite
+            End If
+
+        ElseIf receiver = "Catalog No Price" Then
+            ' Same "DB" rule as the Catalog branch, with the test written the other way round.
+            If Frm_Main.Images_Location <> "DB" Then
+                CrystalReportViewer1.ReportSource = objXrpFilter4
+            Else
+                CrystalReportViewer1.ReportSource = objXrpFilter4_DB
+            End If
+        Else
+            CrystalReportViewer1.ReportSource = objXrpFilter
+        End If
+        CrystalReportViewer1.Refresh()
+        CrystalReportViewer1.RefreshReport()
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' The file name is appended with no separator, so Invoice_Directory must end in a path
+        ' separator.
+        Dim D As String = Frm_Main.Invoice_Directory
+        If Not Directory.Exists(D) Then
+            Directory.CreateDirectory(D)
+        End If
+
+        ' yyyyMMddHHmmss gives a 14-digit stamp to the second, so the name changes only once per
+        ' second.
+        D += "CATALOG_" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
+        Try
+            Dim CrExportOptions As ExportOptions
+            Dim CrDiskFileDestinationOptions As New DiskFileDestinationOptions()
+            Dim CrFormatTypeOptions As New PdfRtfWordFormatOptions()
+            CrDiskFileDestinationOptions.DiskFileName = D
+            ' These branches repeat the receiver and setting choices made in Load, so the PDF
+            ' comes from the same report object the viewer shows.
+            If receiver = "No Image" Then
+                If Frm_Main.Inventory_Report_Print_Template = "Drarilin" Then
+                    With objXrpFilter3
+                        ' Destination, format and PDF options are set on the report's
+                        ' ExportOptions before Export reads them.
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                Else
+                    With objXrpFilter1
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                End If
+
+            ElseIf receiver = "Catalog PO" Then
+                With objXrpFilter_Catalog_PO
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+
+            ElseIf receiver = "Catalog Images4" Then
+                With objXrpFilter_Catalog_Images4
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+            ElseIf receiver = "Catalog Images4 Remarks" Then
+                With objXrpFilter_Catalog_Images4_Remarks
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+
+            ElseIf receiver = "Catalog ROW2" Then
+                With objXrpFilter_Catalog_ROW2
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+            ElseIf receiver = "Catalog WS" Then
+                With objXrpFilter_Catalog_WS
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+            ElseIf receiver = "Catalog Customs" Then
+                With objXrpFilter_Catalog_Customs
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+            ElseIf receiver = "Catalog Lite" Then
+                If Frm_Main.Business_Name = "ElriRex Jewelry" Then
+                    With objXrpFilter_Catalog_ElriRex
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                Else
+                    With objXrpFilter_Catalog_Lite
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                End If
+
+            ElseIf receiver = "Catalog" Then
+                If Frm_Main.Images_Location = "DB" Then
+                    With objXrpFilter2_DB
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+
+                Else
+                    With objXrpFilter2
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                End If
+            ElseIf receiver = "Catalog No Price" Then
+                If Frm_Main.Images_Location <> "DB" Then
+                    With objXrpFilter4
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                Else
+                    With objXrpFilter4_DB
+                        CrExportOptions = .ExportOptions
+                        With CrExportOptions
+                            .ExportDestinationType = ExportDestinationType.DiskFile
+                            .ExportFormatType = ExportFormatType.PortableDocFormat
+                            .DestinationOptions = CrDiskFileDestinationOptions
+                            .FormatOptions = CrFormatTypeOptions
+                        End With
+                        .Export()
+                    End With
+                End If
+
+
+            ElseIf receiver = "Gold Report" Then
+                With objXrpFilter5
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+
+            Else
+                With objXrpFilter
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+            End If
+
+
+        Catch ex As Exception
+            ' The full exception text is shown and the method goes on.
+            Cls_Other_Functions.LocalizedMsgBox(ex.ToString())
+        End Try
+
+        ' The folder opens in the shell even when the export failed, because this runs after the
+        ' Try block.
+        System.Diagnostics.Process.Start(Frm_Main.Invoice_Directory)
+
+    End Sub
+
+    Private Sub Frm_Print_Inventory_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Me.Dispose()
+        GC.Collect()
+    End Sub
+End Class

@@ -1,0 +1,68 @@
+Imports System.Data.SqlClient
+Imports System.Configuration
+
+Public Class Frm_Print_SO_Retail_Invoice
+    Public InvoiceID As String
+    Public file_name_dir As String
+    Public Email As String
+    Public Email_Flag As String
+    Public Bulk_ID As String
+    Public Total_SMS As String
+
+    Private objDataView As DataView
+    Private objXrpFilter As New CR_SO_Retail_Invoice()
+    Private con As SqlConnection
+    Public receiver As String
+
+    Private Sub Frm_Print_SO_Retail_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        con = New SqlConnection
+        ' Reads the first appSettings entry by position, so the order of the config entries
+        ' matters.
+        con.ConnectionString = ConfigurationManager.AppSettings.Get(0)
+
+        Dim da As New SqlDataAdapter
+        Dim JDA As New SqlDataAdapter()
+
+        da.SelectCommand = New SqlCommand
+        da.SelectCommand.Connection = con
+        da.SelectCommand.CommandText = "select * from Z_Special_Order_Invoice,Display "
+        Dim JDST As New DataSet2
+        ' Fill opens and closes the connection itself. Database errors are raised before the Try
+        ' and are not caught.
+        da.Fill(JDST, "Special_Order")
+        objDataView = New System.Data.DataView(JDST.Tables("Special_Order"))
+
+        objXrpFilter.SetDataSource(objDataView)
+
+        Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Try
+            ' Crystal_Report must end with a path separator, because the file name is appended to
+            ' it directly.
+            cr.Load(Frm_Main.Crystal_Report & "CR_SO_Retail_Invoice.rpt")
+            cr.SetDataSource(objDataView)
+            cr.Refresh()
+
+            Dim crPrintDocument As New System.Drawing.Printing.PrinterSettings
+            Dim crPageSetting As New System.Drawing.Printing.PageSettings
+            crPrintDocument.PrinterName = Frm_Main.Printer_Cashier
+
+            cr.PrintToPrinter(crPrintDocument, crPageSetting, False)
+
+            cr.Close()
+            cr.Dispose()
+
+            ' Closing during Load means the form never shows when printing succeeds.
+            Me.Close()
+
+        Catch ex As Exception
+            ' A load or print failure keeps the form open, showing the embedded report bound
+            ' earlier.
+            CrystalReportViewer1.ReportSource = objXrpFilter
+            CrystalReportViewer1.Refresh()
+
+            CrystalReportViewer1.RefreshReport()
+            cr.Close()
+            cr.Dispose()
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,345 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class Frm_Reports_Warehouses_Funds
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_Reports_Warehouses_Funds))
+        Me.T_Brought_Forward = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.DG_TEMP = New System.Windows.Forms.DataGridView()
+        Me.CB_Account = New System.Windows.Forms.ComboBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.DTP_From = New System.Windows.Forms.DateTimePicker()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DTP_TO = New System.Windows.Forms.DateTimePicker()
+        Me.DG = New System.Windows.Forms.DataGridView()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.B_Load = New System.Windows.Forms.Button()
+        Me.L_Warehouse = New System.Windows.Forms.Label()
+        Me.CB_Warehouse = New System.Windows.Forms.ComboBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.CB_Employee = New System.Windows.Forms.ComboBox()
+        CType(Me.DG_TEMP, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'T_Brought_Forward
+        '
+        Me.T_Brought_Forward.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.T_Brought_Forward.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.T_Brought_Forward.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.T_Brought_Forward.ForeColor = System.Drawing.Color.Red
+        Me.T_Brought_Forward.Location = New System.Drawing.Point(233, 132)
+        Me.T_Brought_Forward.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.T_Brought_Forward.Name = "T_Brought_Forward"
+        Me.T_Brought_Forward.Size = New System.Drawing.Size(257, 26)
+        Me.T_Brought_Forward.TabIndex = 2036
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.Black
+        Me.Label2.Location = New System.Drawing.Point(11, 135)
+        Me.Label2.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(194, 20)
+        Me.Label2.TabIndex = 2035
+        Me.Label2.Text = "BROUGHT FORWARD"
+        '
+        'DG_TEMP
+        '
+        Me.DG_TEMP.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG_TEMP.Location = New System.Drawing.Point(1541, 49)
+        Me.DG_TEMP.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.DG_TEMP.Name = "DG_TEMP"
+        Me.DG_TEMP.RowHeadersWidth = 57
+        Me.DG_TEMP.Size = New System.Drawing.Size(53, 30)
+        Me.DG_TEMP.TabIndex = 2034
+        Me.DG_TEMP.Visible = False
+        '
+        'CB_Account
+        '
+        Me.CB_Account.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CB_Account.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CB_Account.ForeColor = System.Drawing.Color.Black
+        Me.CB_Account.FormattingEnabled = True
+        Me.CB_Account.Items.AddRange(New Object() {"MONEY", "MONEY SECONDARY", "CHEQUES"})
+        Me.CB_Account.Location = New System.Drawing.Point(859, 55)
+        Me.CB_Account.Margin = New System.Windows.Forms.Padding(5)
+        Me.CB_Account.Name = "CB_Account"
+        Me.CB_Account.Size = New System.Drawing.Size(191, 27)
+        Me.CB_Account.TabIndex = 2032
+        Me.CB_Account.Text = "MONEY"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.Black
+        Me.Label5.Location = New System.Drawing.Point(855, 24)
+        Me.Label5.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(98, 20)
+        Me.Label5.TabIndex = 2033
+        Me.Label5.Text = "ACCOUNT"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.ForeColor = System.Drawing.Color.Black
+        Me.Label15.Location = New System.Drawing.Point(15, 14)
+        Me.Label15.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(61, 20)
+        Me.Label15.TabIndex = 2029
+        Me.Label15.Text = "FROM"
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'DTP_From
+        '
+        Me.DTP_From.CalendarForeColor = System.Drawing.Color.Navy
+        Me.DTP_From.CalendarTitleForeColor = System.Drawing.Color.Navy
+        Me.DTP_From.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DTP_From.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DTP_From.Location = New System.Drawing.Point(233, 16)
+        Me.DTP_From.Margin = New System.Windows.Forms.Padding(5)
+        Me.DTP_From.Name = "DTP_From"
+        Me.DTP_From.Size = New System.Drawing.Size(181, 26)
+        Me.DTP_From.TabIndex = 2028
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.Location = New System.Drawing.Point(15, 62)
+        Me.Label1.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(33, 20)
+        Me.Label1.TabIndex = 2031
+        Me.Label1.Text = "TO"
+        '
+        'DTP_TO
+        '
+        Me.DTP_TO.CalendarForeColor = System.Drawing.Color.Navy
+        Me.DTP_TO.CalendarTitleForeColor = System.Drawing.Color.Navy
+        Me.DTP_TO.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DTP_TO.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DTP_TO.Location = New System.Drawing.Point(233, 62)
+        Me.DTP_TO.Margin = New System.Windows.Forms.Padding(5)
+        Me.DTP_TO.Name = "DTP_TO"
+        Me.DTP_TO.Size = New System.Drawing.Size(181, 26)
+        Me.DTP_TO.TabIndex = 2030
+        '
+        'DG
+        '
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.BackgroundColor = System.Drawing.Color.White
+        Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DG.DefaultCellStyle = DataGridViewCellStyle1
+        Me.DG.Location = New System.Drawing.Point(7, 166)
+        Me.DG.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.DG.Name = "DG"
+        Me.DG.RowHeadersVisible = False
+        Me.DG.RowHeadersWidth = 57
+        Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DG.Size = New System.Drawing.Size(1441, 533)
+        Me.DG.TabIndex = 2027
+        '
+        'Button4
+        '
+        Me.Button4.BackColor = System.Drawing.Color.Gray
+        Me.Button4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button4.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(30, Byte), Integer), CType(CType(45, Byte), Integer))
+        Me.Button4.FlatAppearance.BorderSize = 0
+        Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button4.Font = New System.Drawing.Font("Gotham Bold", 10.2!)
+        Me.Button4.ForeColor = System.Drawing.Color.White
+        Me.Button4.Location = New System.Drawing.Point(19, 728)
+        Me.Button4.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(219, 54)
+        Me.Button4.TabIndex = 2039
+        Me.Button4.Text = "PRINT REPORT"
+        Me.Button4.UseVisualStyleBackColor = False
+        '
+        'Button5
+        '
+        Me.Button5.BackColor = System.Drawing.Color.Gray
+        Me.Button5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button5.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(30, Byte), Integer), CType(CType(45, Byte), Integer))
+        Me.Button5.FlatAppearance.BorderSize = 0
+        Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button5.Font = New System.Drawing.Font("Gotham Bold", 10.2!)
+        Me.Button5.ForeColor = System.Drawing.Color.White
+        Me.Button5.Location = New System.Drawing.Point(1229, 728)
+        Me.Button5.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(219, 54)
+        Me.Button5.TabIndex = 2038
+        Me.Button5.Text = "CLOSE"
+        Me.Button5.UseVisualStyleBackColor = False
+        '
+        'B_Load
+        '
+        Me.B_Load.BackColor = System.Drawing.Color.Gray
+        Me.B_Load.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Load.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(30, Byte), Integer), CType(CType(45, Byte), Integer))
+        Me.B_Load.FlatAppearance.BorderSize = 0
+        Me.B_Load.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Load.Font = New System.Drawing.Font("Gotham Bold", 10.2!)
+        Me.B_Load.ForeColor = System.Drawing.Color.White
+        Me.B_Load.Location = New System.Drawing.Point(860, 101)
+        Me.B_Load.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.B_Load.Name = "B_Load"
+        Me.B_Load.Size = New System.Drawing.Size(190, 54)
+        Me.B_Load.TabIndex = 2037
+        Me.B_Load.Text = "LOAD REPORT"
+        Me.B_Load.UseVisualStyleBackColor = False
+        '
+        'L_Warehouse
+        '
+        Me.L_Warehouse.AutoSize = True
+        Me.L_Warehouse.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L_Warehouse.ForeColor = System.Drawing.Color.Black
+        Me.L_Warehouse.Location = New System.Drawing.Point(539, 22)
+        Me.L_Warehouse.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.L_Warehouse.Name = "L_Warehouse"
+        Me.L_Warehouse.Size = New System.Drawing.Size(124, 20)
+        Me.L_Warehouse.TabIndex = 18686
+        Me.L_Warehouse.Text = "WAREHOUSE"
+        '
+        'CB_Warehouse
+        '
+        Me.CB_Warehouse.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
+        Me.CB_Warehouse.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CB_Warehouse.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.CB_Warehouse.ForeColor = System.Drawing.Color.Black
+        Me.CB_Warehouse.FormattingEnabled = True
+        Me.CB_Warehouse.Location = New System.Drawing.Point(544, 54)
+        Me.CB_Warehouse.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.CB_Warehouse.Name = "CB_Warehouse"
+        Me.CB_Warehouse.Size = New System.Drawing.Size(278, 28)
+        Me.CB_Warehouse.TabIndex = 18687
+        '
+        'Panel1
+        '
+        Me.Panel1.Location = New System.Drawing.Point(1274, 12)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(458, 127)
+        Me.Panel1.TabIndex = 18688
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.Location = New System.Drawing.Point(539, 102)
+        Me.Label3.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(196, 20)
+        Me.Label3.TabIndex = 18690
+        Me.Label3.Text = "FILTER BY EMPLOYEE"
+        '
+        'CB_Employee
+        '
+        Me.CB_Employee.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CB_Employee.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.CB_Employee.ForeColor = System.Drawing.Color.Black
+        Me.CB_Employee.FormattingEnabled = True
+        Me.CB_Employee.Location = New System.Drawing.Point(543, 127)
+        Me.CB_Employee.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.CB_Employee.Name = "CB_Employee"
+        Me.CB_Employee.Size = New System.Drawing.Size(279, 28)
+        Me.CB_Employee.TabIndex = 18689
+        '
+        'Frm_Reports_Warehouses_Funds
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(1811, 922)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.CB_Employee)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.L_Warehouse)
+        Me.Controls.Add(Me.CB_Warehouse)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.B_Load)
+        Me.Controls.Add(Me.T_Brought_Forward)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DG_TEMP)
+        Me.Controls.Add(Me.CB_Account)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.DTP_From)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DTP_TO)
+        Me.Controls.Add(Me.DG)
+        Me.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.Name = "Frm_Reports_Warehouses_Funds"
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Reports Warehouses Funds"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.DG_TEMP, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DG, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents B_Load As Button
+
+    Friend WithEvents T_Brought_Forward As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents DG_TEMP As DataGridView
+    Friend WithEvents CB_Account As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents DTP_From As DateTimePicker
+    Friend WithEvents Label1 As Label
+    Friend WithEvents DTP_TO As DateTimePicker
+    Friend WithEvents DG As DataGridView
+    Friend WithEvents L_Warehouse As Label
+    Friend WithEvents CB_Warehouse As ComboBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents CB_Employee As ComboBox
+End Class

@@ -1,0 +1,213 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Setup_Settings_Employees
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_Setup_Settings_Employees))
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.DG1 = New System.Windows.Forms.DataGridView()
+        Me.DG = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.T_Employee = New System.Windows.Forms.TextBox()
+        Me.B_Delete = New System.Windows.Forms.Button()
+        Me.B_Update = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        CType(Me.DG1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Button2
+        '
+        Me.Button2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button2.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.Button2.FlatAppearance.BorderSize = 0
+        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button2.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button2.ForeColor = System.Drawing.Color.White
+        Me.Button2.Location = New System.Drawing.Point(839, 434)
+        Me.Button2.BackColor = System.Drawing.Color.Gray
+        Me.Button2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(161, 56)
+        Me.Button2.TabIndex = 1916
+        Me.Button2.Text = "CLOSE"
+        Me.Button2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.Button2.UseCompatibleTextRendering = True
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'DG1
+        '
+        Me.DG1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG1.Location = New System.Drawing.Point(737, 20)
+        Me.DG1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.DG1.Name = "DG1"
+        Me.DG1.RowHeadersWidth = 51
+        Me.DG1.Size = New System.Drawing.Size(51, 65)
+        Me.DG1.TabIndex = 1912
+        Me.DG1.Visible = False
+        '
+        'DG
+        '
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.BackgroundColor = System.Drawing.Color.White
+        Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DG.DefaultCellStyle = DataGridViewCellStyle2
+        Me.DG.Location = New System.Drawing.Point(11, 75)
+        Me.DG.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.DG.Name = "DG"
+        Me.DG.RowHeadersVisible = False
+        Me.DG.RowHeadersWidth = 51
+        Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DG.Size = New System.Drawing.Size(718, 443)
+        Me.DG.TabIndex = 1911
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = ""
+        Me.Column1.MinimumWidth = 6
+        Me.Column1.Name = "Column1"
+        Me.Column1.Text = "Select Item"
+        Me.Column1.UseColumnTextForButtonValue = True
+        Me.Column1.Width = 25
+        '
+        'T_Employee
+        '
+        Me.T_Employee.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.T_Employee.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.T_Employee.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.T_Employee.ForeColor = System.Drawing.Color.Black
+        Me.T_Employee.Location = New System.Drawing.Point(22, 46)
+        Me.T_Employee.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.T_Employee.Name = "T_Employee"
+        Me.T_Employee.Size = New System.Drawing.Size(388, 26)
+        Me.T_Employee.TabIndex = 1909
+        '
+        'B_Delete
+        '
+        Me.B_Delete.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Delete.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.B_Delete.FlatAppearance.BorderSize = 0
+        Me.B_Delete.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Delete.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Delete.ForeColor = System.Drawing.Color.White
+        Me.B_Delete.Location = New System.Drawing.Point(839, 222)
+        Me.B_Delete.BackColor = System.Drawing.Color.Gray
+        Me.B_Delete.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.B_Delete.Name = "B_Delete"
+        Me.B_Delete.Size = New System.Drawing.Size(161, 56)
+        Me.B_Delete.TabIndex = 1915
+        Me.B_Delete.Text = "DELETE"
+        Me.B_Delete.UseVisualStyleBackColor = True
+        Me.B_Delete.Visible = False
+        '
+        'B_Update
+        '
+        Me.B_Update.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Update.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.B_Update.FlatAppearance.BorderSize = 0
+        Me.B_Update.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Update.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Update.ForeColor = System.Drawing.Color.White
+        Me.B_Update.Location = New System.Drawing.Point(839, 129)
+        Me.B_Update.BackColor = System.Drawing.Color.Gray
+        Me.B_Update.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.B_Update.Name = "B_Update"
+        Me.B_Update.Size = New System.Drawing.Size(161, 56)
+        Me.B_Update.TabIndex = 1914
+        Me.B_Update.Text = "UPDATE"
+        Me.B_Update.UseVisualStyleBackColor = True
+        Me.B_Update.Visible = False
+        '
+        'Button1
+        '
+        Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.Button1.FlatAppearance.BorderSize = 0
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(839, 16)
+        Me.Button1.BackColor = System.Drawing.Color.Gray
+        Me.Button1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(161, 56)
+        Me.Button1.TabIndex = 1913
+        Me.Button1.Text = "ADD"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.Location = New System.Drawing.Point(17, 20)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(103, 20)
+        Me.Label1.TabIndex = 1910
+        Me.Label1.Text = "EMPLOYEE"
+        '
+        'Frm_Setup_Settings_Employees
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(1062, 562)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.DG1)
+        Me.Controls.Add(Me.DG)
+        Me.Controls.Add(Me.T_Employee)
+        Me.Controls.Add(Me.B_Delete)
+        Me.Controls.Add(Me.B_Update)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Label1)
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Name = "Frm_Setup_Settings_Employees"
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Accounts Employees"
+        CType(Me.DG1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DG, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents DG1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DG As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents T_Employee As System.Windows.Forms.TextBox
+    Friend WithEvents B_Delete As System.Windows.Forms.Button
+    Friend WithEvents B_Update As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,60 @@
+Partial Class Frm_VELTENIX_APP_CONFIG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label67 As Label
+    Friend WithEvents B_SMS2_Name As Button
+    Friend WithEvents T_SMS2_Name As TextBox
+    Friend WithEvents Label66 As Label
+    Friend WithEvents B_SMS1_Name As Button
+    Friend WithEvents T_SMS1_Name As TextBox
+    Friend WithEvents Label65 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents TG_Export_Stock As Toggle
+    Friend WithEvents TG_Import_Stock As Toggle
+    Friend WithEvents TG_Migrated As Toggle
+    Friend WithEvents Label208 As Label
+    Friend WithEvents TG_Diamond_PO_Stones_Tag_Show_Prefix As Toggle
+    Friend WithEvents B_Repair_Order_Directory As Button
+    Friend WithEvents T_Repair_Order_Directory As TextBox
+    Friend WithEvents Label206 As Label
+    Friend WithEvents Label181 As Label
+    Friend WithEvents TG_Load_Grid_After_Inventory_Maintenance As Toggle
+    Friend WithEvents Label180 As Label
+    Friend WithEvents TG_Inv_Contain_Multiple_Wwarehouses As Toggle
+    Friend WithEvents Label179 As Label
+    Friend WithEvents TG_Bill_Repairs As Toggle
+    Friend WithEvents B_Diamond_PO_Ct_Tag_Prefix As Button
+    Friend WithEvents T_Diamond_PO_Ct_Tag_Prefix As TextBox
+    Friend WithEvents Label171 As Label
+    Friend WithEvents B_Diamond_PO_Stones_Tag_Prefix As Button
+    Friend WithEvents T_Diamond_PO_Stones_Tag_Prefix As TextBox
+    Friend WithEvents Label170 As Label
+    Friend WithEvents Label168 As Label
+    Friend WithEvents tg_Diamond_PO_Gold_Tag_Prefix_Display As Toggle
+    Friend WithEvents Label167 As Label
+    Friend WithEvents TG_Diamond_PO_Stones_Tag_Show_Stones As Toggle
+    Friend WithEvents Label166 As Label
+    Friend WithEvents TG_Diamond_PO_Stones_Tag_Show_Specs As Toggle
+    Friend WithEvents B_Diamond_PO_Stones_Tag_Display As Button
+    Friend WithEvents T_Diamond_PO_Stones_Tag_Display As TextBox
+    Friend WithEvents Label165 As Label
+    Friend WithEvents B_Diamond_PO_Gold_Tag_Display As Button
+    Friend WithEvents T_Diamond_PO_Gold_Tag_Display As TextBox
+    Friend WithEvents Label164 As Label
+    Friend WithEvents B_Diamond_PO_Other7 As Button
+    Friend WithEvents T_Diamond_PO_Other7 As TextBox
+    Friend WithEvents Label153 As Label
+    Friend WithEvents B_Diamond_PO_Other6 As Button
+    Friend WithEvents T_Diamond_PO_Other6 As TextBox
+    Friend WithEvents Label152 As Label
+    Friend WithEvents B_Diamond_PO_Other5 As Button
+    Friend WithEvents T_Diamond_PO_Other5 As TextBox
+    Friend WithEvents Label151 As Label
+    Friend WithEvents B_Diamond_PO_Other4 As Button
+    Friend WithEvents T_Diamond_PO_Other4 As TextBox
+    Friend WithEvents Label150 As Label
+    Friend WithEvents B_Diamond_PO_Other3 As Button
+    Friend WithEvents T_Diamond_PO_Other3 As TextBox
+
+End Class

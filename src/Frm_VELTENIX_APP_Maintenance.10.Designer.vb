@@ -1,0 +1,64 @@
+Partial Class Frm_VELTENIX_APP_Maintenance
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents Button31 As Button
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents T_PORT_READER As TextBox
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Button34 As Button
+    Friend WithEvents Button33 As Button
+    Friend WithEvents T_Weight As TextBox
+    Friend WithEvents Button36 As Button
+    Friend WithEvents Button35 As Button
+    Friend WithEvents L_Connection As Label
+    Friend WithEvents Timer_Scale As Timer
+    Friend WithEvents Button37 As Button
+    Friend WithEvents Button38 As Button
+    Friend WithEvents Button39 As Button
+    Friend WithEvents T_SALES_SMS_TEMPLATE As TextBox
+    Friend WithEvents B_UPDATE_SALES_SMS_TEMPLATE As Button
+    Friend WithEvents Button40 As Button
+    Friend WithEvents Button41 As Button
+    Friend WithEvents T_Secondary_Currency_PO_Labor_Increase As TextBox
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Button44 As Button
+    Friend WithEvents Button43 As Button
+    Friend WithEvents T_Allowed_Flat_Discount_Sales_Order_Gold As TextBox
+    Friend WithEvents Button45 As Button
+    Friend WithEvents T_Application_Update_Location As TextBox
+    Friend WithEvents Button46 As Button
+    Friend WithEvents T_DownLoad_Location As TextBox
+    Friend WithEvents Button47 As Button
+    Friend WithEvents PB_Gallery1 As PictureBox
+    Friend WithEvents Button48 As Button
+    Friend WithEvents Button49 As Button
+    Friend WithEvents Button50 As Button
+    Friend WithEvents B_View_Images As Button
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents Label9 As Label
+    Friend WithEvents CB_Integration_Type As ComboBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents T_Integration_Key As TextBox
+    Friend WithEvents B_Website_Update As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents T_Integration_URL As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents T_Integration_Secret As TextBox
+    Friend WithEvents CB_Website_Integration As CheckBox
+    Friend WithEvents TG_Sales_Simulation As Toggle
+    Friend WithEvents Label38 As Label
+    Friend WithEvents TG_Production_Module2 As Toggle
+    Friend WithEvents Label12 As Label
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents B_Decrypt As Button
+    Friend WithEvents Label14 As Label
+    Friend WithEvents T_Key2 As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents T_Key1 As TextBox
+    Friend WithEvents B_Encrypt As Button
+    Friend WithEvents B_Sales_Archive_Query As Button
+    Friend WithEvents T_Sales_Archive_Query As TextBox
+    Friend WithEvents VELTENIX_CONFIG As TabPage
+    Friend WithEvents B_Sender_ID As Button
+End Class

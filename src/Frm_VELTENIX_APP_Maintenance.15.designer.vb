@@ -1,0 +1,65 @@
+Partial Class Frm_VELTENIX_APP_Maintenance
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TG_Future_Payments_Reminder As Toggle
+    Friend WithEvents B_Rappaprt_Password As System.Windows.Forms.Button
+    Friend WithEvents T_Rappaprt_Password As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents B_Rappaprt_User_Name As System.Windows.Forms.Button
+    Friend WithEvents T_Rappaprt_User_Name As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents B_Gem_Shapes As System.Windows.Forms.Button
+    Friend WithEvents T_Gem_Shapes As System.Windows.Forms.TextBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents TG_Retrieve_Rappaport_Price_Automatically As Toggle
+    Friend WithEvents B_SMTP_Server As System.Windows.Forms.Button
+    Friend WithEvents T_SMTP_Server As System.Windows.Forms.TextBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents TG_Payroll_Module As Toggle
+    Friend WithEvents B_Sales_Order_Inventory_Default As System.Windows.Forms.Button
+    Friend WithEvents T_Sales_Order_Inventory_Default As System.Windows.Forms.TextBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents TG_Client_Voucher_Extra_Copy As Toggle
+    Friend WithEvents B_Supplier_Image_Directory As System.Windows.Forms.Button
+    Friend WithEvents T_Supplier_Image_Directory As System.Windows.Forms.TextBox
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents TG_Certificate_No_Layout As Toggle
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents TG_Override_Exchange_Rate As Toggle
+    Friend WithEvents B_Invoice_Directory As System.Windows.Forms.Button
+    Friend WithEvents T_Invoice_Directory As System.Windows.Forms.TextBox
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents B_Email_Password As System.Windows.Forms.Button
+    Friend WithEvents T_Email_Password As System.Windows.Forms.TextBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents B_Email_User As System.Windows.Forms.Button
+    Friend WithEvents T_Email_User As System.Windows.Forms.TextBox
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents B_SMTP_Port As System.Windows.Forms.Button
+    Friend WithEvents T_SMTP_Port As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents B_Main_Currency_Label As System.Windows.Forms.Button
+    Friend WithEvents T_Main_Currency_Label As System.Windows.Forms.TextBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents B_Secondary_Currency_Label As System.Windows.Forms.Button
+    Friend WithEvents T_Secondary_Currency_Label As System.Windows.Forms.TextBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents TG_Secondary_Currency_Feature As Toggle
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents TG_Print_Invoice As Toggle
+    Friend WithEvents B_Diamond_PO_Ct_Tag_Prefix As System.Windows.Forms.Button
+    Friend WithEvents T_Diamond_PO_Ct_Tag_Prefix As System.Windows.Forms.TextBox
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents B_Diamond_PO_Stones_Tag_Prefix As System.Windows.Forms.Button
+    Friend WithEvents T_Diamond_PO_Stones_Tag_Prefix As System.Windows.Forms.TextBox
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class Frm_VELTENIX_APP_Maintenance
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Diamond_PO_Other2 As Button
+    Friend WithEvents T_Diamond_PO_Other2 As TextBox
+    Friend WithEvents Label148 As Label
+    Friend WithEvents B_Diamond_PO_Other1 As Button
+    Friend WithEvents T_Diamond_PO_Other1 As TextBox
+    Friend WithEvents Label147 As Label
+    Friend WithEvents Label146 As Label
+    Friend WithEvents TG_Inventory_PO_Secondary_Currency As Toggle
+    Friend WithEvents B_Barcode_Label_Repairs As Button
+    Friend WithEvents T_Barcode_Label_Repairs As TextBox
+    Friend WithEvents Label145 As Label
+    Friend WithEvents Label144 As Label
+    Friend WithEvents TG_Repair_Print_Tag_Automatic As Toggle
+    Friend WithEvents B_Images_Location As Button
+    Friend WithEvents T_Images_Location As TextBox
+    Friend WithEvents Label142 As Label
+    Friend WithEvents Label141 As Label
+    Friend WithEvents TG_Production_Multiple_Qty_Handling As Toggle
+    Friend WithEvents Label140 As Label
+    Friend WithEvents TG_Repair_Auto_Supp_Gold_Calc As Toggle
+    Friend WithEvents Label139 As Label
+    Friend WithEvents TG_Supplier_Default_Currency As Toggle
+    Friend WithEvents Label138 As Label
+    Friend WithEvents TG_Single_Product As Toggle
+    Friend WithEvents B_VAT_Type As Button
+    Friend WithEvents T_VAT_Type As TextBox
+    Friend WithEvents Label137 As Label
+    Friend WithEvents Label135 As Label
+    Friend WithEvents TG_Inventory_Add_Deduct_Maintenance As Toggle
+    Friend WithEvents Label134 As Label
+    Friend WithEvents TG_Repair_SMS_Automatic As Toggle
+    Friend WithEvents B_Application_Location As Button
+    Friend WithEvents T_Application_Location As TextBox
+    Friend WithEvents Label133 As Label
+    Friend WithEvents Label132 As Label
+    Friend WithEvents TG_Split_Charges As Toggle
+    Friend WithEvents B_Currency_Control As Button
+    Friend WithEvents T_Currency_Control As TextBox
+    Friend WithEvents Label131 As Label
+    Friend WithEvents TG_Services_Module As Toggle
+    Friend WithEvents Label143 As Label
+    Friend WithEvents TG_Quotation As Toggle
+    Friend WithEvents Label136 As Label
+    Friend WithEvents Label180 As Label
+    Friend WithEvents TG_Inv_Contain_Multiple_Wwarehouses As Toggle
+    Friend WithEvents Label179 As Label
+    Friend WithEvents TG_Bill_Repairs As Toggle
+    Friend WithEvents B_Gold_Ounce_Buying_Downlift As Button
+    Friend WithEvents T_Gold_Ounce_Buying_Downlift As TextBox
+    Friend WithEvents Label178 As Label
+    Friend WithEvents B_Gold_Ounce_Selling_Uplift As Button
+    Friend WithEvents T_Gold_Ounce_Selling_Uplift As TextBox
+    Friend WithEvents Label177 As Label
+    Friend WithEvents Label174 As Label
+    Friend WithEvents TG_PO_Cost_To_Supplier As Toggle
+    Friend WithEvents Label173 As Label
+    Friend WithEvents TG_Print_Invoice_A4 As Toggle
+    Friend WithEvents Label181 As Label
+
+End Class

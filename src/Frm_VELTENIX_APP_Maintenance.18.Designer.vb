@@ -1,0 +1,67 @@
+Partial Class Frm_VELTENIX_APP_Maintenance
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TG_Load_Grid_After_Inventory_Maintenance As Toggle
+    Friend WithEvents Label182 As Label
+    Friend WithEvents TG_Sales_VAT_Calculations As Toggle
+
+    Friend WithEvents B_Google_Drive As Button
+    Friend WithEvents T_Google_Drive As TextBox
+    Friend WithEvents Label185 As Label
+    Friend WithEvents B_MDF As Button
+    Friend WithEvents T_MDF As TextBox
+    Friend WithEvents Label184 As Label
+    Friend WithEvents B_LDF As Button
+    Friend WithEvents T_LDF As TextBox
+    Friend WithEvents Label183 As Label
+    Friend WithEvents B_USB_Drive As Button
+    Friend WithEvents T_USB_Drive As TextBox
+    Friend WithEvents Label176 As Label
+    Friend WithEvents B_Source As Button
+    Friend WithEvents T_Source As TextBox
+    Friend WithEvents Label175 As Label
+    Friend WithEvents Label193 As Label
+    Friend WithEvents TG_Allow_Zero_Gold_Prduction As Toggle
+    Friend WithEvents Label192 As Label
+    Friend WithEvents TG_Quote_Management As Toggle
+    Friend WithEvents Label191 As Label
+    Friend WithEvents TG_Inventory_Warehouses As Toggle
+    Friend WithEvents Label190 As Label
+    Friend WithEvents TG_Daily_Summary_Transactions As Toggle
+    Friend WithEvents Label189 As Label
+    Friend WithEvents TG_Inventory_Validation As Toggle
+    Friend WithEvents Label188 As Label
+    Friend WithEvents TG_RV_PV_Approval As Toggle
+    Friend WithEvents Label187 As Label
+    Friend WithEvents TG_Diamonds_Inventory_Filter_By_Ounce As Toggle
+    Friend WithEvents B_SMS_Body_Production_Order As Button
+    Friend WithEvents T_SMS_Body_Production_Order As TextBox
+    Friend WithEvents Label186 As Label
+    Friend WithEvents B_COM_Port As Button
+    Friend WithEvents T_COM_Port As TextBox
+    Friend WithEvents Label194 As Label
+    Friend WithEvents B_PC_Drive As Button
+    Friend WithEvents T_PC_Drive As TextBox
+    Friend WithEvents Label195 As Label
+    Friend WithEvents B_Stock_Directory As Button
+    Friend WithEvents T_Stock_Directory As TextBox
+    Friend WithEvents Label205 As Label
+    Friend WithEvents B_Monture_Directory As Button
+    Friend WithEvents T_Monture_Directory As TextBox
+    Friend WithEvents Label204 As Label
+    Friend WithEvents B_Stones_Directory As Button
+    Friend WithEvents T_Stones_Directory As TextBox
+    Friend WithEvents Label203 As Label
+    Friend WithEvents B_PO_Directory As Button
+    Friend WithEvents T_PO_Directory As TextBox
+    Friend WithEvents Label202 As Label
+    Friend WithEvents B_Production_Order_Directory As Button
+    Friend WithEvents T_Production_Order_Directory As TextBox
+    Friend WithEvents Label201 As Label
+    Friend WithEvents B_Barcode_Label_Production As Button
+    Friend WithEvents T_Barcode_Label_Production As TextBox
+    Friend WithEvents Label200 As Label
+    Friend WithEvents B_Barcode_Label_Diamond2 As Button
+    Friend WithEvents T_Barcode_Label_Diamond2 As TextBox
+    Friend WithEvents Label199 As Label
+End Class
