@@ -5,7 +5,6 @@ Partial Public Class Frm_Operations_Production
     '----Transactions
     '------------------
 
-    Public Property Checked As Boolean
 
     ''' <summary>
     ''' Saves the edited stone fields over the selected grid row. Carat and Total_Cost must not be

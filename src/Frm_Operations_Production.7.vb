@@ -172,7 +172,6 @@ Partial Public Class Frm_Operations_Production
         End Try
     End Sub
 
-    Public Property Checked As Boolean
 
 
     Private Sub B_Create_Order_Click(sender As Object, e As EventArgs) Handles B_Create_Order.Click

@@ -9,7 +9,6 @@ Imports Seagull.BarTender.Print
 Partial Public Class Frm_Operations_Production_Order
     Inherits System.Windows.Forms.Form
 
-    Public Property Checked As Boolean
 
     Public Sub Create_Online_Status()
         sql = "Select Status from Setup_Online_Status Where Option_Name='Production Orders' order by Status_Position asc "

@@ -3,7 +3,6 @@ Imports Newtonsoft.Json.Linq
 Partial Public Class Frm_Operations_Production_Order
     Inherits System.Windows.Forms.Form
 
-    Public Property [Checked] As Boolean
 #Region "Statuses"
 #End Region
 

@@ -3,7 +3,6 @@ Imports System.Data.SqlClient
 Partial Public Class Frm_Operations_Production_Order
     Inherits System.Windows.Forms.Form
 
-    Public Property Checked As Boolean
 
     ''' <summary>
     ''' Saves the order in two updates: header fields first, then costs and totals. Nothing runs

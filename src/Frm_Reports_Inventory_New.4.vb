@@ -292,27 +292,6 @@ Partial Public Class Frm_Reports_Inventory_New
 
     End Sub
 
-    Private Sub Add_Filter_Parameters()
-        ' Every parameter is added even when its condition was not appended to the SQL. Each name
-        ' must match the placeholder text exactly.
-        cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@Collection", CB_Collection.Text)
-        cmd.Parameters.AddWithValue("@Item_Type", CB_Item_Type.Text)
-        cmd.Parameters.AddWithValue("@Barcode", T_S_REF_NUMBER.Text)
-        cmd.Parameters.AddWithValue("@Model", T_Model.Text)
-        cmd.Parameters.AddWithValue("@Other1", CB_Other1.Text)
-        cmd.Parameters.AddWithValue("@Other2", CB_Other2.Text)
-        cmd.Parameters.AddWithValue("@Other3", CB_Other3.Text)
-        cmd.Parameters.AddWithValue("@Other4", T_Other4.Text)
-        ' If() turns an unset CT_ID or S_ID into "", because a Nothing value cannot be sent as a
-        ' parameter.
-        cmd.Parameters.AddWithValue("@CT_ID", If(CT_ID, ""))
-        cmd.Parameters.AddWithValue("@S_ID", If(S_ID, ""))
-        cmd.Parameters.AddWithValue("@Description", T_Description.Text)
-        cmd.Parameters.AddWithValue("@Num", T_NUM.Text)
-        cmd.Parameters.AddWithValue("@Color", CB_COLOR.Text)
-        cmd.Parameters.AddWithValue("@Origin", CB_Origin.Text)
-    End Sub
 
     Private Sub CB_Warehouse_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Warehouse.SelectedIndexChanged
 

@@ -451,6 +451,7 @@ Partial Public Class Frm_Reports_Inventory_New
         ' Bound as text. It is used only when the "at most" mode is checked, and that mode has
         ' already rejected an empty value.
         cmd.Parameters.AddWithValue("@Qty", T_NUM.Text)
+        cmd.Parameters.AddWithValue("@Num", T_NUM.Text)
         cmd.Parameters.AddWithValue("@Description", T_Description.Text)
     End Sub
 
