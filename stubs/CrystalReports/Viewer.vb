@@ -63,7 +63,8 @@ Namespace CrystalDecisions.Windows.Forms
         Private Shared Function Grid(view As DataView) As Global.System.Windows.Forms.DataGridView
             Dim g As New Global.System.Windows.Forms.DataGridView With {
                 .Dock = Global.System.Windows.Forms.DockStyle.Fill, .ReadOnly = True,
-                .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .DataSource = view}
+                .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .DataSource = view,
+                .AutoSizeColumnsMode = Global.System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells}
             ' Cells the grid can't draw (e.g. bytes that are no image) are left blank instead of a message per cell.
             AddHandler g.DataError, Sub(s, e) e.ThrowException = False
             Return g

@@ -45,7 +45,8 @@ Namespace Microsoft.Reporting.WinForms
         Private Shared Function Grid(data As Object) As Global.System.Windows.Forms.DataGridView
             Dim g As New Global.System.Windows.Forms.DataGridView With {
                 .Dock = Global.System.Windows.Forms.DockStyle.Fill, .ReadOnly = True,
-                .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .DataSource = data}
+                .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .DataSource = data,
+                .AutoSizeColumnsMode = Global.System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells}
             ' Cells the grid can't draw (e.g. bytes that are no image) are left blank instead of a message per cell.
             AddHandler g.DataError, Sub(s, e) e.ThrowException = False
             Return g
