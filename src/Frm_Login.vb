@@ -7,6 +7,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Configuration
 Public Class Frm_Login
+    Implements DPFP.Capture.EventHandler
 
     'Define a delegate
     Public Delegate Sub FunctionCall()
@@ -177,6 +178,46 @@ Public Class Frm_Login
         If feedback = DPFP.Capture.CaptureFeedback.Good Then Return features
         Return Nothing
     End Function
+
+    ''' <summary>
+    ''' A finger that verifies against a user's stored template (users.ThumbImp) logs that user in
+    ''' through the Code path of B_OK_Click. The reader calls this on its own thread.
+    ''' </summary>
+    Public Sub OnComplete(ByVal Capture As Object, ByVal ReaderSerialNumber As String, ByVal Sample As DPFP.Sample) Implements DPFP.Capture.EventHandler.OnComplete
+        Dim features As DPFP.FeatureSet = ExtractFeatures(Sample, DPFP.Processing.DataPurpose.Verification)
+        If features Is Nothing Then Exit Sub
+        Invoke(New FunctionCall(Sub()
+                                    Dim result As New DPFP.Verification.Verification.Result()
+                                    Dim code As String = ""
+                                    cmd = New SqlCommand("select ThumbImp, Code from users where delete_Flag='0'", con)
+                                    con.Open()
+                                    Dim rd As SqlDataReader = cmd.ExecuteReader
+                                    While code = "" AndAlso rd.Read
+                                        If Not rd.IsDBNull(0) Then
+                                            Verificator.Verify(features, New DPFP.Template(rd.GetStream(0)), result)
+                                            If result.Verified Then code = rd(1).ToString
+                                        End If
+                                    End While
+                                    rd.Close()
+                                    con.Close()
+                                    If code = "" Then
+                                        L_Invalid.Visible = True
+                                    Else
+                                        T_Code.Text = code
+                                        B_OK_Click(Nothing, EventArgs.Empty)
+                                    End If
+                                End Sub))
+    End Sub
+    Public Sub OnFingerGone(ByVal Capture As Object, ByVal ReaderSerialNumber As String) Implements DPFP.Capture.EventHandler.OnFingerGone
+    End Sub
+    Public Sub OnFingerTouch(ByVal Capture As Object, ByVal ReaderSerialNumber As String) Implements DPFP.Capture.EventHandler.OnFingerTouch
+    End Sub
+    Public Sub OnReaderConnect(ByVal Capture As Object, ByVal ReaderSerialNumber As String) Implements DPFP.Capture.EventHandler.OnReaderConnect
+    End Sub
+    Public Sub OnReaderDisconnect(ByVal Capture As Object, ByVal ReaderSerialNumber As String) Implements DPFP.Capture.EventHandler.OnReaderDisconnect
+    End Sub
+    Public Sub OnSampleQuality(ByVal Capture As Object, ByVal ReaderSerialNumber As String, ByVal CaptureFeedback As DPFP.Capture.CaptureFeedback) Implements DPFP.Capture.EventHandler.OnSampleQuality
+    End Sub
 
 
     ''' <summary>
