@@ -291,6 +291,12 @@ Public Class Cls_Other_Functions
 
         Return MsgBox(prompt, MsgBoxStyle.OkOnly, "Message")
     End Function
+    ''' <summary>
+    ''' This overload translates the prompt as the three-argument one does, with the title "Message".
+    ''' </summary>
+    Public Shared Function LocalizedMsgBox(prompt As String, buttons As MsgBoxStyle) As MsgBoxResult
+        Return LocalizedMsgBox(prompt, buttons, "Message")
+    End Function
 
     Public Shared Function ResizeAndPadImageWithCompression(originalImage As Image, targetAspectRatio As Double, maxFileSizeKB As Integer) As Image
         Dim originalWidth As Integer = originalImage.Width
@@ -899,7 +905,7 @@ Public Class Cls_Other_Functions
             Dim client = New RestClient($"https://{shopifyUrl}/admin/api/2021-04/variants/{variantId}.json")
             Dim request = New RestRequest(Method.GET)
             ' The Basic header is built here from key and secret encoded as ASCII.
-            Dim auth As String = Convert.ToBase64String(Text.Encoding.ASCII.GetBytes($"{apiKey}:{apiPassword}"))
+            Dim auth As String = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes($"{apiKey}:{apiPassword}"))
             request.AddHeader("Authorization", $"Basic {auth}")
 
             Dim response As RestResponse = client.Execute(request)
@@ -945,7 +951,7 @@ Public Class Cls_Other_Functions
 
             Dim client = New RestClient($"https://{shopifyUrl}/admin/api/2024-01/products/{productId}.json")
             Dim request = New RestRequest(Method.GET)
-            Dim auth As String = Convert.ToBase64String(Text.Encoding.ASCII.GetBytes($"{apiKey}:{apiPassword}"))
+            Dim auth As String = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes($"{apiKey}:{apiPassword}"))
             request.AddHeader("Authorization", $"Basic {auth}")
 
             Dim response As RestResponse = client.Execute(request)

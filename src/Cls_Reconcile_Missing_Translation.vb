@@ -40,7 +40,7 @@ Public Class Cls_Reconcile_Missing_Translation
 
     ' Extracts Control Texts from Forms
     Private Shared Sub ExtractControlTexts(ByVal controlData As List(Of String))
-        Dim assembly = Assembly.GetExecutingAssembly()
+        Dim assembly = Reflection.Assembly.GetExecutingAssembly()
         Dim types = assembly.GetTypes()
 
         For Each Type In types

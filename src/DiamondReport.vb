@@ -132,3 +132,17 @@ Public Class LaserInscriptions
     Public Property laserInscriptions As List(Of String)
 
 End Class
+
+''' <summary>
+''' The report's culet entry. No field of it is read, so it only lets the object deserialize.
+''' </summary>
+Public Class Culet
+
+End Class
+
+''' <summary>
+''' The report's type entry. No field of it is read, so it only lets the object deserialize.
+''' </summary>
+Public Class ReportType
+
+End Class

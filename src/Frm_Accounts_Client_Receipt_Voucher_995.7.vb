@@ -98,10 +98,10 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             ' numbers implicitly, so non-numeric text throws and ends in the Catch.
             If Frm_Main.Currency_Control = "Multiply" Then
                 Converted_Amount = T_AMOUNT_usd.Text + (T_Amount_LBP.Text * T_Exchange_Rate.Text)
-                Converted_Amount = Math.Round(Converted_Amount, 3)
+                Converted_Amount = Math.Round(CDbl(Converted_Amount), 3)
             Else
                 Converted_Amount = T_AMOUNT_usd.Text + (T_Amount_LBP.Text / T_Exchange_Rate.Text)
-                Converted_Amount = Math.Round(Converted_Amount, 3)
+                Converted_Amount = Math.Round(CDbl(Converted_Amount), 3)
             End If
 
             ' An empty stock type falls back to Frm_Main.Main_Gold_Fund_Type.

@@ -128,7 +128,7 @@ Partial Public Class Frm_Main
                 ' overall cost of 30, gives 130.
                 Total_Cost_Price = (Equivalent_Gold_18K * Gold_Buying_18K_Real) + Equivalent_Silver_952 * Silver_925_Buying + Equivalent_Platinum * Platinum_Buying + Overall_Cost
             End If
-            Cost_Price = Math.Round(Total_Cost_Price, 2)
+            Cost_Price = Math.Round(CDbl(Total_Cost_Price), 2)
 
             T_Selling_Price.Text = Total_Selling_Price
         ElseIf (Inventory_Type = "Production" Or Inventory_Type = "Diamond PO" Or Inventory_Type = "Gold PO") And Fixed_Selling_Price.Trim() <> "1" Then
@@ -183,7 +183,7 @@ Partial Public Class Frm_Main
                 End If
 
             End If
-            T_Selling_Price.Text = Math.Round(T_Selling_Price.Text, 2)
+            T_Selling_Price.Text = Math.Round(CDbl(T_Selling_Price.Text), 2)
             If Stock_Secondary_Currency_Flag.Trim = "1" And Fixed_Cost_Flag = "1" Then
                 If Currency_Control = "Multiply" Then
                     Total_Cost_Price = Math.Round(Total_Cost_Price * LBP_RATE_SELL, 2)
@@ -210,7 +210,7 @@ Partial Public Class Frm_Main
 
             End If
 
-            Cost_Price = Math.Round(Total_Cost_Price, 2)
+            Cost_Price = Math.Round(CDbl(Total_Cost_Price), 2)
 
         ElseIf Inventory_Type = "Purchase Order" And Item_Type = "Piece" Then
 
@@ -443,7 +443,7 @@ Partial Public Class Frm_Main
             ElseIf Conf_Margin_Profit = "Percentage" Then
                 T_Selling_Price.Text = Price + (Price * 0.01 * Margin_Profit)
             End If
-            T_Selling_Price.Text = Math.Round(T_Selling_Price.Text, 2)
+            T_Selling_Price.Text = Math.Round(CDbl(T_Selling_Price.Text), 2)
             ' For bulk stock the box shows a per-gram rate ending in "/g", plus the fixed labour
             ' when that isn't "0". It does not hold a single total.
             T_Selling_Price.Text = T_Selling_Price.Text + "/g"

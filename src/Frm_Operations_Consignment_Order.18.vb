@@ -270,27 +270,27 @@ Partial Public Class Frm_Operations_Consignment_Order
                             ' These round before converting, so the stored value is not held to 2
                             ' places: 10.456 rounds to 10.46, and divided by 3.67 it stores
                             ' 2.8501...
-                            cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price").ToString(), 2) / T_EXCHANGE_RATE.Text)
-                            cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price_Equiv").ToString(), 2) / T_EXCHANGE_RATE.Text)
-                            cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Final_Price_Equiv").ToString(), 2) / T_EXCHANGE_RATE.Text)
-                            cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("VAT_Amount").ToString(), 2) / T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price").ToString()), 2) / T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price_Equiv").ToString()), 2) / T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Final_Price_Equiv").ToString()), 2) / T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("VAT_Amount").ToString()), 2) / T_EXCHANGE_RATE.Text)
                         Else
                             cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = CStr(Math.Round(DG_Details.Item(5, i).Value.ToString() * T_EXCHANGE_RATE.Text, 2))
                             cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(DG_Details.Item(7, i).Value.ToString() * T_EXCHANGE_RATE.Text, 2))
                             cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(DG_Details.Item(9, i).Value.ToString() * T_EXCHANGE_RATE.Text, 2))
-                            cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price").ToString(), 2) * T_EXCHANGE_RATE.Text)
-                            cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price_Equiv").ToString(), 2) * T_EXCHANGE_RATE.Text)
-                            cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Final_Price_Equiv").ToString(), 2) * T_EXCHANGE_RATE.Text)
-                            cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("VAT_Amount").ToString(), 2) * T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price").ToString()), 2) * T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price_Equiv").ToString()), 2) * T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Final_Price_Equiv").ToString()), 2) * T_EXCHANGE_RATE.Text)
+                            cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("VAT_Amount").ToString()), 2) * T_EXCHANGE_RATE.Text)
                         End If
                     Else
                         cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Details.Item(5, i).Value.ToString()
                         cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Details.Item(7, i).Value.ToString()
                         cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = DG_Details.Item(9, i).Value.ToString()
-                        cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price").ToString(), 2))
-                        cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price_Equiv").ToString(), 2))
-                        cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Final_Price_Equiv").ToString(), 2))
-                        cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("VAT_Amount").ToString(), 2))
+                        cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price").ToString()), 2))
+                        cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price_Equiv").ToString()), 2))
+                        cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Final_Price_Equiv").ToString()), 2))
+                        cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("VAT_Amount").ToString()), 2))
 
 
                     End If
@@ -299,7 +299,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                     cmd.Parameters.Add("@Weight_Diamond_B", SqlDbType.NVarChar).Value = DG_Details.Item(16, i).Value.ToString()
                     cmd.Parameters.Add("@Weight_SO", SqlDbType.NVarChar).Value = DG_Details.Item(17, i).Value.ToString()
                     cmd.Parameters.Add("@Weight_String", SqlDbType.NVarChar).Value = String_Text
-                    cmd.Parameters.Add("@Vat_Percentage", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("VAT_Percentage").ToString(), 2))
+                    cmd.Parameters.Add("@Vat_Percentage", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("VAT_Percentage").ToString()), 2))
                     cmd.Parameters.Add("@Stock_Type", SqlDbType.NVarChar).Value = dsDetails.Rows(i)("G_Stock_Type").ToString()
                     cmd.Parameters.Add("@Color", SqlDbType.NVarChar).Value = dsDetails.Rows(i)("G_Color").ToString()
                     cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = dsDetails.Rows(i)("Remarks").ToString()
@@ -327,19 +327,19 @@ Partial Public Class Frm_Operations_Consignment_Order
                     ' of 4 gives 75.00.
                     cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Money_Selling_Price").ToString() / dsDetails.Rows(i)("Qty").ToString(), 2))
                     cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Details.Item(6, i).Value.ToString()
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Money_Selling_Price").ToString(), 2))
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Money_Selling_Price").ToString()), 2))
                     cmd.Parameters.Add("@Item_Discount", SqlDbType.NVarChar).Value = "0"
-                    cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Money_Selling_Price").ToString(), 2))
+                    cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Money_Selling_Price").ToString()), 2))
                     cmd.Parameters.Add("@Weight_Gold", SqlDbType.NVarChar).Value = DG_Details.Item(13, i).Value.ToString()
                     cmd.Parameters.Add("@Weight_Diamond_A", SqlDbType.NVarChar).Value = DG_Details.Item(15, i).Value.ToString()
                     cmd.Parameters.Add("@Weight_Diamond_B", SqlDbType.NVarChar).Value = DG_Details.Item(16, i).Value.ToString()
                     cmd.Parameters.Add("@Weight_SO", SqlDbType.NVarChar).Value = DG_Details.Item(17, i).Value.ToString()
                     cmd.Parameters.Add("@Weight_String", SqlDbType.NVarChar).Value = String_Text
-                    cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price").ToString(), 2))
-                    cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Unit_Price_Equiv").ToString(), 2))
-                    cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("Final_Price_Equiv").ToString(), 2))
-                    cmd.Parameters.Add("@Vat_Percentage", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("VAT_Percentage").ToString(), 2))
-                    cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(dsDetails.Rows(i)("VAT_Amount").ToString(), 2))
+                    cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price").ToString()), 2))
+                    cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Unit_Price_Equiv").ToString()), 2))
+                    cmd.Parameters.Add("@Final_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("Final_Price_Equiv").ToString()), 2))
+                    cmd.Parameters.Add("@Vat_Percentage", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("VAT_Percentage").ToString()), 2))
+                    cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(i)("VAT_Amount").ToString()), 2))
                     cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = tms.ToArray()
                     cmd.Parameters.Add("@Stock_Type", SqlDbType.NVarChar).Value = dsDetails.Rows(i)("G_Stock_Type").ToString()
                     cmd.Parameters.Add("@Color", SqlDbType.NVarChar).Value = dsDetails.Rows(i)("G_Color").ToString()

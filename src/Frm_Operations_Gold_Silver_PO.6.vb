@@ -137,11 +137,11 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ' string here means no such lines and the total is left untouched. The label is a
             ' String, but + with a Double adds numerically, so each block accumulates into the
             ' running total.
-            If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
+            If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
             ' This assigns instead of adding, because 18K is the first block to fill T_Total_18K.
             ' The Bulk block that follows adds to it.
-            If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_18K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-            If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+            If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_18K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+            If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
             If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         Catch ex As Exception
         End Try
@@ -166,9 +166,9 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             con.Close()
             DG_Temp.DataSource = dt18Bulk
 
-            If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-            If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_18K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3) + T_Total_18K.Text
-            If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+            If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+            If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_18K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3) + T_Total_18K.Text
+            If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
             If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         Catch ex As Exception
         End Try
@@ -198,14 +198,14 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         DG_Temp.DataSource = dt14K
         ' Labour is rounded to 2 decimals per block before summing, so the total is the sum of
         ' rounded parts. Math.Round rounds a midpoint to even, so 0.125 becomes 0.12.
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
         ' Row 0 assigns the karat total and row 1 adds to it. The row 0 line must stay before the
         ' row 1 line, or the Bulk weight is overwritten.
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_14K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_14K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_14K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_14K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_14K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_14K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         ' CInt also rounds a midpoint to even, and it throws if the sum is beyond the Integer
         ' range.
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
@@ -232,12 +232,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt9K)
         con.Close()
         DG_Temp.DataSource = dt9K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_9K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_9K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_9K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_9K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_9K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_9K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -262,12 +262,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt21K)
         con.Close()
         DG_Temp.DataSource = dt21K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_21K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_21K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_21K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_21K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_21K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_21K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -289,12 +289,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt22K)
         con.Close()
         DG_Temp.DataSource = dt22K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_22K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_22K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_22K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_22K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_22K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_22K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -317,12 +317,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt24K)
         con.Close()
         DG_Temp.DataSource = dt24K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_24K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_24K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_24K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_24K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_24K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_24K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -345,12 +345,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt16K)
         con.Close()
         DG_Temp.DataSource = dt16K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_16K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_16K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_16K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_16K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_16K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_16K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -373,13 +373,13 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt8K)
         con.Close()
         DG_Temp.DataSource = dt8K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
 
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_8K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_8K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_8K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_8K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_8K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_8K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -402,12 +402,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt10K)
         con.Close()
         DG_Temp.DataSource = dt10K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_10K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_10K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_10K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_10K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_10K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_10K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -430,12 +430,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dt17K)
         con.Close()
         DG_Temp.DataSource = dt17K
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_17K.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_17K.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_17K.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_17K.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_17K.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_17K.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Weight_Equivalent_995.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Weight_Equivalent_995.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -458,13 +458,13 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dtSilver)
         con.Close()
         DG_Temp.DataSource = dtSilver
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Silver.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_Silver.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_Silver.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Silver.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_Silver.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_Silver.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
 
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
 
@@ -489,13 +489,13 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp.Fill(dtPlatinum)
         con.Close()
         DG_Temp.DataSource = dtPlatinum
-        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Platinum.Text = Math.Round(DG_Temp.Item(1, 0).Value.ToString, 3)
-        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_Platinum.Text = Math.Round(DG_Temp.Item(1, 1).Value.ToString, 3) + T_Total_Platinum.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(2, 0).Value.ToString, 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(2, 1).Value.ToString, 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Platinum.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
+        If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_Platinum.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_Platinum.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
 
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
-        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 1).Value.ToString, 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
 
         If Not DG_Temp.Item(3, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         If Not DG_Temp.Item(3, 1).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(3, 1).Value.ToString) + CInt(T_Total_Qty.Text)
@@ -517,7 +517,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         DG_Temp.DataSource = dtOthor
         If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Qty.Text = CInt(DG_Temp.Item(1, 0).Value.ToString) + CInt(T_Total_Qty.Text)
         ' This labour figure is rounded to 3 decimals, unlike the 2 used for gold labour.
-        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(DG_Temp.Item(0, 0).Value.ToString, 3) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text
 
         'T Total_Weight_Equivalent_995
 
@@ -538,10 +538,10 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 ' dividing.
                 If Frm_Main.Currency_Control = "Multiply" And Default_Currency = "Primary" Or Frm_Main.Currency_Control = "Divide" And Default_Currency = "Secondary" Then
                     T_Equivalent_Cost_Secondary_Currency.Text = T_Total_Labor_Cost_Price.Text * Frm_Main.LBP_RATE_Buy
-                    T_Equivalent_Cost_Secondary_Currency.Text = Math.Round(T_Equivalent_Cost_Secondary_Currency.Text, 3)
+                    T_Equivalent_Cost_Secondary_Currency.Text = Math.Round(CDbl(T_Equivalent_Cost_Secondary_Currency.Text), 3)
                 Else
                     T_Equivalent_Cost_Secondary_Currency.Text = T_Total_Labor_Cost_Price.Text / Frm_Main.LBP_RATE_Buy
-                    T_Equivalent_Cost_Secondary_Currency.Text = Math.Round(T_Equivalent_Cost_Secondary_Currency.Text, 3)
+                    T_Equivalent_Cost_Secondary_Currency.Text = Math.Round(CDbl(T_Equivalent_Cost_Secondary_Currency.Text), 3)
                 End If
             Else
                 T_Equivalent_Cost_Secondary_Currency.Text = "0"

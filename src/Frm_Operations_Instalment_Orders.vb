@@ -537,7 +537,7 @@ Public Class Frm_Operations_Instalment_Orders
         con = New SqlConnection
         ' The connection string is the first appSettings entry, so the order of entries in the
         ' config matters.
-        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Get(0)
+        con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
         trigger_Gold_Cost = 0
         load_drop_down_lists()
         Load_Pending_Instalments()

@@ -368,7 +368,7 @@ balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Remarks,@Entry_Date,'
                 ' For example, a 270 total over 1.5 carat gives 180 per carat.
                 T_Purchase_Price_Carat.Text = T_Total_Cost_Price_CT.Text / T_Carat.Text
                 ' Rounded to 2 places, and writing the box fires its TextChanged a second time.
-                T_Purchase_Price_Carat.Text = Math.Round(T_Purchase_Price_Carat.Text, 2)
+                T_Purchase_Price_Carat.Text = Math.Round(CDbl(T_Purchase_Price_Carat.Text), 2)
                 Pruchase_Price_Carat_After_Discount = T_Purchase_Price_Carat.Text
             End If
         End If
@@ -510,7 +510,7 @@ balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Remarks,@Entry_Date,'
                 ' The selling side is gated by its own Check_Stop_Price_Carat_Selling flag.
                 If T_Carat.Text <> "" And T_Total_Selling_Price_CT.Text <> "" And Check_Stop_Price_Carat_Selling = 0 Then
                     T_Selling_Price_Carat.Text = T_Total_Selling_Price_CT.Text / T_Carat.Text
-                    T_Selling_Price_Carat.Text = Math.Round(T_Selling_Price_Carat.Text, 2)
+                    T_Selling_Price_Carat.Text = Math.Round(CDbl(T_Selling_Price_Carat.Text), 2)
                     Selling_Price_Carat_After_Discount = T_Selling_Price_Carat.Text
                 End If
             End If

@@ -21,7 +21,7 @@ Partial Public Class Frm_Operations_Production
         Call ControlCustomizer.LayoutConfigFromMain(Me)
 
         con = New SqlConnection
-        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Item(0)
+        con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Item(0)
 
 
         If Frm_Main.Business_Name = "cydevan" Then

@@ -313,13 +313,13 @@ Partial Public Class Frm_Operations_Quotation_Order
                     ' which blanks the description.
                     If DG_Temp.Item(13, 0).Value.ToString > 0 Then
                         If Frm_Main.Show_Weight_Gold_Sales_Invoice.Trim = "1" Then
-                            Invoice_Text = DG_Temp.Item(0, 0).Value.ToString & " " & Math.Round(DG_Temp.Item(13, 0).Value.ToString, 2) & "g"
+                            Invoice_Text = DG_Temp.Item(0, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(13, 0).Value.ToString), 2) & "g"
                         Else
                             Invoice_Text = DG_Temp.Item(0, 0).Value.ToString
                         End If
                     ElseIf DG_Temp.Item(1, 0).Value.ToString > 0 Then
                         If Frm_Main.Show_Weight_Gold_Sales_Invoice.Trim = "1" Then
-                            Invoice_Text = DG_Temp.Item(0, 0).Value.ToString & " " & Math.Round(DG_Temp.Item(1, 0).Value.ToString, 2) & "g"
+                            Invoice_Text = DG_Temp.Item(0, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 2) & "g"
                         End If
                     Else
                         Invoice_Text = ""
@@ -333,9 +333,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Try
                     If Frm_Main.Show_Weight_Gold_Sales_Invoice.Trim = "1" Then
                         If DG_Temp.Item(14, 0).Value.ToString > 0 Then
-                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(2, 0).Value.ToString & " " & Math.Round(DG_Temp.Item(14, 0).Value.ToString, 2) & "g"
+                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(2, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(14, 0).Value.ToString), 2) & "g"
                         ElseIf DG_Temp.Item(3, 0).Value.ToString > 0 Then
-                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(2, 0).Value.ToString & " " & Math.Round(DG_Temp.Item(3, 0).Value.ToString, 2) & "g"
+                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(2, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(3, 0).Value.ToString), 2) & "g"
                         End If
                     End If
 
@@ -348,7 +348,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 If Frm_Main.DIAMOND_ITEMS_STONE_DETAILS_FLAG = "0" Then
                     Try
                         If CDbl(DG_Temp.Item(4, 0).Value) <> 0 Then
-                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(10, 0).Value.ToString.Trim & ":" & Math.Round(DG_Temp.Item(4, 0).Value.ToString, 3) & "ct"
+                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(10, 0).Value.ToString.Trim & ":" & Math.Round(CDbl(DG_Temp.Item(4, 0).Value.ToString), 3) & "ct"
                         End If
                         Try
                             If CDbl(DG_Temp.Item(5, 0).Value.ToString) <> 0 Then
@@ -367,7 +367,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                     End Try
                     Try
                         If CDbl(DG_Temp.Item(6, 0).Value) <> 0 Then
-                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(11, 0).Value.ToString.Trim & ":" & Math.Round(DG_Temp.Item(6, 0).Value.ToString, 3) & "ct"
+                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(11, 0).Value.ToString.Trim & ":" & Math.Round(CDbl(DG_Temp.Item(6, 0).Value.ToString), 3) & "ct"
                         End If
                         Try
                             If CDbl(DG_Temp.Item(7, 0).Value.ToString) <> 0 Then
@@ -386,7 +386,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                     End Try
                     Try
                         If CDbl(DG_Temp.Item(8, 0).Value) <> 0 Then
-                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(12, 0).Value.ToString.Trim & ":" & Math.Round(DG_Temp.Item(8, 0).Value.ToString, 3) & "ct"
+                            Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(12, 0).Value.ToString.Trim & ":" & Math.Round(CDbl(DG_Temp.Item(8, 0).Value.ToString), 3) & "ct"
                         End If
                         Try
                             If CDbl(DG_Temp.Item(9, 0).Value.ToString) <> 0 Then

@@ -45,12 +45,12 @@ Partial Public Class Frm_Operations_Quotation_Order
 
 
         ' Adding Currencies:
-        currencies.Add(New CurrencyInfo(Currencies.USD))
+        currencies.Add(New CurrencyInfo(CurrencyInfo.Currencies.USD))
         ' Lookups below use positions, not codes: 0 is USD, 1 is LBP, 2 is AED and 3 is QR. Adding
         ' or reordering entries changes which currency each label converts to.
-        currencies.Add(New CurrencyInfo(Currencies.LBP))
-        currencies.Add(New CurrencyInfo(Currencies.AED))
-        currencies.Add(New CurrencyInfo(Currencies.QR))
+        currencies.Add(New CurrencyInfo(CurrencyInfo.Currencies.LBP))
+        currencies.Add(New CurrencyInfo(CurrencyInfo.Currencies.AED))
+        currencies.Add(New CurrencyInfo(CurrencyInfo.Currencies.QR))
 
 
         Dim Total_VAT As String = "0"

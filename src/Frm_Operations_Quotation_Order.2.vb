@@ -36,37 +36,37 @@ Partial Public Class Frm_Operations_Quotation_Order
             comPort1.BaudRate = Frm_Main.BaudRate
             comPort1.DataBits = Frm_Main.DataBits
             If Frm_Main.Parity = "None" Then
-                comPort1.Parity = Ports.Parity.None
+                comPort1.Parity = IO.Ports.Parity.None
             ElseIf Frm_Main.Parity = "Even" Then
-                comPort1.Parity = Ports.Parity.Even
+                comPort1.Parity = IO.Ports.Parity.Even
             ElseIf Frm_Main.Parity = "Odd" Then
-                comPort1.Parity = Ports.Parity.Odd
+                comPort1.Parity = IO.Ports.Parity.Odd
             ElseIf Frm_Main.Parity = "Space" Then
-                comPort1.Parity = Ports.Parity.Space
+                comPort1.Parity = IO.Ports.Parity.Space
             Else
-                comPort1.Parity = Ports.Parity.Mark
+                comPort1.Parity = IO.Ports.Parity.Mark
             End If
 
             ' SerialPort rejects StopBits.None when it is set, so that setting ends in the Catch.
             ' Unmatched StopBits or Handshake text leaves the port's current value.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = Ports.StopBits.None
+                comPort1.StopBits = IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
-                comPort1.StopBits = Ports.StopBits.One
+                comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then
-                comPort1.StopBits = Ports.StopBits.OnePointFive
+                comPort1.StopBits = IO.Ports.StopBits.OnePointFive
             ElseIf Frm_Main.StopBits = "Two" Then
-                comPort1.StopBits = Ports.StopBits.Two
+                comPort1.StopBits = IO.Ports.StopBits.Two
             End If
 
             If Frm_Main.Handshake = "None" Then
-                comPort1.Handshake = Ports.Handshake.None
+                comPort1.Handshake = IO.Ports.Handshake.None
             ElseIf Frm_Main.Handshake = "RequestToSendXOnXOff" Then
-                comPort1.Handshake = Ports.Handshake.RequestToSendXOnXOff
+                comPort1.Handshake = IO.Ports.Handshake.RequestToSendXOnXOff
             ElseIf Frm_Main.Handshake = "RequestToSend" Then
-                comPort1.Handshake = Ports.Handshake.RequestToSend
+                comPort1.Handshake = IO.Ports.Handshake.RequestToSend
             ElseIf Frm_Main.Handshake = "XOnXOff" Then
-                comPort1.Handshake = Ports.Handshake.XOnXOff
+                comPort1.Handshake = IO.Ports.Handshake.XOnXOff
             End If
 
             Frm_Main.L_Connection.Text = "Balance Connected"

@@ -406,7 +406,7 @@ Partial Public Class Frm_Operations_Return
         con = New SqlClient.SqlConnection
         ' The connection string is the first appSettings entry, so the order of that section
         ' matters.
-        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Get(0)
+        con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
 
         Skip_Close_Confirmation = 0
 

@@ -35,7 +35,7 @@ Partial Public Class Frm_Operations_Sales_Order
         con = New SqlClient.SqlConnection()
         ' The connection string is the first appSettings entry, so that entry's position in the
         ' config file matters.
-        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Item(0)
+        con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Item(0)
         Frm_Main.Load_Gold_Rates()
         If Frm_Main.Whatsapp_Invoice_Automatic = "1" Then
             CB_Send_Whatsapp.Checked = True

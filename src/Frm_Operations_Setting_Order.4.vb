@@ -432,7 +432,7 @@ Partial Public Class Frm_Operations_Setting_Order
                     ' The discount is a percentage of the subtotal. For example, a subtotal of 250
                     ' with a discount of 10 gives 250 - 250 * 0.01 * 10 = 225.
                     T_Total.Text = T_Subtotal.Text - T_Subtotal.Text * 0.01 * T_Discount.Text
-                    T_Total.Text = Math.Round(T_Total.Text, 2)
+                    T_Total.Text = Math.Round(CDbl(T_Total.Text), 2)
 
                 End If
             End If

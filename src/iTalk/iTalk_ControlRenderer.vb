@@ -1,0 +1,46 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace iTalk
+    ''' <summary>
+    ''' Plain renderer for the iTalk strips: a light background, a gray highlight on the selected
+    ''' or pressed item, thin separators and a border around drop-downs. Text, images and arrows
+    ''' are drawn by ToolStripRenderer itself.
+    ''' </summary>
+    Public Class ControlRenderer
+        Inherits ToolStripRenderer
+
+        Protected Overrides Sub OnRenderToolStripBackground(e As ToolStripRenderEventArgs)
+            e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(246, 246, 246)), e.AffectedBounds)
+        End Sub
+
+        Protected Overrides Sub OnRenderToolStripBorder(e As ToolStripRenderEventArgs)
+            ' Only drop-downs get a border; the bar itself stays flat.
+            If TypeOf e.ToolStrip Is ToolStripDropDown Then
+                e.Graphics.DrawRectangle(New Pen(Color.FromArgb(180, 180, 180)), 0, 0, e.ToolStrip.Width - 1, e.ToolStrip.Height - 1)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnRenderMenuItemBackground(e As ToolStripItemRenderEventArgs)
+            If e.Item.Selected OrElse e.Item.Pressed Then
+                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(220, 220, 220)), New Rectangle(Point.Empty, e.Item.Size))
+            End If
+        End Sub
+
+        Protected Overrides Sub OnRenderButtonBackground(e As ToolStripItemRenderEventArgs)
+            If e.Item.Selected OrElse e.Item.Pressed Then
+                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(220, 220, 220)), New Rectangle(Point.Empty, e.Item.Size))
+            End If
+        End Sub
+
+        Protected Overrides Sub OnRenderSeparator(e As ToolStripSeparatorRenderEventArgs)
+            If e.Vertical Then
+                Dim x As Integer = e.Item.Width \ 2
+                e.Graphics.DrawLine(New Pen(Color.FromArgb(200, 200, 200)), x, 4, x, e.Item.Height - 4)
+            Else
+                Dim y As Integer = e.Item.Height \ 2
+                e.Graphics.DrawLine(New Pen(Color.FromArgb(200, 200, 200)), 4, y, e.Item.Width - 4, y)
+            End If
+        End Sub
+    End Class
+End Namespace
