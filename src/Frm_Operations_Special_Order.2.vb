@@ -6,10 +6,9 @@ Partial Public Class Frm_Operations_Special_Order
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Has no Handles clause, so it runs only if attached elsewhere. Language and layout are
-    ''' applied before any data is loaded.
+    ''' Language and layout are applied before any data is loaded.
     ''' </summary>
-    Private Sub Frm_Operations_Special_Order_New_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_Special_Order_New_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         ApplyHoverTranslations(Me)
