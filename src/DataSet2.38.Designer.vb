@@ -56,7 +56,7 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddZ_Daily_TransactionsRow(ByVal Operation_Day_From As String, ByVal Operation_Day_To As String, ByVal Operation_Day As String, ByVal Sold_Weight_18k As String, ByVal Sold_Weight_995 As String, ByVal Total_Sales As String, ByVal Total_Collected As String, ByVal Total_Credit As String, ByVal Buy_Gold_18K As String, ByVal Buy_Gold995 As String, ByVal Buy_Gold_Money As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Expenses As String) As Z_Daily_TransactionsRow
+        Public Overloads Function AddZ_Daily_TransactionsRow(ByVal Operation_Day_From As String, ByVal Operation_Day_To As String, ByVal Operation_Day As Date, ByVal Sold_Weight_18k As String, ByVal Sold_Weight_995 As String, ByVal Total_Sales As String, ByVal Total_Collected As String, ByVal Total_Credit As String, ByVal Buy_Gold_18K As String, ByVal Buy_Gold995 As String, ByVal Buy_Gold_Money As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Expenses As String) As Z_Daily_TransactionsRow
             Dim rowZ_Daily_TransactionsRow As Z_Daily_TransactionsRow = CType(Me.NewRow,Z_Daily_TransactionsRow)
             Dim columnValuesArray() As Object = New Object() {Operation_Day_From, Operation_Day_To, Operation_Day, Sold_Weight_18k, Sold_Weight_995, Total_Sales, Total_Collected, Total_Credit, Buy_Gold_18K, Buy_Gold995, Buy_Gold_Money, Logo_Small, Logo_Big, Expenses}
             rowZ_Daily_TransactionsRow.ItemArray = columnValuesArray
@@ -104,7 +104,7 @@ Partial Public Class DataSet2
             MyBase.Columns.Add(Me.columnOperation_Day_From)
             Me.columnOperation_Day_To = New Global.System.Data.DataColumn("Operation_Day_To", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOperation_Day_To)
-            Me.columnOperation_Day = New Global.System.Data.DataColumn("Operation_Day", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOperation_Day = New Global.System.Data.DataColumn("Operation_Day", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOperation_Day)
             Me.columnSold_Weight_18k = New Global.System.Data.DataColumn("Sold_Weight_18k", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSold_Weight_18k)

@@ -51,10 +51,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Operation_Day() As String
+        Public Property Operation_Day() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Daily_Transactions.Operation_DayColumn),String)
+                    Return CType(Me(Me.tableZ_Daily_Transactions.Operation_DayColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Operation_Day' in table 'Z_Daily_Transactions' is DBNull.", e)
                 End Try

@@ -248,7 +248,7 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddCertificate1Row(ByVal ID As String, ByVal _Date As String, ByVal Ref_Number As String, ByVal Barcode As String, ByVal Name As String, ByVal Mobile As String, ByVal Price As String, ByVal Description As String, ByVal Certificate_Text As String, ByVal Image As String, ByVal Prefix As String, ByVal Carat As String, ByVal Cut As String, ByVal Clarity As String, ByVal Color As String, ByVal Stone_Type As String, ByVal Stone_Size As String, ByVal Stones_Qty As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Counter As String, ByVal Image_DB As String, ByVal Address As String, ByVal Ingredients As String) As Certificate1Row
+        Public Overloads Function AddCertificate1Row(ByVal ID As Decimal, ByVal _Date As String, ByVal Ref_Number As String, ByVal Barcode As String, ByVal Name As String, ByVal Mobile As String, ByVal Price As Decimal, ByVal Description As String, ByVal Certificate_Text As String, ByVal Image As String, ByVal Prefix As String, ByVal Carat As String, ByVal Cut As String, ByVal Clarity As String, ByVal Color As String, ByVal Stone_Type As String, ByVal Stone_Size As String, ByVal Stones_Qty As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Counter As String, ByVal Image_DB() As Byte, ByVal Address As String, ByVal Ingredients As String) As Certificate1Row
             Dim rowCertificate1Row As Certificate1Row = CType(Me.NewRow,Certificate1Row)
             Dim columnValuesArray() As Object = New Object() {ID, _Date, Ref_Number, Barcode, Name, Mobile, Price, Description, Certificate_Text, Image, Prefix, Carat, Cut, Clarity, Color, Stone_Type, Stone_Size, Stones_Qty, Logo_Small, Logo_Big, Line1, Line2, Line3, Consignment_Line1, Consignment_Line2, Counter, Image_DB, Address, Ingredients}
             rowCertificate1Row.ItemArray = columnValuesArray
@@ -307,7 +307,7 @@ Partial Public Class DataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnDate = New Global.System.Data.DataColumn("Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate)
@@ -319,7 +319,7 @@ Partial Public Class DataSet2
             MyBase.Columns.Add(Me.columnName)
             Me.columnMobile = New Global.System.Data.DataColumn("Mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMobile)
-            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrice)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
@@ -359,7 +359,7 @@ Partial Public Class DataSet2
             MyBase.Columns.Add(Me.columnConsignment_Line2)
             Me.columnCounter = New Global.System.Data.DataColumn("Counter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCounter)
-            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_DB)
             Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAddress)

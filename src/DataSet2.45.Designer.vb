@@ -21,10 +21,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCertificate1.IDColumn),String)
+                    Return CType(Me(Me.tableCertificate1.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Certificate1' is DBNull.", e)
                 End Try
@@ -111,10 +111,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Price() As String
+        Public Property Price() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCertificate1.PriceColumn),String)
+                    Return CType(Me(Me.tableCertificate1.PriceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'Certificate1' is DBNull.", e)
                 End Try
@@ -411,10 +411,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Image_DB() As String
+        Public Property Image_DB() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableCertificate1.Image_DBColumn),String)
+                    Return CType(Me(Me.tableCertificate1.Image_DBColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Image_DB' in table 'Certificate1' is DBNull.", e)
                 End Try

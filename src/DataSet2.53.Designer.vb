@@ -23,7 +23,7 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddTransfer_Branch_LogRow(ByVal ID As String, ByVal Source As String, ByVal Target As String, ByVal Barcode As String, ByVal Description As String, ByVal Entry_Date As String, ByVal Weight As String, ByVal QTY As String) As Transfer_Branch_LogRow
+        Public Overloads Function AddTransfer_Branch_LogRow(ByVal ID As Decimal, ByVal Source As String, ByVal Target As String, ByVal Barcode As String, ByVal Description As String, ByVal Entry_Date As Date, ByVal Weight As Decimal, ByVal QTY As String) As Transfer_Branch_LogRow
             Dim rowTransfer_Branch_LogRow As Transfer_Branch_LogRow = CType(Me.NewRow,Transfer_Branch_LogRow)
             Dim columnValuesArray() As Object = New Object() {ID, Source, Target, Barcode, Description, Entry_Date, Weight, QTY}
             rowTransfer_Branch_LogRow.ItemArray = columnValuesArray
@@ -61,7 +61,7 @@ Partial Public Class DataSet2
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnSource = New Global.System.Data.DataColumn("Source", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSource)
@@ -71,9 +71,9 @@ Partial Public Class DataSet2
             MyBase.Columns.Add(Me.columnBarcode)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntry_Date)
-            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeight)
             Me.columnQTY = New Global.System.Data.DataColumn("QTY", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQTY)
@@ -223,10 +223,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTransfer_Branch_Log.IDColumn),String)
+                    Return CType(Me(Me.tableTransfer_Branch_Log.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Transfer_Branch_Log' is DBNull.", e)
                 End Try
@@ -298,10 +298,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Entry_Date() As String
+        Public Property Entry_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableTransfer_Branch_Log.Entry_DateColumn),String)
+                    Return CType(Me(Me.tableTransfer_Branch_Log.Entry_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entry_Date' in table 'Transfer_Branch_Log' is DBNull.", e)
                 End Try
@@ -313,10 +313,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight() As String
+        Public Property Weight() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTransfer_Branch_Log.WeightColumn),String)
+                    Return CType(Me(Me.tableTransfer_Branch_Log.WeightColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'Transfer_Branch_Log' is DBNull.", e)
                 End Try

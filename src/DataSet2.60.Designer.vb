@@ -394,7 +394,7 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddClient_MS_DTRow(ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Client_ID As String, ByVal Company As String, ByVal NAME As String, ByVal Account_Balance As String, ByVal Account_Balance_Gold As String, ByVal Balance As String, ByVal Balance_G As String, ByVal Date_From As String, ByVal Date_To As String, ByVal C_ID As String, ByVal R_ID As String, ByVal Brought_Forward As String, ByVal remarks As String, ByVal Entry_Date As String, ByVal INV_REC As String, ByVal Debit As String, ByVal Credit As String, ByVal Balance_after As String, ByVal Debit_G As String, ByVal Credit_G As String, ByVal Balance_after_G As String, ByVal source As String, ByVal Designation As String, ByVal Notes As String) As Client_MS_DTRow
+        Public Overloads Function AddClient_MS_DTRow(ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Client_ID As String, ByVal Company As String, ByVal NAME As String, ByVal Account_Balance As String, ByVal Account_Balance_Gold As String, ByVal Balance As String, ByVal Balance_G As String, ByVal Date_From As Date, ByVal Date_To As Date, ByVal C_ID As String, ByVal R_ID As String, ByVal Brought_Forward As String, ByVal remarks As String, ByVal Entry_Date As Date, ByVal INV_REC As String, ByVal Debit As String, ByVal Credit As String, ByVal Balance_after As String, ByVal Debit_G As String, ByVal Credit_G As String, ByVal Balance_after_G As String, ByVal source As String, ByVal Designation As String, ByVal Notes As String) As Client_MS_DTRow
             Dim rowClient_MS_DTRow As Client_MS_DTRow = CType(Me.NewRow,Client_MS_DTRow)
             Dim columnValuesArray() As Object = New Object() {Line1, Line2, Line3, Consignment_Line1, Consignment_Line2, Logo_Small, Logo_Big, Client_ID, Company, NAME, Account_Balance, Account_Balance_Gold, Balance, Balance_G, Date_From, Date_To, C_ID, R_ID, Brought_Forward, remarks, Entry_Date, INV_REC, Debit, Credit, Balance_after, Debit_G, Credit_G, Balance_after_G, source, Designation, Notes}
             rowClient_MS_DTRow.ItemArray = columnValuesArray
@@ -483,9 +483,9 @@ Partial Public Class DataSet2
             MyBase.Columns.Add(Me.columnBalance)
             Me.columnBalance_G = New Global.System.Data.DataColumn("Balance_G", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalance_G)
-            Me.columnDate_From = New Global.System.Data.DataColumn("Date_From", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDate_From = New Global.System.Data.DataColumn("Date_From", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate_From)
-            Me.columnDate_To = New Global.System.Data.DataColumn("Date_To", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDate_To = New Global.System.Data.DataColumn("Date_To", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate_To)
             Me.columnC_ID = New Global.System.Data.DataColumn("C_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnC_ID)
@@ -495,7 +495,7 @@ Partial Public Class DataSet2
             MyBase.Columns.Add(Me.columnBrought_Forward)
             Me.columnremarks = New Global.System.Data.DataColumn("remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnremarks)
-            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntry_Date)
             Me.columnINV_REC = New Global.System.Data.DataColumn("INV_REC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnINV_REC)

@@ -231,10 +231,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Date_From() As String
+        Public Property Date_From() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableClient_MS_DT.Date_FromColumn),String)
+                    Return CType(Me(Me.tableClient_MS_DT.Date_FromColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Date_From' in table 'Client_MS_DT' is DBNull.", e)
                 End Try
@@ -246,10 +246,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Date_To() As String
+        Public Property Date_To() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableClient_MS_DT.Date_ToColumn),String)
+                    Return CType(Me(Me.tableClient_MS_DT.Date_ToColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Date_To' in table 'Client_MS_DT' is DBNull.", e)
                 End Try
@@ -321,10 +321,10 @@ Partial Public Class DataSet2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Entry_Date() As String
+        Public Property Entry_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableClient_MS_DT.Entry_DateColumn),String)
+                    Return CType(Me(Me.tableClient_MS_DT.Entry_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entry_Date' in table 'Client_MS_DT' is DBNull.", e)
                 End Try

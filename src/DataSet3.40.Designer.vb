@@ -21,7 +21,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddEnd_Day_Summary_StatusRow(ByVal ID As String, ByVal Operation_Day As String, ByVal Type As String, ByVal Min_Date As String, ByVal Max_Date As String, ByVal Min_Ref As String, ByVal Max_Ref As String) As End_Day_Summary_StatusRow
+        Public Overloads Function AddEnd_Day_Summary_StatusRow(ByVal ID As Decimal, ByVal Operation_Day As Date, ByVal Type As String, ByVal Min_Date As String, ByVal Max_Date As String, ByVal Min_Ref As String, ByVal Max_Ref As String) As End_Day_Summary_StatusRow
             Dim rowEnd_Day_Summary_StatusRow As End_Day_Summary_StatusRow = CType(Me.NewRow,End_Day_Summary_StatusRow)
             Dim columnValuesArray() As Object = New Object() {ID, Operation_Day, Type, Min_Date, Max_Date, Min_Ref, Max_Ref}
             rowEnd_Day_Summary_StatusRow.ItemArray = columnValuesArray
@@ -58,9 +58,9 @@ Partial Public Class DataSet3
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
-            Me.columnOperation_Day = New Global.System.Data.DataColumn("Operation_Day", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOperation_Day = New Global.System.Data.DataColumn("Operation_Day", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOperation_Day)
             Me.columnType = New Global.System.Data.DataColumn("Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnType)
@@ -218,10 +218,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableEnd_Day_Summary_Status.IDColumn),String)
+                    Return CType(Me(Me.tableEnd_Day_Summary_Status.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'End_Day_Summary_Status' is DBNull.", e)
                 End Try
@@ -233,10 +233,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Operation_Day() As String
+        Public Property Operation_Day() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableEnd_Day_Summary_Status.Operation_DayColumn),String)
+                    Return CType(Me(Me.tableEnd_Day_Summary_Status.Operation_DayColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Operation_Day' in table 'End_Day_Summary_Status' is DBNull.", e)
                 End Try

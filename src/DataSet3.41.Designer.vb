@@ -284,7 +284,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddProduction_OrderRow(ByVal Name As String, ByVal Mobile As String, ByVal Product As String, ByVal Ref_Number As String, ByVal Description As String, ByVal Total_Selling As String, ByVal Type As String, ByVal Weight As String, ByVal Expr1 As String, ByVal Item_Price As String, ByVal Logo_Small As String, ByVal Total_Money As String, ByVal Total_Gold_995 As String, ByVal Line3 As String, ByVal Final_Weight As String, ByVal Image_File_Directory As String, ByVal Image_DB As String, ByVal Inventory_Ref_Number As String, ByVal Modified_By As String, ByVal Name1 As String) As Production_OrderRow
+        Public Overloads Function AddProduction_OrderRow(ByVal Name As String, ByVal Mobile As String, ByVal Product As String, ByVal Ref_Number As String, ByVal Description As String, ByVal Total_Selling As Decimal, ByVal Type As String, ByVal Weight As Decimal, ByVal Expr1 As String, ByVal Item_Price As String, ByVal Logo_Small As String, ByVal Total_Money As Decimal, ByVal Total_Gold_995 As String, ByVal Line3 As String, ByVal Final_Weight As String, ByVal Image_File_Directory As String, ByVal Image_DB() As Byte, ByVal Inventory_Ref_Number As String, ByVal Modified_By As String, ByVal Name1 As String) As Production_OrderRow
             Dim rowProduction_OrderRow As Production_OrderRow = CType(Me.NewRow,Production_OrderRow)
             Dim columnValuesArray() As Object = New Object() {Name, Mobile, Product, Ref_Number, Description, Total_Selling, Type, Weight, Expr1, Item_Price, Logo_Small, Total_Money, Total_Gold_995, Line3, Final_Weight, Image_File_Directory, Image_DB, Inventory_Ref_Number, Modified_By, Name1}
             rowProduction_OrderRow.ItemArray = columnValuesArray
@@ -344,11 +344,11 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnRef_Number)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.columnTotal_Selling = New Global.System.Data.DataColumn("Total_Selling", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Selling = New Global.System.Data.DataColumn("Total_Selling", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Selling)
             Me.columnType = New Global.System.Data.DataColumn("Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnType)
-            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeight)
             Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExpr1)
@@ -356,7 +356,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnItem_Price)
             Me.columnLogo_Small = New Global.System.Data.DataColumn("Logo_Small", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLogo_Small)
-            Me.columnTotal_Money = New Global.System.Data.DataColumn("Total_Money", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Money = New Global.System.Data.DataColumn("Total_Money", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Money)
             Me.columnTotal_Gold_995 = New Global.System.Data.DataColumn("Total_Gold_995", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Gold_995)
@@ -366,7 +366,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnFinal_Weight)
             Me.columnImage_File_Directory = New Global.System.Data.DataColumn("Image_File_Directory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_File_Directory)
-            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_DB)
             Me.columnInventory_Ref_Number = New Global.System.Data.DataColumn("Inventory_Ref_Number", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInventory_Ref_Number)

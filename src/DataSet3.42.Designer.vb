@@ -96,10 +96,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Selling() As String
+        Public Property Total_Selling() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableProduction_Order.Total_SellingColumn),String)
+                    Return CType(Me(Me.tableProduction_Order.Total_SellingColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Selling' in table 'Production_Order' is DBNull.", e)
                 End Try
@@ -126,10 +126,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight() As String
+        Public Property Weight() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableProduction_Order.WeightColumn),String)
+                    Return CType(Me(Me.tableProduction_Order.WeightColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'Production_Order' is DBNull.", e)
                 End Try
@@ -186,10 +186,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Money() As String
+        Public Property Total_Money() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableProduction_Order.Total_MoneyColumn),String)
+                    Return CType(Me(Me.tableProduction_Order.Total_MoneyColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Money' in table 'Production_Order' is DBNull.", e)
                 End Try
@@ -261,10 +261,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Image_DB() As String
+        Public Property Image_DB() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableProduction_Order.Image_DBColumn),String)
+                    Return CType(Me(Me.tableProduction_Order.Image_DBColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Image_DB' in table 'Production_Order' is DBNull.", e)
                 End Try

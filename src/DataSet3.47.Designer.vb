@@ -374,7 +374,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddZ_Sales_ReportRow(ByVal Date_From As String, ByVal Date_To As String, ByVal Filter As String, ByVal Total_Sales As String, ByVal Revenue As String, ByVal Total_Cost As String, ByVal Total_Gold As String, ByVal Total_Qty As String, ByVal Barcode As String, ByVal I_ID As String, ByVal _Date As String, ByVal Name As String, ByVal Description As String, ByVal Final_Price As String, ByVal Qty As String, ByVal Type As String, ByVal Image_DB As String, ByVal Cost_Price As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Details As String, ByVal Gold_Ounce As String, ByVal Money_Price As String, ByVal Gold18K As String) As Z_Sales_ReportRow
+        Public Overloads Function AddZ_Sales_ReportRow(ByVal Date_From As Date, ByVal Date_To As Date, ByVal Filter As String, ByVal Total_Sales As String, ByVal Revenue As Decimal, ByVal Total_Cost As Decimal, ByVal Total_Gold As String, ByVal Total_Qty As String, ByVal Barcode As String, ByVal I_ID As Decimal, ByVal _Date As String, ByVal Name As String, ByVal Description As String, ByVal Final_Price As Decimal, ByVal Qty As String, ByVal Type As String, ByVal Image_DB() As Byte, ByVal Cost_Price As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Details As String, ByVal Gold_Ounce As String, ByVal Money_Price As String, ByVal Gold18K As String) As Z_Sales_ReportRow
             Dim rowZ_Sales_ReportRow As Z_Sales_ReportRow = CType(Me.NewRow,Z_Sales_ReportRow)
             Dim columnValuesArray() As Object = New Object() {Date_From, Date_To, Filter, Total_Sales, Revenue, Total_Cost, Total_Gold, Total_Qty, Barcode, I_ID, _Date, Name, Description, Final_Price, Qty, Type, Image_DB, Cost_Price, Logo_Small, Logo_Big, Line1, Line2, Line3, Consignment_Line1, Consignment_Line2, Details, Gold_Ounce, Money_Price, Gold18K}
             rowZ_Sales_ReportRow.ItemArray = columnValuesArray
@@ -433,17 +433,17 @@ Partial Public Class DataSet3
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnDate_From = New Global.System.Data.DataColumn("Date_From", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDate_From = New Global.System.Data.DataColumn("Date_From", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate_From)
-            Me.columnDate_To = New Global.System.Data.DataColumn("Date_To", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDate_To = New Global.System.Data.DataColumn("Date_To", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate_To)
             Me.columnFilter = New Global.System.Data.DataColumn("Filter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFilter)
             Me.columnTotal_Sales = New Global.System.Data.DataColumn("Total_Sales", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Sales)
-            Me.columnRevenue = New Global.System.Data.DataColumn("Revenue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRevenue = New Global.System.Data.DataColumn("Revenue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRevenue)
-            Me.columnTotal_Cost = New Global.System.Data.DataColumn("Total_Cost", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Cost = New Global.System.Data.DataColumn("Total_Cost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Cost)
             Me.columnTotal_Gold = New Global.System.Data.DataColumn("Total_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Gold)
@@ -451,7 +451,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnTotal_Qty)
             Me.columnBarcode = New Global.System.Data.DataColumn("Barcode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBarcode)
-            Me.columnI_ID = New Global.System.Data.DataColumn("I_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnI_ID = New Global.System.Data.DataColumn("I_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnI_ID)
             Me.columnDate = New Global.System.Data.DataColumn("Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate)
@@ -459,13 +459,13 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnName)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.columnFinal_Price = New Global.System.Data.DataColumn("Final_Price", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFinal_Price = New Global.System.Data.DataColumn("Final_Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFinal_Price)
             Me.columnQty = New Global.System.Data.DataColumn("Qty", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQty)
             Me.columnType = New Global.System.Data.DataColumn("Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnType)
-            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_DB)
             Me.columnCost_Price = New Global.System.Data.DataColumn("Cost_Price", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCost_Price)

@@ -21,10 +21,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Date_From() As String
+        Public Property Date_From() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.Date_FromColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.Date_FromColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Date_From' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try
@@ -36,10 +36,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Date_To() As String
+        Public Property Date_To() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.Date_ToColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.Date_ToColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Date_To' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try
@@ -81,10 +81,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Revenue() As String
+        Public Property Revenue() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.RevenueColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.RevenueColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Revenue' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try
@@ -96,10 +96,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Cost() As String
+        Public Property Total_Cost() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.Total_CostColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.Total_CostColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Cost' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try
@@ -156,10 +156,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property I_ID() As String
+        Public Property I_ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.I_IDColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.I_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'I_ID' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try
@@ -216,10 +216,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Final_Price() As String
+        Public Property Final_Price() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.Final_PriceColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.Final_PriceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Final_Price' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try
@@ -261,10 +261,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Image_DB() As String
+        Public Property Image_DB() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.Image_DBColumn),String)
+                    Return CType(Me(Me.tableZ_Sales_Report.Image_DBColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Image_DB' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try

@@ -21,7 +21,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddBank_HistoryRow(ByVal ID As String, ByVal Account As String, ByVal Entry_Date As String, ByVal Debit As String, ByVal Credit As String, ByVal Balance_Before As String, ByVal Balance_After As String, ByVal Reference As String, ByVal R_ID As String, ByVal Warehouse As String, ByVal Remarks As String, ByVal Name As String, ByVal Employee As String) As Bank_HistoryRow
+        Public Overloads Function AddBank_HistoryRow(ByVal ID As Decimal, ByVal Account As String, ByVal Entry_Date As Date, ByVal Debit As String, ByVal Credit As String, ByVal Balance_Before As String, ByVal Balance_After As String, ByVal Reference As String, ByVal R_ID As String, ByVal Warehouse As String, ByVal Remarks As String, ByVal Name As String, ByVal Employee As String) As Bank_HistoryRow
             Dim rowBank_HistoryRow As Bank_HistoryRow = CType(Me.NewRow,Bank_HistoryRow)
             Dim columnValuesArray() As Object = New Object() {ID, Account, Entry_Date, Debit, Credit, Balance_Before, Balance_After, Reference, R_ID, Warehouse, Remarks, Name, Employee}
             rowBank_HistoryRow.ItemArray = columnValuesArray
@@ -64,11 +64,11 @@ Partial Public Class DataSet3
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnAccount = New Global.System.Data.DataColumn("Account", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccount)
-            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntry_Date)
             Me.columnDebit = New Global.System.Data.DataColumn("Debit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDebit)
@@ -236,10 +236,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBank_History.IDColumn),String)
+                    Return CType(Me(Me.tableBank_History.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Bank_History' is DBNull.", e)
                 End Try
@@ -266,10 +266,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Entry_Date() As String
+        Public Property Entry_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableBank_History.Entry_DateColumn),String)
+                    Return CType(Me(Me.tableBank_History.Entry_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entry_Date' in table 'Bank_History' is DBNull.", e)
                 End Try

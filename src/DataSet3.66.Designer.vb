@@ -64,7 +64,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddInventory_ValidationRow(ByVal Barcode As String, ByVal Category As String, ByVal Description As String, ByVal G_Weight_Gold As String, ByVal Image_DB As String, ByVal External_Ref_Number As String, ByVal T_Total_Selling As String, ByVal Qty_Remaining As String, ByVal Qty_Validated As String, ByVal Qty_in_Stock As String, ByVal inventory_type As String) As Inventory_ValidationRow
+        Public Overloads Function AddInventory_ValidationRow(ByVal Barcode As String, ByVal Category As String, ByVal Description As String, ByVal G_Weight_Gold As Decimal, ByVal Image_DB() As Byte, ByVal External_Ref_Number As String, ByVal T_Total_Selling As Decimal, ByVal Qty_Remaining As String, ByVal Qty_Validated As String, ByVal Qty_in_Stock As String, ByVal inventory_type As String) As Inventory_ValidationRow
             Dim rowInventory_ValidationRow As Inventory_ValidationRow = CType(Me.NewRow,Inventory_ValidationRow)
             Dim columnValuesArray() As Object = New Object() {Barcode, Category, Description, G_Weight_Gold, Image_DB, External_Ref_Number, T_Total_Selling, Qty_Remaining, Qty_Validated, Qty_in_Stock, inventory_type}
             rowInventory_ValidationRow.ItemArray = columnValuesArray
@@ -111,13 +111,13 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnCategory)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.columnG_Weight_Gold = New Global.System.Data.DataColumn("G_Weight_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnG_Weight_Gold = New Global.System.Data.DataColumn("G_Weight_Gold", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnG_Weight_Gold)
-            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_DB)
             Me.columnExternal_Ref_Number = New Global.System.Data.DataColumn("External_Ref_Number", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExternal_Ref_Number)
-            Me.columnT_Total_Selling = New Global.System.Data.DataColumn("T_Total_Selling", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnT_Total_Selling = New Global.System.Data.DataColumn("T_Total_Selling", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnT_Total_Selling)
             Me.columnQty_Remaining = New Global.System.Data.DataColumn("Qty_Remaining", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQty_Remaining)
@@ -318,10 +318,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property G_Weight_Gold() As String
+        Public Property G_Weight_Gold() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableInventory_Validation.G_Weight_GoldColumn),String)
+                    Return CType(Me(Me.tableInventory_Validation.G_Weight_GoldColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'G_Weight_Gold' in table 'Inventory_Validation' is DBNull.", e)
                 End Try
@@ -333,10 +333,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Image_DB() As String
+        Public Property Image_DB() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableInventory_Validation.Image_DBColumn),String)
+                    Return CType(Me(Me.tableInventory_Validation.Image_DBColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Image_DB' in table 'Inventory_Validation' is DBNull.", e)
                 End Try
@@ -363,10 +363,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property T_Total_Selling() As String
+        Public Property T_Total_Selling() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableInventory_Validation.T_Total_SellingColumn),String)
+                    Return CType(Me(Me.tableInventory_Validation.T_Total_SellingColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'T_Total_Selling' in table 'Inventory_Validation' is DBNull.", e)
                 End Try

@@ -240,7 +240,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddOnline_OrdersRow(ByVal ID As String, ByVal Entry_Date As String, ByVal Status As String, ByVal Source As String, ByVal Total As String, ByVal Payment_method As String, ByVal C_ID As String, ByVal Delivery_Company As String, ByVal Package_Color As String, ByVal Website_Order_Number As String, ByVal Remarks As String, ByVal Barcode As String, ByVal Item_Type As String, ByVal Note As String, ByVal Price As String, ByVal Carat As String, ByVal Color As String, ByVal Size As String, ByVal Image_DB As String, ByVal Name As String, ByVal Account_Balance As String, ByVal Mobile As String, ByVal Email As String, ByVal Address As String, ByVal Other1 As String, ByVal Other2 As String, ByVal Delivery_Charge As String, ByVal Description As String, ByVal Chain_Type As String, ByVal Discount_Flag As String) As Online_OrdersRow
+        Public Overloads Function AddOnline_OrdersRow(ByVal ID As Decimal, ByVal Entry_Date As Date, ByVal Status As String, ByVal Source As String, ByVal Total As String, ByVal Payment_method As String, ByVal C_ID As String, ByVal Delivery_Company As String, ByVal Package_Color As String, ByVal Website_Order_Number As String, ByVal Remarks As String, ByVal Barcode As String, ByVal Item_Type As String, ByVal Note As String, ByVal Price As Decimal, ByVal Carat As String, ByVal Color As String, ByVal Size As String, ByVal Image_DB() As Byte, ByVal Name As String, ByVal Account_Balance As String, ByVal Mobile As String, ByVal Email As String, ByVal Address As String, ByVal Other1 As String, ByVal Other2 As String, ByVal Delivery_Charge As String, ByVal Description As String, ByVal Chain_Type As String, ByVal Discount_Flag As String) As Online_OrdersRow
             Dim rowOnline_OrdersRow As Online_OrdersRow = CType(Me.NewRow,Online_OrdersRow)
             Dim columnValuesArray() As Object = New Object() {ID, Entry_Date, Status, Source, Total, Payment_method, C_ID, Delivery_Company, Package_Color, Website_Order_Number, Remarks, Barcode, Item_Type, Note, Price, Carat, Color, Size, Image_DB, Name, Account_Balance, Mobile, Email, Address, Other1, Other2, Delivery_Charge, Description, Chain_Type, Discount_Flag}
             rowOnline_OrdersRow.ItemArray = columnValuesArray
@@ -300,9 +300,9 @@ Partial Public Class DataSet3
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
-            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntry_Date)
             Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStatus)
@@ -328,7 +328,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnItem_Type)
             Me.columnNote = New Global.System.Data.DataColumn("Note", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNote)
-            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrice)
             Me.columnCarat = New Global.System.Data.DataColumn("Carat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCarat)
@@ -336,7 +336,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnColor)
             Me.columnSize = New Global.System.Data.DataColumn("Size", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSize)
-            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_DB)
             Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnName)

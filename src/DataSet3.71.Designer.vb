@@ -21,10 +21,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableOnline_Orders.IDColumn),String)
+                    Return CType(Me(Me.tableOnline_Orders.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Online_Orders' is DBNull.", e)
                 End Try
@@ -36,10 +36,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Entry_Date() As String
+        Public Property Entry_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableOnline_Orders.Entry_DateColumn),String)
+                    Return CType(Me(Me.tableOnline_Orders.Entry_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entry_Date' in table 'Online_Orders' is DBNull.", e)
                 End Try
@@ -231,10 +231,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Price() As String
+        Public Property Price() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableOnline_Orders.PriceColumn),String)
+                    Return CType(Me(Me.tableOnline_Orders.PriceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'Online_Orders' is DBNull.", e)
                 End Try
@@ -291,10 +291,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Image_DB() As String
+        Public Property Image_DB() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableOnline_Orders.Image_DBColumn),String)
+                    Return CType(Me(Me.tableOnline_Orders.Image_DBColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Image_DB' in table 'Online_Orders' is DBNull.", e)
                 End Try

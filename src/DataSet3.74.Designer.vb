@@ -296,7 +296,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddPV_Cashier_DTRow(ByVal Entry_Date As String, ByVal Value_Date As String, ByVal PV_id As String, ByVal RV_id As String, ByVal Total_USD As String, ByVal Total_Gold As String, ByVal S_ID As String, ByVal C_ID As String, ByVal Name As String, ByVal MOF As String, ByVal Invoice_txt As String, ByVal Phone As String, ByVal Address As String, ByVal Balance_USD As String, ByVal balance_Gold As String, ByVal Description As String, ByVal Amount_Gold As String, ByVal Amount_USD As String, ByVal Amount_LBP As String, ByVal Rate As String, ByVal Total_Amount As String, ByVal Payment_Type As String, ByVal Bank As String, ByVal Cheque_Number As String, ByVal Cash_Date As String, ByVal Credit_Card_Type As String, ByVal Account As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Remarks As String, ByVal Employee As String) As PV_Cashier_DTRow
+        Public Overloads Function AddPV_Cashier_DTRow(ByVal Entry_Date As Date, ByVal Value_Date As Date, ByVal PV_id As Decimal, ByVal RV_id As Decimal, ByVal Total_USD As Decimal, ByVal Total_Gold As String, ByVal S_ID As Decimal, ByVal C_ID As String, ByVal Name As String, ByVal MOF As String, ByVal Invoice_txt As String, ByVal Phone As String, ByVal Address As String, ByVal Balance_USD As String, ByVal balance_Gold As String, ByVal Description As String, ByVal Amount_Gold As Decimal, ByVal Amount_USD As Decimal, ByVal Amount_LBP As Decimal, ByVal Rate As Decimal, ByVal Total_Amount As Decimal, ByVal Payment_Type As String, ByVal Bank As String, ByVal Cheque_Number As String, ByVal Cash_Date As String, ByVal Credit_Card_Type As String, ByVal Account As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Remarks As String, ByVal Employee As String) As PV_Cashier_DTRow
             Dim rowPV_Cashier_DTRow As PV_Cashier_DTRow = CType(Me.NewRow,PV_Cashier_DTRow)
             Dim columnValuesArray() As Object = New Object() {Entry_Date, Value_Date, PV_id, RV_id, Total_USD, Total_Gold, S_ID, C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD, balance_Gold, Description, Amount_Gold, Amount_USD, Amount_LBP, Rate, Total_Amount, Payment_Type, Bank, Cheque_Number, Cash_Date, Credit_Card_Type, Account, Logo_Small, Logo_Big, Line1, Line2, Line3, Consignment_Line1, Consignment_Line2, Remarks, Employee}
             rowPV_Cashier_DTRow.ItemArray = columnValuesArray
@@ -362,19 +362,19 @@ Partial Public Class DataSet3
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntry_Date)
-            Me.columnValue_Date = New Global.System.Data.DataColumn("Value_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValue_Date = New Global.System.Data.DataColumn("Value_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValue_Date)
-            Me.columnPV_id = New Global.System.Data.DataColumn("PV_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPV_id = New Global.System.Data.DataColumn("PV_id", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPV_id)
-            Me.columnRV_id = New Global.System.Data.DataColumn("RV_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRV_id = New Global.System.Data.DataColumn("RV_id", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRV_id)
-            Me.columnTotal_USD = New Global.System.Data.DataColumn("Total_USD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_USD = New Global.System.Data.DataColumn("Total_USD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_USD)
             Me.columnTotal_Gold = New Global.System.Data.DataColumn("Total_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Gold)
-            Me.columnS_ID = New Global.System.Data.DataColumn("S_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnS_ID = New Global.System.Data.DataColumn("S_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnS_ID)
             Me.columnC_ID = New Global.System.Data.DataColumn("C_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnC_ID)
@@ -394,15 +394,15 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnbalance_Gold)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.columnAmount_Gold = New Global.System.Data.DataColumn("Amount_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount_Gold = New Global.System.Data.DataColumn("Amount_Gold", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount_Gold)
-            Me.columnAmount_USD = New Global.System.Data.DataColumn("Amount_USD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount_USD = New Global.System.Data.DataColumn("Amount_USD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount_USD)
-            Me.columnAmount_LBP = New Global.System.Data.DataColumn("Amount_LBP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount_LBP = New Global.System.Data.DataColumn("Amount_LBP", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount_LBP)
-            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRate = New Global.System.Data.DataColumn("Rate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRate)
-            Me.columnTotal_Amount = New Global.System.Data.DataColumn("Total_Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Amount = New Global.System.Data.DataColumn("Total_Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Amount)
             Me.columnPayment_Type = New Global.System.Data.DataColumn("Payment_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPayment_Type)

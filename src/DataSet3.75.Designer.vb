@@ -21,10 +21,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Entry_Date() As String
+        Public Property Entry_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Entry_DateColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Entry_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entry_Date' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -36,10 +36,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Value_Date() As String
+        Public Property Value_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Value_DateColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Value_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Value_Date' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -51,10 +51,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PV_id() As String
+        Public Property PV_id() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.PV_idColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.PV_idColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PV_id' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -66,10 +66,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RV_id() As String
+        Public Property RV_id() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.RV_idColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.RV_idColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'RV_id' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -81,10 +81,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_USD() As String
+        Public Property Total_USD() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Total_USDColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Total_USDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_USD' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -111,10 +111,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property S_ID() As String
+        Public Property S_ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.S_IDColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.S_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'S_ID' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -261,10 +261,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount_Gold() As String
+        Public Property Amount_Gold() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Amount_GoldColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Amount_GoldColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount_Gold' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -276,10 +276,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount_USD() As String
+        Public Property Amount_USD() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Amount_USDColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Amount_USDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount_USD' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -291,10 +291,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount_LBP() As String
+        Public Property Amount_LBP() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Amount_LBPColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Amount_LBPColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount_LBP' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -306,10 +306,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Rate() As String
+        Public Property Rate() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.RateColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.RateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Rate' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try
@@ -321,10 +321,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Amount() As String
+        Public Property Total_Amount() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePV_Cashier_DT.Total_AmountColumn),String)
+                    Return CType(Me(Me.tablePV_Cashier_DT.Total_AmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Amount' in table 'PV_Cashier_DT' is DBNull.", e)
                 End Try

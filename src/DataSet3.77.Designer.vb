@@ -394,7 +394,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddSupplier_WholeSaleRow(ByVal Description As String, ByVal Stock_Type As String, ByVal Weight As String, ByVal Weight_995 As String, ByVal Labor As String, ByVal Total_Labor As String, ByVal Stone_Type As String, ByVal Transaction_Type As String, ByVal Gold_Factor As String, ByVal loss As String, ByVal ID As String, ByVal TOTAL_MONEY As String, ByVal TOTAL_GOLD As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Name As String, ByVal Account_Balance As String, ByVal Mobile As String, ByVal Email As String, ByVal Address As String, ByVal Account_Balance_Gold As String, ByVal Entry_Date As String, ByVal Balance_Before As String, ByVal Balance_Before_Gold As String, ByVal Balance_After As String, ByVal Balance_After_Gold As String) As Supplier_WholeSaleRow
+        Public Overloads Function AddSupplier_WholeSaleRow(ByVal Description As String, ByVal Stock_Type As String, ByVal Weight As Decimal, ByVal Weight_995 As Decimal, ByVal Labor As Decimal, ByVal Total_Labor As Decimal, ByVal Stone_Type As String, ByVal Transaction_Type As String, ByVal Gold_Factor As Decimal, ByVal loss As Decimal, ByVal ID As Decimal, ByVal TOTAL_MONEY As Decimal, ByVal TOTAL_GOLD As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String, ByVal Name As String, ByVal Account_Balance As String, ByVal Mobile As String, ByVal Email As String, ByVal Address As String, ByVal Account_Balance_Gold As String, ByVal Entry_Date As Date, ByVal Balance_Before As String, ByVal Balance_Before_Gold As Decimal, ByVal Balance_After As String, ByVal Balance_After_Gold As Decimal) As Supplier_WholeSaleRow
             Dim rowSupplier_WholeSaleRow As Supplier_WholeSaleRow = CType(Me.NewRow,Supplier_WholeSaleRow)
             Dim columnValuesArray() As Object = New Object() {Description, Stock_Type, Weight, Weight_995, Labor, Total_Labor, Stone_Type, Transaction_Type, Gold_Factor, loss, ID, TOTAL_MONEY, TOTAL_GOLD, Logo_Small, Logo_Big, Line1, Line2, Line3, Consignment_Line1, Consignment_Line2, Name, Account_Balance, Mobile, Email, Address, Account_Balance_Gold, Entry_Date, Balance_Before, Balance_Before_Gold, Balance_After, Balance_After_Gold}
             rowSupplier_WholeSaleRow.ItemArray = columnValuesArray
@@ -459,25 +459,25 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnDescription)
             Me.columnStock_Type = New Global.System.Data.DataColumn("Stock_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStock_Type)
-            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeight)
-            Me.columnWeight_995 = New Global.System.Data.DataColumn("Weight_995", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnWeight_995 = New Global.System.Data.DataColumn("Weight_995", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeight_995)
-            Me.columnLabor = New Global.System.Data.DataColumn("Labor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLabor = New Global.System.Data.DataColumn("Labor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLabor)
-            Me.columnTotal_Labor = New Global.System.Data.DataColumn("Total_Labor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Labor = New Global.System.Data.DataColumn("Total_Labor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Labor)
             Me.columnStone_Type = New Global.System.Data.DataColumn("Stone_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStone_Type)
             Me.columnTransaction_Type = New Global.System.Data.DataColumn("Transaction_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTransaction_Type)
-            Me.columnGold_Factor = New Global.System.Data.DataColumn("Gold_Factor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGold_Factor = New Global.System.Data.DataColumn("Gold_Factor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGold_Factor)
-            Me.columnloss = New Global.System.Data.DataColumn("loss", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnloss = New Global.System.Data.DataColumn("loss", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnloss)
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
-            Me.columnTOTAL_MONEY = New Global.System.Data.DataColumn("TOTAL_MONEY", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTOTAL_MONEY = New Global.System.Data.DataColumn("TOTAL_MONEY", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTOTAL_MONEY)
             Me.columnTOTAL_GOLD = New Global.System.Data.DataColumn("TOTAL_GOLD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTOTAL_GOLD)
@@ -507,15 +507,15 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnAddress)
             Me.columnAccount_Balance_Gold = New Global.System.Data.DataColumn("Account_Balance_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccount_Balance_Gold)
-            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntry_Date = New Global.System.Data.DataColumn("Entry_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntry_Date)
             Me.columnBalance_Before = New Global.System.Data.DataColumn("Balance_Before", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalance_Before)
-            Me.columnBalance_Before_Gold = New Global.System.Data.DataColumn("Balance_Before_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBalance_Before_Gold = New Global.System.Data.DataColumn("Balance_Before_Gold", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalance_Before_Gold)
             Me.columnBalance_After = New Global.System.Data.DataColumn("Balance_After", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalance_After)
-            Me.columnBalance_After_Gold = New Global.System.Data.DataColumn("Balance_After_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBalance_After_Gold = New Global.System.Data.DataColumn("Balance_After_Gold", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalance_After_Gold)
         End Sub
         

@@ -51,10 +51,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight() As String
+        Public Property Weight() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.WeightColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.WeightColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -66,10 +66,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight_995() As String
+        Public Property Weight_995() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.Weight_995Column),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.Weight_995Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight_995' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -81,10 +81,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Labor() As String
+        Public Property Labor() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.LaborColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.LaborColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Labor' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -96,10 +96,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Labor() As String
+        Public Property Total_Labor() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.Total_LaborColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.Total_LaborColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Labor' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -141,10 +141,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Gold_Factor() As String
+        Public Property Gold_Factor() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.Gold_FactorColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.Gold_FactorColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Gold_Factor' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -156,10 +156,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property loss() As String
+        Public Property loss() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.lossColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.lossColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'loss' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -171,10 +171,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.IDColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -186,10 +186,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TOTAL_MONEY() As String
+        Public Property TOTAL_MONEY() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.TOTAL_MONEYColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.TOTAL_MONEYColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TOTAL_MONEY' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -411,10 +411,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Entry_Date() As String
+        Public Property Entry_Date() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.Entry_DateColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.Entry_DateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entry_Date' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -441,10 +441,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Balance_Before_Gold() As String
+        Public Property Balance_Before_Gold() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.Balance_Before_GoldColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.Balance_Before_GoldColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Balance_Before_Gold' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try
@@ -471,10 +471,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Balance_After_Gold() As String
+        Public Property Balance_After_Gold() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSupplier_WholeSale.Balance_After_GoldColumn),String)
+                    Return CType(Me(Me.tableSupplier_WholeSale.Balance_After_GoldColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Balance_After_Gold' in table 'Supplier_WholeSale' is DBNull.", e)
                 End Try

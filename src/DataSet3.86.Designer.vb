@@ -364,7 +364,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddZ_Certificate_DTRow(ByVal ID As String, ByVal _Date As String, ByVal Ref_Number As String, ByVal Barcode As String, ByVal Name As String, ByVal Mobile As String, ByVal Price As String, ByVal Description As String, ByVal Certificate_Text As String, ByVal Image As String, ByVal Prefix As String, ByVal Carat As String, ByVal Cut As String, ByVal Clarity As String, ByVal Color As String, ByVal Stone_Type As String, ByVal Stone_Size As String, ByVal Stones_Qty As String, ByVal Counter As String, ByVal Image_DB As String, ByVal Address As String, ByVal Ingredients As String, ByVal Ingredients2 As String, ByVal Appraisal_Details As String, ByVal Stock_Type As String, ByVal Weight As String, ByVal Appraisal_Remarks As String, ByVal Email As String, ByVal G_Tagged_Weight_Gold As String, ByVal Total_Carat As String, ByVal Collection As String, ByVal Category As String, ByVal Employee As String, ByVal Sales_Source As String, ByVal Invoice_Remarks As String, ByVal External_Ref_Number As String, ByVal Price_Text As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String) As Z_Certificate_DTRow
+        Public Overloads Function AddZ_Certificate_DTRow(ByVal ID As Decimal, ByVal _Date As String, ByVal Ref_Number As String, ByVal Barcode As String, ByVal Name As String, ByVal Mobile As String, ByVal Price As Decimal, ByVal Description As String, ByVal Certificate_Text As String, ByVal Image As String, ByVal Prefix As String, ByVal Carat As String, ByVal Cut As String, ByVal Clarity As String, ByVal Color As String, ByVal Stone_Type As String, ByVal Stone_Size As String, ByVal Stones_Qty As String, ByVal Counter As String, ByVal Image_DB() As Byte, ByVal Address As String, ByVal Ingredients As String, ByVal Ingredients2 As String, ByVal Appraisal_Details As String, ByVal Stock_Type As String, ByVal Weight As Decimal, ByVal Appraisal_Remarks As String, ByVal Email As String, ByVal G_Tagged_Weight_Gold As String, ByVal Total_Carat As Decimal, ByVal Collection As String, ByVal Category As String, ByVal Employee As String, ByVal Sales_Source As String, ByVal Invoice_Remarks As String, ByVal External_Ref_Number As String, ByVal Price_Text As String, ByVal Logo_Small As String, ByVal Logo_Big As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Consignment_Line1 As String, ByVal Consignment_Line2 As String) As Z_Certificate_DTRow
             Dim rowZ_Certificate_DTRow As Z_Certificate_DTRow = CType(Me.NewRow,Z_Certificate_DTRow)
             Dim columnValuesArray() As Object = New Object() {ID, _Date, Ref_Number, Barcode, Name, Mobile, Price, Description, Certificate_Text, Image, Prefix, Carat, Cut, Clarity, Color, Stone_Type, Stone_Size, Stones_Qty, Counter, Image_DB, Address, Ingredients, Ingredients2, Appraisal_Details, Stock_Type, Weight, Appraisal_Remarks, Email, G_Tagged_Weight_Gold, Total_Carat, Collection, Category, Employee, Sales_Source, Invoice_Remarks, External_Ref_Number, Price_Text, Logo_Small, Logo_Big, Line1, Line2, Line3, Consignment_Line1, Consignment_Line2}
             rowZ_Certificate_DTRow.ItemArray = columnValuesArray
@@ -438,7 +438,7 @@ Partial Public Class DataSet3
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnDate = New Global.System.Data.DataColumn("Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate)
@@ -450,7 +450,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnName)
             Me.columnMobile = New Global.System.Data.DataColumn("Mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMobile)
-            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrice)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
@@ -476,7 +476,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnStones_Qty)
             Me.columnCounter = New Global.System.Data.DataColumn("Counter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCounter)
-            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImage_DB = New Global.System.Data.DataColumn("Image_DB", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImage_DB)
             Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAddress)
@@ -488,7 +488,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnAppraisal_Details)
             Me.columnStock_Type = New Global.System.Data.DataColumn("Stock_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStock_Type)
-            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeight)
             Me.columnAppraisal_Remarks = New Global.System.Data.DataColumn("Appraisal_Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAppraisal_Remarks)
@@ -496,7 +496,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnEmail)
             Me.columnG_Tagged_Weight_Gold = New Global.System.Data.DataColumn("G_Tagged_Weight_Gold", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnG_Tagged_Weight_Gold)
-            Me.columnTotal_Carat = New Global.System.Data.DataColumn("Total_Carat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Carat = New Global.System.Data.DataColumn("Total_Carat", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Carat)
             Me.columnCollection = New Global.System.Data.DataColumn("Collection", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCollection)

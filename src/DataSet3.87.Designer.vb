@@ -21,10 +21,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ID() As String
+        Public Property ID() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Certificate_DT.IDColumn),String)
+                    Return CType(Me(Me.tableZ_Certificate_DT.IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'Z_Certificate_DT' is DBNull.", e)
                 End Try
@@ -111,10 +111,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Price() As String
+        Public Property Price() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Certificate_DT.PriceColumn),String)
+                    Return CType(Me(Me.tableZ_Certificate_DT.PriceColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'Z_Certificate_DT' is DBNull.", e)
                 End Try
@@ -306,10 +306,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Image_DB() As String
+        Public Property Image_DB() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Certificate_DT.Image_DBColumn),String)
+                    Return CType(Me(Me.tableZ_Certificate_DT.Image_DBColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Image_DB' in table 'Z_Certificate_DT' is DBNull.", e)
                 End Try
@@ -396,10 +396,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight() As String
+        Public Property Weight() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Certificate_DT.WeightColumn),String)
+                    Return CType(Me(Me.tableZ_Certificate_DT.WeightColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'Z_Certificate_DT' is DBNull.", e)
                 End Try
@@ -456,10 +456,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Carat() As String
+        Public Property Total_Carat() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Certificate_DT.Total_CaratColumn),String)
+                    Return CType(Me(Me.tableZ_Certificate_DT.Total_CaratColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Carat' in table 'Z_Certificate_DT' is DBNull.", e)
                 End Try

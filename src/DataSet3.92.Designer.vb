@@ -18,7 +18,7 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddDataTableHavingCashReportDetailsOfCashReportRow(ByVal _RV_PV As String, ByVal name As String, ByVal Receipt_Number As String, ByVal _Date As String, ByVal Total_Amount As String, ByVal Payment_Type As String, ByVal Amount_USD As String, ByVal Amount_LBP As String, ByVal Amount_NI As String) As DataTableHavingCashReportDetailsOfCashReportRow
+        Public Overloads Function AddDataTableHavingCashReportDetailsOfCashReportRow(ByVal _RV_PV As String, ByVal name As String, ByVal Receipt_Number As String, ByVal _Date As String, ByVal Total_Amount As Decimal, ByVal Payment_Type As String, ByVal Amount_USD As Decimal, ByVal Amount_LBP As Decimal, ByVal Amount_NI As String) As DataTableHavingCashReportDetailsOfCashReportRow
             Dim rowDataTableHavingCashReportDetailsOfCashReportRow As DataTableHavingCashReportDetailsOfCashReportRow = CType(Me.NewRow,DataTableHavingCashReportDetailsOfCashReportRow)
             Dim columnValuesArray() As Object = New Object() {_RV_PV, name, Receipt_Number, _Date, Total_Amount, Payment_Type, Amount_USD, Amount_LBP, Amount_NI}
             rowDataTableHavingCashReportDetailsOfCashReportRow.ItemArray = columnValuesArray
@@ -65,13 +65,13 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnReceipt_Number)
             Me.columnDate = New Global.System.Data.DataColumn("Date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate)
-            Me.columnTotal_Amount = New Global.System.Data.DataColumn("Total_Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Amount = New Global.System.Data.DataColumn("Total_Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Amount)
             Me.columnPayment_Type = New Global.System.Data.DataColumn("Payment_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPayment_Type)
-            Me.columnAmount_USD = New Global.System.Data.DataColumn("Amount_USD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount_USD = New Global.System.Data.DataColumn("Amount_USD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount_USD)
-            Me.columnAmount_LBP = New Global.System.Data.DataColumn("Amount_LBP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmount_LBP = New Global.System.Data.DataColumn("Amount_LBP", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount_LBP)
             Me.columnAmount_NI = New Global.System.Data.DataColumn("Amount_NI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount_NI)
@@ -281,10 +281,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Total_Amount() As String
+        Public Property Total_Amount() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableDataTableHavingCashReportDetailsOfCashReport.Total_AmountColumn),String)
+                    Return CType(Me(Me.tableDataTableHavingCashReportDetailsOfCashReport.Total_AmountColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Amount' in table 'DataTableHavingCashReportDetailsOfCashReport' is DBNull.", e)
                 End Try
@@ -311,10 +311,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount_USD() As String
+        Public Property Amount_USD() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableDataTableHavingCashReportDetailsOfCashReport.Amount_USDColumn),String)
+                    Return CType(Me(Me.tableDataTableHavingCashReportDetailsOfCashReport.Amount_USDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount_USD' in table 'DataTableHavingCashReportDetailsOfCashReport' is DBNull.", e)
                 End Try
@@ -326,10 +326,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Amount_LBP() As String
+        Public Property Amount_LBP() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableDataTableHavingCashReportDetailsOfCashReport.Amount_LBPColumn),String)
+                    Return CType(Me(Me.tableDataTableHavingCashReportDetailsOfCashReport.Amount_LBPColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Amount_LBP' in table 'DataTableHavingCashReportDetailsOfCashReport' is DBNull.", e)
                 End Try
