@@ -39,7 +39,7 @@ Public Class Frm_Bulk_SMS_Main
     End Sub
 
     Private Sub B_Send_SMS_From_Cloud_Click(sender As Object, e As EventArgs)
-        Frm_Bulk_SMS_Cloud.Show()
+        Frm_Bulk_SMS_All.Show()
     End Sub
 
     Private Sub B_CLOSE_Click_1(sender As Object, e As EventArgs) Handles B_CLOSE.Click

@@ -355,8 +355,8 @@ Partial Public Class Frm_LookUp
                     Me.Close()
 
                 ElseIf Receiver = "Supplier Gold Bulk Import Screen" Then
-                    Frm_Operations_Inventory_Import.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Operations_Inventory_Import.T_Supplier_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Import_Excel.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Import_Excel.T_Supplier_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
                     Me.Close()
 
                 ElseIf Receiver = "Report SO" Then

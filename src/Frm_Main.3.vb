@@ -196,7 +196,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub ImportInventoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImportInventoryToolStripMenuItem.Click
-        Frm_Operations_Inventory_Import.Show()
+        Frm_Import_Excel.Show()
     End Sub
 
     Private Sub ExportInventoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportInventoryToolStripMenuItem.Click
