@@ -4,7 +4,7 @@ Imports CrystalDecisions.Shared
 Imports DevExpress.Data
 Imports DevExpress.XtraBars
 Imports SyriLix.Cls_Other_Functions
-Imports SyriLix.Frm_Ops_Inventory_Maintenance
+Imports SyriLix.Frm_Operations_Inventory_Maintenance_Production
 Imports Microsoft.ReportingServices.RdlExpressions.ExpressionHostObjectModel
 Imports Microsoft.Web.WebView2.WinForms
 Imports QRCoder
