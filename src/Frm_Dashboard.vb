@@ -30,7 +30,10 @@ Public Class Frm_Dashboard
         CB_Warehouse.DisplayMember = "Warehouse"
         CB_Warehouse.Text = "All"
         B_Search_Click(Nothing, Nothing)
+    End Sub
 
+    ''' <summary>At the end of the day the P and L report mails itself and then closes this form.</summary>
+    Private Sub Frm_Dashboard_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If Receiver = "End Of Day" Then
             Frm_Print_PandL.Receiver = "End Of Day"
             Frm_Print_PandL.Show()
