@@ -9,7 +9,7 @@ Partial Public Class Frm_Admin_Tool_Control
     ''' and active warehouses, and then refreshes the statuses. Nothing is saved here; the controls
     ''' only mirror the current values.
     ''' </summary>
-    Private Sub Frm_Admin_Tool_Control_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Admin_Tool_Control_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Language, layout and hover texts are applied before any values are filled in.
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
