@@ -283,10 +283,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     'IF DETAILS FLAG IS CHOOSEN
     Public dsDetails As DataTable
 
-    ''' <summary>
-    ''' Stays Nothing until a list is assigned, so it must be set before items are added or read.
-    ''' </summary>
-    Dim currencies As List(Of CurrencyInfo)
+    Dim currencies As New List(Of CurrencyInfo)
 
 
     Private Migrated_INV_ID As String
