@@ -408,6 +408,10 @@ Friend Class Engine
         conn.CreateCollation("SQLDATE", AddressOf CompareDates)
         Dim det As New Dictionary(Of String, Func(Of Object(), Object)) From {
             {"sqlsrv_add", Function(a) Add(Arg(a, 0), Arg(a, 1))},
+            {"sqlsrv_num", Function(a)
+                               Dim d As Double
+                               Return If(TypeOf Arg(a, 0) Is String AndAlso TryNumber(a(0), d), NumResult(d), Arg(a, 0))
+                           End Function},
             {"sqlsrv_cast", Function(a) CastTo(Arg(a, 0), CStr(a(1)), False)},
             {"sqlsrv_trycast", Function(a) CastTo(Arg(a, 0), CStr(a(1)), True)},
             {"sqlsrv_date", Function(a)
@@ -552,6 +556,7 @@ Friend Class EngineSession
             Try
                 plan = TSql.Translate(st, _engine.Catalog)
             Catch ex As Exception
+                Console.Error.WriteLine("[sqlserver] translation failed: " & ex.ToString())
                 plan = Plan.Failed(102, "Incorrect syntax near '" & original & "'.")
             End Try
             Dim res = Run(plan, bound)
@@ -777,7 +782,8 @@ Friend Class EngineSession
 
     Private Shared Sub MapError(msg As String, res As StatementResult)
         Dim m As Match
-        msg = Regex.Replace(msg, "^SQLite Error \d+: ", "")
+        m = Regex.Match(msg, "^SQLite Error \d+: '(.*)'\.?$", RegexOptions.Singleline)
+        If m.Success Then msg = m.Groups(1).Value
         m = Regex.Match(msg, "no such table: (?:\w+\.)?(.+)$")
         If m.Success Then res.ErrorNumber = 208 : res.ErrorMessage = "Invalid object name '" & m.Groups(1).Value.Trim("'"c) & "'." : Return
         m = Regex.Match(msg, "no such column: (?:.+\.)?([^.]+)$")

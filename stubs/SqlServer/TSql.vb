@@ -591,7 +591,8 @@ Friend Module TSql
 
     ' SELECT TOP (n) ...  ->  SELECT ... LIMIT n (at the end of that query level)
     Private Sub RewriteTop(t As List(Of Tok))
-        For s = 0 To t.Count - 1
+        For s = 0 To Integer.MaxValue
+            If s >= t.Count Then Exit For
             If Not t(s).IsW("SELECT") Then Continue For
             Dim j = s + 1
             If j < t.Count AndAlso t(j).IsW("DISTINCT", "ALL") Then j += 1
@@ -751,11 +752,48 @@ Friend Module TSql
         Next
     End Sub
 
+    Private ReadOnly NumericFuncs As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "month", "day", "year", "len", "datediff", "datepart", "charindex", "count", "count_big", "datalength", "isnumeric",
+        "patindex", "ceiling", "floor", "round", "abs", "last_insert_rowid"}
+
+    Private Function IsNumericCall(t As List(Of Tok), a As Integer, b As Integer) As Boolean
+        If a < 0 OrElse b < a + 2 OrElse Not t(a + 1).IsOp("(") OrElse CloseOf(t, a + 1) <> b Then Return False
+        If NumericFuncs.Contains(t(a).Text) Then Return True
+        If t(a).Text = "sqlsrv_cast" AndAlso t(b - 1).Kind = TK.Str Then
+            Dim sc As Integer
+            Dim k = KindOf(TypeDecl(t(b - 1).Text), sc)
+            Return k <> ColType.NVarChar AndAlso k <> ColType.DateTime AndAlso k <> ColType.VarBinary
+        End If
+        Return False
+    End Function
+
+    ' MONTH(d) = @p: SQL Server turns the nvarchar side into a number; SQLite gives function results no affinity.
+    Private Sub RewriteNumericCompare(t As List(Of Tok))
+        Dim cmp = {"=", "<>", "!=", "<", ">", "<=", ">="}
+        Dim i = 0
+        While i < t.Count - 2
+            i += 1
+            If t(i).Kind <> TK.Op OrElse Not cmp.Contains(t(i).Text) Then Continue While
+            Dim other = -1
+            If (t(i + 1).Kind = TK.Param OrElse t(i + 1).Kind = TK.Str) AndAlso (i + 2 >= t.Count OrElse Not (t(i + 2).IsOp("+") OrElse t(i + 2).IsOp("-") OrElse t(i + 2).IsOp("*") OrElse t(i + 2).IsOp("/"))) AndAlso
+               IsNumericCall(t, PrimaryStart(t, i - 1), i - 1) Then
+                other = i + 1
+            ElseIf (t(i - 1).Kind = TK.Param OrElse t(i - 1).Kind = TK.Str) AndAlso IsNumericCall(t, i + 1, PrimaryEnd(t, i + 1)) Then
+                other = i - 1
+            End If
+            If other < 0 Then Continue While
+            Dim v = t(other)
+            t.RemoveAt(other)
+            t.InsertRange(other, {Raw("sqlsrv_num"), Op("("), v, Op(")")})
+        End While
+    End Sub
+
     Private Function RewriteExpr(t As List(Of Tok), p As Plan, cat As Catalog, isQuery As Boolean) As String
         RewriteFunctions(t)
         RewriteTop(t)
         RewriteSelectLists(t, p, cat, isQuery)
         RewriteCompoundAssign(t)
+        RewriteNumericCompare(t)
         RewritePlus(t)
         Return Emit(t)
     End Function
