@@ -379,7 +379,7 @@ Partial Public Class Frm_Operations_Production_Dashboard
     ''' <summary>
     ''' Load_Summary needs con, so the connection string must be set first.
     ''' </summary>
-    Private Sub Frm_Operations_Production_Dashboard_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_Production_Dashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
 
