@@ -367,7 +367,7 @@ Partial Public Class Frm_Operations_Production_Order
 
     End Sub
 
-    Private Sub Frm_Operations_Production_Order_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_Production_Order_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
 
