@@ -318,8 +318,8 @@ Partial Public Class Frm_LookUp
                     ' Math.Round receives text and converts it to Double implicitly, so a blank or
                     ' non-numeric balance throws. Midpoints round to even: "0.125" shows as 0.12
                     ' and "1234.567" as 1234.57.
-                    Frm_Operations_WholeSale2.L_Balance_Money.Text = "Balance Money " & Math.Round(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString, 2)
-                    Frm_Operations_WholeSale2.L_Balance_Gold.Text = "Balance Gold " & Math.Round(DG.Item("995 Balance", DG.SelectedRows.Item(0).Index).Value.ToString, 2)
+                    Frm_Operations_WholeSale2.L_Balance_Money.Text = "Balance Money " & Math.Round(CDbl(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString), 2)
+                    Frm_Operations_WholeSale2.L_Balance_Gold.Text = "Balance Gold " & Math.Round(CDbl(DG.Item("995 Balance", DG.SelectedRows.Item(0).Index).Value.ToString), 2)
                     Me.Close()
                 ElseIf Receiver = "Client Buy Gold WholeSale3" Then
                     Frm_Operations_WholeSale3.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
@@ -329,15 +329,15 @@ Partial Public Class Frm_LookUp
                     Frm_Operations_WholeSale3.T_Labor.Text = DG.Item("Default_Labor_Per_Gram", DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_WholeSale3.Client_Loss = DG.Item("Default_Loss_Percentage", DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_WholeSale3.Client_Labor = DG.Item("Default_Labor_Per_Gram", DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Operations_WholeSale3.L_Balance_Money.Text = "Balance Money " & Math.Round(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString, 2)
-                    Frm_Operations_WholeSale3.L_Balance_Gold.Text = "Balance Gold " & Math.Round(DG.Item("995 Balance", DG.SelectedRows.Item(0).Index).Value.ToString, 2)
-                    Frm_Operations_WholeSale3.L_Balance_Silver.Text = "Balance Silver " & Math.Round(DG.Item("Silver Balance", DG.SelectedRows.Item(0).Index).Value.ToString, 2)
+                    Frm_Operations_WholeSale3.L_Balance_Money.Text = "Balance Money " & Math.Round(CDbl(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString), 2)
+                    Frm_Operations_WholeSale3.L_Balance_Gold.Text = "Balance Gold " & Math.Round(CDbl(DG.Item("995 Balance", DG.SelectedRows.Item(0).Index).Value.ToString), 2)
+                    Frm_Operations_WholeSale3.L_Balance_Silver.Text = "Balance Silver " & Math.Round(CDbl(DG.Item("Silver Balance", DG.SelectedRows.Item(0).Index).Value.ToString), 2)
                     Me.Close()
                 ElseIf Receiver = "Wholesales RV" Then
                     Frm_Operations_Whole_Sales_RV.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Whole_Sales_RV.T_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Operations_Whole_Sales_RV.L_Balance_Money.Text = "Balance Money " & Math.Round(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString, 2)
-                    Frm_Operations_Whole_Sales_RV.L_Balance_Gold.Text = "Balance Gold " & Math.Round(DG.Item("995 Balance", DG.SelectedRows.Item(0).Index).Value.ToString, 2)
+                    Frm_Operations_Whole_Sales_RV.L_Balance_Money.Text = "Balance Money " & Math.Round(CDbl(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString), 2)
+                    Frm_Operations_Whole_Sales_RV.L_Balance_Gold.Text = "Balance Gold " & Math.Round(CDbl(DG.Item("995 Balance", DG.SelectedRows.Item(0).Index).Value.ToString), 2)
                     Me.Close()
                 ElseIf Receiver = "Revoke SO" Then
                     Frm_Operations_Return_Special_Maintenance_Order.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
@@ -449,10 +449,10 @@ Partial Public Class Frm_LookUp
                 ElseIf Receiver = "Supplier WholeSale" Then
                     Frm_Operations_Supplier_WholeSale.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Supplier_WholeSale.T_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Operations_Supplier_WholeSale.L_Balance_Money.Text = "Balance Money " & Math.Round(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString, 2)
+                    Frm_Operations_Supplier_WholeSale.L_Balance_Money.Text = "Balance Money " & Math.Round(CDbl(DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString), 2)
                     ' Supplier lists name their gold column "Balance (GOLD)", where client lists
                     ' use "995 Balance".
-                    Frm_Operations_Supplier_WholeSale.L_Balance_Gold.Text = "Balance Gold " & Math.Round(DG.Item("Balance (GOLD)", DG.SelectedRows.Item(0).Index).Value.ToString, 2)
+                    Frm_Operations_Supplier_WholeSale.L_Balance_Gold.Text = "Balance Gold " & Math.Round(CDbl(DG.Item("Balance (GOLD)", DG.SelectedRows.Item(0).Index).Value.ToString), 2)
                     Me.Close()
                 ElseIf Receiver = "Gems Update" Then
                     Frm_Operations_Inventory_Maintenance_Gems.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString

@@ -131,9 +131,9 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         If T_CS_Carat.Text = "" Then
             T_CS_Carat.Text = "0"
         End If
-        T_MD_Carat.Text = Math.Round(T_MD_Carat.Text, 3)
-        T_OD_Carat.Text = Math.Round(T_OD_Carat.Text, 3)
-        T_CS_Carat.Text = Math.Round(T_CS_Carat.Text, 3)
+        T_MD_Carat.Text = Math.Round(CDbl(T_MD_Carat.Text), 3)
+        T_OD_Carat.Text = Math.Round(CDbl(T_OD_Carat.Text), 3)
+        T_CS_Carat.Text = Math.Round(CDbl(T_CS_Carat.Text), 3)
         Line1 = ""
         Line2 = ""
         Line3 = ""

@@ -231,9 +231,9 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
 
             ' Rounded only after the totals are computed, so the totals use the unrounded weights.
-            T_P_Equivalent_Gold_18K.Text = Math.Round(T_P_Equivalent_Gold_18K.Text, 2)
-            T_P_Equivalent_Silver_952.Text = Math.Round(T_P_Equivalent_Silver_952.Text, 2)
-            T_P_Equivalent_Platinum.Text = Math.Round(T_P_Equivalent_Platinum.Text, 2)
+            T_P_Equivalent_Gold_18K.Text = Math.Round(CDbl(T_P_Equivalent_Gold_18K.Text), 2)
+            T_P_Equivalent_Silver_952.Text = Math.Round(CDbl(T_P_Equivalent_Silver_952.Text), 2)
+            T_P_Equivalent_Platinum.Text = Math.Round(CDbl(T_P_Equivalent_Platinum.Text), 2)
 
 
             ' The handlers are called directly with Nothing so the price is refreshed without a

@@ -600,7 +600,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
             ElseIf My.Forms.Frm_Main.Conf_Margin_Profit = "Percentage" Then
                 T_P_Selling_Price.Text = (Factor_Price) + (Factor_Price) * T_P_Margin_Profit.Text * 0.01
             End If
-            T_P_Selling_Price.Text = Math.Round(T_P_Selling_Price.Text, 2)
+            T_P_Selling_Price.Text = Math.Round(CDbl(T_P_Selling_Price.Text), 2)
 
         Catch ex As Exception
             ' Any conversion failure, such as an empty or non-numeric field, sets the selling

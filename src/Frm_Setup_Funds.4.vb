@@ -19,12 +19,12 @@ Partial Public Class Frm_Setup_Funds
                     ' 750 parts gold per thousand. Example: 10 × 750 ÷ 995 = 7.5377, which the
                     ' next line rounds to 7.538.
                     T_TF_Transfer_Amount.Text = (T_TF_Transfer_Amount_18K.Text * 750 / Frm_Main.Main_Gold_Fund_Type)
-                    T_TF_Transfer_Amount.Text = Math.Round(T_TF_Transfer_Amount.Text, 3)
+                    T_TF_Transfer_Amount.Text = Math.Round(CDbl(T_TF_Transfer_Amount.Text), 3)
                 End If
             Else
                 If T_TF_Transfer_Amount_18K.Text <> 0 Then
                     T_TF_Transfer_Amount.Text = (T_TF_Transfer_Amount_18K.Text * 750 / 995)
-                    T_TF_Transfer_Amount.Text = Math.Round(T_TF_Transfer_Amount.Text, 3)
+                    T_TF_Transfer_Amount.Text = Math.Round(CDbl(T_TF_Transfer_Amount.Text), 3)
                 End If
             End If
 
