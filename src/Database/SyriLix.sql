@@ -340,7 +340,8 @@ CREATE TABLE [dbo].[Clients] (
     [Loyalty_Balance] numeric(18,2) NULL,
     [Account_Balance_Silver] numeric(18,2) NULL,
     [Default_Loss_Percentage] numeric(18,2) NULL,
-    [Default_Labor_Per_Gram] numeric(18,2) NULL
+    [Default_Labor_Per_Gram] numeric(18,2) NULL,
+    [Gold_Purchase] numeric(18,2) NULL
 )
 GO
 CREATE TABLE [dbo].[Clients_List] (
@@ -1449,7 +1450,8 @@ CREATE TABLE [dbo].[Manufacturing_Summary] (
     [Status] nvarchar(50) NULL,
     [Worker_ID] numeric(18,0) NULL,
     [Number_PCs] nvarchar(max) NULL,
-    [Delete_Date] datetime NULL
+    [Delete_Date] datetime NULL,
+    [End_Time] datetime NULL
 )
 GO
 CREATE TABLE [dbo].[Online_Order_Details] (
@@ -2613,7 +2615,8 @@ CREATE TABLE [dbo].[RT_HEADER] (
     [COL4] nvarchar(50) NULL,
     [COL5] nvarchar(50) NULL,
     [Col6] nvarchar(50) NULL,
-    [COL7] nvarchar(max) NULL
+    [COL7] nvarchar(max) NULL,
+    [Row] numeric(18,0) NULL
 )
 GO
 CREATE TABLE [dbo].[RT_HEADER_REPAIRS] (
@@ -2623,7 +2626,8 @@ CREATE TABLE [dbo].[RT_HEADER_REPAIRS] (
     [COL4] nvarchar(50) NULL,
     [COL5] nvarchar(50) NULL,
     [Col6] nvarchar(50) NULL,
-    [COL7] nvarchar(max) NULL
+    [COL7] nvarchar(max) NULL,
+    [Row] numeric(18,0) NULL
 )
 GO
 CREATE TABLE [dbo].[Sales_Simulation] (
@@ -3474,7 +3478,8 @@ CREATE TABLE [dbo].[Special_Order] (
     [Total_Cost_Gold] numeric(18,2) NULL,
     [Total_Cost_USD] numeric(18,2) NULL,
     [Total_Gold] numeric(18,2) NULL,
-    [Total_USD] numeric(18,2) NULL
+    [Total_USD] numeric(18,2) NULL,
+    [Total_USD_Only] numeric(18,2) NULL
 )
 GO
 CREATE TABLE [dbo].[Special_Order_Details] (
@@ -3519,7 +3524,10 @@ CREATE TABLE [dbo].[Special_Order_Details] (
     [BD_Supp_USD] numeric(18,2) NULL,
     [BD_Supp_Gold] numeric(18,2) NULL,
     [Delete_Date] datetime NULL,
-    [Delete_User] nvarchar(50) NULL
+    [Delete_User] nvarchar(50) NULL,
+    [P_ID] numeric(18,0) NULL,
+    [Type] nvarchar(50) NULL,
+    [Start_Date] datetime NULL
 )
 GO
 CREATE TABLE [dbo].[Stock] (
@@ -4654,7 +4662,8 @@ CREATE TABLE [dbo].[Z_Certificate] (
     [Sales_Source] nvarchar(50) NULL,
     [Invoice_Remarks] nvarchar(max) NULL,
     [External_Ref_Number] nvarchar(50) NULL,
-    [Price_Text] nvarchar(max) NULL
+    [Price_Text] nvarchar(max) NULL,
+    [ID] numeric(18,0) IDENTITY(1,1) NOT NULL
 )
 GO
 CREATE TABLE [dbo].[Z_Certificate_Details] (
