@@ -2,6 +2,7 @@
 ' (Microsoft.Data.Sqlite), keeps the declared SQL Server column types, types result columns from them, and
 ' provides what T-SQL has and SQLite lacks: case- and trailing-space-insensitive text comparison, dates
 ' compared as dates whatever text they were written in, and the T-SQL functions the program calls.
+Imports System.Data
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -28,7 +29,7 @@ Friend Class Catalog
             cmd.CommandText = "SELECT tbl, col, decl FROM sqlsrv_identity"
             Using r = cmd.ExecuteReader()
                 SyncLock _lock
-                    While r.Read() : _identity(r.GetString(1)) = r.GetString(2) : End While
+                    While r.Read() : _identity(r.GetString(0) & "." & r.GetString(1)) = r.GetString(2) : _identity(r.GetString(1)) = r.GetString(2) : End While
                 End SyncLock
             End Using
         End Using
@@ -49,8 +50,9 @@ Friend Class Catalog
         End SyncLock
     End Sub
 
-    Public Sub AddIdentity(col As String, decl As String)
+    Public Sub AddIdentity(table As String, col As String, decl As String)
         SyncLock _lock
+            _identity(table & "." & col) = decl
             _identity(col) = decl
         End SyncLock
     End Sub
@@ -88,7 +90,7 @@ Friend Class Catalog
             For Each info In _tables.Values
                 Dim d As String = Nothing
                 If info.Decl.TryGetValue(c, d) Then
-                    If d = "integer" Then d = IdentityDecl(c)
+                    If d.Equals("integer", StringComparison.OrdinalIgnoreCase) Then d = IdentityDecl(info.Name & "." & c)
                     Dim sc As Integer
                     If TSql.KindOf(d, sc) <> ColType.NVarChar Then Return d
                     If found Is Nothing Then found = d
@@ -136,7 +138,7 @@ Friend Class Engine
         "yyyy-MM-dd HH:mm:ss.fff", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss",
         "M/d/yyyy h:mm:ss tt", "M/d/yyyy h:mm tt", "M/d/yyyy H:mm:ss", "M/d/yyyy H:mm", "M/d/yyyy",
         "d MMM yyyy", "d MMM yyyy H:mm:ss", "d MMM yyyy h:mm:ss tt", "d MMM yyyy H:mm", "d MMMM yyyy", "MMM d yyyy h:mmtt", "MMM d yyyy",
-        "d/M/yyyy h:mm:ss tt", "d/M/yyyy H:mm:ss", "d/M/yyyy", "d-MMM-yyyy", "yyyyMMdd", "yyyy/MM/dd", "yyyy/MM/dd HH:mm:ss"}
+        "d/M/yyyy h:mm:ss tt", "d/M/yyyy H:mm:ss", "d/M/yyyy", "d-MMM-yyyy", "yyyy/MM/dd", "yyyy/MM/dd HH:mm:ss"}
 
     Public Shared Function ParseDate(s As String, ByRef d As Date) As Boolean
         If s Is Nothing Then Return False
@@ -146,6 +148,7 @@ Friend Class Engine
         s = Regex.Replace(s, "\b00:(\d\d(:\d\d)?)\s*AM$", "12:$1 AM", RegexOptions.IgnoreCase)
         s = Regex.Replace(s, "\s+", " ")
         If DateTime.TryParseExact(s, DateFormats, Us, DateTimeStyles.AllowWhiteSpaces, d) Then Return True
+        If s.IndexOfAny({"/"c, ":"c, "-"c}) < 0 Then Return False
         Return DateTime.TryParse(s, Us, DateTimeStyles.AllowWhiteSpaces, d) OrElse DateTime.TryParse(s, Inv, DateTimeStyles.AllowWhiteSpaces, d)
     End Function
 
@@ -160,17 +163,21 @@ Friend Class Engine
         Return False
     End Function
 
-    Private Shared Function CompareText(a As String, b As String) As Integer
-        Return String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
+    Private Shared Function DateOf(s As String, ByRef d As Date) As Boolean
+        If s.Length < 6 OrElse s.Length > 40 OrElse Not Char.IsDigit(s(0)) Then Return False
+        If s.IndexOfAny({"/"c, "-"c, ":"c}) < 0 AndAlso Not s.Any(Function(ch) Char.IsLetter(ch)) Then Return False
+        Return ParseDate(s, d)
     End Function
 
-    Private Shared Function CompareDates(a As String, b As String) As Integer
-        If a.Length = 23 AndAlso b.Length = 23 AndAlso a(4) = "-"c AndAlso b(4) = "-"c Then Return String.CompareOrdinal(a, b)
+    ' The collation of text and date columns: dates (whatever text they were written in) in time order,
+    ' other text case-insensitively without trailing spaces.
+    Private Shared Function Compare(a As String, b As String) As Integer
+        If a.Length = 23 AndAlso b.Length = 23 AndAlso a(4) = "-"c AndAlso b(4) = "-"c AndAlso a(13) = ":"c AndAlso b(13) = ":"c Then Return String.CompareOrdinal(a, b)
         Dim da, db As Date
-        Dim pa = ParseDate(a, da), pb = ParseDate(b, db)
+        Dim pa = DateOf(a, da), pb = DateOf(b, db)
         If pa AndAlso pb Then Return da.CompareTo(db)
         If pa <> pb Then Return If(pa, -1, 1)
-        Return CompareText(a, b)
+        Return String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
     End Function
 
     ' ---------- numbers ----------
@@ -214,7 +221,7 @@ Friend Class Engine
     End Function
 
     ' CAST / CONVERT to a T-SQL type.
-    Public Shared Function CastTo(v As Object, typeText As String, tryOnly As Boolean) As Object
+    Public Shared Function CastTo(v As Object, typeText As String, tryOnly As Boolean, Optional source As String = Nothing) As Object
         If IsNull(v) Then Return DBNull.Value
         Dim decl = TSql.TypeDecl(typeText)
         Dim scale As Integer
@@ -223,7 +230,12 @@ Friend Class Engine
         Select Case kind
             Case ColType.NVarChar
                 Dim s As String
-                If TypeOf v Is String AndAlso decl.StartsWith("datetime") Then s = CStr(v) Else s = Str(v)
+                Dim srcScale As Integer
+                If source IsNot Nothing AndAlso Not TypeOf v Is String AndAlso TSql.KindOf(source, srcScale) = ColType.Dec AndAlso TryNumber(v, d) Then
+                    s = d.ToString("F" & srcScale, Inv)
+                Else
+                    s = Str(v)
+                End If
                 Dim parts = decl.Split("_"c)
                 Dim n As Integer
                 If parts.Length > 1 AndAlso Integer.TryParse(parts(1), n) AndAlso s.Length > n Then s = s.Substring(0, n)
@@ -404,15 +416,14 @@ Friend Class Engine
     End Function
 
     Private Sub Setup(conn As SqliteConnection)
-        conn.CreateCollation("SQLSRV", AddressOf CompareText)
-        conn.CreateCollation("SQLDATE", AddressOf CompareDates)
+        conn.CreateCollation("SQLSRV", AddressOf Compare)
         Dim det As New Dictionary(Of String, Func(Of Object(), Object)) From {
             {"sqlsrv_add", Function(a) Add(Arg(a, 0), Arg(a, 1))},
             {"sqlsrv_num", Function(a)
                                Dim d As Double
                                Return If(TypeOf Arg(a, 0) Is String AndAlso TryNumber(a(0), d), NumResult(d), Arg(a, 0))
                            End Function},
-            {"sqlsrv_cast", Function(a) CastTo(Arg(a, 0), CStr(a(1)), False)},
+            {"sqlsrv_cast", Function(a) CastTo(Arg(a, 0), CStr(a(1)), False, If(a.Length > 2, CStr(a(2)), Nothing))},
             {"sqlsrv_trycast", Function(a) CastTo(Arg(a, 0), CStr(a(1)), True)},
             {"sqlsrv_date", Function(a)
                                 Dim d As Date
@@ -645,7 +656,7 @@ Friend Class EngineSession
                 cmd.Parameters.AddWithValue("$d", plan.Identity(2))
                 cmd.ExecuteNonQuery()
             End Using
-            _engine.Catalog.AddIdentity(plan.Identity(1), plan.Identity(2))
+            _engine.Catalog.AddIdentity(plan.Identity(0), plan.Identity(1), plan.Identity(2))
         End If
         If Not _engine.Catalog.HasTable(t) Then Return
         Dim q = TSql.Quote(t)
@@ -683,37 +694,27 @@ Friend Class EngineSession
         Dim n = r.FieldCount
         Dim names(n - 1) As String
         Dim decls(n - 1) As String
+        For i = 0 To n - 1
+            names(i) = r.GetName(i)
+            Try
+                decls(i) = r.GetDataTypeName(i)
+            Catch
+            End Try
+            If decls(i) = "INTEGER" Then decls(i) = IdentityDecl(r, i)
+        Next
+        _schemaReader = Nothing
         Dim rows As New List(Of Object())
-        Dim first = True
         While r.Read()
             Dim row(n - 1) As Object
             For i = 0 To n - 1
                 row(i) = r.GetValue(i)
-                If first Then
-                    names(i) = r.GetName(i)
-                    Try
-                        decls(i) = r.GetDataTypeName(i)
-                    Catch
-                    End Try
-                End If
             Next
-            first = False
             rows.Add(row)
         End While
-        If first Then
-            For i = 0 To n - 1
-                names(i) = r.GetName(i)
-                Try
-                    decls(i) = r.GetDataTypeName(i)
-                Catch
-                End Try
-            Next
-        End If
         Dim cols As New List(Of ResultColumn)
         For i = 0 To n - 1
             Dim decl = decls(i)
             If decl IsNot Nothing AndAlso decl = decl.ToUpperInvariant() Then decl = Nothing   ' SQLite storage class: an expression
-            If decl = "integer" Then decl = _engine.Catalog.IdentityDecl(names(i))
             If decl Is Nothing AndAlso plan.Hints IsNot Nothing AndAlso i < plan.Hints.Count Then decl = plan.Hints(i)
             Dim col As New ResultColumn With {.Name = If(names(i).StartsWith("__col"), "", names(i))}
             If decl IsNot Nothing Then
@@ -732,6 +733,21 @@ Friend Class EngineSession
         res.Count = rows.Count
         res.CurCmd = &HC1
     End Sub
+
+    ' SQLite reports its rowid alias (the identity column) and integer expressions alike as INTEGER: the base
+    ' column tells them apart, and the catalogue gives the identity column's declared type.
+    Private _schema As DataTable
+    Private _schemaReader As SqliteDataReader
+    Private Function IdentityDecl(r As SqliteDataReader, i As Integer) As String
+        Try
+            If _schemaReader IsNot r Then _schema = r.GetSchemaTable() : _schemaReader = r
+            Dim row = _schema.Rows(i)
+            Dim t = TryCast(row("BaseTableName"), String), c = TryCast(row("BaseColumnName"), String)
+            If Not String.IsNullOrEmpty(t) AndAlso Not String.IsNullOrEmpty(c) Then Return _engine.Catalog.IdentityDecl(t & "." & c)
+        Catch
+        End Try
+        Return Nothing
+    End Function
 
     Private Shared Function KindByValue(rows As List(Of Object()), i As Integer) As ColType
         Dim anyText = False, anyReal = False, anyInt = False

@@ -2,6 +2,7 @@
 ' rewrites each one into SQLite's dialect (TOP, + on strings, CAST/CONVERT, ISNULL, date functions,
 ' STUFF..FOR XML PATH, DELETE/INSERT without FROM/INTO, dbo. prefixes, CREATE/ALTER TABLE, ...).
 Imports System.Text
+Imports System.Text.RegularExpressions
 
 Friend Enum TK
     Word
@@ -490,7 +491,7 @@ Friend Module TSql
 
     ' ---------- expression rewrites ----------
 
-    Private Sub RewriteFunctions(t As List(Of Tok))
+    Private Sub RewriteFunctions(t As List(Of Tok), cat As Catalog)
         Dim i = 0
         While i < t.Count
             Dim tok = t(i)
@@ -519,6 +520,7 @@ Friend Module TSql
                             Dim ty = TypeText(t, asAt + 1, c - 1)
                             t.RemoveRange(asAt, c - asAt)
                             t.InsertRange(asAt, {Op(","), New Tok(TK.Str, ty)})
+                            AddSourceDecl(t, i + 2, asAt, cat)
                             t(i) = Raw(If(tok.IsW("CAST"), "sqlsrv_cast", "sqlsrv_trycast"))
                         End If
                     Case "CONVERT", "TRY_CONVERT"
@@ -539,6 +541,7 @@ Friend Module TSql
                             repl.Add(Op(",")) : repl.Add(New Tok(TK.Str, ty)) : repl.Add(Op(")"))
                             t.RemoveRange(i, c - i + 1)
                             t.InsertRange(i, repl)
+                            AddSourceDecl(t, i + 2, i + 2 + value.Count, cat)
                         End If
                     Case "STUFF"
                         RewriteStuff(t, i)
@@ -546,6 +549,15 @@ Friend Module TSql
             End If
             i += 1
         End While
+    End Sub
+
+    ' CAST(col AS nvarchar): the declared scale of a numeric column decides the digits of the text.
+    Private Sub AddSourceDecl(t As List(Of Tok), a As Integer, b As Integer, cat As Catalog)
+        If Not (b - a = 1 OrElse (b - a = 3 AndAlso t(a + 1).IsOp("."))) OrElse Not t(b - 1).IsName Then Return
+        Dim decl = cat.AnyColumnDecl(t(b - 1).Text)
+        Dim sc As Integer
+        If decl Is Nothing OrElse KindOf(decl, sc) <> ColType.Dec Then Return
+        t.InsertRange(b + 2, {Op(","), New Tok(TK.Str, decl)})
     End Sub
 
     ' STUFF((SELECT sep + x FROM ... [ORDER BY ...] FOR XML PATH('')), 1, n, '')  ->  (SELECT group_concat(x, sep [ORDER BY ...]) FROM ...)
@@ -609,14 +621,14 @@ Friend Module TSql
             If last + 1 < t.Count AndAlso t(last + 1).IsW("PERCENT") Then last += 1
             If last + 2 < t.Count AndAlso t(last + 1).IsW("WITH") AndAlso t(last + 2).IsW("TIES") Then last += 2
             t.RemoveRange(j, last - j + 1)
-            Dim d = 0, k = s, wrap = False
+            Dim d = 0, k = s, wrap = s > 0 AndAlso t(s - 1).IsW("UNION", "ALL", "EXCEPT", "INTERSECT")
             While k < t.Count
                 If t(k).IsOp("(") Then d += 1
                 If t(k).IsOp(")") Then
                     If d = 0 Then Exit While
                     d -= 1
                 End If
-                If d = 0 AndAlso (t(k).IsW("UNION", "EXCEPT", "INTERSECT") OrElse t(k).IsOp(";")) Then wrap = t(k).Kind = TK.Word : Exit While
+                If d = 0 AndAlso (t(k).IsW("UNION", "EXCEPT", "INTERSECT") OrElse t(k).IsOp(";")) Then wrap = wrap OrElse t(k).Kind = TK.Word : Exit While
                 k += 1
             End While
             Dim lim As New List(Of Tok) From {Raw("LIMIT")}
@@ -788,13 +800,58 @@ Friend Module TSql
         End While
     End Sub
 
+    Private Function IsArith(t As List(Of Tok), k As Integer) As Boolean
+        Return k >= 0 AndAlso k < t.Count AndAlso t(k).Kind = TK.Op AndAlso "+-*/%".Contains(t(k).Text) AndAlso t(k).Text.Length = 1
+    End Function
+
+    ' Comparisons with a literal or parameter use the server's collation (case- and trailing-space-insensitive,
+    ' dates as dates) even when the other side is an expression, as with SQL Server's default collation.
+    Private Sub AddCollations(t As List(Of Tok))
+        Dim cmp = {"=", "<>", "!=", "<", ">", "<=", ">="}
+        Dim i = 0
+        While i < t.Count
+            Dim isCmp = t(i).Kind = TK.Op AndAlso cmp.Contains(t(i).Text)
+            If isCmp OrElse t(i).IsW("BETWEEN") OrElse (t(i).IsW("AND") AndAlso i >= 2 AndAlso BetweenBefore(t, i)) Then
+                Dim j = i + 1
+                Dim e = -1
+                If j < t.Count AndAlso (t(j).Kind = TK.Param OrElse t(j).Kind = TK.Str) Then
+                    e = j
+                ElseIf j + 1 < t.Count AndAlso t(j).Kind = TK.Raw AndAlso t(j).Text = "sqlsrv_add" Then
+                    e = CloseOf(t, j + 1)
+                End If
+                If e >= 0 AndAlso Not IsArith(t, e + 1) AndAlso Not (e + 1 < t.Count AndAlso t(e + 1).IsW("COLLATE")) Then
+                    t.InsertRange(e + 1, {Raw("COLLATE"), Raw("SQLSRV")})
+                End If
+                If isCmp AndAlso i >= 1 Then
+                    Dim k = i - 1
+                    Dim ok = (t(k).Kind = TK.Param OrElse t(k).Kind = TK.Str) AndAlso Not IsArith(t, k - 1)
+                    If Not ok AndAlso t(k).IsOp(")") Then
+                        Dim o = OpenOf(t, k)
+                        ok = o >= 1 AndAlso t(o - 1).Kind = TK.Raw AndAlso t(o - 1).Text = "sqlsrv_add" AndAlso Not IsArith(t, o - 2)
+                    End If
+                    If ok Then t.InsertRange(i, {Raw("COLLATE"), Raw("SQLSRV")}) : i += 2
+                End If
+            End If
+            i += 1
+        End While
+    End Sub
+
+    Private Function BetweenBefore(t As List(Of Tok), i As Integer) As Boolean
+        For k = i - 1 To Math.Max(0, i - 6) Step -1
+            If t(k).IsW("BETWEEN") Then Return True
+            If t(k).IsW("AND", "OR", "WHERE", "ON", "WHEN", "THEN") Then Return False
+        Next
+        Return False
+    End Function
+
     Private Function RewriteExpr(t As List(Of Tok), p As Plan, cat As Catalog, isQuery As Boolean) As String
-        RewriteFunctions(t)
+        RewriteFunctions(t, cat)
         RewriteTop(t)
         RewriteSelectLists(t, p, cat, isQuery)
         RewriteCompoundAssign(t)
         RewriteNumericCompare(t)
         RewritePlus(t)
+        AddCollations(t)
         Return Emit(t)
     End Function
 
@@ -811,7 +868,7 @@ Friend Module TSql
                 Case TK.Word
                     If SqliteOnly.Contains(tok.Text) AndAlso Not (k + 1 < t.Count AndAlso t(k + 1).IsOp("(")) Then
                         sb.Append(Quote(tok.Text))
-                    ElseIf tok.Text.StartsWith("#") Then
+                    ElseIf Not Regex.IsMatch(tok.Text, "^[A-Za-z_][A-Za-z0-9_]*$") Then
                         sb.Append(Quote(tok.Text))
                     Else
                         sb.Append(tok.Text)
@@ -927,7 +984,7 @@ Friend Module TSql
         If notNull AndAlso (Not forAdd OrElse def IsNot Nothing) Then sb.Append(" NOT NULL")
         If def IsNot Nothing AndAlso Not (forAdd AndAlso def.Contains("strftime")) Then sb.Append(" DEFAULT ").Append(def)
         If kind = ColType.NVarChar Then sb.Append(" COLLATE SQLSRV")
-        If kind = ColType.DateTime Then sb.Append(" COLLATE SQLDATE")
+        If kind = ColType.DateTime Then sb.Append(" COLLATE SQLSRV")
         Return sb.ToString()
     End Function
 
