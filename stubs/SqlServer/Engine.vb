@@ -427,6 +427,7 @@ Friend Class Engine
             {"sqlsrv_trycast", Function(a) CastTo(Arg(a, 0), CStr(a(1)), True)},
             {"sqlsrv_date", Function(a)
                                 Dim d As Date
+                                If TypeOf Arg(a, 0) Is String AndAlso CStr(a(0)).Trim() = "" Then Return "1900-01-01 00:00:00.000"
                                 Return If(TypeOf Arg(a, 0) Is String AndAlso ParseDate(CStr(a(0)), d), CObj(Canon(d)), Arg(a, 0))
                             End Function},
             {"sqlsrv_left", Function(a)
@@ -776,6 +777,7 @@ Friend Class EngineSession
             Case ColType.DateTime
                 Dim dt As Date
                 If TypeOf v Is String AndAlso Engine.ParseDate(CStr(v), dt) Then Return dt
+                If TypeOf v Is String AndAlso CStr(v).Trim() = "" Then Return New Date(1900, 1, 1)
                 Return DBNull.Value
             Case ColType.Dec
                 If TypeOf v Is Long Then Return CDec(CLng(v))
@@ -786,7 +788,8 @@ Friend Class EngineSession
                     Return DBNull.Value
                 End Try
             Case ColType.Float
-                Return If(Engine.TryNumber(v, d), CObj(d), 0.0)
+                If Not Engine.TryNumber(v, d) Then Return 0.0
+                Return Double.Parse(d.ToString("G15", Engine.Inv), Engine.Inv)
             Case ColType.Bit
                 If TypeOf v Is String Then Return CStr(v).Trim() = "1" OrElse CStr(v).Trim().Equals("true", StringComparison.OrdinalIgnoreCase)
                 Return Engine.TryNumber(v, d) AndAlso d <> 0

@@ -453,7 +453,13 @@ Friend Module TSql
                 name &= "_text"
             Case "sysname" : name = "nvarchar" : args = "128"
         End Select
-        Return If(args = "", name, name & "_" & args)
+        Dim decl = If(args = "", name, name & "_" & args)
+        ' numeric/decimal/money columns get SQLite's REAL affinity, so that 15 / 2 gives 7.5 as in SQL Server
+        Select Case name
+            Case "numeric", "decimal" : decl = name & "_" & If(args = "", "18_0", args) & "_real"
+            Case "money", "smallmoney" : decl = name & "_real"
+        End Select
+        Return decl
     End Function
 
     Public Function KindOf(decl As String, ByRef scale As Integer) As ColType
@@ -901,6 +907,7 @@ Friend Module TSql
                 p.Sql.Add(RewriteExpr(t, p, cat, False))
             Case "UPDATE"
                 p.CurCmd = &HC5
+                StripSetQualifiers(t)
                 p.Sql.Add(RewriteExpr(t, p, cat, False))
             Case "DELETE"
                 p.CurCmd = &HC4
@@ -930,6 +937,22 @@ Friend Module TSql
         End Select
         Return p
     End Function
+
+    ' UPDATE T SET T.c = ...: SQLite takes bare column names after SET.
+    Private Sub StripSetQualifiers(t As List(Of Tok))
+        Dim d = 0, inSet = False
+        Dim k = 0
+        While k < t.Count
+            If t(k).IsOp("(") Then d += 1
+            If t(k).IsOp(")") Then d -= 1
+            If d = 0 AndAlso t(k).IsW("SET") Then inSet = True
+            If d = 0 AndAlso t(k).IsW("WHERE", "FROM") Then inSet = False
+            If inSet AndAlso d = 0 AndAlso (t(k - 1).IsW("SET") OrElse t(k - 1).IsOp(",")) AndAlso k + 2 < t.Count AndAlso t(k + 1).IsOp(".") AndAlso t(k).IsName Then
+                t.RemoveRange(k, 2)
+            End If
+            k += 1
+        End While
+    End Sub
 
     Private Function ProcPlan(op As String, t As List(Of Tok), k As Integer) As Plan
         Dim name = If(k < t.Count, t(k).Text, "")
