@@ -430,6 +430,16 @@ Friend Class Engine
                                 If TypeOf Arg(a, 0) Is String AndAlso CStr(a(0)).Trim() = "" Then Return "1900-01-01 00:00:00.000"
                                 Return If(TypeOf Arg(a, 0) Is String AndAlso ParseDate(CStr(a(0)), d), CObj(Canon(d)), Arg(a, 0))
                             End Function},
+            {"sqlsrv_xmlvalue", Function(a)
+                                    Dim v = Arg(a, 0)
+                                    If IsNull(v) Then Return DBNull.Value
+                                    Dim text = If(TypeOf v Is Byte(), Encoding.UTF8.GetString(DirectCast(v, Byte())), Str(v))
+                                    Try
+                                        Return Convert.FromBase64String(text.Trim())
+                                    Catch
+                                        Return DBNull.Value
+                                    End Try
+                                End Function},
             {"sqlsrv_left", Function(a)
                                 Dim s = Str(Arg(a, 0)) : Dim n As Double
                                 If s Is Nothing OrElse Not TryNumber(Arg(a, 1), n) Then Return DBNull.Value

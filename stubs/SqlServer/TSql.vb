@@ -239,7 +239,8 @@ Friend Module TSql
         Dim depth = 0
         For i = 0 To toks.Count - 1
             Dim t = toks(i)
-            If depth = 0 AndAlso t.IsOp(";") Then
+            Dim body = cur.Count > 1 AndAlso cur(0).IsW("CREATE", "ALTER") AndAlso cur(1).IsW("PROCEDURE", "PROC", "VIEW", "FUNCTION", "TRIGGER")
+            If depth = 0 AndAlso t.IsOp(";") AndAlso Not body Then
                 If cur.Count > 0 Then res.Add(cur) : cur = New List(Of Tok)
                 Continue For
             End If
@@ -527,6 +528,11 @@ Friend Module TSql
                             t.RemoveRange(asAt, c - asAt)
                             t.InsertRange(asAt, {Op(","), New Tok(TK.Str, ty)})
                             AddSourceDecl(t, i + 2, asAt, cat)
+                            Dim c2 = CloseOf(t, i + 1)
+                            If c2 + 3 < t.Count AndAlso t(c2 + 1).IsOp(".") AndAlso t(c2 + 2).IsW("value") AndAlso t(c2 + 3).IsOp("(") Then
+                                t.RemoveRange(c2 + 1, CloseOf(t, c2 + 3) - c2)
+                                t(i) = Raw("sqlsrv_xmlvalue")
+                            End If
                             t(i) = Raw(If(tok.IsW("CAST"), "sqlsrv_cast", "sqlsrv_trycast"))
                         End If
                     Case "CONVERT", "TRY_CONVERT"
@@ -555,6 +561,23 @@ Friend Module TSql
             End If
             i += 1
         End While
+    End Sub
+
+    ' T UNPIVOT (v FOR n IN (c1, c2, ...)) -> (SELECT *, 'c1' AS n, c1 AS v FROM T WHERE c1 IS NOT NULL UNION ALL ...)
+    Private Sub RewriteUnpivot(t As List(Of Tok))
+        For u = 1 To t.Count - 7
+            If Not t(u).IsW("UNPIVOT") OrElse Not t(u + 1).IsOp("(") OrElse Not t(u + 3).IsW("FOR") OrElse Not t(u + 5).IsW("IN") Then Continue For
+            Dim close = CloseOf(t, u + 1)
+            Dim table = Quote(t(u - 1).Text), valCol = Quote(t(u + 2).Text), nameCol = Quote(t(u + 4).Text)
+            Dim parts As New List(Of String)
+            For Each c In SplitTopCommas(t, u + 7, CloseOf(t, u + 6))
+                If c.Count = 0 Then Continue For
+                parts.Add("SELECT *, '" & c(0).Text.Replace("'", "''") & "' AS " & nameCol & ", " & Quote(c(0).Text) & " AS " & valCol & " FROM " & table & " WHERE " & Quote(c(0).Text) & " IS NOT NULL")
+            Next
+            t.RemoveRange(u - 1, close - u + 2)
+            t.Insert(u - 1, Raw("(" & String.Join(" UNION ALL ", parts) & ")"))
+            Return
+        Next
     End Sub
 
     ' CAST(col AS nvarchar): the declared scale of a numeric column decides the digits of the text.
@@ -689,6 +712,12 @@ Friend Module TSql
                     t.RemoveRange(i0, 2)
                     t.Insert(i1 - 2, Raw("AS"))
                     t.Insert(i1 - 1, alias_)
+                End If
+                If n = 3 AndAlso t(i0).IsName AndAlso t(i0 + 1).IsOp(".") AndAlso t(i1 - 1).IsName Then
+                    ' t.col gets its name as an alias, so that ORDER BY col finds the result column as in SQL Server
+                    t.InsertRange(i1, {Raw("AS"), New Tok(TK.Ident, t(i1 - 1).Text)})
+                    If isTop Then hints.Insert(0, Nothing)
+                    Continue For
                 End If
                 If Not isTop Then Continue For
                 Dim last = t(i1 - 1)
@@ -851,6 +880,7 @@ Friend Module TSql
     End Function
 
     Private Function RewriteExpr(t As List(Of Tok), p As Plan, cat As Catalog, isQuery As Boolean) As String
+        RewriteUnpivot(t)
         RewriteFunctions(t, cat)
         RewriteTop(t)
         RewriteSelectLists(t, p, cat, isQuery)
