@@ -598,7 +598,7 @@ Partial Class Frm_Accounts_Client_New
         '
         'DG_Gallery
         '
-        Me.DG_Gallery.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Gallery.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Gallery.BackgroundColor = System.Drawing.Color.White
         Me.DG_Gallery.BorderStyle = System.Windows.Forms.BorderStyle.None
         DataGridViewCellStyle24.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1262,7 +1262,7 @@ Partial Class Frm_Accounts_Client_New
         '
         'DG_Client_Secondary_List
         '
-        Me.DG_Client_Secondary_List.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Client_Secondary_List.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Client_Secondary_List.BackgroundColor = System.Drawing.Color.White
         Me.DG_Client_Secondary_List.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Client_Secondary_List.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -1344,7 +1344,7 @@ Partial Class Frm_Accounts_Client_New
         '
         'DG_Client_Anniversay_List
         '
-        Me.DG_Client_Anniversay_List.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Client_Anniversay_List.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Client_Anniversay_List.BackgroundColor = System.Drawing.Color.White
         Me.DG_Client_Anniversay_List.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Client_Anniversay_List.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -428,7 +428,7 @@ Partial Class Frm_Accounts_Supplier_New
         '
         'DG_Gallery
         '
-        Me.DG_Gallery.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Gallery.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Gallery.BackgroundColor = System.Drawing.Color.White
         Me.DG_Gallery.BorderStyle = System.Windows.Forms.BorderStyle.None
         DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

@@ -67,7 +67,7 @@ Partial Class Frm_Bulk_SMS_All
         '
         'DG_TEMP
         '
-        Me.DG_TEMP.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_TEMP.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_TEMP.BackgroundColor = System.Drawing.Color.Gray
         Me.DG_TEMP.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_TEMP.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -168,7 +168,7 @@ Partial Class Frm_Bulk_SMS_All
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG.BackgroundColor = System.Drawing.Color.Gray
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -100,7 +100,7 @@ Partial Class Frm_Bulk_SMS_Birthday_New
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG.BackgroundColor = System.Drawing.Color.Gray
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -229,7 +229,7 @@ Partial Class Frm_Bulk_SMS_Birthday_New
         '
         'DG_Clients
         '
-        Me.DG_Clients.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Clients.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Clients.BackgroundColor = System.Drawing.Color.White
         Me.DG_Clients.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Clients.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

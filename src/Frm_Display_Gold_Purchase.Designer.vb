@@ -146,7 +146,7 @@ Partial Class Frm_Display_Gold_Purchase
         '
         'DG_Details
         '
-        Me.DG_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

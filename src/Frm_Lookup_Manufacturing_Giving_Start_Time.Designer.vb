@@ -32,7 +32,7 @@ Partial Class Frm_Lookup_Manufacturing_Giving_Start_Time
         '
         'DG_Details
         '
-        Me.DG_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -743,7 +743,7 @@ Partial Class Frm_New_User
         '
         'DG_Gallery
         '
-        Me.DG_Gallery.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Gallery.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Gallery.BackgroundColor = System.Drawing.Color.White
         Me.DG_Gallery.BorderStyle = System.Windows.Forms.BorderStyle.None
         DataGridViewCellStyle23.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1005,7 +1005,7 @@ Partial Class Frm_New_User
         '
         'DG_Warehouse
         '
-        Me.DG_Warehouse.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Warehouse.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Warehouse.BackgroundColor = System.Drawing.Color.White
         Me.DG_Warehouse.BorderStyle = System.Windows.Forms.BorderStyle.None
         DataGridViewCellStyle59.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

@@ -277,7 +277,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG.BackgroundColor = System.Drawing.Color.White
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -491,7 +491,7 @@ Partial Class Frm_Operations_Consignment_Orders_Actions
         '
         'DG_Consignment_Barcodes
         '
-        Me.DG_Consignment_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Consignment_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Consignment_Barcodes.BackgroundColor = System.Drawing.Color.White
         Me.DG_Consignment_Barcodes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Consignment_Barcodes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2, Me.BarcodeFilter})

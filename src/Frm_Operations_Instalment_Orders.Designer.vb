@@ -381,7 +381,7 @@ Partial Class Frm_Operations_Instalment_Orders
         '
         'DG_Products
         '
-        Me.DG_Products.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Products.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Products.BackgroundColor = System.Drawing.Color.White
         Me.DG_Products.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Products.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

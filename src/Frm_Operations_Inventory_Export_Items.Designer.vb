@@ -197,7 +197,7 @@ Partial Class Frm_Operations_Inventory_Export_Items
         '
         'DG_Catalog_Barcodes
         '
-        Me.DG_Catalog_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Catalog_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Catalog_Barcodes.BackgroundColor = System.Drawing.Color.White
         Me.DG_Catalog_Barcodes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Catalog_Barcodes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2, Me.Barcode, Me.External})

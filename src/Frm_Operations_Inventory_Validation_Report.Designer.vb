@@ -873,7 +873,7 @@ Partial Class Frm_Operations_Inventory_Validation_Report
         '
         'DG_Validation_category
         '
-        Me.DG_Validation_category.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Validation_category.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Validation_category.BackgroundColor = System.Drawing.Color.White
         Me.DG_Validation_category.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Validation_category.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2, Me.ID, Me.Category})

@@ -79,7 +79,7 @@ Partial Class Frm_Operations_Manufacturing
         '
         'DG_Products
         '
-        Me.DG_Products.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Products.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Products.BackgroundColor = System.Drawing.Color.White
         Me.DG_Products.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Products.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -363,7 +363,7 @@ Partial Class Frm_Operations_Manufacturing
         '
         'DG_Product_Details
         '
-        Me.DG_Product_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Product_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Product_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Product_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Product_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

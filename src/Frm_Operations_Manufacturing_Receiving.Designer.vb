@@ -392,7 +392,7 @@ Partial Class Frm_Operations_Manufacturing_Receiving
         '
         'DG_Details
         '
-        Me.DG_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Details.BackgroundColor = System.Drawing.Color.LightGray
         Me.DG_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

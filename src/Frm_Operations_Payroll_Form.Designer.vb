@@ -559,7 +559,7 @@ Partial Class Frm_Operations_Payroll_Form
         '
         'DG_Others
         '
-        Me.DG_Others.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Others.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Others.BackgroundColor = System.Drawing.Color.White
         Me.DG_Others.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Others.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -124,7 +124,7 @@ Partial Class Frm_Operations_Production_Dashboard
         '
         'DG_Employees
         '
-        Me.DG_Employees.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Employees.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Employees.BackgroundColor = System.Drawing.Color.White
         Me.DG_Employees.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Employees.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
@@ -520,7 +520,7 @@ Partial Class Frm_Operations_Production_Dashboard
         '
         'DG_Loss_Details
         '
-        Me.DG_Loss_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Loss_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Loss_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Loss_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -781,7 +781,7 @@ Partial Class Frm_Operations_Production_Dashboard
         '
         'DG_Details_Description
         '
-        Me.DG_Details_Description.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Details_Description.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Details_Description.BackgroundColor = System.Drawing.Color.White
         Me.DG_Details_Description.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

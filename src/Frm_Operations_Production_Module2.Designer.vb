@@ -514,7 +514,7 @@ Partial Class Frm_Operations_Production_Module2
         '
         'DG_Employee_Details
         '
-        Me.DG_Employee_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Employee_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Employee_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Employee_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Employee_Details.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column2})
@@ -567,7 +567,7 @@ Partial Class Frm_Operations_Production_Module2
         '
         'DG_Employees
         '
-        Me.DG_Employees.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Employees.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Employees.BackgroundColor = System.Drawing.Color.White
         Me.DG_Employees.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Employees.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})

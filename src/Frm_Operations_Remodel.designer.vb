@@ -508,7 +508,7 @@ Partial Class Frm_Operations_Remodel
         '
         'DG_Summary
         '
-        Me.DG_Summary.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Summary.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Summary.BackgroundColor = System.Drawing.Color.White
         Me.DG_Summary.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Summary.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -628,7 +628,7 @@ Partial Class Frm_Operations_Remodel
         '
         'DG_GOLD
         '
-        Me.DG_GOLD.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_GOLD.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_GOLD.BackgroundColor = System.Drawing.Color.White
         Me.DG_GOLD.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_GOLD.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -825,7 +825,7 @@ Partial Class Frm_Operations_Remodel
         '
         'DG_Gems
         '
-        Me.DG_Gems.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Gems.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Gems.BackgroundColor = System.Drawing.Color.White
         Me.DG_Gems.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Gems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -1393,7 +1393,7 @@ Partial Class Frm_Operations_Remodel
         '
         'DG_Other
         '
-        Me.DG_Other.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Other.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Other.BackgroundColor = System.Drawing.Color.White
         Me.DG_Other.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Other.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -1560,7 +1560,7 @@ Partial Class Frm_Operations_Repair_Order
         '
         'DG_Product_Details
         '
-        Me.DG_Product_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Product_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Product_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Product_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Product_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -2054,7 +2054,7 @@ Partial Class Frm_Operations_Repair_Order
         '
         'DG_Status
         '
-        Me.DG_Status.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Status.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Status.BackgroundColor = System.Drawing.Color.White
         Me.DG_Status.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Status.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -224,7 +224,7 @@ Partial Class Frm_Operations_Setting_Order
         '
         'DG_Orders
         '
-        Me.DG_Orders.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Orders.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Orders.BackgroundColor = System.Drawing.Color.White
         Me.DG_Orders.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Orders.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -432,7 +432,7 @@ Partial Class Frm_Operations_Setting_Order
         '
         'DG_Status
         '
-        Me.DG_Status.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Status.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Status.BackgroundColor = System.Drawing.Color.White
         Me.DG_Status.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Status.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -588,7 +588,7 @@ Partial Class Frm_Operations_Setting_Order
         '
         'DG_Order_Item_Details
         '
-        Me.DG_Order_Item_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Order_Item_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Order_Item_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Order_Item_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Order_Item_Details.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn1})
@@ -621,7 +621,7 @@ Partial Class Frm_Operations_Setting_Order
         '
         'DG_Order_Items
         '
-        Me.DG_Order_Items.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Order_Items.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Order_Items.BackgroundColor = System.Drawing.Color.White
         Me.DG_Order_Items.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Order_Items.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn3})
@@ -1126,7 +1126,7 @@ Partial Class Frm_Operations_Setting_Order
         '
         'DG_Invoice
         '
-        Me.DG_Invoice.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Invoice.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Invoice.BackgroundColor = System.Drawing.Color.White
         Me.DG_Invoice.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Invoice.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2})

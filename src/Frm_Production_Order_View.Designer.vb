@@ -642,7 +642,7 @@ Partial Class Frm_Production_Order_View
         '
         'DG_Product_Details
         '
-        Me.DG_Product_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Product_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Product_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Product_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Product_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -43,7 +43,7 @@ Partial Class Frm_Reports_Bank_Account_History
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG.BackgroundColor = System.Drawing.Color.White
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -132,7 +132,7 @@ Partial Class Frm_Reports_Gold_Dismantling_Loss
         '
         'DG1
         '
-        Me.DG1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG1.BackgroundColor = System.Drawing.Color.White
         Me.DG1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -1282,7 +1282,7 @@ Partial Class Frm_Reports_Inventory_New
         '
         'DG_Inventory_Suppliers
         '
-        Me.DG_Inventory_Suppliers.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Inventory_Suppliers.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Inventory_Suppliers.BackgroundColor = System.Drawing.Color.White
         Me.DG_Inventory_Suppliers.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Inventory_Suppliers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2, Me.ID, Me.Supplier})

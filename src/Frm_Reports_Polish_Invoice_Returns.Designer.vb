@@ -72,7 +72,7 @@ Partial Class Frm_Reports_Polish_Invoice_Returns
         '
         'DG1
         '
-        Me.DG1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG1.BackgroundColor = System.Drawing.Color.White
         Me.DG1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -1527,7 +1527,7 @@ Partial Class Frm_Reports_Sales
         '
         'DG_Sales_Category
         '
-        Me.DG_Sales_Category.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Sales_Category.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Sales_Category.BackgroundColor = System.Drawing.Color.White
         Me.DG_Sales_Category.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Sales_Category.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2})

@@ -94,7 +94,7 @@ Partial Class Frm_Reports_Settings_Invoices
         '
         'DG_Invoice_Details
         '
-        Me.DG_Invoice_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Invoice_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Invoice_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Invoice_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Invoice_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -117,7 +117,7 @@ Partial Class Frm_Reports_Settings_Invoices
         '
         'DG_Invoice
         '
-        Me.DG_Invoice.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Invoice.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Invoice.BackgroundColor = System.Drawing.Color.White
         Me.DG_Invoice.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Invoice.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -117,7 +117,7 @@ Partial Class Frm_Reports_Settings_Orders
         '
         'DG_Order_Item_Details
         '
-        Me.DG_Order_Item_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Order_Item_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Order_Item_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Order_Item_Details.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Order_Item_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -141,7 +141,7 @@ Partial Class Frm_Reports_Settings_Orders
         '
         'DG_Order_Items
         '
-        Me.DG_Order_Items.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Order_Items.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Order_Items.BackgroundColor = System.Drawing.Color.White
         Me.DG_Order_Items.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Order_Items.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -143,7 +143,7 @@ Partial Class Frm_Reports_Torrinia_Summary
         '
         'DG_Loss_Details
         '
-        Me.DG_Loss_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Loss_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Loss_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Loss_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

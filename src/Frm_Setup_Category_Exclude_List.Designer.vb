@@ -92,7 +92,7 @@ Partial Class Frm_Setup_Category_Exclude_List
         '
         'DG_Setup_Category_Exclude_List
         '
-        Me.DG_Setup_Category_Exclude_List.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Setup_Category_Exclude_List.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Setup_Category_Exclude_List.BackgroundColor = System.Drawing.Color.White
         Me.DG_Setup_Category_Exclude_List.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Setup_Category_Exclude_List.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -293,7 +293,7 @@ Partial Class Frm_Setup_Funds
         '
         'DG_Warehouses
         '
-        Me.DG_Warehouses.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Warehouses.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Warehouses.BackgroundColor = System.Drawing.Color.White
         Me.DG_Warehouses.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_Warehouses.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -2897,7 +2897,7 @@ Partial Class Frm_Setup_Funds
         '
         'DG_WF
         '
-        Me.DG_WF.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_WF.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_WF.BackgroundColor = System.Drawing.Color.White
         Me.DG_WF.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG_WF.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

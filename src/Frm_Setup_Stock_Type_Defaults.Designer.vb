@@ -501,7 +501,7 @@ Partial Class Frm_Setup_Stock_Type_Defaults
         '
         'DG2
         '
-        Me.DG2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG2.BackgroundColor = System.Drawing.Color.White
         Me.DG2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
@@ -780,7 +780,7 @@ Partial Class Frm_Setup_Stock_Type_Defaults
         '
         'DG_Exclude
         '
-        Me.DG_Exclude.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG_Exclude.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG_Exclude.BackgroundColor = System.Drawing.Color.White
         Me.DG_Exclude.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Exclude.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn1})
@@ -997,7 +997,7 @@ Partial Class Frm_Setup_Stock_Type_Defaults
         '
         'DG3
         '
-        Me.DG3.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG3.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG3.BackgroundColor = System.Drawing.Color.White
         Me.DG3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2})

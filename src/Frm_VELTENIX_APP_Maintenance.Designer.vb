@@ -667,7 +667,7 @@ Partial Class Frm_VELTENIX_APP_Maintenance
         '
         'DataGrid
         '
-        Me.DataGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DataGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DataGrid.BackgroundColor = System.Drawing.Color.White
         Me.DataGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -902,7 +902,7 @@ Partial Class Frm_VELTENIX_APP_Maintenance
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.DG.BackgroundColor = System.Drawing.Color.White
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Shape, Me.low_size, Me.high_size, Me.color, Me.clarity, Me.caratprice, Me.datevalue})
