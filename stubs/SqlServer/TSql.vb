@@ -744,9 +744,11 @@ Friend Module TSql
     End Sub
 
     Private Function HintOf(t As List(Of Tok), a As Integer, b As Integer, cat As Catalog) As String
-        If b - a = 1 AndAlso t(a).Kind = TK.Num AndAlso t(a).Text.Contains("."c) Then
+        If b - a = 1 AndAlso t(a).Kind = TK.Num Then
+            If Not t(a).Text.Contains("."c) Then Return "int"
             Return "numeric_38_" & (t(a).Text.Length - t(a).Text.IndexOf("."c) - 1)
         End If
+        If b - a = 1 AndAlso t(a).Kind = TK.Str Then Return "nvarchar_max"
         If b - a < 3 OrElse Not IsFuncName(t(a)) OrElse Not t(a + 1).IsOp("(") OrElse CloseOf(t, a + 1) <> b - 1 Then Return Nothing
         Select Case t(a).Text.ToUpperInvariant()
             Case "COUNT", "LEN", "DATEDIFF", "CHARINDEX", "DATALENGTH", "YEAR", "MONTH", "DAY", "DATEPART", "ISNUMERIC",
