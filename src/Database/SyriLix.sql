@@ -5,7 +5,7 @@
 -- names. Seed rows: DB_Version at HF_ID 252 (so no hotfix step re-runs), the rows the hotfix steps
 -- themselves insert (profiles, layout templates, report names, set-up lists), and the rows the start
 -- path and Frm_Main_Load read: License for Counter 1 (no licence key), configuration rows, warehouse
--- MAIN, one open operation day, one exchange-rate row, Display and Logo.
+-- MAIN, one open operation day, one exchange-rate row, one Funds row of zeros, Display and Logo.
 -- Seed login: user ADMIN, password admin (Users.Password holds Security1.encryptString("admin")).
 CREATE TABLE [dbo].[Adjustments] (
     [A_ID] numeric(18,0) NULL,
@@ -5225,6 +5225,8 @@ INSERT INTO [dbo].[Display] ([Line1], [Line2], [Line3]) VALUES ('SyriLix', '', '
 GO
 INSERT INTO [dbo].[Exchange_Rates] ([ID], [Ounce], [LBP_Rate_Sell], [LBP_Rate_Buy], [EUR_Rate_Sell], [EUR_Rate_Buy], [Gold_Buying_9K], [Gold_Buying_18K], [Gold_Buying_21K], [Gold_Buying_14K], [Gold_Buying_24K], [Gold_Buying_22K], [Gold_Buying_9K_Real], [Gold_Buying_18K_Real], [Gold_Buying_21K_Real], [Gold_Buying_14K_Real], [Gold_Buying_24K_Real], [Gold_Buying_22K_Real], [Gold_Selling_9K], [Gold_Selling_18K], [Gold_Selling_21K], [Gold_Selling_14K], [Gold_Selling_24K], [Gold_Selling_22K], [Silver_925_Buying], [Silver_925_Selling], [Silver_Ounce], [Platinum_Ounce], [Platinum_Buying], [Platinum_Selling]) VALUES (1, 2000, 1, 1, 1, 1, 24.11, 48.22, 56.26, 37.51, 64.3, 58.94, 24.11, 48.22, 56.26, 37.51, 64.3, 58.94, 24.11, 48.22, 56.26, 37.51, 64.3, 58.94, 0.74, 0.74, '25', 1000, 32.15, 32.15)
 GO
+INSERT INTO [dbo].[Funds] ([Safe_Usd], [Safe_Gold_18K], [Safe_Gold_21K], [Safe_Gold_14K], [Safe_Gold_24K], [Safe_Gold_22K], [Safe_Gold_995], [Cashier_Usd], [Safe_Cheques], [Cashier_Cheques], [Safe_Secondary]) VALUES (0, 0, 0, 0, 0, 0, 0, 0, '0', '0', 0)
+GO
 INSERT INTO [dbo].[Expense_Payment_Ref_Number] ([ID], [Dummy_Field]) VALUES (101, '')
 GO
 INSERT INTO [dbo].[License] ([Barcode_Label_Return], [Counter], [Default_Warehouse], [Name], [Dynamic_Warehouse], [Simplified_Inventory_View], [Enable_Inventory_Update_Delete], [RV_XML_Writer], [Install_Update], [Barcode_Prefix], [Print_Receipt_Voucher], [Print_Payment_Voucher], [Auto_Download_Images], [Download_Images_Grouped_By_Category], [Sync_Website_Qty], [Online_Order_Notification], [Sync_Website_Price], [Automatic_idle_Logout]) VALUES ('', '1', 'MAIN', 'SyriLix', '0', '0', '1', '0', '1', 'SY', '1', '1', '0', '0', '0', 0, '0', '0')
@@ -5324,7 +5326,7 @@ INSERT INTO [dbo].[Setup_Stone_Treatment] ([ID], [Stone_Treatment], [Delete_Flag
 GO
 INSERT INTO [dbo].[Setup_VAT_Exchange_Rate] ([ID], [Start_Date], [End_Date], [Rate], [Delete_Flag]) VALUES (1, '2000-01-01 00:00:00', '2999-01-01 00:00:00', 1, '0')
 GO
-INSERT INTO [dbo].[Setup_Warehouses] ([ID], [Warehouse], [Delete_Flag], [Account_Secondary], [Default_Rate], [Currency_Label]) VALUES (1, 'MAIN', '0', 0, 1, '')
+INSERT INTO [dbo].[Setup_Warehouses] ([ID], [Warehouse], [Account_USD], [Account_Cheques], [Delete_Flag], [Account_Secondary], [Default_Rate], [Currency_Label]) VALUES (1, 'MAIN', 0, 0, '0', 0, 1, '')
 GO
 INSERT INTO [dbo].[Supplier_Payment_Ref_Number] ([ID], [Dummy_Field]) VALUES (101, '')
 GO
