@@ -160,7 +160,7 @@ CREATE TABLE [dbo].[Bulk_SMS_Failure] (
 )
 GO
 CREATE TABLE [dbo].[Cachette_Seq] (
-    [Seq] nvarchar(max) NULL,
+    [Seq] numeric(18,0) NULL,
     [Delete_Flag] nchar(10) NULL,
     [Modified_By] nvarchar(50) NULL,
     [Entry_Date] datetime NULL
@@ -191,7 +191,7 @@ CREATE TABLE [dbo].[Client_Attachments] (
 GO
 CREATE TABLE [dbo].[Client_Payment_Details] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
-    [Receipt_Number] nvarchar(max) NULL,
+    [Receipt_Number] numeric(18,0) NULL,
     [Entry_Date] datetime NULL,
     [Value_Date] datetime NULL,
     [Amount_USD] numeric(18,2) NULL,
@@ -236,7 +236,7 @@ CREATE TABLE [dbo].[Client_Payment_Ref_Number] (
 GO
 CREATE TABLE [dbo].[Client_PV_Details] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
-    [Receipt_Number] nvarchar(max) NULL,
+    [Receipt_Number] numeric(18,0) NULL,
     [Entry_Date] datetime NULL,
     [Value_Date] datetime NULL,
     [Amount_USD] numeric(18,2) NULL,
@@ -340,8 +340,7 @@ CREATE TABLE [dbo].[Clients] (
     [Loyalty_Balance] numeric(18,2) NULL,
     [Account_Balance_Silver] numeric(18,2) NULL,
     [Default_Loss_Percentage] numeric(18,2) NULL,
-    [Default_Labor_Per_Gram] numeric(18,2) NULL,
-    [Gold_Purchase] numeric(18,2) NULL
+    [Default_Labor_Per_Gram] numeric(18,2) NULL
 )
 GO
 CREATE TABLE [dbo].[Clients_List] (
@@ -465,7 +464,8 @@ CREATE TABLE [dbo].[Consignment_Main] (
     [Shopify_Order_Id] nvarchar(50) NULL,
     [Split_Flag] char(10) NULL,
     [Total_Money] numeric(18,2) NULL,
-    [Total_Gold_995] numeric(18,2) NULL
+    [Total_Gold_995] numeric(18,2) NULL,
+    [Gold_Purchase] numeric(18,2) NULL
 )
 GO
 CREATE TABLE [dbo].[da_fast_sales] (
@@ -498,8 +498,8 @@ CREATE TABLE [dbo].[Daily_Transactions] (
     [Transaction_Type] nvarchar(50) NULL,
     [Stock_Type] nvarchar(50) NULL,
     [Weight] numeric(18,2) NULL,
-    [Equivalent_18K] nvarchar(max) NULL,
-    [Equivalent_995] nvarchar(max) NULL,
+    [Equivalent_18K] numeric(18,2) NULL,
+    [Equivalent_995] numeric(18,2) NULL,
     [Price] numeric(18,2) NULL,
     [Paid_Amount] numeric(18,2) NULL,
     [Remaining] numeric(18,2) NULL,
@@ -669,7 +669,7 @@ CREATE TABLE [dbo].[expense_details] (
 GO
 CREATE TABLE [dbo].[Expense_Payment_Details] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
-    [Receipt_Number] nvarchar(max) NULL,
+    [Receipt_Number] numeric(18,0) NULL,
     [Entry_Date] datetime NULL,
     [Value_Date] datetime NULL,
     [Amount_USD] numeric(18,2) NULL,
@@ -927,7 +927,7 @@ CREATE TABLE [dbo].[Instalments] (
     [Modified_By] nvarchar(50) NULL,
     [Paid_Amount] numeric(18,2) NULL,
     [Product] nvarchar(max) NULL,
-    [Ref] nvarchar(max) NULL,
+    [Ref] numeric(18,0) NULL,
     [Ref_Number] nvarchar(50) NULL,
     [Status] nvarchar(50) NULL
 )
@@ -1024,11 +1024,6 @@ CREATE TABLE [dbo].[Inventory] (
     [Equivalent_Platinum] numeric(18,2) NULL,
     [Platinum_Ounce] numeric(18,2) NULL,
     [T_Equivalent_Platinum] numeric(18,2) NULL,
-    [Certificate_Number] nvarchar(50) NULL,
-    [Certificate_Type] nvarchar(50) NULL,
-    [Clarity] nvarchar(50) NULL,
-    [Color] nvarchar(50) NULL,
-    [Cut] nvarchar(50) NULL,
     [Image2_DB] image NULL,
     [Image3_DB] image NULL,
     [Image_DB_Image] image NULL,
@@ -1360,7 +1355,7 @@ CREATE TABLE [dbo].[Manufacturing] (
     [Type] nvarchar(50) NULL,
     [Entry_Date] datetime NULL,
     [Prefix] nvarchar(50) NULL,
-    [Ref] nvarchar(max) NULL,
+    [Ref] numeric(18,0) NULL,
     [Ref_Number] nvarchar(50) NULL,
     [Qty] numeric(18,2) NULL,
     [Description] nvarchar(max) NULL,
@@ -1626,12 +1621,14 @@ CREATE TABLE [dbo].[Order_Main] (
     [Balance_Before] numeric(18,2) NULL,
     [Balance_Before_Gold] numeric(18,2) NULL,
     [Balance_After] numeric(18,2) NULL,
-    [Balance_After_Gold] numeric(18,2) NULL
+    [Balance_After_Gold] numeric(18,2) NULL,
+    [Gold_Purchase] numeric(18,2) NULL,
+    [Image] nvarchar(max) NULL
 )
 GO
 CREATE TABLE [dbo].[Order_Return] (
     [Warehouse] nvarchar(50) NULL,
-    [Return_Number] nvarchar(max) NULL,
+    [Return_Number] numeric(18,0) NULL,
     [Invoice_Number] nvarchar(max) NULL,
     [Entry_Date] datetime NULL,
     [Employee] nvarchar(50) NULL,
@@ -1655,7 +1652,7 @@ GO
 CREATE TABLE [dbo].[Order_Return_Details] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
     [Warehouse] nvarchar(50) NULL,
-    [Return_Number] nvarchar(max) NULL,
+    [Return_Number] numeric(18,0) NULL,
     [Invoice_Number] nvarchar(max) NULL,
     [Entry_Date] datetime NULL,
     [Description] nvarchar(max) NULL,
@@ -1905,7 +1902,7 @@ CREATE TABLE [dbo].[Product] (
     [Type] nvarchar(50) NULL,
     [Entry_Date] datetime NULL,
     [Prefix] nvarchar(50) NULL,
-    [Ref] nvarchar(max) NULL,
+    [Ref] numeric(18,0) NULL,
     [Ref_Number] nvarchar(50) NULL,
     [Client_ID] nvarchar(50) NULL,
     [Product] nvarchar(max) NULL,
@@ -2042,10 +2039,10 @@ CREATE TABLE [dbo].[Production_Details] (
     [Certificate_Number] nvarchar(50) NULL,
     [Cachette_Number_New] nvarchar(max) NULL,
     [Stone_Name] nvarchar(50) NULL,
-    [Line3] nvarchar(max) NULL,
-    [Line4] nvarchar(max) NULL,
-    [Line5] nvarchar(max) NULL,
-    [Line6] nvarchar(max) NULL,
+    [Line3] int NULL,
+    [Line4] int NULL,
+    [Line5] int NULL,
+    [Line6] int NULL,
     [Cost_Price] numeric(18,2) NULL,
     [Selling_Price] numeric(18,2) NULL,
     [Description] nvarchar(max) NULL,
@@ -2195,7 +2192,9 @@ CREATE TABLE [dbo].[Production_Stone_Details] (
     [Add_Cost_Supplier] char(10) NULL,
     [S_ID] numeric(18,0) NULL,
     [Delete_Date] datetime NULL,
-    [Delete_User] nvarchar(50) NULL
+    [Delete_User] nvarchar(50) NULL,
+    [Appraisal_Details] nvarchar(1000) NULL,
+    [Appraisal_Remarks] nvarchar(500) NULL
 )
 GO
 CREATE TABLE [dbo].[Production_Transactions] (
@@ -3457,7 +3456,7 @@ CREATE TABLE [dbo].[Special_Order] (
     [Type] nvarchar(50) NULL,
     [Entry_Date] datetime NULL,
     [Prefix] nvarchar(50) NULL,
-    [Ref] nvarchar(max) NULL,
+    [Ref] numeric(18,0) NULL,
     [Ref_Number] nvarchar(50) NULL,
     [Client_ID] nvarchar(50) NULL,
     [Product] nvarchar(max) NULL,
@@ -3479,7 +3478,30 @@ CREATE TABLE [dbo].[Special_Order] (
     [Total_Cost_USD] numeric(18,2) NULL,
     [Total_Gold] numeric(18,2) NULL,
     [Total_USD] numeric(18,2) NULL,
-    [Total_USD_Only] numeric(18,2) NULL
+    [Total_USD_Only] numeric(18,2) NULL,
+    [T_G_18K] nvarchar(max) NULL,
+    [T_G_24K] nvarchar(max) NULL,
+    [T_G_Labor] numeric(18,2) NULL,
+    [T_G_Total] numeric(18,2) NULL,
+    [T_D_CT] nvarchar(max) NULL,
+    [T_D_Price] numeric(18,2) NULL,
+    [T_D_Stones] numeric(18,2) NULL,
+    [T_D_Setting] numeric(18,2) NULL,
+    [T_D_Total] numeric(18,2) NULL,
+    [T_BD_CT] nvarchar(max) NULL,
+    [T_BD_Price] numeric(18,2) NULL,
+    [T_BD_Stones] numeric(18,2) NULL,
+    [T_BD_Setting] numeric(18,2) NULL,
+    [T_BD_Total] numeric(18,2) NULL,
+    [T_CS_CT] nvarchar(max) NULL,
+    [T_CS_Price] numeric(18,2) NULL,
+    [T_CS_Stones] numeric(18,2) NULL,
+    [T_CS_Setting] numeric(18,2) NULL,
+    [T_CS_Total] numeric(18,2) NULL,
+    [T_O_Pearl] numeric(18,2) NULL,
+    [T_O_Matrix] numeric(18,2) NULL,
+    [T_O_Other1] numeric(18,2) NULL,
+    [T_O_Other2] numeric(18,2) NULL
 )
 GO
 CREATE TABLE [dbo].[Special_Order_Details] (
@@ -3731,7 +3753,7 @@ CREATE TABLE [dbo].[Supplier_Attachments] (
 GO
 CREATE TABLE [dbo].[Supplier_Payment_Details] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
-    [Receipt_Number] nvarchar(max) NULL,
+    [Receipt_Number] numeric(18,0) NULL,
     [Entry_Date] datetime NULL,
     [Value_Date] datetime NULL,
     [Amount_Gold] numeric(18,2) NULL,
