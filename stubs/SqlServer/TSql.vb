@@ -224,7 +224,7 @@ Friend Module TSql
             Case "BEGIN"
                 Return nx IsNot Nothing AndAlso nx.IsW("TRAN", "TRANSACTION")
             Case "SET"
-                If first.IsW("UPDATE") Then Return nx IsNot Nothing AndAlso nx.IsW("IDENTITY_INSERT", "NOCOUNT", "ANSI_NULLS", "QUOTED_IDENTIFIER", "DATEFORMAT", "XACT_ABORT", "ANSI_PADDING", "ANSI_WARNINGS", "ARITHABORT", "LANGUAGE", "TRANSACTION", "ROWCOUNT")
+                If first.IsW("UPDATE") OrElse (first.IsW("WITH") AndAlso HasWordAtDepth0(cur, "UPDATE")) Then Return nx IsNot Nothing AndAlso nx.IsW("IDENTITY_INSERT", "NOCOUNT", "ANSI_NULLS", "QUOTED_IDENTIFIER", "DATEFORMAT", "XACT_ABORT", "ANSI_PADDING", "ANSI_WARNINGS", "ARITHABORT", "LANGUAGE", "TRANSACTION", "ROWCOUNT")
                 Return True
             Case "WITH"
                 If nx Is Nothing OrElse Not nx.IsName OrElse i + 2 >= toks.Count Then Return False
@@ -580,6 +580,89 @@ Friend Module TSql
         Next
     End Sub
 
+    ' A JOIN B x LEFT JOIN C y ON c1 ON c2 (joins nested without parentheses, as the query designer writes
+    ' them)  ->  A JOIN (B x LEFT JOIN C y ON c1) ON c2
+    Private Sub RewriteNestedJoins(t As List(Of Tok))
+        Dim j = 0
+        While j < t.Count
+            If t(j).IsW("JOIN") AndAlso Not (j > 0 AndAlso t(j - 1).IsW("CROSS")) AndAlso j + 1 < t.Count Then
+                Dim a = j + 1
+                Dim e = If(t(a).IsOp("("), CloseOf(t, a), a)
+                While e + 2 < t.Count AndAlso t(e + 1).IsOp(".")
+                    e += 2
+                End While
+                If e + 1 < t.Count AndAlso t(e + 1).IsW("AS") Then e += 2 Else If e + 1 < t.Count AndAlso t(e + 1).IsName Then e += 1
+                If e + 1 < t.Count AndAlso t(e + 1).IsW("JOIN", "INNER", "LEFT", "RIGHT", "FULL", "CROSS") Then
+                    Dim d = 0, pending = 0, k = e + 1, onAt = -1
+                    While k < t.Count
+                        If t(k).IsOp("(") Then d += 1
+                        If t(k).IsOp(")") Then d -= 1
+                        If d < 0 Then Exit While
+                        If d = 0 Then
+                            If t(k).IsW("WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "SET") OrElse t(k).IsOp(";") Then Exit While
+                            If t(k).IsW("JOIN") AndAlso Not t(k - 1).IsW("CROSS") Then pending += 1
+                            If t(k).IsW("ON") Then
+                                If pending = 0 Then onAt = k : Exit While
+                                pending -= 1
+                            End If
+                        End If
+                        k += 1
+                    End While
+                    If onAt > 0 Then
+                        t.Insert(onAt, Op(")"))
+                        t.Insert(a, Op("("))
+                    End If
+                End If
+            End If
+            j += 1
+        End While
+    End Sub
+
+    ' UPDATE x SET ... FROM T x JOIN ... (the target named by its alias in FROM)  ->
+    ' UPDATE T AS __upd SET ... FROM T x JOIN ... WHERE __upd.rowid = x.rowid AND (...)
+    Private Sub RewriteUpdateFrom(t As List(Of Tok))
+        Dim d = 0, u = -1, st = -1, f = -1, w = -1, last = t.Count
+        For k = 0 To t.Count - 1
+            If t(k).IsOp("(") Then d += 1
+            If t(k).IsOp(")") Then d -= 1
+            If d <> 0 Then Continue For
+            If u < 0 AndAlso t(k).IsW("UPDATE") Then u = k
+            If u >= 0 AndAlso st < 0 AndAlso t(k).IsW("SET") Then st = k
+            If st > 0 AndAlso f < 0 AndAlso t(k).IsW("FROM") Then f = k
+            If f > 0 AndAlso w < 0 AndAlso t(k).IsW("WHERE") Then w = k
+            If f > 0 AndAlso t(k).IsOp(";") Then last = k : Exit For
+        Next
+        If f < 0 OrElse u + 1 >= t.Count Then Return
+        Dim target = t(u + 1).Text
+        Dim fromEnd = If(w > 0, w, last)
+        d = 0
+        For k = f + 1 To fromEnd - 1
+            If t(k).IsOp("(") Then d += 1
+            If t(k).IsOp(")") Then d -= 1
+            If d <> 0 OrElse Not t(k).IsName OrElse Not (t(k - 1).IsW("FROM", "JOIN") OrElse t(k - 1).IsOp(",")) Then Continue For
+            Dim alias_ = t(k).Text
+            If k + 2 < fromEnd AndAlso t(k + 1).IsW("AS") Then
+                alias_ = t(k + 2).Text
+            ElseIf k + 1 < fromEnd AndAlso t(k + 1).IsName Then
+                alias_ = t(k + 1).Text
+            End If
+            If Not alias_.Equals(target, StringComparison.OrdinalIgnoreCase) Then Continue For
+            Dim table = t(k).Text
+            Dim cond As New List(Of Tok) From {Raw("__upd"), Op("."), Raw("rowid"), Op("="), New Tok(TK.Ident, alias_), Op("."), Raw("rowid")}
+            If w > 0 Then
+                t.Insert(last, Op(")"))
+                cond.Add(Raw("AND")) : cond.Add(Op("("))
+                t.InsertRange(w + 1, cond)
+            Else
+                cond.Insert(0, Raw("WHERE"))
+                t.InsertRange(last, cond)
+            End If
+            t.RemoveAt(u + 1)
+            t.InsertRange(u + 1, {New Tok(TK.Ident, table), Raw("AS"), Raw("__upd")})
+            Return
+        Next
+    End Sub
+
     ' CAST(col AS nvarchar): the declared scale of a numeric column decides the digits of the text.
     Private Sub AddSourceDecl(t As List(Of Tok), a As Integer, b As Integer, cat As Catalog)
         If Not (b - a = 1 OrElse (b - a = 3 AndAlso t(a + 1).IsOp("."))) OrElse Not t(b - 1).IsName Then Return
@@ -882,6 +965,8 @@ Friend Module TSql
     End Function
 
     Private Function RewriteExpr(t As List(Of Tok), p As Plan, cat As Catalog, isQuery As Boolean) As String
+        RewriteNestedJoins(t)
+        RewriteUpdateFrom(t)
         RewriteUnpivot(t)
         RewriteFunctions(t, cat)
         RewriteTop(t)
@@ -932,6 +1017,7 @@ Friend Module TSql
         Select Case head
             Case "SELECT", "WITH"
                 p.CurCmd = &HC1
+                If head = "WITH" AndAlso HasWordAtDepth0(t, "UPDATE") Then StripSetQualifiers(t)
                 p.Sql.Add(RewriteExpr(t, p, cat, True))
             Case "INSERT"
                 p.CurCmd = &HC3
