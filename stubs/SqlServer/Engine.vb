@@ -70,14 +70,23 @@ Friend Class Catalog
         End SyncLock
     End Function
 
-    Public Function DateColumns(t As String) As List(Of String)
-        Dim res As New List(Of String)
+    ' Columns whose stored text the server converts as SQL Server would on assignment: {column, fix-up function}.
+    Public Function ConvertedColumns(t As String) As List(Of String())
+        Dim res As New List(Of String())
         SyncLock _lock
             Dim info As TableInfo = Nothing
             If Not _tables.TryGetValue(t, info) Then Return res
             For Each kv In info.Decl
                 Dim sc As Integer
-                If TSql.KindOf(kv.Value, sc) = ColType.DateTime Then res.Add(kv.Key)
+                Select Case TSql.KindOf(kv.Value, sc)
+                    Case ColType.DateTime : res.Add({kv.Key, "sqlsrv_date(" & TSql.Quote(kv.Key) & ")"})
+                    Case ColType.Dec
+                        Dim name = If(kv.Value.StartsWith("money") OrElse kv.Value.StartsWith("smallmoney"), "money", "numeric")
+                        res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", '" & name & "')"})
+                    Case ColType.Int4, ColType.Int8 : res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", 'int')"})
+                    Case ColType.Float : res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", 'float')"})
+                    Case ColType.Bit : res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", 'bit')"})
+                End Select
             Next
         End SyncLock
         Return res
@@ -398,6 +407,21 @@ Friend Class Engine
         Return If(Double.TryParse(s.TrimStart("$"c), NumberStyles.Float Or NumberStyles.AllowThousands, Inv, d), 1, 0)
     End Function
 
+    ' Text assigned to a number column: SQL Server's implicit conversion ('' is 0 except for numeric/decimal).
+    Private Shared Function NumColumn(v As Object, type As String) As Object
+        If Not TypeOf v Is String Then Return v
+        Dim s = CStr(v).Trim()
+        Dim d As Double
+        If s = "" AndAlso type <> "numeric" Then Return 0L
+        If s <> "" AndAlso TryNumber(s, d) Then
+            If type = "bit" Then Return If(d <> 0, 1L, 0L)
+            Return NumResult(d)
+        End If
+        If type = "bit" AndAlso (s.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse s.Equals("false", StringComparison.OrdinalIgnoreCase)) Then Return If(s.Length = 4, 1L, 0L)
+        If type = "int" OrElse type = "bit" Then Throw New InvalidOperationException("Conversion failed when converting the nvarchar value '" & CStr(v) & "' to data type " & type & ".")
+        Throw New InvalidOperationException("Error converting data type nvarchar to " & type & ".")
+    End Function
+
     Private Shared Function Round0(v As Object, up As Boolean) As Object
         Dim d As Double
         If IsNull(v) OrElse Not TryNumber(v, d) Then Return DBNull.Value
@@ -430,6 +454,12 @@ Friend Class Engine
                                 If TypeOf Arg(a, 0) Is String AndAlso CStr(a(0)).Trim() = "" Then Return "1900-01-01 00:00:00.000"
                                 Return If(TypeOf Arg(a, 0) Is String AndAlso ParseDate(CStr(a(0)), d), CObj(Canon(d)), Arg(a, 0))
                             End Function},
+            {"sqlsrv_nz", Function(a)
+                              Dim d As Double
+                              If TryNumber(Arg(a, 0), d) AndAlso d = 0 Then Throw New InvalidOperationException("Divide by zero error encountered.")
+                              Return Arg(a, 0)
+                          End Function},
+            {"sqlsrv_numcol", Function(a) NumColumn(Arg(a, 0), CStr(a(1)))},
             {"sqlsrv_xmlvalue", Function(a)
                                     Dim v = Arg(a, 0)
                                     If IsNull(v) Then Return DBNull.Value
@@ -673,12 +703,13 @@ Friend Class EngineSession
         Dim q = TSql.Quote(t)
         Exec("DROP TRIGGER IF EXISTS " & TSql.Quote("sqlsrv_di_" & t))
         Exec("DROP TRIGGER IF EXISTS " & TSql.Quote("sqlsrv_du_" & t))
-        Dim cols = _engine.Catalog.DateColumns(t)
+        Dim cols = _engine.Catalog.ConvertedColumns(t)
         If cols.Count = 0 Then Return
-        Dim sets = String.Join(", ", cols.Select(Function(c) TSql.Quote(c) & " = sqlsrv_date(" & TSql.Quote(c) & ")"))
-        Dim body = " BEGIN UPDATE " & q & " SET " & sets & " WHERE rowid = NEW.rowid; END"
+        Dim sets = String.Join(", ", cols.Select(Function(c) TSql.Quote(c(0)) & " = " & c(1)))
+        Dim body = " WHEN " & String.Join(" OR ", cols.Select(Function(c) "typeof(NEW." & TSql.Quote(c(0)) & ") = 'text'")) &
+                   " BEGIN UPDATE " & q & " SET " & sets & " WHERE rowid = NEW.rowid; END"
         Exec("CREATE TRIGGER " & TSql.Quote("sqlsrv_di_" & t) & " AFTER INSERT ON " & q & body)
-        Exec("CREATE TRIGGER " & TSql.Quote("sqlsrv_du_" & t) & " AFTER UPDATE OF " & String.Join(", ", cols.Select(AddressOf TSql.Quote)) & " ON " & q & body)
+        Exec("CREATE TRIGGER " & TSql.Quote("sqlsrv_du_" & t) & " AFTER UPDATE OF " & String.Join(", ", cols.Select(Function(c) TSql.Quote(c(0)))) & " ON " & q & body)
     End Sub
 
     Private Sub RunOne(sql As String, plan As Plan, bound As Dictionary(Of String, Object), res As StatementResult)
@@ -826,6 +857,9 @@ Friend Class EngineSession
         m = Regex.Match(msg, "NOT NULL constraint failed: (.+)\.(.+)")
         If m.Success Then res.ErrorNumber = 515 : res.ErrorMessage = "Cannot insert the value NULL into column '" & m.Groups(2).Value & "', table '" & m.Groups(1).Value & "'; column does not allow nulls. INSERT fails." : Return
         If msg.Contains("UNIQUE constraint failed") Then res.ErrorNumber = 2627 : res.ErrorMessage = "Violation of PRIMARY KEY constraint. Cannot insert duplicate key. (" & msg & ")" : Return
+        If msg.StartsWith("Error converting data type") Then res.ErrorNumber = 8114 : res.ErrorMessage = msg : Return
+        If msg.StartsWith("Conversion failed when converting") Then res.ErrorNumber = 245 : res.ErrorMessage = msg : Return
+        If msg.StartsWith("Divide by zero") Then res.ErrorNumber = 8134 : res.ErrorMessage = msg : Return
         res.ErrorNumber = 50000 : res.ErrorMessage = msg
     End Sub
 End Class

@@ -428,6 +428,22 @@ Friend Module TSql
         End While
     End Sub
 
+    ' a / b  ->  a / sqlsrv_nz(b): dividing by zero is an error, as in SQL Server (SQLite gives NULL).
+    Private Sub RewriteDivide(t As List(Of Tok))
+        For i = 1 To t.Count - 2
+            If Not t(i).IsOp("/") OrElse Not EndsOperand(t(i - 1)) Then Continue For
+            Dim j = i + 1
+            While j < t.Count AndAlso IsUnaryAt(t, j)
+                j += 1
+            End While
+            If j >= t.Count OrElse (t(j).Kind = TK.Num AndAlso Val(t(j).Text) <> 0) Then Continue For
+            Dim e = PrimaryEnd(t, j)
+            If e < 0 Then Continue For
+            t.Insert(e + 1, Op(")"))
+            t.InsertRange(i + 1, {Raw("sqlsrv_nz"), Op("(")})
+        Next
+    End Sub
+
     Private Function TypeText(t As List(Of Tok), a As Integer, b As Integer) As String
         Dim sb As New StringBuilder()
         For k = a To b
@@ -973,6 +989,7 @@ Friend Module TSql
         RewriteSelectLists(t, p, cat, isQuery)
         RewriteCompoundAssign(t)
         RewriteNumericCompare(t)
+        RewriteDivide(t)
         RewritePlus(t)
         AddCollations(t)
         Return Emit(t)
