@@ -295,7 +295,7 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             Safe_Gold_14K = DG_Drop(3, 0).Value.ToString
             Safe_Gold_24K = DG_Drop(4, 0).Value.ToString
             Cashier_Usd_Before = DG_Drop(5, 0).Value.ToString
-            Cashier_Usd_After = Cashier_Usd_Before + T_Total.Text - Total_Visa
+            Cashier_Usd_After = Cashier_Usd_Before + CDbl(T_Total.Text) - Total_Visa
 
             Safe_Gold_After = Safe_Gold_Before
 
@@ -305,14 +305,14 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             Safe_Gold_995 = DG_Drop(9, 0).Value.ToString
             Safe_Secondary = DG_Drop(10, 0).Value.ToString
             Safe_Cheques_After = Safe_Cheques_Before
-            Cashier_Cheques_After = Cashier_Cheques_Before + T_Total_Cheques.Text
+            Cashier_Cheques_After = Cashier_Cheques_Before + CDbl(T_Total_Cheques.Text)
 
             'Warehouses Accounts 
             If Frm_Main.Secondary_Currency_Warehouse_Funds.Trim = "0" Then
                 ' With the setting at "0", the warehouse keeps one cash account fed from T_Total
                 ' less Total_Visa. Otherwise, below, main and secondary cash are kept apart.
-                WH_Account_USD_After = WH_Account_USD_Before + T_Total.Text - Total_Visa
-                WH_Account_Cheques_After = WH_Account_Cheques_Before + T_Total_Cheques.Text
+                WH_Account_USD_After = WH_Account_USD_Before + CDbl(T_Total.Text) - Total_Visa
+                WH_Account_Cheques_After = WH_Account_Cheques_Before + CDbl(T_Total_Cheques.Text)
 
                 'update warehouse
                 sql = "Update Setup_Warehouses set Account_USD='" & WH_Account_USD_After & "', 
@@ -344,9 +344,9 @@ values ('') ; SELECT SCOPE_IDENTITY()"
 
                 ' Total_CASH_MAIN and Total_Cash_Secondary come only from CASH lines in load_grid,
                 ' so card and cheque lines never reach these two accounts.
-                WH_Account_Sec_After = WH_Account_Sec_Before + Total_Cash_Secondary
-                WH_Account_USD_After = WH_Account_USD_Before + Total_CASH_MAIN
-                WH_Account_Cheques_After = WH_Account_Cheques_Before + T_Total_Cheques.Text
+                WH_Account_Sec_After = WH_Account_Sec_Before + CDbl(Total_Cash_Secondary)
+                WH_Account_USD_After = WH_Account_USD_Before + CDbl(Total_CASH_MAIN)
+                WH_Account_Cheques_After = WH_Account_Cheques_Before + CDbl(T_Total_Cheques.Text)
                 'update warehouse
                 sql = "Update Setup_Warehouses set Account_USD='" & WH_Account_USD_After & "', 
                     Account_Cheques='" & WH_Account_Cheques_After & "', 
@@ -623,7 +623,7 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             SV_no = T_Receipt_Number.Text
             ' From here on T_Total includes the cheques. Send_SMS checks the same print boxes so
             ' it does not repeat this step.
-            T_Total.Text = T_Total.Text + T_Total_Cheques.Text
+            T_Total.Text = T_Total.Text + CDbl(T_Total_Cheques.Text)
             sql = "Insert into Z_Receipt_Manager (Counter, Entry_Date, Value_Date, RV_id, Total_USD, C_ID, Name, Invoice_txt, Phone,Address, Balance_USD,Remarks,Employee) values  (@Counter,@Entry_Date,@Value_Date,@RV_id,@Total_USD,@C_ID,@Name,
          @Invoice_txt,@Phone,
          @Address,@Balance_USD,
@@ -1064,14 +1064,14 @@ Amount_LBP as [Amount Secondary],Rate,Total_Amount,Payment_Type,Bank,Cheque_Numb
                 ' Cheque lines count toward T_Total_Cheques and every other type toward T_Total.
                 ' Only CASH lines feed the main and secondary cash figures.
                 If DG_PMT(6, i).Value.ToString = "CHEQUE" Then
-                    T_Total_Cheques.Text = T_Total_Cheques.Text + DG_PMT(5, i).Value.ToString
+                    T_Total_Cheques.Text = T_Total_Cheques.Text + CDbl(DG_PMT(5, i).Value)
                 Else
-                    T_Total.Text = T_Total.Text + DG_PMT(5, i).Value.ToString
+                    T_Total.Text = T_Total.Text + CDbl(DG_PMT(5, i).Value)
                 End If
 
                 If DG_PMT("Payment_Type", i).Value.ToString = "CASH" Then
-                    Total_CASH_MAIN = Total_CASH_MAIN + DG_PMT(2, i).Value.ToString
-                    Total_Cash_Secondary = Total_Cash_Secondary + DG_PMT(3, i).Value.ToString
+                    Total_CASH_MAIN = Total_CASH_MAIN + CDbl(DG_PMT(2, i).Value)
+                    Total_Cash_Secondary = Total_Cash_Secondary + CDbl(DG_PMT(3, i).Value)
 
                 End If
 
@@ -1088,7 +1088,7 @@ Amount_LBP as [Amount Secondary],Rate,Total_Amount,Payment_Type,Bank,Cheque_Numb
             B_Save_Close.Visible = False
         End If
 
-        Total_Amount = T_Total.Text + T_Total_Cheques.Text
+        Total_Amount = T_Total.Text + CDbl(T_Total_Cheques.Text)
         Try
             ' The result is rounded to 2 decimals. A text that cannot be read as a number leaves
             ' the box unchanged.
@@ -1638,7 +1638,7 @@ Amount_LBP as [Amount Secondary],Rate,Total_Amount,Payment_Type,Bank,Cheque_Numb
             ' Print_Receipt has already added the cheques to T_Total when any print box is ticked,
             ' so it is done here only when none is.
             If Not (CB_Print_Receipt.Checked Or CB_Print_A4.Checked Or CB_Gift_Voucher.Checked) Then
-                T_Total.Text = T_Total.Text + T_Total_Cheques.Text
+                T_Total.Text = T_Total.Text + CDbl(T_Total_Cheques.Text)
             End If
             ' Any failure in the SMS is swallowed, so the form still closes after the save.
             Try
