@@ -30,7 +30,7 @@ Public Class Cls_Send_SMS_Broadnet
         Try
 
        
-            Dim Url As String = "http://5.32.122.146:8080/websmpp/balanceReport?userid=YOUR_BALANCE_USER&password=YOUR_BALANCE_PASSWORD"
+            Dim Url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway") & "/websmpp/balanceReport?userid=YOUR_BALANCE_USER&password=YOUR_BALANCE_PASSWORD"
 
             Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(Url)
             Dim Response2 As System.Net.WebResponse = Request.GetResponse()
@@ -153,7 +153,7 @@ Public Class Cls_Send_SMS_Broadnet
         End With
 
 
-        Dim Url As String = "http://5.32.122.146:8080/websmpp/websmsstatus?respid=" & QueryValue(response_id)
+        Dim Url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway") & "/websmpp/websmsstatus?respid=" & QueryValue(response_id)
 
         Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(Url)
         Dim Response As System.Net.WebResponse = Request.GetResponse()
@@ -204,7 +204,7 @@ Public Class Cls_Send_SMS_Broadnet
         con = New SqlConnection
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
 
-        Dim Url As String = "http://5.32.122.146:8080/websmpp/websmsstatus?respid=" & QueryValue(response_id)
+        Dim Url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway") & "/websmpp/websmsstatus?respid=" & QueryValue(response_id)
 
         Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(Url)
         Dim Response As System.Net.WebResponse = Request.GetResponse()
@@ -324,7 +324,7 @@ Public Class Cls_Send_SMS_Broadnet
         Dim response As HttpWebResponse = Nothing
 
         Try
-            Dim url As String = "http://5.32.122.146:8080/websmpp/websms?user="
+            Dim url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway") & "/websmpp/websms?user="
             url += "YOUR_SMS_USER&pass="
             url += "YOUR_SMS_PASSWORD&sid="
             url += QueryValue(SenderID) + "&mno="
@@ -371,7 +371,7 @@ Public Class Cls_Send_SMS_Broadnet
         Dim response As HttpWebResponse = Nothing
 
         Try
-            Dim url As String = "http://5.32.122.146:8080/websmpp/websms?user="
+            Dim url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway") & "/websmpp/websms?user="
             url += QueryValue(UserName) + "&pass="
             url += QueryValue(Password) + "&sid="
             url += QueryValue(SenderID) + "&mno="
@@ -419,7 +419,7 @@ Public Class Cls_Send_SMS_Broadnet
         Dim response As HttpWebResponse = Nothing
 
    
-            Dim url As String = "http://5.32.122.146:8080/websmpp/websms?user="
+            Dim url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway") & "/websmpp/websms?user="
             url += QueryValue(UserName) + "&pass="
             url += QueryValue(Password) + "&sid="
             url += QueryValue(SenderID) + "&mno="

@@ -1,0 +1,79 @@
+' Stand-in for the Broadnet web SMS gateway (http://<gateway>/websmpp/...) that Cls_Send_SMS_Broadnet calls.
+' Usage: SmsGateway <port> <log file> [starting balance, default 1000]
+' Listens on 127.0.0.1:<port> and answers, one plain-text line each:
+'   /websmpp/websms?user=&pass=&sid=&mno=<n>[,<n>...]&type=3|4&text=   "Response: <id>" or "ERROR: <reason>"
+'   /websmpp/websmsstatus?respid=<id>                                   the message's status
+'   /websmpp/balanceReport?userid=&password=                            the balance left and the messages sent
+' Each accepted message gets a fresh id, is kept in memory and appended to the log file (one tab-separated line);
+' it costs one credit per recipient and part (160 characters a part for type 3, 70 for type 4 unicode).
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports System.Web
+
+Module Program
+    Private ReadOnly Messages As New Dictionary(Of String, String)
+    Private Balance As Integer = 1000
+    Private LogPath As String
+
+    Function Main(args As String()) As Integer
+        Dim port As Integer
+        If args.Length < 2 OrElse Not Integer.TryParse(args(0), port) OrElse
+           (args.Length > 2 AndAlso Not Integer.TryParse(args(2), Balance)) Then
+            Console.Error.WriteLine("usage: SmsGateway <port> <log file> [starting balance]")
+            Return 2
+        End If
+        LogPath = Path.GetFullPath(args(1))
+        Dim listener As New HttpListener()
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Console.WriteLine("[smsgateway] listening on 127.0.0.1:" & port & ", log " & LogPath & ", balance " & Balance)
+        Do
+            Dim ctx = listener.GetContext()
+            Dim reply As String
+            Dim q = HttpUtility.ParseQueryString(ctx.Request.Url.Query)
+            SyncLock Messages
+                Select Case ctx.Request.Url.AbsolutePath.ToLowerInvariant()
+                    Case "/websmpp/websms" : reply = Send(q)
+                    Case "/websmpp/websmsstatus" : reply = Status(q("respid"))
+                    Case "/websmpp/balancereport"
+                        reply = If(String.IsNullOrEmpty(q("userid")), "ERROR: missing userid",
+                                   "Balance: " & Balance & vbCrLf & "Messages sent: " & Messages.Count)
+                    Case Else
+                        ctx.Response.StatusCode = 404
+                        reply = "ERROR: unknown request " & ctx.Request.Url.AbsolutePath
+                End Select
+            End SyncLock
+            Dim body = Encoding.UTF8.GetBytes(reply & vbCrLf)
+            ctx.Response.ContentType = "text/plain; charset=utf-8"
+            ctx.Response.ContentLength64 = body.Length
+            ctx.Response.OutputStream.Write(body, 0, body.Length)
+            ctx.Response.Close()
+        Loop
+    End Function
+
+    Private Function Send(q As Specialized.NameValueCollection) As String
+        If String.IsNullOrEmpty(q("user")) OrElse String.IsNullOrEmpty(q("pass")) Then Return "ERROR: missing user or password"
+        Dim text = If(q("text"), "")
+        If text = "" Then Return "ERROR: empty text"
+        Dim numbers = If(q("mno"), "").Split(","c, StringSplitOptions.RemoveEmptyEntries Or StringSplitOptions.TrimEntries)
+        If numbers.Length = 0 Then Return "ERROR: missing mno"
+        For Each n In numbers
+            If Not n.TrimStart("+"c).All(AddressOf Char.IsDigit) OrElse n.TrimStart("+"c) = "" Then Return "ERROR: invalid mno " & n
+        Next
+        Dim partSize = If(q("type") = "4", 70, 160)
+        Dim cost = numbers.Length * CInt(Math.Ceiling(text.Length / partSize))
+        If cost > Balance Then Return "ERROR: insufficient balance"
+        Balance -= cost
+        Dim id = Guid.NewGuid().ToString("N")
+        Messages(id) = "DELIVERED to " & numbers.Length & " number(s)"
+        File.AppendAllText(LogPath, String.Join(vbTab, Date.Now.ToString("s"), id, q("sid"), String.Join(",", numbers),
+                           q("type"), cost, text.Replace(vbCr, "\r").Replace(vbLf, "\n")) & vbLf)
+        Return "Response: " & id
+    End Function
+
+    Private Function Status(respid As String) As String
+        If respid Is Nothing OrElse Not Messages.ContainsKey(respid) Then Return "ERROR: unknown respid " & respid
+        Return Messages(respid)
+    End Function
+End Module
