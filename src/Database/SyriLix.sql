@@ -1972,7 +1972,7 @@ CREATE TABLE [dbo].[Product_Details] (
     [Item_Cost_Price] numeric(18,2) NULL,
     [Item_Selling_Price] numeric(18,2) NULL,
     [Delete_Flag] nchar(10) NULL,
-    [Estimated_Selling_Price] numeric(18,2) NULL,
+    [Estimated_Selling_Price] nvarchar(50) NULL,
     [Deposit] numeric(18,2) NULL,
     [Delete_Date] datetime NULL,
     [Delete_User] nvarchar(50) NULL,
