@@ -312,8 +312,8 @@ CREATE TABLE [dbo].[Clients] (
     [Bday_Flag] nvarchar(max) NULL,
     [Block_Client] nvarchar(max) NULL,
     [Name] nvarchar(50) NULL,
-    [Account_Balance] nvarchar(50) NULL,
-    [Account_Balance_Gold] nvarchar(50) NULL,
+    [Account_Balance] numeric(18,2) NULL,
+    [Account_Balance_Gold] numeric(18,2) NULL,
     [Mobile] nvarchar(50) NULL,
     [Email] nvarchar(50) NULL,
     [address] nvarchar(max) NULL,
@@ -1696,7 +1696,7 @@ CREATE TABLE [dbo].[Other_Account_Statement] (
 GO
 CREATE TABLE [dbo].[Other_Accounts] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
-    [Account_Balance] nvarchar(50) NULL,
+    [Account_Balance] numeric(18,2) NULL,
     [Active_Date] datetime NULL,
     [Address] nvarchar(max) NULL,
     [Delete_Date] datetime NULL,
@@ -3874,8 +3874,8 @@ GO
 CREATE TABLE [dbo].[Suppliers] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
     [Name] nvarchar(50) NULL,
-    [Account_Balance] nvarchar(50) NULL,
-    [Account_Balance_Gold] nvarchar(50) NULL,
+    [Account_Balance] numeric(18,2) NULL,
+    [Account_Balance_Gold] numeric(18,2) NULL,
     [Phone] nvarchar(max) NULL,
     [Mobile] nvarchar(50) NULL,
     [Email] nvarchar(50) NULL,
