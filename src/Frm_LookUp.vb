@@ -513,7 +513,7 @@ Partial Public Class Frm_LookUp
                 ElseIf Receiver = "Loyalty Adjustment" Then
                     Frm_Operations_Adjustment_Customer_Loyalty_Points.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Adjustment_Customer_Loyalty_Points.T_Client_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Operations_Adjustment_Customer_Loyalty_Points.Mobile = DG.Item("mobile", DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Operations_Adjustment_Customer_Loyalty_Points.Mobile = DG.Item("Mobile", DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Adjustment_Customer_Loyalty_Points.Load_Grid()
                     Me.Close()
                 ElseIf Receiver = "Sales New" Then
@@ -549,7 +549,7 @@ Partial Public Class Frm_LookUp
 
                         Frm_Operations_Quotation_Order.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Operations_Quotation_Order.T_Client_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
-                        Frm_Operations_Quotation_Order.Mobile = DG.Item("mobile", DG.SelectedRows.Item(0).Index).Value.ToString
+                        Frm_Operations_Quotation_Order.Mobile = DG.Item("Mobile", DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Operations_Quotation_Order.Balance_Before = DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Operations_Quotation_Order.L_Balance.Text = "Balance " & Frm_Main.Main_Currency_Label & " " & DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Operations_Quotation_Order.T_Name_Certificate.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString

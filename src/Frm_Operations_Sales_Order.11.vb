@@ -202,12 +202,12 @@ Partial Public Class Frm_Operations_Sales_Order
 
         DG_Details.Columns("Item_Type").Visible = False
 
-        DG_Details.Columns("CT_ID").Visible = False
+        DG_Details.Columns("Ct_Id").Visible = False
         DG_Details.Columns("Stock_Type").Visible = False
         DG_Details.Columns("Inventory_Type").Visible = False
 
         DG_Details.Columns("Weight_Silver").Visible = False
-        DG_Details.Columns("Weight_Diamond_b").Visible = False
+        DG_Details.Columns("Weight_Diamond_B").Visible = False
         DG_Details.Columns("Weight_OS").Visible = False
         DG_Details.Columns("Item_Type").Visible = False
         DG_Details.Columns("OD_Stones_Qty").Visible = False
@@ -278,9 +278,9 @@ Partial Public Class Frm_Operations_Sales_Order
             DG_Details.Columns("Shopify_Variant_ID").Visible = False
             DG_Details.Columns("Tax_On_Net_Profit").Visible = False
 
-            DG_Details.Columns("Price").Visible = False
-            DG_Details.Columns("Qty").Visible = False
-            DG_Details.Columns("TOTAL_Price").Visible = False
+            DG_Details.Columns("PRICE").Visible = False
+            DG_Details.Columns("QTY").Visible = False
+            DG_Details.Columns("TOTAL_PRICE").Visible = False
             DG_Details.Columns("Item_Discount").Visible = False
             DG_Details.Columns("Default_Discount").Visible = False
 
@@ -322,7 +322,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 Dim Money_Charges As String = CDbl(dsDetails.Rows(i)("Money_Selling_Price")) - ((CDbl(dsDetails.Rows(i)("Money_Selling_Price")) * 0.01) * CDbl(dsDetails.Rows(i)("Item_Discount")))
                 ' Weight_995 is per piece, so it is multiplied by Qty. For example, 5 with Qty 2
                 ' adds 10.
-                T_Total_Gold_995.Text = CDbl(T_Total_Gold_995.Text) + CDbl(dsDetails.Rows(i)("Weight_995") * CDbl(DG_Details.Item("Qty", i).Value.ToString))
+                T_Total_Gold_995.Text = CDbl(T_Total_Gold_995.Text) + CDbl(dsDetails.Rows(i)("Weight_995") * CDbl(DG_Details.Item("QTY", i).Value.ToString))
                 T_Total_Money.Text = CDbl(T_Total_Money.Text) + CDbl(Money_Charges)
                 T_Total_VAT.Text = CDbl(T_Total_VAT.Text) + CDbl(dsDetails.Rows(i)("VAT_Amount"))
 
@@ -331,7 +331,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 T_Total.Text = CDbl(T_Total.Text) + CDbl(DG_Details.Item("Final_Price", i).Value.ToString)
                 Total_Before_Discount = CDbl(Total_Before_Discount) + CDbl(DG_Details.Item("TOTAL_PRICE", i).Value.ToString)
 
-                TQTy = CDbl(TQTy) + CDbl(DG_Details.Item("Qty", i).Value.ToString)
+                TQTy = CDbl(TQTy) + CDbl(DG_Details.Item("QTY", i).Value.ToString)
                 i = i + 1
             Loop Until i = DG_Details.Rows.Count - 1
 

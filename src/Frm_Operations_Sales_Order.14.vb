@@ -139,7 +139,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 ID = DG_Details.Item("ID", DG_Details.SelectedRows(0).Index).Value.ToString
                 P_Discount.Visible = True
                 P_Split_Charges.Visible = False
-                Stock_Id = DG_Details.Item("Stock_Id", DG_Details.SelectedRows(0).Index).Value.ToString
+                Stock_Id = DG_Details.Item("stock_ID", DG_Details.SelectedRows(0).Index).Value.ToString
                 T_Description.Text = DG_Details.Item("Description", DG_Details.SelectedRows(0).Index).Value.ToString
                 Appraisal_Details = DG_Details.Item("Appraisal_Details", DG_Details.SelectedRows(0).Index).Value.ToString
                 Appraisal_Remarks = DG_Details.Item("Appraisal_Remarks", DG_Details.SelectedRows(0).Index).Value.ToString
@@ -152,7 +152,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 ' Total_Price must be set before the two text boxes below, because their
                 ' TextChanged handlers recompute from it. The stored Item_Discount is written
                 ' last, so it overrides any discount derived from the new price.
-                Total_Price = DG_Details.Item("Total_Price", DG_Details.SelectedRows(0).Index).Value.ToString
+                Total_Price = DG_Details.Item("TOTAL_PRICE", DG_Details.SelectedRows(0).Index).Value.ToString
                 T_New_Price.Text = DG_Details.Item("Final_Price", DG_Details.SelectedRows(0).Index).Value.ToString
                 Try
                     T_Appraised_Price.Text = DG_Details.Item("Appraisal_Price", DG_Details.SelectedRows(0).Index).Value.ToString

@@ -437,7 +437,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = DG_Details.Item(3, I).Value.ToString
 
 
-                cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Details.Item("Qty", I).Value.ToString
+                cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Details.Item("QTY", I).Value.ToString
                 cmd.Parameters.Add("@Weight_995", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_995", I).Value.ToString
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Details.Item(4, I).Value.ToString
                 ' In no-price mode, unit and final prices, equivalents and VAT are all "0" for
@@ -453,8 +453,8 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                     cmd.Parameters.Add("@Vat_Percentage", SqlDbType.NVarChar).Value = "0"
                     cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = "0"
                 Else
-                    cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Details.Item("Price", I).Value.ToString
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Details.Item("Total_Price", I).Value.ToString
+                    cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Details.Item("PRICE", I).Value.ToString
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Details.Item("TOTAL_PRICE", I).Value.ToString
                     cmd.Parameters.Add("@Item_Discount", SqlDbType.NVarChar).Value = DG_Details.Item("Item_Discount", I).Value.ToString
                     cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = DG_Details.Item("Final_Price", I).Value.ToString
                     ' These values are read from dsDetails, not the grid. CDbl throws on empty
