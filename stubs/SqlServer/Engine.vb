@@ -82,7 +82,7 @@ Friend Class Catalog
                     Case ColType.DateTime : res.Add({kv.Key, "sqlsrv_date(" & TSql.Quote(kv.Key) & ")"})
                     Case ColType.Dec
                         Dim name = If(kv.Value.StartsWith("money") OrElse kv.Value.StartsWith("smallmoney"), "money", "numeric")
-                        res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", '" & name & "')"})
+                        res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", '" & name & "', " & sc & ")", "real"})
                     Case ColType.Int4, ColType.Int8 : res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", 'int')"})
                     Case ColType.Float : res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", 'float')"})
                     Case ColType.Bit : res.Add({kv.Key, "sqlsrv_numcol(" & TSql.Quote(kv.Key) & ", 'bit')"})
@@ -407,19 +407,30 @@ Friend Class Engine
         Return If(Double.TryParse(s.TrimStart("$"c), NumberStyles.Float Or NumberStyles.AllowThousands, Inv, d), 1, 0)
     End Function
 
-    ' Text assigned to a number column: SQL Server's implicit conversion ('' is 0 except for numeric/decimal).
-    Private Shared Function NumColumn(v As Object, type As String) As Object
+    ' A value assigned to a number column: SQL Server's implicit conversion of text ('' is 0 except for
+    ' numeric/decimal), and numeric/decimal values kept to the column's scale.
+    Private Shared Function NumColumn(v As Object, type As String, scale As Integer) As Object
+        Dim d As Double
+        If TypeOf v Is Double AndAlso scale >= 0 Then Return Rounded(CDbl(v), scale)
         If Not TypeOf v Is String Then Return v
         Dim s = CStr(v).Trim()
-        Dim d As Double
         If s = "" AndAlso type <> "numeric" Then Return 0L
         If s <> "" AndAlso TryNumber(s, d) Then
             If type = "bit" Then Return If(d <> 0, 1L, 0L)
+            If scale >= 0 Then Return Rounded(d, scale)
             Return NumResult(d)
         End If
         If type = "bit" AndAlso (s.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse s.Equals("false", StringComparison.OrdinalIgnoreCase)) Then Return If(s.Length = 4, 1L, 0L)
         If type = "int" OrElse type = "bit" Then Throw New InvalidOperationException("Conversion failed when converting the nvarchar value '" & CStr(v) & "' to data type " & type & ".")
         Throw New InvalidOperationException("Error converting data type nvarchar to " & type & ".")
+    End Function
+
+    Private Shared Function Rounded(d As Double, scale As Integer) As Object
+        Try
+            Return NumResult(CDbl(Math.Round(CDec(d), scale, MidpointRounding.AwayFromZero)))
+        Catch ex As OverflowException
+            Return d
+        End Try
     End Function
 
     Private Shared Function Round0(v As Object, up As Boolean) As Object
@@ -459,7 +470,7 @@ Friend Class Engine
                               If TryNumber(Arg(a, 0), d) AndAlso d = 0 Then Throw New InvalidOperationException("Divide by zero error encountered.")
                               Return Arg(a, 0)
                           End Function},
-            {"sqlsrv_numcol", Function(a) NumColumn(Arg(a, 0), CStr(a(1)))},
+            {"sqlsrv_numcol", Function(a) NumColumn(Arg(a, 0), CStr(a(1)), If(a.Length > 2, CInt(CLng(a(2))), -1))},
             {"sqlsrv_xmlvalue", Function(a)
                                     Dim v = Arg(a, 0)
                                     If IsNull(v) Then Return DBNull.Value
@@ -706,7 +717,7 @@ Friend Class EngineSession
         Dim cols = _engine.Catalog.ConvertedColumns(t)
         If cols.Count = 0 Then Return
         Dim sets = String.Join(", ", cols.Select(Function(c) TSql.Quote(c(0)) & " = " & c(1)))
-        Dim body = " WHEN " & String.Join(" OR ", cols.Select(Function(c) "typeof(NEW." & TSql.Quote(c(0)) & ") = 'text'")) &
+        Dim body = " WHEN " & String.Join(" OR ", cols.Select(Function(c) "typeof(NEW." & TSql.Quote(c(0)) & ") IN ('text'" & If(c.Length > 2, ", '" & c(2) & "'", "") & ")")) &
                    " BEGIN UPDATE " & q & " SET " & sets & " WHERE rowid = NEW.rowid; END"
         Exec("CREATE TRIGGER " & TSql.Quote("sqlsrv_di_" & t) & " AFTER INSERT ON " & q & body)
         Exec("CREATE TRIGGER " & TSql.Quote("sqlsrv_du_" & t) & " AFTER UPDATE OF " & String.Join(", ", cols.Select(Function(c) TSql.Quote(c(0)))) & " ON " & q & body)
