@@ -47,6 +47,6 @@ Partial Public Class Frm_Reports_Sales
     ''' This DataTable belongs to the form instance, and its rows persist between method calls until
     ''' the field is reassigned.
     ''' </summary>
-    Private dsEX As DataTable
+    Private dsEX As New DataTable
 
 End Class
