@@ -123,9 +123,9 @@ Public Class Frm_Dashboard
         Total_Cost = Sum_Of("select Sum(T_Total_Cost) from Inventory where Delete_Flag='0' and Qty > 0 ")
 
         'Balances still open
-        ds_Client = Get_Table("select Sum(cast(Account_Balance as float)) from Clients where Delete_Flag='0' ")
-        ds_Suppliers = Get_Table("select Sum(cast(Account_Balance as float)), Sum(cast(Account_Balance_Gold as float)) from Suppliers where Delete_Flag='0' ")
-        ds_ACT = Get_Table("select Sum(cast(Account_Balance as float)) from Other_Accounts where Delete_Flag='0' ")
+        ds_Client = Get_Table("select isnull(Sum(cast(Account_Balance as float)), 0) from Clients where Delete_Flag='0' ")
+        ds_Suppliers = Get_Table("select isnull(Sum(cast(Account_Balance as float)), 0), isnull(Sum(cast(Account_Balance_Gold as float)), 0) from Suppliers where Delete_Flag='0' ")
+        ds_ACT = Get_Table("select isnull(Sum(cast(Account_Balance as float)), 0) from Other_Accounts where Delete_Flag='0' ")
         dt = Get_Table("select Sum(Account_USD), Sum(Account_Secondary) from Setup_Warehouses where Delete_Flag='0' " &
                        If(CB_Warehouse.Text <> "" And CB_Warehouse.Text <> "All", " and Warehouse=@Warehouse ", ""))
         Account_Main = Num(dt.Rows(0)(0))
