@@ -212,7 +212,7 @@ Friend Module TSql
                 If first.IsW("WITH") Then Return HasWordAtDepth0(cur, "SELECT", "INSERT", "UPDATE", "DELETE")
                 Return True
             Case "INSERT", "DELETE", "UPDATE"
-                If prev.IsW("ON") Then Return False
+                If prev.IsW("ON") AndAlso Not first.IsW("SET") Then Return False
                 If first.IsW("WITH") Then Return HasWordAtDepth0(cur, "SELECT", "INSERT", "UPDATE", "DELETE")
                 Return True
             Case "ALTER"
