@@ -5,7 +5,8 @@
 -- names. Seed rows: DB_Version at HF_ID 252 (so no hotfix step re-runs), the rows the hotfix steps
 -- themselves insert (profiles, layout templates, report names, set-up lists), and the rows the start
 -- path and Frm_Main_Load read: License for Counter 1 (no licence key), configuration rows, warehouse
--- MAIN, one open operation day, one exchange-rate row, one Funds row of zeros, Display and Logo.
+-- MAIN, one open operation day, one exchange-rate row, one Funds row of zeros, one stock value row
+-- (Daily_Transactions_Stock_Value), Display and Logo.
 -- Seed login: user ADMIN, password admin (Users.Password holds Security1.encryptString("admin")).
 -- Gem_Shapes (VELTENIX_App_Config) points at /tmp/syrilix/Shapes/, where the runner copies the blank
 -- placeholder shape pictures of Database/Shapes/ (the code reads <Gem_Shapes><Shape>.png from there).
@@ -5244,6 +5245,8 @@ GO
 SET IDENTITY_INSERT [dbo].[Client_Payment_Ref_Number] ON
 INSERT INTO [dbo].[Client_Payment_Ref_Number] ([ID], [Dummy_Field]) VALUES (101, '')
 SET IDENTITY_INSERT [dbo].[Client_Payment_Ref_Number] OFF
+GO
+INSERT INTO [dbo].[Daily_Transactions_Stock_Value] ([Stock_Value], [Last_Modified]) VALUES (0, '2025-01-01 00:00:00')
 GO
 SET IDENTITY_INSERT [dbo].[DB_Version] ON
 INSERT INTO [dbo].[DB_Version] ([ID], [Entry_Date], [DB_Version], [HF_ID]) VALUES (1, '2025-01-01 00:00:00', '6.1.7.3', 252)

@@ -812,8 +812,9 @@ Friend Module TSql
                     t.Insert(i1 - 2, Raw("AS"))
                     t.Insert(i1 - 1, alias_)
                 End If
-                If n = 3 AndAlso t(i0).IsName AndAlso t(i0 + 1).IsOp(".") AndAlso t(i1 - 1).IsName Then
-                    ' t.col gets its name as an alias, so that ORDER BY col finds the result column as in SQL Server
+                If (n = 3 AndAlso t(i0).IsName AndAlso t(i0 + 1).IsOp(".") AndAlso t(i1 - 1).IsName) OrElse (n = 1 AndAlso t(i0).IsName) Then
+                    ' t.col gets its name as an alias, so that ORDER BY col finds the result column as in SQL Server;
+                    ' col and t.col are named as the select list spells them (SQLite names them as the table declares)
                     t.InsertRange(i1, {Raw("AS"), New Tok(TK.Ident, t(i1 - 1).Text)})
                     If isTop Then hints.Insert(0, Nothing)
                     Continue For
