@@ -1,0 +1,202 @@
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.IO
+
+''' <summary>
+''' Shared steps of the order, finance and report tests: log in once through Frm_Login (which loads Frm_Main),
+''' and read or prepare rows with parameterised SQL on the program's database.
+''' </summary>
+Friend Module Session
+    Public ReadOnly Property Forms As Global.SyriLix.My.MyProject.MyForms
+        Get
+            Return Global.SyriLix.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Logs ADMIN in through Frm_Login; Frm_Main's Load then reads the configuration. Main stays hidden.</summary>
+    Public Sub Login()
+        If Application.OpenForms.OfType(Of Frm_Main).Any() Then Return
+        Using d As New Dialogs
+            Dim login As Frm_Login = Forms.Frm_Login
+            login.Show()
+            Dialogs.Pump(300)
+            login.T_USER.Text = "ADMIN"
+            login.t_password.Text = "admin"
+            login.B_OK.PerformClick()
+            Dialogs.Pump(1500)
+            Forms.Frm_Main.Hide()
+            login.Hide()
+        End Using
+    End Sub
+
+    Public Function Table(sql As String, ParamArray values() As Object) As DataTable
+        Using con As New SqlConnection(ConfigurationManager.AppSettings.Get(0)), cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim dt As New DataTable
+            Using adp As New SqlDataAdapter(cmd)
+                adp.Fill(dt)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    Public Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Dim dt As DataTable = Table(sql, values)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
+
+    ''' <summary>A client of its own for one test (unique name), with the given account balance.</summary>
+    Public Function NewClient(name As String, balance As String) As String
+        Return Scalar("insert into Clients (Name, Account_Balance, Account_Balance_Gold, Mobile, Delete_Flag, Warehouse) values (@p0, @p1, '0', '70000000', '0', 'MAIN'); select scope_identity()", name, balance).ToString
+    End Function
+
+    ''' <summary>Raises the button's Click as a user's click would (also when its page is not the one shown).</summary>
+    Public Sub Click(button As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(button, {EventArgs.Empty})
+        Dialogs.Pump()
+    End Sub
+
+    Public Function Unique(prefix As String) As String
+        Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
+    End Function
+End Module
+
+''' <summary>J44-J49, J51-J53: vouchers, statements, purchases, expenses, adjustments, funds and payroll.</summary>
+<Collection("Program")>
+Public Class FinanceTests
+
+    ''' <summary>
+    ''' J44 + issues 8, 5, 3: a cash receipt voucher saved and printed A4 lowers the client's balance,
+    ''' takes its number from SCOPE_IDENTITY, writes the amount in words, and the print form shows and
+    ''' exports the voucher's rows.
+    ''' </summary>
+    <Fact>
+    Public Sub Receipt_voucher_saves_prints_in_words_and_exports()
+        Login()
+        Dim name As String = Unique("RV CLIENT")
+        Dim id As String = NewClient(name, "1000")
+        Dim lastRef As Decimal = CDec(Scalar("select max(ID) from Client_Payment_Ref_Number"))
+        Using d As New Dialogs
+            Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
+            rv.Show()
+            Dialogs.Pump()
+            rv.T_C_ID.Text = id
+            rv.T_Client_NAME.Text = name
+            rv.RB_Cash.Checked = True
+            rv.T_AMOUNT_usd.Text = "250"
+            rv.CB_Print_A4.Checked = True
+            rv.B_Saveandprint_Click(Nothing, Nothing)
+            Dialogs.Pump(500)
+            Assert.Equal(750D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+            Dim st As DataTable = Table("select Credit, R_ID from Client_Statement where C_ID=@p0", id)
+            Assert.Equal(250D, CDec(st.Rows(0)("Credit")))
+            Assert.Equal(lastRef + 1, CDec(st.Rows(0)("R_ID")))
+            Assert.Contains("two hundred fifty", Scalar("select Invoice_txt from Z_Receipt_Manager where C_ID=@p0", id).ToString.ToLower)
+
+            ' The A4 print (dynamic layout, as configured) shows the voucher's rows and exports them to PDF.
+            Dim print As Frm_Print_RV_A4_Dynamic = Application.OpenForms.OfType(Of Frm_Print_RV_A4_Dynamic).Single()
+            Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).Single()
+            Assert.Equal(name, grid.Rows(0).Cells("Name").Value.ToString)
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "t3-rv-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+            Forms.Frm_Main.Invoice_Directory = dir
+            print.Export_RV()
+            Assert.Contains(name, File.ReadAllText(Directory.GetFiles(dir, "Receipt_*.pdf").Single()))
+            print.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J48 + issues 3, 9: an expense saved through its form posts to the expense account and is listed by the
+    ''' expenses report over a date range (dates the program wrote as text); a save whose account update fails
+    ''' (rate 0 gives an infinite amount in the UPDATE text) rolls back the expense row; the deleted-expense and
+    ''' cheque report forms open and list.
+    ''' </summary>
+    <Fact>
+    Public Sub Expense_saves_lists_by_date_and_rolls_back_a_failed_save()
+        Login()
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '100', '0'); select scope_identity()", Unique("EXP ACC")).ToString
+        Dim good As String = Unique("EXPENSE OK"), bad As String = Unique("EXPENSE BAD")
+        Using d As New Dialogs
+            For Each remark As String In {good, bad}
+                Dim ex As Frm_Operations_Expenses_New = Forms.Frm_Operations_Expenses_New
+                ex.Receiver = "NEW"
+                ex.Show()
+                Dialogs.Pump()
+                For Each f As Form In Application.OpenForms.OfType(Of Frm_LookUp).ToList() : f.Hide() : Next
+                ex.T_S_ID.Text = acc
+                ex.T_Account.Text = Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc).ToString
+                ex.CB_Expense_Type.Text = "Payroll"
+                ex.T_Remarks.Text = remark
+                ex.T_AMOUNT_USD.Text = "40"
+                If remark = bad Then ex.T_Exchange_Rate.Text = "0" : ex.T_AMOUNT_LBP.Text = "1000"
+                Click(ex.B_Save)
+                If ex.Visible Then ex.Hide()
+            Next
+            Assert.Equal({"Expense Item Successfully Saved", "Operation Failed."}, d.Shown.ToArray())
+        End Using
+        Assert.Equal(40D, CDec(Scalar("select Total from Expenses where Remarks=@p0", good)))
+        Assert.Equal(0, CInt(Scalar("select count(*) from Expenses where Remarks=@p0", bad)))
+        Assert.Equal(140D, CDec(Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc)))
+
+        Dim rep As New Frm_Reports_Expenses
+        rep.Show()
+        Dialogs.Pump()
+        rep.DTP_From.Value = Today.AddDays(-1)
+        rep.DTP_TO.Value = Today
+        rep.B_Load_Click(Nothing, Nothing)
+        Assert.Contains(rep.DG.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Remarks").Value.ToString = good)
+        rep.DTP_From.Value = Today.AddDays(1)
+        rep.DTP_TO.Value = Today.AddDays(2)
+        rep.B_Load_Click(Nothing, Nothing)
+        Assert.DoesNotContain(rep.DG.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Remarks").Value.ToString = good)
+        rep.Close()
+
+        Table("update Expenses set Delete_Flag='1', Delete_User='T3', Delete_Date=@p1 where Remarks=@p0", good, Now)
+        Dim deleted As New Frm_Reports_Deleted_Expenses
+        deleted.Show()
+        Dialogs.Pump()
+        Click(deleted.B_Search)
+        Assert.Contains(deleted.DG.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Remarks").Value.ToString = good)
+        deleted.Close()
+        Dim cheques As New Frm_Reports_Cheques
+        cheques.Show()
+        Dialogs.Pump()
+        Click(cheques.B_Search)
+        Assert.NotNull(cheques.DG.DataSource)
+        cheques.Close()
+    End Sub
+
+    ''' <summary>
+    ''' J52 + issues 8, 10: Setup Funds opens on its summary with the fund balances of the newest Funds row; a
+    ''' transfer from the safe to the cashier saves a new Funds row and the two statement lines, and the summary
+    ''' shows the new balances.
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_funds_shows_balances_and_saves_a_transfer()
+        Login()
+        Dim before As DataRow = Table("select top 1 Safe_Usd, Cashier_Usd from Funds order by ID desc").Rows(0)
+        Dim note As String = Unique("TRANSFER")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim funds As New Frm_Setup_Funds
+            funds.Show()
+            Dialogs.Pump()
+            Assert.Equal(CDec(before("Safe_Usd")), CDec(funds.T_Safe_Usd_Balance.Text))
+            Assert.Equal(CDec(before("Cashier_Usd")), CDec(funds.T_Cashier_Balance_USD.Text))
+            Click(funds.Button2)
+            funds.RB_Safe_Cashier_USD.Checked = True
+            funds.T_Transfer_Amount.Text = "75"
+            funds.T_Notes_Transfer.Text = note
+            Click(funds.B_Transfer)
+            Assert.Contains(d.Shown, Function(m) m.ToLower = "amount successfully transferred")
+            Dim after As DataRow = Table("select top 1 Safe_Usd, Cashier_Usd from Funds order by ID desc").Rows(0)
+            Assert.Equal(CDec(before("Cashier_Usd")) + 75D, CDec(after("Cashier_Usd")))
+            Assert.Equal(CDec(before("Safe_Usd")) - 75D, CDec(after("Safe_Usd")))
+            Assert.Equal(2, CInt(Scalar("select count(*) from Fund_Statement where Notes=@p0", note)))
+            Assert.Equal(CDec(after("Cashier_Usd")), CDec(funds.T_Cashier_Balance_USD.Text))
+            funds.Close()
+        End Using
+    End Sub
+End Class
