@@ -345,7 +345,7 @@ Partial Class Frm_Accounts_Client_New
         'DTP_DOB
         '
         Me.DTP_DOB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_DOB.Location = New System.Drawing.Point(1572, 127)
         Me.DTP_DOB.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_DOB.Name = "DTP_DOB"

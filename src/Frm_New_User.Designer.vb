@@ -384,7 +384,7 @@ Partial Class Frm_New_User
         'DTP_Active_Date
         '
         Me.DTP_Active_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Active_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Active_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Active_Date.Location = New System.Drawing.Point(14, 38)
         Me.DTP_Active_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Active_Date.Name = "DTP_Active_Date"
@@ -613,7 +613,7 @@ Partial Class Frm_New_User
         'DTP_DOB
         '
         Me.DTP_DOB.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_DOB.Location = New System.Drawing.Point(14, 184)
         Me.DTP_DOB.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_DOB.Name = "DTP_DOB"

@@ -571,7 +571,7 @@ Partial Class Frm_Operations_Appraisal
         'DTP_Appraisal_Date
         '
         Me.DTP_Appraisal_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Appraisal_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Appraisal_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Appraisal_Date.Location = New System.Drawing.Point(17, 319)
         Me.DTP_Appraisal_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Appraisal_Date.Name = "DTP_Appraisal_Date"

@@ -115,7 +115,7 @@ Partial Class Frm_Operations_Buy_Gold
         Me.Label3.Text = "REMARKS"
         'DTP_Entry_Date
         Me.DTP_Entry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Entry_Date.Location = New System.Drawing.Point(600, 46)
         Me.DTP_Entry_Date.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DTP_Entry_Date.Name = "DTP_Entry_Date"

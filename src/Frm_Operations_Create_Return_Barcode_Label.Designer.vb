@@ -72,7 +72,7 @@ Partial Class Frm_Operations_Create_Return_Barcode_Label
         'DTP_Expiry_Date
         '
         Me.DTP_Expiry_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expiry_Date.Location = New System.Drawing.Point(397, 72)
         Me.DTP_Expiry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expiry_Date.Name = "DTP_Expiry_Date"

@@ -627,7 +627,7 @@ Partial Class Frm_Operations_Online_Order
         'DTP_Date
         '
         Me.DTP_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Date.Location = New System.Drawing.Point(701, 167)
         Me.DTP_Date.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.DTP_Date.Name = "DTP_Date"

@@ -1080,7 +1080,7 @@ Partial Class Frm_Operations_PO_Gems
         'DTP_Entry_Date
         '
         Me.DTP_Entry_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Entry_Date.Location = New System.Drawing.Point(1964, 368)
         Me.DTP_Entry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Entry_Date.Name = "DTP_Entry_Date"

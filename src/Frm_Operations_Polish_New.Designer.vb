@@ -131,7 +131,7 @@ Partial Class Frm_Operations_Polish_New
         'DTP_Operation_Date
         '
         Me.DTP_Operation_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Operation_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Operation_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Operation_Date.Location = New System.Drawing.Point(11, 91)
         Me.DTP_Operation_Date.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DTP_Operation_Date.Name = "DTP_Operation_Date"

@@ -530,7 +530,7 @@ Partial Class Frm_Operations_Purchase_From_Supplier
         'DTP_Expense_Date
         '
         Me.DTP_Expense_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expense_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expense_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expense_Date.Location = New System.Drawing.Point(765, 38)
         Me.DTP_Expense_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expense_Date.Name = "DTP_Expense_Date"
@@ -749,7 +749,7 @@ Partial Class Frm_Operations_Purchase_From_Supplier
         'DTP_Due_Date
         '
         Me.DTP_Due_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.DTP_Due_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Due_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Due_Date.Location = New System.Drawing.Point(918, 142)
         Me.DTP_Due_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Due_Date.Name = "DTP_Due_Date"

@@ -1848,7 +1848,7 @@ Partial Class Frm_Operations_Remodel
         'DTP_Expected_Delivery_Date
         '
         Me.DTP_Expected_Delivery_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expected_Delivery_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expected_Delivery_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expected_Delivery_Date.Location = New System.Drawing.Point(1457, 35)
         Me.DTP_Expected_Delivery_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expected_Delivery_Date.Name = "DTP_Expected_Delivery_Date"

@@ -1524,7 +1524,7 @@ Partial Class Frm_Operations_Repair_Order
         'DTP_Start_Date
         '
         Me.DTP_Start_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Start_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Start_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Start_Date.Location = New System.Drawing.Point(347, 23)
         Me.DTP_Start_Date.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.DTP_Start_Date.Name = "DTP_Start_Date"
@@ -1595,7 +1595,7 @@ Partial Class Frm_Operations_Repair_Order
         'DTP_Expected_Delivery_Date
         '
         Me.DTP_Expected_Delivery_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expected_Delivery_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expected_Delivery_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expected_Delivery_Date.Location = New System.Drawing.Point(1325, 190)
         Me.DTP_Expected_Delivery_Date.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.DTP_Expected_Delivery_Date.Name = "DTP_Expected_Delivery_Date"

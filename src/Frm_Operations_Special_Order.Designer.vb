@@ -2665,7 +2665,7 @@ Partial Class Frm_Operations_Special_Order
         'DTP_Start_Date
         '
         Me.DTP_Start_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Start_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Start_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Start_Date.Location = New System.Drawing.Point(213, 41)
         Me.DTP_Start_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Start_Date.Name = "DTP_Start_Date"

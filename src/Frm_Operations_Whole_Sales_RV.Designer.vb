@@ -393,7 +393,7 @@ Partial Class Frm_Operations_Whole_Sales_RV
         'DTP_Entry_Date
         '
         Me.DTP_Entry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Entry_Date.Location = New System.Drawing.Point(570, 47)
         Me.DTP_Entry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Entry_Date.Name = "DTP_Entry_Date"

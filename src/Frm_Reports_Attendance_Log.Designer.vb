@@ -340,7 +340,7 @@ Partial Class Frm_Reports_Attendance_Log
         'DTP_OPERATION_DAY
         '
         Me.DTP_OPERATION_DAY.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_OPERATION_DAY.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_OPERATION_DAY.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_OPERATION_DAY.Location = New System.Drawing.Point(16, 42)
         Me.DTP_OPERATION_DAY.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_OPERATION_DAY.Name = "DTP_OPERATION_DAY"

@@ -98,7 +98,7 @@ Partial Class Frm_Setup_VAT_Exchange_Rate
         'DTP_Date_From
         '
         Me.DTP_Date_From.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Date_From.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Date_From.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Date_From.Location = New System.Drawing.Point(24, 34)
         Me.DTP_Date_From.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Date_From.Name = "DTP_Date_From"
@@ -120,7 +120,7 @@ Partial Class Frm_Setup_VAT_Exchange_Rate
         'DTP_Date_To
         '
         Me.DTP_Date_To.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Date_To.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Date_To.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Date_To.Location = New System.Drawing.Point(261, 32)
         Me.DTP_Date_To.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Date_To.Name = "DTP_Date_To"
@@ -222,7 +222,7 @@ Partial Class Frm_Setup_VAT_Exchange_Rate
         'DTP_S_From
         '
         Me.DTP_S_From.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_S_From.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_S_From.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_S_From.Location = New System.Drawing.Point(5, 46)
         Me.DTP_S_From.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_S_From.Name = "DTP_S_From"
@@ -232,7 +232,7 @@ Partial Class Frm_Setup_VAT_Exchange_Rate
         'DTP_S_To
         '
         Me.DTP_S_To.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_S_To.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_S_To.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_S_To.Location = New System.Drawing.Point(254, 46)
         Me.DTP_S_To.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_S_To.Name = "DTP_S_To"
