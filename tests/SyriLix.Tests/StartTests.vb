@@ -14,7 +14,8 @@ Public Class StartTests
             Assert.Contains(d.Shown, Function(s) s.StartsWith("License is not valid"))
             Dim renewal As Frm_License_Renewal = Application.OpenForms.OfType(Of Frm_License_Renewal).Single()
             Assert.False(renewal.B_Proceed.Visible)
-            Assert.False(Application.OpenForms.OfType(Of Frm_Login).Any())
+            ' The timer that would open the login form is stopped.
+            Assert.False(logo.Timer1.Enabled)
             renewal.Hide()
             logo.Hide()
         End Using
