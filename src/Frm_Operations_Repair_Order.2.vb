@@ -257,7 +257,7 @@ Partial Public Class Frm_Operations_Repair_Order
         T_Description.Text = DG_Product_Details.Item("Description", SelectRow).Value.ToString()
         CB_Type_Of_Service.Text = DG_Product_Details.Item("Type_Service", SelectRow).Value.ToString()
         CB_Product.Text = DG_Product_Details.Item("Product", SelectRow).Value.ToString
-        DTP_Start_Date.Text = DG_Product_Details.Item("Start_Date", SelectRow).Value.ToString()
+        DTP_Start_Date.Value = CDate(DG_Product_Details.Item("Start_Date", SelectRow).Value)
         T_Serial_Number.Text = DG_Product_Details.Item("Serial_Number", SelectRow).Value.ToString()
         T_Weight_Before.Text = DG_Product_Details.Item("Weight_Before", SelectRow).Value.ToString()
         T_Supplier_Name.Text = DG_Product_Details.Item("Name", SelectRow).Value.ToString()
