@@ -18,8 +18,51 @@ Public Class OrdersTests
     End Sub
 
     <Fact>
-    Public Sub J37_repair_order_opens()
-        Opens(New Frm_Operations_Repair_Order)
+    Public Sub J37_repair_order_saved_for_a_client_and_finished()
+        Login()
+        Dim client As String = Unique("RO CLIENT"), supplier As String = Unique("RO SUPP")
+        Dim cid As String = NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
+            ro.Show()
+            Dialogs.Pump()
+            Click(ro.B_New)
+            Click(ro.BP_Load_Client)
+            PickInLookUp(client)
+            Choose(ro.CB_Category, "Repair Order")
+            ro.CB_Warehouse.Text = "MAIN"
+            ro.CB_Product_Name.Text = "Ring"
+            Click(ro.B_Create_Product)
+            Dim pid As String = Scalar("select ID from Product where Client_Id=@p0", cid).ToString
+            ro.CB_Type_Of_Service.Text = "Resize"
+            Click(ro.BP_Select)
+            PickInLookUp(supplier)
+            ro.CB_Product.Text = "Ring"
+            ro.T_Description.Text = "resize to 54"
+            ro.T_Weight_Before.Text = "3.2"
+            Click(ro.Button4)
+            Assert.Equal("Pending", Scalar("select Status from Product_Details where P_ID=@p0", pid).ToString)
+            ro.DG_Product_Details.Rows(0).Selected = True
+            Raise(ro, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            ro.CB_Status.Text = "Finished"
+            ro.T_Weight_After.Text = "3.1"
+            ro.T_Supplier_USD.Text = "20"
+            ro.T_Item_Selling_Price_USD.Text = "35"
+            Click(ro.B_Update)
+            ro.T_Cost_Price_Labor.Text = "20"
+            Choose(ro.CB_Product_Status, "Finished")
+            Click(ro.B_Save_Close)
+            Dim line As DataRow = Table("select Status, Loss, Item_Selling_Price from Product_Details where P_ID=@p0", pid).Rows(0)
+            Assert.Equal("Finished", line("Status").ToString)
+            Assert.Equal(0.1D, Math.Round(CDec(line("Loss")), 3))
+            Assert.Equal(20D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            Dim order As DataRow = Table("select Status, Total_Selling_Price from Product where ID=@p0", pid).Rows(0)
+            Assert.Equal("Finished", order("Status").ToString)
+            Assert.Equal(35D, CDec(order("Total_Selling_Price")))
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+            ro.Hide()
+        End Using
     End Sub
 
     <Fact>
