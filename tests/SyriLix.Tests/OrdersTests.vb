@@ -6,6 +6,13 @@
 <Collection("Program")>
 Public Class OrdersTests
 
+    ''' <summary>Clicks a button whose work ends by printing to a printer: there is none here, so only that step fails.</summary>
+    Private Shared Sub ClickPrinting(button As Control)
+        Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Sub() Click(button))
+        Assert.IsType(Of Drawing.Printing.InvalidPrinterException)(ex.GetBaseException())
+        Dialogs.Pump()
+    End Sub
+
     Private Shared Sub Opens(form As Form)
         Login()
         Using d As New Dialogs
@@ -65,9 +72,42 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J38: Polish > Polish Orders picks the client in the look-up; a service picked on the fast grid becomes a pending
+    ''' line, the order is sent (ticket rows), the pending line is finalised into the bill and the bill saved: the order
+    ''' row, the statement line and the client's balance carry its total.
+    ''' </summary>
     <Fact>
-    Public Sub J38_polish_order_opens()
-        Opens(New Frm_Operations_Polish_New)
+    Public Sub J38_polish_order_saved_and_billed()
+        Login()
+        Dim client As String = Unique("POLISH CLIENT"), service As String = Unique("POLISH")
+        Dim cid As String = NewClient(client, "100")
+        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, 15, '0', 'none.png'); select scope_identity()", service).ToString
+        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
+            Dialogs.Pump()
+            PickInLookUp(client)
+            Dim po As Frm_Operations_Polish_New = Forms.Frm_Operations_Polish_New
+            Assert.Equal(cid, po.T_C_ID.Text)
+            po.T_Item_Qty.Text = "2"
+            po.DG1.CurrentCell = po.DG1(2, 0)
+            Raise(po, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
+            Assert.Equal(30D, CDec(Scalar("select Total_Price from Polish_Pending_Order where C_ID=@p0 and Description=@p1", cid, service)))
+            ClickPrinting(po.B_Send_Order)
+            Assert.Equal(2D, CDec(Scalar("select Qty from Polish_Pending_Order_Sent where C_ID=@p0", cid)))
+            po.DG_Pending_Orders.Rows(0).Selected = True
+            Raise(po, "DG_Pending_Orders_CellContentClick", New DataGridViewCellEventArgs(2, 0))
+            Assert.Equal("0", Scalar("select Pending_Flag from Polish_Pending_Order where C_ID=@p0", cid).ToString.Trim)
+            Assert.Equal("30", po.T_Total.Text)
+            Click(po.B_General_Bill)
+            Dim order As DataRow = Table("select O_ID, Total_TTC from Polish_Orders where C_ID=@p0", cid).Rows(0)
+            Assert.Equal(30D, CDec(order("Total_TTC")))
+            Assert.Equal(order("O_ID").ToString, Scalar("select O_ID from Polish_Order_Details where C_ID=@p0", cid).ToString)
+            Assert.Equal(30D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='INVOICE SERVICE'", cid)))
+            Assert.Equal(130D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Assert.Empty(d.Shown)
+        End Using
     End Sub
 
     <Fact>
