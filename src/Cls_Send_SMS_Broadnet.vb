@@ -47,6 +47,7 @@ Public Class Cls_Send_SMS_Broadnet
                     Cls_Other_Functions.LocalizedMsgBox(line.Trim)
                 End If
             End While
+            reader.Close()
         Catch ex As Exception
         End Try
         Return response
@@ -193,6 +194,7 @@ Public Class Cls_Send_SMS_Broadnet
            
             End If
         End While
+        reader.Close()
 
         Return 1
 
@@ -229,6 +231,7 @@ Public Class Cls_Send_SMS_Broadnet
                 con.Close()
             End If
         End While
+        reader.Close()
 
         Return 1
 
@@ -351,6 +354,7 @@ Public Class Cls_Send_SMS_Broadnet
                     End If
                 End If
             End While
+            reader.Close()
 
 
         Catch ex As Exception
@@ -398,6 +402,7 @@ Public Class Cls_Send_SMS_Broadnet
                     End If
                 End If
             End While
+            reader.Close()
 
 
         Catch ex As Exception
@@ -446,6 +451,7 @@ Public Class Cls_Send_SMS_Broadnet
                     End If
                 End If
             End While
+            reader.Close()
 
 
      

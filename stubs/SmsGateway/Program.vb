@@ -4,8 +4,9 @@
 '   /websmpp/websms?user=&pass=&sid=&mno=<n>[,<n>...]&type=3|4&text=   "Response: <id>" or "ERROR: <reason>"
 '   /websmpp/websmsstatus?respid=<id>                                   the message's status
 '   /websmpp/balanceReport?userid=&password=                            the balance left and the messages sent
-' Each accepted message gets a fresh id, is kept in memory and appended to the log file (one tab-separated line);
-' it costs one credit per recipient and part (160 characters a part for type 3, 70 for type 4 unicode).
+' Each accepted message gets a fresh id, is kept in memory and appended to the log file (one tab-separated line:
+' time, id, sender, numbers, type, cost, text); it costs one credit per recipient and part (160 characters a part
+' for type 3, 70 for type 4 unicode). On start the log's messages are read back and their cost taken off the balance.
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -24,6 +25,12 @@ Module Program
             Return 2
         End If
         LogPath = Path.GetFullPath(args(1))
+        If File.Exists(LogPath) Then ' messages of earlier runs keep their status and their cost
+            For Each f In File.ReadAllLines(LogPath).Select(Function(l) l.Split(vbTab))
+                Messages(f(1)) = "DELIVERED to " & f(3).Split(","c).Length & " number(s)"
+                Balance -= CInt(f(5))
+            Next
+        End If
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
         listener.Start()
