@@ -4,24 +4,34 @@ Imports System.IO
 Imports System.Net.Sockets
 
 ''' <summary>
-''' Starts the SQL Server stand-in on the port that src/App.config's connection string names, with a fresh
-''' database made from src/Database/SyriLix.sql, for the tests of the "Program" collection.
+''' Starts the stand-ins the program's jobs reach, on the ports src/App.config names: the SQL Server stand-in with a
+''' fresh database made from src/Database/SyriLix.sql, and the SMS gateway. For the tests of the "Program" collection.
 ''' </summary>
 Public Class ProgramFixture
     Implements IDisposable
 
-    Private ReadOnly server As Process
-    Public ReadOnly DatabaseFile As String = Path.Combine(Path.GetTempPath(), "syrilix-tests-" & Guid.NewGuid().ToString("N") & ".db")
+    Private ReadOnly servers As New List(Of Process)
+    Private ReadOnly root As String = AppDomain.CurrentDomain.BaseDirectory
+    Public ReadOnly WorkFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "syrilix-tests-" & Guid.NewGuid().ToString("N"))).FullName
 
     Public Sub New()
-        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
         While Not Directory.Exists(Path.Combine(root, "stubs", "SqlServer"))
             root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
         End While
-        Dim port As String = New SqlConnectionStringBuilder(ConfigurationManager.AppSettings.Get(0)).DataSource.Split(","c)(1)
-        Dim dll As String = Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")
-        Dim schema As String = Path.Combine(root, "src", "Database", "SyriLix.sql")
-        server = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {port} ""{DatabaseFile}"" ""{schema}""") With {.UseShellExecute = False})
+        Dim dbPort As String = New SqlConnectionStringBuilder(ConfigurationManager.AppSettings.Get(0)).DataSource.Split(","c)(1)
+        Start("SqlServer", dbPort, $"""{Path.Combine(WorkFolder, "SyriLix.db")}"" ""{Path.Combine(root, "src", "Database", "SyriLix.sql")}""")
+        Start("SmsGateway", New Uri(ConfigurationManager.AppSettings.Get("SMS Gateway")).Port.ToString(), $"""{Path.Combine(WorkFolder, "sms.log")}""")
+        ' The folders App.config and the seed name: working files, and the gem shape pictures the program ships.
+        Dim shapes As String = Directory.CreateDirectory("/tmp/syrilix/Shapes").FullName
+        For Each png As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Shapes"))
+            File.Copy(png, Path.Combine(shapes, Path.GetFileName(png)), True)
+        Next
+    End Sub
+
+    Private Sub Start(name As String, port As String, arguments As String)
+        Dim dll As String = Path.Combine(root, "stubs", name, "bin", "Debug", "net10.0", name & ".dll")
+        Dim server As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {port} {arguments}") With {.UseShellExecute = False})
+        servers.Add(server)
         Dim started As DateTime = Now
         Do
             Try
@@ -29,17 +39,18 @@ Public Class ProgramFixture
                 End Using
                 Exit Do
             Catch ex As SocketException
-                If server.HasExited OrElse (Now - started).TotalSeconds > 120 Then Throw New InvalidOperationException("The SQL Server stand-in did not start.", ex)
+                If server.HasExited OrElse (Now - started).TotalSeconds > 120 Then Throw New InvalidOperationException($"The {name} stand-in did not start.", ex)
                 Threading.Thread.Sleep(200)
             End Try
         Loop
-        Directory.CreateDirectory("/tmp/syrilix")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not server.HasExited Then server.Kill()
-        server.WaitForExit()
-        File.Delete(DatabaseFile)
+        For Each server As Process In servers
+            If Not server.HasExited Then server.Kill()
+            server.WaitForExit()
+        Next
+        Directory.Delete(WorkFolder, True)
     End Sub
 End Class
 
