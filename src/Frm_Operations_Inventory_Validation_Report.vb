@@ -329,7 +329,7 @@ Public Class Frm_Operations_Inventory_Validation_Report
                 Inventory_Validation.Warehouse=Inventory.Warehouse
                 and Inventory.Delete_Flag='0' and Inventory_Validation.Delete_Flag='0') as [Qty_Validated],
                 Qty as [Qty in Stock],
-            G_Weight_Gold,T_Total_Selling,inventory_type "
+            G_Weight_Gold,T_Total_Selling,Inventory_Type "
 
         If CB_SHOW_IMAGES.Checked Then
             sql += " ,Image_DB "
