@@ -736,7 +736,7 @@ G_Tagged_Weight_Gold, G_Tagged_Weight_Gold2, Appraisal_Remarks, Appraisal_Detail
                     Cost_Price = DG_Buffer(19, DG_Buffer.SelectedRows(0).Index).Value.ToString()
                     ' This gives the selling price per unit of the original sale. For example, 900
                     ' over 3 pieces gives 300. A zero original quantity yields Infinity or NaN.
-                    Money_Selling_Price = CDbl(DG_Buffer(23, DG_Buffer.SelectedRows(0).Index).Value.ToString()) / CDbl(DG_Buffer("Qty Original", DG_Buffer.SelectedRows(0).Index).Value.ToString())
+                    Money_Selling_Price = CDbl(DG_Buffer(23, DG_Buffer.SelectedRows(0).Index).Value.ToString()) / CDbl(DG_Buffer("QTY Original", DG_Buffer.SelectedRows(0).Index).Value.ToString())
                     Weight_995 = DG_Buffer(24, DG_Buffer.SelectedRows(0).Index).Value.ToString()
                     Vat_Percentage = DG_Buffer(25, DG_Buffer.SelectedRows(0).Index).Value.ToString()
                     VAT_Amount = DG_Buffer(26, DG_Buffer.SelectedRows(0).Index).Value.ToString()
