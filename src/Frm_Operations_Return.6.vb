@@ -286,8 +286,8 @@ Partial Public Class Frm_Operations_Return
         Do
             ' A ".00" suffix is dropped for display, e.g. "150.00" prints as "150".
             Dim Price_Without_Vat = DG_Return_Details.Item(1, v).Value.ToString().Replace(".00", "")
-            Dim Total_Price_Without_Vat = DG_Return_Details.Item("Total_Price", v).Value.ToString().Replace(".00", "")
-            Dim Final_Price_Without_Vat = DG_Return_Details.Item("Final_Price", v).Value.ToString().Replace(".00", "")
+            Dim Total_Price_Without_Vat = DG_Return_Details.Item("TOTAL_PRICE", v).Value.ToString().Replace(".00", "")
+            Dim Final_Price_Without_Vat = DG_Return_Details.Item("FINAL_PRICE", v).Value.ToString().Replace(".00", "")
 
             sql = "insert into Z_Receipt_Details ( Image_DB,Type_Stone,Counter,DESCRIPTION,PRICE,Qty,TOTAL_PRICE,ITEM_DISCOUNT ,FINAL_PRICE) values  
                     ( @Image_DB,@Type_Stone,@Counter,@DESCRIPTION,@PRICE,@Qty,@TOTAL_PRICE,@ITEM_DISCOUNT ,@FINAL_PRICE) "
