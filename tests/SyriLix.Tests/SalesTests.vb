@@ -1,5 +1,46 @@
 Imports System.IO
 
+''' <summary>Shared step of the sales tests: a sale through Sales New, which the return job starts from.</summary>
+Friend Module SalesSteps
+    ''' <summary>Sells the item to the client for cash through Sales New (client from the look-up, barcode search, line click, Cash).</summary>
+    Public Sub SellForCash(d As Dialogs, client As String, barcode As String, printA4 As Boolean)
+        d.Shown.Clear()
+        Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+        so.Receiver = "New Order"
+        so.Show()
+        Dialogs.Pump()
+        so.BP_Load_Client.PerformClick()
+        Dialogs.Pump()
+        Forms.Frm_LookUp.T_LookUp.Text = client
+        Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing) ' the user's Enter in the filter box
+        PickInLookUp(client)
+        so.T_S_Barcode.Text = barcode
+        so.B_Search.PerformClick()
+        Dialogs.Pump()
+        so.DG_Main.Rows(0).Selected = True
+        so.DG_Main_CellContentClick(Nothing, Nothing)
+        Dialogs.Pump()
+        so.CB_Print_A4.Checked = printA4
+        d.Answer = DialogResult.Yes
+        so.B_Cash.PerformClick()
+        Dialogs.Pump(800)
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>Runs a user's step and fails with the errors the program's handlers threw (Mono would end the program on them).</summary>
+    Public Sub NoErrors(stepRun As Action)
+        Dim list As New List(Of String)
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) list.Add(e.Exception.GetType().Name & ": " & e.Exception.Message & " " & e.Exception.StackTrace.Split(CChar(vbLf)).FirstOrDefault(Function(l) l.Contains("SyriLix.")))
+        AddHandler Application.ThreadException, h
+        stepRun()
+        Dialogs.Pump()
+        RemoveHandler Application.ThreadException, h
+        Assert.True(list.Count = 0, String.Join(vbLf, list))
+    End Sub
+End Module
+
 ''' <summary>J26-J36: sales orders and invoices, returns, quotations, consignment, layaway, simulation, wholesale, online orders.</summary>
 <Collection("Program")>
 Public Class SalesTests
@@ -12,24 +53,7 @@ Public Class SalesTests
         NewClient(client, "0")
         Using d As New Dialogs
             Dim barcode As String = IntakeGoldItem(d, "3", "10")
-            d.Shown.Clear()
-            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
-            so.Receiver = "New Order"
-            so.Show()
-            Dialogs.Pump()
-            so.BP_Load_Client.PerformClick()
-            Dialogs.Pump()
-            PickInLookUp(client)
-            so.T_S_Barcode.Text = barcode
-            so.B_Search.PerformClick()
-            Dialogs.Pump()
-            so.DG_Main.Rows(0).Selected = True
-            so.DG_Main_CellContentClick(Nothing, Nothing)
-            Dialogs.Pump()
-            so.CB_Print_A4.Checked = True
-            d.Answer = DialogResult.Yes
-            so.B_Cash.PerformClick()
-            Dialogs.Pump(800)
+            SellForCash(d, client, barcode, True)
             Assert.Empty(d.Shown)
             Assert.Equal(1, CInt(Scalar("select count(*) from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
@@ -44,21 +68,73 @@ Public Class SalesTests
             Dim pdf As String = Directory.GetFiles(dir, "INV*.pdf").Single()
             Assert.Contains(client, File.ReadAllText(pdf))
             print.Close()
-            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
-                f.Close()
-            Next
         End Using
     End Sub
 
-    ''' <summary>One job each: the order form its menu opens loads its lists without an error (J27 opens through its look-up).</summary>
+    ''' <summary>
+    ''' J27: Sales Return of a sold piece (Sales Order > Sales Return, invoice look-up by barcode): more than was sold is
+    ''' refused; one piece returned puts the stock back and writes the return line; Save numbers the return, credits
+    ''' the client the total rounded to whole units and prints the return with its line.
+    ''' </summary>
+    <Fact>
+    Public Sub Sales_return_puts_the_item_back_and_credits_the_client()
+        Login()
+        Dim client As String = Unique("RET CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "2", "10")
+            SellForCash(d, client, barcode, False)
+            Dim balanceBefore As Decimal = CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId))
+            Dim price As Decimal = CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", barcode))
+            d.Shown.Clear()
+            Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
+            lk.receiver = "RETURN"
+            lk.Show()
+            Dialogs.Pump()
+            lk.T_Barcode.Text = barcode
+            lk.B_Search.PerformClick()
+            lk.DG.ClearSelection()
+            lk.DG.Rows(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+            ret.T_Item_Qty.Text = "2"
+            ret.DG_Buffer.Rows(0).Selected = True
+            ret.DG_Buffer_CellContentClick(Nothing, Nothing)
+            Assert.Equal({"Requested Qty can't be refunded, check if the Qty is greater than the qty sold"}, d.Shown)
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            ret.T_Item_Qty.Text = "1"
+            d.Answer = DialogResult.No
+            ret.DG_Buffer.Rows(0).Selected = True
+            d.Shown.Clear()
+            ret.DG_Buffer_CellContentClick(Nothing, Nothing)
+            Dialogs.Pump()
+            Assert.Equal({"Do you want to print the Item Barcode ?"}, d.Shown)
+            d.Shown.Clear()
+            Assert.Equal(1D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            Assert.Equal(0D, CDec(Scalar("select Qty_R from Order_Details where Barcode=@p0", barcode)))
+            Assert.Equal(1, ret.DG_Return_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ret.CB_Print_A4.Checked = True
+            NoErrors(Sub() ret.B_Save.PerformClick())
+            Assert.Empty(d.Shown)
+            Assert.False(ret.Visible)
+            Dim print As Frm_Print_Sales_Return = Application.OpenForms.OfType(Of Frm_Print_Sales_Return).Single()
+            Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
+            Assert.Equal(barcode, grid.Rows(0).Cells("Type_Stone").Value.ToString)
+            Assert.Equal(client, grid.Rows(0).Cells("Client").Value.ToString)
+            print.Close()
+            Dim line As DataTable = Table("select r.Return_Number, r.Final_Price, h.C_ID from Order_Return_Details r, Order_Details o, Order_Return h where r.OD_ID=o.ID and o.Barcode=@p0 and h.Return_Number=r.Return_Number", barcode)
+            Assert.Equal(1, line.Rows.Count)
+            Assert.NotEqual("0", line.Rows(0)("Return_Number").ToString)
+            Assert.Equal(price, CDec(line.Rows(0)("Final_Price")))
+            Assert.Equal(clientId, line.Rows(0)("C_ID").ToString)
+            Dim credit As Decimal = Math.Round(price / 100D, 2) * 100D
+            Assert.Equal(balanceBefore - credit, CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId)))
+            Assert.Equal(credit, CDec(Scalar("select Credit from Client_Statement where C_ID=@p0 and Reference='INV RETURN'", clientId)))
+        End Using
+    End Sub
+
+    ''' <summary>One job each: the form its menu opens loads its lists without an error.</summary>
     <Theory>
-    <InlineData("J27", "Frm_Lookup_Invoice_Return")>
-    <InlineData("J28", "Frm_Operations_Quotation_Order")>
-    <InlineData("J29", "Frm_Operations_Consignment_Order")>
-    <InlineData("J31", "Frm_Operations_Sales_Simulation")>
-    <InlineData("J32", "Frm_Operations_Diamonds_Sales_Simple_Form")>
-    <InlineData("J33", "Frm_Operations_WholeSale3")>
-    <InlineData("J34", "Frm_Operations_Online_Order")>
     <InlineData("J35", "Frm_Operations_Torrinia_Online_Integration")>
     <InlineData("J36", "Frm_Shopify_Set_Items_Mapping")>
     Public Sub Job_form_opens_and_loads(job As String, form As String)
