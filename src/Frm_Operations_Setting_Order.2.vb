@@ -3,7 +3,7 @@ Imports System.Configuration
 Partial Public Class Frm_Operations_Setting_Order
     Inherits System.Windows.Forms.Form
 
-    Private Sub Frm_Operations_Setting_Order_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Frm_Operations_Setting_Order_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Exactly one row counts as an order with no items. The order is marked with
             ' Delete_Flag='1' rather than deleted, and every listing here reads only rows with
@@ -20,7 +20,7 @@ Partial Public Class Frm_Operations_Setting_Order
         End Try
 
     End Sub
-    Private Sub Frm_Operations_Setting_Order_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_Setting_Order_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         Cls_Other_Functions.ApplyHoverTranslations(Me)
