@@ -7,7 +7,7 @@ Partial Public Class Frm_Reports_Inventory_New
 
 
 
-    Private Sub Frm_Reports_Inventory_New_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Reports_Inventory_New_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
