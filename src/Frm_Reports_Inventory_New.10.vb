@@ -14,7 +14,6 @@ Partial Public Class Frm_Reports_Inventory_New
         Category_Report = "0"
 
         Try
-            ' If dsReport was never created, Clear throws; that is ignored so the load carries on.
             dsReport.Clear()
         Catch ex As Exception
 

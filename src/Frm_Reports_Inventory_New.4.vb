@@ -30,7 +30,6 @@ Partial Public Class Frm_Reports_Inventory_New
         Category_Report = "0"
 
         Try
-            ' dsReport can be Nothing here. The error is ignored so the load continues.
             dsReport.Clear()
         Catch
 

@@ -38,7 +38,7 @@ Partial Public Class Frm_Reports_Inventory_New
     Dim Total_Gold As String
     Dim Total_Ct As String
     Dim MySupplierFilter As String
-    Dim dsReport As DataTable
+    Dim dsReport As New DataTable
     Dim Category_Report As String
     Dim From_Value As String
     Dim To_Value As String
