@@ -433,7 +433,7 @@ Partial Public Class Frm_Operations_Sales_Simulation
     Private Sub T_Total_Stone_Price_TextChanged(sender As Object, e As EventArgs) Handles T_Total_Stone_Price.TextChanged
         Cal_Total_Price()
     End Sub
-    Private Sub Frm_Operations_Sales_Simulation_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_Sales_Simulation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         Cls_Other_Functions.ApplyHoverTranslations(Me)
