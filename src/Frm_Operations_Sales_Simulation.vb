@@ -90,7 +90,7 @@ Partial Public Class Frm_Operations_Sales_Simulation
     ''' </summary>
     Dim Derived_Price_Per_Carat As String
     Dim Range As String
-    Dim dsPrices As DataTable
+    Dim dsPrices As New DataTable
     Dim Settings_007 As String
     Dim Settings_020 As String
     Dim Settings_050 As String
