@@ -133,6 +133,90 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J30: Layaway Management lists the clients with an open balance (filtered by name; "&lt; 0" lists those in credit) and a
+    ''' click on an owing client opens a receipt voucher for that client and balance.
+    ''' </summary>
+    <Fact>
+    Public Sub Layaway_lists_open_balances_and_opens_the_receipt_voucher()
+        Login()
+        Dim tag As String = Unique("LAYAWAY")
+        Dim owingId As String = NewClient(tag & " OWES", "250")
+        NewClient(tag & " CREDIT", "-40")
+        NewClient(tag & " SETTLED", "0")
+        Using d As New Dialogs
+            Dim f As Frm_Operations_Layaway_Management = Forms.Frm_Operations_Layaway_Management
+            NoErrors(Sub() f.Show())
+            f.T_CLIENT_FILTER.Text = tag
+            Dim names As Func(Of String()) = Function() f.dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Name").Value.ToString).ToArray()
+            Assert.Equal({tag & " OWES"}, names())
+            f.RB_QTY_Less_Zero.PerformClick()
+            Assert.Equal({tag & " CREDIT"}, names())
+            f.RB_QTY_Greater_Zero.PerformClick()
+            f.dg.ClearSelection()
+            f.dg.Rows(0).Selected = True
+            NoErrors(Sub() Raise(f, "dg_CellContentClick_1", New DataGridViewCellEventArgs(1, 0)))
+            Assert.False(f.Visible)
+            Dim rv As Frm_Accounts_Client_Receipt_Voucher = Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).Single()
+            Assert.Equal(owingId, rv.T_C_ID.Text)
+            Assert.Equal(tag & " OWES", rv.T_Client_NAME.Text)
+            Assert.Equal(250D, CDec(rv.T_Account_USD.Text))
+            rv.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J31: Sales Simulation prices a piece from the rates set in its setup form (gold grams x rate, labour hours x rate, less
+    ''' the discount) and saves it for the client; without a client no simulation starts, without a total none is saved.
+    ''' </summary>
+    <Fact>
+    Public Sub Sales_simulation_prices_and_saves_a_piece()
+        Login()
+        Dim client As String = Unique("SIM CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Using d As New Dialogs
+            Dim setup As Frm_Setup_Sales_Simulation_Prices = Forms.Frm_Setup_Sales_Simulation_Prices
+            NoErrors(Sub() setup.Show())
+            setup.T_Gold_14YG.Text = "60"
+            setup.T_Labor_Hours.Text = "25"
+            setup.B_SAVE.PerformClick()
+            setup.Close()
+            Assert.Equal({"Updated Successfully"}, d.Shown)
+            d.Shown.Clear()
+
+            Dim sim As Frm_Operations_Sales_Simulation = Forms.Frm_Operations_Sales_Simulation
+            NoErrors(Sub() sim.Show())
+            Forms.Frm_LookUp.Close()
+            sim.B_Create_Order.PerformClick()
+            Assert.Equal({"Client Selection is mandatory!"}, d.Shown)
+            d.Shown.Clear()
+            sim.BP_Load_Client.PerformClick()
+            Dialogs.Pump()
+            Forms.Frm_LookUp.T_LookUp.Text = client
+            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
+            PickInLookUp(client)
+            Assert.Equal(client, sim.T_Client_Name.Text)
+            sim.B_Create_Order.PerformClick()
+            sim.B_SAVE.PerformClick()
+            Assert.Equal({"Total Price Is mandatory"}, d.Shown)
+            d.Shown.Clear()
+            sim.T_Gold_14YG.Text = "2"
+            sim.T_Labor_Hours.Text = "3"
+            Assert.Equal(120D, CDec(sim.T_Gold_Total_Price.Text))
+            Assert.Equal(195D, CDec(sim.T_FP_Total_Price.Text))
+            sim.T_FP_Discount.Text = "10"
+            Assert.Equal(175.5D, CDec(sim.T_FP_Grand_Total.Text))
+            NoErrors(Sub() sim.B_SAVE.PerformClick())
+            Assert.Equal({"Successfully Saved"}, d.Shown)
+            Dim row As DataTable = Table("select C_ID, Gold_14YG_Price, Labor_Price, FP_Grand_Total from Sales_Simulation where C_ID=@p0 and Delete_Flag='0'", clientId)
+            Assert.Equal(1, row.Rows.Count)
+            Assert.Equal(120D, CDec(row.Rows(0)("Gold_14YG_Price")))
+            Assert.Equal(75D, CDec(row.Rows(0)("Labor_Price")))
+            Assert.Equal(175.5D, CDec(row.Rows(0)("FP_Grand_Total")))
+        End Using
+    End Sub
+
     ''' <summary>One job each: the form its menu opens loads its lists without an error.</summary>
     <Theory>
     <InlineData("J35", "Frm_Operations_Torrinia_Online_Integration")>
