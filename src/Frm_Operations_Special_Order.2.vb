@@ -103,32 +103,32 @@ Partial Public Class Frm_Operations_Special_Order
                 TC_Supp.SelectTab(TP_Gold)
                 ' The balance-before values are taken from the selected row as it was loaded,
                 ' before any edit on the tab.
-                Supplier_Balance_Gold_Before = T_G_Supplier_Gold.Text
-                Supplier_Balance_USD_Before = T_G_Supplier_USD.Text
+                Supplier_Gold_Before = T_G_Supplier_Gold.Text
+                Supplier_USD_Before = T_G_Supplier_USD.Text
 
             ElseIf DG_Product_Details.Item(2, DG_Product_Details.SelectedRows(0).Index).Value.ToString() = "Diamonds" Then
                 TC_Supp.Controls.Add(TP_Diamonds)
                 TC_Supp.SelectTab(TP_Diamonds)
-                Supplier_Balance_Gold_Before = T_D_Supplier_Gold.Text
-                Supplier_Balance_USD_Before = T_D_Supplier_USD.Text
+                Supplier_Gold_Before = T_D_Supplier_Gold.Text
+                Supplier_USD_Before = T_D_Supplier_USD.Text
 
             ElseIf DG_Product_Details.Item(2, DG_Product_Details.SelectedRows(0).Index).Value.ToString() = "Black Diamonds" Then
                 TC_Supp.Controls.Add(TP_Diamonds_Black)
                 TC_Supp.SelectTab(TP_Diamonds_Black)
-                Supplier_Balance_Gold_Before = T_BD_Supplier_Gold.Text
-                Supplier_Balance_USD_Before = T_BD_Supplier_USD.Text
+                Supplier_Gold_Before = T_BD_Supplier_Gold.Text
+                Supplier_USD_Before = T_BD_Supplier_USD.Text
 
             ElseIf DG_Product_Details.Item(2, DG_Product_Details.SelectedRows(0).Index).Value.ToString() = "Color Stones" Then
                 TC_Supp.Controls.Add(TP_Color_Stone)
                 TC_Supp.SelectTab(TP_Color_Stone)
-                Supplier_Balance_Gold_Before = T_CS_Supplier_Gold.Text
-                Supplier_Balance_USD_Before = T_CS_Supplier_USD.Text
+                Supplier_Gold_Before = T_CS_Supplier_Gold.Text
+                Supplier_USD_Before = T_CS_Supplier_USD.Text
 
             ElseIf DG_Product_Details.Item(2, DG_Product_Details.SelectedRows(0).Index).Value.ToString() = "Other" Then
                 TC_Supp.Controls.Add(TP_Other)
                 TC_Supp.SelectTab(TP_Other)
-                Supplier_Balance_Gold_Before = T_O_Supplier_Gold.Text
-                Supplier_Balance_USD_Before = T_O_Supplier_USD.Text
+                Supplier_Gold_Before = T_O_Supplier_Gold.Text
+                Supplier_USD_Before = T_O_Supplier_USD.Text
 
             End If
 
