@@ -115,9 +115,60 @@ Public Class OrdersTests
         Opens(New Frm_Operations_Setting_Order)
     End Sub
 
+    ''' <summary>
+    ''' J40: a new special order for a client is created; a gold line of a supplier is added and its supplier charge
+    ''' saved, then corrected (the supplier's balance moves by the change only); the order is saved and, opened again
+    ''' from the pending list, shows its client, line and cost.
+    ''' </summary>
     <Fact>
-    Public Sub J40_special_order_opens()
-        Opens(New Frm_Operations_Special_Order)
+    Public Sub J40_special_order_created_line_added_saved_and_reloaded()
+        Login()
+        Dim client As String = Unique("SO CLIENT"), supplier As String = Unique("SO SUPP")
+        NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
+        Dim ref As String
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            so.Show()
+            Dialogs.Pump()
+            Click(so.B_New)
+            ref = so.T_Ref_Number.Text
+            Click(so.BP_Load_Client)
+            PickInLookUp(client)
+            so.CB_Product.Text = "Pendant"
+            so.T_Description.Text = "emerald pendant"
+            so.T_QTY.Text = "1"
+            Click(so.B_Create_Product1)
+            Dim pid As String = Scalar("select ID from Special_Order where Ref_Number=@p0", ref).ToString
+            Click(so.BP_utton2)
+            PickInLookUp(supplier)
+            so.CB_Type.Text = "Gold"
+            Click(so.B_Add1)
+            Assert.Equal("Gold", Scalar("select Type from Special_Order_Details where P_ID=@p0", pid).ToString)
+            For Each charge As String In {"100", "120"}
+                so.DG_Product_Details.Rows(0).Selected = True
+                Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+                so.T_G_Supplier_USD.Text = charge
+                Click(so.Button3)
+            Next
+            Assert.Equal(120D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            Choose(so.CB_Product_Status, "Pending")
+            Click(so.Button13)
+            Assert.Equal(120D, CDec(Scalar("select Total_Cost_USD from Special_Order where ID=@p0", pid)))
+            Assert.Equal({"Are you sure you want to Update the Special_Order Entry ?", "Special Order successfully Updated"}, d.Shown)
+            so.Close()
+        End Using
+        so = Forms.Frm_Operations_Special_Order
+        so.Show()
+        Dialogs.Pump()
+        Dim row As DataGridViewRow = so.DG_Products.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Ref_Number").Value.ToString = ref)
+        row.Selected = True
+        Raise(so, "DG_Products_CellContentClick", New DataGridViewCellEventArgs(2, row.Index))
+        Assert.Equal(client, so.T_Client_Name.Text)
+        Assert.Equal("emerald pendant", so.T_Description.Text)
+        Assert.Equal(1, so.DG_Product_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(120D, CDec(so.T_Total_Cost_USD.Text))
+        so.Close()
     End Sub
 
     <Fact>
