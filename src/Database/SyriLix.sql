@@ -1093,14 +1093,14 @@ CREATE TABLE [dbo].[Inventory_Audit_Log] (
     [Remarks] nvarchar(max) NULL,
     [Barcode] nvarchar(50) NULL,
     [Description] nvarchar(max) NULL,
-    [Qty] numeric(18,2) NULL,
+    [Qty] nvarchar(50) NULL,
     [Entry_Date] datetime NULL,
     [Source] nvarchar(500) NULL,
-    [Weight_Gold] numeric(18,2) NULL,
-    [Weight_Silver] numeric(18,3) NULL,
-    [Stock_Qty] numeric(18,2) NULL,
-    [Weight_Platinum] numeric(18,2) NULL,
-    [G_Weight_Gold] numeric(18,2) NULL,
+    [Weight_Gold] nvarchar(50) NULL,
+    [Weight_Silver] nvarchar(50) NULL,
+    [Stock_Qty] nvarchar(50) NULL,
+    [Weight_Platinum] nvarchar(50) NULL,
+    [G_Weight_Gold] nvarchar(50) NULL,
     [Shopify_Product_ID] nvarchar(50) NULL,
     [Shopify_Variant_ID] nvarchar(50) NULL,
     [Cost_Price] nvarchar(50) NULL,
@@ -4593,16 +4593,16 @@ CREATE TABLE [dbo].[Z_Adjustment] (
 )
 GO
 CREATE TABLE [dbo].[Z_Barcode] (
-    [Loss] numeric(18,2) NULL,
-    [G_Weight] numeric(18,2) NULL,
-    [Weight_Diamond] numeric(18,2) NULL,
+    [Loss] nvarchar(50) NULL,
+    [G_Weight] nvarchar(50) NULL,
+    [Weight_Diamond] nvarchar(50) NULL,
     [External_Ref_Number] nvarchar(50) NULL,
     [External_URL] nvarchar(max) NULL,
     [Type] nvarchar(50) NULL,
     [Description] nvarchar(max) NULL,
     [Barcode] nvarchar(50) NULL,
-    [Price] numeric(18,2) NULL,
-    [Weight_Gold] numeric(18,2) NULL,
+    [Price] nvarchar(50) NULL,
+    [Weight_Gold] nvarchar(50) NULL,
     [Line1] nvarchar(max) NULL,
     [Line2] nvarchar(max) NULL,
     [Line3] nvarchar(max) NULL,
@@ -4610,7 +4610,7 @@ CREATE TABLE [dbo].[Z_Barcode] (
     [Line5] nvarchar(max) NULL,
     [Line6] nvarchar(max) NULL,
     [Set_Pieces] nvarchar(max) NULL,
-    [Weight_Colored_Stone] numeric(18,2) NULL,
+    [Weight_Colored_Stone] nvarchar(50) NULL,
     [Color] nvarchar(50) NULL,
     [Stock_Type] nvarchar(50) NULL,
     [Remarks] nvarchar(500) NULL,
@@ -4636,7 +4636,7 @@ GO
 CREATE TABLE [dbo].[Z_Barcode_Return] (
     [Barcode] nvarchar(50) NULL,
     [Description] nvarchar(max) NULL,
-    [Weight_Gold] numeric(18,2) NULL,
+    [Weight_Gold] nvarchar(50) NULL,
     [Counter] nvarchar(50) NULL
 )
 GO
@@ -5116,7 +5116,7 @@ CREATE TABLE [dbo].[Z_Setting_Invoice] (
     [O_ID] numeric(18,0) NULL,
     [Description] nvarchar(max) NULL,
     [Price] numeric(18,2) NULL,
-    [Stone_Price] numeric(18,2) NULL,
+    [Stone_Price] nvarchar(50) NULL,
     [Total_Price] numeric(18,2) NULL,
     [Qty] numeric(18,2) NULL,
     [C_ID] numeric(18,0) NULL,
@@ -5130,9 +5130,9 @@ CREATE TABLE [dbo].[Z_Setting_Invoice] (
 )
 GO
 CREATE TABLE [dbo].[Z_Setting_Orders] (
-    [Z_O_ID] numeric(18,0) NULL,
+    [Z_O_ID] nvarchar(50) NULL,
     [O_ID] numeric(18,0) NULL,
-    [Z_Order_Item_ID] numeric(18,0) NULL,
+    [Z_Order_Item_ID] nvarchar(50) NULL,
     [Order_Item_ID] numeric(18,0) NULL,
     [Entry_Date] datetime NULL,
     [Employee] nvarchar(50) NULL,
