@@ -204,7 +204,8 @@ Partial Public Class Frm_Operations_Quotation_Order
     ''' These two have no As clause, so both are Object and the class builds only with Option Strict
     ''' Off. Comparisons and arithmetic on them are late-bound and resolved at run time.
     ''' </summary>
-    Dim Save_Invoice_Flag, Save_Flag
+    Dim Save_Invoice_Flag
+    Dim Save_Flag = "0"
 
     Private Ingredients2 As String
 
@@ -281,7 +282,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     Private ds_Gems As DataTable
 
     'IF DETAILS FLAG IS CHOOSEN
-    Public dsDetails As DataTable
+    Public dsDetails As New DataTable
 
     Dim currencies As New List(Of CurrencyInfo)
 
