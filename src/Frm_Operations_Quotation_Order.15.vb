@@ -458,7 +458,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item(24, i).Value.ToString
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = DG_Details.Item(3, i).Value.ToString
 
-                cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Details.Item("Qty", i).Value.ToString
+                cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Details.Item("QTY", i).Value.ToString
                 cmd.Parameters.Add("@Weight_995", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_995", i).Value.ToString
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Details.Item(4, i).Value.ToString
                 If CB_I_No_Price.Checked Then
@@ -472,8 +472,8 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                     cmd.Parameters.Add("@Vat_Percentage", SqlDbType.NVarChar).Value = "0"
                     cmd.Parameters.Add("@Vat_Amount", SqlDbType.NVarChar).Value = "0"
                 Else
-                    cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Details.Item("Price", i).Value.ToString
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Details.Item("Total_Price", i).Value.ToString
+                    cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Details.Item("PRICE", i).Value.ToString
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Details.Item("TOTAL_PRICE", i).Value.ToString
                     cmd.Parameters.Add("@Item_Discount", SqlDbType.NVarChar).Value = DG_Details.Item("Item_Discount", i).Value.ToString
                     cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = DG_Details.Item("Final_Price", i).Value.ToString
                     cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CType(dsDetails.Rows(i).Item("Unit_Price").ToString, Double), 2))

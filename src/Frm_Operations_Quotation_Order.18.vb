@@ -157,7 +157,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Frm_Popup_Gems_Discount.ID = DG_Details.Item("ID", DG_Details.SelectedRows(0).Index).Value.ToString
                 Frm_Popup_Gems_Discount.T_Total_Carats.Text = DG_Details.Item("Weight_Diamond_A", DG_Details.SelectedRows(0).Index).Value.ToString
                 Frm_Popup_Gems_Discount.T_Old_Price.Text = DG_Details.Item("Unit_Price", DG_Details.SelectedRows(0).Index).Value.ToString
-                Frm_Popup_Gems_Discount.T_Total_Price.Text = DG_Details.Item("Total_Price", DG_Details.SelectedRows(0).Index).Value.ToString
+                Frm_Popup_Gems_Discount.T_Total_Price.Text = DG_Details.Item("TOTAL_PRICE", DG_Details.SelectedRows(0).Index).Value.ToString
                 Frm_Popup_Gems_Discount.Show()
 
             End If

@@ -143,11 +143,11 @@ Partial Public Class Frm_Operations_Quotation_Order
         DG_Details.Columns(12).Visible = False
         DG_Details.Columns(19).Visible = False
         DG_Details.Columns(24).Visible = False
-        DG_Details.Columns("CT_ID").Visible = False
+        DG_Details.Columns("Ct_Id").Visible = False
         DG_Details.Columns("Stock_Type").Visible = False
         DG_Details.Columns("Inventory_Type").Visible = False
         DG_Details.Columns("Weight_Silver").Visible = False
-        DG_Details.Columns("Weight_Diamond_b").Visible = False
+        DG_Details.Columns("Weight_Diamond_B").Visible = False
         DG_Details.Columns("Weight_OS").Visible = False
         DG_Details.Columns("Item_Type").Visible = False
         DG_Details.Columns("OD_Stones_Qty").Visible = False
@@ -172,12 +172,12 @@ Partial Public Class Frm_Operations_Quotation_Order
         DG_Details.Columns("Certificate_Number").Visible = False
         DG_Details.Columns("Dimensions").Visible = False
         DG_Details.Columns("G_Tagged_Weight_Gold").Visible = False
-        DG_Details.Columns("Color").Visible = False
-        DG_Details.Columns("Size").Visible = False
+        DG_Details.Columns("color").Visible = False
+        DG_Details.Columns("size").Visible = False
         If Frm_Main.Business_Name = "Northwind Jewelry" Then
-            DG_Details.Columns("Price").Visible = False
-            DG_Details.Columns("Qty").Visible = False
-            DG_Details.Columns("TOTAL_Price").Visible = False
+            DG_Details.Columns("PRICE").Visible = False
+            DG_Details.Columns("QTY").Visible = False
+            DG_Details.Columns("TOTAL_PRICE").Visible = False
             DG_Details.Columns("Item_Discount").Visible = False
         End If
         If Frm_Main.Gen_Show_Cost_Price = "ON" Then

@@ -13,7 +13,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Dim ID As String = DG_Details.Item("ID", DG_Details.SelectedRows(0).Index).Value.ToString
                 P_Discount.Visible = True
                 P_Split_Charges.Visible = False
-                Stock_Id = DG_Details.Item("Stock_Id", DG_Details.SelectedRows(0).Index).Value.ToString
+                Stock_Id = DG_Details.Item("stock_ID", DG_Details.SelectedRows(0).Index).Value.ToString
                 T_Description.Text = DG_Details.Item("Description", DG_Details.SelectedRows(0).Index).Value.ToString
                 Appraisal_Details = DG_Details.Item("Appraisal_Details", DG_Details.SelectedRows(0).Index).Value.ToString
                 Appraisal_Remarks = DG_Details.Item("Appraisal_Remarks", DG_Details.SelectedRows(0).Index).Value.ToString
@@ -26,7 +26,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 End If
 
                 Inventory_Type = DG_Details.Item("Inventory_Type", DG_Details.SelectedRows(0).Index).Value.ToString
-                Total_Price = DG_Details.Item("Total_Price", DG_Details.SelectedRows(0).Index).Value.ToString
+                Total_Price = DG_Details.Item("TOTAL_PRICE", DG_Details.SelectedRows(0).Index).Value.ToString
 
                 T_New_Price.Text = DG_Details.Item("Final_Price", DG_Details.SelectedRows(0).Index).Value.ToString
                 Try
