@@ -60,7 +60,7 @@ Partial Class Frm_LookUp_Quotation
         ' 
         ' DG
         ' 
-        DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         DG.BackgroundColor = System.Drawing.Color.White
         DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Column1})
