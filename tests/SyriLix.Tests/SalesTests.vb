@@ -134,6 +134,63 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J28: New Quotation for a client with an item in stock (an empty one can't be closed), closed (saved): the quotation is
+    ''' numbered, its line written, the stock untouched, its A4 print shows the line, and Re-Print Quotation lists it by the
+    ''' item's barcode.
+    ''' </summary>
+    <Fact>
+    Public Sub Quotation_saves_prints_and_is_listed()
+        Login()
+        Dim client As String = Unique("QUOTE CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = IntakeGoldItem(d, "4", "10")
+            d.Shown.Clear()
+            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+            qo.Receiver = "New Order"
+            NoErrors(Sub() qo.Show())
+            Forms.Frm_LookUp.T_LookUp.Text = client
+            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
+            PickInLookUp(client)
+            Assert.Equal(client, qo.T_Client_Name.Text)
+            qo.B_Credit_Order.PerformClick()
+            Assert.Equal({"You Can't Close and empty Invoice"}, d.Shown)
+            d.Shown.Clear()
+            qo.T_S_Barcode.Text = barcode
+            qo.B_Search.PerformClick()
+            Dialogs.Pump()
+            qo.DG_Main.Rows(0).Selected = True
+            NoErrors(Sub() qo.DG_Main_CellContentClick(Nothing, Nothing))
+            qo.CB_Print_A4.Checked = True
+            NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+            Assert.Equal(1, d.Shown.Count)
+            Assert.StartsWith("Are you sure you want to Close Order #", d.Shown(0))
+            Assert.False(qo.Visible)
+            Dim quote As DataTable = Table("select m.I_ID, d.Final_Price from Quotation_Main m, Quotation_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date and m.Delete_Flag='0'", barcode)
+            Assert.Equal(1, quote.Rows.Count)
+            Dim number As String = quote.Rows(0)("I_ID").ToString
+            Assert.NotEqual("0", number)
+            Assert.Equal(1D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+
+            Dim print As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_Print_Quotation_A4_Dynamic OrElse TypeOf f Is Frm_Print_Quotation_A4)
+            Dim grid As DataGridView = print.Controls.Find("CrystalReportViewer1", True).Single().Controls.OfType(Of DataGridView).First()
+            Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.Value IsNot Nothing AndAlso c.Value.ToString = barcode))
+            print.Close()
+
+            Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
+            lk.receiver = "Report"
+            NoErrors(Sub() lk.Show())
+            lk.T_Barcode.Text = barcode
+            NoErrors(Sub() lk.Button1_Click(Nothing, Nothing))
+            Dim listed As DataGridViewRow() = lk.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
+            Assert.Single(listed)
+            Assert.Equal(number, listed(0).Cells("QUOTATION#").Value.ToString)
+            Assert.Equal(client, listed(0).Cells("CLIENT").Value.ToString)
+            lk.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J30: Layaway Management lists the clients with an open balance (filtered by name; "&lt; 0" lists those in credit) and a
     ''' click on an owing client opens a receipt voucher for that client and balance.
     ''' </summary>
