@@ -1,17 +1,32 @@
 ' Stand-in for the SMTP mail server that C_Send_Email's SmtpClient sends through (host and port from VELTENIX_App_Config).
 ' Usage: SmtpServer <port> <mail folder>
-' Listens on 127.0.0.1:<port>; takes EHLO/HELO, AUTH LOGIN/PLAIN (any user and password), MAIL FROM, RCPT TO, DATA,
-' RSET, NOOP and QUIT (no STARTTLS), and writes each message it accepts into the folder as <time>-<n>.eml, with
-' the envelope sender and recipients in X-Sender/X-Receiver lines before the message as sent.
+' Listens on 127.0.0.1:<port>; takes EHLO/HELO, STARTTLS, AUTH LOGIN/PLAIN (any user and password), MAIL FROM, RCPT TO,
+' DATA, RSET, NOOP and QUIT, and writes each message it accepts into the folder as <time>-<n>.eml, with the envelope
+' sender and recipients in X-Sender/X-Receiver lines before the message as sent.
+' The program's SmtpClient (EnableSsl) asks for STARTTLS, and under Mono it offers TLS 1.0 only: the stand-in makes a
+' self-signed certificate for 127.0.0.1 at each start, writes it to <mail folder>/smtp-cert.pem for the caller to trust
+' (cert-sync --user), and points OpenSSL at openssl-tls1.cnf beside it, which lets TLS 1.0 through.
 Imports System.IO
 Imports System.Net
+Imports System.Net.Security
 Imports System.Net.Sockets
+Imports System.Runtime.InteropServices
+Imports System.Security.Authentication
+Imports System.Security.Cryptography
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Text
 Imports System.Threading
 
 Module Program
     Private Folder As String
     Private Count As Integer
+    Private Certificate As X509Certificate2
+
+    ' OpenSSL reads OPENSSL_CONF from the C environment when .NET first loads it (Environment.SetEnvironmentVariable
+    ' does not reach that environment).
+    <DllImport("libc")>
+    Private Function setenv(name As String, value As String, overwrite As Integer) As Integer
+    End Function
 
     Function Main(args As String()) As Integer
         Dim port As Integer
@@ -21,6 +36,15 @@ Module Program
         End If
         Folder = Path.GetFullPath(args(1))
         Directory.CreateDirectory(Folder)
+        setenv("OPENSSL_CONF", Path.Combine(AppContext.BaseDirectory, "openssl-tls1.cnf"), 1)
+        ' A name of its own for each start: cert-sync files certificates by the hash of their name, and drops a new one
+        ' whose name it already holds.
+        Dim request As New CertificateRequest("CN=127.0.0.1, OU=" & Date.Now.ToString("yyyyMMddHHmmssfff"), RSA.Create(2048), HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1)
+        Dim names As New SubjectAlternativeNameBuilder()
+        names.AddIpAddress(IPAddress.Loopback)
+        request.CertificateExtensions.Add(names.Build())
+        Certificate = request.CreateSelfSigned(DateTimeOffset.Now, DateTimeOffset.Now.AddYears(1))
+        File.WriteAllText(Path.Combine(Folder, "smtp-cert.pem"), Certificate.ExportCertificatePem() & vbLf)
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine("[smtpserver] listening on 127.0.0.1:" & port & ", mail folder " & Folder)
@@ -33,8 +57,10 @@ Module Program
 
     Private Sub Session(client As TcpClient)
         ' Latin-1 keeps every byte of the message as it came.
-        Using stream = client.GetStream(), r As New StreamReader(stream, Encoding.Latin1),
-              w As New StreamWriter(stream, Encoding.Latin1) With {.NewLine = vbCrLf, .AutoFlush = True}
+        Using client
+            Dim stream As Stream = client.GetStream()
+            Dim r As New StreamReader(stream, Encoding.Latin1)
+            Dim w As New StreamWriter(stream, Encoding.Latin1) With {.NewLine = vbCrLf, .AutoFlush = True}
             Dim from As String = Nothing
             Dim rcpts As New List(Of String)
             w.WriteLine("220 127.0.0.1 SMTP ready")
@@ -45,7 +71,15 @@ Module Program
                     Dim verb = line.Split(" "c)(0).ToUpperInvariant()
                     Dim arg = If(line.Length > verb.Length, line.Substring(verb.Length + 1).Trim(), "")
                     Select Case verb
-                        Case "EHLO" : w.WriteLine("250-127.0.0.1" & vbCrLf & "250-AUTH LOGIN PLAIN" & vbCrLf & "250 8BITMIME")
+                        Case "EHLO" : w.WriteLine("250-127.0.0.1" & vbCrLf & If(TypeOf stream Is SslStream, "", "250-STARTTLS" & vbCrLf) & "250-AUTH LOGIN PLAIN" & vbCrLf & "250 8BITMIME")
+                        Case "STARTTLS"
+                            w.WriteLine("220 Ready to start TLS")
+                            Dim tls As New SslStream(stream)
+                            tls.AuthenticateAsServer(Certificate, False, SslProtocols.Tls Or SslProtocols.Tls11 Or SslProtocols.Tls12, False)
+                            stream = tls
+                            r = New StreamReader(stream, Encoding.Latin1)
+                            w = New StreamWriter(stream, Encoding.Latin1) With {.NewLine = vbCrLf, .AutoFlush = True}
+                            from = Nothing : rcpts.Clear()
                         Case "HELO" : w.WriteLine("250 127.0.0.1")
                         Case "AUTH"
                             Dim parts = arg.Split(" "c)
@@ -94,10 +128,10 @@ Module Program
                         Case Else : w.WriteLine("502 Command not implemented")
                     End Select
                 Loop
-            Catch ex As IOException
+            Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is AuthenticationException
+                Console.WriteLine("[smtpserver] " & ex.Message)
             End Try
         End Using
-        client.Close()
     End Sub
 
     ' The address inside "FROM:<a@b>" / "TO:<a@b>".
