@@ -5,7 +5,7 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' Starts the stand-ins the program's jobs reach, on the ports src/App.config names: the SQL Server stand-in with a
-''' fresh database made from src/Database/SyriLix.sql, and the SMS gateway. For the tests of the "Program" collection.
+''' fresh database made from src/Database/SyriLix.sql, the SMS gateway and the mail server. For the tests of the "Program" collection.
 ''' </summary>
 Public Class ProgramFixture
     Implements IDisposable
@@ -13,6 +13,7 @@ Public Class ProgramFixture
     Private ReadOnly servers As New List(Of Process)
     Private ReadOnly root As String = AppDomain.CurrentDomain.BaseDirectory
     Public ReadOnly WorkFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "syrilix-tests-" & Guid.NewGuid().ToString("N"))).FullName
+    Public ReadOnly MailFolder As String = Path.Combine(WorkFolder, "mail")
 
     Public Sub New()
         While Not Directory.Exists(Path.Combine(root, "stubs", "SqlServer"))
@@ -21,6 +22,12 @@ Public Class ProgramFixture
         Dim dbPort As String = New SqlConnectionStringBuilder(ConfigurationManager.AppSettings.Get(0)).DataSource.Split(","c)(1)
         Start("SqlServer", dbPort, $"""{Path.Combine(WorkFolder, "SyriLix.db")}"" ""{Path.Combine(root, "src", "Database", "SyriLix.sql")}""")
         Start("SmsGateway", New Uri(ConfigurationManager.AppSettings.Get("SMS Gateway")).Port.ToString(), $"""{Path.Combine(WorkFolder, "sms.log")}""")
+        ' The mail server on the port the seed's SMTP_Port names; Mono must trust the certificate it made at start.
+        Start("SmtpServer", "14587", $"""{MailFolder}""")
+        Using sync As Process = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{Path.Combine(MailFolder, "smtp-cert.pem")}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            sync.StandardOutput.ReadToEnd()
+            sync.WaitForExit()
+        End Using
         ' The folders App.config and the seed name: working files, and the gem shape pictures the program ships.
         Dim shapes As String = Directory.CreateDirectory("/tmp/syrilix/Shapes").FullName
         For Each png As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Shapes"))
