@@ -1,0 +1,115 @@
+''' <summary>J11-J12: clients and suppliers saved by their forms and picked back through the look-up; Customer 360 and its devices.</summary>
+<Collection("Program")>
+Public Class AccountsTests
+
+    ''' <summary>A click on a look-up row as the grid delivers it.</summary>
+    Private Shared Sub Pick(lookup As Frm_LookUp, row As Integer)
+        lookup.DG.ClearSelection()
+        lookup.DG.Rows(row).Selected = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lookup.DG, {New DataGridViewCellEventArgs(2, row)})
+    End Sub
+
+    ''' <summary>The look-up lists what T_LookUp holds once Enter is pressed (the key is joined to B_Search_Click).</summary>
+    Private Shared Function Search(click As Action, text As String) As Frm_LookUp
+        click()
+        Dialogs.Pump(200)
+        Dim lookup As Frm_LookUp = Application.OpenForms.OfType(Of Frm_LookUp).Single(Function(f) f.Visible)
+        lookup.T_LookUp.Text = text
+        lookup.B_Search_Click(Nothing, Nothing)
+        Return lookup
+    End Function
+
+    <Fact(Skip:="Mono's DateTimePicker: a Custom picker without CustomFormat rejects the date text the look-up sets (see report)")>
+    Public Sub J11_Issue4_Issue8_client_saved_then_listed_and_chosen_in_the_look_up()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 Client " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim client As Frm_Accounts_Client_New = MainWindow.Opened(Sub() main.NewClientToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Client_New).Single()
+            client.B_Save1.PerformClick()
+            Assert.Contains(d.Shown, Function(m) m.Equals("Name is Mandatory", StringComparison.OrdinalIgnoreCase))
+            MainWindow.PickersAsOnWindows(client)
+            client.T_Name.Text = name
+            client.T_Mobile.Text = "70" & Now.Ticks.ToString.Substring(10)
+            client.B_Save1.PerformClick()
+            Assert.Contains("Client successfully Saved", d.Shown)
+            Assert.Equal(1, CInt(MainWindow.Scalar("select count(*) from Clients where Name=@p0 and Delete_Flag='0'", name)))
+            client.Dispose()
+
+            Dim lookup As Frm_LookUp = Search(Sub() main.UpdateClientInformationToolStripMenuItem.PerformClick(), name)
+            Assert.Equal(name, CStr(lookup.DG.Rows(0).Cells("Name").Value))
+            Pick(lookup, 0)
+            Dialogs.Pump(200)
+            client = Application.OpenForms.OfType(Of Frm_Accounts_Client_New).Single(Function(f) f.Visible)
+            Assert.Equal(name, client.T_Name.Text)
+            Assert.True(client.B_Update1.Enabled)
+            Assert.False(client.B_Save1.Enabled)
+            client.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    <Fact(Skip:="Mono's DateTimePicker: a Custom picker without CustomFormat rejects the date text the look-up sets (see report)")>
+    Public Sub J11_Issue4_supplier_saved_then_read_back_through_the_look_up()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 Supplier " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim supplier As Frm_Accounts_Supplier_New = MainWindow.Opened(Sub() main.NewSupplierToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Supplier_New).Single()
+            MainWindow.PickersAsOnWindows(supplier)
+            supplier.T_Name.Text = name
+            supplier.T_Mobile.Text = "03123456"
+            supplier.B_Save.PerformClick()
+            Assert.Contains("Supplier successfully Saved", d.Shown)
+            supplier.Dispose()
+            supplier = MainWindow.Opened(Sub() main.NewSupplierToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Supplier_New).Single()
+            MainWindow.PickersAsOnWindows(supplier)
+            supplier.T_Name.Text = name
+            supplier.T_Mobile.Text = "03123456"
+            supplier.B_Save.PerformClick()
+            Assert.Contains("Supplier Already Exists", d.Shown)
+            Assert.Equal(1, CInt(MainWindow.Scalar("select count(*) from Suppliers where Name=@p0 and Delete_Flag='0'", name)))
+            supplier.Dispose()
+
+            Dim lookup As Frm_LookUp = Search(Sub() main.UpdateSupplierInformationToolStripMenuItem.PerformClick(), name)
+            Pick(lookup, 0)
+            Dialogs.Pump(200)
+            supplier = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_New).Single(Function(f) f.Visible)
+            Assert.Equal(name, supplier.T_Name.Text)
+            Assert.Equal("03123456", supplier.T_Mobile.Text)
+            supplier.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J12_Issue6_Customer_360_opens_and_the_devices_report_none()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 C360 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim client As Frm_Accounts_Client_New = MainWindow.Opened(Sub() main.NewClientToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Client_New).Single()
+            MainWindow.PickersAsOnWindows(client)
+            client.T_Name.Text = name
+            client.T_Mobile.Text = "71" & Now.Ticks.ToString.Substring(10)
+            client.B_Save1.PerformClick()
+            client.Dispose()
+            Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            If Not admin.TG_Customer_360.Checked Then MainWindow.Click_Toggle(admin.TG_Customer_360)
+            admin.Dispose()
+            main = MainWindow.Login("ADMIN", "admin")
+            Dim lookup As Frm_LookUp = Search(Sub() main.BP_360.PerformClick(), name)
+            Dim c360 As Frm_Customer_360 = MainWindow.Opened(Sub() Pick(lookup, 0), 500).OfType(Of Frm_Customer_360).Single()
+            c360.Dispose()
+            lookup.Dispose()
+            admin = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            MainWindow.Click_Toggle(admin.TG_Customer_360)
+            admin.Dispose()
+
+            Dim finger As Frm_Finger_Enrollment = MainWindow.Opened(Sub() MainWindow.Forms.Frm_Finger_Enrollment.Show()).OfType(Of Frm_Finger_Enrollment).Single()
+            Assert.Contains("No fingerprint reader is attached", finger.L_Status.Text)
+            finger.Dispose()
+            Dim face As Frm_FaceMatching = MainWindow.Opened(Sub() MainWindow.Forms.Frm_FaceMatching.Show()).OfType(Of Frm_FaceMatching).Single()
+            Assert.Equal("No DirectShow devices found", face.CB_Camera.Text)
+            face.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+End Class

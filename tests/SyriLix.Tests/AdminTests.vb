@@ -1,0 +1,291 @@
+Imports System.Data.SqlClient
+Imports System.Configuration
+
+''' <summary>Logs in through the program's own Frm_Login (the default instance the program reads back) to its main window.</summary>
+Friend NotInheritable Class MainWindow
+    Friend Shared ReadOnly Property Forms As Global.SyriLix.My.MyProject.MyForms
+        Get
+            Return Global.SyriLix.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>A fresh Frm_Login and Frm_Main (so Main's Load runs for this user); returns the shown main window or Nothing.</summary>
+    Shared Function Login(user As String, password As String) As Frm_Main
+        MainWindow.Forms.Frm_Main = Nothing
+        MainWindow.Forms.Frm_Login = Nothing
+        MainWindow.Forms.Frm_LOGO.Default_Warehouse = "MAIN" ' what Frm_LOGO's Load reads from License once the licence check passes
+        Dim form As Frm_Login = MainWindow.Forms.Frm_Login
+        form.Show()
+        Dialogs.Pump(200)
+        form.T_USER.SelectedItem = user
+        form.t_password.Text = password
+        form.B_OK.PerformClick()
+        Dialogs.Pump(300)
+        Return Application.OpenForms.OfType(Of Frm_Main).FirstOrDefault(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>Clicks a control or menu item and returns the forms it opened.</summary>
+    Shared Function Opened(click As Action, Optional ms As Integer = 300) As List(Of Form)
+        Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible))
+        click()
+        Dialogs.Pump(ms)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso Not before.Contains(f) AndAlso f.GetType().Name <> "MessageBoxForm").ToList()
+    End Function
+
+    ''' <summary>File > New User / Employee: saves a user through Frm_New_User (password as typed, profile by name).</summary>
+    Shared Sub NewUser(main As Frm_Main, name As String, password As String, profile As String)
+        Dim form As Frm_New_User = MainWindow.Opened(Sub() main.MI_New_User.PerformClick()).OfType(Of Frm_New_User).Single()
+        form.T_User.Text = name
+        form.T_Password.Text = password
+        form.CB_Access_Right.Text = profile
+        MainWindow.PickersAsOnWindows(form)
+        form.B_Save.PerformClick()
+        Dialogs.Pump(100)
+    End Sub
+
+    ''' <summary>A click on a switch as Windows delivers it: Click, then MouseClick (which flips it).</summary>
+    Shared Sub Click_Toggle(t As Toggle)
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(Control).GetMethod("OnClick", flags).Invoke(t, {EventArgs.Empty})
+        t.GetType().GetMethod("OnMouseClick", flags).Invoke(t, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Mono shows a Custom date picker that has no CustomFormat as empty text, where Windows shows the short date
+    ''' (Frm_LOGO sets it to dd MMM yyyy): give such pickers that format, so the forms save a date as on Windows.
+    ''' </summary>
+    Shared Sub PickersAsOnWindows(parent As Control)
+        For Each c As Control In parent.Controls
+            Dim p = TryCast(c, DateTimePicker)
+            If p IsNot Nothing AndAlso p.Format = DateTimePickerFormat.Custom AndAlso String.IsNullOrEmpty(p.CustomFormat) Then p.CustomFormat = "dd MMM yyyy"
+            MainWindow.PickersAsOnWindows(c)
+        Next
+    End Sub
+
+    Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using con As New SqlConnection(ConfigurationManager.AppSettings.Get(0)), cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+End Class
+
+''' <summary>J01-J08: login, main window and menus, users, admin configuration, support toolbox, tools/help, UI language.</summary>
+<Collection("Program")>
+Public Class AdminTests
+
+    <Fact>
+    Public Sub J01_login_takes_the_right_password_only()
+        Using d As New Dialogs
+            Assert.Null(MainWindow.Login("ADMIN", "wrong"))
+            Assert.True(MainWindow.Forms.Frm_Login.L_Invalid.Visible)
+            Assert.Equal("", MainWindow.Forms.Frm_Login.t_password.Text)
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Assert.NotNull(main)
+            Assert.Contains("ADMIN", main.Text)
+            Assert.False(MainWindow.Forms.Frm_Login.Visible)
+            main.Hide()
+        End Using
+    End Sub
+    <Fact>
+    Public Sub J03_new_user_and_user_maintenance_save_and_list()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1U" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+            MainWindow.NewUser(main, name, "pw1", "Sales")
+            Assert.Contains("Entry successfully Saved", d.Shown)
+            Assert.Equal("Sales", MainWindow.Scalar("select Profile from Users where User_Name=@p0", name))
+            ' the same name again is refused
+            MainWindow.NewUser(main, name.ToLower, "pw2", "Sales")
+            Assert.True(Application.OpenForms.OfType(Of Frm_New_User).Single().L_User_Exist.Visible)
+            Application.OpenForms.OfType(Of Frm_New_User).Single().Dispose()
+
+            Dim maint As Frm_User_Maintenance = MainWindow.Opened(Sub() main.MI_User_Maintenance.PerformClick()).OfType(Of Frm_User_Maintenance).Single()
+            Dim names = maint.DG.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("User_Name").Value)).ToList()
+            Assert.Contains("ADMIN", names)
+            maint.T_Search.Text = name
+            Assert.Equal(1, maint.DG.Rows.Count)
+            maint.DG.Rows(0).Selected = True
+            maint.T_Code.Text = "7" & name
+            maint.CB_Profile.Text = "Stock"
+            maint.B_Save.PerformClick()
+            Assert.Equal("Stock", MainWindow.Scalar("select Profile from Users where User_Name=@p0", name))
+            Assert.Equal("7" & name, MainWindow.Scalar("select Code from Users where User_Name=@p0", name))
+            maint.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Issue9_change_password_takes_at_the_next_login_and_About_opens()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim about As About = MainWindow.Opened(Sub() main.AboutToolStripMenuItem.PerformClick()).OfType(Of About).Single()
+            Assert.StartsWith("Version ", about.L_Version.Text)
+            about.Dispose()
+            Change_Password(main, "wrong", "n3w", "n3w")
+            Assert.Contains("Old password is not correct", d.Shown)
+            Change_Password(main, "admin", "n3w", "other")
+            Assert.Contains("The new password and its confirmation do not match", d.Shown)
+            Change_Password(main, "admin", "n3w", "n3w")
+            Assert.Contains("Password successfully changed", d.Shown)
+            Assert.Null(MainWindow.Login("ADMIN", "admin"))
+            main = MainWindow.Login("ADMIN", "n3w")
+            Assert.NotNull(main)
+            Change_Password(main, "n3w", "admin", "admin") ' back, for the other tests
+            main = MainWindow.Login("ADMIN", "admin")
+            Assert.NotNull(main)
+            main.Hide()
+        End Using
+    End Sub
+
+    Private Sub Change_Password(main As Frm_Main, old As String, [new] As String, confirm As String)
+        Dim form As Frm_Password_Change = MainWindow.Opened(Sub() main.MI_Change_Password.PerformClick()).OfType(Of Frm_Password_Change).Single()
+        form.T_Old_Password.Text = old
+        form.T_New_Password.Text = [new]
+        form.T_Confirm_Password.Text = confirm
+        form.B_Save.PerformClick()
+        Dialogs.Pump(100)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub J04_Issue10_admin_switch_is_saved_and_shown_again_after_login()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            Assert.False(admin.TG_Print_RV_A4.Checked)
+            MainWindow.Click_Toggle(admin.TG_Print_RV_A4)
+            Assert.Contains("Print RV A4 Enabled !", d.Shown)
+            Assert.Equal("1", CStr(MainWindow.Scalar("select Print_RV_A4 from VELTENIX_Config")).Trim)
+            admin.Dispose()
+            main = MainWindow.Login("ADMIN", "admin")
+            admin = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            Assert.True(admin.TG_Print_RV_A4.Checked)
+            MainWindow.Click_Toggle(admin.TG_Print_RV_A4)
+            Assert.Contains("Print RV A4 Disabled !", d.Shown)
+            Assert.Equal("0", CStr(MainWindow.Scalar("select Print_RV_A4 from VELTENIX_Config")).Trim)
+            admin.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J05_J06_support_toolbox_only_for_SUPPORT_and_its_QuickBooks_connector()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Assert.False(main.MI_Maintenance.Available)
+            If CInt(MainWindow.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
+            main = MainWindow.Login("SUPPORT", "support")
+            Assert.True(main.MI_Maintenance.Available)
+            Dim toolbox As Frm_VELTENIX_APP_Maintenance = MainWindow.Opened(Sub() main.MaintenanceToolStripMenuItem.PerformClick(), 500).OfType(Of Frm_VELTENIX_APP_Maintenance).Single()
+            DirectCast(toolbox.TabPage2.Parent, TabControl).SelectedTab = toolbox.TabPage2
+            Dim qb As Frm_QB_Connector = MainWindow.Opened(Sub() toolbox.Button24.PerformClick()).OfType(Of Frm_QB_Connector).Single()
+            Dim page As String = IO.Path.Combine(IO.Path.GetTempPath(), "t1-qb.html")
+            IO.File.WriteAllText(page, "<html><body>QB</body></html>")
+            qb.T_URL.Text = New Uri(page).AbsoluteUri
+            qb.B_CLR.PerformClick()
+            Dialogs.Pump(300)
+            qb.Dispose()
+            toolbox.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J07_print_note_stores_the_note_for_its_report()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim note As Frm_Operations_Print_Note = MainWindow.Opened(Sub() main.PrintNoteToolStripMenuItem.PerformClick()).OfType(Of Frm_Operations_Print_Note).Single()
+            note.T_NOTE.Text = "t1 note"
+            Try
+                note.B_PRINT.PerformClick()
+            Catch ex As Drawing.Printing.InvalidPrinterException ' no printer on this machine: the print itself can't run here
+            End Try
+            Assert.Equal("t1 note", MainWindow.Scalar("select Description from Z_Polish"))
+            note.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J08_Issue11_a_French_user_sees_menus_buttons_and_messages_in_French()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1FR" & Guid.NewGuid().ToString("N").Substring(0, 4).ToUpper
+            MainWindow.NewUser(main, name, "fr", "Admin")
+            main = MainWindow.Login(name, "fr")
+            main.FrenchToolStripMenuItem.PerformClick()   ' Help > Switch Language > French
+            Assert.Equal("Fichier", main.MI_File_Menu.Text)
+            main.Close()                                   ' leaving the program saves the user's language
+            Dialogs.Pump(200)
+            Assert.Equal("fr", MainWindow.Scalar("select Default_Language from Users where User_Name=@p0", name))
+
+            main = MainWindow.Login(name, "fr")
+            Assert.Equal("Fichier", main.MI_File_Menu.Text)
+            Assert.Equal("Aide", main.MI_HELP.Text)
+            Dim category As Frm_Setup_Category = MainWindow.Opened(Sub() main.CategoryToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Category).Single()
+            Assert.Equal("AJOUTER", category.Button1.Text)
+            Assert.Equal("FERMER", category.Button2.Text)
+            category.T_Category.Text = "T1 FR " & name
+            category.T_Pre_Fix.Text = "TF"
+            category.T_VAT.Text = "0"
+            category.Button1.PerformClick()
+            Dialogs.Pump(100)
+            Assert.Contains("Entrée enregistrée avec succès", d.Shown)
+            category.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>Items that open no form by design, start outside processes, exit, or change the shared day/language.</summary>
+    Private Shared ReadOnly NotAFormItem As New HashSet(Of String) From {
+        "SwitchUserToolStripMenuItem", "LogOutToolStripMenuItem", "CalculatorToolStripMenuItem", "NotePadToolStripMenuItem",
+        "SMSReportAndStatisticsToolStripMenuItem", "DownloadLatestVersionToolStripMenuItem", "InstallLatestVersionOnNextRestartToolStripMenuItem",
+        "DatabaseBackupToolStripMenuItem", "AnydeskToolStripMenuItem", "SendLogFileToSupportToolStripMenuItem", "RefreshRappaportRecordsToolStripMenuItem",
+        "MI_Start_Day", "GemsInventoryValidationResetToolStripMenuItem", "SwitchArabicToolStripMenuItem", "SwitchToSubtitleTranslationToolStripMenuItem",
+        "MI_Inventory_Report_For_Sales_Team", "MI_Operations_Sales_Sales_Simulation", "OrderManagementToolStripMenuItem",
+        "InventoryValidationResetToolStripMenuItem1", "ReceivablesPayablesReportToolStripMenuItem", "ToolStripConsignment",
+        "InventoryTrendToolStripMenuItem", ' Mono's DataVisualization Chart throws NotImplementedException in that form's constructor
+        "MI_New_Inv_Gems"} ' the gem shape pictures (VELTENIX_Config.Gem_Shapes folder) are not there: /work/helpers/db-issues.md
+
+    <Fact>
+    Public Sub Issue9_every_main_menu_item_opens_its_form()
+        Using d As New Dialogs With {.Answer = DialogResult.No}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim faults As New List(Of String)
+            For Each top As ToolStripMenuItem In main.MenuStrip1.Items.OfType(Of ToolStripMenuItem)
+                For Each item As ToolStripMenuItem In Leaves(top).Where(Function(i) i.Enabled) ' what the profile leaves a user to click
+                    Dim shownBefore As Integer = d.Shown.Count
+                    Dim forms As List(Of Form) = Nothing
+                    Try
+                        forms = MainWindow.Opened(Sub() item.PerformClick())
+                        If forms.Count = 0 Then faults.Add($"{top.Text} > {item.Text}: no form opened {String.Join(" | ", d.Shown.Skip(shownBefore))}")
+                    Catch ex As Exception
+                        faults.Add($"{top.Text} > {item.Text}: {ex.GetType().Name}: {ex.Message}")
+                    End Try
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot main AndAlso x.Visible AndAlso x.GetType().Name <> "MessageBoxForm").ToList()
+                        f.Hide()
+                        f.Dispose()
+                    Next
+                Next
+            Next
+            main.Hide()
+            Assert.True(faults.Count = 0, String.Join(Environment.NewLine, faults))
+        End Using
+    End Sub
+
+    Private Shared Iterator Function Leaves(item As ToolStripMenuItem) As IEnumerable(Of ToolStripMenuItem)
+        If NotAFormItem.Contains(item.Name) Then Return
+        Dim children = item.DropDownItems.OfType(Of ToolStripMenuItem).ToList()
+        If children.Count = 0 Then Yield item
+        For Each child In children
+            For Each leaf In Leaves(child)
+                Yield leaf
+            Next
+        Next
+    End Function
+End Class
