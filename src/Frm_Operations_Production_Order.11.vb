@@ -293,7 +293,7 @@ Partial Public Class Frm_Operations_Production_Order
         adp.Fill(wtemp)
         con.Close()
         DG_JOBS.DataSource = wtemp
-        DG_JOBS.Columns("ID").Visible = False
+        DG_JOBS.Columns("Id").Visible = False
 
         Try
             ' DATEDIFF returns int, so dividing by 60 truncates. For example, 150 minutes gives 2
