@@ -57,7 +57,7 @@ Partial Public Class Frm_Operations_Production_Order
                 cmd.Parameters.AddWithValue("@Line4", T_Line4.Text)
                 cmd.Parameters.AddWithValue("@Line5", T_Line5.Text)
                 cmd.Parameters.AddWithValue("@Line6", T_Line6.Text)
-                cmd.Parameters.AddWithValue("@Barcode_Prefix", Prefix.Trim())
+                cmd.Parameters.AddWithValue("@Barcode_Prefix", Trim(Prefix))
                 cmd.Parameters.AddWithValue("@Barcode_Ref_Number", Barcode_Ref_Number)
                 ' Dates are sent as text in the current culture's format, not as date values.
                 cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now))
