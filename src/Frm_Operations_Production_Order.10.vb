@@ -23,7 +23,7 @@ Partial Public Class Frm_Operations_Production_Order
         ' The expected date is today plus the configured day count, e.g. 14 gives two weeks from
         ' today. This replaces any date already on the form, and CInt throws if the setting is not
         ' numeric.
-        DTP_Expected_Delivery_Date.Text = Today.AddDays(CInt(Frm_Main.Repair_Order_Highlight_Repairs_Days))
+        DTP_Expected_Delivery_Date.Value = Today.AddDays(CInt(Frm_Main.Repair_Order_Highlight_Repairs_Days))
 
         sql = "Insert into Tracking_Details (Shop_Name, Order_Number, Start_Date, 
                 Expected_End_Date, Order_Description, Status1, Status1_Flag, Status2, Status2_Flag, Status3, 

@@ -364,7 +364,7 @@ Job_Charge,Product_Weight,P.Category,p.Entry_Date as [Received_Date],
 
         ' This replaces any date the user picked before it is saved. For example, a setting of 7
         ' gives today plus 7 days.
-        DTP_Expected_Delivery_Date.Text = Today.AddDays(CInt(Frm_Main.Repair_Order_Highlight_Repairs_Days))
+        DTP_Expected_Delivery_Date.Value = Today.AddDays(CInt(Frm_Main.Repair_Order_Highlight_Repairs_Days))
 
         sql = "Insert into Tracking_Details (Shop_Name, Order_Number, Start_Date, 
                 Expected_End_Date, Order_Description, Status1, Status1_Flag, Status2, Status2_Flag, Status3, 

@@ -575,7 +575,7 @@ Partial Public Class Frm_Operations_Setting_Order
         con.Close()
 
         ' The expected delivery date defaults to the day after today.
-        DTP_Expected_Delivery_Date.Text = Today.AddDays(1)
+        DTP_Expected_Delivery_Date.Value = Today.AddDays(1)
 
 
         sql = "Insert into Tracking_Details (Shop_Name, Order_Number, Start_Date, 
