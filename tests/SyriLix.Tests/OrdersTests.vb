@@ -171,9 +171,56 @@ Public Class OrdersTests
         so.Close()
     End Sub
 
+    ''' <summary>
+    ''' J41: [PRODUCTION] opens the production order (default module); a new order is created for a client, a polish
+    ''' line of a supplier is added on its line form (the supplier is charged), and the order is saved "Finished - Sell":
+    ''' status stored, the client charged the selling price, the production receipt shown (no printer here) with the line.
+    ''' </summary>
     <Fact>
-    Public Sub J41_production_opens()
-        Opens(New Frm_Operations_Production)
+    Public Sub J41_production_order_created_line_added_and_sold()
+        Login()
+        Dim client As String = Unique("PROD CLIENT"), supplier As String = Unique("PROD SUPP")
+        Dim cid As String = NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Dim errors As New List(Of String)
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.Message)
+        AddHandler Application.ThreadException, h
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+            Dialogs.Pump()
+            Dim po As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+            Click(po.B_New)
+            Click(po.BP_Load_Client)
+            PickInLookUp(client)
+            po.CB_Product.Text = "Ring"
+            po.T_Description.Text = "engagement ring"
+            Click(po.B_Create_Product)
+            Dim order As DataRow = Table("select ID, Ref_Number, Status from Production_Order where C_ID=@p0", cid).Rows(0)
+            Assert.Equal("Pending", order("Status").ToString)
+            Assert.Equal(order("Ref_Number").ToString, po.T_PO_Number.Text)
+            Choose(po.CB_Product_Detail_Type, "Polish")
+            Click(po.B_Add)
+            Dim line As Frm_Operations_Production_Others = Forms.Frm_Operations_Production_Others
+            Click(line.BP_Select)
+            PickInLookUp(supplier)
+            line.T_Description.Text = "final polish"
+            line.CB_Show_Production_Sheet.Checked = True
+            line.T_Cost_Charge.Text = "40"
+            line.T_Selling_Charge.Text = "60"
+            Click(line.B_Save)
+            Assert.Equal(40D, CDec(Scalar("select Cost_Price from Production_Details where PO_ID=@p0 and Type='Polish'", po.T_PO_Number.Text)))
+            Assert.Equal(40D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            Assert.Equal("60", po.T_P_Selling_Price.Text)
+            Choose(po.CB_Product_Status, "Finished - Sell")
+            po.CB_Warehouse.Text = "MAIN"
+            po.T_P_Margin_Profit.Text = "0"
+            Click(po.B_Save)
+            Assert.Equal("Finished - Sell", Scalar("select Status from Production_Order where ID=@p0", order("ID")).ToString)
+            Assert.Equal(60D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Assert.Equal(60D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Production Order'", cid)))
+            Assert.Equal({"Are you sure you want to Update the Production Order Entry ?", "Do you want to Print a production Receipt ?"}, d.Shown)
+        End Using
+        RemoveHandler Application.ThreadException, h
     End Sub
 
     <Fact>
