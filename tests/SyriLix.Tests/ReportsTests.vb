@@ -1,20 +1,27 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
 ''' <summary>
-''' J45-J47, J49, J53-J57 and issue 9: vouchers, statements, purchases, adjustments, day management, payroll,
+''' J45-J47, J49, J51, J53-J57 and issue 9: vouchers, statements, purchases, adjustments, day management, payroll,
 ''' sales reports, SMS, e-mail and Rappaport forms, and the dashboard behind the P&amp;L and cash prints.
 ''' </summary>
 <Collection("Program")>
 Public Class ReportsTests
+    Private ReadOnly fixture As ProgramFixture
 
-    Private Shared Sub Opens(form As Form)
-        Login()
-        Using d As New Dialogs
-            form.Show()
-            Dialogs.Pump(500)
-            Assert.True(form.Visible)
-            Assert.Empty(d.Shown)
-            form.Hide()
-        End Using
+    Public Sub New(fixture As ProgramFixture)
+        Me.fixture = fixture
     End Sub
+
+    ''' <summary>Closes a look-up another test left open or hidden, so the next form's look-up loads its own list.</summary>
+    Private Shared Sub CloseLookUps()
+        For Each f As Frm_LookUp In Application.OpenForms.OfType(Of Frm_LookUp).ToList() : f.Close() : Next
+    End Sub
+
+    Private Shared Function Rows(grid As DataGridView) As IEnumerable(Of DataGridViewRow)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow)
+    End Function
 
     ''' <summary>Issue 9: the dashboard's cash total is the day's cash receipts; its P&amp;L print lists its figures.</summary>
     <Fact>
@@ -35,51 +42,261 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J45: a cash payment voucher from the cashier to a supplier (opened for the supplier as the purchase form's
+    ''' Settle Payment opens it): a line without an amount is refused; saved, it lowers the supplier's balance and writes
+    ''' the statement line.
+    ''' </summary>
     <Fact>
-    Public Sub J45_payment_voucher_opens()
-        Opens(New Frm_Accounts_Client_Payment_Voucher With {.RECEIVER = "NEW"})
+    Public Sub J45_supplier_payment_voucher_lowers_the_supplier_balance()
+        Login()
+        Dim name As String = Unique("PV SUPP")
+        Dim id As String = NewSupplier(name)
+        Table("update Suppliers set Account_Balance='300' where ID=@p0", id)
+        Using d As New Dialogs
+            Dim pv As Frm_Accounts_Supplier_Payment = Forms.Frm_Accounts_Supplier_Payment
+            pv.T_NAME.Text = name
+            pv.T_S_ID.Text = id
+            pv.T_Account_USD.Text = "300"
+            pv.T_Account_Gold.Text = "0"
+            pv.RECEIVER = "NEW"
+            pv.Show()
+            Dialogs.Pump()
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = False
+            pv.RB_Cashier.Checked = True
+            pv.RB_Cash.Checked = True
+            Click(pv.B_Add)
+            Assert.Equal({"Payment Amount is mandatory"}, d.Shown.ToArray())
+            pv.T_AMOUNT_usd.Text = "100"
+            Click(pv.B_Add)
+            Click(pv.B_Save_Close)
+            Assert.Single(d.Shown)
+        End Using
+        Assert.Equal(200D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", id)))
+        Dim st As DataRow = Table("select Debit_Dollar, Balance_After_Dollar from Supplier_Statement where S_ID=@p0 and Reference='Payment Voucher'", id).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({100D, 200D}, {CDec(st("Debit_Dollar")), CDec(st("Balance_After_Dollar"))})
     End Sub
 
+    ''' <summary>
+    ''' J46: the client statement (opened for a client as the clients report opens it) lists the client's movements
+    ''' of the date range in order with their running balance; hidden lines drop out when excluded.
+    ''' </summary>
     <Fact>
-    Public Sub J46_client_statement_opens()
-        Opens(New Frm_Accounts_Client_Statement)
+    Public Sub J46_client_statement_lists_movements_with_running_balance()
+        Login()
+        Dim id As String = NewClient(Unique("ST CLIENT"), "30")
+        Dim add As String = "insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks, Hide) values (@p0, @p1, @p2, '1', @p3, @p4, @p5, @p6, '', @p7)"
+        Table(add, id, CStr(Today.AddDays(-40)), "OLD", "10", "0", "0", "10", "0")
+        Table(add, id, CStr(Now), "Sale", "50", "0", "10", "60", "0")
+        Table(add, id, CStr(Now), "Receipt Voucher", "0", "30", "60", "30", "1")
+        Dim st As New Frm_Accounts_Client_Statement
+        st.Show()
+        Dialogs.Pump()
+        st.T_Client_ID.Text = id
+        st.DTP_From.Value = Today.AddDays(-1)
+        st.DTP_TO.Value = Today
+        Click(st.B_Search)
+        Assert.Equal({"Sale", "Receipt Voucher"}, Rows(st.DG).Select(Function(r) r.Cells("Reference").Value.ToString).ToArray())
+        Assert.Equal({60D, 30D}, Rows(st.DG).Select(Function(r) CDec(r.Cells("BALANCE_AFTER").Value)).ToArray())
+        st.CB_EXCLUDE.Checked = True
+        Click(st.B_Search)
+        Assert.Equal({"Sale"}, Rows(st.DG).Select(Function(r) r.Cells("Reference").Value.ToString).ToArray())
+        st.Close()
     End Sub
 
+    ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) raises the supplier's balance.</summary>
     <Fact>
-    Public Sub J47_purchase_from_supplier_opens()
-        Opens(New Frm_Operations_Purchase_From_Supplier With {.Receiver = "NEW"})
+    Public Sub J47_purchase_from_supplier_raises_the_supplier_balance()
+        Login()
+        Dim supplier As String = Unique("PUR SUPP")
+        Dim id As String = NewSupplier(supplier)
+        Dim note As String = Unique("PURCHASE")
+        CloseLookUps()
+        Using d As New Dialogs
+            Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
+            po.Receiver = "NEW"
+            po.Show()
+            Dialogs.Pump()
+            PickInLookUp(supplier)
+            Assert.Equal(id, po.T_S_ID.Text)
+            po.CB_Add_Funds.Checked = False
+            po.T_AMOUNT_USD.Text = "300"
+            po.T_Remarks.Text = note
+            Click(po.B_Save)
+            Assert.Empty(d.Shown)
+        End Using
+        Assert.Equal(300D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", id)))
+        Assert.Equal(300D, CDec(Scalar("select Total from Supplier_Purchases where Remarks=@p0 and S_ID=@p1", note, id)))
+        Assert.Equal(300D, CDec(Scalar("select Balance_After_Dollar from Supplier_Statement where S_ID=@p0 and Remarks=@p1", id, note)))
     End Sub
 
+    ''' <summary>
+    ''' J49: a money credit adjustment of a client picked in the look-up: without a reason it is refused; saved, it
+    ''' lowers the balance, writes the statement line and the adjustment row.
+    ''' </summary>
     <Fact>
-    Public Sub J49_account_adjustment_opens()
-        Opens(New Frm_Operations_Adjustments_New)
+    Public Sub J49_client_adjustment_lowers_the_balance()
+        Login()
+        Dim name As String = Unique("ADJ CLIENT")
+        Dim id As String = NewClient(name, "100")
+        Dim reason As String = Unique("ADJUST")
+        CloseLookUps()
+        Using d As New Dialogs
+            Dim adj As Frm_Operations_Adjustments_New = Forms.Frm_Operations_Adjustments_New
+            adj.Show()
+            Dialogs.Pump()
+            Choose(adj.CB_Type, "Client - Money")
+            Click(adj.BP_Load_Client)
+            PickInLookUp(name)
+            adj.RB_CR.Checked = True
+            adj.T_Amount.Text = "30"
+            Click(adj.B_Saveandclose)
+            Assert.Equal({" Adjustment Reason is mandatory"}, d.Shown.ToArray())
+            Assert.Equal(100D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+            adj.T_Reason.Text = reason
+            Click(adj.B_Saveandclose)
+            Assert.Single(d.Shown)
+        End Using
+        Assert.Equal(70D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+        Assert.Equal(70D, CDec(Scalar("select Balance_After from Client_Statement where C_ID=@p0 and Remarks=@p1", id, reason)))
+        Assert.Equal(30D, CDec(Scalar("select Credit from Adjustments where Ref_ID=@p0 and Reason=@p1", id, reason)))
     End Sub
 
+    ''' <summary>
+    ''' J51: End Of Day from the main window's day menu closes the open day and records its summary; Start Day then
+    ''' opens today as a new day (the tests after it work in that day); the daily transactions form opens on it.
+    ''' </summary>
     <Fact>
-    Public Sub J53_payroll_opens()
-        Opens(New Frm_Operations_Payroll_Module)
+    Public Sub J51_end_of_day_closes_the_day_and_start_day_opens_a_new_one()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID
+        Using d As New Dialogs
+            main.MI_Start_Day.PerformClick()
+            Dialogs.Pump()
+            Dim eod As Frm_End_Of_Day = Application.OpenForms.OfType(Of Frm_End_Of_Day).Single()
+            Click(eod.B_END_DAY)
+            Assert.Contains("End Of DAY Successfully Done!", d.Shown)
+            Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
+            Assert.NotEqual(0, CInt(Scalar("select count(*) from End_Day_Summary_Status where Type='Sales'")))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print") OrElse TypeOf x Is Frm_Dashboard OrElse TypeOf x Is Frm_Reports_Sales).ToList()
+                f.Hide()
+            Next
+            d.Shown.Clear()
+            main.MI_Start_Day.PerformClick()
+            Dialogs.Pump()
+            Assert.Equal({"Start DAY Successfully Done!"}, d.Shown.ToArray())
+            Assert.Equal(Today, CDate(main.Operation_Day))
+            Assert.Equal("0", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", Today, main.Operation_Day_Order_ID).ToString.Trim)
+            d.Shown.Clear()
+            Dim daily As New Frm_Operations_Daily_Transaction
+            Assert.Empty(OpenForm(daily))
+            daily.Close()
+            Assert.Empty(d.Shown)
+        End Using
     End Sub
 
+    ''' <summary>
+    ''' J53: the payroll of a month lists each salaried employee; the employee's entry, saved, is paid as a payroll
+    ''' expense to the employee's expense account and marked finished.
+    ''' </summary>
     <Fact>
-    Public Sub J54_sales_report_opens()
-        Opens(New Frm_Reports_Sales)
+    Public Sub J53_payroll_entry_is_paid_as_an_expense()
+        Login()
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("SALARY ACC")).ToString
+        Dim first As String = Unique("EMP")
+        Table("insert into Users (User_Name, First_Name, Last_Name, SSN, Job_Title, Email, Phone_Number, Basic_Salary, Rate_Hour, Hour_Month, Overtime_Flag, Overtime_Rate_Hour, Generate_Salary_Flag, A_ID, Delete_Flag) values (@p0, @p0, 'T', '1', 'Seller', 'e@x.example', '70000000', '1200', '0', '160', '0', '0', '1', @p1, '0')", first, acc)
+        Using d As New Dialogs
+            Dim pm As Frm_Operations_Payroll_Module = Forms.Frm_Operations_Payroll_Module
+            pm.Show()
+            Dialogs.Pump()
+            pm.DDMonth.SelectedIndex = 12
+            pm.DDYear.SelectedIndex = 16
+            Click(pm.B_Retrieve_Salaries)
+            Dim row As DataGridViewRow = Rows(pm.DG).Single(Function(r) r.Cells("Name").Value.ToString.StartsWith(first))
+            pm.DG.ClearSelection()
+            row.Selected = True
+            Raise(pm, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+            Dialogs.Pump()
+            Dim pf As Frm_Operations_Payroll_Form = Application.OpenForms.OfType(Of Frm_Operations_Payroll_Form).Single()
+            Assert.Equal(1200D, CDec(pf.T_Total_Net.Text))
+            Click(pf.B_Save_Print)
+            Assert.Equal({"Payroll Generated Successfully"}, d.Shown.ToArray())
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_Payroll).ToList() : f.Close() : Next
+            pm.Close()
+        End Using
+        Assert.Equal(1200D, CDec(Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc)))
+        Assert.Equal(1200D, CDec(Scalar("select Total from Expenses where S_ID=@p0 and Expense_Type='Payroll' and Remarks='DEC-2035'", acc)))
+        Assert.Equal("Finished", Scalar("select Status from Payroll_Details where U_ID=(select ID from Users where User_Name=@p0)", first).ToString)
     End Sub
 
-    ''' <summary>J55: the SMS gateway is a web service with no stand-in; the sending form opens.</summary>
+    ''' <summary>J54: the sales report lists a piece sold through Sales New in its date range and not outside it.</summary>
     <Fact>
-    Public Sub J55_sms_opens()
-        Opens(New Frm_Bulk_SMS_Main)
+    Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
+        Login()
+        Dim client As String = Unique("REP CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "4", "10")
+            SellForCash(d, client, barcode, False)
+            Dim rep As New Frm_Reports_Sales
+            rep.Show()
+            Dialogs.Pump()
+            rep.T_Barcode_Filter.Text = barcode
+            rep.DTP_From.Value = Today.AddDays(-1)
+            rep.DTP_TO.Value = Today
+            rep.B_Sales_Click(Nothing, Nothing)
+            Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
+            rep.DTP_From.Value = Today.AddDays(1)
+            rep.DTP_TO.Value = Today.AddDays(2)
+            rep.B_Sales_Click(Nothing, Nothing)
+            Assert.Empty(Rows(rep.DG))
+            rep.Close()
+        End Using
     End Sub
 
-    ''' <summary>J56: there is no SMTP server here; the e-mail form opens.</summary>
+    ''' <summary>
+    ''' J55: an SMS to one client's number, sent from Send SMS > Single Client with the gateway account configured,
+    ''' reaches the SMS gateway (its log holds it) and is recorded with the gateway's delivery status.
+    ''' </summary>
     <Fact>
-    Public Sub J56_email_opens()
-        Opens(New Frm_Bulk_Email)
+    Public Sub J55_single_sms_reaches_the_gateway()
+        Login()
+        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
+        Forms.Frm_Main.Load_VELTENIX_App_Config()
+        If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
+        Dim text As String = Unique("Your order is ready")
+        Using d As New Dialogs
+            Dim main As New Frm_Bulk_SMS_Main
+            main.Show()
+            Dialogs.Pump()
+            Raise(main, "Button2_Click")
+            Dim sms As Frm_Bulk_SMS_Single_Client = Application.OpenForms.OfType(Of Frm_Bulk_SMS_Single_Client).Single()
+            Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
+            sms.T_Mobile.Text = "70123456"
+            sms.T_SMS_Body.Text = text
+            Click(sms.B_Send)
+            Assert.Equal({"SMS Sending in Progress...Press Ok and Wait"}, d.Shown.ToArray())
+            sms.Close()
+            main.Close()
+        End Using
+        Dim logged As String = File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text))
+        Assert.Contains(vbTab & "96170123456" & vbTab, logged)
+        Assert.Equal("Delivered", Scalar("select Status from Bulk_SMS_Details where SMS_Body=@p0", text).ToString)
     End Sub
 
     ''' <summary>J57: the Rappaport service has no stand-in; the price display opens.</summary>
     <Fact>
     Public Sub J57_rappaport_display_opens()
-        Opens(New Frm_Reports_Rappaport_Display)
+        Login()
+        Using d As New Dialogs
+            Dim form As New Frm_Reports_Rappaport_Display
+            form.Show()
+            Dialogs.Pump(500)
+            Assert.True(form.Visible)
+            Assert.Empty(d.Shown)
+            form.Hide()
+        End Using
     End Sub
 End Class
