@@ -185,11 +185,11 @@ Partial Public Class Frm_Operations_Consignment_Order
 
             DG_Details.Columns(24).Visible = False
 
-            DG_Details.Columns("CT_ID").Visible = False
+            DG_Details.Columns("Ct_Id").Visible = False
             DG_Details.Columns("Stock_Type").Visible = False
             DG_Details.Columns("Inventory_Type").Visible = False
             DG_Details.Columns("Weight_Silver").Visible = False
-            DG_Details.Columns("Weight_Diamond_b").Visible = False
+            DG_Details.Columns("Weight_Diamond_B").Visible = False
             DG_Details.Columns("Weight_OS").Visible = False
             DG_Details.Columns("Item_Type").Visible = False
             DG_Details.Columns("OD_Stones_Qty").Visible = False
@@ -222,9 +222,9 @@ Partial Public Class Frm_Operations_Consignment_Order
 
             ' For this one business name, price, quantity, total and discount columns are hidden.
             If Frm_Main.Business_Name = "MineVia" Then
-                DG_Details.Columns("Price").Visible = False
-                DG_Details.Columns("Qty").Visible = False
-                DG_Details.Columns("TOTAL_Price").Visible = False
+                DG_Details.Columns("PRICE").Visible = False
+                DG_Details.Columns("QTY").Visible = False
+                DG_Details.Columns("TOTAL_PRICE").Visible = False
                 DG_Details.Columns("Item_Discount").Visible = False
             End If
 
