@@ -100,7 +100,7 @@ Public Class Frm_Lookup_Consignment
             sql = " select I_ID as [CONSIGNMENT#],O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Total,Email,Counter" +
                      " from Clients c, Consignment_Main S where  C.ID = S.C_ID and I_ID=@I_ID and Name like '%' + @Client + '%'  and S.Delete_Flag='0' "
         ElseIf T_Barcode.Text <> "" Then
-            sql = " select I_ID as [CONSIGNMENT#],O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Total,Email,Counter" +
+            sql = " select I_ID as [CONSIGNMENT#],O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Total,Email,S.Counter" +
                      " from Clients c, Consignment_Main S,Consignment_Details OD where  od.Entry_Date= O_Date and od.Barcode =@Barcode and   C.ID = S.C_ID  and Name like '%' + @Client + '%'  and S.Delete_Flag='0' "
 
         Else
