@@ -191,6 +191,63 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J29: New Consignment (memo) order for a client (an empty one can't be closed): closing it saves the line as pending,
+    ''' takes the item out of stock, and Re-Print Consignment lists the order by the item's barcode.
+    ''' </summary>
+    <Fact>
+    Public Sub Consignment_takes_the_item_out_and_is_listed()
+        Login()
+        Dim client As String = Unique("MEMO CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = IntakeGoldItem(d, "5", "10")
+            ' The category as Setup > Category saves it: no VAT, tax not on net profit (the shared helper leaves them NULL).
+            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", barcode)
+            d.Shown.Clear()
+            Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
+            co.Receiver = "New Order"
+            NoErrors(Sub() co.Show())
+            Forms.Frm_LookUp.T_LookUp.Text = client
+            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
+            PickInLookUp(client)
+            Assert.Equal(client, co.T_Client_Name.Text)
+            co.B_Credit_Order.PerformClick()
+            Assert.Equal({"You Can't Close and empty Consignment"}, d.Shown)
+            d.Shown.Clear()
+            co.T_S_Barcode.Text = barcode
+            co.B_Search.PerformClick()
+            Dialogs.Pump()
+            co.DG_Main.Rows(0).Selected = True
+            NoErrors(Sub() co.DG_Main_CellContentClick(Nothing, Nothing))
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            NoErrors(Sub() co.B_Credit_Order.PerformClick())
+            Assert.Equal(1, d.Shown.Count)
+            Assert.StartsWith("Are you sure you want to Close Consignment Order #", d.Shown(0))
+            Assert.False(co.Visible)
+            Dim memo As DataTable = Table("select m.I_ID, m.C_ID, d.Status from Consignment_Main m, Consignment_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date and m.Delete_Flag='0' and d.Delete_Flag='0'", barcode)
+            Assert.Equal(1, memo.Rows.Count)
+            Dim number As String = memo.Rows(0)("I_ID").ToString
+            Assert.NotEqual("0", number)
+            Assert.Equal("Pending", memo.Rows(0)("Status").ToString.Trim)
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+
+            Dim lk As Frm_Lookup_Consignment = Forms.Frm_Lookup_Consignment
+            lk.receiver = "Report"
+            NoErrors(Sub() lk.Show())
+            lk.T_Barcode.Text = barcode
+            NoErrors(Sub() lk.B_Search_Click(Nothing, Nothing))
+            Dim listed As DataGridViewRow() = lk.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
+            Assert.Single(listed)
+            Assert.Equal(number, listed(0).Cells("CONSIGNMENT#").Value.ToString)
+            Assert.Equal(client, listed(0).Cells("CLIENT").Value.ToString)
+            lk.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J30: Layaway Management lists the clients with an open balance (filtered by name; "&lt; 0" lists those in credit) and a
     ''' click on an owing client opens a receipt voucher for that client and balance.
     ''' </summary>
