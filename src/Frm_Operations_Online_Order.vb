@@ -315,6 +315,8 @@ Public Class Frm_Operations_Online_Order
         adp.Fill(dt)
         con.Close()
         DG.DataSource = dt
+        ' Mono's grid makes no column for a byte() field (Windows makes an image column) and can't show a NULL one: add it empty.
+        If DG.Columns("Image") Is Nothing Then DG.Columns.Insert(2, New DataGridViewImageColumn With {.Name = "Image"})
         ' The grid keeps an empty new-row line, so Rows(0) exists even when the order has no
         ' items.
         DG.Rows(0).Selected = False
