@@ -105,7 +105,7 @@ Public Class Frm_Lookup_Online_Orders
         DG.Columns.Item("Total").Width = 100
         DG.Columns.Item("Source").Width = 100
         DG.Columns.Item("Delivery_Company").Width = 100
-        DG.Columns.Item("Payment_Method").Width = 100
+        DG.Columns.Item("Payment_method").Width = 100
         DG.Columns.Item("Package_Color").Width = 100
         DG.Columns.Item("Remarks").Width = 250
 
