@@ -331,6 +331,55 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
+    ''' added (under 200, so Aramex charges 4 delivery: total 154), and the online orders list shows it with that total.
+    ''' </summary>
+    <Fact>
+    Public Sub Online_order_saved_with_delivery_and_listed()
+        Login()
+        Dim client As String = Unique("WEB CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Using d As New Dialogs
+            Dim lk As Frm_Lookup_Online_Orders = Forms.Frm_Lookup_Online_Orders
+            NoErrors(Sub() lk.Show())
+            NoErrors(Sub() lk.B_New_Order.PerformClick())
+            Dim oo As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+            oo.BP_Load_Client.PerformClick()
+            Dialogs.Pump()
+            Forms.Frm_LookUp.T_LookUp.Text = client
+            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
+            PickInLookUp(client)
+            Assert.Equal(client, oo.T_Client_Name.Text)
+            Choose(oo.CB_Payment_Method, "COD")
+            oo.B_Create_Order.PerformClick()
+            Assert.Equal({"Delivery Company Is mandatory"}, d.Shown)
+            Choose(oo.CB_DeliveredBy, "Aramex")
+            Choose(oo.CB_Status, "New")
+            NoErrors(Sub() oo.B_Create_Order.PerformClick())
+            Dim order As String = oo.T_Order_Number.Text
+            Assert.Equal(clientId, Scalar("select C_ID from Online_Order_Main where ID=@p0", order).ToString)
+            Choose(oo.CB_Type, "New")
+            oo.T_Description.Text = "Custom pendant"
+            oo.T_Price.Text = "150"
+            NoErrors(Sub() oo.B_Add.PerformClick())
+            Assert.Equal("Custom pendant", oo.DG.Rows(0).Cells("Description").Value.ToString)
+            Assert.Equal(154D, CDec(oo.T_Total.Text))
+            Assert.Equal(154D, CDec(Scalar("select Total from Online_Order_Main where ID=@p0", order)))
+            oo.Close()
+
+            lk.T_Order_Number.Text = order
+            NoErrors(Sub() lk.B_Load_Order.PerformClick())
+            Dim listed As DataGridViewRow() = lk.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
+            Assert.Single(listed)
+            Assert.Equal(client, listed(0).Cells("Name").Value.ToString)
+            Assert.Equal("Aramex", listed(0).Cells("Delivery_Company").Value.ToString)
+            Assert.Equal(154D, CDec(listed(0).Cells("Total").Value))
+            lk.Close()
+            Assert.Single(d.Shown)
+        End Using
+    End Sub
+
     ''' <summary>One job each: the form its menu opens loads its lists without an error.</summary>
     <Theory>
     <InlineData("J35", "Frm_Operations_Torrinia_Online_Integration")>
