@@ -19,7 +19,7 @@ Public Class AccountsTests
         Return lookup
     End Function
 
-    <Fact(Skip:="Mono's DateTimePicker: a Custom picker without CustomFormat rejects the date text the look-up sets (see report)")>
+    <Fact>
     Public Sub J11_Issue4_Issue8_client_saved_then_listed_and_chosen_in_the_look_up()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
@@ -27,7 +27,6 @@ Public Class AccountsTests
             Dim client As Frm_Accounts_Client_New = MainWindow.Opened(Sub() main.NewClientToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Client_New).Single()
             client.B_Save1.PerformClick()
             Assert.Contains(d.Shown, Function(m) m.Equals("Name is Mandatory", StringComparison.OrdinalIgnoreCase))
-            MainWindow.PickersAsOnWindows(client)
             client.T_Name.Text = name
             client.T_Mobile.Text = "70" & Now.Ticks.ToString.Substring(10)
             client.B_Save1.PerformClick()
@@ -48,20 +47,18 @@ Public Class AccountsTests
         End Using
     End Sub
 
-    <Fact(Skip:="Mono's DateTimePicker: a Custom picker without CustomFormat rejects the date text the look-up sets (see report)")>
+    <Fact>
     Public Sub J11_Issue4_supplier_saved_then_read_back_through_the_look_up()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Supplier " & Guid.NewGuid().ToString("N").Substring(0, 6)
             Dim supplier As Frm_Accounts_Supplier_New = MainWindow.Opened(Sub() main.NewSupplierToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Supplier_New).Single()
-            MainWindow.PickersAsOnWindows(supplier)
             supplier.T_Name.Text = name
             supplier.T_Mobile.Text = "03123456"
             supplier.B_Save.PerformClick()
             Assert.Contains("Supplier successfully Saved", d.Shown)
             supplier.Dispose()
             supplier = MainWindow.Opened(Sub() main.NewSupplierToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Supplier_New).Single()
-            MainWindow.PickersAsOnWindows(supplier)
             supplier.T_Name.Text = name
             supplier.T_Mobile.Text = "03123456"
             supplier.B_Save.PerformClick()
@@ -86,7 +83,6 @@ Public Class AccountsTests
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 C360 " & Guid.NewGuid().ToString("N").Substring(0, 6)
             Dim client As Frm_Accounts_Client_New = MainWindow.Opened(Sub() main.NewClientToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Client_New).Single()
-            MainWindow.PickersAsOnWindows(client)
             client.T_Name.Text = name
             client.T_Mobile.Text = "71" & Now.Ticks.ToString.Substring(10)
             client.B_Save1.PerformClick()

@@ -38,7 +38,6 @@ Friend NotInheritable Class MainWindow
         form.T_User.Text = name
         form.T_Password.Text = password
         form.CB_Access_Right.Text = profile
-        MainWindow.PickersAsOnWindows(form)
         form.B_Save.PerformClick()
         Dialogs.Pump(100)
     End Sub
@@ -50,17 +49,6 @@ Friend NotInheritable Class MainWindow
         t.GetType().GetMethod("OnMouseClick", flags).Invoke(t, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
-    ''' <summary>
-    ''' Mono shows a Custom date picker that has no CustomFormat as empty text, where Windows shows the short date
-    ''' (Frm_LOGO sets it to dd MMM yyyy): give such pickers that format, so the forms save a date as on Windows.
-    ''' </summary>
-    Shared Sub PickersAsOnWindows(parent As Control)
-        For Each c As Control In parent.Controls
-            Dim p = TryCast(c, DateTimePicker)
-            If p IsNot Nothing AndAlso p.Format = DateTimePickerFormat.Custom AndAlso String.IsNullOrEmpty(p.CustomFormat) Then p.CustomFormat = "dd MMM yyyy"
-            MainWindow.PickersAsOnWindows(c)
-        Next
-    End Sub
 
     Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using con As New SqlConnection(ConfigurationManager.AppSettings.Get(0)), cmd As New SqlCommand(sql, con)

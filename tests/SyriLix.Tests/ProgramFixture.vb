@@ -33,6 +33,10 @@ Public Class ProgramFixture
         For Each png As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Shapes"))
             File.Copy(png, Path.Combine(shapes, Path.GetFileName(png)), True)
         Next
+        ' Mono takes the program's Windows paths (C:\Backoffice\...) as file names in the working folder: the gallery's
+        ' placeholder picture goes there under that name.
+        ' (cp: under MONO_IOMAP, File.Copy would turn the backslashes into folders, which Image.FromFile does not look in).
+        Process.Start(New ProcessStartInfo("cp", $"""{Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.jpg")}"" ""C:\Backoffice\Gallery\Empty.jpg""") With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
     Private Sub Start(name As String, port As String, arguments As String)

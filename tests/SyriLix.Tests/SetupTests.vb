@@ -34,7 +34,6 @@ Public Class SetupTests
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim vat As Frm_Setup_VAT_Exchange_Rate = MainWindow.Opened(Sub() main.MI_SETUP_Tax_Exchange_Rate.PerformClick()).OfType(Of Frm_Setup_VAT_Exchange_Rate).Single()
-            MainWindow.PickersAsOnWindows(vat)
             vat.B_Load.PerformClick()
             Assert.Contains(d.Shown, Function(m) m.Equals("Rate is Mandatory", StringComparison.OrdinalIgnoreCase))
             Dim before As Integer = CInt(MainWindow.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'"))
