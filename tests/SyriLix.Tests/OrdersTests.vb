@@ -223,9 +223,62 @@ Public Class OrdersTests
         RemoveHandler Application.ThreadException, h
     End Sub
 
+    ''' <summary>
+    ''' J42: Operations > Manufacturing Orders: a new order is started; gold is given to a worker on the giving form
+    ''' (line added, slip saved and shown); the order, found again by Search, lists the giving under the worker. Employee
+    ''' Work Logging saves an employee's weighed work with its picture and lists it for today.
+    ''' </summary>
     <Fact>
-    Public Sub J42_manufacturing_opens()
-        Opens(New Frm_Operations_Manufacturing)
+    Public Sub J42_manufacturing_order_giving_and_work_logging()
+        Login()
+        Dim worker As String = Unique("WORKER"), item As String = Unique("GOLD WIRE"), employee As String = Unique("EMP")
+        Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Manufacturing_Items (Description, Type, Delete_Flag) values (@p1, 'Gold', '0'); insert into Setup_Employee (Employee, Delete_Flag) values (@p2, '0')", worker, item, employee)
+        Dim description As String = Unique("BANGLE ORDER")
+        Using d As New Dialogs
+            Dim mo As New Frm_Operations_Manufacturing
+            Assert.Empty(OpenForm(mo))
+            Click(mo.B_New)
+            mo.T_Description.Text = description
+            mo.T_QTY.Text = "2"
+            Click(mo.B_Start_Order)
+            Dim moId As String = Scalar("select ID from Manufacturing where Description=@p0 and Status='Pending'", description).ToString
+            mo.CB_Worker_Details.Text = worker
+            mo.RB_Giving.Checked = True
+            Click(mo.B_Open_Form)
+            Dim giving As Frm_Operations_Manufacturing_Giving = Forms.Frm_Operations_Manufacturing_Giving
+            Dialogs.Pump()
+            giving.RB_Giving_Items.Checked = True
+            giving.CB_Description.Text = item
+            giving.RB_Other_Item.Checked = True
+            giving.T_Qty.Text = "1"
+            giving.T_Weight.Text = "12.5"
+            giving.T_Derived_Weight_18K.Text = "12.5"
+            Click(giving.B_Add)
+            Assert.Equal(12.5D, CDec(Scalar("select Weight from Manufacturing_Giving_Details where MO_ID=@p0 and Description=@p1", moId, item)))
+            Click(giving.B_Save_Print)
+            Dim slip As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Manufacturing_Giving_Slip")
+            slip.Close()
+            Click(mo.B_Search)
+            Dim row As DataGridViewRow = mo.DG_Products.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
+            row.Selected = True
+            Raise(mo, "DG_Products_CellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+            Assert.Equal(worker, mo.DG_Product_Details.Rows(0).Cells("worker").Value.ToString)
+            Assert.Equal("Giving", mo.DG_Product_Details.Rows(0).Cells("Type").Value.ToString)
+            mo.Close()
+
+            Dim log As New Frm_Operations_Employee_Work_Logging
+            Dim errs As List(Of String) = OpenForm(log)
+            Assert.True(errs.Count = 0, String.Join(vbLf, errs))
+            log.CB_Employee.Text = employee
+            log.T_Weight.Text = "3.75"
+            log.T_Remarks.Text = description
+            log.PB_Image.BackgroundImage = New Drawing.Bitmap(40, 30)
+            Click(log.B_Add)
+            Assert.Equal(3.75D, CDec(Scalar("select Weight from Employee_Work_Logging where Employee=@p0", employee)))
+            Assert.Contains(log.DG.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Remarks").Value.ToString = description)
+            log.Close()
+            Assert.Empty(d.Shown)
+        End Using
     End Sub
 
     <Fact>
