@@ -1,3 +1,5 @@
+Imports System.IO
+
 ''' <summary>
 ''' J37-J43, J50: repair/remodel, polish, setting, special, production, manufacturing, appraisal and gold purchase
 ''' orders. Each test opens the job's entry form as its menu does (behind the licence check, ADMIN logged in) and
@@ -12,6 +14,11 @@ Public Class OrdersTests
         Assert.IsType(Of Drawing.Printing.InvalidPrinterException)(ex.GetBaseException())
         Dialogs.Pump()
     End Sub
+
+    ''' <summary>Whether a report viewer shows the text in a cell of one of its grids.</summary>
+    Private Shared Function Shows(viewer As Control, text As String) As Boolean
+        Return viewer.Controls.Cast(Of Control).Any(Function(c) If(TypeOf c Is DataGridView, DirectCast(c, DataGridView).Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(x) text.Equals(x.Value))), Shows(c, text)))
+    End Function
 
     Private Shared Sub Opens(form As Form)
         Login()
@@ -281,9 +288,44 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with a stone line; Save and Print
+    ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
+    ''' the certificate exports to a PDF holding the appraisal.
+    ''' </summary>
     <Fact>
-    Public Sub J43_appraisal_opens()
-        Opens(New Frm_Operations_Appraisal)
+    Public Sub J43_appraisal_saved_and_certificate_printed()
+        Login()
+        Dim client As String = Unique("APPR CLIENT")
+        Dim cid As String = NewClient(client, "0")
+        Dim details As String = Unique("18K RING")
+        Using d As New Dialogs
+            Dim ap As Frm_Operations_Appraisal = Forms.Frm_Operations_Appraisal
+            Assert.Empty(OpenForm(ap))
+            Click(ap.BP_Load_Client)
+            PickInLookUp(client)
+            ap.T_Appraisal_Details.Text = details
+            ap.T_PRICE.Text = "1500"
+            ap.T_Weight_Gold.Text = "4.2"
+            Click(ap.B_Create_Appraisal)
+            Dim aid As String = Scalar("select ID from Appraisal_Main where C_ID=@p0", cid).ToString
+            Assert.Equal(1500D, CDec(Scalar("select Price from Appraisal_Main where ID=@p0", aid)))
+            ap.T_Carat.Text = "0.5"
+            ap.CB_Stone_Name.Text = "Diamond"
+            ap.T_Stones_Count.Text = "1"
+            Click(ap.B_Add)
+            Assert.Equal(1, CInt(Scalar("select count(*) from Appraisal_Details where A_ID=@p0", aid)))
+            Click(ap.B_Save_Print)
+            Assert.Equal("Valuation", Scalar("select Reference from Client_Statement where C_ID=@p0", cid).ToString)
+            Assert.Empty(d.Shown)
+            Dim cert As Frm_Print_Certificate_Dynamic = Application.OpenForms.OfType(Of Frm_Print_Certificate_Dynamic).Single()
+            Assert.True(Shows(cert.CrystalReportViewer1, details))
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "d3-cert-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+            Forms.Frm_Main.Invoice_Directory = dir
+            cert.Export_Invoice()
+            Assert.Contains(details, File.ReadAllText(Directory.GetFiles(dir, "Cert*.pdf").Single()))
+            cert.Close()
+        End Using
     End Sub
 
     <Fact>
