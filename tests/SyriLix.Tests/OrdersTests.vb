@@ -1,9 +1,9 @@
 Imports System.IO
 
 ''' <summary>
-''' J37-J43, J50: repair/remodel, polish, setting, special, production, manufacturing, appraisal and gold purchase
-''' orders. Each test opens the job's entry form as its menu does (behind the licence check, ADMIN logged in) and
-''' checks that it loads on the database without a message.
+''' J37-J43, J50: repair, polish, setting, special, production and manufacturing orders, appraisals and gold purchase.
+''' Each test does its job through the forms its menu opens (behind the licence check, ADMIN logged in; clients,
+''' suppliers and workers made with unique names) and checks the rows saved, the balances moved and what is shown.
 ''' </summary>
 <Collection("Program")>
 Public Class OrdersTests
@@ -20,6 +20,7 @@ Public Class OrdersTests
         Return viewer.Controls.Cast(Of Control).Any(Function(c) If(TypeOf c Is DataGridView, DirectCast(c, DataGridView).Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(x) text.Equals(x.Value))), Shows(c, text)))
     End Function
 
+    ''' <summary>The open-only case of a job whose full test waits for a database fix (db-issues).</summary>
     Private Shared Sub Opens(form As Form)
         Login()
         Using d As New Dialogs
@@ -31,6 +32,11 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
+    ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
+    ''' balance moved), and the order saved Finished with its selling total.
+    ''' </summary>
     <Fact>
     Public Sub J37_repair_order_saved_for_a_client_and_finished()
         Login()
@@ -328,8 +334,39 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J50: [GOLD PURCHASE]: 10 g of 18K bought from a client (line added, purchase saved): the purchase and its line
+    ''' are stored, the client's account is credited the total on a statement line, and the safe's 18K gold rises by
+    ''' the weight (new Funds row, fund statement line).
+    ''' </summary>
     <Fact>
-    Public Sub J50_gold_purchase_opens()
-        Opens(New Frm_Operations_Buy_Gold)
+    Public Sub J50_gold_purchase_saved_and_balances_moved()
+        Login()
+        Dim client As String = Unique("GP CLIENT")
+        Dim cid As String = NewClient(client, "0")
+        Dim safe18 As Decimal = CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc"))
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Gold_Purchase_Click_1")
+            Dialogs.Pump()
+            Dim bg As Frm_Operations_Buy_Gold = Forms.Frm_Operations_Buy_Gold
+            Click(bg.BP_utton2)
+            PickInLookUp(client)
+            Choose(bg.CB_Stock_Type, "18K")
+            bg.T_Description.Text = "broken chain"
+            bg.T_Weight.Text = "10"
+            bg.T_Buying_Price_Main.Text = "60"
+            Click(bg.B_Add)
+            Assert.Equal(10D, CDec(Scalar("select Weight from Gold_Purchase_Details where C_ID=@p0", cid)))
+            Dim total As Decimal = CDec(bg.T_Total_Buying_Price.Text)
+            Assert.True(total > 0)
+            Click(bg.B_Saveandclose)
+            Dim gp As Object = Scalar("select ID from Gold_Purchase where C_ID=@p0", cid)
+            Assert.Equal(CDec(gp), CDec(Scalar("select GP_ID from Gold_Purchase_Details where C_ID=@p0", cid)))
+            Assert.Equal(-total, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Assert.Equal(total, CDec(Scalar("select Credit from Client_Statement where C_ID=@p0", cid)))
+            Assert.Equal(safe18 + 10D, CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc")))
+            Assert.Equal(10D, CDec(Scalar("select Debit from Fund_Statement where Action='Gold Purchase' and Notes=@p0", gp.ToString)))
+            Assert.Empty(d.Shown)
+        End Using
     End Sub
 End Class
