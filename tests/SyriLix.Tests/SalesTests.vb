@@ -332,6 +332,60 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
+    ''' (entered negative), saved: the transaction holds both lines and its totals, and the client's money and gold balances
+    ''' move by them (30, 7.54), with a statement line.
+    ''' </summary>
+    <Fact>
+    Public Sub Wholesale_transaction_moves_the_client_balances()
+        Login()
+        Dim client As String = Unique("WHOLESALE CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", clientId) ' as Clients > New Client saves it
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim ws As Frm_Operations_WholeSale3 = Forms.Frm_Operations_WholeSale3
+            NoErrors(Sub() ws.Show())
+            Choose(ws.CB_Stock_Type, "18K")
+            ws.T_Weight.Text = "10"
+            ws.T_Labor.Text = "5"
+            ws.T_Description.Text = "Bangles"
+            ws.B_Add.PerformClick()
+            Assert.Equal({"Client Selection is mandatory"}, d.Shown)
+            d.Shown.Clear()
+            ws.BP_utton2.PerformClick()
+            Dialogs.Pump()
+            Forms.Frm_LookUp.T_LookUp.Text = client
+            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
+            PickInLookUp(client)
+            Assert.Equal(client, ws.T_Name.Text)
+            ws.T_Labor.Text = "5"
+            Assert.Equal(7.54D, CDec(ws.T_Weight_995.Text))
+            NoErrors(Sub() ws.B_Add.PerformClick())
+            ws.RB_Payment.Checked = True
+            Choose(ws.CB_Stock_Type, "Other")
+            ws.T_Unit_Price.Text = "20"
+            NoErrors(Sub() ws.B_Add.PerformClick())
+            Assert.Equal({-20D, 50D}, Table("select Total_Labor from WholeSale_Details where C_ID=@p0 and Delete_Flag='0' order by Total_Labor", clientId).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+            Assert.Equal(30D, CDec(ws.T_Total_Operation_Labor.Text))
+            NoErrors(Sub() ws.Button1.PerformClick())
+            Assert.Equal({"Are you sure you want to save ?"}, d.Shown)
+            Assert.False(ws.Visible)
+            Dim main As DataTable = Table("select ID, Total_Labor, Total_Weight from WholeSale_Main where C_ID=@p0", clientId)
+            Assert.Equal(1, main.Rows.Count)
+            Assert.Equal(30D, CDec(main.Rows(0)("Total_Labor")))
+            Assert.Equal(7.54D, CDec(main.Rows(0)("Total_Weight")))
+            Assert.Equal({"Payment", "Sales"}, Table("select Transaction_Type from WholeSale_Details where WS_ID=@p0 and Delete_Flag='0' order by Transaction_Type", main.Rows(0)("ID")).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString.Trim).ToArray())
+            Dim balances As DataRow = Table("select Account_Balance, Account_Balance_Gold from Clients where ID=@p0", clientId).Rows(0)
+            Assert.Equal(30D, CDec(balances("Account_Balance")))
+            Assert.Equal(7.54D, CDec(balances("Account_Balance_Gold")))
+            Assert.Equal(30D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Whole Sale Operation'", clientId)))
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).ToList()
+                f.Close()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
     ''' added (under 200, so Aramex charges 4 delivery: total 154), and the online orders list shows it with that total.
     ''' </summary>
