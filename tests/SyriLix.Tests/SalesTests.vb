@@ -332,6 +332,55 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J32: Create New Diamond (diamond sales sheet): a sold sheet needs the client; saved, its row is written and the A4
+    ''' sheet shows it; the same barcode a second time is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub Diamond_sales_sheet_saves_and_prints()
+        Login()
+        Dim barcode As String = Unique("DS").Replace(" ", "")
+        Using d As New Dialogs
+            Dim fill As Func(Of Frm_Operations_Diamonds_Sales_Simple_Form) =
+                Function()
+                    Dim f As Frm_Operations_Diamonds_Sales_Simple_Form = Forms.Frm_Operations_Diamonds_Sales_Simple_Form
+                    f.Receiver = "New"
+                    NoErrors(Sub() f.Show())
+                    f.T_Barcode.Text = barcode
+                    f.T_Description.Text = "Solitaire ring"
+                    f.T_Weight.Text = "3.2"
+                    f.T_Gold_Karat.Text = "18"
+                    f.T_Diamond_Weight.Text = "0.5"
+                    f.T_Price.Text = "2400"
+                    f.CB_Sold.Checked = True
+                    Return f
+                End Function
+            Dim sheet As Frm_Operations_Diamonds_Sales_Simple_Form = fill()
+            sheet.B_Save.PerformClick()
+            Assert.Equal({"Client Name is mandatory"}, d.Shown)
+            d.Shown.Clear()
+            sheet.T_Client_Name.Text = "Walk-in " & barcode
+            NoErrors(Sub() sheet.B_Save.PerformClick())
+            Assert.Empty(d.Shown)
+            Assert.False(sheet.Visible)
+            Dim row As DataRow = Table("select Client_Name, Price, Status, Delete_Flag from Diamonds_Sales_Template where Barcode=@p0", barcode).Rows.Cast(Of DataRow).Single()
+            Assert.Equal("Walk-in " & barcode, row("Client_Name").ToString)
+            Assert.Equal(2400D, CDec(row("Price")))
+            Assert.Equal("Sold", row("Status").ToString.Trim)
+            Dim print As Frm_Print_Diamonds_Sales_Template = Application.OpenForms.OfType(Of Frm_Print_Diamonds_Sales_Template).Single()
+            Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
+            Assert.Equal("*" & barcode & "*", grid.Rows(0).Cells("Barcode").Value.ToString)
+            print.Close()
+
+            sheet = fill()
+            sheet.T_Client_Name.Text = "Walk-in " & barcode
+            sheet.B_Save.PerformClick()
+            Assert.Equal({"Barcode Already Exist!"}, d.Shown)
+            Assert.Equal(1, CInt(Scalar("select count(*) from Diamonds_Sales_Template where Barcode=@p0", barcode)))
+            sheet.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
     ''' (entered negative), saved: the transaction holds both lines and its totals, and the client's money and gold balances
     ''' move by them (30, 7.54), with a statement line.
