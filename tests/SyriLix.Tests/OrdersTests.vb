@@ -123,9 +123,54 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J39: an open setting order of a client with one item taken in (rows as the client look-up and Add Item write
+    ''' them) is opened from the pending list of Settings > Setting Order; a second item is added (its tag goes to the
+    ''' print viewer); the first is completed with its charge, which puts it on the invoice; the invoice is generated:
+    ''' invoice row, client statement and balance; the order stays open while the second item is pending.
+    ''' </summary>
     <Fact>
-    Public Sub J39_setting_order_opens()
-        Opens(New Frm_Operations_Setting_Order)
+    Public Sub J39_setting_order_item_added_completed_and_invoiced()
+        Login()
+        Dim client As String = Unique("SET CLIENT")
+        Dim cid As String = NewClient(client, "50")
+        Dim oid As String = Scalar("select isnull(max(O_ID), 0) + 1 from Setting_Orders").ToString
+        Dim entry As String = CStr(Now)
+        Table("insert into Setting_Orders (O_ID, Entry_Date, C_ID, Status, Delete_Flag) values (@p0, @p1, @p2, 'Open', '0'); " &
+              "insert into Setting_Order_Items (O_ID, Entry_Date, Entry_Date_Time, C_ID, Description, Employee, Weight_Before, Weight_After, Weight_CT, Loss, Charge, Status, Qty_Used, Delete_Flag) " &
+              "values (@p0, @p1, @p1, @p2, 'Ring', 'ADMIN', 4, 0, 0, 0, 0, 'Pending', 0, '0')", oid, entry, cid)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Settings_Click")
+            Dialogs.Pump()
+            Dim so As Frm_Operations_Setting_Order = Forms.Frm_Operations_Setting_Order
+            Dim row As DataGridViewRow = so.DG_Orders.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
+            row.Selected = True
+            Raise(so, "DG_Orders_CellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+            Assert.Equal(client, so.T_Client_Name.Text)
+            so.CB_D_Item_Description.Text = "Pendant"
+            so.CB_D_Employee.Text = "ADMIN"
+            so.T_D_Weight_Before.Text = "2"
+            Click(so.B_Add_Item)
+            Dim tag As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders")
+            tag.Close()
+            Assert.Equal(2, CInt(Scalar("select count(*) from Setting_Order_Items where O_ID=@p0 and Status='Pending'", oid)))
+            Dim ring As DataGridViewRow = so.DG_Order_Items.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = "Ring")
+            ring.Selected = True
+            Raise(so, "DG_Order_Items_CellContentClick", New DataGridViewCellEventArgs(1, ring.Index))
+            so.CB_D_Status.Text = "Completed"
+            so.T_D_Weight_After.Text = "3.9"
+            so.T_D_Charge.Text = "25"
+            Click(so.B_Update_Item)
+            Assert.Equal("Completed", Scalar("select Status from Setting_Order_Items where O_ID=@p0 and Description='Ring'", oid).ToString)
+            Assert.Equal("25", so.T_Total.Text)
+            Click(so.B_Generate_Invoice)
+            Dim iid As Object = Scalar("select I_ID from Setting_Invoice_Details where O_ID=@p0 and Status='Billed'", oid)
+            Assert.Equal(25D, CDec(Scalar("select Total from Setting_Invoices where I_ID=@p0", iid)))
+            Assert.Equal(75D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Assert.Equal(25D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0", cid)))
+            Assert.Equal("Open", Scalar("select Status from Setting_Orders where O_ID=@p0", oid).ToString)
+            Assert.Equal({"Are you sure you want to Update the selected order item ?"}, d.Shown)
+        End Using
     End Sub
 
     ''' <summary>
