@@ -20,18 +20,6 @@ Public Class OrdersTests
         Return viewer.Controls.Cast(Of Control).Any(Function(c) If(TypeOf c Is DataGridView, DirectCast(c, DataGridView).Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(x) text.Equals(x.Value))), Shows(c, text)))
     End Function
 
-    ''' <summary>The open-only case of a job whose full test waits for a database fix (db-issues).</summary>
-    Private Shared Sub Opens(form As Form)
-        Login()
-        Using d As New Dialogs
-            form.Show()
-            Dialogs.Pump(500)
-            Assert.True(form.Visible)
-            Assert.Empty(d.Shown)
-            form.Hide()
-        End Using
-    End Sub
-
     ''' <summary>
     ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
@@ -411,7 +399,114 @@ Public Class OrdersTests
             Assert.Equal(total, CDec(Scalar("select Credit from Client_Statement where C_ID=@p0", cid)))
             Assert.Equal(safe18 + 10D, CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc")))
             Assert.Equal(10D, CDec(Scalar("select Debit from Fund_Statement where Action='Gold Purchase' and Notes=@p0", gp.ToString)))
+            Assert.False(bg.Visible)
             Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J37 rules: an order can't be created without a client (nothing stored), and an order with a pending line can't
+    ''' be saved Finished (refused, status stays Pending).
+    ''' </summary>
+    <Fact>
+    Public Sub J37_repair_order_refuses_no_client_and_finishing_with_a_pending_line()
+        Login()
+        Dim client As String = Unique("RO2 CLIENT"), supplier As String = Unique("RO2 SUPP")
+        Dim cid As String = NewClient(client, "0")
+        NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
+            ro.Show()
+            Dialogs.Pump()
+            Click(ro.B_New)
+            Dim ref As String = ro.T_Ref_Number.Text
+            Choose(ro.CB_Category, "Repair Order")
+            ro.CB_Warehouse.Text = "MAIN"
+            Click(ro.B_Create_Product)
+            Assert.Equal(0, CInt(Scalar("select count(*) from Product where Ref_Number=@p0", ref)))
+            Click(ro.BP_Load_Client)
+            PickInLookUp(client)
+            Click(ro.B_Create_Product)
+            Dim pid As String = Scalar("select ID from Product where Client_Id=@p0", cid).ToString
+            ro.CB_Type_Of_Service.Text = "Polish"
+            Click(ro.BP_Select)
+            PickInLookUp(supplier)
+            ro.CB_Product.Text = "Chain"
+            ro.T_Description.Text = "clean"
+            Click(ro.Button4)
+            ro.T_Cost_Price_Labor.Text = "5"
+            Choose(ro.CB_Product_Status, "Finished")
+            Click(ro.B_Save_Close)
+            Assert.Equal({"Client is mandatory", "Need to finish all pending order details before."}, d.Shown)
+            Assert.Equal("Pending", Scalar("select Status from Product where ID=@p0", pid).ToString)
+            ro.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J38 rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
+    ''' that part and leaves the rest pending.
+    ''' </summary>
+    <Fact>
+    Public Sub J38_polish_line_finalised_in_part_and_not_beyond_its_pending_quantity()
+        Login()
+        Dim client As String = Unique("POLISH2 CLIENT"), service As String = Unique("POLISH2")
+        Dim cid As String = NewClient(client, "0")
+        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, 7, '0', 'none.png'); select scope_identity()", service).ToString
+        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
+            Dialogs.Pump()
+            PickInLookUp(client)
+            Dim po As Frm_Operations_Polish_New = Forms.Frm_Operations_Polish_New
+            po.T_Item_Qty.Text = "3"
+            po.DG1.CurrentCell = po.DG1(2, 0)
+            Raise(po, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
+            For Each qty As String In {"5", "2"}
+                po.T_Item_Qty.Text = qty
+                po.DG_Pending_Orders.Rows(0).Selected = True
+                Raise(po, "DG_Pending_Orders_CellContentClick", New DataGridViewCellEventArgs(2, 0))
+            Next
+            Assert.Equal({"Selected Qty is greater than Pending Qty "}, d.Shown)
+            Dim pending As DataRow = Table("select Pending_Qty, Pending_Flag from Polish_Pending_Order where C_ID=@p0", cid).Rows(0)
+            Assert.Equal(1D, CDec(pending("Pending_Qty")))
+            Assert.Equal("1", pending("Pending_Flag").ToString.Trim)
+            Assert.Equal(14D, CDec(Scalar("select Total_Price from Polish_Order_Details where C_ID=@p0", cid)))
+            Assert.Equal("14", po.T_Total.Text)
+            po.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J50 rules: a line needs a client, a silver line needs a barcode, and a purchase with no line is not saved;
+    ''' nothing is stored and the client's balance stays.
+    ''' </summary>
+    <Fact>
+    Public Sub J50_gold_purchase_refuses_incomplete_lines_and_an_empty_purchase()
+        Login()
+        Dim client As String = Unique("GP2 CLIENT")
+        Dim cid As String = NewClient(client, "25")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Gold_Purchase_Click_1")
+            Dialogs.Pump()
+            Dim bg As Frm_Operations_Buy_Gold = Forms.Frm_Operations_Buy_Gold
+            Choose(bg.CB_Stock_Type, "18K")
+            bg.T_Description.Text = "ring"
+            bg.T_Weight.Text = "3"
+            bg.T_Buying_Price_Main.Text = "60"
+            Click(bg.B_Add)
+            Click(bg.BP_utton2)
+            PickInLookUp(client)
+            Choose(bg.CB_Stock_Type, "Silver")
+            bg.T_Barcode.Text = ""
+            Click(bg.B_Add)
+            Click(bg.B_Saveandclose)
+            Assert.Equal({"Client Selection is mandatory", "Barcode is mandatory", "You can't save if no items were added"}, d.Shown)
+            Assert.Equal(0, CInt(Scalar("select count(*) from Gold_Purchase_Details where C_ID=@p0", cid)))
+            Assert.Equal(0, CInt(Scalar("select count(*) from Gold_Purchase where C_ID=@p0", cid)))
+            Assert.Equal(25D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            bg.Close()
+            Dialogs.Pump()
         End Using
     End Sub
 End Class
