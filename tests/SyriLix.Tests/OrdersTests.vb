@@ -509,4 +509,50 @@ Public Class OrdersTests
             Dialogs.Pump()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J40 rule: saving a special order Finished charges the client the order's total (USD and gold, the default) on a
+    ''' statement line, and shows the invoice that fits its lines (pearl: the "other" layout) with the client.
+    ''' </summary>
+    <Fact>
+    Public Sub J40_special_order_finished_charges_the_client_and_shows_the_invoice()
+        Login()
+        Dim client As String = Unique("SO2 CLIENT"), supplier As String = Unique("SO2 SUPP")
+        Dim cid As String = NewClient(client, "10")
+        NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
+            so.Show()
+            Dialogs.Pump()
+            Click(so.B_New)
+            Dim ref As String = so.T_Ref_Number.Text
+            Click(so.BP_Load_Client)
+            PickInLookUp(client)
+            so.CB_Product.Text = "Necklace"
+            so.T_Description.Text = "pearl necklace"
+            so.T_QTY.Text = "1"
+            Click(so.B_Create_Product1)
+            Click(so.BP_utton2)
+            PickInLookUp(supplier)
+            so.CB_Type.Text = "Other"
+            Click(so.B_Add1)
+            so.DG_Product_Details.Rows(0).Selected = True
+            Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            so.T_O_Pearl.Text = "300"
+            so.T_O_Supplier_USD.Text = "200"
+            Click(so.Button9)
+            Choose(so.CB_Product_Status, "Finished")
+            Click(so.Button13)
+            Dim order As DataRow = Table("select Status, Total_USD from Special_Order where Ref_Number=@p0", ref).Rows(0)
+            Assert.Equal("Finished", order("Status").ToString)
+            Assert.Equal(300D, CDec(order("Total_USD")))
+            Assert.Equal(310D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Assert.Equal(300D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Special Order'", cid)))
+            Dim invoice As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_SO_M")
+            Assert.True(Shows(invoice.Controls.Find("CrystalReportViewer1", True).Single(), client))
+            invoice.Close()
+            Assert.Equal({"Are you sure you want to Update the Special_Order Entry ?", "Special Order successfully Updated"}, d.Shown)
+            so.Close()
+        End Using
+    End Sub
 End Class
