@@ -11,11 +11,20 @@ Public Class ProgramFixture
     Implements IDisposable
 
     Private ReadOnly servers As New List(Of Process)
-    Private ReadOnly root As String = AppDomain.CurrentDomain.BaseDirectory
+    Private root As String = AppDomain.CurrentDomain.BaseDirectory
     Public ReadOnly WorkFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "syrilix-tests-" & Guid.NewGuid().ToString("N"))).FullName
     Public ReadOnly MailFolder As String = Path.Combine(WorkFolder, "mail")
 
     Public Sub New()
+        Try
+            StartAll()
+        Catch
+            Dispose()
+            Throw
+        End Try
+    End Sub
+
+    Private Sub StartAll()
         While Not Directory.Exists(Path.Combine(root, "stubs", "SqlServer"))
             root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
         End While
@@ -48,6 +57,8 @@ Public Class ProgramFixture
             Try
                 Using client As New TcpClient("127.0.0.1", CInt(port))
                 End Using
+                ' A server already on that port (another run's) answers too; this one then has ended.
+                If server.WaitForExit(300) Then Throw New InvalidOperationException($"The {name} stand-in did not start: port {port} is taken.")
                 Exit Do
             Catch ex As SocketException
                 If server.HasExited OrElse (Now - started).TotalSeconds > 120 Then Throw New InvalidOperationException($"The {name} stand-in did not start.", ex)
