@@ -57,8 +57,9 @@ Public Class ProgramFixture
             Try
                 Using client As New TcpClient("127.0.0.1", CInt(port))
                 End Using
-                ' A server already on that port (another run's) answers too; this one then has ended.
-                If server.WaitForExit(300) Then Throw New InvalidOperationException($"The {name} stand-in did not start: port {port} is taken.")
+                ' A server already on that port (another run's) answers too; this one then has ended. The database must
+                ' be this run's own; another run's SMS gateway or mail server serves as well.
+                If server.WaitForExit(300) AndAlso name = "SqlServer" Then Throw New InvalidOperationException($"The {name} stand-in did not start: port {port} is taken.")
                 Exit Do
             Catch ex As SocketException
                 If server.HasExited OrElse (Now - started).TotalSeconds > 120 Then Throw New InvalidOperationException($"The {name} stand-in did not start.", ex)
