@@ -265,6 +265,7 @@ Public Class OrdersTests
             Assert.Equal(60D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
             Assert.Equal(60D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Production Order'", cid)))
             Assert.Equal({"Are you sure you want to Update the Production Order Entry ?", "Do you want to Print a production Receipt ?"}, d.Shown)
+            po.Close()
         End Using
         RemoveHandler Application.ThreadException, h
     End Sub
