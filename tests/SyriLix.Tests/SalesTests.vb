@@ -39,6 +39,15 @@ Friend Module SalesSteps
         RemoveHandler Application.ThreadException, h
         Assert.True(list.Count = 0, String.Join(vbLf, list))
     End Sub
+
+    ''' <summary>Intake leaves its purchase order open (hidden, unsaved): dropped, so that leaving the program later is not refused.</summary>
+    Public Function Intake(d As Dialogs, weight As String) As String
+        Dim barcode As String = IntakeGoldItem(d, weight, "10")
+        For Each po As Frm_Operations_Gold_Silver_PO In Application.OpenForms.OfType(Of Frm_Operations_Gold_Silver_PO).ToList()
+            po.Dispose()
+        Next
+        Return barcode
+    End Function
 End Module
 
 ''' <summary>J26-J36: sales orders and invoices, returns, quotations, consignment, layaway, simulation, wholesale, online orders.</summary>
@@ -52,7 +61,7 @@ Public Class SalesTests
         Dim client As String = Unique("SO CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs
-            Dim barcode As String = IntakeGoldItem(d, "3", "10")
+            Dim barcode As String = Intake(d, "3")
             SellForCash(d, client, barcode, True)
             Assert.Empty(d.Shown)
             Assert.Equal(1, CInt(Scalar("select count(*) from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
@@ -82,7 +91,7 @@ Public Class SalesTests
         Dim client As String = Unique("RET CLIENT")
         Dim clientId As String = NewClient(client, "0")
         Using d As New Dialogs
-            Dim barcode As String = IntakeGoldItem(d, "2", "10")
+            Dim barcode As String = Intake(d, "2")
             SellForCash(d, client, barcode, False)
             Dim balanceBefore As Decimal = CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId))
             Dim price As Decimal = CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", barcode))
@@ -144,7 +153,7 @@ Public Class SalesTests
         Dim client As String = Unique("QUOTE CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim barcode As String = IntakeGoldItem(d, "4", "10")
+            Dim barcode As String = Intake(d, "4")
             d.Shown.Clear()
             Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
             qo.Receiver = "New Order"
@@ -200,7 +209,7 @@ Public Class SalesTests
         Dim client As String = Unique("MEMO CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim barcode As String = IntakeGoldItem(d, "5", "10")
+            Dim barcode As String = Intake(d, "5")
             ' The category as Setup > Category saves it: no VAT, tax not on net profit (the shared helper leaves them NULL).
             Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", barcode)
             d.Shown.Clear()
