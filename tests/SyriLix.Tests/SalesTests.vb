@@ -445,7 +445,8 @@ Public Class SalesTests
 
     ''' <summary>
     ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
-    ''' added (under 200, so Aramex charges 4 delivery: total 154), and the online orders list shows it with that total.
+    ''' added (under 200, so Aramex charges 4 delivery: total 154), then one of 60 (from 200 on, delivery is free: 210), and
+    ''' the online orders list shows the order with that total.
     ''' </summary>
     <Fact>
     Public Sub Online_order_saved_with_delivery_and_listed()
@@ -478,6 +479,12 @@ Public Class SalesTests
             Assert.Equal("Custom pendant", oo.DG.Rows(0).Cells("Description").Value.ToString)
             Assert.Equal(154D, CDec(oo.T_Total.Text))
             Assert.Equal(154D, CDec(Scalar("select Total from Online_Order_Main where ID=@p0", order)))
+            Choose(oo.CB_Type, "New")
+            oo.T_Description.Text = "Chain"
+            oo.T_Price.Text = "60"
+            NoErrors(Sub() oo.B_Add.PerformClick())
+            Assert.Equal("0", oo.T_Delivery_Charge.Text)
+            Assert.Equal(210D, CDec(Scalar("select Total from Online_Order_Main where ID=@p0", order)))
             oo.Close()
 
             lk.T_Order_Number.Text = order
@@ -486,7 +493,7 @@ Public Class SalesTests
             Assert.Single(listed)
             Assert.Equal(client, listed(0).Cells("Name").Value.ToString)
             Assert.Equal("Aramex", listed(0).Cells("Delivery_Company").Value.ToString)
-            Assert.Equal(154D, CDec(listed(0).Cells("Total").Value))
+            Assert.Equal(210D, CDec(listed(0).Cells("Total").Value))
             lk.Close()
             Assert.Single(d.Shown)
         End Using
