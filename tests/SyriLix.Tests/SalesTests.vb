@@ -290,8 +290,9 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J31: Sales Simulation prices a piece from the rates set in its setup form (gold grams x rate, labour hours x rate, less
-    ''' the discount) and saves it for the client; without a client no simulation starts, without a total none is saved.
+    ''' J31: Sales Simulation prices a piece from the rates set in its setup forms (gold grams x rate, labour hours x rate,
+    ''' stones x carats x the price of the stone's carat range, less the discount) and saves it for the client; without a
+    ''' client no simulation starts, without a total none is saved.
     ''' </summary>
     <Fact>
     Public Sub Sales_simulation_prices_and_saves_a_piece()
@@ -306,6 +307,18 @@ Public Class SalesTests
             setup.B_SAVE.PerformClick()
             setup.Close()
             Assert.Equal({"Updated Successfully"}, d.Shown)
+            d.Shown.Clear()
+
+            Dim stone As String = Unique("RUBY")
+            Dim stones As Frm_Setup_Sales_Simulation_Stone_Prices = Forms.Frm_Setup_Sales_Simulation_Stone_Prices
+            NoErrors(Sub() stones.Show())
+            stones.T_Stone_Name.Text = stone
+            For r As Integer = 1 To 13
+                stones.Controls.Find("T_Range" & r, True).Single().Text = If(r = 2, "500", "900")
+            Next
+            stones.Button1.PerformClick()
+            stones.Close()
+            Assert.Equal({"Entry successfully Saved"}, d.Shown)
             d.Shown.Clear()
 
             Dim sim As Frm_Operations_Sales_Simulation = Forms.Frm_Operations_Sales_Simulation
@@ -328,15 +341,22 @@ Public Class SalesTests
             sim.T_Labor_Hours.Text = "3"
             Assert.Equal(120D, CDec(sim.T_Gold_Total_Price.Text))
             Assert.Equal(195D, CDec(sim.T_FP_Total_Price.Text))
+            Choose(sim.CB_Stone_Type, stone)
+            sim.T_NStones.Text = "2"
+            sim.T_Carat.Text = "0.3"
+            Assert.Equal(500D, CDec(sim.T_Price_Per_Carat.Text))
+            NoErrors(Sub() sim.B_ADD.PerformClick())
+            Assert.Equal(300D, CDec(sim.T_Total_Stone_Price.Text))
+            Assert.Equal(495D, CDec(sim.T_FP_Total_Price.Text))
             sim.T_FP_Discount.Text = "10"
-            Assert.Equal(175.5D, CDec(sim.T_FP_Grand_Total.Text))
+            Assert.Equal(445.5D, CDec(sim.T_FP_Grand_Total.Text))
             NoErrors(Sub() sim.B_SAVE.PerformClick())
             Assert.Equal({"Successfully Saved"}, d.Shown)
             Dim row As DataTable = Table("select C_ID, Gold_14YG_Price, Labor_Price, FP_Grand_Total from Sales_Simulation where C_ID=@p0 and Delete_Flag='0'", clientId)
             Assert.Equal(1, row.Rows.Count)
             Assert.Equal(120D, CDec(row.Rows(0)("Gold_14YG_Price")))
             Assert.Equal(75D, CDec(row.Rows(0)("Labor_Price")))
-            Assert.Equal(175.5D, CDec(row.Rows(0)("FP_Grand_Total")))
+            Assert.Equal(445.5D, CDec(row.Rows(0)("FP_Grand_Total")))
         End Using
     End Sub
 
