@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Shared step of the sales tests: a sale through Sales New, which the return job starts from.</summary>
+''' <summary>Shared steps of the sales tests: a sale through Sales New (the return job starts from it), a stock intake, error capture.</summary>
 Friend Module SalesSteps
     ''' <summary>Sells the item to the client for cash through Sales New (client from the look-up, barcode search, line click, Cash).</summary>
     Public Sub SellForCash(d As Dialogs, client As String, barcode As String, printA4 As Boolean)
