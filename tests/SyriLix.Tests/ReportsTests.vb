@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 
 ''' <summary>
 ''' J45-J47, J49, J51, J53-J57 and issue 9: vouchers, statements, purchases, adjustments, day management, payroll,
@@ -284,6 +282,35 @@ Public Class ReportsTests
         Dim logged As String = File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text))
         Assert.Contains(vbTab & "96170123456" & vbTab, logged)
         Assert.Equal("Delivered", Scalar("select Status from Bulk_SMS_Details where SMS_Body=@p0", text).ToString)
+    End Sub
+
+    ''' <summary>
+    ''' J56: an e-mail sent from Send Email to the clients of a group goes through the configured SMTP server (the
+    ''' stand-in) and is logged as sent.
+    ''' </summary>
+    <Fact>
+    Public Sub J56_group_email_reaches_the_smtp_server()
+        Login()
+        Dim group As String = Unique("MAIL GROUP")
+        Table("insert into Setup_Group (Groups, Delete_Flag) values (@p0, '0')", group)
+        Dim address As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Groups=@p1, Email=@p2 where ID=@p0", NewClient(Unique("MAIL CLIENT"), "0"), group, address)
+        Dim subject As String = Unique("New collection")
+        Using d As New Dialogs
+            Dim mail As New Frm_Bulk_Email
+            mail.Show()
+            Dialogs.Pump()
+            mail.CB_Group.Text = group
+            Dialogs.Pump()
+            Assert.Equal("1", mail.T_TOTAL_CLIENTS.Text)
+            mail.T_EMAIL_SUBJECT.Text = subject
+            mail.T_EMAIL_Body.Text = "Come and see it."
+            Click(mail.B_Send)
+            Assert.Equal({"Email Sending in progress...Please wait until page is closed"}, d.Shown.ToArray())
+        End Using
+        Assert.Equal("Mail Sent", Scalar("select Status from Email_Logging where Subject=@p0 and Email_To=@p1", subject, address).ToString)
+        Dim sent As String = Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)).Single(Function(t) t.Contains(subject))
+        Assert.Contains(address, sent)
     End Sub
 
     ''' <summary>J57: the Rappaport service has no stand-in; the price display opens.</summary>
