@@ -6,7 +6,7 @@ Partial Class Frm_VELTENIX_APP_Maintenance
     ''' website-integration fields and the default production module directly from VELTENIX_Config. This
     ''' method only fills controls and writes nothing back.
     ''' </summary>
-    Private Sub FAT_Users_Load(sender As Object, e As EventArgs)
+    Private Sub FAT_Users_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)

@@ -6,7 +6,7 @@ Partial Public Class Frm_Setup_Exchange_Rates
         Me.Close()
     End Sub
 
-    Private Sub Frm_Setup_Exchange_Rate_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Setup_Exchange_Rate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         Cls_Other_Functions.ApplyHoverTranslations(Me)

@@ -192,7 +192,7 @@ Partial Public Class Frm_Setup_Profile_Access_Details
         Load_Profile()
     End Sub
 
-    Private Sub Frm_Setup_Profile_Access_Details_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Setup_Profile_Access_Details_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, My.Forms.Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         Cls_Other_Functions.ApplyHoverTranslations(Me)

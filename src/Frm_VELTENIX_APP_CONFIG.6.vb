@@ -6,7 +6,7 @@ Partial Class Frm_VELTENIX_APP_CONFIG
     ''' It only reads those settings and changes none of them, and the database is touched only by
     ''' the warehouse query at the end.
     ''' </summary>
-    Private Sub Frm_VELTENIX_APP_CONFIG_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_VELTENIX_APP_CONFIG_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The language is switched before layout and hover texts are applied, so both run against
         ' controls that already carry the chosen language.
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)

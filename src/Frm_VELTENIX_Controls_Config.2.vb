@@ -9,7 +9,7 @@ Partial Public Class Frm_VELTENIX_Controls_Config
     ''' Every switch is loaded from the running settings in Frm_Main, not read from the database, so
     ''' the screen shows whatever those values held when it opened.
     ''' </summary>
-    Private Sub Frm_VELTENIX_Controls_Config_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_VELTENIX_Controls_Config_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
 
         ControlCustomizer.LayoutConfigFromMain(Me)
