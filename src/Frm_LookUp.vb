@@ -86,7 +86,7 @@ Partial Public Class Frm_LookUp
                     End If
                     ' DTP_DOB.Text is parsed with the current culture. Empty text resets the
                     ' picker, and text that does not parse throws.
-                    Frm_Accounts_Client_New.DTP_DOB.Text = Format(DG.Item(15, DG.SelectedRows.Item(0).Index).Value, "d")
+                    Frm_Accounts_Client_New.DTP_DOB.Text = String.Format("{0:d}", DG.Item(15, DG.SelectedRows.Item(0).Index).Value)
 
                     Frm_Accounts_Client_New.T_Ring_Size.Text = DG.Item(16, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Accounts_Client_New.File_Name = DG.Item(18, DG.SelectedRows.Item(0).Index).Value.ToString
@@ -1150,7 +1150,7 @@ Partial Public Class Frm_LookUp
                     Frm_Accounts_Supplier_New.T_Address.Text = DG.Item(9, DG.SelectedRows.Item(0).Index).Value.ToString
                     ' Parsed by the picker in the same way as DTP_DOB in the client profile
                     ' branch.
-                    Frm_Accounts_Supplier_New.DTP_Active_Date.Text = Format(DG.Item(10, DG.SelectedRows.Item(0).Index).Value, "d")
+                    Frm_Accounts_Supplier_New.DTP_Active_Date.Text = String.Format("{0:d}", DG.Item(10, DG.SelectedRows.Item(0).Index).Value)
                     Frm_Accounts_Supplier_New.T_Remarks.Text = DG.Item(11, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Accounts_Supplier_New.Default_Currency = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString()
                     Frm_Accounts_Supplier_New.C_ID = ds.Rows(DG.SelectedRows.Item(0).Index)("C_ID").ToString()
@@ -1193,7 +1193,7 @@ Partial Public Class Frm_LookUp
                     Frm_Accounts_Other_New.T_Mobile.Text = DG.Item(6, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Accounts_Other_New.T_EMAIL.Text = DG.Item(7, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Accounts_Other_New.T_Address.Text = DG.Item(8, DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Accounts_Other_New.DTP_Active_Date.Text = Format(DG.Item(9, DG.SelectedRows.Item(0).Index).Value, "d")
+                    Frm_Accounts_Other_New.DTP_Active_Date.Text = String.Format("{0:d}", DG.Item(9, DG.SelectedRows.Item(0).Index).Value)
                     Frm_Accounts_Other_New.T_Remarks.Text = DG.Item(10, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Accounts_Other_New.Default_Currency = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString()
                     ' Same currency rule as the supplier profile: any value but exact "Primary"
