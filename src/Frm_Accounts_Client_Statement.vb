@@ -269,7 +269,7 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
                     Frm_Accounts_Client_Receipt_Voucher_995.RECEIVER = "PRINT"
 
                     Frm_Accounts_Client_Receipt_Voucher_995.T_Receipt_Number.Text = DG_TEMP(1, 0).Value.ToString
-                    Frm_Accounts_Client_Receipt_Voucher_995.DTP_Entry_Date.Text = DG_TEMP(2, 0).Value.ToString
+                    Frm_Accounts_Client_Receipt_Voucher_995.DTP_Entry_Date.Text = String.Format("{0:d}", DG_TEMP(2, 0).Value)
                     Frm_Accounts_Client_Receipt_Voucher_995.T_Client_NAME.Text = DG_TEMP(3, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher_995.T_C_ID.Text = DG_TEMP(4, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher_995.Mobile = DG_TEMP(5, 0).Value.ToString
@@ -282,7 +282,7 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
                     Frm_Accounts_Client_Receipt_Voucher.RECEIVER = "PRINT"
 
                     Frm_Accounts_Client_Receipt_Voucher.T_Receipt_Number.Text = DG_TEMP(1, 0).Value.ToString
-                    Frm_Accounts_Client_Receipt_Voucher.DTP_Entry_Date.Text = DG_TEMP(2, 0).Value.ToString
+                    Frm_Accounts_Client_Receipt_Voucher.DTP_Entry_Date.Text = String.Format("{0:d}", DG_TEMP(2, 0).Value)
                     Frm_Accounts_Client_Receipt_Voucher.T_Client_NAME.Text = DG_TEMP(3, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher.T_C_ID.Text = DG_TEMP(4, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher.Mobile = DG_TEMP(5, 0).Value.ToString

@@ -453,7 +453,7 @@ GROUP BY
             End If
 
 
-            Frm_Accounts_Client_New.DTP_DOB.Text = DG_TEMP.Item(15, 0).Value.ToString()
+            Frm_Accounts_Client_New.DTP_DOB.Text = String.Format("{0:d}", DG_TEMP.Item(15, 0).Value)
             Frm_Accounts_Client_New.T_Ring_Size.Text = DG_TEMP.Item(16, 0).Value.ToString()
             Frm_Accounts_Client_New.File_Name = DG_TEMP.Item(18, 0).Value.ToString()
             Frm_Accounts_Client_New.Directory = DG_TEMP.Item(19, 0).Value.ToString()

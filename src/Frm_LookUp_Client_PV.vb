@@ -46,7 +46,7 @@ Public Class Frm_LookUp_Client_PV
                     ' Index 0 is the designer's SELECT button column, so the query's columns start
                     ' at 1 in SELECT-list order.
                     Frm_Accounts_Client_Payment_Voucher.T_Receipt_Number.Text = .Item(1, .SelectedRows(0).Index).Value.ToString
-                    Frm_Accounts_Client_Payment_Voucher.DTP_Entry_Date.Text = .Item(2, .SelectedRows(0).Index).Value.ToString
+                    Frm_Accounts_Client_Payment_Voucher.DTP_Entry_Date.Text = String.Format("{0:d}", .Item(2, .SelectedRows(0).Index).Value)
                     Frm_Accounts_Client_Payment_Voucher.T_NAME.Text = .Item(3, .SelectedRows(0).Index).Value.ToString
                     Frm_Accounts_Client_Payment_Voucher.T_C_ID.Text = .Item(4, .SelectedRows(0).Index).Value.ToString
                     Frm_Accounts_Client_Payment_Voucher.Mobile = .Item(5, .SelectedRows(0).Index).Value.ToString

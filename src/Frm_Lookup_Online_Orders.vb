@@ -33,7 +33,7 @@ Public Class Frm_Lookup_Online_Orders
         Frm_Operations_Online_Order.CB_Source.Text = DG.Item("Source", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.CB_PackageColor.Text = DG.Item("Package_Color", DG.SelectedRows(0).Index).Value.ToString
 
-        Frm_Operations_Online_Order.DTP_Date.Text = DG.Item("Date", DG.SelectedRows(0).Index).Value.ToString
+        Frm_Operations_Online_Order.DTP_Date.Text = String.Format("{0:d}", DG.Item("Date", DG.SelectedRows(0).Index).Value)
         Frm_Operations_Online_Order.C_ID = DG.Item("C_ID", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.T_Website_Order_ID.Text = DG.Item("Website_Order_Number", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.T_Other1.Text = DG.Item("Other1", DG.SelectedRows(0).Index).Value.ToString

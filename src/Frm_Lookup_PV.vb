@@ -57,7 +57,7 @@ Public Class Frm_Lookup_PV
                     ' Column 0 is the SELECT button column, so bound data starts at index 1 in
                     ' query order: 1 PAYMENT#, 2 DATE, 3 NAME, 4 ID, and so on.
                     Frm_Accounts_Supplier_Payment.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                    Frm_Accounts_Supplier_Payment.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                    Frm_Accounts_Supplier_Payment.DTP_Entry_Date.Text = String.Format("{0:d}", DG.Item(2, DG.SelectedRows(0).Index).Value)
                     Frm_Accounts_Supplier_Payment.T_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                     Frm_Accounts_Supplier_Payment.T_S_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                     Frm_Accounts_Supplier_Payment.Mobile = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString
@@ -72,7 +72,7 @@ Public Class Frm_Lookup_PV
                 ElseIf Type = "Expense" Then
                     Frm_Accounts_Other_Payment.RECEIVER = "PRINT"
                     Frm_Accounts_Other_Payment.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                    Frm_Accounts_Other_Payment.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                    Frm_Accounts_Other_Payment.DTP_Entry_Date.Text = String.Format("{0:d}", DG.Item(2, DG.SelectedRows(0).Index).Value)
                     Frm_Accounts_Other_Payment.T_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                     Frm_Accounts_Other_Payment.T_S_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                     Frm_Accounts_Other_Payment.Mobile = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString

@@ -44,7 +44,7 @@ Public Class Frm_Lookup_RV
             If Frm_Main.Client995.Trim = "1" Then
                 Frm_Accounts_Client_Receipt_Voucher_995.RECEIVER = "PRINT"
                 Frm_Accounts_Client_Receipt_Voucher_995.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                Frm_Accounts_Client_Receipt_Voucher_995.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                Frm_Accounts_Client_Receipt_Voucher_995.DTP_Entry_Date.Text = String.Format("{0:d}", DG.Item(2, DG.SelectedRows(0).Index).Value)
                 Frm_Accounts_Client_Receipt_Voucher_995.T_Client_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Client_Receipt_Voucher_995.T_C_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Client_Receipt_Voucher_995.Mobile = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString
@@ -57,7 +57,7 @@ Public Class Frm_Lookup_RV
             Else
                 Frm_Accounts_Client_Receipt_Voucher.RECEIVER = "PRINT"
                 Frm_Accounts_Client_Receipt_Voucher.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                Frm_Accounts_Client_Receipt_Voucher.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                Frm_Accounts_Client_Receipt_Voucher.DTP_Entry_Date.Text = String.Format("{0:d}", DG.Item(2, DG.SelectedRows(0).Index).Value)
                 Frm_Accounts_Client_Receipt_Voucher.T_Client_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Client_Receipt_Voucher.T_C_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Client_Receipt_Voucher.Mobile = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString

@@ -172,7 +172,7 @@ order by ID asc
                 T_Password.Text = dt.Rows(0).ItemArray(1).ToString
                 T_Password.Text = Security1.decryptString(T_Password.Text)
                 T_Code.Text = dt.Rows(0).ItemArray(2).ToString
-                DTP_Active_Date.Text = dt.Rows(0).ItemArray(3).ToString
+                DTP_Active_Date.Text = String.Format("{0:d}", dt.Rows(0).ItemArray(3))
                 CB_Access_Right.Text = dt.Rows(0).ItemArray(4).ToString
                 T_Phone_Number.Text = dt.Rows(0).ItemArray(5).ToString
                 T_Annual_Leaves.Text = dt.Rows(0).ItemArray(7).ToString
@@ -183,7 +183,7 @@ order by ID asc
                 CB_Warehouse.Text = dt.Rows(0)("Warehouse").ToString
                 T_First_Name.Text = dt.Rows(0)("First_Name").ToString
                 T_Last_Name.Text = dt.Rows(0)("Last_Name").ToString
-                DTP_DOB.Text = dt.Rows(0)("DOB").ToString
+                DTP_DOB.Text = String.Format("{0:d}", dt.Rows(0)("DOB"))
                 T_SSN.Text = dt.Rows(0)("SSN").ToString
                 T_Job_Title.Text = dt.Rows(0)("Job_Title").ToString
                 T_Phone_Number.Text = dt.Rows(0)("Phone_Number").ToString

@@ -77,7 +77,7 @@ Public Class Frm_Operations_Appraisal
             CB_Appraisal_Remarks.Text = dt.Rows(0)("Appraisal_Remarks").ToString
             T_Weight_Gold.Text = dt.Rows(0)("Weight_Gold").ToString
             T_PRICE.Text = dt.Rows(0)("Price").ToString
-            DTP_Appraisal_Date.Text = dt.Rows(0)("Entry_Date").ToString
+            DTP_Appraisal_Date.Text = String.Format("{0:d}", dt.Rows(0)("Entry_Date"))
             Try
                 ' A NULL Image_DB fails the Byte() cast. The Catch then shows no picture, so a
                 ' missing photo does not stop the form from loading.

@@ -539,7 +539,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
                 Frm_Accounts_Client_New.CB_Bday_Flag.Checked = False
             End If
 
-            Frm_Accounts_Client_New.DTP_DOB.Text = DG.Item(15, 0).Value.ToString
+            Frm_Accounts_Client_New.DTP_DOB.Text = String.Format("{0:d}", DG.Item(15, 0).Value)
             Frm_Accounts_Client_New.T_Ring_Size.Text = DG.Item(16, 0).Value.ToString
 
             Frm_Accounts_Client_New.File_Name = DG.Item(18, 0).Value.ToString

@@ -55,7 +55,7 @@ Public Class Frm_Operations_Instalment_Orders
         T_Amount.Text = DG_Temp.Item(3, 0).Value.ToString
         T_Description.Text = DG_Temp.Item(4, 0).Value.ToString
         CB_Status.Text = DG_Temp.Item(5, 0).Value.ToString
-        DTP_Start_Date.Text = DG_Temp.Item(6, 0).Value.ToString
+        DTP_Start_Date.Text = String.Format("{0:d}", DG_Temp.Item(6, 0).Value)
         C_ID = DG_Temp.Item(7, 0).Value.ToString
         L_Paid_Amount.Text = "Paid Amount : $" & DG_Temp.Item(8, 0).Value.ToString
 

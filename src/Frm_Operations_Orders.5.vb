@@ -202,7 +202,7 @@ Partial Public Class Frm_Operations_Orders
         Entry_Date = DG_Temp(9, 0).Value.ToString
         Email = DG_Temp(10, 0).Value.ToString
         T_Serial_Number.Text = DG_Temp(11, 0).Value.ToString
-        DTP_Expected_Delivery_Date.Text = DG_Temp(12, 0).Value.ToString
+        DTP_Expected_Delivery_Date.Text = String.Format("{0:d}", DG_Temp(12, 0).Value)
         If T_Total_Cost_Price.Text = "" Then T_Total_Cost_Price.Text = "0"
         T_Client_Name.Text = DG_Temp(14, 0).Value.ToString
         Address = DG_Temp(15, 0).Value.ToString

@@ -472,7 +472,7 @@ Partial Public Class Frm_Operations_Production_Order
         T_Ref_Number.Text = Barcode_Ref_Number
 
         i = i + 1
-        DTP_Expected_Delivery_Date.Text = DG_Temp.Item(i + 1, 0).Value.ToString
+        DTP_Expected_Delivery_Date.Text = String.Format("{0:d}", DG_Temp.Item(i + 1, 0).Value)
         CB_Collection.Text = DG_Temp.Item("Collection", 0).Value.ToString
 
         Existing_Ref = "1"

@@ -79,7 +79,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         Else
             Frm_Accounts_Client_New.CB_Bday_Flag.Checked = False
         End If
-        Frm_Accounts_Client_New.DTP_DOB.Text = DG.Item(15, 0).Value.ToString
+        Frm_Accounts_Client_New.DTP_DOB.Text = String.Format("{0:d}", DG.Item(15, 0).Value)
         Frm_Accounts_Client_New.T_Ring_Size.Text = DG.Item(16, 0).Value.ToString
         Frm_Accounts_Client_New.File_Name = DG.Item(18, 0).Value.ToString
         Frm_Accounts_Client_New.Directory = DG.Item(19, 0).Value.ToString

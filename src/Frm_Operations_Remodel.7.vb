@@ -41,7 +41,7 @@ Partial Public Class Frm_Operations_Remodel
         Entry_Date = DG_Temp.Item(9, 0).Value.ToString
         Email = DG_Temp.Item(10, 0).Value.ToString
         T_Serial_Number.Text = DG_Temp.Item(11, 0).Value.ToString
-        DTP_Expected_Delivery_Date.Text = DG_Temp.Item(12, 0).Value.ToString
+        DTP_Expected_Delivery_Date.Text = String.Format("{0:d}", DG_Temp.Item(12, 0).Value)
         ' An empty cost is shown as "0", so later numeric reads of this box don't see a blank.
         If T_Total_Cost_Price.Text = "" Then T_Total_Cost_Price.Text = "0"
         T_Client_Name.Text = DG_Temp.Item(14, 0).Value.ToString

@@ -109,7 +109,7 @@ Partial Public Class Frm_Operations_Repair_Order
         Instagram = DG_Temp.Item("Instagram", 0).Value.ToString
         Reference = DG_Temp.Item("Reference", 0).Value.ToString
         CB_Category.Text = DG_Temp.Item(20, 0).Value.ToString
-        DTP_Expected_Delivery_Date.Text = DG_Temp.Item(21, 0).Value.ToString
+        DTP_Expected_Delivery_Date.Text = String.Format("{0:d}", DG_Temp.Item(21, 0).Value)
         T_ORDER_REMARKS.Text = DG_Temp.Item("Order_Remarks", 0).Value.ToString
         T_Deposit.Text = DG_Temp.Item("DownPayment", 0).Value.ToString
         T_External_Ref_Number.Text = DG_Temp.Item("External_Ref_Number", 0).Value.ToString

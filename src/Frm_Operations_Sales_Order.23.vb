@@ -77,7 +77,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 Frm_Accounts_Client_New.CB_Bday_Flag.Checked = False
             End If
 
-            Frm_Accounts_Client_New.DTP_DOB.Text = DG(15, 0).Value.ToString
+            Frm_Accounts_Client_New.DTP_DOB.Text = String.Format("{0:d}", DG(15, 0).Value)
             Frm_Accounts_Client_New.T_Ring_Size.Text = DG(16, 0).Value.ToString
             Frm_Accounts_Client_New.File_Name = DG(18, 0).Value.ToString
             Frm_Accounts_Client_New.Directory = DG(19, 0).Value.ToString

@@ -349,8 +349,8 @@ Public Class Frm_Operations_Torrinia_Online_Integration
         End If
         T_Name.Text = DG("Name", DG.SelectedRows(0).Index).Value.ToString()
         T_Order_Number.Text = DG("Order#", DG.SelectedRows(0).Index).Value.ToString()
-        DTP_Entry.Text = DG("Entry_Date", DG.SelectedRows(0).Index).Value.ToString()
-        DTP_Deadline.Text = DG("Deadline_Date", DG.SelectedRows(0).Index).Value.ToString()
+        DTP_Entry.Text = String.Format("{0:d}", DG("Entry_Date", DG.SelectedRows(0).Index).Value)
+        DTP_Deadline.Text = String.Format("{0:d}", DG("Deadline_Date", DG.SelectedRows(0).Index).Value)
         T_CATEGORY.Text = DG("Category", DG.SelectedRows(0).Index).Value.ToString()
         T_QTY.Text = DG("Quantity", DG.SelectedRows(0).Index).Value.ToString()
         T_COLLECTION.Text = DG("Collection", DG.SelectedRows(0).Index).Value.ToString()

@@ -24,7 +24,7 @@ Public Class Frm_Pending_Orders
         ' The connection string is the first appSettings entry, so the order of entries matters.
         con.ConnectionString = ConfigurationManager.AppSettings.Get(0)
         ' The default range starts ten days back. It only applies once ALL DATES is unchecked.
-        DTP_From.Text = Today.AddDays(-10).Day & "-" & Today.AddDays(-10).Month & "-" & Today.AddDays(-10).Year
+        DTP_From.Value = Today.AddDays(-10)
         sql = " select Employee FROM Setup_Employee where delete_Flag='0' order by employee asc "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)

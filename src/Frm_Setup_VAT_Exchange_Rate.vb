@@ -152,7 +152,7 @@ Public Class Frm_Setup_VAT_Exchange_Rate
         con = New SqlConnection
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
 
-        DTP_S_From.Text = "01-Jan-2000"
+        DTP_S_From.Value = #1/1/2000#
         Call Load_Grid()
 
     End Sub
