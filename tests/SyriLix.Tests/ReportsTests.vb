@@ -162,18 +162,26 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J51: End Of Day from the main window's day menu closes the open day and records its summary; Start Day then
-    ''' opens today as a new day (the tests after it work in that day); the daily transactions form opens on it.
+    ''' J51: End Of Day from the main window's day menu is refused while a sales order of the day is open; with the
+    ''' order closed it closes the day and records its summary; Start Day then opens today as a new day (the tests
+    ''' after it work in that day); the daily transactions form opens on it.
     ''' </summary>
     <Fact>
     Public Sub J51_end_of_day_closes_the_day_and_start_day_opens_a_new_one()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main
         Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID
+        Dim orderId As String = Scalar("insert into Order_Main (C_ID, O_Date, O_Status, Total, Operation_Day, Operation_Day_Order_ID, Shift_ID, I_ID, Delete_Flag) values (@p0, @p1, '0', 10, @p2, @p3, @p4, 0, '0'); select scope_identity()", NewClient(Unique("OPEN CLIENT"), "0"), CStr(Now), day, order, main.Shift_Id).ToString
+        main.Load_Orders_Counter()
         Using d As New Dialogs
             main.MI_Start_Day.PerformClick()
             Dialogs.Pump()
             Dim eod As Frm_End_Of_Day = Application.OpenForms.OfType(Of Frm_End_Of_Day).Single()
+            Click(eod.B_END_DAY)
+            Assert.Equal({"All Sales orders must be closed before ending the day"}, d.Shown.ToArray())
+            Assert.Equal("0", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
+            Table("update Order_Main set O_Status='1' where ID=@p0", orderId)
+            main.Load_Orders_Counter()
             Click(eod.B_END_DAY)
             Assert.Contains("End Of DAY Successfully Done!", d.Shown)
             Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
