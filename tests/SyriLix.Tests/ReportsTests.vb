@@ -103,7 +103,7 @@ Public Class ReportsTests
         st.Close()
     End Sub
 
-    ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) raises the supplier's balance.</summary>
+    ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) needs an amount; saved, it raises the supplier's balance.</summary>
     <Fact>
     Public Sub J47_purchase_from_supplier_raises_the_supplier_balance()
         Login()
@@ -119,10 +119,12 @@ Public Class ReportsTests
             PickInLookUp(supplier)
             Assert.Equal(id, po.T_S_ID.Text)
             po.CB_Add_Funds.Checked = False
-            po.T_AMOUNT_USD.Text = "300"
             po.T_Remarks.Text = note
             Click(po.B_Save)
-            Assert.Empty(d.Shown)
+            Assert.Equal({"Amount is mandatory"}, d.Shown.ToArray())
+            po.T_AMOUNT_USD.Text = "300"
+            Click(po.B_Save)
+            Assert.Single(d.Shown)
         End Using
         Assert.Equal(300D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", id)))
         Assert.Equal(300D, CDec(Scalar("select Total from Supplier_Purchases where Remarks=@p0 and S_ID=@p1", note, id)))
@@ -263,32 +265,39 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55: an SMS to one client's number, sent from Send SMS > Single Client with the gateway account configured,
-    ''' reaches the SMS gateway (its log holds it) and is recorded with the gateway's delivery status.
+    ''' J55: an SMS to one client's number from Send SMS > Single Client: without a gateway account the gateway refuses it
+    ''' and it is recorded as not delivered and pending; with the account configured it reaches the SMS gateway (its
+    ''' log holds it) and is recorded with the gateway's delivery status.
     ''' </summary>
     <Fact>
     Public Sub J55_single_sms_reaches_the_gateway()
         Login()
-        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
-        Forms.Frm_Main.Load_VELTENIX_App_Config()
         If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
+        Dim refused As String = Unique("No account")
         Dim text As String = Unique("Your order is ready")
         Using d As New Dialogs
             Dim main As New Frm_Bulk_SMS_Main
             main.Show()
             Dialogs.Pump()
-            Raise(main, "Button2_Click")
-            Dim sms As Frm_Bulk_SMS_Single_Client = Application.OpenForms.OfType(Of Frm_Bulk_SMS_Single_Client).Single()
-            Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
-            sms.T_Mobile.Text = "70123456"
-            sms.T_SMS_Body.Text = text
-            Click(sms.B_Send)
-            Assert.Equal({"SMS Sending in Progress...Press Ok and Wait"}, d.Shown.ToArray())
-            sms.Close()
+            For Each body As String In {refused, text}
+                Table("update VELTENIX_App_Config set User_Name=@p0, Password=@p1", If(body = refused, "", "syrilix"), If(body = refused, "", "sms-pass"))
+                Forms.Frm_Main.Load_VELTENIX_App_Config()
+                Raise(main, "Button2_Click")
+                Dim sms As Frm_Bulk_SMS_Single_Client = Application.OpenForms.OfType(Of Frm_Bulk_SMS_Single_Client).Single()
+                Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
+                sms.T_Mobile.Text = "70123456"
+                sms.T_SMS_Body.Text = body
+                Click(sms.B_Send)
+                sms.Close()
+            Next
+            Assert.Equal({"SMS Sending in Progress...Press Ok and Wait", "SMS Sending in Progress...Press Ok and Wait"}, d.Shown.ToArray())
             main.Close()
         End Using
-        Dim logged As String = File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text))
-        Assert.Contains(vbTab & "96170123456" & vbTab, logged)
+        Assert.Equal("Not Delivered", Scalar("select Status from Bulk_SMS_Details where SMS_Body=@p0", refused).ToString)
+        Assert.Equal("R0", Scalar("select Status from Bulk_SMS_Failure where Body=@p0", refused).ToString)
+        Dim logged As String() = File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log"))
+        Assert.DoesNotContain(logged, Function(l) l.EndsWith(refused))
+        Assert.Contains(vbTab & "96170123456" & vbTab, logged.Single(Function(l) l.EndsWith(text)))
         Assert.Equal("Delivered", Scalar("select Status from Bulk_SMS_Details where SMS_Body=@p0", text).ToString)
     End Sub
 
