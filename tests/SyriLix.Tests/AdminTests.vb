@@ -208,6 +208,10 @@ Public Class AdminTests
             main = MainWindow.Login(name, "fr")
             main.FrenchToolStripMenuItem.PerformClick()   ' Help > Switch Language > French
             Assert.Equal("Fichier", main.MI_File_Menu.Text)
+            ' The main window refuses to close while an order window (another test's) is open.
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Operations_Sales_Order OrElse TypeOf x Is Frm_Operations_Production_Order OrElse TypeOf x Is Frm_Operations_Gold_Silver_PO OrElse TypeOf x Is Frm_Operations_PO_Diamond_Item).ToList()
+                f.Dispose()
+            Next
             main.Close()                                   ' leaving the program saves the user's language
             Dialogs.Pump(200)
             Assert.Equal("fr", MainWindow.Scalar("select Default_Language from Users where User_Name=@p0", name))
