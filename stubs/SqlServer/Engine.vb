@@ -70,6 +70,17 @@ Friend Class Catalog
         End SyncLock
     End Function
 
+    ' The declared type of a table's column (identity columns as declared in the DDL), or Nothing.
+    Public Function ColumnDecl(t As String, c As String) As String
+        Dim d As String = Nothing
+        SyncLock _lock
+            Dim info As TableInfo = Nothing
+            If Not _tables.TryGetValue(t, info) OrElse Not info.Decl.TryGetValue(c, d) Then Return Nothing
+        End SyncLock
+        If d.Equals("integer", StringComparison.OrdinalIgnoreCase) Then d = IdentityDecl(t & "." & c)
+        Return d
+    End Function
+
     ' Columns whose stored text the server converts as SQL Server would on assignment: {column, fix-up function}.
     Public Function ConvertedColumns(t As String) As List(Of String())
         Dim res As New List(Of String())
@@ -407,6 +418,29 @@ Friend Class Engine
         Return If(Double.TryParse(s.TrimStart("$"c), NumberStyles.Float Or NumberStyles.AllowThousands, Inv, d), 1, 0)
     End Function
 
+    ' Text compared with a number or datetime column: converted to the column's type as SQL Server does, or the
+    ' conversion error SQL Server raises.
+    Public Shared Function CompareValue(v As Object, kind As String) As Object
+        If Not TypeOf v Is String Then Return v
+        Dim s = CStr(v).Trim()
+        Dim d As Double, dt As Date
+        Select Case kind
+            Case "datetime"
+                If s = "" Then Return Canon(New Date(1900, 1, 1))
+                If ParseDate(s, dt) Then Return Canon(dt)
+                Throw New InvalidOperationException("Conversion failed when converting date and/or time from character string.")
+            Case "numeric"
+                If s <> "" AndAlso TryNumber(s, d) Then Return NumResult(d)
+                Throw New InvalidOperationException("Error converting data type nvarchar to numeric.")
+            Case Else
+                If s = "" Then Return 0L
+                If TryNumber(s, d) Then Return NumResult(d)
+                If kind = "bit" AndAlso (s.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse s.Equals("false", StringComparison.OrdinalIgnoreCase)) Then Return If(s.Length = 4, 1L, 0L)
+                If kind = "float" Then Throw New InvalidOperationException("Error converting data type nvarchar to float.")
+                Throw New InvalidOperationException("Conversion failed when converting the nvarchar value '" & CStr(v) & "' to data type " & kind & ".")
+        End Select
+    End Function
+
     ' A value assigned to a number column: SQL Server's implicit conversion of text ('' is 0 except for
     ' numeric/decimal), and numeric/decimal values kept to the column's scale.
     Private Shared Function NumColumn(v As Object, type As String, scale As Integer) As Object
@@ -470,6 +504,7 @@ Friend Class Engine
                               If TryNumber(Arg(a, 0), d) AndAlso d = 0 Then Throw New InvalidOperationException("Divide by zero error encountered.")
                               Return Arg(a, 0)
                           End Function},
+            {"sqlsrv_cmpval", Function(a) CompareValue(Arg(a, 0), CStr(a(1)))},
             {"sqlsrv_numcol", Function(a) NumColumn(Arg(a, 0), CStr(a(1)), If(a.Length > 2, CInt(CLng(a(2))), -1))},
             {"sqlsrv_xmlvalue", Function(a)
                                     Dim v = Arg(a, 0)
@@ -652,6 +687,11 @@ Friend Class EngineSession
                 Case PlanKind.RollbackTran : Rollback() : res.EnvChange = 10
                 Case PlanKind.Proc : RunProc(plan)
                 Case PlanKind.Run
+                    For Each c In plan.Checks
+                        Dim v As Object = Nothing
+                        If c(0).Kind = TK.Str Then v = c(0).Text Else If Not bound.TryGetValue(c(0).Text, v) Then Continue For
+                        Engine.CompareValue(v, c(1).Text)
+                    Next
                     Dim several = plan.Sql.Count > 1
                     If several Then Exec("SAVEPOINT sqlsrv_stmt")
                     Try
@@ -669,7 +709,7 @@ Friend Class EngineSession
         Catch ex As SqliteException
             MapError(ex.Message, res)
         Catch ex As Exception
-            res.ErrorNumber = 50000 : res.ErrorMessage = ex.Message
+            MapError(ex.Message, res)
         End Try
         If res.ErrorMessage IsNot Nothing Then res.Columns = Nothing : res.Count = -1
         Return res
@@ -870,6 +910,7 @@ Friend Class EngineSession
         If msg.Contains("UNIQUE constraint failed") Then res.ErrorNumber = 2627 : res.ErrorMessage = "Violation of PRIMARY KEY constraint. Cannot insert duplicate key. (" & msg & ")" : Return
         If msg.StartsWith("Error converting data type") Then res.ErrorNumber = 8114 : res.ErrorMessage = msg : Return
         If msg.StartsWith("Conversion failed when converting") Then res.ErrorNumber = 245 : res.ErrorMessage = msg : Return
+        If msg.StartsWith("Conversion failed when converting date") Then res.ErrorNumber = 241 : res.ErrorMessage = msg : Return
         If msg.StartsWith("Divide by zero") Then res.ErrorNumber = 8134 : res.ErrorMessage = msg : Return
         res.ErrorNumber = 50000 : res.ErrorMessage = msg
     End Sub

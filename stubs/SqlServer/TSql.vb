@@ -63,6 +63,7 @@ Friend Class Plan
     Public ProcName As String
     Public ErrorNumber As Integer = 102
     Public ErrorMessage As String
+    Public Checks As New List(Of Tok())               ' {value (parameter or literal), kind}: converted before the run
     Public Shared Function Failed(number As Integer, msg As String) As Plan
         Return New Plan With {.Kind = PlanKind.Fail, .ErrorNumber = number, .ErrorMessage = msg}
     End Function
@@ -973,6 +974,94 @@ Friend Module TSql
         End While
     End Sub
 
+    ' col = @p / col BETWEEN @a AND @b with a number or datetime column: the text value is converted to the column's
+    ' type (sqlsrv_cmpval), failing as SQL Server does when it can't be.
+    Private Sub ConvertComparedValues(t As List(Of Tok), p As Plan, cat As Catalog)
+        Dim aliases As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        For k = 1 To t.Count - 1
+            If Not (t(k - 1).IsW("FROM", "JOIN", "UPDATE", "INTO") OrElse t(k - 1).IsOp(",")) OrElse Not t(k).IsName OrElse Not cat.HasTable(t(k).Text) Then Continue For
+            aliases(t(k).Text) = t(k).Text
+            If k + 2 < t.Count AndAlso t(k + 1).IsW("AS") AndAlso t(k + 2).IsName Then
+                aliases(t(k + 2).Text) = t(k).Text
+            ElseIf k + 1 < t.Count AndAlso t(k + 1).IsName Then
+                aliases(t(k + 1).Text) = t(k).Text
+            End If
+        Next
+        If aliases.Count = 0 Then Return
+        Dim tables = aliases.Values.Distinct(StringComparer.OrdinalIgnoreCase).ToList()
+        Dim cmp = {"=", "<>", "!=", "<", ">", "<=", ">="}
+        Dim i = 1
+        While i < t.Count - 1
+            Dim isCmp = t(i).Kind = TK.Op AndAlso cmp.Contains(t(i).Text)
+            If isCmp OrElse t(i).IsW("BETWEEN") Then
+                ' column on the left
+                Dim kind = ColumnKindBefore(t, i - 1, aliases, tables, cat)
+                If kind IsNot Nothing Then
+                    WrapValue(t, i + 1, kind, p)
+                    If t(i).IsW("BETWEEN") Then
+                        Dim a = i + 1
+                        While a < t.Count AndAlso Not t(a).IsW("AND")
+                            a += 1
+                        End While
+                        If a < t.Count Then WrapValue(t, a + 1, kind, p)
+                    End If
+                ElseIf isCmp Then
+                    ' column on the right, value on the left (possibly followed by COLLATE SQLSRV)
+                    Dim v = i - 1
+                    If v >= 2 AndAlso t(v).Kind = TK.Raw AndAlso t(v).Text = "SQLSRV" Then v -= 2
+                    Dim e = PrimaryEnd(t, i + 1)
+                    If e > i AndAlso Not IsArith(t, e + 1) Then
+                        kind = ColumnKindBefore(t, e, aliases, tables, cat)
+                        If kind IsNot Nothing AndAlso (e = i + 1 OrElse e = i + 3) Then WrapValue(t, v, kind, p)
+                    End If
+                End If
+            End If
+            i += 1
+        End While
+    End Sub
+
+    ' The compared kind of the column reference ending at k (col or q.col, not part of a larger expression).
+    Private Function ColumnKindBefore(t As List(Of Tok), k As Integer, aliases As Dictionary(Of String, String), tables As List(Of String), cat As Catalog) As String
+        If k < 0 OrElse Not t(k).IsName OrElse (k + 1 < t.Count AndAlso t(k + 1).IsOp("(")) Then Return Nothing
+        Dim st = k
+        Dim decl As String = Nothing
+        If k >= 2 AndAlso t(k - 1).IsOp(".") Then
+            st = k - 2
+            Dim tbl As String = Nothing
+            If Not aliases.TryGetValue(t(k - 2).Text, tbl) Then Return Nothing
+            decl = cat.ColumnDecl(tbl, t(k).Text)
+        Else
+            For Each tbl In tables
+                Dim d = cat.ColumnDecl(tbl, t(k).Text)
+                If d Is Nothing Then Continue For
+                If decl IsNot Nothing AndAlso CompareKind(d) <> CompareKind(decl) Then Return Nothing
+                decl = d
+            Next
+        End If
+        If decl Is Nothing OrElse (st > 0 AndAlso IsArith(t, st - 1)) Then Return Nothing
+        Return CompareKind(decl)
+    End Function
+
+    Private Function CompareKind(decl As String) As String
+        Dim sc As Integer
+        Select Case KindOf(decl, sc)
+            Case ColType.Dec : Return If(decl.StartsWith("money") OrElse decl.StartsWith("smallmoney"), "float", "numeric")
+            Case ColType.Int4, ColType.Int8 : Return "int"
+            Case ColType.Bit : Return "bit"
+            Case ColType.Float : Return "float"
+            Case ColType.DateTime : Return "datetime"
+        End Select
+        Return Nothing
+    End Function
+
+    Private Sub WrapValue(t As List(Of Tok), v As Integer, kind As String, p As Plan)
+        If v < 0 OrElse v >= t.Count OrElse Not (t(v).Kind = TK.Param OrElse t(v).Kind = TK.Str) Then Return
+        If IsArith(t, v + 1) OrElse (v > 0 AndAlso IsArith(t, v - 1) AndAlso Not IsUnaryAt(t, v - 1)) Then Return
+        p.Checks.Add({t(v), New Tok(TK.Str, kind)})
+        t.InsertRange(v + 1, {Op(","), New Tok(TK.Str, kind), Op(")")})
+        t.InsertRange(v, {Raw("sqlsrv_cmpval"), Op("(")})
+    End Sub
+
     Private Function BetweenBefore(t As List(Of Tok), i As Integer) As Boolean
         For k = i - 1 To Math.Max(0, i - 6) Step -1
             If t(k).IsW("BETWEEN") Then Return True
@@ -993,6 +1082,7 @@ Friend Module TSql
         RewriteDivide(t)
         RewritePlus(t)
         AddCollations(t)
+        ConvertComparedValues(t, p, cat)
         Return Emit(t)
     End Function
 
