@@ -23,20 +23,20 @@ Private Sub T_Gold_Ounce_Price_TextChanged(sender As Object, e As EventArgs) Han
             ' Example with price 2000, ounce uplift 0, Converter 32 and fineness 750: 2000 * 32 *
             ' 750 / 1,000,000 = 48, then Uplift is added. Math.Round's default sends midpoints to
             ' the even digit, so 2.125 becomes 2.12.
-            T_Selling_9K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_9K_Value / 1000000) + Uplift, 2)
-            T_Selling_18K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_18K_Value / 1000000) + Uplift, 2)
+            T_Selling_9K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_9K_Value / 1000000) + Uplift, 2)
+            T_Selling_18K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_18K_Value / 1000000) + Uplift, 2)
             ' 8K, 10K, 16K and 17K use fixed fineness values: 333, 417, 667 and 708 are 8, 10, 16
             ' and 17 out of 24 in thousandths. They are not read from Frm_Main.Stock_Type values,
             ' so changing those settings leaves these four unchanged. The same holds for the Real
             ' and Buying lines below.
-            T_Selling_8K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * (333) / 1000000) + Uplift, 2)
-            T_Selling_10K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * (417) / 1000000) + Uplift, 2)
-            T_Selling_16K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * (667) / 1000000) + Uplift, 2)
-            T_Selling_17K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * (708) / 1000000) + Uplift, 2)
-            T_Selling_21K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_21K_Value / 1000000) + Uplift, 2)
-            T_Selling_22K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_22K_Value / 1000000) + Uplift, 2)
-            T_Selling_14K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_14K_Value / 1000000) + Uplift, 2)
-            T_Selling_24K.Text = Math.Round(((T_Gold_Ounce_Price.Text + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_24K_Value / 1000000) + Uplift, 2)
+            T_Selling_8K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * (333) / 1000000) + Uplift, 2)
+            T_Selling_10K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * (417) / 1000000) + Uplift, 2)
+            T_Selling_16K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * (667) / 1000000) + Uplift, 2)
+            T_Selling_17K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * (708) / 1000000) + Uplift, 2)
+            T_Selling_21K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_21K_Value / 1000000) + Uplift, 2)
+            T_Selling_22K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_22K_Value / 1000000) + Uplift, 2)
+            T_Selling_14K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_14K_Value / 1000000) + Uplift, 2)
+            T_Selling_24K.Text = Math.Round(((CDbl(T_Gold_Ounce_Price.Text) + Frm_Main.Gold_Ounce_Uplift) * Converter * Frm_Main.Stock_Type_24K_Value / 1000000) + Uplift, 2)
 
 
 
