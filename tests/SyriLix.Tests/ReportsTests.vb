@@ -206,6 +206,48 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' Issue 3 + J51: End Of Day with the buying rate at 0 and an expense in the secondary currency: the summary's
+    ''' expense total (sum(Amount_LBP)/@LBP_Rate) fails in SQL (divide by zero, SqlException); Send_End_Day_Report's
+    ''' Try catches it, so no summary SMS or mail goes out, and the day still ends (Start Day then opens the next).
+    ''' </summary>
+    <Fact>
+    Public Sub Issue3_end_of_day_summary_stops_at_a_failing_select_and_the_day_still_ends()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID, rate As String = main.LBP_RATE_Buy
+        Table("insert into Expenses (Operation_Day, Operation_Day_Order_ID, E_ID, Delete_Flag, Amount_USD, Amount_LBP, Remarks) values (@p0, @p1, 0, '0', 0, 1000, @p2)", day, order, Unique("LBP EXPENSE"))
+        Dim manager As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@shop.example"
+        Table("insert into email_library (Email, Mobile) values (@p0, '96170777666')", manager)
+        Table("update VELTENIX_App_Config set End_Day_SMS='1', User_Name='syrilix', Password='sms-pass'")
+        main.Load_VELTENIX_App_Config()
+        main.Load_Orders_Counter()
+        Using d As New Dialogs
+            Try
+                main.LBP_RATE_Buy = "0"
+                main.MI_Start_Day.PerformClick()
+                Dialogs.Pump()
+                Click(Application.OpenForms.OfType(Of Frm_End_Of_Day).Single().B_END_DAY)
+            Finally
+                main.LBP_RATE_Buy = rate
+                Table("delete from email_library where Email=@p0", manager)
+                Table("update VELTENIX_App_Config set End_Day_SMS='0'")
+            End Try
+            Assert.Contains("End Of DAY Successfully Done!", d.Shown)
+            Assert.DoesNotContain("Mail Sent", d.Shown)
+            Dim smsLog As String = Path.Combine(fixture.WorkFolder, "sms.log")
+            Assert.False(File.Exists(smsLog) AndAlso File.ReadAllLines(smsLog).Any(Function(l) l.Contains(vbTab & "96170777666" & vbTab)))
+            Assert.DoesNotContain(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager))
+            Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print") OrElse TypeOf x Is Frm_Dashboard OrElse TypeOf x Is Frm_Reports_Sales).ToList()
+                f.Hide()
+            Next
+            main.MI_Start_Day.PerformClick()
+            Dialogs.Pump()
+            Assert.Contains("Start DAY Successfully Done!", d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J53: the payroll of a month lists each salaried employee; the employee's entry, saved, is paid as a payroll
     ''' expense to the employee's expense account and marked finished.
     ''' </summary>
