@@ -31,8 +31,9 @@ Public Class ReportsTests
             Dialogs.Pump()
             Dim expected As Object = Scalar("select Sum(Amount_USD) from Client_Payment_Details where Delete_Flag='0' and Cancel_Flag is null and upper(Payment_Type)='CASH' and Entry_Date between @p0 and @p1", Today, Today.AddDays(1).AddSeconds(-1))
             Assert.Equal(If(IsDBNull(expected), 0D, Math.Round(CDec(expected), 2)), CDec(dash.T_Total_USD_Cash.Text))
+            Dim before As List(Of Frm_Print_PandL) = Application.OpenForms.OfType(Of Frm_Print_PandL).ToList()
             Click(dash.B_PandL)
-            Dim pl As Frm_Print_PandL = Application.OpenForms.OfType(Of Frm_Print_PandL).Single()
+            Dim pl As Frm_Print_PandL = Application.OpenForms.OfType(Of Frm_Print_PandL).Except(before).Single()
             Assert.NotEmpty(pl.CrystalReportViewer1.Controls)
             pl.Close()
             dash.Hide()
@@ -165,8 +166,9 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' J51: End Of Day from the main window's day menu is refused while a sales order of the day is open; with the
-    ''' order closed it closes the day and records its summary; Start Day then opens today as a new day (the tests
-    ''' after it work in that day); the daily transactions form opens on it.
+    ''' order closed it closes the day, records its summary and, with the summary SMS switched on, sends the summary by SMS
+    ''' (gateway stand-in) and e-mail (SMTP stand-in) to the report list; Start Day then opens today as a new day (the
+    ''' tests after it work in that day); the daily transactions form opens on it.
     ''' </summary>
     <Fact>
     Public Sub J51_end_of_day_closes_the_day_and_start_day_opens_a_new_one()
@@ -184,12 +186,24 @@ Public Class ReportsTests
             Assert.Equal("0", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
             Table("update Order_Main set O_Status='1' where ID=@p0", orderId)
             main.Load_Orders_Counter()
-            Click(eod.B_END_DAY)
+            Dim manager As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@shop.example"
+            Table("insert into email_library (Email, Mobile) values (@p0, '96170999888')", manager)
+            Table("update VELTENIX_App_Config set End_Day_SMS='1', User_Name='syrilix', Password='sms-pass'")
+            main.Load_VELTENIX_App_Config()
+            Try
+                Click(eod.B_END_DAY)
+            Finally
+                Table("delete from email_library where Email=@p0", manager)
+                Table("update VELTENIX_App_Config set End_Day_SMS='0'")
+            End Try
+            Assert.Contains("Mail Sent", d.Shown)
             Assert.Contains("End Of DAY Successfully Done!", d.Shown)
+            Assert.Contains(File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")), Function(l) l.Contains(vbTab & "96170999888" & vbTab) AndAlso l.Contains("Operation Day: " & CDate(day).ToString("dd-MM-yyyy")))
+            Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("End of Day Report"))
             Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
             Assert.NotEqual(0, CInt(Scalar("select count(*) from End_Day_Summary_Status where Type='Sales'")))
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print") OrElse TypeOf x Is Frm_Dashboard OrElse TypeOf x Is Frm_Reports_Sales).ToList()
-                f.Hide()
+                f.Close()
             Next
             d.Shown.Clear()
             main.MI_Start_Day.PerformClick()
@@ -239,7 +253,7 @@ Public Class ReportsTests
             Assert.DoesNotContain(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager))
             Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print") OrElse TypeOf x Is Frm_Dashboard OrElse TypeOf x Is Frm_Reports_Sales).ToList()
-                f.Hide()
+                f.Close()
             Next
             main.MI_Start_Day.PerformClick()
             Dialogs.Pump()
