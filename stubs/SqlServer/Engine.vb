@@ -501,7 +501,7 @@ Friend Class Engine
                             End Function},
             {"sqlsrv_nz", Function(a)
                               Dim d As Double
-                              If TryNumber(Arg(a, 0), d) AndAlso d = 0 Then Throw New InvalidOperationException("Divide by zero error encountered.")
+                              If TryNumber(Arg(a, 0), d) AndAlso d = 0 AndAlso Not IsNull(Arg(a, 1)) Then Throw New InvalidOperationException("Divide by zero error encountered.")
                               Return Arg(a, 0)
                           End Function},
             {"sqlsrv_cmpval", Function(a) CompareValue(Arg(a, 0), CStr(a(1)))},

@@ -429,20 +429,29 @@ Friend Module TSql
         End While
     End Sub
 
-    ' a / b  ->  a / sqlsrv_nz(b): dividing by zero is an error, as in SQL Server (SQLite gives NULL).
+    ' a / b  ->  a / sqlsrv_nz(b, a): dividing a non-NULL value by zero is an error, as in SQL Server (SQLite gives NULL).
     Private Sub RewriteDivide(t As List(Of Tok))
-        For i = 1 To t.Count - 2
-            If Not t(i).IsOp("/") OrElse Not EndsOperand(t(i - 1)) Then Continue For
+        Dim i = 1
+        While i < t.Count - 1
+            If Not t(i).IsOp("/") OrElse Not EndsOperand(t(i - 1)) Then i += 1 : Continue While
             Dim j = i + 1
             While j < t.Count AndAlso IsUnaryAt(t, j)
                 j += 1
             End While
-            If j >= t.Count OrElse (t(j).Kind = TK.Num AndAlso Val(t(j).Text) <> 0) Then Continue For
-            Dim e = PrimaryEnd(t, j)
-            If e < 0 Then Continue For
-            t.Insert(e + 1, Op(")"))
+            Dim e = If(j < t.Count, PrimaryEnd(t, j), -1)
+            Dim ls = PrimaryStart(t, i - 1)
+            While ls >= 2 AndAlso (t(ls - 1).IsOp("*") OrElse t(ls - 1).IsOp("/") OrElse t(ls - 1).IsOp("%")) AndAlso EndsOperand(t(ls - 2))
+                ls = PrimaryStart(t, ls - 2)
+            End While
+            If e < 0 OrElse ls < 0 OrElse (t(j).Kind = TK.Num AndAlso Val(t(j).Text) <> 0) Then i += 1 : Continue While
+            Dim dividend = t.GetRange(ls, i - ls)
+            Dim repl As New List(Of Tok) From {Op(",")}
+            repl.AddRange(dividend)
+            repl.Add(Op(")"))
+            t.InsertRange(e + 1, repl)
             t.InsertRange(i + 1, {Raw("sqlsrv_nz"), Op("(")})
-        Next
+            i += 3
+        End While
     End Sub
 
     Private Function TypeText(t As List(Of Tok), a As Integer, b As Integer) As String
