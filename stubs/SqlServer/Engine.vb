@@ -1,7 +1,9 @@
 ' Stand-in for Microsoft SQL Server: the storage side. Runs the translated statements on SQLite
 ' (Microsoft.Data.Sqlite), keeps the declared SQL Server column types, types result columns from them, and
 ' provides what T-SQL has and SQLite lacks: case- and trailing-space-insensitive text comparison, dates
-' compared as dates whatever text they were written in, and the T-SQL functions the program calls.
+' compared as dates whatever text they were written in, text assigned to or compared with number and datetime
+' columns converted as SQL Server converts it (with its conversion errors), numeric values kept at their scale,
+' division by zero as an error, and the T-SQL functions the program calls.
 Imports System.Data
 Imports System.Globalization
 Imports System.Text
