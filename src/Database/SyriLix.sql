@@ -5316,6 +5316,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Description] ON
 INSERT INTO [dbo].[Setup_Description] ([ID], [Description], [Selling_Price], [Delete_Flag], [Fore_Color], [Back_Color], [Cost_Price], [Link_Stock], [Barcode], [VAT_Percentage], [Dynamic_Pricing]) VALUES (0, ' ', 0, '1', '255,0,0,0', '255,255,255,255', 0, '0', '0', 0, '0')
 SET IDENTITY_INSERT [dbo].[Setup_Description] OFF
 GO
+-- The cash line of a client payment voucher is written with A_ID 0 and listed through a join on Setup_Accounts;
+-- Delete_Flag '1' keeps the row out of the account lists.
+SET IDENTITY_INSERT [dbo].[Setup_Accounts] ON
+INSERT INTO [dbo].[Setup_Accounts] ([ID], [Account], [Balance], [Delete_Flag]) VALUES (0, ' ', 0, '1')
+SET IDENTITY_INSERT [dbo].[Setup_Accounts] OFF
+GO
 SET IDENTITY_INSERT [dbo].[Setup_Diamond_Cut] ON
 INSERT INTO [dbo].[Setup_Diamond_Cut] ([ID], [Cut], [Prefix], [Delete_Flag]) VALUES (1, 'Asscher', 'AS', '0')
 INSERT INTO [dbo].[Setup_Diamond_Cut] ([ID], [Cut], [Prefix], [Delete_Flag]) VALUES (2, 'Asshcer Sq.Emerald', 'AS', '0')

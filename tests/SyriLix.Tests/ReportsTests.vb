@@ -42,6 +42,41 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
+    ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
+    ''' </summary>
+    <Fact>
+    Public Sub J45_client_payment_voucher_raises_the_balance_and_pays_from_the_cashier()
+        Login()
+        Dim name As String = Unique("PV CLIENT")
+        Dim id As String = NewClient(name, "100")
+        Dim cashier As Decimal = CDec(Scalar("select top 1 Cashier_Usd from Funds order by ID desc"))
+        Using d As New Dialogs
+            Dim pv As Frm_Accounts_Client_Payment_Voucher = Forms.Frm_Accounts_Client_Payment_Voucher
+            pv.RECEIVER = "NEW"
+            pv.Show()
+            Dialogs.Pump()
+            pv.T_C_ID.Text = id
+            pv.T_NAME.Text = name
+            pv.T_Account_USD.Text = "100"
+            pv.RB_Cashier.Checked = True
+            pv.RB_Cash.Checked = True
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = False
+            Click(pv.B_Add)
+            Assert.Equal({"Payment Amount is mandatory"}, d.Shown.ToArray())
+            pv.T_AMOUNT_usd.Text = "60"
+            Click(pv.B_Add)
+            Click(pv.B_Save_Close)
+            Assert.Equal(1, d.Shown.Count)
+        End Using
+        Assert.Equal(160D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+        Dim st As DataRow = Table("select Debit, Balance_Before, Balance_After, Reference from Client_Statement where C_ID=@p0", id).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({60D, 100D, 160D}, {CDec(st("Debit")), CDec(st("Balance_Before")), CDec(st("Balance_After"))})
+        Assert.Equal(cashier - 60D, CDec(Scalar("select top 1 Cashier_Usd from Funds order by ID desc")))
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a supplier (opened for the supplier as the purchase form's
     ''' Settle Payment opens it): a line without an amount is refused; saved, it lowers the supplier's balance and writes
     ''' the statement line.
