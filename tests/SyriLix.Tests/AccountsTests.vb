@@ -31,7 +31,7 @@ Public Class AccountsTests
             client.T_Mobile.Text = "70" & Now.Ticks.ToString.Substring(10)
             client.B_Save1.PerformClick()
             Assert.Contains("Client successfully Saved", d.Shown)
-            Assert.Equal(1, CInt(MainWindow.Scalar("select count(*) from Clients where Name=@p0 and Delete_Flag='0'", name)))
+            Assert.Equal(1, CInt(Session.Scalar("select count(*) from Clients where Name=@p0 and Delete_Flag='0'", name)))
             client.Dispose()
 
             Dim lookup As Frm_LookUp = Search(Sub() main.UpdateClientInformationToolStripMenuItem.PerformClick(), name)
@@ -63,7 +63,7 @@ Public Class AccountsTests
             supplier.T_Mobile.Text = "03123456"
             supplier.B_Save.PerformClick()
             Assert.Contains("Supplier Already Exists", d.Shown)
-            Assert.Equal(1, CInt(MainWindow.Scalar("select count(*) from Suppliers where Name=@p0 and Delete_Flag='0'", name)))
+            Assert.Equal(1, CInt(Session.Scalar("select count(*) from Suppliers where Name=@p0 and Delete_Flag='0'", name)))
             supplier.Dispose()
 
             Dim lookup As Frm_LookUp = Search(Sub() main.UpdateSupplierInformationToolStripMenuItem.PerformClick(), name)
@@ -99,10 +99,10 @@ Public Class AccountsTests
             MainWindow.Click_Toggle(admin.TG_Customer_360)
             admin.Dispose()
 
-            Dim finger As Frm_Finger_Enrollment = MainWindow.Opened(Sub() MainWindow.Forms.Frm_Finger_Enrollment.Show()).OfType(Of Frm_Finger_Enrollment).Single()
+            Dim finger As Frm_Finger_Enrollment = MainWindow.Opened(Sub() Session.Forms.Frm_Finger_Enrollment.Show()).OfType(Of Frm_Finger_Enrollment).Single()
             Assert.Contains("No fingerprint reader is attached", finger.L_Status.Text)
             finger.Dispose()
-            Dim face As Frm_FaceMatching = MainWindow.Opened(Sub() MainWindow.Forms.Frm_FaceMatching.Show()).OfType(Of Frm_FaceMatching).Single()
+            Dim face As Frm_FaceMatching = MainWindow.Opened(Sub() Session.Forms.Frm_FaceMatching.Show()).OfType(Of Frm_FaceMatching).Single()
             Assert.Equal("No DirectShow devices found", face.CB_Camera.Text)
             face.Dispose()
             main.Hide()

@@ -3,18 +3,12 @@ Imports System.Configuration
 
 ''' <summary>Logs in through the program's own Frm_Login (the default instance the program reads back) to its main window.</summary>
 Friend NotInheritable Class MainWindow
-    Friend Shared ReadOnly Property Forms As Global.SyriLix.My.MyProject.MyForms
-        Get
-            Return Global.SyriLix.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>A fresh Frm_Login and Frm_Main (so Main's Load runs for this user); returns the shown main window or Nothing.</summary>
     Shared Function Login(user As String, password As String) As Frm_Main
-        MainWindow.Forms.Frm_Main = Nothing
-        MainWindow.Forms.Frm_Login = Nothing
-        MainWindow.Forms.Frm_LOGO.Default_Warehouse = "MAIN" ' what Frm_LOGO's Load reads from License once the licence check passes
-        Dim form As Frm_Login = MainWindow.Forms.Frm_Login
+        Session.Forms.Frm_Main = Nothing
+        Session.Forms.Frm_Login = Nothing
+        Session.Forms.Frm_LOGO.Default_Warehouse = "MAIN" ' what Frm_LOGO's Load reads from License once the licence check passes
+        Dim form As Frm_Login = Session.Forms.Frm_Login
         form.Show()
         Dialogs.Pump(200)
         form.T_USER.SelectedItem = user
@@ -48,17 +42,6 @@ Friend NotInheritable Class MainWindow
         GetType(Control).GetMethod("OnClick", flags).Invoke(t, {EventArgs.Empty})
         t.GetType().GetMethod("OnMouseClick", flags).Invoke(t, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
-
-
-    Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using con As New SqlConnection(ConfigurationManager.AppSettings.Get(0)), cmd As New SqlCommand(sql, con)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 End Class
 
 ''' <summary>J01-J08: login, main window and menus, users, admin configuration, support toolbox, tools/help, UI language.</summary>
@@ -69,12 +52,12 @@ Public Class AdminTests
     Public Sub J01_login_takes_the_right_password_only()
         Using d As New Dialogs
             Assert.Null(MainWindow.Login("ADMIN", "wrong"))
-            Assert.True(MainWindow.Forms.Frm_Login.L_Invalid.Visible)
-            Assert.Equal("", MainWindow.Forms.Frm_Login.t_password.Text)
+            Assert.True(Session.Forms.Frm_Login.L_Invalid.Visible)
+            Assert.Equal("", Session.Forms.Frm_Login.t_password.Text)
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Assert.NotNull(main)
             Assert.Contains("ADMIN", main.Text)
-            Assert.False(MainWindow.Forms.Frm_Login.Visible)
+            Assert.False(Session.Forms.Frm_Login.Visible)
             main.Hide()
         End Using
     End Sub
@@ -85,7 +68,7 @@ Public Class AdminTests
             Dim name As String = "T1U" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
             MainWindow.NewUser(main, name, "pw1", "Sales")
             Assert.Contains("Entry successfully Saved", d.Shown)
-            Assert.Equal("Sales", MainWindow.Scalar("select Profile from Users where User_Name=@p0", name))
+            Assert.Equal("Sales", Session.Scalar("select Profile from Users where User_Name=@p0", name))
             ' the same name again is refused
             MainWindow.NewUser(main, name.ToLower, "pw2", "Sales")
             Assert.True(Application.OpenForms.OfType(Of Frm_New_User).Single().L_User_Exist.Visible)
@@ -100,8 +83,8 @@ Public Class AdminTests
             maint.T_Code.Text = "7" & name
             maint.CB_Profile.Text = "Stock"
             maint.B_Save.PerformClick()
-            Assert.Equal("Stock", MainWindow.Scalar("select Profile from Users where User_Name=@p0", name))
-            Assert.Equal("7" & name, MainWindow.Scalar("select Code from Users where User_Name=@p0", name))
+            Assert.Equal("Stock", Session.Scalar("select Profile from Users where User_Name=@p0", name))
+            Assert.Equal("7" & name, Session.Scalar("select Code from Users where User_Name=@p0", name))
             maint.Dispose()
             main.Hide()
         End Using
@@ -148,14 +131,14 @@ Public Class AdminTests
             Assert.False(admin.TG_Print_RV_A4.Checked)
             MainWindow.Click_Toggle(admin.TG_Print_RV_A4)
             Assert.Contains("Print RV A4 Enabled !", d.Shown)
-            Assert.Equal("1", CStr(MainWindow.Scalar("select Print_RV_A4 from VELTENIX_Config")).Trim)
+            Assert.Equal("1", CStr(Session.Scalar("select Print_RV_A4 from VELTENIX_Config")).Trim)
             admin.Dispose()
             main = MainWindow.Login("ADMIN", "admin")
             admin = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
             Assert.True(admin.TG_Print_RV_A4.Checked)
             MainWindow.Click_Toggle(admin.TG_Print_RV_A4)
             Assert.Contains("Print RV A4 Disabled !", d.Shown)
-            Assert.Equal("0", CStr(MainWindow.Scalar("select Print_RV_A4 from VELTENIX_Config")).Trim)
+            Assert.Equal("0", CStr(Session.Scalar("select Print_RV_A4 from VELTENIX_Config")).Trim)
             admin.Dispose()
             main.Hide()
         End Using
@@ -166,7 +149,7 @@ Public Class AdminTests
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Assert.False(main.MI_Maintenance.Available)
-            If CInt(MainWindow.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
+            If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
             main = MainWindow.Login("SUPPORT", "support")
             Assert.True(main.MI_Maintenance.Available)
             Dim toolbox As Frm_VELTENIX_APP_Maintenance = MainWindow.Opened(Sub() main.MaintenanceToolStripMenuItem.PerformClick(), 500).OfType(Of Frm_VELTENIX_APP_Maintenance).Single()
@@ -193,7 +176,7 @@ Public Class AdminTests
                 note.B_PRINT.PerformClick()
             Catch ex As Drawing.Printing.InvalidPrinterException ' no printer on this machine: the print itself can't run here
             End Try
-            Assert.Equal("t1 note", MainWindow.Scalar("select Description from Z_Polish"))
+            Assert.Equal("t1 note", Session.Scalar("select Description from Z_Polish"))
             note.Dispose()
             main.Hide()
         End Using
@@ -214,7 +197,7 @@ Public Class AdminTests
             Next
             main.Close()                                   ' leaving the program saves the user's language
             Dialogs.Pump(200)
-            Assert.Equal("fr", MainWindow.Scalar("select Default_Language from Users where User_Name=@p0", name))
+            Assert.Equal("fr", Session.Scalar("select Default_Language from Users where User_Name=@p0", name))
 
             main = MainWindow.Login(name, "fr")
             Assert.Equal("Fichier", main.MI_File_Menu.Text)

@@ -16,14 +16,14 @@ Public Class SetupTests
             category.T_VAT.Text = "11"
             category.Button1.PerformClick()
             Assert.Contains("Entry successfully Saved", d.Shown)
-            Assert.Equal("RG", CStr(MainWindow.Scalar("select Prefix from Setup_Category where Category=@p0", name)).Trim)
+            Assert.Equal("RG", CStr(Session.Scalar("select Prefix from Setup_Category where Category=@p0", name)).Trim)
             Assert.Contains(category.DG.Rows.Cast(Of DataGridViewRow), Function(r) CStr(If(r.Cells(2).Value, "").ToString) = name)
             category.T_Category.Text = name
             category.T_Pre_Fix.Text = "rg"
             category.T_VAT.Text = "11"
             category.Button1.PerformClick()
             Assert.Contains("Category Already Exists!", d.Shown)
-            Assert.Equal(1, CInt(MainWindow.Scalar("select count(*) from Setup_Category where Category=@p0 and Delete_Flag='0'", name)))
+            Assert.Equal(1, CInt(Session.Scalar("select count(*) from Setup_Category where Category=@p0 and Delete_Flag='0'", name)))
             category.Dispose()
             main.Hide()
         End Using
@@ -36,16 +36,16 @@ Public Class SetupTests
             Dim vat As Frm_Setup_VAT_Exchange_Rate = MainWindow.Opened(Sub() main.MI_SETUP_Tax_Exchange_Rate.PerformClick()).OfType(Of Frm_Setup_VAT_Exchange_Rate).Single()
             vat.B_Load.PerformClick()
             Assert.Contains(d.Shown, Function(m) m.Equals("Rate is Mandatory", StringComparison.OrdinalIgnoreCase))
-            Dim before As Integer = CInt(MainWindow.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'"))
+            Dim before As Integer = CInt(Session.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'"))
             vat.DTP_Date_From.Value = Today.AddYears(5)
             vat.DTP_Date_To.Value = Today.AddYears(5)
             vat.T_Rate.Text = "89500"
             vat.B_Load.PerformClick()
-            Assert.Equal(before + 1, CInt(MainWindow.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'")))
+            Assert.Equal(before + 1, CInt(Session.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'")))
             vat.T_Rate.Text = "90000"
             vat.B_Load.PerformClick()
             Assert.Contains("Exchange Rate Already Exists at this date Range !", d.Shown)
-            Assert.Equal(before + 1, CInt(MainWindow.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'")))
+            Assert.Equal(before + 1, CInt(Session.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'")))
             vat.Dispose()
             main.Hide()
         End Using
