@@ -441,7 +441,7 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
             Import_Diamond_CSV()
         End If
     End Sub
-    Sub Import_Gold_CSV()
+    Sub Import_Gold_CSV() Handles Button13.Click
         Dim Result As String = ""
         Dim csPath = T_Directory.Text
         Dim reader As New System.IO.StreamReader(csPath)
@@ -527,7 +527,7 @@ Jump_Again:
         End If
     End Sub
 
-    Sub Import_Other_Stock_CSV()
+    Sub Import_Other_Stock_CSV() Handles Button18.Click
         Dim Result As String = ""
         Dim csPath = T_Directory.Text
         Dim reader As New System.IO.StreamReader(csPath)

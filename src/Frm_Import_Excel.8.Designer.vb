@@ -328,14 +328,14 @@ Partial Class Frm_Import_Excel
         Me.Button13.Location = New System.Drawing.Point(958, 222)
         Me.Button13.Size = New System.Drawing.Size(150, 34)
         Me.Button13.Name = "Button13"
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Import Gold File"
         '
         'Button14
         '
         Me.Button14.Location = New System.Drawing.Point(10, 264)
         Me.Button14.Size = New System.Drawing.Size(150, 34)
         Me.Button14.Name = "Button14"
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Save Gold Stock"
         '
         'TabPage6
         '
@@ -348,7 +348,7 @@ Partial Class Frm_Import_Excel
         Me.Button18.Location = New System.Drawing.Point(168, 264)
         Me.Button18.Size = New System.Drawing.Size(150, 34)
         Me.Button18.Name = "Button18"
-        Me.Button18.Text = "Button18"
+        Me.Button18.Text = "Import Other Stock File"
         '
         'Button19
         '
