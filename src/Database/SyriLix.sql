@@ -4499,6 +4499,12 @@ CREATE TABLE [dbo].[VELTENIX_Layout_Config] (
     [Bts_CB_Mouse_Over_Back_Color] nvarchar(50) NULL
 )
 GO
+-- Warehouse: named only in a cross join of Frm_Shopfiy_Fetch_Orders' variant look-up; one column, so the query's
+-- id and delete_Flag stay those of Shopify_Additional_Variants.
+CREATE TABLE [dbo].[Warehouse] (
+    [Warehouse] nvarchar(50) NULL
+)
+GO
 CREATE TABLE [dbo].[Warehouse_Fund_Statement] (
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
     [Remarks] nvarchar(max) NULL,
@@ -5392,6 +5398,8 @@ GO
 SET IDENTITY_INSERT [dbo].[Setup_Warehouses] ON
 INSERT INTO [dbo].[Setup_Warehouses] ([ID], [Warehouse], [Account_USD], [Account_Cheques], [Delete_Flag], [Account_Secondary], [Default_Rate], [Currency_Label]) VALUES (1, 'MAIN', 0, 0, '0', 0, 1, '')
 SET IDENTITY_INSERT [dbo].[Setup_Warehouses] OFF
+GO
+INSERT INTO [dbo].[Warehouse] ([Warehouse]) VALUES ('MAIN')
 GO
 SET IDENTITY_INSERT [dbo].[Supplier_Payment_Ref_Number] ON
 INSERT INTO [dbo].[Supplier_Payment_Ref_Number] ([ID], [Dummy_Field]) VALUES (101, '')
