@@ -5,7 +5,7 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' Starts the stand-ins the program's jobs reach, on the ports src/App.config names: the SQL Server stand-in with a
-''' fresh database made from src/Database/SyriLix.sql, the SMS gateway and the mail server. For the tests of the "Program" collection.
+''' fresh database made from src/Database/SyriLix.sql, the SMS gateway, the mail server and the web shop. For the tests of the "Program" collection.
 ''' </summary>
 Public Class ProgramFixture
     Implements IDisposable
@@ -33,10 +33,14 @@ Public Class ProgramFixture
         Start("SmsGateway", New Uri(ConfigurationManager.AppSettings.Get("SMS Gateway")).Port.ToString(), $"""{Path.Combine(WorkFolder, "sms.log")}""")
         ' The mail server on the port the seed's SMTP_Port names; Mono must trust the certificate it made at start.
         Start("SmtpServer", "14587", $"""{MailFolder}""")
-        Using sync As Process = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{Path.Combine(MailFolder, "smtp-cert.pem")}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            sync.StandardOutput.ReadToEnd()
-            sync.WaitForExit()
-        End Using
+        ' The web shop (Shopify / WooCommerce) on the port the shop tests point the website setting at; its certificate too.
+        Start("WebShop", "15443", $"""{Path.Combine(WorkFolder, "webshop")}""")
+        For Each pem As String In {Path.Combine(MailFolder, "smtp-cert.pem"), Path.Combine(WorkFolder, "webshop", "webshop-cert.pem")}
+            Using sync As Process = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{pem}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                sync.StandardOutput.ReadToEnd()
+                sync.WaitForExit()
+            End Using
+        Next
         ' The folders App.config and the seed name: working files, and the gem shape pictures the program ships.
         Dim shapes As String = Directory.CreateDirectory("/tmp/syrilix/Shapes").FullName
         For Each png As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Shapes"))
