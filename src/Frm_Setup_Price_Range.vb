@@ -58,8 +58,7 @@ Public Class Frm_Setup_Price_Range
         adp.Fill(table)
         con.Close()
         DG.DataSource = table
-        ' Column lookup by name ignores case, so "ID" finds the Id column returned by the query.
-        DG.Columns("ID").Visible = False
+        DG.Columns("Id").Visible = False
         T_From.Clear()
         T_To.Clear()
         T_Range.Clear()
@@ -78,7 +77,7 @@ Public Class Frm_Setup_Price_Range
             cmd.Parameters.AddWithValue("@Range", T_Range.Text)
             ' A row must be selected here; the Update and Delete buttons only become visible after
             ' a grid row is clicked.
-            cmd.Parameters.AddWithValue("@Id", DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString)
+            cmd.Parameters.AddWithValue("@Id", DG.Item("Id", DG.SelectedRows(0).Index).Value.ToString)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
@@ -96,7 +95,7 @@ Public Class Frm_Setup_Price_Range
             If respuesta = MsgBoxResult.Yes Then
                 sql = " Delete Setup_Price_Range  where ID= @Id"
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Id", DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@Id", DG.Item("Id", DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
