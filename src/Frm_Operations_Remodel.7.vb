@@ -117,6 +117,8 @@ Partial Public Class Frm_Operations_Remodel
         adp.Fill(ds_Main)
         con.Close()
         DG_Products.DataSource = ds_Main
+        ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1): add it empty.
+        If DG_Products.Columns("Image_DB") Is Nothing Then DG_Products.Columns.Insert(1, New DataGridViewImageColumn With {.Name = "Image_DB"})
 
         DG_Products.Columns(0).Width = 100
 
