@@ -1,0 +1,99 @@
+Imports System.Net
+Imports Newtonsoft.Json.Linq
+
+''' <summary>J36: the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
+<Collection("Program")>
+Public Class ShopTests
+    Private Const Shop As String = "127.0.0.1:15443"
+
+    ''' <summary>Points the website setting at the stand-in (Shopify, any key) and has Frm_Main read it again.</summary>
+    Private Shared Sub UseShop()
+        Scalar("update VELTENIX_CONFIG set Website_Integration='1', Website_Integration_Type='SHOPIFY', Website_Integration_key='key', Website_Integration_Secret='secret', Website_Integration_URL=@p0", Shop)
+        Login()
+        Forms.Frm_Main.Load_VELTENIX_Config()
+        ' In this test host under Mono, HttpUtility (RestSharp encodes query strings with it) reads the web configuration
+        ' on first use, which takes ConfigurationManager over and leaves AppSettings empty (the program run on its own keeps
+        ' them); an encoder set beforehand keeps it from doing so.
+        Type.GetType("System.Web.Util.HttpEncoder, System.Web, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a") _
+            .GetProperty("Current").SetValue(Nothing, Activator.CreateInstance(Type.GetType("System.Web.Util.HttpEncoder, System.Web, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")))
+    End Sub
+
+    ''' <summary>A call to the shop as its customer (or as anyone reading it) would make.</summary>
+    Private Shared Function Call_Shop(method As String, path As String, Optional body As JObject = Nothing) As JObject
+        Using web As New WebClient()
+            web.Headers(HttpRequestHeader.ContentType) = "application/json"
+            Dim url As String = $"https://{Shop}/admin/api/2024-01/{path}"
+            Return JObject.Parse(If(body Is Nothing, web.DownloadString(url), web.UploadString(url, method, body.ToString())))
+        End Using
+    End Function
+
+    ''' <summary>The user clicks the order's Select button in Fetch Orders' list: its lines are fetched into DG_Details.</summary>
+    Private Shared Function Pick(fetch As Frm_Shopfiy_Fetch_Orders, orderId As String) As DataGridViewRow
+        Dim row As DataGridViewRow = fetch.DG_Main.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value?.ToString = orderId)
+        row.Selected = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(fetch.DG_Main, {New DataGridViewCellEventArgs(0, row.Index)})
+        Dialogs.Pump()
+        Return row
+    End Function
+
+    ''' <summary>
+    ''' J36: an item pushed from stock becomes a product of the shop, with its ids kept on the item; an order a customer
+    ''' places for it is listed by Fetch Orders and imported and closed as a sale of that item (a new client, the shop's order id on
+    ''' the order), after which the list shows it Processed and importing it again adds nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub J36_pushed_item_sold_on_the_shop_is_fetched_as_a_sale_once()
+        UseShop()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim itemId As String = Scalar("select ID from Inventory where Barcode=@p0", barcode).ToString
+            Dim push As Frm_Shopify_Push_Product = Forms.Frm_Shopify_Push_Product
+            push.Inventory_ID = itemId ' as the production order's Post_Shopify fills it
+            push.T_Product_Title.Text = "Ring " & barcode
+            push.T_SKU.Text = barcode
+            push.T_Selling_Price.Text = "150"
+            push.Show()
+            Dialogs.Pump()
+            d.Shown.Clear()
+            push.B_Push.PerformClick()
+            Dialogs.Pump()
+            Assert.Equal({"Product successfully published"}, d.Shown)
+            Dim item As DataRow = Table("select Shopify_Post, Shopify_Product_ID, Shopify_Variant_ID from Inventory where ID=@p0", itemId).Rows(0)
+            Dim product As JObject = Call_Shop("GET", $"products/{item("Shopify_Product_ID")}.json")("product")
+            Assert.Equal("Ring " & barcode, product("title").ToString)
+            Assert.Equal(item("Shopify_Variant_ID").ToString, product("variants")(0)("id").ToString)
+            Assert.Equal(barcode, product("variants")(0)("sku").ToString)
+
+            Dim email As String = Unique("buyer").Replace(" ", "") & "@example.com"
+            Dim order As JObject = Call_Shop("POST", "orders.json", New JObject From {{"order", New JObject From {
+                {"line_items", New JArray(New JObject From {{"variant_id", product("variants")(0)("id")}, {"quantity", 1}})},
+                {"customer", New JObject From {{"first_name", "Web"}, {"last_name", "Buyer"}, {"email", email}}},
+                {"payment_gateway_names", New JArray("manual")}}}})("order")
+
+            Dim fetch As Frm_Shopfiy_Fetch_Orders = Forms.Frm_Shopfiy_Fetch_Orders
+            fetch.Show()
+            Dialogs.Pump()
+            ' The program asks for created_at from From 00:00-12:00 to To 23:59:59+14:00: a day either side takes in an order of now.
+            fetch.DTP_From.Value = Today.AddDays(-1)
+            fetch.DTP_TO.Value = Today.AddDays(1)
+            fetch.B_Push.PerformClick() ' View
+            Dialogs.Pump()
+            Assert.Equal("Pending", Pick(fetch, order("id").ToString).Cells("status").Value)
+            Assert.Equal(barcode, fetch.DG_Details.Rows(0).Cells("productsku").Value)
+            d.Shown.Clear()
+            NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
+            Assert.Contains("Import Completed!", d.Shown)
+            Dim sale As DataRow = Table("select ID, C_ID from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
+            Assert.Equal(email, Scalar("select Email from Clients where ID=@p0", sale("C_ID")).ToString)
+            Assert.Equal(150D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("ID"), barcode)))
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where ID=@p0", itemId)))
+            Assert.Equal("1", Scalar("select O_Status from Order_Main where ID=@p0", sale("ID")).ToString.Trim)
+
+            Assert.Equal("Processed", Pick(fetch, order("id").ToString).Cells("status").Value)
+            fetch.B_IMPORT_SELECTED.PerformClick()
+            Dialogs.Pump()
+            Assert.Equal(1, CInt(Scalar("select count(*) from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString)))
+            fetch.Close()
+        End Using
+    End Sub
+End Class
