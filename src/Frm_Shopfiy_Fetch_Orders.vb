@@ -347,8 +347,8 @@ Public Class Frm_Shopfiy_Fetch_Orders
         Dim request As New RestRequest("orders.json", Method.GET)
         Dim authValue As String = Convert.ToBase64String(Encoding.ASCII.GetBytes($"{apiKey}:{apiPassword}"))
         request.AddHeader("Authorization", $"Basic {authValue}")
-        request.AddParameter("created_at_min", $"{selectedFromDate.ToString("yyyy-MM-dd")}T00:00:00-12:00") ' add start date parameter
-        request.AddParameter("created_at_max", $"{selectedToDate.ToString("yyyy-MM-dd")}T23:59:59+14:00") ' add end date parameter
+        request.AddParameter("created_at_min", $"{selectedFromDate.ToString("yyyy-MM-dd")}T00:00:00+14:00") ' add start date parameter
+        request.AddParameter("created_at_max", $"{selectedToDate.ToString("yyyy-MM-dd")}T23:59:59-12:00") ' add end date parameter
 
         ' This is a single request for up to 250 orders, and no further pages are read.
         request.AddParameter("limit", "250")

@@ -621,11 +621,11 @@ Public Class Frm_Shopify_Product_Listing
             request.AddHeader("Authorization", ($"Basic {encodedAuthentication}"))
 
             If CB_ALL_DATES.Checked = False Then
-                ' The bounds take the widest UTC offsets. The From day at 00:00 -12:00 is 12:00
-                ' UTC that day, and the To day at 23:59:59 +14:00 is 09:59:59 UTC that day, so the
-                ' window starts 12 hours after and ends 14 hours before the UTC day bounds.
-                request.AddParameter("created_at_min", $"{SelectedDateFrom.ToString("yyyy-MM-dd")}T00:00:00-12:00")
-                request.AddParameter("created_at_max", $"{SelectedDateTo.ToString("yyyy-MM-dd")}T23:59:59+14:00")
+                ' The bounds take the widest UTC offsets. The From day at 00:00 +14:00 is 10:00
+                ' UTC the day before, and the To day at 23:59:59 -12:00 is 11:59:59 UTC the day after,
+                ' so the window covers the chosen days in every zone.
+                request.AddParameter("created_at_min", $"{SelectedDateFrom.ToString("yyyy-MM-dd")}T00:00:00+14:00")
+                request.AddParameter("created_at_max", $"{SelectedDateTo.ToString("yyyy-MM-dd")}T23:59:59-12:00")
 
             End If
             ' since_id asks for products with a greater ID than the last one received, so paging

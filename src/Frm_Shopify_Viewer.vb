@@ -251,13 +251,13 @@ Dim Count As Integer
         Shopify_Order_request.AddHeader("Authorization", $"Basic {base64EncodedCredentials_Ord}")
 
         ' Add parameters to the request to filter orders created within the selected dates
-        Shopify_Order_request.AddParameter("created_at_min", $"{DTP_From_Date.ToString("yyyy-MM-dd")}T00:00:00-12:00")
-        ' Together with the -12:00 on the minimum, the +14:00 offset stretches the window across
+        Shopify_Order_request.AddParameter("created_at_min", $"{DTP_From_Date.ToString("yyyy-MM-dd")}T00:00:00+14:00")
+        ' Together with the +14:00 on the minimum, the -12:00 offset stretches the window across
         ' the widest UTC offsets, so no order placed on the chosen calendar days is missed in any
-        ' zone. For example, a From day D starts at D 12:00 UTC, and a To day E ends at E 09:59:59
-        ' UTC. The window can also pull in orders from the day before or after in the shop's own
-        ' zone.
-        Shopify_Order_request.AddParameter("created_at_max", $"{DTP_TO_Date.ToString("yyyy-MM-dd")}T23:59:59+14:00")
+        ' zone. For example, a From day D starts at D-1 10:00 UTC, and a To day E ends at E+1
+        ' 11:59:59 UTC. The window can also pull in orders from the day before or after in the
+        ' shop's own zone.
+        Shopify_Order_request.AddParameter("created_at_max", $"{DTP_TO_Date.ToString("yyyy-MM-dd")}T23:59:59-12:00")
 
         ' Add limit parameter
         Shopify_Order_request.AddParameter("limit", "250")

@@ -73,10 +73,7 @@ Public Class ShopTests
             Dim fetch As Frm_Shopfiy_Fetch_Orders = Forms.Frm_Shopfiy_Fetch_Orders
             fetch.Show()
             Dialogs.Pump()
-            ' The program asks for created_at from From 00:00-12:00 to To 23:59:59+14:00: a day either side takes in an order of now.
-            fetch.DTP_From.Value = Today.AddDays(-1)
-            fetch.DTP_TO.Value = Today.AddDays(1)
-            fetch.B_Push.PerformClick() ' View
+            fetch.B_Push.PerformClick() ' View: today's orders, the pickers' default
             Dialogs.Pump()
             Assert.Equal("Pending", Pick(fetch, order("id").ToString).Cells("status").Value)
             Assert.Equal(barcode, fetch.DG_Details.Rows(0).Cells("productsku").Value)
