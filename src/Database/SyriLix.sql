@@ -2110,6 +2110,8 @@ CREATE TABLE [dbo].[Production_Order] (
     [Ref_Number] nvarchar(50) NULL,
     [Shift_ID] numeric(18,0) NULL,
     [Status] nvarchar(50) NULL,
+    [T_Profit_Percentage] numeric(18,2) NULL,
+    [T_Total_Cost] numeric(18,2) NULL,
     [T_Total_Selling] numeric(18,2) NULL,
     [Total_Cost] numeric(18,2) NULL,
     [Total_Selling] numeric(18,2) NULL,
