@@ -252,6 +252,8 @@ Public Class Frm_lookUp_Invoice
             DG.Columns(11).Visible = False
             DG.Columns(12).Visible = False
             DG.Columns(15).Visible = False
+            ' Mono's grid makes no column for a byte() field (Windows makes an image column): add it empty where Windows has it.
+            If DG.Columns("Image_DB") Is Nothing Then DG.Columns.Insert(16, New DataGridViewImageColumn With {.Name = "Image_DB"})
             DG.Columns("Image_DB").Visible = False
             ' Clears the first row's default selection so a click acts on the row the user picks.
             DG.Rows(0).Selected = False
