@@ -92,7 +92,7 @@ Public Class Frm_Reports_Online_Orders
         Me.DG.Columns.Item("Total").Width = 100
         Me.DG.Columns.Item("Source").Width = 100
         Me.DG.Columns.Item("Delivery_Company").Width = 100
-        Me.DG.Columns.Item("Payment_Method").Width = 100
+        Me.DG.Columns.Item("Payment_method").Width = 100
         Me.DG.Columns.Item("Package_Color").Width = 100
         Me.DG.Columns.Item("Remarks").Width = 250
 
