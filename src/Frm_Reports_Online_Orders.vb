@@ -141,6 +141,8 @@ Public Class Frm_Reports_Online_Orders
         adp.Fill(dt)
         con.Close()
         Me.DG.DataSource = dt
+        ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
+        Cls_Grid_Picture_Column.Add(Me.DG, "Image_DB", 0)
         ' The byte column binds as an image column, so this cast depends on Image_DB holding
         ' binary data.
         CType(Me.DG.Columns.Item("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
