@@ -219,6 +219,8 @@ GROUP BY
         adp.Fill(dt)
         con.Close()
         Me.DG.DataSource = dt
+        ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
+        Cls_Grid_Picture_Column.Add(Me.DG, "Image", 0)
         CType(Me.DG.Columns.Item("Image"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
 
 
