@@ -23,4 +23,29 @@ Public Class SweepTests
             services.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J25: Load Produced Items lists with its picture column after the designer's image column (Mono's grid makes none
+    ''' for the byte() field); the next Load Inventory Report has the columns where the report reads them by index; Load
+    ''' Catalog runs.
+    ''' </summary>
+    <Fact>
+    Public Sub J25_produced_items_then_inventory_report_and_catalog_load()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "2.5")
+            Dim f As New Frm_Reports_Inventory_New()
+            Assert.Empty(OpenForm(f))
+            NoErrors(Sub() f.Button6.PerformClick())
+            Assert.IsType(Of DataGridViewImageColumn)(f.DG.Columns(1))
+            f.T_S_REF_NUMBER.Text = barcode
+            NoErrors(Sub() f.B_Load_Inv_Report.PerformClick())
+            Assert.Equal(barcode, f.DG.Item(2, 0).Value.ToString)
+            f.Close()
+            Dim c As New Frm_Reports_Inventory_Catalog()
+            Assert.Empty(OpenForm(c))
+            NoErrors(Sub() c.B_Load_Catalog.PerformClick())
+            c.Close()
+        End Using
+    End Sub
 End Class
