@@ -153,7 +153,7 @@ Public Class Frm_Operations_Employee_Work_Logging
 
         DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column) and can't show a NULL one: add it empty.
-        If DG.Columns("Image_DB") Is Nothing Then DG.Columns.Insert(3, New DataGridViewImageColumn With {.Name = "Image_DB"})
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB", 3)
 
         ' These column names must match the fields selected in the query above. The byte column
         ' Image_DB is bound as an image column, which the DirectCast relies on.

@@ -118,7 +118,7 @@ Partial Public Class Frm_Operations_Remodel
         con.Close()
         DG_Products.DataSource = ds_Main
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1): add it empty.
-        If DG_Products.Columns("Image_DB") Is Nothing Then DG_Products.Columns.Insert(1, New DataGridViewImageColumn With {.Name = "Image_DB"})
+        Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB", 1)
 
         DG_Products.Columns(0).Width = 100
 
