@@ -76,7 +76,7 @@ Public Class OrdersTests
     ''' <summary>
     ''' J38: Polish > Polish Orders picks the client in the look-up; a service picked on the fast grid becomes a pending
     ''' line, the order is sent (ticket rows), the pending line is finalised into the bill and the bill saved: the order
-    ''' row, the statement line and the client's balance carry its total.
+    ''' row, the statement line and the client's balance carry its total; Pending Orders lists it as finished, not delivered.
     ''' </summary>
     <Fact>
     Public Sub J38_polish_order_saved_and_billed()
@@ -108,6 +108,15 @@ Public Class OrdersTests
             Assert.Equal(30D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='INVOICE SERVICE'", cid)))
             Assert.Equal(130D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
             Assert.Empty(d.Shown)
+            ' The home panel's Pending Orders lists the billed order among those finished and not delivered.
+            Raise(Forms.Frm_Main, "B_Polish_Pending_Orders_Click")
+            Dialogs.Pump()
+            Dim pending As Frm_Pending_Orders = Forms.Frm_Pending_Orders
+            pending.RB_FINISHED_NOT_DELIVERED.Checked = True
+            pending.T_Name_Mobile.Text = client
+            NoErrors(Sub() pending.B_Search.PerformClick())
+            Assert.Equal(order("O_ID").ToString, pending.DG.Rows(0).Cells("Order#").Value.ToString)
+            pending.Close()
         End Using
     End Sub
 
