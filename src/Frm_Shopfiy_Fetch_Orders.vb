@@ -96,7 +96,7 @@ Public Class Frm_Shopfiy_Fetch_Orders
         DG_Details.Columns.Add("variant", "Variant Title")
         DG_Details.Columns.Add("variantid", "Variant ID")
 
-        If DG_Main.Rows.Count > 1 Then
+        If DG_Main.Rows.Count > 0 Then
             Dim selectedOrderId As Integer = DG_Main.Rows(Count).Cells(1).Value
             ' The order is looked up in the list cached by WC_ListAllOrders. An unknown id leaves
             ' the grid empty.

@@ -6,9 +6,9 @@ Imports Newtonsoft.Json.Linq
 Public Class ShopTests
     Private Const Shop As String = "127.0.0.1:15443"
 
-    ''' <summary>Points the website setting at the stand-in (Shopify, any key) and has Frm_Main read it again.</summary>
-    Private Shared Sub UseShop()
-        Scalar("update VELTENIX_CONFIG set Website_Integration='1', Website_Integration_Type='SHOPIFY', Website_Integration_key='key', Website_Integration_Secret='secret', Website_Integration_URL=@p0", Shop)
+    ''' <summary>Points the website setting at the stand-in (Shopify, or WooCommerce at its URL; any key) and has Frm_Main read it again.</summary>
+    Private Shared Sub UseShop(Optional kind As String = "SHOPIFY", Optional url As String = Shop)
+        Scalar("update VELTENIX_CONFIG set Website_Integration='1', Website_Integration_Type=@p0, Website_Integration_key='key', Website_Integration_Secret='secret', Website_Integration_URL=@p1", kind, url)
         Login()
         Forms.Frm_Main.Load_VELTENIX_Config()
         ' In this test host under Mono, HttpUtility (RestSharp encodes query strings with it) reads the web configuration
@@ -19,10 +19,10 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>A call to the shop as its customer (or as anyone reading it) would make.</summary>
-    Private Shared Function Call_Shop(method As String, path As String, Optional body As JObject = Nothing) As JObject
+    Private Shared Function Call_Shop(method As String, path As String, Optional body As JObject = Nothing, Optional api As String = "admin/api/2024-01") As JObject
         Using web As New WebClient()
             web.Headers(HttpRequestHeader.ContentType) = "application/json"
-            Dim url As String = $"https://{Shop}/admin/api/2024-01/{path}"
+            Dim url As String = $"https://{Shop}/{api}/{path}"
             Return JObject.Parse(If(body Is Nothing, web.DownloadString(url), web.UploadString(url, method, body.ToString())))
         End Using
     End Function
@@ -90,6 +90,41 @@ Public Class ShopTests
             fetch.B_IMPORT_SELECTED.PerformClick()
             Dialogs.Pump()
             Assert.Equal(1, CInt(Scalar("select count(*) from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString)))
+            fetch.Close()
+        End Using
+    End Sub
+    ''' <summary>
+    ''' J36 on WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
+    ''' line (through the product's variations) and imported as a closed sale of that item.
+    ''' </summary>
+    <Fact>
+    Public Sub J36_woocommerce_order_is_fetched_as_a_sale()
+        UseShop("WOOCOMMERCE", "https://" & Shop)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim product As JObject = Call_Shop("POST", "products", New JObject From {{"name", "Ring " & barcode}, {"regular_price", "120"}}, "wp-json/wc/v3")
+            Dim variation As JObject = Call_Shop("POST", $"products/{product("id")}/variations", New JObject From {{"sku", barcode}, {"regular_price", "120"}, {"description", "18K"}}, "wp-json/wc/v3")
+            ' The item's shop ids, as Set Items Mapping keeps them.
+            Scalar("update Inventory set Shopify_Product_ID=@p1, Shopify_Variant_ID=@p2 where Barcode=@p0", barcode, product("id").ToString, variation("id").ToString)
+            Dim email As String = Unique("woo").Replace(" ", "") & "@example.com"
+            Dim order As JObject = Call_Shop("POST", "orders", New JObject From {
+                {"line_items", New JArray(New JObject From {{"product_id", product("id")}, {"variation_id", variation("id")}, {"quantity", 1}})},
+                {"billing", New JObject From {{"first_name", "Woo"}, {"last_name", "Buyer"}, {"email", email}}},
+                {"payment_method_title", "Cash"}}, "wp-json/wc/v3")
+
+            Dim fetch As Frm_Shopfiy_Fetch_Orders = Forms.Frm_Shopfiy_Fetch_Orders
+            fetch.Show()
+            Dialogs.Pump()
+            fetch.B_Push.PerformClick()
+            Dialogs.Pump()
+            Pick(fetch, order("id").ToString)
+            Assert.Equal("18K", fetch.DG_Details.Rows(0).Cells("variant").Value)
+            d.Shown.Clear()
+            NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
+            Dim sale As DataRow = Table("select ID, C_ID, O_Status from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
+            Assert.Equal(email, Scalar("select Email from Clients where ID=@p0", sale("C_ID")).ToString)
+            Assert.Equal(120D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("ID"), barcode)))
+            Assert.Equal("1", sale("O_Status").ToString.Trim)
             fetch.Close()
         End Using
     End Sub
