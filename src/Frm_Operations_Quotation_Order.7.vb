@@ -122,7 +122,8 @@ Partial Public Class Frm_Operations_Quotation_Order
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dsDetails)
         con.Close()
-        DG_Details.DataSource = dsDetails
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG_Details.DataSource = New DataView(dsDetails)
         Try
             DG_Details.Columns("Percentage").DefaultCellStyle.Format = "N2"
         Catch ex As Exception
