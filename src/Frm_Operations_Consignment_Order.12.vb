@@ -156,7 +156,8 @@ Partial Public Class Frm_Operations_Consignment_Order
         adp.Fill(dsDetails)
         con.Close()
 
-        DG_Details.DataSource = dsDetails
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG_Details.DataSource = New DataView(dsDetails)
 
         Try
             ' Only the report query names this column Percentage. In the other mode the lookup
