@@ -2,8 +2,8 @@ Imports System.IO
 
 ''' <summary>Shared steps of the sales tests: a sale through Sales New (the return job starts from it), a stock intake, error capture.</summary>
 Friend Module SalesSteps
-    ''' <summary>Sells the item to the client for cash through Sales New (client from the look-up, barcode search, line click, Cash).</summary>
-    Public Sub SellForCash(d As Dialogs, client As String, barcode As String, printA4 As Boolean)
+    ''' <summary>Sells the items to the client for cash through Sales New (client from the look-up, barcode search, line click, Cash).</summary>
+    Public Sub SellForCash(d As Dialogs, client As String, barcode As String, printA4 As Boolean, ParamArray more As String())
         d.Shown.Clear()
         Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
         so.Receiver = "New Order"
@@ -14,18 +14,31 @@ Friend Module SalesSteps
         Forms.Frm_LookUp.T_LookUp.Text = client
         Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing) ' the user's Enter in the filter box
         PickInLookUp(client)
-        so.T_S_Barcode.Text = barcode
-        so.B_Search.PerformClick()
-        Dialogs.Pump()
-        so.DG_Main.Rows(0).Selected = True
-        so.DG_Main_CellContentClick(Nothing, Nothing)
-        Dialogs.Pump()
+        For Each item As String In {barcode}.Concat(more)
+            so.T_S_Barcode.Text = item
+            so.B_Search.PerformClick()
+            Dialogs.Pump()
+            so.DG_Main.Rows(0).Selected = True
+            so.DG_Main_CellContentClick(Nothing, Nothing)
+            Dialogs.Pump()
+        Next
         so.CB_Print_A4.Checked = printA4
         d.Answer = DialogResult.Yes
         so.B_Cash.PerformClick()
         Dialogs.Pump(800)
         For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
             f.Close()
+        Next
+    End Sub
+
+    ''' <summary>Adds each item to an order form's lines: barcode search, then a click on the line found.</summary>
+    Public Sub AddItems(box As TextBox, search As Button, found As DataGridView, pick As Action, ParamArray barcodes As String())
+        For Each item As String In barcodes
+            box.Text = item
+            search.PerformClick()
+            Dialogs.Pump()
+            found.Rows(0).Selected = True
+            NoErrors(pick)
         Next
     End Sub
 
@@ -54,22 +67,24 @@ End Module
 <Collection("Program")>
 Public Class SalesTests
 
-    ''' <summary>J26 + issues 5, 7: a gold piece sold for cash through Sales New; the invoice print shows and exports its rows.</summary>
+    ''' <summary>J26 + issues 5, 7: two gold pieces sold for cash through Sales New (total their sum); the invoice print shows and exports its rows.</summary>
     <Fact>
     Public Sub Sales_order_cash_invoice_prints_and_exports()
         Login()
         Dim client As String = Unique("SO CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs
-            Dim barcode As String = Intake(d, "3")
-            SellForCash(d, client, barcode, True)
+            Dim barcode As String = Intake(d, "3"), second As String = Intake(d, "1")
+            SellForCash(d, client, barcode, True, second)
             Assert.Empty(d.Shown)
-            Assert.Equal(1, CInt(Scalar("select count(*) from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
+            Dim lines As DataTable = Table("select Final_Price from Order_Details where Barcode in (@p0, @p1) and Delete_Flag='0'", barcode, second)
+            Assert.Equal(2, lines.Rows.Count)
+            Assert.Equal(lines.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r(0))), CDec(Scalar("select Total from Order_Main where C_ID=(select ID from Clients where Name=@p0)", client)))
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
 
             Dim print As Frm_Print_Invoice_A4_Dynamic = Application.OpenForms.OfType(Of Frm_Print_Invoice_A4_Dynamic).Single()
             Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
-            Assert.Equal(barcode, grid.Rows(0).Cells("Barcode").Value.ToString)
+            Assert.Equal({barcode, second}.OrderBy(Function(b) b), grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).OrderBy(Function(b) b))
             Assert.Equal(client, grid.Rows(0).Cells("Client_Name").Value.ToString)
             Dim dir As String = Path.Combine(Path.GetTempPath(), "t2-inv-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
             Forms.Frm_Main.Invoice_Directory = dir
@@ -81,9 +96,9 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J27: Sales Return of a sold piece (Sales Order > Sales Return, invoice look-up by barcode): more than was sold is
-    ''' refused; one piece returned puts the stock back and writes the return line; Save numbers the return, credits
-    ''' the client the total rounded to whole units and prints the return with its line.
+    ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
+    ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
+    ''' return, credits the client the total rounded to whole units and prints the return with its lines.
     ''' </summary>
     <Fact>
     Public Sub Sales_return_puts_the_item_back_and_credits_the_client()
@@ -91,10 +106,11 @@ Public Class SalesTests
         Dim client As String = Unique("RET CLIENT")
         Dim clientId As String = NewClient(client, "0")
         Using d As New Dialogs
-            Dim barcode As String = Intake(d, "2")
-            SellForCash(d, client, barcode, False)
+            Dim barcode As String = Intake(d, "2"), second As String = Intake(d, "1")
+            SellForCash(d, client, barcode, False, second)
             Dim balanceBefore As Decimal = CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId))
             Dim price As Decimal = CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", barcode))
+            Dim price2 As Decimal = CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", second))
             d.Shown.Clear()
             Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
             lk.receiver = "RETURN"
@@ -107,13 +123,15 @@ Public Class SalesTests
             NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
             Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
             ret.T_Item_Qty.Text = "2"
-            ret.DG_Buffer.Rows(0).Selected = True
+            Dim pick As Action(Of String) = Sub(b) ret.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = b).Selected = True
+            pick(barcode)
             ret.DG_Buffer_CellContentClick(Nothing, Nothing)
             Assert.Equal({"Requested Qty can't be refunded, check if the Qty is greater than the qty sold"}, d.Shown)
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
             ret.T_Item_Qty.Text = "1"
             d.Answer = DialogResult.No
-            ret.DG_Buffer.Rows(0).Selected = True
+            ret.DG_Buffer.ClearSelection()
+            pick(barcode)
             d.Shown.Clear()
             ret.DG_Buffer_CellContentClick(Nothing, Nothing)
             Dialogs.Pump()
@@ -122,13 +140,19 @@ Public Class SalesTests
             Assert.Equal(1D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
             Assert.Equal(0D, CDec(Scalar("select Qty_R from Order_Details where Barcode=@p0", barcode)))
             Assert.Equal(1, ret.DG_Return_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ret.DG_Buffer.ClearSelection()
+            pick(second)
+            NoErrors(Sub() ret.DG_Buffer_CellContentClick(Nothing, Nothing))
+            Assert.Equal({"Do you want to print the Item Barcode ?"}, d.Shown)
+            d.Shown.Clear()
+            Assert.Equal(2, ret.DG_Return_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             ret.CB_Print_A4.Checked = True
             NoErrors(Sub() ret.B_Save.PerformClick())
             Assert.Empty(d.Shown)
             Assert.False(ret.Visible)
             Dim print As Frm_Print_Sales_Return = Application.OpenForms.OfType(Of Frm_Print_Sales_Return).Single()
             Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
-            Assert.Equal(barcode, grid.Rows(0).Cells("Type_Stone").Value.ToString)
+            Assert.Equal({barcode, second}.OrderBy(Function(b) b), grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Type_Stone").Value.ToString).OrderBy(Function(b) b))
             Assert.Equal(client, grid.Rows(0).Cells("Client").Value.ToString)
             print.Close()
             Dim line As DataTable = Table("select r.Return_Number, r.Final_Price, h.C_ID from Order_Return_Details r, Order_Details o, Order_Return h where r.OD_ID=o.ID and o.Barcode=@p0 and h.Return_Number=r.Return_Number", barcode)
@@ -136,16 +160,16 @@ Public Class SalesTests
             Assert.NotEqual("0", line.Rows(0)("Return_Number").ToString)
             Assert.Equal(price, CDec(line.Rows(0)("Final_Price")))
             Assert.Equal(clientId, line.Rows(0)("C_ID").ToString)
-            Dim credit As Decimal = Math.Round(price / 100D, 2) * 100D
+            Dim credit As Decimal = Math.Round((price + price2) / 100D, 2) * 100D
             Assert.Equal(balanceBefore - credit, CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId)))
             Assert.Equal(credit, CDec(Scalar("select Credit from Client_Statement where C_ID=@p0 and Reference='INV RETURN'", clientId)))
         End Using
     End Sub
 
     ''' <summary>
-    ''' J28: New Quotation for a client with an item in stock (an empty one can't be closed), closed (saved): the quotation is
-    ''' numbered, its line written, the stock untouched, its A4 print shows the line, and Re-Print Quotation lists it by the
-    ''' item's barcode.
+    ''' J28: New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
+    ''' numbered, both lines written and its total their sum, the stock untouched, its A4 print shows the lines, and
+    ''' Re-Print Quotation lists it by an item's barcode.
     ''' </summary>
     <Fact>
     Public Sub Quotation_saves_prints_and_is_listed()
@@ -153,7 +177,7 @@ Public Class SalesTests
         Dim client As String = Unique("QUOTE CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim barcode As String = Intake(d, "4")
+            Dim barcode As String = Intake(d, "4"), second As String = Intake(d, "2")
             d.Shown.Clear()
             Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
             qo.Receiver = "New Order"
@@ -165,25 +189,24 @@ Public Class SalesTests
             qo.B_Credit_Order.PerformClick()
             Assert.Equal({"You Can't Close and empty Invoice"}, d.Shown)
             d.Shown.Clear()
-            qo.T_S_Barcode.Text = barcode
-            qo.B_Search.PerformClick()
-            Dialogs.Pump()
-            qo.DG_Main.Rows(0).Selected = True
-            NoErrors(Sub() qo.DG_Main_CellContentClick(Nothing, Nothing))
+            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode, second)
             qo.CB_Print_A4.Checked = True
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             Assert.Equal(1, d.Shown.Count)
             Assert.StartsWith("Are you sure you want to Close Order #", d.Shown(0))
             Assert.False(qo.Visible)
-            Dim quote As DataTable = Table("select m.I_ID, d.Final_Price from Quotation_Main m, Quotation_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date and m.Delete_Flag='0'", barcode)
-            Assert.Equal(1, quote.Rows.Count)
+            Dim quote As DataTable = Table("select m.I_ID, d.Final_Price, m.Total from Quotation_Main m, Quotation_Details d where d.Barcode in (@p0, @p1) and d.Entry_Date=m.O_Date and m.Delete_Flag='0'", barcode, second)
+            Assert.Equal(2, quote.Rows.Count)
+            Assert.Equal(quote.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("Final_Price"))), CDec(quote.Rows(0)("Total")))
             Dim number As String = quote.Rows(0)("I_ID").ToString
             Assert.NotEqual("0", number)
             Assert.Equal(1D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
 
             Dim print As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_Print_Quotation_A4_Dynamic OrElse TypeOf f Is Frm_Print_Quotation_A4)
             Dim grid As DataGridView = print.Controls.Find("CrystalReportViewer1", True).Single().Controls.OfType(Of DataGridView).First()
-            Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.Value IsNot Nothing AndAlso c.Value.ToString = barcode))
+            For Each item As String In {barcode, second}
+                Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.Value IsNot Nothing AndAlso c.Value.ToString = item))
+            Next
             print.Close()
 
             Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
@@ -200,8 +223,9 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J29: New Consignment (memo) order for a client (an empty one can't be closed): closing it saves the line as pending,
-    ''' takes the item out of stock, and Re-Print Consignment lists the order by the item's barcode.
+    ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
+    ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
+    ''' item's barcode.
     ''' </summary>
     <Fact>
     Public Sub Consignment_takes_the_item_out_and_is_listed()
@@ -209,9 +233,9 @@ Public Class SalesTests
         Dim client As String = Unique("MEMO CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim barcode As String = Intake(d, "5")
-            ' The category as Setup > Category saves it: no VAT, tax not on net profit (the shared helper leaves them NULL).
-            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", barcode)
+            Dim barcode As String = Intake(d, "5"), second As String = Intake(d, "2")
+            ' The categories as Setup > Category saves them: no VAT, tax not on net profit (the shared helper leaves them NULL).
+            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID in (select Ct_Id from Inventory where Barcode in (@p0, @p1))", barcode, second)
             d.Shown.Clear()
             Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
             co.Receiver = "New Order"
@@ -223,22 +247,19 @@ Public Class SalesTests
             co.B_Credit_Order.PerformClick()
             Assert.Equal({"You Can't Close and empty Consignment"}, d.Shown)
             d.Shown.Clear()
-            co.T_S_Barcode.Text = barcode
-            co.B_Search.PerformClick()
-            Dialogs.Pump()
-            co.DG_Main.Rows(0).Selected = True
-            NoErrors(Sub() co.DG_Main_CellContentClick(Nothing, Nothing))
+            AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), barcode, second)
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
             NoErrors(Sub() co.B_Credit_Order.PerformClick())
             Assert.Equal(1, d.Shown.Count)
             Assert.StartsWith("Are you sure you want to Close Consignment Order #", d.Shown(0))
             Assert.False(co.Visible)
-            Dim memo As DataTable = Table("select m.I_ID, m.C_ID, d.Status from Consignment_Main m, Consignment_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date and m.Delete_Flag='0' and d.Delete_Flag='0'", barcode)
-            Assert.Equal(1, memo.Rows.Count)
+            Dim memo As DataTable = Table("select m.I_ID, m.C_ID, d.Status, d.Final_Price, m.Total from Consignment_Main m, Consignment_Details d where d.Barcode in (@p0, @p1) and d.Entry_Date=m.O_Date and m.Delete_Flag='0' and d.Delete_Flag='0'", barcode, second)
+            Assert.Equal(2, memo.Rows.Count)
+            Assert.Equal(memo.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("Final_Price"))), CDec(memo.Rows(0)("Total")))
             Dim number As String = memo.Rows(0)("I_ID").ToString
             Assert.NotEqual("0", number)
             Assert.Equal("Pending", memo.Rows(0)("Status").ToString.Trim)
-            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            Assert.Equal(0D, CDec(Scalar("select sum(Qty) from Inventory where Barcode in (@p0, @p1)", barcode, second)))
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
                 f.Close()
             Next
