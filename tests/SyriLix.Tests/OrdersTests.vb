@@ -21,6 +21,23 @@ Public Class OrdersTests
     End Function
 
     ''' <summary>
+    ''' Puts a polish service of this price on the first fast button, opens Polish > Polish Orders for the client picked
+    ''' in the look-up and takes qty of the service, which becomes a pending line.
+    ''' </summary>
+    Private Shared Function PolishPendingLine(client As String, service As String, price As Integer, qty As String) As Frm_Operations_Polish_New
+        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, @p1, '0', 'none.png'); select scope_identity()", service, price).ToString
+        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
+        Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
+        Dialogs.Pump()
+        PickInLookUp(client)
+        Dim po As Frm_Operations_Polish_New = Forms.Frm_Operations_Polish_New
+        po.T_Item_Qty.Text = qty
+        po.DG1.CurrentCell = po.DG1(2, 0)
+        Raise(po, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
+        Return po
+    End Function
+
+    ''' <summary>
     ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
     ''' balance moved), and the order saved Finished with its selling total.
@@ -83,17 +100,9 @@ Public Class OrdersTests
         Login()
         Dim client As String = Unique("POLISH CLIENT"), service As String = Unique("POLISH")
         Dim cid As String = NewClient(client, "100")
-        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, 15, '0', 'none.png'); select scope_identity()", service).ToString
-        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
         Using d As New Dialogs
-            Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
-            Dialogs.Pump()
-            PickInLookUp(client)
-            Dim po As Frm_Operations_Polish_New = Forms.Frm_Operations_Polish_New
+            Dim po As Frm_Operations_Polish_New = PolishPendingLine(client, service, 15, "2")
             Assert.Equal(cid, po.T_C_ID.Text)
-            po.T_Item_Qty.Text = "2"
-            po.DG1.CurrentCell = po.DG1(2, 0)
-            Raise(po, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
             Assert.Equal(30D, CDec(Scalar("select Total_Price from Polish_Pending_Order where C_ID=@p0 and Description=@p1", cid, service)))
             ClickPrinting(po.B_Send_Order)
             Assert.Equal(2D, CDec(Scalar("select Qty from Polish_Pending_Order_Sent where C_ID=@p0", cid)))
@@ -462,16 +471,8 @@ Public Class OrdersTests
         Login()
         Dim client As String = Unique("POLISH2 CLIENT"), service As String = Unique("POLISH2")
         Dim cid As String = NewClient(client, "0")
-        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, 7, '0', 'none.png'); select scope_identity()", service).ToString
-        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
         Using d As New Dialogs
-            Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
-            Dialogs.Pump()
-            PickInLookUp(client)
-            Dim po As Frm_Operations_Polish_New = Forms.Frm_Operations_Polish_New
-            po.T_Item_Qty.Text = "3"
-            po.DG1.CurrentCell = po.DG1(2, 0)
-            Raise(po, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
+            Dim po As Frm_Operations_Polish_New = PolishPendingLine(client, service, 7, "3")
             For Each qty As String In {"5", "2"}
                 po.T_Item_Qty.Text = qty
                 po.DG_Pending_Orders.Rows(0).Selected = True

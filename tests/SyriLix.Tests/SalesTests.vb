@@ -545,13 +545,6 @@ Public Class SalesTests
     <InlineData("J35", "Frm_Operations_Torrinia_Online_Integration")>
     <InlineData("J36", "Frm_Shopify_Set_Items_Mapping")>
     Public Sub Job_form_opens_and_loads(job As String, form As String)
-        Login()
-        Using d As New Dialogs
-            Dim f As Form = CType(Activator.CreateInstance(GetType(Frm_LOGO).Assembly.GetType("SyriLix." & form)), Form)
-            Dim errors As List(Of String) = OpenForm(f)
-            Assert.True(errors.Count = 0, job & " " & form & ": " & String.Join(vbLf, errors))
-            Assert.True(f.Visible, job & " " & form & " closed itself: " & String.Join("|", d.Shown))
-            f.Close()
-        End Using
+        FormOpensAndLoads(job, form)
     End Sub
 End Class
