@@ -7,7 +7,7 @@ Partial Public Class Frm_Import_Excel
     ''' Inserts one Inventory row per grid row, shows a confirmation and closes the form. Every
     ''' value, numeric or not, is bound as NVarChar text.
     ''' </summary>
-    Public Sub Save_Diamond_Stock_Old()
+    Public Sub Save_Diamond_Stock_Old() Handles Button3.Click
         Dim i As Integer = 0
         ' One timestamp is taken before the loop and shared by every imported row. It is stored as
         ' text formatted by the current culture.

@@ -126,7 +126,7 @@ Partial Class Frm_Import_Excel
         Me.Button3.Location = New System.Drawing.Point(800, 10)
         Me.Button3.Size = New System.Drawing.Size(150, 34)
         Me.Button3.Name = "Button3"
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Save Diamond Stock"
         '
         'DG_TEMP
         '
@@ -173,7 +173,7 @@ Partial Class Frm_Import_Excel
         Me.Button4.Location = New System.Drawing.Point(642, 52)
         Me.Button4.Size = New System.Drawing.Size(150, 34)
         Me.Button4.Name = "Button4"
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Images Folder"
         '
         'CB_PRINT_BARCODE
         '

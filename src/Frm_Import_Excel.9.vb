@@ -112,6 +112,10 @@ Partial Public Class Frm_Import_Excel
         Frm_LookUp.Show()
     End Sub
 
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then T_IMAGES_DIRECTORY.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
     Private Sub B_Migration_Save_Click(sender As Object, e As EventArgs) Handles B_Migration_Save.Click
         SaveStock()
     End Sub
