@@ -86,7 +86,7 @@ Partial Public Class Frm_Customer_360
         End If
         ' Gems come from Stones_Inventory and carry no gold conversion, so both weight columns are
         ' zero.
-        sql = sql & "union all select  Od.Barcode,C.Name,o.I_ID as [Inv/Ret#],O.O_Date as [Date],o.O_ID as [Order#],I.Category,I.Description,
+        sql = sql & " union all select  Od.Barcode,C.Name,o.I_ID as [Inv/Ret#],O.O_Date as [Date],o.O_ID as [Order#],I.Category,I.Description,
             Price, Unit_Price,
         od.Qty,od.qty_R, od.Total_Price, od.Item_Discount, od.Final_Price,
         ((Price  * qty_R) - (Price*Qty_R)*0.01*(item_discount)) As [Final Price After Return],Appraisal_Price,

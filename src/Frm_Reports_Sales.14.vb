@@ -133,7 +133,7 @@ and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
                 sql &= " and od.warehouse=@Warehouse"
             End If
 
-            sql &= "Group by I.Category "
+            sql &= " Group by I.Category "
 
             sql &= " UNION ALL select  I.Category,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
@@ -192,7 +192,7 @@ and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
                 sql &= " and od.warehouse=@Warehouse"
             End If
 
-            sql &= "Group by I.Category,od.CT_ID "
+            sql &= " Group by I.Category,od.CT_ID "
 
 
             sql &= " UNION ALL select  I.Category,Sum(ord.Qty)*(-1),(Select Sum(Qty) from inventory where delete_Flag='0' and CT_ID=OD.CT_ID)  as[Remaining Stock QTY], 

@@ -91,7 +91,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
-            sql = sql & "Group by I.Collection "
+            sql = sql & " Group by I.Collection "
 
             sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty), Sum(ord.Final_Price)*(-1)
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
@@ -143,7 +143,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
-            sql = sql & "Group by I.Collection "
+            sql = sql & " Group by I.Collection "
             sql += " UNION ALL select  I.Collection,Sum(ord.Qty), 
 Sum(ord.Final_Price)*(-1),'0'
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 

@@ -120,7 +120,7 @@ and Orr.Entry_Date between @DateFrom and @DateTo and od.delete_Flag='0'    "
         and O.O_ID = OD.O_ID  and Od.Entry_Date between @DateFrom and @DateTo 
             and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then sql += " and od.warehouse=@Warehouse"
-            sql += "Group by I.Category "
+            sql += " Group by I.Category "
             sql += " UNION ALL select  I.Category,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
@@ -163,7 +163,7 @@ and Orr.Entry_Date between @DateFrom and @DateTo and od.delete_Flag='0'    "
         and O.O_ID = OD.O_ID  and Od.Entry_Date between @DateFrom and @DateTo 
             and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then sql += " and od.warehouse=@Warehouse"
-            sql += "Group by I.Category,od.CT_ID "
+            sql += " Group by I.Category,od.CT_ID "
             sql += " UNION ALL select  I.Category,Sum(ord.Qty)*(-1),(Select Sum(Qty) from inventory where delete_Flag='0' and CT_ID=OD.CT_ID)  as[Remaining Stock QTY], 
 Sum(ord.Final_Price)*(-1),'0'
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 

@@ -558,7 +558,7 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
             ' The order by applies to the whole union. Column names come from the first select, so
             ' Service lines appear under the same headings. Their VAT% and VAT_Amount come from
             ' the stored order line, not from the category.
-            sql += "order by I_ID asc"
+            sql += " order by I_ID asc"
 
         End If
         ' Unbinding first drops the previous load's columns before the new table is bound.

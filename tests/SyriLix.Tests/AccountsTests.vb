@@ -93,6 +93,9 @@ Public Class AccountsTests
             main = MainWindow.Login("ADMIN", "admin")
             Dim lookup As Frm_LookUp = Search(Sub() main.BP_360.PerformClick(), name)
             Dim c360 As Frm_Customer_360 = MainWindow.Opened(Sub() Pick(lookup, 0), 500).OfType(Of Frm_Customer_360).Single()
+            c360.T_Search_Barcode.Text = "NO SUCH BARCODE"
+            c360.B_SALES_DETAILS.PerformClick()
+            Assert.Equal(0, CType(c360.DG.DataSource, DataTable).Rows.Count)
             c360.Dispose()
             lookup.Dispose()
             admin = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()

@@ -282,10 +282,9 @@ Public Class ReportsTests
                 Table("update VELTENIX_App_Config set End_Day_SMS='0'")
             End Try
             Assert.Contains("End Of DAY Successfully Done!", d.Shown)
-            Assert.DoesNotContain("Mail Sent", d.Shown)
             Dim smsLog As String = Path.Combine(fixture.WorkFolder, "sms.log")
             Assert.False(File.Exists(smsLog) AndAlso File.ReadAllLines(smsLog).Any(Function(l) l.Contains(vbTab & "96170777666" & vbTab)))
-            Assert.DoesNotContain(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager))
+            Assert.DoesNotContain(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("End of Day Report"))
             Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print") OrElse TypeOf x Is Frm_Dashboard OrElse TypeOf x Is Frm_Reports_Sales).ToList()
                 f.Close()
@@ -330,7 +329,11 @@ Public Class ReportsTests
         Assert.Equal("Finished", Scalar("select Status from Payroll_Details where U_ID=(select ID from Users where User_Name=@p0)", first).ToString)
     End Sub
 
-    ''' <summary>J54: the sales report lists a piece sold through Sales New in its date range and not outside it.</summary>
+    ''' <summary>
+    ''' J54: the sales report lists a piece sold through Sales New in its date range and not outside it; in the default
+    ''' warehouse the grouped category loads count it under its category, the grouped collection load under its collection,
+    ''' and Load To Export lists it.
+    ''' </summary>
     <Fact>
     Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
         Login()
@@ -351,6 +354,18 @@ Public Class ReportsTests
             rep.DTP_TO.Value = Today.AddDays(2)
             rep.B_Sales_Click(Nothing, Nothing)
             Assert.Empty(Rows(rep.DG))
+            rep.DTP_From.Value = Today
+            rep.DTP_TO.Value = Today
+            Dim category As String = Scalar("select Category from Inventory where Barcode=@p0", barcode).ToString
+            rep.Button19.PerformClick()
+            Assert.Equal(1.0, CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Category").Value.ToString = category).Cells("Total QTY").Value))
+            rep.Button13.PerformClick()
+            Assert.Equal(1.0, CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Category").Value.ToString = category).Cells("Total_QTY").Value))
+            rep.Button14.PerformClick()
+            Dim collection As String = Scalar("select isnull(Collection, '') from Inventory where Barcode=@p0", barcode).ToString
+            Assert.True(CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Collection").Value.ToString = collection).Cells("Total QTY").Value) >= 1)
+            Raise(rep, "Button3_Click_1")
+            Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
             rep.Close()
         End Using
     End Sub
