@@ -281,6 +281,7 @@ Partial Public Class Frm_Operations_Orders
         adp.Fill(dt)
         con.Close()
         DG_Products.DataSource = dt
+        Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB", 1)
         DG_Products.Columns(0).Width = 100
         DG_Products.Columns(1).Width = 100
         DG_Products.Columns(2).Visible = False

@@ -186,7 +186,7 @@ Public Class Frm_Operations_Polish_Order_Extended_Screen
         ' One row per entry date and client, with quantities summed across all turnaround types.
         ' For example, 3 and 4 for the same client and date show as 7.
         DG_All_Dates.DataSource = dt4
-        DG_All_Dates.Columns.Item("Qty").Width = 50
+        DG_All_Dates.Columns.Item("QTY").Width = 50
 
 
         DG_All_Dates.RowHeadersVisible = False

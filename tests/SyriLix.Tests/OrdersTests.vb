@@ -104,6 +104,11 @@ Public Class OrdersTests
             Dim po As Frm_Operations_Polish_New = PolishPendingLine(client, service, 15, "2")
             Assert.Equal(cid, po.T_C_ID.Text)
             Assert.Equal(30D, CDec(Scalar("select Total_Price from Polish_Pending_Order where C_ID=@p0 and Description=@p1", cid, service)))
+            ' The extended screen (a second display) totals the pending pieces per day and client.
+            Dim screen As New Frm_Operations_Polish_Order_Extended_Screen
+            Assert.Empty(OpenForm(screen))
+            Assert.Equal(2D, CDec(screen.DG_All_Dates.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString = client).Cells("QTY").Value))
+            screen.Close()
             ClickPrinting(po.B_Send_Order)
             Assert.Equal(2D, CDec(Scalar("select Qty from Polish_Pending_Order_Sent where C_ID=@p0", cid)))
             po.DG_Pending_Orders.Rows(0).Selected = True
@@ -342,6 +347,12 @@ Public Class OrdersTests
             Assert.Equal(3.75D, CDec(Scalar("select Weight from Employee_Work_Logging where Employee=@p0", employee)))
             Assert.Contains(log.DG.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Remarks").Value.ToString = description)
             log.Close()
+            ' [MANUFACTURING ORDER] lists a client's pending manufacturing order with its picture column.
+            Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", NewClient(Unique("MO CLIENT"), "0"), description, Now)
+            NoErrors(Sub() Raise(Forms.Frm_Main, "Button3_Click_2"))
+            Dim orders As Frm_Operations_Orders = Forms.Frm_Operations_Orders
+            Assert.Contains(orders.DG_Products.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
+            orders.Close()
             Assert.Empty(d.Shown)
         End Using
     End Sub
