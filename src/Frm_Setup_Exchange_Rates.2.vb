@@ -98,8 +98,8 @@ Partial Public Class Frm_Setup_Exchange_Rates
         T_Selling_9K.Text = (DG1.Item(25, 0).Value).ToString()
 
         T_Platinum_Ounce_Price.Text = (DG1.Item(26, 0).Value).ToString()
-        T_Platinum_Selling_Price.Text = (DG1.Item(27, 0).Value).ToString()
-        T_Platinum_Buying_Price.Text = (DG1.Item(28, 0).Value).ToString()
+        T_Platinum_Selling_Price.Text = (DG1.Item(28, 0).Value).ToString()
+        T_Platinum_Buying_Price.Text = (DG1.Item(27, 0).Value).ToString()
     End Sub
 
     ''' <summary>

@@ -50,4 +50,33 @@ Public Class SetupTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J10 daily rates: Update saves a new Exchange_Rates row from the boxes and closes; opened again, the form shows
+    ''' the platinum buying and selling prices as saved (its load once put each into the other's box).
+    ''' </summary>
+    <Fact>
+    Public Sub J10_daily_rates_saved_and_shown_again_as_saved()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim rates As Frm_Setup_Exchange_Rates = MainWindow.Opened(Sub() main.DailyRatesToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Exchange_Rates).Single()
+            rates.T_Platinum_Ounce_Price.Text = "1000"
+            rates.T_Platinum_Buying_Price.Text = "30.5"
+            rates.T_Platinum_Selling_Price.Text = "35.5"
+            rates.Button2.PerformClick()
+            Dialogs.Pump(200)
+            Assert.False(rates.Visible)
+            Dim row As DataRow = Session.Table("select top 1 ID, Platinum_Buying, Platinum_Selling from Exchange_Rates order by ID desc").Rows(0)
+            Try
+                Assert.Equal({30.5D, 35.5D}, {CDec(row("Platinum_Buying")), CDec(row("Platinum_Selling"))})
+                rates = MainWindow.Opened(Sub() main.DailyRatesToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Exchange_Rates).Single()
+                Assert.Equal({30.5D, 35.5D}, {CDec(rates.T_Platinum_Buying_Price.Text), CDec(rates.T_Platinum_Selling_Price.Text)})
+                rates.Dispose()
+            Finally
+                Session.Table("delete from Exchange_Rates where ID=@p0", row("ID")) ' the other tests price with the seed's rates
+                main.Load_Gold_Rates()
+                main.Hide()
+            End Try
+        End Using
+    End Sub
 End Class
