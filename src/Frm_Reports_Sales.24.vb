@@ -126,7 +126,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             End If
 
 
-            sql &= "Group by od.Description "
+            sql &= " Group by od.Description "
 
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
             sql &= " UNION ALL select  od.Description,Sum(ord.Qty), Sum(ord.Final_Price)*(-1)
@@ -209,7 +209,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
                 sql &= MyCategoryFilter
             End If
 
-            sql &= "Group by od.Description "
+            sql &= " Group by od.Description "
 
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
             sql &= " UNION ALL select  od.Description,Sum(ord.Qty), 

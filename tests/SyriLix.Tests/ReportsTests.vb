@@ -332,7 +332,7 @@ Public Class ReportsTests
     ''' <summary>
     ''' J54: the sales report lists a piece sold through Sales New in its date range and not outside it; in the default
     ''' warehouse the grouped category loads count it under its category, the grouped collection load under its collection,
-    ''' and Load To Export lists it.
+    ''' Load To Export lists it and Load Grouped Items counts it under its description (all stock types; none under gems).
     ''' </summary>
     <Fact>
     Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
@@ -366,6 +366,12 @@ Public Class ReportsTests
             Assert.True(CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Collection").Value.ToString = collection).Cells("Total QTY").Value) >= 1)
             Raise(rep, "Button3_Click_1")
             Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
+            rep.Button3.PerformClick()
+            Dim description As String = Scalar("select Description from Order_Details where Barcode=@p0", barcode).ToString
+            Assert.True(CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Description").Value.ToString = description).Cells("Total QTY").Value) >= 1)
+            rep.RB_Gems.Checked = True
+            rep.Button3.PerformClick()
+            Assert.DoesNotContain(Rows(rep.DG), Function(r) r.Cells("Description").Value.ToString = description)
             rep.Close()
         End Using
     End Sub
