@@ -38,7 +38,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                        od.Weight_Platinum,od.VAT_Percentage,od.VAT_Amount,I.Image_DB,I.G_Stock_Type,
                        I.G_Color,I.Remarks,'' as [Appraisal_Price],I.Appraisal_Details,I.Appraisal_Remarks,
                        '' as [Clarity],'' as [Stone_Color],'' as [Cut],'' as Certificate_Type, '' as Certificate_Number, '' as Dimensions,
-                       I.G_Tagged_Weight_Gold,i.location as [Location],I.Shopify_Variant_ID,I.Shopify_Product_ID, od.Color, od.Size
+                       I.G_Tagged_Weight_Gold,i.location as [location],I.Shopify_Variant_ID,I.Shopify_Product_ID, od.Color, od.Size
                 FROM Consignment_Details od, Inventory I where   od.Item_Type<> 'Stone' and  i.inventory_type in ('Purchase Order','Production') 
                        and i.Id=od.Stock_Id and od.entry_Date=@Entry_Date "
             ' The counter filter and the @Sold_Counter parameter further down use the same

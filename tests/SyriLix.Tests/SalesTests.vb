@@ -225,7 +225,7 @@ Public Class SalesTests
     ''' <summary>
     ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
     ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
-    ''' item's barcode.
+    ''' item's barcode and opens it with both lines and its total.
     ''' </summary>
     <Fact>
     Public Sub Consignment_takes_the_item_out_and_is_listed()
@@ -273,7 +273,13 @@ Public Class SalesTests
             Assert.Single(listed)
             Assert.Equal(number, listed(0).Cells("CONSIGNMENT#").Value.ToString)
             Assert.Equal(client, listed(0).Cells("CLIENT").Value.ToString)
-            lk.Close()
+            lk.DG.ClearSelection()
+            lk.DG.Rows(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            Dim shown As Frm_Operations_Consignment_Order = Application.OpenForms.OfType(Of Frm_Operations_Consignment_Order).Single()
+            Assert.Equal({barcode, second}.OrderBy(Function(b) b), shown.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).OrderBy(Function(b) b))
+            Assert.Equal(CDec(memo.Rows(0)("Total")), CDec(shown.T_Total.Text))
+            shown.Close()
         End Using
     End Sub
 
