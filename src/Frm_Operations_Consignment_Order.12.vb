@@ -58,7 +58,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                        I.Clarity,I.Color as [Stone_Color],i.Cut as [Cut],I.Certificate_Type as Certificate_Type, I.Certificate_Number as Certificate_Number,
                      Dimension_Length + 'x' + Dimension_Width+ 'x'+ Dimension_Depth as Dimensions ,'0' as [G_Tagged_Weight_Gold],'','','', od.Color, od.Size
                 From Consignment_Details od, Stones_Inventory I 
-                      Where i.Id = od.Stock_Id and od.Item_Type= 'Stone'   and od.entry_Date=@Entry_Date"
+                      Where i.Id = od.Stock_Id and od.Item_Type= 'Stone'   and od.entry_Date=@Entry_Date "
             If Frm_Main.Invoice_Contain_Multiple_Warehouses <> "1" Then
                 sql = sql + "  and Od.Counter=@Sold_Counter   "
             End If

@@ -60,7 +60,7 @@ Partial Public Class Frm_Operations_Sales_Order
                      Dimension_Length + 'x' + Dimension_Width+ 'x'+ Dimension_Depth as Dimensions 
                             ,'0' as [G_Tagged_Weight_Gold],'' ,'','','0',I.Barcode,'0','','',od.Default_Discount, od.Color, od.Size
                 From Order_Details od, Stones_Inventory I 
-                      Where i.Id = od.Stock_Id and od.Item_Type= 'Stone'   and od.entry_Date=@Entry_Date"
+                      Where i.Id = od.Stock_Id and od.Item_Type= 'Stone'   and od.entry_Date=@Entry_Date "
 
             If Frm_Main.Invoice_Contain_Multiple_Warehouses <> "1" Then
                 sql = sql & "  and Od.Counter=@Sold_Counter   "

@@ -284,6 +284,59 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J26, J29 with invoices that may span warehouses (setting Invoice_Contain_Multiple_Warehouses): Re-Print Invoice and
+    ''' Re-Print Consignment, which then load the lines of every counter, open the invoice and the memo with their line.
+    ''' </summary>
+    <Fact>
+    Public Sub Reprints_with_invoices_over_warehouses_show_their_lines()
+        Login()
+        Dim client As String = Unique("MW CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim sold As String = Intake(d, "3"), memo As String = Intake(d, "2")
+            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", memo)
+            SellForCash(d, client, sold, False)
+            Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
+            co.Receiver = "New Order"
+            co.Show()
+            PickInLookUp(client)
+            AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), memo)
+            co.B_Credit_Order.PerformClick()
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+            Dim lines As Func(Of DataGridView, String()) = Function(g) g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).ToArray()
+            Forms.Frm_Main.Invoice_Contain_Multiple_Warehouses = "1"
+            Try
+                Dim inv As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
+                inv.receiver = "Report"
+                inv.Show()
+                inv.T_Barcode.Text = sold
+                inv.B_Search.PerformClick()
+                inv.DG.ClearSelection()
+                inv.DG.Rows(0).Selected = True
+                NoErrors(Sub() inv.DG_CellContentClick(Nothing, Nothing))
+                Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
+                Assert.Equal({sold}, lines(so.DG_Details))
+                so.Close()
+                Dim lk As Frm_Lookup_Consignment = Forms.Frm_Lookup_Consignment
+                lk.receiver = "Report"
+                lk.Show()
+                lk.T_Barcode.Text = memo
+                lk.B_Search_Click(Nothing, Nothing)
+                lk.DG.ClearSelection()
+                lk.DG.Rows(0).Selected = True
+                NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+                co = Application.OpenForms.OfType(Of Frm_Operations_Consignment_Order).Single()
+                Assert.Equal({memo}, lines(co.DG_Details))
+                co.Close()
+            Finally
+                Forms.Frm_Main.Invoice_Contain_Multiple_Warehouses = "0"
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J30: Layaway Management lists the clients with an open balance (filtered by name; "&lt; 0" lists those in credit) and a
     ''' click on an owing client opens a receipt voucher for that client and balance.
     ''' </summary>
