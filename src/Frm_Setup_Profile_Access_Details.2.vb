@@ -31,7 +31,7 @@ Partial Public Class Frm_Setup_Profile_Access_Details
 
     End Sub
 
-    Private Sub Form1_Shown(sender As Object, e As EventArgs)
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         loadprofilecombo()
     End Sub
 

@@ -90,10 +90,9 @@ Partial Public Class Frm_Setup_Profile_Access_Details
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
     ''' <summary>
-    ''' Like the other fields above, this reference is Nothing until some method assigns it, so any
-    ''' code that reads it before then must allow for Nothing.
+    ''' The profiles list behind CB_Profile_Name: loadprofilecombo empties and refills this one table.
     ''' </summary>
-    Dim ds_Profiles As DataTable
+    Dim ds_Profiles As New DataTable
 
     'END OF----------------------------------------------------------------------------------------------------------------------------------------------------OF END
 

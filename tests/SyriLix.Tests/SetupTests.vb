@@ -79,4 +79,34 @@ Public Class SetupTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J03 profiles (Setup>Profiles Management): the form lists the profiles when it is shown; a new profile is created
+    ''' by name, chosen, given a switch and saved; chosen again, its switches load as saved.
+    ''' </summary>
+    <Fact>
+    Public Sub J03_profile_listed_created_and_its_switches_saved()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim profiles As Frm_Setup_Profile_Access_Details = MainWindow.Opened(Sub() main.ProfilesManagementToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Profile_Access_Details).Single()
+            Dim names As Func(Of List(Of String)) = Function() profiles.CB_Profile_Name.Items.Cast(Of DataRowView).Select(Function(r) r("Profile_Name").ToString).ToList()
+            Assert.Contains("Sales", names())
+            Dim name As String = "T1P" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+            profiles.CB_Profile_Name.Text = name
+            Session.Click(profiles.B_New)
+            Assert.Contains("Entry successfully Saved", d.Shown)
+            profiles.CB_Profile_Name.SelectedIndex = names().IndexOf(name)
+            profiles.OP_Sales.Checked = True
+            Session.Click(profiles.B_Save)
+            Dialogs.Pump(100)
+            Dim id As Object = Session.Scalar("select ID from Profiles where Profile_Name=@p0", name)
+            Assert.Equal("ON", CStr(Session.Scalar("select OP_Sales from Profile_Access_Details where P_ID=@p0", id)).Trim)
+            profiles.CB_Profile_Name.SelectedIndex = names().IndexOf("Sales")
+            profiles.CB_Profile_Name.SelectedIndex = names().IndexOf(name)
+            Assert.True(profiles.OP_Sales.Checked)
+            Assert.False(profiles.Setup.Checked)
+            profiles.Dispose()
+            main.Hide()
+        End Using
+    End Sub
 End Class
