@@ -27,6 +27,7 @@ Partial Public Class Frm_Setup_Funds
                     ' they can later be written as the statement's balance before.
                     Safe_USD = T_Safe_Usd_Balance.Text
                     Safe_Secondary = T_Safe_Secondary_Balance.Text
+                    Safe_Cheques = T_Safe_Cheque_Balance.Text
                     ' One timestamp is shared by the funds row and the statement entry, so both
                     ' records carry the same moment.
                     Transfer_Date = Now

@@ -199,4 +199,32 @@ Public Class FinanceTests
             funds.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J52: a safe cheque adjustment (Safe Balance Adjustments, DR cheques) on a freshly opened Setup Funds saves the new
+    ''' funds row and its statement line with the cheque balance before and after (the balance before was read from a
+    ''' field only a transfer fills, so the line failed to save).
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_funds_safe_cheque_adjustment_records_its_statement_line()
+        Login()
+        Dim before As Decimal = CDec(Scalar("select top 1 Safe_Cheques from Funds order by ID desc"))
+        Dim note As String = Unique("CHEQUE ADJ")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim funds As New Frm_Setup_Funds
+            funds.Show()
+            Dialogs.Pump()
+            Click(funds.B_Safe_Balance_Adjustment)
+            funds.RB_Main_Fund.Checked = True
+            funds.RB_DR_Cheque.Checked = True
+            funds.T_Adjustment_Amount.Text = "10"
+            funds.T_Notes_Adjustment.Text = note
+            Click(funds.Button9)
+            Assert.Contains("Amount Successfully Adjusted", d.Shown)
+            funds.Close()
+        End Using
+        Assert.Equal(before + 10D, CDec(Scalar("select top 1 Safe_Cheques from Funds order by ID desc")))
+        Dim line As DataRow = Table("select Balance_Before, Balance_After from Fund_Statement where Notes=@p0", note).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({before, before + 10D}, {CDec(line("Balance_Before")), CDec(line("Balance_After"))})
+    End Sub
 End Class
