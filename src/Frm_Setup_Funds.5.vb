@@ -364,7 +364,7 @@ balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Ent
     End Sub
 
 
-    Private Sub B_WF_Deduct_Click(sender As Object, e As EventArgs)
+    Private Sub B_WF_Deduct_Click(sender As Object, e As EventArgs) Handles B_WF_Deduct.Click
 
         ' The grid is reloaded before any validation, so it refreshes even when the click is
         ' rejected.
@@ -495,7 +495,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
         Load_Summary()
     End Sub
 
-    Private Sub Button20_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button20_Click_1(sender As Object, e As EventArgs) Handles B_Warehouse_Fund_Adjustment.Click
         ' The new page is added before the old one is removed, so the tab control never has zero
         ' pages and SelectTab finds its target.
         TC_Funds.Controls.Add(TP_Warehouse_Funds_Adjustment)
@@ -503,7 +503,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
         TC_Funds.SelectTab(TP_Warehouse_Funds_Adjustment)
     End Sub
 
-    Private Sub Button23_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button23_Click_2(sender As Object, e As EventArgs) Handles Button23.Click
         ' This is the reverse of the swap to the adjustment page: only one of the two pages is
         ' present at a time.
         TC_Funds.Controls.Add(TP_Summary)

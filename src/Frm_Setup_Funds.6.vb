@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Partial Public Class Frm_Setup_Funds
-    Private Sub Button24_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button24_Click_1(sender As Object, e As EventArgs) Handles Button24.Click
         If CB_Account.Text = "" Or CB_Bank2.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Bank Selection is mandatory", MsgBoxStyle.Information, "")
         ElseIf T_CA_Transfer_Amount.Text = "" Then
@@ -270,7 +270,7 @@ balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Ent
 
     End Sub
 
-    Private Sub B_Update_Click(sender As Object, e As EventArgs)
+    Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_WF_Add.Click
         Load_Warehouse_Funds_Grid()
         ' WF_ID is set only by clicking a warehouse row and is cleared after each adjustment, so
         ' every update needs a fresh selection.

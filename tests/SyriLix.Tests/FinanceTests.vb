@@ -227,4 +227,43 @@ Public Class FinanceTests
         Dim line As DataRow = Table("select Balance_Before, Balance_After from Fund_Statement where Notes=@p0", note).Rows.Cast(Of DataRow).Single()
         Assert.Equal({before, before + 10D}, {CDec(line("Balance_Before")), CDec(line("Balance_After"))})
     End Sub
+
+    ''' <summary>
+    ''' J52: Setup Funds' Transfer From Bank To Bank moves the amount between the two picked bank accounts with a history
+    ''' line each; Warehouse Funds Adjustments opens its page listing the warehouses, where Add and Deduct ask for a
+    ''' warehouse first, and Back returns to the summary (none of these buttons was joined to its handler).
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_funds_transfers_between_banks_and_opens_warehouse_funds()
+        Login()
+        Dim bank1 As String = Unique("BANK FROM"), bank2 As String = Unique("BANK TO")
+        Dim id1 As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank1).ToString
+        Dim id2 As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '50', '0'); select scope_identity()", bank2).ToString
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim funds As New Frm_Setup_Funds
+            funds.Show()
+            Dialogs.Pump()
+            Click(funds.Button8)
+            Choose(funds.CB_Account, bank1)
+            Choose(funds.CB_Bank2, bank2)
+            funds.T_CA_Transfer_Amount.Text = "30"
+            Click(funds.Button24)
+            Assert.Equal({"Transfer was successful"}, d.Shown.ToArray())
+            Assert.Equal(970D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", id1)))
+            Assert.Equal(80D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", id2)))
+            Assert.Equal(2, CInt(Scalar("select count(*) from Bank_History where A_ID in (@p0, @p1)", id1, id2)))
+            Click(funds.Button7)
+            d.Shown.Clear()
+            Click(funds.B_Warehouse_Fund_Adjustment)
+            Assert.Same(funds.TP_Warehouse_Funds_Adjustment, funds.TC_Funds.SelectedTab)
+            Assert.Contains(funds.DG_WF.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Warehouse").Value.ToString = "MAIN")
+            funds.T_WF_Updated_Amount.Text = "5"
+            Click(funds.B_WF_Add)
+            Click(funds.B_WF_Deduct)
+            Assert.Equal({"Warehouse Selection is Mandatory!", "Warehouse Selection is Mandatory!"}, d.Shown.ToArray())
+            Click(funds.Button23)
+            Assert.Same(funds.TP_Summary, funds.TC_Funds.SelectedTab)
+            funds.Close()
+        End Using
+    End Sub
 End Class
