@@ -565,7 +565,8 @@ Public Class Frm_Operations_Consignment_Orders_Actions
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(ds_Consignment)
         con.Close()
-        DG.DataSource = ds_Consignment
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(ds_Consignment)
         DG.Rows(0).Selected = False
         DG.Columns(1).Visible = False
         DG.Columns(2).Visible = False

@@ -294,17 +294,8 @@ Public Class SalesTests
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim sold As String = Intake(d, "3"), memo As String = Intake(d, "2")
-            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", memo)
             SellForCash(d, client, sold, False)
-            Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
-            co.Receiver = "New Order"
-            co.Show()
-            PickInLookUp(client)
-            AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), memo)
-            co.B_Credit_Order.PerformClick()
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            Consign(client, memo)
             Dim lines As Func(Of DataGridView, String()) = Function(g) g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).ToArray()
             Forms.Frm_Main.Invoice_Contain_Multiple_Warehouses = "1"
             Try
@@ -327,12 +318,71 @@ Public Class SalesTests
                 lk.DG.ClearSelection()
                 lk.DG.Rows(0).Selected = True
                 NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
-                co = Application.OpenForms.OfType(Of Frm_Operations_Consignment_Order).Single()
+                Dim co As Frm_Operations_Consignment_Order = Application.OpenForms.OfType(Of Frm_Operations_Consignment_Order).Single()
                 Assert.Equal({memo}, lines(co.DG_Details))
                 co.Close()
             Finally
                 Forms.Frm_Main.Invoice_Contain_Multiple_Warehouses = "0"
             End Try
+        End Using
+    End Sub
+
+    ''' <summary>Closes a new consignment (memo) order of the items for the client (categories without VAT, as Setup > Category saves them).</summary>
+    Private Shared Sub Consign(client As String, ParamArray barcodes As String())
+        For Each b As String In barcodes
+            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", b)
+        Next
+        Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
+        co.Receiver = "New Order"
+        co.Show()
+        PickInLookUp(client)
+        AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), barcodes)
+        co.B_Credit_Order.PerformClick()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' J29 Consignment Orders Actions: the client's pending memo lines are listed; one returned goes back to stock and leaves
+    ''' the list, the other sold opens Sales New for the client with that piece and is marked sold.
+    ''' </summary>
+    <Fact>
+    Public Sub Consignment_actions_return_one_piece_and_sell_the_other()
+        Login()
+        Dim client As String = Unique("MEMO ACT CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim back As String = Intake(d, "2"), sold As String = Intake(d, "1")
+            Consign(client, back, sold)
+            Dim ca As Frm_Operations_Consignment_Orders_Actions = Forms.Frm_Operations_Consignment_Orders_Actions
+            NoErrors(Sub() ca.Show())
+            ca.BP_Load_Client.PerformClick()
+            PickInLookUp(client)
+            Assert.Equal(clientId, ca.C_ID)
+            Dim listed As Func(Of String()) = Function() ca.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).OrderBy(Function(b) b).ToArray()
+            Dim pick As Action(Of String) = Sub(b)
+                                                ca.DG.ClearSelection()
+                                                ca.DG.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = b).Selected = True
+                                                Raise(ca, "DG_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+                                                ca.T_Return__Sell_Qty.Text = "1"
+                                            End Sub
+            NoErrors(Sub() ca.B_Load.PerformClick())
+            Assert.Equal({back, sold}.OrderBy(Function(b) b), listed())
+            pick(back)
+            NoErrors(Sub() ca.B_Return_To_Stock.PerformClick())
+            Assert.Equal(1D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", back)))
+            Assert.Equal("Returned", Scalar("select Status from Consignment_Details where Barcode=@p0 and Delete_Flag='0'", back).ToString.Trim)
+            Assert.Equal({sold}, listed())
+            pick(sold)
+            NoErrors(Sub() ca.B_Sell_Item.PerformClick())
+            Assert.Equal("Sold", Scalar("select Status from Consignment_Details where Barcode=@p0 and Delete_Flag='0'", sold).ToString.Trim)
+            Assert.Empty(listed())
+            Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
+            Assert.Equal(client, so.T_Client_Name.Text)
+            Assert.Equal({sold}, so.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString))
+            so.Close()
+            ca.Close()
         End Using
     End Sub
 
