@@ -163,7 +163,7 @@ and   C.ID = S.C_ID  "
     ' --- [LOOKUP RECORDS] ---
     Public Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Clearing keeps the same table bound to the grid while it is refilled.
+        ' The table is emptied before it is refilled.
         ds_Lookup.Clear()
         sql = " select Distinct I_ID as [QUOTATION#],O_Date as [DATE],c.Name as [CLIENT],Total,S.Warehouse ,C.id as [C_ID],
     C.Mobile,C.address,C.Email,account_balance
@@ -199,7 +199,8 @@ and   C.ID = S.C_ID  "
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(ds_Lookup)
         con.Close()
-        DG.DataSource = ds_Lookup
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(ds_Lookup)
         ' Client ID, mobile, address and email stay in the table for the SELL handler but are
         ' hidden. The balance column stays visible.
         DG.Columns(6).Visible = False

@@ -169,7 +169,7 @@ Public Class SalesTests
     ''' <summary>
     ''' J28: New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
     ''' numbered, both lines written and its total their sum, the stock untouched, its A4 print shows the lines, and
-    ''' Re-Print Quotation lists it by an item's barcode.
+    ''' Re-Print Quotation lists it by an item's barcode (after a search that found none).
     ''' </summary>
     <Fact>
     Public Sub Quotation_saves_prints_and_is_listed()
@@ -212,6 +212,9 @@ Public Class SalesTests
             Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
             lk.receiver = "Report"
             NoErrors(Sub() lk.Show())
+            lk.T_Barcode.Text = barcode & "X"
+            lk.Button1_Click(Nothing, Nothing)
+            Assert.Empty(lk.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
             lk.T_Barcode.Text = barcode
             NoErrors(Sub() lk.Button1_Click(Nothing, Nothing))
             Dim listed As DataGridViewRow() = lk.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
