@@ -933,14 +933,14 @@ Delete_Flag,Transaction_Type,Gold_Factor,Loss,Carat, Unit_Price,Weight_995_Silve
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
         adp = New SqlDataAdapter(cmd)
-        ' Clear drops the rows but keeps the columns, so the grid's column settings survive the
-        ' refill.
+        ' Clear drops the rows but keeps the columns.
         dt_Details.Clear()
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt_Details)
         con.Close()
-        DG.DataSource = dt_Details
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(dt_Details)
         DG.Columns("ID").Visible = False
         If hide_alloy_from_Grid = "1" Then
             DG.Columns("Alloy_Type").Visible = False

@@ -544,7 +544,7 @@ Public Class SalesTests
 
     ''' <summary>
     ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
-    ''' (entered negative), saved: the transaction holds both lines and its totals, and the client's money and gold balances
+    ''' (entered negative), both listed, saved: the transaction holds both lines and its totals, and the client's money and gold balances
     ''' move by them (30, 7.54), with a statement line.
     ''' </summary>
     <Fact>
@@ -578,6 +578,7 @@ Public Class SalesTests
             NoErrors(Sub() ws.B_Add.PerformClick())
             Assert.Equal({-20D, 50D}, Table("select Total_Labor from WholeSale_Details where C_ID=@p0 and Delete_Flag='0' order by Total_Labor", clientId).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
             Assert.Equal(30D, CDec(ws.T_Total_Operation_Labor.Text))
+            Assert.Equal({"Payment", "Sales"}, ws.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Transaction_Type").Value.ToString.Trim).OrderBy(Function(t) t))
             NoErrors(Sub() ws.Button1.PerformClick())
             Assert.Equal({"Are you sure you want to save ?"}, d.Shown)
             Assert.False(ws.Visible)
