@@ -151,6 +151,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(DS)
         con.Close()
         DG.DataSource = DS
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("ID").Index + 1)
         DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
         'adjust image column's size mode to stretsh
     End Sub
@@ -251,6 +252,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(dsCOL)
         con.Close()
         DG.DataSource = dsCOL
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("Model").Index + 1)
         DG.Columns("Image_DB").Width = 80
         Try
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
@@ -321,6 +323,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(dsWish)
         con.Close()
         DG.DataSource = dsWish
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("Model").Index + 1)
         DG.Columns("Image_DB").Width = 80
         Try
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
@@ -354,6 +357,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(dsAVGSpent)
         con.Close()
         DG.DataSource = dsAVGSpent
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("Model").Index + 1)
         DG.Columns("Image_DB").Width = 80
         Try
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch

@@ -1,4 +1,4 @@
-''' <summary>J11-J12: clients and suppliers saved by their forms and picked back through the look-up; Customer 360 and its devices.</summary>
+''' <summary>J11-J12: clients and suppliers saved by their forms and picked back through the look-up; Customer 360 (its lists) and its devices.</summary>
 <Collection("Program")>
 Public Class AccountsTests
 
@@ -78,7 +78,7 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub J12_Issue6_Customer_360_opens_and_the_devices_report_none()
+    Public Sub J12_Issue6_Customer_360_lists_and_the_devices_report_none()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 C360 " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -96,6 +96,15 @@ Public Class AccountsTests
             c360.T_Search_Barcode.Text = "NO SUCH BARCODE"
             c360.B_SALES_DETAILS.PerformClick()
             Assert.Equal(0, CType(c360.DG.DataSource, DataTable).Rows.Count)
+            ' The lists with pictures (repairs, collection, suggestions, wishlist) show them in an image column.
+            Dim barcode As String = "W" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper
+            Session.Table("insert into Inventory (Barcode, Description, Qty, Delete_Flag) values (@p0, 'WISHED RING', 1, '0')", barcode)
+            Session.Table("insert into Clients_Wishlist (C_ID, Barcode, Delete_Flag) values (@p0, @p1, '0')", Session.Scalar("select ID from Clients where Name=@p0", name), barcode)
+            For Each list As Button In {c360.B_Repairs_Custom_Order, c360.B_Collection_Remaining_Items, c360.B_Suggest_Items, c360.B_Client_Wishlist}
+                Session.Click(list)
+                Assert.IsType(Of DataGridViewImageColumn)(c360.DG.Columns("Image_DB"))
+            Next
+            Assert.Equal(barcode, c360.DG.Item("Barcode", 0).Value.ToString)
             c360.Dispose()
             lookup.Dispose()
             admin = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
