@@ -1456,7 +1456,7 @@ Amount_LBP as [Amount Secondary],Rate,Total_Amount,Payment_Type,Bank,Cheque_Numb
                     DG_TEMP.DataSource = dt
 
                     Dim A_Balance_Before As String = DG_TEMP(0, 0).Value.ToString
-                    Dim A_Balance_After As String = A_Balance_Before + Amount_After_Card_Rate
+                    Dim A_Balance_After As String = CDbl(A_Balance_Before) + CDbl(Amount_After_Card_Rate)
 
                     sql = "Update Setup_Accounts set balance= @Balance where id= @ID"
                     cmd = New SqlCommand(sql, con)

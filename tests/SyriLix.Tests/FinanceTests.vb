@@ -266,4 +266,37 @@ Public Class FinanceTests
             funds.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J44: a receipt voucher paid by card: the card line adds (its bank balance was two strings joined, "0.00" and
+    ''' "29.4", so the line failed), and the saved voucher lowers the client's balance and banks the amount less the
+    ''' card's rate in the card's account, with its history line.
+    ''' </summary>
+    <Fact>
+    Public Sub Receipt_voucher_by_card_banks_the_amount_less_the_card_rate()
+        Login()
+        Dim name As String = Unique("CARD CLIENT")
+        Dim id As String = NewClient(name, "1000")
+        Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("CARD BANK")).ToString
+        Dim card As String = Unique("CARD")
+        Table("insert into Setup_Cards_Type (Card_Type, Rate, A_ID, Delete_Flag) values (@p0, '2', @p1, '0')", card, account)
+        Using d As New Dialogs
+            Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
+            rv.Show()
+            Dialogs.Pump()
+            rv.T_C_ID.Text = id
+            rv.T_Client_NAME.Text = name
+            rv.CB_Print_A4.Checked = False
+            rv.CB_Print_Receipt.Checked = False
+            rv.RB_Credit_Card.Checked = True
+            rv.T_AMOUNT_usd.Text = "30"
+            Choose(rv.CB_Card_Type, card)
+            Click(rv.B_Add)
+            Click(rv.B_Save_Close)
+            Assert.Empty(d.Shown)
+        End Using
+        Assert.Equal(970D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+        Assert.Equal(29.4D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+        Assert.Equal(29.4D, CDec(Scalar("select Debit from Bank_History where A_ID=@p0 and Reference='RV'", account)))
+    End Sub
 End Class
