@@ -42,6 +42,33 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J25: the inventory audit log with pictures lists a piece's intake line with its picture column; its print takes
+    ''' the listed line.
+    ''' </summary>
+    <Fact>
+    Public Sub J25_audit_log_with_pictures_lists_and_prints_the_intake()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "2", "10")
+            Dim log As Frm_Reports_Inventory_Audit_Log = Forms.Frm_Reports_Inventory_Audit_Log
+            log.Show()
+            Dialogs.Pump()
+            log.T_S_REF_NUMBER.Text = barcode
+            log.CB_With_Images.Checked = True
+            Click(log.B_Load)
+            Assert.IsType(Of DataGridViewImageColumn)(log.DG.Columns(0))
+            Assert.Equal(barcode, Rows(log.DG).Single().Cells("Barcode").Value.ToString)
+            Click(log.B_Print_Report)
+            Dim pr As Frm_Print_Audit_Log_With_Images = Application.OpenForms.OfType(Of Frm_Print_Audit_Log_With_Images).Single()
+            Dim view As DataView = CType(CType(pr.CrystalReportViewer1.Controls(0), DataGridView).DataSource, DataView)
+            Assert.Equal({barcode}, view.Cast(Of DataRowView).Select(Function(r) r("Barcode").ToString).ToArray())
+            pr.Close()
+            log.Close()
+            Assert.Empty(d.Shown.Except({"Item Added successfully"}))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
