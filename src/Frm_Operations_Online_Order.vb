@@ -90,7 +90,7 @@ Public Class Frm_Operations_Online_Order
         Me.CB_SIZE.Text = DG.Item("Size", DG.SelectedRows(0).Index).Value.ToString
         Me.CB_Chain_Type.Text = DG.Item("Chain_Type", DG.SelectedRows(0).Index).Value.ToString
         ' Trim lets a padded "1" still count as discounted. Any other value unchecks the box.
-        If DG.Item("Discount_flag", DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
+        If DG.Item("Discount_Flag", DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
             CB_Discount.Checked = True
         Else
             CB_Discount.Checked = False

@@ -600,7 +600,8 @@ Public Class SalesTests
     ''' <summary>
     ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
     ''' added (under 200, so Aramex charges 4 delivery: total 154), then one of 60 (from 200 on, delivery is free: 210), and
-    ''' the online orders list shows the order with that total.
+    ''' the online orders list shows the order with that total; opened from the list, the second item's price lowered to 20 brings
+    ''' the delivery charge back (total 174).
     ''' </summary>
     <Fact>
     Public Sub Online_order_saved_with_delivery_and_listed()
@@ -648,8 +649,20 @@ Public Class SalesTests
             Assert.Equal(client, listed(0).Cells("Name").Value.ToString)
             Assert.Equal("Aramex", listed(0).Cells("Delivery_Company").Value.ToString)
             Assert.Equal(210D, CDec(listed(0).Cells("Total").Value))
+            lk.DG.Rows(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            oo = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+            oo.DG.ClearSelection()
+            oo.DG.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = "Chain").Selected = True
+            NoErrors(Sub() Raise(oo, "DG_CellContentClick", New DataGridViewCellEventArgs(1, 0)))
+            Assert.Equal(60D, CDec(oo.T_Price.Text))
+            oo.T_Price.Text = "20"
+            d.Answer = DialogResult.Yes
+            oo.B_Update.PerformClick()
+            Assert.Equal(174D, CDec(Scalar("select Total from Online_Order_Main where ID=@p0", order)))
+            oo.Close()
             lk.Close()
-            Assert.Single(d.Shown)
+            Assert.Equal(2, d.Shown.Count)
         End Using
     End Sub
 
