@@ -123,7 +123,7 @@ and O.Operation_Day = @Operation_Day "
         If DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
             ' Column 0 is the designer's Revoke button column, so the query's columns start at
             ' index 1: 1 is INVOICE#, 3 is CLIENT, 4 is the client id.
-            Dim result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Revoke the Invoice Entry: " & vbNewLine & vbNewLine & "Client: " & DG.Item(3, DG.SelectedRows(0).Index).Value.ToString & vbNewLine & vbNewLine & "Invoice#" & DG.Item(1, DG.SelectedRows(0).Index).Value.ToString & vbNewLine & vbNewLine & "Total Amount: " & DG.Item(13, DG.SelectedRows(0).Index).Value.ToString, 276, "Confirm Update !")
+            Dim result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Revoke the Invoice Entry: " & vbNewLine & vbNewLine & "Client: " & DG.Item(3, DG.SelectedRows(0).Index).Value.ToString & vbNewLine & vbNewLine & "Invoice#" & DG.Item(1, DG.SelectedRows(0).Index).Value.ToString & vbNewLine & vbNewLine & "Total Amount: " & DG.Item(14, DG.SelectedRows(0).Index).Value.ToString, 276, "Confirm Update !")
             If result = vbYes Then
                 Dim Invoice As String = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
                 Dim Client As String = DG.Item("CLIENT", DG.SelectedRows(0).Index).Value.ToString
