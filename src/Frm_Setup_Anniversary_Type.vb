@@ -71,7 +71,7 @@ Public Class Frm_Setup_Anniversary_Type
                 sql = "Update Setup_Anniversary_Type set Type=@Type where Type= @OldType"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Type", T_Type.Text)
-                cmd.Parameters.AddWithValue("@OldType", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@OldType", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
@@ -116,7 +116,7 @@ Public Class Frm_Setup_Anniversary_Type
         If DG.SelectedRows(0).Index = DG.RowCount - 1 Then Exit Sub
         B_Delete.Visible = True
         B_Update.Visible = True
-        T_Type.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
+        T_Type.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
     End Sub
 
     Public Sub load_grid()

@@ -120,4 +120,30 @@ Public Class AccountsTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J12 anniversary types: a type added is picked from the list back into its box and renamed by Update (the
+    ''' pick and the rename once read the hidden ID column instead of the type).
+    ''' </summary>
+    <Fact>
+    Public Sub J12_anniversary_type_added_picked_and_renamed()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim types As Frm_Setup_Anniversary_Type = MainWindow.Opened(Sub() main.ToolStripMenuItem3.PerformClick()).OfType(Of Frm_Setup_Anniversary_Type).Single()
+            Dim name As String = "T1A" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+            types.T_Type.Text = name
+            types.B_Add.PerformClick()
+            Dim row As Integer = types.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(If(r.Cells(2).Value, "").ToString) = name).Index
+            types.DG.ClearSelection()
+            types.DG.Rows(row).Selected = True
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(types.DG, {New DataGridViewCellEventArgs(0, row)})
+            Assert.Equal(name, types.T_Type.Text)
+            types.T_Type.Text = name & " RENAMED"
+            types.B_Update.PerformClick()
+            Assert.Equal(1, CInt(Session.Scalar("select count(*) from Setup_Anniversary_Type where Type=@p0 and Delete_Flag='0'", name & " RENAMED")))
+            Assert.Equal(0, CInt(Session.Scalar("select count(*) from Setup_Anniversary_Type where Type=@p0", name)))
+            types.Dispose()
+            main.Hide()
+        End Using
+    End Sub
 End Class
