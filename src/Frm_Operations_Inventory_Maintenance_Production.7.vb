@@ -89,7 +89,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         ' The combo text only gates the filter. The value compared is S_CT_ID, and a Nothing
         ' S_CT_ID is sent as "".
         If CB_S_Category.Text <> "" Then
-            sql = sql & " and CT_ID=@S_CT_ID"
+            sql = sql & " and CT_ID=@S_CT_ID "
             prms.Add(New SqlParameter("@S_CT_ID", If(S_CT_ID, "")))
         End If
 
