@@ -204,7 +204,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     ''' These two have no As clause, so both are Object and the class builds only with Option Strict
     ''' Off. Comparisons and arithmetic on them are late-bound and resolved at run time.
     ''' </summary>
-    Dim Save_Invoice_Flag
+    Dim Save_Invoice_Flag = "0"
     Dim Save_Flag = "0"
 
     Private Ingredients2 As String

@@ -226,6 +226,39 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J28 Quotation > Open Orders: a new quotation with an item, closed unsaved, is kept for its client and listed; a click
+    ''' reopens it with its line, and closing it then numbers it.
+    ''' </summary>
+    <Fact>
+    Public Sub Quotation_left_open_is_listed_and_reopened()
+        Login()
+        Dim client As String = Unique("HELD QUOTE CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+            qo.Receiver = "New Order"
+            qo.Show()
+            PickInLookUp(client)
+            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            qo.Close()
+            Dim open As Frm_Lookup_Quotation_Orders = Forms.Frm_Lookup_Quotation_Orders
+            NoErrors(Sub() open.Show())
+            Dim held As DataGridViewRow = open.DG_Open_Orders.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("ID").Value.ToString = clientId)
+            open.DG_Open_Orders.ClearSelection()
+            held.Selected = True
+            NoErrors(Sub() Raise(open, "DG_Open_Orders_CellContentClick", New DataGridViewCellEventArgs(0, held.Index)))
+            qo = Application.OpenForms.OfType(Of Frm_Operations_Quotation_Order).Single()
+            Assert.Equal({barcode}, qo.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString))
+            NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+            Assert.NotEqual("0", Scalar("select m.I_ID from Quotation_Main m, Quotation_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date", barcode).ToString)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
     ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
     ''' item's barcode and opens it with both lines and its total.
