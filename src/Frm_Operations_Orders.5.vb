@@ -190,6 +190,7 @@ Partial Public Class Frm_Operations_Orders
         adp.Fill(dt)
         con.Close()
         DG_Temp.DataSource = dt
+        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB", 13)
         Client_Id = DG_Temp(0, 0).Value.ToString
         T_Ref_Number.Text = DG_Temp(1, 0).Value.ToString
         T_QTY.Text = DG_Temp(2, 0).Value.ToString

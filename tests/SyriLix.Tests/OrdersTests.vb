@@ -348,10 +348,16 @@ Public Class OrdersTests
             Assert.Contains(log.DG.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Remarks").Value.ToString = description)
             log.Close()
             ' [MANUFACTURING ORDER] lists a client's pending manufacturing order with its picture column.
-            Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", NewClient(Unique("MO CLIENT"), "0"), description, Now)
+            ' Its search by the client's name opens the one order found, with its client and job.
+            Dim client As String = Unique("MO CLIENT")
+            Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", NewClient(client, "0"), description, Now)
             NoErrors(Sub() Raise(Forms.Frm_Main, "Button3_Click_2"))
             Dim orders As Frm_Operations_Orders = Forms.Frm_Operations_Orders
             Assert.Contains(orders.DG_Products.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
+            orders.T_Name_Mobile.Text = client
+            NoErrors(Sub() Click(orders.B_Search_Remodel))
+            Assert.Equal(client, orders.T_Client_Name.Text)
+            Assert.Equal(description, orders.T_Description_Job.Text)
             orders.Close()
             Assert.Empty(d.Shown)
         End Using
