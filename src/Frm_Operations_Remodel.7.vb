@@ -23,6 +23,7 @@ Partial Public Class Frm_Operations_Remodel
         con.Close()
 
         DG_Temp.DataSource = ds_Main
+        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB", 13)
         ' Needs P_ID to match a non-deleted product with a client row. With no row, reading row 0
         ' throws. Column indices follow the SELECT order, where Image_DB is 13 and Name is 14.
         Client_Id = DG_Temp.Item(0, 0).Value.ToString

@@ -480,6 +480,27 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J37 remodels: [REMODELS] searched by a client's name opens the client's one pending remodel order with its client
+    ''' and job description.
+    ''' </summary>
+    <Fact>
+    Public Sub J37_remodel_order_found_by_client_and_opened()
+        Login()
+        Dim client As String = Unique("REMODEL CLIENT"), job As String = Unique("RESET STONE")
+        Table("insert into product (Client_ID, Ref_Number, Description, Qty, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'RM', @p1, 1, 'Pending', 'Remodel Order', '0', 'MAIN', @p2)", NewClient(client, "0"), job, Now)
+        Using d As New Dialogs
+            NoErrors(Sub() Raise(Forms.Frm_Main, "B_Instalments_Click_1"))
+            Dim rm As Frm_Operations_Remodel = Forms.Frm_Operations_Remodel
+            rm.T_Name_Mobile.Text = client
+            NoErrors(Sub() Click(rm.B_Search_Remodel))
+            Assert.Equal(client, rm.T_Client_Name.Text)
+            Assert.Equal(job, rm.T_Description_Job.Text)
+            Assert.Empty(d.Shown)
+            rm.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J38 rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
     ''' that part and leaves the rest pending.
     ''' </summary>
