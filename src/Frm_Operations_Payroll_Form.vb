@@ -196,7 +196,8 @@ Public Class Frm_Operations_Payroll_Form
         adp.Fill(dsE)
         con.Close()
 
-        DG_Others.DataSource = dsE
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG_Others.DataSource = New DataView(dsE)
         ' Column 0 is the designer's DELETE button column, so the bound ID lands at index 1. It is
         ' hidden here, but the delete handler still reads it from that index.
         DG_Others.Columns(1).Visible = False

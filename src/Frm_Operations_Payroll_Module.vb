@@ -266,7 +266,8 @@ Public Class Frm_Operations_Payroll_Module
         adp.Fill(dsE)
         con.Close()
 
-        DG.DataSource = dsE
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(dsE)
 
         Try
             DG.SelectedRows(0).Selected = False

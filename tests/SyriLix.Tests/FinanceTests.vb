@@ -329,4 +329,67 @@ Public Class FinanceTests
         Assert.Equal(300D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
         Assert.Equal("0", Scalar("select O_Status from Order_Main where I_ID=@p0", invoice).ToString.Trim)
     End Sub
+
+    ''' <summary>
+    ''' J53: on an employee's payroll entry an added earning and deduction are listed and counted in the net, a listed line
+    ''' deleted drops out; the saved entry, retrieved again, is listed as finished and its revoke takes the net back off
+    ''' the expense account and deletes the expense (both grids listed nothing once their table was refilled, Mono).
+    ''' </summary>
+    <Fact>
+    Public Sub Payroll_entry_lists_its_earnings_and_deductions_and_is_revoked()
+        Login()
+        Dim first As String = Unique("EMP"), acc As String = NewEmployee(first)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim pm As Frm_Operations_Payroll_Module = Forms.Frm_Operations_Payroll_Module
+            pm.Show()
+            Dialogs.Pump()
+            pm.DDMonth.SelectedIndex = 11
+            pm.DDYear.SelectedIndex = 16
+            Dim open As Func(Of Frm_Operations_Payroll_Form) =
+                Function()
+                    Click(pm.B_Retrieve_Salaries)
+                    Dim row As DataGridViewRow = pm.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString.StartsWith(first))
+                    pm.DG.ClearSelection()
+                    row.Selected = True
+                    Raise(pm, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+                    Dialogs.Pump()
+                    Return Application.OpenForms.OfType(Of Frm_Operations_Payroll_Form).Single()
+                End Function
+            Dim pf As Frm_Operations_Payroll_Form = open()
+            pf.CB_Type.Text = "Bonus"
+            pf.RB_Add.Checked = True
+            pf.T_Amount.Text = "100"
+            Click(pf.B_Add)
+            pf.RB_Deduct.Checked = True
+            pf.T_Amount.Text = "50"
+            Click(pf.B_Add)
+            Dim lines As List(Of DataGridViewRow) = pf.DG_Others.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+            Assert.Equal({"Earning", "Deduction"}, lines.Select(Function(r) r.Cells("Action").Value.ToString).ToArray())
+            Assert.Equal(1250D, CDec(pf.T_Total_Net.Text))
+            pf.DG_Others.ClearSelection()
+            lines(1).Selected = True
+            Raise(pf, "DG_CellContentClick", New DataGridViewCellEventArgs(0, lines(1).Index))
+            Dialogs.Pump()
+            Assert.Equal(1, pf.DG_Others.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(1300D, CDec(pf.T_Total_Net.Text))
+            Click(pf.B_Save_Print)
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_Payroll).ToList() : f.Close() : Next
+            Assert.Equal(1300D, CDec(Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc)))
+            pf = open()
+            Assert.True(pf.B_Revoke_Payroll.Visible)
+            Click(pf.B_Revoke_Payroll)
+            Assert.Contains("Revoke Successfully Done", d.Shown)
+            pm.Close()
+        End Using
+        Assert.Equal(0D, CDec(Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc)))
+        Assert.Equal("Pending", Scalar("select Status from Payroll_Details where U_ID=(select ID from Users where User_Name=@p0)", first).ToString)
+        Assert.Equal("1", Scalar("select Delete_Flag from Expenses where S_ID=@p0", acc).ToString.Trim)
+    End Sub
+
+    ''' <summary>An employee paid a monthly salary of 1200 into an expense account of its own; returns the account's ID.</summary>
+    Private Shared Function NewEmployee(first As String) As String
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("SALARY ACC")).ToString
+        Table("insert into Users (User_Name, First_Name, Last_Name, SSN, Job_Title, Email, Phone_Number, Basic_Salary, Rate_Hour, Hour_Month, Overtime_Flag, Overtime_Rate_Hour, Generate_Salary_Flag, A_ID, Delete_Flag) values (@p0, @p0, 'T', '1', 'Seller', 'e@x.example', '70000000', '1200', '0', '160', '0', '0', '1', @p1, '0')", first, acc)
+        Return acc
+    End Function
 End Class
