@@ -277,7 +277,7 @@ Public Class Frm_Reports_Clients
                     fs3.Write("" & ",")
 
 
-                    fs3.Write(DG.Item("Address", x).Value.ToString() & ",")
+                    fs3.Write(DG.Item("address", x).Value.ToString() & ",")
                     fs3.Write(DG.Item("Town", x).Value.ToString() & ",")
                     fs3.Write(DG.Item("State", x).Value.ToString() & ",")
                     fs3.Write(DG.Item("PostCode", x).Value.ToString() & ",")
@@ -866,7 +866,7 @@ Values (@Client_ID,@Name,@account_balance,@Account_Balance_Gold,@mobile,@email,
             cmd.Parameters.Add("@Account_Balance_Gold", SqlDbType.NVarChar).Value = DG.Item("Balance 995", x).Value.ToString()
 
             cmd.Parameters.Add("@mobile", SqlDbType.NVarChar).Value = DG.Item("mobile", x).Value.ToString()
-            cmd.Parameters.Add("@email", SqlDbType.NVarChar).Value = DG.Item("Email", x).Value.ToString()
+            cmd.Parameters.Add("@email", SqlDbType.NVarChar).Value = DG.Item("email", x).Value.ToString()
             cmd.Parameters.Add("@Last_Payment_Date", SqlDbType.NVarChar).Value = DG.Item("Last Payment Date", x).Value.ToString()
             cmd.Parameters.Add("@Active_Date", SqlDbType.NVarChar).Value = DG.Item("Active_Date", x).Value.ToString()
             cmd.Parameters.Add("@Last_Transaction_Date", SqlDbType.NVarChar).Value = DG.Item("Last Transaction Date", x).Value.ToString()

@@ -166,6 +166,36 @@ Public Class ReportsTests
         st.Close()
     End Sub
 
+    ''' <summary>
+    ''' J46: the clients report (the list the client statement is opened from) finds a client by name; its print takes the
+    ''' client's mobile and e-mail, its export writes the client's line with the address.
+    ''' </summary>
+    <Fact>
+    Public Sub J46_clients_report_prints_and_exports_the_client()
+        Login()
+        Dim name As String = Unique("LIST CLIENT")
+        Dim id As String = NewClient(name, "25")
+        Dim mail As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Email=@p1, Address='12 Gold Street' where ID=@p0", id, mail)
+        Using d As New Dialogs
+            Dim rep As New Frm_Reports_Clients
+            rep.Show()
+            Dialogs.Pump()
+            rep.T_LookUp.Text = name
+            Click(rep.Button2)
+            Assert.Equal(id, Rows(rep.DG).Single().Cells("CLIENT ID").Value.ToString)
+            Click(rep.B_Print_Report)
+            Dim printed As DataRow = Table("select mobile, email from Z_Clients where Client_ID=@p0", id).Rows(0)
+            Assert.Equal({"70000000", mail}, {printed("mobile").ToString, printed("email").ToString})
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print_Clients")).ToList() : f.Close() : Next
+            Click(rep.B_Export2)
+            Assert.Equal({"Export Successfully Done."}, d.Shown.ToArray())
+            Dim csv As String = Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Clients_*.csv").Select(Function(f) File.ReadAllText(f)).First(Function(t) t.Contains(name))
+            Assert.Contains(name & "," & id & ",," & mail & ",,70000000,,,12 Gold Street,", csv)
+            rep.Close()
+        End Using
+    End Sub
+
     ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) needs an amount; saved, it raises the supplier's balance.</summary>
     <Fact>
     Public Sub J47_purchase_from_supplier_raises_the_supplier_balance()
