@@ -167,8 +167,8 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
             Do
                 objwriter.Write(DG.Item("Purchase#", na).Value.ToString & ",")
                 objwriter.Write(DG.Item("Name", na).Value.ToString & ",")
-                objwriter.Write(DG.Item("value_date", na).Value.ToString & ",")
-                objwriter.Write(DG.Item("value_date", na).Value.ToString & ",")
+                objwriter.Write(DG.Item("Value_Date", na).Value.ToString & ",")
+                objwriter.Write(DG.Item("Value_Date", na).Value.ToString & ",")
                 objwriter.Write("" & ",")
                 objwriter.Write("" & ",")
                 objwriter.Write(DG.Item("Remarks", na).Value.ToString & ",")

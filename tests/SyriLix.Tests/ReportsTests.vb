@@ -17,6 +17,15 @@ Public Class ReportsTests
         For Each f As Frm_LookUp In Application.OpenForms.OfType(Of Frm_LookUp).ToList() : f.Close() : Next
     End Sub
 
+    ''' <summary>Clicks an export button whose handler ends opening the export folder: Mono has no program to open it with.</summary>
+    Private Shared Sub ClickExport(button As Control)
+        Try
+            Click(button)
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ComponentModel.Win32Exception
+            Dialogs.Pump()
+        End Try
+    End Sub
+
     Private Shared Function Rows(grid As DataGridView) As IEnumerable(Of DataGridViewRow)
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow)
     End Function
@@ -222,6 +231,29 @@ Public Class ReportsTests
         Assert.Equal(300D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", id)))
         Assert.Equal(300D, CDec(Scalar("select Total from Supplier_Purchases where Remarks=@p0 and S_ID=@p1", note, id)))
         Assert.Equal(300D, CDec(Scalar("select Balance_After_Dollar from Supplier_Statement where S_ID=@p0 and Remarks=@p1", id, note)))
+    End Sub
+
+    ''' <summary>J47: the supplier purchases report lists a supplier's purchase of the day and exports it.</summary>
+    <Fact>
+    Public Sub J47_supplier_purchases_report_exports_the_purchase()
+        Login()
+        Dim supplier As String = Unique("EXP SUPP")
+        Dim note As String = Unique("BILL")
+        Table("insert into Supplier_Purchases (E_ID, S_ID, Value_Date, Amount_USD, Amount_LBP, Gold_Amount, Rate, Total, Remarks, Delete_Flag, Modified_By) values (990001, @p0, @p1, 40, 0, 0, 1, 40, @p2, '0', 'ADMIN')", NewSupplier(supplier), Today, note)
+        Using d As New Dialogs
+            Dim rep As Frm_Reports_Supplier_Purchases = Forms.Frm_Reports_Supplier_Purchases
+            rep.Show()
+            Dialogs.Pump()
+            rep.T_Supplier.Text = supplier
+            rep.DTP_From.Value = Today
+            rep.DTP_TO.Value = Today
+            Click(rep.B_Load)
+            Assert.Equal(note, Rows(rep.DG).Single().Cells("Remarks").Value.ToString)
+            ClickExport(rep.B_Export2)
+            Assert.Equal({"Export Successfully Done."}, d.Shown.ToArray())
+            rep.Close()
+        End Using
+        Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Supplier_Purchase_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & supplier & "," & Today.ToString("d")) AndAlso t.Contains(note))
     End Sub
 
     ''' <summary>
