@@ -291,8 +291,8 @@ Public Class Frm_Reports_Expenses
                 ' the B_Load_Click result has all these columns.
                 W.Write(DG.Item("EXPENSE#", i).Value.ToString & ",")
                 W.Write(DG.Item("Name", i).Value.ToString & ",")
-                W.Write(DG.Item("value_date", i).Value.ToString & ",")
-                W.Write(DG.Item("value_date", i).Value.ToString & ",")
+                W.Write(DG.Item("Value_Date", i).Value.ToString & ",")
+                W.Write(DG.Item("Value_Date", i).Value.ToString & ",")
                 W.Write("" & ",")
                 W.Write(DG.Item("Warehouse", i).Value.ToString & ",")
                 W.Write(DG.Item("Remarks", i).Value.ToString & ",")

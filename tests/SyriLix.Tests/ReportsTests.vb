@@ -256,6 +256,28 @@ Public Class ReportsTests
         Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Supplier_Purchase_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & supplier & "," & Today.ToString("d")) AndAlso t.Contains(note))
     End Sub
 
+    ''' <summary>J48: the expenses report lists an expense of the day paid to an account and exports it.</summary>
+    <Fact>
+    Public Sub J48_expenses_report_exports_the_expense()
+        Login()
+        Dim note As String = Unique("RENT")
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("LANDLORD")).ToString
+        Table("insert into Expenses (E_ID, S_ID, Value_Date, Amount_USD, Amount_LBP, Rate, Total, Expense_Type, Remarks, Delete_Flag, Warehouse, Modified_By) values (990002, @p0, @p1, 70, 0, 1, 70, 'Rent', @p2, '0', 'MAIN', 'ADMIN')", acc, Today, note)
+        Using d As New Dialogs
+            Dim rep As Frm_Reports_Expenses = Forms.Frm_Reports_Expenses
+            rep.Show()
+            Dialogs.Pump()
+            rep.DTP_From.Value = Today
+            rep.DTP_TO.Value = Today
+            Click(rep.B_Load)
+            Assert.Equal(990002D, CDec(Rows(rep.DG).Single(Function(r) r.Cells("Remarks").Value.ToString = note).Cells("EXPENSE#").Value))
+            ClickExport(rep.B_Export2)
+            Assert.Equal({"Export Successfully Done."}, d.Shown.ToArray())
+            rep.Close()
+        End Using
+        Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Purchase_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("990002") AndAlso t.Contains(note))
+    End Sub
+
     ''' <summary>
     ''' J49: a money credit adjustment of a client picked in the look-up: without a reason it is refused; saved, it
     ''' lowers the balance, writes the statement line and the adjustment row.
