@@ -636,6 +636,7 @@ Partial Class Frm_Operations_Production_Order
         '
         'DTP_Expected_Delivery_Date
         '
+        Me.DTP_Expected_Delivery_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expected_Delivery_Date.Location = New System.Drawing.Point(326, 42)
         Me.DTP_Expected_Delivery_Date.Size = New System.Drawing.Size(150, 24)
         Me.DTP_Expected_Delivery_Date.Name = "DTP_Expected_Delivery_Date"

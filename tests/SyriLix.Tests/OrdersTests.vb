@@ -243,7 +243,8 @@ Public Class OrdersTests
     ''' <summary>
     ''' J41: [PRODUCTION] opens the production order (default module); a new order is created for a client, a polish
     ''' line of a supplier is added on its line form (the supplier is charged), and the order is saved "Finished - Sell":
-    ''' status stored, the client charged the selling price, the production receipt shown (no printer here) with the line.
+    ''' status stored, the client charged the selling price, the production receipt shown (no printer here) with the line;
+    ''' revoked, it is pending again, uncharged, and reopens.
     ''' </summary>
     <Fact>
     Public Sub J41_production_order_created_line_added_and_sold()
@@ -289,6 +290,24 @@ Public Class OrdersTests
             Assert.Equal(60D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Production Order'", cid)))
             Assert.Equal({"Are you sure you want to Update the Production Order Entry ?", "Do you want to Print a production Receipt ?"}, d.Shown)
             po.Close()
+            ' Revoked on Return Production / Maintenance Order: pending again, the client's charge undone, and the order
+            ' reopened with its client and the expected delivery date stored.
+            Dim revoke As Frm_Operations_Return_Production_Maintenance_Order = Forms.Frm_Operations_Return_Production_Maintenance_Order
+            revoke.Show()
+            Dialogs.Pump()
+            revoke.RB_Production_Orders.Checked = True
+            revoke.CB_ALL_DATES.Checked = True
+            revoke.T_Name_Mobile.Text = client
+            Click(revoke.B_Search)
+            revoke.DG.Rows(0).Selected = True
+            Raise(revoke, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Assert.Equal("Pending", Scalar("select Status from Production_Order where ID=@p0", order("ID")).ToString)
+            Assert.Equal(0D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Dim delivery As Date = CDate(Scalar("select Expected_Delivery_Date from Production_Order where ID=@p0", order("ID")))
+            Dim reopened As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+            Assert.Equal(client, reopened.T_Client_Name.Text)
+            Assert.Equal(delivery, reopened.DTP_Expected_Delivery_Date.Value.Date)
+            reopened.Close()
         End Using
         RemoveHandler Application.ThreadException, h
     End Sub
