@@ -100,9 +100,9 @@ Partial Public Class Frm_Reports_Sales
                     file.Write(DG.Item("Warehouse", i).Value.ToString + ",")
                     file.Write(",")
                     ' The Item field is the category followed by a space and the description.
-                    file.Write(DG.Item("Category", i).Value.ToString + " " + DG.Item("description", i).Value.ToString + ",")
-                    file.Write(DG.Item("description", i).Value.ToString + ",")
-                    file.Write(DG.Item("qty", i).Value.ToString + ",")
+                    file.Write(DG.Item("Category", i).Value.ToString + " " + DG.Item("Description", i).Value.ToString + ",")
+                    file.Write(DG.Item("Description", i).Value.ToString + ",")
+                    file.Write(DG.Item("Qty", i).Value.ToString + ",")
                     file.Write(",") 'Rate
                     file.Write(DG.Item("Final_Price", i).Value.ToString + ",")
                     file.Write(DG.Item("Date", i).Value.ToString)

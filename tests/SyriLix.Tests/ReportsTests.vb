@@ -441,9 +441,10 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J54: the sales report lists a piece sold through Sales New in its date range and not outside it; in the default
-    ''' warehouse the grouped category loads count it under its category, the grouped collection load under its collection,
-    ''' Load To Export lists it and Load Grouped Items counts it under its description (all stock types; none under gems).
+    ''' J54: the sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
+    ''' sale) and not outside it; in the default warehouse the grouped category loads count it under its category, the
+    ''' grouped collection load under its collection, Load To Export lists it and Load Grouped Items counts it under its
+    ''' description (all stock types; none under gems).
     ''' </summary>
     <Fact>
     Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
@@ -461,6 +462,10 @@ Public Class ReportsTests
             rep.DTP_TO.Value = Today
             rep.B_Sales_Click(Nothing, Nothing)
             Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
+            ClickExport(rep.B_Export2)
+            Assert.Contains("Export Successfully Done.", d.Shown)
+            Dim description As String = Scalar("select Description from Order_Details where Barcode=@p0", barcode).ToString
+            Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Sold_Jewelry_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & client & ",") AndAlso t.Contains("," & description & ",1"))
             rep.DTP_From.Value = Today.AddDays(1)
             rep.DTP_TO.Value = Today.AddDays(2)
             rep.B_Sales_Click(Nothing, Nothing)
@@ -478,7 +483,6 @@ Public Class ReportsTests
             Raise(rep, "Button3_Click_1")
             Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
             rep.Button3.PerformClick()
-            Dim description As String = Scalar("select Description from Order_Details where Barcode=@p0", barcode).ToString
             Assert.True(CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Description").Value.ToString = description).Cells("Total QTY").Value) >= 1)
             rep.RB_Gems.Checked = True
             rep.Button3.PerformClick()
