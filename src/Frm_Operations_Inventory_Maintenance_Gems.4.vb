@@ -168,7 +168,8 @@ WHERE
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dsresult)
         con.Close()
-        DG.DataSource = dsresult
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(dsresult)
         DG.Columns(0).Width = 100
         DG.Columns(1).Width = 120
         DG.Columns(2).Visible = False
