@@ -279,7 +279,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     Private Unit_Selling_Price As String
     Private Bulk_Weight As String
     Private Bulk_Qty As String
-    Private ds_Gems As DataTable
+    Private ds_Gems As New DataTable
 
     'IF DETAILS FLAG IS CHOOSEN
     Public dsDetails As New DataTable

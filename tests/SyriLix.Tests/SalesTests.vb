@@ -259,6 +259,32 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J28: a stone found in the gems stock and added to a new quotation (2 ct at 500 a carat) makes a line of 1000.
+    ''' </summary>
+    <Fact>
+    Public Sub Quotation_stone_line_and_its_gems_discount()
+        Login()
+        Dim client As String = Unique("GEM QUOTE CLIENT")
+        NewClient(client, "0")
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+        Dim barcode As String = "S" & tag
+        Scalar("insert into Stones_Inventory (S_ID, CT_ID, Barcode, Description, Carat, Stones_Qty, Cut, Clarity, Color, Stone_Size, Warehouse, Delete_Flag, Sell_Stone_Per_Piece, NoStones_Flag, Certificate_Flag, Secondary_Currency_Flag, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Entry_Date) values (@p0, @p1, @p2, 'Ruby', 2, 1, 'Oval', 'VS', 'Red', '', 'MAIN', '0', '0', '0', '0', '0', 300, 500, getdate())",
+               NewSupplier("GEM SUPP " & tag), NewCategory("GEM " & tag, "S" & tag), barcode)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+            qo.Receiver = "New Order"
+            qo.Show()
+            PickInLookUp(client)
+            qo.RB_Gems_Inventory.Checked = True
+            qo.T_Carat.Text = "2"
+            qo.T_Stone_Qty.Text = "1"
+            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            Assert.Equal(1000D, CDec(Scalar("select Final_Price from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
+            qo.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
     ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
     ''' item's barcode and opens it with both lines and its total.
