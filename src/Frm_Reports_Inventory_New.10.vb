@@ -28,7 +28,8 @@ Partial Public Class Frm_Reports_Inventory_New
         adp.Fill(dsReport)
         con.Close()
 
-        DG.DataSource = dsReport
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(dsReport)
         DG.Columns(0).Visible = False
 
         ' Cost columns and the gold panel are hidden when cost display is off.

@@ -78,6 +78,30 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J25: on the inventory report, Load To Export Odoo after Load Inventory Report lists a piece with its unit price, and
+    ''' Export Odoo writes it.
+    ''' </summary>
+    <Fact>
+    Public Sub J25_inventory_report_exports_to_odoo_after_the_report()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "3", "10")
+            d.Shown.Clear()
+            Dim rep As Frm_Reports_Inventory_New = Forms.Frm_Reports_Inventory_New
+            rep.Show()
+            Dialogs.Pump()
+            rep.T_S_REF_NUMBER.Text = barcode
+            Click(rep.B_Load_Inv_Report)
+            Click(rep.B_Load_To_Export_Odoo)
+            Assert.NotEqual("", Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Unit Price USD").Value.ToString)
+            ClickExport(rep.B_Export_Odoo)
+            Assert.Equal({"Export Successfully Done."}, d.Shown.ToArray())
+            rep.Close()
+            Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Stock_Odoo_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(barcode))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
