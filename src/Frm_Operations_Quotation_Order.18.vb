@@ -153,7 +153,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             If Not DG_Details.SelectedRows(0).Index = DG_Details.RowCount - 1 And DG_Details.Item("Item_Type", DG_Details.SelectedRows(0).Index).Value.ToString = "STONE" Then
 
 
-                Frm_Popup_Gems_Discount.Receiver = "Sales"
+                Frm_Popup_Gems_Discount.Receiver = "Quotation"
                 Frm_Popup_Gems_Discount.ID = DG_Details.Item("ID", DG_Details.SelectedRows(0).Index).Value.ToString
                 Frm_Popup_Gems_Discount.T_Total_Carats.Text = DG_Details.Item("Weight_Diamond_A", DG_Details.SelectedRows(0).Index).Value.ToString
                 Frm_Popup_Gems_Discount.T_Old_Price.Text = DG_Details.Item("Unit_Price", DG_Details.SelectedRows(0).Index).Value.ToString

@@ -65,8 +65,7 @@ Public Class Frm_Popup_Gems_Discount
             ' Example: 3 carats at a total of 1000.00 gives 333.33.
             Dim U_Price As String = Math.Round(CDbl(T_Total_Price_New.Text) / CDbl(T_Total_Carats.Text), 2)
 
-            ' Only "Consignment" writes to Consignment_Details. Every other Receiver, including
-            ' "Quotation", updates Order_Details.
+            ' "Consignment" writes to Consignment_Details, "Quotation" to Quotation_Details, every other Receiver to Order_Details.
             If Receiver = "Consignment" Then
 
 
@@ -76,6 +75,8 @@ Public Class Frm_Popup_Gems_Discount
             Unit_Price= @Unit_Price,
             Modified_By=@Modified_By
                        where ID= @ID"
+            ElseIf Receiver = "Quotation" Then
+                sql = " Update Quotation_Details set Item_discount =@Item_Discount, Final_price=@Final_Price, Unit_Price= @Unit_Price, Modified_By=@Modified_By where ID= @ID"
             Else
 
                 sql = " Update Order_Details set 

@@ -259,7 +259,8 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J28: a stone found in the gems stock and added to a new quotation (2 ct at 500 a carat) makes a line of 1000.
+    ''' J28: a stone on a new quotation (2 ct at 500 a carat), double-clicked for the gems discount and priced at 400 a carat:
+    ''' the quotation's own line takes the new total (800), and no sales order is touched.
     ''' </summary>
     <Fact>
     Public Sub Quotation_stone_line_and_its_gems_discount()
@@ -279,7 +280,16 @@ Public Class SalesTests
             qo.T_Carat.Text = "2"
             qo.T_Stone_Qty.Text = "1"
             AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode)
-            Assert.Equal(1000D, CDec(Scalar("select Final_Price from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
+            Dim lineId As String = Scalar("select ID from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode).ToString
+            qo.DG_Details.ClearSelection()
+            qo.DG_Details.Rows(0).Selected = True
+            NoErrors(Sub() Raise(qo, "DG_Details_CellContentDoubleClick", New DataGridViewCellEventArgs(1, 0)))
+            Dim gems As Frm_Popup_Gems_Discount = Application.OpenForms.OfType(Of Frm_Popup_Gems_Discount).Single()
+            gems.T_New_Price.Text = "400"
+            NoErrors(Sub() gems.B_Select.PerformClick())
+            Assert.Equal(800D, CDec(Scalar("select Final_Price from Quotation_Details where ID=@p0", lineId)))
+            Assert.Equal(800D, CDec(qo.T_Total.Text))
+            Assert.Empty(Application.OpenForms.OfType(Of Frm_Operations_Sales_Order))
             qo.Close()
         End Using
     End Sub
