@@ -112,7 +112,8 @@ Public Class Frm_Operations_Transfer_Reception
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(ds)
         con.Close()
-        DG.DataSource = ds
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(ds)
         L_Total_Items.Text = "Total Items: " & ds.Rows.Count
 
         If CB_SHOW_IMAGES.Checked = True Then
