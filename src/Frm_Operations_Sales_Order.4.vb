@@ -51,7 +51,7 @@ Partial Public Class Frm_Operations_Sales_Order
                   Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, 
                 Certificate_Flag, Certificate_Type, 
             Certificate_Number, Cachette_Number,C.ID as [CT_ID],
-            Secondary_Currency_Flag,Sell_Stone_Per_Piece,G.Warehouse,G.Parcel,' ' as Skip_weight_calculations
+            Secondary_Currency_Flag,Sell_Stone_Per_Piece,G.Warehouse,G.Parcel,' ' as Skip_Weight_Calculations
             From Stones_Inventory G, suppliers S, Setup_Category C  
             where S.Id = G.S_ID
             and  C.ID = G.CT_ID and g.delete_flag='0' and "

@@ -95,6 +95,41 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>A ruby of 2 ct in the gems stock (bought at 300, sold at 500 a carat), of its own category and supplier.</summary>
+    Private Shared Function NewStone() As String
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+        Scalar("insert into Stones_Inventory (S_ID, CT_ID, Barcode, Description, Carat, Stones_Qty, Cut, Clarity, Color, Stone_Size, Warehouse, Delete_Flag, Sell_Stone_Per_Piece, NoStones_Flag, Certificate_Flag, Secondary_Currency_Flag, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Entry_Date) values (@p0, @p1, @p2, 'Ruby', 2, 1, 'Oval', 'VS', 'Red', '', 'MAIN', '0', '0', '0', '0', '0', 300, 500, getdate())",
+               NewSupplier("GEM SUPP " & tag), NewCategory("GEM " & tag, "S" & tag), "S" & tag)
+        Return "S" & tag
+    End Function
+
+    ''' <summary>J26: a stone from the gems stock (2 ct at 500 a carat) sold on credit through Sales New: the invoice holds its line of 1000.</summary>
+    <Fact>
+    Public Sub Sales_order_sells_a_stone()
+        Login()
+        Dim client As String = Unique("GEM SALE CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Dim barcode As String = NewStone()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+            so.Receiver = "New Order"
+            so.Show()
+            so.BP_Load_Client.PerformClick()
+            PickInLookUp(client)
+            so.RB_Gems_Inventory.Checked = True
+            so.T_Carat.Text = "2"
+            so.T_Stone_Qty.Text = "1"
+            AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            Assert.False(so.Visible)
+            Assert.Equal(1000D, CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
+            Assert.Equal(1000D, CDec(Scalar("select Total from Order_Main where C_ID=@p0 and I_ID<>'0'", clientId)))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
@@ -267,10 +302,7 @@ Public Class SalesTests
         Login()
         Dim client As String = Unique("GEM QUOTE CLIENT")
         NewClient(client, "0")
-        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
-        Dim barcode As String = "S" & tag
-        Scalar("insert into Stones_Inventory (S_ID, CT_ID, Barcode, Description, Carat, Stones_Qty, Cut, Clarity, Color, Stone_Size, Warehouse, Delete_Flag, Sell_Stone_Per_Piece, NoStones_Flag, Certificate_Flag, Secondary_Currency_Flag, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Entry_Date) values (@p0, @p1, @p2, 'Ruby', 2, 1, 'Oval', 'VS', 'Red', '', 'MAIN', '0', '0', '0', '0', '0', 300, 500, getdate())",
-               NewSupplier("GEM SUPP " & tag), NewCategory("GEM " & tag, "S" & tag), barcode)
+        Dim barcode As String = NewStone()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
             qo.Receiver = "New Order"
