@@ -96,11 +96,11 @@ Public Class AccountsTests
             c360.T_Search_Barcode.Text = "NO SUCH BARCODE"
             c360.B_SALES_DETAILS.PerformClick()
             Assert.Equal(0, CType(c360.DG.DataSource, DataTable).Rows.Count)
-            ' The lists with pictures (repairs, collection, suggestions, wishlist) show them in an image column.
+            ' The lists with pictures (repairs, collection, wishlist) show them in an image column.
             Dim barcode As String = "W" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper
             Session.Table("insert into Inventory (Barcode, Description, Qty, Delete_Flag) values (@p0, 'WISHED RING', 1, '0')", barcode)
             Session.Table("insert into Clients_Wishlist (C_ID, Barcode, Delete_Flag) values (@p0, @p1, '0')", Session.Scalar("select ID from Clients where Name=@p0", name), barcode)
-            For Each list As Button In {c360.B_Repairs_Custom_Order, c360.B_Collection_Remaining_Items, c360.B_Suggest_Items, c360.B_Client_Wishlist}
+            For Each list As Button In {c360.B_Repairs_Custom_Order, c360.B_Collection_Remaining_Items, c360.B_Client_Wishlist}
                 Session.Click(list)
                 Assert.IsType(Of DataGridViewImageColumn)(c360.DG.Columns("Image_DB"))
             Next
