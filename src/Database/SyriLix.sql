@@ -1369,7 +1369,8 @@ CREATE TABLE [dbo].[Manufacturing] (
     [Delete_Flag] nchar(10) NULL,
     [Modified_By] nvarchar(50) NULL,
     [Delete_Date] datetime NULL,
-    [Delete_User] nvarchar(50) NULL
+    [Delete_User] nvarchar(50) NULL,
+    [Warehouse] nvarchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[Manufacturing_Details] (
@@ -5460,7 +5461,7 @@ INSERT INTO [dbo].[Users] ([ID], [User_Name], [Password], [Warehouse], [Delete_F
 SET IDENTITY_INSERT [dbo].[Users] OFF
 GO
 SET IDENTITY_INSERT [dbo].[VELTENIX_App_Config] ON
-INSERT INTO [dbo].[VELTENIX_App_Config] ([ID], [Default_Main_Screen], [Retrieve_Rappaport_Price_Automatically], [Skip_Bill], [Supplier_Image_Directory], [Service_Module], [Row_Template_Height], [Loyalty_Points], [Menu_Ready_Made_Gold_Label], [Menu_Ready_Made_Diamond], [Menu_Ready_Made_Gold_Predefined], [Gold_Ounce_Uplift], [Gold_Ounce_Downlift], [Gems_Sales_Grid_View], [Other1], [Other2], [Other3], [Other4], [RFID_Sales_Connector], [Services_Extended_Screen], [Gem_Shapes], [Client995], [Exchange_Days], [Gold_Ounce_Selling_Uplift], [Repair_Order_Highlight_Repairs_Days], [SMTP_Server], [SMTP_Port], [Email_User], [Email_Password], [Gold_Ounce_Buying_Downlift], [Invoice_Directory], [Monture_Directory], [PO_Directory], [Production_Order_Directory], [Repair_Order_Directory], [Stock_Directory], [Stones_Directory], [Sync_Directory], [Client_Image_Directory]) VALUES (1, 'Default', '0', '1', '/tmp/syrilix/', '1', '25', '0', 'Gold', 'Diamonds', 'Gold By Piece', 0, 0, '0', '', '', '', '', '0', '0', '/tmp/syrilix/Shapes/', '0', '0', '0', '7', '127.0.0.1', '14587', 'shop@localhost', '', '0', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/')
+INSERT INTO [dbo].[VELTENIX_App_Config] ([ID], [Default_Main_Screen], [Retrieve_Rappaport_Price_Automatically], [Skip_Bill], [Supplier_Image_Directory], [Service_Module], [Row_Template_Height], [Loyalty_Points], [Menu_Ready_Made_Gold_Label], [Menu_Ready_Made_Diamond], [Menu_Ready_Made_Gold_Predefined], [Gold_Ounce_Uplift], [Gold_Ounce_Downlift], [Gems_Sales_Grid_View], [Other1], [Other2], [Other3], [Other4], [RFID_Sales_Connector], [Services_Extended_Screen], [Gem_Shapes], [Client995], [Exchange_Days], [Gold_Ounce_Selling_Uplift], [Repair_Order_Highlight_Repairs_Days], [SMTP_Server], [SMTP_Port], [Email_User], [Email_Password], [Gold_Ounce_Buying_Downlift], [Invoice_Directory], [Monture_Directory], [PO_Directory], [Production_Order_Directory], [Repair_Order_Directory], [Stock_Directory], [Stones_Directory], [Sync_Directory], [Client_Image_Directory], [Main_Currency_Label], [Secondary_Currency_Label]) VALUES (1, 'Default', '0', '1', '/tmp/syrilix/', '1', '25', '0', 'Gold', 'Diamonds', 'Gold By Piece', 0, 0, '0', '', '', '', '', '0', '0', '/tmp/syrilix/Shapes/', '0', '0', '0', '7', '127.0.0.1', '14587', 'shop@localhost', '', '0', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', 'USD', 'LBP')
 SET IDENTITY_INSERT [dbo].[VELTENIX_App_Config] OFF
 GO
 SET IDENTITY_INSERT [dbo].[VELTENIX_CONFIG] ON
