@@ -64,8 +64,8 @@ Partial Public Class Frm_Operations_Special_Order
             Supplier_Balance_USD_Before = DG_Temp.Item(0, 0).Value.ToString
             Supplier_Balance_Gold_Before = DG_Temp.Item(1, 0).Value.ToString
 
-            Supplier_Balance_USD_After = Supplier_Balance_USD_Before + statement_dollar
-            Supplier_Balance_Gold_After = Supplier_Balance_Gold_Before + statement_gold
+            Supplier_Balance_USD_After = CDbl(Supplier_Balance_USD_Before) + CDbl(statement_dollar)
+            Supplier_Balance_Gold_After = CDbl(Supplier_Balance_Gold_Before) + CDbl(statement_gold)
 
 
             ' Both debit columns are fixed at '0', and the credit columns carry the signed
@@ -239,8 +239,8 @@ Partial Public Class Frm_Operations_Special_Order
             Supplier_Balance_USD_Before = DG_Temp.Item(0, 0).Value.ToString
             Supplier_Balance_Gold_Before = DG_Temp.Item(1, 0).Value.ToString
 
-            Supplier_Balance_USD_After = Supplier_Balance_USD_Before + statement_dollar
-            Supplier_Balance_Gold_After = Supplier_Balance_Gold_Before + statement_gold
+            Supplier_Balance_USD_After = CDbl(Supplier_Balance_USD_Before) + CDbl(statement_dollar)
+            Supplier_Balance_Gold_After = CDbl(Supplier_Balance_Gold_Before) + CDbl(statement_gold)
 
 
             sql = " Insert Into Supplier_Statement ( Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Entry_date,'0',@Credit_Dollar,@Balance_Before_Dollar,@Balance_After_Dollar,'0',@Credit_Grams,@Balance_Before_Grams,@Balance_After_Grams,'PRODUCTION',@S_ID,@R_ID,'2')"
@@ -392,8 +392,8 @@ Partial Public Class Frm_Operations_Special_Order
             Supplier_Balance_USD_Before = DG_Temp.Item(0, 0).Value.ToString
             Supplier_Balance_Gold_Before = DG_Temp.Item(1, 0).Value.ToString
 
-            Supplier_Balance_USD_After = Supplier_Balance_USD_Before + statement_dollar
-            Supplier_Balance_Gold_After = Supplier_Balance_Gold_Before + statement_gold
+            Supplier_Balance_USD_After = CDbl(Supplier_Balance_USD_Before) + CDbl(statement_dollar)
+            Supplier_Balance_Gold_After = CDbl(Supplier_Balance_Gold_Before) + CDbl(statement_gold)
 
 
             sql = " Insert Into Supplier_Statement ( Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Entry_date,'0',@Credit_Dollar,@Balance_Before_Dollar,@Balance_After_Dollar,'0',@Credit_Grams,@Balance_Before_Grams,@Balance_After_Grams,'PRODUCTION',@S_ID,@R_ID,'2')"
