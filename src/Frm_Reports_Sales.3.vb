@@ -144,6 +144,8 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             adp.Fill(dt)
             con.Close()
             DG.DataSource = dt
+            ' Mono's grid makes no column for a byte() field (Windows makes an image column after the services fields): add it empty.
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image", 30)
             ' Clears the selection the grid places on its first row after binding.
             DG.Rows(0).Selected = False
             ' In this layout 14 is Equiv Weight, 15 is Cost and 23 is Weight 18K.
@@ -332,6 +334,8 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             adp.Fill(dt)
             con.Close()
             DG.DataSource = dt
+            ' Mono's grid makes no column for a byte() field (Windows makes an image column after the gold fields): add it empty.
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 29)
             DG.Rows(0).Selected = False
             DG.Columns(15).DefaultCellStyle.Format = "N2"
             DG.Columns(14).DefaultCellStyle.Format = "N2"
@@ -480,6 +484,8 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             adp.Fill(dt)
             con.Close()
             DG.DataSource = dt
+            ' Mono's grid makes no column for a byte() field (Windows makes an image column after the stones fields): add it empty.
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 24)
             DG.Rows(0).Selected = False
             If Frm_Main.Sales_VAT_Calculations <> "1" Then
                 DG.Columns(21).Visible = False
@@ -854,6 +860,8 @@ END AS [Mixed_Payment_Credit_Card]
             adp.Fill(dt)
             con.Close()
             DG.DataSource = dt
+            ' Mono's grid makes no column for a byte() field (Windows makes an image column after the model field): add it empty.
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 30)
             DG.Rows(0).Selected = False
             DG.Columns(15).DefaultCellStyle.Format = "N2"
             DG.Columns(14).DefaultCellStyle.Format = "N2"

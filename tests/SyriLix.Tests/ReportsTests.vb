@@ -466,9 +466,10 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' J54: the sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
-    ''' sale) and not outside it; in the default warehouse the grouped category loads count it under its category, the
-    ''' grouped collection load under its collection, Load To Export lists it and Load Grouped Items counts it under its
-    ''' description (all stock types; none under gems).
+    ''' sale; with pictures, for all stock types and for gold, it lists it too) and not outside it; in the default
+    ''' warehouse the grouped category loads count it under its category, the grouped collection load under its
+    ''' collection, Load To Export lists it and Load Grouped Items counts it under its description (all stock types; none
+    ''' under gems).
     ''' </summary>
     <Fact>
     Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
@@ -490,6 +491,16 @@ Public Class ReportsTests
             Assert.Contains("Export Successfully Done.", d.Shown)
             Dim description As String = Scalar("select Description from Order_Details where Barcode=@p0", barcode).ToString
             Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Sold_Jewelry_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & client & ",") AndAlso t.Contains("," & description & ",1"))
+            rep.CB_With_Images.Checked = True
+            rep.B_Sales_Click(Nothing, Nothing)
+            Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(30))
+            Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
+            rep.RB_GOLD.Checked = True
+            rep.B_Sales_Click(Nothing, Nothing)
+            Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(29))
+            Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
+            rep.RB_All.Checked = True
+            rep.CB_With_Images.Checked = False
             rep.DTP_From.Value = Today.AddDays(1)
             rep.DTP_TO.Value = Today.AddDays(2)
             rep.B_Sales_Click(Nothing, Nothing)
