@@ -454,8 +454,8 @@ Public Class Frm_Operations_Appraisal
     End Sub
 
     Public Sub Load_Details()
-        ' Rows are cleared on the same DataTable instance, so DG stays bound to it.
-        ' Print_Appraisal later reads the rows last loaded here.
+        ' Rows are cleared on the same DataTable instance; Print_Appraisal later reads the rows
+        ' last loaded here.
         dsAppraisal.Clear()
 
         sql = " Select ID, Carat, Cut,
@@ -471,7 +471,8 @@ From Appraisal_Details Where A_ID = @A_ID and delete_Flag='0'
         adp.Fill(dsAppraisal)
         con.Close()
 
-        DG.DataSource = dsAppraisal
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(dsAppraisal)
         ' Column 0 is the designer's SELECT button column. Column 1 is the ID from the query: it
         ' is hidden but read by index in the update and delete handlers, so the query's column
         ' order matters.

@@ -383,7 +383,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with a stone line; Save and Print
+    ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
     ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
     ''' the certificate exports to a PDF holding the appraisal.
     ''' </summary>
@@ -409,6 +409,16 @@ Public Class OrdersTests
             ap.T_Stones_Count.Text = "1"
             Click(ap.B_Add)
             Assert.Equal(1, CInt(Scalar("select count(*) from Appraisal_Details where A_ID=@p0", aid)))
+            ' A second stone is listed beside the first, and picking the first line shows it.
+            ap.T_Carat.Text = "0.25"
+            ap.CB_Stone_Name.Text = "Ruby"
+            ap.T_Stones_Count.Text = "2"
+            Click(ap.B_Add)
+            Assert.Equal(2, ap.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ap.DG.ClearSelection()
+            ap.DG.Rows(0).Selected = True
+            Raise(ap, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Assert.Equal("Diamond", ap.CB_Stone_Name.Text)
             Click(ap.B_Save_Print)
             Assert.Equal("Valuation", Scalar("select Reference from Client_Statement where C_ID=@p0", cid).ToString)
             Assert.Empty(d.Shown)
