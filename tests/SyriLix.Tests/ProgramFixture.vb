@@ -50,6 +50,9 @@ Public Class ProgramFixture
         ' placeholder picture goes there under that name.
         ' (cp: under MONO_IOMAP, File.Copy would turn the backslashes into folders, which Image.FromFile does not look in).
         Process.Start(New ProcessStartInfo("cp", $"""{Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.jpg")}"" ""C:\Backoffice\Gallery\Empty.jpg""") With {.UseShellExecute = False}).WaitForExit()
+        ' MONO_IOMAP's file calls (File.ReadAllBytes) look for it in the folders C:/Backoffice/Gallery.
+        Directory.CreateDirectory("C:/Backoffice/Gallery")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.jpg"), "C:/Backoffice/Gallery/Empty.jpg", True)
     End Sub
 
     Private Sub Start(name As String, port As String, arguments As String)

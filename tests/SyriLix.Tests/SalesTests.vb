@@ -485,7 +485,12 @@ Public Class SalesTests
             Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
             Assert.Equal(client, so.T_Client_Name.Text)
             Assert.Equal({sold}, so.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString))
-            so.Close()
+            ' The sale is made, so no held order is left open (an open order stops End Of Day).
+            NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            Assert.Equal(1, CInt(Scalar("select count(*) from Order_Details where Barcode=@p0 and Delete_Flag='0'", sold)))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
             ca.Close()
         End Using
     End Sub
