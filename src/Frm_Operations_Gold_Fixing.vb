@@ -58,7 +58,8 @@ Public Class Frm_Operations_Gold_Fixing
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dsSales)
         con.Close()
-        DG_Sales.DataSource = dsSales
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG_Sales.DataSource = New DataView(dsSales)
         ' ID is hidden but kept, because Button1_Click uses it as the update key.
         DG_Sales.Columns("ID").Visible = False
         DG_Sales.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
@@ -97,7 +98,7 @@ I.Category,
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dsSalesReturns)
         con.Close()
-        DG_Sales_Returns.DataSource = dsSalesReturns
+        DG_Sales_Returns.DataSource = New DataView(dsSalesReturns)
         DG_Sales_Returns.Columns("ID").Visible = False
         DG_Sales_Returns.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
 
@@ -136,7 +137,7 @@ I.Category,
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dsGoldPurchases)
         con.Close()
-        DG_Gold_Purchases.DataSource = dsGoldPurchases
+        DG_Gold_Purchases.DataSource = New DataView(dsGoldPurchases)
         DG_Gold_Purchases.Columns("ID").Visible = False
         DG_Gold_Purchases.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
     End Sub

@@ -435,7 +435,7 @@ Public Class OrdersTests
     ''' <summary>
     ''' J50: [GOLD PURCHASE]: 10 g of 18K bought from a client (line added, purchase saved): the purchase and its line
     ''' are stored, the client's account is credited the total on a statement line, and the safe's 18K gold rises by
-    ''' the weight (new Funds row, fund statement line).
+    ''' the weight (new Funds row, fund statement line); Gold Fixing lists it as pending and fixes its ounce price.
     ''' </summary>
     <Fact>
     Public Sub J50_gold_purchase_saved_and_balances_moved()
@@ -466,6 +466,22 @@ Public Class OrdersTests
             Assert.Equal(10D, CDec(Scalar("select Debit from Fund_Statement where Action='Gold Purchase' and Notes=@p0", gp.ToString)))
             Assert.False(bg.Visible)
             Assert.Empty(d.Shown)
+            ' Gold Fixing lists the purchase among the pending ones (loaded twice, as a user reloads); the fixed ounce price is
+            ' stored on its line, which then leaves the pending list.
+            Raise(Forms.Frm_Main, "GoldFixingToolStripMenuItem_Click")
+            Dim gf As Frm_Operations_Gold_Fixing = Forms.Frm_Operations_Gold_Fixing
+            Dialogs.Pump()
+            gf.CB_Pending_Items.Checked = True
+            gf.CB_ALL_DATES.Checked = True
+            Click(gf.B_Load)
+            Click(gf.B_Load)
+            Dim pending As Func(Of Boolean) = Function() gf.DG_Gold_Purchases.Rows.Cast(Of DataGridViewRow).Any(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString = client)
+            Assert.True(pending())
+            gf.T_Fixed_Ounce.Text = "2000"
+            Click(gf.Button1)
+            Assert.Equal(2000D, CDec(Scalar("select Fixed_Ounce_Price from Gold_Purchase_Details where C_ID=@p0", cid)))
+            Assert.False(pending())
+            gf.Close()
         End Using
     End Sub
 
