@@ -872,6 +872,8 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 adp.Fill(T9)
                 con.Close()
                 DG.DataSource = T9
+                ' Mono's grid makes no column for a byte() field (Windows makes an image column at 13): add it empty.
+                If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 13)
                 DG.Rows(0).Selected = False
                 DG.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
 
@@ -1398,6 +1400,8 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 adp.Fill(T9)
                 con.Close()
                 DG.DataSource = T9
+                ' Mono's grid makes no column for a byte() field (Windows makes an image column at 13): add it empty.
+                If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 13)
                 DG.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
 
                 If CB_With_Images.Checked = True Then

@@ -466,10 +466,10 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' J54: the sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
-    ''' sale; with pictures, Load Sales Details for all stock types and for gold, and Load Sales, list it too) and not
-    ''' outside it; in the default warehouse the grouped category loads count it under its category, the grouped
-    ''' collection load under its collection, Load To Export lists it and Load Grouped Items counts it under its
-    ''' description (all stock types; none under gems).
+    ''' sale; with pictures, Load Sales Details for all stock types and for gold, Load Sales and Load Sales Details 2
+    ''' list it too, Load Returns loads) and not outside it; in the default warehouse the grouped category loads count it
+    ''' under its category, the grouped collection load under its collection, Load To Export lists it and Load Grouped
+    ''' Items counts it under its description (all stock types; none under gems).
     ''' </summary>
     <Fact>
     Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
@@ -503,6 +503,11 @@ Public Class ReportsTests
             Raise(rep, "B_Secondary_Click")
             Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(30))
             Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
+            Raise(rep, "Button7_Click")
+            Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(13))
+            Assert.NotEmpty(Rows(rep.DG))
+            Raise(rep, "B_LOAD_RETURNS_Click")
+            Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(12))
             rep.CB_With_Images.Checked = False
             rep.DTP_From.Value = Today.AddDays(1)
             rep.DTP_TO.Value = Today.AddDays(2)
