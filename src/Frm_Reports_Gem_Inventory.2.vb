@@ -232,7 +232,7 @@ GROUP BY PD.Stone_Type, PD.Stone_Name
         con.Close()
         DG.DataSource = dt
 
-        DG.Columns(3).DefaultCellStyle.Format = "N2"
+        DG.Columns(2).DefaultCellStyle.Format = "N2"
     End Sub
 
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles B3.Click

@@ -101,6 +101,19 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>J25: the gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
+    <Fact>
+    Public Sub J25_gems_inventory_lists_produced_stones()
+        Login()
+        Dim gems As Frm_Reports_Gem_Inventory = Forms.Frm_Reports_Gem_Inventory
+        gems.Show()
+        Dialogs.Pump()
+        Click(gems.B_Produced_Items_Stones)
+        Assert.Equal({"Stone_Type", "Stone_Name", "Total Carat"}, gems.DG.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name).ToArray())
+        Assert.Equal("N2", gems.DG.Columns("Total Carat").DefaultCellStyle.Format)
+        gems.Close()
+    End Sub
+
     ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
