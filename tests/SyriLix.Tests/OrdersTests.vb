@@ -37,6 +37,21 @@ Public Class OrdersTests
         Return po
     End Function
 
+    ''' <summary>[GOLD PURCHASE] for the client picked in the look-up: a line of 18K at 60 a gram is added.</summary>
+    Private Shared Function BuyGoldLine(client As String, description As String, weight As String) As Frm_Operations_Buy_Gold
+        Raise(Forms.Frm_Main, "B_Gold_Purchase_Click_1")
+        Dialogs.Pump()
+        Dim bg As Frm_Operations_Buy_Gold = Forms.Frm_Operations_Buy_Gold
+        Click(bg.BP_utton2)
+        PickInLookUp(client)
+        Choose(bg.CB_Stock_Type, "18K")
+        bg.T_Description.Text = description
+        bg.T_Weight.Text = weight
+        bg.T_Buying_Price_Main.Text = "60"
+        Click(bg.B_Add)
+        Return bg
+    End Function
+
     ''' <summary>
     ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
@@ -444,16 +459,7 @@ Public Class OrdersTests
         Dim cid As String = NewClient(client, "0")
         Dim safe18 As Decimal = CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc"))
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Raise(Forms.Frm_Main, "B_Gold_Purchase_Click_1")
-            Dialogs.Pump()
-            Dim bg As Frm_Operations_Buy_Gold = Forms.Frm_Operations_Buy_Gold
-            Click(bg.BP_utton2)
-            PickInLookUp(client)
-            Choose(bg.CB_Stock_Type, "18K")
-            bg.T_Description.Text = "broken chain"
-            bg.T_Weight.Text = "10"
-            bg.T_Buying_Price_Main.Text = "60"
-            Click(bg.B_Add)
+            Dim bg As Frm_Operations_Buy_Gold = BuyGoldLine(client, "broken chain", "10")
             Assert.Equal(10D, CDec(Scalar("select Weight from Gold_Purchase_Details where C_ID=@p0", cid)))
             Dim total As Decimal = CDec(bg.T_Total_Buying_Price.Text)
             Assert.True(total > 0)
@@ -602,6 +608,30 @@ Public Class OrdersTests
             bg.Close()
             Dialogs.Pump()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' J50 with pictures kept in the database (Images_Location DB): a purchase line is listed with the purchase total.
+    ''' </summary>
+    <Fact>
+    Public Sub J50_gold_purchase_line_listed_with_pictures_in_the_database()
+        Login()
+        Dim client As String = Unique("GP3 CLIENT")
+        NewClient(client, "0")
+        Dim kept As String = Forms.Frm_Main.Images_Location
+        Forms.Frm_Main.Images_Location = "DB"
+        Try
+            Using d As New Dialogs With {.Answer = DialogResult.Yes}
+                Dim bg As Frm_Operations_Buy_Gold = Nothing
+                NoErrors(Sub() bg = BuyGoldLine(client, "old ring", "4"))
+                Assert.Equal("old ring", bg.DG_Details.Rows(0).Cells("Description").Value.ToString)
+                Assert.True(CDec(bg.T_Total_Buying_Price.Text) > 0)
+                bg.Close()
+                Dialogs.Pump()
+            End Using
+        Finally
+            Forms.Frm_Main.Images_Location = kept
+        End Try
     End Sub
 
     ''' <summary>
