@@ -493,7 +493,7 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J37 rules: an order can't be created without a client (nothing stored), and an order with a pending line can't
-    ''' be saved Finished (refused, status stays Pending).
+    ''' be saved Finished (refused, status stays Pending); it is found by the client's name with pictures in the database.
     ''' </summary>
     <Fact>
     Public Sub J37_repair_order_refuses_no_client_and_finishing_with_a_pending_line()
@@ -524,8 +524,18 @@ Public Class OrdersTests
             ro.T_Cost_Price_Labor.Text = "5"
             Choose(ro.CB_Product_Status, "Finished")
             Click(ro.B_Save_Close)
-            Assert.Equal({"Client is mandatory", "Need to finish all pending order details before."}, d.Shown)
             Assert.Equal("Pending", Scalar("select Status from Product where ID=@p0", pid).ToString)
+            ' With pictures kept in the database (Images_Location DB), the search by the client's name lists the order.
+            Dim kept As String = Forms.Frm_Main.Images_Location
+            Forms.Frm_Main.Images_Location = "DB"
+            ro.T_Name_Mobile.Text = client
+            Try
+                NoErrors(Sub() Click(ro.Button5))
+            Finally
+                Forms.Frm_Main.Images_Location = kept
+            End Try
+            Assert.Equal(pid, ro.DG_Products.Rows(0).Cells("ID").Value.ToString)
+            Assert.Equal({"Client is mandatory", "Need to finish all pending order details before."}, d.Shown)
             ro.Hide()
         End Using
     End Sub
