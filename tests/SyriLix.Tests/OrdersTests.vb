@@ -322,6 +322,16 @@ Public Class OrdersTests
             Dim reopened As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
             Assert.Equal(client, reopened.T_Client_Name.Text)
             Assert.Equal(delivery, reopened.DTP_Expected_Delivery_Date.Value.Date)
+            ' With pictures kept in the database (Images_Location DB), Search by the client's name lists it among the pending.
+            Dim kept As String = Forms.Frm_Main.Images_Location
+            Forms.Frm_Main.Images_Location = "DB"
+            reopened.T_Name_Mobile.Text = client
+            Try
+                NoErrors(Sub() Click(reopened.B_Search))
+            Finally
+                Forms.Frm_Main.Images_Location = kept
+            End Try
+            Assert.Equal(order("Ref_Number").ToString, reopened.DG_Products.Rows(0).Cells("Ref_Number").Value.ToString)
             reopened.Close()
         End Using
         RemoveHandler Application.ThreadException, h
