@@ -52,6 +52,17 @@ Public Class OrdersTests
         Return bg
     End Function
 
+    ''' <summary>Runs a user's step with pictures kept in the database (Images_Location DB) and fails on the errors it threw.</summary>
+    Private Shared Sub PicturesInDatabase(stepRun As Action)
+        Dim kept As String = Forms.Frm_Main.Images_Location
+        Forms.Frm_Main.Images_Location = "DB"
+        Try
+            NoErrors(stepRun)
+        Finally
+            Forms.Frm_Main.Images_Location = kept
+        End Try
+    End Sub
+
     ''' <summary>
     ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
@@ -323,14 +334,8 @@ Public Class OrdersTests
             Assert.Equal(client, reopened.T_Client_Name.Text)
             Assert.Equal(delivery, reopened.DTP_Expected_Delivery_Date.Value.Date)
             ' With pictures kept in the database (Images_Location DB), Search by the client's name lists it among the pending.
-            Dim kept As String = Forms.Frm_Main.Images_Location
-            Forms.Frm_Main.Images_Location = "DB"
             reopened.T_Name_Mobile.Text = client
-            Try
-                NoErrors(Sub() Click(reopened.B_Search))
-            Finally
-                Forms.Frm_Main.Images_Location = kept
-            End Try
+            PicturesInDatabase(Sub() Click(reopened.B_Search))
             Assert.Equal(order("Ref_Number").ToString, reopened.DG_Products.Rows(0).Cells("Ref_Number").Value.ToString)
             reopened.Close()
         End Using
@@ -536,14 +541,8 @@ Public Class OrdersTests
             Click(ro.B_Save_Close)
             Assert.Equal("Pending", Scalar("select Status from Product where ID=@p0", pid).ToString)
             ' With pictures kept in the database (Images_Location DB), the search by the client's name lists the order.
-            Dim kept As String = Forms.Frm_Main.Images_Location
-            Forms.Frm_Main.Images_Location = "DB"
             ro.T_Name_Mobile.Text = client
-            Try
-                NoErrors(Sub() Click(ro.Button5))
-            Finally
-                Forms.Frm_Main.Images_Location = kept
-            End Try
+            PicturesInDatabase(Sub() Click(ro.Button5))
             Assert.Equal(pid, ro.DG_Products.Rows(0).Cells("ID").Value.ToString)
             Assert.Equal({"Client is mandatory", "Need to finish all pending order details before."}, d.Shown)
             ro.Hide()
@@ -638,20 +637,14 @@ Public Class OrdersTests
         Login()
         Dim client As String = Unique("GP3 CLIENT")
         NewClient(client, "0")
-        Dim kept As String = Forms.Frm_Main.Images_Location
-        Forms.Frm_Main.Images_Location = "DB"
-        Try
-            Using d As New Dialogs With {.Answer = DialogResult.Yes}
-                Dim bg As Frm_Operations_Buy_Gold = Nothing
-                NoErrors(Sub() bg = BuyGoldLine(client, "old ring", "4"))
-                Assert.Equal("old ring", bg.DG_Details.Rows(0).Cells("Description").Value.ToString)
-                Assert.True(CDec(bg.T_Total_Buying_Price.Text) > 0)
-                bg.Close()
-                Dialogs.Pump()
-            End Using
-        Finally
-            Forms.Frm_Main.Images_Location = kept
-        End Try
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim bg As Frm_Operations_Buy_Gold = Nothing
+            PicturesInDatabase(Sub() bg = BuyGoldLine(client, "old ring", "4"))
+            Assert.Equal("old ring", bg.DG_Details.Rows(0).Cells("Description").Value.ToString)
+            Assert.True(CDec(bg.T_Total_Buying_Price.Text) > 0)
+            bg.Close()
+            Dialogs.Pump()
+        End Using
     End Sub
 
     ''' <summary>
