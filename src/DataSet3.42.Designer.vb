@@ -126,10 +126,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Weight() As Decimal
+        Public Property Weight() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableProduction_Order.WeightColumn),Decimal)
+                    Return CType(Me(Me.tableProduction_Order.WeightColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'Production_Order' is DBNull.", e)
                 End Try

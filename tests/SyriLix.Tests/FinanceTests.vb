@@ -15,6 +15,10 @@ Friend Module Session
 
     ''' <summary>Logs ADMIN in through Frm_Login; Frm_Main's Load then reads the configuration. Main stays hidden.</summary>
     Public Sub Login()
+        ' A receipt voucher an earlier test left open would stop this test's sales ("Please Close the Client Receipt Voucher First").
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+            f.Close()
+        Next
         If Application.OpenForms.OfType(Of Frm_Main).Any() Then Return
         Using d As New Dialogs
             Dim login As Frm_Login = Forms.Frm_Login

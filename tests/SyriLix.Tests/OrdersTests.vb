@@ -315,6 +315,7 @@ Public Class OrdersTests
             Assert.Equal(60D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
             Assert.Equal(60D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Production Order'", cid)))
             Assert.Equal({"Are you sure you want to Update the Production Order Entry ?", "Do you want to Print a production Receipt ?"}, d.Shown)
+            Assert.True(errors.Count = 0, String.Join(vbLf, errors))
             po.Close()
             ' Revoked on Return Production / Maintenance Order: pending again, the client's charge undone, and the order
             ' reopened with its client and the expected delivery date stored.

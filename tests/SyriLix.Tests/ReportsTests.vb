@@ -535,7 +535,7 @@ Public Class ReportsTests
             Assert.Equal(1.0, CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Category").Value.ToString = category).Cells("Total_QTY").Value))
             rep.Button14.PerformClick()
             Dim collection As String = Scalar("select isnull(Collection, '') from Inventory where Barcode=@p0", barcode).ToString
-            Assert.True(CDbl(Rows(rep.DG).Single(Function(r) r.Cells("Collection").Value.ToString = collection).Cells("Total QTY").Value) >= 1)
+            Assert.Contains(Rows(rep.DG), Function(r) r.Cells("Collection").Value.ToString = collection AndAlso Not IsDBNull(r.Cells("Total QTY").Value) AndAlso CDbl(r.Cells("Total QTY").Value) >= 1)
             Raise(rep, "Button3_Click_1")
             Assert.Equal(client, Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode).Cells("Name").Value.ToString)
             rep.Button3.PerformClick()

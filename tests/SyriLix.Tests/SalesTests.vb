@@ -121,7 +121,7 @@ Public Class SalesTests
             so.T_Stone_Qty.Text = "1"
             AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
             NoErrors(Sub() so.B_Credit_Order.PerformClick())
-            Assert.False(so.Visible)
+            Assert.False(so.Visible, String.Join("|", d.Shown))
             Assert.Equal(1000D, CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
             Assert.Equal(1000D, CDec(Scalar("select Total from Order_Main where C_ID=@p0 and I_ID<>'0'", clientId)))
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
@@ -322,7 +322,9 @@ Public Class SalesTests
             Assert.Equal(800D, CDec(Scalar("select Final_Price from Quotation_Details where ID=@p0", lineId)))
             Assert.Equal(800D, CDec(qo.T_Total.Text))
             Assert.Empty(Application.OpenForms.OfType(Of Frm_Operations_Sales_Order))
-            qo.Close()
+            ' Closed saved, so no held quotation is left for the next New Quotation to pick up.
+            NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+            Assert.False(qo.Visible, String.Join("|", d.Shown))
         End Using
     End Sub
 
