@@ -54,13 +54,7 @@ Public Class OrdersTests
 
     ''' <summary>Runs a user's step with pictures kept in the database (Images_Location DB) and fails on the errors it threw.</summary>
     Private Shared Sub PicturesInDatabase(stepRun As Action)
-        Dim kept As String = Forms.Frm_Main.Images_Location
-        Forms.Frm_Main.Images_Location = "DB"
-        Try
-            NoErrors(stepRun)
-        Finally
-            Forms.Frm_Main.Images_Location = kept
-        End Try
+        WithPicturesInDatabase(Sub() NoErrors(stepRun))
     End Sub
 
     ''' <summary>
