@@ -65,10 +65,11 @@ Partial Public Class Frm_Setup_Funds
 
     ''' <summary>
     ''' Lists the warehouses and their fund columns in DG_WF (after its SELECT column: ID, then the
-    ''' warehouse name), for the warehouse funds adjustment page.
+    ''' warehouse name), for the warehouse funds adjustment page. The money columns are named
+    ''' "Account_" plus each currency label, the names its row click reads.
     ''' </summary>
     Public Sub Load_Warehouse_Funds_Grid()
-        DG_WF.DataSource = Fill_Table("select ID, Warehouse, Account_USD, Account_Secondary, Account_Cheques from Setup_Warehouses where delete_flag='0' order by ID")
+        DG_WF.DataSource = Fill_Table("select ID, Warehouse, Account_USD as [Account_" & Frm_Main.Main_Currency_Label & "], Account_Secondary as [Account_" & Frm_Main.Secondary_Currency_Label & "], Account_Cheques from Setup_Warehouses where delete_flag='0' order by ID")
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

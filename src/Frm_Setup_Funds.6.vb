@@ -390,7 +390,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
         ' columns changes what is shown.
         T_WF_WAREHOUSE.Text = DG_WF.Item(2, DG_WF.SelectedRows(0).Index).Value.ToString()
         ' Columns are found by "Account_" plus the currency label, so the label USD reads
-        ' Account_USD. The labels must match real column names or the lookup fails. The update
+        ' Account_USD; Load_Warehouse_Funds_Grid names the columns by the same labels. The update
         ' handler reads the fixed Account_USD and Account_Secondary columns.
         T_WF_Balance_Main.Text = DG_WF.Item("Account_" & Frm_Main.Main_Currency_Label, DG_WF.SelectedRows(0).Index).Value.ToString()
         WF_Balance_Main_Before = DG_WF.Item("Account_" & Frm_Main.Main_Currency_Label, DG_WF.SelectedRows(0).Index).Value.ToString()

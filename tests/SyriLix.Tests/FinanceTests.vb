@@ -235,7 +235,9 @@ Public Class FinanceTests
     ''' <summary>
     ''' J52: Setup Funds' Transfer From Bank To Bank moves the amount between the two picked bank accounts with a history
     ''' line each; Warehouse Funds Adjustments opens its page listing the warehouses, where Add and Deduct ask for a
-    ''' warehouse first, and Back returns to the summary (none of these buttons was joined to its handler).
+    ''' warehouse first; a warehouse row clicked (its balance columns were named other than the click reads them), Add
+    ''' and Deduct change its balance with a history line each; Back returns to the summary (none of these buttons was
+    ''' joined to its handler).
     ''' </summary>
     <Fact>
     Public Sub Setup_funds_transfers_between_banks_and_opens_warehouse_funds()
@@ -243,6 +245,8 @@ Public Class FinanceTests
         Dim bank1 As String = Unique("BANK FROM"), bank2 As String = Unique("BANK TO")
         Dim id1 As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank1).ToString
         Dim id2 As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '50', '0'); select scope_identity()", bank2).ToString
+        Dim whName As String = Unique("WH FUNDS")
+        Dim wh As String = Scalar("insert into Setup_Warehouses (Warehouse, Account_USD, Account_Cheques, Delete_Flag, Account_Secondary, Default_Rate, Currency_Label) values (@p0, 100, 0, '0', 0, 1, ''); select scope_identity()", whName).ToString
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim funds As New Frm_Setup_Funds
             funds.Show()
@@ -265,6 +269,25 @@ Public Class FinanceTests
             Click(funds.B_WF_Add)
             Click(funds.B_WF_Deduct)
             Assert.Equal({"Warehouse Selection is Mandatory!", "Warehouse Selection is Mandatory!"}, d.Shown.ToArray())
+            Dim pick As Action =
+                Sub()
+                    Dim row As DataGridViewRow = funds.DG_WF.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("ID").Value.ToString = wh)
+                    funds.DG_WF.ClearSelection()
+                    row.Selected = True
+                    Raise(funds, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+                End Sub
+            pick()
+            Assert.Equal({whName, "100"}, {funds.T_WF_WAREHOUSE.Text, CDec(funds.T_WF_Balance_Main.Text).ToString("0")})
+            funds.RB_WF_Main.Checked = True
+            funds.T_WF_Updated_Amount.Text = "5"
+            Click(funds.B_WF_Add)
+            pick()
+            funds.T_WF_Updated_Amount.Text = "20"
+            Click(funds.B_WF_Deduct)
+            Assert.Equal(2, d.Shown.Count)
+            Assert.Equal(85D, CDec(Scalar("select Account_USD from Setup_Warehouses where ID=@p0", wh)))
+            Dim lines As DataTable = Table("select Debit, Credit, Balance_After from Warehouse_Fund_Statement where WH_ID=@p0 order by ID", wh)
+            Assert.Equal({5D, 0D, 105D, 0D, 20D, 85D}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(v) CDec(v))).ToArray())
             Click(funds.Button23)
             Assert.Same(funds.TP_Summary, funds.TC_Funds.SelectedTab)
             funds.Close()
