@@ -128,7 +128,8 @@ Public Class Frm_Reports_Transfer_Logs
         adp.Fill(ds)
         con.Close()
 
-        DG.DataSource = ds
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(ds)
 
 
     End Sub
