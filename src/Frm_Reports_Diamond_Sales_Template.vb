@@ -59,7 +59,8 @@ Public Class Frm_Reports_Diamond_Sales_Template
         adp.Fill(ds1)
         con.Close()
 
-        DG.DataSource = ds1
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(ds1)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -603,7 +603,8 @@ Public Class SalesTests
 
     ''' <summary>
     ''' J32: Create New Diamond (diamond sales sheet): a sold sheet needs the client; saved, its row is written and the A4
-    ''' sheet shows it; the same barcode a second time is refused.
+    ''' sheet shows it; the same barcode a second time is refused; the sheets report finds it among the sold ones by barcode
+    ''' (after a search that found none) and opens it, and a new price is updated.
     ''' </summary>
     <Fact>
     Public Sub Diamond_sales_sheet_saves_and_prints()
@@ -647,6 +648,30 @@ Public Class SalesTests
             Assert.Equal({"Barcode Already Exist!"}, d.Shown)
             Assert.Equal(1, CInt(Scalar("select count(*) from Diamonds_Sales_Template where Barcode=@p0", barcode)))
             sheet.Close()
+            d.Shown.Clear()
+
+            ' The sheets report finds it after a search that found none, opens it, and its price is updated.
+            Dim report As Frm_Reports_Diamond_Sales_Template = Forms.Frm_Reports_Diamond_Sales_Template
+            NoErrors(Sub() report.Show())
+            report.RB_Sold.Checked = True
+            report.T_Barcode.Text = barcode & "X"
+            report.B_Load.PerformClick()
+            report.T_Barcode.Text = barcode
+            NoErrors(Sub() report.B_Load.PerformClick())
+            Assert.Equal({"Walk-in " & barcode}, report.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Client_Name").Value.ToString))
+            report.DG.ClearSelection()
+            report.DG.Rows(0).Selected = True
+            NoErrors(Sub() Raise(report, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+            sheet = Application.OpenForms.OfType(Of Frm_Operations_Diamonds_Sales_Simple_Form).Single()
+            sheet.T_Price.Text = "2600"
+            NoErrors(Sub() sheet.B_Update.PerformClick())
+            Assert.Empty(d.Shown)
+            Assert.Equal(2600D, CDec(Scalar("select Price from Diamonds_Sales_Template where Barcode=@p0", barcode)))
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_Diamonds_Sales_Template).ToList()
+                f.Close()
+            Next
+            If sheet.Visible Then sheet.Close()
+            report.Close()
         End Using
     End Sub
 
