@@ -257,7 +257,8 @@ Order by ID asc
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_Details)
             con.Close()
-            DG_Details.DataSource = dt_Details
+            ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+            DG_Details.DataSource = New DataView(dt_Details)
 
 
             ' Only lines with a nonzero Gold_Factor count toward these totals.
@@ -275,7 +276,7 @@ Order by ID asc
             adp.Fill(dt_SUMS)
             con.Close()
             ' The hidden DG_SUMS grid holds the totals that the reprint reads.
-            DG_SUMS.DataSource = dt_SUMS
+            DG_SUMS.DataSource = New DataView(dt_SUMS)
         End If
     End Sub
 

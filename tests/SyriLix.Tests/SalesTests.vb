@@ -730,6 +730,59 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J33: a wholesale sale of the given weight (18K, 5 a gram) for the client, saved.</summary>
+    Private Shared Sub WholesaleSale(client As String, weight As String)
+        Dim ws As Frm_Operations_WholeSale3 = Forms.Frm_Operations_WholeSale3
+        ws.Show()
+        ws.BP_utton2.PerformClick()
+        Dialogs.Pump()
+        PickInLookUp(client)
+        Choose(ws.CB_Stock_Type, "18K")
+        ws.T_Weight.Text = weight
+        ws.T_Labor.Text = "5"
+        ws.T_Description.Text = "Bangles"
+        NoErrors(Sub() ws.B_Add.PerformClick())
+        NoErrors(Sub() ws.Button1.PerformClick())
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own line and
+    ''' labour total and reprints.
+    ''' </summary>
+    <Fact>
+    Public Sub Wholesale_transactions_report_reprints_each_transaction()
+        Login()
+        Dim client As String = Unique("WS REPRINT CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", clientId)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            WholesaleSale(client, "10")
+            WholesaleSale(client, "20")
+            Dim rep As Frm_Reports_Wholesale_Transactions = Forms.Frm_Reports_Wholesale_Transactions
+            NoErrors(Sub() rep.Show())
+            rep.T_Client.Text = client
+            NoErrors(Sub() rep.Button1_Click(Nothing, Nothing))
+            Dim rows As DataGridViewRow() = rep.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
+            Assert.Equal(2, rows.Length)
+            For Each row As DataGridViewRow In rows
+                rep.DG.ClearSelection()
+                row.Selected = True
+                NoErrors(Sub() Raise(rep, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index)))
+                Dim labor As Decimal = CDec(row.Cells("Total_Labor").Value)
+                Assert.Equal({labor}, rep.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)))
+                NoErrors(Sub() Raise(rep, "Button2_Click_1"))
+                Dim print As Frm_Print_WholeSale_Transaction_Dynamic = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).Single()
+                Assert.Equal(labor.ToString("0.00"), rep.Total_Operation_Money)
+                print.Close()
+            Next
+            Assert.Equal({50D, 100D}, rows.Select(Function(r) CDec(r.Cells("Total_Labor").Value)).OrderBy(Function(x) x))
+            rep.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
     ''' added (under 200, so Aramex charges 4 delivery: total 154), then one of 60 (from 200 on, delivery is free: 210), and
