@@ -380,10 +380,10 @@ Partial Public Class Frm_Accounts_Supplier_Payment
                         adp.Fill(DT)
                         DG_TEMP.DataSource = DT
                         A_Balance_Before = DG_TEMP.Item(0, 0).Value.ToString
-                        ' The account is credited back by Converted_Amount. Example: a balance of
-                        ' 2000 with Converted_Amount 150 gives 2150, which is written to both
-                        ' Bank_History and Setup_accounts.
-                        A_Balance_After = CDbl(A_Balance_Before) + CDbl(Converted_Amount)
+                        ' The account is credited back by the deleted line's Total_Amount (column 6).
+                        ' Example: a balance of 2000 with a line of 150 gives 2150, which is written
+                        ' to both Bank_History and Setup_accounts.
+                        A_Balance_After = CDbl(A_Balance_Before) + CDbl(DG_PMT.Item(6, DG_PMT.SelectedRows(0).Index).Value)
 
                         ' The history row records the before and after balances read inside the
                         ' same transaction, and is written before the balance itself is updated.
@@ -394,7 +394,7 @@ Partial Public Class Frm_Accounts_Supplier_Payment
                         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
                         cmd.Parameters.AddWithValue("@Remarks", T_Remarks.Text)
                         cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
-                        cmd.Parameters.AddWithValue("@Debit", If(Converted_Amount, ""))
+                        cmd.Parameters.AddWithValue("@Debit", DG_PMT.Item(6, DG_PMT.SelectedRows(0).Index).Value.ToString)
                         cmd.Parameters.AddWithValue("@Balance_Before", A_Balance_Before)
                         cmd.Parameters.AddWithValue("@Balance_After", A_Balance_After)
                         cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)

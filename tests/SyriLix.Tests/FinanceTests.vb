@@ -328,6 +328,48 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J45: a supplier payment voucher paid from a bank account takes each line off the bank as it is added; a line
+    ''' deleted before saving gives its own amount back to the bank (it gave back the amount of the last line added).
+    ''' </summary>
+    <Fact>
+    Public Sub Supplier_payment_line_deleted_gives_its_amount_back_to_the_bank()
+        Login()
+        Dim name As String = Unique("PVB SUPP"), bank As String = Unique("PVB BANK")
+        Dim id As String = NewSupplier(name)
+        Table("update Suppliers set Account_Balance='300' where ID=@p0", id)
+        Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim pv As Frm_Accounts_Supplier_Payment = Forms.Frm_Accounts_Supplier_Payment
+            pv.T_NAME.Text = name
+            pv.T_S_ID.Text = id
+            pv.T_Account_USD.Text = "300"
+            pv.T_Account_Gold.Text = "0"
+            pv.RECEIVER = "NEW"
+            pv.Show()
+            Dialogs.Pump()
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = False
+            pv.RB_Bank_Account.Checked = True
+            Choose(pv.CB_Account, bank)
+            For Each amount As String In {"40", "5"}
+                pv.T_AMOUNT_usd.Text = amount
+                Click(pv.B_Add)
+            Next
+            Assert.Equal(955D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+            Dim line As DataGridViewRow = pv.DG_PMT.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso CDec(r.Cells("Total_Amount").Value) = 40D)
+            pv.DG_PMT.ClearSelection()
+            line.Selected = True
+            Raise(pv, "DG_PMT_CellContentClick", New DataGridViewCellEventArgs(0, line.Index))
+            Dialogs.Pump()
+            Click(pv.B_Save_Close)
+            Assert.Equal({"Are you sure you want to Delete the Payment Entry ?"}, d.Shown.ToArray())
+        End Using
+        Assert.Equal(995D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+        Assert.Equal(40D, CDec(Scalar("select Debit from Bank_History where A_ID=@p0 and Reference='Delete Supplier PV'", account)))
+        Assert.Equal(295D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", id)))
+    End Sub
+
+    ''' <summary>
     ''' J49: Revoke Invoice finds an invoice of the day by its number; the confirmation shows the invoice's total after tax
     ''' (it showed the gold total, a column off), and the revoke cancels the order and credits the client's balance.
     ''' </summary>
