@@ -328,8 +328,9 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J45: a supplier payment voucher paid from a bank account takes each line off the bank as it is added; a line
-    ''' deleted before saving gives its own amount back to the bank (it gave back the amount of the last line added).
+    ''' J45: a supplier payment voucher (menu, supplier picked in the look-up) paid from a bank account takes each line
+    ''' off the bank as it is added; a line deleted before saving gives its own amount back to the bank (it gave back the
+    ''' amount of the last line added).
     ''' </summary>
     <Fact>
     Public Sub Supplier_payment_line_deleted_gives_its_amount_back_to_the_bank()
@@ -339,14 +340,10 @@ Public Class FinanceTests
         Table("update Suppliers set Account_Balance='300' where ID=@p0", id)
         Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim pv As Frm_Accounts_Supplier_Payment = Forms.Frm_Accounts_Supplier_Payment
-            pv.T_NAME.Text = name
-            pv.T_S_ID.Text = id
-            pv.T_Account_USD.Text = "300"
-            pv.T_Account_Gold.Text = "0"
-            pv.RECEIVER = "NEW"
-            pv.Show()
+            Forms.Frm_Main.NewPaymentVoucherToolStripMenuItem.PerformClick()
             Dialogs.Pump()
+            PickInLookUp(name)
+            Dim pv As Frm_Accounts_Supplier_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).Single()
             pv.CB_Print_Receipt.Checked = False
             pv.CB_Print_A4.Checked = False
             pv.RB_Bank_Account.Checked = True
