@@ -497,10 +497,10 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
 
         If Inventory_Type = "Purchase Order" And Item_Type = "Piece" Then
 
-            ''Applying default_discount to the selling price then checking if entered_price equal to or greater than cost/discounted price
-            Dim Discounted_Price As String = CStr(CDbl(T_Selling_Price.Text) - (CDbl(T_Selling_Price.Text) * CDbl(Default_Discount) * 0.01))
-
             Try
+                ''Applying default_discount to the selling price then checking if entered_price equal to or greater than cost/discounted price
+                Dim Discounted_Price As String = CStr(CDbl(T_Selling_Price.Text) - (CDbl(T_Selling_Price.Text) * CDbl(Default_Discount) * 0.01))
+
                 ' This Function is used for checking the possibility of applying discount 
                 If CDbl(T_Check_Selling_Price.Text) <= CDbl(Discounted_Price) And CDbl(T_Check_Selling_Price.Text) >= CDbl(Cost_Price) And Default_Discount <> 0 Then
                     Me.L_PRICE_VALIDITY.Text = "You Have Crossed the Allowed Discount"

@@ -169,7 +169,7 @@ Partial Public Class Frm_Main
     '-----------------------------------------------------
     '********************  Variables   ************
     '-----------------------------------------------------
-    Dim Gold_Labor_Cost_Price_Gram As String
+    Dim Gold_Labor_Cost_Price_Gram As Double
     Dim Gold_Labor_Cost_Price_Fixed As String
     Dim Buying_Price_Gram As String
     Dim Cost_Price As String
@@ -387,7 +387,7 @@ Partial Public Class Frm_Main
     Dim Stock_Secondary_Currency_Flag As String
     Dim Stock_Type As String
     Dim Price As String
-    Dim Gold_Labor_Selling_Price_Gram As String
+    Dim Gold_Labor_Selling_Price_Gram As Double
     Dim Selling_Price_Gram As String
     Dim Gold_Weight As String
     Dim Margin_Profit As String

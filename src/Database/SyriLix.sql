@@ -4132,7 +4132,7 @@ CREATE TABLE [dbo].[VELTENIX_App_Config] (
     [Main_Image_X_Axis] nvarchar(50) NULL,
     [Main_Image_Y_Axis] nvarchar(50) NULL,
     [Manufacturing_Model] nvarchar(max) NULL,
-    [Margin_Profit] numeric(18,2) NULL,
+    [Margin_Profit] nvarchar(50) NULL,
     [MDF] nvarchar(max) NULL,
     [Migrated] nvarchar(50) NULL,
     [Migration_Inventory_ID] numeric(18,0) NULL,
@@ -5461,7 +5461,7 @@ INSERT INTO [dbo].[Users] ([ID], [User_Name], [Password], [Warehouse], [Delete_F
 SET IDENTITY_INSERT [dbo].[Users] OFF
 GO
 SET IDENTITY_INSERT [dbo].[VELTENIX_App_Config] ON
-INSERT INTO [dbo].[VELTENIX_App_Config] ([ID], [Default_Main_Screen], [Retrieve_Rappaport_Price_Automatically], [Skip_Bill], [Supplier_Image_Directory], [Service_Module], [Row_Template_Height], [Loyalty_Points], [Menu_Ready_Made_Gold_Label], [Menu_Ready_Made_Diamond], [Menu_Ready_Made_Gold_Predefined], [Gold_Ounce_Uplift], [Gold_Ounce_Downlift], [Gems_Sales_Grid_View], [Other1], [Other2], [Other3], [Other4], [RFID_Sales_Connector], [Services_Extended_Screen], [Gem_Shapes], [Client995], [Exchange_Days], [Gold_Ounce_Selling_Uplift], [Repair_Order_Highlight_Repairs_Days], [SMTP_Server], [SMTP_Port], [Email_User], [Email_Password], [Gold_Ounce_Buying_Downlift], [Invoice_Directory], [Monture_Directory], [PO_Directory], [Production_Order_Directory], [Repair_Order_Directory], [Stock_Directory], [Stones_Directory], [Sync_Directory], [Client_Image_Directory], [Main_Currency_Label], [Secondary_Currency_Label]) VALUES (1, 'Default', '0', '1', '/tmp/syrilix/', '1', '25', '0', 'Gold', 'Diamonds', 'Gold By Piece', 0, 0, '0', '', '', '', '', '0', '0', '/tmp/syrilix/Shapes/', '0', '0', '0', '7', '127.0.0.1', '14587', 'shop@localhost', '', '0', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', 'USD', 'LBP')
+INSERT INTO [dbo].[VELTENIX_App_Config] ([ID], [Default_Main_Screen], [Retrieve_Rappaport_Price_Automatically], [Skip_Bill], [Supplier_Image_Directory], [Service_Module], [Row_Template_Height], [Loyalty_Points], [Menu_Ready_Made_Gold_Label], [Menu_Ready_Made_Diamond], [Menu_Ready_Made_Gold_Predefined], [Gold_Ounce_Uplift], [Gold_Ounce_Downlift], [Gems_Sales_Grid_View], [Other1], [Other2], [Other3], [Other4], [RFID_Sales_Connector], [Services_Extended_Screen], [Gem_Shapes], [Client995], [Exchange_Days], [Gold_Ounce_Selling_Uplift], [Repair_Order_Highlight_Repairs_Days], [SMTP_Server], [SMTP_Port], [Email_User], [Email_Password], [Gold_Ounce_Buying_Downlift], [Invoice_Directory], [Monture_Directory], [PO_Directory], [Production_Order_Directory], [Repair_Order_Directory], [Stock_Directory], [Stones_Directory], [Sync_Directory], [Client_Image_Directory], [Main_Currency_Label], [Secondary_Currency_Label], [Margin_Profit]) VALUES (1, 'Default', '0', '1', '/tmp/syrilix/', '1', '25', '0', 'Gold', 'Diamonds', 'Gold By Piece', 0, 0, '0', '', '', '', '', '0', '0', '/tmp/syrilix/Shapes/', '0', '0', '0', '7', '127.0.0.1', '14587', 'shop@localhost', '', '0', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', 'USD', 'LBP', 'Percentage')
 SET IDENTITY_INSERT [dbo].[VELTENIX_App_Config] OFF
 GO
 SET IDENTITY_INSERT [dbo].[VELTENIX_CONFIG] ON

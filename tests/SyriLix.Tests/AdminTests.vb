@@ -61,6 +61,35 @@ Public Class AdminTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J02: the home panel's item check shows a gold piece's price (its labour and the day's gram price were two strings
+    ''' joined, "10.00" and "48.22", so the check failed; the margin setting was not seeded) and judges a price under cost;
+    ''' the repair order check finds an order by its number and saves its delivery.
+    ''' </summary>
+    <Fact>
+    Public Sub J02_home_panel_checks_an_items_price_and_delivers_a_repair_order()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim order As String
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            main.T_S_REF_NUMBER.Text = Intake(d, "5")
+            d.Shown.Clear()
+            Raise(main, "T_S_REF_NUMBER_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Assert.Equal("291.10", main.T_Selling_Price.Text)
+            main.T_Check_Selling_Price.Text = "1"
+            Assert.Equal("Price Not Accepted - Under Cost", main.L_PRICE_VALIDITY.Text)
+            Raise(main, "B_CLR_Click")
+            order = Scalar("insert into Product (Client_ID, Status, Type, Total_Selling_Price, Delivery_Status, Delete_Flag) values (@p0, 'Finished', 'Repair', 40, 'Pending', '0'); select scope_identity()", NewClient(Unique("HOME CLIENT"), "0")).ToString
+            main.T_O_Number.Text = "R" & order
+            Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Assert.Equal("Delivery Status: Pending", main.L_O_Delivery_Status.Text)
+            main.T_O_D_Delivered_To.Text = "SELF"
+            Raise(main, "Button4_Click_1")
+            Assert.Empty(d.Shown)
+        End Using
+        Assert.Equal("SELF", Scalar("select Delivered_To from Product where ID=@p0", order).ToString)
+    End Sub
     <Fact>
     Public Sub J03_new_user_and_user_maintenance_save_and_list()
         Using d As New Dialogs
