@@ -178,7 +178,7 @@ Reference,C_ID,R_ID,Priority,Remarks) values (@Entry_date,'0',@Credit,@Balance_B
                         ' For a supplier the sign is the reverse of the client case. Adding raises
                         ' the balance, for example 1000 + 75 = 1075, and the delete path lowers it
                         ' by the same amount.
-                        Added_Balance = Current_Balance + Added_Balance_Dollar
+                        Added_Balance = CDbl(Current_Balance) + CDbl(Added_Balance_Dollar)
                         Added_Balance_Gold = Current_Balance_Gold
 
                         sql = " Update Suppliers set Account_Balance = @Account_Balance
@@ -386,7 +386,7 @@ Reference,S_ID,R_ID,Priority,Remarks) values (@Entry_date,'0',@Credit_Dollar,@Ba
 
                             ' This is the reverse of the add, so the client balance rises and the
                             ' amount is recorded as a debit.
-                            Added_Balance = Current_Balance + Added_Balance_Dollar
+                            Added_Balance = CDbl(Current_Balance) + CDbl(Added_Balance_Dollar)
 
                             Added_Balance_Gold = Current_Balance_Gold
 
