@@ -331,7 +331,7 @@ Partial Public Class Frm_Setup_Funds
                 con.Close()
             ElseIf RB_TF_18.Checked = True Then
                 Safe_Gold = T_Safe_Gold_Balance_18K.Text
-                T_Safe_Gold_Balance_18K.Text = CDbl(T_Safe_Gold_Balance_18K.Text) + T_TF_Transfer_Amount_18K.Text * 750 / 995
+                T_Safe_Gold_Balance_18K.Text = CDbl(T_Safe_Gold_Balance_18K.Text) + CDbl(T_TF_Transfer_Amount_18K.Text)
                 sql = "Insert into funds(Safe_Usd,Safe_Secondary, Safe_Gold_18K, Safe_Gold_21K, Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_22K, Safe_Gold_995,Cashier_Usd,Safe_Cheques,Cashier_Cheques,Last_modified,Modified_By) values (@Safe_Usd,@Safe_Secondary,@Safe_Gold_18K,@Safe_Gold_21K,@Safe_Gold_14K,@Safe_Gold_24K,@Safe_Gold_22K,@Safe_Gold_995,@Cashier_Usd,@Safe_Cheques,@Cashier_Cheques,@Last_modified,@Modified_By)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Safe_Usd", SqlDbType.NVarChar).Value = T_Safe_Usd_Balance.Text

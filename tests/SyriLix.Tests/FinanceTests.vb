@@ -295,6 +295,37 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J52: Setup Funds' Funds Transfers, 18K gold from a supplier back into the safe: the safe's 18K balance gains the
+    ''' 18K weight its statement line records (it gained the weight's 995 equivalent), the supplier the 995 equivalent.
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_funds_18K_gold_from_a_supplier_raises_the_safe_by_its_weight()
+        Login()
+        Dim name As String = Unique("GOLD SUPP"), note As String = Unique("SUPP TO SAFE")
+        Dim id As String = NewSupplier(name)
+        Dim before As Decimal = CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc"))
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim funds As New Frm_Setup_Funds
+            funds.Show()
+            Dialogs.Pump()
+            Click(funds.Button18)
+            funds.T_TF_Supplier1_Filter.Text = name
+            Choose(funds.CB_TF_Supplier1, name)
+            funds.RB_TF_18.Checked = True
+            funds.T_TF_Transfer_Amount_18K.Text = "10"
+            funds.T_Notes_Adjustment.Text = note
+            Click(funds.Button21)
+            Assert.Equal({"Amount Successfully Transferred"}, d.Shown.ToArray())
+            Application.OpenForms.OfType(Of Frm_Print_Funds_Transfer).Single().Close()
+            funds.Close()
+        End Using
+        Assert.Equal(before + 10D, CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc")))
+        Dim line As DataRow = Table("select Debit, Balance_After from Fund_Statement where Notes like '%' + @p0", note).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({10D, before + 10D}, {CDec(line("Debit")), CDec(line("Balance_After"))})
+        Assert.Equal(7.54D, CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", id)))
+    End Sub
+
+    ''' <summary>
     ''' J44: a receipt voucher paid by card: the card line adds (its bank balance was two strings joined, "0.00" and
     ''' "29.4", so the line failed), and the saved voucher lowers the client's balance and banks the amount less the
     ''' card's rate in the card's account, with its history line.
