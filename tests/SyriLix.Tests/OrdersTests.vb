@@ -338,6 +338,40 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41 dashboard (Production Order > Dashboard): a manufacturer found by name takes 10 g of 18K in and gives 9 g out;
+    ''' both lines are listed with the totals in and out and the total per description.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_dashboard_lists_a_manufacturers_gold_in_and_out()
+        Login()
+        Dim supplier As String = Unique("DASH SUPP"), item As String = Unique("DASH GOLD")
+        NewSupplier(supplier)
+        Table("insert into Setup_Prod_Description (Description, Barcode, Gems_Inventory, Finished_Goods, Out_As_Piece) values (@p0, '', '0', '0', '0')", item)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+            Dialogs.Pump()
+            Dim po As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+            Click(po.Button2)
+            Dim dash As Frm_Operations_Production_Dashboard = Forms.Frm_Operations_Production_Dashboard
+            dash.T_Employee_Filter.Text = supplier
+            dash.DG_Employees.Rows(0).Selected = True
+            NoErrors(Sub() Raise(dash, "DG_EMPLOYEES_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+            For Each move As Button In {dash.B_IN, dash.B_OUT}
+                dash.CB_Description.Text = item
+                Choose(dash.CB_Stock_Type, "18K")
+                dash.T_Gold_Amount.Text = If(move Is dash.B_IN, "10", "9")
+                NoErrors(Sub() Click(move))
+            Next
+            Assert.Equal(2, dash.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal({"10.00", "8.99"}, {dash.T_Total_In.Text, dash.T_Total_Out.Text})
+            Assert.Equal(item, dash.DG_Details_Description.Rows(0).Cells("Description").Value.ToString)
+            Assert.Empty(d.Shown)
+            dash.Close()
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J42: Operations > Manufacturing Orders: a new order is started; gold is given to a worker on the giving form
     ''' (line added, slip saved and shown); the order, found again by Search, lists the giving under the worker. Employee
     ''' Work Logging saves an employee's weighed work with its picture and lists it for today.
