@@ -184,9 +184,7 @@ Public Class FinanceTests
         Dim before As DataRow = Table("select top 1 Safe_Usd, Cashier_Usd from Funds order by ID desc").Rows(0)
         Dim note As String = Unique("TRANSFER")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim funds As New Frm_Setup_Funds
-            funds.Show()
-            Dialogs.Pump()
+            Dim funds As Frm_Setup_Funds = OpenFunds()
             Assert.Equal(CDec(before("Safe_Usd")), CDec(funds.T_Safe_Usd_Balance.Text))
             Assert.Equal(CDec(before("Cashier_Usd")), CDec(funds.T_Cashier_Balance_USD.Text))
             Click(funds.Button2)
@@ -215,9 +213,7 @@ Public Class FinanceTests
         Dim before As Decimal = CDec(Scalar("select top 1 Safe_Cheques from Funds order by ID desc"))
         Dim note As String = Unique("CHEQUE ADJ")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim funds As New Frm_Setup_Funds
-            funds.Show()
-            Dialogs.Pump()
+            Dim funds As Frm_Setup_Funds = OpenFunds()
             Click(funds.B_Safe_Balance_Adjustment)
             funds.RB_Main_Fund.Checked = True
             funds.RB_DR_Cheque.Checked = True
@@ -248,9 +244,7 @@ Public Class FinanceTests
         Dim whName As String = Unique("WH FUNDS")
         Dim wh As String = Scalar("insert into Setup_Warehouses (Warehouse, Account_USD, Account_Cheques, Delete_Flag, Account_Secondary, Default_Rate, Currency_Label) values (@p0, 100, 0, '0', 0, 1, ''); select scope_identity()", whName).ToString
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim funds As New Frm_Setup_Funds
-            funds.Show()
-            Dialogs.Pump()
+            Dim funds As Frm_Setup_Funds = OpenFunds()
             Click(funds.Button8)
             Choose(funds.CB_Account, bank1)
             Choose(funds.CB_Bank2, bank2)
@@ -305,9 +299,7 @@ Public Class FinanceTests
         Dim id As String = NewSupplier(name)
         Dim before As Decimal = CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc"))
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim funds As New Frm_Setup_Funds
-            funds.Show()
-            Dialogs.Pump()
+            Dim funds As Frm_Setup_Funds = OpenFunds()
             Click(funds.Button18)
             funds.T_TF_Supplier1_Filter.Text = name
             Choose(funds.CB_TF_Supplier1, name)
@@ -482,6 +474,14 @@ Public Class FinanceTests
         Assert.Equal("Pending", Scalar("select Status from Payroll_Details where U_ID=(select ID from Users where User_Name=@p0)", first).ToString)
         Assert.Equal("1", Scalar("select Delete_Flag from Expenses where S_ID=@p0", acc).ToString.Trim)
     End Sub
+
+    ''' <summary>Opens Setup Funds as its menu item does, on its summary page.</summary>
+    Private Shared Function OpenFunds() As Frm_Setup_Funds
+        Dim funds As New Frm_Setup_Funds
+        funds.Show()
+        Dialogs.Pump()
+        Return funds
+    End Function
 
     ''' <summary>An employee paid a monthly salary of 1200 into an expense account of its own; returns the account's ID.</summary>
     Private Shared Function NewEmployee(first As String) As String
