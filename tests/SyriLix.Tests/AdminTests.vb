@@ -90,6 +90,27 @@ Public Class AdminTests
         End Using
         Assert.Equal("SELF", Scalar("select Delivered_To from Product where ID=@p0", order).ToString)
     End Sub
+
+    ''' <summary>J02: after login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
+    <Fact>
+    Public Sub J02_login_shows_the_configured_main_window_variant()
+        Using d As New Dialogs
+            Try
+                For Each c In {("Template_Lite", "Admin", GetType(Frm_Main_Template_Lite)), ("Al Obvezo", "Admin", GetType(Frm_Main_Al_Obvezo)), ("Default", "Stock", GetType(Frm_Main_Stock_Only))}
+                    Table("update VELTENIX_App_Config set Default_Main_Screen=@p0", c.Item1)
+                    Dim user As String = Unique("VARIANT")
+                    Table("insert into Users (User_Name, Password, Profile, Warehouse, Delete_Flag, Access_Right, Layout_Template_ID, Default_Language) select @p0, Password, @p1, Warehouse, '0', Access_Right, Layout_Template_ID, Default_Language from Users where User_Name='ADMIN'", user, c.Item2)
+                    Assert.Null(MainWindow.Login(user, "admin"))
+                    Dim shown As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible AndAlso f.GetType().Name.StartsWith("Frm_Main"))
+                    Assert.IsType(c.Item3, shown)
+                    shown.Hide()
+                Next
+            Finally
+                Table("update VELTENIX_App_Config set Default_Main_Screen='Default'")
+            End Try
+            MainWindow.Login("ADMIN", "admin").Hide()
+        End Using
+    End Sub
     <Fact>
     Public Sub J03_new_user_and_user_maintenance_save_and_list()
         Using d As New Dialogs
