@@ -37,7 +37,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
                     Else
                         ' Any other increase type adds the entered amount as a flat value, e.g.
                         ' 1000 + 50 = 1050.
-                        Price = Price + T_COST_MARGING_PERCENTAGE_INCREASE.Text
+                        Price = CDbl(Price) + CDbl(T_COST_MARGING_PERCENTAGE_INCREASE.Text)
                     End If
                 End If
             Else
