@@ -704,9 +704,8 @@ Public Class Frm_Shopfiy_Fetch_Orders
                 Dim DeliveryCharge As String = "0"
                 Dim Row_Index As Integer = 0
                 Do
-                    ' The lookup by name ignores case and matches the "sellingprice" column. The
-                    ' loop needs at least one row, which the check at the top ensures.
-                    totalPrice = CStr(CDbl(totalPrice) + CDbl(DG_Details.Item("SellingPrice", Row_Index).Value.ToString))
+                    ' The loop needs at least one row, which the check at the top ensures.
+                    totalPrice = CStr(CDbl(totalPrice) + CDbl(DG_Details.Item("sellingprice", Row_Index).Value.ToString))
                     Row_Index += 1
                 Loop Until Row_Index = DG_Details.Rows.Count
                 If shippingFees = "" Then
@@ -752,7 +751,7 @@ Public Class Frm_Shopfiy_Fetch_Orders
                     Dim Color As String = ""
                     Dim Size As String = ""
                     Dim Carat As String = "0"
-                    Dim Price As String = DG_Details.Item("SellingPrice", Item_Index).Value.ToString
+                    Dim Price As String = DG_Details.Item("sellingprice", Item_Index).Value.ToString
 
                     PB_Image.BackgroundImage = Nothing
 

@@ -38,7 +38,7 @@ Public Class ShopTests
 
     ''' <summary>
     ''' J36: an item pushed from stock becomes a product of the shop, with its ids kept on the item; an order a customer
-    ''' places for it is listed by Fetch Orders and imported and closed as a sale of that item (a new client, the shop's order id on
+    ''' places for it is listed by Fetch Orders, pushed to the online orders, and imported and closed as a sale of that item (a new client, the shop's order id on
     ''' the order), after which the list shows it Processed and importing it again adds nothing.
     ''' </summary>
     <Fact>
@@ -68,6 +68,7 @@ Public Class ShopTests
             Dim order As JObject = Call_Shop("POST", "orders.json", New JObject From {{"order", New JObject From {
                 {"line_items", New JArray(New JObject From {{"variant_id", product("variants")(0)("id")}, {"quantity", 1}})},
                 {"customer", New JObject From {{"first_name", "Web"}, {"last_name", "Buyer"}, {"email", email}}},
+                {"shipping_lines", New JArray(New JObject From {{"price", "7.00"}})},
                 {"payment_gateway_names", New JArray("manual")}}}})("order")
 
             Dim fetch As Frm_Shopfiy_Fetch_Orders = Forms.Frm_Shopfiy_Fetch_Orders
@@ -77,6 +78,13 @@ Public Class ShopTests
             Dialogs.Pump()
             Assert.Equal("Pending", Pick(fetch, order("id").ToString).Cells("status").Value)
             Assert.Equal(barcode, fetch.DG_Details.Rows(0).Cells("productsku").Value)
+            ' Push To Online Orders: an online order of the line (150, under 200: delivery 4), opened from the online orders list.
+            NoErrors(Sub() Click(fetch.B_Push_Online_Orders))
+            Assert.Equal(154D, CDec(Scalar("select Total from Online_Order_Main where Website_Order_Number=@p0 and Delete_Flag='0'", order("id").ToString)))
+            Dim online As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+            Assert.Equal("Web Buyer", online.T_Client_Name.Text)
+            online.Close()
+            Forms.Frm_Lookup_Online_Orders.Close()
             d.Shown.Clear()
             NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
             Assert.Contains("Import Completed!", d.Shown)
