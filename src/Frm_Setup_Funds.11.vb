@@ -52,6 +52,11 @@ Partial Public Class Frm_Setup_Funds
                 boxes(i).Text = dt.Rows(0)(i).ToString
             End If
         Next
+        ' The gold stock update page shows the same safe gold balances (18K to 995).
+        Dim goldPage As TextBox() = {T_SU_18, T_SU_21, T_SU_14, T_SU_24, T_SU_22, T_SU_995}
+        For i As Integer = 0 To goldPage.Length - 1
+            goldPage(i).Text = boxes(i + 2).Text
+        Next
     End Sub
 
     ''' <summary>

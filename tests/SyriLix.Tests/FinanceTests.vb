@@ -214,12 +214,7 @@ Public Class FinanceTests
         Dim note As String = Unique("CHEQUE ADJ")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim funds As Frm_Setup_Funds = OpenFunds()
-            Click(funds.B_Safe_Balance_Adjustment)
-            funds.RB_Main_Fund.Checked = True
-            funds.RB_DR_Cheque.Checked = True
-            funds.T_Adjustment_Amount.Text = "10"
-            funds.T_Notes_Adjustment.Text = note
-            Click(funds.Button9)
+            AdjustSafe(funds, funds.RB_DR_Cheque, "10", note)
             Assert.Contains("Amount Successfully Adjusted", d.Shown)
             funds.Close()
         End Using
@@ -315,6 +310,35 @@ Public Class FinanceTests
         Dim line As DataRow = Table("select Debit, Balance_After from Fund_Statement where Notes like '%' + @p0", note).Rows.Cast(Of DataRow).Single()
         Assert.Equal({10D, before + 10D}, {CDec(line("Debit")), CDec(line("Balance_After"))})
         Assert.Equal(7.54D, CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", id)))
+    End Sub
+
+    ''' <summary>
+    ''' J52: Setup Funds' Gold Stock Update page shows the safe's gold balances (its boxes were never filled, so every
+    ''' transfer there threw on the empty stock amount): 18K gold moved to 995 leaves the safe's 18K lower by the weight
+    ''' and its 995 higher, and a weight above the balance is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_funds_gold_page_shows_the_safe_gold_and_moves_18K_to_995()
+        Login()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim funds As Frm_Setup_Funds = OpenFunds()
+            funds.CB_Stock_Type.Text = "18K"
+            AdjustSafe(funds, funds.RB_DR_Gold, "10", Unique("GOLD IN"))
+            Dim before As DataRow = Table("select top 1 Safe_Gold_18K, Safe_Gold_995 from Funds order by ID desc").Rows(0)
+            d.Shown.Clear()
+            Click(funds.Button1)
+            Assert.Equal(CDec(before(0)), CDec(funds.T_SU_18.Text))
+            funds.T_TR_18.Text = CStr(CDec(before(0)) + 1)
+            Click(funds.B_Transfer_18_995)
+            funds.T_TR_18.Text = "4"
+            Click(funds.B_Transfer_18_995)
+            Assert.Equal({"Transfer Amount should be less then Stock Amount", "Transfer was successful"}, d.Shown.ToArray())
+            Assert.Equal(CDec(before(0)) - 4D, CDec(funds.T_SU_18.Text))
+            funds.Close()
+            Dim after As DataRow = Table("select top 1 Safe_Gold_18K, Safe_Gold_995 from Funds order by ID desc").Rows(0)
+            Assert.Equal(CDec(before(0)) - 4D, CDec(after(0)))
+            Assert.True(CDec(after(1)) > CDec(before(1)))
+        End Using
     End Sub
 
     ''' <summary>
@@ -482,6 +506,17 @@ Public Class FinanceTests
         Dialogs.Pump()
         Return funds
     End Function
+
+    ''' <summary>A Safe Balance Adjustment of the main fund on its page (the option, amount and note given), then back to the summary.</summary>
+    Private Shared Sub AdjustSafe(funds As Frm_Setup_Funds, choice As RadioButton, amount As String, note As String)
+        Click(funds.B_Safe_Balance_Adjustment)
+        funds.RB_Main_Fund.Checked = True
+        choice.Checked = True
+        funds.T_Adjustment_Amount.Text = amount
+        funds.T_Notes_Adjustment.Text = note
+        Click(funds.Button9)
+        Click(funds.Button4)
+    End Sub
 
     ''' <summary>An employee paid a monthly salary of 1200 into an expense account of its own; returns the account's ID.</summary>
     Private Shared Function NewEmployee(first As String) As String
