@@ -256,9 +256,9 @@ Partial Public Class Frm_Operations_PO_Gems
                 ' The secondary-currency equivalent is posted when the order's price currency
                 ' differs from the default currency. Otherwise the total cost is posted.
                 If (Default_Currency = "Secondary" And Not CB_Prices_Secondary_Currency.Checked) Or (Default_Currency = "Primary" And CB_Prices_Secondary_Currency.Checked) Then
-                    Supplier_Balance_After = Supplier_Balance_Before + T_Equivalent_Cost_Secondary_Currency.Text
+                    Supplier_Balance_After = CDbl(Supplier_Balance_Before) + CDbl(T_Equivalent_Cost_Secondary_Currency.Text)
                 Else
-                    Supplier_Balance_After = Supplier_Balance_Before + T_Total_Cost_Price.Text
+                    Supplier_Balance_After = CDbl(Supplier_Balance_Before) + CDbl(T_Total_Cost_Price.Text)
                 End If
                 Dim Supplier_Balance_After_Gold = DG_TEMP.Item(1, 0).Value.ToString
 
