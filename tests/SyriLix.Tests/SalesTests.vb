@@ -328,6 +328,62 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>Adds a gold piece, then a stone of 2 ct (its stock picked first) to an order form's lines.</summary>
+    Private Shared Sub AddPieceAndStone(box As TextBox, search As Button, found As DataGridView, pick As Action, gems As RadioButton, carat As TextBox, stoneQty As TextBox, piece As String, stone As String)
+        AddItems(box, search, found, pick, piece)
+        gems.Checked = True
+        carat.Text = "2"
+        stoneQty.Text = "1"
+        AddItems(box, search, found, pick, stone)
+    End Sub
+
+    ''' <summary>
+    ''' J26, J28, J29 with pictures kept in the database: Sales New, New Quotation and New Consignment each find a gold piece
+    ''' and a stone by barcode and take both lines, and are closed with them.
+    ''' </summary>
+    <Fact>
+    Public Sub Orders_with_pictures_in_database_take_pieces_and_stones()
+        Login()
+        Dim client As String = Unique("PIC CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim pieces As String() = {Intake(d, "3"), Intake(d, "2"), Intake(d, "1")}
+            Dim stones As String() = {NewStone(), NewStone(), NewStone()}
+            Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID in (select Ct_Id from Inventory where Barcode in (@p0, @p1, @p2)) or ID in (select CT_ID from Stones_Inventory where Barcode in (@p3, @p4, @p5))", pieces(0), pieces(1), pieces(2), stones(0), stones(1), stones(2))
+            WithPicturesInDatabase(
+                Sub()
+                    Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+                    so.Receiver = "New Order"
+                    so.Show()
+                    so.BP_Load_Client.PerformClick()
+                    PickInLookUp(client)
+                    AddPieceAndStone(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), so.RB_Gems_Inventory, so.T_Carat, so.T_Stone_Qty, pieces(0), stones(0))
+                    NoErrors(Sub() so.B_Credit_Order.PerformClick())
+                    For Each rv As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                        rv.Close() ' the voucher the sale opened (an open one stops the quotation)
+                    Next
+                    Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+                    qo.Receiver = "New Order"
+                    qo.Show()
+                    PickInLookUp(client)
+                    AddPieceAndStone(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), qo.RB_Gems_Inventory, qo.T_Carat, qo.T_Stone_Qty, pieces(1), stones(1))
+                    NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+                    Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
+                    co.Receiver = "New Order"
+                    co.Show()
+                    PickInLookUp(client)
+                    AddPieceAndStone(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), co.RB_Gems_Inventory, co.T_Carat, co.T_Stone_Qty, pieces(2), stones(2))
+                    NoErrors(Sub() co.B_Credit_Order.PerformClick())
+                End Sub)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+            Assert.Equal(2, CInt(Scalar("select count(*) from Order_Details o, Order_Main m where o.Barcode in (@p0, @p1) and o.Delete_Flag='0' and o.Entry_Date=m.O_Date and m.I_ID<>'0'", pieces(0), stones(0))))
+            Assert.Equal(2, CInt(Scalar("select count(*) from Quotation_Details q, Quotation_Main m where q.Barcode in (@p0, @p1) and q.Delete_Flag='0' and q.Entry_Date=m.O_Date and m.I_ID<>'0'", pieces(1), stones(1))))
+            Assert.Equal(2, CInt(Scalar("select count(*) from Consignment_Details c, Consignment_Main m where c.Barcode in (@p0, @p1) and c.Delete_Flag='0' and c.Entry_Date=m.O_Date and m.I_ID<>'0'", pieces(2), stones(2))))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
     ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
