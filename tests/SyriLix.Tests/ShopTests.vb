@@ -136,4 +136,37 @@ Public Class ShopTests
             fetch.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J36 product listing: a shop product's SKU maps it onto the item with that barcode (Update ID by SKU); the item's
+    ''' fixed selling price is listed beside the shop's price and pushed to the shop's variant (the push once sent the
+    ''' listed "/id", which the shop does not know).
+    ''' </summary>
+    <Fact>
+    Public Sub J36_listing_maps_an_item_by_sku_and_pushes_its_price()
+        UseShop()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim product As JObject = Call_Shop("POST", "products.json", New JObject From {{"product", New JObject From {
+                {"title", "Ring " & barcode}, {"status", "active"}, {"variants", New JArray(New JObject From {{"sku", barcode}, {"price", "120"}})}}}})("product")
+            Dim listing As Frm_Shopify_Product_Listing = Forms.Frm_Shopify_Product_Listing
+            listing.Show()
+            Dialogs.Pump()
+            listing.CB_ALL_DATES.Checked = True
+            Click(listing.B_Push)
+            listing.CB_Skipped_Mapped_Items.Checked = False
+            Click(listing.B_Update)
+            Dim item As DataRow = Table("select ID, Shopify_Product_ID, Shopify_Variant_ID from Inventory where Barcode=@p0", barcode).Rows(0)
+            Assert.Equal(product("id").ToString, item("Shopify_Product_ID").ToString)
+            Assert.Equal(product("variants")(0)("id").ToString, item("Shopify_Variant_ID").ToString)
+            Scalar("update Inventory set Fixed_Selling_Price='1', T_Total_Selling=175 where ID=@p0", item("ID"))
+            Click(listing.Button3)
+            Assert.Equal(175D, CDec(listing.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("sku").Value.ToString = barcode).Cells("system_price").Value))
+            d.Shown.Clear()
+            Click(listing.Button2)
+            Assert.Equal({"Update done."}, d.Shown)
+            Assert.Equal(175D, CDec(Call_Shop("GET", $"products/{product("id")}.json")("product")("variants")(0)("price")))
+            listing.Close()
+        End Using
+    End Sub
 End Class
