@@ -72,7 +72,7 @@ Partial Public Class Frm_Operations_Special_Order
         T_T_CS_CT.Text = Sum("CS_Ct") : T_T_CS_Price.Text = Sum("CS_Price") : T_T_CS_Stone.Text = Sum("CS_Stones") : T_T_CS_Setting.Text = Sum("CS_Setting") : T_T_CS_Total.Text = Sum("CS_Total")
         T_T_O_Pearl.Text = Sum("O_Pearl") : T_T_O_Matrix.Text = Sum("O_Matrix") : T_T_O_Other1.Text = Sum("O_Other1") : T_T_O_Other2.Text = Sum("O_Other2")
         ' The client pays the gold in grams and the rest in USD; the cost is what the suppliers charge.
-        T_Total_Gold.Text = Math.Round(Sum("G_Total"), 2)
+        T_Total_Gold.Text = Math.Round(Sum("G_24K"), 2)
         T_Total_USD.Text = Math.Round(Sum("D_Total") + Sum("BD_Total") + Sum("CS_Total") + Sum("O_Pearl") + Sum("O_Matrix") + Sum("O_Other1") + Sum("O_Other2"), 2)
         T_Total_Cost_USD.Text = Math.Round(Sum("G_Supp_Usd") + Sum("D_Supp_USD") + Sum("CS_Supp_USD") + Sum("O_Supp_USD") + Sum("BD_Supp_USD"), 2)
         T_Total_Cost_Gold.Text = Math.Round(Sum("G_Supp_Gold") + Sum("D_Supp_Gold") + Sum("CS_Supp_Gold") + Sum("O_Supp_Gold") + Sum("BD_Supp_Gold"), 2)

@@ -261,6 +261,50 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J40 rule: a gold line of 5 g 18K (labour 10) is its 24K weight in grams; saved Finished (USD and gold, the
+    ''' default), the order's gold total and the client's gold balance and statement line carry those grams.
+    ''' </summary>
+    <Fact>
+    Public Sub J40_special_order_gold_line_charges_the_client_its_24k_grams()
+        Login()
+        Dim client As String = Unique("SO3 CLIENT"), supplier As String = Unique("SO3 SUPP")
+        Dim cid As String = NewClient(client, "0")
+        NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
+            so.Show()
+            Dialogs.Pump()
+            Click(so.B_New)
+            Dim ref As String = so.T_Ref_Number.Text
+            Click(so.BP_Load_Client)
+            PickInLookUp(client)
+            so.CB_Product.Text = "Bangle"
+            so.T_Description.Text = "gold bangle"
+            so.T_QTY.Text = "1"
+            Click(so.B_Create_Product1)
+            Click(so.BP_utton2)
+            PickInLookUp(supplier)
+            so.CB_Type.Text = "Gold"
+            Click(so.B_Add1)
+            so.DG_Product_Details.Rows(0).Selected = True
+            Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            so.T_G_18K.Text = "5"
+            so.T_G_Labor.Text = "10"
+            Click(so.Button3)
+            Dim grams As Decimal = Math.Round(5D * 750D / 995D, 2)
+            Choose(so.CB_Product_Status, "Finished")
+            Click(so.Button13)
+            Assert.Equal(grams, CDec(Scalar("select Total_Gold from Special_Order where Ref_Number=@p0", ref)))
+            Assert.Equal(grams, CDec(Scalar("select Account_Balance_Gold from Clients where ID=@p0", cid)))
+            Assert.Equal(grams, CDec(Scalar("select Debit_Grams from Client_Statement where C_ID=@p0 and Reference='Special Order'", cid)))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_SO")).ToList()
+                f.Close()
+            Next
+            so.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41: [PRODUCTION] opens the production order (default module); a new order is created for a client, a polish
     ''' line of a supplier is added on its line form (the supplier is charged), and the order is saved "Finished - Sell":
     ''' status stored, the client charged the selling price, the production receipt shown (no printer here) with the line;
