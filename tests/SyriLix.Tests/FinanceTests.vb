@@ -414,6 +414,40 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J49: a Bank Account adjustment (menu New Account Adjustment): its look-up (Frm_Lookup_Bank_Account) lists the bank accounts on SEARCH, the
+    ''' picked one is credited (lowered) by the amount with its bank history line and the adjustment row.
+    ''' </summary>
+    <Fact>
+    Public Sub Bank_account_adjustment_picks_the_account_in_its_look_up()
+        Login()
+        Dim bank As String = Unique("ADJ BANK"), reason As String = Unique("BANK ADJUST")
+        Dim id As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '500', '0'); select scope_identity()", bank).ToString
+        Using d As New Dialogs
+            Forms.Frm_Main.AdjustmentNewToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            Dim adj As Frm_Operations_Adjustments_New = Application.OpenForms.OfType(Of Frm_Operations_Adjustments_New).Single()
+            Choose(adj.CB_Type, "Bank Account")
+            Click(adj.BP_Load_Client)
+            Dim lookUp As Frm_Lookup_Bank_Account = Application.OpenForms.OfType(Of Frm_Lookup_Bank_Account).Single()
+            Click(lookUp.Button2)
+            Dim row As DataGridViewRow = lookUp.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Account").Value.ToString = bank)
+            lookUp.DG.ClearSelection()
+            row.Selected = True
+            Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+            Dialogs.Pump()
+            Assert.Equal(bank, adj.T_Name.Text)
+            adj.RB_CR.Checked = True
+            adj.T_Amount.Text = "30"
+            adj.T_Reason.Text = reason
+            Click(adj.B_Saveandclose)
+            Assert.Empty(d.Shown)
+        End Using
+        Assert.Equal(470D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", id)))
+        Assert.Equal(30D, CDec(Scalar("select Credit from Bank_History where A_ID=@p0 and Reference='Adjustment'", id)))
+        Assert.Equal("Bank Account", Scalar("select Ref from Adjustments where Reason=@p0", reason).ToString)
+    End Sub
+
+    ''' <summary>
     ''' J49: Revoke Invoice finds an invoice of the day by its number; the confirmation shows the invoice's total after tax
     ''' (it showed the gold total, a column off), and the revoke cancels the order and credits the client's balance.
     ''' </summary>
