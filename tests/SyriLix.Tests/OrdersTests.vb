@@ -58,6 +58,30 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Special Orders Management: a new order for the client picked in the look-up, with a line of the given type of the
+    ''' supplier picked in the look-up; the line is picked, which opens its page.
+    ''' </summary>
+    Private Shared Function SpecialOrderLine(client As String, supplier As String, product As String, description As String, type As String) As Frm_Operations_Special_Order
+        Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
+        so.Show()
+        Dialogs.Pump()
+        Click(so.B_New)
+        Click(so.BP_Load_Client)
+        PickInLookUp(client)
+        so.CB_Product.Text = product
+        so.T_Description.Text = description
+        so.T_QTY.Text = "1"
+        Click(so.B_Create_Product1)
+        Click(so.BP_utton2)
+        PickInLookUp(supplier)
+        so.CB_Type.Text = type
+        Click(so.B_Add1)
+        so.DG_Product_Details.Rows(0).Selected = True
+        Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+        Return so
+    End Function
+
+    ''' <summary>
     ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
     ''' balance moved), and the order saved Finished with its selling total.
@@ -215,24 +239,12 @@ Public Class OrdersTests
         Dim client As String = Unique("SO CLIENT"), supplier As String = Unique("SO SUPP")
         NewClient(client, "0")
         Dim sid As String = NewSupplier(supplier)
-        Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
+        Dim so As Frm_Operations_Special_Order
         Dim ref As String
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            so.Show()
-            Dialogs.Pump()
-            Click(so.B_New)
+            so = SpecialOrderLine(client, supplier, "Pendant", "emerald pendant", "Gold")
             ref = so.T_Ref_Number.Text
-            Click(so.BP_Load_Client)
-            PickInLookUp(client)
-            so.CB_Product.Text = "Pendant"
-            so.T_Description.Text = "emerald pendant"
-            so.T_QTY.Text = "1"
-            Click(so.B_Create_Product1)
             Dim pid As String = Scalar("select ID from Special_Order where Ref_Number=@p0", ref).ToString
-            Click(so.BP_utton2)
-            PickInLookUp(supplier)
-            so.CB_Type.Text = "Gold"
-            Click(so.B_Add1)
             Assert.Equal("Gold", Scalar("select Type from Special_Order_Details where P_ID=@p0", pid).ToString)
             For Each charge As String In {"100", "120"}
                 so.DG_Product_Details.Rows(0).Selected = True
@@ -271,23 +283,8 @@ Public Class OrdersTests
         Dim cid As String = NewClient(client, "0")
         NewSupplier(supplier)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
-            so.Show()
-            Dialogs.Pump()
-            Click(so.B_New)
+            Dim so As Frm_Operations_Special_Order = SpecialOrderLine(client, supplier, "Bangle", "gold bangle", "Gold")
             Dim ref As String = so.T_Ref_Number.Text
-            Click(so.BP_Load_Client)
-            PickInLookUp(client)
-            so.CB_Product.Text = "Bangle"
-            so.T_Description.Text = "gold bangle"
-            so.T_QTY.Text = "1"
-            Click(so.B_Create_Product1)
-            Click(so.BP_utton2)
-            PickInLookUp(supplier)
-            so.CB_Type.Text = "Gold"
-            Click(so.B_Add1)
-            so.DG_Product_Details.Rows(0).Selected = True
-            Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
             so.T_G_18K.Text = "5"
             so.T_G_Labor.Text = "10"
             Click(so.Button3)
@@ -732,23 +729,8 @@ Public Class OrdersTests
         Dim cid As String = NewClient(client, "10")
         Dim sid As String = NewSupplier(supplier)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
-            so.Show()
-            Dialogs.Pump()
-            Click(so.B_New)
+            Dim so As Frm_Operations_Special_Order = SpecialOrderLine(client, supplier, "Necklace", "pearl necklace", "Other")
             Dim ref As String = so.T_Ref_Number.Text
-            Click(so.BP_Load_Client)
-            PickInLookUp(client)
-            so.CB_Product.Text = "Necklace"
-            so.T_Description.Text = "pearl necklace"
-            so.T_QTY.Text = "1"
-            Click(so.B_Create_Product1)
-            Click(so.BP_utton2)
-            PickInLookUp(supplier)
-            so.CB_Type.Text = "Other"
-            Click(so.B_Add1)
-            so.DG_Product_Details.Rows(0).Selected = True
-            Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
             so.T_O_Pearl.Text = "300"
             so.T_O_Supplier_USD.Text = "200"
             Click(so.Button9)
