@@ -292,14 +292,14 @@ Public Class Frm_Operations_Transfer_Between_Branches
                     W_Qty_In_Stock = TBL_SH.Rows(0).Item("Qty")
                     W_Weight_In_Stock = TBL_SH.Rows(0).Item("G_Weight_Gold")
 
-                    W_Qty_In_Stock = CInt(W_Qty_In_Stock) - CInt(DG.Item("Qty", DG.SelectedRows(0).Index).Value.ToString)
+                    W_Qty_In_Stock = CInt(W_Qty_In_Stock) - CInt(DG.Item("QTY", DG.SelectedRows(0).Index).Value.ToString)
                     ' String minus string: Visual Basic converts both to Double and the result
                     ' back to String, e.g. "12.5" - "2.5" gives "10". The conversion uses the
                     ' current culture's decimal separator.
                     W_Weight_In_Stock = W_Weight_In_Stock - DG.Item("Weight", DG.SelectedRows(0).Index).Value.ToString
 
                     Target_Qty_Pending_In_Stock = TBL_SH.Rows(0).Item("Qty_Pending")
-                    Target_Qty_Pending_In_Stock = CInt(Target_Qty_Pending_In_Stock) - CInt(DG.Item("Qty", DG.SelectedRows(0).Index).Value.ToString)
+                    Target_Qty_Pending_In_Stock = CInt(Target_Qty_Pending_In_Stock) - CInt(DG.Item("QTY", DG.SelectedRows(0).Index).Value.ToString)
 
 
                     Target_Weight_Pending_In_Stock = TBL_SH.Rows(0).Item("Weight_Pending")
@@ -323,7 +323,7 @@ Public Class Frm_Operations_Transfer_Between_Branches
 
                     ' The source side gets quantity and weight back, e.g. Qty 3 + 2 = 5 and weight
                     ' 10.25 + 4.75 = 15.
-                    W_Qty_In_Stock2 = CDbl(W_Qty_In_Stock2) + CDbl(DG.Item("Qty", DG.SelectedRows(0).Index).Value.ToString)
+                    W_Qty_In_Stock2 = CDbl(W_Qty_In_Stock2) + CDbl(DG.Item("QTY", DG.SelectedRows(0).Index).Value.ToString)
                     W_Weigt_In_Stock_2 = CDbl(W_Weigt_In_Stock_2) + CDbl(DG.Item("Weight", DG.SelectedRows(0).Index).Value.ToString)
 
                     sql = " Update Inventory set Qty = @Qty, 
@@ -374,7 +374,7 @@ Public Class Frm_Operations_Transfer_Between_Branches
                     cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
                     cmd.Parameters.AddWithValue("@Barcode", DG.Item("Barcode", DG.SelectedRows(0).Index).Value.ToString)
                     cmd.Parameters.AddWithValue("@Description", DG.Item("Description", DG.SelectedRows(0).Index).Value.ToString)
-                    cmd.Parameters.AddWithValue("@Qty", DG.Item("Qty", DG.SelectedRows(0).Index).Value.ToString)
+                    cmd.Parameters.AddWithValue("@Qty", DG.Item("QTY", DG.SelectedRows(0).Index).Value.ToString)
                     cmd.Parameters.AddWithValue("@G_Weight_Gold", DG.Item("Weight", DG.SelectedRows(0).Index).Value.ToString)
                     cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                     cmd.Parameters.AddWithValue("@Weight_Gold", W_Weigt_In_Stock_2)
@@ -405,7 +405,7 @@ Public Class Frm_Operations_Transfer_Between_Branches
                     cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
                     cmd.Parameters.AddWithValue("@Barcode", DG.Item("Barcode", DG.SelectedRows(0).Index).Value.ToString)
                     cmd.Parameters.AddWithValue("@Description", "-" & DG.Item("Description", DG.SelectedRows(0).Index).Value.ToString)
-                    cmd.Parameters.AddWithValue("@Qty", "-" & DG.Item("Qty", DG.SelectedRows(0).Index).Value.ToString)
+                    cmd.Parameters.AddWithValue("@Qty", "-" & DG.Item("QTY", DG.SelectedRows(0).Index).Value.ToString)
                     cmd.Parameters.AddWithValue("@G_Weight_Gold", DG.Item("Weight", DG.SelectedRows(0).Index).Value.ToString)
                     cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                     cmd.Parameters.AddWithValue("@Weight_Gold", W_Weight_In_Stock)
