@@ -500,7 +500,7 @@ Dim Count As Integer
         If e.ColumnIndex = 0 Then  'Button Column Index Name
             ' Handle button click here
             If e.RowIndex >= 0 Then ' Ensure a valid row was clicked
-                If DG_Main.Rows.Count > 1 Then
+                If DG_Main.Rows.Count > 0 Then
                     ' The id is looked up in the orders list from the last WooCommerce listing.
                     Dim orderId As Integer = CInt(DG_Main.Rows(e.RowIndex).Cells(1).Value)
 

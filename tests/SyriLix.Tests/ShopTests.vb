@@ -103,7 +103,8 @@ Public Class ShopTests
     End Sub
     ''' <summary>
     ''' J36 on WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
-    ''' line (through the product's variations) and imported as a closed sale of that item.
+    ''' line (through the product's variations) and imported as a closed sale of that item; the sales viewer shows it with
+    ''' its line.
     ''' </summary>
     <Fact>
     Public Sub J36_woocommerce_order_is_fetched_as_a_sale()
@@ -134,6 +135,17 @@ Public Class ShopTests
             Assert.Equal(120D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("ID"), barcode)))
             Assert.Equal("1", sale("O_Status").ToString.Trim)
             fetch.Close()
+            ' The sales viewer lists the order too and shows its line when its Select is clicked.
+            Dim viewer As Frm_Shopify_Viewer = Forms.Frm_Shopify_Viewer
+            viewer.Show()
+            Dialogs.Pump()
+            Click(viewer.B_Push)
+            Dim listed As DataGridViewRow = viewer.DG_Main.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value?.ToString = order("id").ToString)
+            listed.Selected = True
+            viewer.DG_Main.CurrentCell = listed.Cells(0)
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(viewer.DG_Main, {New DataGridViewCellEventArgs(0, listed.Index)})
+            Assert.Equal("18K", viewer.DG_Details.Rows(0).Cells("variant").Value)
+            viewer.Close()
         End Using
     End Sub
 
