@@ -461,8 +461,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         DG_Temp.DataSource = dtSilver
         If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Silver.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
         If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_Silver.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_Silver.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text
 
         If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
         If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
@@ -492,8 +492,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         DG_Temp.DataSource = dtPlatinum
         If Not DG_Temp.Item(1, 0).Value.ToString = "" Then T_Total_Platinum.Text = Math.Round(CDbl(DG_Temp.Item(1, 0).Value.ToString), 3)
         If Not DG_Temp.Item(1, 1).Value.ToString = "" Then T_Total_Platinum.Text = Math.Round(CDbl(DG_Temp.Item(1, 1).Value.ToString), 3) + T_Total_Platinum.Text
-        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
-        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text + T_Total_Weight_Equivalent_995.Text
+        If Not DG_Temp.Item(2, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 0).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text
+        If Not DG_Temp.Item(2, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(2, 1).Value.ToString), 3) + T_Total_Labor_Cost_Price.Text
 
         If Not DG_Temp.Item(0, 0).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 0).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
         If Not DG_Temp.Item(0, 1).Value.ToString = "" Then T_Total_Labor_Cost_Price.Text = Math.Round(CDbl(DG_Temp.Item(0, 1).Value.ToString), 2) + T_Total_Labor_Cost_Price.Text
