@@ -1,7 +1,7 @@
 Imports System.Net
 Imports Newtonsoft.Json.Linq
 
-''' <summary>J36: the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
+''' <summary>J35: the wholesale portal's orders; J36: the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
 <Collection("Program")>
 Public Class ShopTests
     Private Const Shop As String = "127.0.0.1:15443"
@@ -88,9 +88,9 @@ Public Class ShopTests
             d.Shown.Clear()
             NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
             Assert.Contains("Import Completed!", d.Shown)
-            Dim sale As DataRow = Table("select ID, C_ID from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
+            Dim sale As DataRow = Table("select ID, O_ID, C_ID from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
             Assert.Equal(email, Scalar("select Email from Clients where ID=@p0", sale("C_ID")).ToString)
-            Assert.Equal(150D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("ID"), barcode)))
+            Assert.Equal(150D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("O_ID"), barcode)))
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where ID=@p0", itemId)))
             Assert.Equal("1", Scalar("select O_Status from Order_Main where ID=@p0", sale("ID")).ToString.Trim)
 
@@ -130,9 +130,9 @@ Public Class ShopTests
             Assert.Equal("18K", fetch.DG_Details.Rows(0).Cells("variant").Value)
             d.Shown.Clear()
             NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
-            Dim sale As DataRow = Table("select ID, C_ID, O_Status from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
+            Dim sale As DataRow = Table("select O_ID, C_ID, O_Status from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
             Assert.Equal(email, Scalar("select Email from Clients where ID=@p0", sale("C_ID")).ToString)
-            Assert.Equal(120D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("ID"), barcode)))
+            Assert.Equal(120D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("O_ID"), barcode)))
             Assert.Equal("1", sale("O_Status").ToString.Trim)
             fetch.Close()
             ' The sales viewer lists the order too and shows its line when its Select is clicked.
@@ -179,6 +179,70 @@ Public Class ShopTests
             Assert.Equal({"Update done."}, d.Shown)
             Assert.Equal(175D, CDec(Call_Shop("GET", $"products/{product("id")}.json")("product")("variants")(0)("price")))
             listing.Close()
+        End Using
+    End Sub
+
+    ''' <summary>A click on an order's Select in the wholesale (Torrinia) orders list: the order opens on the details tab.</summary>
+    Private Shared Sub OpenOrder(orders As Frm_Operations_Torrinia_Online_Integration, orderId As String)
+        Dim row As DataGridViewRow = orders.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Order#").Value?.ToString = orderId)
+        orders.DG.ClearSelection()
+        row.Selected = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(orders.DG, {New DataGridViewCellEventArgs(0, row.Index)})
+    End Sub
+
+    ''' <summary>
+    ''' J35: a wholesale client given online access (a portal user) places an order on the portal (second database, here
+    ''' the same one); the wholesale orders screen lists it under New by the user's name, opens it with its lines, saves
+    ''' changed details, and moves it to OnGoing and then Finished, each list showing it under its new status.
+    ''' </summary>
+    <Fact>
+    Public Sub J35_portal_order_listed_updated_and_finished()
+        Login()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim client As String = Unique("B2B")
+            Dim clientId As String = NewClient(client, "0")
+            Dim access As Frm_Operations_Torrinia_Clients_Online_Access = Forms.Frm_Operations_Torrinia_Clients_Online_Access
+            access.T_ID.Text = clientId ' as the client profile's Online Access button fills it
+            access.T_Name.Text = client
+            access.Show()
+            Dialogs.Pump()
+            access.T_USER.Text = Unique("portal").Replace(" ", "")
+            access.T_PASSWORD.Text = "secret"
+            Click(access.B_Save)
+            Assert.Contains("User Created Successfully", d.Shown)
+            access.Close()
+            Dim order As String = Scalar("insert into Order_Main (Client_ID, Entry_Date, Deadline_Date, Category, Quantity, Collection, Gold_Color, Size, Remarks, Status) values (@p0, @p1, @p1, 'RINGS', '2', 'BRIDAL', 'Yellow', '7', 'rush', 'New'); select scope_identity()", clientId, Now).ToString
+            Scalar("insert into Order_Details (Order_Number, Type, Quantity, Notes) values (@p0, 'Engraving', '1', 'initials')", order)
+
+            Dim kept As String = Forms.Frm_Main.Business_Name
+            Forms.Frm_Main.Business_Name = "Contoso Gems Boutique" ' the one business whose WHOLESALE button opens these orders
+            Click(Forms.Frm_Main.B_WholeSale)
+            Forms.Frm_Main.Business_Name = kept
+            Dim orders As Frm_Operations_Torrinia_Online_Integration = Application.OpenForms.OfType(Of Frm_Operations_Torrinia_Online_Integration).Single()
+            Choose(orders.CB_S_STATUS, "New")
+            orders.T_S_Name_Mobile.Text = client
+            NoErrors(Sub() Click(orders.B_SEARCH))
+            NoErrors(Sub() OpenOrder(orders, order))
+            Assert.Equal(client, orders.T_Name.Text)
+            Assert.Equal("BRIDAL", orders.T_COLLECTION.Text)
+            Assert.Equal("initials", orders.DG_Details.Rows(0).Cells("Notes").Value)
+            orders.T_Remarks.Text = "rush, gift box"
+            NoErrors(Sub() Click(orders.B_Update_Details))
+            Assert.Equal("rush, gift box", Scalar("select Remarks from Order_Main where ID=@p0", order))
+            OpenOrder(orders, order)
+            NoErrors(Sub() Click(orders.Button4)) ' OnGoing
+            Choose(orders.CB_S_STATUS, "OnGoing")
+            Click(orders.B_SEARCH)
+            OpenOrder(orders, order)
+            Assert.False(orders.B_MOVE_TO_PRODUCTION.Visible)
+            NoErrors(Sub() Click(orders.B_FINALIZE_ORDER))
+            Choose(orders.CB_S_STATUS, "Finished")
+            Click(orders.B_SEARCH)
+            Assert.Contains(orders.DG.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("Order#").Value?.ToString = order)
+            Assert.Equal("Finished", Scalar("select Status from Order_Main where ID=@p0", order))
+            orders.Close()
+            ' The portal's database is this one here: its order would look like an unfinished sale to the tests after this one.
+            Scalar("delete from Order_Details where Order_Number=@p0; delete from Order_Main where ID=@p0", order)
         End Using
     End Sub
 End Class
