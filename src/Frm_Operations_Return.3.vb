@@ -65,7 +65,7 @@ Partial Public Class Frm_Operations_Return
                     ' The voucher opens as a new entry for this client. The balance left after the
                     ' return is both its opening balance and its amount.
                     Frm_Accounts_Client_Payment_Voucher.T_C_ID.Text = Client_ID
-                    Frm_Accounts_Client_Payment_Voucher.T_NAME.Text = T_Client_Name.Text
+                    Frm_Accounts_Client_Payment_Voucher.T_NAME.Text = T_Client.Text
                     Frm_Accounts_Client_Payment_Voucher.Balance_Before = Balance_After
                     Frm_Accounts_Client_Payment_Voucher.T_Account_USD.Text = Balance_After
                     Frm_Accounts_Client_Payment_Voucher.Mobile = Mobile

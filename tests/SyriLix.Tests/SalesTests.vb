@@ -133,7 +133,8 @@ Public Class SalesTests
     ''' <summary>
     ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
-    ''' return, credits the client the total rounded to whole units and prints the return with its lines.
+    ''' return, credits the client the total rounded to whole units, prints the return with its lines and, with Refund
+    ''' ticked, opens the client's payment voucher for the balance left.
     ''' </summary>
     <Fact>
     Public Sub Sales_return_puts_the_item_back_and_credits_the_client()
@@ -182,9 +183,15 @@ Public Class SalesTests
             d.Shown.Clear()
             Assert.Equal(2, ret.DG_Return_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             ret.CB_Print_A4.Checked = True
+            ret.CB_REFUND.Checked = True
             NoErrors(Sub() ret.B_Save.PerformClick())
             Assert.Empty(d.Shown)
             Assert.False(ret.Visible)
+            Dim credit As Decimal = Math.Round((price + price2) / 100D, 2) * 100D
+            Dim refund As Frm_Accounts_Client_Payment_Voucher = Application.OpenForms.OfType(Of Frm_Accounts_Client_Payment_Voucher).Single()
+            Assert.Equal({clientId, client}, {refund.T_C_ID.Text, refund.T_NAME.Text})
+            Assert.Equal(balanceBefore - credit, Math.Round(CDec(refund.T_Account_USD.Text), 2))
+            refund.Close()
             Dim print As Frm_Print_Sales_Return = Application.OpenForms.OfType(Of Frm_Print_Sales_Return).Single()
             Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
             Assert.Equal({barcode, second}.OrderBy(Function(b) b), grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Type_Stone").Value.ToString).OrderBy(Function(b) b))
@@ -195,7 +202,6 @@ Public Class SalesTests
             Assert.NotEqual("0", line.Rows(0)("Return_Number").ToString)
             Assert.Equal(price, CDec(line.Rows(0)("Final_Price")))
             Assert.Equal(clientId, line.Rows(0)("C_ID").ToString)
-            Dim credit As Decimal = Math.Round((price + price2) / 100D, 2) * 100D
             Assert.Equal(balanceBefore - credit, CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId)))
             Assert.Equal(credit, CDec(Scalar("select Credit from Client_Statement where C_ID=@p0 and Reference='INV RETURN'", clientId)))
         End Using
