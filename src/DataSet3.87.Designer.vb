@@ -111,10 +111,10 @@ Partial Public Class DataSet3
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Price() As Decimal
+        Public Property Price() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Certificate_DT.PriceColumn),Decimal)
+                    Return CType(Me(Me.tableZ_Certificate_DT.PriceColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'Z_Certificate_DT' is DBNull.", e)
                 End Try

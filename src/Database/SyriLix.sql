@@ -808,12 +808,12 @@ CREATE TABLE [dbo].[Gems_Rappaport] (
 )
 GO
 CREATE TABLE [dbo].[Gold_Account_Barcodes] (
-    [Gold18K] numeric(18,2) NULL,
+    [Gold18K] nchar(10) NULL,
     [Gold14K] nchar(10) NULL,
     [Gold21K] nchar(10) NULL,
     [Gold22K] nchar(10) NULL,
     [Gold24K] nchar(10) NULL,
-    [Gold995] numeric(18,2) NULL,
+    [Gold995] nchar(10) NULL,
     [Warehouse] nvarchar(50) NULL,
     [ID] numeric(18,0) IDENTITY(1,1) NOT NULL
 )
@@ -1379,7 +1379,7 @@ CREATE TABLE [dbo].[Manufacturing_Details] (
     [RM_ID] numeric(18,0) NULL,
     [Entry_Date] datetime NULL,
     [Modified_By] nvarchar(50) NULL,
-    [Carat] numeric(18,2) NULL,
+    [Carat] nvarchar(50) NULL,
     [Cut] nvarchar(50) NULL,
     [Clarity] nvarchar(50) NULL,
     [Color] nvarchar(50) NULL,
@@ -2178,7 +2178,7 @@ CREATE TABLE [dbo].[Production_Stone_Details] (
     [Inventory_ID] numeric(18,0) NULL,
     [Barcode] nvarchar(50) NULL,
     [Description] nvarchar(max) NULL,
-    [Carat] numeric(18,2) NULL,
+    [Carat] nvarchar(50) NULL,
     [Cut] nvarchar(50) NULL,
     [Clarity] nvarchar(50) NULL,
     [Color] nvarchar(50) NULL,
@@ -4667,7 +4667,7 @@ CREATE TABLE [dbo].[Z_Certificate] (
     [Name] nvarchar(50) NULL,
     [Mobile] nvarchar(50) NULL,
     [Date] datetime NULL,
-    [Price] numeric(18,2) NULL,
+    [Price] nvarchar(max) NULL,
     [Description] nvarchar(max) NULL,
     [Certificate_Text] nvarchar(max) NULL,
     [Image] nvarchar(max) NULL,
@@ -5461,7 +5461,7 @@ INSERT INTO [dbo].[Users] ([ID], [User_Name], [Password], [Warehouse], [Delete_F
 SET IDENTITY_INSERT [dbo].[Users] OFF
 GO
 SET IDENTITY_INSERT [dbo].[VELTENIX_App_Config] ON
-INSERT INTO [dbo].[VELTENIX_App_Config] ([ID], [Default_Main_Screen], [Retrieve_Rappaport_Price_Automatically], [Skip_Bill], [Supplier_Image_Directory], [Service_Module], [Row_Template_Height], [Loyalty_Points], [Menu_Ready_Made_Gold_Label], [Menu_Ready_Made_Diamond], [Menu_Ready_Made_Gold_Predefined], [Gold_Ounce_Uplift], [Gold_Ounce_Downlift], [Gems_Sales_Grid_View], [Other1], [Other2], [Other3], [Other4], [RFID_Sales_Connector], [Services_Extended_Screen], [Gem_Shapes], [Client995], [Exchange_Days], [Gold_Ounce_Selling_Uplift], [Repair_Order_Highlight_Repairs_Days], [SMTP_Server], [SMTP_Port], [Email_User], [Email_Password], [Gold_Ounce_Buying_Downlift], [Invoice_Directory], [Monture_Directory], [PO_Directory], [Production_Order_Directory], [Repair_Order_Directory], [Stock_Directory], [Stones_Directory], [Sync_Directory], [Client_Image_Directory], [Main_Currency_Label], [Secondary_Currency_Label], [Margin_Profit]) VALUES (1, 'Default', '0', '1', '/tmp/syrilix/', '1', '25', '0', 'Gold', 'Diamonds', 'Gold By Piece', 0, 0, '0', '', '', '', '', '0', '0', '/tmp/syrilix/Shapes/', '0', '0', '0', '7', '127.0.0.1', '14587', 'shop@localhost', '', '0', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', 'USD', 'LBP', 'Percentage')
+INSERT INTO [dbo].[VELTENIX_App_Config] ([ID], [Default_Main_Screen], [Retrieve_Rappaport_Price_Automatically], [Skip_Bill], [Supplier_Image_Directory], [Service_Module], [Row_Template_Height], [Loyalty_Points], [Menu_Ready_Made_Gold_Label], [Menu_Ready_Made_Diamond], [Menu_Ready_Made_Gold_Predefined], [Gold_Ounce_Uplift], [Gold_Ounce_Downlift], [Gems_Sales_Grid_View], [Other1], [Other2], [Other3], [Other4], [RFID_Sales_Connector], [Services_Extended_Screen], [Gem_Shapes], [Client995], [Exchange_Days], [Gold_Ounce_Selling_Uplift], [Repair_Order_Highlight_Repairs_Days], [SMTP_Server], [SMTP_Port], [Email_User], [Email_Password], [Gold_Ounce_Buying_Downlift], [Invoice_Directory], [Monture_Directory], [PO_Directory], [Production_Order_Directory], [Repair_Order_Directory], [Stock_Directory], [Stones_Directory], [Sync_Directory], [Client_Image_Directory], [Main_Currency_Label], [Secondary_Currency_Label], [Margin_Profit], [Repair_Receipt_Copies]) VALUES (1, 'Default', '0', '1', '/tmp/syrilix/', '1', '25', '0', 'Gold', 'Diamonds', 'Gold By Piece', 0, 0, '0', '', '', '', '', '0', '0', '/tmp/syrilix/Shapes/', '0', '0', '0', '7', '127.0.0.1', '14587', 'shop@localhost', '', '0', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', '/tmp/syrilix/', 'USD', 'LBP', 'Percentage', '1')
 SET IDENTITY_INSERT [dbo].[VELTENIX_App_Config] OFF
 GO
 SET IDENTITY_INSERT [dbo].[VELTENIX_CONFIG] ON

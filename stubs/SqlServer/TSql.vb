@@ -558,8 +558,9 @@ Friend Module TSql
                             If c2 + 3 < t.Count AndAlso t(c2 + 1).IsOp(".") AndAlso t(c2 + 2).IsW("value") AndAlso t(c2 + 3).IsOp("(") Then
                                 t.RemoveRange(c2 + 1, CloseOf(t, c2 + 3) - c2)
                                 t(i) = Raw("sqlsrv_xmlvalue")
+                            Else
+                                t(i) = Raw(If(tok.IsW("CAST"), "sqlsrv_cast", "sqlsrv_trycast"))
                             End If
-                            t(i) = Raw(If(tok.IsW("CAST"), "sqlsrv_cast", "sqlsrv_trycast"))
                         End If
                     Case "CONVERT", "TRY_CONVERT"
                         Dim c = CloseOf(t, i + 1)
