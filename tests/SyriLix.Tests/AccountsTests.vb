@@ -1,4 +1,4 @@
-''' <summary>J11-J12: clients and suppliers saved by their forms and picked back through the look-up; Customer 360 (its lists) and its devices.</summary>
+''' <summary>J11-J12: clients and suppliers saved by their forms and picked back through the look-up, expense accounts, contacts and the CSV imports; Customer 360 (its lists) and its devices.</summary>
 <Collection("Program")>
 Public Class AccountsTests
 
@@ -143,6 +143,64 @@ Public Class AccountsTests
             Assert.Equal(1, CInt(Session.Scalar("select count(*) from Setup_Anniversary_Type where Type=@p0 and Delete_Flag='0'", name & " RENAMED")))
             Assert.Equal(0, CInt(Session.Scalar("select count(*) from Setup_Anniversary_Type where Type=@p0", name)))
             types.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J11 expense accounts and contacts: an account is saved once (name and mobile) and updated from its profile; a
+    ''' contact number must have 8 digits and is kept once; the contacts import keeps 8-digit numbers (a 7-digit one
+    ''' starting with 3 gains its leading 0, separators dropped); the clients import saves each line (a blank balance
+    ''' as 0, a birthday flagged).
+    ''' </summary>
+    <Fact>
+    Public Sub J11_expense_account_contacts_and_imports()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 Account " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            For Each answer As String In {"Account successfully Saved", "Account Already Exists"}
+                Dim account As Frm_Accounts_Other_New = MainWindow.Opened(Sub() main.NewAccountToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Other_New).Single()
+                account.T_Name.Text = name
+                account.T_Mobile.Text = "70111222"
+                account.B_Save.PerformClick()
+                Assert.Equal(answer, d.Shown.Last())
+                account.Dispose()
+            Next
+            Dim lookup As Frm_LookUp = Search(Sub() main.UpdateAccountInfromationToolStripMenuItem.PerformClick(), name)
+            Pick(lookup, 0)
+            Dialogs.Pump(200)
+            Dim profile As Frm_Accounts_Other_New = Application.OpenForms.OfType(Of Frm_Accounts_Other_New).Single(Function(f) f.Visible)
+            Assert.Equal("70111222", profile.T_Mobile.Text)
+            profile.T_Remarks.Text = "Rent"
+            profile.B_Update.PerformClick()
+            Assert.Equal("Rent", Scalar("select Remarks from Other_Accounts where Name=@p0 and Delete_Flag='0'", name))
+
+            Dim digits As String = (Now.Ticks Mod 1000000).ToString("000000")
+            Dim contacts As Frm_Other_Contacts = MainWindow.Opened(Sub() main.ManageOtherContactsToolStripMenuItem.PerformClick()).OfType(Of Frm_Other_Contacts).Single()
+            For Each typed As String() In {({"123", " Wrong Mobile format "}), ({"79" & digits, "Entry successfully Saved"}), ({"79" & digits, "Mobile Number already Exist"})}
+                contacts.T_Mobile_Number.Text = typed(0)
+                contacts.B_Add1.PerformClick()
+                Assert.Equal(typed(1), d.Shown.Last())
+            Next
+            contacts.Dispose()
+            Dim csv As String = IO.Path.Combine(IO.Path.GetTempPath(), "contacts-" & digits & ".csv")
+            IO.File.WriteAllLines(csv, {"Mobile", "3" & digits, "78-" & digits, "1234"})
+            Dim import As Frm_Import_Contacts_csv = MainWindow.Opened(Sub() main.ImportFromCSVToolStripMenuItem.PerformClick()).OfType(Of Frm_Import_Contacts_csv).Single()
+            import.T_Directory.Text = csv
+            import.Button1.PerformClick()
+            import.Button3.PerformClick()
+            Assert.Equal(2, CInt(Scalar("select count(*) from Other_Contacts where Mobile in (@p0, @p1, '1234')", "03" & digits, "78" & digits)))
+
+            Dim clients As String = IO.Path.Combine(IO.Path.GetTempPath(), "clients-" & digits & ".csv")
+            IO.File.WriteAllLines(clients, {"Name,Mobile,Email,Account_Balance,Birthday,Country,Address,Town,State,PostCode,Remarks",
+                name & " A,3" & digits & ",a@example.com,,,Lebanon,Street,Town,State,1000,csv", name & " B,77" & digits & ",,25,1/2/1990,Lebanon,Street,Town,State,1000,csv"})
+            Dim importClients As Frm_Import_Clients_CSV = MainWindow.Opened(Sub() main.MI_Import_CLients.PerformClick()).OfType(Of Frm_Import_Clients_CSV).Single()
+            importClients.T_Directory.Text = clients
+            importClients.Button1.PerformClick()
+            importClients.Button3.PerformClick()
+            Dim saved As DataTable = Session.Table("select Mobile, Account_Balance, Bday_Flag, Warehouse from Clients where Name like @p0 order by Name", name & " _")
+            Assert.Equal({"03" & digits, "0.00", "0", "MAIN"}, saved.Rows(0).ItemArray.Select(Function(v) v.ToString.Trim))
+            Assert.Equal({"77" & digits, "25.00", "1", "MAIN"}, saved.Rows(1).ItemArray.Select(Function(v) v.ToString.Trim))
             main.Hide()
         End Using
     End Sub
