@@ -245,4 +245,37 @@ Public Class ShopTests
             Scalar("delete from Order_Details where Order_Number=@p0; delete from Order_Main where ID=@p0", order)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J35 Move To Production: a portal order with its picture (kept as base64 text) opens with the picture and becomes a
+    ''' pending production order of its client (the picture, the order's details in its description); the order is OnGoing.
+    ''' </summary>
+    <Fact>
+    Public Sub J35_portal_order_moved_to_production_with_its_picture()
+        Login()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim clientId As String = NewClient(Unique("B2B"), "0")
+            Dim picture As Byte()
+            Using bmp As New Drawing.Bitmap(20, 20), ms As New IO.MemoryStream()
+                bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+                picture = ms.ToArray()
+            End Using
+            Dim order As String = Scalar("insert into Order_Main (Client_ID, Entry_Date, Deadline_Date, Category, Quantity, Collection, Gold_Color, Size, Remarks, Status, Image) values (@p0, @p1, @p1, 'RINGS', '2', 'BRIDAL', 'Yellow', '7', 'rush', 'New', @p2); select scope_identity()", clientId, Now, Convert.ToBase64String(picture)).ToString
+            Dim orders As New Frm_Operations_Torrinia_Online_Integration
+            orders.Show()
+            Dialogs.Pump()
+            Choose(orders.CB_S_STATUS, "New")
+            Click(orders.B_SEARCH)
+            OpenOrder(orders, order)
+            Assert.NotNull(orders.PB1.BackgroundImage)
+            NoErrors(Sub() Click(orders.B_MOVE_TO_PRODUCTION))
+            Assert.Equal("OnGoing", Scalar("select Status from Order_Main where ID=@p0", order))
+            Dim production As DataRow = Table("select C_ID, Qty, Product, Status, Image_DB from Production_Order where Description=@p0", $"ORDER# {order} BRIDAL Yellow 7  rush").Rows(0)
+            Assert.Equal(clientId, production("C_ID").ToString)
+            Assert.Equal("Pending", production("Status").ToString)
+            Assert.NotEmpty(CType(production("Image_DB"), Byte()))
+            orders.Close()
+            Scalar("delete from Order_Main where ID=@p0", order)
+        End Using
+    End Sub
 End Class
