@@ -131,6 +131,40 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J26 Print Certificate: a line of a sale picked, with its price included and appraised at 999, stages the line's
+    ''' certificate (its barcode, the client and the price statement) and opens the certificate print.
+    ''' </summary>
+    <Fact>
+    Public Sub Sales_order_line_certificate_is_printed()
+        Login()
+        Dim client As String = Unique("CERT CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "3")
+            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+            so.Receiver = "New Order"
+            so.Show()
+            so.BP_Load_Client.PerformClick()
+            PickInLookUp(client)
+            AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            so.DG_Details.ClearSelection()
+            so.DG_Details.Rows(0).Selected = True
+            so.DG_Details_CellContentClick(Nothing, Nothing)
+            so.CB_Include_Price.Checked = True
+            so.T_Appraised_Price.Text = "999"
+            NoErrors(Sub() Click(so.B_Print_Certificate))
+            Dim cert As DataRow = Table("select Ref_Number, Name, Price from Z_Certificate where Counter=@p0", Forms.Frm_Main.Counter).Rows.Cast(Of DataRow).Single()
+            Assert.Equal({barcode, client}, {cert("Ref_Number").ToString, cert("Name").ToString})
+            Assert.EndsWith(" 999", cert("Price").ToString)
+            Application.OpenForms.OfType(Of Frm_Print_Certificate_Dynamic).Single().Close()
+            NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
     ''' return, credits the client the total rounded to whole units, prints the return with its lines and, with Refund
