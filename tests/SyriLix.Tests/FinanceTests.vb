@@ -139,6 +139,8 @@ Public Class FinanceTests
                 Click(ex.B_Save)
                 If ex.Visible Then ex.Hide()
             Next
+            ' The failed entry's form and the payment voucher the saved one opened (Settle Payment) are closed.
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Operations_Expenses_New OrElse TypeOf x Is Frm_Accounts_Other_Payment).ToList() : f.Close() : Next
             Assert.Equal({"Expense Item Successfully Saved", "Operation Failed."}, d.Shown.ToArray())
         End Using
         Assert.Equal(40D, CDec(Scalar("select Total from Expenses where Remarks=@p0", good)))
@@ -386,6 +388,8 @@ Public Class FinanceTests
         Dim id As String = NewSupplier(name)
         Table("update Suppliers set Account_Balance='300' where ID=@p0", id)
         Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
+        ' A purchase saved with Settle Payment (J47) leaves its supplier voucher open; the menu refuses a second one.
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList() : f.Close() : Next
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Forms.Frm_Main.NewPaymentVoucherToolStripMenuItem.PerformClick()
             Dialogs.Pump()
@@ -472,6 +476,7 @@ Public Class FinanceTests
             Dialogs.Pump()
             Assert.EndsWith("Total Amount: 200.00", d.Shown.First())
             revoke.Close()
+            Application.OpenForms.OfType(Of Frm_LookUp_Orders).Single().Close()
         End Using
         Assert.Equal(300D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
         Assert.Equal("0", Scalar("select O_Status from Order_Main where I_ID=@p0", invoice).ToString.Trim)
