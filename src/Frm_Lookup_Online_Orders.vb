@@ -64,7 +64,7 @@ Public Class Frm_Lookup_Online_Orders
 
         If T_Client.Text <> "" Then
             ' The client text is matched as a substring of either the name or the mobile.
-            sql = sql & " And  ( C.Client_Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
+            sql = sql & " And  ( C.Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
         End If
         If T_Order_Number.Text <> "" Then
             sql = sql & "    and O.ID = @OrderNumber  "

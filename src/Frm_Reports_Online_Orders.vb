@@ -50,7 +50,7 @@ Public Class Frm_Reports_Online_Orders
         ' A filter applies only when its box is non-empty; the client text matches name or mobile
         ' anywhere.
         If Me.T_Client.Text <> "" Then
-            sql &= " And  ( C.Client_Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
+            sql &= " And  ( C.Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
 
         End If
         If Me.T_Order_Number.Text <> "" Then
@@ -109,7 +109,7 @@ Public Class Frm_Reports_Online_Orders
         End If
 
         If Me.T_Client.Text <> "" Then
-            sql &= " And  ( C.Client_Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
+            sql &= " And  ( C.Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
 
         End If
         If Me.T_Order_Number.Text <> "" Then
@@ -174,7 +174,7 @@ Public Class Frm_Reports_Online_Orders
         End If
 
         If Me.T_Client.Text <> "" Then
-            sql &= " And  ( C.Client_Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
+            sql &= " And  ( C.Name Like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%')   "
 
         End If
         If Me.T_Order_Number.Text <> "" Then

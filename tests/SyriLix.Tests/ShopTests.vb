@@ -1,7 +1,7 @@
 Imports System.Net
 Imports Newtonsoft.Json.Linq
 
-''' <summary>J35: the wholesale portal's orders; J36: the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
+''' <summary>J34: the online orders lists; J35: the wholesale portal's orders; J36: the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
 <Collection("Program")>
 Public Class ShopTests
     Private Const Shop As String = "127.0.0.1:15443"
@@ -276,6 +276,40 @@ Public Class ShopTests
             Assert.NotEmpty(CType(production("Image_DB"), Byte()))
             orders.Close()
             Scalar("delete from Order_Main where ID=@p0", order)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J34: the online orders list and the online orders report (orders, their lines, their items) find a client's order by
+    ''' the client's name typed in "Client Name or Mobile" (the name was looked for in Clients.Client_Name, which nothing fills).
+    ''' </summary>
+    <Fact>
+    Public Sub J34_online_orders_found_by_the_clients_name()
+        Login()
+        Using d As New Dialogs
+            Dim client As String = Unique("WEB NAME")
+            Dim order As String = Scalar("insert into Online_Order_Main (C_ID, Entry_Date, Status, Total, Source, Delivery_Company, Payment_method, Delete_Flag) values (@p0, @p1, 'New', 154, 'Website', 'Aramex', 'COD', '0'); select scope_identity()", NewClient(client, "0"), Now).ToString
+            Dim barcode As String = "ONLINE" & order
+            Scalar("insert into Online_Order_Details (O_ID, Entry_Date, Barcode, Item_Type, Price, Delete_Flag) values (@p0, @p1, @p2, 'New', 150, '0')", order, Now, barcode)
+            Dim Listed = Function(grid As DataGridView, column As String) grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(column).Value.ToString).ToArray()
+            Dim list As Frm_Lookup_Online_Orders = Forms.Frm_Lookup_Online_Orders
+            list.Show()
+            Dialogs.Pump()
+            list.T_Client.Text = client
+            NoErrors(Sub() Click(list.B_Load_Order))
+            Assert.Equal({order}, Listed(list.DG, "ID"))
+            list.Close()
+            Dim report As Frm_Reports_Online_Orders = Forms.Frm_Reports_Online_Orders
+            report.Show()
+            Dialogs.Pump()
+            report.T_Client.Text = client
+            For Each load As Button In {report.B_Load_Order, report.Button2}
+                NoErrors(Sub() Click(load))
+                Assert.Equal({order}, Listed(report.DG, "ID"))
+            Next
+            NoErrors(Sub() Click(report.Button1))
+            Assert.Equal({barcode}, Listed(report.DG, "Barcode"))
+            report.Close()
         End Using
     End Sub
 End Class
