@@ -317,11 +317,16 @@ Public Class FinanceTests
     ''' <summary>
     ''' J52: Setup Funds' Gold Stock Update page shows the safe's gold balances (its boxes were never filled, so every
     ''' transfer there threw on the empty stock amount): 18K gold moved to 995 leaves the safe's 18K lower by the weight
-    ''' and its 995 higher, and a weight above the balance is refused.
+    ''' and its 995 higher, a weight above the balance is refused, and 18K moved to a warehouse's stock adds the weight and
+    ''' a piece to the warehouse's 18K gold item (Gold_Account_Barcodes).
     ''' </summary>
     <Fact>
     Public Sub Setup_funds_gold_page_shows_the_safe_gold_and_moves_18K_to_995()
         Login()
+        Dim warehouse As String = Unique("GOLD WH"), barcode As String = CStr(880000 + New Random().Next(9999))
+        Table("insert into Setup_Warehouses (Warehouse, Account_USD, Account_Cheques, Delete_Flag, Account_Secondary, Default_Rate, Currency_Label) values (@p0, 0, 0, '0', 0, 1, '')", warehouse)
+        Table("insert into Gold_Account_Barcodes (Gold18K, Warehouse) values (@p0, @p1)", barcode, warehouse)
+        Table("insert into Inventory (Barcode, Warehouse, Delete_Flag, QTY, G_Weight_Gold) values (@p0, @p1, '0', 2, 20)", barcode, warehouse)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim funds As Frm_Setup_Funds = OpenFunds()
             funds.CB_Stock_Type.Text = "18K"
@@ -336,11 +341,17 @@ Public Class FinanceTests
             Click(funds.B_Transfer_18_995)
             Assert.Equal({"Transfer Amount should be less then Stock Amount", "Transfer was successful"}, d.Shown.ToArray())
             Assert.Equal(CDec(before(0)) - 4D, CDec(funds.T_SU_18.Text))
-            funds.Close()
             Dim after As DataRow = Table("select top 1 Safe_Gold_18K, Safe_Gold_995 from Funds order by ID desc").Rows(0)
             Assert.Equal(CDec(before(0)) - 4D, CDec(after(0)))
             Assert.True(CDec(after(1)) > CDec(before(1)))
+            Choose(funds.CB_Warehouse_Transfer, warehouse)
+            funds.T_TR_18.Text = "2"
+            Click(funds.B_Transfer_18_Stock)
+            funds.Close()
+            Assert.Equal(CDec(before(0)) - 6D, CDec(Scalar("select top 1 Safe_Gold_18K from Funds order by ID desc")))
         End Using
+        Dim item As DataRow = Table("select QTY, G_Weight_Gold from Inventory where Barcode=@p0", barcode).Rows(0)
+        Assert.Equal({3D, 22D}, {CDec(item(0)), CDec(item(1))})
     End Sub
 
     ''' <summary>
