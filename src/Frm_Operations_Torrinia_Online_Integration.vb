@@ -384,7 +384,8 @@ Public Class Frm_Operations_Torrinia_Online_Integration
         DG_TEMP.DataSource = dt1
 
         Try
-            Dim bytArray() As Byte = DG_TEMP("Image", 0).Value
+            ' Read from the table: Mono's grid makes no column for a byte() field (Windows makes an image column).
+            Dim bytArray() As Byte = dt1.Rows(0)("Image")
             Dim m As New IO.MemoryStream(bytArray)
             Try
                 ' If the bytes are not a readable image, the picture is cleared.
