@@ -344,7 +344,7 @@ Public Class Frm_Shopify_Product_Listing
 
                 Dim BarCode As String = DG.Item("sku", i).Value.ToString()
 
-                Dim Shopify_Product_ID As String = DG.Item("id", i).Value.ToString()
+                Dim Shopify_Product_ID As String = Replace(DG.Item("id", i).Value.ToString(), "/", "")
                 Dim Current_Price As String = DG.Item("price", i).Value.ToString()
                 Dim System_Price As String = DG.Item("system_price", i).Value.ToString()
                 If System_Price <> "0" And Shopify_Product_ID <> "" Then

@@ -151,8 +151,8 @@ Public Class ShopTests
 
     ''' <summary>
     ''' J36 product listing: a shop product's SKU maps it onto the item with that barcode (Update ID by SKU); the item's
-    ''' fixed selling price is listed beside the shop's price and pushed to the shop's variant (the push once sent the
-    ''' listed "/id", which the shop does not know).
+    ''' fixed selling price is listed beside the shop's price and pushed to the shop's variant, then to the whole product
+    ''' (the pushes once sent the listed "/id", which the shop does not know).
     ''' </summary>
     <Fact>
     Public Sub J36_listing_maps_an_item_by_sku_and_pushes_its_price()
@@ -178,6 +178,11 @@ Public Class ShopTests
             Click(listing.Button2)
             Assert.Equal({"Update done."}, d.Shown)
             Assert.Equal(175D, CDec(Call_Shop("GET", $"products/{product("id")}.json")("product")("variants")(0)("price")))
+            ' Update Selling Price On Website With Product ID sets it on every variant of the product.
+            Scalar("update Inventory set T_Total_Selling=180 where ID=@p0", item("ID"))
+            Click(listing.Button3)
+            Click(listing.Button5)
+            Assert.Equal(180D, CDec(Call_Shop("GET", $"products/{product("id")}.json")("product")("variants")(0)("price")))
             listing.Close()
         End Using
     End Sub
