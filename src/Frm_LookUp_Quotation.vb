@@ -30,6 +30,15 @@ Public Class Frm_LookUp_Quotation
                 Frm_Operations_Quotation_Order.T_Total.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Operations_Quotation_Order.Mobile = DG.Item(7, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Operations_Quotation_Order.Email = DG.Item(9, DG.SelectedRows(0).Index).Value.ToString
+                ' The quotation's lines are listed by the counter that made it (Sold_Counter), as the consignment and
+                ' invoice look-ups hand it on.
+                cmd = New SqlCommand("select Counter from Quotation_Main where I_ID=@I_ID and O_Date=@O_Date and Warehouse=@Warehouse and Delete_Flag='0'", con)
+                cmd.Parameters.AddWithValue("@I_ID", DG.Item(1, DG.SelectedRows(0).Index).Value)
+                cmd.Parameters.AddWithValue("@O_Date", DG.Item(2, DG.SelectedRows(0).Index).Value)
+                cmd.Parameters.AddWithValue("@Warehouse", DG.Item(5, DG.SelectedRows(0).Index).Value)
+                con.Open()
+                Frm_Operations_Quotation_Order.Sold_Counter = "" & cmd.ExecuteScalar()
+                con.Close()
                 Frm_Operations_Quotation_Order.Show()
                 Me.Close()
             Else

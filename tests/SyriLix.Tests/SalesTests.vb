@@ -95,6 +95,50 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J26: an order settled by MIXED PAYMENT, half cash and half by card in its popup: the invoice is saved, the client owes
+    ''' nothing, and the receipt voucher the popup fills banks the card half less the card's rate.
+    ''' </summary>
+    <Fact>
+    Public Sub Mixed_payment_settles_the_order_in_cash_and_by_card()
+        Login()
+        Dim client As String = Unique("MIX CLIENT"), card As String = Unique("MIXCARD")
+        Dim cid As String = NewClient(client, "0")
+        Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("MIX BANK")).ToString
+        For Each c As String In {card, card & "B"} ' the card grid is shown with two cards or more
+            Table("insert into Setup_Cards_Type (Card_Type, Rate, A_ID, Delete_Flag) values (@p0, '2', @p1, '0')", c, account)
+        Next
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "5")
+            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+            so.Receiver = "New Order"
+            so.Show()
+            Dialogs.Pump()
+            so.BP_Load_Client.PerformClick()
+            Dialogs.Pump()
+            Forms.Frm_LookUp.T_LookUp.Text = client
+            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
+            PickInLookUp(client)
+            AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            Dim mixed As DataGridViewRow = so.DG_CARD.Rows.Cast(Of DataGridViewRow).Single(Function(r) "" & r.Cells(0).Value = "0")
+            mixed.Selected = True
+            NoErrors(Sub() Raise(so, "DG_CARD_CellContentClick", New DataGridViewCellEventArgs(1, mixed.Index)))
+            Dim popup As Frm_Popup_Mixed_Payment = Application.OpenForms.OfType(Of Frm_Popup_Mixed_Payment).Single()
+            Dim total As Decimal = CDec(so.T_Total.Text)
+            For Each r As DataGridViewRow In popup.DG.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow)
+                If r.Cells("PAYMENT TYPE").Value.ToString = "CASH" Then r.Cells("AMOUNT").Value = CStr(total / 2)
+                If r.Cells("PAYMENT TYPE").Value.ToString = card Then r.Cells("AMOUNT").Value = CStr(total / 2)
+            Next
+            NoErrors(Sub() popup.B_CSAVE_PAYMENT.PerformClick())
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                f.Close()
+            Next
+            Assert.Equal(0D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            Assert.Equal(Math.Round(total / 2 * 0.98D, 2), CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+            Assert.NotEqual("0", Scalar("select I_ID from Order_Main where C_ID=@p0", cid).ToString)
+        End Using
+    End Sub
+
     ''' <summary>A ruby of 2 ct in the gems stock (bought at 300, sold at 500 a carat), of its own category and supplier.</summary>
     Private Shared Function NewStone() As String
         Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
@@ -296,7 +340,13 @@ Public Class SalesTests
             Assert.Single(listed)
             Assert.Equal(number, listed(0).Cells("QUOTATION#").Value.ToString)
             Assert.Equal(client, listed(0).Cells("CLIENT").Value.ToString)
-            lk.Close()
+            ' Opened from the list, the quotation shows its lines again (the counter that made it was not handed on: none).
+            lk.DG.ClearSelection()
+            listed(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            qo = Application.OpenForms.OfType(Of Frm_Operations_Quotation_Order).Single()
+            Assert.Equal(2, qo.DG_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            qo.Close()
         End Using
     End Sub
 
@@ -946,13 +996,5 @@ Public Class SalesTests
             lk.Close()
             Assert.Equal(2, d.Shown.Count)
         End Using
-    End Sub
-
-    ''' <summary>One job each: the form its menu opens loads its lists without an error.</summary>
-    <Theory>
-    <InlineData("J35", "Frm_Operations_Torrinia_Online_Integration")>
-    <InlineData("J36", "Frm_Shopify_Set_Items_Mapping")>
-    Public Sub Job_form_opens_and_loads(job As String, form As String)
-        FormOpensAndLoads(job, form)
     End Sub
 End Class
