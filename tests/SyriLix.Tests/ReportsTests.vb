@@ -264,6 +264,9 @@ Public Class ReportsTests
             po.T_AMOUNT_USD.Text = "300"
             Click(po.B_Save)
             Assert.Single(d.Shown)
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList()
+                f.Close() ' Settle Payment opened it; a later New Payment Voucher is refused while it is open
+            Next
         End Using
         Assert.Equal(300D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", id)))
         Assert.Equal(300D, CDec(Scalar("select Total from Supplier_Purchases where Remarks=@p0 and S_ID=@p1", note, id)))
@@ -394,6 +397,9 @@ Public Class ReportsTests
             Assert.Equal({"Start DAY Successfully Done!"}, d.Shown.ToArray())
             Assert.Equal(Today, CDate(main.Operation_Day))
             Assert.Equal("0", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", Today, main.Operation_Day_Order_ID).ToString.Trim)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Setup_Exchange_Rates OrElse TypeOf x Is Frm_Setup_Funds).ToList()
+                f.Close() ' Start Day opens them; later tests open their own
+            Next
             d.Shown.Clear()
             Dim daily As New Frm_Operations_Daily_Transaction
             Assert.Empty(OpenForm(daily))
