@@ -5,6 +5,18 @@ Friend Module SalesSteps
     ''' <summary>Sells the items to the client for cash through Sales New (client from the look-up, barcode search, line click, Cash).</summary>
     Public Sub SellForCash(d As Dialogs, client As String, barcode As String, printA4 As Boolean, ParamArray more As String())
         d.Shown.Clear()
+        Dim so As Frm_Operations_Sales_Order = NewSale(client, {barcode}.Concat(more).ToArray())
+        so.CB_Print_A4.Checked = printA4
+        d.Answer = DialogResult.Yes
+        so.B_Cash.PerformClick()
+        Dialogs.Pump(800)
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>Sales New for a client (picked in the look-up) with the items added by barcode.</summary>
+    Public Function NewSale(client As String, ParamArray items As String()) As Frm_Operations_Sales_Order
         Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
         so.Receiver = "New Order"
         so.Show()
@@ -14,7 +26,7 @@ Friend Module SalesSteps
         Forms.Frm_LookUp.T_LookUp.Text = client
         Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing) ' the user's Enter in the filter box
         PickInLookUp(client)
-        For Each item As String In {barcode}.Concat(more)
+        For Each item As String In items
             so.T_S_Barcode.Text = item
             so.B_Search.PerformClick()
             Dialogs.Pump()
@@ -22,14 +34,8 @@ Friend Module SalesSteps
             so.DG_Main_CellContentClick(Nothing, Nothing)
             Dialogs.Pump()
         Next
-        so.CB_Print_A4.Checked = printA4
-        d.Answer = DialogResult.Yes
-        so.B_Cash.PerformClick()
-        Dialogs.Pump(800)
-        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
-            f.Close()
-        Next
-    End Sub
+        Return so
+    End Function
 
     ''' <summary>Adds each item to an order form's lines: barcode search, then a click on the line found.</summary>
     Public Sub AddItems(box As TextBox, search As Button, found As DataGridView, pick As Action, ParamArray barcodes As String())
@@ -109,17 +115,7 @@ Public Class SalesTests
             Table("insert into Setup_Cards_Type (Card_Type, Rate, A_ID, Delete_Flag) values (@p0, '2', @p1, '0')", c, account)
         Next
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim barcode As String = Intake(d, "5")
-            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
-            so.Receiver = "New Order"
-            so.Show()
-            Dialogs.Pump()
-            so.BP_Load_Client.PerformClick()
-            Dialogs.Pump()
-            Forms.Frm_LookUp.T_LookUp.Text = client
-            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
-            PickInLookUp(client)
-            AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            Dim so As Frm_Operations_Sales_Order = NewSale(client, Intake(d, "5"))
             Dim mixed As DataGridViewRow = so.DG_CARD.Rows.Cast(Of DataGridViewRow).Single(Function(r) "" & r.Cells(0).Value = "0")
             mixed.Selected = True
             NoErrors(Sub() Raise(so, "DG_CARD_CellContentClick", New DataGridViewCellEventArgs(1, mixed.Index)))
