@@ -57,6 +57,20 @@ Public Class OrdersTests
         WithPicturesInDatabase(Sub() NoErrors(stepRun))
     End Sub
 
+    ''' <summary>[PRODUCTION] opens the production order (default module); a new ring order is created for the client picked in the look-up.</summary>
+    Private Shared Function NewProductionOrder(client As String, description As String) As Frm_Operations_Production_Order
+        Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+        Dialogs.Pump()
+        Dim po As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+        Click(po.B_New)
+        Click(po.BP_Load_Client)
+        PickInLookUp(client)
+        po.CB_Product.Text = "Ring"
+        po.T_Description.Text = description
+        Click(po.B_Create_Product)
+        Return po
+    End Function
+
     ''' <summary>
     ''' Special Orders Management: a new order for the client picked in the look-up, with a line of the given type of the
     ''' supplier picked in the look-up; the line is picked, which opens its page.
@@ -112,6 +126,19 @@ Public Class OrdersTests
             ro.T_Weight_Before.Text = "3.2"
             Click(ro.Button4)
             Assert.Equal("Pending", Scalar("select Status from Product_Details where P_ID=@p0", pid).ToString)
+            ' Print Receipt stages the order's ticket and prints it as many times as Repair_Receipt_Copies (1); the
+            ' receipt form prints from its Load with no printer here, so that print is the click's one error.
+            Dim printed As New List(Of Exception)
+            Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) printed.Add(e.Exception)
+            AddHandler Application.ThreadException, h
+            Try
+                Click(ro.B_Print_Receipt)
+            Finally
+                RemoveHandler Application.ThreadException, h
+            End Try
+            Assert.IsType(Of Drawing.Printing.InvalidPrinterException)(Assert.Single(printed))
+            Application.OpenForms.OfType(Of Frm_Print_MO).ToList().ForEach(Sub(f) f.Close())
+            Assert.Equal(client, Scalar("select Name from Z_MO where R_ID=@p0", "*R" & pid & "*").ToString)
             ro.DG_Product_Details.Rows(0).Selected = True
             Raise(ro, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
             ro.CB_Status.Text = "Finished"
@@ -317,15 +344,7 @@ Public Class OrdersTests
         Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.Message)
         AddHandler Application.ThreadException, h
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
-            Dialogs.Pump()
-            Dim po As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
-            Click(po.B_New)
-            Click(po.BP_Load_Client)
-            PickInLookUp(client)
-            po.CB_Product.Text = "Ring"
-            po.T_Description.Text = "engagement ring"
-            Click(po.B_Create_Product)
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, "engagement ring")
             Dim order As DataRow = Table("select ID, Ref_Number, Status from Production_Order where C_ID=@p0", cid).Rows(0)
             Assert.Equal("Pending", order("Status").ToString)
             Assert.Equal(order("Ref_Number").ToString, po.T_PO_Number.Text)
@@ -376,6 +395,89 @@ Public Class OrdersTests
             reopened.Close()
         End Using
         RemoveHandler Application.ThreadException, h
+    End Sub
+
+    ''' <summary>
+    ''' J41 to stock: an order saved without a picture, pictures kept as files (Images_Location not DB), with an 18K gold
+    ''' line of a supplier, saved "Finished - Stock" in a category: the stock item is made with its category and barcode.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_order_without_a_picture_finished_to_stock()
+        Login()
+        Dim client As String = Unique("PROD2 CLIENT"), supplier As String = Unique("PROD2 SUPP"), job As String = Unique("SIGNET")
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 5).ToUpper
+        NewClient(client, "0")
+        NewSupplier(supplier)
+        NewCategory("PRODRING " & tag, "P" & tag)
+        Assert.NotEqual("DB", Forms.Frm_Main.Images_Location)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, job)
+            Choose(po.CB_Product_Detail_Type, "Gold")
+            Click(po.B_Add)
+            Dim gold As Frm_Operations_Production_Gold = Forms.Frm_Operations_Production_Gold
+            Click(gold.BP_Load_Supplier_Gold)
+            PickInLookUp(supplier)
+            Choose(gold.CB_Stock_Type, "18K")
+            gold.T_Weight.Text = "5"
+            Click(gold.B_Save)
+            Choose(po.CB_Category, "PRODRING " & tag)
+            Choose(po.CB_Product_Status, "Finished - Stock")
+            po.CB_Warehouse.Text = "MAIN"
+            po.T_P_Margin_Profit.Text = "0"
+            NoErrors(Sub() Click(po.B_Save))
+            Dim item As DataRow = Table("select Category, Barcode, Ref_Number from Inventory where Description=@p0", job).Rows(0)
+            Assert.Equal("PRODRING " & tag, item("Category").ToString)
+            Assert.Equal("P" & tag & item("Ref_Number").ToString, item("Barcode").ToString)
+            Assert.Equal("Finished - Stock", Scalar("select Status from Production_Order where Description=@p0", job).ToString)
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J41 on Production Module3 (Frm_Operations_Production): on a new order a stone line (0.5 ct, not charged) is added
+    ''' and totalled; an 18K gold line charged to a supplier is added and deleted again, which takes the charge back.
+    ''' The module's look-ups hand the form no client or supplier, so the test sets them as a pick would.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_module3_stone_line_added_and_gold_line_deleted()
+        Login()
+        Dim kept As String = Forms.Frm_Main.Default_Production_Module
+        Dim cid As String = NewClient(Unique("PROD3 CLIENT"), "0")
+        Dim sid As String = NewSupplier(Unique("PROD3 SUPP"))
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.Default_Production_Module = "Module3"
+            Try
+                Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+            Finally
+                Forms.Frm_Main.Default_Production_Module = kept
+            End Try
+            Dialogs.Pump()
+            Dim pr As Frm_Operations_Production = Forms.Frm_Operations_Production
+            Click(pr.B_New)
+            pr.C_ID = cid
+            pr.T_Description.Text = Unique("BROOCH")
+            Click(pr.B_Create_Order)
+            pr.T_Carat.Text = "0.5"
+            pr.T_Purchase_Price_Carat.Text = "200"
+            pr.T_Total_Cost.Text = "100"
+            pr.CB_S_Add_Cost.Checked = False
+            NoErrors(Sub() Click(pr.B_Add))
+            Assert.Equal("0.5", Scalar("select Carat from Production_Stone_Details where PO_Number=@p0", pr.PO_ID).ToString)
+            Assert.Equal(0.5D, CDec(pr.T_TOTAL_CARATS.Text))
+            pr.S_ID = sid
+            Choose(pr.CB_Stock_Type, "18K")
+            pr.T_Weight_Gold.Text = "10"
+            pr.T_Labor_FIXED.Text = "20"
+            pr.CB_G_Add_Cost.Checked = True
+            NoErrors(Sub() Click(pr.B_ADD_GOLD))
+            Assert.Equal(20D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            pr.DG_Gold.Rows(0).Selected = True
+            NoErrors(Sub() Raise(pr, "DG_Gold_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+            Assert.Equal(0D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            Assert.Equal("1", Scalar("select Delete_Flag from Production_Service_Details where PO_Number=@p0", pr.PO_ID).ToString.Trim)
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+            pr.Close()
+        End Using
     End Sub
 
     ''' <summary>
@@ -469,7 +571,8 @@ Public Class OrdersTests
             ' [MANUFACTURING ORDER] lists a client's pending manufacturing order with its picture column.
             ' Its search by the client's name opens the one order found, with its client and job.
             Dim client As String = Unique("MO CLIENT")
-            Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", NewClient(client, "0"), description, Now)
+            Dim cid As String = NewClient(client, "0")
+            Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", cid, description, Now)
             NoErrors(Sub() Raise(Forms.Frm_Main, "Button3_Click_2"))
             Dim orders As Frm_Operations_Orders = Forms.Frm_Operations_Orders
             Assert.Contains(orders.DG_Products.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
@@ -477,6 +580,15 @@ Public Class OrdersTests
             NoErrors(Sub() Click(orders.B_Search_Remodel))
             Assert.Equal(client, orders.T_Client_Name.Text)
             Assert.Equal(description, orders.T_Description_Job.Text)
+            ' A gems line added with its Carat box left empty (three stones counted) is stored and listed.
+            orders.T_Carat.Text = ""
+            orders.CB_Stone_Name.Text = "Ruby"
+            orders.T_Stones_Count.Text = "3"
+            orders.T_Cost_Price_Stones.Text = "40"
+            NoErrors(Sub() Click(orders.B_Add))
+            Dim pid As Object = Scalar("select ID from product where Client_ID=@p0", cid)
+            Assert.Equal("3", Scalar("select Stones from Manufacturing_Details where RM_ID=@p0 and Type='Gems'", pid).ToString)
+            Assert.Equal(1, orders.DG_Gems.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             orders.Close()
             Assert.Empty(d.Shown)
         End Using
