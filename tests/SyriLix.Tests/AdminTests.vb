@@ -104,6 +104,7 @@ Public Class AdminTests
                     Dim shown As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible AndAlso f.GetType().Name.StartsWith("Frm_Main"))
                     Assert.IsType(c.Item3, shown)
                     shown.Hide()
+                    shown.Dispose() ' a variant left open would ask its closing questions when the run ends
                 Next
             Finally
                 Table("update VELTENIX_App_Config set Default_Main_Screen='Default'")
