@@ -151,7 +151,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(DS)
         con.Close()
         DG.DataSource = DS
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("ID").Index + 1)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
         'adjust image column's size mode to stretsh
     End Sub
@@ -252,7 +252,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(dsCOL)
         con.Close()
         DG.DataSource = dsCOL
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("Model").Index + 1)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns("Image_DB").Width = 80
         Try
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
@@ -323,7 +323,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(dsWish)
         con.Close()
         DG.DataSource = dsWish
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("Model").Index + 1)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns("Image_DB").Width = 80
         Try
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
@@ -357,7 +357,7 @@ Partial Public Class Frm_Customer_360
         adp.Fill(dsAVGSpent)
         con.Close()
         DG.DataSource = dsAVGSpent
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", DG.Columns("Model").Index + 1)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns("Image_DB").Width = 80
         Try
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch

@@ -130,7 +130,7 @@ Partial Public Class Frm_Operations_Buy_Gold
         adp.Fill(ds)
         con.Close()
         DG_Details.DataSource = ds
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Details, "Image_DB", 1)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Details, "Image_DB")
         DG_Details.Columns(0).Width = 100
         DG_Details.Columns(1).Width = 100
         DG_Details.Columns(2).Visible = False

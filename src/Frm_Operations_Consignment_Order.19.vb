@@ -210,7 +210,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
         adp.Fill(dt)
         con.Close()
         DG_Main.DataSource = dt
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
 
         ' The grid keeps one extra blank row at the end, so RowCount 1 means no results and
         ' RowCount 2 means exactly one match.
@@ -336,7 +336,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
             adp.Fill(dt)
             con.Close()
             DG_Main.DataSource = dt
-            If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB", 2)
+            If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
             ds_Gems.Clear()
             ' The gems result is also kept in ds_Gems after the grid is bound.
             ds_Gems = dt

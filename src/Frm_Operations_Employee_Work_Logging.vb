@@ -153,7 +153,7 @@ Public Class Frm_Operations_Employee_Work_Logging
 
         DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column) and can't show a NULL one: add it empty.
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", 3)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
 
         ' These column names must match the fields selected in the query above. The byte column
         ' Image_DB is bound as an image column, which the DirectCast relies on.

@@ -69,7 +69,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         ' The column indexes used below depend on the order the grid ends up with after binding.
         ' Adding or reordering selected columns shifts every hidden or shown column.
         DG.DataSource = dt
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns(0).Width = 100
         DG.Columns(1).Width = 120
         DG.Columns(2).Width = 120

@@ -529,7 +529,7 @@ Loss,Line4,Line5,Line1,Stock_Type,Color,Remarks) values (@Encoded_Barcode,@Origi
         adp.Fill(dt)
         con.Close()
         DG.DataSource = dt
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns(0).Width = 100
         DG.Columns(1).Width = 120
         DG.Columns(2).Width = 120

@@ -250,7 +250,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
 
         DG.DataSource = dt
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", 58)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Clears the default selection so no item is treated as chosen until the user clicks one.
         DG.Rows(0).Selected = False
 

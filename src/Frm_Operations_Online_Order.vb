@@ -316,7 +316,7 @@ Public Class Frm_Operations_Online_Order
         con.Close()
         DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column) and can't show a NULL one: add it empty.
-        Cls_Grid_Picture_Column.Add(DG, "Image", 2)
+        Cls_Grid_Picture_Column.Add(DG, "Image")
         ' The grid keeps an empty new-row line, so Rows(0) exists even when the order has no
         ' items.
         DG.Rows(0).Selected = False

@@ -190,7 +190,7 @@ Partial Public Class Frm_Operations_Orders
         adp.Fill(dt)
         con.Close()
         DG_Temp.DataSource = dt
-        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB", 13)
+        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB")
         Client_Id = DG_Temp(0, 0).Value.ToString
         T_Ref_Number.Text = DG_Temp(1, 0).Value.ToString
         T_QTY.Text = DG_Temp(2, 0).Value.ToString
@@ -282,7 +282,7 @@ Partial Public Class Frm_Operations_Orders
         adp.Fill(dt)
         con.Close()
         DG_Products.DataSource = dt
-        Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB", 1)
+        Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB")
         DG_Products.Columns(0).Width = 100
         DG_Products.Columns(1).Width = 100
         DG_Products.Columns(2).Visible = False

@@ -175,7 +175,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         adp.Fill(dt2)
         con.Close()
         DG.DataSource = dt2
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns(0).Width = 100
         DG.Columns(1).Width = 120
         DG.Columns(2).Visible = False

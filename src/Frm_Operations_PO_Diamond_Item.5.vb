@@ -43,7 +43,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         con.Close()
 
         DG_Temp.DataSource = dt
-        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB", 58)
+        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB")
 
         ' Row 0 must exist. The barcode has to match at least one row, or this first cell read
         ' throws.

@@ -620,7 +620,7 @@ External_URL, Virtual_Cost_Price,Weight_Colored_Stone)" &
         con.Close()
 
         DG.DataSource = dt
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Column indexes here are positional, so reordering the SELECT list changes which columns
         ' they affect.
         DG.Columns(0).Width = 100

@@ -180,7 +180,7 @@ Partial Public Class Frm_Operations_Production_Dashboard
         adp.Fill(dtblData)
         con.Close()
         DG_Employee_Details.DataSource = dtblData
-        Cls_Grid_Picture_Column.Add(DG_Employee_Details, "Image_DB", 8)
+        Cls_Grid_Picture_Column.Add(DG_Employee_Details, "Image_DB")
 
         DG_Employee_Details.Columns("Description").Width = 250
         DG_Employee_Details.Columns("Image_DB").Width = 90

@@ -79,7 +79,7 @@ Partial Public Class Frm_Operations_Production_Order
         adp.Fill(dt_SO)
         con.Close()
         DG_Products.DataSource = dt_SO
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB", 1)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB")
         DG_Products.Columns(12).Visible = False
         DG_Products.Columns(11).Visible = False
         DG_Products.Columns(0).Width = 100

@@ -289,7 +289,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
         adp.Fill(tb)
         con.Close()
         DG_Main.DataSource = tb
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
 
         If DG_Main.RowCount <> 1 Then
             DG_Main.Rows(0).Selected = False

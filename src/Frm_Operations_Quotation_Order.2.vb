@@ -168,7 +168,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             adp.Fill(dt)
             con.Close()
             DG_Main.DataSource = dt
-            If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB", 2)
+            If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
             ds_Gems.Clear()
             ds_Gems = dt
 

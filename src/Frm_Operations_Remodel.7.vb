@@ -23,7 +23,7 @@ Partial Public Class Frm_Operations_Remodel
         con.Close()
 
         DG_Temp.DataSource = ds_Main
-        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB", 13)
+        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB")
         ' Needs P_ID to match a non-deleted product with a client row. With no row, reading row 0
         ' throws. Column indices follow the SELECT order, where Image_DB is 13 and Name is 14.
         Client_Id = DG_Temp.Item(0, 0).Value.ToString
@@ -119,7 +119,7 @@ Partial Public Class Frm_Operations_Remodel
         con.Close()
         DG_Products.DataSource = ds_Main
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1): add it empty.
-        Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB", 1)
+        Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB")
 
         DG_Products.Columns(0).Width = 100
 

@@ -231,7 +231,7 @@ Job_Charge,Product_Weight,P.Category,p.Entry_Date as [Received_Date],
             adp.Fill(dt)
             con.Close()
             DG_Products.DataSource = dt
-            If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB", 1)
+            If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB")
             DG_Products.Columns("Ref_Number").Width = 100
             DG_Products.Columns("Name").Width = 100
             DG_Products.Columns("Finished Count").Visible = False

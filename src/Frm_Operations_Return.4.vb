@@ -29,7 +29,7 @@ order by ID asc"
         con.Close()
         DG_Buffer.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column) and can't show a NULL one: add it empty.
-        Cls_Grid_Picture_Column.Add(DG_Buffer, "Image", DG_Buffer.Columns.Count - 1)
+        Cls_Grid_Picture_Column.Add(DG_Buffer, "Image")
         DG_Buffer.RowTemplate.Height = 150
         DG_Buffer.Columns(0).Width = 120
         DG_Buffer.Columns("ITEM").Width = 250
@@ -118,7 +118,7 @@ order by ord.ID asc"
         adp.Fill(dt)
         con.Close()
         DG_Return_Details.DataSource = dt
-        Cls_Grid_Picture_Column.Add(DG_Return_Details, "Image_DB", DG_Return_Details.Columns.Count)
+        Cls_Grid_Picture_Column.Add(DG_Return_Details, "Image_DB")
         ' Once returns exist for this date and warehouse the combo is locked, so later returns go
         ' to the same warehouse. With no returns it is editable unless updates are off and
         ' warehouses are not dynamic.

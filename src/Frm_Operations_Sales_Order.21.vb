@@ -274,7 +274,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
         con.Close()
 
         DG_Main.DataSource = DT
-        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB", 2)
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
 
         ' When the grid row count is 1, the selection, column width and image steps are skipped.
         If DG_Main.RowCount = 1 Then

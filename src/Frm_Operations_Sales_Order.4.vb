@@ -91,7 +91,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 adp.Fill(dt_SO)
                 con.Close()
                 DG_Main.DataSource = dt_SO
-                If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB", 2)
+                If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
                 ds_Gems.Clear()
                 ds_Gems = dt_SO
                 If DG_Main.RowCount <> 1 Then

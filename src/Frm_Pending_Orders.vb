@@ -101,7 +101,7 @@ Public Class Frm_Pending_Orders
         con.Close()
         DG.DataSource = Dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1 and ID): add it empty.
-        Cls_Grid_Picture_Column.Add(DG, "Image", 2)
+        Cls_Grid_Picture_Column.Add(DG, "Image")
         ' These column names must match the aliases in the SELECT, or the lookups throw.
         DG.Columns("ID").Visible = False
         DG.Columns("Image").Width = 200

@@ -27,7 +27,7 @@ and AM.Entry_Date between @From and @To
         con.Close()
         DG.DataSource = dta
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after Price): add it empty.
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", 6)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
 
         ' Indexes count the REPRINT button column at 0, so the data columns start at 1; index 6 is
         ' Image_DB, and 7 and 8 are details and remarks.

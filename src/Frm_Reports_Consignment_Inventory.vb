@@ -304,7 +304,7 @@ Public Class Frm_Reports_Consignment_Inventory
         DG.DataSource = DT
         DG.RowTemplate.Height = 85
         ' Mono's grid makes no column for a byte() field (Windows makes an image column last): add it empty.
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", 5)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Index 5 is Image_DB, the sixth column of the select. Its bytes make the grid generate an
         ' image column, which the cast needs, so reordering the select breaks this.
         DG.Columns(5).Width = 150

@@ -162,7 +162,7 @@ Public Class Frm_Reports_Inventory_Audit_Log
         DG.DataSource = dt
         If CB_With_Images.Checked Then
             ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
-            Cls_Grid_Picture_Column.Add(DG, "Image_DB", 0)
+            Cls_Grid_Picture_Column.Add(DG, "Image_DB")
             ' The Image_DB column is fetched only when the box is checked, so this lookup must
             ' stay inside the same check.
             Dim Img As DataGridViewImageColumn = DG.Columns("Image_DB")

@@ -979,7 +979,7 @@ union all Select  'Size:' + I4.G_Size From Inventory I4 Where I4.ID = I.ID  and 
                 con.Close()
                 DG.DataSource = dt
                 ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column2): add it empty.
-                Cls_Grid_Picture_Column.Add(DG, "Image_DB", 1)
+                Cls_Grid_Picture_Column.Add(DG, "Image_DB")
                 ' The raw metal and weight columns stay in the query because the union needs a
                 ' fixed column layout. They are only hidden from view.
                 DG.Columns("G_Loss2").Visible = False

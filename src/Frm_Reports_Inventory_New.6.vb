@@ -420,7 +420,7 @@ Partial Public Class Frm_Reports_Inventory_New
         con.Close()
         DG.DataSource = dtv
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1): add it empty.
-        Cls_Grid_Picture_Column.Add(DG, "Image_DB", 1)
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns(0).Visible = False
         CType(DG.Columns(1), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
     End Sub

@@ -173,7 +173,7 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
             ' The cast holds only because Image_DB is a binary column, which the grid
             ' auto-generates as an image column; Image_DB exists only in the repair query.
             ' Mono's grid makes no column for a byte() field (Windows makes an image column): add it empty where Windows has it.
-            Cls_Grid_Picture_Column.Add(DG, "Image_DB", 19)
+            Cls_Grid_Picture_Column.Add(DG, "Image_DB")
             CType(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
             T_Total_USD.Text = "0"
             T_Total_Cost.Text = "0"

@@ -142,7 +142,7 @@ Public Class Frm_Reports_Online_Orders
         con.Close()
         Me.DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
-        Cls_Grid_Picture_Column.Add(Me.DG, "Image_DB", 0)
+        Cls_Grid_Picture_Column.Add(Me.DG, "Image_DB")
         ' The byte column binds as an image column, so this cast depends on Image_DB holding
         ' binary data.
         CType(Me.DG.Columns.Item("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
@@ -220,7 +220,7 @@ GROUP BY
         con.Close()
         Me.DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
-        Cls_Grid_Picture_Column.Add(Me.DG, "Image", 0)
+        Cls_Grid_Picture_Column.Add(Me.DG, "Image")
         CType(Me.DG.Columns.Item("Image"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
 
 

@@ -451,7 +451,7 @@ Partial Public Class Frm_Reports_Sales
         con.Close()
         DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column at 30, after Warehouse): add it empty.
-        If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 30)
+        If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' This runs outside the Try, so at least one grid row must exist.
         DG.Rows(0).Selected = False
         ' These indexes follow the SELECT order: 14 Equiv Weight, 15 Cost, 23 Weight 18K.

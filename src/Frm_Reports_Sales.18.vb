@@ -516,7 +516,7 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
             con.Close()
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column at 12): add it empty.
-            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 12)
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
 
             ' The column names come from the first SELECT, so these names apply to the whole union
             ' result.

@@ -145,7 +145,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             con.Close()
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the services fields): add it empty.
-            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image", 30)
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image")
             ' Clears the selection the grid places on its first row after binding.
             DG.Rows(0).Selected = False
             ' In this layout 14 is Equiv Weight, 15 is Cost and 23 is Weight 18K.
@@ -335,7 +335,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             con.Close()
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the gold fields): add it empty.
-            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 29)
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
             DG.Rows(0).Selected = False
             DG.Columns(15).DefaultCellStyle.Format = "N2"
             DG.Columns(14).DefaultCellStyle.Format = "N2"
@@ -485,7 +485,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             con.Close()
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the stones fields): add it empty.
-            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 24)
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
             DG.Rows(0).Selected = False
             If Frm_Main.Sales_VAT_Calculations <> "1" Then
                 DG.Columns(21).Visible = False
@@ -861,7 +861,7 @@ END AS [Mixed_Payment_Credit_Card]
             con.Close()
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the model field): add it empty.
-            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 30)
+            If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
             DG.Rows(0).Selected = False
             DG.Columns(15).DefaultCellStyle.Format = "N2"
             DG.Columns(14).DefaultCellStyle.Format = "N2"

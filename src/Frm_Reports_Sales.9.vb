@@ -873,7 +873,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 con.Close()
                 DG.DataSource = T9
                 ' Mono's grid makes no column for a byte() field (Windows makes an image column at 13): add it empty.
-                If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 13)
+                If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
                 DG.Rows(0).Selected = False
                 DG.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
 
@@ -1401,7 +1401,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 con.Close()
                 DG.DataSource = T9
                 ' Mono's grid makes no column for a byte() field (Windows makes an image column at 13): add it empty.
-                If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB", 13)
+                If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
                 DG.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
 
                 If CB_With_Images.Checked = True Then

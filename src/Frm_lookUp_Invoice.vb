@@ -253,7 +253,7 @@ Public Class Frm_lookUp_Invoice
             DG.Columns(12).Visible = False
             DG.Columns(15).Visible = False
             ' Mono's grid makes no column for a byte() field (Windows makes an image column): add it empty where Windows has it.
-            Cls_Grid_Picture_Column.Add(DG, "Image_DB", 16)
+            Cls_Grid_Picture_Column.Add(DG, "Image_DB")
             DG.Columns("Image_DB").Visible = False
             ' Clears the first row's default selection so a click acts on the row the user picks.
             DG.Rows(0).Selected = False
