@@ -135,7 +135,7 @@ Public Class Frm_Operations_Payroll_Form
         End If
 
         Dim Overtime_Earnings As Double
-        If CB_Overtime.Checked = False Then
+        If CB_Overtime.Checked = True Then
             Overtime_Earnings = Overtime_hours * CDbl(T_Overtime_Rate_Hour.Text)
         Else
             Overtime_Earnings = 0

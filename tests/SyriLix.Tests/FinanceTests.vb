@@ -549,6 +549,42 @@ Public Class FinanceTests
         Assert.Equal("1", Scalar("select Delete_Flag from Expenses where S_ID=@p0", acc).ToString.Trim)
     End Sub
 
+    ''' <summary>
+    ''' J53: hours worked beyond the month's quota (170 of 160, from the attendance log) are paid at the overtime rate to an
+    ''' employee eligible for overtime and not to one who is not (the form paid them the other way round).
+    ''' </summary>
+    <Fact>
+    Public Sub Payroll_pays_overtime_only_to_an_eligible_employee()
+        Login()
+        Dim names As New Dictionary(Of String, String)
+        For Each flag As String In {"1", "0"}
+            Dim first As String = Unique("OT EMP"), acc As String = NewEmployee(first)
+            Dim id As Object = Scalar("select ID from Users where User_Name=@p0", first)
+            Table("update Users set Overtime_Flag=@p1, Overtime_Rate_Hour='10' where ID=@p0", id, flag)
+            Table("insert into Attendance_Log (U_ID, Check_In_Date, Check_Out_Date, Status, Operation_Day) values (@p0, '2035-10-01 00:00:00', '2035-10-08 02:00:00', 'Check Out', '2035-10-01 00:00:00')", id)
+            names(flag) = first
+        Next
+        Dim pm As Frm_Operations_Payroll_Module = Forms.Frm_Operations_Payroll_Module
+        pm.Show()
+        Dialogs.Pump()
+        pm.DDMonth.SelectedIndex = 10
+        pm.DDYear.SelectedIndex = 16
+        Click(pm.B_Retrieve_Salaries)
+        Dim earnings As New List(Of Decimal)
+        For Each flag As String In {"1", "0"}
+            Dim row As DataGridViewRow = pm.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString.StartsWith(names(flag)))
+            pm.DG.ClearSelection()
+            row.Selected = True
+            Raise(pm, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+            Dialogs.Pump()
+            Dim pf As Frm_Operations_Payroll_Form = Application.OpenForms.OfType(Of Frm_Operations_Payroll_Form).Single()
+            earnings.Add(CDec(pf.T_Earnings.Text))
+            pf.Close()
+        Next
+        pm.Close()
+        Assert.Equal({1300D, 1200D}, earnings.ToArray())
+    End Sub
+
     ''' <summary>Opens Setup Funds as its menu item does, on its summary page.</summary>
     Private Shared Function OpenFunds() As Frm_Setup_Funds
         Dim funds As New Frm_Setup_Funds
