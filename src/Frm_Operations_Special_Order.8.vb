@@ -76,7 +76,7 @@ Partial Public Class Frm_Operations_Special_Order
         T_Total_USD.Text = Math.Round(Sum("D_Total") + Sum("BD_Total") + Sum("CS_Total") + Sum("O_Pearl") + Sum("O_Matrix") + Sum("O_Other1") + Sum("O_Other2"), 2)
         T_Total_Cost_USD.Text = Math.Round(Sum("G_Supp_Usd") + Sum("D_Supp_USD") + Sum("CS_Supp_USD") + Sum("O_Supp_USD") + Sum("BD_Supp_USD"), 2)
         T_Total_Cost_Gold.Text = Math.Round(Sum("G_Supp_Gold") + Sum("D_Supp_Gold") + Sum("CS_Supp_Gold") + Sum("O_Supp_Gold") + Sum("BD_Supp_Gold"), 2)
-        If T_Total_USD_Only.Text = "" Then T_Total_USD_Only.Text = T_Total_USD.Text
+        T_Total_USD_Only.Text = T_Total_USD.Text
     End Sub
 
     ''' <summary>

@@ -831,11 +831,11 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J40 rule: the pearl line's supplier charge moves the supplier's balance; saving a special order Finished charges
-    ''' the client the order's total (USD and gold, the default) on a statement line, and shows the invoice that fits its
-    ''' lines (pearl: the "other" layout) with the client.
+    ''' the client the order's total (USD and gold, the default, or USD Only: the USD-only total follows the lines) on a
+    ''' statement line, and shows the invoice that fits its lines (pearl: the "other" layout) with the client.
     ''' </summary>
-    <Fact>
-    Public Sub J40_special_order_finished_charges_the_client_and_shows_the_invoice()
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub J40_special_order_finished_charges_the_client_and_shows_the_invoice(usdOnly As Boolean)
         Login()
         Dim client As String = Unique("SO2 CLIENT"), supplier As String = Unique("SO2 SUPP")
         Dim cid As String = NewClient(client, "10")
@@ -847,6 +847,7 @@ Public Class OrdersTests
             so.T_O_Supplier_USD.Text = "200"
             Click(so.Button9)
             Assert.Equal(200D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            so.RB_USD.Checked = usdOnly
             Choose(so.CB_Product_Status, "Finished")
             Click(so.Button13)
             Dim order As DataRow = Table("select Status, Total_USD from Special_Order where Ref_Number=@p0", ref).Rows(0)
