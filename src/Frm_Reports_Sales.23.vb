@@ -191,7 +191,7 @@ Partial Public Class Frm_Reports_Sales
                     DG.Rows(i).DefaultCellStyle.ForeColor = Color.Black
 
                 End If
-                T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG.Item("QTY", i).Value.ToString)
+                T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG.Item("Qty", i).Value.ToString)
                 T_Total_Sales.Text = CDbl(T_Total_Sales.Text) + CDbl(DG.Item("Final_Price", i).Value.ToString)
                 T_Total_Gold.Text = CDbl(T_Total_Gold.Text) + CDbl(DG.Item("Weight 18K", i).Value.ToString)
                 T_Total_Costs.Text = CDbl(T_Total_Costs.Text) + CDbl(DG.Item("Cost", i).Value.ToString)

@@ -486,7 +486,7 @@ Public Class ReportsTests
     ''' <summary>
     ''' J54: the sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
     ''' sale; with pictures, Load Sales Details for all stock types and for gold, Load Sales and Load Sales Details 2
-    ''' list it too, Load Returns loads) and not outside it; in the default warehouse the grouped category loads count it
+    ''' list it too, Load Returns loads, Load Gold Sales totals it) and not outside it; in the default warehouse the grouped category loads count it
     ''' under its category, the grouped collection load under its collection, Load To Export lists it and Load Grouped
     ''' Items counts it under its description (all stock types; none under gems).
     ''' </summary>
@@ -510,6 +510,8 @@ Public Class ReportsTests
             Assert.Contains("Export Successfully Done.", d.Shown)
             Dim description As String = Scalar("select Description from Order_Details where Barcode=@p0", barcode).ToString
             Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Sold_Jewelry_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & client & ",") AndAlso t.Contains("," & description & ",1"))
+            Click(rep.B_Gold_Sales)
+            Assert.Equal({1D, CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", barcode)), 4D}, {CDec(rep.T_Total_Qty.Text), CDec(rep.T_Total_Sales.Text), CDec(rep.T_Total_Gold.Text)})
             rep.CB_With_Images.Checked = True
             rep.B_Sales_Click(Nothing, Nothing)
             Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(30))
