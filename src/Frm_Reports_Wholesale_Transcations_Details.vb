@@ -80,8 +80,8 @@ Select S.Name,SD.Entry_Date,sd.Description,sd.Gold_Factor,sd.Stock_Type,sd.Weigh
             DG.Columns("Total_All_Gold").Visible = False
 
             Try
-                Dim Labor As Integer = 0
-                Dim Gold As Integer = 0
+                Dim Labor As Decimal = 0
+                Dim Gold As Decimal = 0
 
                 For Each row As DataGridViewRow In DG.Rows
                     Labor += Convert.ToDecimal(row.Cells("Total_All_Labor").Value)
@@ -130,8 +130,8 @@ Select C.Name,SD.Entry_Date,sd.Description,sd.Gold_Factor,sd.Stock_Type,sd.Weigh
 
 
             Try
-                Dim Labor As Integer = 0
-                Dim Gold As Integer = 0
+                Dim Labor As Decimal = 0
+                Dim Gold As Decimal = 0
 
                 For Each row As DataGridViewRow In DG.Rows
                     Labor += Convert.ToDecimal(row.Cells("Total_All_Labor").Value)

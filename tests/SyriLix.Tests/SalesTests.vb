@@ -892,7 +892,7 @@ Public Class SalesTests
 
     ''' <summary>
     ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own line and
-    ''' labour total and reprints.
+    ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995.
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transactions_report_reprints_each_transaction()
@@ -922,6 +922,14 @@ Public Class SalesTests
             Next
             Assert.Equal({50D, 100D}, rows.Select(Function(r) CDec(r.Cells("Total_Labor").Value)).OrderBy(Function(x) x))
             rep.Close()
+            ' WholeSale > Report All Transactions totals the two: 150 in labour and 22.62 g of 995 (7.54 + 15.08).
+            Dim all As Frm_Reports_Wholesale_Transcations_Details = Forms.Frm_Reports_Wholesale_Transcations_Details
+            NoErrors(Sub() all.Show())
+            all.T_Client.Text = client
+            all.RB_Clients.Checked = True
+            NoErrors(Sub() all.B_Load_Report.PerformClick())
+            Assert.Equal({150D, 22.62D}, {CDec(all.T_Total_Operation_Labor.Text), CDec(all.T_Total_Operation_Gold.Text)})
+            all.Close()
         End Using
     End Sub
 
