@@ -103,7 +103,7 @@ Partial Public Class Frm_Operations_Special_Order
     ''' </summary>
     Public Sub Update_Product()
         Load_Product_Details()
-        sql = "Update Special_Order set Ref_Number=@Ref_Number, Product=@Product, Qty=@Qty, Description=@Description, Status=@Status, Estimated_Weight=@Estimated_Weight, Estimated_Selling_Price=@Estimated_Selling_Price, Total_USD=@Total_USD, Total_Gold=@Total_Gold, Total_Cost_USD=@Total_Cost_USD, Total_Cost_Gold=@Total_Cost_Gold where ID=@ID"
+        sql = "Update Special_Order set Ref_Number=@Ref_Number, Product=@Product, Qty=@Qty, Description=@Description, Status=@Status, Estimated_Weight=@Estimated_Weight, Estimated_Selling_Price=@Estimated_Selling_Price, Total_USD=@Total_USD, Total_Gold=@Total_Gold, Total_Cost_USD=@Total_Cost_USD, Total_Cost_Gold=@Total_Cost_Gold, Total_USD_Only=@Total_USD_Only, T_G_18K=@T_G_18K, T_G_24K=@T_G_24K, T_G_Labor=@T_G_Labor, T_G_Total=@T_G_Total, T_D_CT=@T_D_CT, T_D_Price=@T_D_Price, T_D_Stones=@T_D_Stones, T_D_Setting=@T_D_Setting, T_D_Total=@T_D_Total, T_BD_CT=@T_BD_CT, T_BD_Price=@T_BD_Price, T_BD_Stones=@T_BD_Stones, T_BD_Setting=@T_BD_Setting, T_BD_Total=@T_BD_Total, T_CS_CT=@T_CS_CT, T_CS_Price=@T_CS_Price, T_CS_Stones=@T_CS_Stone, T_CS_Setting=@T_CS_Setting, T_CS_Total=@T_CS_Total, T_O_Pearl=@T_O_Pearl, T_O_Matrix=@T_O_Matrix, T_O_Other1=@T_O_Other1, T_O_Other2=@T_O_Other2 where ID=@ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Ref_Number", T_Ref_Number.Text)
         cmd.Parameters.AddWithValue("@Product", CB_Product.Text)
@@ -116,6 +116,11 @@ Partial Public Class Frm_Operations_Special_Order
         cmd.Parameters.AddWithValue("@Total_Gold", If(RB_USD.Checked, "0", T_Total_Gold.Text))
         cmd.Parameters.AddWithValue("@Total_Cost_USD", T_Total_Cost_USD.Text)
         cmd.Parameters.AddWithValue("@Total_Cost_Gold", T_Total_Cost_Gold.Text)
+        ' The special orders report reads the order's line totals and its USD-only total from here.
+        cmd.Parameters.AddWithValue("@Total_USD_Only", T_Total_USD_Only.Text)
+        For Each t As TextBox In {T_T_G_18K, T_T_G_24K, T_T_G_Labor, T_T_G_Total, T_T_D_CT, T_T_D_Price, T_T_D_Stones, T_T_D_Setting, T_T_D_Total, T_T_BD_CT, T_T_BD_Price, T_T_BD_Stones, T_T_BD_Setting, T_T_BD_Total, T_T_CS_CT, T_T_CS_Price, T_T_CS_Stone, T_T_CS_Setting, T_T_CS_Total, T_T_O_Pearl, T_T_O_Matrix, T_T_O_Other1, T_T_O_Other2}
+            cmd.Parameters.AddWithValue("@" & t.Name.Substring(2), t.Text)
+        Next
         cmd.Parameters.AddWithValue("@ID", If(P_ID, ""))
         con.Open()
         cmd.ExecuteNonQuery()

@@ -832,7 +832,8 @@ Public Class OrdersTests
     ''' <summary>
     ''' J40 rule: the pearl line's supplier charge moves the supplier's balance; saving a special order Finished charges
     ''' the client the order's total (USD and gold, the default, or USD Only: the USD-only total follows the lines) on a
-    ''' statement line, and shows the invoice that fits its lines (pearl: the "other" layout) with the client.
+    ''' statement line, and shows the invoice that fits its lines (pearl: the "other" layout) with the client; the special
+    ''' orders report lists it with its line totals.
     ''' </summary>
     <Theory, InlineData(False), InlineData(True)>
     Public Sub J40_special_order_finished_charges_the_client_and_shows_the_invoice(usdOnly As Boolean)
@@ -860,6 +861,22 @@ Public Class OrdersTests
             invoice.Close()
             Assert.Equal({"Are you sure you want to Update the Special_Order Entry ?", "Special Order successfully Updated"}, d.Shown)
             so.Close()
+            ' The special orders report finds the client's finished order and totals its pearl line (an order without a
+            ' picture shows the shop's Empty.bmp from the special orders folder).
+            Dim folder As String = Configuration.ConfigurationManager.AppSettings("Special_Order_Directory")
+            If Not File.Exists(folder & "Empty.bmp") Then
+                Using empty As New Drawing.Bitmap(1, 1)
+                    empty.Save(folder & "Empty.bmp")
+                End Using
+            End If
+            Dim report As Frm_Reports_Special_Orders = Forms.Frm_Reports_Special_Orders
+            report.Show()
+            Click(report.Bp_Load_Client)
+            PickInLookUp(client)
+            Click(report.B_Search)
+            Assert.Equal(ref, report.DG.Rows(0).Cells("Ref_Number").Value.ToString)
+            Assert.Equal({300D, 300D}, {CDec(report.T_T_O_Pearl.Text), CDec(report.T_Total_USD.Text)})
+            report.Close()
         End Using
     End Sub
 End Class
