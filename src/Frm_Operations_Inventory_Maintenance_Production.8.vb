@@ -480,7 +480,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             If DG("Inventory_Type", DG.SelectedRows(0).Index).Value.ToString = "Production" Then
                 ' Production items whose id is at or below Migrated_INV_ID, when Migrated is "1",
                 ' are shown in the normal layout. They are not recalculated.
-                If Migrated = "1" And CInt(Inv_Id) <= CInt(Migrated_INV_ID) Then
+                If Migrated = "1" AndAlso CInt(Inv_Id) <= CInt(Migrated_INV_ID) Then
 
                     B_Revoke.Visible = False
                     P_Normal.Visible = True
