@@ -299,6 +299,8 @@ and Entry_DATE between @DateFrom and @DateTo "
             Loop Until i = DG.Rows.Count - 1
         Catch
         End Try
+        T_Total_Balance.Text = CDbl(T_Total_Debit.Text) - CDbl(T_Total_Credit.Text)
+        T_Total_Balance.Text = Format(T_Total_Balance.Text, "Standard")
         T_Account.Text = Format(T_Account.Text, "Standard")
 
         ' Gold balance is debit minus credit in grams, e.g. 250 debit and 100 credit give 150.

@@ -585,6 +585,29 @@ Public Class FinanceTests
         Assert.Equal({1300D, 1200D}, earnings.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' J46: a supplier's statement (menu look-up) after money adjustments of 200 credit and 50 debit: Search totals the debits,
+    ''' the credits and their balance (the balance stayed 0, though the 18K search and the A4 print's header show it).
+    ''' </summary>
+    <Fact>
+    Public Sub Supplier_statement_search_totals_the_money_balance()
+        Login()
+        Dim name As String = Unique("ST SUPP")
+        Dim id As String = NewSupplier(name)
+        Table("insert into Supplier_Statement (Entry_Date, Debit_Dollar, Credit_Dollar, Balance_Before_Dollar, Balance_After_Dollar, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Reference, S_ID, R_ID) values (@p1, 0, 200, 0, 200, 0, 0, 0, 0, 'Adjustment', @p0, 1), (@p1, 50, 0, 200, 150, 0, 0, 0, 0, 'Adjustment', @p0, 2)", id, Now)
+        Using d As New Dialogs
+            Forms.Frm_LookUp.Receiver = "Supplier Statement"
+            Forms.Frm_LookUp.Show()
+            Dialogs.Pump()
+            PickInLookUp(name)
+            Dim st As Frm_Accounts_Supplier_Statement = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Statement).Single()
+            Click(st.B_Search)
+            Dim totals As Decimal() = {CDec(st.T_Total_Debit.Text), CDec(st.T_Total_Credit.Text), CDec(st.T_Total_Balance.Text)}
+            st.Close()
+            Assert.Equal({50D, 200D, -150D}, totals)
+        End Using
+    End Sub
+
     ''' <summary>Opens Setup Funds as its menu item does, on its summary page.</summary>
     Private Shared Function OpenFunds() As Frm_Setup_Funds
         Dim funds As New Frm_Setup_Funds
