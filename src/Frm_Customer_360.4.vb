@@ -396,7 +396,7 @@ GROUP BY
         If C_ID <> "" Then
             sql = " select  ID,ID,Name ,Account_balance,mobile,email,address,Remarks,Fidelity_Discount,code,Groups,Mof, Block_Client,Reference,BDAY_FLAG,DOB,Ring_Size,Account_balance_Gold,
                 Image_File_name,Image_File_Directory,country ,Skip_Bill
-                ,Instagram, Town, State, PostCode     ,Wholesaler           
+                ,Instagram, Town, State, PostCode     ,Wholesaler, Warehouse           
                 from Clients where ID = @C_ID "
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@C_ID", C_ID)
@@ -439,6 +439,7 @@ GROUP BY
             Frm_Accounts_Client_New.T_Discount.Text = DG_TEMP.Item(8, 0).Value.ToString()
             Frm_Accounts_Client_New.T_Code.Text = DG_TEMP.Item(9, 0).Value.ToString()
             Frm_Accounts_Client_New.CB_Group.Text = DG_TEMP.Item(10, 0).Value.ToString()
+            Frm_Accounts_Client_New.CB_Warehouse.Text = DG_TEMP.Item("Warehouse", 0).Value.ToString()
             Frm_Accounts_Client_New.T_MOF.Text = DG_TEMP.Item(11, 0).Value.ToString()
             If DG_TEMP.Item(12, 0).Value.ToString.Trim = "1" Then
                 Frm_Accounts_Client_New.CB_Block_Client.Checked = True

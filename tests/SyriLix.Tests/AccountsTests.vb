@@ -105,6 +105,13 @@ Public Class AccountsTests
                 Assert.IsType(Of DataGridViewImageColumn)(c360.DG.Columns("Image_DB"))
             Next
             Assert.Equal(barcode, c360.DG.Item("Barcode", 0).Value.ToString)
+            ' Update Client Details (radial menu) opens the client's profile with its warehouse, so an update is saved.
+            d.Answer = DialogResult.Yes
+            GetType(Frm_Customer_360).GetMethod("BB_Updae_Client_Details_ItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c360, {Nothing, Nothing})
+            Dim profile As Frm_Accounts_Client_New = Application.OpenForms.OfType(Of Frm_Accounts_Client_New).Single(Function(f) f.Visible)
+            profile.T_Remarks.Text = "Updated from 360"
+            profile.B_Update1.PerformClick()
+            Assert.Equal("Updated from 360", Session.Scalar("select Remarks from Clients where Name=@p0", name))
             c360.Dispose()
             lookup.Dispose()
             admin = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
