@@ -32,7 +32,7 @@ Public Class Frm_Setup_Revenue_Share_Listing
 
             Dim main_DG As String
 
-            main_DG = DG.Item(0, 0).Value.ToString
+            main_DG = DG.Item(1, 0).Value.ToString
             ' The count is not filtered on delete_flag, so a soft-deleted name still blocks adding
             ' it again.
             If main_DG = "1" Then

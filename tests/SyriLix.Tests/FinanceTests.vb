@@ -608,6 +608,29 @@ Public Class FinanceTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J52: Setup Revenue Share Listing keeps a name once: a second Add of the same name is refused (the count was read from
+    ''' the grid's button column, so the name was saved twice and the total percentage counted it twice).
+    ''' </summary>
+    <Fact>
+    Public Sub Revenue_share_listing_keeps_a_name_once()
+        Login()
+        Dim name As String = Unique("SHARE")
+        Using d As New Dialogs
+            Dim rs As Frm_Setup_Revenue_Share_Listing = Forms.Frm_Setup_Revenue_Share_Listing
+            rs.Show()
+            Dialogs.Pump()
+            For i As Integer = 1 To 2
+                rs.T_Name.Text = name
+                rs.T_Percentage.Text = "10"
+                Click(rs.B_Add)
+            Next
+            rs.Close()
+            Assert.Equal({"Entry successfully Saved", "Name Already Exists!"}, d.Shown.ToArray())
+        End Using
+        Assert.Equal(1, CInt(Scalar("select count(*) from Setup_Revenue_Share_Listing where Name=@p0", name)))
+    End Sub
+
     ''' <summary>Opens Setup Funds as its menu item does, on its summary page.</summary>
     Private Shared Function OpenFunds() As Frm_Setup_Funds
         Dim funds As New Frm_Setup_Funds
