@@ -185,7 +185,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                     ' When Migrated is "True", items with IDs up to Migrated_INV_ID are shown as
                     ' normal. CInt fails on a non-numeric ID, and the outer Catch then skips the
                     ' rest of this block.
-                    If Migrated = "True" And CInt(Inv_Id) <= CInt(Migrated_INV_ID) Then
+                    If Migrated = "True" AndAlso CInt(Inv_Id) <= CInt(Migrated_INV_ID) Then
                         B_Revoke.Visible = False
                         P_Normal.Visible = True
                         P_Production.Visible = False
