@@ -449,8 +449,8 @@ Public Class Frm_Operations_Expenses_New
                     ' Index 2 is account_balance, following the column order of the select above.
                     Frm_Accounts_Other_Payment.T_Account_USD.Text = DG_Temp.Item(2, 0).Value.ToString
                     Frm_Accounts_Other_Payment.MOF = DG_Temp.Item(3, 0).Value.ToString
-                    Frm_Accounts_Other_Payment.Mobile = DG_Temp.Item(4, 0).Value.ToString
-                    Frm_Accounts_Other_Payment.Address = DG_Temp.Item(5, 0).Value.ToString
+                    Frm_Accounts_Other_Payment.Mobile = DG_Temp.Item(5, 0).Value.ToString
+                    Frm_Accounts_Other_Payment.Address = DG_Temp.Item(7, 0).Value.ToString
                     Frm_Accounts_Other_Payment.RECEIVER = "NEW"
                     Frm_Accounts_Other_Payment.Type = Type
                     Frm_Accounts_Other_Payment.BringToFront()
@@ -486,8 +486,8 @@ Public Class Frm_Operations_Expenses_New
                 Frm_Accounts_Other_Payment.T_NAME.Text = T_Name.Text
                 Frm_Accounts_Other_Payment.T_Account_USD.Text = DG_Temp.Item(2, 0).Value.ToString
                 Frm_Accounts_Other_Payment.MOF = DG_Temp.Item(3, 0).Value.ToString
-                Frm_Accounts_Other_Payment.Mobile = DG_Temp.Item(4, 0).Value.ToString
-                Frm_Accounts_Other_Payment.Address = DG_Temp.Item(5, 0).Value.ToString
+                Frm_Accounts_Other_Payment.Mobile = DG_Temp.Item(5, 0).Value.ToString
+                Frm_Accounts_Other_Payment.Address = DG_Temp.Item(7, 0).Value.ToString
                 Frm_Accounts_Other_Payment.RECEIVER = "NEW"
                 Frm_Accounts_Other_Payment.Type = Type
                 Frm_Accounts_Other_Payment.Show()

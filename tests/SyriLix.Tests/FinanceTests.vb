@@ -631,6 +631,37 @@ Public Class FinanceTests
         Assert.Equal(1, CInt(Scalar("select count(*) from Setup_Revenue_Share_Listing where Name=@p0", name)))
     End Sub
 
+    ''' <summary>
+    ''' J48: an expense saved with Settle Payment opens the account's payment voucher; its A4 print carries the account's mobile
+    ''' and address (the voucher was handed the phone as mobile and the mobile as address, two columns off).
+    ''' </summary>
+    <Fact>
+    Public Sub Expense_settled_prints_the_accounts_mobile_and_address()
+        Login()
+        Dim name As String = Unique("SETTLE ACC")
+        Table("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency, Phone, Mobile, Email, Address) values (@p0, '0', '0', 'USD', '01222333', '70444555', 'a@x.example', 'HAMRA STREET')", name)
+        Using d As New Dialogs
+            Forms.Frm_Main.NewExpensesEntryToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(name)
+            Dim ex As Frm_Operations_Expenses_New = Application.OpenForms.OfType(Of Frm_Operations_Expenses_New).Single()
+            ex.CB_Expense_Type.Text = "Payroll"
+            ex.T_AMOUNT_USD.Text = "40"
+            ex.CB_Settle_Payment.Checked = True
+            Click(ex.B_Save)
+            Dim pv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = True
+            pv.RB_Cash.Checked = True
+            pv.T_AMOUNT_usd.Text = "40"
+            Click(pv.B_Add)
+            Click(pv.B_Save_Close)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Print_Account_PV_A4_Dynamic OrElse TypeOf x Is Frm_Print_Account_PV_A4).ToList() : f.Close() : Next
+        End Using
+        Dim printed As DataRow = Table("select Phone, Address from Z_Receipt_Manager where Name=@p0", name).Rows(0)
+        Assert.Equal({"70444555", "HAMRA STREET"}, {printed("Phone").ToString, printed("Address").ToString})
+    End Sub
+
     ''' <summary>Opens Setup Funds as its menu item does, on its summary page.</summary>
     Private Shared Function OpenFunds() As Frm_Setup_Funds
         Dim funds As New Frm_Setup_Funds
