@@ -186,7 +186,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 DG.Enabled = False
                 ' Grid column positions are fixed: 2 file name, 4 order-line ID, 5 barcode, 6
                 ' weight, 10 quantity, 23 item type and 24 existing-item flag.
-                File_Name = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                File_Name = Convert.ToString(DG.Item(2, DG.SelectedRows(0).Index).Value)
 
 
                 Try
