@@ -230,7 +230,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             If Response = vbYes Then    ' User chose Yes.
                 ' Column 2 holds the file name used by the image deletion below. Column 4 holds
                 ' the purchase order detail ID.
-                File_Name = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                File_Name = Convert.ToString(DG.Item(2, DG.SelectedRows(0).Index).Value)
                 Try
                     If con.State = ConnectionState.Closed Then
                         con.Open()
