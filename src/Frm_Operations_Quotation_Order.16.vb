@@ -372,7 +372,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
 
         ' The button caption is localized, so every translation of "Proceed" is accepted. Any
         ' caption other than these or "Validate" does nothing.
-        If {"Proceed", "تابع", "Continuer", "Continuar", "Procedi", "Melanjutkan"}.Contains(B_Proceed.Text) Then
+        If {"Proceed", "تابع", "Continuer", "Continuar", "Procedi", "Melanjutkan"}.Contains(B_Proceed.Text, StringComparer.OrdinalIgnoreCase) Then
             ' Either per-gram setting at "1" routes to the per-gram sale, which needs a price per
             ' gram.
             If (Frm_Main.Sales_Gold_Set_Labor_Per_Gram.Trim = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All = "1") Then

@@ -367,7 +367,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
             Exit Sub
         End If
         ' Matches the button caption in each supported language.
-        If {"Proceed", "تابع", "Continuer", "Continuar", "Procedi", "Melanjutkan"}.Contains(B_Proceed.Text) Then
+        If {"Proceed", "تابع", "Continuer", "Continuar", "Procedi", "Melanjutkan"}.Contains(B_Proceed.Text, StringComparer.OrdinalIgnoreCase) Then
             If Frm_Main.Sales_Gold_Set_Labor_Per_Gram.Trim = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All = "1" Then
                 If T_SELLING_PRICE_PER_GRAM.Text = "" Then
                     Cls_Other_Functions.LocalizedMsgBox("Selling Price Per Gram is mandatory!")

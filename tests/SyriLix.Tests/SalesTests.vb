@@ -171,6 +171,46 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J26, J28: bulk gold sold by weight: in Sales New and in New Quotation, just opened (the Proceed button still shows
+    ''' its designer caption), 5 g of a 20 g bulk item weighed in and proceeded make a line of 5 g; the sale takes the 5 g
+    ''' out of the stock, the quotation leaves it.
+    ''' </summary>
+    <Fact>
+    Public Sub Bulk_gold_is_sold_and_quoted_by_weight()
+        Login()
+        Dim client As String = Unique("BULK CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim bulk As String = Intake(d, "20")
+            Scalar("update Inventory set G_Item_Type='Bulk' where Barcode=@p0", bulk)
+            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+            so.Receiver = "New Order"
+            so.Show()
+            so.BP_Load_Client.PerformClick()
+            PickInLookUp(client)
+            AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), bulk)
+            so.T_Weight.Text = "5"
+            NoErrors(Sub() Click(so.B_Proceed))
+            Assert.Equal(5D, CDec(Scalar("select Weight_Gold from Order_Details where Barcode=@p0 and Delete_Flag='0'", bulk)))
+            Assert.Equal(15D, CDec(Scalar("select G_Weight_Gold from Inventory where Barcode=@p0", bulk)))
+            NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+            qo.Receiver = "New Order"
+            qo.Show()
+            PickInLookUp(client)
+            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), bulk)
+            qo.T_Weight.Text = "5"
+            NoErrors(Sub() Click(qo.B_Proceed))
+            Assert.Equal(5D, CDec(Scalar("select Weight_Gold from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", bulk)))
+            Assert.Equal(15D, CDec(Scalar("select G_Weight_Gold from Inventory where Barcode=@p0", bulk)))
+            NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_") OrElse TypeOf x Is Frm_Accounts_Client_Receipt_Voucher).ToList()
+                f.Close()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J26 Print Certificate: a line of a sale picked, with its price included and appraised at 999, stages the line's
     ''' certificate (its barcode, the client and the price statement) and opens the certificate print.
     ''' </summary>
