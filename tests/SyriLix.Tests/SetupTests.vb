@@ -29,6 +29,48 @@ Public Class SetupTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J09 brand (Inventory Attributes>Brand): an added brand is offered by stock maintenance; renamed, the stock
+    ''' items that carry it are renamed with it; deleted, it leaves that list and the setup grid.
+    ''' </summary>
+    <Fact>
+    Public Sub J09_brand_renamed_on_its_stock_and_deleted_from_the_stock_lists()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim brand As Frm_Setup_Brand = MainWindow.Opened(Sub() main.BrandToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Brand).Single()
+            Dim name As String = Session.Unique("T1BR")
+            Dim stockBrands As Func(Of List(Of String)) = Function()
+                                                               Dim maint As New Frm_Operations_Inventory_Maintenance_Gold
+                                                               StockSteps.OpenForm(maint)
+                                                               Dim items = maint.CB_Brand.Items.Cast(Of Object).Select(Function(i) i.ToString).ToList()
+                                                               maint.Dispose()
+                                                               Return items
+                                                           End Function
+            Dim pick As Action(Of String) = Sub(value)
+                                                Dim row As Integer = brand.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells("Brand").Value, "").ToString = value).Index
+                                                brand.DG.ClearSelection()
+                                                brand.DG.Rows(row).Selected = True
+                                                StockSteps.Raise(brand, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row))
+                                            End Sub
+            brand.T_Brand.Text = name
+            brand.B_Add.PerformClick()
+            Assert.Contains(name, stockBrands())
+            Session.Table("insert into Inventory (Barcode, Brand, Delete_Flag) values (@p0, @p1, '0')", name, name)
+            pick(name)
+            Assert.Equal(name, brand.T_Brand.Text)
+            brand.T_Brand.Text = name & "N"
+            brand.B_Update.PerformClick()
+            Assert.Equal(name & "N", Session.Scalar("select Brand from Inventory where Barcode=@p0", name))
+            pick(name & "N")
+            brand.B_Delete.PerformClick()
+            Assert.DoesNotContain(brand.DG.Rows.Cast(Of DataGridViewRow), Function(r) If(r.Cells("Brand").Value, "").ToString.StartsWith(name))
+            Assert.DoesNotContain(name & "N", stockBrands())
+            Session.Table("delete from Inventory where Barcode=@p0", name)
+            brand.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub J10_tax_exchange_rate_is_saved_and_an_overlapping_one_refused()
         Using d As New Dialogs
