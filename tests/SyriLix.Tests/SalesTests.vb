@@ -194,6 +194,9 @@ Public Class SalesTests
             Assert.Equal(5D, CDec(Scalar("select Weight_Gold from Order_Details where Barcode=@p0 and Delete_Flag='0'", bulk)))
             Assert.Equal(15D, CDec(Scalar("select G_Weight_Gold from Inventory where Barcode=@p0", bulk)))
             NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                f.Close() ' the voucher the sale opened (an open one stops the quotation's close)
+            Next
             Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
             qo.Receiver = "New Order"
             qo.Show()
@@ -204,7 +207,8 @@ Public Class SalesTests
             Assert.Equal(5D, CDec(Scalar("select Weight_Gold from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", bulk)))
             Assert.Equal(15D, CDec(Scalar("select G_Weight_Gold from Inventory where Barcode=@p0", bulk)))
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_") OrElse TypeOf x Is Frm_Accounts_Client_Receipt_Voucher).ToList()
+            Assert.False(qo.Visible, String.Join("|", d.Shown))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
                 f.Close()
             Next
         End Using
