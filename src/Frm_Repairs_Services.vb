@@ -265,7 +265,7 @@ and sd5.id=c5 and sd6.id=c6 " &
                     adp.SelectCommand.ExecuteNonQuery()
                     adp.Fill(dt2)
                     con.Close()
-                    Frm_Operations_Repair_Order.CB_Supplier.Text = dt2.Rows(0)("Name").ToString
+                    Frm_Operations_Repair_Order.T_Supplier_Name.Text = dt2.Rows(0)("Name").ToString
                     Frm_Operations_Repair_Order.S_ID = S_ID
                     Frm_Operations_Repair_Order.Override_Supplier_Mapping = "1"
 

@@ -689,15 +689,19 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37 rules: an order can't be created without a client (nothing stored), and an order with a pending line can't
-    ''' be saved Finished (refused, status stays Pending); it is found by the client's name with pictures in the database.
+    ''' J37 rules: an order can't be created without a client (nothing stored); a service picked on the repairs services
+    ''' menu (double-click on TYPE OF SERVICE) fills the line with its price and shows its supplier on the line, not in
+    ''' the order list's supplier filter; an order with a pending line can't be saved Finished (refused, status stays
+    ''' Pending); it is found by the client's name with pictures in the database.
     ''' </summary>
     <Fact>
     Public Sub J37_repair_order_refuses_no_client_and_finishing_with_a_pending_line()
         Login()
         Dim client As String = Unique("RO2 CLIENT"), supplier As String = Unique("RO2 SUPP")
         Dim cid As String = NewClient(client, "0")
-        NewSupplier(supplier)
+        Dim sid As String = NewSupplier(supplier), service As String = Unique("CLEAN")
+        Dim did As Object = Scalar("insert into Setup_Description_Repairs (S_ID, Description, Cost_Price, Selling_Price, Delete_Flag) values (@p0, @p1, 4, 12, '0'); select scope_identity()", sid, service)
+        Table("update da_fast_sales_Repairs set C1=@p0, C2=@p0, C3=@p0, C4=@p0, C5=@p0, C6=@p0 where Type='1' and Row=1", did)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
             ro.Show()
@@ -712,12 +716,17 @@ Public Class OrdersTests
             PickInLookUp(client)
             Click(ro.B_Create_Product)
             Dim pid As String = Scalar("select ID from Product where Client_Id=@p0", cid).ToString
-            ro.CB_Type_Of_Service.Text = "Polish"
-            Click(ro.BP_Select)
-            PickInLookUp(supplier)
+            Raise(ro, "Label17_DoubleClick")
+            Dim menu As Frm_Repairs_Services = Application.OpenForms.OfType(Of Frm_Repairs_Services).Single()
+            menu.DG_Menu.CurrentCell = menu.DG_Menu(0, 0)
+            Raise(menu, "DG_FAST_HEADER_CellClick1", New DataGridViewCellEventArgs(0, 0))
+            menu.DG.CurrentCell = menu.DG(0, 0)
+            Raise(menu, "DG1_CellClick", New DataGridViewCellEventArgs(0, 0))
+            Assert.Equal({service, "12.00", supplier, ""}, {ro.CB_Type_Of_Service.Text, ro.T_Item_Selling_Price_USD.Text, ro.T_Supplier_Name.Text, ro.CB_Supplier.Text})
             ro.CB_Product.Text = "Chain"
             ro.T_Description.Text = "clean"
             Click(ro.Button4)
+            Assert.Equal(sid, Scalar("select S_ID from Product_Details where P_ID=@p0 and Type_Service=@p1", pid, service).ToString)
             ro.T_Cost_Price_Labor.Text = "5"
             Choose(ro.CB_Product_Status, "Finished")
             Click(ro.B_Save_Close)
