@@ -342,6 +342,7 @@ Public Class Frm_Operations_WholeSale3
             Frm_Accounts_Client_Statement_Silver.T_Account.Text = Client_Closing_Balance_USD
             Frm_Accounts_Client_Statement_Silver.T_Account_995.Text = Client_Closing_Balance_Gold
             Frm_Accounts_Client_Statement_Silver.T_Account_Silver.Text = Client_Closing_Balance_Silver
+            Frm_Accounts_Client_Statement_Silver.Show()
         Else
             Frm_Accounts_Client_Statement.T_Client_ID.Text = C_ID
             Frm_Accounts_Client_Statement.T_NAME.Text = T_Name.Text

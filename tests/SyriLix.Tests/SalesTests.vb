@@ -864,7 +864,8 @@ Public Class SalesTests
     ''' <summary>
     ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
     ''' (entered negative), both listed, saved: the transaction holds both lines and its totals, and the client's money and gold balances
-    ''' move by them (30, 7.54), with a statement line.
+    ''' move by them (30, 7.54), with a statement line. Client Statement opens the client's silver statement when silver
+    ''' balances are kept.
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transaction_moves_the_client_balances()
@@ -888,6 +889,17 @@ Public Class SalesTests
             Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
             PickInLookUp(client)
             Assert.Equal(client, ws.T_Name.Text)
+            ' Client Statement, with silver balances kept (Silver_Balance 1), opens the silver statement for the client.
+            Dim silver As String = Forms.Frm_Main.Silver_Balance
+            Forms.Frm_Main.Silver_Balance = "1"
+            Try
+                NoErrors(Sub() ws.Button4.PerformClick())
+            Finally
+                Forms.Frm_Main.Silver_Balance = silver
+            End Try
+            Dim statement As Frm_Accounts_Client_Statement_Silver = Application.OpenForms.OfType(Of Frm_Accounts_Client_Statement_Silver).Single()
+            Assert.Equal(clientId, statement.T_Client_ID.Text)
+            statement.Close()
             ws.T_Labor.Text = "5"
             Assert.Equal(7.54D, CDec(ws.T_Weight_995.Text))
             NoErrors(Sub() ws.B_Add.PerformClick())
