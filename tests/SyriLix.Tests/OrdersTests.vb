@@ -872,12 +872,6 @@ Public Class OrdersTests
             so.Close()
             ' The special orders report finds the client's finished order and totals its pearl line (an order without a
             ' picture shows the shop's Empty.bmp from the special orders folder).
-            Dim folder As String = Configuration.ConfigurationManager.AppSettings("Special_Order_Directory")
-            If Not File.Exists(folder & "Empty.bmp") Then
-                Using empty As New Drawing.Bitmap(1, 1)
-                    empty.Save(folder & "Empty.bmp")
-                End Using
-            End If
             Dim report As Frm_Reports_Special_Orders = Forms.Frm_Reports_Special_Orders
             report.Show()
             Click(report.Bp_Load_Client)

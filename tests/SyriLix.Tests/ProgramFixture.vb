@@ -46,6 +46,8 @@ Public Class ProgramFixture
         For Each png As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Shapes"))
             File.Copy(png, Path.Combine(shapes, Path.GetFileName(png)), True)
         Next
+        ' The special orders folder's shared picture for orders without one.
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.bmp"), "/tmp/syrilix/Empty.bmp", True)
         ' Mono takes the program's Windows paths (C:\Backoffice\...) as file names in the working folder: the gallery's
         ' placeholder picture goes there under that name.
         ' (cp: under MONO_IOMAP, File.Copy would turn the backslashes into folders, which Image.FromFile does not look in).
