@@ -609,6 +609,33 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J46: the client's 995 statement printed A4 stages every line for the print, a gold-only line (no money balance)
+    ''' and a money line of 1,000 and more as the grid shows them (formatted text, as the print's table types them).
+    ''' </summary>
+    <Fact>
+    Public Sub Client_statement_995_prints_gold_only_and_large_money_lines()
+        Login()
+        Dim name As String = Unique("ST995")
+        Dim id As String = NewClient(name, "1500")
+        Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Remarks) values (@p0, @p1, 'Gold', '1', 5, 0, 0, 5, '')", id, Now)
+        Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks) values (@p0, @p1, 'Sale', '2', 1500, 0, 0, 1500, '')", id, Now)
+        Using d As New Dialogs
+            Dim st As Frm_Accounts_Client_Statement_995 = Forms.Frm_Accounts_Client_Statement_995
+            st.T_Client_ID.Text = id
+            st.T_NAME.Text = name
+            st.Show()
+            Dialogs.Pump()
+            Click(st.B_Search)
+            Click(st.B_Print_A4)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print_Client_Statement")).ToList() : f.Close() : Next
+            st.Close()
+        End Using
+        Dim staged As DataTable = Table("select INV_REC, Balance_After, Balance_After_G from Z_Statement_Details order by INV_REC")
+        Assert.Equal({"GOLD / 1", "SALE / 2"}, staged.Rows.Cast(Of DataRow).Select(Function(r) r("INV_REC").ToString).ToArray())
+        Assert.Equal({"5.00", "1,500.00"}, {staged.Rows(0)("Balance_After_G").ToString, staged.Rows(1)("Balance_After").ToString})
+    End Sub
+
+    ''' <summary>
     ''' J52: Setup Revenue Share Listing keeps a name once: a second Add of the same name is refused (the count was read from
     ''' the grid's button column, so the name was saved twice and the total percentage counted it twice).
     ''' </summary>
