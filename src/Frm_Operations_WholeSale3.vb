@@ -330,7 +330,7 @@ Public Class Frm_Operations_WholeSale3
         Dim Client_Closing_Balance_Gold As String = dt.Rows(0).ItemArray(1)
         Dim Client_Closing_Balance_Silver As String = dt.Rows(0).ItemArray(2)
 
-        If Frm_Main.Client995 = "True" AndAlso Frm_Main.Silver_Balance.Trim <> "1" Then
+        If Frm_Main.Client995 = "1" AndAlso Frm_Main.Silver_Balance.Trim <> "1" Then
             Frm_Accounts_Client_Statement_995.T_Client_ID.Text = C_ID
             Frm_Accounts_Client_Statement_995.T_NAME.Text = T_Name.Text
             Frm_Accounts_Client_Statement_995.T_Account.Text = Client_Closing_Balance_USD

@@ -864,8 +864,8 @@ Public Class SalesTests
     ''' <summary>
     ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
     ''' (entered negative), both listed, saved: the transaction holds both lines and its totals, and the client's money and gold balances
-    ''' move by them (30, 7.54), with a statement line. Client Statement opens the client's silver statement when silver
-    ''' balances are kept.
+    ''' move by them (30, 7.54), with a statement line. Client Statement opens the client's 995 statement when 995
+    ''' balances are kept, its silver statement when silver balances are.
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transaction_moves_the_client_balances()
@@ -889,13 +889,20 @@ Public Class SalesTests
             Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
             PickInLookUp(client)
             Assert.Equal(client, ws.T_Name.Text)
-            ' Client Statement, with silver balances kept (Silver_Balance 1), opens the silver statement for the client.
-            Dim silver As String = Forms.Frm_Main.Silver_Balance
-            Forms.Frm_Main.Silver_Balance = "1"
+            ' Client Statement opens the client's 995 statement when clients keep 995 balances (Client995 1, as the settings
+            ' save it), and the silver one when silver balances are kept (Silver_Balance 1).
+            Dim kept As String() = {Forms.Frm_Main.Client995, Forms.Frm_Main.Silver_Balance}
             Try
+                Forms.Frm_Main.Client995 = "1"
+                NoErrors(Sub() ws.Button4.PerformClick())
+                Dim statement995 As Frm_Accounts_Client_Statement_995 = Application.OpenForms.OfType(Of Frm_Accounts_Client_Statement_995).Single()
+                Assert.Equal(clientId, statement995.T_Client_ID.Text)
+                statement995.Close()
+                Forms.Frm_Main.Silver_Balance = "1"
                 NoErrors(Sub() ws.Button4.PerformClick())
             Finally
-                Forms.Frm_Main.Silver_Balance = silver
+                Forms.Frm_Main.Client995 = kept(0)
+                Forms.Frm_Main.Silver_Balance = kept(1)
             End Try
             Dim statement As Frm_Accounts_Client_Statement_Silver = Application.OpenForms.OfType(Of Frm_Accounts_Client_Statement_Silver).Single()
             Assert.Equal(clientId, statement.T_Client_ID.Text)
