@@ -63,8 +63,8 @@ Partial Public Class Frm_Operations_Consignment_Order
             CB_Split_Charges.Visible = True
         End If
 
-        ' Only the exact text "True", after trimming, turns automatic SMS on.
-        If Frm_Main.Send_SMS_Auto.Trim = "True" Then
+        ' Automatic SMS is on when the setting is "1", as the settings forms save it.
+        If Frm_Main.Send_SMS_Auto.Trim = "1" Then
             CB_Send_SMS.Checked = True
         Else
             CB_Send_SMS.Checked = False

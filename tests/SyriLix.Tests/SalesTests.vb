@@ -517,7 +517,7 @@ Public Class SalesTests
     ''' <summary>
     ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
     ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
-    ''' item's barcode and opens it with both lines and its total.
+    ''' item's barcode and opens it with both lines and its total. With SMS sent automatically the order opens with Send SMS ticked.
     ''' </summary>
     <Fact>
     Public Sub Consignment_takes_the_item_out_and_is_listed()
@@ -531,7 +531,16 @@ Public Class SalesTests
             d.Shown.Clear()
             Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
             co.Receiver = "New Order"
-            NoErrors(Sub() co.Show())
+            ' With SMS sent automatically (Send_SMS_Auto 1, as the settings save it) the order opens with Send SMS ticked.
+            Dim sms As String = Forms.Frm_Main.Send_SMS_Auto
+            Forms.Frm_Main.Send_SMS_Auto = "1"
+            Try
+                NoErrors(Sub() co.Show())
+            Finally
+                Forms.Frm_Main.Send_SMS_Auto = sms
+            End Try
+            Assert.True(co.CB_Send_SMS.Checked)
+            co.CB_Send_SMS.Checked = False
             Forms.Frm_LookUp.T_LookUp.Text = client
             Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
             PickInLookUp(client)
