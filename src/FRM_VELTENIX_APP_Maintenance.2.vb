@@ -24,8 +24,6 @@ Partial Class Frm_VELTENIX_APP_Maintenance
         If Frm_Main.Sales_Simulation.Trim = "1" Then TG_Sales_Simulation.Checked = True Else TG_Sales_Simulation.Checked = False
         T_Application_Version.Text = $"Version {My.Application.Info.Version.ToString}"
         Load_HF()
-        ' The same Sales_SMS_Template value also fills T_SMS_Sales further down, so both boxes
-        ' start with identical text.
         T_SALES_SMS_TEMPLATE.Text = Frm_Main.Sales_SMS_Template
         ' Numeric settings such as this increase, the flat discount and the ounce uplift are
         ' copied as text. Nothing here parses or range-checks them, so a malformed stored value is
@@ -42,7 +40,7 @@ Partial Class Frm_VELTENIX_APP_Maintenance
         T_Main_Image_Width.Text = Frm_Main.Main_Image_Width
         T_Main_Image_Height.Text = Frm_Main.Main_Image_Height
         T_Name.Text = Frm_Main.Business_Name
-        T_SMS_Sales.Text = Frm_Main.Sales_SMS_Template
+        T_SMS_Sales.Text = Frm_Main.Send_SMS_Sales_Template
         T_Crystal_Reports.Text = Frm_Main.Crystal_Report_Directory
         T_Return.Text = Frm_Main.Barcode_Label_Return
         T_Default_Warehouse.Text = Frm_Main.Default_Warehouse

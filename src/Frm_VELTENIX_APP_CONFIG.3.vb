@@ -242,29 +242,26 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
 
-    ''' <summary>
-    ''' Export_CSV is shared across branches because the update has no WHERE clause.
-    ''' </summary>
     Private Sub B_ExportCSV_Click(sender As Object, e As EventArgs) Handles B_ExportCSV.Click
-        sql = "Update VELTENIX_App_Config 
-            Set Export_CSV=@Value"
+        sql = "Update License 
+            Set Export_CSV_Directory=@Value where counter=@Counter "
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
-        ' The stored value gets one trailing space that Frm_Main.Export_CSV does not get. For
-        ' example, "C:\Exp" is stored as "C:\Exp " but held in memory as "C:\Exp", so the two
-        ' copies differ by that space.
+        ' The stored value gets one trailing space that Frm_Main.Export_CSV_Directory does not get
+        ' (Frm_Main trims it when it reads the setting).
         cmd.Parameters.AddWithValue("@Value", T_Export_CSV.Text & " ")
+        cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        Frm_Main.Export_CSV = T_Export_CSV.Text
+        Frm_Main.Export_CSV_Directory = T_Export_CSV.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
 
 
     ''' <summary>
-    ''' User_Directory is per branch, stored in the License row picked by Frm_Main.Counter.
-    ''' Special_Order, Sync_Directory and Client_Image_Directory, by contrast, go to the shared
-    ''' VELTENIX_App_Config.
+    ''' User_Directory is per branch, stored in the License row picked by Frm_Main.Counter, like the
+    ''' Special_Order_Directory. Sync_Directory and Client_Image_Directory, by contrast, go to the
+    ''' shared VELTENIX_App_Config.
     ''' </summary>
     Private Sub B_User_Directory_Click(sender As Object, e As EventArgs) Handles B_User_Directory.Click
         sql = "Update License 
@@ -281,14 +278,15 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
 
     Private Sub B_Special_Order_Click(sender As Object, e As EventArgs) Handles B_Special_Order.Click
-        sql = "Update VELTENIX_App_Config 
-            Set Special_Order=@Value  "
+        sql = "Update License 
+            Set Special_Order_Directory=@Value  where counter=@Counter "
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Special_Order_Directory.Text)
+        cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        Frm_Main.Special_Order = T_Special_Order_Directory.Text
+        Frm_Main.Special_Order_Directory = T_Special_Order_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
 

@@ -672,18 +672,15 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_ExportCSV_Click(sender As Object, e As EventArgs) Handles B_ExportCSV.Click
-        ' Frm_Main.Export_CSV is also set to "1" or "0" by TG_Export_CSV_Click. That handler
-        ' writes VELTENIX_App_Config.Export_CSV instead of License. The in-memory value is whichever of
-        ' the two handlers ran last.
         sql = "Update License 
-            Set Export_CSV=@Value where counter=@Counter "
+            Set Export_CSV_Directory=@Value where counter=@Counter "
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Export_CSV.Text)
         cmd.Parameters.AddWithValue("@Counter", "" & Frm_Main.Counter)
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        Frm_Main.Export_CSV = T_Export_CSV.Text
+        Frm_Main.Export_CSV_Directory = T_Export_CSV.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -701,18 +698,15 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Special_Order_Click(sender As Object, e As EventArgs) Handles B_Special_Order.Click
-        ' Frm_Main.Special_Order is also set to "1" or "0" by TG_Special_Order_Click. Saving the
-        ' directory here replaces that flag in memory with the directory text, and the toggle
-        ' replaces it back.
         sql = "Update License 
-            Set Special_Order=@Value  where counter=@Counter "
+            Set Special_Order_Directory=@Value  where counter=@Counter "
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Special_Order_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", "" & Frm_Main.Counter)
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        Frm_Main.Special_Order = T_Special_Order_Directory.Text
+        Frm_Main.Special_Order_Directory = T_Special_Order_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
 
