@@ -317,7 +317,7 @@ Partial Public Class Frm_Accounts_Client_New
         Balance = dt.Rows(0).ItemArray(0)
         Balance_995 = dt.Rows(0).ItemArray(1)
         ' Client995 picks the statement form that also shows the gold balance.
-        If Frm_Main.Client995 = "True" Then
+        If Frm_Main.Client995 = "1" Then
             Frm_Accounts_Client_Statement_995.T_Client_ID.Text = T_ID.Text
             Frm_Accounts_Client_Statement_995.T_NAME.Text = T_Name.Text
             Frm_Accounts_Client_Statement_995.T_Account.Text = Balance

@@ -42,6 +42,17 @@ Public Class AccountsTests
             Assert.Equal(name, client.T_Name.Text)
             Assert.True(client.B_Update1.Enabled)
             Assert.False(client.B_Save1.Enabled)
+            ' Statement opens the client's 995 statement when clients keep 995 balances (Client995 1, as the settings save it).
+            Dim kept As String = main.Client995
+            main.Client995 = "1"
+            Try
+                client.Button3.PerformClick()
+            Finally
+                main.Client995 = kept
+            End Try
+            Dim statement As Frm_Accounts_Client_Statement_995 = Application.OpenForms.OfType(Of Frm_Accounts_Client_Statement_995).Single()
+            Assert.Equal(name, statement.T_NAME.Text)
+            statement.Close()
             client.Dispose()
             main.Hide()
         End Using
