@@ -330,14 +330,12 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
     Private Sub TG_Discount_Sales_Enabled_Click(sender As Object, e As EventArgs) Handles TG_Discount_Sales_Enabled.Click
         If TG_Discount_Sales_Enabled.Checked = False Then
-            sql = "Update VELTENIX_App_Config Set Discount_Sales_Enabled='1'"
+            sql = "Update VELTENIX_App_Config Set Set_Discount_Sales_Enabled='1'"
             Result = "Enabled"
-            ' The session field here is named Set_Discount_Sales_Enabled while the column is
-            ' Discount_Sales_Enabled. A rename of either must be matched by hand.
             Frm_Main.Set_Discount_Sales_Enabled = "1"
 
         Else
-            sql = "Update VELTENIX_App_Config Set Discount_Sales_Enabled='0'"
+            sql = "Update VELTENIX_App_Config Set Set_Discount_Sales_Enabled='0'"
             Result = "Disabled"
             Frm_Main.Set_Discount_Sales_Enabled = "0"
 

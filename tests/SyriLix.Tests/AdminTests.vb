@@ -359,4 +359,30 @@ Public Class AdminTests
             End Try
         End Using
     End Sub
+    ''' <summary>
+    ''' J04/J05: switches flipped in the configuration form and in the support toolbox are on again after the next login
+    ''' (they are saved where Frm_Main reads them), and off again once flipped back.
+    ''' </summary>
+    <Fact>
+    Public Sub J04_J05_switches_flipped_are_shown_again_after_login()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
+            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled"})}
+                Dim was As New List(Of Boolean)
+                For Each round In {1, 2, 3}
+                    main = MainWindow.Login("SUPPORT", "support")
+                    Dim item As ToolStripMenuItem = main.MI_Maintenance.DropDownItems.OfType(Of ToolStripMenuItem).Single(Function(i) i.Name = c.Item1)
+                    Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
+                    For k = 0 To c.Item2.Length - 1
+                        Dim t As Toggle = DirectCast(form.Controls.Find(c.Item2(k), True).Single(), Toggle)
+                        If round = 1 Then was.Add(t.Checked) Else Assert.True(t.Checked = (was(k) Xor round = 2), c.Item2(k))
+                        If round < 3 Then MainWindow.Click_Toggle(t)
+                    Next
+                    form.Dispose()
+                Next
+            Next
+            main.Hide()
+        End Using
+    End Sub
 End Class
