@@ -636,11 +636,11 @@ set Image_DB2=cast(Image_DB as varbinary(max)) where ID = @ID "
     Private Sub TG_Print_Receipt_Click(sender As Object, e As EventArgs) Handles TG_Print_Receipt.Click
 
         If TG_Print_Receipt.Checked = False Then
-            sql = "Update VELTENIX_App_Config Set Print_Receipt_Voucher='1'"
+            sql = "Update License Set Print_Receipt_Voucher='1'"
             Result = "Enabled"
             My.Forms.Frm_Main.Print_Receipt_Voucher = "1"
         Else
-            sql = "Update VELTENIX_App_Config Set Print_Receipt_Voucher='0'"
+            sql = "Update License Set Print_Receipt_Voucher='0'"
             Result = "Disabled"
             My.Forms.Frm_Main.Print_Receipt_Voucher = "0"
         End If
@@ -710,11 +710,11 @@ set Image_DB2=cast(Image_DB as varbinary(max)) where ID = @ID "
 
 
         If TG_Print_Payment_Voucher.Checked = False Then
-            sql = "Update VELTENIX_App_Config Set Print_Payment_Voucher='1'"
+            sql = "Update License Set Print_Payment_Voucher='1'"
             Result = "Enabled"
             My.Forms.Frm_Main.Print_Payment_Voucher = "1"
         Else
-            sql = "Update VELTENIX_App_Config Set Print_Payment_Voucher='0'"
+            sql = "Update License Set Print_Payment_Voucher='0'"
             Result = "Disabled"
             My.Forms.Frm_Main.Print_Payment_Voucher = "0"
         End If

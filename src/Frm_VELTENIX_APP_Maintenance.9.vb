@@ -308,12 +308,12 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
 
     Private Sub TG_Diamond_PO_Stones_Tag_Show_Prefix_Click(sender As Object, e As EventArgs) Handles TG_Diamond_PO_Stones_Tag_Show_Prefix.Click
         If TG_Diamond_PO_Stones_Tag_Show_Prefix.Checked = False Then
-            sql = ("Update VELTENIX_App_Config Set Diamond_PO_Stones_Tag_Show_Prefix='1'")
+            sql = ("Update License Set Diamond_PO_Stones_Tag_Show_Prefix='1'")
             Result = "Enabled"
             Frm_Main.Diamond_PO_Stones_Tag_Show_Prefix = "1"
 
         Else
-            sql = ("Update VELTENIX_App_Config Set Diamond_PO_Stones_Tag_Show_Prefix='0'")
+            sql = ("Update License Set Diamond_PO_Stones_Tag_Show_Prefix='0'")
             Result = "Disabled"
             Frm_Main.Diamond_PO_Stones_Tag_Show_Prefix = "0"
 

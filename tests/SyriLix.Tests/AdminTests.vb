@@ -368,7 +368,8 @@ Public Class AdminTests
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
-            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled"})}
+            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled"}),
+                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix"})}
                 Dim was As New List(Of Boolean)
                 For Each round In {1, 2, 3}
                     main = MainWindow.Login("SUPPORT", "support")
@@ -376,6 +377,7 @@ Public Class AdminTests
                     Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                     For k = 0 To c.Item2.Length - 1
                         Dim t As Toggle = DirectCast(form.Controls.Find(c.Item2(k), True).Single(), Toggle)
+                        If TypeOf t.Parent Is TabPage Then DirectCast(t.Parent.Parent, TabControl).SelectedTab = DirectCast(t.Parent, TabPage)
                         If round = 1 Then was.Add(t.Checked) Else Assert.True(t.Checked = (was(k) Xor round = 2), c.Item2(k))
                         If round < 3 Then MainWindow.Click_Toggle(t)
                     Next
