@@ -646,6 +646,10 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
             Result = "Disabled"
             Frm_Main.Gold_Purchase_Sales = "0"
         End If
+        cmd = New SqlClient.SqlCommand(sql, con)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
         ' The message shows the column name Gold_Purchase_Sales followed by the state.
         Cls_Other_Functions.LocalizedMsgBox("Gold_Purchase_Sales " & Result & " !")
     End Sub
@@ -669,6 +673,10 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
             Result = "Disabled"
             Frm_Main.Manufacturing_Model = "0"
         End If
+        cmd = New SqlClient.SqlCommand(sql, con)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
         Cls_Other_Functions.LocalizedMsgBox("Manufacturing_Model " & Result & " !")
     End Sub
 

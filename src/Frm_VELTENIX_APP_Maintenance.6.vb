@@ -250,6 +250,10 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             Result = "Disabled"
             Frm_Main.Gold_Purchase_Sales = "0"
         End If
+        cmd = New SqlCommand(sql, con)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
         ' Result is a shared field set in both branches, so the message always reflects the branch
         ' just taken.
         Cls_Other_Functions.LocalizedMsgBox("Gold_Purchase_Sales " & Result & " !")
@@ -271,6 +275,10 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             Result = "Disabled"
             Frm_Main.Manufacturing_Model = "0"
         End If
+        cmd = New SqlCommand(sql, con)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
         Cls_Other_Functions.LocalizedMsgBox("Manufacturing_Model " & Result & " !")
     End Sub
 

@@ -368,8 +368,8 @@ Public Class AdminTests
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
-            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled"}),
-                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix"})}
+            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled", "Toggle13", "TG_Manufacturing"}),
+                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix", "Toggle13", "TG_Manufacturing"})}
                 Dim was As New List(Of Boolean)
                 For Each round In {1, 2, 3}
                     main = MainWindow.Login("SUPPORT", "support")
