@@ -50,7 +50,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Barcode_Label_Click(sender As Object, e As EventArgs) Handles B_Barcode_Label.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Barcode_Label=@Barcode_Label  "
 
         cmd = New SqlCommand(sql, con)
@@ -68,7 +68,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
 
 
     Private Sub B_Barcode_Label_Stone_Click(sender As Object, e As EventArgs) Handles B_Barcode_Label_Stone.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Barcode_Label_Stone=@Barcode_Label_Stone  "
 
         cmd = New SqlCommand(sql, con)
@@ -81,7 +81,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Barcode_Label_Diamond_Click(sender As Object, e As EventArgs) Handles B_Barcode_Label_Diamond.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Barcode_Label_Diamond=@Barcode_Label_Diamond  "
 
         cmd = New SqlCommand(sql, con)
@@ -94,7 +94,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Barcode_Label_Diamond2_Click(sender As Object, e As EventArgs) Handles B_Barcode_Label_Diamond2.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Barcode_Label_Diamond2=@Barcode_Label_Diamond2  "
 
         cmd = New SqlCommand(sql, con)
@@ -107,7 +107,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Barcode_Label_Production_Click(sender As Object, e As EventArgs) Handles B_Barcode_Label_Production.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Barcode_Label_Production=@Barcode_Label_Production  "
 
         cmd = New SqlCommand(sql, con)
@@ -120,7 +120,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Production_Order_Directory_Click(sender As Object, e As EventArgs) Handles B_Production_Order_Directory.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Production_Order_Directory=@Production_Order_Directory  "
 
         cmd = New SqlCommand(sql, con)
@@ -133,7 +133,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_PO_Directory_Click(sender As Object, e As EventArgs) Handles B_PO_Directory.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set PO_Directory=@PO_Directory  "
 
         cmd = New SqlCommand(sql, con)
@@ -146,7 +146,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Stones_Directory_Click(sender As Object, e As EventArgs) Handles B_Stones_Directory.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Stones_Directory=@Stones_Directory  "
 
         cmd = New SqlCommand(sql, con)
@@ -159,7 +159,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Monture_Directory_Click(sender As Object, e As EventArgs) Handles B_Monture_Directory.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Monture_Directory=@Monture_Directory  "
 
         cmd = New SqlCommand(sql, con)
@@ -172,7 +172,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Stock_Directory_Click(sender As Object, e As EventArgs) Handles B_Stock_Directory.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Stock_Directory=@Stock_Directory  "
 
         cmd = New SqlCommand(sql, con)
@@ -299,7 +299,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub B_Repair_Order_Directory_Click(sender As Object, e As EventArgs) Handles B_Repair_Order_Directory.Click
-        sql = "Update VELTENIX_App_Config 
+        sql = "Update License 
             Set Repair_Order_Directory=@Repair_Order_Directory  "
 
         cmd = New SqlCommand(sql, con)

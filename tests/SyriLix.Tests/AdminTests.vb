@@ -315,14 +315,17 @@ Public Class AdminTests
         Next
     End Function
     ''' <summary>
-    ''' J04/J05: the export and special-order directories saved in the configuration form and in the support toolbox are
-    ''' shown again on reopen and leave the Export CSV and Special Order switches as they were; the toolbox's sales SMS
+    ''' J04/J05: the export and special-order directories, the label templates and order directories saved in the
+    ''' configuration form and in the support toolbox are shown again on reopen and after the next login (saved where
+    ''' Frm_Main reads them) and leave the Export CSV and Special Order switches as they were; the toolbox's sales SMS
     ''' template shows again what it saved.
     ''' </summary>
     <Fact>
     Public Sub J04_J05_directories_and_sms_template_saved_are_shown_again_and_leave_the_switches()
         Dim flags As Object() = {Session.Scalar("select Export_CSV from VELTENIX_App_Config"), Session.Scalar("select Special_Order from VELTENIX_App_Config")}
         Dim sms As Object = Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config")
+        Dim columns As String() = {"Export_CSV_Directory", "Special_Order_Directory", "Barcode_Label", "Barcode_Label_Stone", "Barcode_Label_Diamond", "Barcode_Label_Diamond2", "Barcode_Label_Production", "Production_Order_Directory", "PO_Directory", "Stones_Directory", "Monture_Directory", "Stock_Directory", "Repair_Order_Directory"}
+        Dim license As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
         Using d As New Dialogs
             Try
                 Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
@@ -331,30 +334,34 @@ Public Class AdminTests
                 For Each open As Func(Of Form) In {Function() MainWindow.Opened(Sub() main.ConfigurationToolStripMenuItem.PerformClick(), 500).Single(),
                                                    Function() MainWindow.Opened(Sub() main.MaintenanceToolStripMenuItem.PerformClick(), 500).Single()}
                     Dim dir As String = "/tmp/" & Guid.NewGuid().ToString("N").Substring(0, 6) & "/"
+                    Dim boxes As New Dictionary(Of String, String) From {{"T_Export_CSV", "B_ExportCSV"}, {"T_Special_Order_Directory", "B_Special_Order"}, {"T_SMS_Sales", "B_SMS_Sales"}}
+                    For Each name In columns.Skip(2)
+                        boxes.Add("T_" & name, "B_" & name)
+                    Next
                     Dim form As Form = open()
                     Dim c = Function(name As String) form.Controls.Find(name, True).Single()
-                    Dim page As Control = c("B_ExportCSV").Parent
-                    If TypeOf page Is TabPage Then DirectCast(page.Parent, TabControl).SelectedTab = page ' the toolbox's setting page
-                    c("T_Export_CSV").Text = dir & "csv"
-                    DirectCast(c("B_ExportCSV"), Button).PerformClick()
-                    c("T_Special_Order_Directory").Text = dir & "so"
-                    DirectCast(c("B_Special_Order"), Button).PerformClick()
-                    c("T_SMS_Sales").Text = "Informative"
-                    DirectCast(c("B_SMS_Sales"), Button).PerformClick()
+                    For Each box In boxes
+                        Dim page As Control = c(box.Value).Parent
+                        If TypeOf page Is TabPage Then DirectCast(page.Parent, TabControl).SelectedTab = page ' the toolbox's setting page
+                        c(box.Key).Text = If(box.Key = "T_SMS_Sales", "Informative", dir & box.Key)
+                        DirectCast(c(box.Value), Button).PerformClick()
+                    Next
                     form.Dispose()
-                    form = open()
-                    Assert.Equal(dir & "csv", c("T_Export_CSV").Text)
-                    Assert.Equal(dir & "so", c("T_Special_Order_Directory").Text)
-                    Assert.Equal("Informative", c("T_SMS_Sales").Text)
-                    form.Dispose()
+                    For Each again In {False, True}
+                        If again Then main = MainWindow.Login("SUPPORT", "support")
+                        form = open()
+                        For Each box In boxes
+                            Assert.Equal(If(box.Key = "T_SMS_Sales", "Informative", dir & box.Key), c(box.Key).Text.Trim)
+                        Next
+                        form.Dispose()
+                    Next
                     Assert.Equal(flags(0), Session.Scalar("select Export_CSV from VELTENIX_App_Config"))
                     Assert.Equal(flags(1), Session.Scalar("select Special_Order from VELTENIX_App_Config"))
-                    Assert.Equal(dir & "csv", CStr(Session.Scalar("select Export_CSV_Directory from License where Counter='1'")).Trim)
                 Next
                 main.Hide()
             Finally
                 Session.Table("update VELTENIX_App_Config set Export_CSV=@p0, Special_Order=@p1, Send_SMS_Sales_Template=@p2", flags(0), flags(1), sms)
-                Session.Table("update License set Export_CSV_Directory='/tmp/syrilix/', Special_Order_Directory='/tmp/syrilix/'")
+                Session.Table("update License set " & String.Join(", ", columns.Select(Function(n, i) n & "=@p" & i)), license.ItemArray)
                 MainWindow.Login("ADMIN", "admin").Hide()
             End Try
         End Using
