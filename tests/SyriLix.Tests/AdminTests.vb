@@ -394,4 +394,57 @@ Public Class AdminTests
             main.Hide()
         End Using
     End Sub
+    ''' <summary>
+    ''' J20: the tag layout saved in Help > Barcode Layout is shown again on reopen; with the configuration's barcode print
+    ''' route "VELTENIX", Tools > Print on Tag writes a TSPL .prn file in C:\PRN_FILES holding the layout's sizes and
+    ''' positions and the typed lines (sending it on needs a label printer, which this machine has not).
+    ''' </summary>
+    <Fact>
+    Public Sub J20_print_on_tag_writes_the_prn_file_of_the_saved_layout()
+        Dim route As Object = Session.Scalar("select Barcode_Print_From from VELTENIX_App_Config")
+        Dim boxes As String() = {"T_Tag_Width", "T_Tag_Height", "T_Tag_Gap", "T_L1_X", "T_L1_Y", "T_L1_Size", "T_L2_X", "T_L2_Y", "T_L2_Size", "T_L3_X", "T_L3_Y", "T_L3_Size", "T_L4_X", "T_L4_Y", "T_L4_Size", "T_L5_X", "T_L5_Y", "T_L5_Size", "T_L6_X", "T_L6_Y", "T_L6_Size", "T_Barcode_X", "T_Barcode_Y", "T_QRcode_X", "T_QRcode_Y"}
+        Using d As New Dialogs
+            Try
+                Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+                If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
+                main = MainWindow.Login("SUPPORT", "support")
+                Dim layout As Frm_Setup_Barcode_Layout = MainWindow.Opened(Sub() main.BarcodeLayoutControlToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Barcode_Layout).Single()
+                For i = 0 To boxes.Length - 1
+                    layout.Controls.Find(boxes(i), True).Single().Text = (20 + i).ToString
+                Next
+                layout.B_Save.PerformClick()
+                Assert.Contains("Template Successfully Saved", d.Shown)
+                layout.Dispose()
+                layout = MainWindow.Opened(Sub() main.BarcodeLayoutControlToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Barcode_Layout).Single()
+                Assert.Equal(Enumerable.Range(20, boxes.Length).Select(Function(v) v.ToString), boxes.Select(Function(b) layout.Controls.Find(b, True).Single().Text))
+                layout.Dispose()
+
+                Dim config As Form = MainWindow.Opened(Sub() main.ConfigurationToolStripMenuItem.PerformClick(), 500).Single()
+                config.Controls.Find("T_Barcode_Print_From", True).Single().Text = "VELTENIX"
+                DirectCast(config.Controls.Find("B_Barcode_Print_From", True).Single(), Button).PerformClick()
+                config.Dispose()
+                IO.Directory.CreateDirectory("C:/PRN_FILES") ' Mono: where the program's file calls look for C:\PRN_FILES\
+                Dim before As New HashSet(Of String)(IO.Directory.GetFiles("C:/PRN_FILES"))
+                Dim tag As Frm_Operations_Barcode_Print = MainWindow.Opened(Sub() main.PrintNameOnTagToolStripMenuItem.PerformClick()).OfType(Of Frm_Operations_Barcode_Print).Single()
+                tag.T_Line1.Text = Unique("T20")
+                tag.T_Line2.Text = "18K"
+                tag.T_Line6.Text = "2.50 g"
+                Try
+                    tag.B_Print_Barcode.PerformClick()
+                Catch ex As Exception When TypeOf ex Is ComponentModel.Win32Exception OrElse TypeOf ex Is IO.IOException ' no label printer here
+                End Try
+                tag.Dispose()
+                Dim prn As String = IO.File.ReadAllText(IO.Directory.GetFiles("C:/PRN_FILES").Single(Function(f) Not before.Contains(f)))
+                Assert.Contains("SIZE 20 mm, 21 mm" & vbCrLf & "GAP 22 mm, 0 mm", prn)
+                Assert.Contains("TEXT 23,24,""25"",180,1,1,""" & tag.T_Line1.Text & """", prn)
+                Assert.Contains("TEXT 26,27,""28"",180,1,1,""18K""", prn)
+                Assert.Contains("BARCODE 41,42,""39"",41,0,180,1,3,""" & tag.T_Line1.Text & """", prn)
+                Assert.Contains("TEXT 38,39,""40"",180,1,1,""2.50 g""", prn)
+                main.Hide()
+            Finally
+                Session.Table("update VELTENIX_App_Config set Barcode_Print_From=@p0", route)
+                MainWindow.Login("ADMIN", "admin").Hide()
+            End Try
+        End Using
+    End Sub
 End Class
