@@ -447,4 +447,35 @@ Public Class AdminTests
             End Try
         End Using
     End Sub
+    ''' <summary>
+    ''' J08: Help > Switch Language to Spanish and back to English turns the menus back and the forms opened after it
+    ''' show English; Switch to Subtitle Translation > French shows a button's French text while the mouse is over it,
+    ''' gone when it leaves, and None shows none.
+    ''' </summary>
+    <Fact>
+    Public Sub J08_language_switch_and_back_and_hover_translation()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            main.SpanishToolStripMenuItem.PerformClick()
+            Assert.Equal("Archivo", main.MI_File_Menu.Text)
+            main.EnglishToolStripMenuItem.PerformClick()
+            Assert.Equal("File", main.MI_File_Menu.Text)
+            Assert.Equal("Help", main.MI_HELP.Text)
+            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+            Dim hovered = Function(language As ToolStripMenuItem) As String()
+                              language.PerformClick()
+                              Dim category As Frm_Setup_Category = MainWindow.Opened(Sub() main.CategoryToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Category).Single()
+                              Assert.Equal("ADD", category.Button1.Text)
+                              GetType(Control).GetMethod("OnMouseHover", flags).Invoke(category.Button1, {EventArgs.Empty})
+                              Dim shown = category.Controls.Cast(Of Control).Where(Function(c) "HoverLabel".Equals(c.Tag)).Select(Function(c) c.Text).ToArray()
+                              GetType(Control).GetMethod("OnMouseLeave", flags).Invoke(category.Button1, {EventArgs.Empty})
+                              Assert.DoesNotContain(category.Controls.Cast(Of Control), Function(c) "HoverLabel".Equals(c.Tag))
+                              category.Dispose()
+                              Return shown
+                          End Function
+            Assert.Equal({"AJOUTER"}, hovered(main.FrenchToolStripMenuItem1))
+            Assert.Empty(hovered(main.NoneToolStripMenuItem))
+            main.Hide()
+        End Using
+    End Sub
 End Class
