@@ -542,6 +542,7 @@ Public Class Frm_Shopfiy_Fetch_Orders
 
         Else
             Tags = ""
+            orderName = DG_Main.Rows(Count).Cells(1).Value.ToString
         End If
         Try
             ' Column lookup by name ignores case, so this finds "shippingfees". A missing column

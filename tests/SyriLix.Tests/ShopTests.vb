@@ -103,8 +103,8 @@ Public Class ShopTests
     End Sub
     ''' <summary>
     ''' J36 on WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
-    ''' line (through the product's variations) and imported as a closed sale of that item; the sales viewer shows it with
-    ''' its line.
+    ''' line (through the product's variations) and imported as a closed sale of that item, named by its order id; the sales
+    ''' viewer shows it with its line.
     ''' </summary>
     <Fact>
     Public Sub J36_woocommerce_order_is_fetched_as_a_sale()
@@ -130,8 +130,9 @@ Public Class ShopTests
             Assert.Equal("18K", fetch.DG_Details.Rows(0).Cells("variant").Value)
             d.Shown.Clear()
             NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
-            Dim sale As DataRow = Table("select O_ID, C_ID, O_Status from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
+            Dim sale As DataRow = Table("select O_ID, C_ID, O_Status, Shopify_Order_Name from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
             Assert.Equal(email, Scalar("select Email from Clients where ID=@p0", sale("C_ID")).ToString)
+            Assert.Equal(order("id").ToString, sale("Shopify_Order_Name").ToString) ' as Import All names it (not the shipping fee of the list's column 11)
             Assert.Equal(120D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("O_ID"), barcode)))
             Assert.Equal("1", sale("O_Status").ToString.Trim)
             fetch.Close()
