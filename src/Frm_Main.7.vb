@@ -228,6 +228,10 @@ FROM     VELTENIX_App_Config order by id Asc"
             Target_DB_Name = dt.Rows(0)("Target_DB_Name").ToString.Trim
             Sync_Directory = dt.Rows(0)("Sync_Directory").ToString.Trim
             Print_Old_Tags = dt.Rows(0)("Print_Old_Tags").ToString.Trim
+            Import_Warehouse_Stock_From_Cloud = dt.Rows(0)("Import_Warehouse_Stock_From_Cloud").ToString.Trim
+            Export_Warehouse_Stock_To_Cloud = dt.Rows(0)("Export_Warehouse_Stock_To_Cloud").ToString.Trim
+            Setting_Order_Default_S_ID = dt.Rows(0)("Setting_Order_Default_S_ID").ToString.Trim
+            Dashboard = dt.Rows(0)("Dashboard").ToString.Trim
         Catch
             ' This is reached on any failure in the block above: connection, query, an empty table
             ' or a missing column.

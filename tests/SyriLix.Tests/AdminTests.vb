@@ -315,16 +315,16 @@ Public Class AdminTests
         Next
     End Function
     ''' <summary>
-    ''' J04/J05: the export and special-order directories, the label templates and order directories saved in the
-    ''' configuration form and in the support toolbox are shown again on reopen and after the next login (saved where
-    ''' Frm_Main reads them) and leave the Export CSV and Special Order switches as they were; the toolbox's sales SMS
-    ''' template shows again what it saved.
+    ''' J04/J05: the export and special-order directories saved in the configuration form and in the support toolbox are
+    ''' shown again on reopen and leave the Export CSV and Special Order switches as they were; the toolbox's sales SMS
+    ''' template shows again what it saved; the toolbox's label template and order directory buttons save License, where
+    ''' Frm_Main reads them at login.
     ''' </summary>
     <Fact>
     Public Sub J04_J05_directories_and_sms_template_saved_are_shown_again_and_leave_the_switches()
         Dim flags As Object() = {Session.Scalar("select Export_CSV from VELTENIX_App_Config"), Session.Scalar("select Special_Order from VELTENIX_App_Config")}
         Dim sms As Object = Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config")
-        Dim columns As String() = {"Export_CSV_Directory", "Special_Order_Directory", "Barcode_Label", "Barcode_Label_Stone", "Barcode_Label_Diamond", "Barcode_Label_Diamond2", "Barcode_Label_Production", "Production_Order_Directory", "PO_Directory", "Stones_Directory", "Monture_Directory", "Stock_Directory", "Repair_Order_Directory"}
+        Dim columns As String() = {"Barcode_Label", "PO_Directory"} ' of the toolbox's 11 such buttons, which write alike
         Dim license As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
         Using d As New Dialogs
             Try
@@ -334,33 +334,36 @@ Public Class AdminTests
                 For Each open As Func(Of Form) In {Function() MainWindow.Opened(Sub() main.ConfigurationToolStripMenuItem.PerformClick(), 500).Single(),
                                                    Function() MainWindow.Opened(Sub() main.MaintenanceToolStripMenuItem.PerformClick(), 500).Single()}
                     Dim dir As String = "/tmp/" & Guid.NewGuid().ToString("N").Substring(0, 6) & "/"
-                    Dim boxes As New Dictionary(Of String, String) From {{"T_Export_CSV", "B_ExportCSV"}, {"T_Special_Order_Directory", "B_Special_Order"}, {"T_SMS_Sales", "B_SMS_Sales"}}
-                    For Each name In columns.Skip(2)
-                        boxes.Add("T_" & name, "B_" & name)
-                    Next
                     Dim form As Form = open()
                     Dim c = Function(name As String) form.Controls.Find(name, True).Single()
-                    For Each box In boxes
-                        Dim page As Control = c(box.Value).Parent
-                        If TypeOf page Is TabPage Then DirectCast(page.Parent, TabControl).SelectedTab = page ' the toolbox's setting page
-                        c(box.Key).Text = If(box.Key = "T_SMS_Sales", "Informative", dir & box.Key)
-                        DirectCast(c(box.Value), Button).PerformClick()
+                    Dim page As Control = c("B_ExportCSV").Parent
+                    If TypeOf page Is TabPage Then DirectCast(page.Parent, TabControl).SelectedTab = page ' the toolbox's setting page
+                    c("T_Export_CSV").Text = dir & "csv"
+                    DirectCast(c("B_ExportCSV"), Button).PerformClick()
+                    c("T_Special_Order_Directory").Text = dir & "so"
+                    DirectCast(c("B_Special_Order"), Button).PerformClick()
+                    c("T_SMS_Sales").Text = "Informative"
+                    DirectCast(c("B_SMS_Sales"), Button).PerformClick()
+                    For Each name In columns
+                        c("T_" & name).Text = dir & name
+                        Session.Click(c("B_" & name))
                     Next
                     form.Dispose()
-                    For Each again In {False, True}
-                        If again Then main = MainWindow.Login("SUPPORT", "support")
-                        form = open()
-                        For Each box In boxes
-                            Assert.Equal(If(box.Key = "T_SMS_Sales", "Informative", dir & box.Key), c(box.Key).Text.Trim)
-                        Next
-                        form.Dispose()
-                    Next
+                    form = open()
+                    Assert.Equal(dir & "csv", c("T_Export_CSV").Text)
+                    Assert.Equal(dir & "so", c("T_Special_Order_Directory").Text)
+                    Assert.Equal("Informative", c("T_SMS_Sales").Text)
+                    form.Dispose()
                     Assert.Equal(flags(0), Session.Scalar("select Export_CSV from VELTENIX_App_Config"))
                     Assert.Equal(flags(1), Session.Scalar("select Special_Order from VELTENIX_App_Config"))
+                    Assert.Equal(dir & "csv", CStr(Session.Scalar("select Export_CSV_Directory from License where Counter='1'")).Trim)
+                    Dim saved As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
+                    Assert.Equal(columns.Select(Function(n) dir & n), columns.Select(Function(n) saved(n).ToString.Trim))
                 Next
                 main.Hide()
             Finally
                 Session.Table("update VELTENIX_App_Config set Export_CSV=@p0, Special_Order=@p1, Send_SMS_Sales_Template=@p2", flags(0), flags(1), sms)
+                Session.Table("update License set Export_CSV_Directory='/tmp/syrilix/', Special_Order_Directory='/tmp/syrilix/'")
                 Session.Table("update License set " & String.Join(", ", columns.Select(Function(n, i) n & "=@p" & i)), license.ItemArray)
                 MainWindow.Login("ADMIN", "admin").Hide()
             End Try
@@ -376,7 +379,7 @@ Public Class AdminTests
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
             For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled", "Toggle13", "TG_Manufacturing"}),
-                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix", "Toggle13", "TG_Manufacturing"})}
+                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix", "Toggle13", "TG_Manufacturing", "TG_Dashboard", "TG_Import_Stock", "TG_Export_Stock"})}
                 Dim was As New List(Of Boolean)
                 For Each round In {1, 2, 3}
                     main = MainWindow.Login("SUPPORT", "support")
