@@ -4109,7 +4109,7 @@ CREATE TABLE [dbo].[VELTENIX_App_Config] (
     [Gold_Ounce_Buying_Downlift] nvarchar(50) NULL,
     [Gold_Ounce_Selling_Uplift] nvarchar(50) NULL,
     [Gold_PO_Labor_Selling_Null] nvarchar(50) NULL,
-    [Gold_Purchase] numeric(18,2) NULL,
+    [Gold_Purchase] nvarchar(max) NULL,
     [Gold_Purchase_Auto] nvarchar(50) NULL,
     [Gold_Purchase_Labor_Additional] nvarchar(50) NULL,
     [Gold_Purchase_Labor_Multiplier] nvarchar(50) NULL,

@@ -378,7 +378,7 @@ Public Class AdminTests
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
-            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled", "Toggle13", "TG_Manufacturing"}),
+            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled", "Toggle13", "TG_Manufacturing", "TG_Gold_Purchase"}),
                            ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix", "Toggle13", "TG_Manufacturing", "TG_Dashboard", "TG_Import_Stock", "TG_Export_Stock"})}
                 Dim was As New List(Of Boolean)
                 For Each round In {1, 2, 3}
