@@ -426,7 +426,6 @@ Public Class AdminTests
                 config.Controls.Find("T_Barcode_Print_From", True).Single().Text = "VELTENIX"
                 DirectCast(config.Controls.Find("B_Barcode_Print_From", True).Single(), Button).PerformClick()
                 config.Dispose()
-                IO.Directory.CreateDirectory("C:/PRN_FILES") ' Mono: where the program's file calls look for C:\PRN_FILES\
                 Dim before As New HashSet(Of String)(IO.Directory.GetFiles("C:/PRN_FILES"))
                 Dim tag As Frm_Operations_Barcode_Print = MainWindow.Opened(Sub() main.PrintNameOnTagToolStripMenuItem.PerformClick()).OfType(Of Frm_Operations_Barcode_Print).Single()
                 tag.T_Line1.Text = Unique("T20")

@@ -55,6 +55,8 @@ Public Class ProgramFixture
         ' MONO_IOMAP's file calls (File.ReadAllBytes) look for it in the folders C:/Backoffice/Gallery.
         Directory.CreateDirectory("C:/Backoffice/Gallery")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.jpg"), "C:/Backoffice/Gallery/Empty.jpg", True)
+        ' Print on Tag writes its label files in C:\PRN_FILES\, which MONO_IOMAP's file calls look for in the folders C:/PRN_FILES.
+        Directory.CreateDirectory("C:/PRN_FILES")
     End Sub
 
     Private Sub Start(name As String, port As String, arguments As String)
