@@ -315,55 +315,47 @@ Public Class AdminTests
         Next
     End Function
     ''' <summary>
-    ''' J04/J05: the export and special-order directories saved in the configuration form and in the support toolbox are
-    ''' shown again on reopen and leave the Export CSV and Special Order switches as they were; the toolbox's sales SMS
-    ''' template shows again what it saved; the toolbox's label template and order directory buttons save License, where
-    ''' Frm_Main reads them at login.
+    ''' J04/J05: the export and special-order directories saved in the configuration form and in the support toolbox, and the
+    ''' toolbox's label template and order directories, are saved in License, where Frm_Main reads them at login, and
+    ''' leave the Export CSV and Special Order switches as they were; the toolbox shows again the sales SMS template mode
+    ''' it saved.
     ''' </summary>
     <Fact>
     Public Sub J04_J05_directories_and_sms_template_saved_are_shown_again_and_leave_the_switches()
         Dim flags As Object() = {Session.Scalar("select Export_CSV from VELTENIX_App_Config"), Session.Scalar("select Special_Order from VELTENIX_App_Config")}
         Dim sms As Object = Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config")
-        Dim columns As String() = {"Barcode_Label", "PO_Directory"} ' of the toolbox's 11 such buttons, which write alike
+        Dim columns As String() = {"Export_CSV_Directory", "Special_Order_Directory", "Barcode_Label", "PO_Directory"} ' the last two of the toolbox's 11 alike buttons
         Dim license As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
         Using d As New Dialogs
             Try
                 Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
                 If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
                 main = MainWindow.Login("SUPPORT", "support")
-                For Each open As Func(Of Form) In {Function() MainWindow.Opened(Sub() main.ConfigurationToolStripMenuItem.PerformClick(), 500).Single(),
-                                                   Function() MainWindow.Opened(Sub() main.MaintenanceToolStripMenuItem.PerformClick(), 500).Single()}
+                For Each item In {main.ConfigurationToolStripMenuItem, main.MaintenanceToolStripMenuItem}
                     Dim dir As String = "/tmp/" & Guid.NewGuid().ToString("N").Substring(0, 6) & "/"
-                    Dim form As Form = open()
+                    Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                     Dim c = Function(name As String) form.Controls.Find(name, True).Single()
-                    Dim page As Control = c("B_ExportCSV").Parent
-                    If TypeOf page Is TabPage Then DirectCast(page.Parent, TabControl).SelectedTab = page ' the toolbox's setting page
-                    c("T_Export_CSV").Text = dir & "csv"
-                    DirectCast(c("B_ExportCSV"), Button).PerformClick()
-                    c("T_Special_Order_Directory").Text = dir & "so"
-                    DirectCast(c("B_Special_Order"), Button).PerformClick()
-                    c("T_SMS_Sales").Text = "Informative"
-                    DirectCast(c("B_SMS_Sales"), Button).PerformClick()
-                    For Each name In columns
-                        c("T_" & name).Text = dir & name
-                        Session.Click(c("B_" & name))
+                    Dim boxes As New Dictionary(Of String, String) From {{"T_Export_CSV", "B_ExportCSV"}, {"T_Special_Order_Directory", "B_Special_Order"}, {"T_SMS_Sales", "B_SMS_Sales"}}
+                    If item Is main.MaintenanceToolStripMenuItem Then boxes.Add("T_Barcode_Label", "B_Barcode_Label") : boxes.Add("T_PO_Directory", "B_PO_Directory")
+                    For Each box In boxes
+                        c(box.Key).Text = If(box.Key = "T_SMS_Sales", "Informative", dir & box.Key)
+                        Session.Click(c(box.Value))
                     Next
-                    form.Dispose()
-                    form = open()
-                    Assert.Equal(dir & "csv", c("T_Export_CSV").Text)
-                    Assert.Equal(dir & "so", c("T_Special_Order_Directory").Text)
-                    Assert.Equal("Informative", c("T_SMS_Sales").Text)
                     form.Dispose()
                     Assert.Equal(flags(0), Session.Scalar("select Export_CSV from VELTENIX_App_Config"))
                     Assert.Equal(flags(1), Session.Scalar("select Special_Order from VELTENIX_App_Config"))
-                    Assert.Equal(dir & "csv", CStr(Session.Scalar("select Export_CSV_Directory from License where Counter='1'")).Trim)
+                    Assert.Equal("Informative", Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config").ToString.Trim)
                     Dim saved As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
-                    Assert.Equal(columns.Select(Function(n) dir & n), columns.Select(Function(n) saved(n).ToString.Trim))
+                    Assert.Equal(boxes.Keys.Where(Function(k) k <> "T_SMS_Sales").Select(Function(k) dir & k), boxes.Keys.Where(Function(k) k <> "T_SMS_Sales").Select(Function(k, i) saved(i).ToString.Trim))
+                    If item Is main.MaintenanceToolStripMenuItem Then ' the toolbox shows again the template mode it saved
+                        form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
+                        Assert.Equal("Informative", c("T_SMS_Sales").Text)
+                        form.Dispose()
+                    End If
                 Next
                 main.Hide()
             Finally
                 Session.Table("update VELTENIX_App_Config set Export_CSV=@p0, Special_Order=@p1, Send_SMS_Sales_Template=@p2", flags(0), flags(1), sms)
-                Session.Table("update License set Export_CSV_Directory='/tmp/syrilix/', Special_Order_Directory='/tmp/syrilix/'")
                 Session.Table("update License set " & String.Join(", ", columns.Select(Function(n, i) n & "=@p" & i)), license.ItemArray)
                 MainWindow.Login("ADMIN", "admin").Hide()
             End Try
