@@ -324,7 +324,10 @@ Public Class AdminTests
     Public Sub J04_J05_directories_and_sms_template_saved_are_shown_again_and_leave_the_switches()
         Dim flags As Object() = {Session.Scalar("select Export_CSV from VELTENIX_App_Config"), Session.Scalar("select Special_Order from VELTENIX_App_Config")}
         Dim sms As Object = Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config")
-        Dim columns As String() = {"Export_CSV_Directory", "Special_Order_Directory", "Barcode_Label", "PO_Directory"} ' the last two of the toolbox's 11 alike buttons
+        ' Box, button and License column; both forms have the first two, the toolbox the last two of its 11 alike buttons.
+        Dim fields = {("T_Export_CSV", "B_ExportCSV", "Export_CSV_Directory"), ("T_Special_Order_Directory", "B_Special_Order", "Special_Order_Directory"),
+                      ("T_Barcode_Label", "B_Barcode_Label", "Barcode_Label"), ("T_PO_Directory", "B_PO_Directory", "PO_Directory")}
+        Dim columns As String() = fields.Select(Function(f) f.Item3).ToArray()
         Dim license As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
         Using d As New Dialogs
             Try
@@ -335,18 +338,19 @@ Public Class AdminTests
                     Dim dir As String = "/tmp/" & Guid.NewGuid().ToString("N").Substring(0, 6) & "/"
                     Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                     Dim c = Function(name As String) form.Controls.Find(name, True).Single()
-                    Dim boxes As New Dictionary(Of String, String) From {{"T_Export_CSV", "B_ExportCSV"}, {"T_Special_Order_Directory", "B_Special_Order"}, {"T_SMS_Sales", "B_SMS_Sales"}}
-                    If item Is main.MaintenanceToolStripMenuItem Then boxes.Add("T_Barcode_Label", "B_Barcode_Label") : boxes.Add("T_PO_Directory", "B_PO_Directory")
+                    Dim boxes = fields.Take(If(item Is main.MaintenanceToolStripMenuItem, 4, 2)).ToArray()
                     For Each box In boxes
-                        c(box.Key).Text = If(box.Key = "T_SMS_Sales", "Informative", dir & box.Key)
-                        Session.Click(c(box.Value))
+                        c(box.Item1).Text = dir & box.Item3
+                        Session.Click(c(box.Item2))
                     Next
+                    c("T_SMS_Sales").Text = "Informative"
+                    Session.Click(c("B_SMS_Sales"))
                     form.Dispose()
                     Assert.Equal(flags(0), Session.Scalar("select Export_CSV from VELTENIX_App_Config"))
                     Assert.Equal(flags(1), Session.Scalar("select Special_Order from VELTENIX_App_Config"))
                     Assert.Equal("Informative", Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config").ToString.Trim)
                     Dim saved As DataRow = Session.Table("select " & String.Join(", ", columns) & " from License where Counter='1'").Rows(0)
-                    Assert.Equal(boxes.Keys.Where(Function(k) k <> "T_SMS_Sales").Select(Function(k) dir & k), boxes.Keys.Where(Function(k) k <> "T_SMS_Sales").Select(Function(k, i) saved(i).ToString.Trim))
+                    Assert.Equal(boxes.Select(Function(b) dir & b.Item3), boxes.Select(Function(b) saved(b.Item3).ToString.Trim))
                     If item Is main.MaintenanceToolStripMenuItem Then ' the toolbox shows again the template mode it saved
                         form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                         Assert.Equal("Informative", c("T_SMS_Sales").Text)
