@@ -160,7 +160,7 @@ Partial Public Class Frm_Operations_Production_Order
 
                 Else
 
-                    Supplier_USD = (Gold_Weight * Labor_Cost_Gram) - Labor_Cost_Fixed
+                    Supplier_USD = (Gold_Weight * Labor_Cost_Gram) + Labor_Cost_Fixed
                     Supplier_Balance_After = Supplier_Balance_Before - Supplier_USD
 
                 End If

@@ -131,10 +131,10 @@ Partial Public Class Frm_Operations_Production_Order
                     Dim Temp002 As String = (Platinum_Weight * Frm_Main.Platinum_Buying)
                     Supplier_Balance_After = Supplier_Balance_Before - Supplier_USD - Temp002
                 Else
-                    ' For gold stock this is weight times the per-gram labor, minus the fixed
-                    ' labor. For example, 20 g * 3 - 10 = 50. The metal itself is settled in grams
+                    ' For gold stock this is weight times the per-gram labor, plus the fixed
+                    ' labor. For example, 20 g * 3 + 10 = 70. The metal itself is settled in grams
                     ' further down, not in dollars.
-                    Supplier_USD = (Gold_Weight * Labor_Cost_Gram) - Labor_Cost_Fixed
+                    Supplier_USD = (Gold_Weight * Labor_Cost_Gram) + Labor_Cost_Fixed
                     Supplier_Balance_After = Supplier_Balance_Before - Supplier_USD
                 End If
 

@@ -71,6 +71,20 @@ Public Class OrdersTests
         Return po
     End Function
 
+    ''' <summary>Adds an 18K gold line of the supplier picked in the look-up, of this weight and labour (a gram, fixed), on the order's line form.</summary>
+    Private Shared Sub AddGoldLine(po As Frm_Operations_Production_Order, supplier As String, weight As String, perGram As String, fixedLabour As String)
+        Choose(po.CB_Product_Detail_Type, "Gold")
+        Click(po.B_Add)
+        Dim gold As Frm_Operations_Production_Gold = Forms.Frm_Operations_Production_Gold
+        Click(gold.BP_Load_Supplier_Gold)
+        PickInLookUp(supplier)
+        Choose(gold.CB_Stock_Type, "18K")
+        gold.T_Weight.Text = weight
+        gold.T_Labor_Cost_Price_Usd.Text = perGram
+        gold.T_Labor_Cost_Price_Usd_Fixed.Text = fixedLabour
+        Click(gold.B_Save)
+    End Sub
+
     ''' <summary>
     ''' Special Orders Management: a new order for the client picked in the look-up, with a line of the given type of the
     ''' supplier picked in the look-up; the line is picked, which opens its page.
@@ -412,14 +426,7 @@ Public Class OrdersTests
         Assert.NotEqual("DB", Forms.Frm_Main.Images_Location)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, job)
-            Choose(po.CB_Product_Detail_Type, "Gold")
-            Click(po.B_Add)
-            Dim gold As Frm_Operations_Production_Gold = Forms.Frm_Operations_Production_Gold
-            Click(gold.BP_Load_Supplier_Gold)
-            PickInLookUp(supplier)
-            Choose(gold.CB_Stock_Type, "18K")
-            gold.T_Weight.Text = "5"
-            Click(gold.B_Save)
+            AddGoldLine(po, supplier, "5", "", "")
             Choose(po.CB_Category, "PRODRING " & tag)
             Choose(po.CB_Product_Status, "Finished - Stock")
             po.CB_Warehouse.Text = "MAIN"
@@ -429,6 +436,33 @@ Public Class OrdersTests
             Assert.Equal("PRODRING " & tag, item("Category").ToString)
             Assert.Equal("P" & tag & item("Ref_Number").ToString, item("Barcode").ToString)
             Assert.Equal("Finished - Stock", Scalar("select Status from Production_Order where Description=@p0", job).ToString)
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J41 rule: a gold line of a supplier (10 g of 18K at 2 a gram plus 5 fixed labour) charges the supplier 25 and
+    ''' 7.54 g; the line deleted on the order, or taken back to be edited, gives both back.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_gold_line_deleted_or_edited_gives_the_supplier_charge_back()
+        Login()
+        Dim client As String = Unique("PROD4 CLIENT"), supplier As String = Unique("PROD4 SUPP")
+        NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Dim balance As Func(Of Decimal()) = Function() Table("select Account_Balance, Account_Balance_Gold from Suppliers where ID=@p0", sid).Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, Unique("CHARM"))
+            For Each button As Button In {po.B_Delete, po.B_Delete_Update}
+                AddGoldLine(po, supplier, "10", "2", "5")
+                Assert.Equal({25D, 7.54D}, balance())
+                po.DG_Product_Details.Rows(0).Selected = True
+                Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Click(button)
+                Assert.Equal({0D, 0D}, balance())
+            Next
+            Forms.Frm_Operations_Production_Gold.Close()
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
             po.Close()
         End Using
     End Sub
