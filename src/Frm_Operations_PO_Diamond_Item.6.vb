@@ -53,6 +53,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         ' Rows are read through the grid, not the DataTable, so the grid's column order must keep
         ' following the select list.
         DG_Temp.DataSource = dt
+        Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB")
 
 
         ' Flags count as set only when the trimmed value is exactly "1". A NULL reads as an empty
