@@ -348,9 +348,9 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
         Dim i As Int16 = 0
         Do
 
-            ' Column 23 is the weight text used on the line and in both SMS bodies. For one
+            ' Invoice_Text is the weight text used on the line and in both SMS bodies. For one
             ' configured business name, each "/" is put on its own line.
-            Dim s As String = DG_Details.Item(23, i).Value.ToString
+            Dim s As String = DG_Details.Item("Invoice_Text", i).Value.ToString
 
             If Frm_Main.Business_Name = "Sample Gem House" Then
                 s = s.Replace("/", vbNewLine)

@@ -366,6 +366,9 @@ Public Class SalesTests
             For Each item As String In {barcode, second}
                 Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.Value IsNot Nothing AndAlso c.Value.ToString = item))
             Next
+            ' Each printed line carries its piece's weight text (e.g. "18K 4g"), as the sales invoice does.
+            Dim weightText As String = Scalar("select Invoice_Text from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode).ToString
+            Assert.Equal(weightText, grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = barcode).Cells("Weight_String").Value.ToString)
             print.Close()
 
             Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
