@@ -366,7 +366,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 cmd.Parameters.AddWithValue("@Balance_Before", Balance_Before)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@CID", CID)
-                cmd.Parameters.AddWithValue("@RID", ID)
+                cmd.Parameters.AddWithValue("@RID", RID)
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
 

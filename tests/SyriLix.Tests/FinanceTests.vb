@@ -689,6 +689,59 @@ Public Class FinanceTests
         Assert.Equal({"70444555", "HAMRA STREET"}, {printed("Phone").ToString, printed("Address").ToString})
     End Sub
 
+    ''' <summary>
+    ''' J45 + J49: a client payment voucher of two bank-account lines, revoked line by line in Adjustments RV / PV: the
+    ''' client's balance and the bank account come back, and each "Return PV" statement line carries the voucher's number
+    ''' (a cheque or bank line's was bound to the line's own ID, as the cash lines' is not).
+    ''' </summary>
+    <Fact>
+    Public Sub Client_payment_voucher_revoked_line_by_line_names_the_voucher()
+        Login()
+        Dim name As String = Unique("PV REVOKE"), bank As String = Unique("PVR BANK")
+        Dim id As String = NewClient(name, "100")
+        Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim pv As New Frm_Accounts_Client_Payment_Voucher With {.RECEIVER = "NEW"}
+            pv.Show()
+            Dialogs.Pump()
+            pv.T_C_ID.Text = id
+            pv.T_NAME.Text = name
+            pv.T_Account_USD.Text = "100"
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = False
+            pv.RB_Bank_Account.Checked = True
+            Choose(pv.CB_Account, bank)
+            For Each amount As String In {"30", "20"}
+                pv.T_AMOUNT_usd.Text = amount
+                Click(pv.B_Add)
+            Next
+            Click(pv.B_Save_Close)
+            Assert.Equal(950D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+            RevokeVouchers(Function(f) f.RB_C_PV, name, 2)
+        End Using
+        Dim voucher As String = Scalar("select Receipt_Number from Client_PV_Details where C_ID=@p0", id).ToString
+        Assert.Equal({100D, 1000D}, {CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)), CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account))})
+        Assert.Equal({voucher, voucher}, Table("select R_ID from Client_Statement where C_ID=@p0 and Reference='Return PV'", id).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+    End Sub
+
+    ''' <summary>Revokes the listed voucher lines of the named account in Adjustments RV / PV (menu), of the kind its option picks.</summary>
+    Private Shared Sub RevokeVouchers(kind As Func(Of Frm_Operations_Adjustment_RV_PV, RadioButton), name As String, lines As Integer)
+        Forms.Frm_Main.AdjustmentRCPVGoldPurchaseToolStripMenuItem.PerformClick()
+        Dialogs.Pump()
+        Dim adj As Frm_Operations_Adjustment_RV_PV = Application.OpenForms.OfType(Of Frm_Operations_Adjustment_RV_PV).Single()
+        kind(adj).Checked = True
+        adj.T_Name.Text = name
+        Click(adj.B_Search)
+        For i As Integer = 1 To lines
+            adj.DG.ClearSelection()
+            adj.DG.Rows(0).Selected = True
+            Raise(adj, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Dialogs.Pump()
+        Next
+        Assert.Empty(adj.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
+        adj.Close()
+    End Sub
+
     ''' <summary>Opens Setup Funds as its menu item does, on its summary page.</summary>
     Private Shared Function OpenFunds() As Frm_Setup_Funds
         Dim funds As New Frm_Setup_Funds
