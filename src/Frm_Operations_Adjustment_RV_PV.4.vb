@@ -333,7 +333,7 @@ Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Fund
                 WH_Account_USD_After = CDbl(WH_Account_USD_Before)
                 WH_Account_Cheques_After = CDbl(WH_Account_Cheques_Before) - CDbl(Old_Amount_Cash)
 
-                sql = " Insert Into Warehouse_Fund_Statement (Employee,WH_ID,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@User,'" & WH_ID & "',@Client_Name,N'" & Entry_Date & "','" & Old_Amount_Cash & "','0','" & WH_Account_Cheques_Before & "','" & WH_Account_Cheques_After & "','Cashier','Cancel Client RV',N'CHEQUES',@Ref_NO,'3')"
+                sql = " Insert Into Warehouse_Fund_Statement (Employee,WH_ID,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@User,'" & WH_ID & "',@Client_Name,N'" & Entry_Date & "','0','" & Old_Amount_Cash & "','" & WH_Account_Cheques_Before & "','" & WH_Account_Cheques_After & "','Cashier','Cancel Client RV',N'CHEQUES',@Ref_NO,'3')"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
                 cmd.Parameters.AddWithValue("@Client_Name", Client_Name)

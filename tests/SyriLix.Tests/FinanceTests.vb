@@ -724,6 +724,39 @@ Public Class FinanceTests
         Assert.Equal({voucher, voucher}, Table("select R_ID from Client_Statement where C_ID=@p0 and Reference='Return PV'", id).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
     End Sub
 
+    ''' <summary>
+    ''' J44 + J49: a receipt voucher paid by cheque, revoked in Adjustments RV / PV: the client's balance comes back and the
+    ''' branch's cheque fund's "Cancel Client RV" line credits the amount it takes off (it was written as a debit, unlike
+    ''' the cash line beside it and the cashier's cheque line).
+    ''' </summary>
+    <Fact>
+    Public Sub Receipt_voucher_by_cheque_revoked_credits_the_branch_cheques()
+        Login()
+        Dim name As String = Unique("RV CHEQUE"), bank As String = Unique("CHQ BANK")
+        Dim id As String = NewClient(name, "1000")
+        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
+            rv.Show()
+            Dialogs.Pump()
+            rv.T_C_ID.Text = id
+            rv.T_Client_NAME.Text = name
+            rv.CB_Print_A4.Checked = False
+            rv.CB_Print_Receipt.Checked = False
+            rv.RB_Cheque.Checked = True
+            rv.T_AMOUNT_usd.Text = "50"
+            rv.T_ChequeNum.Text = "100200"
+            Choose(rv.CB_Bank, bank)
+            Click(rv.B_Add)
+            Click(rv.B_Save_Close)
+            Assert.Equal(950D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+            RevokeVouchers(Function(f) f.RB_C_RV, name, 1)
+        End Using
+        Assert.Equal(1000D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+        Dim line As DataRow = Table("select Debit, Credit, Balance_Before, Balance_After from Warehouse_Fund_Statement where Name=@p0 and Action='Cancel Client RV'", name).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({0D, 50D, CDec(line("Balance_Before")) - 50D}, {CDec(line("Debit")), CDec(line("Credit")), CDec(line("Balance_After"))})
+    End Sub
+
     ''' <summary>Revokes the listed voucher lines of the named account in Adjustments RV / PV (menu), of the kind its option picks.</summary>
     Private Shared Sub RevokeVouchers(kind As Func(Of Frm_Operations_Adjustment_RV_PV, RadioButton), name As String, lines As Integer)
         Forms.Frm_Main.AdjustmentRCPVGoldPurchaseToolStripMenuItem.PerformClick()
