@@ -368,13 +368,7 @@ Public Class FinanceTests
         Dim card As String = Unique("CARD")
         Table("insert into Setup_Cards_Type (Card_Type, Rate, A_ID, Delete_Flag) values (@p0, '2', @p1, '0')", card, account)
         Using d As New Dialogs
-            Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
-            rv.Show()
-            Dialogs.Pump()
-            rv.T_C_ID.Text = id
-            rv.T_Client_NAME.Text = name
-            rv.CB_Print_A4.Checked = False
-            rv.CB_Print_Receipt.Checked = False
+            Dim rv As Frm_Accounts_Client_Receipt_Voucher = OpenReceiptVoucher(id, name)
             rv.RB_Credit_Card.Checked = True
             rv.T_AMOUNT_usd.Text = "30"
             Choose(rv.CB_Card_Type, card)
@@ -736,13 +730,7 @@ Public Class FinanceTests
         Dim id As String = NewClient(name, "1000")
         Table("insert into Setup_Bank (Bank) values (@p0)", bank)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
-            rv.Show()
-            Dialogs.Pump()
-            rv.T_C_ID.Text = id
-            rv.T_Client_NAME.Text = name
-            rv.CB_Print_A4.Checked = False
-            rv.CB_Print_Receipt.Checked = False
+            Dim rv As Frm_Accounts_Client_Receipt_Voucher = OpenReceiptVoucher(id, name)
             rv.RB_Cheque.Checked = True
             rv.T_AMOUNT_usd.Text = "50"
             rv.T_ChequeNum.Text = "100200"
@@ -756,6 +744,18 @@ Public Class FinanceTests
         Dim line As DataRow = Table("select Debit, Credit, Balance_Before, Balance_After from Warehouse_Fund_Statement where Name=@p0 and Action='Cancel Client RV'", name).Rows.Cast(Of DataRow).Single()
         Assert.Equal({0D, 50D, CDec(line("Balance_Before")) - 50D}, {CDec(line("Debit")), CDec(line("Credit")), CDec(line("Balance_After"))})
     End Sub
+
+    ''' <summary>A new receipt voucher for the client, as the menu's look-up fills it, with its prints unticked.</summary>
+    Private Shared Function OpenReceiptVoucher(id As String, name As String) As Frm_Accounts_Client_Receipt_Voucher
+        Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
+        rv.Show()
+        Dialogs.Pump()
+        rv.T_C_ID.Text = id
+        rv.T_Client_NAME.Text = name
+        rv.CB_Print_A4.Checked = False
+        rv.CB_Print_Receipt.Checked = False
+        Return rv
+    End Function
 
     ''' <summary>Revokes the listed voucher lines of the named account in Adjustments RV / PV (menu), of the kind its option picks.</summary>
     Private Shared Sub RevokeVouchers(kind As Func(Of Frm_Operations_Adjustment_RV_PV, RadioButton), name As String, lines As Integer)
