@@ -468,6 +468,47 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41 rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), taken back to be
+    ''' edited, opens with its certificate ticked, and saved again keeps it.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_stone_line_edited_keeps_its_certificate()
+        Login()
+        Dim client As String = Unique("PROD5 CLIENT"), supplier As String = Unique("PROD5 SUPP")
+        NewClient(client, "0")
+        ' Not the run's first supplier: the edit once read the supplier's id for the certificate box (id 1 read as ticked).
+        NewSupplier(Unique("PROD5 OTHER"))
+        NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, Unique("SOLITAIRE"))
+            Choose(po.CB_Product_Detail_Type, "White Diamond")
+            Click(po.B_Add)
+            Dim stone As Frm_Operations_Production_Stones = Forms.Frm_Operations_Production_Stones
+            Click(stone.BP_Select)
+            PickInLookUp(supplier)
+            stone.T_Carat.Text = "0.5"
+            stone.T_Stone_Size.Text = "1"
+            stone.T_Purchase_Price_Carat.Text = "1000"
+            stone.T_Selling_Price_Carat.Text = "1500"
+            stone.CB_Certificate.Checked = True
+            stone.CB_Certificate_Type.Text = "GIA"
+            stone.T_Certificate_Number.Text = "123"
+            Click(stone.B_Save)
+            po.RB_Stones.Checked = True
+            Click(po.B_Load)
+            po.DG_Product_Details.Rows(0).Selected = True
+            Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Click(po.B_Delete_Update)
+            stone = Forms.Frm_Operations_Production_Stones
+            Assert.True(stone.CB_Certificate.Checked)
+            Click(stone.B_Save)
+            Assert.Equal("1", Scalar("select Certificate_Flag from Production_Details where PO_ID=@p0 and Delete_Flag='0'", po.T_PO_Number.Text).ToString.Trim)
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41 on Production Module3 (Frm_Operations_Production): on a new order a stone line (0.5 ct, not charged) is added
     ''' and totalled; an 18K gold line charged to a supplier is added and deleted again, which takes the charge back.
     ''' The module's look-ups hand the form no client or supplier, so the test sets them as a pick would.
