@@ -352,7 +352,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             t = DG_Details.Item(24, I).Value.ToString
             Inventory_Type = DG_Details.Item("Inventory_Type", I).Value.ToString
             Stock_Id = DG_Details.Item(2, I).Value.ToString
-            ' With "DB", image bytes come from the table row. Otherwise, grid column 24 is treated
+            ' With "DB", image bytes come from the table row. Otherwise, Image_File_Directory is treated
             ' as a file path. Any failure leaves no image.
             If Frm_Main.Images_Location = "DB" Then
 
@@ -366,7 +366,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
 
             Else
                 Try
-                    PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item(24, I).Value.ToString)
+                    PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item("Image_File_Directory", I).Value.ToString)
                 Catch ex As Exception
                     PictureBox1.BackgroundImage = Nothing
                 End Try
@@ -433,7 +433,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
                 cmd.Parameters.Add("@Barcode2", SqlDbType.NVarChar).Value = "*" & DG_Details.Item(3, I).Value.ToString & "*"
                 cmd.Parameters.Add("@Counter", SqlDbType.NVarChar).Value = Frm_Main.Counter
-                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item(24, I).Value.ToString
+                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item("Image_File_Directory", I).Value.ToString
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = DG_Details.Item(3, I).Value.ToString
 
 
@@ -524,7 +524,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Barcode2", SqlDbType.NVarChar).Value = "*" & DG_Details.Item(3, I).Value.ToString & "*"
                 cmd.Parameters.Add("@Counter", SqlDbType.NVarChar).Value = Frm_Main.Counter
 
-                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item(24, I).Value.ToString
+                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item("Image_File_Directory", I).Value.ToString
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = DG_Details.Item(3, I).Value.ToString
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Details.Item(4, I).Value.ToString
                 ' Unit price is the money selling price divided by quantity, rounded to 2 places.

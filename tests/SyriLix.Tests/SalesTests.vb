@@ -92,6 +92,8 @@ Public Class SalesTests
             Dim grid As DataGridView = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
             Assert.Equal({barcode, second}.OrderBy(Function(b) b), grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).OrderBy(Function(b) b))
             Assert.Equal(client, grid.Rows(0).Cells("Client_Name").Value.ToString)
+            ' Each printed line names its piece's picture (the item's Image_File_Directory), not its weight text.
+            Assert.Equal(Scalar("select Image_File_Directory from Inventory where Barcode=@p0", barcode).ToString, grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = barcode).Cells("image").Value.ToString)
             Dim dir As String = Path.Combine(Path.GetTempPath(), "t2-inv-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
             Forms.Frm_Main.Invoice_Directory = dir
             print.Export_Invoice()
