@@ -370,7 +370,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             'Get Image From DB or Path
             If Frm_Main.Images_Location = "DB" Then
                 ' The picture comes either from the Image_DB bytes of the line or from the file
-                ' path in column 24. Any failure leaves no picture, which is handled below.
+                ' path in Image_File_Directory. Any failure leaves no picture, which is handled below.
                 Try
                     Dim MS2 As New MemoryStream(DirectCast(dsDetails.Rows(i).Item("Image_DB"), Byte()))
                     PictureBox1.BackgroundImage = Image.FromStream(MS2)
@@ -380,7 +380,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 End Try
             Else
             Try
-                PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item(24, i).Value.ToString)
+                PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item("Image_File_Directory", i).Value.ToString)
 
             Catch
                     PictureBox1.BackgroundImage = Nothing
@@ -455,7 +455,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
                 cmd.Parameters.Add("@Barcode2", SqlDbType.NVarChar).Value = "*" & DG_Details.Item(3, i).Value.ToString & "*"
                 cmd.Parameters.Add("@Counter", SqlDbType.NVarChar).Value = Frm_Main.Counter
-                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item(24, i).Value.ToString
+                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item("Image_File_Directory", i).Value.ToString
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = DG_Details.Item(3, i).Value.ToString
 
                 cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Details.Item("QTY", i).Value.ToString
@@ -536,7 +536,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
                 cmd.Parameters.Add("@Barcode2", SqlDbType.NVarChar).Value = "*" & DG_Details.Item(3, i).Value.ToString & "*"
                 cmd.Parameters.Add("@Counter", SqlDbType.NVarChar).Value = Frm_Main.Counter
-                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item(24, i).Value.ToString
+                cmd.Parameters.Add("@Image", SqlDbType.NVarChar).Value = DG_Details.Item("Image_File_Directory", i).Value.ToString
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = DG_Details.Item(3, i).Value.ToString
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Details.Item(4, i).Value.ToString
                 ' With split charges, the price comes from Money_Selling_Price, and the unit price

@@ -370,7 +370,10 @@ Public Class SalesTests
             Next
             ' Each printed line carries its piece's weight text (e.g. "18K 4g"), as the sales invoice does.
             Dim weightText As String = Scalar("select Invoice_Text from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode).ToString
-            Assert.Equal(weightText, grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = barcode).Cells("Weight_String").Value.ToString)
+            Dim printed As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = barcode)
+            Assert.Equal(weightText, printed.Cells("Weight_String").Value.ToString)
+            ' ... and names the item's picture (its Image_File_Directory), not its weight text.
+            Assert.Equal(Scalar("select Image_File_Directory from Inventory where Barcode=@p0", barcode).ToString, printed.Cells("image").Value.ToString)
             print.Close()
 
             Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
