@@ -69,8 +69,8 @@ Public Class Frm_Operations_Purchase_From_Supplier
                     Frm_Accounts_Supplier_Payment.T_Account_USD.Text = DG_Temp.Item(2, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.T_Account_Gold.Text = DG_Temp.Item(3, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.MOF = DG_Temp.Item(4, 0).Value.ToString
-                    Frm_Accounts_Supplier_Payment.Mobile = DG_Temp.Item(5, 0).Value.ToString
-                    Frm_Accounts_Supplier_Payment.Address = DG_Temp.Item(6, 0).Value.ToString
+                    Frm_Accounts_Supplier_Payment.Mobile = DG_Temp.Item(6, 0).Value.ToString
+                    Frm_Accounts_Supplier_Payment.Address = DG_Temp.Item(8, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.Default_Currency = DG_Temp.Item("Default_Currency", 0).Value.ToString.Trim
                     Frm_Accounts_Supplier_Payment.RECEIVER = "NEW"
                     Frm_Accounts_Supplier_Payment.Show()
@@ -254,8 +254,8 @@ Public Class Frm_Operations_Purchase_From_Supplier
                     Frm_Accounts_Supplier_Payment.T_Account_USD.Text = DG_Temp.Item(2, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.T_Account_Gold.Text = DG_Temp.Item(3, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.MOF = DG_Temp.Item(4, 0).Value.ToString
-                    Frm_Accounts_Supplier_Payment.Mobile = DG_Temp.Item(5, 0).Value.ToString
-                    Frm_Accounts_Supplier_Payment.Address = DG_Temp.Item(6, 0).Value.ToString
+                    Frm_Accounts_Supplier_Payment.Mobile = DG_Temp.Item(6, 0).Value.ToString
+                    Frm_Accounts_Supplier_Payment.Address = DG_Temp.Item(8, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.Default_Currency = DG_Temp.Item("Default_Currency", 0).Value.ToString.Trim
                     Frm_Accounts_Supplier_Payment.RECEIVER = "NEW"
                     Frm_Accounts_Supplier_Payment.Show()
@@ -913,8 +913,8 @@ where E_id=@E_ID"
                     Frm_Accounts_Supplier_Payment.T_Account_USD.Text = DG_Temp.Item(2, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.T_Account_Gold.Text = DG_Temp.Item(3, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.MOF = DG_Temp.Item(4, 0).Value.ToString
-                    Frm_Accounts_Supplier_Payment.Mobile = DG_Temp.Item(5, 0).Value.ToString
-                    Frm_Accounts_Supplier_Payment.Address = DG_Temp.Item(6, 0).Value.ToString
+                    Frm_Accounts_Supplier_Payment.Mobile = DG_Temp.Item(6, 0).Value.ToString
+                    Frm_Accounts_Supplier_Payment.Address = DG_Temp.Item(8, 0).Value.ToString
                     Frm_Accounts_Supplier_Payment.Default_Currency = DG_Temp.Item("Default_Currency", 0).Value.ToString.Trim
                     Frm_Accounts_Supplier_Payment.RECEIVER = "NEW"
                     Frm_Accounts_Supplier_Payment.Show()

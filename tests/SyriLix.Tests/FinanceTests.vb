@@ -745,6 +745,40 @@ Public Class FinanceTests
         Assert.Equal({0D, 50D, CDec(line("Balance_Before")) - 50D}, {CDec(line("Debit")), CDec(line("Credit")), CDec(line("Balance_After"))})
     End Sub
 
+    ''' <summary>
+    ''' J47: a purchase saved with Settle Payment opens the supplier's payment voucher; its A4 print carries the supplier's
+    ''' mobile and address (the voucher was handed the phone as mobile and the mobile as address, one column off).
+    ''' </summary>
+    <Fact>
+    Public Sub Purchase_settled_prints_the_suppliers_mobile_and_address()
+        Login()
+        Dim name As String = Unique("SETTLE SUPP")
+        Table("update Suppliers set Phone='01222333', Mobile='71444555', Address='ACHRAFIEH STREET' where ID=@p0", NewSupplier(name))
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_LookUp).ToList() : f.Close() : Next
+        Using d As New Dialogs
+            Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
+            po.Receiver = "NEW"
+            po.Show()
+            Dialogs.Pump()
+            PickInLookUp(name)
+            po.CB_Add_Funds.Checked = False
+            po.CB_Settle_Payment.Checked = True
+            po.T_AMOUNT_USD.Text = "300"
+            Click(po.B_Save)
+            Dim pv As Frm_Accounts_Supplier_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).Single()
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = True
+            pv.RB_Cashier.Checked = True
+            pv.RB_Cash.Checked = True
+            pv.T_AMOUNT_usd.Text = "300"
+            Click(pv.B_Add)
+            Click(pv.B_Save_Close)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print_Supplier_PV")).ToList() : f.Close() : Next
+        End Using
+        Dim printed As DataRow = Table("select Phone, Address from Z_Receipt_Manager where Name=@p0", name).Rows(0)
+        Assert.Equal({"71444555", "ACHRAFIEH STREET"}, {printed("Phone").ToString, printed("Address").ToString})
+    End Sub
+
     ''' <summary>A new receipt voucher for the client, as the menu's look-up fills it, with its prints unticked.</summary>
     Private Shared Function OpenReceiptVoucher(id As String, name As String) As Frm_Accounts_Client_Receipt_Voucher
         Dim rv As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
