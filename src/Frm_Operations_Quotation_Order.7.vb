@@ -198,7 +198,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             Dim I As Integer = 0
             Dim price As String
             Do
-                If CDbl(DG_Details(9, I).Value.ToString) <= CDbl(DG_Details(18, I).Value.ToString) Then
+                If CDbl(DG_Details(9, I).Value.ToString) <= CDbl(DG_Details("Cost_Price", I).Value.ToString) Then
                     DG_Details.Rows(I).DefaultCellStyle.BackColor = Color.IndianRed
                     DG_Details.Rows(I).DefaultCellStyle.ForeColor = Color.Black
                 End If

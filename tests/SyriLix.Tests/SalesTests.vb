@@ -431,6 +431,35 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J28: a quoted line discounted to a price under its cost is marked red (IndianRed), as Sales New marks it; at its list price it is not.</summary>
+    <Fact>
+    Public Sub Quotation_line_discounted_under_cost_is_marked()
+        Login()
+        Dim client As String = Unique("UNDER COST CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+            qo.Receiver = "New Order"
+            qo.Show()
+            PickInLookUp(client)
+            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            Assert.NotEqual(Drawing.Color.IndianRed, qo.DG_Details.Rows(0).DefaultCellStyle.BackColor)
+            qo.DG_Details.ClearSelection()
+            qo.DG_Details.Rows(0).Selected = True
+            qo.DG_Details_CellContentClick(Nothing, Nothing)
+            qo.T_Item_Discount.Text = "10" ' 116.44 less 10 % is under its cost of 106.44
+            NoErrors(Sub() qo.B_Set_Discount.PerformClick())
+            Assert.True(CDec(qo.DG_Details.Rows(0).Cells("Final_Price").Value) < CDec(qo.DG_Details.Rows(0).Cells("Cost_Price").Value))
+            Assert.Equal(Drawing.Color.IndianRed, qo.DG_Details.Rows(0).DefaultCellStyle.BackColor)
+            NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+            Assert.False(qo.Visible, String.Join("|", d.Shown))
+            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+                f.Close()
+            Next
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J28: a stone on a new quotation (2 ct at 500 a carat), double-clicked for the gems discount and priced at 400 a carat:
     ''' the quotation's own line takes the new total (800), and no sales order is touched.
