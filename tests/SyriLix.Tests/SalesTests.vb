@@ -37,6 +37,23 @@ Friend Module SalesSteps
         Return so
     End Function
 
+    ''' <summary>New Quotation for a client (picked in the look-up) with the items added by barcode.</summary>
+    Public Function NewQuotation(client As String, ParamArray items As String()) As Frm_Operations_Quotation_Order
+        Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
+        qo.Receiver = "New Order"
+        qo.Show()
+        PickInLookUp(client)
+        AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), items)
+        Return qo
+    End Function
+
+    ''' <summary>Closes the print previews the steps opened.</summary>
+    Public Sub ClosePrints()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
+            f.Close()
+        Next
+    End Sub
+
     ''' <summary>Adds each item to an order form's lines: barcode search, then a click on the line found.</summary>
     Public Sub AddItems(box As TextBox, search As Button, found As DataGridView, pick As Action, ParamArray barcodes As String())
         For Each item As String In barcodes
@@ -409,11 +426,7 @@ Public Class SalesTests
         Dim clientId As String = NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
-            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
-            qo.Receiver = "New Order"
-            qo.Show()
-            PickInLookUp(client)
-            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            Dim qo As Frm_Operations_Quotation_Order = NewQuotation(client, barcode)
             qo.Close()
             Dim open As Frm_Lookup_Quotation_Orders = Forms.Frm_Lookup_Quotation_Orders
             NoErrors(Sub() open.Show())
@@ -439,11 +452,7 @@ Public Class SalesTests
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
-            Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
-            qo.Receiver = "New Order"
-            qo.Show()
-            PickInLookUp(client)
-            AddItems(qo.T_S_Barcode, qo.B_Search, qo.DG_Main, Sub() qo.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            Dim qo As Frm_Operations_Quotation_Order = NewQuotation(client, barcode)
             Assert.NotEqual(Drawing.Color.IndianRed, qo.DG_Details.Rows(0).DefaultCellStyle.BackColor)
             qo.DG_Details.ClearSelection()
             qo.DG_Details.Rows(0).Selected = True
@@ -454,9 +463,7 @@ Public Class SalesTests
             Assert.Equal(Drawing.Color.IndianRed, qo.DG_Details.Rows(0).DefaultCellStyle.BackColor)
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             Assert.False(qo.Visible, String.Join("|", d.Shown))
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
         End Using
     End Sub
 
