@@ -549,10 +549,10 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Item_Discount", SqlDbType.NVarChar).Value = "0"
                 cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CType(dsDetails.Rows(i).Item("Money_Selling_Price").ToString, Double), 2))
                 cmd.Parameters.Add("@Weight_Gold", SqlDbType.NVarChar).Value = DG_Details.Item(13, i).Value.ToString
-                cmd.Parameters.Add("@Weight_Diamond_A", SqlDbType.NVarChar).Value = DG_Details.Item(15, i).Value.ToString
+                cmd.Parameters.Add("@Weight_Diamond_A", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_Diamond_A", i).Value.ToString
                 cmd.Parameters.Add("@Weight_995", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_995", i).Value.ToString
-                cmd.Parameters.Add("@Weight_Diamond_B", SqlDbType.NVarChar).Value = DG_Details.Item(16, i).Value.ToString
-                cmd.Parameters.Add("@Weight_SO", SqlDbType.NVarChar).Value = DG_Details.Item(17, i).Value.ToString
+                cmd.Parameters.Add("@Weight_Diamond_B", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_Diamond_B", i).Value.ToString
+                cmd.Parameters.Add("@Weight_SO", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_OS", i).Value.ToString
                 cmd.Parameters.Add("@Weight_String", SqlDbType.NVarChar).Value = s
 
                 cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CType(dsDetails.Rows(i).Item("Unit_Price").ToString, Double), 2))

@@ -496,9 +496,16 @@ Public Class SalesTests
             Assert.Equal(800D, CDec(Scalar("select Final_Price from Quotation_Details where ID=@p0", lineId)))
             Assert.Equal(800D, CDec(qo.T_Total.Text))
             Assert.Empty(Application.OpenForms.OfType(Of Frm_Operations_Sales_Order))
-            ' Closed saved, so no held quotation is left for the next New Quotation to pick up.
+            ' Closed saved (so no held quotation is left for the next New Quotation to pick up), with the charges split: the
+            ' A4 print's line keeps the stone's 2 ct.
+            qo.CB_Split_Charges.Checked = True
+            qo.CB_Print_A4.Checked = True
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             Assert.False(qo.Visible, String.Join("|", d.Shown))
+            Dim print As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_Print_Quotation_A4_Dynamic OrElse TypeOf f Is Frm_Print_Quotation_A4)
+            Dim grid As DataGridView = print.Controls.Find("CrystalReportViewer1", True).Single().Controls.OfType(Of DataGridView).First()
+            Assert.Equal(2D, CDec(grid.Rows(0).Cells("Weight_Diamond_A").Value))
+            ClosePrints()
         End Using
     End Sub
 
