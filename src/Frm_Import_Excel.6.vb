@@ -99,10 +99,11 @@ Partial Public Class Frm_Import_Excel
             Purchase_Price_Carat_After_Discount = CDbl(Purchase_Price_Carat) - (CDbl(Purchase_Price_Carat) * 0.01 * CDbl(Discount_Cost))
             Dim Total_Cost_Price As String
 
-            ' Sell_Stone_Per_Piece "1" multiplies by Carat, any other value by Stones_Qty.
-            ' Example: 950 per unit times 2.5 ct gives 2375. In the Stones_Qty case, an empty
-            ' quantity was defaulted to "0", which gives a total of 0.
-            If Sell_Stone_Per_Piece = "1" Then
+            ' A stone sold by the carat (Sell_Stone_Per_Piece "0") multiplies by Carat, one sold by
+            ' the piece by Stones_Qty, as the gems purchase order does. Example: 950 a carat times
+            ' 2.5 ct gives 2375. In the Stones_Qty case, an empty quantity was defaulted to "0",
+            ' which gives a total of 0.
+            If Sell_Stone_Per_Piece = "0" Then
                 Total_Cost_Price = Math.Round(CDbl(Purchase_Price_Carat_After_Discount) * CDbl(Carat), 2)
             Else
                 Total_Cost_Price = Math.Round(CDbl(Purchase_Price_Carat_After_Discount) * CDbl(Stones_Qty), 2)
@@ -111,7 +112,7 @@ Partial Public Class Frm_Import_Excel
             Selling_Price_Carat_After_Discount = CDbl(Selling_Price_Carat) - (CDbl(Selling_Price_Carat) * 0.01 * CDbl(Discount_Selling))
             Dim Total_Selling_Price As String
 
-            If Sell_Stone_Per_Piece = "1" Then
+            If Sell_Stone_Per_Piece = "0" Then
                 Total_Selling_Price = Math.Round(CDbl(Selling_Price_Carat_After_Discount) * CDbl(Carat), 2)
             Else
                 Total_Selling_Price = Math.Round(CDbl(Selling_Price_Carat_After_Discount) * CDbl(Stones_Qty), 2)
