@@ -485,7 +485,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
                         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before," &
                       "balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_Date,@Debit,'0',@Balance_Before," &
-                      "@Balance_After,'Cashier','Client Return RV',N'CHEQUES',@Notes,'3')"
+                      "@Balance_After,'Cashier','Client Return PV',N'CHEQUES',@Notes,'3')"
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
                         cmd.Parameters.AddWithValue("@Name", Client_Name)
@@ -530,7 +530,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
                         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before," &
                       "balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_Date,@Debit,'0',@Balance_Before," &
-                        "@Balance_After,'Safe','Client Return RV',N'CHEQUES',@Notes,'3')"
+                        "@Balance_After,'Safe','Client Return PV',N'CHEQUES',@Notes,'3')"
 
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)

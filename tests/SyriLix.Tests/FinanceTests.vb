@@ -695,14 +695,7 @@ Public Class FinanceTests
         Dim id As String = NewClient(name, "100")
         Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim pv As New Frm_Accounts_Client_Payment_Voucher With {.RECEIVER = "NEW"}
-            pv.Show()
-            Dialogs.Pump()
-            pv.T_C_ID.Text = id
-            pv.T_NAME.Text = name
-            pv.T_Account_USD.Text = "100"
-            pv.CB_Print_Receipt.Checked = False
-            pv.CB_Print_A4.Checked = False
+            Dim pv As Frm_Accounts_Client_Payment_Voucher = OpenPaymentVoucher(id, name)
             pv.RB_Bank_Account.Checked = True
             Choose(pv.CB_Account, bank)
             For Each amount As String In {"30", "20"}
@@ -716,6 +709,33 @@ Public Class FinanceTests
         Dim voucher As String = Scalar("select Receipt_Number from Client_PV_Details where C_ID=@p0", id).ToString
         Assert.Equal({100D, 1000D}, {CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)), CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account))})
         Assert.Equal({voucher, voucher}, Table("select R_ID from Client_Statement where C_ID=@p0 and Reference='Return PV'", id).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' J45 + J49: a client payment voucher paid by cheque from the cashier, revoked in Adjustments RV / PV: the cashier's
+    ''' cheque fund gets the amount back on a "Client Return PV" line, as a cash line's revoke names it (a cheque line's
+    ''' was named "Client Return RV", as if a receipt voucher had been revoked).
+    ''' </summary>
+    <Fact>
+    Public Sub Client_payment_voucher_cheque_revoked_is_a_PV_return()
+        Login()
+        Dim name As String = Unique("PV CHEQUE"), bank As String = Unique("PVC BANK")
+        Dim id As String = NewClient(name, "100")
+        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim pv As Frm_Accounts_Client_Payment_Voucher = OpenPaymentVoucher(id, name)
+            pv.RB_Cashier.Checked = True
+            pv.RB_Cheque.Checked = True
+            pv.T_ChequeNum.Text = "300400"
+            Choose(pv.CB_Bank, bank)
+            pv.T_AMOUNT_usd.Text = "25"
+            Click(pv.B_Add)
+            Click(pv.B_Save_Close)
+            RevokeVouchers(Function(f) f.RB_C_PV, name, 1)
+        End Using
+        Assert.Equal(100D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+        Dim lines As DataTable = Table("select Action, Debit, Credit from Fund_Statement where Name=@p0 and Account='CHEQUES' order by ID", name)
+        Assert.Equal({"Client PV", "0", "25", "Client Return PV", "25", "0"}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) {r(0).ToString, CDec(r(1)).ToString("0"), CDec(r(2)).ToString("0")}).ToArray())
     End Sub
 
     ''' <summary>
@@ -778,6 +798,19 @@ Public Class FinanceTests
         Dim printed As DataRow = Table("select Phone, Address from Z_Receipt_Manager where Name=@p0", name).Rows(0)
         Assert.Equal({"71444555", "ACHRAFIEH STREET"}, {printed("Phone").ToString, printed("Address").ToString})
     End Sub
+
+    ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>
+    Private Shared Function OpenPaymentVoucher(id As String, name As String) As Frm_Accounts_Client_Payment_Voucher
+        Dim pv As New Frm_Accounts_Client_Payment_Voucher With {.RECEIVER = "NEW"}
+        pv.Show()
+        Dialogs.Pump()
+        pv.T_C_ID.Text = id
+        pv.T_NAME.Text = name
+        pv.T_Account_USD.Text = "100"
+        pv.CB_Print_Receipt.Checked = False
+        pv.CB_Print_A4.Checked = False
+        Return pv
+    End Function
 
     ''' <summary>A new receipt voucher for the client, as the menu's look-up fills it, with its prints unticked.</summary>
     Private Shared Function OpenReceiptVoucher(id As String, name As String) As Frm_Accounts_Client_Receipt_Voucher
