@@ -541,7 +541,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 cmd.Parameters.Add("@Weight_Diamond_A", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_Diamond_A", I).Value.ToString
                 cmd.Parameters.Add("@Weight_995", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_995", I).Value.ToString
                 cmd.Parameters.Add("@Weight_Diamond_B", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_Diamond_B", I).Value.ToString
-                cmd.Parameters.Add("@Weight_SO", SqlDbType.NVarChar).Value = DG_Details.Item(17, I).Value.ToString
+                cmd.Parameters.Add("@Weight_SO", SqlDbType.NVarChar).Value = DG_Details.Item("Weight_OS", I).Value.ToString
                 cmd.Parameters.Add("@Weight_String", SqlDbType.NVarChar).Value = Inv_Client_Weight_Gold
                 cmd.Parameters.Add("@Unit_Price", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(I)("Unit_Price").ToString), 2))
                 cmd.Parameters.Add("@Unit_Price_Equiv", SqlDbType.NVarChar).Value = CStr(Math.Round(CDbl(dsDetails.Rows(I)("Unit_Price_Equiv").ToString), 2))

@@ -267,6 +267,29 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J26 with the charges split: a piece set with stones (0.5, 0.2 and 0.1 ct) sold on credit prints each stone weight in its place.</summary>
+    <Fact>
+    Public Sub Sales_order_with_split_charges_prints_the_stone_weights()
+        Login()
+        Dim client As String = Unique("SPLIT CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "3")
+            Scalar("update Inventory set Inventory_Type='Production', MD_Carat=0.5, OD_Carat=0.2, CS_Carat=0.1, T_Equivalent_Gold_18K=3, T_Equivalent_Silver_952=0, T_Equivalent_Platinum=0, T_Total_Labor=30, T_Total_Diamonds_Stones=100, T_Overall_Cost=200, T_Total_Cost=200, T_Profit_Percentage=50, T_Total_Selling=300, T_Overall_Selling=300, T_Total_Selling_WS=300 where Barcode=@p0", barcode) ' priced as a produced piece
+            Dim so As Frm_Operations_Sales_Order = NewSale(client, barcode)
+            so.CB_Split_Charges.Checked = True
+            so.CB_Print_A4.Checked = True
+            NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            Dim print As Frm_Print_Invoice_A4_Dynamic = Application.OpenForms.OfType(Of Frm_Print_Invoice_A4_Dynamic).Single()
+            Dim line As DataGridViewRow = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).First().Rows(0)
+            Assert.Equal({0.5D, 0.2D, 0.1D}, {"Weight_Diamond_A", "Weight_Diamond_B", "Weight_SO"}.Select(Function(c) CDec(line.Cells(c).Value)))
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                f.Close()
+            Next
+            ClosePrints()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
