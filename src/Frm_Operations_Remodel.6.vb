@@ -150,7 +150,7 @@ Partial Public Class Frm_Operations_Remodel
     Private Sub B_Gems_Import_Click(sender As Object, e As EventArgs) Handles BP_Gems_Import.Click
         'Upload of Purchase-Stock return initiated..
         Frm_Popup_Import_Stock.Barcode = T_Ref_Number.Text
-        Frm_Popup_Import_Stock.Receiver = "Manufacturing Details" 'If Receiver is Manufacturing->This is used in the Return functionality
+        Frm_Popup_Import_Stock.Receiver = "Remodel Details" 'If Receiver is Remodel->This is used in the Return functionality
         Frm_Popup_Import_Stock.L_Weight.Text = "Carat"
         Frm_Popup_Import_Stock.Show()
     End Sub

@@ -837,6 +837,49 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J37 remodels: a stone taken from stock (0.5 ct of a 2 ct ruby parcel at 100 a carat) on a new remodel order fills
+    ''' the order's gems line and is logged for the remodel; the line is stored as imported from its barcode, and deleted
+    ''' it gives the carats back to stock.
+    ''' </summary>
+    <Fact>
+    Public Sub J37_remodel_stone_taken_from_stock_and_given_back()
+        Login()
+        Dim client As String = Unique("REMODEL2 CLIENT"), barcode As String = Unique("RG").Replace(" ", "")
+        Dim cid As String = NewClient(client, "0")
+        Table("insert into Stones_Inventory (Barcode, Carat, Stones_Qty, Purchase_Price_Carat, Certificate_Flag, NoStones_Flag, Stone_Type, Sell_Stone_Per_Piece, Parcel, Warehouse, Delete_Flag) " &
+              "values (@p0, 2, 5, 100, '0', '0', 'Ruby', '0', '0', 'MAIN', '0')", barcode)
+        Dim carats As Func(Of Decimal) = Function() CDec(Scalar("select Carat from Stones_Inventory where Barcode=@p0", barcode))
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Instalments_Click_1")
+            Dim rm As Frm_Operations_Remodel = Forms.Frm_Operations_Remodel
+            Click(rm.B_New_REMODEL)
+            Click(rm.BP_Load_Client)
+            PickInLookUp(client)
+            rm.CB_Warehouse.Text = "MAIN"
+            rm.T_Description_Job.Text = "reset the ruby"
+            Click(rm.B_Create_Product)
+            Click(rm.BP_Gems_Import)
+            Dim import As Frm_Popup_Import_Stock = Forms.Frm_Popup_Import_Stock
+            import.T_Barcode.Text = barcode
+            import.T_Weight.Text = "0.5"
+            import.T_QTY.Text = "1"
+            Click(import.BP_Import_Item)
+            Assert.Equal({"0.5", "Ruby", "50"}, {rm.T_Carat.Text, rm.CB_Stone_Name.Text, rm.T_Cost_Price_Stones.Text})
+            Assert.Equal("Remodel - " & rm.T_Ref_Number.Text, Scalar("select Action from Gems_Audit_Log where Barcode=@p0", barcode).ToString)
+            Assert.Equal(1.5D, carats())
+            Click(rm.B_Add)
+            Dim pid As Object = Scalar("select ID from Product where Client_Id=@p0", cid)
+            Assert.Equal(barcode, Scalar("select Import_From from Remodel_Details where RM_ID=@p0 and Import_Flag='1'", pid).ToString)
+            rm.DG_Gems.Rows(0).Selected = True
+            Raise(rm, "DG_Gems_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Click(rm.B_Delete_Gems)
+            Assert.Equal(2D, carats())
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+            rm.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J38 rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
     ''' that part and leaves the rest pending.
     ''' </summary>
