@@ -428,7 +428,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
 
     End Sub
 
-    Private Sub B_Save_Sales_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub B_Save_Sales_Click(ByVal sender As Object, ByVal e As EventArgs) Handles B_Update_Description.Click
 
         sql = " Update Consignment_Details set Description=@Description " _
                    & "where ID= @ID"

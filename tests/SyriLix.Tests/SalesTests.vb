@@ -624,6 +624,20 @@ Public Class SalesTests
             d.Shown.Clear()
             AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), barcode, second)
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            ' With line descriptions editable (Allow_Sales_Description_Update 1), a line picked takes a new description.
+            Dim allow As String = Forms.Frm_Main.Allow_Sales_Description_Update
+            Forms.Frm_Main.Allow_Sales_Description_Update = "1"
+            Try
+                co.DG_Details.ClearSelection()
+                co.DG_Details.Rows(0).Selected = True
+                co.DG_Details_CellContentClick(Nothing, Nothing)
+                Assert.True(co.B_Update_Description.Visible)
+                co.T_Description.Text = "RING ON APPROVAL"
+                NoErrors(Sub() co.B_Update_Description.PerformClick())
+            Finally
+                Forms.Frm_Main.Allow_Sales_Description_Update = allow
+            End Try
+            Assert.Equal("RING ON APPROVAL", Scalar("select Description from Consignment_Details where ID=@p0", co.DG_Details.Rows(0).Cells("ID").Value).ToString)
             NoErrors(Sub() co.B_Credit_Order.PerformClick())
             Assert.Equal(1, d.Shown.Count)
             Assert.StartsWith("Are you sure you want to Close Consignment Order #", d.Shown(0))
