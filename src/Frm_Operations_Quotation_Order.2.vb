@@ -266,7 +266,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     End Sub
 
     Private Sub B_ADMIN_ACCESS_Click(sender As Object, e As EventArgs) Handles B_ADMIN_ACCESS.Click
-        Frm_POPUP_ADMIN_APPROVAL.Receiver = "Sales"
+        Frm_POPUP_ADMIN_APPROVAL.Receiver = "Quotation"
         Frm_POPUP_ADMIN_APPROVAL.Show()
     End Sub
 

@@ -491,6 +491,51 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J28 with allowed discounts enforced (and the discount button enabled): a quoted piece allowed 5 % is refused 10 %; once an admin approves in the
+    ''' approval popup the quotation opened, the 10 % is taken.
+    ''' </summary>
+    <Fact>
+    Public Sub Quotation_discount_over_the_allowed_one_is_taken_with_admin_approval()
+        Login()
+        Dim client As String = Unique("APPROVAL CLIENT")
+        NewClient(client, "0")
+        Dim kept As String() = {Forms.Frm_Main.Inventory_Discount_Type, Forms.Frm_Main.OP_Exceed_Allowed_Discount, Forms.Frm_Main.Set_Discount_Sales_Enabled}
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Scalar("update Inventory set Default_Discount=5 where Barcode=@p0", barcode)
+            Forms.Frm_Main.Inventory_Discount_Type = "ALLOWED DISC"
+            Forms.Frm_Main.OP_Exceed_Allowed_Discount = "OFF"
+            Forms.Frm_Main.Set_Discount_Sales_Enabled = "1"
+            Try
+                Dim qo As Frm_Operations_Quotation_Order = NewQuotation(client, barcode)
+                Dim discount As Action = Sub()
+                                             qo.DG_Details.ClearSelection()
+                                             qo.DG_Details.Rows(0).Selected = True
+                                             qo.DG_Details_CellContentClick(Nothing, Nothing)
+                                             qo.T_Item_Discount.Text = "10"
+                                             NoErrors(Sub() qo.B_Set_Discount.PerformClick())
+                                         End Sub
+                d.Shown.Clear()
+                discount()
+                Assert.Equal({"You have crossed the allowed discount %"}, d.Shown)
+                NoErrors(Sub() qo.B_ADMIN_ACCESS.PerformClick())
+                Dim approval As Frm_POPUP_ADMIN_APPROVAL = Application.OpenForms.OfType(Of Frm_POPUP_ADMIN_APPROVAL).Single()
+                approval.T_USER.Text = "ADMIN"
+                approval.t_password.Text = "admin"
+                NoErrors(Sub() approval.B_OK_Click(Nothing, Nothing))
+                discount()
+                Assert.Equal(10D, CDec(Scalar("select Item_Discount from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
+                NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+                ClosePrints()
+            Finally
+                Forms.Frm_Main.Inventory_Discount_Type = kept(0)
+                Forms.Frm_Main.OP_Exceed_Allowed_Discount = kept(1)
+                Forms.Frm_Main.Set_Discount_Sales_Enabled = kept(2)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J28: a stone on a new quotation (2 ct at 500 a carat), double-clicked for the gems discount and priced at 400 a carat:
     ''' the quotation's own line takes the new total (800), and no sales order is touched.
     ''' </summary>
