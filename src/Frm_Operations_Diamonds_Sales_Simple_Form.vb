@@ -276,7 +276,7 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
         End Try
     End Sub
     Private Sub B_Capture_Image_Click(sender As Object, e As EventArgs) Handles B_Capture_Image.Click
-        Frm_Capture_Image.Receiver = "Jordan PO"
+        Frm_Capture_Image.Receiver = "Obvezo PO"
         Frm_Capture_Image.Show()
     End Sub
     Private Sub B_Delete_Click(sender As Object, e As EventArgs) Handles B_Delete.Click

@@ -958,10 +958,23 @@ Public Class SalesTests
             Assert.Equal({"Client Name is mandatory"}, d.Shown)
             d.Shown.Clear()
             sheet.T_Client_Name.Text = "Walk-in " & barcode
+            ' Capture Image hands its picture to the sheet (no camera here: the frame it saves stands ready as its file).
+            NoErrors(Sub() sheet.B_Capture_Image.PerformClick())
+            Dim capture As Frm_Capture_Image = Application.OpenForms.OfType(Of Frm_Capture_Image).Single()
+            Dim frames As String() = Enumerable.Range(-1, 6).Select(Function(s) "C:/Backoffice/Gallery/Capture/" & Now.AddSeconds(s).ToString("yyyyMMddHmmss") & ".jpg").ToArray()
+            Directory.CreateDirectory("C:/Backoffice/Gallery/Capture")
+            For Each frame As String In frames
+                File.Copy("C:/Backoffice/Gallery/Empty.jpg", frame, True)
+            Next
+            NoErrors(Sub() capture.Button1.PerformClick())
+            Array.ForEach(frames, Sub(f) File.Delete(f))
+            Assert.False(capture.Visible)
+            Assert.NotNull(sheet.PB_Gallery1.BackgroundImage)
             NoErrors(Sub() sheet.B_Save.PerformClick())
             Assert.Empty(d.Shown)
             Assert.False(sheet.Visible)
-            Dim row As DataRow = Table("select Client_Name, Price, Status, Delete_Flag from Diamonds_Sales_Template where Barcode=@p0", barcode).Rows.Cast(Of DataRow).Single()
+            Dim row As DataRow = Table("select Client_Name, Price, Status, Delete_Flag, File_Name from Diamonds_Sales_Template where Barcode=@p0", barcode).Rows.Cast(Of DataRow).Single()
+            Assert.EndsWith(".Jpeg", row("File_Name").ToString)
             Assert.Equal("Walk-in " & barcode, row("Client_Name").ToString)
             Assert.Equal(2400D, CDec(row("Price")))
             Assert.Equal("Sold", row("Status").ToString.Trim)
