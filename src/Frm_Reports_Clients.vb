@@ -923,7 +923,7 @@ Values (@Client_ID,@Name,@account_balance,@Account_Balance_Gold,@mobile,@email,
             ' An 8-character number starting with 03 loses its leading 0 and gains the 961 prefix,
             ' e.g. 03123456 becomes 9613123456. Any other 8-character number is prefixed whole,
             ' e.g. 71123456 becomes 96171123456. Other lengths are sent unchanged.
-            Mob = DG.Item("Mobile", Count).Value.ToString().Trim()
+            Mob = DG.Item("mobile", Count).Value.ToString().Trim()
             MMobile = Mob
             '------961
             If Mob.StartsWith("03") And Mob.Length = 8 Then

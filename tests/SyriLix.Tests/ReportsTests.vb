@@ -242,6 +242,42 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J11: the clients report's Send SMS sends the typed text to the listed client's number through the SMS gateway
+    ''' (stand-in: its log holds it), for a shop that has sent SMS before.
+    ''' </summary>
+    <Fact>
+    Public Sub J11_clients_report_sends_an_sms_to_the_listed_client()
+        Login()
+        If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
+        If IsDBNull(Scalar("select max(Bulk_ID) from Bulk_SMS_Details")) Then Table("insert into Bulk_SMS_Details (Bulk_ID, SMS_Body, Status) values (1, @p0, 'Delivered')", Unique("EARLIER"))
+        Dim name As String = Unique("SMS CLIENT")
+        Dim mobile As String = "7" & (Now.Ticks Mod 10000000).ToString("0000000")
+        Table("update Clients set Mobile=@p1 where ID=@p0", NewClient(name, "0"), mobile)
+        Dim text As String = Unique("Our new collection is in")
+        Dim kept As DataRow = Table("select User_Name, Password from VELTENIX_App_Config").Rows(0)
+        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
+        Forms.Frm_Main.Load_VELTENIX_App_Config()
+        Using d As New Dialogs
+            Try
+                Dim rep As New Frm_Reports_Clients
+                rep.Show()
+                Dialogs.Pump()
+                rep.T_LookUp.Text = name
+                Click(rep.Button2)
+                rep.CB_Send_SMS.Checked = True
+                rep.T_SMS_Body.Text = text
+                Choose(rep.CB_Sender_ID, rep.CB_Sender_ID.Items(0).ToString)
+                Click(rep.Button1)
+            Finally
+                Table("update VELTENIX_App_Config set User_Name=@p0, Password=@p1", kept(0), kept(1))
+                Forms.Frm_Main.Load_VELTENIX_App_Config()
+            End Try
+            Assert.Equal({"SMS Sending in Progress...Press Ok and Wait"}, d.Shown.ToArray())
+        End Using
+        Assert.Contains(vbTab & "961" & mobile & vbTab, File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text)))
+    End Sub
+
     ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) needs an amount; saved, it raises the supplier's balance.</summary>
     <Fact>
     Public Sub J47_purchase_from_supplier_raises_the_supplier_balance()
