@@ -826,7 +826,7 @@ and ID.S_ID=S.ID
             cmd.Parameters.Add("@Inv_ST_MID", SqlDbType.NVarChar).Value = Inv_ST_MID
             cmd.ExecuteNonQuery()
             con.Close()
-            If (Frm_Operations_PO_Diamond_Item.T_Weight_Gold_A.Text <> "0" And Frm_Operations_PO_Diamond_Item.T_Weight_Gold_A.Text <> "") Or (Frm_Operations_PO_Diamond_Item.T_Weight_Gold_B.Text <> "0" And Frm_Operations_PO_Diamond_Item.T_Weight_Gold_B.Text <> "") Then
+            If (Frm_Operations_Inventory_Maintenance_Production.T_Weight_Gold.Text <> "0" And Frm_Operations_Inventory_Maintenance_Production.T_Weight_Gold.Text <> "") Or (Frm_Operations_Inventory_Maintenance_Production.T_Weight_Gold2.Text <> "0" And Frm_Operations_Inventory_Maintenance_Production.T_Weight_Gold2.Text <> "") Then
 
                 If DG_Gold.Rows.Count > 1 Then
                     Frm_Operations_Inventory_Maintenance_Production.Gold_External_Calculation = "1"
