@@ -133,7 +133,7 @@ Public Class Frm_Reports_Clients_Anniversary
                     System.Diagnostics.Process.Start(url1)
                 End If
             Else
-                Call Cls_Other_Functions.LocalizedMsgBox("Instagram Address is not saved for " & DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                Call Cls_Other_Functions.LocalizedMsgBox("Instagram Address is not saved for " & DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
             End If
         Catch
         End Try

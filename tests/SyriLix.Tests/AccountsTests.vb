@@ -166,6 +166,32 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
+    ''' J12 anniversaries report (Clients Anniversaries menu): a client's anniversary of the day is listed with the
+    ''' client's name and type; its Instagram button names the client whose address is not saved.
+    ''' </summary>
+    <Fact>
+    Public Sub J12_anniversaries_report_lists_the_client_and_names_a_missing_instagram()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 Anniv " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Session.Table("insert into Client_Anniversary_List (C_ID, Date, Type, Delete_Flag) values (@p0, @p1, 'WEDDING', '0')", Session.NewClient(name, "0"), Today.AddYears(-5).ToShortDateString())
+            Dim report As Frm_Reports_Clients_Anniversary = MainWindow.Opened(Sub() main.ClientsAnniversariesToolStripMenuItem.PerformClick()).OfType(Of Frm_Reports_Clients_Anniversary).Single()
+            report.DTP_FROM.Value = Today
+            report.DTP_TO.Value = Today
+            report.T_LookUp.Text = name
+            Session.Click(report.Button2)
+            Dim row As DataGridViewRow = report.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow)
+            Assert.Equal({name, "WEDDING"}, {row.Cells("Name").Value.ToString, row.Cells("Type").Value.ToString})
+            report.DG.ClearSelection()
+            row.Selected = True
+            Session.Click(report.PictureBox1)
+            Assert.Equal({"Instagram Address is not saved for " & name}, d.Shown.ToArray())
+            report.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J11 expense accounts and contacts: an account is saved once (name and mobile) and updated from its profile; a
     ''' contact number must have 8 digits and is kept once; the contacts import keeps 8-digit numbers (a 7-digit one
     ''' starting with 3 gains its leading 0, separators dropped); the clients import saves each line (a blank balance
