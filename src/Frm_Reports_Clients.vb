@@ -397,9 +397,9 @@ delete_flag='0' and email like '%@%'  "
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
-        If DG("Mobile", DG.SelectedRows(0).Index).Value.ToString() <> "" And T_SMS_Body.Text <> "" Then
+        If DG("mobile", DG.SelectedRows(0).Index).Value.ToString() <> "" And T_SMS_Body.Text <> "" Then
             Dim sMobile As String
-            sMobile = DG("Mobile", DG.SelectedRows(0).Index).Value.ToString()
+            sMobile = DG("mobile", DG.SelectedRows(0).Index).Value.ToString()
             ' This uses the same number rewriting as the SMS send. Only 8-character numbers open a
             ' chat; any other length does nothing.
             If sMobile.StartsWith("03") And sMobile.Length = 8 Then

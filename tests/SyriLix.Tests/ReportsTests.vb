@@ -243,8 +243,9 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J11: the clients report's Send SMS sends the typed text to the listed client's number through the SMS gateway
-    ''' (stand-in: its log holds it), for a shop that has sent SMS before.
+    ''' J11: the clients report's WhatsApp button opens the chat link of the selected client's number; its Send SMS sends
+    ''' the typed text to the listed client's number through the SMS gateway (stand-in: its log holds it), for a shop
+    ''' that has sent SMS before.
     ''' </summary>
     <Fact>
     Public Sub J11_clients_report_sends_an_sms_to_the_listed_client()
@@ -267,6 +268,9 @@ Public Class ReportsTests
                 Click(rep.Button2)
                 rep.CB_Send_SMS.Checked = True
                 rep.T_SMS_Body.Text = text
+                rep.DG.ClearSelection()
+                rep.DG.Rows(0).Selected = True
+                ClickExport(rep.PictureBox2) ' WhatsApp: the chat link is opened (Mono has no program to open it with)
                 Choose(rep.CB_Sender_ID, rep.CB_Sender_ID.Items(0).ToString)
                 Click(rep.Button1)
             Finally
