@@ -748,7 +748,7 @@ Public Class Frm_Operations_Inventory_Export_Items
             End If
 
             If S_ID <> "" Then
-                sql &= " and S_ID =@S_ID "
+                sql &= " and I.S_ID =@S_ID "
                 Sql_Parameters.Add(New SqlParameter("@S_ID", S_ID))
             End If
 
@@ -846,7 +846,7 @@ Public Class Frm_Operations_Inventory_Export_Items
             End If
 
             If S_ID <> "" Then
-                sql &= " and S_ID =@S_ID "
+                sql &= " and I.S_ID =@S_ID "
                 Sql_Parameters.Add(New SqlParameter("@S_ID", S_ID))
             End If
 
