@@ -355,10 +355,10 @@ Partial Public Class Frm_Operations_Sales_Order
             NEW_O_ID = DG_Temp.Item(0, 0).Value.ToString
             ' An empty result or an O_ID of "0" starts numbering at 1, and any failure here also
             ' falls back to 1.
-            If NEW_O_ID = "" Or O_ID = "0" Then
+            If NEW_O_ID = "" Or NEW_O_ID = "0" Then
                 NEW_O_ID = "1"
             Else
-                NEW_O_ID = CInt(O_ID) + 1
+                NEW_O_ID = CInt(NEW_O_ID) + 1
             End If
         Catch
             NEW_O_ID = "1"

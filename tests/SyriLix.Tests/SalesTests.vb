@@ -291,6 +291,59 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J26 Bill Item (setting Bill_Item 1): of a held order reopened from Open Orders, one line billed on its own moves to a
+    ''' new order numbered after the day's last one, so the order held after it keeps only its own line; all three are then closed.
+    ''' </summary>
+    <Fact>
+    Public Sub Bill_item_moves_a_line_to_a_new_order_of_its_own()
+        Login()
+        Dim client As String = Unique("BILL CLIENT")
+        NewClient(client, "0")
+        Dim kept As String = Forms.Frm_Main.Bill_Item
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim stay As String = Intake(d, "2"), billed As String = Intake(d, "1"), other As String = Intake(d, "3")
+            Dim first As Frm_Operations_Sales_Order = NewSale(client, stay, billed)
+            Dim firstOrder As String = first.O_ID
+            first.Close()
+            NewSale(client, other).Close()
+            Dim reopen As Func(Of String, Frm_Operations_Sales_Order) =
+                Function(order)
+                    Dim lo As Frm_LookUp_Orders = Forms.Frm_LookUp_Orders
+                    lo.Show()
+                    Dim row As DataGridViewRow = lo.DG_Open_Orders.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString = client AndAlso r.Cells("Order#").Value.ToString = order)
+                    lo.DG_Open_Orders.ClearSelection()
+                    row.Selected = True
+                    NoErrors(Sub() Raise(lo, "DG_Open_Orders_CellContentClick", New DataGridViewCellEventArgs(0, row.Index)))
+                    Return Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
+                End Function
+            Dim lines As Func(Of Frm_Operations_Sales_Order, String()) = Function(f) f.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).OrderBy(Function(b) b).ToArray()
+            Forms.Frm_Main.Bill_Item = "1"
+            Try
+                Dim so As Frm_Operations_Sales_Order = reopen(firstOrder)
+                so.DG_Details.ClearSelection()
+                so.DG_Details.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = billed).Selected = True
+                so.DG_Details_CellContentClick(Nothing, Nothing)
+                NoErrors(Sub() so.B_BILL_ITEM.PerformClick())
+            Finally
+                Forms.Frm_Main.Bill_Item = kept
+            End Try
+            Forms.Frm_LookUp_Orders.Close()
+            Dim orders As String() = {stay, billed, other}.Select(Function(b) Scalar("select O_ID from Order_Details where Barcode=@p0 and Delete_Flag='0'", b).ToString).ToArray()
+            Assert.Equal(3, orders.Distinct().Count())
+            For i As Integer = 0 To 2
+                Dim held As Frm_Operations_Sales_Order = reopen(orders(i))
+                Assert.Equal({{stay, billed, other}(i)}, lines(held))
+                NoErrors(Sub() held.B_Credit_Order.PerformClick())
+                For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                    f.Close()
+                Next
+                ClosePrints()
+                Forms.Frm_LookUp_Orders.Close()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
     ''' return, credits the client the total rounded to whole units, prints the return with its lines and, with Refund
