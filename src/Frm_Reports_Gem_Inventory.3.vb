@@ -220,6 +220,7 @@ CASE
 
         con.Close()
         DG.DataSource = DT
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
 
         DG.Columns(2).Visible = False
         DG.Columns(1).Visible = False

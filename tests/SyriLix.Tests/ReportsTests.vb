@@ -115,6 +115,27 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J25: the gems inventory's Load Other Stock lists a loose stone with its barcode shown and totals its carats and
+    ''' its cost (carats x cost per carat).
+    ''' </summary>
+    <Fact>
+    Public Sub J25_gems_inventory_other_stock_totals_a_loose_stone()
+        Login()
+        Dim barcode As String = "ST" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+        Dim category As String = NewCategory(Unique("DIAM"), "D" & barcode)
+        Table("insert into Stones_Inventory (S_ID, Entry_Date, Barcode, Carat, Cut, Clarity, Color, Ct_Id, Description, Stone_Type, Stones_Qty, Qty, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Certificate_Flag, Delete_Flag, Warehouse, Sell_Stone_Per_Piece, Secondary_Currency_Flag) values (@p0, @p1, @p2, 1.25, 'round', 'VS1', 'G', @p3, 'LOOSE DIAMOND', 'Diamond', 1, 1, 900, 1500, '0', '0', 'MAIN', '0', '0')", NewSupplier(Unique("GEM SUPP")), Now, barcode, category)
+        Dim gems As Frm_Reports_Gem_Inventory = Forms.Frm_Reports_Gem_Inventory
+        gems.Show()
+        Dialogs.Pump()
+        gems.T_S_REF_NUMBER.Text = barcode
+        Click(gems.Button1)
+        Assert.True(gems.DG.Columns("Barcode").Visible)
+        Assert.Equal(barcode, Rows(gems.DG).Single().Cells("Barcode").Value.ToString)
+        Assert.Equal({1.25D, 1125D}, {CDec(gems.T_Total_Carats.Text), CDec(gems.T_Total_Stones_Cost_Price.Text)})
+        gems.Close()
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
