@@ -138,6 +138,7 @@ CASE
         adp.Fill(dt)
         con.Close()
         DG.DataSource = dt
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Columns 0 to 2 are the image name, the image data or folder, and G.ID, placed by the
         ' select order.
         DG.Columns(2).Visible = False

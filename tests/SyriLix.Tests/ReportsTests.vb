@@ -115,8 +115,8 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J25: the gems inventory's Load Other Stock lists a loose stone with its barcode shown and totals its carats and
-    ''' its cost (carats x cost per carat).
+    ''' J25: the gems inventory's Load Other Stock, and its Load Report with the pictures kept in the database, list a
+    ''' loose stone with its barcode shown and total its carats and its cost (carats x cost per carat).
     ''' </summary>
     <Fact>
     Public Sub J25_gems_inventory_other_stock_totals_a_loose_stone()
@@ -132,6 +132,9 @@ Public Class ReportsTests
         Assert.True(gems.DG.Columns("Barcode").Visible)
         Assert.Equal(barcode, Rows(gems.DG).Single().Cells("Barcode").Value.ToString)
         Assert.Equal({1.25D, 1125D}, {CDec(gems.T_Total_Carats.Text), CDec(gems.T_Total_Stones_Cost_Price.Text)})
+        WithPicturesInDatabase(Sub() Click(gems.Button2))
+        Assert.True(gems.DG.Columns("Barcode").Visible)
+        Assert.Equal({1.25D, 1125D, 1875D}, {CDec(gems.T_Total_Carats.Text), CDec(gems.T_Total_Stones_Cost_Price.Text), CDec(gems.T_Total_Estimate_Selling.Text)})
         gems.Close()
     End Sub
 
