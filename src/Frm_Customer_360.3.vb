@@ -173,7 +173,7 @@ Partial Public Class Frm_Customer_360
             DirectCast(DG.Columns(33), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
         Catch ex As Exception
         End Try
-        If Frm_Main.Gen_Show_Cost_Price = "OFF" Then DG.Columns(19).Visible = False
+        If Frm_Main.Gen_Show_Cost_Price = "OFF" Then DG.Columns(18).Visible = False
     End Sub
 
     Private Sub B_Refresh_Click(sender As Object, e As EventArgs)
