@@ -152,8 +152,7 @@ Public Class AccountsTests
             Dim barcode As String = IntakeGoldItem(d, "3", "10")
             SellForCash(d, client, barcode, False)
             Dim report As New Frm_Reports_Clients
-            report.Show()
-            Dialogs.Pump()
+            Assert.Empty(OpenForm(report))
             report.T_LookUp.Text = client
             Session.Click(report.Button2)
             report.DG.ClearSelection()
