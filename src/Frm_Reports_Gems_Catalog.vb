@@ -480,6 +480,7 @@ CASE
         adp.Fill(tbl)
         con.Close()
         DG.DataSource = tbl
+        Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Columns 0 to 2 are the two image columns and G.ID. They are hidden by position, so the
         ' select order must stay.
         DG.Columns(2).Visible = False
@@ -1140,6 +1141,7 @@ CASE
         adp.Fill(tbl)
         con.Close()
         DG.DataSource = tbl
+        If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Hidden by position, not name: 0 and 1 are the image columns and 2 is G.ID.
         DG.Columns(2).Visible = False
         DG.Columns(1).Visible = False

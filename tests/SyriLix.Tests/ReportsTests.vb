@@ -139,6 +139,27 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J25: the gems catalog's Load Report Based On Rapnet, and its Load Report with the pictures kept in the database,
+    ''' list a loose stone with its barcode shown and its stone ID hidden.
+    ''' </summary>
+    <Fact>
+    Public Sub J25_gems_catalog_shows_the_stone_barcode()
+        Login()
+        Dim barcode As String = "SC" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+        Table("insert into Stones_Inventory (S_ID, Entry_Date, Barcode, Carat, Cut, Clarity, Color, Ct_Id, Description, Stone_Type, Stones_Qty, Qty, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Certificate_Flag, Delete_Flag, Warehouse, Sell_Stone_Per_Piece, Secondary_Currency_Flag) values (@p0, @p1, @p2, 0.75, 'pear', 'SI1', 'H', @p3, 'CATALOG DIAMOND', 'Diamond', 1, 1, 800, 1200, '0', '0', 'MAIN', '0', '0')", NewSupplier(Unique("GEM SUPP")), Now, barcode, NewCategory(Unique("DIAM"), "D" & barcode))
+        Dim catalog As Frm_Reports_Gems_Catalog = Forms.Frm_Reports_Gems_Catalog
+        Assert.Empty(OpenForm(catalog))
+        catalog.T_S_REF_NUMBER.Text = barcode
+        For Each load As Action In {Sub() Click(catalog.Button1), Sub() WithPicturesInDatabase(Sub() Click(catalog.Button2))}
+            load()
+            Assert.Equal(barcode, Rows(catalog.DG).Single().Cells("Barcode").Value.ToString)
+            Assert.True(catalog.DG.Columns("Barcode").Visible)
+            Assert.False(catalog.DG.Columns("ID").Visible)
+        Next
+        catalog.Close()
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
