@@ -140,41 +140,6 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J12 Customer 360 opened from the clients report (Client 360): Sales Details lists the client's sale; where cost
-    ''' prices are not shown (Gen_Show_Cost_Price OFF) its Cost column is hidden.
-    ''' </summary>
-    <Fact>
-    Public Sub J12_Customer_360_sales_details_hide_the_cost_where_costs_are_not_shown()
-        Session.Login()
-        Using d As New Dialogs
-            Dim client As String = Session.Unique("C360 COST")
-            Session.NewClient(client, "0")
-            Dim barcode As String = IntakeGoldItem(d, "3", "10")
-            SellForCash(d, client, barcode, False)
-            Dim report As New Frm_Reports_Clients
-            Assert.Empty(OpenForm(report))
-            report.T_LookUp.Text = client
-            Session.Click(report.Button2)
-            report.DG.ClearSelection()
-            report.DG.Rows(0).Selected = True
-            Dim main As Frm_Main = Session.Forms.Frm_Main
-            Dim kept As String = main.Gen_Show_Cost_Price
-            main.Gen_Show_Cost_Price = "OFF"
-            Try
-                Session.Click(report.B_Client_360)
-                Dim c360 As Frm_Customer_360 = Application.OpenForms.OfType(Of Frm_Customer_360).Single(Function(f) f.Visible)
-                Session.Click(c360.B_SALES_DETAILS)
-                Assert.Equal(barcode, c360.DG.Item("Barcode", 0).Value.ToString)
-                Assert.False(c360.DG.Columns("Cost").Visible)
-                c360.Close()
-            Finally
-                main.Gen_Show_Cost_Price = kept
-            End Try
-            report.Close()
-        End Using
-    End Sub
-
-    ''' <summary>
     ''' J12 anniversary types: a type added is picked from the list back into its box and renamed by Update (the
     ''' pick and the rename once read the hidden ID column instead of the type).
     ''' </summary>

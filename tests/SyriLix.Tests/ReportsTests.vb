@@ -160,6 +160,41 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J12 Customer 360 opened from the clients report (Client 360): Sales Details lists the client's sale; where cost
+    ''' prices are not shown (Gen_Show_Cost_Price OFF) its Cost column is hidden.
+    ''' </summary>
+    <Fact>
+    Public Sub J12_Customer_360_sales_details_hide_the_cost_where_costs_are_not_shown()
+        Login()
+        Using d As New Dialogs
+            Dim client As String = Unique("C360 COST")
+            NewClient(client, "0")
+            Dim barcode As String = IntakeGoldItem(d, "3", "10")
+            SellForCash(d, client, barcode, False)
+            Dim report As New Frm_Reports_Clients
+            Assert.Empty(OpenForm(report))
+            report.T_LookUp.Text = client
+            Click(report.Button2)
+            report.DG.ClearSelection()
+            report.DG.Rows(0).Selected = True
+            Dim main As Frm_Main = Forms.Frm_Main
+            Dim kept As String = main.Gen_Show_Cost_Price
+            main.Gen_Show_Cost_Price = "OFF"
+            Try
+                Click(report.B_Client_360)
+                Dim c360 As Frm_Customer_360 = Application.OpenForms.OfType(Of Frm_Customer_360).Single(Function(f) f.Visible)
+                Click(c360.B_SALES_DETAILS)
+                Assert.Equal(barcode, c360.DG.Item("Barcode", 0).Value.ToString)
+                Assert.False(c360.DG.Columns("Cost").Visible)
+                c360.Close()
+            Finally
+                main.Gen_Show_Cost_Price = kept
+            End Try
+            report.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
