@@ -98,8 +98,8 @@ and   C.ID = S.C_ID  "
                     ' is the key for the update below.
                     Frm_Operations_Sales_Order.DG_Details.Rows(0).Selected = True
                     Frm_Operations_Sales_Order.DG_Details_CellContentClick(Nothing, Nothing)
-                    ' The line total is the quoted unit price times quantity, e.g. 250 × 2 = 500.
-                    Frm_Operations_Sales_Order.T_New_Price.Text = CStr(CDbl(ds_Temp.Rows(Line).Item("Final_Price")) * CDbl(ds_Temp.Rows(Line).Item("Qty")))
+                    ' The quotation line's Final_Price is already its total (unit price times quantity, after discount).
+                    Frm_Operations_Sales_Order.T_New_Price.Text = CStr(ds_Temp.Rows(Line).Item("Final_Price"))
                     ' Discount as a percentage of the list total, e.g. list 600, new 500: (600 −
                     ' 500) / 6 = 16.67.
                     Frm_Operations_Sales_Order.T_Item_Discount.Text = CStr(Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2))

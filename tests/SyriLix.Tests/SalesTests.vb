@@ -544,6 +544,46 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J28 Quotation Actions: a quotation of a piece taken twice, sold from the quotations list, goes onto Sales New at the
+    ''' quoted line total (Final_Price, already qty times the unit price) with no discount added, and is sold for cash.
+    ''' </summary>
+    <Fact>
+    Public Sub Quotation_sold_through_quotation_actions_keeps_its_line_price()
+        Login()
+        Dim client As String = Unique("QUOTE SALE CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Scalar("update Inventory set Qty=2 where Barcode=@p0", barcode) ' two of the piece in stock
+            Forms.Frm_Operations_Quotation_Order.T_Qty.Text = "2"
+            Dim qo As Frm_Operations_Quotation_Order = NewQuotation(client, barcode)
+            NoErrors(Sub() qo.B_Credit_Order.PerformClick())
+            ClosePrints()
+            Dim quoted As DataRow = Table("select Qty, Final_Price from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode).Rows(0)
+            Assert.Equal(2D, CDec(quoted("Qty")))
+            Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
+            NoErrors(Sub() lk.Show())
+            lk.T_Barcode.Text = barcode
+            NoErrors(Sub() lk.Button1_Click(Nothing, Nothing))
+            lk.DG.ClearSelection()
+            lk.DG.Rows(0).Selected = True
+            d.Shown.Clear()
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            Assert.Equal({"Finalize the Order from Sales Page"}, d.Shown)
+            Dim sold As DataRow = Table("select Qty, Final_Price, Item_Discount from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode).Rows(0)
+            Assert.Equal({2D, CDec(quoted("Final_Price")), 0D}, {CDec(sold("Qty")), CDec(sold("Final_Price")), CDec(sold("Item_Discount"))})
+            Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
+            NoErrors(Sub() so.B_Cash.PerformClick())
+            Dialogs.Pump(800)
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                f.Close()
+            Next
+            ClosePrints()
+            Assert.False(so.Visible, String.Join("|", d.Shown))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J28 with allowed discounts enforced (and the discount button enabled): a quoted piece allowed 5 % is refused 10 %; once an admin approves in the
     ''' approval popup the quotation opened, the 10 % is taken.
     ''' </summary>
