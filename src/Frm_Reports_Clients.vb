@@ -912,7 +912,7 @@ Values (@Client_ID,@Name,@account_balance,@Account_Balance_Gold,@mobile,@email,
 
         ' A blank maximum (no earlier batch) starts at 1; otherwise the batch number is one past
         ' the highest stored, e.g. 41 becomes 42. Every message in this send shares it.
-        Bulk_ID = dt2.Rows(0).ItemArray(0)
+        Bulk_ID = dt2.Rows(0).ItemArray(0).ToString
         If Bulk_ID = "" Then
             Bulk_ID = "1"
         Else

@@ -324,14 +324,16 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' J11: the clients report's WhatsApp button opens the chat link of the selected client's number; its Send SMS sends
-    ''' the typed text to the listed client's number through the SMS gateway (stand-in: its log holds it), for a shop
-    ''' that has sent SMS before.
+    ''' the typed text to the listed client's number through the SMS gateway (stand-in: its log holds it), as the shop's
+    ''' first bulk send (batch 1).
     ''' </summary>
     <Fact>
     Public Sub J11_clients_report_sends_an_sms_to_the_listed_client()
         Login()
         If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
-        If IsDBNull(Scalar("select max(Bulk_ID) from Bulk_SMS_Details")) Then Table("insert into Bulk_SMS_Details (Bulk_ID, SMS_Body, Status) values (1, @p0, 'Delivered')", Unique("EARLIER"))
+        ' A shop's first bulk send (no batch number stored yet) is batch 1: the stored numbers are set aside meanwhile.
+        Dim batches As DataTable = Table("select ID, Bulk_ID from Bulk_SMS_Details where Bulk_ID is not null")
+        Table("update Bulk_SMS_Details set Bulk_ID=NULL")
         Dim name As String = Unique("SMS CLIENT")
         Dim mobile As String = "7" & (Now.Ticks Mod 10000000).ToString("0000000")
         Table("update Clients set Mobile=@p1 where ID=@p0", NewClient(name, "0"), mobile)
@@ -356,8 +358,12 @@ Public Class ReportsTests
             Finally
                 Table("update VELTENIX_App_Config set User_Name=@p0, Password=@p1", kept(0), kept(1))
                 Forms.Frm_Main.Load_VELTENIX_App_Config()
+                For Each r As DataRow In batches.Rows
+                    Table("update Bulk_SMS_Details set Bulk_ID=@p1 where ID=@p0", r(0), r(1))
+                Next
             End Try
             Assert.Equal({"SMS Sending in Progress...Press Ok and Wait"}, d.Shown.ToArray())
+            Assert.Equal(1D, CDec(Scalar("select Bulk_ID from Bulk_SMS_Details where SMS_Body=@p0", text)))
         End Using
         Assert.Contains(vbTab & "961" & mobile & vbTab, File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text)))
     End Sub
