@@ -46,7 +46,8 @@ Partial Public Class Frm_Reports_Inventory_New
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dsReport)
         con.Close()
-        DG.DataSource = dsReport
+        ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
+        DG.DataSource = New DataView(dsReport)
         DG.Columns(0).Visible = False
 
         ' These column names must match the report query's aliases, or the lookup returns Nothing
