@@ -351,6 +351,7 @@ Public Class Frm_Accounts_Client_Statement_995
             Frm_lookUp_Invoice.Show()
             Frm_lookUp_Invoice.T_Invoice_Number.Text = v2
             Frm_lookUp_Invoice.B_Search_Click(Nothing, Nothing)
+            Frm_lookUp_Invoice.DG.Rows(0).Selected = True
             Frm_lookUp_Invoice.DG_CellContentClick(Nothing, Nothing)
             Me.Close()
         ElseIf v1 = "INVOICE SERVICE" Then

@@ -285,6 +285,7 @@ Public Class Frm_Accounts_Client_Statement_Silver
             Frm_lookUp_Invoice.Show()
             Frm_lookUp_Invoice.T_Invoice_Number.Text = ref_id1
             Frm_lookUp_Invoice.B_Search_Click(Nothing, Nothing)
+            Frm_lookUp_Invoice.DG.Rows(0).Selected = True
             Frm_lookUp_Invoice.DG_CellContentClick(Nothing, Nothing)
             Me.Close()
         ElseIf module1 = "INVOICE SERVICE" Then

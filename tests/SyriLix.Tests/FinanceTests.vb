@@ -630,6 +630,37 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J46: a double click on a sale's INVOICE row of the client's 995 and Silver statements opens the invoice in the sales form
+    ''' with its line (the found invoice was not selected in the invoice look-up, so opening it threw).
+    ''' </summary>
+    <Fact>
+    Public Sub Statements_995_and_silver_open_the_invoice_on_double_click()
+        Login()
+        Dim name As String = Unique("STINV")
+        Dim id As String = NewClient(name, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "2")
+            SellForCash(d, name, barcode, False)
+            For Each st As Form In {CType(Forms.Frm_Accounts_Client_Statement_995, Form), Forms.Frm_Accounts_Client_Statement_Silver}
+                Dim box As Func(Of String, Control) = Function(n) st.Controls.Find(n, True).First()
+                box("T_Client_ID").Text = id
+                box("T_NAME").Text = name
+                Dim grid As DataGridView = box("DG") ' the search renames it
+                st.Show()
+                Dialogs.Pump()
+                Click(box("B_Search"))
+                grid.ClearSelection()
+                grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells(2).Value.ToString.Trim = "INVOICE").Selected = True
+                NoErrors(Sub() Raise(st, "DG_DoubleClick"))
+                Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
+                Assert.Equal({barcode}, so.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString).ToArray())
+                so.Close()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_lookUp_Invoice OrElse x Is st).ToList() : f.Close() : Next
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J52: Setup Revenue Share Listing keeps a name once: a second Add of the same name is refused (the count was read from
     ''' the grid's button column, so the name was saved twice and the total percentage counted it twice).
     ''' </summary>
