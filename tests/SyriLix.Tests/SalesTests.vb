@@ -183,9 +183,7 @@ Public Class SalesTests
             Assert.False(so.Visible, String.Join("|", d.Shown))
             Assert.Equal(1000D, CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
             Assert.Equal(1000D, CDec(Scalar("select Total from Order_Main where C_ID=@p0 and I_ID<>'0'", clientId)))
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
         End Using
     End Sub
 
@@ -227,9 +225,7 @@ Public Class SalesTests
             Assert.Equal(15D, CDec(Scalar("select G_Weight_Gold from Inventory where Barcode=@p0", bulk)))
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             Assert.False(qo.Visible, String.Join("|", d.Shown))
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
         End Using
     End Sub
 
@@ -261,9 +257,7 @@ Public Class SalesTests
             Assert.EndsWith(" 999", cert("Price").ToString)
             Application.OpenForms.OfType(Of Frm_Print_Certificate_Dynamic).Single().Close()
             NoErrors(Sub() so.B_Credit_Order.PerformClick())
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
         End Using
     End Sub
 
@@ -514,9 +508,7 @@ Public Class SalesTests
             Assert.Equal({barcode}, qo.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Barcode").Value.ToString))
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             Assert.NotEqual("0", Scalar("select m.I_ID from Quotation_Main m, Quotation_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date", barcode).ToString)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
         End Using
     End Sub
 
@@ -717,9 +709,7 @@ Public Class SalesTests
                     AddPieceAndStone(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), co.RB_Gems_Inventory, co.T_Carat, co.T_Stone_Qty, pieces(2), stones(2))
                     NoErrors(Sub() co.B_Credit_Order.PerformClick())
                 End Sub)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
             Assert.Equal(2, CInt(Scalar("select count(*) from Order_Details o, Order_Main m where o.Barcode in (@p0, @p1) and o.Delete_Flag='0' and o.Entry_Date=m.O_Date and m.I_ID<>'0'", pieces(0), stones(0))))
             Assert.Equal(2, CInt(Scalar("select count(*) from Quotation_Details q, Quotation_Main m where q.Barcode in (@p0, @p1) and q.Delete_Flag='0' and q.Entry_Date=m.O_Date and m.I_ID<>'0'", pieces(1), stones(1))))
             Assert.Equal(2, CInt(Scalar("select count(*) from Consignment_Details c, Consignment_Main m where c.Barcode in (@p0, @p1) and c.Delete_Flag='0' and c.Entry_Date=m.O_Date and m.I_ID<>'0'", pieces(2), stones(2))))
@@ -787,9 +777,7 @@ Public Class SalesTests
             Assert.NotEqual("0", number)
             Assert.Equal("Pending", memo.Rows(0)("Status").ToString.Trim)
             Assert.Equal(0D, CDec(Scalar("select sum(Qty) from Inventory where Barcode in (@p0, @p1)", barcode, second)))
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
 
             Dim lk As Frm_Lookup_Consignment = Forms.Frm_Lookup_Consignment
             lk.receiver = "Report"
@@ -865,9 +853,7 @@ Public Class SalesTests
         PickInLookUp(client)
         AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), barcodes)
         co.B_Credit_Order.PerformClick()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-            f.Close()
-        Next
+        ClosePrints()
     End Sub
 
     ''' <summary>
@@ -911,9 +897,7 @@ Public Class SalesTests
             ' The sale is made, so no held order is left open (an open order stops End Of Day).
             NoErrors(Sub() so.B_Credit_Order.PerformClick())
             Assert.Equal(1, CInt(Scalar("select count(*) from Order_Details where Barcode=@p0 and Delete_Flag='0'", sold)))
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
-                f.Close()
-            Next
+            ClosePrints()
             ca.Close()
         End Using
     End Sub
