@@ -388,7 +388,7 @@ Partial Public Class Frm_Main
     End Sub
 
     'Inventory Validation 
-    Private Sub InventoryValidationResetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InventoryValidationResetToolStripMenuItem.Click
+    Private Sub InventoryValidationResetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InventoryValidationResetToolStripMenuItem.Click, InventoryValidationResetToolStripMenuItem1.Click
         Frm_Operations_Inventory_Validation_Reset.Show()
     End Sub
 

@@ -579,7 +579,7 @@ Partial Public Class Frm_Main
 
 #Region "Inventory Report - Sales Team"
 
-    Private Sub InventoryReportForSalesTeamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MI_Tools_Inv_Report_Sales_Team.Click
+    Private Sub InventoryReportForSalesTeamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MI_Tools_Inv_Report_Sales_Team.Click, MI_Inventory_Report_For_Sales_Team.Click
         Frm_Reports_Inventory_Report_Sales_Team.Show()
     End Sub
 

@@ -243,7 +243,7 @@ Partial Public Class Frm_Main
         End If
     End Sub
 
-    Private Sub B_SALES_SIMULATION_Click(sender As Object, e As EventArgs) Handles B_SALES_SIMULATION.Click
+    Private Sub B_SALES_SIMULATION_Click(sender As Object, e As EventArgs) Handles B_SALES_SIMULATION.Click, MI_Operations_Sales_Sales_Simulation.Click
         Frm_Operations_Sales_Simulation.Show()
     End Sub
 

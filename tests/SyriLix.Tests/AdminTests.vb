@@ -273,8 +273,7 @@ Public Class AdminTests
         "SMSReportAndStatisticsToolStripMenuItem", "DownloadLatestVersionToolStripMenuItem", "InstallLatestVersionOnNextRestartToolStripMenuItem",
         "DatabaseBackupToolStripMenuItem", "AnydeskToolStripMenuItem", "SendLogFileToSupportToolStripMenuItem", "RefreshRappaportRecordsToolStripMenuItem",
         "MI_Start_Day", "GemsInventoryValidationResetToolStripMenuItem", "SwitchArabicToolStripMenuItem", "SwitchToSubtitleTranslationToolStripMenuItem",
-        "MI_Inventory_Report_For_Sales_Team", "MI_Operations_Sales_Sales_Simulation", "OrderManagementToolStripMenuItem",
-        "InventoryValidationResetToolStripMenuItem1", "ReceivablesPayablesReportToolStripMenuItem", "ToolStripConsignment",
+        "OrderManagementToolStripMenuItem", "ReceivablesPayablesReportToolStripMenuItem", "ToolStripConsignment",
         "InventoryTrendToolStripMenuItem", ' Mono's DataVisualization Chart throws NotImplementedException in that form's constructor
         "MI_New_Inv_Gems"} ' the gem shape pictures (VELTENIX_Config.Gem_Shapes folder) are not there: /work/helpers/db-issues.md
 
