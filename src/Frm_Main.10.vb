@@ -424,7 +424,7 @@ Partial Public Class Frm_Main
             adp.Fill(dt_Temp)
             con.Close()
             DG_Temp.DataSource = dt_Temp
-            L_Pending_SMS.Text = "Scheduled MSG: " + DG_Temp(0, 0).Value.ToString
+            L_Scheduled_Messages.Text = "Scheduled MSG: " + DG_Temp(0, 0).Value.ToString
         Catch
             Try
                 con.Close()

@@ -91,6 +91,34 @@ Public Class AdminTests
         Assert.Equal("SELF", Scalar("select Delivered_To from Product where ID=@p0", order).ToString)
     End Sub
 
+    ''' <summary>
+    ''' J02: the home panel's Scheduled MSG counter counts the messages still to send, a WhatsApp message that Sales New
+    ''' schedules for a sale among them (its insert sets no status), and Pending SMS keeps the failed SMS count.
+    ''' </summary>
+    <Fact>
+    Public Sub J02_Issue20_home_panel_counts_the_message_a_sale_schedules()
+        Login()
+        Dim client As String = Unique("SCHEDULE CLIENT"), scheduled As String = Forms.Frm_Main.Schedule_Sales_Message
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim so As Frm_Operations_Sales_Order = NewSale(client, Intake(d, "2"))
+            so.CB_Send_Whatsapp.Checked = True
+            d.Answer = DialogResult.Yes
+            Forms.Frm_Main.Schedule_Sales_Message = "1"
+            Try
+                so.B_Cash.PerformClick()
+                Dialogs.Pump(800)
+            Finally
+                Forms.Frm_Main.Schedule_Sales_Message = scheduled
+            End Try
+            ClosePrints()
+        End Using
+        Forms.Frm_Main.Load_Orders_Counter()
+        Assert.NotEqual("Scheduled MSG: 0", Forms.Frm_Main.L_Scheduled_Messages.Text)
+        Assert.Equal("Scheduled MSG: " & Scalar("select count(ID) from Scheduled_Messages where Process_Flag='0' and Delete_Flag='0'").ToString, Forms.Frm_Main.L_Scheduled_Messages.Text)
+        Assert.Equal("Pending SMS: " & Scalar("select count(ID) from Bulk_SMS_Failure where Status in ('0','R0')").ToString, Forms.Frm_Main.L_Pending_SMS.Text)
+    End Sub
+
     ''' <summary>J02: after login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
     <Fact>
     Public Sub J02_login_shows_the_configured_main_window_variant()
