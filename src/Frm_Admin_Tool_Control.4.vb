@@ -233,7 +233,7 @@ Partial Public Class Frm_Admin_Tool_Control
     End Sub
 
     Private Sub TG_Sales_Report_With_Images_Checked_Load(sender As Object, e As EventArgs) Handles TG_Sales_Report_With_Images_Checked.Load
-
+        TG_Sales_Report_With_Images_Checked.Checked = (Frm_Main.Sales_Report_With_Images_Automatic_Check.Trim = "1")
     End Sub
 
     ''' <summary>

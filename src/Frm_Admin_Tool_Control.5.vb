@@ -658,7 +658,7 @@ Partial Public Class Frm_Admin_Tool_Control
     End Sub
 
     Private Sub TG_LookUp_Suppliers_Show_Balances_Load(sender As Object, e As EventArgs) Handles TG_LookUp_Suppliers_Show_Balances.Load
-
+        TG_LookUp_Suppliers_Show_Balances.Checked = (Frm_Main.LookUp_Suppliers_Show_Balances.Trim = "1")
     End Sub
 
     ''' <summary>

@@ -5,7 +5,7 @@ Partial Public Class Frm_Admin_Tool_Control
     Inherits System.Windows.Forms.Form
 
     Private Sub TG_WholeSale_Rv_Load(sender As Object, e As EventArgs) Handles TG_WholeSale_Rv.Load
-
+        TG_WholeSale_Rv.Checked = (Frm_Main.WholeSales_RV.Trim = "1")
     End Sub
 
     Private Sub TG_End_Day_Summary_Click(sender As Object, e As EventArgs) Handles TG_End_Day_Summary.Click
@@ -390,6 +390,33 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
         con.Close()
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
 
+    End Sub
+
+    ''' <summary>
+    ''' Aligns the pending consignment lines to the ounce price in T_Gold_Ounce, as B_Align_Costs does for the
+    ''' inventory: each line is logged first in Consignment_Bulk_Price_Update_Log, then its cost and selling prices
+    ''' move by the ounce difference on its gold weight and it takes the new ounce price.
+    ''' </summary>
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Dim Entry_Date As Date = Date.Now
+        Dim Difference As String = "(((@T_Gold_Ounce - Gold_Ounce)*32*750/995000)*Weight_Gold)"
+        Dim Filter As String = " WHERE Status='Pending' AND Delete_Flag='0' AND Weight_Gold<>0 "
+        If CB_ALL_DATES.Checked = False Then Filter &= "AND Entry_Date BETWEEN @FromDate AND @ToDate "
+        If CB_Warehouse.Text <> "" Then Filter &= "AND Warehouse=@Warehouse "
+        For Each Statement As String In {"INSERT INTO Consignment_Bulk_Price_Update_Log SELECT ID, Barcode, @Entry_Date, Gold_Ounce, Cost_Price, Qty, Total_Price, Item_Discount, Final_Price, Weight_Gold, @T_Gold_Ounce - Gold_Ounce, " & Difference & ", @User FROM Consignment_Details" & Filter,
+                "UPDATE Consignment_Details SET Gold_Ounce=@T_Gold_Ounce, Modified_By=@User, Cost_Price=Cost_Price+" & Difference & ", Price=Price+" & Difference & ", Total_Price=Total_Price+" & Difference & ", Final_Price=Final_Price+" & Difference & Filter}
+            cmd = New SqlClient.SqlCommand(Statement, con)
+            cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+            cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+            cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
+            cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
+            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+        Next
+        Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
     End Sub
 
     ''' <summary>

@@ -721,6 +721,11 @@ Partial Class Frm_VELTENIX_APP_CONFIG
         Else
             TG_Sync_Website_Price.Checked = False
         End If
+        If Frm_Main.Online_Order_Notification = "1" Then
+            TG_Online_Order_Notification.Checked = True
+        Else
+            TG_Online_Order_Notification.Checked = False
+        End If
         If Frm_Main.RFID_Sales_Connector = "1" Then
             TG_RFID_Sales_Connector.Checked = True
         Else

@@ -465,6 +465,30 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
+    ''' <summary>
+    ''' Switches of VELTENIX_App_Config settings that Frm_Main holds under the column's name. As with the other
+    ''' toggles, a Checked of False on click gives "1" and "Enabled".
+    ''' </summary>
+    Private Sub App_Config_Toggle_Click(sender As Object, e As EventArgs) Handles Toggle9.Click, TG_Attendance_Management.Click, TG_Labor_Null.Click, TG_Auto_RV.Click, TG_Skip_Price_Calculation.Click
+        Dim Column As String
+        Select Case CType(sender, Toggle).Name
+            Case "Toggle9" : Column = "Finger_Print_Aaccess"
+            Case "TG_Labor_Null" : Column = "Gold_PO_Labor_Selling_Null"
+            Case "TG_Auto_RV" : Column = "Sales_Order_RV_Automatic"
+            Case Else : Column = CType(sender, Toggle).Name.Substring(3)
+        End Select
+        Dim Value As String = If(CType(sender, Toggle).Checked, "0", "1")
+        Result = If(Value = "1", "Enabled", "Disabled")
+        sql = "Update VELTENIX_App_Config Set " & Column & "=@Value"
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Value", Value)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
+        CallByName(Frm_Main, Column, CallType.Let, Value)
+        Cls_Other_Functions.LocalizedMsgBox(Column & " " & Result & " !")
+    End Sub
+
     Private Sub TG_Sync_Website_Qty_Click(sender As Object, e As EventArgs) Handles TG_Sync_Website_Qty.Click
         If TG_Sync_Website_Qty.Checked = False Then
             ' Unlike the other License updates, this one has no counter filter, so every License

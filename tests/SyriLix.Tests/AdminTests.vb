@@ -223,6 +223,33 @@ Public Class AdminTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J04: the Admin Portal's Align Pending Consignment Cost and Selling Prices logs each pending consignment line of the
+    ''' warehouse picked in Consignment_Bulk_Price_Update_Log, then moves its cost and selling prices by the ounce difference
+    ''' on its gold weight (100 on 10 g: 24.12) and stores the new ounce price; a sold line stays as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub J04_Issue20_align_pending_consignment_prices_logs_and_moves_each_pending_line()
+        Dim warehouse As String = Unique("T20WH"), barcode As String = Unique("T20C")
+        Session.Table("insert into Consignment_Details (Status, Barcode, Warehouse, Gold_Ounce, Weight_Gold, Cost_Price, Price, Qty, Total_Price, Item_Discount, Final_Price, Delete_Flag, Entry_Date) values ('Pending', @p0, @p1, 2000, 10, 500, 800, 1, 800, 0, 800, '0', @p2), ('Sold', @p0, @p1, 2000, 10, 500, 800, 1, 800, 0, 800, '0', @p2)", barcode, warehouse, Now)
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            admin.T_Gold_Ounce.Text = "2100"
+            admin.CB_Warehouse.Text = warehouse
+            Session.Click(admin.Button9)
+            Assert.Contains("Prices Updated Successfully ", d.Shown)
+            admin.Dispose()
+            main.Hide()
+        End Using
+        Dim prices = Function(status As String) Session.Table("select Gold_Ounce, Cost_Price, Price, Total_Price, Final_Price from Consignment_Details where Barcode=@p0 and Status=@p1", barcode, status).Rows(0).ItemArray.Select(Function(v) Math.Round(CDec(v), 2))
+        Assert.Equal({2100D, 524.12D, 824.12D, 824.12D, 824.12D}, prices("Pending"))
+        Assert.Equal({2000D, 500D, 800D, 800D, 800D}, prices("Sold"))
+        Dim log As DataRow = Session.Table("select Gold_Ounce, Cost_Price, Final_Price, Weight_Gold, Ounce_Difference, Amount_Difference, Modified_By from Consignment_Bulk_Price_Update_Log where Barcode=@p0", barcode).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({2000D, 500D, 800D, 10D, 100D, 24.12D}, log.ItemArray.Take(6).Select(Function(v) Math.Round(CDec(v), 2)))
+        Assert.Equal("ADMIN", log("Modified_By").ToString)
+    End Sub
+
     <Fact>
     Public Sub J05_J06_support_toolbox_only_for_SUPPORT_and_its_QuickBooks_connector()
         Using d As New Dialogs
@@ -393,20 +420,21 @@ Public Class AdminTests
         End Using
     End Sub
     ''' <summary>
-    ''' J04/J05: switches flipped in the configuration form and in the support toolbox are on again after the next login
-    ''' (they are saved where Frm_Main reads them), and off again once flipped back.
+    ''' J04/J05: switches flipped in the configuration form, the support toolbox and the Admin Portal are on again after the
+    ''' next login (they are saved where Frm_Main reads them and shown from it), and off again once flipped back.
     ''' </summary>
     <Fact>
     Public Sub J04_J05_switches_flipped_are_shown_again_after_login()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
-            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled", "Toggle13", "TG_Manufacturing", "TG_Gold_Purchase"}),
-                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix", "Toggle13", "TG_Manufacturing", "TG_Dashboard", "TG_Import_Stock", "TG_Export_Stock"})}
+            For Each c In {("ConfigurationToolStripMenuItem", {"TG_Discount_Sales_Enabled", "Toggle13", "TG_Manufacturing", "TG_Gold_Purchase", "Toggle9", "TG_Attendance_Management", "TG_Labor_Null", "TG_Auto_RV", "TG_Skip_Price_Calculation", "TG_Online_Order_Notification"}),
+                           ("MaintenanceToolStripMenuItem", {"TG_Print_Receipt", "TG_Print_Payment_Voucher", "TG_Diamond_PO_Stones_Tag_Show_Prefix", "Toggle13", "TG_Manufacturing", "TG_Dashboard", "TG_Import_Stock", "TG_Export_Stock"}),
+                           ("MI_Admin_Portal", {"TG_LookUp_Suppliers_Show_Balances", "TG_Sales_Report_With_Images_Checked", "TG_WholeSale_Rv"})}
                 Dim was As New List(Of Boolean)
                 For Each round In {1, 2, 3}
                     main = MainWindow.Login("SUPPORT", "support")
-                    Dim item As ToolStripMenuItem = main.MI_Maintenance.DropDownItems.OfType(Of ToolStripMenuItem).Single(Function(i) i.Name = c.Item1)
+                    Dim item As ToolStripMenuItem = main.MI_HELP.DropDownItems.OfType(Of ToolStripMenuItem).Concat(main.MI_Maintenance.DropDownItems.OfType(Of ToolStripMenuItem)).Single(Function(i) i.Name = c.Item1)
                     Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                     For k = 0 To c.Item2.Length - 1
                         Dim t As Toggle = DirectCast(form.Controls.Find(c.Item2(k), True).Single(), Toggle)
