@@ -257,6 +257,7 @@ Partial Class Frm_Import_Excel
         Me.Button9.Size = New System.Drawing.Size(150, 34)
         Me.Button9.Name = "Button9"
         Me.Button9.Text = "Button9"
+        Me.Button9.Visible = False
         '
         'TabControl1
         '
@@ -296,6 +297,7 @@ Partial Class Frm_Import_Excel
         Me.Button10.Size = New System.Drawing.Size(150, 34)
         Me.Button10.Name = "Button10"
         Me.Button10.Text = "Button10"
+        Me.Button10.Visible = False
         '
         'Button11
         '
@@ -303,6 +305,7 @@ Partial Class Frm_Import_Excel
         Me.Button11.Size = New System.Drawing.Size(150, 34)
         Me.Button11.Name = "Button11"
         Me.Button11.Text = "Button11"
+        Me.Button11.Visible = False
         '
         'TabPage4
         '
@@ -316,6 +319,7 @@ Partial Class Frm_Import_Excel
         Me.Button12.Size = New System.Drawing.Size(150, 34)
         Me.Button12.Name = "Button12"
         Me.Button12.Text = "Button12"
+        Me.Button12.Visible = False
         '
         'TabPage5
         '
@@ -356,6 +360,7 @@ Partial Class Frm_Import_Excel
         Me.Button19.Size = New System.Drawing.Size(150, 34)
         Me.Button19.Name = "Button19"
         Me.Button19.Text = "Button19"
+        Me.Button19.Visible = False
         '
         'TabPage7
         '
