@@ -84,8 +84,8 @@ Select S.Name,SD.Entry_Date,sd.Description,sd.Gold_Factor,sd.Stock_Type,sd.Weigh
                 Dim Gold As Decimal = 0
 
                 For Each row As DataGridViewRow In DG.Rows
-                    Labor += Convert.ToDecimal(row.Cells("Total_All_Labor").Value)
-                    Gold += Convert.ToDecimal(row.Cells("Total_All_Gold").Value)
+                    Labor += Convert.ToDecimal(row.Cells("Total_Labor").Value)
+                    Gold += Convert.ToDecimal(row.Cells("Weight_995").Value)
                 Next
 
                 T_Total_Operation_Labor.Text = Labor
@@ -134,8 +134,8 @@ Select C.Name,SD.Entry_Date,sd.Description,sd.Gold_Factor,sd.Stock_Type,sd.Weigh
                 Dim Gold As Decimal = 0
 
                 For Each row As DataGridViewRow In DG.Rows
-                    Labor += Convert.ToDecimal(row.Cells("Total_All_Labor").Value)
-                    Gold += Convert.ToDecimal(row.Cells("Total_All_Gold").Value)
+                    Labor += Convert.ToDecimal(row.Cells("Total_Labor").Value)
+                    Gold += Convert.ToDecimal(row.Cells("Weight_995").Value)
                 Next
 
                 T_Total_Operation_Labor.Text = Labor

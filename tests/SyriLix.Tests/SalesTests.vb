@@ -1167,18 +1167,20 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J33: a wholesale sale of the given weight (18K, 5 a gram) for the client, saved.</summary>
-    Private Shared Sub WholesaleSale(client As String, weight As String)
+    ''' <summary>J33: a wholesale sale for the client, a line of each given weight (18K, 5 a gram), saved.</summary>
+    Private Shared Sub WholesaleSale(client As String, ParamArray weights As String())
         Dim ws As Frm_Operations_WholeSale3 = Forms.Frm_Operations_WholeSale3
         ws.Show()
         ws.BP_utton2.PerformClick()
         Dialogs.Pump()
         PickInLookUp(client)
-        Choose(ws.CB_Stock_Type, "18K")
-        ws.T_Weight.Text = weight
-        ws.T_Labor.Text = "5"
-        ws.T_Description.Text = "Bangles"
-        NoErrors(Sub() ws.B_Add.PerformClick())
+        For Each weight As String In weights
+            Choose(ws.CB_Stock_Type, "18K")
+            ws.T_Weight.Text = weight
+            ws.T_Labor.Text = "5"
+            ws.T_Description.Text = "Bangles"
+            NoErrors(Sub() ws.B_Add.PerformClick())
+        Next
         NoErrors(Sub() ws.Button1.PerformClick())
         For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).ToList()
             f.Close()
@@ -1186,8 +1188,9 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own line and
-    ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995.
+    ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own lines and
+    ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995 (each transaction once, not
+    ''' once a line).
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transactions_report_reprints_each_transaction()
@@ -1197,7 +1200,7 @@ Public Class SalesTests
         Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", clientId)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             WholesaleSale(client, "10")
-            WholesaleSale(client, "20")
+            WholesaleSale(client, "5", "15")
             Dim rep As Frm_Reports_Wholesale_Transactions = Forms.Frm_Reports_Wholesale_Transactions
             NoErrors(Sub() rep.Show())
             rep.T_Client.Text = client
@@ -1209,7 +1212,7 @@ Public Class SalesTests
                 row.Selected = True
                 NoErrors(Sub() Raise(rep, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index)))
                 Dim labor As Decimal = CDec(row.Cells("Total_Labor").Value)
-                Assert.Equal({labor}, rep.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)))
+                Assert.Equal(labor, rep.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Sum(Function(r) CDec(r.Cells("Total_Labor").Value)))
                 NoErrors(Sub() Raise(rep, "Button2_Click_1"))
                 Dim print As Frm_Print_WholeSale_Transaction_Dynamic = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).Single()
                 Assert.Equal(labor.ToString("0.00"), rep.Total_Operation_Money)
