@@ -4,8 +4,8 @@ Imports System.IO
 
 ''' <summary>
 ''' Form showing a wholesale transaction report. Set Receiver2 before the form loads, because it
-''' decides where the data comes from. Any value other than "New Wholesale" or "Reprint Wholesale"
-''' leaves the viewer empty.
+''' decides where the data comes from. Callers that set receiver and WS_ID instead (the wholesale
+''' receipt voucher, WholeSale1, Report All Transactions) are handed on to the plain layout.
 ''' </summary>
 Public Class Frm_Print_WholeSale_Transaction_Dynamic
     Public Email As String
@@ -283,6 +283,11 @@ Public Class Frm_Print_WholeSale_Transaction_Dynamic
             CrystalReportViewer1.RefreshReport() ''Refresh, WHEN Load by click 2 times
             objXrpFilter = rptDoc
 
+        Else
+            Frm_Print_WholeSale_Transaction.receiver = receiver
+            Frm_Print_WholeSale_Transaction.WS_ID = WS_ID
+            Frm_Print_WholeSale_Transaction.Show()
+            Close()
         End If
 
 

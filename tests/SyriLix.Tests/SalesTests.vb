@@ -1190,7 +1190,7 @@ Public Class SalesTests
     ''' <summary>
     ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own lines and
     ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995 (each transaction once, not
-    ''' once a line).
+    ''' once a line) and its Print shows their lines (the dynamic layout hands it on to the plain one).
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transactions_report_reprints_each_transaction()
@@ -1227,7 +1227,36 @@ Public Class SalesTests
             all.RB_Clients.Checked = True
             NoErrors(Sub() all.B_Load_Report.PerformClick())
             Assert.Equal({150D, 22.62D}, {CDec(all.T_Total_Operation_Labor.Text), CDec(all.T_Total_Operation_Gold.Text)})
+            NoErrors(Sub() all.Button2.PerformClick())
+            Dim printed As DataGridView = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction).Single().CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
+            Assert.Equal({25D, 50D, 75D}, printed.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)).OrderBy(Function(x) x))
+            ClosePrints()
             all.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J33 Wholesale receipt voucher (from the main window): 20 received from the client is saved, lowers the client's money
+    ''' balance and prints with its line (the dynamic layout hands the voucher on to the plain one).
+    ''' </summary>
+    <Fact>
+    Public Sub Wholesale_receipt_voucher_saves_and_prints_its_line()
+        Login()
+        Dim client As String = Unique("WS RV CLIENT")
+        Dim clientId As String = NewClient(client, "100")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            NoErrors(Sub() Click(Forms.Frm_Main.B_WHOLESALES_RV))
+            Dim rv As Frm_Operations_Whole_Sales_RV = Application.OpenForms.OfType(Of Frm_Operations_Whole_Sales_RV).Single()
+            rv.BP_utton2.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(client)
+            rv.T_Labor.Text = "20"
+            NoErrors(Sub() rv.B_Add.PerformClick())
+            NoErrors(Sub() rv.Button1.PerformClick())
+            Assert.Equal(80D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId)))
+            Dim printed As DataGridView = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction).Single().CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
+            Assert.Equal({-20D}, printed.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)))
+            ClosePrints()
         End Using
     End Sub
 
