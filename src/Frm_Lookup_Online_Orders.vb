@@ -27,6 +27,7 @@ Public Class Frm_Lookup_Online_Orders
         ' O.Entry_Date.
         Frm_Operations_Online_Order.T_Order_Number.Text = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.CB_Status.Text = DG.Item("Status", DG.SelectedRows(0).Index).Value.ToString
+        Frm_Operations_Online_Order.T_Delivery_Charge.Text = DG.Item("Delivery_Charge", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.T_Total.Text = DG.Item("Total", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.CB_Payment_Method.Text = DG.Item("Payment_method", DG.SelectedRows(0).Index).Value.ToString
         Frm_Operations_Online_Order.CB_DeliveredBy.Text = DG.Item("Delivery_Company", DG.SelectedRows(0).Index).Value.ToString

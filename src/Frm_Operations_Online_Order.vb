@@ -344,12 +344,14 @@ Public Class Frm_Operations_Online_Order
             con.Close()
             If dt2.Rows.Count > 0 Then
                 ' Orders of 200 or more pay no delivery. Below that the charge is 4 for Nour,
-                ' Aramex and Website, blank for DHL so staff type it, and 0 for any other company.
-                ' E.g. items worth 150 via Aramex give charge 4 and total 154. Via DHL they give a
-                ' blank charge and total 150.
+                ' Aramex and Website, the one typed for the order for DHL, and 0 for any other
+                ' company. E.g. items worth 150 via Aramex give charge 4 and total 154. Via DHL
+                ' with 10 typed they give total 160.
                 If dt2.Rows(0).ItemArray(0) >= 200 Then
                     Me.T_Delivery_Charge.Text = "0"
                     Me.T_Total.Text = dt2.Rows(0).ItemArray(0)
+                ElseIf CB_DeliveredBy.Text = "DHL" Then
+                    Me.T_Total.Text = dt2.Rows(0).ItemArray(0) + CDbl(Me.T_Delivery_Charge.Text)
                 Else
                     ' The charge is written before the total because setting T_Delivery_Charge
                     ' fires its TextChanged handler, which adds the charge to whatever total is
@@ -357,10 +359,7 @@ Public Class Frm_Operations_Online_Order
                     ' add the charge twice, e.g. 150 + 4 shown as 158.
                     Me.T_Delivery_Charge.Text = "4"
                     Me.T_Total.Text = dt2.Rows(0).ItemArray(0) + 4
-                    If CB_DeliveredBy.Text = "DHL" Then
-                        Me.T_Delivery_Charge.Text = ""
-                        Me.T_Total.Text = dt2.Rows(0).ItemArray(0)
-                    ElseIf CB_DeliveredBy.Text <> "Nour" And CB_DeliveredBy.Text <> "Aramex" And CB_DeliveredBy.Text <> "Website" Then
+                    If CB_DeliveredBy.Text <> "Nour" And CB_DeliveredBy.Text <> "Aramex" And CB_DeliveredBy.Text <> "Website" Then
                         Me.T_Delivery_Charge.Text = "0"
                         Me.T_Total.Text = dt2.Rows(0).ItemArray(0)
                     End If
@@ -403,7 +402,7 @@ Public Class Frm_Operations_Online_Order
             Me.T_Total.Text = "0"
         End If
 
-        ' DHL is the one company for which load_grid leaves the charge blank, so it must be typed
+        ' DHL is the one company whose charge load_grid takes as typed, so it must be typed
         ' before saving. For other companies a blank charge falls back to 0 below.
         If Me.T_Delivery_Charge.Text = "" And Me.CB_DeliveredBy.Text = "DHL" Then
             Cls_Other_Functions.LocalizedMsgBox("Delivery Charge is Mandatory!")

@@ -47,6 +47,17 @@ Friend Module SalesSteps
         Return qo
     End Function
 
+    ''' <summary>Online Orders > New Order for a client (picked in the look-up).</summary>
+    Public Function NewOnlineOrder(client As String) As Frm_Operations_Online_Order
+        NoErrors(Sub() Forms.Frm_Lookup_Online_Orders.Show())
+        NoErrors(Sub() Forms.Frm_Lookup_Online_Orders.B_New_Order.PerformClick())
+        Dim oo As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+        oo.BP_Load_Client.PerformClick()
+        Dialogs.Pump()
+        PickInLookUp(client)
+        Return oo
+    End Function
+
     ''' <summary>Closes the print previews the steps opened.</summary>
     Public Sub ClosePrints()
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
@@ -1273,14 +1284,7 @@ Public Class SalesTests
         Dim clientId As String = NewClient(client, "0")
         Using d As New Dialogs
             Dim lk As Frm_Lookup_Online_Orders = Forms.Frm_Lookup_Online_Orders
-            NoErrors(Sub() lk.Show())
-            NoErrors(Sub() lk.B_New_Order.PerformClick())
-            Dim oo As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
-            oo.BP_Load_Client.PerformClick()
-            Dialogs.Pump()
-            Forms.Frm_LookUp.T_LookUp.Text = client
-            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
-            PickInLookUp(client)
+            Dim oo As Frm_Operations_Online_Order = NewOnlineOrder(client)
             Assert.Equal(client, oo.T_Client_Name.Text)
             Choose(oo.CB_Payment_Method, "COD")
             oo.B_Create_Order.PerformClick()

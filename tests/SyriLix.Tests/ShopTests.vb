@@ -286,6 +286,47 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
+    ''' J34: an online order delivered by DHL takes the charge typed for it (asked for when blank), 10, and keeps it as two items
+    ''' of 150 and 30 are added (total 190, saved on the order); opened again from the online orders list it shows that charge.
+    ''' </summary>
+    <Fact>
+    Public Sub J34_dhl_order_keeps_its_typed_charge()
+        Login()
+        Dim client As String = Unique("DHL CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim list As Frm_Lookup_Online_Orders = Forms.Frm_Lookup_Online_Orders
+            Dim oo As Frm_Operations_Online_Order = NewOnlineOrder(client)
+            Choose(oo.CB_Payment_Method, "COD")
+            Choose(oo.CB_DeliveredBy, "DHL")
+            Choose(oo.CB_Status, "New")
+            oo.B_Create_Order.PerformClick()
+            Assert.Equal({"Delivery Charge is Mandatory!"}, d.Shown)
+            oo.T_Delivery_Charge.Text = "10"
+            NoErrors(Sub() oo.B_Create_Order.PerformClick())
+            Dim order As String = oo.T_Order_Number.Text
+            For Each price As String In {"150", "30"}
+                Choose(oo.CB_Type, "New")
+                oo.T_Description.Text = "Pendant"
+                oo.T_Price.Text = price
+                NoErrors(Sub() oo.B_Add.PerformClick())
+            Next
+            Assert.Equal(2, oo.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Dim saved As DataRow = Table("select Total, Delivery_Charge from Online_Order_Main where ID=@p0", order).Rows(0)
+            Assert.Equal({190D, 10D}, {CDec(saved("Total")), CDec(saved("Delivery_Charge"))})
+            oo.Close()
+            list.T_Order_Number.Text = order
+            NoErrors(Sub() list.B_Load_Order.PerformClick())
+            list.DG.Rows(0).Selected = True
+            NoErrors(Sub() list.DG_CellContentClick(Nothing, Nothing))
+            oo = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+            Assert.Equal({10D, 190D}, {CDec(oo.T_Delivery_Charge.Text), CDec(oo.T_Total.Text)})
+            oo.Close()
+            list.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J34: the online orders list and the online orders report (orders, their lines, their items) find a client's order by
     ''' the client's name typed in "Client Name or Mobile" (the name was looked for in Clients.Client_Name, which nothing fills).
     ''' </summary>
