@@ -67,26 +67,28 @@ Public Class Frm_Operations_Torrinia_Online_Integration
 
         'Sets Image
 
-        Dim ms As MemoryStream = New MemoryStream
-        Dim PixTemp11 As Bitmap
-        ' PB1 must hold a picture here, because a Bitmap cannot be built from Nothing.
-        PixTemp11 = New Bitmap(PB1.BackgroundImage)
-        Dim PixTemp22 As Image
-        ' Any value other than "1" takes the path without compression.
-        If Frm_Main.Compress_Images <> "1" Then
-            PixTemp22 = ResizeAndPadImage(PixTemp11, 1)
-        Else
-            PixTemp22 = ResizeAndPadImageWithCompression(PixTemp11, 1, 500)
+        ' An order without a picture goes to production without one.
+        If PB1.BackgroundImage IsNot Nothing Then
+            Dim ms As MemoryStream = New MemoryStream
+            Dim PixTemp11 As Bitmap
+            PixTemp11 = New Bitmap(PB1.BackgroundImage)
+            Dim PixTemp22 As Image
+            ' Any value other than "1" takes the path without compression.
+            If Frm_Main.Compress_Images <> "1" Then
+                PixTemp22 = ResizeAndPadImage(PixTemp11, 1)
+            Else
+                PixTemp22 = ResizeAndPadImageWithCompression(PixTemp11, 1, 500)
+            End If
+            PixTemp22.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+
+            con.Open()
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = POSID
+
+            cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray
+            cmd.ExecuteNonQuery()
+            con.Close()
         End If
-        PixTemp22.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-
-        con.Open()
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = POSID
-
-        cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray
-        cmd.ExecuteNonQuery()
-        con.Close()
 
         ' The identity of this row becomes the order's reference number. The row itself only
         ' stores the production id.
@@ -153,6 +155,7 @@ Public Class Frm_Operations_Torrinia_Online_Integration
         ' The tabs are switched by adding and removing pages, so only one page is present at a
         ' time.
         TC.Controls.Add(TP1)
+        TP1.Show()
         TC.Controls.Remove(TP3)
     End Sub
 
@@ -341,6 +344,7 @@ Public Class Frm_Operations_Torrinia_Online_Integration
 
     Private Sub DG_Products_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         TC.Controls.Add(TP3)
+        TP3.Show()
         ' The last row is the blank new-row line. Clicking it opens an empty details tab without
         ' loading anything.
         If DG.SelectedRows(0).Index = DG.RowCount - 1 Then
@@ -397,7 +401,8 @@ Public Class Frm_Operations_Torrinia_Online_Integration
             m.Dispose()
 
         Catch
-
+            ' The order has no picture (NULL): the one of the order opened before is not kept.
+            PB1.BackgroundImage = Nothing
         End Try
 
         sql = " Select Type, Quantity, Notes
@@ -447,6 +452,7 @@ Public Class Frm_Operations_Torrinia_Online_Integration
         ' The form opens on the filtering tab. The details tab is added only when an order is
         ' selected.
         TC.Controls.Remove(TP3)
+        TP1.Show()
 
     End Sub
 

@@ -255,9 +255,11 @@ Public Class ShopTests
     ''' <summary>
     ''' J35 Move To Production: a portal order with its picture (kept as base64 text) opens with the picture and becomes a
     ''' pending production order of its client (the picture, the order's details in its description); the order is OnGoing.
+    ''' An order without a picture, opened next, shows none and becomes a production order without one. The list page shows
+    ''' when the screen opens and after each move, the details page when an order is opened.
     ''' </summary>
     <Fact>
-    Public Sub J35_portal_order_moved_to_production_with_its_picture()
+    Public Sub J35_portal_orders_moved_to_production_with_their_picture_or_none()
         Login()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim clientId As String = NewClient(Unique("B2B"), "0")
@@ -267,21 +269,30 @@ Public Class ShopTests
                 picture = ms.ToArray()
             End Using
             Dim order As String = Scalar("insert into Order_Main (Client_ID, Entry_Date, Deadline_Date, Category, Quantity, Collection, Gold_Color, Size, Remarks, Status, Image) values (@p0, @p1, @p1, 'RINGS', '2', 'BRIDAL', 'Yellow', '7', 'rush', 'New', @p2); select scope_identity()", clientId, Now, Convert.ToBase64String(picture)).ToString
+            Dim bare As String = Scalar("insert into Order_Main (Client_ID, Entry_Date, Deadline_Date, Category, Quantity, Collection, Gold_Color, Size, Remarks, Status) values (@p0, @p1, @p1, 'RINGS', '1', 'PLAIN', 'White', '6', 'none', 'New'); select scope_identity()", clientId, Now).ToString
             Dim orders As New Frm_Operations_Torrinia_Online_Integration
             orders.Show()
             Dialogs.Pump()
+            Assert.True(orders.TP1.Visible)
             Choose(orders.CB_S_STATUS, "New")
             Click(orders.B_SEARCH)
             OpenOrder(orders, order)
+            Assert.True(orders.TP3.Visible)
             Assert.NotNull(orders.PB1.BackgroundImage)
             NoErrors(Sub() Click(orders.B_MOVE_TO_PRODUCTION))
+            Assert.True(orders.TP1.Visible)
             Assert.Equal("OnGoing", Scalar("select Status from Order_Main where ID=@p0", order))
             Dim production As DataRow = Table("select C_ID, Qty, Product, Status, Image_DB from Production_Order where Description=@p0", $"ORDER# {order} BRIDAL Yellow 7  rush").Rows(0)
             Assert.Equal(clientId, production("C_ID").ToString)
             Assert.Equal("Pending", production("Status").ToString)
             Assert.NotEmpty(CType(production("Image_DB"), Byte()))
+            OpenOrder(orders, bare)
+            Assert.Null(orders.PB1.BackgroundImage)
+            NoErrors(Sub() Click(orders.B_MOVE_TO_PRODUCTION))
+            Assert.Equal("OnGoing", Scalar("select Status from Order_Main where ID=@p0", bare))
+            Assert.Equal(DBNull.Value, Scalar("select Image_DB from Production_Order where Description=@p0", $"ORDER# {bare} PLAIN White 6  none"))
             orders.Close()
-            Scalar("delete from Order_Main where ID=@p0", order)
+            Scalar("delete from Order_Main where ID in (@p0, @p1)", order, bare)
         End Using
     End Sub
 
