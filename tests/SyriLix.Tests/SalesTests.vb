@@ -47,6 +47,17 @@ Friend Module SalesSteps
         Return qo
     End Function
 
+    ''' <summary>Online Orders > New Order for a client (picked in the look-up).</summary>
+    Public Function NewOnlineOrder(client As String) As Frm_Operations_Online_Order
+        NoErrors(Sub() Forms.Frm_Lookup_Online_Orders.Show())
+        NoErrors(Sub() Forms.Frm_Lookup_Online_Orders.B_New_Order.PerformClick())
+        Dim oo As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+        oo.BP_Load_Client.PerformClick()
+        Dialogs.Pump()
+        PickInLookUp(client)
+        Return oo
+    End Function
+
     ''' <summary>Closes the print previews the steps opened.</summary>
     Public Sub ClosePrints()
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print_")).ToList()
@@ -1167,18 +1178,20 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J33: a wholesale sale of the given weight (18K, 5 a gram) for the client, saved.</summary>
-    Private Shared Sub WholesaleSale(client As String, weight As String)
+    ''' <summary>J33: a wholesale sale for the client, a line of each given weight (18K, 5 a gram), saved.</summary>
+    Private Shared Sub WholesaleSale(client As String, ParamArray weights As String())
         Dim ws As Frm_Operations_WholeSale3 = Forms.Frm_Operations_WholeSale3
         ws.Show()
         ws.BP_utton2.PerformClick()
         Dialogs.Pump()
         PickInLookUp(client)
-        Choose(ws.CB_Stock_Type, "18K")
-        ws.T_Weight.Text = weight
-        ws.T_Labor.Text = "5"
-        ws.T_Description.Text = "Bangles"
-        NoErrors(Sub() ws.B_Add.PerformClick())
+        For Each weight As String In weights
+            Choose(ws.CB_Stock_Type, "18K")
+            ws.T_Weight.Text = weight
+            ws.T_Labor.Text = "5"
+            ws.T_Description.Text = "Bangles"
+            NoErrors(Sub() ws.B_Add.PerformClick())
+        Next
         NoErrors(Sub() ws.Button1.PerformClick())
         For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).ToList()
             f.Close()
@@ -1186,8 +1199,9 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own line and
-    ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995.
+    ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own lines and
+    ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995 (each transaction once, not
+    ''' once a line) and its Print shows their lines (the dynamic layout hands it on to the plain one).
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transactions_report_reprints_each_transaction()
@@ -1197,7 +1211,7 @@ Public Class SalesTests
         Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", clientId)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             WholesaleSale(client, "10")
-            WholesaleSale(client, "20")
+            WholesaleSale(client, "5", "15")
             Dim rep As Frm_Reports_Wholesale_Transactions = Forms.Frm_Reports_Wholesale_Transactions
             NoErrors(Sub() rep.Show())
             rep.T_Client.Text = client
@@ -1209,7 +1223,7 @@ Public Class SalesTests
                 row.Selected = True
                 NoErrors(Sub() Raise(rep, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index)))
                 Dim labor As Decimal = CDec(row.Cells("Total_Labor").Value)
-                Assert.Equal({labor}, rep.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)))
+                Assert.Equal(labor, rep.DG_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Sum(Function(r) CDec(r.Cells("Total_Labor").Value)))
                 NoErrors(Sub() Raise(rep, "Button2_Click_1"))
                 Dim print As Frm_Print_WholeSale_Transaction_Dynamic = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).Single()
                 Assert.Equal(labor.ToString("0.00"), rep.Total_Operation_Money)
@@ -1224,7 +1238,36 @@ Public Class SalesTests
             all.RB_Clients.Checked = True
             NoErrors(Sub() all.B_Load_Report.PerformClick())
             Assert.Equal({150D, 22.62D}, {CDec(all.T_Total_Operation_Labor.Text), CDec(all.T_Total_Operation_Gold.Text)})
+            NoErrors(Sub() all.Button2.PerformClick())
+            Dim printed As DataGridView = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction).Single().CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
+            Assert.Equal({25D, 50D, 75D}, printed.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)).OrderBy(Function(x) x))
+            ClosePrints()
             all.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J33 Wholesale receipt voucher (from the main window): 20 received from the client is saved, lowers the client's money
+    ''' balance and prints with its line (the dynamic layout hands the voucher on to the plain one).
+    ''' </summary>
+    <Fact>
+    Public Sub Wholesale_receipt_voucher_saves_and_prints_its_line()
+        Login()
+        Dim client As String = Unique("WS RV CLIENT")
+        Dim clientId As String = NewClient(client, "100")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            NoErrors(Sub() Click(Forms.Frm_Main.B_WHOLESALES_RV))
+            Dim rv As Frm_Operations_Whole_Sales_RV = Application.OpenForms.OfType(Of Frm_Operations_Whole_Sales_RV).Single()
+            rv.BP_utton2.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(client)
+            rv.T_Labor.Text = "20"
+            NoErrors(Sub() rv.B_Add.PerformClick())
+            NoErrors(Sub() rv.Button1.PerformClick())
+            Assert.Equal(80D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId)))
+            Dim printed As DataGridView = Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction).Single().CrystalReportViewer1.Controls.OfType(Of DataGridView).First()
+            Assert.Equal({-20D}, printed.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("Total_Labor").Value)))
+            ClosePrints()
         End Using
     End Sub
 
@@ -1241,14 +1284,7 @@ Public Class SalesTests
         Dim clientId As String = NewClient(client, "0")
         Using d As New Dialogs
             Dim lk As Frm_Lookup_Online_Orders = Forms.Frm_Lookup_Online_Orders
-            NoErrors(Sub() lk.Show())
-            NoErrors(Sub() lk.B_New_Order.PerformClick())
-            Dim oo As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
-            oo.BP_Load_Client.PerformClick()
-            Dialogs.Pump()
-            Forms.Frm_LookUp.T_LookUp.Text = client
-            Forms.Frm_LookUp.B_Search_Click(Nothing, Nothing)
-            PickInLookUp(client)
+            Dim oo As Frm_Operations_Online_Order = NewOnlineOrder(client)
             Assert.Equal(client, oo.T_Client_Name.Text)
             Choose(oo.CB_Payment_Method, "COD")
             oo.B_Create_Order.PerformClick()
