@@ -38,7 +38,7 @@ Public Class Cls_Retrieve_Rappaport_API
                     New JProperty("password", Rappaport_Password))),
                 New JProperty("body", New JObject(
                     New JProperty("shape", Shape)))))).ToString(Newtonsoft.Json.Formatting.None)
-        Dim url = "https://technet.rapaport.com/HTTP/JSON/Prices/GetPriceSheet.aspx "
+        Dim url = System.Configuration.ConfigurationManager.AppSettings.Get("Rappaport Prices") & "/HTTP/JSON/Prices/GetPriceSheet.aspx "
         Dim request As System.Net.WebRequest = System.Net.WebRequest.Create(url)
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"

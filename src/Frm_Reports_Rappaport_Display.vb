@@ -54,7 +54,7 @@ Public Class Frm_Reports_Rappaport_Display
         ' Only the shape differs between the round and pear requests. The credentials are
         ' decrypted just before they are placed in the header.
         Dim replcode As String = "{ ""request"": {  ""header"": {  ""username"": """ + GET_Rappaport_User_Name + """, ""password"": """ + GET_Rappaport_Password + """ }, ""body"": { ""shape"": """ + GET_Shape + """ }}}"
-        Dim uri As String = "https://technet.rapaport.com/HTTP/JSON/Prices/GetPriceSheet.aspx "
+        Dim uri As String = System.Configuration.ConfigurationManager.AppSettings.Get("Rappaport Prices") & "/HTTP/JSON/Prices/GetPriceSheet.aspx "
         Dim request As Net.WebRequest = Net.WebRequest.Create(uri)
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"
@@ -84,7 +84,7 @@ Public Class Frm_Reports_Rappaport_Display
         GET_Rappaport_Password = Security1.decryptString(My.Forms.Frm_Main.Rappaport_Password)
 
         Dim replcode As String = "{ ""request"": {  ""header"": {  ""username"": """ + GET_Rappaport_User_Name + """, ""password"": """ + GET_Rappaport_Password + """ }, ""body"": { ""shape"": """ + GET_Shape + """ }}}"
-        Dim uri As String = "https://technet.rapaport.com/HTTP/JSON/Prices/GetPriceSheet.aspx "
+        Dim uri As String = System.Configuration.ConfigurationManager.AppSettings.Get("Rappaport Prices") & "/HTTP/JSON/Prices/GetPriceSheet.aspx "
         Dim request As Net.WebRequest = Net.WebRequest.Create(uri)
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"

@@ -136,7 +136,7 @@ ORDER BY HF_ID DESC "
 
         Dim Jsonx As String = "{ ""request"": {  ""header"": {  ""username"": ""YOUR_RAPAPORT_USERNAME"", ""password"": ""YOUR_RAPAPORT_PASSWORD"" }, ""body"": { ""shape"": ""round"" }}}"
         Dim data As String = Jsonx
-        Dim httpWebRequest2 As System.Net.WebRequest = System.Net.WebRequest.Create("https://technet.rapaport.com/HTTP/JSON/Prices/GetPriceSheet.aspx ")
+        Dim httpWebRequest2 As System.Net.WebRequest = System.Net.WebRequest.Create(System.Configuration.ConfigurationManager.AppSettings.Get("Rappaport Prices") & "/HTTP/JSON/Prices/GetPriceSheet.aspx ")
         httpWebRequest2.Method = "POST"
         httpWebRequest2.ContentType = "application/x-www-form-urlencoded"
         Dim requestStream As System.IO.Stream = httpWebRequest2.GetRequestStream()

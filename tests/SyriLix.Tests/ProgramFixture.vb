@@ -35,6 +35,8 @@ Public Class ProgramFixture
         Start("SmtpServer", "14587", $"""{MailFolder}""")
         ' The web shop (Shopify / WooCommerce) on the port the shop tests point the website setting at; its certificate too.
         Start("WebShop", "15443", $"""{Path.Combine(WorkFolder, "webshop")}""")
+        ' The Rappaport price sheet service, on the port of the program's Rappaport Prices setting.
+        Start("Rappaport", New Uri(ConfigurationManager.AppSettings.Get("Rappaport Prices")).Port.ToString(), "")
         For Each pem As String In {Path.Combine(MailFolder, "smtp-cert.pem"), Path.Combine(WorkFolder, "webshop", "webshop-cert.pem")}
             Using sync As Process = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{pem}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 sync.StandardOutput.ReadToEnd()

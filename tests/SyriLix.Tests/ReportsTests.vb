@@ -747,15 +747,28 @@ Public Class ReportsTests
         Assert.Contains(address, sent)
     End Sub
 
-    ''' <summary>J57: the Rappaport service has no stand-in; the price display opens.</summary>
+    ''' <summary>
+    ''' J57: Reports > View Rappaport Live lists the round, then the pear price sheet that the Rappaport service (its stand-in)
+    ''' answers for the seed's account, and Refresh stores both shapes' prices in Gems_Rappaport, where the stones are priced.
+    ''' </summary>
     <Fact>
-    Public Sub J57_rappaport_display_opens()
+    Public Sub J57_rappaport_live_lists_the_price_sheets_and_refresh_stores_them()
         Login()
         Using d As New Dialogs
-            Dim form As New Frm_Reports_Rappaport_Display
-            form.Show()
+            Forms.Frm_Main.ViewRappaportLiveToolStripMenuItem.PerformClick()
             Dialogs.Pump(500)
-            Assert.True(form.Visible)
+            Dim form As Frm_Reports_Rappaport_Display = Forms.Frm_Reports_Rappaport_Display
+            form.DG.Rows.Clear()
+            Click(form.B_Check_Selling_Price)
+            Click(form.Button1)
+            Dim shapes As Dictionary(Of String, Integer) = Rows(form.DG).GroupBy(Function(r) CStr(r.Cells(0).Value)).ToDictionary(Function(g) g.Key, Function(g) g.Count())
+            Assert.Equal({"round", "pear"}, shapes.Keys.ToArray())
+            Assert.Equal("51", CStr(Rows(form.DG).Single(Function(r) CStr(r.Cells(0).Value) = "pear" AndAlso CStr(r.Cells(2).Value) = "1.49" AndAlso CStr(r.Cells(3).Value) = "G" AndAlso CStr(r.Cells(4).Value) = "VS1").Cells(5).Value))
+            Click(form.Bp_Refresh)
+            For Each shape As String In shapes.Keys
+                Assert.Equal(shapes(shape), CInt(Scalar("select count(*) from Gems_Rappaport where Shape=@p0", shape)))
+            Next
+            Assert.Equal(51D, CDec(Scalar("select CaratPrice from Gems_Rappaport where Shape='pear' and High_Size='1.49' and Color='G' and Clarity='VS1'")))
             Assert.Empty(d.Shown)
             form.Hide()
         End Using
