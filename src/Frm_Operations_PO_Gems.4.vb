@@ -97,7 +97,7 @@ Partial Public Class Frm_Operations_PO_Gems
 
         LabelPleaseWait.Visible = True
         LabelPleaseWait.ForeColor = Color.Red
-        Dim HRD_Client As New RestSharp.RestClient("https://my.hrdantwerp.com")
+        Dim HRD_Client As New RestSharp.RestClient(System.Configuration.ConfigurationManager.AppSettings.Get("HRD Reports"))
 
         Dim HRD_Request As New RestSharp.RestRequest(String.Format("/Diamond/GetReport?reportNumber={0}&externalId=", T_Certificate_Number.Text.Trim), Method.GET)
 
@@ -189,7 +189,7 @@ Partial Public Class Frm_Operations_PO_Gems
         Dim F_ReportNumber As String = T_Certificate_Number.Text.Trim
         LabelPleaseWait.Visible = True
         LabelPleaseWait.ForeColor = Color.Red
-        Dim Client As New RestClient("https://tools.igi.org")
+        Dim Client As New RestClient(System.Configuration.ConfigurationManager.AppSettings.Get("IGI Reports"))
         Dim request As New RestRequest(String.Format("/report/details?r={0}", F_ReportNumber), Method.GET)
         request.AddHeader("Ocp-Apim-Subscription-Key", "YOUR_IGI_SUBSCRIPTION_KEY")
 

@@ -37,6 +37,8 @@ Public Class ProgramFixture
         Start("WebShop", "15443", $"""{Path.Combine(WorkFolder, "webshop")}""")
         ' The Rappaport price sheet service, on the port of the program's Rappaport Prices setting.
         Start("Rappaport", New Uri(ConfigurationManager.AppSettings.Get("Rappaport Prices")).Port.ToString(), "")
+        ' The HRD and IGI certificate look-ups, on the port of the program's HRD Reports and IGI Reports settings.
+        Start("GemLabs", New Uri(ConfigurationManager.AppSettings.Get("HRD Reports")).Port.ToString(), "")
         For Each pem As String In {Path.Combine(MailFolder, "smtp-cert.pem"), Path.Combine(WorkFolder, "webshop", "webshop-cert.pem")}
             Using sync As Process = Process.Start(New ProcessStartInfo("cert-sync", $"--user ""{pem}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 sync.StandardOutput.ReadToEnd()
