@@ -199,14 +199,10 @@ Partial Public Class Frm_LookUp
                     Frm_Customer_360.Show()
                     Me.Close()
                 ElseIf Receiver = "New Setting Order" Then
-
-                    ' This check runs before the tab change and the insert, so a refused pick
-                    ' writes nothing to Setting_Orders.
-                    If Application.OpenForms().OfType(Of Frm_Operations_Setting_Order).Any Then
-                        LocalizedMsgBox("Close the Setting Order Page and try again", MsgBoxStyle.Information, "")
-                        Exit Sub
-                    End If
-
+                    ' The page whose NEW opened this look-up may have been closed since: it is shown
+                    ' first, so that its Load (which fills the order list on TP_Main) runs before
+                    ' TP_Main is taken out below.
+                    Frm_Operations_Setting_Order.Show()
                     ' TP_Details is added before SelectTab, which can only select a page already
                     ' in TC_Setting. Removing TP_Main leaves the details page as the only one
                     ' shown.

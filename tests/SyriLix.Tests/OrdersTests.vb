@@ -220,35 +220,33 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J39: an open setting order of a client with one item taken in (rows as the client look-up and Add Item write
-    ''' them) is opened from the pending list of Settings > Setting Order; a second item is added (its tag goes to the
-    ''' print viewer); the first is completed with its charge, which puts it on the invoice; the invoice is generated:
-    ''' invoice row, client statement and balance; the order stays open while the second item is pending.
+    ''' J39: on Settings > Setting Order, NEW creates an open order for the client picked in the look-up and shows it;
+    ''' two items are added (each tag goes to the print viewer); the first is completed with its charge, which puts it
+    ''' on the invoice; the invoice is generated: invoice row, client statement and balance; the order stays open while
+    ''' the second item is pending.
     ''' </summary>
     <Fact>
-    Public Sub J39_setting_order_item_added_completed_and_invoiced()
+    Public Sub J39_setting_order_created_items_added_completed_and_invoiced()
         Login()
         Dim client As String = Unique("SET CLIENT")
         Dim cid As String = NewClient(client, "50")
-        Dim oid As String = Scalar("select isnull(max(O_ID), 0) + 1 from Setting_Orders").ToString
-        Dim entry As String = CStr(Now)
-        Table("insert into Setting_Orders (O_ID, Entry_Date, C_ID, Status, Delete_Flag) values (@p0, @p1, @p2, 'Open', '0'); " &
-              "insert into Setting_Order_Items (O_ID, Entry_Date, Entry_Date_Time, C_ID, Description, Employee, Weight_Before, Weight_After, Weight_CT, Loss, Charge, Status, Qty_Used, Delete_Flag) " &
-              "values (@p0, @p1, @p1, @p2, 'Ring', 'ADMIN', 4, 0, 0, 0, 0, 'Pending', 0, '0')", oid, entry, cid)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Raise(Forms.Frm_Main, "B_Settings_Click")
             Dialogs.Pump()
             Dim so As Frm_Operations_Setting_Order = Forms.Frm_Operations_Setting_Order
-            Dim row As DataGridViewRow = so.DG_Orders.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
-            row.Selected = True
-            Raise(so, "DG_Orders_CellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+            Click(so.B_New)
+            PickInLookUp(client)
+            Dim oid As String = Scalar("select O_ID from Setting_Orders where C_ID=@p0 and Status='Open'", cid).ToString
+            Assert.Equal(oid, so.T_O_ID.Text)
             Assert.Equal(client, so.T_Client_Name.Text)
-            so.CB_D_Item_Description.Text = "Pendant"
-            so.CB_D_Employee.Text = "ADMIN"
-            so.T_D_Weight_Before.Text = "2"
-            Click(so.B_Add_Item)
-            Dim tag As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders")
-            tag.Close()
+            Assert.Same(so.TP_Details, so.TC_Setting.SelectedTab)
+            For Each description As String In {"Ring", "Pendant"}
+                so.CB_D_Item_Description.Text = description
+                so.CB_D_Employee.Text = "ADMIN"
+                so.T_D_Weight_Before.Text = "4"
+                Click(so.B_Add_Item)
+                Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders").Close()
+            Next
             Assert.Equal(2, CInt(Scalar("select count(*) from Setting_Order_Items where O_ID=@p0 and Status='Pending'", oid)))
             Dim ring As DataGridViewRow = so.DG_Order_Items.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = "Ring")
             ring.Selected = True
@@ -266,6 +264,44 @@ Public Class OrdersTests
             Assert.Equal(25D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0", cid)))
             Assert.Equal("Open", Scalar("select Status from Setting_Orders where O_ID=@p0", oid).ToString)
             Assert.Equal({"Are you sure you want to Update the selected order item ?"}, d.Shown)
+            so.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J39 rule: the Setting Order page closed while its NEW's client look-up is still open, the client picked there
+    ''' gets the new order on the page shown again; the page closed and opened again from the menu loads without an
+    ''' error and lists the order and the item descriptions.
+    ''' </summary>
+    <Fact>
+    Public Sub J39_setting_order_page_closed_before_the_client_is_picked()
+        Login()
+        Dim client As String = Unique("SET2 CLIENT"), item As String = Unique("BANGLE")
+        Dim cid As String = NewClient(client, "0")
+        Table("insert into Setup_Setting_Description (Description) values (@p0)", item)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "B_Settings_Click")
+            Dialogs.Pump()
+            Click(Forms.Frm_Operations_Setting_Order.B_New)
+            Forms.Frm_Operations_Setting_Order.Close()
+            PickInLookUp(client)
+            Dim so As Frm_Operations_Setting_Order = Forms.Frm_Operations_Setting_Order
+            Dim oid As String = Scalar("select O_ID from Setting_Orders where C_ID=@p0", cid).ToString
+            Assert.True(so.Visible)
+            Assert.Equal(oid, so.T_O_ID.Text)
+            Assert.Same(so.TP_Details, so.TC_Setting.SelectedTab)
+            so.CB_D_Item_Description.Text = item
+            so.CB_D_Employee.Text = "ADMIN"
+            so.T_D_Weight_Before.Text = "2"
+            Click(so.B_Add_Item)
+            Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders").Close()
+            so.Close()
+            NoErrors(Sub() Raise(Forms.Frm_Main, "SettingOrderToolStripMenuItem_Click"))
+            so = Forms.Frm_Operations_Setting_Order
+            Assert.Contains(so.DG_Orders.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
+            Assert.Contains(item, so.CB_D_Item_Description.Items.Cast(Of String))
+            so.Close()
+            Assert.Empty(d.Shown)
         End Using
     End Sub
 
