@@ -429,7 +429,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub SetupServicesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetupServicesToolStripMenuItem.Click
-        Frm_Setup_Services.Show()
+        Frm_Setup_Description.Show()
     End Sub
 
     Private Sub Timer2_Tick_1(sender As Object, e As EventArgs) Handles Timer2.Tick

@@ -21,12 +21,31 @@ Public Class OrdersTests
     End Function
 
     ''' <summary>
-    ''' Puts a polish service of this price on the first fast button, opens Polish > Polish Orders for the client picked
-    ''' in the look-up and takes qty of the service, which becomes a pending line.
+    ''' Sets up a polish service of this price in Polish > Setup Services, maps it on the first button in Setup Services
+    ''' Mapping, opens Polish > Polish Orders for the client picked in the look-up and takes qty of the service, which
+    ''' becomes a pending line.
     ''' </summary>
     Private Shared Function PolishPendingLine(client As String, service As String, price As Integer, qty As String) As Frm_Operations_Polish_New
-        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, @p1, '0', 'none.png'); select scope_identity()", service, price).ToString
-        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
+        Raise(Forms.Frm_Main, "SetupServicesToolStripMenuItem_Click")
+        Dialogs.Pump()
+        Dim setup As Frm_Setup_Description = Application.OpenForms.OfType(Of Frm_Setup_Description).Single()
+        setup.T_Description.Text = service
+        setup.T_Price.Text = CStr(price)
+        setup.T_Directory.Text = "none.png"
+        Click(setup.Button1)
+        setup.Close()
+        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values ('0', '0', '0', '1', 1)")
+        Raise(Forms.Frm_Main, "SetupServicesMappingToolStripMenuItem_Click")
+        Dialogs.Pump()
+        Dim map As Frm_Setup_Fast_Sales = Forms.Frm_Setup_Fast_Sales
+        map.DG1.CurrentCell = map.DG1(2, 0)
+        Raise(map, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
+        map.CB_Description.Text = service
+        Click(map.B_Search)
+        map.DG.Rows(0).Selected = True
+        Raise(map, "DG_Main_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+        Click(map.B_Save)
+        map.Close()
         Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
         Dialogs.Pump()
         PickInLookUp(client)
@@ -176,7 +195,8 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J38: Polish > Polish Orders picks the client in the look-up; a service picked on the fast grid becomes a pending
+    ''' J38: a service set up in Polish > Setup Services at its price is mapped on a button in Setup Services Mapping;
+    ''' Polish > Polish Orders picks the client in the look-up; the service picked on the fast grid becomes a pending
     ''' line, the order is sent (ticket rows), the pending line is finalised into the bill and the bill saved: the order
     ''' row, the statement line and the client's balance carry its total; Pending Orders lists it as finished, not delivered.
     ''' </summary>
@@ -206,7 +226,7 @@ Public Class OrdersTests
             Assert.Equal(order("O_ID").ToString, Scalar("select O_ID from Polish_Order_Details where C_ID=@p0", cid).ToString)
             Assert.Equal(30D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='INVOICE SERVICE'", cid)))
             Assert.Equal(130D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
-            Assert.Empty(d.Shown)
+            Assert.Equal({"Entry successfully Saved"}, d.Shown)
             ' The home panel's Pending Orders lists the billed order among those finished and not delivered.
             Raise(Forms.Frm_Main, "B_Polish_Pending_Orders_Click")
             Dialogs.Pump()
@@ -931,7 +951,7 @@ Public Class OrdersTests
                 po.DG_Pending_Orders.Rows(0).Selected = True
                 Raise(po, "DG_Pending_Orders_CellContentClick", New DataGridViewCellEventArgs(2, 0))
             Next
-            Assert.Equal({"Selected Qty is greater than Pending Qty "}, d.Shown)
+            Assert.Equal({"Entry successfully Saved", "Selected Qty is greater than Pending Qty "}, d.Shown)
             Dim pending As DataRow = Table("select Pending_Qty, Pending_Flag from Polish_Pending_Order where C_ID=@p0", cid).Rows(0)
             Assert.Equal(1D, CDec(pending("Pending_Qty")))
             Assert.Equal("1", pending("Pending_Flag").ToString.Trim)
