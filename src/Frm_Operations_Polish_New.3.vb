@@ -433,7 +433,7 @@ ORDER BY NEWID()"
 
                 ' Taking the full quantity clears Pending_Flag, which removes the row from the
                 ' pending list. A part quantity only lowers Pending_Qty.
-                If Qty_Finalized = DG_Pending_Orders.Item(6, DG_Pending_Orders.SelectedRows.Item(0).Index).Value.ToString Then
+                If CInt(Qty_Finalized) = CInt(DG_Pending_Orders.Item(6, DG_Pending_Orders.SelectedRows.Item(0).Index).Value.ToString) Then
                     sql = "Update Polish_Pending_Order set pending_qty='0',pending_Flag='0' where ID = @ID "
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(1, DG_Pending_Orders.SelectedRows.Item(0).Index).Value.ToString

@@ -937,7 +937,7 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J38 rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
-    ''' that part and leaves the rest pending.
+    ''' that part and leaves the rest pending; the rest typed in full then takes the line off the pending list.
     ''' </summary>
     <Fact>
     Public Sub J38_polish_line_finalised_in_part_and_not_beyond_its_pending_quantity()
@@ -957,6 +957,11 @@ Public Class OrdersTests
             Assert.Equal("1", pending("Pending_Flag").ToString.Trim)
             Assert.Equal(14D, CDec(Scalar("select Total_Price from Polish_Order_Details where C_ID=@p0", cid)))
             Assert.Equal("14", po.T_Total.Text)
+            po.T_Item_Qty.Text = "1"
+            po.DG_Pending_Orders.Rows(0).Selected = True
+            Raise(po, "DG_Pending_Orders_CellContentClick", New DataGridViewCellEventArgs(2, 0))
+            Assert.Equal("0", Scalar("select Pending_Flag from Polish_Pending_Order where C_ID=@p0", cid).ToString.Trim)
+            Assert.Equal("21", po.T_Total.Text)
             po.Hide()
         End Using
     End Sub
