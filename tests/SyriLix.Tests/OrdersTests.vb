@@ -196,9 +196,10 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J38: a service set up in Polish > Setup Services at its price is mapped on a button in Setup Services Mapping;
-    ''' Polish > Polish Orders picks the client in the look-up; the service picked on the fast grid becomes a pending
-    ''' line, the order is sent (ticket rows), the pending line is finalised into the bill and the bill saved: the order
-    ''' row, the statement line and the client's balance carry its total; Pending Orders lists it as finished, not delivered.
+    ''' Polish > Polish Orders (named after the seed's service module) picks the client in the look-up; the service
+    ''' picked on the fast grid becomes a pending line, the order is sent (ticket rows), the pending line is finalised
+    ''' into the bill and the bill saved: the order row, the statement line and the client's balance carry its total;
+    ''' Pending Orders lists it as finished, not delivered.
     ''' </summary>
     <Fact>
     Public Sub J38_polish_order_saved_and_billed()
@@ -206,6 +207,7 @@ Public Class OrdersTests
         Dim client As String = Unique("POLISH CLIENT"), service As String = Unique("POLISH")
         Dim cid As String = NewClient(client, "100")
         Using d As New Dialogs
+            Assert.Equal("Polish Orders", Forms.Frm_Main.PolishOrdersToolStripMenuItem.Text)
             Dim po As Frm_Operations_Polish_New = PolishPendingLine(client, service, 15, "2")
             Assert.Equal(cid, po.T_C_ID.Text)
             Assert.Equal(30D, CDec(Scalar("select Total_Price from Polish_Pending_Order where C_ID=@p0 and Description=@p1", cid, service)))
