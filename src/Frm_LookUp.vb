@@ -288,7 +288,7 @@ Partial Public Class Frm_LookUp
                     Frm_Operations_Special_Order.Mobile = DG.Item(4, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Special_Order.Address = DG.Item("Address", DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Special_Order.Balance_Before_USD = DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString
-                    Frm_Operations_Special_Order.Balance_Before_Gold = DG.Item(16, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Operations_Special_Order.Balance_Before_Gold = DG.Item(17, DG.SelectedRows.Item(0).Index).Value.ToString
 
                     Me.Close()
 
