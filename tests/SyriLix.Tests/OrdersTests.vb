@@ -21,12 +21,31 @@ Public Class OrdersTests
     End Function
 
     ''' <summary>
-    ''' Puts a polish service of this price on the first fast button, opens Polish > Polish Orders for the client picked
-    ''' in the look-up and takes qty of the service, which becomes a pending line.
+    ''' Sets up a polish service of this price in Polish > Setup Services, maps it on the first button in Setup Services
+    ''' Mapping, opens Polish > Polish Orders for the client picked in the look-up and takes qty of the service, which
+    ''' becomes a pending line.
     ''' </summary>
     Private Shared Function PolishPendingLine(client As String, service As String, price As Integer, qty As String) As Frm_Operations_Polish_New
-        Dim did As String = Scalar("insert into Setup_Description (Item_Description, Price, Delete_Flag, Directory) values (@p0, @p1, '0', 'none.png'); select scope_identity()", service, price).ToString
-        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values (@p0, '0', '0', '1', 1)", did)
+        Raise(Forms.Frm_Main, "SetupServicesToolStripMenuItem_Click")
+        Dialogs.Pump()
+        Dim setup As Frm_Setup_Description = Application.OpenForms.OfType(Of Frm_Setup_Description).Single()
+        setup.T_Description.Text = service
+        setup.T_Price.Text = CStr(price)
+        setup.T_Directory.Text = "none.png"
+        Click(setup.Button1)
+        setup.Close()
+        Table("delete from da_fast_sales where Type='1' and Row=1; insert into da_fast_sales (C1, C2, C3, Type, Row) values ('0', '0', '0', '1', 1)")
+        Raise(Forms.Frm_Main, "SetupServicesMappingToolStripMenuItem_Click")
+        Dialogs.Pump()
+        Dim map As Frm_Setup_Fast_Sales = Forms.Frm_Setup_Fast_Sales
+        map.DG1.CurrentCell = map.DG1(2, 0)
+        Raise(map, "DG_FAST_CellClick", New DataGridViewCellEventArgs(2, 0))
+        map.CB_Description.Text = service
+        Click(map.B_Search)
+        map.DG.Rows(0).Selected = True
+        Raise(map, "DG_Main_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+        Click(map.B_Save)
+        map.Close()
         Raise(Forms.Frm_Main, "PolishOrdersToolStripMenuItem_Click")
         Dialogs.Pump()
         PickInLookUp(client)
@@ -176,9 +195,11 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J38: Polish > Polish Orders picks the client in the look-up; a service picked on the fast grid becomes a pending
-    ''' line, the order is sent (ticket rows), the pending line is finalised into the bill and the bill saved: the order
-    ''' row, the statement line and the client's balance carry its total; Pending Orders lists it as finished, not delivered.
+    ''' J38: a service set up in Polish > Setup Services at its price is mapped on a button in Setup Services Mapping;
+    ''' Polish > Polish Orders (named after the seed's service module) picks the client in the look-up; the service
+    ''' picked on the fast grid becomes a pending line, the order is sent (ticket rows), the pending line is finalised
+    ''' into the bill and the bill saved: the order row, the statement line and the client's balance carry its total;
+    ''' Pending Orders lists it as finished, not delivered.
     ''' </summary>
     <Fact>
     Public Sub J38_polish_order_saved_and_billed()
@@ -186,6 +207,7 @@ Public Class OrdersTests
         Dim client As String = Unique("POLISH CLIENT"), service As String = Unique("POLISH")
         Dim cid As String = NewClient(client, "100")
         Using d As New Dialogs
+            Assert.Equal("Polish Orders", Forms.Frm_Main.PolishOrdersToolStripMenuItem.Text)
             Dim po As Frm_Operations_Polish_New = PolishPendingLine(client, service, 15, "2")
             Assert.Equal(cid, po.T_C_ID.Text)
             Assert.Equal(30D, CDec(Scalar("select Total_Price from Polish_Pending_Order where C_ID=@p0 and Description=@p1", cid, service)))
@@ -206,7 +228,7 @@ Public Class OrdersTests
             Assert.Equal(order("O_ID").ToString, Scalar("select O_ID from Polish_Order_Details where C_ID=@p0", cid).ToString)
             Assert.Equal(30D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='INVOICE SERVICE'", cid)))
             Assert.Equal(130D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
-            Assert.Empty(d.Shown)
+            Assert.Equal({"Entry successfully Saved"}, d.Shown)
             ' The home panel's Pending Orders lists the billed order among those finished and not delivered.
             Raise(Forms.Frm_Main, "B_Polish_Pending_Orders_Click")
             Dialogs.Pump()
@@ -220,35 +242,33 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J39: an open setting order of a client with one item taken in (rows as the client look-up and Add Item write
-    ''' them) is opened from the pending list of Settings > Setting Order; a second item is added (its tag goes to the
-    ''' print viewer); the first is completed with its charge, which puts it on the invoice; the invoice is generated:
-    ''' invoice row, client statement and balance; the order stays open while the second item is pending.
+    ''' J39: on Settings > Setting Order, NEW creates an open order for the client picked in the look-up and shows it;
+    ''' two items are added (each tag goes to the print viewer); the first is completed with its charge, which puts it
+    ''' on the invoice; the invoice is generated: invoice row, client statement and balance; the order stays open while
+    ''' the second item is pending.
     ''' </summary>
     <Fact>
-    Public Sub J39_setting_order_item_added_completed_and_invoiced()
+    Public Sub J39_setting_order_created_items_added_completed_and_invoiced()
         Login()
         Dim client As String = Unique("SET CLIENT")
         Dim cid As String = NewClient(client, "50")
-        Dim oid As String = Scalar("select isnull(max(O_ID), 0) + 1 from Setting_Orders").ToString
-        Dim entry As String = CStr(Now)
-        Table("insert into Setting_Orders (O_ID, Entry_Date, C_ID, Status, Delete_Flag) values (@p0, @p1, @p2, 'Open', '0'); " &
-              "insert into Setting_Order_Items (O_ID, Entry_Date, Entry_Date_Time, C_ID, Description, Employee, Weight_Before, Weight_After, Weight_CT, Loss, Charge, Status, Qty_Used, Delete_Flag) " &
-              "values (@p0, @p1, @p1, @p2, 'Ring', 'ADMIN', 4, 0, 0, 0, 0, 'Pending', 0, '0')", oid, entry, cid)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Raise(Forms.Frm_Main, "B_Settings_Click")
             Dialogs.Pump()
             Dim so As Frm_Operations_Setting_Order = Forms.Frm_Operations_Setting_Order
-            Dim row As DataGridViewRow = so.DG_Orders.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
-            row.Selected = True
-            Raise(so, "DG_Orders_CellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+            Click(so.B_New)
+            PickInLookUp(client)
+            Dim oid As String = Scalar("select O_ID from Setting_Orders where C_ID=@p0 and Status='Open'", cid).ToString
+            Assert.Equal(oid, so.T_O_ID.Text)
             Assert.Equal(client, so.T_Client_Name.Text)
-            so.CB_D_Item_Description.Text = "Pendant"
-            so.CB_D_Employee.Text = "ADMIN"
-            so.T_D_Weight_Before.Text = "2"
-            Click(so.B_Add_Item)
-            Dim tag As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders")
-            tag.Close()
+            Assert.Same(so.TP_Details, so.TC_Setting.SelectedTab)
+            For Each description As String In {"Ring", "Pendant"}
+                so.CB_D_Item_Description.Text = description
+                so.CB_D_Employee.Text = "ADMIN"
+                so.T_D_Weight_Before.Text = "4"
+                Click(so.B_Add_Item)
+                Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders").Close()
+            Next
             Assert.Equal(2, CInt(Scalar("select count(*) from Setting_Order_Items where O_ID=@p0 and Status='Pending'", oid)))
             Dim ring As DataGridViewRow = so.DG_Order_Items.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = "Ring")
             ring.Selected = True
@@ -266,6 +286,44 @@ Public Class OrdersTests
             Assert.Equal(25D, CDec(Scalar("select Debit from Client_Statement where C_ID=@p0", cid)))
             Assert.Equal("Open", Scalar("select Status from Setting_Orders where O_ID=@p0", oid).ToString)
             Assert.Equal({"Are you sure you want to Update the selected order item ?"}, d.Shown)
+            so.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J39 rule: the Setting Order page closed while its NEW's client look-up is still open, the client picked there
+    ''' gets the new order on the page shown again; the page closed and opened again from the menu loads without an
+    ''' error and lists the order and the item descriptions.
+    ''' </summary>
+    <Fact>
+    Public Sub J39_setting_order_page_closed_before_the_client_is_picked()
+        Login()
+        Dim client As String = Unique("SET2 CLIENT"), item As String = Unique("BANGLE")
+        Dim cid As String = NewClient(client, "0")
+        Table("insert into Setup_Setting_Description (Description) values (@p0)", item)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "B_Settings_Click")
+            Dialogs.Pump()
+            Click(Forms.Frm_Operations_Setting_Order.B_New)
+            Forms.Frm_Operations_Setting_Order.Close()
+            PickInLookUp(client)
+            Dim so As Frm_Operations_Setting_Order = Forms.Frm_Operations_Setting_Order
+            Dim oid As String = Scalar("select O_ID from Setting_Orders where C_ID=@p0", cid).ToString
+            Assert.True(so.Visible)
+            Assert.Equal(oid, so.T_O_ID.Text)
+            Assert.Same(so.TP_Details, so.TC_Setting.SelectedTab)
+            so.CB_D_Item_Description.Text = item
+            so.CB_D_Employee.Text = "ADMIN"
+            so.T_D_Weight_Before.Text = "2"
+            Click(so.B_Add_Item)
+            Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders").Close()
+            so.Close()
+            NoErrors(Sub() Raise(Forms.Frm_Main, "SettingOrderToolStripMenuItem_Click"))
+            so = Forms.Frm_Operations_Setting_Order
+            Assert.Contains(so.DG_Orders.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
+            Assert.Contains(item, so.CB_D_Item_Description.Items.Cast(Of String))
+            so.Close()
+            Assert.Empty(d.Shown)
         End Using
     End Sub
 
@@ -881,7 +939,7 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J38 rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
-    ''' that part and leaves the rest pending.
+    ''' that part and leaves the rest pending; the rest typed in full then takes the line off the pending list.
     ''' </summary>
     <Fact>
     Public Sub J38_polish_line_finalised_in_part_and_not_beyond_its_pending_quantity()
@@ -895,12 +953,17 @@ Public Class OrdersTests
                 po.DG_Pending_Orders.Rows(0).Selected = True
                 Raise(po, "DG_Pending_Orders_CellContentClick", New DataGridViewCellEventArgs(2, 0))
             Next
-            Assert.Equal({"Selected Qty is greater than Pending Qty "}, d.Shown)
+            Assert.Equal({"Entry successfully Saved", "Selected Qty is greater than Pending Qty "}, d.Shown)
             Dim pending As DataRow = Table("select Pending_Qty, Pending_Flag from Polish_Pending_Order where C_ID=@p0", cid).Rows(0)
             Assert.Equal(1D, CDec(pending("Pending_Qty")))
             Assert.Equal("1", pending("Pending_Flag").ToString.Trim)
             Assert.Equal(14D, CDec(Scalar("select Total_Price from Polish_Order_Details where C_ID=@p0", cid)))
             Assert.Equal("14", po.T_Total.Text)
+            po.T_Item_Qty.Text = "1"
+            po.DG_Pending_Orders.Rows(0).Selected = True
+            Raise(po, "DG_Pending_Orders_CellContentClick", New DataGridViewCellEventArgs(2, 0))
+            Assert.Equal("0", Scalar("select Pending_Flag from Polish_Pending_Order where C_ID=@p0", cid).ToString.Trim)
+            Assert.Equal("21", po.T_Total.Text)
             po.Hide()
         End Using
     End Sub
