@@ -330,7 +330,6 @@ Public Class ReportsTests
     <Fact>
     Public Sub J11_clients_report_sends_an_sms_to_the_listed_client()
         Login()
-        If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
         ' A shop's first bulk send (no batch number stored yet) is batch 1: the stored numbers are set aside meanwhile.
         Dim batches As DataTable = Table("select ID, Bulk_ID from Bulk_SMS_Details where Bulk_ID is not null")
         Table("update Bulk_SMS_Details set Bulk_ID=NULL")
@@ -338,9 +337,6 @@ Public Class ReportsTests
         Dim mobile As String = "7" & (Now.Ticks Mod 10000000).ToString("0000000")
         Table("update Clients set Mobile=@p1 where ID=@p0", NewClient(name, "0"), mobile)
         Dim text As String = Unique("Our new collection is in")
-        Dim kept As DataRow = Table("select User_Name, Password from VELTENIX_App_Config").Rows(0)
-        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
-        Forms.Frm_Main.Load_VELTENIX_App_Config()
         Using d As New Dialogs
             Try
                 Dim rep As New Frm_Reports_Clients
@@ -356,8 +352,6 @@ Public Class ReportsTests
                 Choose(rep.CB_Sender_ID, rep.CB_Sender_ID.Items(0).ToString)
                 Click(rep.Button1)
             Finally
-                Table("update VELTENIX_App_Config set User_Name=@p0, Password=@p1", kept(0), kept(1))
-                Forms.Frm_Main.Load_VELTENIX_App_Config()
                 For Each r As DataRow In batches.Rows
                     Table("update Bulk_SMS_Details set Bulk_ID=@p1 where ID=@p0", r(0), r(1))
                 Next
@@ -500,7 +494,7 @@ Public Class ReportsTests
             main.Load_Orders_Counter()
             Dim manager As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@shop.example"
             Table("insert into email_library (Email, Mobile) values (@p0, '96170999888')", manager)
-            Table("update VELTENIX_App_Config set End_Day_SMS='1', User_Name='syrilix', Password='sms-pass'")
+            Table("update VELTENIX_App_Config set End_Day_SMS='1'")
             main.Load_VELTENIX_App_Config()
             Try
                 Click(eod.B_END_DAY)
@@ -547,7 +541,7 @@ Public Class ReportsTests
         Table("insert into Expenses (Operation_Day, Operation_Day_Order_ID, E_ID, Delete_Flag, Amount_USD, Amount_LBP, Remarks) values (@p0, @p1, 0, '0', 0, 1000, @p2)", day, order, Unique("LBP EXPENSE"))
         Dim manager As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@shop.example"
         Table("insert into email_library (Email, Mobile) values (@p0, '96170777666')", manager)
-        Table("update VELTENIX_App_Config set End_Day_SMS='1', User_Name='syrilix', Password='sms-pass'")
+        Table("update VELTENIX_App_Config set End_Day_SMS='1'")
         main.Load_VELTENIX_App_Config()
         main.Load_Orders_Counter()
         Using d As New Dialogs
@@ -689,7 +683,6 @@ Public Class ReportsTests
     <Fact>
     Public Sub J55_single_sms_reaches_the_gateway()
         Login()
-        If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
         Dim refused As String = Unique("No account")
         Dim text As String = Unique("Your order is ready")
         Using d As New Dialogs
