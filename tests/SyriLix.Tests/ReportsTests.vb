@@ -608,7 +608,8 @@ Public Class ReportsTests
     ''' sale; with pictures, Load Sales Details for all stock types and for gold, Load Sales and Load Sales Details 2
     ''' list it too, Load Returns loads, Load Gold Sales totals it) and not outside it; in the default warehouse the grouped category loads count it
     ''' under its category, the grouped collection load under its collection, Load To Export lists it and Load Grouped
-    ''' Items counts it under its description (all stock types; none under gems).
+    ''' Items counts it under its description (all stock types; none under gems). Sales Archive lists the sale with its
+    ''' client, by barcode in the day's range and by the client's name over all dates, and not in a later range.
     ''' </summary>
     <Fact>
     Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
@@ -672,6 +673,24 @@ Public Class ReportsTests
             rep.Button3.PerformClick()
             Assert.DoesNotContain(Rows(rep.DG), Function(r) r.Cells("Description").Value.ToString = description)
             rep.Close()
+            Dim arch As New Frm_Reports_Sales_Archive
+            Assert.Empty(OpenForm(arch))
+            arch.T_Barcode.Text = barcode
+            arch.DTP_From.Value = Today
+            arch.DTP_TO.Value = Today
+            Click(arch.B_Load_Order)
+            Assert.Equal(client, Rows(arch.DG).Single().Cells("Name").Value.ToString)
+            arch.T_Barcode.Clear()
+            arch.T_Name.Text = client
+            arch.CB_ALL_DATES.Checked = True
+            Click(arch.B_Load_Order)
+            Assert.Equal(barcode, Rows(arch.DG).Single().Cells("Barcode").Value.ToString)
+            arch.CB_ALL_DATES.Checked = False
+            arch.DTP_From.Value = Today.AddDays(1)
+            arch.DTP_TO.Value = Today.AddDays(2)
+            Click(arch.B_Load_Order)
+            Assert.Empty(Rows(arch.DG))
+            arch.Close()
         End Using
     End Sub
 
