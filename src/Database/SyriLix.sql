@@ -5249,7 +5249,7 @@ CREATE TABLE [dbo].[Z_Stats_Top_Clients] (
     [Total] numeric(18,2) NULL
 )
 GO
-INSERT INTO [dbo].[Barcode_Template] ([Tag_Width]) VALUES ('1')
+INSERT INTO [dbo].[Barcode_Template] ([Tag_Width], [Tag_Height], [Tag_Gap], [Line1_X], [Line1_Y], [Line1_Size], [Line2_X], [Line2_Y], [Line2_Size], [Line3_X], [Line3_Y], [Line3_Size], [Line4_X], [Line4_Y], [Line4_Size], [Line5_X], [Line5_Y], [Line5_Size], [Line6_X], [Line6_Y], [Line6_Size], [Barcode_X], [Barcode_Y], [QRCode_X], [QRCode_Y]) VALUES ('76', '12', '3', '600', '90', '1', '600', '74', '1', '600', '58', '1', '600', '42', '1', '600', '26', '1', '290', '40', '1', '290', '90', '380', '90')
 GO
 SET IDENTITY_INSERT [dbo].[Client_Payment_Ref_Number] ON
 INSERT INTO [dbo].[Client_Payment_Ref_Number] ([ID], [Dummy_Field]) VALUES (101, '')
