@@ -192,7 +192,8 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J11 expense accounts and contacts: an account is saved once (name and mobile) and updated from its profile; a
+    ''' J11 expense accounts and contacts: an account is saved once (name, mobile, MOF) and updated from its profile; the
+    ''' accounts list prints it with its MOF; a
     ''' contact number must have 8 digits and is kept once; the contacts import keeps 8-digit numbers (a 7-digit one
     ''' starting with 3 gains its leading 0, separators dropped); the clients import saves each line (a blank balance
     ''' as 0, a birthday flagged).
@@ -206,6 +207,7 @@ Public Class AccountsTests
                 Dim account As Frm_Accounts_Other_New = MainWindow.Opened(Sub() main.NewAccountToolStripMenuItem.PerformClick()).OfType(Of Frm_Accounts_Other_New).Single()
                 account.T_Name.Text = name
                 account.T_Mobile.Text = "70111222"
+                account.T_MOF.Text = "MOF 12-A"
                 account.B_Save.PerformClick()
                 Assert.Equal(answer, d.Shown.Last())
                 account.Dispose()
@@ -218,6 +220,15 @@ Public Class AccountsTests
             profile.T_Remarks.Text = "Rent"
             profile.B_Update.PerformClick()
             Assert.Equal("Rent", Scalar("select Remarks from Other_Accounts where Name=@p0 and Delete_Flag='0'", name))
+            Dim list As Frm_Reports_Other_Accounts = MainWindow.Opened(Sub() main.ListOfAccountsToolStripMenuItem.PerformClick()).OfType(Of Frm_Reports_Other_Accounts).Single()
+            list.T_LookUp.Text = name
+            list.Button5.PerformClick()
+            list.B_Print_Report.PerformClick()
+            Dim print As Frm_Print_Other_Accounts = Application.OpenForms.OfType(Of Frm_Print_Other_Accounts).Single()
+            Dim printed As DataGridViewRow = print.CrystalReportViewer1.Controls.OfType(Of DataGridView).Single().Rows(0)
+            Assert.Equal({name, "MOF 12-A"}, {printed.Cells("Name").Value.ToString, printed.Cells("Total").Value.ToString})
+            print.Dispose()
+            list.Dispose()
 
             Dim digits As String = (Now.Ticks Mod 1000000).ToString("000000")
             Dim contacts As Frm_Other_Contacts = MainWindow.Opened(Sub() main.ManageOtherContactsToolStripMenuItem.PerformClick()).OfType(Of Frm_Other_Contacts).Single()

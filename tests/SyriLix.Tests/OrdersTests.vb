@@ -590,7 +590,8 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J42: Operations > Manufacturing Orders: a new order is started; gold is given to a worker on the giving form
+    ''' J42: a gold item is added in Manufacturing Setup (gold ticked, so no carats). Operations > Manufacturing Orders:
+    ''' a new order is started; the item is given to a worker on the giving form
     ''' (line added, slip saved and shown); the order, found again by Search, lists the giving under the worker. Employee
     ''' Work Logging saves an employee's weighed work with its picture and lists it for today.
     ''' </summary>
@@ -598,9 +599,18 @@ Public Class OrdersTests
     Public Sub J42_manufacturing_order_giving_and_work_logging()
         Login()
         Dim worker As String = Unique("WORKER"), item As String = Unique("GOLD WIRE"), employee As String = Unique("EMP")
-        Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Manufacturing_Items (Description, Type, Delete_Flag) values (@p1, 'Gold', '0'); insert into Setup_Employee (Employee, Delete_Flag) values (@p2, '0')", worker, item, employee)
+        Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Employee (Employee, Delete_Flag) values (@p1, '0')", worker, employee)
         Dim description As String = Unique("BANGLE ORDER")
         Using d As New Dialogs
+            Dim setup As New Frm_Manufacturing_Setup
+            Assert.Empty(OpenForm(setup))
+            setup.T_Description.Text = item
+            setup.T_Group_Name.Text = "WIRE"
+            setup.T_Weight.Text = "1"
+            Click(setup.B_Add)
+            setup.Close()
+            Assert.Equal({"Entry successfully Saved"}, d.Shown.ToArray())
+            d.Shown.Clear()
             Dim mo As New Frm_Operations_Manufacturing
             Assert.Empty(OpenForm(mo))
             Click(mo.B_New)
