@@ -55,9 +55,10 @@ Partial Public Class Frm_Import_Excel
     Private Shared ReadOnly Gold_Columns As String() = {"Description", "Qty", "G_Item_Type", "G_Stock_Type", "G_Weight_Gold", "G_Loss", "G_Size", "G_Color", "G_Labor_Cost_Fixed", "G_Labor_Cost_Price", "G_Labor_Selling_Fixed", "G_Labor_Selling_Price", "G_Set_Pieces", "T_Total_Cost", "T_Total_Selling", "T_Profit_Percentage", "Fixed_Cost_Price", "Fixed_Selling_Price", "Origin", "Location", "Collection", "External_Ref_Number", "Remarks"}
 
     ''' <summary>
-    ''' Adds every row of the gold file in DG to Inventory as a Gold PO item of supplier S_ID in the
-    ''' chosen warehouse. The category is the third field; each item gets the next reference and
-    ''' barcode of its category prefix.
+    ''' Adds every row of the gold file in DG to Inventory as a gold item of supplier S_ID in the
+    ''' chosen warehouse, as Inventory New takes one in (a Purchase Order item whose blank margin is
+    ''' 1 in Multiplier mode, 0 otherwise), so that Sales New sells it by weight. The category is the
+    ''' third field; each item gets the next reference and barcode of its category prefix.
     ''' </summary>
     Sub Save_Gold_Stock()
         If S_ID = "" Or DG.DataSource Is Nothing Then
@@ -85,8 +86,8 @@ Partial Public Class Frm_Import_Excel
             Dim Ref As Integer = CInt(Val(cmd.ExecuteScalar().ToString)) + 1
             con.Close()
             If Ref < 101 Then Ref = 101
-            sql = "Insert into Inventory (S_ID,Entry_Date,Prefix,Ref_Number,Barcode,CT_ID,Category,Inventory_Type,Delete_Flag,Warehouse" & String.Concat(cols.Select(Function(c) "," & c)) &
-                ") values (@S_ID,@Entry_Date,@Prefix,@Ref_Number,@Barcode,@CT_ID,@Category,'Gold PO','0',@Warehouse" & String.Concat(cols.Select(Function(c) ",@" & c)) & ")"
+            sql = "Insert into Inventory (S_ID,Entry_Date,Prefix,Ref_Number,Barcode,CT_ID,Category,Inventory_Type,Delete_Flag,Warehouse,G_Margin_Profit" & String.Concat(cols.Select(Function(c) "," & c)) &
+                ") values (@S_ID,@Entry_Date,@Prefix,@Ref_Number,@Barcode,@CT_ID,@Category,'Purchase Order','0',@Warehouse,@G_Margin_Profit" & String.Concat(cols.Select(Function(c) ",@" & c)) & ")"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@S_ID", S_ID)
             cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
@@ -96,6 +97,7 @@ Partial Public Class Frm_Import_Excel
             cmd.Parameters.AddWithValue("@CT_ID", ct.Rows(0)("ID").ToString)
             cmd.Parameters.AddWithValue("@Category", r(2).ToString)
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+            cmd.Parameters.AddWithValue("@G_Margin_Profit", If(Frm_Main.Conf_Margin_Profit.Trim = "Multiplier", "1", "0"))
             For Each c As String In cols
                 cmd.Parameters.AddWithValue("@" & c, r(c).ToString)
             Next
