@@ -118,7 +118,6 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         Certificate_Flag = "0"
         Entry_Date = Now
         Save_Flag = "0"
-        Load_PO_Number()
         Load_drop_down_lists()
         B_Existing_Barcode.Visible = True
         If Frm_Main.PO_Cost_To_Supplier = "1" Then
@@ -171,8 +170,9 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         CB_Warehouse.DataSource = Frm_Main.ds_User_Warehouses
         CB_Warehouse.DisplayMember = Frm_Main.ds_User_Warehouses.Columns("Warehouse").ToString
         ' Binding a DataSource selects the first warehouse, so the default warehouse is set again
-        ' after binding.
+        ' after binding. The order's header row, written with the number, takes this warehouse.
         CB_Warehouse.Text = Frm_Main.Default_Warehouse.ToString
+        Load_PO_Number()
 
         If Frm_Main.Business_Name = "DorleTec" Then
 
