@@ -98,7 +98,7 @@ Partial Public Class DataSet3
             Me.columnT_Total_Selling = MyBase.Columns("T_Total_Selling")
             Me.columnQty_Remaining = MyBase.Columns("Qty_Remaining")
             Me.columnQty_Validated = MyBase.Columns("Qty_Validated")
-            Me.columnQty_in_Stock = MyBase.Columns("Qty_in_Stock")
+            Me.columnQty_in_Stock = MyBase.Columns("Qty in Stock")
             Me.columninventory_type = MyBase.Columns("inventory_type")
         End Sub
         
@@ -123,7 +123,7 @@ Partial Public Class DataSet3
             MyBase.Columns.Add(Me.columnQty_Remaining)
             Me.columnQty_Validated = New Global.System.Data.DataColumn("Qty_Validated", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQty_Validated)
-            Me.columnQty_in_Stock = New Global.System.Data.DataColumn("Qty_in_Stock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnQty_in_Stock = New Global.System.Data.DataColumn("Qty in Stock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQty_in_Stock)
             Me.columninventory_type = New Global.System.Data.DataColumn("inventory_type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninventory_type)
@@ -413,7 +413,7 @@ Partial Public Class DataSet3
                 Try 
                     Return CType(Me(Me.tableInventory_Validation.Qty_in_StockColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Qty_in_Stock' in table 'Inventory_Validation' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Qty in Stock' in table 'Inventory_Validation' is DBNull.", e)
                 End Try
             End Get
             Set
