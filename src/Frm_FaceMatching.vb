@@ -64,7 +64,7 @@ Public Class Frm_FaceMatching
         FaceListt.Clear()
         '
         Dim c_ref As String = ""
-        If (Reference = "Users") Or (Reference = "Attendance") Then c_ref = "Users"
+        If (Reference = "Users") Or (Reference = "Attendance") Or (Reference = "Approval") Then c_ref = "Users"
 
         sql = "SELECT R_ID, FacePositionXc, FacePositionYc, FacePositionW, FacePositionAngle, Eye1X, Eye1Y, Eye2X, Eye2Y, Template, Image, FaceImage,Reference FROM image_data Where Delete_Flag='0' and Reference=@Reference "
         cmd = New SqlCommand(sql, con)
