@@ -246,7 +246,7 @@ Public Class Frm_Capture_Image
                 Frm_Operations_Remodel.Directory = Directory
                 Frm_Operations_Remodel.File_Name = Date_Time_Value & ".Jpeg"
                 Me.Close()
-            ElseIf Receiver = "Manufacturing Order" Then
+            ElseIf Receiver = "Orders" Then
                 Frm_Operations_Orders.PB_Gallery1.BackgroundImage = AForge.Imaging.Image.FromFile(Directory)
                 Frm_Operations_Orders.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Operations_Orders.Directory = Directory
@@ -381,6 +381,12 @@ Public Class Frm_Capture_Image
                 Frm_Accounts_Client_New.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Accounts_Client_New.Directory = Directory
                 Frm_Accounts_Client_New.File_Name = Date_Time_Value & ".Jpeg"
+                Me.Close()
+            ElseIf Receiver = "Special Order" Then
+                Frm_Operations_Special_Order.PB_Gallery1.BackgroundImage = AForge.Imaging.Image.FromFile(Directory)
+                Frm_Operations_Special_Order.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
+                Frm_Operations_Special_Order.Directory = Directory
+                Frm_Operations_Special_Order.File_Name = Date_Time_Value & ".Jpeg"
                 Me.Close()
             End If
         Catch

@@ -27,7 +27,7 @@ Partial Public Class Frm_Operations_Orders
     End Sub
 
     Private Sub B_Capture_Image_Click(sender As Object, e As EventArgs) Handles BP_Capture_Image.Click
-        Frm_Capture_Image.Receiver = "Manufacturing Order"
+        Frm_Capture_Image.Receiver = "Orders"
         Frm_Capture_Image.Show()
     End Sub
 

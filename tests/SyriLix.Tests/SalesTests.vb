@@ -1037,15 +1037,7 @@ Public Class SalesTests
             sheet.T_Client_Name.Text = "Walk-in " & barcode
             ' Capture Image hands its picture to the sheet (no camera here: the frame it saves stands ready as its file).
             NoErrors(Sub() sheet.B_Capture_Image.PerformClick())
-            Dim capture As Frm_Capture_Image = Application.OpenForms.OfType(Of Frm_Capture_Image).Single()
-            Dim frames As String() = Enumerable.Range(-1, 6).Select(Function(s) "C:/Backoffice/Gallery/Capture/" & Now.AddSeconds(s).ToString("yyyyMMddHmmss") & ".jpg").ToArray()
-            Directory.CreateDirectory("C:/Backoffice/Gallery/Capture")
-            For Each frame As String In frames
-                File.Copy("C:/Backoffice/Gallery/Empty.jpg", frame, True)
-            Next
-            NoErrors(Sub() capture.Button1.PerformClick())
-            Array.ForEach(frames, Sub(f) File.Delete(f))
-            Assert.False(capture.Visible)
+            CaptureFrame()
             Assert.NotNull(sheet.PB_Gallery1.BackgroundImage)
             NoErrors(Sub() sheet.B_Save.PerformClick())
             Assert.Empty(d.Shown)
