@@ -579,6 +579,13 @@ From Appraisal_Details Where A_ID = @A_ID and delete_Flag='0'
                 Else
                     Frm_Print_Certificate_Dynamic.Print_On_Card = "0"
                 End If
+                ' The certificate is mailed to the appraisal's client and named by its number.
+                cmd = New SqlCommand("select Email from Clients where ID=@ID", con)
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = C_ID
+                con.Open()
+                Frm_Print_Certificate_Dynamic.Email = cmd.ExecuteScalar().ToString
+                con.Close()
+                Frm_Print_Certificate_Dynamic.InvoiceID = A_ID
                 Frm_Print_Certificate_Dynamic.Show()
 
             Else

@@ -829,6 +829,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Frm_Print_Certificate_Dynamic.Print_On_Card = "0"
             End If
 
+            Frm_Print_Certificate_Dynamic.Email = Email
             Frm_Print_Certificate_Dynamic.Show()
         Else
             ' The fixed layout only distinguishes card from plain, so the template boxes are

@@ -940,6 +940,7 @@ Stone_Type,Stone_Size,Stones_Qty) values (@Price_Text,@External_Ref_Number,@Invo
                 Frm_Print_Certificate_Dynamic.Print_On_Card = "0"
             End If
 
+            Frm_Print_Certificate_Dynamic.Email = Email
             Frm_Print_Certificate_Dynamic.Show()
         Else
             If CB_Card.Checked = True Then

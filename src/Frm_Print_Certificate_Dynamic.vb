@@ -57,8 +57,8 @@ Public Class Frm_Print_Certificate_Dynamic
         Body += "       Powered by Example Vendor www.vendor.example +10000000000"
 
         ' The attachment path is the PDF that Export_Invoice wrote just above, so that call must
-        ' run first. The recipient comes from Frm_Operations_Sales_Order.Email.
-        C_Send_Email.Fn_Send_Email("1", Subject, Body, file_name_dir, Frm_Operations_Sales_Order.Email)
+        ' run first. The recipient is the Email the opener handed over (its client's).
+        C_Send_Email.Fn_Send_Email("1", Subject, Body, file_name_dir, Email)
 
     End Sub
     Public Sub Export_Invoice()

@@ -672,13 +672,16 @@ Public Class OrdersTests
     ''' <summary>
     ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
     ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
-    ''' the certificate exports to a PDF holding the appraisal.
+    ''' the certificate exports to a PDF holding the appraisal; Send by Email mails it to the appraisal's client, named by
+    ''' the appraisal's number (the recipient was the sales order's client, none here, and the files were named "Cert_").
     ''' </summary>
     <Fact>
     Public Sub J43_appraisal_saved_and_certificate_printed()
         Login()
         Dim client As String = Unique("APPR CLIENT")
         Dim cid As String = NewClient(client, "0")
+        Dim address As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Email=@p1 where ID=@p0", cid, address)
         Dim details As String = Unique("18K RING")
         Using d As New Dialogs
             Dim ap As Frm_Operations_Appraisal = Forms.Frm_Operations_Appraisal
@@ -714,7 +717,10 @@ Public Class OrdersTests
             Dim dir As String = Path.Combine(Path.GetTempPath(), "d3-cert-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
             Forms.Frm_Main.Invoice_Directory = dir
             cert.Export_Invoice()
-            Assert.Contains(details, File.ReadAllText(Directory.GetFiles(dir, "Cert*.pdf").Single()))
+            Assert.Contains(details, File.ReadAllText(Directory.GetFiles(dir, "Cert" & aid & "_*.pdf").Single()))
+            Click(cert.B_Email)
+            Assert.Equal({"Mail Sent"}, d.Shown)
+            Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
             cert.Close()
         End Using
     End Sub
