@@ -480,6 +480,8 @@ Public Class Frm_Operations_Purchase_From_Supplier
         Me.Close()
     End Sub
     Sub SAVE_PMT()
+        ' A save refused below counts as failed, so the buttons that call this keep the form open.
+        Transaction_Failed = "1"
         If T_AMOUNT_LBP.Text = "" And T_AMOUNT_USD.Text = "" And T_Gold_Amount.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Amount Is Mandatory", MsgBoxStyle.Information, " ")
             Exit Sub

@@ -62,6 +62,16 @@ Friend Module Session
         Dialogs.Pump()
     End Sub
 
+    ''' <summary>Purchase From Supplier as its menu opens it, with the supplier picked in the look-up it opens.</summary>
+    Public Function NewPurchase(supplier As String) As Frm_Operations_Purchase_From_Supplier
+        Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
+        po.Receiver = "NEW"
+        po.Show()
+        Dialogs.Pump()
+        PickInLookUp(supplier)
+        Return po
+    End Function
+
     Public Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
     End Function
@@ -807,11 +817,7 @@ Public Class FinanceTests
         Table("update Suppliers set Phone='01222333', Mobile='71444555', Address='ACHRAFIEH STREET' where ID=@p0", NewSupplier(name))
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_LookUp).ToList() : f.Close() : Next
         Using d As New Dialogs
-            Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
-            po.Receiver = "NEW"
-            po.Show()
-            Dialogs.Pump()
-            PickInLookUp(name)
+            Dim po As Frm_Operations_Purchase_From_Supplier = NewPurchase(name)
             po.CB_Add_Funds.Checked = False
             po.CB_Settle_Payment.Checked = True
             po.T_AMOUNT_USD.Text = "300"
@@ -828,6 +834,30 @@ Public Class FinanceTests
         End Using
         Dim printed As DataRow = Table("select Phone, Address from Z_Receipt_Manager where Name=@p0", name).Rows(0)
         Assert.Equal({"71444555", "ACHRAFIEH STREET"}, {printed("Phone").ToString, printed("Address").ToString})
+    End Sub
+
+    ''' <summary>
+    ''' J47: a purchase with Settle Payment ticked and no amount is refused ("Amount is mandatory") by Save and New, Save and
+    ''' Print and Save, and stays open with no supplier payment voucher (the refused save went on as a saved one: each
+    ''' opened the voucher and Save closed the purchase).
+    ''' </summary>
+    <Fact>
+    Public Sub Purchase_without_amount_is_refused_and_stays_open()
+        Login()
+        Dim name As String = Unique("NO AMOUNT SUPP")
+        NewSupplier(name)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_LookUp).ToList() : f.Close() : Next
+        Using d As New Dialogs
+            Dim po As Frm_Operations_Purchase_From_Supplier = NewPurchase(name)
+            po.CB_Settle_Payment.Checked = True
+            For Each save As Button In {po.B_Save_New, po.B_Save_Print, po.B_Save}
+                Click(save)
+            Next
+            Assert.Equal({"Amount is mandatory", "Amount is mandatory", "Amount is mandatory"}, d.Shown)
+            Assert.True(po.Visible)
+            Assert.Empty(Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment))
+            po.Close()
+        End Using
     End Sub
 
     ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>

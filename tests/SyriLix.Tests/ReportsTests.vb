@@ -377,11 +377,7 @@ Public Class ReportsTests
         Dim note As String = Unique("PURCHASE")
         CloseLookUps()
         Using d As New Dialogs
-            Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
-            po.Receiver = "NEW"
-            po.Show()
-            Dialogs.Pump()
-            PickInLookUp(supplier)
+            Dim po As Frm_Operations_Purchase_From_Supplier = NewPurchase(supplier)
             Assert.Equal(id, po.T_S_ID.Text)
             po.CB_Add_Funds.Checked = False
             po.T_Remarks.Text = note
