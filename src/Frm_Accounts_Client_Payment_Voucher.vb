@@ -562,8 +562,6 @@ Public Class Frm_Accounts_Client_Payment_Voucher
 
     Sub Print_Receipt()
         If CB_Print_Receipt.Checked = False And CB_Print_A4.Checked = False Then Exit Sub
-        Dim tw As New ToWord(Convert.ToDecimal(T_Total_USD.Text), currencies(0))
-        Invoice_txt = tw.ConvertToEnglish
         '*********************************
         'DELETE FROM RECEIPT TABLE
         '*********************************
@@ -582,6 +580,8 @@ Public Class Frm_Accounts_Client_Payment_Voucher
         '***START OF PRINT
         Dim Music As String = T_Receipt_Number.Text
         T_Total_USD.Text = CDbl(T_Total_USD.Text) + CDbl(T_Total_Bank.Text) + CDbl(T_Total_Cheques.Text)
+        Dim tw As New ToWord(Convert.ToDecimal(T_Total_USD.Text), currencies(0))
+        Invoice_txt = tw.ConvertToEnglish
         sql = "Insert into Z_Receipt_Manager ( Counter,Entry_Date, Value_Date, PV_id, 
 Total_USD,  C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD,Remarks,Employee) values  (@Counter,@Entry_Date,@Value_Date,@PV_ID,
          @Total_USD,@C_ID,@Name ,

@@ -601,10 +601,6 @@ values ('') ; SELECT SCOPE_IDENTITY()"
 
         If CB_Print_Receipt.Checked = True Or CB_Print_A4.Checked = True Or CB_Gift_Voucher.Checked = True Then
             Dim converter As ToWord
-            ' currencies(0) is the USD entry added in Load. The words are built from T_Total
-            ' before the cheque total is added to it below.
-            converter = New ToWord(Convert.ToDecimal(T_Total.Text), currencies(0))
-            Invoice_txt = converter.ConvertToEnglish
             ' Clearing by Counter drops this workstation's previous receipt, so the report shows
             ' only this one.
             sql = " Delete Z_Receipt_Manager where Counter =@Counter "
@@ -624,6 +620,10 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             ' From here on T_Total includes the cheques. Send_SMS checks the same print boxes so
             ' it does not repeat this step.
             T_Total.Text = T_Total.Text + CDbl(T_Total_Cheques.Text)
+            ' currencies(0) is the USD entry added in Load. The words are those of the whole
+            ' amount, cheques included.
+            converter = New ToWord(Convert.ToDecimal(T_Total.Text), currencies(0))
+            Invoice_txt = converter.ConvertToEnglish
             sql = "Insert into Z_Receipt_Manager (Counter, Entry_Date, Value_Date, RV_id, Total_USD, C_ID, Name, Invoice_txt, Phone,Address, Balance_USD,Remarks,Employee) values  (@Counter,@Entry_Date,@Value_Date,@RV_id,@Total_USD,@C_ID,@Name,
          @Invoice_txt,@Phone,
          @Address,@Balance_USD,

@@ -11,9 +11,9 @@ Partial Public Class Frm_Accounts_Supplier_Payment
         If CB_Print_Receipt.Checked = False And CB_Print_A4.Checked = False Then
             Exit Sub
         End If
-        ' The amount in words is taken from T_Total_USD before cheques are added to it below, so
-        ' it spells the cash total alone.
-        Dim OBJ = New ToWord(Convert.ToDecimal(T_Total_USD.Text), currencies(0))
+        ' The amount in words is the voucher's whole amount, Deducted_USD, which it prints as
+        ' its total (cash, cheque and bank lines).
+        Dim OBJ = New ToWord(Convert.ToDecimal(Deducted_USD), currencies(0))
         Invoice_txt = OBJ.ConvertToEnglish
         ' Earlier rows for this Counter are cleared from both receipt tables first. The report
         ' query joins on Counter alone, so it then shows only this receipt.

@@ -860,6 +860,65 @@ Public Class FinanceTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J44 + J45: a voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
+    ''' voucher of 100 cash and 50 by cheque, a client payment voucher and a supplier payment voucher of 60 cash and 40 from
+    ''' a bank account (the words were those of the cash alone).
+    ''' </summary>
+    <Fact>
+    Public Sub Vouchers_write_their_whole_amount_in_words()
+        Login()
+        Dim client As String = Unique("WORDS CLIENT"), supplier As String = Unique("WORDS SUPP"), bank As String = Unique("WORDS BANK"), account As String = Unique("WORDS ACC")
+        Dim cid As String = NewClient(client, "1000")
+        Table("update Suppliers set Account_Balance='300' where ID=@p0", NewSupplier(supplier))
+        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
+        Table("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0')", account)
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList() : f.Close() : Next
+        Dim words As New List(Of String)
+        Dim printed As Action(Of String, Control) =
+            Sub(name, save)
+                Click(save)
+                ClosePrints()
+                Dim text As String = Scalar("select Invoice_txt from Z_Receipt_Manager where Name=@p0", name).ToString
+                words.Add(text.Substring(0, text.LastIndexOf(" "c)))
+            End Sub
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim rv As Frm_Accounts_Client_Receipt_Voucher = OpenReceiptVoucher(cid, client)
+            rv.RB_Cash.Checked = True
+            rv.T_AMOUNT_usd.Text = "100"
+            Click(rv.B_Add)
+            rv.RB_Cheque.Checked = True
+            rv.T_AMOUNT_usd.Text = "50"
+            rv.T_ChequeNum.Text = "100300"
+            Choose(rv.CB_Bank, bank)
+            Click(rv.B_Add)
+            rv.CB_Print_A4.Checked = True
+            printed(client, rv.B_Save_Close)
+
+            Dim pv As Frm_Accounts_Client_Payment_Voucher = OpenPaymentVoucher(cid, client)
+            Forms.Frm_Main.NewPaymentVoucherToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(supplier)
+            Dim spv As Frm_Accounts_Supplier_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).Single()
+            spv.CB_Print_Receipt.Checked = False
+            ' The two payment vouchers name these controls alike.
+            For Each voucher As Form In {CType(pv, Form), spv}
+                Dim box As Func(Of String, Control) = Function(n) voucher.Controls.Find(n, True).Single()
+                CType(box("RB_Cashier"), RadioButton).Checked = True
+                CType(box("RB_Cash"), RadioButton).Checked = True
+                box("T_AMOUNT_usd").Text = "60"
+                Click(box("B_Add"))
+                CType(box("RB_Bank_Account"), RadioButton).Checked = True
+                Choose(CType(box("CB_Account"), ComboBox), account)
+                box("T_AMOUNT_usd").Text = "40"
+                Click(box("B_Add"))
+                CType(box("CB_Print_A4"), CheckBox).Checked = True
+                printed(If(voucher Is pv, client, supplier), box("B_Save_Close"))
+            Next
+        End Using
+        Assert.Equal({"One Hundred Fifty", "One Hundred", "One Hundred"}, words.ToArray())
+    End Sub
+
     ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>
     Private Shared Function OpenPaymentVoucher(id As String, name As String) As Frm_Accounts_Client_Payment_Voucher
         Dim pv As New Frm_Accounts_Client_Payment_Voucher With {.RECEIVER = "NEW"}
