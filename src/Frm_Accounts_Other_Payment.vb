@@ -157,6 +157,8 @@ Public Class Frm_Accounts_Other_Payment
             Balance_Before = T_Account_USD.Text
 
         ElseIf RECEIVER = "PRINT" Then
+            ' A reprint prints the voucher's date, which its look-up put in DTP_Entry_Date.
+            Entry_Date = DTP_Entry_Date.Text
             save = 1
             B_Add.Enabled = False
             DG_PMT.Enabled = False

@@ -90,6 +90,8 @@ Partial Public Class Frm_Accounts_Supplier_Payment
             Balance_Before = T_Account_USD.Text
             Balance_Before_Gold = T_Account_Gold.Text
         ElseIf RECEIVER = "PRINT" Then
+            ' A reprint prints the voucher's date, which its look-up put in DTP_Entry_Date.
+            Entry_Date = DTP_Entry_Date.Text
             ' Print mode is read-only and counts as saved, so closing is never blocked.
             save = 1
             B_Add.Enabled = False
