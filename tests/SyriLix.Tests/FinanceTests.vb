@@ -62,6 +62,16 @@ Friend Module Session
         Dialogs.Pump()
     End Sub
 
+    ''' <summary>Purchase From Supplier as its menu opens it, with the supplier picked in the look-up it opens.</summary>
+    Public Function NewPurchase(supplier As String) As Frm_Operations_Purchase_From_Supplier
+        Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
+        po.Receiver = "NEW"
+        po.Show()
+        Dialogs.Pump()
+        PickInLookUp(supplier)
+        Return po
+    End Function
+
     Public Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
     End Function
@@ -807,11 +817,7 @@ Public Class FinanceTests
         Table("update Suppliers set Phone='01222333', Mobile='71444555', Address='ACHRAFIEH STREET' where ID=@p0", NewSupplier(name))
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_LookUp).ToList() : f.Close() : Next
         Using d As New Dialogs
-            Dim po As Frm_Operations_Purchase_From_Supplier = Forms.Frm_Operations_Purchase_From_Supplier
-            po.Receiver = "NEW"
-            po.Show()
-            Dialogs.Pump()
-            PickInLookUp(name)
+            Dim po As Frm_Operations_Purchase_From_Supplier = NewPurchase(name)
             po.CB_Add_Funds.Checked = False
             po.CB_Settle_Payment.Checked = True
             po.T_AMOUNT_USD.Text = "300"
@@ -828,6 +834,131 @@ Public Class FinanceTests
         End Using
         Dim printed As DataRow = Table("select Phone, Address from Z_Receipt_Manager where Name=@p0", name).Rows(0)
         Assert.Equal({"71444555", "ACHRAFIEH STREET"}, {printed("Phone").ToString, printed("Address").ToString})
+    End Sub
+
+    ''' <summary>
+    ''' J47: a purchase with Settle Payment ticked and no amount is refused ("Amount is mandatory") by Save and New, Save and
+    ''' Print and Save, and stays open with no supplier payment voucher (the refused save went on as a saved one: each
+    ''' opened the voucher and Save closed the purchase).
+    ''' </summary>
+    <Fact>
+    Public Sub Purchase_without_amount_is_refused_and_stays_open()
+        Login()
+        Dim name As String = Unique("NO AMOUNT SUPP")
+        NewSupplier(name)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_LookUp).ToList() : f.Close() : Next
+        Using d As New Dialogs
+            Dim po As Frm_Operations_Purchase_From_Supplier = NewPurchase(name)
+            po.CB_Settle_Payment.Checked = True
+            For Each save As Button In {po.B_Save_New, po.B_Save_Print, po.B_Save}
+                Click(save)
+            Next
+            Assert.Equal({"Amount is mandatory", "Amount is mandatory", "Amount is mandatory"}, d.Shown)
+            Assert.True(po.Visible)
+            Assert.Empty(Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment))
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J44 + J45: a voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
+    ''' voucher of 100 cash and 50 by cheque, a client payment voucher and a supplier payment voucher of 60 cash and 40 from
+    ''' a bank account (the words were those of the cash alone).
+    ''' </summary>
+    <Fact>
+    Public Sub Vouchers_write_their_whole_amount_in_words()
+        Login()
+        Dim client As String = Unique("WORDS CLIENT"), supplier As String = Unique("WORDS SUPP"), bank As String = Unique("WORDS BANK"), account As String = Unique("WORDS ACC")
+        Dim cid As String = NewClient(client, "1000")
+        Table("update Suppliers set Account_Balance='300' where ID=@p0", NewSupplier(supplier))
+        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
+        Table("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0')", account)
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList() : f.Close() : Next
+        Dim words As New List(Of String)
+        Dim printed As Action(Of String, Control) =
+            Sub(name, save)
+                Click(save)
+                ClosePrints()
+                Dim text As String = Scalar("select Invoice_txt from Z_Receipt_Manager where Name=@p0", name).ToString
+                words.Add(text.Substring(0, text.LastIndexOf(" "c)))
+            End Sub
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim rv As Frm_Accounts_Client_Receipt_Voucher = OpenReceiptVoucher(cid, client)
+            rv.RB_Cash.Checked = True
+            rv.T_AMOUNT_usd.Text = "100"
+            Click(rv.B_Add)
+            rv.RB_Cheque.Checked = True
+            rv.T_AMOUNT_usd.Text = "50"
+            rv.T_ChequeNum.Text = "100300"
+            Choose(rv.CB_Bank, bank)
+            Click(rv.B_Add)
+            rv.CB_Print_A4.Checked = True
+            printed(client, rv.B_Save_Close)
+
+            Dim pv As Frm_Accounts_Client_Payment_Voucher = OpenPaymentVoucher(cid, client)
+            Forms.Frm_Main.NewPaymentVoucherToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(supplier)
+            Dim spv As Frm_Accounts_Supplier_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).Single()
+            spv.CB_Print_Receipt.Checked = False
+            ' The two payment vouchers name these controls alike.
+            For Each voucher As Form In {CType(pv, Form), spv}
+                Dim box As Func(Of String, Control) = Function(n) voucher.Controls.Find(n, True).Single()
+                CType(box("RB_Cashier"), RadioButton).Checked = True
+                CType(box("RB_Cash"), RadioButton).Checked = True
+                box("T_AMOUNT_usd").Text = "60"
+                Click(box("B_Add"))
+                CType(box("RB_Bank_Account"), RadioButton).Checked = True
+                Choose(CType(box("CB_Account"), ComboBox), account)
+                box("T_AMOUNT_usd").Text = "40"
+                Click(box("B_Add"))
+                CType(box("CB_Print_A4"), CheckBox).Checked = True
+                printed(If(voucher Is pv, client, supplier), box("B_Save_Close"))
+            Next
+        End Using
+        Assert.Equal({"One Hundred Fifty", "One Hundred", "One Hundred"}, words.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' J45: a client, a supplier and an expense payment voucher reprinted A4 through their Re-Print menus' look-ups print the
+    ''' voucher's date as its entry date (the reprint handed the print no entry date, so it printed 01/01/1900).
+    ''' </summary>
+    <Fact>
+    Public Sub Payment_vouchers_reprinted_print_their_date()
+        Login()
+        Dim number As Integer = 700000 + New Random().Next(99999) * 3
+        Dim bank As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT BANK")).ToString
+        Dim payees As String() = {NewClient(Unique("REPRINT CLIENT"), "0"), NewSupplier(Unique("REPRINT SUPP")), Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT ACC")).ToString}
+        Dim details As String() = {"Client_PV_Details (C_ID", "Supplier_Payment_Details (S_ID", "Expense_Payment_Details (S_ID"}
+        For i As Integer = 0 To 2
+            Table("insert into " & details(i) & ", Receipt_Number, Entry_Date, Value_Date, Amount_USD, Amount_LBP, Rate, Total_Amount, Payment_Type, A_ID, Delete_Flag) values (@p0, @p1, @p2, @p3, 25, 0, 1, 25, 'Cash', @p4, '0')", payees(i), number + i, Now, Today, bank)
+        Next
+        Table("update Supplier_Payment_Details set Amount_Gold=0 where Receipt_Number=@p0", number + 1)
+        Dim isVoucher As Func(Of Form, Boolean) = Function(f) TypeOf f Is Frm_Accounts_Client_Payment_Voucher OrElse TypeOf f Is Frm_Accounts_Supplier_Payment OrElse TypeOf f Is Frm_Accounts_Other_Payment
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(isVoucher).ToList() : f.Close() : Next
+        Dim dates As New List(Of Date)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = Forms.Frm_Main
+            Dim menus As ToolStripMenuItem() = {main.RePrintPaymentVoucherToolStripMenuItem, main.RePrintPaymentVoucherToolStripMenuItem1, main.RePrintPVToolStripMenuItem}
+            For i As Integer = 0 To 2
+                menus(i).PerformClick()
+                Dialogs.Pump()
+                Dim lookUp As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_LookUp_Client_PV OrElse TypeOf f Is Frm_Lookup_PV)
+                lookUp.Controls.Find("T_Payment_Number", True).Single().Text = CStr(number + i)
+                Click(lookUp.Controls.Find("Button2", True).Single())
+                Dim found As DataGridView = CType(lookUp.Controls.Find("DG", True).Single(), DataGridView)
+                found.Rows(0).Selected = True
+                Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Dialogs.Pump()
+                Dim voucher As Form = Application.OpenForms.Cast(Of Form).Single(isVoucher)
+                CType(voucher.Controls.Find("CB_Print_Receipt", True).Single(), CheckBox).Checked = False
+                CType(voucher.Controls.Find("CB_Print_A4", True).Single(), CheckBox).Checked = True
+                Click(voucher.Controls.Find("B_Save_Close", True).Single())
+                ClosePrints()
+                dates.Add(CDate(Scalar("select Entry_Date from Z_Receipt_Manager where PV_id=@p0", number + i)).Date)
+            Next
+        End Using
+        Assert.Equal({Today, Today, Today}, dates.ToArray())
     End Sub
 
     ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>
