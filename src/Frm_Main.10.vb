@@ -229,6 +229,7 @@ Partial Public Class Frm_Main
         Frm_Accounts_Client_New.B_Update1.Enabled = False
         Frm_Accounts_Client_New.B_Delete1.Enabled = False
         Frm_Accounts_Client_New.B_Save1.Enabled = True
+        Frm_Accounts_Client_New.Receiver = ""
         Frm_Accounts_Client_New.CB_Country.Text = Default_Client_Country
         Frm_Accounts_Client_New.Show()
     End Sub
