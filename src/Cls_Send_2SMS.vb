@@ -16,7 +16,7 @@ Public Class Cls_Send_2SMS
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
         Dim User_Name = Frm_Main.User_Name
         Dim Password = Frm_Main.Password
-        Dim url As String = "http://api.infobip.com/api/v3/sendsms/plain?user=" & EncodeQueryValue(User_Name) & "&password=" & EncodeQueryValue(Password) & "&sender=" & EncodeQueryValue(SenderID) & "&SMSText=" & EncodeQueryValue(Message) & "&GSM=" & EncodeQueryValue(Mobile_Number)
+        Dim url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway Infobip") & "/api/v3/sendsms/plain?user=" & EncodeQueryValue(User_Name) & "&password=" & EncodeQueryValue(Password) & "&sender=" & EncodeQueryValue(SenderID) & "&SMSText=" & EncodeQueryValue(Message) & "&GSM=" & EncodeQueryValue(Mobile_Number)
 
         Dim request As Net.WebRequest = Net.WebRequest.Create(url)
         Dim response As Net.WebResponse = request.GetResponse()

@@ -31,7 +31,7 @@ Public Class Cls_Send_2SMS_Arabic
 
         Dim Password = Frm_Main.Password
 
-        Dim url As String = "http://api.infobip.com/api/v3/sendsms/plain?user=" & QueryValue(UserName) & "&Password =" & QueryValue(Password) & "&sender=" & QueryValue(SenderID) & "&SMSText=" & QueryValue(Message) & "&GSM=" & QueryValue(Mobile_Number)
+        Dim url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway Infobip") & "/api/v3/sendsms/plain?user=" & QueryValue(UserName) & "&Password =" & QueryValue(Password) & "&sender=" & QueryValue(SenderID) & "&SMSText=" & QueryValue(Message) & "&GSM=" & QueryValue(Mobile_Number)
 
         Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(url)
         Dim Response As System.Net.WebResponse = Request.GetResponse()

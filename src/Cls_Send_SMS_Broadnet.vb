@@ -103,7 +103,7 @@ Public Class Cls_Send_SMS_Broadnet
         End With
 
 
-        Dim Url As String = "http://smppa5.broadnet.me:8080/websmpp/websmsstatus?respid=" & QueryValue(response_id)
+        Dim Url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway International") & "/websmpp/websmsstatus?respid=" & QueryValue(response_id)
 
         Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(Url)
         Dim Response As System.Net.WebResponse = Request.GetResponse()
@@ -143,6 +143,7 @@ Public Class Cls_Send_SMS_Broadnet
            
             End If
         End While
+        reader.Close()
 
         Return 1
 
@@ -242,7 +243,7 @@ Public Class Cls_Send_SMS_Broadnet
         con = New SqlConnection
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
 
-        Dim Url As String = "http://smppa5.broadnet.me:8080/websmpp/websmsstatus?respid=" & QueryValue(response_id)
+        Dim Url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway International") & "/websmpp/websmsstatus?respid=" & QueryValue(response_id)
 
         Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(Url)
         Dim Response As System.Net.WebResponse = Request.GetResponse()
@@ -267,6 +268,7 @@ Public Class Cls_Send_SMS_Broadnet
                 con.Close()
             End If
         End While
+        reader.Close()
 
         Return 1
 
@@ -281,7 +283,7 @@ Public Class Cls_Send_SMS_Broadnet
         Dim response As HttpWebResponse = Nothing
 
         Try
-            Dim url As String = "https://smppa5.broadnet.me:8443/websmpp/websms?user="
+            Dim url As String = System.Configuration.ConfigurationManager.AppSettings.Get("SMS Gateway International") & "/websmpp/websms?user="
             url += QueryValue(UserName) + "&pass="
             url += QueryValue(Password) + "&sid="
             url += QueryValue(SenderID) + "&mno="
@@ -308,6 +310,7 @@ Public Class Cls_Send_SMS_Broadnet
                     End If
                 End If
             End While
+            reader.Close()
             Frm_Main.Load_Orders_Counter()
 
         Catch ex As Exception

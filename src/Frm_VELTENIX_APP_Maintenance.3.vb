@@ -104,7 +104,7 @@ ORDER BY HF_ID DESC "
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
 
-        Dim client = New RestClient("https://api.infobip.com/sms/1/text/single")
+        Dim client = New RestClient(ConfigurationManager.AppSettings.Get("SMS Gateway Infobip") & "/sms/1/text/single")
         Dim request = New RestRequest(Method.POST)
         request.AddHeader("accept", "application/json")
         request.AddHeader("content-type", "application/json")

@@ -681,6 +681,17 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>Send SMS > Single Client: the typed text to one number, from the first sender ID.</summary>
+    Private Shared Sub SendSingleSms(main As Frm_Bulk_SMS_Main, mobile As String, body As String)
+        Raise(main, "Button2_Click")
+        Dim sms As Frm_Bulk_SMS_Single_Client = Application.OpenForms.OfType(Of Frm_Bulk_SMS_Single_Client).Single()
+        Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
+        sms.T_Mobile.Text = mobile
+        sms.T_SMS_Body.Text = body
+        Click(sms.B_Send)
+        sms.Close()
+    End Sub
+
     ''' <summary>
     ''' J55: an SMS to one client's number from Send SMS > Single Client: without a gateway account the gateway refuses it
     ''' and it is recorded as not delivered and pending; with the account configured it reaches the SMS gateway (its
@@ -699,13 +710,7 @@ Public Class ReportsTests
             For Each body As String In {refused, text}
                 Table("update VELTENIX_App_Config set User_Name=@p0, Password=@p1", If(body = refused, "", "syrilix"), If(body = refused, "", "sms-pass"))
                 Forms.Frm_Main.Load_VELTENIX_App_Config()
-                Raise(main, "Button2_Click")
-                Dim sms As Frm_Bulk_SMS_Single_Client = Application.OpenForms.OfType(Of Frm_Bulk_SMS_Single_Client).Single()
-                Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
-                sms.T_Mobile.Text = "70123456"
-                sms.T_SMS_Body.Text = body
-                Click(sms.B_Send)
-                sms.Close()
+                SendSingleSms(main, "70123456", body)
             Next
             Assert.Equal({"SMS Sending in Progress...Press Ok and Wait", "SMS Sending in Progress...Press Ok and Wait"}, d.Shown.ToArray())
             main.Close()
@@ -716,6 +721,41 @@ Public Class ReportsTests
         Assert.DoesNotContain(logged, Function(l) l.EndsWith(refused))
         Assert.Contains(vbTab & "96170123456" & vbTab, logged.Single(Function(l) l.EndsWith(text)))
         Assert.Equal("Delivered", Scalar("select Status from Bulk_SMS_Details where SMS_Body=@p0", text).ToString)
+    End Sub
+
+    ''' <summary>
+    ''' J55 + issue 25: an SMS to a number outside Lebanon (Send SMS > Single Client) goes through the international
+    ''' gateway (App.config "SMS Gateway International"; stand-in: its log holds it) and is recorded with the status that
+    ''' gateway reports, which the SMS report's refresh reads again; the support toolbox's test SMS goes through infobip's
+    ''' interface ("SMS Gateway Infobip") to the same stand-in.
+    ''' </summary>
+    <Fact>
+    Public Sub J55_J05_international_and_infobip_sms_reach_their_gateways()
+        Login()
+        If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
+        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
+        Forms.Frm_Main.Load_VELTENIX_App_Config()
+        Dim text As String = Unique("Your piece has arrived")
+        Using d As New Dialogs
+            Dim main As New Frm_Bulk_SMS_Main
+            main.Show()
+            Dialogs.Pump()
+            SendSingleSms(main, "447700900123", text)
+            main.Close()
+            Assert.Contains(vbTab & "447700900123" & vbTab, File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text)))
+            Assert.Equal("DELIVERED to 1 number(s)", Scalar("select Delivery_Status from Bulk_SMS_Details where SMS_Body=@p0", text).ToString)
+            Table("update Bulk_SMS_Details set Delivery_Status=NULL where SMS_Body=@p0", text)
+            Dim report As New Frm_Reports_Bulk_SMS_Report
+            Assert.Empty(OpenForm(report))
+            Click(report.Button1)
+            report.Close()
+            Assert.Equal("DELIVERED to 1 number(s)", Scalar("select Delivery_Status from Bulk_SMS_Details where SMS_Body=@p0", text).ToString)
+            Dim toolbox As New Frm_VELTENIX_APP_Maintenance
+            Assert.Empty(OpenForm(toolbox))
+            Click(toolbox.Button7)
+            toolbox.Close()
+        End Using
+        Assert.Contains(File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")), Function(l) l.Contains(vbTab & "SyriLix" & vbTab & "9610000000" & vbTab))
     End Sub
 
     ''' <summary>
