@@ -55,6 +55,8 @@ Public Class ProgramFixture
         ' MONO_IOMAP's file calls (File.ReadAllBytes) look for it in the folders C:/Backoffice/Gallery.
         Directory.CreateDirectory("C:/Backoffice/Gallery")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.jpg"), "C:/Backoffice/Gallery/Empty.jpg", True)
+        ' Search By Image runs python C:\Backoffice\compare_images.py: the stand-in script goes there under that name.
+        Process.Start(New ProcessStartInfo("cp", $"""{Path.Combine(root, "stubs", "CompareImages", "compare_images.py")}"" ""C:\Backoffice\compare_images.py""") With {.UseShellExecute = False}).WaitForExit()
         ' Print on Tag writes its label files in C:\PRN_FILES\, which MONO_IOMAP's file calls look for in the folders C:/PRN_FILES.
         Directory.CreateDirectory("C:/PRN_FILES")
     End Sub
