@@ -239,6 +239,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         Else
             T_Ref_Number.Clear()
             CB_Category.Text = ""
+            ' Mono's combo keeps the picked item when its text is cleared (Windows drops it): drop it, so that the next pick is a change.
+            CB_Category.SelectedIndex = -1
             CB_Item_Type.Text = ""
             CT_ID = ""
             T_Description.Clear()
