@@ -26,6 +26,8 @@ Partial Public Class Frm_Setup_Profile_Access_Details
         ' Starting with no selection leaves the combo text blank, so no profile's permissions load
         ' until the administrator picks one.
         CB_Profile_Name.SelectedIndex = -1
+        ' Mono's combo keeps showing the dropped item's text (Windows blanks it): blank it, as the Save guard reads the text.
+        CB_Profile_Name.Text = ""
         cmd.Dispose()
         Me.Refresh()
 

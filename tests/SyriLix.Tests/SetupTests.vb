@@ -124,7 +124,9 @@ Public Class SetupTests
 
     ''' <summary>
     ''' J03 profiles (Setup>Profiles Management): the form lists the profiles when it is shown; a new profile is created
-    ''' by name, chosen, given a switch and saved; chosen again, its switches load as saved.
+    ''' by name, chosen, given a switch and saved; Save again, with the list loaded again and no profile chosen, asks for
+    ''' one (issue 26: Mono's combo still showed "Admin", and Save threw at SelectedItem("ID")); chosen again, its
+    ''' switches load as saved.
     ''' </summary>
     <Fact>
     Public Sub J03_profile_listed_created_and_its_switches_saved()
@@ -143,6 +145,9 @@ Public Class SetupTests
             Dialogs.Pump(100)
             Dim id As Object = Session.Scalar("select ID from Profiles where Profile_Name=@p0", name)
             Assert.Equal("ON", CStr(Session.Scalar("select OP_Sales from Profile_Access_Details where P_ID=@p0", id)).Trim)
+            d.Shown.Clear()
+            Session.Click(profiles.B_Save) ' the list was loaded again with no profile chosen
+            Assert.Equal({"Profile Selection is mandatory"}, d.Shown.ToArray())
             profiles.CB_Profile_Name.SelectedIndex = names().IndexOf("Sales")
             profiles.CB_Profile_Name.SelectedIndex = names().IndexOf(name)
             Assert.True(profiles.OP_Sales.Checked)
