@@ -57,6 +57,12 @@ Public Class ProgramFixture
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Gallery", "Empty.jpg"), "C:/Backoffice/Gallery/Empty.jpg", True)
         ' Search By Image runs python C:\Backoffice\compare_images.py: the stand-in script goes there under that name.
         Process.Start(New ProcessStartInfo("cp", $"""{Path.Combine(root, "stubs", "CompareImages", "compare_images.py")}"" ""C:\Backoffice\compare_images.py""") With {.UseShellExecute = False}).WaitForExit()
+        ' The exports are written in C:\Backoffice\<folder>\: the program checks (and makes) the folder under that name, and
+        ' MONO_IOMAP's file calls write in the folders C:/Backoffice/<folder>; both are made.
+        For Each folder As String In {"End_Day_Summary_Report", "Reports", "Sales_Report", "Consignment", "Gems_Inventory", "Expenses_Report", "Exports", "Funds_Report", "Downloads", "Gallery\Capture"}
+            Directory.CreateDirectory("C:\Backoffice\" & folder & "\")
+            Directory.CreateDirectory("C:/Backoffice/" & folder.Replace("\", "/"))
+        Next
         ' Print on Tag writes its label files in C:\PRN_FILES\, which MONO_IOMAP's file calls look for in the folders C:/PRN_FILES.
         Directory.CreateDirectory("C:/PRN_FILES")
     End Sub

@@ -478,7 +478,8 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' J51: End Of Day from the main window's day menu is refused while a sales order of the day is open; with the
-    ''' order closed it closes the day, records its summary and, with the summary SMS switched on, sends the summary by SMS
+    ''' order closed it closes the day, records its summary, exports it (END_DAY_&lt;date&gt;.pdf in
+    ''' C:\Backoffice\End_Day_Summary_Report\, issue 26) and, with the summary SMS switched on, sends the summary by SMS
     ''' (gateway stand-in) and e-mail (SMTP stand-in) to the report list; Start Day then opens today as a new day (the
     ''' tests after it work in that day); the daily transactions form opens on it.
     ''' </summary>
@@ -510,6 +511,7 @@ Public Class ReportsTests
             End Try
             Assert.Contains("Mail Sent", d.Shown)
             Assert.Contains("End Of DAY Successfully Done!", d.Shown)
+            Assert.True(File.Exists("C:/Backoffice/End_Day_Summary_Report/END_DAY_" & Today.ToString("yyyyMMddHHmmss") & ".pdf"), String.Join("|", d.Shown))
             Assert.Contains(File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")), Function(l) l.Contains(vbTab & "96170999888" & vbTab) AndAlso l.Contains("Operation Day: " & CDate(day).ToString("dd-MM-yyyy")))
             Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("End of Day Report"))
             Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
