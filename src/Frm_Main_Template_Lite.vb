@@ -59,6 +59,7 @@ Public Class Frm_Main_Template_Lite
         Frm_Accounts_Client_New.B_Update1.Enabled = False
         Frm_Accounts_Client_New.B_Delete1.Enabled = False
         Frm_Accounts_Client_New.B_Save1.Enabled = True
+        Frm_Accounts_Client_New.Receiver = ""
         Frm_Accounts_Client_New.Show()
     End Sub
 
