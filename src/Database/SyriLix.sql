@@ -2729,7 +2729,7 @@ CREATE TABLE [dbo].[Scheduled_Messages] (
     [Sender_ID] nvarchar(50) NULL,
     [Counter] nvarchar(50) NULL,
     [Processed_By] nvarchar(50) NULL,
-    [Status] nvarchar(50) NULL DEFAULT 'Pending'
+    [Status] AS (CASE WHEN [Process_Flag]='0' THEN 'Pending' ELSE 'Processed' END)
 )
 GO
 CREATE TABLE [dbo].[Setting_Invoice_Details] (

@@ -1195,12 +1195,16 @@ Friend Module TSql
         Return New Plan With {.Kind = PlanKind.Proc, .ProcOp = op, .ProcName = name}
     End Function
 
-    ' Column definition: name type [IDENTITY(a,b)] [NULL|NOT NULL] [DEFAULT x] [CONSTRAINT c] [PRIMARY KEY] ...
-    Private Function ColumnDef(t As List(Of Tok), table As String, forAdd As Boolean, ByRef identity As String()) As String
+    ' Column definition: name type [IDENTITY(a,b)] [NULL|NOT NULL] [DEFAULT x] [CONSTRAINT c] [PRIMARY KEY] ..., or name AS (expr)
+    Private Function ColumnDef(t As List(Of Tok), table As String, forAdd As Boolean, ByRef identity As String(), cat As Catalog) As String
         If t.Count < 2 Then Return Nothing
         Dim name = t(0).Text
         Dim k = 1
-        If t(k).IsW("AS") Then Return ""   ' computed column: not kept
+        If t(k).IsW("AS") AndAlso k + 1 < t.Count Then
+            ' computed column: SQLite's generated column of the translated expression, typed as text
+            Dim e = If(t(k + 1).IsOp("("), CloseOf(t, k + 1), t.Count - 1)
+            Return Quote(name) & " nvarchar GENERATED ALWAYS AS (" & RewriteExpr(t.GetRange(k + 1, e - k), New Plan, cat, False) & ") VIRTUAL COLLATE SQLSRV"
+        End If
         Dim typeEnd = k
         If typeEnd + 1 < t.Count AndAlso t(typeEnd + 1).IsOp("(") Then typeEnd = CloseOf(t, typeEnd + 1)
         Dim decl = TypeDecl(TypeText(t, k, typeEnd))
@@ -1286,7 +1290,7 @@ Friend Module TSql
             For Each def In SplitTopCommas(t, k + 3, close)
                 If def.Count = 0 OrElse def(0).IsW("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "INDEX") Then Continue For
                 Dim ident As String() = Nothing
-                Dim c = ColumnDef(def, table, False, ident)
+                Dim c = ColumnDef(def, table, False, ident, cat)
                 If c Is Nothing Then Return Plan.Failed(102, "Incorrect syntax near '" & def(0).Text & "'.")
                 If c <> "" Then cols.Add(c)
                 If ident IsNot Nothing Then p.Identity = ident
@@ -1324,7 +1328,7 @@ Friend Module TSql
                     Return Plan.Failed(2705, "Column names in each table must be unique. Column name '" & def(0).Text & "' in table '" & table & "' is specified more than once.")
                 End If
                 Dim ident As String() = Nothing
-                Dim c = ColumnDef(def, table, True, ident)
+                Dim c = ColumnDef(def, table, True, ident, cat)
                 If c Is Nothing Then Return Plan.Failed(102, "Incorrect syntax near '" & def(0).Text & "'.")
                 If ident IsNot Nothing Then Return Plan.Failed(2744, "Multiple identity columns specified for table '" & table & "'.")
                 If c <> "" Then p.Sql.Add("ALTER TABLE " & Quote(table) & " ADD COLUMN " & c)

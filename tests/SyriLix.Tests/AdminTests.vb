@@ -92,8 +92,9 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' J02: the home panel's Scheduled MSG counter counts the messages still to send, a WhatsApp message that Sales New
-    ''' schedules for a sale among them (its insert sets no status), and Pending SMS keeps the failed SMS count.
+    ''' J02: the home panel's Scheduled MSG counter counts the messages still to send: the SMS and WhatsApp messages that
+    ''' Sales New schedules for a sale are counted (their inserts set no status), and the SMS then sent from Scheduled
+    ''' Messages (which the counter opens) no longer is; Pending SMS keeps the failed SMS count.
     ''' </summary>
     <Fact>
     Public Sub J02_Issue20_home_panel_counts_the_message_a_sale_schedules()
@@ -102,6 +103,7 @@ Public Class AdminTests
         NewClient(client, "0")
         Using d As New Dialogs
             Dim so As Frm_Operations_Sales_Order = NewSale(client, Intake(d, "2"))
+            so.CB_Send_SMS.Checked = True
             so.CB_Send_Whatsapp.Checked = True
             d.Answer = DialogResult.Yes
             Forms.Frm_Main.Schedule_Sales_Message = "1"
@@ -117,6 +119,18 @@ Public Class AdminTests
         Assert.NotEqual("Scheduled MSG: 0", Forms.Frm_Main.L_Scheduled_Messages.Text)
         Assert.Equal("Scheduled MSG: " & Scalar("select count(ID) from Scheduled_Messages where Process_Flag='0' and Delete_Flag='0'").ToString, Forms.Frm_Main.L_Scheduled_Messages.Text)
         Assert.Equal("Pending SMS: " & Scalar("select count(ID) from Bulk_SMS_Failure where Status in ('0','R0')").ToString, Forms.Frm_Main.L_Pending_SMS.Text)
+        Dim counted As Integer = CInt(Forms.Frm_Main.L_Scheduled_Messages.Text.Split(":"c)(1))
+        Dim sms As String = Scalar("select max(ID) from Scheduled_Messages where Message_Type='SMS' and Process_Flag='0'").ToString
+        Dim sm As Frm_Operations_Scheduled_Messages = MainWindow.Opened(Sub() Raise(Forms.Frm_Main, "L_Scheduled_Messages_DoubleClick")).OfType(Of Frm_Operations_Scheduled_Messages).Single()
+        Click(sm.B_Load_Details)
+        Dim row As DataGridViewRow = sm.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("ID").Value.ToString = sms)
+        row.Selected = True
+        Raise(sm, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+        Click(sm.B_Send_Message)
+        sm.Close()
+        Assert.Equal("1", Scalar("select Process_Flag from Scheduled_Messages where ID=@p0", sms).ToString.Trim)
+        Forms.Frm_Main.Load_Orders_Counter()
+        Assert.Equal("Scheduled MSG: " & (counted - 1), Forms.Frm_Main.L_Scheduled_Messages.Text)
     End Sub
 
     ''' <summary>J02: after login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
