@@ -823,10 +823,13 @@ Friend Module TSql
                     t.Insert(i1 - 2, Raw("AS"))
                     t.Insert(i1 - 1, alias_)
                 End If
-                If (n = 3 AndAlso t(i0).IsName AndAlso t(i0 + 1).IsOp(".") AndAlso t(i1 - 1).IsName) OrElse (n = 1 AndAlso t(i0).IsName) Then
+                ' (col) and (t.col), as DISTINCT(col) is written, are named as col is
+                Dim c0 = i0, c1 = i1
+                If n >= 3 AndAlso t(i0).IsOp("(") AndAlso CloseOf(t, i0) = i1 - 1 Then c0 += 1 : c1 -= 1
+                If (c1 - c0 = 3 AndAlso t(c0).IsName AndAlso t(c0 + 1).IsOp(".") AndAlso t(c1 - 1).IsName) OrElse (c1 - c0 = 1 AndAlso t(c0).IsName) Then
                     ' t.col gets its name as an alias, so that ORDER BY col finds the result column as in SQL Server;
                     ' col and t.col are named as the select list spells them (SQLite names them as the table declares)
-                    t.InsertRange(i1, {Raw("AS"), New Tok(TK.Ident, t(i1 - 1).Text)})
+                    t.InsertRange(i1, {Raw("AS"), New Tok(TK.Ident, t(c1 - 1).Text)})
                     If isTop Then hints.Insert(0, Nothing)
                     Continue For
                 End If
