@@ -69,7 +69,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
     Dim Source As String
     Dim From_Value As String
     Dim To_Value As String
-    Dim pythonScript As String
-    Dim folderPath As String
+    Dim pythonScript As String = "C:\Backoffice\compare_images.py"
+    Dim folderPath As String = "C:\Backoffice\Images"
     Public uploadedImagePath As String
 End Class
