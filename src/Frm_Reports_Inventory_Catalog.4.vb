@@ -322,7 +322,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
                 sql += MyBarcodeFilter_Match
             End If
         Else
-            sql += "Union All "
+            sql += " Union All "
 
             sql += " select   Barcode
               From Inventory I Where delete_flag='0' and Show_Catalog='1'  and Image_DB is not Null   and Inventory_Type = 'Production'  "
@@ -414,7 +414,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
 
             End If
         End If
-        sql += "Union All "
+        sql += " Union All "
         sql += " select   Barcode
       From Inventory I Where delete_flag='0' and Show_Catalog='1'  and Image_DB is not Null  and Inventory_Type in ('Purchase Order') and G_Item_Type = 'Piece' "
         If T_PRICE_MAX.Text <> "" And T_PRICE_MIN.Text <> "" Then
@@ -510,7 +510,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
 
         End If
 
-        sql += "Union All "
+        sql += " Union All "
 
         sql += " select   Barcode
         From Inventory I Where delete_flag='0' and Show_Catalog='1'  and Image_DB is not Null and Inventory_Type in ('Purchase Order') and G_Item_Type = 'Bulk' 
