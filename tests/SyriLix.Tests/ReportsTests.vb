@@ -742,9 +742,6 @@ Public Class ReportsTests
     <Fact>
     Public Sub J55_J05_international_and_infobip_sms_reach_their_gateways()
         Login()
-        If CInt(Scalar("select count(*) from Setup_Sender_Id")) = 0 Then Table("insert into Setup_Sender_Id (Sender_ID) values ('SYRILIX')")
-        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
-        Forms.Frm_Main.Load_VELTENIX_App_Config()
         Dim text As String = Unique("Your piece has arrived")
         Using d As New Dialogs
             Dim main As New Frm_Bulk_SMS_Main
