@@ -37,9 +37,9 @@ Module Program
         Folder = Path.GetFullPath(args(1))
         Directory.CreateDirectory(Folder)
         setenv("OPENSSL_CONF", Path.Combine(AppContext.BaseDirectory, "openssl-tls1.cnf"), 1)
-        ' A name of its own for each start: cert-sync files certificates by the hash of their name, and drops a new one
-        ' whose name it already holds.
-        Dim request As New CertificateRequest("CN=127.0.0.1, OU=" & Date.Now.ToString("yyyyMMddHHmmssfff"), RSA.Create(2048), HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1)
+        ' A name of its own for each stand-in and start: cert-sync files certificates by the hash of their name, and drops
+        ' a new one whose name it already holds.
+        Dim request As New CertificateRequest("CN=127.0.0.1, OU=SmtpServer " & Date.Now.ToString("yyyyMMddHHmmssfff"), RSA.Create(2048), HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1)
         Dim names As New SubjectAlternativeNameBuilder()
         names.AddIpAddress(IPAddress.Loopback)
         request.CertificateExtensions.Add(names.Build())

@@ -44,8 +44,8 @@ Module Program
         End If
         Dim folder = Directory.CreateDirectory(Path.GetFullPath(args(1))).FullName
         setenv("OPENSSL_CONF", Path.Combine(AppContext.BaseDirectory, "openssl-tls1.cnf"), 1)
-        ' A name of its own for each start: cert-sync drops a certificate whose name it already holds.
-        Dim request As New CertificateRequest("CN=127.0.0.1, OU=" & Date.Now.ToString("yyyyMMddHHmmssfff"), RSA.Create(2048), HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1)
+        ' A name of its own for each stand-in and start: cert-sync drops a certificate whose name it already holds.
+        Dim request As New CertificateRequest("CN=127.0.0.1, OU=WebShop " & Date.Now.ToString("yyyyMMddHHmmssfff"), RSA.Create(2048), HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1)
         Dim names As New SubjectAlternativeNameBuilder()
         names.AddIpAddress(IPAddress.Loopback)
         request.CertificateExtensions.Add(names.Build())
