@@ -577,6 +577,7 @@ Partial Class Frm_Operations_Payroll_Form
         Me.DG_Others.Name = "DG_Others"
         Me.DG_Others.RowHeadersVisible = False
         Me.DG_Others.RowHeadersWidth = 57
+        Me.DG_Others.RowTemplate.Height = 29
         Me.DG_Others.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG_Others.Size = New System.Drawing.Size(821, 298)
         Me.DG_Others.TabIndex = 18742

@@ -60,6 +60,7 @@ Partial Class Frm_Operations_Payroll_Module
         Me.DG.Name = "DG"
         Me.DG.RowHeadersVisible = False
         Me.DG.RowHeadersWidth = 51
+        Me.DG.RowTemplate.Height = 29
         Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG.Size = New System.Drawing.Size(1639, 425)
         Me.DG.TabIndex = 2019

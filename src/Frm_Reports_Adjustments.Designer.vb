@@ -100,6 +100,7 @@ Partial Class Frm_Reports_Adjustments
         Me.DG.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DG.Name = "DG"
         Me.DG.RowHeadersVisible = False
+        Me.DG.RowTemplate.Height = 29
         Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG.Size = New System.Drawing.Size(1165, 625)
         Me.DG.TabIndex = 289

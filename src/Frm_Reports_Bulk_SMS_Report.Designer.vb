@@ -90,6 +90,7 @@ Partial Class Frm_Reports_Bulk_SMS_Report
         Me.DG.Name = "DG"
         Me.DG.RowHeadersVisible = False
         Me.DG.RowHeadersWidth = 51
+        Me.DG.RowTemplate.Height = 29
         Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG.Size = New System.Drawing.Size(1522, 625)
         Me.DG.TabIndex = 2019

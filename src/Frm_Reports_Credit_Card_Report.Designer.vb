@@ -55,6 +55,7 @@ Partial Class Frm_Reports_Credit_Card_Report
         Me.DG.Name = "DG"
         Me.DG.RowHeadersVisible = False
         Me.DG.RowHeadersWidth = 51
+        Me.DG.RowTemplate.Height = 29
         Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG.Size = New System.Drawing.Size(1331, 625)
         Me.DG.TabIndex = 296

@@ -149,6 +149,7 @@ Partial Class Frm_Reports_Gold_Dismantling_Loss
         Me.DG1.Name = "DG1"
         Me.DG1.RowHeadersVisible = False
         Me.DG1.RowHeadersWidth = 51
+        Me.DG1.RowTemplate.Height = 29
         Me.DG1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG1.Size = New System.Drawing.Size(1043, 423)
         Me.DG1.TabIndex = 77849

@@ -252,6 +252,7 @@ Partial Class Frm_Reports_Maintenance_Sepcial_Orders
         Me.DG_Details.Name = "DG_Details"
         Me.DG_Details.RowHeadersVisible = False
         Me.DG_Details.RowHeadersWidth = 51
+        Me.DG_Details.RowTemplate.Height = 29
         Me.DG_Details.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG_Details.Size = New System.Drawing.Size(1196, 169)
         Me.DG_Details.TabIndex = 1968

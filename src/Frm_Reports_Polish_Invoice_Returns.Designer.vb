@@ -89,6 +89,7 @@ Partial Class Frm_Reports_Polish_Invoice_Returns
         Me.DG1.Name = "DG1"
         Me.DG1.RowHeadersVisible = False
         Me.DG1.RowHeadersWidth = 51
+        Me.DG1.RowTemplate.Height = 29
         Me.DG1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG1.Size = New System.Drawing.Size(1568, 604)
         Me.DG1.TabIndex = 459

@@ -766,6 +766,33 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J55: SMS &amp; Emails > Bulk SMS Report lists a message with its text on screen: its row, drawn as the grid draws
+    ''' it, shows the number in the Mobile_Number cell, not only the cell's background.
+    ''' </summary>
+    <Fact>
+    Public Sub J55_bulk_sms_report_rows_show_their_text()
+        Login()
+        Dim text As String = Unique("Report text")
+        Table("insert into Bulk_SMS_Details (Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Status) values (@p0, 'SyriLix', '96170123456', @p1, 'Delivered')", Now, text)
+        Using d As New Dialogs
+            Forms.Frm_Main.BulkSMSReportToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            Dim report As Frm_Reports_Bulk_SMS_Report = Forms.Frm_Reports_Bulk_SMS_Report
+            Click(report.B_Search)
+            Dim row As DataGridViewRow = Rows(report.DG).Single(Function(r) r.Cells("SMS_Body").Value.ToString = text)
+            report.DG.FirstDisplayedScrollingRowIndex = row.Index
+            Dim cell As Drawing.Rectangle = report.DG.GetCellDisplayRectangle(report.DG.Columns("Mobile_Number").Index, row.Index, False)
+            Using shot As New Drawing.Bitmap(report.DG.Width, report.DG.Height)
+                report.DG.DrawToBitmap(shot, New Drawing.Rectangle(0, 0, shot.Width, shot.Height))
+                Dim colours As Integer = Enumerable.Range(cell.Left + 2, cell.Width - 4).SelectMany(Function(x) Enumerable.Range(cell.Top + 2, cell.Height - 4).Select(Function(y) shot.GetPixel(x, y))).Distinct().Count()
+                Assert.True(colours > 1, "the cell shows only its background")
+            End Using
+            report.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J56: an e-mail sent from Send Email to the clients of a group goes through the configured SMTP server (the
     ''' stand-in) and is logged as sent.
     ''' </summary>
