@@ -793,6 +793,8 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             Entry_Date = Now()
             Balance_Before = T_Account_USD.Text
         ElseIf RECEIVER = "PRINT" Then
+            ' A reprint prints the voucher's date, which its look-up put in DTP_Entry_Date.
+            Entry_Date = DTP_Entry_Date.Text
             ' Reopens a saved receipt read-only. save = 1 lets the form close without saving.
             save = 1
             B_Add.Enabled = False

@@ -920,45 +920,54 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J45: a client, a supplier and an expense payment voucher reprinted A4 through their Re-Print menus' look-ups print the
-    ''' voucher's date as its entry date (the reprint handed the print no entry date, so it printed 01/01/1900).
+    ''' J45 + J44: a client, a supplier and an expense payment voucher and a receipt voucher reprinted A4 through their Re-Print
+    ''' menus' look-ups print the voucher's date as its entry date (the reprint handed the print no entry date, so it printed
+    ''' 01/01/1900).
     ''' </summary>
     <Fact>
     Public Sub Payment_vouchers_reprinted_print_their_date()
         Login()
-        Dim number As Integer = 700000 + New Random().Next(99999) * 3
+        Dim number As Integer = 700000 + New Random().Next(99999) * 4
         Dim bank As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT BANK")).ToString
-        Dim payees As String() = {NewClient(Unique("REPRINT CLIENT"), "0"), NewSupplier(Unique("REPRINT SUPP")), Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT ACC")).ToString}
-        Dim details As String() = {"Client_PV_Details (C_ID", "Supplier_Payment_Details (S_ID", "Expense_Payment_Details (S_ID"}
-        For i As Integer = 0 To 2
+        Dim client As String = NewClient(Unique("REPRINT CLIENT"), "0")
+        Dim payees As String() = {client, NewSupplier(Unique("REPRINT SUPP")), Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT ACC")).ToString, client}
+        Dim details As String() = {"Client_PV_Details (C_ID", "Supplier_Payment_Details (S_ID", "Expense_Payment_Details (S_ID", "Client_Payment_Details (C_ID"}
+        For i As Integer = 0 To 3
             Table("insert into " & details(i) & ", Receipt_Number, Entry_Date, Value_Date, Amount_USD, Amount_LBP, Rate, Total_Amount, Payment_Type, A_ID, Delete_Flag) values (@p0, @p1, @p2, @p3, 25, 0, 1, 25, 'Cash', @p4, '0')", payees(i), number + i, Now, Today, bank)
         Next
         Table("update Supplier_Payment_Details set Amount_Gold=0 where Receipt_Number=@p0", number + 1)
-        Dim isVoucher As Func(Of Form, Boolean) = Function(f) TypeOf f Is Frm_Accounts_Client_Payment_Voucher OrElse TypeOf f Is Frm_Accounts_Supplier_Payment OrElse TypeOf f Is Frm_Accounts_Other_Payment
+        Dim isVoucher As Func(Of Form, Boolean) = Function(f) TypeOf f Is Frm_Accounts_Client_Payment_Voucher OrElse TypeOf f Is Frm_Accounts_Supplier_Payment OrElse TypeOf f Is Frm_Accounts_Other_Payment OrElse TypeOf f Is Frm_Accounts_Client_Receipt_Voucher
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(isVoucher).ToList() : f.Close() : Next
         Dim dates As New List(Of Date)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = Forms.Frm_Main
-            Dim menus As ToolStripMenuItem() = {main.RePrintPaymentVoucherToolStripMenuItem, main.RePrintPaymentVoucherToolStripMenuItem1, main.RePrintPVToolStripMenuItem}
-            For i As Integer = 0 To 2
+            Dim menus As ToolStripMenuItem() = {main.RePrintPaymentVoucherToolStripMenuItem, main.RePrintPaymentVoucherToolStripMenuItem1, main.RePrintPVToolStripMenuItem, main.RePrintReceiptVoucherToolStripMenuItem}
+            For i As Integer = 0 To 3
                 menus(i).PerformClick()
                 Dialogs.Pump()
-                Dim lookUp As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_LookUp_Client_PV OrElse TypeOf f Is Frm_Lookup_PV)
-                lookUp.Controls.Find("T_Payment_Number", True).Single().Text = CStr(number + i)
-                Click(lookUp.Controls.Find("Button2", True).Single())
-                Dim found As DataGridView = CType(lookUp.Controls.Find("DG", True).Single(), DataGridView)
-                found.Rows(0).Selected = True
-                Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                If i = 3 Then
+                    ' The receipt look-up opens the one receipt its search finds.
+                    Dim rvLookUp As Frm_Lookup_RV = Application.OpenForms.OfType(Of Frm_Lookup_RV).Single()
+                    rvLookUp.T_Receipt_Number.Text = CStr(number + i)
+                    Click(rvLookUp.B_Search)
+                Else
+                    Dim lookUp As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_LookUp_Client_PV OrElse TypeOf f Is Frm_Lookup_PV)
+                    lookUp.Controls.Find("T_Payment_Number", True).Single().Text = CStr(number + i)
+                    Click(lookUp.Controls.Find("Button2", True).Single())
+                    Dim found As DataGridView = CType(lookUp.Controls.Find("DG", True).Single(), DataGridView)
+                    found.Rows(0).Selected = True
+                    Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                End If
                 Dialogs.Pump()
                 Dim voucher As Form = Application.OpenForms.Cast(Of Form).Single(isVoucher)
                 CType(voucher.Controls.Find("CB_Print_Receipt", True).Single(), CheckBox).Checked = False
                 CType(voucher.Controls.Find("CB_Print_A4", True).Single(), CheckBox).Checked = True
                 Click(voucher.Controls.Find("B_Save_Close", True).Single())
                 ClosePrints()
-                dates.Add(CDate(Scalar("select Entry_Date from Z_Receipt_Manager where PV_id=@p0", number + i)).Date)
+                dates.Add(CDate(Scalar("select Entry_Date from Z_Receipt_Manager where PV_id=@p0 or RV_id=@p0", number + i)).Date)
             Next
         End Using
-        Assert.Equal({Today, Today, Today}, dates.ToArray())
+        Assert.Equal({Today, Today, Today, Today}, dates.ToArray())
     End Sub
 
     ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>
