@@ -153,6 +153,8 @@ Public Class Frm_Operations_Setting_Return
             load_Sales_Charge_Details()
 
         Else
+            ' A reprint prints the return's date, which its look-up put in T_Entry_Date.
+            Return_Date = T_Entry_Date.Text
             B_Save_Close.Text = "Print Invoice Return"
             save = 1
             load_Order_Return_Details()

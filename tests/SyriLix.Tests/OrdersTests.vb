@@ -328,6 +328,40 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J38 + J39: a polish return and a setting return saved three days ago, reprinted through Polish > Re-Print Return
+    ''' Order and Settings > Reprint Order Return, print the date they were saved (the reprint handed the print no date).
+    ''' </summary>
+    <Fact>
+    Public Sub Returns_reprinted_print_the_date_they_were_saved()
+        Login()
+        Dim cid As String = NewClient(Unique("RETURN CLIENT"), "0")
+        Dim number As String = CStr(800000 + New Random().Next(99999))
+        Dim saved As Date = Today.AddDays(-3)
+        Table("insert into Polish_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Subtotal, Discount, Total, Total_Tax, Total_TTC) values (@p0, @p0, @p1, @p2, '10', '0', 10, 0, 10)", number, saved, cid)
+        Table("insert into Polish_Order_Return_Details (R_ID, O_ID, Description, Price, Qty, Total_Price, VAT_Percentage, VAT_Amount, Total_TTC) values (@p0, @p0, 'RING', 10, 1, 10, 0, 0, 10)", number)
+        Table("insert into Setting_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Subtotal, Discount, Total) values (@p0, @p0, @p1, @p2, '10', '0', 10)", number, saved, cid)
+        Table("insert into Setting_Order_Return_Details (R_ID, O_ID, Description, Price, Qty) values (@p0, @p0, 'RING', 10, 1)", number)
+        Using d As New Dialogs
+            For Each menu As ToolStripMenuItem In {Forms.Frm_Main.RePrintReturnOrderToolStripMenuItem, Forms.Frm_Main.ReprintOrderReturnToolStripMenuItem}
+                menu.PerformClick()
+                Dialogs.Pump()
+                Dim lookUp As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_Lookup_Invoice_Return OrElse TypeOf f Is Frm_Lookup_Setting_Invoice_Return)
+                lookUp.Controls.Find("T_Invoice_Number", True).Single().Text = number
+                Click(lookUp.Controls.Find("B_Search", True).Single())
+                Dim found As DataGridView = CType(lookUp.Controls.Find("DG", True).Single(), DataGridView)
+                found.Rows(0).Selected = True
+                Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Dialogs.Pump()
+                Dim reprint As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_Operations_Polish_Return OrElse TypeOf f Is Frm_Operations_Setting_Return)
+                Click(reprint.Controls.Find("B_Save_Close", True).Single())
+                ClosePrints()
+            Next
+        End Using
+        Assert.Equal(saved, CDate(Scalar("select Entry_Date from Z_Polish where R_ID=@p0", number)))
+        Assert.Equal(saved, CDate(Scalar("select Entry_Date from Z_Setting_Invoice where R_ID=@p0", number)))
+    End Sub
+
+    ''' <summary>
     ''' J40: a new special order for a client is created; a gold line of a supplier is added and its supplier charge
     ''' saved, then corrected (the supplier's balance moves by the change only); the order is saved and, opened again
     ''' from the pending list, shows its client, line and cost.
