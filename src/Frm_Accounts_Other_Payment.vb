@@ -470,7 +470,7 @@ values ('') ; SELECT SCOPE_IDENTITY()"
         If CB_Print_Receipt.Checked = False And CB_Print_A4.Checked = False Then
             Exit Sub
         End If
-        Dim amountToConvert As Decimal = Convert.ToDecimal(T_Total_USD.Text) ' Amount to be converted
+        Dim amountToConvert As Decimal = Convert.ToDecimal(Deducted_USD) ' Amount to be converted
         Dim converter As New ToWord(amountToConvert, currencies(0))
         Invoice_txt = converter.ConvertToEnglish()
         sql = " Delete Z_Receipt_Manager where Counter ='" & Frm_Main.Counter & "' "

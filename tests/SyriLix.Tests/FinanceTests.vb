@@ -862,18 +862,19 @@ Public Class FinanceTests
 
     ''' <summary>
     ''' J44 + J45: a voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
-    ''' voucher of 100 cash and 50 by cheque, a client payment voucher and a supplier payment voucher of 60 cash and 40 from
-    ''' a bank account (the words were those of the cash alone).
+    ''' voucher of 100 cash and 50 by cheque, a client, a supplier and an expense payment voucher of 60 cash and 40 from a
+    ''' bank account (the words were those of the cash alone).
     ''' </summary>
     <Fact>
     Public Sub Vouchers_write_their_whole_amount_in_words()
         Login()
-        Dim client As String = Unique("WORDS CLIENT"), supplier As String = Unique("WORDS SUPP"), bank As String = Unique("WORDS BANK"), account As String = Unique("WORDS ACC")
+        Dim client As String = Unique("WORDS CLIENT"), supplier As String = Unique("WORDS SUPP"), bank As String = Unique("WORDS BANK"), account As String = Unique("WORDS ACC"), expense As String = Unique("WORDS EXP")
         Dim cid As String = NewClient(client, "1000")
         Table("update Suppliers set Account_Balance='300' where ID=@p0", NewSupplier(supplier))
         Table("insert into Setup_Bank (Bank) values (@p0)", bank)
         Table("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0')", account)
-        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList() : f.Close() : Next
+        Table("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency) values (@p0, '300', '0', 'USD')", expense)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_Accounts_Other_Payment).ToList() : f.Close() : Next
         Dim words As New List(Of String)
         Dim printed As Action(Of String, Control) =
             Sub(name, save)
@@ -901,8 +902,13 @@ Public Class FinanceTests
             PickInLookUp(supplier)
             Dim spv As Frm_Accounts_Supplier_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).Single()
             spv.CB_Print_Receipt.Checked = False
-            ' The two payment vouchers name these controls alike.
-            For Each voucher As Form In {CType(pv, Form), spv}
+            Forms.Frm_Main.ExpensePaymentNewPVToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(expense)
+            Dim epv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
+            epv.CB_Print_Receipt.Checked = False
+            ' The three payment vouchers name these controls alike.
+            For Each voucher As Form In {CType(pv, Form), spv, epv}
                 Dim box As Func(Of String, Control) = Function(n) voucher.Controls.Find(n, True).Single()
                 CType(box("RB_Cashier"), RadioButton).Checked = True
                 CType(box("RB_Cash"), RadioButton).Checked = True
@@ -913,10 +919,10 @@ Public Class FinanceTests
                 box("T_AMOUNT_usd").Text = "40"
                 Click(box("B_Add"))
                 CType(box("CB_Print_A4"), CheckBox).Checked = True
-                printed(If(voucher Is pv, client, supplier), box("B_Save_Close"))
+                printed(If(voucher Is pv, client, If(voucher Is spv, supplier, expense)), box("B_Save_Close"))
             Next
         End Using
-        Assert.Equal({"One Hundred Fifty", "One Hundred", "One Hundred"}, words.ToArray())
+        Assert.Equal({"One Hundred Fifty", "One Hundred", "One Hundred", "One Hundred"}, words.ToArray())
     End Sub
 
     ''' <summary>
