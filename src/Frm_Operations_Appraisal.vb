@@ -566,6 +566,12 @@ From Appraisal_Details Where A_ID = @A_ID and delete_Flag='0'
             ' the counter.
             Print_Appraisal()
 
+            ' The certificate is mailed to the appraisal's client and named by its number.
+            cmd = New SqlCommand("select Email from Clients where ID=@ID", con)
+            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = C_ID
+            con.Open()
+            Dim Email As String = cmd.ExecuteScalar().ToString
+            con.Close()
             ' With dynamic layouts, the checkboxes are tested in order: card "1", template 3 "3",
             ' template 4 "4", otherwise "0". If several are ticked, the first wins. The fixed
             ' layout only receives "1" or "0", so templates 3 and 4 are ignored there.
@@ -579,12 +585,7 @@ From Appraisal_Details Where A_ID = @A_ID and delete_Flag='0'
                 Else
                     Frm_Print_Certificate_Dynamic.Print_On_Card = "0"
                 End If
-                ' The certificate is mailed to the appraisal's client and named by its number.
-                cmd = New SqlCommand("select Email from Clients where ID=@ID", con)
-                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = C_ID
-                con.Open()
-                Frm_Print_Certificate_Dynamic.Email = cmd.ExecuteScalar().ToString
-                con.Close()
+                Frm_Print_Certificate_Dynamic.Email = Email
                 Frm_Print_Certificate_Dynamic.InvoiceID = A_ID
                 Frm_Print_Certificate_Dynamic.Show()
 
@@ -594,6 +595,8 @@ From Appraisal_Details Where A_ID = @A_ID and delete_Flag='0'
                 Else
                     Frm_Print_Certificate.Print_On_Card = "0"
                 End If
+                Frm_Print_Certificate.Email = Email
+                Frm_Print_Certificate.InvoiceID = A_ID
                 Frm_Print_Certificate.Show()
 
             End If

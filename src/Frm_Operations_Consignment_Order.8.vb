@@ -526,6 +526,7 @@ Stone_Type,Stone_Size,Stones_Qty) values (@Ingredients,@Address,@Counter,@Ref_Nu
         End If
         ' Show returns immediately, so all Z_Certificate rows must already be inserted at this
         ' point.
+        Frm_Print_Certificate.Email = Email
         Frm_Print_Certificate.Show()
         ' This reapplies the current tax basis to every line and reloads the grid, just as
         ' toggling CB_Split_Charges would.

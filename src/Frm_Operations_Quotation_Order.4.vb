@@ -839,6 +839,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             Else
                 Frm_Print_Certificate.Print_On_Card = "0"
             End If
+            Frm_Print_Certificate.Email = Email
             Frm_Print_Certificate.Show()
 
         End If

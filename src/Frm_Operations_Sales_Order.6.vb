@@ -949,6 +949,7 @@ Stone_Type,Stone_Size,Stones_Qty) values (@Price_Text,@External_Ref_Number,@Invo
                 Frm_Print_Certificate.Print_On_Card = "0"
             End If
 
+            Frm_Print_Certificate.Email = Email
             Frm_Print_Certificate.Show()
         End If
         ' Show does not wait for the print form, so these lines run as soon as it opens. The

@@ -87,6 +87,8 @@ Public Class Frm_Print_Certificate
     ''' picks between the two appraisal layouts.
     ''' </summary>
     Public Print_On_Card As String
+    ''' <summary>The recipient of Send by Email and the number that names the exported file, handed by the opener.</summary>
+    Public Email, InvoiceID As String
 
     Private Sub Frm_Print_Certificate_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
@@ -524,7 +526,7 @@ Public Class Frm_Print_Certificate
         ' with a path separator. Otherwise the PDF lands in the parent folder with the folder name
         ' as a prefix. The stamp is 14 digits to the second, so two exports in the same second
         ' produce the same path.
-        file_name_dir &= "Cert_" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
+        file_name_dir &= "Cert" & InvoiceID & "_" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
 
         'Export the report as PDF
         Try
@@ -995,8 +997,8 @@ Public Class Frm_Print_Certificate
                 "Best Regards," & vbNewLine & vbNewLine & Frm_Main.Business_Name & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine &
                 "       Powered by BrimeLia www.brimelia.example +15550100000"
 
-            ' The recipient address is read from the Email member of Frm_Operations_Sales_Order.
-            Fn_Send_Email("1", sbj, msg, file_name_dir, Frm_Operations_Sales_Order.Email)
+            ' The recipient is the Email the opener handed over (its client's).
+            Fn_Send_Email("1", sbj, msg, file_name_dir, Email)
         Catch
             LocalizedMsgBox("Something went wrong; email not sent")
 

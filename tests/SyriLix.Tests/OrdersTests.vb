@@ -775,7 +775,8 @@ Public Class OrdersTests
     ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
     ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
     ''' the certificate exports to a PDF holding the appraisal; Send by Email mails it to the appraisal's client, named by
-    ''' the appraisal's number (the recipient was the sales order's client, none here, and the files were named "Cert_").
+    ''' the appraisal's number (the recipient was the sales order's client, none here, and the files were named "Cert_"),
+    ''' in the dynamic layout and, printed again with the Admin Portal's Dynamic Print Layouts off, in the fixed one.
     ''' </summary>
     <Fact>
     Public Sub J43_appraisal_saved_and_certificate_printed()
@@ -824,6 +825,20 @@ Public Class OrdersTests
             Assert.Equal({"Mail Sent"}, d.Shown)
             Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
             cert.Close()
+            Dim layouts As String = Forms.Frm_Main.Dynamic_Print_Layouts
+            Forms.Frm_Main.Dynamic_Print_Layouts = "0"
+            Try
+                Click(ap.B_Save_Print)
+            Finally
+                Forms.Frm_Main.Dynamic_Print_Layouts = layouts
+            End Try
+            Dim fixedCert As Frm_Print_Certificate = Application.OpenForms.OfType(Of Frm_Print_Certificate).Single()
+            Forms.Frm_Main.Invoice_Directory = dir & "fixed" & Path.DirectorySeparatorChar
+            Click(fixedCert.B_Email)
+            Assert.Single(Directory.GetFiles(Forms.Frm_Main.Invoice_Directory, "Cert" & aid & "_*.pdf"))
+            Assert.Equal({"Mail Sent", "Mail Sent"}, d.Shown)
+            Assert.Equal(2, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
+            fixedCert.Close()
         End Using
     End Sub
 
