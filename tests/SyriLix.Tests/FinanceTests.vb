@@ -862,18 +862,19 @@ Public Class FinanceTests
 
     ''' <summary>
     ''' J44 + J45: a voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
-    ''' voucher of 100 cash and 50 by cheque, a client payment voucher and a supplier payment voucher of 60 cash and 40 from
-    ''' a bank account (the words were those of the cash alone).
+    ''' voucher of 100 cash and 50 by cheque, a client, a supplier and an expense payment voucher of 60 cash and 40 from a
+    ''' bank account (the words were those of the cash alone).
     ''' </summary>
     <Fact>
     Public Sub Vouchers_write_their_whole_amount_in_words()
         Login()
-        Dim client As String = Unique("WORDS CLIENT"), supplier As String = Unique("WORDS SUPP"), bank As String = Unique("WORDS BANK"), account As String = Unique("WORDS ACC")
+        Dim client As String = Unique("WORDS CLIENT"), supplier As String = Unique("WORDS SUPP"), bank As String = Unique("WORDS BANK"), account As String = Unique("WORDS ACC"), expense As String = Unique("WORDS EXP")
         Dim cid As String = NewClient(client, "1000")
         Table("update Suppliers set Account_Balance='300' where ID=@p0", NewSupplier(supplier))
         Table("insert into Setup_Bank (Bank) values (@p0)", bank)
         Table("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0')", account)
-        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList() : f.Close() : Next
+        Table("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency) values (@p0, '300', '0', 'USD')", expense)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Accounts_Supplier_Payment OrElse TypeOf x Is Frm_Accounts_Other_Payment).ToList() : f.Close() : Next
         Dim words As New List(Of String)
         Dim printed As Action(Of String, Control) =
             Sub(name, save)
@@ -901,8 +902,13 @@ Public Class FinanceTests
             PickInLookUp(supplier)
             Dim spv As Frm_Accounts_Supplier_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).Single()
             spv.CB_Print_Receipt.Checked = False
-            ' The two payment vouchers name these controls alike.
-            For Each voucher As Form In {CType(pv, Form), spv}
+            Forms.Frm_Main.ExpensePaymentNewPVToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(expense)
+            Dim epv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
+            epv.CB_Print_Receipt.Checked = False
+            ' The three payment vouchers name these controls alike.
+            For Each voucher As Form In {CType(pv, Form), spv, epv}
                 Dim box As Func(Of String, Control) = Function(n) voucher.Controls.Find(n, True).Single()
                 CType(box("RB_Cashier"), RadioButton).Checked = True
                 CType(box("RB_Cash"), RadioButton).Checked = True
@@ -913,52 +919,61 @@ Public Class FinanceTests
                 box("T_AMOUNT_usd").Text = "40"
                 Click(box("B_Add"))
                 CType(box("CB_Print_A4"), CheckBox).Checked = True
-                printed(If(voucher Is pv, client, supplier), box("B_Save_Close"))
+                printed(If(voucher Is pv, client, If(voucher Is spv, supplier, expense)), box("B_Save_Close"))
             Next
         End Using
-        Assert.Equal({"One Hundred Fifty", "One Hundred", "One Hundred"}, words.ToArray())
+        Assert.Equal({"One Hundred Fifty", "One Hundred", "One Hundred", "One Hundred"}, words.ToArray())
     End Sub
 
     ''' <summary>
-    ''' J45: a client, a supplier and an expense payment voucher reprinted A4 through their Re-Print menus' look-ups print the
-    ''' voucher's date as its entry date (the reprint handed the print no entry date, so it printed 01/01/1900).
+    ''' J45 + J44: a client, a supplier and an expense payment voucher and a receipt voucher reprinted A4 through their Re-Print
+    ''' menus' look-ups print the voucher's date as its entry date (the reprint handed the print no entry date, so it printed
+    ''' 01/01/1900).
     ''' </summary>
     <Fact>
     Public Sub Payment_vouchers_reprinted_print_their_date()
         Login()
-        Dim number As Integer = 700000 + New Random().Next(99999) * 3
+        Dim number As Integer = 700000 + New Random().Next(99999) * 4
         Dim bank As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT BANK")).ToString
-        Dim payees As String() = {NewClient(Unique("REPRINT CLIENT"), "0"), NewSupplier(Unique("REPRINT SUPP")), Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT ACC")).ToString}
-        Dim details As String() = {"Client_PV_Details (C_ID", "Supplier_Payment_Details (S_ID", "Expense_Payment_Details (S_ID"}
-        For i As Integer = 0 To 2
+        Dim client As String = NewClient(Unique("REPRINT CLIENT"), "0")
+        Dim payees As String() = {client, NewSupplier(Unique("REPRINT SUPP")), Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT ACC")).ToString, client}
+        Dim details As String() = {"Client_PV_Details (C_ID", "Supplier_Payment_Details (S_ID", "Expense_Payment_Details (S_ID", "Client_Payment_Details (C_ID"}
+        For i As Integer = 0 To 3
             Table("insert into " & details(i) & ", Receipt_Number, Entry_Date, Value_Date, Amount_USD, Amount_LBP, Rate, Total_Amount, Payment_Type, A_ID, Delete_Flag) values (@p0, @p1, @p2, @p3, 25, 0, 1, 25, 'Cash', @p4, '0')", payees(i), number + i, Now, Today, bank)
         Next
         Table("update Supplier_Payment_Details set Amount_Gold=0 where Receipt_Number=@p0", number + 1)
-        Dim isVoucher As Func(Of Form, Boolean) = Function(f) TypeOf f Is Frm_Accounts_Client_Payment_Voucher OrElse TypeOf f Is Frm_Accounts_Supplier_Payment OrElse TypeOf f Is Frm_Accounts_Other_Payment
+        Dim isVoucher As Func(Of Form, Boolean) = Function(f) TypeOf f Is Frm_Accounts_Client_Payment_Voucher OrElse TypeOf f Is Frm_Accounts_Supplier_Payment OrElse TypeOf f Is Frm_Accounts_Other_Payment OrElse TypeOf f Is Frm_Accounts_Client_Receipt_Voucher
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(isVoucher).ToList() : f.Close() : Next
         Dim dates As New List(Of Date)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = Forms.Frm_Main
-            Dim menus As ToolStripMenuItem() = {main.RePrintPaymentVoucherToolStripMenuItem, main.RePrintPaymentVoucherToolStripMenuItem1, main.RePrintPVToolStripMenuItem}
-            For i As Integer = 0 To 2
+            Dim menus As ToolStripMenuItem() = {main.RePrintPaymentVoucherToolStripMenuItem, main.RePrintPaymentVoucherToolStripMenuItem1, main.RePrintPVToolStripMenuItem, main.RePrintReceiptVoucherToolStripMenuItem}
+            For i As Integer = 0 To 3
                 menus(i).PerformClick()
                 Dialogs.Pump()
-                Dim lookUp As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_LookUp_Client_PV OrElse TypeOf f Is Frm_Lookup_PV)
-                lookUp.Controls.Find("T_Payment_Number", True).Single().Text = CStr(number + i)
-                Click(lookUp.Controls.Find("Button2", True).Single())
-                Dim found As DataGridView = CType(lookUp.Controls.Find("DG", True).Single(), DataGridView)
-                found.Rows(0).Selected = True
-                Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                If i = 3 Then
+                    ' The receipt look-up opens the one receipt its search finds.
+                    Dim rvLookUp As Frm_Lookup_RV = Application.OpenForms.OfType(Of Frm_Lookup_RV).Single()
+                    rvLookUp.T_Receipt_Number.Text = CStr(number + i)
+                    Click(rvLookUp.B_Search)
+                Else
+                    Dim lookUp As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) TypeOf f Is Frm_LookUp_Client_PV OrElse TypeOf f Is Frm_Lookup_PV)
+                    lookUp.Controls.Find("T_Payment_Number", True).Single().Text = CStr(number + i)
+                    Click(lookUp.Controls.Find("Button2", True).Single())
+                    Dim found As DataGridView = CType(lookUp.Controls.Find("DG", True).Single(), DataGridView)
+                    found.Rows(0).Selected = True
+                    Raise(lookUp, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                End If
                 Dialogs.Pump()
                 Dim voucher As Form = Application.OpenForms.Cast(Of Form).Single(isVoucher)
                 CType(voucher.Controls.Find("CB_Print_Receipt", True).Single(), CheckBox).Checked = False
                 CType(voucher.Controls.Find("CB_Print_A4", True).Single(), CheckBox).Checked = True
                 Click(voucher.Controls.Find("B_Save_Close", True).Single())
                 ClosePrints()
-                dates.Add(CDate(Scalar("select Entry_Date from Z_Receipt_Manager where PV_id=@p0", number + i)).Date)
+                dates.Add(CDate(Scalar("select Entry_Date from Z_Receipt_Manager where PV_id=@p0 or RV_id=@p0", number + i)).Date)
             Next
         End Using
-        Assert.Equal({Today, Today, Today}, dates.ToArray())
+        Assert.Equal({Today, Today, Today, Today}, dates.ToArray())
     End Sub
 
     ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>
