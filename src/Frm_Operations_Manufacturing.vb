@@ -33,6 +33,7 @@ Public Class Frm_Operations_Manufacturing
         ' TP_Details was removed in Load, so it must be back in the tab control before SelectTab
         ' can pick it.
         TC_Manufacturing.Controls.Add(TP_Details)
+        TP_Details.Show()
         Clear_Boxes()
         TC_Manufacturing.Controls.Remove(TP_Summary)
 
@@ -261,6 +262,7 @@ Public Class Frm_Operations_Manufacturing
             Exit Sub
         End If
         TC_Manufacturing.Controls.Add(TP_Details)
+        TP_Details.Show()
 
         ' Index 0 is the button column, so the data columns are shifted by one: 1 ID, 2
         ' Entry_Date, 5 Ref_Number, 6 Description, 7 Qty, 8 Image, 9 Notes, 10 Client_Notes. Any
@@ -345,6 +347,7 @@ Public Class Frm_Operations_Manufacturing
         P_Details.Enabled = False
         B_Start_Order.Visible = True
         TC_Manufacturing.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         Load_Pending_Products()
 
         TC_Manufacturing.Controls.Remove(TP_Details)

@@ -39,6 +39,7 @@ Partial Public Class Frm_Operations_Orders
         P_Product.Visible = False
         B_Create_Product.Visible = True
         TC_Production.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         Load_Details()
         TC_Production.Controls.Remove(TP_Details)
         TC_Production.SelectTab(TP_Summary)
@@ -58,6 +59,7 @@ Partial Public Class Frm_Operations_Orders
         ' The details page is added before the summary page is removed, so the tab control always
         ' holds at least one page.
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         Clear_Boxes()
         TC_Production.Controls.Remove(TP_Summary)
         TC_Production.SelectTab(TP_Details)

@@ -146,6 +146,7 @@ Partial Public Class Frm_Operations_Orders
         ' The details tab is removed at load and added back only when an order is opened. The
         ' summary tab is removed at the same time.
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         ' Column 2 is the ID column that Search_Pending_Orders_Query hides.
         P_ID = DG_Products(2, DG_Products.SelectedRows(0).Index).Value.ToString
         Load_Product_Main()

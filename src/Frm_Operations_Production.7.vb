@@ -428,6 +428,7 @@ Partial Public Class Frm_Operations_Production
 
         ' Adding the details tab and removing the summary tab leaves only the entry page visible.
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         TC_Production.Controls.Remove(TP_Summary)
 
         TC_Production.SelectTab(TP_Details)

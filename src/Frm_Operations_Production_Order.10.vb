@@ -242,6 +242,7 @@ Partial Public Class Frm_Operations_Production_Order
     Public Sub B_New_Click(sender As Object, e As EventArgs) Handles B_New.Click
         Receiver = "New"
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         TC_Production.Controls.Remove(TP_Summary)
         TC_Production.SelectTab(TP_Details)
         ' Existing_Ref "0" marks the form as a new order. Load_PO_Main sets it to "1".
@@ -360,6 +361,7 @@ Partial Public Class Frm_Operations_Production_Order
 
     Public Sub Load_PO_Main()
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         sql = "Select C_ID,Qty,Ref_Number,Product,Description,Image_File_Name,Image_File_Directory,Status,Notes,  Inventory_Ref_Number,Line1,Line2,Line3,Line4,Line5,Line6,  Fixed_Cost_Price, Fixed_Selling_Price,Overall_Cost,Total_Cost,Profit_Percentage,
                 Total_Selling,Inventory_Ref_Number,CT_ID,Barcode_Prefix,Barcode_Ref_Number,
             Expected_Delivery_Date,Image_DB,Counter,Collection  from Production_Order where ID=@PO_ID"

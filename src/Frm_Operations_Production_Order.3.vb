@@ -130,6 +130,7 @@ Partial Public Class Frm_Operations_Production_Order
         ' The summary tab is added before the details tab is removed, so SelectTab has it to
         ' select.
         TC_Production.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         ' A finished order keeps its status; anything else returns to Pending.
         If Finish_Flag <> "1" Then
             CB_Product_Status.Text = "Pending"

@@ -44,6 +44,7 @@ Partial Public Class Frm_Operations_Remodel
         P_Product.Visible = False
         B_Create_Product.Visible = True
         TC_Production.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         Load_Details()
         TC_Production.Controls.Remove(TP_Details)
         TC_Production.SelectTab(TP_Summary)
@@ -64,6 +65,7 @@ Partial Public Class Frm_Operations_Remodel
     Private Sub B_New_REMODEL_Click(sender As Object, e As EventArgs) Handles B_New_REMODEL.Click
         Receiver = "New"
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         Clear_Boxes()
         TC_Production.Controls.Remove(TP_Summary)
         TC_Production.SelectTab(TP_Details)

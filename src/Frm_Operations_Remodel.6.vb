@@ -519,6 +519,7 @@ Partial Public Class Frm_Operations_Remodel
         End If
         ' The details page must be back in the tab control before SelectTab below.
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         '
         P_ID = DG_Products(2, DG_Products.SelectedRows(0).Index).Value.ToString
         Load_Product_Main()

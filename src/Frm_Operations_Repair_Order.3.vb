@@ -6,6 +6,7 @@ Partial Public Class Frm_Operations_Repair_Order
             Exit Sub
         End If
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         P_ID = DG_Products.Item("ID", DG_Products.SelectedRows(0).Index).Value.ToString
         TC_Production.Controls.Remove(TP_Summary)
         TC_Production.SelectTab(TP_Details)
@@ -178,6 +179,7 @@ Partial Public Class Frm_Operations_Repair_Order
         Receiver = "New"
         'Add tab page
         TC_Production.Controls.Add(TP_Details)
+        TP_Details.Show()
         'Clear Textboxes
         Clear_Boxes()
         'Hide Summary Tab page

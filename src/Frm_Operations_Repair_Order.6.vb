@@ -90,6 +90,7 @@ Partial Public Class Frm_Operations_Repair_Order
         B_Create_Product.Visible = True
         ' TP_Summary has to be back in TC_Production before SelectTab can select it.
         TC_Production.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         Load_Pending_Products()
         TC_Production.Controls.Remove(TP_Details)
         TC_Production.SelectTab(TP_Summary)

@@ -79,24 +79,28 @@ Partial Public Class Frm_Setup_Funds
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         TC_Funds.Controls.Add(TP_Transfers)
+        TP_Transfers.Show()
         TC_Funds.Controls.Remove(TP_Summary)
         TC_Funds.SelectTab(TP_Transfers)
     End Sub
 
     Private Sub B_Back_Click(sender As Object, e As EventArgs) Handles B_Back.Click
         TC_Funds.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         TC_Funds.Controls.Remove(TP_Transfers)
         TC_Funds.SelectTab(TP_Summary)
     End Sub
 
     Private Sub B_Safe_Balance_Adjustment_Click(sender As Object, e As EventArgs) Handles B_Safe_Balance_Adjustment.Click
         TC_Funds.Controls.Add(TP_Adjustment)
+        TP_Adjustment.Show()
         TC_Funds.Controls.Remove(TP_Summary)
         TC_Funds.SelectTab(TP_Adjustment)
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         TC_Funds.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         TC_Funds.Controls.Remove(TP_Adjustment)
         TC_Funds.SelectTab(TP_Summary)
     End Sub

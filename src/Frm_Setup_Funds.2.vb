@@ -29,6 +29,7 @@ Partial Public Class Frm_Setup_Funds
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         TC_Funds.Controls.Add(TP_Cheques_Bank)
+        TP_Cheques_Bank.Show()
         T_CA_Safe_Balance.Text = T_Safe_Cheque_Balance.Text
         T_CA_Cashier_Balance.Text = T_Cashier_Cheque_Balance.Text
         TP_Cheques_Bank.Text = "Cheques to Account"
@@ -163,12 +164,14 @@ Partial Public Class Frm_Setup_Funds
     ''' </summary>
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         TC_Funds.Controls.Add(TP_Gold_Stock_Update)
+        TP_Gold_Stock_Update.Show()
         TC_Funds.Controls.Remove(TP_Summary)
         TC_Funds.SelectTab(TP_Gold_Stock_Update)
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         TC_Funds.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         TC_Funds.Controls.Remove(TP_Gold_Stock_Update)
         TC_Funds.SelectTab(TP_Summary)
     End Sub

@@ -557,6 +557,7 @@ Partial Public Class Frm_Setup_Funds
     ''' </summary>
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         TC_Funds.Controls.Add(TP_Funds_Transfers)
+        TP_Funds_Transfers.Show()
         TC_Funds.Controls.Remove(TP_Summary)
         TC_Funds.SelectTab(TP_Funds_Transfers)
     End Sub
@@ -566,6 +567,7 @@ Partial Public Class Frm_Setup_Funds
     ''' </summary>
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         TC_Funds.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         TC_Funds.Controls.Remove(TP_Funds_Transfers)
         TC_Funds.SelectTab(TP_Summary)
     End Sub

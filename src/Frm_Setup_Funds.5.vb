@@ -499,6 +499,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
         ' The new page is added before the old one is removed, so the tab control never has zero
         ' pages and SelectTab finds its target.
         TC_Funds.Controls.Add(TP_Warehouse_Funds_Adjustment)
+        TP_Warehouse_Funds_Adjustment.Show()
         TC_Funds.Controls.Remove(TP_Summary)
         TC_Funds.SelectTab(TP_Warehouse_Funds_Adjustment)
     End Sub
@@ -507,6 +508,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
         ' This is the reverse of the swap to the adjustment page: only one of the two pages is
         ' present at a time.
         TC_Funds.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         TC_Funds.Controls.Remove(TP_Warehouse_Funds_Adjustment)
         TC_Funds.SelectTab(TP_Summary)
     End Sub

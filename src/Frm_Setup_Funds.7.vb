@@ -126,6 +126,7 @@ Partial Public Class Frm_Setup_Funds
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         TC_Funds.Controls.Add(TP_Summary)
+        TP_Summary.Show()
         TC_Funds.Controls.Remove(TP_Cheques_Bank)
         TC_Funds.SelectTab(TP_Summary)
     End Sub
@@ -140,6 +141,7 @@ Partial Public Class Frm_Setup_Funds
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         TC_Funds.Controls.Add(TP_Cheques_Bank)
+        TP_Cheques_Bank.Show()
         T_CA_Safe_Balance.Text = T_Safe_Usd_Balance.Text
         T_CA_Cashier_Balance.Text = T_Cashier_Balance_USD.Text
         TP_Cheques_Bank.Text = "Cash to Account"

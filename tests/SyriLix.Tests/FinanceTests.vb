@@ -240,7 +240,7 @@ Public Class FinanceTests
     ''' line each; Warehouse Funds Adjustments opens its page listing the warehouses, where Add and Deduct ask for a
     ''' warehouse first; a warehouse row clicked (its balance columns were named other than the click reads them), Add
     ''' and Deduct change its balance with a history line each; Back returns to the summary (none of these buttons was
-    ''' joined to its handler).
+    ''' joined to its handler). Each page shows when switched to.
     ''' </summary>
     <Fact>
     Public Sub Setup_funds_transfers_between_banks_and_opens_warehouse_funds()
@@ -253,6 +253,7 @@ Public Class FinanceTests
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim funds As Frm_Setup_Funds = OpenFunds()
             Click(funds.Button8)
+            Assert.True(funds.TP_Cheques_Bank.Visible)
             Choose(funds.CB_Account, bank1)
             Choose(funds.CB_Bank2, bank2)
             funds.T_CA_Transfer_Amount.Text = "30"
@@ -265,6 +266,7 @@ Public Class FinanceTests
             d.Shown.Clear()
             Click(funds.B_Warehouse_Fund_Adjustment)
             Assert.Same(funds.TP_Warehouse_Funds_Adjustment, funds.TC_Funds.SelectedTab)
+            Assert.True(funds.TP_Warehouse_Funds_Adjustment.Visible)
             Assert.Contains(funds.DG_WF.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Warehouse").Value.ToString = "MAIN")
             funds.T_WF_Updated_Amount.Text = "5"
             Click(funds.B_WF_Add)
@@ -291,6 +293,7 @@ Public Class FinanceTests
             Assert.Equal({5D, 0D, 105D, 0D, 20D, 85D}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(v) CDec(v))).ToArray())
             Click(funds.Button23)
             Assert.Same(funds.TP_Summary, funds.TC_Funds.SelectedTab)
+            Assert.True(funds.TP_Summary.Visible)
             funds.Close()
         End Using
     End Sub

@@ -404,7 +404,7 @@ Public Class OrdersTests
     ''' J41: [PRODUCTION] opens the production order (default module); a new order is created for a client, a polish
     ''' line of a supplier is added on its line form (the supplier is charged), and the order is saved "Finished - Sell":
     ''' status stored, the client charged the selling price, the production receipt shown (no printer here) with the line;
-    ''' revoked, it is pending again, uncharged, and reopens.
+    ''' revoked, it is pending again, uncharged, and reopens. The order's page shows when it is created and reopened.
     ''' </summary>
     <Fact>
     Public Sub J41_production_order_created_line_added_and_sold()
@@ -417,6 +417,7 @@ Public Class OrdersTests
         AddHandler Application.ThreadException, h
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, "engagement ring")
+            Assert.True(po.TP_Details.Visible)
             Dim order As DataRow = Table("select ID, Ref_Number, Status from Production_Order where C_ID=@p0", cid).Rows(0)
             Assert.Equal("Pending", order("Status").ToString)
             Assert.Equal(order("Ref_Number").ToString, po.T_PO_Number.Text)
@@ -458,6 +459,7 @@ Public Class OrdersTests
             Assert.Equal(0D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
             Dim delivery As Date = CDate(Scalar("select Expected_Delivery_Date from Production_Order where ID=@p0", order("ID")))
             Dim reopened As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+            Assert.True(reopened.TP_Details.Visible)
             Assert.Equal(client, reopened.T_Client_Name.Text)
             Assert.Equal(delivery, reopened.DTP_Expected_Delivery_Date.Value.Date)
             ' With pictures kept in the database (Images_Location DB), Search by the client's name lists it among the pending.
@@ -567,8 +569,9 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 on Production Module3 (Frm_Operations_Production): on a new order a stone line (0.5 ct, not charged) is added
-    ''' and totalled; an 18K gold line charged to a supplier is added and deleted again, which takes the charge back.
+    ''' J41 on Production Module3 (Frm_Operations_Production): a new order opens on its page; a stone line (0.5 ct, not
+    ''' charged) is added and totalled; an 18K gold line charged to a supplier is added and deleted again, which takes the
+    ''' charge back.
     ''' The module's look-ups hand the form no client or supplier, so the test sets them as a pick would.
     ''' </summary>
     <Fact>
@@ -587,6 +590,7 @@ Public Class OrdersTests
             Dialogs.Pump()
             Dim pr As Frm_Operations_Production = Forms.Frm_Operations_Production
             Click(pr.B_New)
+            Assert.True(pr.TP_Details.Visible)
             pr.C_ID = cid
             pr.T_Description.Text = Unique("BROOCH")
             Click(pr.B_Create_Order)
@@ -649,8 +653,8 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J42: a gold item is added in Manufacturing Setup (gold ticked, so no carats). Operations > Manufacturing Orders:
-    ''' a new order is started; the item is given to a worker on the giving form
-    ''' (line added, slip saved and shown); the order, found again by Search, lists the giving under the worker. Employee
+    ''' a new order is started (its page shows); the item is given to a worker on the giving form (line added, slip saved
+    ''' and shown); the order, found again by Search, opens on its page and lists the giving under the worker. Employee
     ''' Work Logging saves an employee's weighed work with its picture and lists it for today.
     ''' </summary>
     <Fact>
@@ -672,6 +676,7 @@ Public Class OrdersTests
             Dim mo As New Frm_Operations_Manufacturing
             Assert.Empty(OpenForm(mo))
             Click(mo.B_New)
+            Assert.True(mo.TP_Details.Visible)
             mo.T_Description.Text = description
             mo.T_QTY.Text = "2"
             Click(mo.B_Start_Order)
@@ -696,6 +701,7 @@ Public Class OrdersTests
             Dim row As DataGridViewRow = mo.DG_Products.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
             row.Selected = True
             Raise(mo, "DG_Products_CellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+            Assert.True(mo.TP_Details.Visible)
             Assert.Equal(worker, mo.DG_Product_Details.Rows(0).Cells("worker").Value.ToString)
             Assert.Equal("Giving", mo.DG_Product_Details.Rows(0).Cells("Type").Value.ToString)
             mo.Close()
@@ -721,6 +727,7 @@ Public Class OrdersTests
             Assert.Contains(orders.DG_Products.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
             orders.T_Name_Mobile.Text = client
             NoErrors(Sub() Click(orders.B_Search_Remodel))
+            Assert.True(orders.TP_Details.Visible)
             Assert.Equal(client, orders.T_Client_Name.Text)
             Assert.Equal(description, orders.T_Description_Job.Text)
             ' A gems line added with its Carat box left empty (three stones counted) is stored and listed.
@@ -841,7 +848,8 @@ Public Class OrdersTests
     ''' J37 rules: an order can't be created without a client (nothing stored); a service picked on the repairs services
     ''' menu (double-click on TYPE OF SERVICE) fills the line with its price and shows its supplier on the line, not in
     ''' the order list's supplier filter; an order with a pending line can't be saved Finished (refused, status stays
-    ''' Pending); it is found by the client's name with pictures in the database.
+    ''' Pending) and the list shows again; it is found by the client's name with pictures in the database and opens on
+    ''' its page.
     ''' </summary>
     <Fact>
     Public Sub J37_repair_order_refuses_no_client_and_finishing_with_a_pending_line()
@@ -879,10 +887,12 @@ Public Class OrdersTests
             ro.T_Cost_Price_Labor.Text = "5"
             Choose(ro.CB_Product_Status, "Finished")
             Click(ro.B_Save_Close)
+            Assert.True(ro.TP_Summary.Visible)
             Assert.Equal("Pending", Scalar("select Status from Product where ID=@p0", pid).ToString)
             ' With pictures kept in the database (Images_Location DB), the search by the client's name lists the order.
             ro.T_Name_Mobile.Text = client
             PicturesInDatabase(Sub() Click(ro.Button5))
+            Assert.True(ro.TP_Details.Visible)
             Assert.Equal(pid, ro.DG_Products.Rows(0).Cells("ID").Value.ToString)
             Assert.Equal({"Client is mandatory", "Need to finish all pending order details before."}, d.Shown)
             ro.Hide()
@@ -890,8 +900,8 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37 remodels: [REMODELS] searched by a client's name opens the client's one pending remodel order with its client
-    ''' and job description.
+    ''' J37 remodels: [REMODELS] searched by a client's name opens the client's one pending remodel order on its page,
+    ''' with its client and job description.
     ''' </summary>
     <Fact>
     Public Sub J37_remodel_order_found_by_client_and_opened()
@@ -903,6 +913,7 @@ Public Class OrdersTests
             Dim rm As Frm_Operations_Remodel = Forms.Frm_Operations_Remodel
             rm.T_Name_Mobile.Text = client
             NoErrors(Sub() Click(rm.B_Search_Remodel))
+            Assert.True(rm.TP_Details.Visible)
             Assert.Equal(client, rm.T_Client_Name.Text)
             Assert.Equal(job, rm.T_Description_Job.Text)
             Assert.Empty(d.Shown)
