@@ -41,6 +41,7 @@ Partial Public Class Frm_Operations_Setting_Order
             TC_Setting.Controls.Add(TP_Details)
             TC_Setting.Controls.Remove(TP_Main)
             TC_Setting.SelectTab(TP_Details)
+            TP_Details.Show()
             B_Back.Visible = False
             P_Item.Enabled = False
             P_Order_Item.Enabled = False
@@ -200,6 +201,7 @@ Partial Public Class Frm_Operations_Setting_Order
         ' Re-running the search refreshes the list so changes made on the details tab show up.
         B_Search_Click(Nothing, Nothing)
         TC_Setting.SelectTab(TP_Main)
+        TP_Main.Show()
     End Sub
     Sub Add_To_Invoice()
 

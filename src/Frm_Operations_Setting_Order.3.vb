@@ -311,6 +311,7 @@ Partial Public Class Frm_Operations_Setting_Order
             Mobile = DG_Orders.Item(7, DG_Orders.SelectedRows(0).Index).Value.ToString
             TC_Setting.Controls.Remove(TP_Main)
             TC_Setting.SelectTab(TP_Details)
+            TP_Details.Show()
             T_Barcode_Scan.Focus()
             Load_Invoice_Details()
             Load_Order_Items()

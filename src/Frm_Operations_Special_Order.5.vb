@@ -194,6 +194,7 @@ Partial Public Class Frm_Operations_Special_Order
         Load_Pending_Products()
         TC_Production.Controls.Remove(TP_Details)
         TC_Production.SelectTab(TP_Summary)
+        TP_Summary.Show()
         NOT_NEW = "0"
     End Sub
     Private Sub PB_Gallery1_Click(sender As Object, e As EventArgs) Handles PB_Gallery1.Click

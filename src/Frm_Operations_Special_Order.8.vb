@@ -161,6 +161,7 @@ Partial Public Class Frm_Operations_Special_Order
         TC_Production.Controls.Add(TP_Details)
         TC_Production.Controls.Remove(TP_Summary)
         TC_Production.SelectTab(TP_Details)
+        TP_Details.Show()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

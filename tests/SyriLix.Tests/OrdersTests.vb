@@ -245,7 +245,7 @@ Public Class OrdersTests
     ''' J39: on Settings > Setting Order, NEW creates an open order for the client picked in the look-up and shows it;
     ''' two items are added (each tag goes to the print viewer); the first is completed with its charge, which puts it
     ''' on the invoice; the invoice is generated: invoice row, client statement and balance; the order stays open while
-    ''' the second item is pending.
+    ''' the second item is pending. Reprint Setting Order opens the invoice on the details page, shown.
     ''' </summary>
     <Fact>
     Public Sub J39_setting_order_created_items_added_completed_and_invoiced()
@@ -287,13 +287,24 @@ Public Class OrdersTests
             Assert.Equal("Open", Scalar("select Status from Setting_Orders where O_ID=@p0", oid).ToString)
             Assert.Equal({"Are you sure you want to Update the selected order item ?"}, d.Shown)
             so.Close()
+            Raise(Forms.Frm_Main, "ReprintSettingOrderToolStripMenuItem_Click")
+            Dialogs.Pump()
+            Dim lk As Frm_LookUp_Setting = Forms.Frm_LookUp_Setting
+            lk.T_Invoice_Number.Text = iid.ToString
+            Click(lk.B_Search)
+            lk.DG.Rows(0).Selected = True
+            Raise(lk, "DG_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            Dialogs.Pump()
+            Assert.True(Forms.Frm_Operations_Setting_Order.TP_Details.Visible)
+            Forms.Frm_Operations_Setting_Order.Close()
         End Using
     End Sub
 
     ''' <summary>
     ''' J39 rule: the Setting Order page closed while its NEW's client look-up is still open, the client picked there
     ''' gets the new order on the page shown again; the page closed and opened again from the menu loads without an
-    ''' error and lists the order and the item descriptions.
+    ''' error and lists the order and the item descriptions; the order opened from the list, or by its scanned number,
+    ''' shows the details page, and Back the list page.
     ''' </summary>
     <Fact>
     Public Sub J39_setting_order_page_closed_before_the_client_is_picked()
@@ -322,15 +333,25 @@ Public Class OrdersTests
             so = Forms.Frm_Operations_Setting_Order
             Assert.Contains(so.DG_Orders.Rows.Cast(Of DataGridViewRow), Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
             Assert.Contains(item, so.CB_D_Item_Description.Items.Cast(Of String))
+            Dim row As DataGridViewRow = so.DG_Orders.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Order#").Value.ToString = oid)
+            row.Selected = True
+            Raise(so, "DG_Orders_CellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+            Assert.True(so.TP_Details.Visible)
+            Click(so.B_Back)
+            Assert.True(so.TP_Main.Visible)
+            so.T_Barcode_Order_Number.Text = "20000" & oid
+            Raise(so, "T_Barcode_Order_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Assert.True(so.TP_Details.Visible)
             so.Close()
             Assert.Empty(d.Shown)
         End Using
     End Sub
 
     ''' <summary>
-    ''' J40: a new special order for a client is created; a gold line of a supplier is added and its supplier charge
-    ''' saved, then corrected (the supplier's balance moves by the change only); the order is saved and, opened again
-    ''' from the pending list, shows its client, line and cost.
+    ''' J40: a new special order for a client is created (its details page and the line's gold page shown); a gold line
+    ''' of a supplier is added and its supplier charge saved, then corrected (the supplier's balance moves by the change
+    ''' only); the order is saved and, opened again from the pending list, shows its client, line and cost; Back shows
+    ''' the list page.
     ''' </summary>
     <Fact>
     Public Sub J40_special_order_created_line_added_saved_and_reloaded()
@@ -342,6 +363,7 @@ Public Class OrdersTests
         Dim ref As String
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             so = SpecialOrderLine(client, supplier, "Pendant", "emerald pendant", "Gold")
+            Assert.True(so.TP_Gold.Visible)
             ref = so.T_Ref_Number.Text
             Dim pid As String = Scalar("select ID from Special_Order where Ref_Number=@p0", ref).ToString
             Assert.Equal("Gold", Scalar("select Type from Special_Order_Details where P_ID=@p0", pid).ToString)
@@ -368,6 +390,8 @@ Public Class OrdersTests
         Assert.Equal("emerald pendant", so.T_Description.Text)
         Assert.Equal(1, so.DG_Product_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Assert.Equal(120D, CDec(so.T_Total_Cost_USD.Text))
+        Click(so.B_Back)
+        Assert.True(so.TP_Summary.Visible)
         so.Close()
     End Sub
 
