@@ -202,23 +202,26 @@ Partial Public Class Frm_Operations_Special_Order
     ''' </summary>
     Public Sub Print_RV()
 
-        ' Both tables are emptied first, so they hold only the latest receipt.
-        sql = " Truncate table Z_Receipt"
+        ' This counter's rows of both tables are deleted first, so they hold only the latest receipt.
+        sql = " Delete Z_Receipt_Manager where Counter =@Counter "
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
 
-        sql = " Truncate table Z_Receipt_Details"
+        sql = " Delete Z_Receipt_Details_Manager where Counter =@Counter "
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
 
         If DownPayment_Type = "GOLD" Then
 
-            sql = "Insert into Z_Receipt (Entry_Date,Value_Date,Invoice_Id,Total,Total_Gold,C_ID,Client_Name,MOF,Invoice_txt,Phone,Address,Balance_USd, Balance_Gold) values  (@Entry_Date,@Entry_Date,@Receipt_Number,'0',@Amount,@Client_Id,@Client_Name,@MOF,'',@Mobile,@Address,@Balance_USD,@Balance_Gold)"
+            sql = "Insert into Z_Receipt_Manager (Counter,Entry_Date,Value_Date,RV_id,Total_USD,Total_Gold,C_ID,Name,MOF,Invoice_txt,Phone,Address,Balance_USd, Balance_Gold) values  (@Counter,@Entry_Date,@Entry_Date,@Receipt_Number,'0',@Amount,@Client_Id,@Client_Name,@MOF,'',@Mobile,@Address,@Balance_USD,@Balance_Gold)"
             cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
             cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, ""))
             cmd.Parameters.AddWithValue("@Receipt_Number", If(Receipt_Number, ""))
             cmd.Parameters.AddWithValue("@Amount", T_Down_Payment.Text)
@@ -235,15 +238,17 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql = "insert into Z_Receipt_DETAILS (Price, Type) values (@Price,'GOLD')"
+            sql = "insert into Z_Receipt_DETAILS_Manager (Counter, Amount_Gold, Payment_Type) values (@Counter,@Price,'GOLD')"
             cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
             cmd.Parameters.AddWithValue("@Price", T_Down_Payment.Text)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
         Else
-            sql = "Insert into Z_Receipt (Entry_Date,Value_Date,Invoice_Id,Total,Total_Gold,C_ID,Client_Name,MOF,Invoice_txt,Phone,Address,Balance_USd, Balance_Gold) values  (@Entry_Date,@Entry_Date,@Receipt_Number,@Amount,'0',@Client_Id,@Client_Name,@MOF,'',@Mobile,@Address,@Balance_USD,@Balance_Gold)"
+            sql = "Insert into Z_Receipt_Manager (Counter,Entry_Date,Value_Date,RV_id,Total_USD,Total_Gold,C_ID,Name,MOF,Invoice_txt,Phone,Address,Balance_USd, Balance_Gold) values  (@Counter,@Entry_Date,@Entry_Date,@Receipt_Number,@Amount,'0',@Client_Id,@Client_Name,@MOF,'',@Mobile,@Address,@Balance_USD,@Balance_Gold)"
             cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
             cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, ""))
             cmd.Parameters.AddWithValue("@Receipt_Number", If(Receipt_Number, ""))
             cmd.Parameters.AddWithValue("@Amount", T_Down_Payment.Text)
@@ -258,8 +263,9 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql = "insert into Z_Receipt_DETAILS (Price, Type) values (@Price,'CASH')"
+            sql = "insert into Z_Receipt_DETAILS_Manager (Counter, Amount_USD, Total_Amount, Payment_Type) values (@Counter,@Price,@Price,'CASH')"
             cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
             cmd.Parameters.AddWithValue("@Price", T_Down_Payment.Text)
             con.Open()
             cmd.ExecuteNonQuery()

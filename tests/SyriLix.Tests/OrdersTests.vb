@@ -106,9 +106,9 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' Special Orders Management: a new order for the client picked in the look-up, with a line of the given type of the
-    ''' supplier picked in the look-up; the line is picked, which opens its page.
+    ''' supplier picked in the look-up; the line is picked, which opens its page. A down payment, if given, is paid in cash.
     ''' </summary>
-    Private Shared Function SpecialOrderLine(client As String, supplier As String, product As String, description As String, type As String) As Frm_Operations_Special_Order
+    Private Shared Function SpecialOrderLine(client As String, supplier As String, product As String, description As String, type As String, Optional downPayment As String = "") As Frm_Operations_Special_Order
         Dim so As Frm_Operations_Special_Order = Forms.Frm_Operations_Special_Order
         so.Show()
         Dialogs.Pump()
@@ -118,6 +118,7 @@ Public Class OrdersTests
         so.CB_Product.Text = product
         so.T_Description.Text = description
         so.T_QTY.Text = "1"
+        so.T_Down_Payment.Text = downPayment
         Click(so.B_Create_Product1)
         Click(so.BP_utton2)
         PickInLookUp(supplier)
@@ -348,7 +349,8 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J40: a new special order for a client is created (its details page and the line's gold page shown); a gold line
+    ''' J40: a new special order for a client is created with a cash down payment, whose receipt shows the client, the
+    ''' amount and the balance after it (its details page and the line's gold page shown); a gold line
     ''' of a supplier is added and its supplier charge saved, then corrected (the supplier's balance moves by the change
     ''' only); the order is saved and, opened again from the pending list, shows its client, line and cost; Back shows
     ''' the list page.
@@ -362,7 +364,12 @@ Public Class OrdersTests
         Dim so As Frm_Operations_Special_Order
         Dim ref As String
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            so = SpecialOrderLine(client, supplier, "Pendant", "emerald pendant", "Gold")
+            so = SpecialOrderLine(client, supplier, "Pendant", "emerald pendant", "Gold", "150")
+            Dim receipt As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_RV_Receipt")
+            Dim paid As DataGridViewRow = receipt.Controls.Find("CrystalReportViewer1", True).Single().Controls.OfType(Of DataGridView).Single().Rows(0)
+            Assert.Equal(client, paid.Cells("Name").Value.ToString)
+            Assert.Equal({150D, -150D}, {CDec(paid.Cells("Amount_USD").Value), CDec(paid.Cells("Balance_USD").Value)})
+            receipt.Close()
             Assert.True(so.TP_Gold.Visible)
             ref = so.T_Ref_Number.Text
             Dim pid As String = Scalar("select ID from Special_Order where Ref_Number=@p0", ref).ToString
