@@ -209,6 +209,7 @@ Partial Public Class Frm_LookUp
                     Frm_Operations_Setting_Order.TC_Setting.Controls.Add(Frm_Operations_Setting_Order.TP_Details)
                     Frm_Operations_Setting_Order.TC_Setting.Controls.Remove(Frm_Operations_Setting_Order.TP_Main)
                     Frm_Operations_Setting_Order.TC_Setting.SelectTab(Frm_Operations_Setting_Order.TP_Details)
+                    Frm_Operations_Setting_Order.TP_Details.Show()
 
                     Frm_Operations_Setting_Order.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Setting_Order.T_Client_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString

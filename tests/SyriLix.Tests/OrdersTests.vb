@@ -263,6 +263,7 @@ Public Class OrdersTests
             Assert.Equal(oid, so.T_O_ID.Text)
             Assert.Equal(client, so.T_Client_Name.Text)
             Assert.Same(so.TP_Details, so.TC_Setting.SelectedTab)
+            Assert.True(so.TP_Details.Visible)
             For Each description As String In {"Ring", "Pendant"}
                 so.CB_D_Item_Description.Text = description
                 so.CB_D_Employee.Text = "ADMIN"
