@@ -220,9 +220,10 @@ Public Class Frm_Operations_WholeSale1
         Select Case Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to save ?" _
                                                     , MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm !")
             Case MsgBoxResult.Yes
-                sql = "Insert into WholeSale_Main (Operation_Day,Operation_Day_Order_ID,Shift_ID,Counter,Entry_Date,Value_Date,C_ID,Total_Labor,Total_Weight,Delete_Flag,Modified_By) Values ( @Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Counter,@Entry_Date,@Value_Date,@C_ID,@Total_Labor
+                sql = "Insert into WholeSale_Main (Warehouse,Operation_Day,Operation_Day_Order_ID,Shift_ID,Counter,Entry_Date,Value_Date,C_ID,Total_Labor,Total_Weight,Delete_Flag,Modified_By) Values ( @Warehouse,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Counter,@Entry_Date,@Value_Date,@C_ID,@Total_Labor
     ,@Total_Weight,'0',@Modified_By)      ; SELECT SCOPE_IDENTITY()"
                 cmd = New SqlCommand(sql, con)
+                cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
                 cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
                 cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
                 cmd.Parameters.Add("@Shift_ID", SqlDbType.NVarChar).Value = Frm_Main.Shift_Id

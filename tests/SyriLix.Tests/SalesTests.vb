@@ -1170,30 +1170,36 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J33: a wholesale sale for the client, a line of each given weight (18K, 5 a gram), saved.</summary>
-    Private Shared Sub WholesaleSale(client As String, ParamArray weights As String())
-        Dim ws As Frm_Operations_WholeSale3 = Forms.Frm_Operations_WholeSale3
+    ''' <summary>
+    ''' J33: a wholesale sale for the client on a wholesale form (WholeSale3, or the Al Obvezo main window's WholeSale1, whose
+    ''' controls are named alike), a line of each given weight (18K, 5 a gram), saved. Its print is closed: the dynamic layout
+    ''' of WholeSale1's hands it on to the plain one and closes in its Load, which leaves it among Mono's open forms.
+    ''' </summary>
+    Private Shared Sub WholesaleSale(ws As Form, client As String, ParamArray weights As String())
+        Dim c As Func(Of String, Object) = Function(name) ws.Controls.Find(name, True).Single()
         ws.Show()
-        ws.BP_utton2.PerformClick()
+        c("BP_utton2").PerformClick()
         Dialogs.Pump()
         PickInLookUp(client)
         For Each weight As String In weights
-            Choose(ws.CB_Stock_Type, "18K")
-            ws.T_Weight.Text = weight
-            ws.T_Labor.Text = "5"
-            ws.T_Description.Text = "Bangles"
-            NoErrors(Sub() ws.B_Add.PerformClick())
+            Choose(c("CB_Stock_Type"), "18K")
+            c("T_Weight").Text = weight
+            c("T_Labor").Text = "5"
+            c("T_Description").Text = "Bangles"
+            NoErrors(Sub() c("B_Add").PerformClick())
         Next
-        NoErrors(Sub() ws.Button1.PerformClick())
-        For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_WholeSale_Transaction_Dynamic).ToList()
-            f.Close()
+        NoErrors(Sub() c("Button1").PerformClick())
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Print_WholeSale_Transaction OrElse TypeOf x Is Frm_Print_WholeSale_Transaction_Dynamic).ToList()
+            f.Dispose()
         Next
     End Sub
 
     ''' <summary>
-    ''' J33 WholeSale Transactions > Reprint: the client's two transactions are listed; each one picked shows its own lines and
-    ''' labour total and reprints; Report All Transactions totals both in labour and in grams of 995 (each transaction once, not
-    ''' once a line) and its Print shows their lines (the dynamic layout hands it on to the plain one).
+    ''' J33 WholeSale Transactions > Reprint: the client's two transactions, one made on Wholesale and one on the Al Obvezo main
+    ''' window's WHOLESALE (WholeSale1, whose header kept no warehouse, so the report, filtered to the default warehouse, left it
+    ''' out), are listed; each one picked shows its own lines and labour total and reprints; Report All Transactions totals both
+    ''' in labour and in grams of 995 (each transaction once, not once a line) and its Print shows their lines (the dynamic
+    ''' layout hands it on to the plain one).
     ''' </summary>
     <Fact>
     Public Sub Wholesale_transactions_report_reprints_each_transaction()
@@ -1202,8 +1208,9 @@ Public Class SalesTests
         Dim clientId As String = NewClient(client, "0")
         Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", clientId)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            WholesaleSale(client, "10")
-            WholesaleSale(client, "5", "15")
+            WholesaleSale(Forms.Frm_Operations_WholeSale3, client, "10")
+            Click(Forms.Frm_Main_Al_Obvezo.B_WholeSale)
+            WholesaleSale(Application.OpenForms.OfType(Of Frm_Operations_WholeSale1).Single(), client, "5", "15")
             Dim rep As Frm_Reports_Wholesale_Transactions = Forms.Frm_Reports_Wholesale_Transactions
             NoErrors(Sub() rep.Show())
             rep.T_Client.Text = client
