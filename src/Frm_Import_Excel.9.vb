@@ -71,6 +71,10 @@ Partial Public Class Frm_Import_Excel
             Dim n As String = Array.Find(Gold_Columns, Function(x) String.Equals(x, c.ColumnName, StringComparison.OrdinalIgnoreCase))
             If n IsNot Nothing Then cols.Add(n)
         Next
+        ' The columns a file leaves out that Inventory New always stores: its labour cost, fixed labour and cost flags.
+        Dim Defaults As New Dictionary(Of String, String) From {{"G_Labor_Cost_Price", "0"}, {"G_Labor_Cost_Fixed", "0"}, {"G_Labor_Selling_Fixed", "0"}, {"Fixed_Cost_Price", "0"},
+            {"Secondary_Currency_Flag", If(Frm_Main.Inventory_PO_Secondary_Currency = "1" AndAlso Frm_Main.Secondary_Currency_PO_Auto_Check.Trim = "1", "1", "0")}}
+        cols.AddRange(Defaults.Keys.Except(cols).ToList())
         Entry_Date = Now
         For Each r As DataRow In dt.Rows
             cmd = New SqlCommand("Select ID,Prefix FROM Setup_Category where Category=@Category and delete_flag='0'", con)
@@ -99,7 +103,7 @@ Partial Public Class Frm_Import_Excel
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             cmd.Parameters.AddWithValue("@G_Margin_Profit", If(Frm_Main.Conf_Margin_Profit.Trim = "Multiplier", "1", "0"))
             For Each c As String In cols
-                cmd.Parameters.AddWithValue("@" & c, r(c).ToString)
+                cmd.Parameters.AddWithValue("@" & c, If(dt.Columns.Contains(c), r(c).ToString, Defaults(c)))
             Next
             con.Open()
             cmd.ExecuteNonQuery()
