@@ -535,6 +535,11 @@ External_URL, Virtual_Cost_Price,Weight_Colored_Stone)" &
         T_Ref_Number.Clear()
         T_Carat.Text = ""
         CB_Category.Text = ""
+        ' Mono's combo keeps the picked item when its text is cleared (Windows drops it, with no change raised): drop it
+        ' without a change, so that the next pick is one.
+        RemoveHandler CB_Category.SelectedIndexChanged, AddressOf CB_Category_SelectedIndexChanged
+        CB_Category.SelectedIndex = -1
+        AddHandler CB_Category.SelectedIndexChanged, AddressOf CB_Category_SelectedIndexChanged
         CT_ID = ""
         T_Description.Clear()
         CB_Cut.Text = ""
