@@ -485,6 +485,18 @@ Partial Public Class Frm_LookUp
                     Frm_Operations_Production_Others.T_Supplier.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Production_Others.Prod_Loss_Benefit = DG.Item(12, DG.SelectedRows.Item(0).Index).Value.ToString
                     Me.Close()
+                ElseIf Receiver = "Production Gold Details" Then
+                    Frm_Operations_Production.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Operations_Production.T_Supplier_Name_Gold.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Me.Close()
+                ElseIf Receiver = "Production Stone Details" Then
+                    Frm_Operations_Production.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Operations_Production.T_Supplier_Name_Stone_Details.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Me.Close()
+                ElseIf Receiver = "Production Other Details" Then
+                    Frm_Operations_Production.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Frm_Operations_Production.T_Service_Supplier_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
+                    Me.Close()
                 ElseIf Receiver = "D PO" Then
                     Frm_Operations_PO_Diamond_Item.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_PO_Diamond_Item.T_Supplier_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
@@ -825,10 +837,11 @@ Partial Public Class Frm_LookUp
                     Me.Close()
 
                 ElseIf Receiver = "Production Order New" Then
-                    ' Only the block check happens here. No client data is passed on, and the
-                    ' lookup closes in both cases.
                     If DG.Item(12, DG.SelectedRows.Item(0).Index).Value.ToString.Trim = "1" Then
                         LocalizedMsgBox("Please Contact Manager", MsgBoxStyle.Information, "")
+                    Else
+                        Frm_Operations_Production.C_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
+                        Frm_Operations_Production.T_Client_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
                     End If
 
                     Me.Close()

@@ -214,7 +214,10 @@ Reference,S_ID,R_ID,Priority,Remarks) values (@Entry_Date,@Debit_Dollar,'0',@Bal
     End Sub
 
     Private Sub B_Back_Click(sender As Object, e As EventArgs) Handles B_Back.Click
-
+        TC_Production.Controls.Add(TP_Summary)
+        TP_Summary.Show()
+        TC_Production.Controls.Remove(TP_Details)
+        TC_Production.SelectTab(TP_Summary)
     End Sub
 
 

@@ -100,7 +100,7 @@ Partial Public Class Frm_Operations_Production
 
 
     Private Sub BP_Load_Client_Click(sender As Object, e As EventArgs) Handles BP_Load_Client.Click
-        Frm_LookUp.Receiver = "Production Order NEW"
+        Frm_LookUp.Receiver = "Production Order New"
         Frm_LookUp.Show()
     End Sub
 

@@ -534,10 +534,10 @@ Public Class Frm_Operations_Production_Module2
         End If
         Try
             sql = " Insert Into Production_Transactions (Operation_Day,Transaction_Type,S_ID,Entry_date,Description,[In],Out,Delete_Flag,
-Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By) 
+Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By,Employee) 
             values 
          (@Operation_Day,@Transaction_Type,@S_ID,@Entry_Date,@Description,'0',@Out,'0',@Qty,@Carat
-         ,@Reference_Number,@Notes,@Barcode,@Stock_Type,@Modified_By)
+         ,@Reference_Number,@Notes,@Barcode,@Stock_Type,@Modified_By,@Employee)
           ; SELECT SCOPE_IDENTITY()"
 
             cmd = New SqlClient.SqlCommand(sql, con)
@@ -554,6 +554,7 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
             Add_Param(cmd, "@Barcode", Barcode)
             Add_Param(cmd, "@Stock_Type", CB_Stock_Type.Text)
             Add_Param(cmd, "@Modified_By", Frm_Login.T_USER.Text.ToUpper)
+            Add_Param(cmd, "@Employee", CB_Employee.Text)
             cmd.Transaction = myTrans
             ' SCOPE_IDENTITY returns the new ID as a decimal. CStr turns it into the text that
             ' printing and later OUT corrections look up.
@@ -793,10 +794,10 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
 
         Try
             sql = " Insert Into Production_Transactions (Operation_Day,Transaction_Type,S_ID,Entry_date,Description,[In],Out,Delete_Flag
-        ,Qty,Carat,Reference_Number,Notes,Modified_by,Barcode,Stock_Type) 
+        ,Qty,Carat,Reference_Number,Notes,Modified_by,Barcode,Stock_Type,Employee) 
             values 
          (@Operation_Day,@Transaction_Type,@S_ID,@Entry_Date,@Description,@In,'0','0',
-         @Qty, @Carat,@Reference_Number,@Notes,@Modified_By,@Barcode,@Stock_Type)
+         @Qty, @Carat,@Reference_Number,@Notes,@Modified_By,@Barcode,@Stock_Type,@Employee)
         ; SELECT SCOPE_IDENTITY()"
 
             cmd = New SqlClient.SqlCommand(sql, con)
@@ -813,6 +814,7 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
             Add_Param(cmd, "@Modified_By", Frm_Login.T_USER.Text.ToUpper)
             Add_Param(cmd, "@Barcode", Barcode)
             Add_Param(cmd, "@Stock_Type", CB_Stock_Type.Text)
+            Add_Param(cmd, "@Employee", CB_Employee.Text)
             cmd.Transaction = myTrans
             T_ID = CStr(cmd.ExecuteScalar())
             myTrans.Commit()
@@ -1163,14 +1165,15 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
             End If
             If Frm_Main.Prod_Module2_Convert_995 = "1" Then
 
+                ' The karat comes from the Stock_Type field: the inventory row's G_Stock_Type for a
+                ' stock piece (set above), the type picked in CB_Stock_Type for a line by
+                ' description (no barcode), as TRANSFER takes its own type box.
+                If Barcode = "" Then Stock_Type = CB_Stock_Type.Text
                 ' With conversion on, Silver and Platinum cannot be posted at all. Returning False
                 ' makes the caller roll back the inventory rows already changed above.
                 If Stock_Type = "Silver" Or Stock_Type = "Platinum" Then
                     Return False
                 End If
-                ' The karat comes from the Stock_Type field. That field is set above from the
-                ' inventory row's G_Stock_Type when that branch runs; CB_Stock_Type is not
-                ' consulted here.
                 If Stock_Type <> "" Then
                     If Stock_Type.Contains("K") Then
                         Dim Converted_Stock_Type As String = Stock_Type.Replace("K", "")

@@ -635,17 +635,19 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 on Production Module3 (Frm_Operations_Production): a new order opens on its page; a stone line (0.5 ct, not
-    ''' charged) is added and totalled; an 18K gold line charged to a supplier is added and deleted again, which takes the
-    ''' charge back.
-    ''' The module's look-ups hand the form no client or supplier, so the test sets them as a pick would.
+    ''' J41 on Production Module3 (Frm_Operations_Production): NEW opens the order's page, and the order is made for the
+    ''' client picked in its look-up. A stone line (0.5 ct, 100), an 18K gold line (20 fixed labour) and a service (30), each
+    ''' of the supplier picked in its own look-up, charge that supplier and are listed with its name; the gold line deleted
+    ''' takes its charge back. BACK returns to the first page, whose NEW opens the order's page again.
     ''' </summary>
     <Fact>
     Public Sub J41_production_module3_stone_line_added_and_gold_line_deleted()
         Login()
         Dim kept As String = Forms.Frm_Main.Default_Production_Module
-        Dim cid As String = NewClient(Unique("PROD3 CLIENT"), "0")
-        Dim sid As String = NewSupplier(Unique("PROD3 SUPP"))
+        Dim client As String = Unique("PROD3 CLIENT"), supplier As String = Unique("PROD3 SUPP")
+        Dim cid As String = NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Dim balance As Func(Of Decimal) = Function() CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid))
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Forms.Frm_Main.Default_Production_Module = "Module3"
             Try
@@ -657,29 +659,102 @@ Public Class OrdersTests
             Dim pr As Frm_Operations_Production = Forms.Frm_Operations_Production
             Click(pr.B_New)
             Assert.True(pr.TP_Details.Visible)
-            pr.C_ID = cid
+            Click(pr.BP_Load_Client)
+            PickInLookUp(client)
             pr.T_Description.Text = Unique("BROOCH")
             Click(pr.B_Create_Order)
+            Assert.Equal(pr.T_PO_Number.Text, CStr(Scalar("select PO_Number from Production where C_ID=@p0", cid)))
+            Click(pr.BP_Search1)
+            PickInLookUp(supplier)
             pr.T_Carat.Text = "0.5"
             pr.T_Purchase_Price_Carat.Text = "200"
             pr.T_Total_Cost.Text = "100"
-            pr.CB_S_Add_Cost.Checked = False
+            pr.CB_S_Add_Cost.Checked = True
             NoErrors(Sub() Click(pr.B_Add))
+            Assert.Equal(100D, balance())
             Assert.Equal("0.5", Scalar("select Carat from Production_Stone_Details where PO_Number=@p0", pr.PO_ID).ToString)
             Assert.Equal(0.5D, CDec(pr.T_TOTAL_CARATS.Text))
-            pr.S_ID = sid
+            Assert.Equal(supplier, pr.DG_Stones.Rows(0).Cells("Name").Value.ToString)
+            Click(pr.BP_loup)
+            PickInLookUp(supplier)
             Choose(pr.CB_Stock_Type, "18K")
             pr.T_Weight_Gold.Text = "10"
             pr.T_Labor_FIXED.Text = "20"
             pr.CB_G_Add_Cost.Checked = True
             NoErrors(Sub() Click(pr.B_ADD_GOLD))
-            Assert.Equal(20D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            Assert.Equal(120D, balance())
+            Assert.Equal(supplier, pr.DG_Gold.Rows(0).Cells("Name").Value.ToString)
             pr.DG_Gold.Rows(0).Selected = True
             NoErrors(Sub() Raise(pr, "DG_Gold_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
-            Assert.Equal(0D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            Assert.Equal(100D, balance())
             Assert.Equal("1", Scalar("select Delete_Flag from Production_Service_Details where PO_Number=@p0", pr.PO_ID).ToString.Trim)
+            Click(pr.BP_Search2)
+            PickInLookUp(supplier)
+            pr.T_Service_Cost.Text = "30"
+            pr.CB_O_Add_Cost.Checked = True
+            NoErrors(Sub() Click(pr.B_Add_Service))
+            Assert.Equal(130D, balance())
+            Assert.Equal(supplier, pr.DG_Services.Rows(0).Cells("Name").Value.ToString)
             Assert.DoesNotContain("Operation Failed.", d.Shown)
+            Click(pr.B_Back)
+            Assert.Same(pr.TP_Summary, pr.TC_Production.SelectedTab)
+            Assert.True(pr.TP_Summary.Visible)
+            Assert.False(pr.TC_Production.TabPages.Contains(pr.TP_Details))
+            Click(pr.B_New)
+            Assert.True(pr.TP_Details.Visible)
             pr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J41 on Production Module2 (Frm_Operations_Production_Module2), Prod Module2 Convert 995 on: a manufacturer found
+    ''' by name takes 10 g of 18K casting in and gives 1 g of 22K casting out, both by description (no barcode) with the
+    ''' EMPLOYEE picked. Each is listed on the form and in the supplier statement converted by the TYPE picked (7.54 and
+    ''' 0.92 g, balance -6.62), and Reports > Production Module2 finds both by that employee.
+    ''' </summary>
+    <Fact>
+    Public Sub Production_module2_in_and_out_book_the_employee_and_the_picked_karat()
+        Login()
+        Dim supplier As String = Unique("MOD2 SUPP"), item As String = Unique("MOD2 CASTING"), employee As String = Unique("MOD2 EMP")
+        Dim sid As String = NewSupplier(supplier)
+        Table("update Suppliers set Manufacturer='1' where ID=@p0; insert into Setup_Prod_Description (Description, Barcode, Gems_Inventory, Finished_Goods, Out_As_Piece) values (@p1, '', '0', '0', '0'); insert into Setup_Employee (Employee, Delete_Flag) values (@p2, '0')", sid, item, employee)
+        Dim kept As String() = {Forms.Frm_Main.Default_Production_Module, Forms.Frm_Main.Prod_Module2_Convert_995}
+        Using d As New Dialogs
+            Forms.Frm_Main.Default_Production_Module = "Module2"
+            Forms.Frm_Main.Prod_Module2_Convert_995 = "1"
+            Try
+                Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+                Dialogs.Pump()
+                Dim m2 As Frm_Operations_Production_Module2 = Forms.Frm_Operations_Production_Module2
+                m2.T_Employee_Filter.Text = supplier
+                m2.DG_Employees.Rows(0).Selected = True
+                NoErrors(Sub() Raise(m2, "DG_Employees_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+                Choose(m2.CB_Employee, employee)
+                For Each move As Button In {m2.B_IN, m2.B_OUT}
+                    m2.CB_Description.Text = item
+                    Choose(m2.CB_Stock_Type, If(move Is m2.B_IN, "18K", "22K"))
+                    m2.T_Weight.Text = If(move Is m2.B_IN, "10", "1")
+                    NoErrors(Sub() Click(move))
+                Next
+                Assert.Equal(2, m2.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                Assert.Equal({"10.00", "1.00"}, {m2.T_Total_In.Text, m2.T_Total_Out.Text})
+                Dim statement As DataTable = Table("select Reference, Debit_Grams, Credit_Grams from Supplier_Statement where S_ID=@p0 order by ID", sid)
+                Assert.Equal({"PRODUCTION IN", "PRODUCTION OUT"}, statement.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+                Assert.Equal({7.54D, 0.92D}, {Math.Round(CDec(statement.Rows(0)(1)), 2), Math.Round(CDec(statement.Rows(1)(2)), 2)})
+                Assert.Equal(-6.62D, Math.Round(CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", sid)), 2))
+                m2.Close()
+                Raise(Forms.Frm_Main, "ProductionReportToolStripMenuItem_Click")
+                Dialogs.Pump()
+                Dim report As Frm_Reports_Production_Module2 = Forms.Frm_Reports_Production_Module2
+                Choose(report.CB_Employee, employee)
+                NoErrors(Sub() Click(report.Button1))
+                Assert.Equal({supplier, supplier}, report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Name").Value.ToString))
+                report.Close()
+            Finally
+                Forms.Frm_Main.Default_Production_Module = kept(0)
+                Forms.Frm_Main.Prod_Module2_Convert_995 = kept(1)
+            End Try
+            Assert.Empty(d.Shown)
         End Using
     End Sub
 
