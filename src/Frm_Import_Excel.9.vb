@@ -34,11 +34,10 @@ Partial Public Class Frm_Import_Excel
     End Sub
 
     ''' <summary>
-    ''' Runs the Rappaport check for the row and points Shape_Directory at the picture of its cut in
+    ''' Points Shape_Directory at the picture of the row's cut in
     ''' the Gem_Shapes folder (Other.png for a cut with no picture).
     ''' </summary>
     Sub Shape_Trigger()
-        Retrieve_Rappaport_Price()
         Dim Shape As String
         Select Case Cut
             Case "Round", "Round Brilliant" : Shape = "Round"

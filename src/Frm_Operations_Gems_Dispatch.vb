@@ -19,6 +19,13 @@ Public Class Frm_Operations_Gems_Dispatch
     ''' Grams computed by Trigger_Changes and read afterwards by the production insert.
     ''' </summary>
     Dim Converted_Amount As String
+    ''' <summary>
+    ''' What Send_Item / Return_Item moved (stones, carats, barcode typed), kept for the employee
+    ''' paths' production row: they clear those boxes, and Trigger_Changes the carat, before it.
+    ''' </summary>
+    Dim Moved_Qty As String
+    Dim Moved_Carat As String
+    Dim Moved_Reference As String
     Dim Barcode As String
     Dim CertificateFlag As String
     Dim Stone_Size As String
@@ -135,6 +142,9 @@ Public Class Frm_Operations_Gems_Dispatch
         con.Close()
         ' The carat field is not cleared here. The employee return path reads it afterwards in
         ' Trigger_Changes, and B_Deduct_Qty_Click clears it itself.
+        Moved_Qty = T_Qty.Text
+        Moved_Carat = T_Modified_Carat_Weight.Text
+        Moved_Reference = T_BARCODE.Text
         T_BARCODE.Clear()
         T_Qty.Clear()
         T_BARCODE.Focus()
@@ -224,6 +234,9 @@ Public Class Frm_Operations_Gems_Dispatch
         cmd.ExecuteNonQuery()
         con.Close()
         ' As in Return_Item, the carat field stays filled for Trigger_Changes.
+        Moved_Qty = T_Qty.Text
+        Moved_Carat = T_Modified_Carat_Weight.Text
+        Moved_Reference = T_BARCODE.Text
         T_BARCODE.Clear()
         T_Qty.Clear()
         T_BARCODE.Focus()
@@ -372,9 +385,9 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
             ' Converted_Amount is the gram figure Trigger_Changes just computed, so this insert
             ' has to stay after that call. Returns go in Out; sends go in In.
             cmd.Parameters.Add("@Out", SqlDbType.NVarChar).Value = Converted_Amount
-            cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = T_Qty.Text
-            cmd.Parameters.Add("@Carat", SqlDbType.NVarChar).Value = T_Modified_Carat_Weight.Text
-            cmd.Parameters.Add("@Reference_Number", SqlDbType.NVarChar).Value = T_BARCODE.Text
+            cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = Moved_Qty
+            cmd.Parameters.Add("@Carat", SqlDbType.NVarChar).Value = Moved_Carat
+            cmd.Parameters.Add("@Reference_Number", SqlDbType.NVarChar).Value = Moved_Reference
             cmd.Parameters.Add("@Notes", SqlDbType.NVarChar).Value = T_NOTES.Text
             cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = Barcode
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
@@ -477,9 +490,9 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
             cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(entry_date)
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = Description
             cmd.Parameters.Add("@In", SqlDbType.NVarChar).Value = Converted_Amount
-            cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = T_Qty.Text
-            cmd.Parameters.Add("@Carat", SqlDbType.NVarChar).Value = T_Modified_Carat_Weight.Text
-            cmd.Parameters.Add("@Reference_Number", SqlDbType.NVarChar).Value = T_BARCODE.Text
+            cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = Moved_Qty
+            cmd.Parameters.Add("@Carat", SqlDbType.NVarChar).Value = Moved_Carat
+            cmd.Parameters.Add("@Reference_Number", SqlDbType.NVarChar).Value = Moved_Reference
             cmd.Parameters.Add("@Notes", SqlDbType.NVarChar).Value = T_NOTES.Text
             cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = Barcode
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper

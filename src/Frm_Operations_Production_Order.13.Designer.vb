@@ -310,7 +310,7 @@ Partial Class Frm_Operations_Production_Order
         Me.CB_Product_Detail_Type.Location = New System.Drawing.Point(326, 10)
         Me.CB_Product_Detail_Type.Size = New System.Drawing.Size(150, 24)
         Me.CB_Product_Detail_Type.Name = "CB_Product_Detail_Type"
-        Me.CB_Product_Detail_Type.Items.AddRange(New Object() {"Gold/Silver", "White Diamond", "Black Diamond", "Colored Stone", "Labor", "Settings", "Polish", "Packaging", "Other"})
+        Me.CB_Product_Detail_Type.Items.AddRange(New Object() {"Gold/Silver/Platinum", "White Diamond", "Black Diamond", "Colored Stone", "Labor", "Settings", "Polish", "Packaging", "Other"})
         '
         'Label4
         '

@@ -48,7 +48,7 @@ Public Class Frm_Popup_Search_By_Stone
 
 
         If CB_ALL_DATES.Checked = False Then
-            sql += "  And entry_date between @From_Date and @To_Date "
+            sql += "  And I.entry_date between @From_Date and @To_Date "
             ' .Date drops the picker's time of day, so the range starts at midnight of the From
             ' day.
             cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)

@@ -1428,7 +1428,7 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
         If DT.Rows.Count = 0 Then
 
 
-            sql = "Select Barcode,Stock_ID from   Shopify_Additional_Variants,Warehouse
+            sql = "Select Barcode,Stock_ID,(select Warehouse from Inventory where ID=Stock_ID) as Warehouse from   Shopify_Additional_Variants
                     where Product_id=@Product_id 
                         and Variant_id=@Variant_ID 
                     and delete_Flag='0'

@@ -90,9 +90,13 @@ Public Class OrdersTests
         Return po
     End Function
 
-    ''' <summary>Adds an 18K gold line of the supplier picked in the look-up, of this weight and labour (a gram, fixed), on the order's line form.</summary>
+    ''' <summary>
+    ''' Adds an 18K gold line of the supplier picked in the look-up, of this weight and labour (a gram, fixed), on the order's
+    ''' line form, the gold type picked from the type list (it offered "Gold/Silver", which Add took to the Others form).
+    ''' </summary>
     Private Shared Sub AddGoldLine(po As Frm_Operations_Production_Order, supplier As String, weight As String, perGram As String, fixedLabour As String)
-        Choose(po.CB_Product_Detail_Type, "Gold")
+        Choose(po.CB_Product_Detail_Type, "Gold/Silver/Platinum")
+        Assert.Equal("Gold/Silver/Platinum", po.CB_Product_Detail_Type.SelectedItem)
         Click(po.B_Add)
         Dim gold As Frm_Operations_Production_Gold = Forms.Frm_Operations_Production_Gold
         Click(gold.BP_Load_Supplier_Gold)

@@ -102,6 +102,47 @@ Public Class ShopTests
         End Using
     End Sub
     ''' <summary>
+    ''' J36: an order for a second variant of an item's product, made the item's by Diamonds Maintenance's ADD MULTIPLE
+    ''' VARIANTS, is imported as a sale of that item at the variant's price (the variants' look-up gave no warehouse, which
+    ''' the import reads: it threw and sold nothing).
+    ''' </summary>
+    <Fact>
+    Public Sub J36_order_of_an_additional_variant_is_sold_as_its_item()
+        UseShop()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim itemId As String = Scalar("select ID from Inventory where Barcode=@p0", barcode).ToString
+            Dim variants As JToken = Call_Shop("POST", "products.json", New JObject From {{"product", New JObject From {{"title", "Ring " & barcode}, {"variants", New JArray(
+                New JObject From {{"title", "Size 7"}, {"sku", barcode}, {"price", "150.00"}}, New JObject From {{"title", "Size 8"}, {"price", "160.00"}})}}}})("product")("variants")
+            Scalar("update Inventory set Shopify_Product_ID=@p0, Shopify_Variant_ID=@p1 where ID=@p2", variants(0)("product_id").ToString, variants(0)("id").ToString, itemId)
+            Dim more As Frm_Shopify_Multiple_Variants = Forms.Frm_Shopify_Multiple_Variants
+            more.Stock_ID = itemId ' as Diamonds Maintenance's ADD MULTIPLE VARIANTS fills it for the item
+            more.Barcode = barcode
+            more.T_PRODUCT_ID.Text = variants(0)("product_id").ToString
+            more.Show()
+            Dialogs.Pump()
+            more.T_Variant_ID.Text = variants(1)("id").ToString
+            more.B_Add.PerformClick()
+            more.Close()
+            Dim order As JObject = Call_Shop("POST", "orders.json", New JObject From {{"order", New JObject From {
+                {"line_items", New JArray(New JObject From {{"variant_id", variants(1)("id")}, {"quantity", 1}})},
+                {"customer", New JObject From {{"first_name", "Size"}, {"last_name", "Eight"}, {"email", Unique("eight").Replace(" ", "") & "@example.com"}}}}}})("order")
+            Dim fetch As Frm_Shopfiy_Fetch_Orders = Forms.Frm_Shopfiy_Fetch_Orders
+            fetch.Show()
+            Dialogs.Pump()
+            fetch.B_Push.PerformClick()
+            Dialogs.Pump()
+            Pick(fetch, order("id").ToString)
+            d.Shown.Clear()
+            NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
+            Assert.Contains("Import Completed!", d.Shown)
+            Dim sale As Object = Scalar("select O_ID from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString)
+            Assert.Equal(160D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale, barcode)))
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where ID=@p0", itemId)))
+            fetch.Close()
+        End Using
+    End Sub
+    ''' <summary>
     ''' J36 on WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
     ''' line (through the product's variations) and imported as a closed sale of that item, named by its order id; the sales
     ''' viewer shows it with its line.
