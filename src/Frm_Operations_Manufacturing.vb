@@ -408,7 +408,7 @@ Public Class Frm_Operations_Manufacturing
     End Sub
 
     Sub Load_Pending_Products()
-
+        DG_Products.Visible = True
     End Sub
 
     ''' <summary>

@@ -784,7 +784,7 @@ Friend Module TSql
     End Function
 
     ' Select lists: "alias = expr" -> "expr AS alias"; for the statement's result, unnamed expressions get a
-    ' placeholder name (sent as an empty name) and a type hint from their outer function.
+    ' placeholder name (sent as an empty name) and a type hint from their outer function or their arithmetic.
     Private Sub RewriteSelectLists(t As List(Of Tok), p As Plan, cat As Catalog, isQuery As Boolean)
         Dim topDone = Not isQuery
         Dim depth = 0
@@ -863,6 +863,8 @@ Friend Module TSql
             Return "numeric_38_" & (t(a).Text.Length - t(a).Text.IndexOf("."c) - 1)
         End If
         If b - a = 1 AndAlso t(a).Kind = TK.Str Then Return "nvarchar_max"
+        Dim prec, scale As Integer, isDec As Boolean
+        If SplitAt(t, a, b) >= 0 OrElse t(a).IsOp("-") Then Return If(DecOf(t, a, b, cat, prec, scale, isDec) AndAlso isDec, "numeric_" & prec & "_" & scale, Nothing)
         If b - a < 3 OrElse Not IsFuncName(t(a)) OrElse Not t(a + 1).IsOp("(") OrElse CloseOf(t, a + 1) <> b - 1 Then Return Nothing
         Select Case t(a).Text.ToUpperInvariant()
             Case "COUNT", "LEN", "DATEDIFF", "CHARINDEX", "DATALENGTH", "YEAR", "MONTH", "DAY", "DATEPART", "ISNUMERIC",
@@ -888,6 +890,70 @@ Friend Module TSql
                 Next
         End Select
         Return Nothing
+    End Function
+
+    ' Where an expression of + - * / splits: its last + or - outside brackets, else its last * or /; -1 if none.
+    Private Function SplitAt(t As List(Of Tok), a As Integer, b As Integer) As Integer
+        Dim split = -1, d = 0
+        For k = a To b - 1
+            If t(k).IsOp("(") Then d += 1
+            If t(k).IsOp(")") Then d -= 1
+            If d <> 0 OrElse k = a OrElse Not EndsOperand(t(k - 1)) Then Continue For
+            If t(k).IsOp("+") OrElse t(k).IsOp("-") OrElse ((t(k).IsOp("*") OrElse t(k).IsOp("/")) AndAlso
+                (split < 0 OrElse t(split).IsOp("*") OrElse t(split).IsOp("/"))) Then split = k
+        Next
+        Return split
+    End Function
+
+    ' Precision p and scale s of an expression of numbers as SQL Server types it: + and - keep the larger scale, *
+    ' adds the scales, / takes max(6, s1 + p2 + 1); over 38 digits the scale gives way (not below 6) to the integer
+    ' digits. Integers count as decimal(10,0) (bigint 19); dec: a decimal takes part (integers alone stay integer).
+    ' False where a part is no number: text, float, a parameter, CASE, a sub-query.
+    Private Function DecOf(t As List(Of Tok), a As Integer, b As Integer, cat As Catalog, ByRef p As Integer, ByRef s As Integer, ByRef dec As Boolean) As Boolean
+        If b <= a Then Return False
+        Dim k = SplitAt(t, a, b)
+        If k < 0 Then
+            If t(a).IsOp("(") AndAlso CloseOf(t, a) = b - 1 Then Return DecOf(t, a + 1, b - 1, cat, p, s, dec)
+            If t(a).IsOp("-") OrElse t(a).IsOp("+") Then Return DecOf(t, a + 1, b, cat, p, s, dec)
+            Dim decl As String
+            If b - a = 1 AndAlso t(a).Kind = TK.Num Then
+                ' a number is an int, or a numeric of the digits written (10.00: numeric(4,2))
+                Dim n = t(a).Text, dot = n.IndexOf("."c)
+                If n.IndexOfAny({"e"c, "E"c}) >= 0 Then Return False
+                If dot < 0 AndAlso n.Length < 10 Then p = 10 : s = 0 : dec = False : Return True
+                s = If(dot < 0, 0, n.Length - dot - 1)
+                p = Math.Max(1, If(dot < 0, n, n.Substring(0, dot)).TrimStart("0"c).Length + s)
+                dec = True : Return True
+            ElseIf b - a = 1 AndAlso t(a).IsName Then
+                decl = cat.AnyColumnDecl(t(a).Text)
+            ElseIf b - a = 3 AndAlso t(a).IsName AndAlso t(a + 1).IsOp(".") AndAlso t(b - 1).IsName Then
+                decl = cat.AnyColumnDecl(t(b - 1).Text)
+            Else
+                decl = HintOf(t, a, b, cat)
+            End If
+            If decl Is Nothing Then Return False
+            Select Case KindOf(decl, s)
+                Case ColType.Dec
+                    If Not Integer.TryParse(decl.Split("_"c)(1), p) Then p = 19
+                    If t(a).IsW("SUM") Then p = 38
+                    dec = True
+                Case ColType.Int4 : p = 10 : dec = False
+                Case ColType.Int8 : p = 19 : dec = False
+                Case Else : Return False
+            End Select
+            Return True
+        End If
+        Dim p2, s2 As Integer, dec2 As Boolean
+        If Not DecOf(t, a, k, cat, p, s, dec) OrElse Not DecOf(t, k + 1, b, cat, p2, s2, dec2) Then Return False
+        If Not dec AndAlso Not dec2 Then p = Math.Max(p, p2) : Return True
+        Select Case t(k).Text
+            Case "*" : p += p2 + 1 : s += s2
+            Case "/" : Dim q = Math.Max(6, s + p2 + 1) : p += s2 - s + q : s = q
+            Case Else : Dim q = Math.Max(s, s2) : p = Math.Max(p - s, p2 - s2) + q + 1 : s = q
+        End Select
+        If p > 38 Then s = Math.Min(s, Math.Max(38 - p + s, 6)) : p = 38
+        dec = True
+        Return True
     End Function
 
     Private Sub RewriteCompoundAssign(t As List(Of Tok))

@@ -720,8 +720,9 @@ Public Class OrdersTests
     ''' <summary>
     ''' J42: a gold item is added in Manufacturing Setup (gold ticked, so no carats). Operations > Manufacturing Orders:
     ''' a new order is started (its page shows); the item is given to a worker on the giving form (line added, slip saved
-    ''' and shown); the order, found again by Search, opens on its page and lists the giving under the worker. Employee
-    ''' Work Logging saves an employee's weighed work with its picture and lists it for today.
+    ''' and shown); BACK shows the list again, where the order, found again by Search, opens on its page and lists the
+    ''' giving under the worker. Employee Work Logging saves an employee's weighed work with its picture and lists it for
+    ''' today.
     ''' </summary>
     <Fact>
     Public Sub J42_manufacturing_order_giving_and_work_logging()
@@ -763,6 +764,8 @@ Public Class OrdersTests
             Click(giving.B_Save_Print)
             Dim slip As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Manufacturing_Giving_Slip")
             slip.Close()
+            Click(mo.Button1)
+            Assert.True(mo.DG_Products.Visible)
             Click(mo.B_Search)
             Dim row As DataGridViewRow = mo.DG_Products.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Description").Value.ToString = description)
             row.Selected = True
