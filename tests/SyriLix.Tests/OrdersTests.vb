@@ -712,9 +712,10 @@ Public Class OrdersTests
 
     ''' <summary>
     ''' J41 on Production Module2 (Frm_Operations_Production_Module2), Prod Module2 Convert 995 on: a manufacturer found
-    ''' by name takes 10 g of 18K casting in and gives 1 g of 22K casting out, both by description (no barcode) with the
-    ''' EMPLOYEE picked. Each is listed on the form and in the supplier statement converted by the TYPE picked (7.54 and
-    ''' 0.92 g, balance -6.62), and Reports > Production Module2 finds both by that employee.
+    ''' by name takes 10.00 g of 18K casting in and gives 9.80 g of 22K casting out, both by description (no barcode) with
+    ''' the EMPLOYEE picked. Each is listed on the form (DIFF 0.20, an exact decimal as on SQL Server) and in the supplier
+    ''' statement converted by the TYPE picked (7.54 and 9.03 g, balance 1.49), and Reports > Production Module2 finds
+    ''' both by that employee, its DIFF and LOAD GROUPING's Total Diff 0.20.
     ''' </summary>
     <Fact>
     Public Sub Production_module2_in_and_out_book_the_employee_and_the_picked_karat()
@@ -737,15 +738,15 @@ Public Class OrdersTests
                 For Each move As Button In {m2.B_IN, m2.B_OUT}
                     m2.CB_Description.Text = item
                     Choose(m2.CB_Stock_Type, If(move Is m2.B_IN, "18K", "22K"))
-                    m2.T_Weight.Text = If(move Is m2.B_IN, "10", "1")
+                    m2.T_Weight.Text = If(move Is m2.B_IN, "10.00", "9.80")
                     NoErrors(Sub() Click(move))
                 Next
                 Assert.Equal(2, m2.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-                Assert.Equal({"10.00", "1.00"}, {m2.T_Total_In.Text, m2.T_Total_Out.Text})
+                Assert.Equal({"10.00", "9.80", "0.20"}, {m2.T_Total_In.Text, m2.T_Total_Out.Text, m2.T_Total_Diff.Text})
                 Dim statement As DataTable = Table("select Reference, Debit_Grams, Credit_Grams from Supplier_Statement where S_ID=@p0 order by ID", sid)
                 Assert.Equal({"PRODUCTION IN", "PRODUCTION OUT"}, statement.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
-                Assert.Equal({7.54D, 0.92D}, {Math.Round(CDec(statement.Rows(0)(1)), 2), Math.Round(CDec(statement.Rows(1)(2)), 2)})
-                Assert.Equal(-6.62D, Math.Round(CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", sid)), 2))
+                Assert.Equal({7.54D, 9.03D}, {Math.Round(CDec(statement.Rows(0)(1)), 2), Math.Round(CDec(statement.Rows(1)(2)), 2)})
+                Assert.Equal(1.49D, Math.Round(CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", sid)), 2))
                 m2.Close()
                 Raise(Forms.Frm_Main, "ProductionReportToolStripMenuItem_Click")
                 Dialogs.Pump()
@@ -753,6 +754,9 @@ Public Class OrdersTests
                 Choose(report.CB_Employee, employee)
                 NoErrors(Sub() Click(report.Button1))
                 Assert.Equal({supplier, supplier}, report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Name").Value.ToString))
+                Assert.Equal("0.20", report.T_Total_Diff.Text)
+                Click(report.Button3)
+                Assert.Equal("0.20", report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow).Cells("Total Diff").FormattedValue.ToString)
                 report.Close()
             Finally
                 Forms.Frm_Main.Default_Production_Module = kept(0)

@@ -847,49 +847,4 @@ Public Class ReportsTests
             form.Hide()
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Issue 36: Production Module2 takes 10.00 g of an item in from a manufacturer and 9.80 g out; its DIFF box, and
-    ''' Reports > Production Module2's totals and LOAD GROUPING's Total Diff, read 0.20 as SQL Server's exact decimal
-    ''' Sum([In])-Sum(Out) gives (the stand-in's sum of floats read 0.199999999999999).
-    ''' </summary>
-    <Fact>
-    Public Sub Production_module2_diff_is_exact()
-        Login()
-        Dim supplier As String = Unique("MOD2 SUPP"), item As String = Unique("MOD2 GOLD")
-        Table("update Suppliers set Manufacturer='1' where ID=@p0", NewSupplier(supplier))
-        Table("insert into Setup_Prod_Description (Description, Barcode, Gems_Inventory, Finished_Goods, Out_As_Piece) values (@p0, '', '0', '0', '0')", item)
-        Dim kept As String = Forms.Frm_Main.Default_Production_Module
-        Using d As New Dialogs
-            Forms.Frm_Main.Default_Production_Module = "Module2"
-            Try
-                Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
-                Dialogs.Pump()
-                Dim m2 As Frm_Operations_Production_Module2 = Forms.Frm_Operations_Production_Module2
-                m2.T_Employee_Filter.Text = supplier
-                m2.DG_Employees.Rows(0).Selected = True
-                Raise(m2, "DG_Employees_CellContentClick", New DataGridViewCellEventArgs(0, 0))
-                For Each move As Button In {m2.B_IN, m2.B_OUT}
-                    m2.CB_Description.Text = item
-                    Choose(m2.CB_Stock_Type, "18K")
-                    m2.T_Weight.Text = If(move Is m2.B_IN, "10.00", "9.80")
-                    NoErrors(Sub() Click(move))
-                Next
-                Assert.Equal({"10.00", "9.80", "0.20"}, {m2.T_Total_In.Text, m2.T_Total_Out.Text, m2.T_Total_Diff.Text})
-                m2.Close()
-                Raise(Forms.Frm_Main, "ProductionReportToolStripMenuItem_Click")
-                Dialogs.Pump()
-            Finally
-                Forms.Frm_Main.Default_Production_Module = kept
-            End Try
-            Dim report As Frm_Reports_Production_Module2 = Forms.Frm_Reports_Production_Module2
-            report.T_NAME.Text = supplier
-            Click(report.Button1)
-            Assert.Equal("0.20", report.T_Total_Diff.Text)
-            Click(report.Button3)
-            Assert.Equal("0.20", Rows(report.DG_Employee_Details).Single().Cells("Total Diff").FormattedValue.ToString)
-            report.Close()
-            Assert.Empty(d.Shown)
-        End Using
-    End Sub
 End Class
