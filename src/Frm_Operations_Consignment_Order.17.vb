@@ -546,6 +546,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
         '*********************Z_Inovice_Details End**********************
         If CB_Print_A4.Checked = True Or CB_Invoice_Template2.Checked = True Or CB_Invoice_Template3.Checked = True Then
 
+            If CB_Split_Charges.Checked = True Then Frm_Print_Consignment_Dynamic.Split_Flag = "1" Else Frm_Print_Consignment_Dynamic.Split_Flag = "0"
             ' Both settings open the same dynamic consignment layout.
             If Frm_Main.Dynamic_Print_Layouts.Trim = "1" Then
                 Frm_Print_Consignment_Dynamic.Email = Email

@@ -83,6 +83,7 @@ Public Class Frm_Operations_Transfer_Gems_Between_Branches
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Frm_Print_Transfer_Branch.TO_ID = TO_ID
+        Frm_Print_Transfer_Branch.Gems_Flag = "1"
         Frm_Print_Transfer_Branch.Show()
 
         Me.Close()

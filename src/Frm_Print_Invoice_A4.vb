@@ -1248,6 +1248,12 @@ Public Class Frm_Print_Invoice_A4
             CrystalReportViewer1.RefreshReport()
             rptSTest2.Close()
             rptSTest2.Dispose()
+        Else
+            CrystalReportViewer1.ReportSource = objXrpFilter
+            CrystalReportViewer1.Refresh()
+            CrystalReportViewer1.RefreshReport()
+            rptSTest2.Close()
+            rptSTest2.Dispose()
         End If
 
     End Sub

@@ -46,6 +46,10 @@ Public Class Frm_Print_Sales_Dynamic
         CrystalReportViewer1.ReportSource = objXrpFilter
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
+        ' As Frm_Print_Sales_Details: the e-mailed report is mailed once it is bound.
+        If Send_Email_Flag = "True" Then
+            Send_Email()
+        End If
     End Sub
 
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click

@@ -9,7 +9,8 @@ Imports SyriLix.Frm_Reports_Transfer_Logs
 Imports SyriLix.Cls_Other_Functions
 
 ''' <summary>
-''' Shows branch transfers for one destination, or every transfer when TO_ID is "ALL".
+''' Shows branch transfers for one destination, or every transfer when TO_ID is "ALL". With Gems_Flag
+''' "1" it shows the gems transfer of that TO_ID.
 ''' </summary>
 Public Class Frm_Print_Transfer_Branch
 
@@ -22,7 +23,7 @@ Public Class Frm_Print_Transfer_Branch
     Dim objDataView As DataView
     Dim objXrpFilter As New CR_Transfer_Between_Branches 'Report Name
     Dim con As SqlConnection 'Connection Name
-    Public receiver, TL_ID, TO_ID As String
+    Public receiver, TL_ID, TO_ID, Gems_Flag As String
     Private Sub Frm_Print_Transfer_Branch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
@@ -45,6 +46,10 @@ Public Class Frm_Print_Transfer_Branch
         ' are added for it.
         If TO_ID = "ALL" Then
             daSA.SelectCommand.CommandText = Frm_Reports_Transfer_Logs.SQLREPORT
+        ElseIf Gems_Flag = "1" Then
+            ' A gems transfer's lines are in Transfer_Branch_Log_Gems, under its own TO_ID.
+            daSA.SelectCommand.CommandText = "select * from Transfer_Branch_Log_Gems ,Display where TO_ID =@TO_ID "
+            daSA.SelectCommand.Parameters.AddWithValue("@TO_ID", If(TO_ID, String.Empty))
         Else
             ' Display has no join condition, so each log row is paired with every Display row.
             daSA.SelectCommand.CommandText = "select *

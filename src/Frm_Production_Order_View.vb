@@ -452,8 +452,8 @@ Public Class Frm_Production_Order_View
         End If
 
         ' Labor per row is Labor_Cost_Gram*Weight + Labor_Cost_Fixed: 5 g at 10 a gram plus 20
-        ' fixed gives 70. Only rows typed 'Gold/Silver' are counted here.
-        sql = "Select sum(Weight_After18K),Sum(Weight_After_Silver), Sum(Labor_Cost_Gram*Weight+Labor_Cost_Fixed),Sum(Labor_Selling_Gram*Weight+Labor_Selling_Fixed)   From Production_Details where PO_ID=@PO_ID and delete_Flag ='0' and type= 'Gold/Silver' "
+        ' fixed gives 70. The rows are the gold types the gold lines query lists.
+        sql = "Select sum(Weight_After18K),Sum(Weight_After_Silver), Sum(Labor_Cost_Gram*Weight+Labor_Cost_Fixed),Sum(Labor_Selling_Gram*Weight+Labor_Selling_Fixed)   From Production_Details where PO_ID=@PO_ID and delete_Flag ='0' and ( type= 'Gold/Silver/Platinum' or type= 'Gold/Silver' or Type='Gold' or Type='Silver' or Type='Platinum') "
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@PO_ID", T_PO_Number.Text)

@@ -364,7 +364,9 @@ Partial Public Class Frm_Reports_Sales
             ' e-mailed report.
             CB_Warehouse.Text = ""
             B_Sales_Click(Nothing, Nothing)
+            Send_Email_Flag = "True"
             B_Print_Click(Nothing, Nothing)
+            Send_Email_Flag = ""
 
         End If
         ' With date-range access off, the pickers stay at whatever values they already hold.

@@ -410,6 +410,7 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
 
         If Receiver = "Sales Details" Then
             If Frm_Main.Dynamic_Print_Layouts.Trim = "1" Then
+                If Send_Email_Flag = "True" Then Frm_Print_Sales_Dynamic.Send_Email_Flag = "True"
                 Frm_Print_Sales_Dynamic.Show()
             Else
                 If CB_With_Images.Checked = True Then
@@ -419,7 +420,7 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
                         Frm_Print_Sales_Details.receiver = "Images No Revenue"
                     End If
                 End If
-                If Receiver = "Email Report" Then
+                If Send_Email_Flag = "True" Then
                     Frm_Print_Sales_Details.Send_Email_Flag = "True"
                 End If
                 ' This is checked last, so the cost layout overrides either image layout.

@@ -42,6 +42,10 @@ Partial Public Class Frm_Reports_Sales
     Dim To_Value As String
 
     Dim Export As String
+    ''' <summary>
+    ''' "True" only while Load prints the e-mailed report: the print it opens mails it.
+    ''' </summary>
+    Dim Send_Email_Flag As String
 
     ''' <summary>
     ''' This DataTable belongs to the form instance, and its rows persist between method calls until

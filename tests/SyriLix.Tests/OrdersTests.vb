@@ -540,6 +540,7 @@ Public Class OrdersTests
     ''' <summary>
     ''' J41 to stock: an order saved without a picture, pictures kept as files (Images_Location not DB), with an 18K gold
     ''' line of a supplier, saved "Finished - Stock" in a category: the stock item is made with its category and barcode.
+    ''' Opened from Reports > Production Report, its view counts the gold line in EQUIV GOLD and FINAL COST (issue 38).
     ''' </summary>
     <Fact>
     Public Sub J41_production_order_without_a_picture_finished_to_stock()
@@ -552,7 +553,7 @@ Public Class OrdersTests
         Assert.NotEqual("DB", Forms.Frm_Main.Images_Location)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, job)
-            AddGoldLine(po, supplier, "5", "", "")
+            AddGoldLine(po, supplier, "5", "2", "5")
             Choose(po.CB_Category, "PRODRING " & tag)
             Choose(po.CB_Product_Status, "Finished - Stock")
             po.CB_Warehouse.Text = "MAIN"
@@ -563,6 +564,18 @@ Public Class OrdersTests
             Assert.Equal("P" & tag & item("Ref_Number").ToString, item("Barcode").ToString)
             Assert.Equal("Finished - Stock", Scalar("select Status from Production_Order where Description=@p0", job).ToString)
             po.Close()
+            Raise(Forms.Frm_Main, "ProductionReportToolStripMenuItem_Click")
+            Dim report As Frm_Reports_Maintenance_Sepcial_Orders = Application.OpenForms.OfType(Of Frm_Reports_Maintenance_Sepcial_Orders).Single()
+            report.RB_Production_Stock.Checked = True
+            report.T_SO_Reference.Text = Scalar("select Ref_Number from Production_Order where Description=@p0", job).ToString
+            Click(report.B_Load)
+            report.DG.Rows(0).Selected = True
+            Click(report.B_View_Details)
+            Dim view As Frm_Production_Order_View = Application.OpenForms.OfType(Of Frm_Production_Order_View).Single()
+            Assert.Equal(5D, CDec(view.T_P_Equivalent_Gold_18K.Text))
+            Assert.Equal(Math.Round(15 + 5 * CDbl(Forms.Frm_Main.Gold_Buying_18K_Real), 2), CDbl(view.T_P_Total_Cost.Text))
+            view.Close()
+            report.Close()
         End Using
     End Sub
 

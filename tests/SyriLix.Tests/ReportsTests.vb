@@ -504,6 +504,7 @@ Public Class ReportsTests
             Assert.True(File.Exists("C:/Backoffice/End_Day_Summary_Report/END_DAY_" & Today.ToString("yyyyMMddHHmmss") & ".pdf"), String.Join("|", d.Shown))
             Assert.Contains(File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")), Function(l) l.Contains(vbTab & "96170999888" & vbTab) AndAlso l.Contains("Operation Day: " & CDate(day).ToString("dd-MM-yyyy")))
             Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("End of Day Report"))
+            Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("Detailed Sales Report"))
             Assert.Equal("1", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
             Assert.NotEqual(0, CInt(Scalar("select count(*) from End_Day_Summary_Status where Type='Sales'")))
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print") OrElse TypeOf x Is Frm_Dashboard OrElse TypeOf x Is Frm_Reports_Sales).ToList()
@@ -564,6 +565,31 @@ Public Class ReportsTests
             main.MI_Start_Day.PerformClick()
             Dialogs.Pump()
             Assert.Contains("Start DAY Successfully Done!", d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Issue 38 + J51: End Of Day's sales report (End_Day_Sales_Report on) with Dynamic Print Layouts off: the sales report,
+    ''' opened as End Of Day opens it, mails the plain layout's report to the report list and closes. Mono raises its Load
+    ''' before making its window, so the print's closing of it there disposes it and its Show throws (README, Under Mono).
+    ''' </summary>
+    <Fact>
+    Public Sub Issue38_end_of_day_sales_report_is_mailed_in_the_plain_layout()
+        Login()
+        Dim manager As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@shop.example"
+        Table("insert into email_library (Email, Mobile) values (@p0, '96170555444')", manager)
+        Dim main As Frm_Main = Forms.Frm_Main, layouts As String = main.Dynamic_Print_Layouts
+        Using d As New Dialogs
+            Try
+                main.Dynamic_Print_Layouts = "0"
+                Forms.Frm_Reports_Sales.Receiver = "Email Report"
+                Assert.Throws(Of ObjectDisposedException)(Sub() Forms.Frm_Reports_Sales.Show())
+            Finally
+                main.Dynamic_Print_Layouts = layouts
+                Table("delete from email_library where Email=@p0", manager)
+            End Try
+            Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("Detailed Sales Report"))
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_Sales_Details).ToList() : f.Close() : Next
         End Using
     End Sub
 

@@ -101,7 +101,11 @@ End Module
 <Collection("Program")>
 Public Class SalesTests
 
-    ''' <summary>J26 + issues 5, 7: two gold pieces sold for cash through Sales New (total their sum); the invoice print shows and exports its rows.</summary>
+    ''' <summary>
+    ''' J26 + issues 5, 7: two gold pieces sold for cash through Sales New (total their sum); the invoice print shows and exports
+    ''' its rows. With Dynamic Print Layouts off and no Invoice_Layout (the seed), PRINT A4's preview shows the default report's
+    ''' rows (issue 38: it was blank).
+    ''' </summary>
     <Fact>
     Public Sub Sales_order_cash_invoice_prints_and_exports()
         Login()
@@ -128,6 +132,16 @@ Public Class SalesTests
             Dim pdf As String = Directory.GetFiles(dir, "INV*.pdf").Single()
             Assert.Contains(client, File.ReadAllText(pdf))
             print.Close()
+            Dim third As String = Intake(d, "2"), layouts As String = Forms.Frm_Main.Dynamic_Print_Layouts
+            Forms.Frm_Main.Dynamic_Print_Layouts = "0"
+            Try
+                SellForCash(d, client, third, True)
+            Finally
+                Forms.Frm_Main.Dynamic_Print_Layouts = layouts
+            End Try
+            Dim plain As Frm_Print_Invoice_A4 = Application.OpenForms.OfType(Of Frm_Print_Invoice_A4).Single()
+            Assert.Equal(third, plain.CrystalReportViewer1.Controls.OfType(Of DataGridView).First().Rows(0).Cells("Barcode").Value.ToString)
+            plain.Close()
         End Using
     End Sub
 
@@ -291,6 +305,26 @@ Public Class SalesTests
             For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
                 f.Close()
             Next
+            ClosePrints()
+        End Using
+    End Sub
+
+    ''' <summary>J29 with the charges split: a consignment closed with PRINT A4 prints the split layout (issue 38: it printed the plain one).</summary>
+    <Fact>
+    Public Sub Consignment_with_split_charges_prints_the_split_layout()
+        Login()
+        Dim client As String = Unique("SPLIT MEMO CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim co As Frm_Operations_Consignment_Order = NewConsignment(client, Intake(d, "2"))
+            co.CB_Split_Charges.Checked = True
+            co.CB_Print_A4.Checked = True
+            NoErrors(Sub() co.B_Credit_Order.PerformClick())
+            Dim print As Frm_Print_Consignment_Dynamic = Application.OpenForms.OfType(Of Frm_Print_Consignment_Dynamic).Single()
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "t38-con-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+            Forms.Frm_Main.Invoice_Directory = dir
+            print.Export_Invoice()
+            Assert.Contains("(CR_Consignment_Split)", File.ReadAllText(Directory.GetFiles(dir, "CON*.pdf").Single()))
             ClosePrints()
         End Using
     End Sub
@@ -853,8 +887,8 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>Closes a new consignment (memo) order of the items for the client (categories without VAT, as Setup > Category saves them).</summary>
-    Private Shared Sub Consign(client As String, ParamArray barcodes As String())
+    ''' <summary>A new consignment (memo) order of the items for the client (categories without VAT, as Setup > Category saves them), not yet closed.</summary>
+    Private Shared Function NewConsignment(client As String, ParamArray barcodes As String()) As Frm_Operations_Consignment_Order
         For Each b As String In barcodes
             Scalar("update Setup_Category set VAT=0, Tax_On_Net_Profit='0' where ID=(select Ct_Id from Inventory where Barcode=@p0)", b)
         Next
@@ -863,7 +897,12 @@ Public Class SalesTests
         co.Show()
         PickInLookUp(client)
         AddItems(co.T_S_Barcode, co.B_Search, co.DG_Main, Sub() co.DG_Main_CellContentClick(Nothing, Nothing), barcodes)
-        co.B_Credit_Order.PerformClick()
+        Return co
+    End Function
+
+    ''' <summary>Closes a new consignment (memo) order of the items for the client.</summary>
+    Private Shared Sub Consign(client As String, ParamArray barcodes As String())
+        NewConsignment(client, barcodes).B_Credit_Order.PerformClick()
         ClosePrints()
     End Sub
 
