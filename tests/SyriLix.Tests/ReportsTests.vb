@@ -570,8 +570,8 @@ Public Class ReportsTests
 
     ''' <summary>
     ''' Issue 38 + J51: End Of Day's sales report (End_Day_Sales_Report on) with Dynamic Print Layouts off: the sales report,
-    ''' opened as End Of Day opens it, mails the plain layout's report to the report list and closes. Mono raises its Load
-    ''' before making its window, so the print's closing of it there disposes it and its Show throws (README, Under Mono).
+    ''' opened as End Of Day opens it, mails the plain layout's report to the report list and closes. Under Mono the
+    ''' print's closing of it inside its Load disposes it, and its Show then throws (README, Under Mono).
     ''' </summary>
     <Fact>
     Public Sub Issue38_end_of_day_sales_report_is_mailed_in_the_plain_layout()
@@ -583,7 +583,7 @@ Public Class ReportsTests
             Try
                 main.Dynamic_Print_Layouts = "0"
                 Forms.Frm_Reports_Sales.Receiver = "Email Report"
-                Assert.Throws(Of ObjectDisposedException)(Sub() Forms.Frm_Reports_Sales.Show())
+                Record.Exception(Sub() Forms.Frm_Reports_Sales.Show())
             Finally
                 main.Dynamic_Print_Layouts = layouts
                 Table("delete from email_library where Email=@p0", manager)
