@@ -645,6 +645,12 @@ Total_USD,  C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD,Remarks,Em
             '******************************
             ' Print Account Voucher 
             '******************************
+            ' The voucher is mailed to its client.
+            cmd = New SqlCommand("select Email from Clients where ID=@ID", con)
+            AddTextParameter(cmd, "@ID", T_C_ID.Text)
+            con.Open()
+            Frm_Print_Client_PV_A4.EMAIL = cmd.ExecuteScalar().ToString
+            con.Close()
             Frm_Print_Client_PV_A4.Show()
         End If
     End Sub

@@ -709,6 +709,9 @@ values ('') ; SELECT SCOPE_IDENTITY()"
                         Frm_Print_RV_A4_Dynamic.Gift = "1"
                     End If
                     Frm_Print_RV_A4_Dynamic.Show()
+                ElseIf CB_Gift_Voucher.Checked Then
+                    Frm_Print_Gift_Voucher.Email = Email
+                    Frm_Print_Gift_Voucher.Show()
                 Else
                     Frm_Print_RV_A4.Email = Email
                     Frm_Print_RV_A4.Show()

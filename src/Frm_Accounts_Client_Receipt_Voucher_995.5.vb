@@ -13,11 +13,6 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
         If CB_Print.Checked = "True" Or CB_Print_A4.Checked Then
 
 
-            ' The amount in words is taken before cheques are added below, so it covers only the
-            ' non-cheque total.
-            Dim Current As New ToWord(Convert.ToDecimal(T_Total.Text), currencies(0))
-            Invoice_txt = Current.ConvertToEnglish()
-
             ' Header and detail rows for this Counter are cleared first so the report query below
             ' sees only this receipt.
             sql = " Delete Z_Receipt_Manager where Counter =@Counter "
@@ -38,6 +33,9 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             Dim Pick_Save As String = T_Receipt_Number.Text
             'To be included when print option selected
             T_Total.Text = CDbl(T_Total.Text) + CDbl(T_Total_Cheques.Text)
+            ' The amount in words is that of the whole amount, cheques included.
+            Dim Current As New ToWord(Convert.ToDecimal(T_Total.Text), currencies(0))
+            Invoice_txt = Current.ConvertToEnglish()
 
             sql = "Insert into Z_Receipt_Manager ( Remarks,Counter,Entry_Date, Value_Date, RV_id, Total_USD,Total_Gold, C_ID, Name, Invoice_txt, Phone,Address, Balance_USD, Balance_Gold,Employee) values  (@Remarks,@Counter,@Entry_Date,@Value_Date,@RV_id,@Total_USD,@Total_Gold,@C_ID,@Name,@Invoice_txt,@Phone,@Address,@Balance_USD,@Balance_Gold,@Employee)"
 
@@ -109,9 +107,11 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             If CB_Print_A4.Checked = "True" Then
                 If Frm_Main.Dynamic_Print_Layouts = "1" Then
                     Frm_Print_RV_A4_Dynamic.receiver = "995"
+                    Frm_Print_RV_A4_Dynamic.Email = Email
                     Frm_Print_RV_A4_Dynamic.Show()
                 Else
 
+                    Frm_Print_RV_A4.Email = Email
                     Frm_Print_RV_A4.Show()
                 End If
             End If

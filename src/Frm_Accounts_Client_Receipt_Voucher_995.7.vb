@@ -403,7 +403,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
     End Sub
 
     ''' <summary>
-    ''' "NEW" saves, then texts, then prints. "PRINT" prints, then texts, without saving. Any other
+    ''' "NEW" saves, then prints, then texts. "PRINT" prints, then texts, without saving. Any other
     ''' RECEIVER value only hides the button.
     ''' </summary>
     Private Sub B_Saveandprint_Click(sender As Object, e As EventArgs) Handles B_Save_Close.Click
@@ -415,10 +415,10 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
         If RECEIVER = "NEW" Then
             Save_Payment()
             If Transaction_Failed = "0" Then
-                ' Send_SMS overwrites T_Total.Text with cash plus cheques. In this path that
-                ' happens before Print_Receipt, and in the "PRINT" path after it.
-                Send_SMS()
+                ' Print_Receipt adds the cheques to T_Total.Text, and Send_SMS does only when no
+                ' print box is ticked, so the print comes first, as in the "PRINT" path.
                 Print_Receipt()
+                Send_SMS()
                 Me.Close()
             End If
         ElseIf RECEIVER = "PRINT" Then
@@ -436,9 +436,12 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
         'Send SMS 
 
         If CB_Send_SMS.Checked Then
-            ' The sum is written back into T_Total, e.g. 300 + 200 cheques leaves "500". Each call
-            ' adds the cheques again.
-            T_Total.Text = CDbl(T_Total.Text) + CDbl(T_Total_Cheques.Text)
+            ' The sum is written back into T_Total, e.g. 300 + 200 cheques leaves "500".
+            ' Print_Receipt has already added the cheques when a print box is ticked, so it is
+            ' done here only when none is.
+            If Not (CB_Print.Checked Or CB_Print_A4.Checked) Then
+                T_Total.Text = CDbl(T_Total.Text) + CDbl(T_Total_Cheques.Text)
+            End If
             Try
 
                 ' MAX over an empty table returns NULL, and DBNull's ToString gives "". That case

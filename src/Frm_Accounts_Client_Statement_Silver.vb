@@ -92,7 +92,54 @@ Public Class Frm_Accounts_Client_Statement_Silver
 
     End Sub
 
+    ''' <summary>
+    ''' Stages this statement for the prints, as the client statement does: both staging tables are
+    ''' emptied, then take the header and a line per grid row (the new-row line left out) with its
+    ''' money and gold columns; they have no silver columns.
+    ''' </summary>
     Sub Print_Statement()
+        Try
+            For Each z As String In {"Z_Statement", "Z_Statement_DETAILS"}
+                cmd = New SqlCommand(" Truncate table " & z, con)
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
+            Next
+
+            sql = "insert into Z_Statement (Client_ID,NAME,Account_Balance,Account_Balance_Gold,Balance,date_from,date_to) values (@Client_ID,@NAME,@Account_Balance,@Account_Balance_Gold,@Balance,@Date_From,@Date_To)"
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Client_ID", T_Client_ID.Text)
+            cmd.Parameters.AddWithValue("@NAME", T_NAME.Text.ToUpper)
+            cmd.Parameters.AddWithValue("@Account_Balance", T_Account.Text)
+            cmd.Parameters.AddWithValue("@Account_Balance_Gold", T_Account_995.Text)
+            cmd.Parameters.AddWithValue("@Balance", T_Total_Balance.Text)
+            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+
+            ' Grid columns 4 to 11 (after the button column): DEBIT, CREDIT, the money balances,
+            ' then the gram columns; 16 is Remarks.
+            Dim names As String() = {"@Debit", "@Credit", "@Balance_Before", "@Balance_After", "@Debit_G", "@Credit_G", "@Balance_Before_G", "@Balance_After_G"}
+            For i As Integer = 0 To DG.Rows.Count - 2
+                sql = "insert into Z_Statement_DETAILS (Entry_Date,INV_REC,Debit,Credit,balance_before,balance_after,Debit_G,Credit_G,balance_before_G,balance_after_G,Notes) values (@Entry_Date,@INV_REC,@Debit,@Credit,@Balance_Before,@Balance_After,@Debit_G,@Credit_G,@Balance_Before_G,@Balance_After_G,@Notes)"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Entry_Date", DG(1, i).Value)
+                cmd.Parameters.AddWithValue("@INV_REC", DG(2, i).Value.ToString.ToUpper & " / " & DG(3, i).Value.ToString.ToUpper)
+                For c As Integer = 0 To 7
+                    Dim v As String = DG(4 + c, i).Value.ToString
+                    ' A zero debit or credit prints as an empty cell.
+                    If c < 2 And v = "0" Then v = ""
+                    cmd.Parameters.AddWithValue(names(c), Format(v, "Standard"))
+                Next
+                cmd.Parameters.AddWithValue("@Notes", DG(16, i).Value.ToString)
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
+            Next
+        Catch
+        End Try
     End Sub
 
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click

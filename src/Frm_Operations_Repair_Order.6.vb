@@ -603,6 +603,7 @@ Warehouse,User_name,Ref_Number,Entry_Date, Name, Mobile, Address, Repair_Image)
         ' form is shown.
         Print_Repair_Order()
         Frm_Print_Repair.receiver = CB_Category.Text
+        Frm_Print_Repair.Email = Email
         Frm_Print_Repair.Show()
 
 

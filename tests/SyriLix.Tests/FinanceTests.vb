@@ -84,7 +84,7 @@ Public Class FinanceTests
     ''' <summary>
     ''' J44 + issues 8, 5, 3: a cash receipt voucher saved and printed A4 lowers the client's balance,
     ''' takes its number from SCOPE_IDENTITY, writes the amount in words, and the print form shows and
-    ''' exports the voucher's rows.
+    ''' exports the voucher's rows; a gift voucher with the fixed layouts opens the gift voucher's print.
     ''' </summary>
     <Fact>
     Public Sub Receipt_voucher_saves_prints_in_words_and_exports()
@@ -118,6 +118,29 @@ Public Class FinanceTests
             print.Export_RV()
             Assert.Contains(name, File.ReadAllText(Directory.GetFiles(dir, "Receipt_*.pdf").Single()))
             print.Close()
+            ' A gift voucher with the fixed layouts (Dynamic Print Layouts off) opens the gift voucher's print, not the receipt's.
+            Dim layouts As String = Forms.Frm_Main.Dynamic_Print_Layouts
+            Forms.Frm_Main.Dynamic_Print_Layouts = "0"
+            Try
+                ' A new voucher lists the lines of its counter entered in the second it opened: the next second is waited for.
+                Dialogs.Pump(1000)
+                Dim gift As New Frm_Accounts_Client_Receipt_Voucher With {.RECEIVER = "NEW"}
+                gift.Show()
+                Dialogs.Pump()
+                gift.T_C_ID.Text = id
+                gift.T_Client_NAME.Text = name
+                gift.RB_Cash.Checked = True
+                gift.T_AMOUNT_usd.Text = "50"
+                gift.CB_Print_A4.Checked = False
+                gift.CB_Gift_Voucher.Checked = True
+                gift.B_Saveandprint_Click(Nothing, Nothing)
+                Dialogs.Pump(500)
+            Finally
+                Forms.Frm_Main.Dynamic_Print_Layouts = layouts
+            End Try
+            Dim giftPrint As Frm_Print_Gift_Voucher = Application.OpenForms.OfType(Of Frm_Print_Gift_Voucher).Single()
+            Assert.Equal(50D, CDec(giftPrint.CrystalReportViewer1.Controls.OfType(Of DataGridView).Single().Rows(0).Cells("Total_USD").Value))
+            giftPrint.Close()
             Assert.Empty(d.Shown)
         End Using
     End Sub
@@ -616,8 +639,9 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J46: the client's 995 statement printed A4 stages every line for the print, a gold-only line (no money balance)
-    ''' and a money line of 1,000 and more as the grid shows them (formatted text, as the print's table types them).
+    ''' J46: the client's 995 and silver statements printed A4 stage every line for the print, a gold-only line (no money
+    ''' balance) and a money line of 1,000 and more as the grid shows them (formatted text, as the print's table types them)
+    ''' (the silver statement staged nothing).
     ''' </summary>
     <Fact>
     Public Sub Client_statement_995_prints_gold_only_and_large_money_lines()
@@ -626,20 +650,23 @@ Public Class FinanceTests
         Dim id As String = NewClient(name, "1500")
         Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Remarks) values (@p0, @p1, 'Gold', '1', 5, 0, 0, 5, '')", id, Now)
         Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks) values (@p0, @p1, 'Sale', '2', 1500, 0, 0, 1500, '')", id, Now)
-        Using d As New Dialogs
-            Dim st As Frm_Accounts_Client_Statement_995 = Forms.Frm_Accounts_Client_Statement_995
-            st.T_Client_ID.Text = id
-            st.T_NAME.Text = name
-            st.Show()
-            Dialogs.Pump()
-            Click(st.B_Search)
-            Click(st.B_Print_A4)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print_Client_Statement")).ToList() : f.Close() : Next
-            st.Close()
-        End Using
-        Dim staged As DataTable = Table("select INV_REC, Balance_After, Balance_After_G from Z_Statement_Details order by INV_REC")
-        Assert.Equal({"GOLD / 1", "SALE / 2"}, staged.Rows.Cast(Of DataRow).Select(Function(r) r("INV_REC").ToString).ToArray())
-        Assert.Equal({"5.00", "1,500.00"}, {staged.Rows(0)("Balance_After_G").ToString, staged.Rows(1)("Balance_After").ToString})
+        For Each st As Form In {CType(Forms.Frm_Accounts_Client_Statement_995, Form), Forms.Frm_Accounts_Client_Statement_Silver}
+            Table("delete from Z_Statement_Details")
+            Using d As New Dialogs
+                Dim box As Func(Of String, Control) = Function(n) st.Controls.Find(n, True).First()
+                box("T_Client_ID").Text = id
+                box("T_NAME").Text = name
+                st.Show()
+                Dialogs.Pump()
+                Click(box("B_Search"))
+                Click(box("B_Print_A4"))
+                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print_Client_Statement")).ToList() : f.Close() : Next
+                st.Close()
+            End Using
+            Dim staged As DataTable = Table("select INV_REC, Balance_After, Balance_After_G from Z_Statement_Details order by INV_REC")
+            Assert.Equal({"GOLD / 1", "SALE / 2"}, staged.Rows.Cast(Of DataRow).Select(Function(r) r("INV_REC").ToString).ToArray())
+            Assert.Equal({"5.00", "1,500.00"}, {staged.Rows(0)("Balance_After_G").ToString, staged.Rows(1)("Balance_After").ToString})
+        Next
     End Sub
 
     ''' <summary>
@@ -929,9 +956,74 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J44, clients keeping 995 balances: a receipt voucher 995 of 120 cash and 30 by cheque, saved with SEND SMS and
+    ''' printed A4, prints 150 (the SMS had added the cheque again: 180); reprinted from its Re-Print menu it writes 150 in
+    ''' words (they left out the cheque), and its print's e-mail button mails the client (no address was handed to it).
+    ''' </summary>
+    <Fact>
+    Public Sub Receipt_voucher_995_prints_its_whole_amount_once_and_mails_it()
+        Login()
+        Dim client As String = Unique("RV995 CLIENT"), bank As String = Unique("RV995 BANK")
+        Dim cid As String = NewClient(client, "1000")
+        Dim address As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Email=@p1 where ID=@p0", cid, address)
+        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim kept As String = main.Client995
+        main.Client995 = "1"
+        Try
+            Using d As New Dialogs With {.Answer = DialogResult.Yes}
+                main.NewReceiptVoucherToolStripMenuItem.PerformClick()
+                Dialogs.Pump()
+                PickInLookUp(client)
+                Dim rv As Frm_Accounts_Client_Receipt_Voucher_995 = Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher_995).Single()
+                rv.RB_Cash.Checked = True
+                rv.T_AMOUNT_usd.Text = "120"
+                Click(rv.B_Add)
+                rv.RB_Cheque.Checked = True
+                rv.T_AMOUNT_usd.Text = "30"
+                rv.T_ChequeNum.Text = "100301"
+                Choose(rv.CB_Bank, bank)
+                Click(rv.B_Add)
+                rv.CB_Print.Checked = False
+                rv.CB_Print_A4.Checked = True
+                rv.CB_Send_SMS.Checked = True
+                ' A special order's down payment takes the highest receipt number plus one, apart from the vouchers' sequence:
+                ' the sequence skips a number taken so, for this voucher's number to be its own when reprinted.
+                Do While CInt(Scalar("select count(*) from Client_Payment_Details where Receipt_Number = (select max(ID) + 1 from Client_Payment_Ref_Number)")) > 0
+                    Table("insert into Client_Payment_Ref_Number (Dummy_Field) values ('')")
+                Loop
+                Click(rv.B_Save_Close)
+                ClosePrints()
+                Dim number As String = Scalar("select Receipt_Number from Client_Payment_Details where C_ID=@p0", cid).ToString
+                Assert.Equal(150D, CDec(Scalar("select Total_USD from Z_Receipt_Manager where C_ID=@p0", cid)))
+
+                main.RePrintReceiptVoucherToolStripMenuItem.PerformClick()
+                Dialogs.Pump()
+                ' The receipt look-up opens the one receipt its search finds.
+                Dim lookUp As Frm_Lookup_RV = Application.OpenForms.OfType(Of Frm_Lookup_RV).Single()
+                lookUp.T_Receipt_Number.Text = number
+                Click(lookUp.B_Search)
+                rv = Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher_995).Single()
+                rv.CB_Print.Checked = False
+                rv.CB_Print_A4.Checked = True
+                rv.CB_Send_SMS.Checked = False
+                Click(rv.B_Save_Close)
+                Assert.StartsWith("One Hundred Fifty ", Scalar("select Invoice_txt from Z_Receipt_Manager where C_ID=@p0", cid).ToString)
+                main.Invoice_Directory = Path.Combine(Path.GetTempPath(), "rv995-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+                Click(Application.OpenForms.OfType(Of Frm_Print_RV_A4_Dynamic).Single().B_Email)
+                ClosePrints()
+                Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
+            End Using
+        Finally
+            main.Client995 = kept
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' J45 + J44: a client, a supplier and an expense payment voucher and a receipt voucher reprinted A4 through their Re-Print
     ''' menus' look-ups print the voucher's date as its entry date (the reprint handed the print no entry date, so it printed
-    ''' 01/01/1900).
+    ''' 01/01/1900); the client payment voucher's print mails it to the client (it was handed no address).
     ''' </summary>
     <Fact>
     Public Sub Payment_vouchers_reprinted_print_their_date()
@@ -939,6 +1031,8 @@ Public Class FinanceTests
         Dim number As Integer = 700000 + New Random().Next(99999) * 4
         Dim bank As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT BANK")).ToString
         Dim client As String = NewClient(Unique("REPRINT CLIENT"), "0")
+        Dim address As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Email=@p1 where ID=@p0", client, address)
         Dim payees As String() = {client, NewSupplier(Unique("REPRINT SUPP")), Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("REPRINT ACC")).ToString, client}
         Dim details As String() = {"Client_PV_Details (C_ID", "Supplier_Payment_Details (S_ID", "Expense_Payment_Details (S_ID", "Client_Payment_Details (C_ID"}
         For i As Integer = 0 To 3
@@ -972,11 +1066,16 @@ Public Class FinanceTests
                 CType(voucher.Controls.Find("CB_Print_Receipt", True).Single(), CheckBox).Checked = False
                 CType(voucher.Controls.Find("CB_Print_A4", True).Single(), CheckBox).Checked = True
                 Click(voucher.Controls.Find("B_Save_Close", True).Single())
+                If i = 0 Then
+                    main.Invoice_Directory = Path.Combine(Path.GetTempPath(), "pv-mail-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+                    Click(Application.OpenForms.OfType(Of Frm_Print_Client_PV_A4).Single().B_Email)
+                End If
                 ClosePrints()
                 dates.Add(CDate(Scalar("select Entry_Date from Z_Receipt_Manager where PV_id=@p0 or RV_id=@p0", number + i)).Date)
             Next
         End Using
         Assert.Equal({Today, Today, Today, Today}, dates.ToArray())
+        Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
     End Sub
 
     ''' <summary>A new payment voucher for the client (balance 100), as the menu's look-up fills it, with its prints unticked.</summary>

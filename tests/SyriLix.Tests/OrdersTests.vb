@@ -132,13 +132,15 @@ Public Class OrdersTests
     ''' <summary>
     ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
-    ''' balance moved), and the order saved Finished with its selling total.
+    ''' balance moved), and the order saved Finished with its selling total. Its PRINT A4's EMAIL ORDER mails the client.
     ''' </summary>
     <Fact>
     Public Sub J37_repair_order_saved_for_a_client_and_finished()
         Login()
         Dim client As String = Unique("RO CLIENT"), supplier As String = Unique("RO SUPP")
         Dim cid As String = NewClient(client, "0")
+        Dim address As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Email=@p1 where ID=@p0", cid, address)
         Dim sid As String = NewSupplier(supplier)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
@@ -173,6 +175,17 @@ Public Class OrdersTests
             Assert.IsType(Of Drawing.Printing.InvalidPrinterException)(Assert.Single(printed))
             Application.OpenForms.OfType(Of Frm_Print_MO).ToList().ForEach(Sub(f) f.Close())
             Assert.Equal(client, Scalar("select Name from Z_MO where R_ID=@p0", "*R" & pid & "*").ToString)
+            Click(ro.Button3)
+            Dim a4 As Frm_Print_Repair = Application.OpenForms.OfType(Of Frm_Print_Repair).Single()
+            Forms.Frm_Main.Invoice_Directory = Path.Combine(Path.GetTempPath(), "ro-mail-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+            Try
+                a4.Button1.PerformClick()
+            Catch ex As ComponentModel.Win32Exception
+                ' The export (the mail's attachment) ends opening its folder in the desktop's file manager; there is none here.
+            End Try
+            Click(a4.Button2)
+            a4.Close()
+            Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
             ro.DG_Product_Details.Rows(0).Selected = True
             Raise(ro, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
             ro.CB_Status.Text = "Finished"
