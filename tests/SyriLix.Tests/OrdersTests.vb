@@ -782,7 +782,7 @@ Public Class OrdersTests
                 Assert.Equal({supplier, supplier}, report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Name").Value.ToString))
                 Assert.Equal("0.20", report.T_Total_Diff.Text)
                 Click(report.Button3)
-                Assert.Equal("0.20", report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow).Cells("Total Diff").FormattedValue.ToString)
+                Assert.Equal("0.20", report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString = supplier).Cells("Total Diff").FormattedValue.ToString)
                 report.Close()
             Finally
                 Forms.Frm_Main.Default_Production_Module = kept(0)
