@@ -731,6 +731,7 @@ Partial Public Class Frm_LookUp
                         Frm_Accounts_Client_Receipt_Voucher_995.Balance_Before = DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Accounts_Client_Receipt_Voucher_995.T_Account_USD.Text = DG.Item(3, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Accounts_Client_Receipt_Voucher_995.Mobile = DG.Item(4, DG.SelectedRows.Item(0).Index).Value.ToString
+                        Frm_Accounts_Client_Receipt_Voucher_995.Email = DG.Item(5, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Accounts_Client_Receipt_Voucher_995.Address = DG.Item(6, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Accounts_Client_Receipt_Voucher_995.Balance_Before_Gold = DG.Item(17, DG.SelectedRows.Item(0).Index).Value.ToString
                         Frm_Accounts_Client_Receipt_Voucher_995.RECEIVER = "NEW"

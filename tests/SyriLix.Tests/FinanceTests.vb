@@ -958,7 +958,8 @@ Public Class FinanceTests
     ''' <summary>
     ''' J44, clients keeping 995 balances: a receipt voucher 995 of 120 cash and 30 by cheque, saved with SEND SMS and
     ''' printed A4, prints 150 (the SMS had added the cheque again: 180); reprinted from its Re-Print menu it writes 150 in
-    ''' words (they left out the cheque), and its print's e-mail button mails the client (no address was handed to it).
+    ''' words (they left out the cheque), and the e-mail button of each print, new and reprinted, mails the client (no
+    ''' address was handed to them).
     ''' </summary>
     <Fact>
     Public Sub Receipt_voucher_995_prints_its_whole_amount_once_and_mails_it()
@@ -994,6 +995,8 @@ Public Class FinanceTests
                     Table("insert into Client_Payment_Ref_Number (Dummy_Field) values ('')")
                 Loop
                 Click(rv.B_Save_Close)
+                main.Invoice_Directory = Path.Combine(Path.GetTempPath(), "rv995-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+                Click(Application.OpenForms.OfType(Of Frm_Print_RV_A4_Dynamic).Single().B_Email)
                 ClosePrints()
                 Dim number As String = Scalar("select Receipt_Number from Client_Payment_Details where C_ID=@p0", cid).ToString
                 Assert.Equal(150D, CDec(Scalar("select Total_USD from Z_Receipt_Manager where C_ID=@p0", cid)))
@@ -1010,10 +1013,9 @@ Public Class FinanceTests
                 rv.CB_Send_SMS.Checked = False
                 Click(rv.B_Save_Close)
                 Assert.StartsWith("One Hundred Fifty ", Scalar("select Invoice_txt from Z_Receipt_Manager where C_ID=@p0", cid).ToString)
-                main.Invoice_Directory = Path.Combine(Path.GetTempPath(), "rv995-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
                 Click(Application.OpenForms.OfType(Of Frm_Print_RV_A4_Dynamic).Single().B_Email)
                 ClosePrints()
-                Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
+                Assert.Equal(2, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
             End Using
         Finally
             main.Client995 = kept
