@@ -791,7 +791,7 @@ Partial Class Frm_Operations_Production_Order
         Me.CB_Product_Status.Location = New System.Drawing.Point(484, 10)
         Me.CB_Product_Status.Size = New System.Drawing.Size(150, 24)
         Me.CB_Product_Status.Name = "CB_Product_Status"
-        Me.CB_Product_Status.Items.AddRange(New Object() {"Pending", "Finished"})
+        Me.CB_Product_Status.Items.AddRange(New Object() {"Pending", "Finished - Sell", "Finished - Stock"})
         '
         'P_Details
         '
@@ -1403,6 +1403,7 @@ Partial Class Frm_Operations_Production_Order
         Me.CB_STATUS_JOB.Location = New System.Drawing.Point(800, 136)
         Me.CB_STATUS_JOB.Size = New System.Drawing.Size(150, 24)
         Me.CB_STATUS_JOB.Name = "CB_STATUS_JOB"
+        Me.CB_STATUS_JOB.Items.AddRange(New Object() {"Pending", "Finished"})
         '
         'Label33
         '

@@ -518,6 +518,8 @@ Public Class OrdersTests
             Assert.Equal(40D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
             Assert.Equal("60", po.T_P_Selling_Price.Text)
             Choose(po.CB_Product_Status, "Finished - Sell")
+            Assert.Equal("Finished - Sell", po.CB_Product_Status.SelectedItem)
+            Assert.Contains("Finished", po.CB_STATUS_JOB.Items.Cast(Of String)())
             po.CB_Warehouse.Text = "MAIN"
             po.T_P_Margin_Profit.Text = "0"
             Click(po.B_Save)
@@ -573,6 +575,7 @@ Public Class OrdersTests
             AddGoldLine(po, supplier, "5", "2", "5")
             Choose(po.CB_Category, "PRODRING " & tag)
             Choose(po.CB_Product_Status, "Finished - Stock")
+            Assert.Equal("Finished - Stock", po.CB_Product_Status.SelectedItem)
             po.CB_Warehouse.Text = "MAIN"
             po.T_P_Margin_Profit.Text = "0"
             NoErrors(Sub() Click(po.B_Save))
