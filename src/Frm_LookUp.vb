@@ -969,7 +969,7 @@ Partial Public Class Frm_LookUp
                         Frm_Accounts_Client_Statement_995.Show()
                         Me.Close()
                     ElseIf Frm_Main.Silver_Balance.Trim = "1" Then
-                        If Application.OpenForms().OfType(Of Frm_Accounts_Client_Statement_995).Any Then
+                        If Application.OpenForms().OfType(Of Frm_Accounts_Client_Statement_Silver).Any Then
                             LocalizedMsgBox("Close the Client Statement Page and try again", MsgBoxStyle.Information, "")
                             Exit Sub
                         End If

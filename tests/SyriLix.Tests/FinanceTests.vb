@@ -641,13 +641,16 @@ Public Class FinanceTests
     ''' <summary>
     ''' J46: the client's 995 and silver statements printed A4 stage every line for the print, a gold-only line (no money
     ''' balance) and a money line of 1,000 and more as the grid shows them (formatted text, as the print's table types them)
-    ''' (the silver statement staged nothing).
+    ''' (the silver statement staged nothing). The silver statement, open, refuses a second client picked from the look-up (the
+    ''' look-up checked the 995 statement, so the silver one took the second client over the first's lines).
     ''' </summary>
     <Fact>
     Public Sub Client_statement_995_prints_gold_only_and_large_money_lines()
         Login()
         Dim name As String = Unique("ST995")
         Dim id As String = NewClient(name, "1500")
+        Dim other As String = Unique("ST995")
+        NewClient(other, "0")
         Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Remarks) values (@p0, @p1, 'Gold', '1', 5, 0, 0, 5, '')", id, Now)
         Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks) values (@p0, @p1, 'Sale', '2', 1500, 0, 0, 1500, '')", id, Now)
         For Each st As Form In {CType(Forms.Frm_Accounts_Client_Statement_995, Form), Forms.Frm_Accounts_Client_Statement_Silver}
@@ -661,6 +664,20 @@ Public Class FinanceTests
                 Click(box("B_Search"))
                 Click(box("B_Print_A4"))
                 For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name.StartsWith("Frm_Print_Client_Statement")).ToList() : f.Close() : Next
+                If TypeOf st Is Frm_Accounts_Client_Statement_Silver Then ' open, it refuses a second client picked from the menu's look-up
+                    Dim kept As String = Forms.Frm_Main.Silver_Balance
+                    Forms.Frm_Main.Silver_Balance = "1"
+                    Try
+                        Forms.Frm_LookUp.Receiver = "Client Statement"
+                        Forms.Frm_LookUp.Show()
+                        Dialogs.Pump()
+                        PickInLookUp(other)
+                    Finally
+                        Forms.Frm_Main.Silver_Balance = kept
+                        Forms.Frm_LookUp.Close()
+                    End Try
+                    Assert.Equal({"Close the Client Statement Page and try again", id}, {d.Shown.LastOrDefault(), box("T_Client_ID").Text})
+                End If
                 st.Close()
             End Using
             Dim staged As DataTable = Table("select INV_REC, Balance_After, Balance_After_G from Z_Statement_Details order by INV_REC")
