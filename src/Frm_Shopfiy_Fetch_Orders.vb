@@ -1401,7 +1401,7 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
 
         ' The oldest stock row with quantity above zero that carries this product and variant id
         ' is sold first.
-        sql = "Select Barcode, Qty,Description from Inventory where Shopify_Product_id=@Product_id 
+        sql = "Select Barcode, Qty,Description,Warehouse from Inventory where Shopify_Product_id=@Product_id 
                         and Shopify_Variant_id=@Variant_ID  and delete_Flag='0' "
         ' Without a warehouse the search spans all warehouses. The @Warehouse parameter is added
         ' either way.
@@ -1492,8 +1492,10 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
                 con.Close()
                 Exit Sub
             End If
+        Else
+            Item_Warehouse = DT.Rows(0).Item("Warehouse").ToString
         End If
-        ' Item_Warehouse is assigned only in the fallback lookup above.
+        ' Item_Warehouse is the warehouse of the stock row found above.
         If Frm_Main.Website_Sell_To_Source_Warehouse.Trim = "1" Then
             Frm_Operations_Sales_Order.CB_Warehouse.Text = Item_Warehouse
         End If

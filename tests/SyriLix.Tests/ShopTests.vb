@@ -144,8 +144,8 @@ Public Class ShopTests
     End Sub
     ''' <summary>
     ''' J36 on WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
-    ''' line (through the product's variations) and imported as a closed sale of that item, named by its order id; the sales
-    ''' viewer shows it with its line.
+    ''' line (through the product's variations) and imported as a closed sale of that item in its warehouse (issue 41: the
+    ''' order's was left empty), named by its order id; the sales viewer shows it with its line.
     ''' </summary>
     <Fact>
     Public Sub J36_woocommerce_order_is_fetched_as_a_sale()
@@ -161,6 +161,10 @@ Public Class ShopTests
                 {"line_items", New JArray(New JObject From {{"product_id", product("id")}, {"variation_id", variation("id")}, {"quantity", 1}})},
                 {"billing", New JObject From {{"first_name", "Woo"}, {"last_name", "Buyer"}, {"email", email}}},
                 {"payment_method_title", "Cash"}}, "wp-json/wc/v3")
+            ' The item stands in a second warehouse of the user's (as Frm_Main's Load lists those the user is given).
+            Dim warehouse As String = Unique("WEB")
+            Forms.Frm_Main.ds_User_Warehouses.Rows.Add(Scalar("insert into Setup_Warehouses (Warehouse, Account_USD, Account_Cheques, Delete_Flag, Account_Secondary, Default_Rate, Currency_Label) values (@p0, 0, 0, '0', 0, 1, ''); select scope_identity()", warehouse), warehouse)
+            Scalar("update Inventory set Warehouse=@p0 where Barcode=@p1", warehouse, barcode)
 
             Dim fetch As Frm_Shopfiy_Fetch_Orders = Forms.Frm_Shopfiy_Fetch_Orders
             fetch.Show()
@@ -171,11 +175,12 @@ Public Class ShopTests
             Assert.Equal("18K", fetch.DG_Details.Rows(0).Cells("variant").Value)
             d.Shown.Clear()
             NoErrors(Sub() fetch.B_IMPORT_SELECTED.PerformClick())
-            Dim sale As DataRow = Table("select O_ID, C_ID, O_Status, Shopify_Order_Name from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
+            Dim sale As DataRow = Table("select O_ID, C_ID, O_Status, Shopify_Order_Name, Warehouse from Order_Main where Shopify_Order_Id=@p0 and Delete_Flag='0'", order("id").ToString).Rows(0)
             Assert.Equal(email, Scalar("select Email from Clients where ID=@p0", sale("C_ID")).ToString)
             Assert.Equal(order("id").ToString, sale("Shopify_Order_Name").ToString) ' as Import All names it (not the shipping fee of the list's column 11)
             Assert.Equal(120D, CDec(Scalar("select Final_Price from Order_Details where O_ID=@p0 and Barcode=@p1 and Delete_Flag='0'", sale("O_ID"), barcode)))
             Assert.Equal("1", sale("O_Status").ToString.Trim)
+            Assert.Equal(warehouse, sale("Warehouse").ToString) ' sold in the item's warehouse (Website Sell To Source Warehouse)
             fetch.Close()
             ' The sales viewer lists the order too and shows its line when its Select is clicked.
             Dim viewer As Frm_Shopify_Viewer = Forms.Frm_Shopify_Viewer
