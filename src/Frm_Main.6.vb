@@ -51,8 +51,6 @@ Partial Public Class Frm_Main
         Counter = System.Configuration.ConfigurationSettings.AppSettings.Get("Counter")
         Sender_ID = Sender_ID
 
-        Soft_Name = BUSINESS_NAME
-        L_Soft_Name.Text = BUSINESS_NAME
         Load_Gold_Rates()
         MI_Special_Access.Visible = False
         ' This query text is replaced a few lines down, so it only matters while
@@ -111,6 +109,8 @@ Partial Public Class Frm_Main
         End Try
         Load_VELTENIX_Config()
         Load_VELTENIX_App_Config()
+        Soft_Name = BUSINESS_NAME
+        L_Soft_Name.Text = BUSINESS_NAME
         Load_VELTENIX_Controls_Config()
         Load_VELTENIX_Layout_Config()
         ' An empty name hides the menu item. The text is assigned again further down without

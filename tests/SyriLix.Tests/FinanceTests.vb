@@ -1016,6 +1016,8 @@ Public Class FinanceTests
                 Click(Application.OpenForms.OfType(Of Frm_Print_RV_A4_Dynamic).Single().B_Email)
                 ClosePrints()
                 Assert.Equal(2, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
+                ' The subject begins with the shop's name (the seed's License Name).
+                Assert.StartsWith("SyriLix - Receipt Voucher", Scalar("select Subject from Email_Logging where Email_To=@p0", address).ToString)
             End Using
         Finally
             main.Client995 = kept
