@@ -70,7 +70,7 @@ Public Class Cls_Other_Functions
         .Tag = "HoverLabel"
     }
 
-        Dim pos As Point = Cursor.Position
+        Dim pos As Point = ctrl.FindForm.PointToClient(Cursor.Position)
         hoverLabel.Location = New Point(pos.X, pos.Y + OffsetY)
 
         ' FindForm returns Nothing for a control that is not on a form, and this call then throws.
@@ -169,11 +169,12 @@ Public Class Cls_Other_Functions
             ElseIf TypeOf ctrl Is System.Windows.Forms.MenuStrip Then
                 Dim menuStrip As System.Windows.Forms.MenuStrip = CType(ctrl, System.Windows.Forms.MenuStrip)
 
-                ' The loop variable is typed ToolStripMenuItem, so a separator or any other item
-                ' type among the top-level items throws InvalidCastException. Submenu items are
-                ' type-checked instead.
-                For Each menuItem As System.Windows.Forms.ToolStripMenuItem In menuStrip.Items
-                    TranslateMenuItem(menuItem, resourceDictionary, resourceManager, culture, translationFound)
+                ' Top-level items are type-checked like submenu items, so a separator or any other
+                ' item type is skipped.
+                For Each menuItem As System.Windows.Forms.ToolStripItem In menuStrip.Items
+                    If TypeOf menuItem Is System.Windows.Forms.ToolStripMenuItem Then
+                        TranslateMenuItem(CType(menuItem, System.Windows.Forms.ToolStripMenuItem), resourceDictionary, resourceManager, culture, translationFound)
+                    End If
 
                 Next
             End If
@@ -331,6 +332,7 @@ Public Class Cls_Other_Functions
 
         ' Resize to 500x500
         Dim resizedSquareBitmap As New Bitmap(squareBitmap, 500, 500)
+        squareBitmap.Dispose()
 
         ' Now compress down to the size limit
         Dim encoderParams As New System.Drawing.Imaging.EncoderParameters(1)
@@ -442,6 +444,7 @@ Public Class Cls_Other_Functions
         Dim reader As StreamReader = New StreamReader(filename)
 
         Dim fileData As String = reader.ReadToEnd
+        reader.Close()
 
         Dim records() As String = fileData.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
 
@@ -510,7 +513,7 @@ Public Class Cls_Other_Functions
     ''' </summary>
     Public Shared Function ShrinkURL(strURL As String) As String
         Dim strRequest As String
-        strRequest = "http://tinyurl.com/api-create.php?url=" & strURL.ToLower
+        strRequest = "http://tinyurl.com/api-create.php?url=" & Uri.EscapeDataString(strURL.ToLower)
         Dim objRequest As Net.HttpWebRequest
         objRequest = Net.WebRequest.Create(strRequest)
         objRequest.Method = "GET"
@@ -551,14 +554,23 @@ Public Class Cls_Other_Functions
             ' An empty locations array throws here, and the Catch turns that into False.
             Dim locationId As String = jsonResponse("locations")(0)("id").ToString()
 
+            ' Get inventory item ID of the product variant
+            request = New RestRequest($"/admin/api/2024-01/variants/{variantId}.json", Method.GET)
+            response = client.Execute(request)
+            If Not response.IsSuccessful Then
+                Console.WriteLine("Failed to get inventory item ID: " & response.Content)
+                Return False
+            End If
+            Dim inventoryItemId As String = JObject.Parse(response.Content)("variant")("inventory_item_id").ToString()
+
             ' Set inventory level for the product variant
-            request = New RestRequest("/admin/api/2024-01/inventory_levels/set.json", Method.PUT)
+            request = New RestRequest("/admin/api/2024-01/inventory_levels/set.json", Method.POST)
             request.AddHeader("Content-Type", "application/json")
             ' Set up basic authentication
             client.Authenticator = New Authenticators.HttpBasicAuthenticator(apiKey, apiPassword)
 
             ' Add JSON body
-            Dim body = New With {.inventory_item_id = variantId, .location_id = locationId, .available = newQuantity}
+            Dim body = New With {.inventory_item_id = inventoryItemId, .location_id = locationId, .available = newQuantity}
             Dim jsonBody As String = JsonConvert.SerializeObject(body)
             request.AddJsonBody(jsonBody)
 
@@ -930,8 +942,8 @@ Public Class Cls_Other_Functions
                 Return Decimal.MinusOne
             End If
 
-            ' Decimal.Parse follows the machine's current culture.
-            Dim price As Decimal = Decimal.Parse(priceToken.ToString())
+            ' Decimal.Parse uses the invariant culture, matching the dot-decimal prices returned.
+            Dim price As Decimal = Decimal.Parse(priceToken.ToString(), System.Globalization.CultureInfo.InvariantCulture)
 
             Return price
         Catch ex As Exception
@@ -979,7 +991,7 @@ Public Class Cls_Other_Functions
                 Return Decimal.MinusOne
             End If
 
-            Dim price As Decimal = Decimal.Parse(priceToken.ToString())
+            Dim price As Decimal = Decimal.Parse(priceToken.ToString(), System.Globalization.CultureInfo.InvariantCulture)
             Return price
 
         Catch ex As Exception
