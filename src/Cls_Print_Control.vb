@@ -29,6 +29,7 @@ Public Class Cls_Print_Control
 
         Dim Report_Path As String = Frm_Main.Crystal_Report & CR_Name
         Dim Report = New ReportDocument
+        Try
         ' CR_Name is appended directly to Frm_Main.Crystal_Report, so that path must end with a
         ' separator.
         Report.Load(Frm_Main.Crystal_Report & CR_Name)
@@ -40,8 +41,10 @@ Public Class Cls_Print_Control
         Default_Printer.PrinterName = Printer_Name
 
         Report.PrintToPrinter(Default_Printer, DefaultPageSetting, False)
-        Report.Close()
-        Report.Dispose()
+        Finally
+            Report.Close()
+            Report.Dispose()
+        End Try
         System.GC.Collect()
         Return 1
 
