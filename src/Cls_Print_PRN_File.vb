@@ -33,9 +33,12 @@ Public Class Cls_Print_PRN_File
         Dim Dt As New DataTable
 
         SqlDb.Open()
-        Da.SelectCommand.ExecuteNonQuery()
-        Da.Fill(Dt)
-        SqlDb.Close()
+        Try
+            Da.SelectCommand.ExecuteNonQuery()
+            Da.Fill(Dt)
+        Finally
+            SqlDb.Close()
+        End Try
 
 
         ' Only the first row of Barcode_Template is used. An empty table makes Rows(0) throw
@@ -67,7 +70,7 @@ Public Class Cls_Print_PRN_File
         Dim QRCode_Y_T As String = Dt.Rows(0).Item("QRCode_Y").ToString
 
         'Create Directory If Not Exist
-        Dim path As String = Today.Day & Today.Month & Today.Year & TimeOfDay.Hour & TimeOfDay.Minute & TimeOfDay.Second
+        Dim path As String = Now.ToString("ddMMyyyyHHmmss") & "_" & Guid.NewGuid().ToString("N")
         If Directory.Exists("C:\PRN_FILES\") Then
         Else
             Directory.CreateDirectory("C:\PRN_FILES\")
@@ -107,14 +110,14 @@ Public Class Cls_Print_PRN_File
                  "SET CUTTER OFF" & vbCrLf &
                  "<xpml></page></xpml><xpml><page quantity='0' pitch='25.4 mm'></xpml>DOWNLOAD " & Chr(34) & "FORM_0.BAS" & Chr(34) & vbCrLf &
                  "CODEPAGE 1252" & vbCrLf &
-                 "TEXT " & Line1_X_T & "," & Line1_Y_T & "," & Chr(34) & Line1_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Line1 & Chr(34) & vbCrLf &
-                 "TEXT " & Line2_X_T & "," & Line2_Y_T & "," & Chr(34) & Line2_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Line2 & Chr(34) & vbCrLf &
-                 "TEXT " & Line3_X_T & "," & Line3_Y_T & "," & Chr(34) & Line3_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Line3 & Chr(34) & vbCrLf &
-                 "TEXT " & Line4_X_T & "," & Line4_Y_T & "," & Chr(34) & Line4_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Line4 & Chr(34) & vbCrLf &
-                 "TEXT " & Line5_X_T & "," & Line5_Y_T & "," & Chr(34) & Line5_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Line5 & Chr(34) & vbCrLf &
-                 "BARCODE " & Barcode_X_T & "," & Barcode_Y_T & "," & Chr(34) & "39" & Chr(34) & ",41,0,180,1,3," & Chr(34) & Barcode & Chr(34) & vbCrLf &
-                 "TEXT " & Line6_X_T & "," & Line6_Y_T & "," & Chr(34) & Line6_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Line6 & Chr(34) & vbCrLf &
-                 "QRCODE " & QRCode_X_T & "," & QRCode_Y_T & ",L,2,A,180,M2,S7," & Chr(34) & QRCode & Chr(34) & vbCrLf &
+                 "TEXT " & Line1_X_T & "," & Line1_Y_T & "," & Chr(34) & Line1_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Esc_Quote(Line1) & Chr(34) & vbCrLf &
+                 "TEXT " & Line2_X_T & "," & Line2_Y_T & "," & Chr(34) & Line2_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Esc_Quote(Line2) & Chr(34) & vbCrLf &
+                 "TEXT " & Line3_X_T & "," & Line3_Y_T & "," & Chr(34) & Line3_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Esc_Quote(Line3) & Chr(34) & vbCrLf &
+                 "TEXT " & Line4_X_T & "," & Line4_Y_T & "," & Chr(34) & Line4_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Esc_Quote(Line4) & Chr(34) & vbCrLf &
+                 "TEXT " & Line5_X_T & "," & Line5_Y_T & "," & Chr(34) & Line5_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Esc_Quote(Line5) & Chr(34) & vbCrLf &
+                 "BARCODE " & Barcode_X_T & "," & Barcode_Y_T & "," & Chr(34) & "39" & Chr(34) & ",41,0,180,1,3," & Chr(34) & Esc_Quote(Barcode) & Chr(34) & vbCrLf &
+                 "TEXT " & Line6_X_T & "," & Line6_Y_T & "," & Chr(34) & Line6_Size_T & Chr(34) & ",180,1,1," & Chr(34) & Esc_Quote(Line6) & Chr(34) & vbCrLf &
+                 "QRCODE " & QRCode_X_T & "," & QRCode_Y_T & ",L,2,A,180,M2,S7," & Chr(34) & Esc_Quote(QRCode) & Chr(34) & vbCrLf &
                  "EOP" & vbCrLf &
                  "<xpml></page></xpml><xpml><page quantity='1' pitch='25.4 mm'></xpml>AA$=" & Chr(34) & "650.00" & Chr(34) & vbCrLf &
                  "SIZE " & Tag_Width_T & " mm, " & Tag_Height_T & " mm" & vbCrLf &
@@ -129,5 +132,10 @@ Public Class Cls_Print_PRN_File
         Cls_Raw_Printer_Helper.SendFileToPrinter(Frm_Main.Barcode_Printer, "C:\PRN_FILES\" & path & ".prn")
         Return 1
 
+    End Function
+
+    Private Shared Function Esc_Quote(s As String) As String
+        If s Is Nothing Then Return s
+        Return s.Replace(Chr(34), "\[" & Chr(34) & "]")
     End Function
 End Class
