@@ -77,8 +77,8 @@ Public Class Cls_Reconcile_Missing_Translation
                             ProcessMenuItems(DirectCast(ctrl, MenuStrip), controlData)
                         End If
 
-                        If TypeOf ctrl Is ContextMenuStrip Then
-                            ProcessContextMenuItems(DirectCast(ctrl, ContextMenuStrip), controlData)
+                        If ctrl.ContextMenuStrip IsNot Nothing Then
+                            ProcessContextMenuItems(ctrl.ContextMenuStrip, controlData)
                         End If
 
                         If ctrl.HasChildren Then
@@ -86,6 +86,7 @@ Public Class Cls_Reconcile_Missing_Translation
                         End If
                     Next
                 End While
+                formInstance.Dispose()
             End If
         Next
     End Sub
