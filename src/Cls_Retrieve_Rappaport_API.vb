@@ -22,9 +22,12 @@ Public Class Cls_Retrieve_Rappaport_API
             Dim sqlDa As New SqlClient.SqlDataAdapter(SqlCmd)
             Dim VELTENIX_App_Config As New DataTable
             SqlCon.Open()
+            Try
             sqlDa.SelectCommand.ExecuteNonQuery()
             sqlDa.Fill(VELTENIX_App_Config)
+            Finally
             SqlCon.Close()
+            End Try
             Rappaport_User_Name = Security1.decryptString(CType(VELTENIX_App_Config.Rows(0).ItemArray.GetValue(0), String))
             Rappaport_Password = Security1.decryptString(CType(VELTENIX_App_Config.Rows(0).ItemArray.GetValue(1), String))
         Else
@@ -55,6 +58,8 @@ Public Class Cls_Retrieve_Rappaport_API
         Dim response As System.Net.WebResponse = request.GetResponse()
         Dim reader As New IO.StreamReader(response.GetResponseStream)
         Dim result As String = reader.ReadToEnd()
+        reader.Close()
+        response.Close()
         Dim msg As String = result
 
         Dim nResponse As JObject = JObject.Parse(msg)
@@ -62,11 +67,12 @@ Public Class Cls_Retrieve_Rappaport_API
         If rppnArray IsNot Nothing Then
             sql = "Delete Gems_Rappaport where shape=@Shape "
 
-            SqlCmd = New SqlClient.SqlCommand(sql, SqlCon)
-            SqlCmd.Parameters.Add("@Shape", SqlDbType.NVarChar).Value = Shape
             SqlCon.Open()
+            Dim SqlTran As SqlClient.SqlTransaction = SqlCon.BeginTransaction()
+            Try
+            SqlCmd = New SqlClient.SqlCommand(sql, SqlCon, SqlTran)
+            SqlCmd.Parameters.Add("@Shape", SqlDbType.NVarChar).Value = Shape
             SqlCmd.ExecuteNonQuery()
-            SqlCon.Close()
             For Each rppn As JToken In rppnArray
                 Dim Shp As String = rppn("shape").ToString
                 Dim Low_Size As String = rppn("low_size").ToString
@@ -78,7 +84,7 @@ Public Class Cls_Retrieve_Rappaport_API
                 sql = "insert into Gems_Rappaport  (Entry_Date,Shape, Low_Size, High_Size, 
             Color, Clarity, CaratPrice,DateValue)  values ( @Entry_Date,@Shape, @Low_Size, @High_Size, 
             @Color, @Clarity, @CaratPrice,@DateValue)"
-                SqlCmd = New SqlClient.SqlCommand(sql, SqlCon)
+                SqlCmd = New SqlClient.SqlCommand(sql, SqlCon, SqlTran)
                 SqlCmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CType(Now, String)
                 SqlCmd.Parameters.Add("@Shape", SqlDbType.NVarChar).Value = Shp
                 SqlCmd.Parameters.Add("@Low_Size", SqlDbType.NVarChar).Value = Low_Size
@@ -88,10 +94,14 @@ Public Class Cls_Retrieve_Rappaport_API
                 SqlCmd.Parameters.Add("@CaratPrice", SqlDbType.NVarChar).Value = CaratPrice
                 SqlCmd.Parameters.Add("@DateValue", SqlDbType.NVarChar).Value = Hdate
 
-                SqlCon.Open()
                 SqlCmd.ExecuteNonQuery()
-                SqlCon.Close()
             Next
+            SqlTran.Commit()
+            Finally
+            SqlCon.Close()
+            End Try
+        Else
+            Return msg
         End If
         Return "Success"
     End Function
