@@ -28,6 +28,7 @@ Public Class Cls_Send_2SMS
 
         Dim CountNumber As Integer = 0
         ' Read the content.
+        Try
 
         While Not (responseFromServer Is Nothing)
             CountNumber = CountNumber + 1
@@ -183,9 +184,15 @@ Public Class Cls_Send_2SMS
 
                 End If
             Catch ex As Exception
+                con.Close()
+                If responseFromServer IsNot Nothing Then res = ex.Message
             End Try
 
         End While
+        Finally
+            reader.Close()
+            response.Close()
+        End Try
         Console.ReadLine()
         Return res
 
