@@ -263,9 +263,12 @@ Partial Class Frm_VELTENIX_APP_Maintenance
         ' The Close call below is therefore what releases it. ExecuteNonQuery also needs it open
         ' at this point.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
 
         ' VELTENIX_Config must hold at least one row. If it is empty, Rows(0) throws, and this line and
         ' the rest of the method are skipped, including the sales archive query. A NULL column
