@@ -105,8 +105,13 @@ Public Class Frm_Accounts_Banks
                 cmd.ExecuteNonQuery()
                 con.Close()
                 load_grid()
+                B_Delete.Visible = False
+                B_Update.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles B_Update.Click
@@ -123,7 +128,10 @@ Public Class Frm_Accounts_Banks
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
         ' The buttons are hidden after the refresh because no row is loaded anymore; a grid
         ' click on a data row shows them again.
@@ -147,7 +155,10 @@ Public Class Frm_Accounts_Banks
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
