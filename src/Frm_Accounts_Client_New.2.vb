@@ -293,6 +293,7 @@ Partial Public Class Frm_Accounts_Client_New
             ' Checking the box raises CheckedChanged, which shows the discount fields.
             CB_Fidelity.Checked = True
         Catch
+            If con.State = ConnectionState.Open Then con.Close()
             T_Discount.Clear()
         End Try
     End Sub
