@@ -19,12 +19,16 @@ Partial Public Class Frm_Accounts_Client_New
             adp.Fill(dt)
             con.Close()
 
-            ' Any failure above leaves the grid with its previous rows and shows no message.
+            ' Any failure above leaves the grid with its previous rows and shows a message.
             DG_Client_Anniversay_List.DataSource = dt
             ' The delete handler reads the row ID from column 1, which is the bound ID behind the
             ' grid's own leading column. The bound columns must keep their order.
             DG_Client_Anniversay_List.Columns(1).Visible = False
         Catch
+            If con.State = ConnectionState.Open Then
+                con.Close()
+            End If
+            Call Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
         End Try
     End Sub
     Private Sub DG_Client_Secondary_List_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_Client_Secondary_List.CellContentClick
@@ -255,10 +259,13 @@ Partial Public Class Frm_Accounts_Client_New
             cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = T_ID.Text
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' The count is read back through the DG grid's first cell, which replaces whatever DG
             ' showed before.
@@ -305,9 +312,9 @@ Partial Public Class Frm_Accounts_Client_New
             If Template IsNot Nothing Then
                 sql = "Update Clients set
                         Wholesaler=@Wholesaler, Town=@Town, State=@State, PostCode=@PostCode,
-                        Instagram=@Instagram, Skip_Bill=@Skip_Bill,Country=@Country,Warehouse=@Warehouse,Thumbimp=@ThumbImp, Ring_Size=@Ring_Size,BDAY_FLAG=@BDAY_FLAG,Block_Client=@Block_Client,Name=@Name, mobile=@mobile,MOF=@MOF,email=@email,address=@address,Active_Date=@Active_Date,remarks=@remarks, delete_flag=@delete_flag,DOB=@DOB, Fidelity_Discount=@Fidelity_Discount,Code=@Code,Groups=@Groups,Reference=@Reference,Account_Balance_Silver=@Account_Balance_Silver,Default_Loss_Percentage=@Default_Loss_Percentage,Default_Labor_Per_Gram=@Default_Labor_Per_Gram where id= @ID"
+                        Instagram=@Instagram, Skip_Bill=@Skip_Bill,Country=@Country,Warehouse=@Warehouse,Thumbimp=@ThumbImp, Ring_Size=@Ring_Size,BDAY_FLAG=@BDAY_FLAG,Block_Client=@Block_Client,Name=@Name, mobile=@mobile,MOF=@MOF,email=@email,address=@address,Active_Date=@Active_Date,remarks=@remarks, delete_flag=@delete_flag,DOB=@DOB, Fidelity_Discount=@Fidelity_Discount,Code=@Code,Groups=@Groups,Reference=@Reference,Default_Loss_Percentage=@Default_Loss_Percentage,Default_Labor_Per_Gram=@Default_Labor_Per_Gram where id= @ID"
             Else
-                sql = "Update Clients set  Wholesaler=@Wholesaler,  Town=@Town, State=@State, PostCode=@PostCode, Instagram=@Instagram, Skip_Bill=@Skip_Bill,Country=@Country,Warehouse=@Warehouse,Ring_Size=@Ring_Size,BDAY_FLAG=@BDAY_FLAG,Block_Client=@Block_Client,Name=@Name, mobile=@mobile,MOF=@MOF,email=@email,address=@address,Active_Date=@Active_Date,remarks=@remarks, delete_flag=@delete_flag,DOB=@DOB, Fidelity_Discount=@Fidelity_Discount,Code=@Code,Groups=@Groups,Reference=@Reference,Account_Balance_Silver=@Account_Balance_Silver,Default_Loss_Percentage=@Default_Loss_Percentage,Default_Labor_Per_Gram=@Default_Labor_Per_Gram where id= @ID"
+                sql = "Update Clients set  Wholesaler=@Wholesaler,  Town=@Town, State=@State, PostCode=@PostCode, Instagram=@Instagram, Skip_Bill=@Skip_Bill,Country=@Country,Warehouse=@Warehouse,Ring_Size=@Ring_Size,BDAY_FLAG=@BDAY_FLAG,Block_Client=@Block_Client,Name=@Name, mobile=@mobile,MOF=@MOF,email=@email,address=@address,Active_Date=@Active_Date,remarks=@remarks, delete_flag=@delete_flag,DOB=@DOB, Fidelity_Discount=@Fidelity_Discount,Code=@Code,Groups=@Groups,Reference=@Reference,Default_Loss_Percentage=@Default_Loss_Percentage,Default_Labor_Per_Gram=@Default_Labor_Per_Gram where id= @ID"
 
 
             End If
@@ -316,7 +323,7 @@ Partial Public Class Frm_Accounts_Client_New
             If Template IsNot Nothing Then
                 Dim strmMemoryStream As New MemoryStream()
                 Template.Serialize(strmMemoryStream)
-                cmd.Parameters.Add("@ThumbImp", SqlDbType.VarBinary).Value = strmMemoryStream.GetBuffer()
+                cmd.Parameters.Add("@ThumbImp", SqlDbType.VarBinary).Value = strmMemoryStream.ToArray()
             End If
 
             cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = T_ID.Text.ToString()
@@ -346,16 +353,19 @@ Partial Public Class Frm_Accounts_Client_New
             cmd.Parameters.Add("@Town", SqlDbType.NVarChar).Value = T_TOWN.Text
             cmd.Parameters.Add("@State", SqlDbType.NVarChar).Value = T_STATE.Text
             cmd.Parameters.Add("@PostCode", SqlDbType.NVarChar).Value = T_POSTCODE.Text
-            ' Every update writes 0 to Account_Balance_Silver, whatever it held before.
+            ' Account_Balance_Silver is not in either statement, so an update keeps its stored value.
             cmd.Parameters.Add("@Account_Balance_Silver", SqlDbType.NVarChar).Value = "0"
             cmd.Parameters.Add("@Default_Loss_Percentage", SqlDbType.NVarChar).Value = T_Default_Loss_Percentage.Text
             cmd.Parameters.Add("@Default_Labor_Per_Gram", SqlDbType.NVarChar).Value = T_Default_Labor_Per_Gram.Text
 
             ' The client row and its image fields are written by two separate commands with no
             ' transaction, so a failure in the second leaves the first in place.
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' Without a new photo the client points at Empty.jpg in the fixed gallery folder. The
             ' stored directory field is the full path, e.g. "C:\Backoffice\Gallery\Empty.jpg", so
@@ -454,7 +464,9 @@ Partial Public Class Frm_Accounts_Client_New
             Exit Sub
         End If
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+            OpenFileDialog1.FileName = ""
+        End If
         OpenFileDialog1.Filter = "Files (*.*) |*.*"
 
 
