@@ -25,8 +25,11 @@ Partial Public Class Frm_Accounts_Client_New
             cmd.Parameters.Add("@Code", SqlDbType.NVarChar).Value = T_Code.Text
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = T_ID.Text.ToString
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 End Class
