@@ -177,6 +177,8 @@ Public Class Frm_Accounts_Client_Payment_Voucher
             Else
                 L_Secondary_Currency.Text = Frm_Main.Secondary_Currency_Label
                 T_Exchange_Rate.Text = Frm_Main.LBP_RATE_Buy
+                L_Main_Currency.Enabled = True
+                T_AMOUNT_usd.Enabled = True
             End If
         End If
     End Sub
@@ -235,7 +237,7 @@ Public Class Frm_Accounts_Client_Payment_Voucher
             If Reference_ID = "" Then
                 Reference_ID = "0"
             End If
-            sql = "Update Client_PV_Details set Warehouse=@Warehouse ,  Modified_By =@Modified_By ,Source=@Source,I_ID=@I_ID,Payment_Source=@Payment_Source,Receipt_Number =@Receipt_Number where entry_date =@Entry_Date"
+            sql = "Update Client_PV_Details set Warehouse=@Warehouse ,  Modified_By =@Modified_By ,Source=@Source,I_ID=@I_ID,Payment_Source=@Payment_Source,Receipt_Number =@Receipt_Number where entry_date =@Entry_Date and counter=@Counter"
             cmd = New SqlCommand(sql, con)
             AddTextParameter(cmd, "@Warehouse", CB_Warehouse.Text)
             AddTextParameter(cmd, "@Modified_By", Frm_Login.T_USER.Text.ToUpper)
@@ -244,6 +246,7 @@ Public Class Frm_Accounts_Client_Payment_Voucher
             AddTextParameter(cmd, "@Payment_Source", Source)
             AddTextParameter(cmd, "@Receipt_Number", T_Receipt_Number.Text)
             AddTextParameter(cmd, "@Entry_Date", Entry_Date)
+            AddTextParameter(cmd, "@Counter", Frm_Main.Counter)
             cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
             '*********************************
@@ -432,6 +435,7 @@ Public Class Frm_Accounts_Client_Payment_Voucher
                 End If
             Catch ex As Exception
                 Cls_Other_Functions.LocalizedMsgBox("Warehouse is Mandatory")
+                Throw
             End Try
 
             '*********************************
@@ -828,7 +832,7 @@ Total_USD,  C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD,Remarks,Em
                     DG_PMT.SelectedRows.Item(0).Index).Value.ToString)
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
-                    A_ID = DG_PMT(11, DG_PMT.SelectedRows.Item(0).Index).Value.ToString
+                    Dim A_ID As String = DG_PMT(11, DG_PMT.SelectedRows.Item(0).Index).Value.ToString
                     If A_ID <> "0" Then
                         Dim Deleted_Amount As String = DG_PMT(5, DG_PMT.SelectedRows.Item(0).Index).Value.ToString
                         '*********************
@@ -1079,8 +1083,10 @@ Total_USD,  C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD,Remarks,Em
             ElseIf RB_Cheque.Checked = True Then
                 If T_ChequeNum.Text = "" And Not RB_Bank_Account.Checked = "True" Then
                     Cls_Other_Functions.LocalizedMsgBox("Cheque Number is mandatory", vbInformation, "")
+                    Transaction_Failed = "1"
                 ElseIf CB_Bank.Text = "" And Not RB_Bank_Account.Checked = "True" Then
                     Cls_Other_Functions.LocalizedMsgBox("Bank Selection is mandatory", vbInformation, "")
+                    Transaction_Failed = "1"
                 Else
                     If A_ID = "" Then
                         sql = "Insert into Client_PV_Details (Receipt_Number,Entry_Date,Value_Date, Amount_Usd,Amount_LBP,Rate,Total_Amount, Cheque_Number,Bank,Cash_Date,A_ID, Operation_Day, Operation_Day_Order_ID, Shift_ID, Payment_Type,Payment_Source,C_ID,Operator,Counter,Delete_Flag) values ('0',@Entry_Date,@Value_Date,@Amount_Usd,@Amount_LBP,@Rate,@Total_Amount,@Cheque_Number,@Bank,@Cash_Date,'0',@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Payment_Type,@Payment_Source,@C_ID,@Operator,@Counter,'0')"
@@ -1204,7 +1210,7 @@ Total_USD,  C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD,Remarks,Em
     Sub Send_SMS()
         If CB_Send_SMS.Checked = True Then
             Dim Music As String
-            T_Total_USD.Text = CDbl(T_Total_USD.Text) + CDbl(T_Total_Bank.Text) + CDbl(T_Total_Cheques.Text)
+            If CB_Print_Receipt.Checked = False And CB_Print_A4.Checked = False Then T_Total_USD.Text = CDbl(T_Total_USD.Text) + CDbl(T_Total_Bank.Text) + CDbl(T_Total_Cheques.Text)
             sql = " select max(Bulk_ID) from Bulk_SMS_Details "
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
