@@ -23,6 +23,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
         Try
 
             ' Any open state is closed first so the new transaction starts on a fresh open.
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             ' Each command below must have its Transaction set to this transaction. SqlClient
@@ -30,6 +31,9 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             ' has no Transaction. The whole receipt then commits or rolls back as one unit.
             transaction = con.BeginTransaction()
             Transaction_Failed = "0"
+            If CB_Warehouse.Text = "" Then
+                CB_Warehouse.Text = Frm_Main.Default_Warehouse.ToString
+            End If
 
 
             'Update Balance==============================================================================================================================================================
@@ -377,7 +381,7 @@ where id =@WH_ID"
                 End If
             Catch ex As Exception
                 Cls_Other_Functions.LocalizedMsgBox("Warehouse is Mandatory")
-                con.Close()
+                Throw
             End Try
 
             'Enter Statement for CASH payment
