@@ -18,12 +18,11 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
                     ' so the fee deduction below changes only this local copy.
                     Dim Line_Amount_USD As Double = CDbl(DG_PMT(6, DG_PMT.SelectedRows(0).Index).Value.ToString())
                     Try
-                        ' A new transaction is begun only when the connection is closed; otherwise
-                        ' the existing transaction field is reused.
+                        ' The connection is opened when closed, and a new transaction is always begun.
                         If con.State = ConnectionState.Closed Then
                             con.Open()
-                            transaction = con.BeginTransaction()
                         End If
+                        transaction = con.BeginTransaction()
 
                         ' The grid reloads only while this stays "0"; the Catch sets it to "1".
                         Transaction_Failed = "0"
@@ -120,7 +119,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
 
                     Catch ex As Exception
                         ' rollback only if any failure 
-                        If Not transaction Is Nothing Then
+                        If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                             ' Rolling back undoes the delete flag together with any balance
                             ' change, so a failure leaves the line and the balance unchanged.
                             transaction.Rollback()
@@ -264,6 +263,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
     ''' </summary>
     Public Sub CB_Card_Type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Card_Type.SelectedIndexChanged
         ' get selected credit card data
+        Dim Opened_Here As Boolean = False
         Try
             sql = "select ID,Rate,A_ID from Setup_Cards_Type where delete_flag='0' and Card_Type=@card_type "
             cmd = New SqlCommand(sql, con)
@@ -274,6 +274,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             ' Open throws when the connection is already open; the Catch then clears all three
             ' values.
             con.Open()
+            Opened_Here = True
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_cc)
             con.Close()
@@ -285,6 +286,9 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             A_ID = DG_TEMP.Item(2, 0).Value.ToString
 
         Catch
+            If Opened_Here AndAlso con.State = ConnectionState.Open Then
+                con.Close()
+            End If
             Credit_Card_ID = ""
             Credit_Card_Rate = ""
             A_ID = ""
