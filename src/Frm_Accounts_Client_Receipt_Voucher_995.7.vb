@@ -67,12 +67,12 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
 
         Try
 
-            ' A transaction is begun only when this call opens the connection. The Finally below
-            ' closes it again.
+            ' A transaction is begun on every click, opening the connection first if needed. The
+            ' Finally below closes it again.
             If con.State = ConnectionState.Closed Then
                 con.Open()
-                transaction = con.BeginTransaction()
             End If
+            transaction = con.BeginTransaction()
 
             ' The Catch sets this to "1". The code after End Try and B_Saveandprint_Click both
             ' read it to decide whether to go on.
@@ -194,7 +194,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
                 ' The balance is read inside the same transaction, so the read, the update and the
                 ' history row commit or roll back together. With no matching account row, the Item
                 ' lookup throws and the whole payment is rolled back.
-                sql = " Select Balance from Setup_accounts where id =@A_ID "
+                sql = " Select Balance from Setup_accounts with (UPDLOCK) where id =@A_ID "
                 cmd = New SqlCommand(sql, con)
                 Add_Sql_Parameter(cmd, "@A_ID", A_ID)
                 adp = New SqlDataAdapter(cmd)
@@ -508,6 +508,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
 
 
             Catch ex As Exception
+                If con.State = ConnectionState.Open Then con.Close()
 
             End Try
 
@@ -567,9 +568,12 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_TEMP.DataSource = dt
         Dim count As Integer = DG_TEMP.Item(0, 0).Value
         If count = 1 Then
@@ -579,9 +583,12 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             adp = New SqlDataAdapter(cmd)
             Dim dt1 As New DataTable()
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt1)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt1)
+            Finally
+                con.Close()
+            End Try
             DG_TEMP.DataSource = dt1
             ' Item(0, 0) is Access_Right because it is the first column selected.
             Dim Access_Right As Integer = DG_TEMP.Item(0, 0).Value
@@ -627,6 +634,7 @@ Partial Public Class Frm_Accounts_Client_Receipt_Voucher_995
             Credit_Card_Rate = DG_TEMP.Item(1, 0).Value.ToString
             A_ID = DG_TEMP.Item(2, 0).Value.ToString
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
             Credit_Card_ID = ""
             Credit_Card_Rate = ""
             A_ID = ""
