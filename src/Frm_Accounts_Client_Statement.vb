@@ -6,6 +6,7 @@ Public Class Frm_Accounts_Client_Statement
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
     Dim sender As Integer
+    Dim Statement_Staged As Boolean
     Public Receiver As String
     Public email As String
 
@@ -81,16 +82,22 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
         sql += "ORDER BY ID ASC "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@C_ID", T_Client_ID.Text)
-        ' The dates are sent as text with a time appended, so the range covers the whole first and
-        ' last day up to 23:59:59. SQL Server parses this text under its own date format settings.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' The dates are sent as date values with a time set, so the range covers the whole first and
+        ' last day up to 23:59:59.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            Exit Sub
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         With DG
             .EditMode = DataGridViewEditMode.EditOnEnter
@@ -130,6 +137,7 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
 
     End Sub
     Sub Print_Statement()
+        Statement_Staged = False
         Try
             ' Both staging tables are emptied first so they hold only this statement.
             sql = " Truncate table Z_Statement "
@@ -156,11 +164,10 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
             cmd.ExecuteNonQuery()
             con.Close()
 
-            ' Int16 caps the copy at 32,767 rows; a longer statement overflows into the Catch.
-            Dim ss As Int16 = 0
+            Dim ss As Integer = 0
             Dim dbt As String
             Dim cdt As String
-            Do
+            Do While ss < DG.Rows.Count - 1
                 dbt = DG(4, ss).Value.ToString
                 cdt = DG(5, ss).Value.ToString
 
@@ -192,9 +199,12 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
                 cmd.ExecuteNonQuery()
                 con.Close()
                 ss += 1
-            Loop Until ss = DG.Rows.Count - 1
+            Loop
+            Statement_Staged = True
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -204,7 +214,9 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
         ' opens the print only once.
         B_Print_A4.Visible = False
         Print_Statement()
-        Frm_Print_Client_Statement.Show()
+        If Statement_Staged Then
+            Frm_Print_Client_Statement.Show()
+        End If
     End Sub
 
     Private Sub B_Close1_Click(sender As Object, e As EventArgs) Handles B_Close1.Click
@@ -275,7 +287,7 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
                     Frm_Accounts_Client_Receipt_Voucher_995.Mobile = DG_TEMP(5, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher_995.Address = DG_TEMP(6, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher_995.T_Account_USD.Text = DG_TEMP(7, 0).Value.ToString
-                    Frm_Accounts_Client_Receipt_Voucher_995.T_Account_995.Text = DG_TEMP(7, 0).Value.ToString
+                    Frm_Accounts_Client_Receipt_Voucher_995.T_Account_995.Text = DG_TEMP(8, 0).Value.ToString
                     Frm_Accounts_Client_Receipt_Voucher_995.Show()
                 Else
 
@@ -333,7 +345,9 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles B_Print_Receipt.Click
         B_Print_Receipt.Visible = False
         Print_Statement()
-        Frm_Print_Mini_Client_Statement.Show()
+        If Statement_Staged Then
+            Frm_Print_Mini_Client_Statement.Show()
+        End If
     End Sub
 
     Private Sub B_Refresh_Click(sender As Object, e As EventArgs) Handles BP_Refresh.Click
@@ -368,8 +382,8 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
             Else
                 Frm_Reports_Polish_Orders_Details.Show()
                 Frm_Reports_Polish_Orders_Details.T_Invoice_ID.Text = ID
-                ' This assigns the picker control itself, not its date.
-                Frm_Reports_Polish_Orders_Details.DTP_From = DTP_From
+                ' This copies the picker's date, not the control itself.
+                Frm_Reports_Polish_Orders_Details.DTP_From.Value = DTP_From.Value
                 Frm_Reports_Polish_Orders_Details.B_Load_Sales_Click(Nothing, Nothing)
             End If
         ElseIf refType = "Consignment" Then
