@@ -170,6 +170,8 @@ Public Class Frm_Accounts_Client_Statement_995
             Loop Until index = DG.Rows.Count - 1
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -195,10 +197,13 @@ Public Class Frm_Accounts_Client_Statement_995
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
 
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
 
@@ -274,11 +279,11 @@ Public Class Frm_Accounts_Client_Statement_995
         T_Total_Balance.Text = "0"
         Try
             Dim index As Integer = 0
-            ' A conversion error on any row, such as a blank cell, ends the loop through the empty
-            ' Catch, and the totals keep whatever was summed up to that row.
+            ' A blank cell counts as zero. Any other conversion error on a row ends the loop through
+            ' the empty Catch, and the totals keep whatever was summed up to that row.
             Do
-                T_Total_Debit.Text = CDbl(T_Total_Debit.Text) + CDbl(DG(4, index).Value.ToString)
-                T_Total_Credit.Text = CDbl(T_Total_Credit.Text) + CDbl(DG(5, index).Value.ToString)
+                T_Total_Debit.Text = CDbl(T_Total_Debit.Text) + If(DG(4, index).Value.ToString.Trim = "", 0.0, CDbl(DG(4, index).Value.ToString))
+                T_Total_Credit.Text = CDbl(T_Total_Credit.Text) + If(DG(5, index).Value.ToString.Trim = "", 0.0, CDbl(DG(5, index).Value.ToString))
 
                 DG.Rows(index).DefaultCellStyle.BackColor = Color.White
                 DG.Rows(index).Height = 29
