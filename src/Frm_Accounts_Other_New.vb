@@ -109,7 +109,7 @@ Public Class Frm_Accounts_Other_New
         ' the count of live accounts with this name and mobile.
         Dim x As Integer = DG(0, 0).Value
 
-        If x = 1 Then
+        If x >= 1 Then
             Cls_Other_Functions.LocalizedMsgBox("Account Already Exists", MsgBoxStyle.Information, "")
             Exit Sub
         Else
@@ -133,8 +133,11 @@ Public Class Frm_Accounts_Other_New
             cmd.Parameters.AddWithValue("@Remarks", T_Remarks.Text.ToString())
             cmd.Parameters.AddWithValue("@MOF", T_MOF.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             Cls_Other_Functions.LocalizedMsgBox("Account successfully Saved", MsgBoxStyle.Information, "")
 
@@ -206,8 +209,11 @@ where id= @Id"
             ' the id can only be set by code.
             cmd.Parameters.AddWithValue("@Id", T_S_ID.Text.ToString())
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Account Successfully Updated", MsgBoxStyle.Information, "")
 
             Me.Close()
