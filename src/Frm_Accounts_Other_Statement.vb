@@ -76,9 +76,12 @@ Public Class Frm_Accounts_Other_Statement
 
         Dim db As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(db)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(db)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = db
         With DG
 
@@ -113,6 +116,8 @@ Public Class Frm_Accounts_Other_Statement
                 Cls_Print_Control.Fn_Print_Direct_CR("select * from Z_Statement_Details,Z_Statement,Display,logo ", "Client_MS_DT", "CR_Client_Statement_Mini_New.rpt", Frm_Main.Printer_Cashier)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
+            B_Print_Receipt.Visible = True
         End Try
     End Sub
     Sub Write_Statement()
