@@ -194,7 +194,7 @@ Public Class Frm_Accounts_Supplier_New
 
         ' A duplicate is a non-deleted row with the same name and the same mobile. The same name
         ' with a different mobile is accepted.
-        If i = 1 Then
+        If i >= 1 Then
             Cls_Other_Functions.LocalizedMsgBox("Supplier Already Exists", MsgBoxStyle.Information, "")
             Exit Sub
         End If
@@ -238,8 +238,11 @@ Public Class Frm_Accounts_Supplier_New
         cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text.ToString
         cmd.Parameters.Add("@MOF", SqlDbType.NVarChar).Value = T_MOF.Text
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Supplier successfully Saved", MsgBoxStyle.Information, "")
 
         If Receiver = "Supplier Expense" Then
@@ -281,6 +284,7 @@ Public Class Frm_Accounts_Supplier_New
         cmd.ExecuteNonQuery()
         con.Close()
         T_Account_Name.Clear()
+        C_ID = "0"
         Cls_Other_Functions.LocalizedMsgBox("Supplier Link Removed!", MsgBoxStyle.Information, "")
     End Sub
 
@@ -370,7 +374,8 @@ Public Class Frm_Accounts_Supplier_New
             T_Description.Text = DG_Gallery.Item(3, DG_Gallery.SelectedRows(0).Index).Value.ToString
             Directory_Attachment = DG_Gallery.Item(5, DG_Gallery.SelectedRows(0).Index).Value.ToString
         Catch
-
+            Attachment_ID = ""
+            Directory_Attachment = ""
         End Try
         ' The delete button is shown only once an attachment ID has been read from a row.
         If Attachment_ID <> "" Then
@@ -427,12 +432,14 @@ Public Class Frm_Accounts_Supplier_New
             Exit Sub
         End If
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         OpenFileDialog1.Filter = "Files (*.*) |*.*"
         Directory_Attachment = OpenFileDialog1.FileName
         File_Attachment = OpenFileDialog1.SafeFileName
 
-        ' Cancelling the dialog leaves FileName empty, which ends the upload here.
+        ' An empty FileName ends the upload here.
         If Directory_Attachment = "" Then
             Cls_Other_Functions.LocalizedMsgBox("File Name is empty; Upload not successful")
             Exit Sub
@@ -446,10 +453,14 @@ Public Class Frm_Accounts_Supplier_New
         End If
 
         ' File.Copy onto the same path throws, so the copy is skipped when the chosen file is
-        ' already the stored one. With overwrite on, a new file of the same name replaces the one
-        ' on disk that earlier rows point to.
-        If Directory_Attachment <> Attachment_Location & File_Attachment Then
-            IO.File.Copy(Directory_Attachment, Attachment_Location & File_Attachment, True)
+        ' already the stored one. A new file whose name is already taken on disk is stored under
+        ' a unique prefixed name.
+        Dim Stored_Path As String = Attachment_Location & File_Attachment
+        If Directory_Attachment <> Stored_Path Then
+            If IO.File.Exists(Stored_Path) Then
+                Stored_Path = Attachment_Location & Guid.NewGuid().ToString("N") & "_" & File_Attachment
+            End If
+            IO.File.Copy(Directory_Attachment, Stored_Path, True)
         End If
 
         ' The @C_ID parameter carries the supplier ID into the S_ID column.
@@ -462,7 +473,7 @@ Public Class Frm_Accounts_Supplier_New
         cmd.Parameters.Add("@Entry_Date", SqlDbType.VarChar).Value = CStr(Now)
         cmd.Parameters.Add("@Description", SqlDbType.VarChar).Value = T_Description.Text
         cmd.Parameters.Add("@File_Name", SqlDbType.VarChar).Value = File_Attachment
-        cmd.Parameters.Add("@File_Directory", SqlDbType.VarChar).Value = Attachment_Location & File_Attachment
+        cmd.Parameters.Add("@File_Directory", SqlDbType.VarChar).Value = Stored_Path
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.VarChar).Value = "0"
         con.Open()
         cmd.ExecuteNonQuery()
