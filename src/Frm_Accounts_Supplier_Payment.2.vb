@@ -180,9 +180,12 @@ Partial Public Class Frm_Accounts_Supplier_Payment
             Dim dt As New DataTable
             con.Open()
 
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
 
 
             ' Needs an active warehouse row with this name; only the first match is used.
@@ -200,6 +203,8 @@ Partial Public Class Frm_Accounts_Supplier_Payment
             Else
                 L_Secondary_Currency.Text = Frm_Main.Secondary_Currency_Label
                 T_Exchange_Rate.Text = Frm_Main.LBP_RATE_Buy
+                L_Main_Currency.Enabled = True
+                T_AMOUNT_usd.Enabled = (Default_Currency <> "Secondary")
             End If
         End If
 
