@@ -13,6 +13,7 @@ Partial Public Class Frm_Accounts_Supplier_Payment
 
         Try
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction()
 
@@ -86,9 +87,16 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             End If
 
 
-            sql = " Insert Into Supplier_Statement ( Remarks,Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Remarks,N'" & Now & "',N'" & Deducted_USD & "','0','" & Balance_Before & "','" & T_Account_USD.Text & "',N'" & Deducted_Gold & "','0','" & Balance_Before_Gold & "','" & T_Account_Gold.Text & "','Payment Voucher',@S_ID,'" & T_Receipt_Number.Text & "','3')"
+            sql = " Insert Into Supplier_Statement ( Remarks,Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Remarks,@Entry_Date,@Debit_Dollar,'0',@Balance_Before_Dollar,@Balance_After_Dollar,@Debit_Grams,'0',@Balance_Before_Grams,@Balance_After_Grams,'Payment Voucher',@S_ID,'" & T_Receipt_Number.Text & "','3')"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Remarks", Remarks)
+            cmd.Parameters.AddWithValue("@Entry_Date", Now)
+            cmd.Parameters.AddWithValue("@Debit_Dollar", CDbl(Deducted_USD))
+            cmd.Parameters.AddWithValue("@Balance_Before_Dollar", CDbl(Balance_Before))
+            cmd.Parameters.AddWithValue("@Balance_After_Dollar", CDbl(T_Account_USD.Text))
+            cmd.Parameters.AddWithValue("@Debit_Grams", CDbl(Deducted_Gold))
+            cmd.Parameters.AddWithValue("@Balance_Before_Grams", CDbl(Balance_Before_Gold))
+            cmd.Parameters.AddWithValue("@Balance_After_Grams", CDbl(T_Account_Gold.Text))
             cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
             cmd.Transaction = transaction
 
@@ -264,6 +272,7 @@ values ('') ; SELECT SCOPE_IDENTITY()"
 
             Catch he As Exception
                 Cls_Other_Functions.LocalizedMsgBox("Warehouse is Mandatory")
+                Throw
             End Try
 
 
