@@ -24,10 +24,13 @@ Public Class Frm_Accounts_Suppliers_Statement
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As DataTable = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_DROP.DataSource = dt
 
@@ -82,10 +85,13 @@ and ss.Entry_DATE between @From and @To  "
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As DataTable = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
 
