@@ -170,6 +170,7 @@ Public Class Frm_Admin_Layout_Customization
         T_Back_Color = ColorTranslator.FromHtml("#" & Frm_Main.T_BackColor)
 
         M_Fore_Color = ColorTranslator.FromHtml("#" & Frm_Main.M_ForeColor)
+        M_Back_Color = ColorTranslator.FromHtml("#" & Frm_Main.M_BackColor)
         FRM_Back_Color = ColorTranslator.FromHtml("#" & Frm_Main.Frm_BackColor)
 
         ControlCustomizer.LayoutConfigFromMain(Me)
@@ -538,6 +539,7 @@ Where ID=@ID
         Frm_Main.Bts_CB_Font_Size = NUP_Bts_CB_Font_Size.Text
         Frm_Main.Bts_CB_ForeColor = Fore_String
         Frm_Main.Bts_CB_BackColor = Back_String
+        Frm_Main.Bts_CB_Mouse_Over_Back_Color = Bts_CB_Mouse_Over_Back_Color_String
         Frm_Main.L_RB_Font = CB_L_RB_Font.SelectedItem.ToString
         Frm_Main.L_RB_Font_Size = NUP_L_RB_Font_Size.Text
         Frm_Main.L_RB_ForeColor = L_RB_Fore_String
@@ -604,13 +606,13 @@ Where ID=@ID
 
         ' The picker starts from the colour currently applied in Frm_Main, not from the value
         ' already chosen on this form. The returned colour becomes the working value.
-        Bts_CB_Fore_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.Bts_CB_ForeColor))
+        Bts_CB_Fore_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.Bts_CB_ForeColor))
         Preview_Changes()
 
     End Sub
 
     Private Sub B_Bts_CB_Back_Color_Click(sender As Object, e As EventArgs) Handles B_Bts_CB_Back_Color.Click
-        Bts_CB_Back_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.Bts_CB_BackColor))
+        Bts_CB_Back_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.Bts_CB_BackColor))
         Preview_Changes()
     End Sub
 
@@ -631,12 +633,12 @@ Where ID=@ID
     End Sub
 
     Private Sub B_L_RB_Fore_Color_Click(sender As Object, e As EventArgs) Handles B_L_RB_Fore_Color.Click
-        L_RB_Fore_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.L_RB_ForeColor))
+        L_RB_Fore_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.L_RB_ForeColor))
         Preview_Changes()
     End Sub
 
     Private Sub B_L_RB_Back_Color_Click(sender As Object, e As EventArgs) Handles B_L_RB_Back_Color.Click
-        L_RB_Back_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.L_RB_BackColor))
+        L_RB_Back_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.L_RB_BackColor))
         Preview_Changes()
     End Sub
 
@@ -657,12 +659,12 @@ Where ID=@ID
     End Sub
 
     Private Sub B_T_Fore_Color_Click(sender As Object, e As EventArgs) Handles B_T_Fore_Color.Click
-        T_Fore_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.T_ForeColor))
+        T_Fore_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.T_ForeColor))
         Preview_Changes()
     End Sub
 
     Private Sub B_FRM_Back_Color_Click(sender As Object, e As EventArgs) Handles B_FRM_Back_Color.Click
-        FRM_Back_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.Frm_BackColor))
+        FRM_Back_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.Frm_BackColor))
         Preview_Changes()
     End Sub
 
@@ -718,6 +720,10 @@ Where ID=@ID
     Private Sub B_Delete_Template_Click(sender As Object, e As EventArgs) Handles B_Delete_Template.Click
         ' Templates with ID 1, 2 and 3 are system templates and can never be deleted. The same
         ' three IDs are refused for updating in B_Apply_Changes_Click.
+        If CB_Template.SelectedItem Is Nothing Then
+            LocalizedMsgBox("Need to select a template first", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
         If CB_Template.SelectedItem.Item("ID").ToString = "1" Or CB_Template.SelectedItem.Item("ID").ToString = "2" Or CB_Template.SelectedItem.Item("ID").ToString = "3" Then
             LocalizedMsgBox("This is a system Template and Can't Be Deleted", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Exit Sub
@@ -738,7 +744,7 @@ Where ID=@ID
     End Sub
 
     Private Sub B_Bts_CB_Mouse_Over_Back_Color_Click(sender As Object, e As EventArgs) Handles B_Bts_CB_Mouse_Over_Back_Color.Click
-        Bts_CB_Mouse_Over_Back_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.Bts_CB_Mouse_Over_Back_Color))
+        Bts_CB_Mouse_Over_Back_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.Bts_CB_Mouse_Over_Back_Color))
         Preview_Changes()
     End Sub
 
@@ -754,7 +760,7 @@ Where ID=@ID
     End Sub
 
     Private Sub B_T_Back_Color_Click(sender As Object, e As EventArgs) Handles B_T_Back_Color.Click
-        T_Back_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.T_BackColor))
+        T_Back_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.T_BackColor))
         Preview_Changes()
     End Sub
 
@@ -775,12 +781,12 @@ Where ID=@ID
     End Sub
 
     Private Sub B_M_Fore_Color_Click(sender As Object, e As EventArgs) Handles B_M_Fore_Color.Click
-        M_Fore_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.M_ForeColor))
+        M_Fore_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.M_ForeColor))
         Preview_Changes()
     End Sub
 
     Private Sub B_M_Back_Color_Click(sender As Object, e As EventArgs) Handles B_M_Back_Color.Click
-        M_Back_Color = ControlCustomizer.ChooseFontColor(Drawing.Color.FromName(Frm_Main.M_BackColor))
+        M_Back_Color = ControlCustomizer.ChooseFontColor(ColorTranslator.FromHtml("#" & Frm_Main.M_BackColor))
         Preview_Changes()
     End Sub
 
@@ -795,6 +801,10 @@ Where ID=@ID
 
         ' A system template's settings are never rewritten. The only allowed action is to assign
         ' it to the current user, or to all users when CB_Apply is checked.
+        If CB_Template.SelectedItem Is Nothing Then
+            LocalizedMsgBox("Need to select a template first", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
         If CB_Template.SelectedItem.Item("ID").ToString = "1" Or CB_Template.SelectedItem.Item("ID").ToString = "2" Or CB_Template.SelectedItem.Item("ID").ToString = "3" Then
             LocalizedMsgBox("This is a system Template and Can't Be Updated. Create a new One if needed", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Dim Response = LocalizedMsgBox("Do You want to apply the Template to the user?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm!")
