@@ -23,6 +23,9 @@ Partial Public Class Frm_Admin_Tool_Control
         If CB_ALL_DATES.Checked = False Then
             sql += "AND entry_date BETWEEN @FromDate AND @ToDate "
         End If
+        If CB_Warehouse.Text <> "" Then
+            sql += "AND Warehouse = @Warehouse "
+        End If
 
         cmd = New SqlCommand(sql, con)
         ' The same timestamp is written as Entry_Date here and as Last_Modified below, which ties
@@ -37,9 +40,15 @@ Partial Public Class Frm_Admin_Tool_Control
             ' included.
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        If CB_Warehouse.Text <> "" Then
+            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        End If
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' SQL Server evaluates every SET expression against the row's values from before the
         ' update, so gold_Ounce in the cost terms is still the old price.
@@ -69,9 +78,12 @@ Where Inventory_Type = 'Production' AND (Delete_Flag = '0') and T_Equivalent_Gol
         If CB_Warehouse.Text <> "" Then
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         End If
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         sql = " Update Inventory Set Last_Modified = @Last_Modified, "
         sql += "   Gold_Ounce = @T_Gold_Ounce, "
@@ -112,9 +124,12 @@ Where Inventory_Type = 'Production' AND (Delete_Flag = '0') and T_Equivalent_Gol
         If CB_Warehouse.Text <> "" Then
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         End If
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
 
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
