@@ -18,6 +18,7 @@ Partial Public Class Frm_Admin_Tool_Control
     }
 
         Using proc = Process.Start(startInfo)
+            proc.BeginErrorReadLine()
             ' All of standard output is read before WaitForExit; waiting first can hang once the
             ' child fills the output pipe and blocks on writing.
             Dim output = proc.StandardOutput.ReadToEnd()
@@ -57,8 +58,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         With con
             .Open()
-            cmd.ExecuteNonQuery()
-            .Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                .Close()
+            End Try
         End With
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -77,8 +81,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         With con
             .Open()
-            cmd.ExecuteNonQuery()
-            .Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                .Close()
+            End Try
         End With
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -97,8 +104,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         With con
             .Open()
-            cmd.ExecuteNonQuery()
-            .Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                .Close()
+            End Try
         End With
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -117,8 +127,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         With con
             .Open()
-            cmd.ExecuteNonQuery()
-            .Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                .Close()
+            End Try
         End With
         LocalizedMsgBox("Updated Successfully!")
     End Sub
