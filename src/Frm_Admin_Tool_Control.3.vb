@@ -336,10 +336,13 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dtS As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtS)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtS)
+        Finally
+            con.Close()
+        End Try
         ' DataSource is set before DisplayMember and ValueMember. Each row shows its Description
         ' and carries its Barcode as the selected value.
         CB_DEFAULT_PRODUCTION_DESCRIPTION.DataSource = dtS
