@@ -28,7 +28,12 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Secondary_Currency_PO_Labor_Increase=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Secondary_Currency_PO_Labor_Increase.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Secondary_Currency_PO_Labor_Increase Set to " + T_Secondary_Currency_PO_Labor_Increase.Text + "  !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -52,7 +57,12 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Allowed_Flat_Discount_Sales_Order_Gold=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Allowed_Flat_Discount_Sales_Order_Gold.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold = T_Allowed_Flat_Discount_Sales_Order_Gold.Text
         Cls_Other_Functions.LocalizedMsgBox("Allowed_Flat_Discount_Sales_Order_Gold Set to " + T_Allowed_Flat_Discount_Sales_Order_Gold.Text + "  !")
 
@@ -436,7 +446,12 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Diamond_PO_Virtual_Cost_Percentage=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Virtual_Cost_Percentage.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamond PO Virtual Cost Value has been Updated !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
