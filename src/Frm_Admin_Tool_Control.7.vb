@@ -5,8 +5,8 @@ Partial Public Class Frm_Admin_Tool_Control
 
     ''' <summary>
     ''' Logs the affected stock, then updates it in two passes: rows with Secondary_Currency_Flag
-    ''' '0', then rows with '1'. Each pass is its own command with no shared transaction, so if the
-    ''' second pass fails, the log and the first pass stay applied.
+    ''' '0', then rows with '1'. The log and both passes share one transaction, so if any of them
+    ''' fails, none of them stays applied.
     ''' </summary>
     Private Sub B_Allign_Cost_Selling_Click(sender As Object, e As EventArgs) Handles B_Allign_Cost_Selling.Click
 
@@ -32,6 +32,9 @@ Partial Public Class Frm_Admin_Tool_Control
         If CB_ALL_DATES.Checked = False Then
             sql = sql & "AND entry_date BETWEEN @FromDate AND @ToDate "
         End If
+        If CB_Warehouse.Text <> "" Then
+            sql = sql & "AND Warehouse=@Warehouse "
+        End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", dtToday)
         ' Convert.ToDecimal throws on empty or non-numeric text. That happens here, before
@@ -44,9 +47,15 @@ Partial Public Class Frm_Admin_Tool_Control
             ' when entry_date has a time part.
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
+        If CB_Warehouse.Text <> "" Then
+            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        End If
+        Dim tran As SqlTransaction = Nothing
+        Try
         con.Open()
+        tran = con.BeginTransaction()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
 
         ' An empty value means no rounding. A non-empty value is pasted into the SQL text, so it
         ' must read as a nonzero SQL number. Zero would make CEILING divide by zero.
@@ -134,8 +143,8 @@ Partial Public Class Frm_Admin_Tool_Control
             sql = sql + "  and entry_date between @FromDate and @ToDate "
         End If
 
-        ' An empty warehouse means every warehouse. The log insert above has no warehouse filter,
-        ' so it lists rows for all warehouses either way.
+        ' An empty warehouse means every warehouse. The log insert above uses the same warehouse
+        ' filter, so it lists the same rows.
         If CB_Warehouse.Text <> "" Then
             sql = sql + " and Warehouse=@Warehouse "
         End If
@@ -154,9 +163,8 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         ' Gold_Ounce now holds the new price for these rows. Running again with the same price
         ' adds nothing more.
-        con.Open()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
 
         ' Second pass: secondary-currency rows. The price difference is first scaled by
         ' LBP_RATE_SELL, whose text is pasted into the SQL and must read as a SQL number.
@@ -313,9 +321,15 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         ' Only reached when the log and both updates have run without throwing. The message below
         ' is shown even if no rows matched.
-        con.Open()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
+        tran.Commit()
+        Catch
+            If tran IsNot Nothing Then tran.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
     End Sub
