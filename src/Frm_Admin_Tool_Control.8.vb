@@ -282,6 +282,10 @@ Partial Public Class Frm_Admin_Tool_Control
             sql &= "AND entry_date BETWEEN @FromDate AND @ToDate "
         End If
 
+        If CB_Warehouse.Text <> "" Then
+            sql &= "AND Warehouse = @Warehouse "
+        End If
+
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         ' Convert.ToDecimal throws on empty or non-numeric text, so nothing is written when the
@@ -295,12 +299,18 @@ Partial Public Class Frm_Admin_Tool_Control
             ' day through 23:59:59. Rows stamped after 23:59:59 on that day fall outside BETWEEN.
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
+        If CB_Warehouse.Text <> "" Then
+            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        End If
 
         ' Each statement commits on its own. If a later one fails, the log rows and any earlier
         ' update stay applied.
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' In a SQL Server UPDATE every SET expression reads the row's values from before the
         ' update. So gold_Ounce in the cost formulas is still the old price even though Gold_Ounce
@@ -339,8 +349,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         End If
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
 
         sql = " Update Inventory Set Last_Modified =@Entry_Date, "
@@ -386,8 +399,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         End If
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
 
     End Sub
@@ -468,7 +484,12 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
                         ' the bytes are not a readable image, the catch leaves BackgroundImage as
                         ' Nothing, and the save below then writes no file for that barcode.
                         Dim imgstream As New MemoryStream(CType(Tb_Invoice.Rows(i)("Image_DB"), Byte()))
-                        PictureBox.BackgroundImage = System.Drawing.Image.FromStream(imgstream)
+                        Dim oldImage = PictureBox.BackgroundImage
+                        PictureBox.BackgroundImage = Nothing
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
+                        Using srcImage = System.Drawing.Image.FromStream(imgstream)
+                            PictureBox.BackgroundImage = New Bitmap(srcImage)
+                        End Using
                         imgstream.Dispose()
                         imgstream.Flush()
                     Catch ex As Exception
@@ -741,7 +762,9 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
                     Try
                         Dim imgstream As New MemoryStream(CType(Tb_Invoice.Rows(i)("Image_DB"), Byte()))
-                        PictureBox.BackgroundImage = System.Drawing.Image.FromStream(imgstream)
+                        Using srcImage = System.Drawing.Image.FromStream(imgstream)
+                            PictureBox.BackgroundImage = New Bitmap(srcImage)
+                        End Using
                         imgstream.Dispose()
                     Catch ex As Exception
                         PictureBox.BackgroundImage = Nothing
