@@ -48,6 +48,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
     Private Sub B_Align_Sellings_Click(sender As Object, e As EventArgs) Handles B_Align_Sellings.Click
         Dim DT As Date = Date.Now
+        Dim Gold_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Gold_Ounce.Text, Gold_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
         sql = "INSERT INTO Inventory_Bulk_Price_Update_Log "
         sql += "SELECT ID, Barcode, @Entry_Date, Gold_Ounce, T_Total_Cost, T_Total_Selling, T_Equivalent_Gold_18K, "
         sql += "@T_Gold_Ounce - Gold_Ounce AS Ounce_Difference, "
@@ -60,8 +65,12 @@ Partial Public Class Frm_Admin_Tool_Control
         If CB_ALL_DATES.Checked = False Then
             sql += "AND entry_date BETWEEN @FromDate AND @ToDate "
         End If
+        If CB_Warehouse.Text <> "" Then
+            sql += "AND Warehouse=@Warehouse "
+        End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", DT)
+        cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         If CB_ALL_DATES.Checked = False Then
@@ -69,12 +78,14 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
         con.Open()
+        Dim Tran As SqlTransaction = con.BeginTransaction()
+        Try
+        cmd.Transaction = Tran
         cmd.ExecuteNonQuery()
-        con.Close()
         'END OF FIRST QUERY INSERTING IN NEW TABLE 
         Dim Currency_Ceil As String = If(CB_Ceil.SelectedItem IsNot Nothing, CB_Ceil.SelectedItem.ToString(), String.Empty)
         If CB_Apply_Margin_Profit.Checked = False Then
-            sql = " Update Inventory Set Last_Modified ='" & DT & "',
+            sql = " Update Inventory Set Last_Modified =@Last_Modified,
             Gold_Ounce =@T_Gold_Ounce, "
             If String.IsNullOrEmpty(Currency_Ceil) Then
                 sql += "      T_Total_Selling = T_Total_Selling + (((@T_Gold_Ounce - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) ,
@@ -92,7 +103,7 @@ Partial Public Class Frm_Admin_Tool_Control
             End If
         Else
             If Frm_Main.Conf_Margin_Profit = "Percentage" Then
-                sql = " Update Inventory Set Last_Modified ='" & DT & "',
+                sql = " Update Inventory Set Last_Modified =@Last_Modified,
             Gold_Ounce =@T_Gold_Ounce,  "
                 If String.IsNullOrEmpty(Currency_Ceil) Then
                     sql += " T_Total_Selling = T_Total_Selling + (((@T_Gold_Ounce - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) + ((((@T_Gold_Ounce - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) * (T_Profit_Percentage /100))  ,
@@ -108,7 +119,7 @@ Partial Public Class Frm_Admin_Tool_Control
                     sql += "AND (Fixed_Selling_Price = '1') "
                 End If
             Else
-                sql = " Update Inventory Set Last_Modified ='" & DT & "',
+                sql = " Update Inventory Set Last_Modified =@Last_Modified,
             Gold_Ounce =@T_Gold_Ounce, "
                 If String.IsNullOrEmpty(Currency_Ceil) Then
                     sql += " T_Total_Selling = T_Total_Selling  + ((((@T_Gold_Ounce - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) * (T_Profit_Percentage ))  ,
@@ -138,12 +149,12 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
-        con.Open()
+        cmd.Parameters.AddWithValue("@Last_Modified", DT)
+        cmd.Transaction = Tran
         cmd.ExecuteNonQuery()
-        con.Close()
         '----------->LBP Records 
         If CB_Apply_Margin_Profit.Checked = False Then
-            sql = " Update Inventory Set Last_Modified ='" & DT & "', "
+            sql = " Update Inventory Set Last_Modified =@Last_Modified, "
             sql += "   Gold_Ounce =@T_Gold_Ounce, "
             If String.IsNullOrEmpty(Currency_Ceil) Then
                 If Frm_Main.Currency_Control = "Multiply" Then
@@ -176,8 +187,8 @@ Partial Public Class Frm_Admin_Tool_Control
                 sql += "AND (Fixed_Selling_Price = '1') "
             End If
         Else
-            If Frm_Main.Diamond_PO_COST_Inc_Type = "Percentage" Then
-                sql = " Update Inventory Set Last_Modified ='" & DT & "', "
+            If Frm_Main.Conf_Margin_Profit = "Percentage" Then
+                sql = " Update Inventory Set Last_Modified =@Last_Modified, "
                 sql += "  Gold_Ounce =@T_Gold_Ounce, "
                 If String.IsNullOrEmpty(Currency_Ceil) Then
                     If Frm_Main.Currency_Control = "Multiply" Then
@@ -207,7 +218,7 @@ Partial Public Class Frm_Admin_Tool_Control
                     sql += "AND (Fixed_Selling_Price = '1') "
                 End If
             Else
-                sql = " Update Inventory Set Last_Modified ='" & DT & "', "
+                sql = " Update Inventory Set Last_Modified =@Last_Modified, "
                 If String.IsNullOrEmpty(Currency_Ceil) Then
                     If Frm_Main.Currency_Control = "Multiply" Then
                         sql += "  Gold_Ounce =@T_Gold_Ounce, T_Total_Selling = T_Total_Selling  + (((((@T_Gold_Ounce - gold_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ")*32*750/995000)*T_Equivalent_Gold_18K) * (T_Profit_Percentage ))  ,
@@ -252,9 +263,16 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
-        con.Open()
+        cmd.Parameters.AddWithValue("@Last_Modified", DT)
+        cmd.Transaction = Tran
         cmd.ExecuteNonQuery()
+        Tran.Commit()
+        Catch
+        Tran.Rollback()
+        Throw
+        Finally
         con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
 
     End Sub
