@@ -57,13 +57,15 @@ Public Class Frm_Bulk_Email
 
         Dim dt As DataTable = New DataTable
 
-        con.Open()
+        Try
+            con.Open()
 
-        adp.SelectCommand.ExecuteNonQuery()
+            adp.SelectCommand.ExecuteNonQuery()
 
-        adp.Fill(dt)
-
-        con.Close()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
 
@@ -108,7 +110,7 @@ Public Class Frm_Bulk_Email
         Subject_ = Me.T_EMAIL_SUBJECT.Text
         Body_ = Me.T_EMAIL_Body.Text
 
-        Dim i As Int16
+        Dim i As Integer
 
 
         i = 0
@@ -179,13 +181,15 @@ and Groups =@Groups
 
         Dim dt As DataTable = New DataTable
 
-        con.Open()
+        Try
+            con.Open()
 
-        adp.SelectCommand.ExecuteNonQuery()
+            adp.SelectCommand.ExecuteNonQuery()
 
-        adp.Fill(dt)
-
-        con.Close()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_Temp.DataSource = dt
         ' The grid keeps its blank new-row line at the end, so one is taken off the count. For
