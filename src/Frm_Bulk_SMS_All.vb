@@ -58,7 +58,9 @@ Public Class Frm_Bulk_SMS_All
         Catch
         End Try
 
-        CB_Sender_ID.Text = CB_Sender_ID.Items(0)
+        If CB_Sender_ID.Items.Count > 0 Then
+            CB_Sender_ID.Text = CB_Sender_ID.Items(0)
+        End If
 
         If receiver = "Other Contacts" Then
             ' Numbers that also belong to an active client are left out of this list.
@@ -141,7 +143,7 @@ Public Class Frm_Bulk_SMS_All
         DG.DataSource = dttable
         DG.Columns(0).Visible = False
 
-        Dim i As Int16
+        Dim i As Integer
         i = 0
 
         Do
@@ -275,7 +277,7 @@ Public Class Frm_Bulk_SMS_All
             Exit Sub
         End If
 
-        Dim i As Int16
+        Dim i As Integer
 
         i = 0
         Do
