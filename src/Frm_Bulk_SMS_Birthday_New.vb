@@ -179,8 +179,9 @@ Skip:
         ' with the hidden column 0 left out, so changing the column order changes what lands
         ' where.
         Dim x As Short = 0
-        Do
+        Do While x < DG.Rows.Count - 1
             con.Open()
+            Try
             Using cmd As New SqlCommand("INSERT INTO Z_Bulk_SMS (Total,Bulk_ID, Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Response_Code, Status) VALUES(@val1, @val2,@val3, @val4,@val5, @val6,@val7,@val8)", con)
                 cmd.Parameters.AddWithValue("@val1", total)
                 cmd.Parameters.AddWithValue("@val2", DG.Item(1, x).Value.ToString)
@@ -192,9 +193,11 @@ Skip:
                 cmd.Parameters.AddWithValue("@val8", DG.Item(7, x).Value.ToString)
                 cmd.ExecuteNonQuery()
             End Using
-            con.Close()
+            Finally
+                con.Close()
+            End Try
             x = x + 1
-        Loop Until x = DG.Rows.Count - 1
+        Loop
 
         sql = "select * from Bulk_SMS_Details where  id='0'"
         cmd = New SqlCommand(sql, con)
