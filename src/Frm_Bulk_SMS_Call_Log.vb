@@ -62,8 +62,9 @@ Public Class Frm_Bulk_SMS_Call_Log
         con.Close()
         DG_Temp.DataSource = DT
         Dim temp As String = DG_Temp.RowCount - 1
-        Dim x As Short = 0
-        Do
+        Dim x As Integer = 0
+        Mobiles_String = ""
+        Do While x < DG_Temp.Rows.Count - 1
             Mob = DG_Temp.Item(0, x).Value.ToString.Trim
             ' Numbers are turned into the 961 form: "03ABCDEF" becomes "9613ABCDEF", "00961…"
             ' longer than 10 characters loses its "00", and any other 8-digit number not starting
@@ -93,7 +94,7 @@ Public Class Frm_Bulk_SMS_Call_Log
                 res = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobiles_String, T_SMS_Body.Text, CB_Sender_ID.Text)
                 Mobiles_String = ""
             End If
-        Loop Until x = DG_Temp.Rows.Count - 1
+        Loop
         ' Whatever is left after the last full batch of 100 is sent here. The report is only built
         ' when this remainder is not empty.
         If Not Mobiles_String = "" Then
@@ -143,6 +144,7 @@ Public Class Frm_Bulk_SMS_Call_Log
         Dim DT1 As DataTable
         Do
             con.Open()
+            Try
             ' Columns 1 to 7 of Bulk_SMS_Details are copied in this order. Column 0 is hidden and
             ' not copied.
             Using insertCmd As New SqlCommand("INSERT INTO Z_Bulk_SMS (Total,Bulk_ID, Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Response_Code, Status) " &
@@ -158,7 +160,9 @@ Public Class Frm_Bulk_SMS_Call_Log
                 insertCmd.Parameters.AddWithValue("@val8", DG.Item(7, x).Value.ToString)
                 insertCmd.ExecuteNonQuery()
             End Using
-            con.Close()
+            Finally
+                con.Close()
+            End Try
             x = x + 1
         Loop Until x = DG.Rows.Count - 1
         sql = "select * from Bulk_SMS_Details where  id='0'"
@@ -287,6 +291,7 @@ Public Class Frm_Bulk_SMS_Call_Log
             Mob = "961" & Mob
         Else
             Cls_Other_Functions.LocalizedMsgBox("Invalid Mobile Number entered")
+            Exit Sub
         End If
         Mobiles_String = Mob
 
@@ -294,6 +299,11 @@ Public Class Frm_Bulk_SMS_Call_Log
             Dim y As String = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobiles_String, T_SMS_Body.Text, CB_Sender_ID.Text)
             Cls_Other_Functions.LocalizedMsgBox("SMS Sending in progress...Please wait until page is closed", vbInformation + vbOKOnly, "")
 
+            sql = "Delete Z_Bulk_SMS"
+            cmd = New SqlCommand(sql, con)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
             sql = "select Count(*) from Bulk_SMS_Details where  Bulk_ID=@Bulk_ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Bulk_ID", Bulk_ID)
