@@ -77,7 +77,7 @@ Public Class Frm_Bulk_SMS_New
         DG_Temp.DataSource = dt
         Dim Count, Result As String
         Count = DG_Temp.RowCount - 1
-        Dim iCounter As Int16 = 0
+        Dim iCounter As Integer = 0
         ' DG_Temp keeps a blank new-row at the end, so Rows.Count - 1 is the number of data rows.
         ' With no rows the loop body never runs.
         Do Until iCounter = DG_Temp.Rows.Count - 1
@@ -372,6 +372,7 @@ and Groups =@Group
             End If
             Call Cls_Other_Functions.LocalizedMsgBox("SMS Sending in progress...Please wait until page is closed", MsgBoxStyle.Information, "")
             T_Test_Mobile.Clear()
+            Mobiles_String = ""
         End If
     End Sub
     Private Sub T_Test_Mobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Test_Mobile.KeyPress
