@@ -72,6 +72,7 @@ Public Class Frm_Bulk_SMS_Other_Contacts_New
             ' The grid shows an empty row for new entries at the end, so the real row count is
             ' RowCount - 1; the loop below stops at the same bound.
             Total_Rows = DG_Temp.RowCount - 1
+            Mobiles_String = ""
 
             Dim x As Int16 = 0
             Do While x < DG_Temp.Rows.Count - 1
@@ -118,12 +119,12 @@ Public Class Frm_Bulk_SMS_Other_Contacts_New
             Cls_Other_Functions.LocalizedMsgBox("SMS Sending in progress...Please wait until page is closed", MsgBoxStyle.Information, "")
 
 
-            ' Any error while copying the log is ignored and the form still closes.
+            ' Any error while copying the log is shown to the user and the form still closes.
             Try
                 Load_Grid()
 
             Catch ex As Exception
-
+                Cls_Other_Functions.LocalizedMsgBox("The SMS log could not be copied for printing: " & ex.Message, MsgBoxStyle.Critical, "")
             End Try
 
 
