@@ -129,9 +129,8 @@ Public Class Frm_Bulk_SMS_Personalised_New
         con.Close()
         DG_Temp.DataSource = dt2
 
-        Dim y As Short = 0
-        ' Count - 1 skips the grid's blank new-row placeholder. Short limits the loop to 32,767
-        ' client rows; a larger list overflows.
+        Dim y As Integer = 0
+        ' Count - 1 skips the grid's blank new-row placeholder.
         Do While y < DG_Temp.Rows.Count - 1
 
             Mob = DG_Temp.Item(0, y).Value.ToString.Trim
@@ -218,7 +217,7 @@ Cont:
         DG.DataSource = dt
         DG.Columns(0).Visible = False
 
-        Dim x As Short = 0
+        Dim x As Integer = 0
         Do While x < DG.Rows.Count - 1
 
             con.Open()
