@@ -48,13 +48,14 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
         Try
 
 
+            If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
             Dim a = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Cancel the selected SMS ?", 276, "Confirm Cnacellation !")
             If a = MsgBoxResult.Yes Then
                 sql = " update Bulk_SMS_Failure set status ='2',Reprocess_By=@Reprocess_By,Reprocess_Date=@Reprocess_Date where Id= @Id"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Reprocess_By", Frm_Login.T_USER.Text.ToUpper)
                 cmd.Parameters.AddWithValue("@Reprocess_Date", CStr(Now))
-                cmd.Parameters.AddWithValue("@Id", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@Id", DG.Item(1, e.RowIndex).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
@@ -63,7 +64,8 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
             End If
 
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Send_SMS_To_Client()
@@ -87,7 +89,7 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
         Else
             Bulk_ID = CInt(Bulk_ID) + 1
         End If
-        ' Any error ends the loop silently, and rows already updated keep their new status.
+        ' Any error ends the loop with a message, and rows already updated keep their new status.
         Try
             Dim i As Integer = 0
             ' Set once so every row in the run shares one timestamp.
@@ -122,6 +124,8 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
             Call B_Load_Details_Click(Nothing, Nothing)
 
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -173,7 +177,8 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
             End If
 
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
