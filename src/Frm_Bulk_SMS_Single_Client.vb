@@ -284,21 +284,26 @@ Public Class Frm_Bulk_SMS_Single_Client
 
             Mob = Mob
         End If
+        Dim SMS_Text As String = T_SMS_Body.Text
         If CB_SMS_Client_Name.Checked = True Then
 
-            T_SMS_Body.Text = "Dear " & T_Name.Text & ", " & T_SMS_Body.Text
+            SMS_Text = "Dear " & T_Name.Text & ", " & T_SMS_Body.Text
 
 
         End If
         Dim Send_Result As String
         ' Numbers starting with "961" go through FnSendSMSType3, and other numbers longer than 8
         ' digits go through the international call. A number shorter than 8 digits matches neither
-        ' branch, so no send call runs, but the progress message below still shows.
+        ' branch, so the user is told, nothing is sent and the form is kept.
         If Mob.ToString.StartsWith("961") Then
-            Send_Result = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mob, T_SMS_Body.Text, CB_Sender_ID.Text)
+            Send_Result = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mob, SMS_Text, CB_Sender_ID.Text)
         ElseIf Mob.Length > 8 Then
-            Send_Result = Cls_Send_SMS_Broadnet.FnSendSMSType_International(Bulk_ID, Mob, T_SMS_Body.Text, CB_Sender_ID.Text)
+            Send_Result = Cls_Send_SMS_Broadnet.FnSendSMSType_International(Bulk_ID, Mob, SMS_Text, CB_Sender_ID.Text)
 
+        Else
+            LocalizedMsgBox("Invalid Mobile Number entered", MsgBoxStyle.Information, "")
+            B_Send.Visible = True
+            Exit Sub
         End If
         LocalizedMsgBox("SMS Sending in Progress...Press Ok and Wait", MsgBoxStyle.Information, "")
 
