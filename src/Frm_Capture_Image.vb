@@ -148,7 +148,9 @@ Public Class Frm_Capture_Image
             ' (10,10), and text that does not fit that box is cut off.
             If Not T_TEXT_SIZE.Text = "" Then
                 g = System.Drawing.Graphics.FromImage(image)
-                g.DrawString(T_TEXT_ON_SCREEN.Text, New Font("Arial", CType(T_TEXT_SIZE.Text, Single)), System.Drawing.Brushes.Black, New Rectangle(10, 10, 200, 50))
+                Using overlayFont As New Font("Arial", CType(T_TEXT_SIZE.Text, Single))
+                    g.DrawString(T_TEXT_ON_SCREEN.Text, overlayFont, System.Drawing.Brushes.Black, New Rectangle(10, 10, 200, 50))
+                End Using
                 g.Dispose()
             End If
         Catch
@@ -171,10 +173,12 @@ Public Class Frm_Capture_Image
             End If
             Dim Directory As String = Target_Directory & Date_Time_Value & ".jpg"
             ' When the player is not running no file is written, so the FromFile call in the
-            ' matching branch throws, the empty Catch swallows it, and the window stays open with
+            ' matching branch throws, the Catch shows its message, and the window stays open with
             ' nothing handed over.
             If VideoSourcePlayer1.IsRunning = True Then
-                VideoSourcePlayer1.GetCurrentVideoFrame().Save(Directory, ImageFormat.Jpeg)
+                Using frame As Bitmap = VideoSourcePlayer1.GetCurrentVideoFrame()
+                    frame.Save(Directory, ImageFormat.Jpeg)
+                End Using
             End If
             ' Each branch loads the saved JPEG from disk rather than the in-memory frame.
             ' Directory carries the full path. File_Name is the stamp plus ".Jpeg", which is not
@@ -286,7 +290,7 @@ Public Class Frm_Capture_Image
                 ' Crop-capable receivers get a separate Bitmap as originalImage. The crop
                 ' rectangle is cleared and crop mode turned off, so no earlier selection applies
                 ' to the new photo, and Refresh repaints at once.
-                Frm_Operations_PO_Gems.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_PO_Gems.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_PO_Gems.cropRect = Rectangle.Empty
                 Frm_Operations_PO_Gems.isCropMode = False
                 Frm_Operations_PO_Gems.PB_Gallery1.Refresh()
@@ -302,7 +306,7 @@ Public Class Frm_Capture_Image
                 Frm_Operations_Inventory_Maintenance_Gems.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Operations_Inventory_Maintenance_Gems.Directory = Directory
                 Frm_Operations_Inventory_Maintenance_Gems.File_Name = Date_Time_Value & ".Jpeg"
-                Frm_Operations_Inventory_Maintenance_Gems.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_Inventory_Maintenance_Gems.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_Inventory_Maintenance_Gems.cropRect = Rectangle.Empty
                 Frm_Operations_Inventory_Maintenance_Gems.isCropMode = False
                 Frm_Operations_Inventory_Maintenance_Gems.PB_Gallery1.Refresh()
@@ -312,7 +316,7 @@ Public Class Frm_Capture_Image
                 Frm_Operations_Gold_Silver_PO.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Operations_Gold_Silver_PO.Directory = Directory
                 Frm_Operations_Gold_Silver_PO.File_Name = Date_Time_Value & ".Jpeg"
-                Frm_Operations_Gold_Silver_PO.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_Gold_Silver_PO.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_Gold_Silver_PO.cropRect = Rectangle.Empty
                 Frm_Operations_Gold_Silver_PO.isCropMode = False
                 Frm_Operations_Gold_Silver_PO.PB_Gallery1.Refresh()
@@ -322,7 +326,7 @@ Public Class Frm_Capture_Image
                 Frm_Operations_PO_Diamond_Item.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Operations_PO_Diamond_Item.Directory = Directory
                 Frm_Operations_PO_Diamond_Item.File_Name = Date_Time_Value & ".Jpeg"
-                Frm_Operations_PO_Diamond_Item.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_PO_Diamond_Item.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_PO_Diamond_Item.cropRect = Rectangle.Empty
                 Frm_Operations_PO_Diamond_Item.isCropMode = False
                 Frm_Operations_PO_Diamond_Item.PB_Gallery1.Refresh()
@@ -349,7 +353,7 @@ Public Class Frm_Capture_Image
                 Frm_Operations_Inventory_Maintenance_Production.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Operations_Inventory_Maintenance_Production.Directory = Directory
                 Frm_Operations_Inventory_Maintenance_Production.File_Name = Date_Time_Value & ".Jpeg"
-                Frm_Operations_Inventory_Maintenance_Production.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_Inventory_Maintenance_Production.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_Inventory_Maintenance_Production.cropRect = Rectangle.Empty
                 Frm_Operations_Inventory_Maintenance_Production.isCropMode = False
                 Frm_Operations_Inventory_Maintenance_Production.PB_Gallery1.Refresh()
@@ -361,7 +365,7 @@ Public Class Frm_Capture_Image
                 ' is replaced here.
                 Frm_Operations_Inventory_Maintenance_Production.Directory2 = Directory
                 Frm_Operations_Inventory_Maintenance_Production.File_Name2 = Date_Time_Value & ".Jpeg"
-                Frm_Operations_Inventory_Maintenance_Production.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_Inventory_Maintenance_Production.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_Inventory_Maintenance_Production.cropRect = Rectangle.Empty
                 Frm_Operations_Inventory_Maintenance_Production.isCropMode = False
                 Frm_Operations_Inventory_Maintenance_Production.PB_Gallery2.Refresh()
@@ -371,7 +375,7 @@ Public Class Frm_Capture_Image
                 Frm_Operations_Inventory_Maintenance_Gold.PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 Frm_Operations_Inventory_Maintenance_Gold.Directory = Directory
                 Frm_Operations_Inventory_Maintenance_Gold.File_Name = Date_Time_Value & ".Jpeg"
-                Frm_Operations_Inventory_Maintenance_Gold.originalImage = New Bitmap(AForge.Imaging.Image.FromFile(Directory))
+                Frm_Operations_Inventory_Maintenance_Gold.originalImage = LoadBitmapCopy(Directory)
                 Frm_Operations_Inventory_Maintenance_Gold.cropRect = Rectangle.Empty
                 Frm_Operations_Inventory_Maintenance_Gold.isCropMode = False
                 Frm_Operations_Inventory_Maintenance_Gold.PB_Gallery1.Refresh()
@@ -389,9 +393,16 @@ Public Class Frm_Capture_Image
                 Frm_Operations_Special_Order.File_Name = Date_Time_Value & ".Jpeg"
                 Me.Close()
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
+
+    Private Function LoadBitmapCopy(path As String) As Bitmap
+        Using loaded As Bitmap = AForge.Imaging.Image.FromFile(path)
+            Return New Bitmap(loaded)
+        End Using
+    End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Me.Close()
