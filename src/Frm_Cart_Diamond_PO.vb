@@ -39,8 +39,8 @@ Public Class Frm_Cart_Diamond_PO
         adp.Fill(T)
         con.Close()
         DG.DataSource = T
-        ' Any failure, such as no matching row, jumps to the empty Catch and leaves the remaining
-        ' fields at their designer defaults (Qty "1", stock type "18K").
+        ' Any failure, such as no matching row, jumps to the Catch, which reports the error and
+        ' leaves the remaining fields at their designer defaults (Qty "1", stock type "18K").
         Try
 
             T_Barcode.Text = DG.Item(2, 0).Value.ToString
@@ -127,7 +127,8 @@ Public Class Frm_Cart_Diamond_PO
                 T_P_Other1.Text = DG.Item(46, 0).Value.ToString
                 T_P_Other2.Text = DG.Item(47, 0).Value.ToString
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
