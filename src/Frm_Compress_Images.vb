@@ -6,7 +6,9 @@ Public Class Frm_Compress_Images
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Try
             Directory.CreateDirectory(T_Target_Directory.Text)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
         End Try
         Dim newFolder As String
         ' Only subfolders are processed; JPEGs lying directly in the source folder are not copied.
@@ -18,8 +20,8 @@ Public Class Frm_Compress_Images
             Catch
             End Try
             Dim Dir As New DirectoryInfo(origFolder)
-            ' AllDirectories puts JPEGs from nested subfolders all into one newFolder, so files
-            ' with the same name overwrite each other.
+            ' AllDirectories also picks up JPEGs from nested subfolders; each one is saved
+            ' under the matching subfolder of the target.
             Dim images() As System.IO.FileInfo = Dir.GetFiles("*.jpg", SearchOption.AllDirectories)
             For Each file As System.IO.FileInfo In images
                 Try
@@ -28,10 +30,13 @@ Public Class Frm_Compress_Images
                         ' This always stretches to exactly 500 by 374 pixels, whatever the
                         ' original aspect ratio.
                         Using newBMP As New Bitmap(bmp, 500, 374)
-                            newBMP.Save(IO.Path.Combine(newFolder, file.Name), System.Drawing.Imaging.ImageFormat.Jpeg)
+                            Dim outFolder As String = Replace(file.DirectoryName, T_Source_Directory.Text, T_Target_Directory.Text, 1, -1, CompareMethod.Binary)
+                            Directory.CreateDirectory(outFolder)
+                            newBMP.Save(IO.Path.Combine(outFolder, file.Name), System.Drawing.Imaging.ImageFormat.Jpeg)
                         End Using
                     End Using
-                Catch
+                Catch ex As Exception
+                    MessageBox.Show(file.FullName & ": " & ex.Message)
                 End Try
             Next
         Next
