@@ -70,9 +70,12 @@ c_id =@C_ID and Entry_DATE between @Date_From and @Date_To  "
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = DT
 
