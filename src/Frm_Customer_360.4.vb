@@ -184,12 +184,12 @@ GROUP BY
             L_Total_Spent.Text = "Total Amount Spent: " & tot.ToString("F2")
             ' This nets item quantities, excluding Service and Stones lines, against returned
             ' quantities of the matching order lines, joined on OD_ID.
-            sql = "Select ( Select sum(QTY) from order_details where C_ID =@C_ID and delete_flag=0 and inventory_type<>'Service' and inventory_type<>'Stones')
+            sql = "Select COALESCE(( Select sum(QTY) from order_details where C_ID =@C_ID and delete_flag=0 and inventory_type<>'Service' and inventory_type<>'Stones'), 0)
             -
-                          ( Select sum(ord.QTY) from order_return_details ord, order_details od where C_ID =@C_ID and ord.delete_flag=0 and 
+                          COALESCE(( Select sum(ord.QTY) from order_return_details ord, order_details od where C_ID =@C_ID and ord.delete_flag=0 and 
                             od.delete_flag=0 and od.inventory_type<>'Service' and od.inventory_type<>'Stones'
                             and ord.OD_ID = od.ID 
-                    ) AS [Total QTY Bought] "
+                    ), 0) AS [Total QTY Bought] "
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@C_ID", C_ID)
             adp = New SqlClient.SqlDataAdapter(cmd)
@@ -266,13 +266,14 @@ GROUP BY
 
 
         Catch ex As Exception
-            ' Close is wrapped because it may itself throw. Every error is discarded without a
+            ' Close is wrapped because it may itself throw. Every error is then shown in a
             ' message.
             Try
                 con.Close()
             Catch ex1 As Exception
 
             End Try
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
 
         End Try
     End Sub
@@ -286,6 +287,7 @@ GROUP BY
     ''' after Trim.
     ''' </summary>
     Private Sub DG_DoubleClick(sender As Object, e As EventArgs) Handles DG.DoubleClick
+        If DG.SelectedRows.Count = 0 Then Exit Sub
         Dim Description As String = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString.Trim()
         Dim DOC_NO As String = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString().Trim
 
