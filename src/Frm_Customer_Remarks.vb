@@ -77,10 +77,12 @@ Public Class Frm_Customer_Remarks
                 .Close()
             End With
 
-            ' Unlike the Client 360 path, an empty stored value leaves the account screen's
-            ' remarks box as it was.
+            ' Like the Client 360 path, an empty stored value clears the account screen's
+            ' remarks box.
             If ds.Rows(0)("Remarks").ToString <> "" Then
                 Frm_Accounts_Client_New.T_Remarks.Text = ds.Rows(0)("Remarks").ToString
+            Else
+                Frm_Accounts_Client_New.T_Remarks.Text = ""
             End If
             LocalizedMsgBox("Remarks Successfully Updated", MsgBoxStyle.Information, "")
         End If
