@@ -9,6 +9,7 @@ Public Class Frm_End_Of_Day
     Dim con, con2 As SqlConnection
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
+    Dim Day_Tran As SqlTransaction
     ''' <summary>
     ''' Filled by Send_End_Day_Report; the e-mail body wraps the same text.
     ''' </summary>
@@ -49,12 +50,11 @@ Public Class Frm_End_Of_Day
         sql = "Select top 5  Safe_Usd,Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K
             ,Safe_Gold_22K,Safe_Gold_995,Safe_Secondary from funds order by id desc"
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         adp = New SqlDataAdapter(cmd)
         Dim dtb_Temp As DataTable = New DataTable
-        con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dtb_Temp)
-        con.Close()
         DG_Temp.DataSource = dtb_Temp
         Safe_USD = DG_Temp.Item(0, 0).Value.ToString
         Cashier_USD = DG_Temp.Item(1, 0).Value.ToString
@@ -71,48 +71,45 @@ Public Class Frm_End_Of_Day
         ' Cashier side: the whole balance leaves, so balance_after is 0.
         sql = " Insert Into Fund_Statement (Employee,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,'SYSTEM',@Entry_Date,'0',@Credit,@Balance_Before,'0','Cashier','Transfer Cashier to Safe',N'MONEY','End OF Day','1')"
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Time_Entry
         cmd.Parameters.Add("@Credit", SqlDbType.NVarChar).Value = Cashier_USD
         cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Cashier_USD
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
         ' Safe side. Example: safe 1,000 and cashier 250 give balance_after 1,250.
         sql = " Insert Into Fund_Statement (Employee,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,'SYSTEM',@Entry_Date,@Debit,'0',@Balance_Before,@Balance_After,'Safe','Transfer Cashier to Safe',N'MONEY','End OF Day','2')"
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Time_Entry
         cmd.Parameters.Add("@Debit", SqlDbType.NVarChar).Value = Cashier_USD
         cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Safe_USD
         cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = CStr(CDbl(Safe_USD) + CDbl(Cashier_USD))
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,'SYSTEM',@Entry_Date,'0',@Credit,@Balance_Before,'0','Cashier','Transfer Cashier to Safe',N'CHEQUES','End OF Day','1')"
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Time_Entry
         cmd.Parameters.Add("@Credit", SqlDbType.NVarChar).Value = Cashier_Cheques
         cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Cashier_Cheques
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,'SYSTEM',@Entry_Date,@Debit,'0',@Balance_Before,@Balance_After,'Safe','Transfer Cashier to Safe',N'CHEQUES','End OF Day','2')"
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Time_Entry
         cmd.Parameters.Add("@Debit", SqlDbType.NVarChar).Value = Cashier_Cheques
         cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Safe_Cheques
         cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = CStr(CDbl(Safe_Cheques) + CDbl(Cashier_Cheques))
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         ' Funds keeps a history of snapshots, and this new row becomes the latest one read next
         ' time. Cashier_Usd and Cashier_Cheques are written as '0'.
         sql = "Insert into funds(Safe_Secondary,Safe_Usd,  Safe_Gold_18K, Safe_Gold_21K, Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_22K,Safe_Gold_995, Cashier_Usd,Safe_Cheques,Cashier_Cheques,Last_modified,Modified_By) values (@Safe_Secondary,@Safe_Usd,@Safe_Gold_18K,@Safe_Gold_21K,@Safe_Gold_14K,@Safe_Gold_24K,@Safe_Gold_22K,@Safe_Gold_995,'0',@Safe_Cheques,'0',@Last_Modified,@Modified_By)"
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
         cmd.Parameters.Add("@Safe_Secondary", SqlDbType.NVarChar).Value = Safe_Secondary
         cmd.Parameters.Add("@Safe_Usd", SqlDbType.NVarChar).Value = CStr(CDbl(Safe_USD) + CDbl(Cashier_USD))
@@ -124,9 +121,7 @@ Public Class Frm_End_Of_Day
         cmd.Parameters.Add("@Safe_Gold_995", SqlDbType.NVarChar).Value = Safe_Gold_995
         cmd.Parameters.Add("@Safe_Cheques", SqlDbType.NVarChar).Value = CStr(CDbl(Safe_Cheques) + CDbl(Cashier_Cheques))
         cmd.Parameters.Add("@Last_Modified", SqlDbType.NVarChar).Value = Time_Entry
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
     End Sub
     Private Sub Frm_End_Of_Day_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -219,26 +214,27 @@ Union All Select 'Production Transaction',Min(Entry_Date),Max(Entry_Date),Min(ID
         ' Hidden before any write, so the closing cannot be started a second time from this form.
         B_END_DAY.Visible = False
 
+        con.Open()
+        Day_Tran = con.BeginTransaction()
+        Try
         '**********************   Operation Day Closing
         sql = " update Operation_shift Set status='1' where Operation_Day =@Operation_Day and order_id=@Order_ID and shift_id =@Shift_Id  "
         ' Order of steps: close the shift, close the day, move funds, save the summary rows, then
-        ' send reports. Each statement opens and closes the connection on its own with no
-        ' transaction, so a failure partway leaves the earlier steps committed.
+        ' send reports. The steps up to the summary rows share one open connection and one
+        ' transaction, so a failure partway leaves none of them committed.
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
         cmd.Parameters.Add("@Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
         cmd.Parameters.Add("@Shift_Id", SqlDbType.NVarChar).Value = Frm_Main.Shift_Id
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
         sql = " update Operation_Day set status='1' where Operation_Day =@Operation_Day and order_id=@Order_ID "
         cmd = New SqlCommand(sql, con)
+        cmd.Transaction = Day_Tran
         ' Uses the day and order id copied into the hidden text boxes at load, upper-cased.
         cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = T_Entry_D.Text.ToString.ToUpper
         cmd.Parameters.Add("@Order_ID", SqlDbType.NVarChar).Value = T_Operation_Day_Order_ID.Text.ToString.ToUpper
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         '**********************   Transfer Cashier to safe
         Move_Funds_To_Safe()
@@ -253,7 +249,7 @@ Union All Select 'Production Transaction',Min(Entry_Date),Max(Entry_Date),Min(ID
                         Values (@Operation_Day, @Type, @Min_Date, @Max_Date, @Min_Ref, @Max_Ref)
                 "
             cmd = New SqlCommand(sql, con)
-            con.Open()
+            cmd.Transaction = Day_Tran
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@Type", SqlDbType.NVarChar).Value = DG.Item(0, I).Value.ToString
             cmd.Parameters.Add("@Min_Date", SqlDbType.NVarChar).Value = DG.Item(1, I).Value.ToString
@@ -261,10 +257,17 @@ Union All Select 'Production Transaction',Min(Entry_Date),Max(Entry_Date),Min(ID
             cmd.Parameters.Add("@Min_Ref", SqlDbType.NVarChar).Value = DG.Item(3, I).Value.ToString
             cmd.Parameters.Add("@Max_Ref", SqlDbType.NVarChar).Value = DG.Item(4, I).Value.ToString
             cmd.ExecuteNonQuery()
-            con.Close()
 
             I = I + 1
         Loop Until I = DG.Rows.Count - 1
+            Day_Tran.Commit()
+        Catch
+            Day_Tran.Rollback()
+            Throw
+        Finally
+            Day_Tran = Nothing
+            con.Close()
+        End Try
 
 
         ' Each report has its own setting in Frm_Main; "1" turns it on.
