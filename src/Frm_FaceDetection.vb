@@ -44,7 +44,7 @@ Public Class Frm_FaceDetection
 
             FacePosition = New FSDK.TFacePosition
             ' Presizing keeps two eye points and a full-length template buffer in place, so the
-            ' Eye1 and Eye2 parameters can still read indexes 0 and 1 if eye or template detection
+            ' Eye1 and Eye2 parameters can still read indexes 0 and 1 if eye detection
             ' throws.
             ReDim FacialFeatures(1)
             ReDim Template(FSDK.TemplateSize - 1)
@@ -71,9 +71,11 @@ Public Class Frm_FaceDetection
                 Template = imagee.GetFaceTemplateInRegion(FacePosition)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error retrieving face template.")
+                Exit Sub
             End Try
             savetodb()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Enrollment error")
         End Try
     End Sub
 
