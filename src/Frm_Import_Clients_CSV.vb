@@ -74,7 +74,8 @@ Public Class Frm_Import_Clients_CSV
 
         Dim S_DATA As String = ""
         Dim path As String = T_Directory.Text
-        Dim reader As New StreamReader(path)
+        If path = "" Then Exit Sub
+        Using reader As New StreamReader(path)
         Dim table As New DataTable
         Dim row As DataRow
         ' The header line supplies the column names; Save_Client looks up Mobile, Email,
@@ -95,6 +96,7 @@ Public Class Frm_Import_Clients_CSV
         Loop
 
         DG.DataSource = table
+        End Using
     End Sub
 
     Public CT_ID As String
@@ -180,8 +182,11 @@ values (@Name,@Account_Balance,@Mobile,@Email,@Active_Date,@Delete_Flag,@Block_C
             ' Each row is inserted and committed on its own. If a row fails, the rows before it
             ' stay saved.
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cpt = Cpt + 1
         Loop Until Cpt = DG.RowCount - 1
 
