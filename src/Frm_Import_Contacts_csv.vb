@@ -12,8 +12,8 @@ Public Class Frm_Import_Contacts_csv
     Dim Entry_Date As String
     Dim Count As Integer
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
         T_Directory.Text = OpenFileDialog1.FileName
         T_File_Name.Text = OpenFileDialog1.SafeFileName
     End Sub
@@ -21,7 +21,7 @@ Public Class Frm_Import_Contacts_csv
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim path As String = T_Directory.Text
 
-        Dim reader As New System.IO.StreamReader(path)
+        Using reader As New System.IO.StreamReader(path)
         Dim data As New DataTable
         ' The first line of the file becomes the column name, not a data row. An empty file makes
         ' ReadLine return Nothing, and Split then fails.
@@ -37,6 +37,7 @@ Public Class Frm_Import_Contacts_csv
         End While
 
         DG.DataSource = data
+        End Using
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -70,9 +71,12 @@ Public Class Frm_Import_Contacts_csv
                 adp = New SqlDataAdapter(cmd)
                 Dim DT_itms As New DataTable
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DT_itms)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(DT_itms)
+                Finally
+                    con.Close()
+                End Try
 
                 ' The count query returns one row. A zero in its first column means the number is
                 ' not yet stored.
@@ -82,8 +86,11 @@ Public Class Frm_Import_Contacts_csv
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Mobile", cleanMobile)
                     con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
                 End If
             End If
 
