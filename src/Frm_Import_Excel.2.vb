@@ -21,7 +21,7 @@ Partial Public Class Frm_Import_Excel
         Dim Directory As String = T_Directory.Text
 
         ' T_Directory.Text is opened as the full path of the file, not as a folder.
-        Dim reader As New StreamReader(Directory)
+        Using reader As New StreamReader(Directory)
 
         Dim MyTable As New System.Data.DataTable
         ' An empty file makes ReadLine return Nothing, so Split throws here. Every comma splits,
@@ -46,6 +46,7 @@ Partial Public Class Frm_Import_Excel
 
         ' Setting DataSource replaces whatever table the grid showed before.
         DG.DataSource = MyTable
+        End Using
     End Sub
 
 End Class
