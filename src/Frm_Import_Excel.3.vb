@@ -107,6 +107,7 @@ Partial Public Class Frm_Import_Excel
 
 
                 Catch ex As Exception
+                    con.Close()
                 End Try
 
             End If
@@ -205,6 +206,7 @@ Jump1:
 
 
                 Catch ex As Exception
+                    con.Close()
                 End Try
 
             End If
@@ -263,6 +265,8 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
 
                 ' EndsWith is case-sensitive here. Only names ending exactly ".Png" or ".Bmp" pick
                 ' PNG or BMP; every other name is saved as JPEG.
+                Png_Flag = "0"
+                BMP_Flag = "0"
                 If Image_Path.EndsWith(".Png") Then
                     Png_Flag = "1"
                 Else : If Image_Path.EndsWith(".Bmp") Then
@@ -332,7 +336,9 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
             ' The picture is cleared on every row, so a file that fails to load leaves it empty
             ' and that row is not saved. Without this, the previous row's image would be written
             ' again.
+            Dim Loaded_Image As Image = PB_Gallery1.BackgroundImage
             PB_Gallery1.BackgroundImage = Nothing
+            If Loaded_Image IsNot Nothing Then Loaded_Image.Dispose()
             I = I + 1
         Loop Until I = DG.Rows.Count - 1
         Cls_Other_Functions.LocalizedMsgBox("Image Updated successfully")
@@ -363,6 +369,7 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
             dr.ItemArray = New Object() {CsvRows(0), CsvRows(1)}
             CSVdt.Rows.Add(dr)
         End While
+        reader.Close()
         DG.DataSource = CSVdt
     End Sub
     Private Sub Frm_Import_Excel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -481,6 +488,7 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
                 CsvRows(6), CsvRows(7), CsvRows(8), CsvRows(9), CsvRows(10), CsvRows(11), CsvRows(12), CsvRows(13)}
             CSVdt.Rows.Add(dr)
         End While
+        reader.Close()
         DG.DataSource = CSVdt
         '----------------Validate Categories
         Dim I As Integer = 0
@@ -560,6 +568,7 @@ Jump_Again:
                                          CsvRows(6), CsvRows(7), CsvRows(8)}
             CSVdt.Rows.Add(dr)
         End While
+        reader.Close()
         DG.DataSource = CSVdt
     End Sub
 
