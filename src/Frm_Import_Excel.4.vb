@@ -56,8 +56,11 @@ Partial Public Class Frm_Import_Excel
                 cmd = New SqlCommand(sql, con)
                 Add_Row_Parameters(i)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 ' Audit row for a new item, tagged 'Bulk Insert', built from the same values as
                 ' the Stock insert.
                 sql = "Insert into Stock_Trace(Weight,Selling_Labor,Gold_Flag,Secondary_Flag, Barcode,S_ID,Description,Category, Brand,General1,General2,General3,General4,Choice,Choice2,UOM,QTY_Original,QTY,QTY_Ordered,Delivery_Date, Cost_Price_Usd, Cost_Price_LBP,Cost_Price_Eur,Cost_Price_Additional, Selling_Price_USd, Selling_Price_LBP,Selling_Price_Eur, P_ID,Entry_Date,Last_Modified,Last_Modified_by,Delete_Flag,Source) VALUES  ('0','0','0','0', @C0,'0',@C2,@C1, @C3,@C4,@C5,@C6,@C7,@C8,@C9, @C10,@C11,@C11,'0',@Entry_Date, @C12,@C13,'0','0',@C14,@C15,'0','0',@Entry_Date,@Entry_Date,@User ,'0','Bulk Insert')"
@@ -156,6 +159,7 @@ Partial Public Class Frm_Import_Excel
 
         filepath = T_Directory.Text
         Dim sr As New StreamReader(filepath)
+        Try
 
         theText = sr.ReadLine
 
@@ -224,6 +228,9 @@ Partial Public Class Frm_Import_Excel
 
             myOtherDataTable.Rows.Add(row)
         Loop
+        Finally
+            sr.Close()
+        End Try
 
         DG.DataSource = myOtherDataTable
 
@@ -233,8 +240,8 @@ Partial Public Class Frm_Import_Excel
         Category1 = ""
 
         con.Open()
-        ' The body runs before the count test, so the file must contain at least one data row.
-        Do
+        ' The count is tested before the body, so a file with no data rows checks nothing.
+        Do Until i = myOtherDataTable.Rows.Count
             sql = "Select Count(*) From Setup_category where category = @Category and delete_flag ='0'  "
             cmd = New SqlCommand(sql, con)
             ' The category is taken by position, from the second field, whatever its header says.
@@ -253,7 +260,7 @@ Partial Public Class Frm_Import_Excel
 
             i = i + 1
 
-        Loop Until i = myOtherDataTable.Rows.Count
+        Loop
         con.Close()
 
         If Category1 <> "" Then
@@ -415,7 +422,9 @@ Partial Public Class Frm_Import_Excel
             End If
             ' Cleared on every row. If no file is found for the next row, the IsNot Nothing test
             ' then skips that row instead of saving the previous picture.
+            Dim Old_Image As Drawing.Image = PB_Gallery1.BackgroundImage
             PB_Gallery1.BackgroundImage = Nothing
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
 
             ' Same stopping rule as SaveStock: the last grid row is not processed.
             i = i + 1
@@ -440,6 +449,7 @@ Partial Public Class Frm_Import_Excel
 
         filepath = T_Directory.Text
         Dim sr As New StreamReader(filepath)
+        Try
 
         theText = sr.ReadLine
 
@@ -460,6 +470,9 @@ Partial Public Class Frm_Import_Excel
 
             myOtherDataTable1.Rows.Add(row1)
         Loop
+        Finally
+            sr.Close()
+        End Try
 
         DG.DataSource = myOtherDataTable1
 
@@ -602,7 +615,9 @@ Partial Public Class Frm_Import_Excel
                 End If
 
             End If
+            Dim Old_Image As Drawing.Image = PB_Gallery1.BackgroundImage
             PB_Gallery1.BackgroundImage = Nothing
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
 
             i = i + 1
 
@@ -631,6 +646,7 @@ Partial Public Class Frm_Import_Excel
 
         filepath = T_Directory.Text
         Dim sr As New StreamReader(filepath)
+        Try
 
         theText = sr.ReadLine
 
@@ -687,6 +703,9 @@ Partial Public Class Frm_Import_Excel
 
             myOtherDataTable.Rows.Add(row)
         Loop
+        Finally
+            sr.Close()
+        End Try
 
         DG.DataSource = myOtherDataTable
 
