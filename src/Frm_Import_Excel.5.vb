@@ -8,7 +8,7 @@ Partial Public Class Frm_Import_Excel
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         Dim File_Name As String = T_Directory.Text
-        Dim stream_reader As New StreamReader(File_Name)
+        Using stream_reader As New StreamReader(File_Name)
         Dim tba As New DataTable
 
         Dim line As String()
@@ -31,6 +31,7 @@ Partial Public Class Frm_Import_Excel
 
         Loop
         DG.DataSource = tba
+        End Using
 
     End Sub
 
@@ -85,7 +86,6 @@ Inventory_ID, Barcode, Description,
                     @Import_Flag, @Import_Barcode, @Delete_Flag ,@Sell_Stone_Per_Piece)
     
                 "
-            con.Open()
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Inv_ST_MID", SqlDbType.NVarChar).Value = Inv_ST_MID
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = DG.Item("Entry_Date", i).Value.ToString
@@ -124,6 +124,7 @@ Inventory_ID, Barcode, Description,
             cmd.Parameters.Add("@Import_Barcode", SqlDbType.NVarChar).Value = "0"
             cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
 
+            con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
             ' Linking the item to the group lets later rows for the same ID reuse the same group
