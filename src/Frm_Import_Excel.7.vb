@@ -18,7 +18,7 @@ Partial Public Class Frm_Import_Excel
         Dim G_Labor_Cost_Fixed, G_Labor_Selling_Fixed As String
         Dim G_Stock_Type2, G_Weight_Gold2, G_Loss2 As String
         Dim Qty As String
-        Do
+        Do While i < (DG.RowCount - 1)
             sql = " Insert into Inventory (Origin,Location,Gold_External_Calculation,Qty_Pending,Weight_Pending,Default_Discount, S_ID, Entry_Date, Prefix, Ref_Number, Barcode, CT_ID, Category, Description, Image_File_Name,
 Image_File_Directory , Delete_Flag, Inventory_Type, G_Item_Type, G_Stock_Type, G_Weight_Gold,
 G_Loss, G_Size, G_Color, G_Labor_Cost_Fixed, G_Labor_Cost_Price, G_Labor_Selling_Fixed,
@@ -300,10 +300,13 @@ values (@Origin,@Location,@Gold_External_Calculation,@Qty_Pending,@Weight_Pendin
             cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = DG.Item(44, i).Value.ToString
 
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             i = i + 1
-        Loop Until i = (DG.RowCount - 1)
+        Loop
         Cls_Other_Functions.LocalizedMsgBox("Import successfully Done")
         Me.Close()
     End Sub
