@@ -27,7 +27,7 @@ Public Class Frm_Import_External_Data_Prices
 
         Dim strPath As String = T_Directory.Text
 
-        Dim sr As New StreamReader(strPath)
+        Using sr As New StreamReader(strPath)
 
         Dim dt As New DataTable()
         Dim values() As String
@@ -40,6 +40,7 @@ Public Class Frm_Import_External_Data_Prices
 
         While sr.EndOfStream = False
             values = sr.ReadLine().Split(",")
+            If values.Length < 3 Then Continue While
 
             Dim dr As DataRow = dt.NewRow()
 
@@ -50,6 +51,7 @@ Public Class Frm_Import_External_Data_Prices
         End While
 
         DG.DataSource = dt
+        End Using
 
     End Sub
 
@@ -63,16 +65,20 @@ Public Class Frm_Import_External_Data_Prices
         Dim i As Integer
 
         i = 0
+        If DG.RowCount - 1 < 1 Then Exit Sub
 
         ' Soft-deletes every current template row before inserting, so afterwards only the rows
         ' from this import carry Delete_Flag '0'.
-        sql = " Update External_Reference_Pricing Set Delete_Flag='1', Delete_Date=@Delete_Date, Delete_User=@Delete_User" & vbCrLf
+        sql = " Update External_Reference_Pricing Set Delete_Flag='1', Delete_Date=@Delete_Date, Delete_User=@Delete_User where Delete_Flag='0'" & vbCrLf
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@Delete_Date", SqlDbType.NVarChar).Value = Cur_Date
         cmd.Parameters.Add("@Delete_User", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Do
             sql = " Insert into External_Reference_Pricing ( Entry_Date,Ref_Number,Cost_Price,Selling_Price,Delete_Flag,Modified_By) " & vbCrLf &
