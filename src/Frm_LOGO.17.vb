@@ -124,11 +124,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','6','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','5','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','6','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -143,11 +143,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','7','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','5','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','7','Failure')"
             Create_DB_Version()
         End Try
         ' Only rows still null are set to 'Percentage', so a value already chosen in the settings
@@ -163,11 +163,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','8','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','5','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.0','23','8','Failure')"
             Create_DB_Version()
         End Try
 
@@ -382,11 +382,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','2','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -399,11 +399,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','3','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -416,11 +416,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','4','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -433,11 +433,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','5','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -450,11 +450,11 @@ Add Gold_Factor numeric(18,2)
 
             sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','6','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.4.1','27','6','Failure')"
             Create_DB_Version()
         End Try
     End Sub
