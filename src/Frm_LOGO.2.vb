@@ -102,7 +102,10 @@ Partial Public Class Frm_LOGO
                 If DT2.Rows(0).ItemArray(0) = 0 Then Cls_Retrieve_Rappaport_API.Retrieve_Rappaport_API("pear")
             End If
         Catch
-
+            Try
+                con.Close()
+            Catch
+            End Try
         End Try
 
         'INVALIDDDDDDDDDDDDDDDDDDDDDDDDDDDDDDDDD
@@ -291,12 +294,12 @@ For More Info Contact us at +15555550100")
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(DT3_VALID)
         con.Close()
-        MY_DB_Version = DT3_VALID.Rows(0).Item("DB_Version").ToString().Trim
         If (DT3_VALID.Rows.Count = 0) Then
             Max_Id = "0"
             LocalizedMsgBox("Check with Admin")
             Exit Sub
         End If
+        MY_DB_Version = DT3_VALID.Rows(0).Item("DB_Version").ToString().Trim
         ' This value decides where the step chain resumes. It is matched against the text cases
         ' below.
         Max_Id = (DT3_VALID.Rows(0).ItemArray(0))
