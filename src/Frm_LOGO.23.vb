@@ -78,8 +78,8 @@ Partial Public Class Frm_LOGO
 
             ' The Ok row is written only after both the command and the Close succeed. Any
             ' exception above goes to the Failure row instead. Entry_Date is Now as text in the
-            ' current culture's format, and SQL Server converts that text to datetime.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.8.2.0','47','1','Ok')"
+            ' ISO 8601 format, and SQL Server converts that text to datetime.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-dd\THH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.2.0','47','1','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
@@ -373,12 +373,12 @@ Partial Public Class Frm_LOGO
             upd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.8.2.0','47','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.8.2.0','47','10','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.8.2.0','47','9','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.8.2.0','47','10','Failure')"
             Call Create_DB_Version()
         End Try
         'HF_SUB_ID 10 END
