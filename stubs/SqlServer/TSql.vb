@@ -522,6 +522,18 @@ Friend Module TSql
         End While
     End Sub
 
+    ' FROM T WITH (UPDLOCK), WITH (NOLOCK), ...: SQLite has no table hints; it locks the whole database on a write.
+    Private Sub StripTableHints(t As List(Of Tok))
+        Dim k = 0
+        While k + 2 < t.Count
+            If t(k).IsW("WITH") AndAlso t(k + 1).IsOp("(") AndAlso t(k + 2).IsW("NOLOCK", "UPDLOCK", "ROWLOCK", "HOLDLOCK", "XLOCK", "READPAST", "TABLOCK", "TABLOCKX", "PAGLOCK", "SERIALIZABLE", "READCOMMITTED", "READUNCOMMITTED", "REPEATABLEREAD") Then
+                t.RemoveRange(k, CloseOf(t, k + 1) - k + 1)
+            Else
+                k += 1
+            End If
+        End While
+    End Sub
+
     ' ---------- expression rewrites ----------
 
     Private Sub RewriteFunctions(t As List(Of Tok), cat As Catalog)
@@ -1197,6 +1209,7 @@ Friend Module TSql
 
     Public Function Translate(t As List(Of Tok), cat As Catalog) As Plan
         StripDbo(t)
+        StripTableHints(t)
         If t.Count = 0 Then Return New Plan With {.Kind = PlanKind.NoOp}
         Dim p As New Plan()
         Dim head = t(0).Text.ToUpperInvariant()
