@@ -507,6 +507,24 @@ Public Class AdminTests
                 Assert.Contains("TEXT 26,27,""28"",180,1,1,""18K""", prn)
                 Assert.Contains("BARCODE 41,42,""39"",41,0,180,1,3,""" & tag.T_Line1.Text & """", prn)
                 Assert.Contains("TEXT 38,39,""40"",180,1,1,""2.50 g""", prn)
+                ' Two tags printed at once, one with an inch mark: each has a file of its own with its one job, the mark escaped.
+                before = New HashSet(Of String)(IO.Directory.GetFiles("C:/PRN_FILES"))
+                tag = MainWindow.Opened(Sub() main.PrintNameOnTagToolStripMenuItem.PerformClick()).OfType(Of Frm_Operations_Barcode_Print).Single()
+                tag.T_Line1.Text = Unique("T20")
+                tag.T_Line2.Text = "7"" chain"
+                For i = 1 To 2
+                    Try
+                        tag.B_Print_Barcode.PerformClick()
+                    Catch ex As Exception When TypeOf ex Is ComponentModel.Win32Exception OrElse TypeOf ex Is IO.IOException ' no label printer here
+                    End Try
+                Next
+                tag.Dispose()
+                Dim jobs As String() = IO.Directory.GetFiles("C:/PRN_FILES").Where(Function(f) Not before.Contains(f)).Select(Function(f) IO.File.ReadAllText(f)).ToArray()
+                Assert.Equal(2, jobs.Length)
+                For Each job As String In jobs
+                    Assert.Single(System.Text.RegularExpressions.Regex.Matches(job, "PRINT 1,1"))
+                    Assert.Contains("TEXT 26,27,""28"",180,1,1,""7\[""] chain""", job)
+                Next
                 main.Hide()
             Finally
                 Session.Table("update VELTENIX_App_Config set Barcode_Print_From=@p0", route)
