@@ -183,6 +183,8 @@ Public Class ReportsTests
             Try
                 Click(report.B_Client_360)
                 Dim c360 As Frm_Customer_360 = Application.OpenForms.OfType(Of Frm_Customer_360).Single(Function(f) f.Visible)
+                ' One item bought and none returned: the average per item is the amount spent.
+                Assert.Equal(c360.L_Total_Spent.Text.Replace("Total Amount Spent: ", "Average Amount Spent Per Item: "), c360.L_Avg_Spent.Text)
                 Click(c360.B_SALES_DETAILS)
                 Assert.Equal(barcode, c360.DG.Item("Barcode", 0).Value.ToString)
                 Assert.False(c360.DG.Columns("Cost").Visible)
