@@ -659,11 +659,15 @@ Partial Public Class Frm_Main
     Private Sub RefreshRappaportRecordsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RefreshRappaportRecordsToolStripMenuItem.Click
         Try
             ' Round shapes are fetched first, then pear shapes. A failure in either call, whatever
-            ' its cause, shows the connection message, and the success message appears only after
-            ' both calls return.
+            ' its cause, shows the connection message, and the success message appears only when
+            ' both calls return Success.
             Dim I_round_diamonds As String = Cls_Retrieve_Rappaport_API.Retrieve_Rappaport_API("round")
             Dim I_pear_diamonds As String = Cls_Retrieve_Rappaport_API.Retrieve_Rappaport_API("pear")
-            Cls_Other_Functions.LocalizedMsgBox("Rappaport Records Retrieved Successfully")
+            If I_round_diamonds = "Success" AndAlso I_pear_diamonds = "Success" Then
+                Cls_Other_Functions.LocalizedMsgBox("Rappaport Records Retrieved Successfully")
+            Else
+                Cls_Other_Functions.LocalizedMsgBox("Something Went Wrong. Check your connection")
+            End If
         Catch
             Cls_Other_Functions.LocalizedMsgBox("Something Went Wrong. Check your connection")
         End Try
