@@ -487,10 +487,14 @@ Partial Public Class Frm_Accounts_Client_New
         End If
 
         ' Copying a file onto itself throws, so a file already in the folder is only recorded
-        ' again. Overwrite is on, so a new file with the same name replaces the old copy that
-        ' earlier rows point to.
-        If Directory_Attachment <> New_Attachment_Directory + File_Attachment Then
-            IO.File.Copy(Directory_Attachment, New_Attachment_Directory + File_Attachment, True)
+        ' again. A new file whose name is already taken on disk is stored under a unique
+        ' prefixed name.
+        Dim Stored_Path As String = New_Attachment_Directory + File_Attachment
+        If Directory_Attachment <> Stored_Path Then
+            If IO.File.Exists(Stored_Path) Then
+                Stored_Path = New_Attachment_Directory + Guid.NewGuid().ToString("N") + "_" + File_Attachment
+            End If
+            IO.File.Copy(Directory_Attachment, Stored_Path, True)
         End If
 
 
@@ -503,7 +507,7 @@ Partial Public Class Frm_Accounts_Client_New
         cmd.Parameters.Add("@Entry_Date", SqlDbType.VarChar).Value = CStr(Now)
         cmd.Parameters.Add("@Description", SqlDbType.VarChar).Value = T_Description.Text
         cmd.Parameters.Add("@File_Name", SqlDbType.VarChar).Value = File_Attachment
-        cmd.Parameters.Add("@File_Directory", SqlDbType.VarChar).Value = (New_Attachment_Directory + File_Attachment)
+        cmd.Parameters.Add("@File_Directory", SqlDbType.VarChar).Value = Stored_Path
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.VarChar).Value = "0"
         con.Open()
         cmd.ExecuteNonQuery()
