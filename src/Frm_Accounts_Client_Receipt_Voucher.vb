@@ -143,6 +143,8 @@ Public Class Frm_Accounts_Client_Receipt_Voucher
             Else
                 L_Secondary_Currency.Text = Frm_Main.Secondary_Currency_Label
                 T_Exchange_Rate.Text = Frm_Main.LBP_RATE_Buy
+                L_Main_Currency.Enabled = True
+                T_AMOUNT_usd.Enabled = True
             End If
 
         End If
