@@ -67,6 +67,8 @@ Public Class Frm_Accounts_Other_Payment
             Else
                 L_Secondary_Currency.Text = Frm_Main.Secondary_Currency_Label
                 T_Exchange_Rate.Text = Frm_Main.LBP_RATE_Buy
+                L_Main_Currency.Enabled = True
+                T_AMOUNT_usd.Enabled = (Default_Currency <> "Secondary")
 
             End If
 
