@@ -190,10 +190,9 @@ Public Class Frm_Accounts_Client_Statement_995
         sql += " ORDER BY ID ASC "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@C_ID", T_Client_ID.Text)
-        ' The bounds are date text with times added so the whole To day is included, and SQL
-        ' Server has to accept the picker's short date format.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' The bounds are date values with a time set so the whole To day is included.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
 
@@ -239,8 +238,8 @@ Public Class Frm_Accounts_Client_Statement_995
         sql += "ORDER BY ID ASC "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@C_ID", T_Client_ID.Text)
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
 
