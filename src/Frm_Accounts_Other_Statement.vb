@@ -68,10 +68,10 @@ Public Class Frm_Accounts_Other_Statement
         sql = " select  Entry_date ,Reference,R_ID as [REF#],DEBIT,CREDIT,BALANCE_BEFORE,BALANCE_AFTER,Remarks  from Other_Account_Statement where  S_id =@S_id and Entry_DATE between @date_from and @date_to ORDER BY ID ASC "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@S_id", T_S_ID.Text)
-        ' Each picker's short date gets a time added, so the inclusive range runs from midnight on
-        ' From to the last second of To.
-        cmd.Parameters.AddWithValue("@date_from", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@date_to", DTP_TO.Text & " 11:59:59 PM")
+        ' Each picker's date gets a time set, so the inclusive range runs from midnight on From to
+        ' the last second of To.
+        cmd.Parameters.AddWithValue("@date_from", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@date_to", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
 
         Dim db As New DataTable
