@@ -58,6 +58,27 @@ Public Class AccountsTests
         End Using
     End Sub
 
+    ''' <summary>J11: a client updated from its profile keeps its silver balance (every update wrote 0 over it).</summary>
+    <Fact>
+    Public Sub J11_client_updated_keeps_its_silver_balance()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 Silver " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim id As String = Session.NewClient(name, "0")
+            Session.Table("update Clients set Account_Balance_Silver='12.50', Mobile=@p1 where ID=@p0", id, "72" & Now.Ticks.ToString.Substring(10))
+            Dim lookup As Frm_LookUp = Search(Sub() main.UpdateClientInformationToolStripMenuItem.PerformClick(), name)
+            Pick(lookup, 0)
+            Dialogs.Pump(200)
+            Dim client As Frm_Accounts_Client_New = Application.OpenForms.OfType(Of Frm_Accounts_Client_New).Single(Function(f) f.Visible)
+            client.T_Remarks.Text = "Silver kept"
+            client.B_Update1.PerformClick()
+            Assert.Equal("Silver kept", Session.Scalar("select Remarks from Clients where ID=@p0", id))
+            Assert.Equal(12.5D, CDec(Session.Scalar("select Account_Balance_Silver from Clients where ID=@p0", id)))
+            client.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub J11_Issue4_supplier_saved_then_read_back_through_the_look_up()
         Using d As New Dialogs
