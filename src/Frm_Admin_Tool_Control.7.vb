@@ -150,9 +150,8 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
 
         cmd = New SqlCommand(sql, con)
-        ' Sent as text in the current culture's date format, unlike @Entry_Date in the log, which
-        ' is sent as a Date.
-        cmd.Parameters.AddWithValue("@Last_Modified", CStr(dtToday))
+        ' Sent as a Date, like @Entry_Date in the log.
+        cmd.Parameters.AddWithValue("@Last_Modified", dtToday)
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
@@ -209,9 +208,8 @@ Partial Public Class Frm_Admin_Tool_Control
                 sql = sql + "AND (Fixed_Selling_Price = '1') "
             End If
         Else
-            ' The margin mode for this pass comes from Diamond_PO_COST_Inc_Type, not from
-            ' Conf_Margin_Profit as in the first pass. The two settings can differ.
-            If Frm_Main.Diamond_PO_COST_Inc_Type = "Percentage" Then
+            ' The margin mode for this pass comes from Conf_Margin_Profit, as in the first pass.
+            If Frm_Main.Conf_Margin_Profit = "Percentage" Then
                 sql = " Update Inventory Set Last_Modified =@Last_Modified, "
                 sql += "  Gold_Ounce =@T_Gold_Ounce, "
                 If String.IsNullOrEmpty(sCeiledval) Then
@@ -310,7 +308,7 @@ Partial Public Class Frm_Admin_Tool_Control
         ' The parameters match the first update's, so both passes use the same price, dates and
         ' warehouse.
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Last_Modified", CStr(dtToday))
+        cmd.Parameters.AddWithValue("@Last_Modified", dtToday)
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
