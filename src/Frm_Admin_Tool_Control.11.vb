@@ -22,11 +22,15 @@ Partial Public Class Frm_Admin_Tool_Control
         If CB_ALL_DATES.Checked = False Then
             sql += "AND entry_date BETWEEN @FromDate AND @ToDate "
         End If
+        If CB_Warehouse.Text <> "" Then
+            sql += "AND Warehouse=@Warehouse "
+        End If
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", E_Date)
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
+        cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
 
 
         If CB_ALL_DATES.Checked = False Then
@@ -41,7 +45,7 @@ Partial Public Class Frm_Admin_Tool_Control
         Dim Ceil_Value = If(CB_Ceil.SelectedItem IsNot Nothing, CB_Ceil.SelectedItem.ToString(), String.Empty)
 
         If CB_Apply_Margin_Profit.Checked = False Then
-            sql = " Update Inventory Set Last_Modified ='" & E_Date & "'," & vbCrLf &
+            sql = " Update Inventory Set Last_Modified =@Last_Modified," & vbCrLf &
                 "            Gold_Ounce ='" & T_Gold_Ounce.Text & "', "
 
             If String.IsNullOrEmpty(Ceil_Value) Then
@@ -67,7 +71,7 @@ Partial Public Class Frm_Admin_Tool_Control
 
             If Frm_Main.Conf_Margin_Profit = "Percentage" Then
 
-                sql = " Update Inventory Set Last_Modified ='" & E_Date & "'," & vbCrLf &
+                sql = " Update Inventory Set Last_Modified =@Last_Modified," & vbCrLf &
                 "            Gold_Ounce ='" & T_Gold_Ounce.Text & "',  "
                 If String.IsNullOrEmpty(Ceil_Value) Then
                     sql += " T_Total_Selling = T_Total_Selling + (((" & T_Gold_Ounce.Text & " - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) + ((((" & T_Gold_Ounce.Text & " - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) * (T_Profit_Percentage /100))  ," & vbCrLf &
@@ -90,7 +94,7 @@ Partial Public Class Frm_Admin_Tool_Control
 
             Else
 
-                sql = " Update Inventory Set Last_Modified ='" & E_Date & "'," & vbCrLf &
+                sql = " Update Inventory Set Last_Modified =@Last_Modified," & vbCrLf &
             "            Gold_Ounce ='" & T_Gold_Ounce.Text & "', "
                 If String.IsNullOrEmpty(Ceil_Value) Then
                     sql += " T_Total_Selling = T_Total_Selling  + ((((" & T_Gold_Ounce.Text & " - gold_Ounce)*32*750/995000)*T_Equivalent_Gold_18K) * (T_Profit_Percentage ))  ," & vbCrLf &
@@ -114,7 +118,7 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
 
         If CB_ALL_DATES.Checked = False Then
-            sql += "  and entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' "
+            sql += "  and entry_date between @FromDate and @ToDate "
         End If
 
         If CB_Warehouse.Text <> "" Then
@@ -123,13 +127,16 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        cmd.Parameters.AddWithValue("@Last_Modified", E_Date)
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
 
         '*************************Secondary Rates**************
         If CB_Apply_Margin_Profit.Checked = False Then
-            sql = " Update Inventory Set Last_Modified ='" & E_Date & "', "
+            sql = " Update Inventory Set Last_Modified =@Last_Modified, "
             sql += "   Gold_Ounce ='" & T_Gold_Ounce.Text & "', "
             If String.IsNullOrEmpty(Ceil_Value) Then
                 If Frm_Main.Currency_Control = "Multiply" Then
@@ -170,9 +177,9 @@ Partial Public Class Frm_Admin_Tool_Control
 
         Else
 
-            If Frm_Main.Diamond_PO_COST_Inc_Type = "Percentage" Then
+            If Frm_Main.Conf_Margin_Profit = "Percentage" Then
 
-                sql = " Update Inventory Set Last_Modified ='" & E_Date & "', "
+                sql = " Update Inventory Set Last_Modified =@Last_Modified, "
                 sql += "  Gold_Ounce ='" & T_Gold_Ounce.Text & "', "
 
                 If String.IsNullOrEmpty(Ceil_Value) Then
@@ -215,7 +222,7 @@ Partial Public Class Frm_Admin_Tool_Control
                 End If
 
             Else
-                sql = " Update Inventory Set Last_Modified ='" & E_Date & "', "
+                sql = " Update Inventory Set Last_Modified =@Last_Modified, "
                 If String.IsNullOrEmpty(Ceil_Value) Then
 
 
@@ -271,7 +278,7 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
 
         If CB_ALL_DATES.Checked = False Then
-            sql += "  and entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' "
+            sql += "  and entry_date between @FromDate and @ToDate "
         End If
 
         If CB_Warehouse.Text <> "" Then
@@ -280,6 +287,9 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        cmd.Parameters.AddWithValue("@Last_Modified", E_Date)
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
