@@ -18,10 +18,14 @@ Partial Public Class Frm_Admin_Tool_Control
         If Not CB_ALL_DATES.Checked() Then
             sql &= "AND entry_date BETWEEN @FromDate AND @ToDate "
         End If
+        If CB_Warehouse.Text <> "" Then
+            sql &= "AND Warehouse=@Warehouse "
+        End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", date_now)
         cmd.Parameters.AddWithValue("@T_Silver_Ounce", Convert.ToDecimal(T_Silver_Ounce.Text))
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
+        cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         If Not CB_ALL_DATES.Checked() Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
@@ -31,7 +35,7 @@ Partial Public Class Frm_Admin_Tool_Control
         con.Close()
         Dim Ceil_Value As String = If(CB_Ceil.SelectedItem IsNot Nothing, CB_Ceil.SelectedItem.ToString(), String.Empty)
         If CB_Apply_Margin_Profit.Checked = False Then
-            sql = " Update Inventory Set Last_Modified ='" & date_now & "',
+            sql = " Update Inventory Set Last_Modified =@Last_Modified,
             Silver_Ounce ='" & T_Silver_Ounce.Text & "', "
             If String.IsNullOrEmpty(Ceil_Value) Then
 
@@ -55,7 +59,7 @@ Partial Public Class Frm_Admin_Tool_Control
             End If
         Else
             If Frm_Main.Conf_Margin_Profit = "Percentage" Then
-                sql = " Update Inventory Set Last_Modified ='" & date_now & "',
+                sql = " Update Inventory Set Last_Modified =@Last_Modified,
             silver_Ounce ='" & T_Silver_Ounce.Text & "',  "
                 If String.IsNullOrEmpty(Ceil_Value) Then
 
@@ -81,7 +85,7 @@ Partial Public Class Frm_Admin_Tool_Control
                 End If
             Else
 
-                sql = " Update Inventory Set Last_Modified ='" & date_now & "',
+                sql = " Update Inventory Set Last_Modified =@Last_Modified,
             Silver_Ounce ='" & T_Silver_Ounce.Text & "', "
                 If String.IsNullOrEmpty(Ceil_Value) Then
 
@@ -105,18 +109,21 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
 
         If Not CB_ALL_DATES.Checked() Then
-            sql &= "  and entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' "
+            sql &= "  and entry_date between @FromDate and @ToDate "
         End If
         If CB_Warehouse.Text <> "" Then
             sql = sql + " and Warehouse=@Warehouse "
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        cmd.Parameters.AddWithValue("@Last_Modified", date_now)
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
         If CB_Apply_Margin_Profit.Checked = False Then
-            sql = " Update Inventory Set Last_Modified ='" & date_now & "', "
+            sql = " Update Inventory Set Last_Modified =@Last_Modified, "
 
 
             sql &= "   Silver_Ounce ='" & T_Silver_Ounce.Text & "', "
@@ -159,8 +166,8 @@ Partial Public Class Frm_Admin_Tool_Control
 
 
         Else
-            If Frm_Main.Diamond_PO_COST_Inc_Type = "Percentage" Then
-                sql = " Update Inventory Set Last_Modified ='" & date_now & "', "
+            If Frm_Main.Conf_Margin_Profit = "Percentage" Then
+                sql = " Update Inventory Set Last_Modified =@Last_Modified, "
 
                 sql &= "  Silver_Ounce ='" & T_Silver_Ounce.Text & "', "
                 If String.IsNullOrEmpty(Ceil_Value) Then
@@ -201,7 +208,7 @@ Partial Public Class Frm_Admin_Tool_Control
                     sql &= "AND (Fixed_Selling_Price = '1') "
                 End If
             Else
-                sql = " Update Inventory Set Last_Modified ='" & date_now & "', "
+                sql = " Update Inventory Set Last_Modified =@Last_Modified, "
 
                 If String.IsNullOrEmpty(Ceil_Value) Then
                     If Frm_Main.Currency_Control = "Multiply" Then
@@ -248,13 +255,16 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
 
         If Not CB_ALL_DATES.Checked() Then
-            sql &= "  and entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' "
+            sql &= "  and entry_date between @FromDate and @ToDate "
         End If
         If CB_Warehouse.Text <> "" Then
             sql = sql + " and Warehouse=@Warehouse "
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        cmd.Parameters.AddWithValue("@Last_Modified", date_now)
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
