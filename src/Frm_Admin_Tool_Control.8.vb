@@ -429,8 +429,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         Next
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
     End Sub
@@ -762,6 +765,9 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
                     Try
                         Dim imgstream As New MemoryStream(CType(Tb_Invoice.Rows(i)("Image_DB"), Byte()))
+                        Dim oldImage = PictureBox.BackgroundImage
+                        PictureBox.BackgroundImage = Nothing
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
                         Using srcImage = System.Drawing.Image.FromStream(imgstream)
                             PictureBox.BackgroundImage = New Bitmap(srcImage)
                         End Using
