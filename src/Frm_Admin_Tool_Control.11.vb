@@ -39,8 +39,11 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
 
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Dim Ceil_Value = If(CB_Ceil.SelectedItem IsNot Nothing, CB_Ceil.SelectedItem.ToString(), String.Empty)
 
@@ -131,8 +134,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
         cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         '*************************Secondary Rates**************
         If CB_Apply_Margin_Profit.Checked = False Then
@@ -291,8 +297,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
         cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
 
