@@ -31,8 +31,11 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         End If
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Dim Ceil_Value As String = If(CB_Ceil.SelectedItem IsNot Nothing, CB_Ceil.SelectedItem.ToString(), String.Empty)
         If CB_Apply_Margin_Profit.Checked = False Then
             sql = " Update Inventory Set Last_Modified =@Last_Modified,
@@ -120,8 +123,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
         cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         If CB_Apply_Margin_Profit.Checked = False Then
             sql = " Update Inventory Set Last_Modified =@Last_Modified, "
 
@@ -266,8 +272,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
         cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Prices Updated Successfully ")
     End Sub
 
