@@ -264,6 +264,59 @@ Public Class AdminTests
         Assert.Equal("ADMIN", log("Modified_By").ToString)
     End Sub
 
+    ''' <summary>
+    ''' J04: the Admin Portal's Align Sellings (an empty ounce box asks for a value) and Align Cost and Selling, with a
+    ''' warehouse picked, log and move only that warehouse's Gold PO items (100 on 10 g: 24.12); an item of another
+    ''' warehouse is neither logged nor moved.
+    ''' </summary>
+    <Fact>
+    Public Sub J04_Issue44_align_prices_log_only_the_warehouse_picked()
+        Dim warehouse As String = Unique("T44WH"), other As String = Unique("T44WO"), barcode As String = Unique("T44A"), elsewhere As String = Unique("T44B")
+        For Each item In {(barcode, warehouse), (elsewhere, other)}
+            Session.Table("insert into Inventory (Barcode, Warehouse, Inventory_Type, Delete_Flag, Fixed_Selling_Price, Fixed_Cost_Price, Secondary_Currency_Flag, T_Equivalent_Gold_18K, Gold_Ounce, T_Total_Cost, T_Total_Cost_before_Margin, T_Total_Selling, T_Total_Selling_WS, Entry_Date) values (@p0, @p1, 'Gold PO', '0', '1', '1', '0', 10, 2000, 500, 500, 800, 800, @p2)", item.Item1, item.Item2, Now)
+        Next
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            admin.CB_Apply_Margin_Profit.Checked = False
+            admin.CB_ALL_DATES.Checked = True
+            admin.CB_Warehouse.Text = warehouse
+            admin.T_Gold_Ounce.Text = ""
+            Session.Click(admin.B_Align_Sellings)
+            Assert.Equal({"Invalid Value Given !"}, d.Shown)
+            admin.T_Gold_Ounce.Text = "2100"
+            Session.Click(admin.B_Align_Sellings)
+            admin.T_Gold_Ounce.Text = "2200"
+            Session.Click(admin.B_Allign_Cost_Selling)
+            Assert.Equal(2, d.Shown.Where(Function(m) m = "Prices Updated Successfully ").Count())
+            admin.Dispose()
+            main.Hide()
+        End Using
+        Dim prices = Function(code As String) Session.Table("select Gold_Ounce, T_Total_Cost, T_Total_Selling from Inventory where Barcode=@p0", code).Rows(0).ItemArray.Select(Function(v) Math.Round(CDec(v), 2))
+        Assert.Equal({2200D, 524.12D, 848.24D}, prices(barcode))
+        Assert.Equal({2000D, 500D, 800D}, prices(elsewhere))
+        Assert.Equal(2, CInt(Session.Scalar("select count(*) from Inventory_Bulk_Price_Update_Log where Barcode=@p0", barcode)))
+        Assert.Equal(0, CInt(Session.Scalar("select count(*) from Inventory_Bulk_Price_Update_Log where Barcode=@p0", elsewhere)))
+    End Sub
+
+    ''' <summary>
+    ''' J04: Admin Layout Customization asks for a template when Delete is clicked right after it opens (none picked)
+    ''' and when Apply is clicked with only a name typed.
+    ''' </summary>
+    <Fact>
+    Public Sub J04_Issue44_layout_customization_asks_for_a_template_when_none_is_picked()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim layout As Frm_Admin_Layout_Customization = MainWindow.Opened(Sub() Session.Forms.Frm_Admin_Layout_Customization.Show(), 500).OfType(Of Frm_Admin_Layout_Customization).Single()
+            Session.Click(layout.B_Delete_Template)
+            layout.CB_Template.Text = Unique("T44 LAYOUT")
+            Session.Click(layout.B_Apply_Changes)
+            Assert.Equal({"Need to select a template first", "Need to select a template first"}, d.Shown)
+            layout.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub J05_J06_support_toolbox_only_for_SUPPORT_and_its_QuickBooks_connector()
         Using d As New Dialogs
