@@ -20,6 +20,7 @@ Public Class Frm_Import_Contacts_csv
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim path As String = T_Directory.Text
+        If path = "" Then Exit Sub
 
         Using reader As New System.IO.StreamReader(path)
         Dim data As New DataTable
