@@ -26,6 +26,7 @@ Public Class Frm_Import_External_Data_Prices
         Dim Cur_Date As String = ""
 
         Dim strPath As String = T_Directory.Text
+        If strPath = "" Then Exit Sub
 
         Using sr As New StreamReader(strPath)
 
