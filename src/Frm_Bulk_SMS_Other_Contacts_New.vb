@@ -351,6 +351,11 @@ Public Class Frm_Bulk_SMS_Other_Contacts_New
                 Cls_Other_Functions.LocalizedMsgBox("SMS Sending in progress...Please wait until page is closed", MsgBoxStyle.Information, "")
 
 
+                sql = "Delete Z_Bulk_SMS"
+                cmd = New SqlCommand(sql, con)
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
                 sql = "select Count(*) from Bulk_SMS_Details where  Bulk_ID=@Bulk_ID"
 
 
