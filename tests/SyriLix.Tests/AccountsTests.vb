@@ -262,6 +262,9 @@ Public Class AccountsTests
             Dim csv As String = IO.Path.Combine(IO.Path.GetTempPath(), "contacts-" & digits & ".csv")
             IO.File.WriteAllLines(csv, {"Mobile", "3" & digits, "78-" & digits, "1234"})
             Dim import As Frm_Import_Contacts_csv = MainWindow.Opened(Sub() main.ImportFromCSVToolStripMenuItem.PerformClick()).OfType(Of Frm_Import_Contacts_csv).Single()
+            ' Load with no file chosen (its dialog cancelled) loads nothing.
+            import.Button1.PerformClick()
+            Assert.Null(import.DG.DataSource)
             import.T_Directory.Text = csv
             import.Button1.PerformClick()
             import.Button3.PerformClick()
@@ -271,6 +274,9 @@ Public Class AccountsTests
             IO.File.WriteAllLines(clients, {"Name,Mobile,Email,Account_Balance,Birthday,Country,Address,Town,State,PostCode,Remarks",
                 name & " A,3" & digits & ",a@example.com,,,Lebanon,Street,Town,State,1000,csv", name & " B,77" & digits & ",,25,1/2/1990,Lebanon,Street,Town,State,1000,csv"})
             Dim importClients As Frm_Import_Clients_CSV = MainWindow.Opened(Sub() main.MI_Import_CLients.PerformClick()).OfType(Of Frm_Import_Clients_CSV).Single()
+            ' Load with no file chosen (its dialog cancelled) loads nothing.
+            importClients.Button1.PerformClick()
+            Assert.Null(importClients.DG.DataSource)
             importClients.T_Directory.Text = clients
             importClients.Button1.PerformClick()
             importClients.Button3.PerformClick()

@@ -794,6 +794,70 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J55 + issue 44: Send SMS > Single Client with the client's name option sends "Dear name, " and the whole text typed
+    ''' (up to its 120 characters); a number too short to send is refused with a message, nothing is sent and the text stays.
+    ''' </summary>
+    <Fact>
+    Public Sub J55_single_sms_with_the_name_sends_the_whole_text()
+        Login()
+        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
+        Forms.Frm_Main.Load_VELTENIX_App_Config()
+        Dim text As String = Unique("Our new collection is in").PadRight(118, "."c)
+        Dim kept As String = Unique("Short number")
+        Using d As New Dialogs
+            Dim sms As New Frm_Bulk_SMS_Single_Client
+            Assert.Empty(OpenForm(sms))
+            Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
+            sms.CB_SMS_Client_Name.Checked = True
+            sms.T_Name.Text = "Ann"
+            sms.T_Mobile.Text = "70123456"
+            sms.T_SMS_Body.Text = text
+            Click(sms.B_Send)
+            Assert.Contains(vbTab & "96170123456" & vbTab, File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith("Dear Ann, " & text)))
+            sms.T_Mobile.Text = "7012345"
+            sms.T_SMS_Body.Text = kept
+            Click(sms.B_Send)
+            Assert.Equal(kept, sms.T_SMS_Body.Text)
+            sms.Close()
+            Assert.Equal({"SMS Sending in Progress...Press Ok and Wait", "Invalid Mobile Number entered"}, d.Shown.ToArray())
+        End Using
+        Assert.DoesNotContain(File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")), Function(l) l.EndsWith(kept))
+    End Sub
+
+    ''' <summary>
+    ''' J55 + issue 44: Send SMS > Bulk SMS sends its test message to the test number only, and the bulk sent after it on
+    ''' the same screen goes to the group's clients only, not to the test number again.
+    ''' </summary>
+    <Fact>
+    Public Sub J55_bulk_sms_after_a_test_sms_goes_to_the_group_only()
+        Login()
+        Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
+        Forms.Frm_Main.Load_VELTENIX_App_Config()
+        Dim group As String = Unique("SMS GROUP")
+        Table("insert into Setup_Group (Groups, Delete_Flag) values (@p0, '0')", group)
+        Table("update Clients set Groups=@p1, Mobile='71234567' where ID=@p0", NewClient(Unique("SMS CLIENT"), "0"), group)
+        Dim test As String = Unique("Test of the offer")
+        Dim bulk As String = Unique("The offer")
+        Using d As New Dialogs
+            Dim sms As New Frm_Bulk_SMS_New
+            Assert.Empty(OpenForm(sms))
+            Choose(sms.CB_Sender_ID, sms.CB_Sender_ID.Items(0).ToString)
+            sms.CB_Group.Text = group
+            Dialogs.Pump()
+            Assert.Equal("1", sms.T_Total_Clients.Text)
+            sms.T_SMS_Body.Text = test
+            sms.T_Test_Mobile.Text = "76543210"
+            Click(sms.Button2)
+            sms.T_SMS_Body.Text = bulk
+            Click(sms.B_Send)
+            Assert.Equal({"SMS Sending in progress...Please wait until page is closed", "SMS Sending in progress...Please wait until page is closed"}, d.Shown.ToArray())
+        End Using
+        Dim logged As String() = File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log"))
+        Assert.Contains(vbTab & "96176543210" & vbTab, logged.Single(Function(l) l.EndsWith(test)))
+        Assert.Contains(vbTab & "96171234567" & vbTab, logged.Single(Function(l) l.EndsWith(bulk)))
+    End Sub
+
+    ''' <summary>
     ''' J55: SMS &amp; Emails > Bulk SMS Report lists a message with its text on screen: its row, drawn as the grid draws
     ''' it, shows the number in the Mobile_Number cell, not only the cell's background.
     ''' </summary>
