@@ -179,7 +179,7 @@ Public Class Frm_Bulk_SMS_Other_Contacts_New
         DG.Columns(0).Visible = False
 
         Dim x As Int16 = 0
-        Do
+        Do While x < DG.Rows.Count - 1
 
 
             con.Open()
@@ -199,7 +199,7 @@ Public Class Frm_Bulk_SMS_Other_Contacts_New
 
             x = x + 1
 
-        Loop Until x = DG.Rows.Count - 1
+        Loop
 
         ' Rebinds DG to rows with id '0' instead of the batch just copied.
         sql = "select * from Bulk_SMS_Details where  id='0'"
