@@ -15,7 +15,7 @@ Partial Public Class Frm_Import_Excel
 
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         Dim I As Integer = 0
-        Do
+        Do While I < DG.Rows.Count - 1
             Dim EXTERNAL_REF_NUMBER As String = DG.Item("External_Ref_Number", I).Value.ToString
             Dim SERVICE_TYPE As String = DG.Item("Service_Type", I).Value.ToString
             Dim SERVICE_AMOUNT As String = DG.Item("Service_Amount", I).Value.ToString
@@ -113,7 +113,7 @@ Partial Public Class Frm_Import_Excel
             End If
 Jump1:
             I = I + 1
-        Loop Until I = DG.Rows.Count - 1
+        Loop
 
         Cls_Other_Functions.LocalizedMsgBox("Import Done Successfully")
         Me.Close()
@@ -121,7 +121,7 @@ Jump1:
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
 
         Dim I As Integer = 0
-        Do
+        Do While I < DG.Rows.Count - 1
             Dim Item_Barcode As String = DG.Item("Barcode", I).Value.ToString
             Dim SERVICE_TYPE As String = DG.Item("Service_Type", I).Value.ToString
             Dim SERVICE_AMOUNT As String = DG.Item("Service_Amount", I).Value.ToString
@@ -212,7 +212,7 @@ Jump1:
             End If
 Jump1:
             I = I + 1
-        Loop Until I = DG.Rows.Count - 1
+        Loop
 
         Cls_Other_Functions.LocalizedMsgBox("Import Done Successfully")
         Me.Close()
@@ -248,7 +248,7 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
 
         Dim I As Integer = 0
-        Do
+        Do While I < DG.Rows.Count - 1
 
             ' Column 0 holds the barcode and column 1 the image path, whatever the header names
             ' are.
@@ -340,7 +340,7 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
             PB_Gallery1.BackgroundImage = Nothing
             If Loaded_Image IsNot Nothing Then Loaded_Image.Dispose()
             I = I + 1
-        Loop Until I = DG.Rows.Count - 1
+        Loop
         Cls_Other_Functions.LocalizedMsgBox("Image Updated successfully")
         Me.Close()
     End Sub
@@ -496,9 +496,9 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
         Dim FLag As Object
 
         con.Open()
-' The check runs at least once, so the file needs at least one data row. The connection stays open
-' across all rows and is closed after the last.
-Jump_Again:
+' The count is tested before each check, so a file with no data rows checks nothing. The connection
+' stays open across all rows and is closed after the last.
+        Do Until I = CSVdt.Rows.Count
         sql = "Select Count(*) From Setup_category where category = @Category and delete_flag ='0'  "
         cmd = New SqlClient.SqlCommand(sql, con)
         ' The category is read from the third CSV column, index 2.
@@ -519,7 +519,7 @@ Jump_Again:
 
         I = I + 1
 
-        If I <> CSVdt.Rows.Count Then GoTo Jump_Again
+        Loop
         con.Close()
 
 
