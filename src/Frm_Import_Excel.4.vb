@@ -33,7 +33,7 @@ Partial Public Class Frm_Import_Excel
         Dim Old_Qty As String
         Dim ID_Deleted As String
         Dim LocationID As String ' Defaulted at 0 since it is automatically added .
-        Do
+        Do While i < DG.RowCount - 1
 
             ' Only live rows are counted, so a barcode whose rows are all flagged deleted is
             ' treated as new.
@@ -115,8 +115,11 @@ Partial Public Class Frm_Import_Excel
                 cmd.Parameters.AddWithValue("@Cost_Price_LBP", Old_Avg_Cost_Lbp)
                 cmd.Parameters.AddWithValue("@ID", ID_Deleted)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 ' This audit row records the incoming quantity and the file's unit costs, not the
                 ' new stock total or the averaged costs. It is tagged 'Bulk Insert Existing'.
                 sql = "Insert into Stock_Trace(Weight,Selling_Labor,Gold_Flag,Secondary_Flag, Barcode,S_ID,Description,Category, Brand,General1,General2,General3,General4,Choice,Choice2,UOM,QTY_Original,QTY,QTY_Ordered,Delivery_Date, Cost_Price_Usd, Cost_Price_LBP,Cost_Price_Eur,Cost_Price_Additional, Selling_Price_USd, Selling_Price_LBP,Selling_Price_Eur, P_ID,Entry_Date,Last_Modified,Last_Modified_by,Delete_Flag,Source) VALUES  ('0','0','0','0', @C0,'0',@C2,@C1, @C3,@C4,@C5,@C6,@C7,@C8,@C9, @C10,@C11,@C11,'0',@Entry_Date, @C12,@C13,'0','0',@C14,@C15,'0','0',@Entry_Date,@Entry_Date,@User ,'0','Bulk Insert Existing')"
@@ -130,11 +133,11 @@ Partial Public Class Frm_Import_Excel
 
             End If
 
-            ' The loop test comes after the body and stops at RowCount - 1. Rows 0 to RowCount - 2
+            ' The loop test comes before the body and stops at RowCount - 1. Rows 0 to RowCount - 2
             ' are written, and the last grid row is never read.
             i = i + 1
 
-        Loop Until i = DG.RowCount - 1
+        Loop
 
 
         Cls_Other_Functions.LocalizedMsgBox("Stock Successfully saved")
@@ -285,9 +288,11 @@ Partial Public Class Frm_Import_Excel
         Dim Barcode As String
         Dim Number As String
 
-        Do
+        Do While i < DG.Rows.Count - 1
             Barcode = DG.Item(0, i).Value.ToString
             Number = DG.Item(1, i).Value.ToString
+            Png_Flag = "0"
+            BMP_Flag = "0"
 
             If T_IMAGES_DIRECTORY.Text <> "" And Number <> "" Then
 
@@ -411,9 +416,8 @@ Partial Public Class Frm_Import_Excel
                     bmpImage.Dispose() ' This solved the memory leak.
 
                     Cls_Memory_Management.FlushMemory()
-                    ' The flags are form fields and are cleared only here, after a database write.
-                    ' If a row sets a flag while probing files but is not written, the flag
-                    ' carries over to the next row.
+                    ' The flags are form fields; they are also cleared at the start of each row, so
+                    ' a row that sets a flag while probing files but is not written leaves none.
                     Png_Flag = "0"
                     BMP_Flag = "0"
 
@@ -429,7 +433,7 @@ Partial Public Class Frm_Import_Excel
             ' Same stopping rule as SaveStock: the last grid row is not processed.
             i = i + 1
 
-        Loop Until i = DG.Rows.Count - 1
+        Loop
 
 
         Cls_Other_Functions.LocalizedMsgBox("Image Updated successfully")
@@ -489,9 +493,11 @@ Partial Public Class Frm_Import_Excel
         Dim Barcode As String
         Dim Number As String
 
-        Do
+        Do While i < DG.Rows.Count - 1
             Barcode = DG.Item(0, i).Value.ToString
             Number = DG.Item(1, i).Value.ToString
+            Png_Flag = "0"
+            BMP_Flag = "0"
 
             If T_IMAGES_DIRECTORY.Text <> "" And Number <> "" Then
 
@@ -621,7 +627,7 @@ Partial Public Class Frm_Import_Excel
 
             i = i + 1
 
-        Loop Until i = DG.Rows.Count - 1
+        Loop
 
 
         Cls_Other_Functions.LocalizedMsgBox("Image Updated successfully")
@@ -715,7 +721,7 @@ Partial Public Class Frm_Import_Excel
         Category1 = ""
 
         con.Open()
-        Do
+        Do Until i = myOtherDataTable.Rows.Count
             sql = "Select Count(*) From Setup_category where category = @Category 
                     and delete_flag ='0'  "
             cmd = New SqlCommand(sql, con)
@@ -732,7 +738,7 @@ Partial Public Class Frm_Import_Excel
 
             i = i + 1
 
-        Loop Until i = myOtherDataTable.Rows.Count
+        Loop
         con.Close()
 
         If Category1 <> "" Then
