@@ -39,7 +39,7 @@ Partial Public Class Frm_Import_Excel
         Dim i As Integer
         Dim Inv_ST_MID As String
         i = 0
-        Do
+        Do While i < DG.RowCount - 1
             ' An item whose Inv_ST_MID is null or "0" has no stone group yet, so it gets a new
             ' one.
             sql = "select Inv_ST_MID from Inventory where ID=@ID and Inv_ST_MID is not null "
@@ -140,7 +140,7 @@ Inventory_ID, Barcode, Description,
 
             i = i + 1
 
-        Loop Until i = DG.RowCount - 1
+        Loop
 
         Cls_Other_Functions.LocalizedMsgBox("Import was done successfully, Now Total Diamond Weight will be updated")
 
