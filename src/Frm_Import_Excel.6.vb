@@ -28,7 +28,7 @@ Partial Public Class Frm_Import_Excel
             Secondary_Currency = "0"
         End If
 
-        Do
+        Do While I < DG.Rows.Count - 1
             ' Every listed column must exist in DG. A cell whose Value is Nothing makes ToString
             ' throw. DBNull cells read as "".
             Barcode = DG.Item("Barcode", I).Value.ToString
@@ -577,7 +577,7 @@ External_URL, Virtual_Cost_Price,Weight_Colored_Stone) values (@Collection,@Coun
             End If
 
             I = I + 1
-        Loop Until I = DG.Rows.Count - 1
+        Loop
 
         ' Labels are queued row by row and handed to the print monitor once, after the loop.
         ' Receiver chooses between "Stone" and "Stone2" from the template checkbox and is set
