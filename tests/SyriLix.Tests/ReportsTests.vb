@@ -571,6 +571,35 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J51 + issue 44: End Of Day on a newest funds row whose cashier cheques balance is NULL fails while moving the funds
+    ''' to the safe; nothing of it is kept: the day stays open and no fund statement line is written (the shift and the
+    ''' day were closed and the cash lines written before the failure).
+    ''' </summary>
+    <Fact>
+    Public Sub Issue44_end_of_day_failing_on_a_null_funds_balance_leaves_the_day_open()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID
+        Dim lines As Integer = CInt(Scalar("select count(*) from Fund_Statement"))
+        Dim funds As String = Scalar("insert into Funds (Safe_Usd, Cashier_Usd, Safe_Cheques, Cashier_Cheques, Safe_Gold_18K, Safe_Gold_21K, Safe_Gold_14K, Safe_Gold_24K, Safe_Gold_22K, Safe_Gold_995, Safe_Secondary) values (100, 20, '0', NULL, 0, 0, 0, 0, 0, 0, 0); select scope_identity()").ToString
+        main.Load_Orders_Counter()
+        Using d As New Dialogs
+            Try
+                main.MI_Start_Day.PerformClick()
+                Dialogs.Pump()
+                Dim eod As Frm_End_Of_Day = Application.OpenForms.OfType(Of Frm_End_Of_Day).Single()
+                Assert.NotNull(Record.Exception(Sub() Click(eod.B_END_DAY)))
+                eod.Close()
+            Finally
+                Table("delete from Funds where ID=@p0", funds)
+            End Try
+            Assert.DoesNotContain("End Of DAY Successfully Done!", d.Shown)
+        End Using
+        Assert.Equal("0", Scalar("select Status from Operation_Day where Operation_Day=@p0 and Order_ID=@p1", CDate(day), order).ToString.Trim)
+        Assert.Equal(lines, CInt(Scalar("select count(*) from Fund_Statement")))
+    End Sub
+
+    ''' <summary>
     ''' Issue 38 + J51: End Of Day's sales report (End_Day_Sales_Report on) with Dynamic Print Layouts off: the sales report,
     ''' opened as End Of Day opens it, mails the plain layout's report to the report list and closes. Under Mono the
     ''' print's closing of it inside its Load disposes it, and its Show then throws (README, Under Mono).
