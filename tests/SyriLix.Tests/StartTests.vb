@@ -20,4 +20,23 @@ Public Class StartTests
             logo.Hide()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Hotfix_45_logs_its_steps_under_today_on_a_day_first_client()
+        ' A Thai client writes dates day first in the Buddhist era (17/12/2569 for 17 Dec 2026).
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+        Try
+            Dim logo As New Frm_LOGO()
+            GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
+            logo.Execute_HF_45()
+            logo.Dispose()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        ' The fresh database has every column already, so each of the 15 steps logs its Failure row, dated now.
+        Dim logged As DataTable = Session.Table("select Entry_Date from HF_LOG where HF_ID = 45")
+        Assert.Equal(15, logged.Rows.Count)
+        Assert.All(logged.Rows.Cast(Of DataRow), Sub(r) Assert.InRange(CDate(r(0)), Now.AddMinutes(-5), Now.AddMinutes(1)))
+    End Sub
 End Class
