@@ -38,7 +38,7 @@ Partial Public Class Frm_LOGO
 
             ' The log row text is placed in sql_Statement before Create_DB_Version is called, and
             ' each step builds it again with its own sub ID and status.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','1','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
@@ -46,7 +46,7 @@ Partial Public Class Frm_LOGO
             ' Closing here lets the next step's con.Open() succeed. Opening a SqlConnection that
             ' is already open throws, so every later step would then be logged as Failure.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','1','Failure')"
             Create_DB_Version()
 
         End Try
@@ -63,13 +63,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','2','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','2','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','2','Failure')"
             Create_DB_Version()
 
         End Try
@@ -86,13 +86,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','3','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','3','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','3','Failure')"
             Create_DB_Version()
 
         End Try
@@ -111,13 +111,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','1','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','1','Failure')"
             Create_DB_Version()
 
         End Try
@@ -134,13 +134,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','2','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','2','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','2','Failure')"
             Create_DB_Version()
 
         End Try
@@ -157,13 +157,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','3','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','3','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','3','Failure')"
             Create_DB_Version()
 
         End Try
@@ -180,13 +180,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','4','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.0','18','4','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','4','Failure')"
             Create_DB_Version()
 
         End Try
@@ -203,13 +203,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','5','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','5','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','5','Failure')"
             Create_DB_Version()
 
         End Try
@@ -226,13 +226,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','6','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','6','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','6','Failure')"
             Create_DB_Version()
 
         End Try
@@ -249,13 +249,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','7','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','7','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','7','Failure')"
             Create_DB_Version()
 
         End Try
@@ -277,13 +277,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','8','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','8','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','8','Failure')"
             Create_DB_Version()
 
         End Try
@@ -300,13 +300,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','9','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','9','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','9','Failure')"
             Create_DB_Version()
 
         End Try
@@ -323,13 +323,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','10','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','10','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','10','Failure')"
             Create_DB_Version()
 
         End Try
@@ -346,13 +346,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','11','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','11','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','11','Failure')"
             Create_DB_Version()
 
         End Try
@@ -372,13 +372,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','12','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','18','12','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','12','Failure')"
             Create_DB_Version()
 
         End Try
@@ -397,13 +397,13 @@ Partial Public Class Frm_LOGO
             con.Close()
 
             ' This step is logged under HF_ID 19, not 18.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','19','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','19','12','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.5.0.2','19','12','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','19','12','Failure')"
             Create_DB_Version()
 
         End Try
