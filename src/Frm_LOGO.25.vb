@@ -25,14 +25,14 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','1','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             ' This is reached with the connection open when ExecuteNonQuery fails, or closed when
             ' Open fails. Close on a closed SqlConnection does nothing, so both cases leave it
             ' closed for the next step.
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','1','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -44,11 +44,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','2','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','2','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','2','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','2','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -60,11 +60,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','3','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','3','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','3','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','3','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -76,11 +76,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','4','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','4','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -94,11 +94,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','5','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','5','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -112,11 +112,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','5','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','5','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -128,11 +128,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','6','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','6','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','6','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','6','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -146,11 +146,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','7','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','7','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','7','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','7','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -162,11 +162,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','8','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','8','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','8','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','8','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -178,11 +178,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','8','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','8','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','54','8','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','8','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -203,11 +203,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','1','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','1','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -220,11 +220,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','2','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','2','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','2','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','2','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -236,11 +236,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','3','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','3','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','3','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','3','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -252,11 +252,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','4','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','4','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -268,11 +268,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','5','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','5','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -284,11 +284,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','5','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.5.0','55','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','5','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -308,11 +308,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','1','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','1','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -324,11 +324,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','2','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','2','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','2','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','2','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -340,11 +340,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','3','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','3','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','3','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','3','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -356,11 +356,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -374,11 +374,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','5','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','5','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -390,11 +390,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','6','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','6','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','6','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','6','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -409,11 +409,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -429,11 +429,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','5.8.6.0','56','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Failure')"
             Call Create_DB_Version()
         End Try
 
