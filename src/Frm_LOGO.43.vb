@@ -60,11 +60,11 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
                 ", con)
             com.ExecuteNonQuery()
             con.Close()
-            ' Now is turned into text with the current culture's date format before it goes into
+            ' Now is turned into ISO 8601 text with the invariant culture before it goes into
             ' the SQL. sql_Statement is overwritten by every step, so it only ever holds the
             ' latest log row.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','1','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Calling Close on a SqlConnection that is already closed does nothing, so this also
@@ -72,7 +72,7 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             ' row records only 'Ok' or 'Failure'.
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','1','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','1','Failure')"
             Create_DB_Version()
 
         End Try
@@ -89,12 +89,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','2','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','2','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','2','Failure')"
             Create_DB_Version()
         End Try
         '--------------------- Update Of VELTENIX_Config Table -----------------------
@@ -111,12 +111,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','3','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','3','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','3','Failure')"
             Create_DB_Version()
         End Try
         '--------------------Alter Table Of VELTENIX_Config------------------'
@@ -129,12 +129,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','2','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','2','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','2','Failure')"
             Create_DB_Version()
         End Try
 
@@ -148,12 +148,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','3','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','3','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','3','Failure')"
             Create_DB_Version()
         End Try
 
@@ -167,12 +167,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','4','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','4','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','4','Failure')"
             Create_DB_Version()
         End Try
 
@@ -188,12 +188,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
             Create_DB_Version()
         End Try
 
@@ -226,12 +226,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
             Create_DB_Version()
         End Try
 
@@ -302,12 +302,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
             Create_DB_Version()
         End Try
 
@@ -339,12 +339,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
             Create_DB_Version()
         End Try
 
@@ -368,12 +368,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','113','1','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','113','1','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','1','Failure')"
             Create_DB_Version()
         End Try
 
@@ -390,12 +390,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','113','2','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','113','2','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','2','Failure')"
             Create_DB_Version()
         End Try
 
@@ -412,12 +412,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','113','3','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','113','3','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','3','Failure')"
             Create_DB_Version()
         End Try
 
@@ -432,12 +432,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','113','4','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','113','4','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113','4','Failure')"
             Create_DB_Version()
         End Try
 
@@ -464,12 +464,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now & "','5.10.5.0','114','1','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','114','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now & "','5.10.5.0','114','1','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','114','1','Failure')"
             Create_DB_Version()
         End Try
     End Sub
