@@ -24,13 +24,13 @@ Partial Public Class Frm_LOGO
                       ", con)
             command2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "134" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "134" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             ' Close also runs here so that the next step's Open does not find the connection still
             ' open. Closing a connection that is already closed is allowed.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "134" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "134" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
 
@@ -56,11 +56,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "135" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "135" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "135" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "135" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
 
@@ -82,11 +82,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -98,11 +98,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command3.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -114,11 +114,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command4.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -142,11 +142,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "137" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "137" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.1" & "','" & "137" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "137" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -163,11 +163,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.2" & "','" & "138" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.2" & "','" & "138" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.2" & "','" & "138" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.2" & "','" & "138" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -180,11 +180,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command3.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.2" & "','" & "138" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.2" & "','" & "138" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.2" & "','" & "138" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.2" & "','" & "138" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -197,11 +197,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.2" & "','" & "139" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.2" & "','" & "139" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.2" & "','" & "139" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.2" & "','" & "139" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -224,11 +224,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -244,11 +244,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -262,11 +262,11 @@ Partial Public Class Frm_LOGO
             command4.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -278,11 +278,11 @@ Partial Public Class Frm_LOGO
             command5.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -298,11 +298,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -323,11 +323,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
 
@@ -347,11 +347,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "141" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "141" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -376,11 +376,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "141" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "141" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -411,11 +411,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -435,11 +435,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -462,11 +462,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "3" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "3" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "3" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "3" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -487,11 +487,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "4" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "4" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','" & "5.10.7.4" & "','" & "143" & "','" & "4" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "143" & "','" & "4" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
 
