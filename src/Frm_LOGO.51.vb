@@ -24,9 +24,9 @@ Partial Public Class Frm_LOGO
             cmd8.ExecuteNonQuery()
             con.Close()
             ' The log row is built into sql_Statement before Create_DB_Version is called. Now goes
-            ' into the text in the machine's date format.
+            ' into the text in ISO 8601 format with the invariant culture.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                    "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "1" & "','" & "Ok" &
+                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "1" & "','" & "Ok" &
                                     "')"
             Create_DB_Version()
         Catch
@@ -34,7 +34,7 @@ Partial Public Class Frm_LOGO
             ' that is already open cannot be opened again.
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                  "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "1" & "','" & "Failure" &
+                                  "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "1" & "','" & "Failure" &
                                   "')"
             Create_DB_Version()
             Exit Try
@@ -53,13 +53,13 @@ Partial Public Class Frm_LOGO
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                    "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "2" & "','" & "Ok" &
+                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "2" & "','" & "Ok" &
                                     "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                  "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "2" & "','" & "Failure" &
+                                  "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "2" & "','" & "Failure" &
                                   "')"
             Create_DB_Version()
             Exit Try
@@ -80,13 +80,13 @@ Partial Public Class Frm_LOGO
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                    "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "3" & "','" & "Ok" &
+                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "3" & "','" & "Ok" &
                                     "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "3" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "3" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -130,13 +130,13 @@ SET IDENTITY_INSERT Transfer_Branch_Log_O_ID ON
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "4" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "4" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "4" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "4" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -155,13 +155,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -179,13 +179,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             con.Close()
             ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -202,13 +202,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             con.Close()
             ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -225,13 +225,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             con.Close()
             ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -249,13 +249,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -275,13 +275,13 @@ CREATE TABLE [dbo].[Setup_Location](
             con.Close()
             ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -296,13 +296,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -317,13 +317,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -339,13 +339,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "7" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "7" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "7" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "7" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -361,13 +361,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "8" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "8" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now & "','" & "6.0.0.5" & "','" & "160" & "','" & "8" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "8" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -393,13 +393,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                     "'" & Now & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
+                     "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
                      "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                         "'" & Now & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
+                         "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
                          "')"
             Create_DB_Version()
             Exit Try
@@ -437,13 +437,13 @@ SET IDENTITY_INSERT Transfer_Branch_Log_Gems_O_ID ON
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                               "'" & Now & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Ok" &
+                               "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Ok" &
                                "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                             "'" & Now & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Failure" &
+                             "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Failure" &
                              "')"
             Create_DB_Version()
             Exit Try
@@ -461,13 +461,13 @@ SET IDENTITY_INSERT Transfer_Branch_Log_Gems_O_ID ON
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                   "'" & Now & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
+                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                         "'" & Now & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
+                         "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
                          "')"
             Create_DB_Version()
             Exit Try
