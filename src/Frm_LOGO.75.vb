@@ -31,7 +31,7 @@ Partial Public Class Frm_LOGO
         Try
             con.Open()
             Dim Command As New SqlCommand("Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,@DB_Version,@HF_ID,'1','Ok')", con)
-            Command.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+            Command.Parameters.AddWithValue("@Entry_Date", Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture))
             Command.Parameters.AddWithValue("@DB_Version", DB_Version)
             Command.Parameters.AddWithValue("@HF_ID", HF_ID)
             Command.ExecuteNonQuery()
