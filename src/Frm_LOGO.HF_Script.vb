@@ -21,15 +21,15 @@ Partial Public Class Frm_LOGO
             cmd8.ExecuteNonQuery()
             con.Close()
             ' The log row is placed in sql_Statement before Create_DB_Version runs. Now is turned
-            ' into text using the machine's current culture, so the format of Entry_Date follows
-            ' regional settings.
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','72','1','Ok')"
+            ' into ISO 8601 text using the invariant culture, so the format of Entry_Date does not
+            ' follow regional settings.
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','72','1','Ok')"
             Create_DB_Version()
         Catch
             ' Closing here lets the next step's con.Open succeed even when the failure came after
             ' the connection was opened. Closing an already closed SqlConnection does nothing.
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','72','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','72','1','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -43,11 +43,11 @@ Partial Public Class Frm_LOGO
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','72','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','72','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','72','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','72','1','Failure')"
             Create_DB_Version()
         End Try
 
@@ -67,11 +67,11 @@ Partial Public Class Frm_LOGO
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -82,11 +82,11 @@ Partial Public Class Frm_LOGO
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Failure')"
             Create_DB_Version()
         End Try
 
@@ -106,11 +106,11 @@ Partial Public Class Frm_LOGO
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Failure')"
             Create_DB_Version()
         End Try
 
@@ -130,11 +130,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.0.0','73','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73','1','Failure')"
             Create_DB_Version()
         End Try
     End Sub
@@ -157,11 +157,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','1','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -172,11 +172,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','2','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','2','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','2','Failure')"
             Create_DB_Version()
         End Try
 
@@ -189,11 +189,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','3','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','3','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','3','Failure')"
             Create_DB_Version()
         End Try
 
@@ -205,11 +205,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','4','Failure')"
             Create_DB_Version()
         End Try
 
@@ -222,11 +222,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','4','Failure')"
             Create_DB_Version()
         End Try
 
@@ -255,11 +255,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.1.0','74','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74','4','Failure')"
             Create_DB_Version()
         End Try
 
@@ -281,11 +281,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','1','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -298,11 +298,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','2','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','2','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','2','Failure')"
             Create_DB_Version()
         End Try
 
@@ -315,11 +315,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','3','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','3','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','3','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -329,11 +329,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','4','Failure')"
             Create_DB_Version()
         End Try
 
@@ -345,11 +345,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','5','Failure')"
             Create_DB_Version()
         End Try
 
@@ -362,11 +362,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','6','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','6','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','6','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','6','Failure')"
             Create_DB_Version()
         End Try
 
@@ -381,11 +381,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','75','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75','5','Failure')"
             Create_DB_Version()
         End Try
     End Sub
@@ -404,11 +404,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','76','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','76','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','76','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','76','1','Failure')"
             Create_DB_Version()
         End Try
 
@@ -420,11 +420,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','76','1','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','76','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.9.2.0','76','1','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','76','1','Failure')"
             Create_DB_Version()
         End Try
     End Sub
