@@ -141,13 +141,13 @@ Partial Public Class Frm_LOGO
                 con.Close()
                 ' The attempt to add the column is recorded in HF_LOG under HF_ID 172, sub 1, with
                 ' status Ok. This is separate from the DB_Version step chain below.
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0.7','172','1','Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','172','1','Ok')"
                 Create_DB_Version()
             Catch
                 con.Close()
                 ' A failed attempt to add the column is recorded under the same HF_ID and sub id,
                 ' but with status Failure.
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0.7','172','1','Failure')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','172','1','Failure')"
                 Create_DB_Version()
             End Try
 
@@ -577,1262 +577,1262 @@ Label2:
         Execute_HF_1()
         ' The version text is only a label, and several steps share one. Ordering and resume use
         ' HF_ID alone.
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0','1')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0','1')"
         Create_DB_Version()
 
 Label3:
         Execute_HF_2()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0','2')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0','2')"
         Create_DB_Version()
 
 Label4:
         Execute_HF_3()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0.1','3')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3')"
         Create_DB_Version()
 
 Label5:
         Execute_HF_4()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0.1','4')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4')"
         Create_DB_Version()
 
 Label6:
         Execute_HF_5()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0.1','5')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5')"
         Create_DB_Version()
 
 Label7:
         Execute_HF_6()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0.1','6')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','6')"
         Create_DB_Version()
 
 Label8:
         Execute_HF_7()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.0','7')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.0','7')"
         Create_DB_Version()
 
 Label9:
         Execute_HF_8()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.1','8')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.1','8')"
         Create_DB_Version()
 
 Label10:
         Execute_HF_9()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.1','9')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.1','9')"
         Create_DB_Version()
 
 Label11:
         Execute_HF_10()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.2','10')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.2','10')"
         Create_DB_Version()
 
 Label12:
         Execute_HF_11()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.2','11')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.2','11')"
         Create_DB_Version()
 
 Label13:
         Execute_HF_12()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.2','12')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.2','12')"
         Create_DB_Version()
 
 Label14:
         Execute_HF_13()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0.4','13')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.4','13')"
         Create_DB_Version()
 
 Label15:
         Execute_HF_14()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.4.0.0','14')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.0','14')"
         Create_DB_Version()
 
 Label16:
         Execute_HF_15()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.4.0.1','15')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.1','15')"
         Create_DB_Version()
 
 Label17:
         Execute_HF_16()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.4.0.2','16')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.2','16')"
         Create_DB_Version()
 
 Label18:
         Execute_HF_17()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.4.0.3','17')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.3','17')"
         Create_DB_Version()
 
 Label19:
         Execute_HF_18()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.5.0.0','18')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.5.0.0','18')"
         Create_DB_Version()
 
 Label20:
         Execute_HF_19()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.5.0.2','19')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.5.0.2','19')"
         Create_DB_Version()
 
 Label21:
         Execute_HF_20()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.3.0','20')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.3.0','20')"
         Create_DB_Version()
 
 Label22:
         Execute_HF_21()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.3.0','21')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.3.0','21')"
         Create_DB_Version()
 
 Label23:
         Execute_HF_22()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.3.0','22')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.3.0','22')"
         Create_DB_Version()
 
 Label24:
         Execute_HF_23()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.0','23')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.0','23')"
         Create_DB_Version()
 
 Label25:
         Execute_HF_24()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.0','24')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.0','24')"
         Create_DB_Version()
 
 Label26:
         Execute_HF_25()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.1','25')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.1','25')"
         Create_DB_Version()
 
 Label27:
         Execute_HF_26()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.1','26')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.1','26')"
         Create_DB_Version()
 
 Label28:
         Execute_HF_27()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.1','27')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.1','27')"
         Create_DB_Version()
 
 Label29:
         Execute_HF_28()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.1','28')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.1','28')"
         Create_DB_Version()
 
 Label30:
         Execute_HF_29()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.1','29')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.1','29')"
         Create_DB_Version()
 
 Label31:
         Execute_HF_30()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.1','30')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.1','30')"
         Create_DB_Version()
 
 Label32:
         Execute_HF_31()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.2','31')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.2','31')"
         Create_DB_Version()
 
 Label33:
         Execute_HF_32()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.4','32')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.4','32')"
         Create_DB_Version()
 
 Label34:
         Execute_HF_33()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.4','33')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.4','33')"
         Create_DB_Version()
 
 Label35:
         Execute_HF_34()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.4','34')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.4','34')"
         Create_DB_Version()
 
 Label36:
         Execute_HF_35()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.5','35')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.5','35')"
         Create_DB_Version()
 
 Label37:
         Execute_HF_36()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.6','36')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.6','36')"
         Create_DB_Version()
 
 Label38:
         Execute_HF_37()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.6','37')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.6','37')"
         Create_DB_Version()
 
 Label39:
         Execute_HF_38()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.6','38')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.6','38')"
         Create_DB_Version()
 
 Label40:
         Execute_HF_39()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.4.6','39')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.6','39')"
         Create_DB_Version()
 
 Label41:
         Execute_HF_40()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.0.0','40')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.7.0.0','40')"
         Create_DB_Version()
 
 Label42:
         Execute_HF_41()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.0.0','41')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.7.0.0','41')"
         Create_DB_Version()
 
 Label43:
         Execute_HF_42()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.0.0','42')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.7.0.0','42')"
         Create_DB_Version()
 
 Label44:
         Execute_HF_43()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.0.1','43')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.7.0.1','43')"
         Create_DB_Version()
 
 Label45:
         Execute_HF_44()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.0.0','44')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.0.0','44')"
         Create_DB_Version()
 
 Label46:
         Execute_HF_45()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.0.1','45')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.0.1','45')"
         Create_DB_Version()
 
 Label47:
         Execute_HF_46()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.1.0','46')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.1.0','46')"
         Create_DB_Version()
 
 Label48:
         Execute_HF_47()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.2.0','47')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.2.0','47')"
         Create_DB_Version()
 
 Label49:
         Execute_HF_48()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.2.0','48')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.2.0','48')"
         Create_DB_Version()
 
 Label50:
         Execute_HF_49()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.2.0','49')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.2.0','49')"
         Create_DB_Version()
 
 Label51:
         Execute_HF_50()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.3.0','50')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.3.0','50')"
         Create_DB_Version()
 
 Label52:
         Execute_HF_51()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.3.0','51')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.3.0','51')"
         Create_DB_Version()
 
 Label53:
         Execute_HF_52()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.3.0','52')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.3.0','52')"
         Create_DB_Version()
 
 Label54:
         Execute_HF_53()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.3.0','53')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.3.0','53')"
         Create_DB_Version()
 
 Label55:
         Execute_HF_54()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.5.0','54')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54')"
         Create_DB_Version()
 
 Label56:
         Execute_HF_55()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.5.0','55')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55')"
         Create_DB_Version()
 
 Label57:
         Execute_HF_56()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.6.0','56')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56')"
         Create_DB_Version()
 
 Label58:
         Execute_HF_57()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.0','57')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.0','57')"
         Create_DB_Version()
 
 Label59:
         Execute_HF_58()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.0','58')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.0','58')"
         Create_DB_Version()
 
 Label60:
         Execute_HF_59()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.0','59')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.0','59')"
         Create_DB_Version()
 
 Label61:
         Execute_HF_60()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.1','60')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.1','60')"
         Create_DB_Version()
 
 Label62:
         Execute_HF_61()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.1','61')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.1','61')"
         Create_DB_Version()
 
 Label63:
         Execute_HF_62()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.1','62')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.1','62')"
         Create_DB_Version()
 
 Label64:
         Execute_HF_63()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.1','63')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.1','63')"
         Create_DB_Version()
 
 Label65:
         Execute_HF_64()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.1','64')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.1','64')"
         Create_DB_Version()
 
 Label66:
         Execute_HF_65()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.7.1','65')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.7.1','65')"
         Create_DB_Version()
 
 Label67:
         Execute_HF_66()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','66')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','66')"
         Create_DB_Version()
 
 Label68:
         Execute_HF_67()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','67')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','67')"
         Create_DB_Version()
 
 Label69:
         Execute_HF_68()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','68')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','68')"
         Create_DB_Version()
 
 Label70:
         Execute_HF_69()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','69')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','69')"
         Create_DB_Version()
 
 Label71:
         Execute_HF_70()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','70')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','70')"
         Create_DB_Version()
 
 Label72:
         Execute_HF_71()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','71')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','71')"
         Create_DB_Version()
 
 Label73:
         Execute_HF_72()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','72')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','72')"
         Create_DB_Version()
 
 Label74:
         Execute_HF_73()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0.0','73')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.0.0','73')"
         Create_DB_Version()
 
 Label75:
         Execute_HF_74()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.1.0','74')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.1.0','74')"
         Create_DB_Version()
 
 Label76:
         Execute_HF_75()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.2.0','75')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','75')"
         Create_DB_Version()
 
 Label77:
         Execute_HF_76()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.2.0','76')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.2.0','76')"
         Create_DB_Version()
 
 Label78:
         Execute_HF_77()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.3.0','77')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.3.0','77')"
         Create_DB_Version()
 
 Label79:
         Execute_HF_78()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.4.0','78')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.4.0','78')"
         Create_DB_Version()
 
 Label80:
         Execute_HF_79()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.4.0','79')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.4.0','79')"
         Create_DB_Version()
 
 Label81:
         Execute_HF_80()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.5.0','80')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.5.0','80')"
         Create_DB_Version()
 
 Label82:
         Execute_HF_81()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.6.0','81')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.6.0','81')"
         Create_DB_Version()
 
 Label83:
         Execute_HF_82()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.6.0','82')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.6.0','82')"
         Create_DB_Version()
 
 Label84:
         Execute_HF_83()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.6.0','83')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.6.0','83')"
         Create_DB_Version()
 
 Label85:
         Execute_HF_84()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.8.0','84')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.8.0','84')"
         Create_DB_Version()
 
 Label86:
         Execute_HF_85()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.8.0','85')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.8.0','85')"
         Create_DB_Version()
 
 Label87:
         Execute_HF_86()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.8.0','86')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.8.0','86')"
         Create_DB_Version()
 
 Label88:
         Execute_HF_87()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.8.0','87')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.8.0','87')"
         Create_DB_Version()
 
 Label89:
         Execute_HF_88()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.10.0','88')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.10.0','88')"
         Create_DB_Version()
 
 Label90:
         Execute_HF_89()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.11.0','89')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.11.0','89')"
         Create_DB_Version()
 
 Label91:
         Execute_HF_90()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.11.0','90')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.11.0','90')"
         Create_DB_Version()
 
 Label92:
         Execute_HF_91()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.12.0','91')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.12.0','91')"
         Create_DB_Version()
 
 Label93:
         Execute_HF_92()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.12.0','92')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.9.12.0','92')"
         Create_DB_Version()
 
 Label94:
         Execute_HF_93()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','93')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','93')"
         Create_DB_Version()
 
 Label95:
         Execute_HF_94()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','94')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','94')"
         Create_DB_Version()
 
 Label96:
         Execute_HF_95()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','95')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','95')"
         Create_DB_Version()
 
 Label97:
         Execute_HF_96()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','96')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','96')"
         Create_DB_Version()
 
 Label98:
         Execute_HF_97()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','97')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','97')"
         Create_DB_Version()
 
 Label99:
         Execute_HF_98()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','98')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','98')"
         Create_DB_Version()
 
 Label100:
         Execute_HF_99()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.0.0','99')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.0.0','99')"
         Create_DB_Version()
 
 Label101:
         Execute_HF_100()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.1.0','100')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.1.0','100')"
         Create_DB_Version()
 
 Label102:
         Execute_HF_101()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.2.0','101')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.2.0','101')"
         Create_DB_Version()
 
 Label103:
         Execute_HF_102()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.3.0','102')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.3.0','102')"
         Create_DB_Version()
 
 Label104:
         Execute_HF_103()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.3.0','103')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.3.0','103')"
         Create_DB_Version()
 
 Label105:
         Execute_HF_104()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.3.0','104')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.3.0','104')"
         Create_DB_Version()
 
 Label106:
         Execute_HF_105()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.3.0','105')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.3.0','105')"
         Create_DB_Version()
 
 Label107:
         Execute_HF_106()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.3.0','106')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.3.0','106')"
         Create_DB_Version()
 
 Label108:
         Execute_HF_107()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.3.0','107')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.3.0','107')"
         Create_DB_Version()
 
 Label109:
         Execute_HF_108()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.4.0','108')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.4.0','108')"
         Create_DB_Version()
 
 Label110:
         Execute_HF_109()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.4.0','109')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.4.0','109')"
         Create_DB_Version()
 
 Label111:
         Execute_HF_110()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.4.0','110')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.4.0','110')"
         Create_DB_Version()
 
 Label112:
         Execute_HF_111()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.4.0','111')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.4.0','111')"
         Create_DB_Version()
 
 Label113:
         Execute_HF_112()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.5.0','112')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112')"
         Create_DB_Version()
 
 Label114:
         Execute_HF_113()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.5.0','113')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','113')"
         Create_DB_Version()
 
 Label115:
         Execute_HF_114()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.5.0','114')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','114')"
         Create_DB_Version()
 
 Label116:
         Execute_HF_115()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.5.0','115')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','115')"
         Create_DB_Version()
 
 Label117:
         Execute_HF_116()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.5.0','116')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','116')"
         Create_DB_Version()
 
 Label118:
         Execute_HF_117()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.5.0','117')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','117')"
         Create_DB_Version()
 
 Label119:
         Execute_HF_118()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','118')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','118')"
         Create_DB_Version()
 
 Label120:
         Execute_HF_119()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','119')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','119')"
         Create_DB_Version()
 
 Label121:
         Execute_HF_120()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','120')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','120')"
         Create_DB_Version()
 
 Label122:
         Execute_HF_121()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','121')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','121')"
         Create_DB_Version()
 
 Label123:
         Execute_HF_122()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','122')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','122')"
         Create_DB_Version()
 
 Label124:
         Execute_HF_123()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','123')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','123')"
         Create_DB_Version()
 
 Label125:
         Execute_HF_124()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.6.0','124')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.6.0','124')"
         Create_DB_Version()
 
 Label126:
         Execute_HF_125()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.0','125')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.0','125')"
         Create_DB_Version()
 
 Label127:
         Execute_HF_126()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.0','126')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.0','126')"
         Create_DB_Version()
 
 Label128:
         Execute_HF_127()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.0','127')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.0','127')"
         Create_DB_Version()
 
 Label129:
         Execute_HF_128()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.0','128')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.0','128')"
         Create_DB_Version()
 
 Label130:
         Execute_HF_129()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.0','129')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.0','129')"
         Create_DB_Version()
 
 Label131:
         Execute_HF_130()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.0','130')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.0','130')"
         Create_DB_Version()
 
 Label132:
         Execute_HF_131()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','131')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','131')"
         Create_DB_Version()
 
 Label133:
         Execute_HF_132()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','132')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','132')"
         Create_DB_Version()
 
 Label134:
         Execute_HF_133()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','133')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','133')"
         Create_DB_Version()
 
 Label135:
         Execute_HF_134()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','134')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','134')"
         Create_DB_Version()
 
 Label136:
         Execute_HF_135()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','135')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','135')"
         Create_DB_Version()
 
 Label137:
         Execute_HF_136()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','136')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','136')"
         Create_DB_Version()
 
 Label138:
         Execute_HF_137()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.1','137')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.1','137')"
         Create_DB_Version()
 
 Label139:
         Execute_HF_138()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.2','138')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.2','138')"
         Create_DB_Version()
 
 Label140:
         Execute_HF_139()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.2','139')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.2','139')"
         Create_DB_Version()
 
 Label141:
         Execute_HF_140()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.3','140')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.3','140')"
         Create_DB_Version()
 
 Label142:
         Execute_HF_141()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.3','141')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.3','141')"
         Create_DB_Version()
 
 Label143:
         Execute_HF_142()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.4','142')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.4','142')"
         Create_DB_Version()
 
 Label144:
         Execute_HF_143()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.4','143')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.4','143')"
         Create_DB_Version()
 
 Label145:
         Execute_HF_144()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.4','144')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.4','144')"
         Create_DB_Version()
 
 Label146:
         Execute_HF_145()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.4','145')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.4','145')"
         Create_DB_Version()
 
 Label147:
         Execute_HF_146()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.4','146')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.4','146')"
         Create_DB_Version()
 
 Label148:
         Execute_HF_147()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.7.4','147')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.7.4','147')"
         Create_DB_Version()
 
 Label149:
         Execute_HF_148()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.8.0','148')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.8.0','148')"
         Create_DB_Version()
 
 Label150:
         Execute_HF_149()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.8.0','149')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.8.0','149')"
         Create_DB_Version()
 
 Label151:
         Execute_HF_150()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.8.0','150')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.8.0','150')"
         Create_DB_Version()
 
 Label152:
         Execute_HF_151()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.10.8.0','151')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.8.0','151')"
         Create_DB_Version()
 
 Label153:
         Execute_HF_152()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.1','152')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.1','152')"
         Create_DB_Version()
 
 Label154:
         Execute_HF_153()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.1','153')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.1','153')"
         Create_DB_Version()
 
 Label155:
         Execute_HF_154()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.2','154')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.2','154')"
         Create_DB_Version()
 
 Label156:
         Execute_HF_155()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.3','155')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.3','155')"
         Create_DB_Version()
 
 Label157:
         Execute_HF_156()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.3','156')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.3','156')"
         Create_DB_Version()
 
 Label158:
         Execute_HF_157()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.3','157')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.3','157')"
         Create_DB_Version()
 
 Label159:
         Execute_HF_158()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.5','158')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.5','158')"
         Create_DB_Version()
 
 Label160:
         Execute_HF_159()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.5','159')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.5','159')"
         Create_DB_Version()
 
 Label161:
         Execute_HF_160()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.5','160')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.5','160')"
         Create_DB_Version()
 
 Label162:
         Execute_HF_161()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.5','161')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.5','161')"
         Create_DB_Version()
 
 Label163:
         Execute_HF_162()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','162')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','162')"
         Create_DB_Version()
 
 Label164:
         Execute_HF_163()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','163')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','163')"
         Create_DB_Version()
 
 Label165:
         Execute_HF_164()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','164')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','164')"
         Create_DB_Version()
 
 Label166:
         Execute_HF_165()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','165')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','165')"
         Create_DB_Version()
 
 Label167:
         Execute_HF_166()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','166')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','166')"
         Create_DB_Version()
 
 Label168:
         Execute_HF_167()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','167')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','167')"
         Create_DB_Version()
 
 Label169:
         Execute_HF_168()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','168')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','168')"
         Create_DB_Version()
 
 Label170:
         Execute_HF_169()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','169')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','169')"
         Create_DB_Version()
 
 Label171:
         Execute_HF_170()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','170')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','170')"
         Create_DB_Version()
 
 Label172:
         Execute_HF_171()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0.7','171')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.7','171')"
         Create_DB_Version()
 
 Label173:
         Execute_HF_172()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.0','172')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.0','172')"
         Create_DB_Version()
 
 Label174:
         Execute_HF_173()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.0','173')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.0','173')"
         Create_DB_Version()
 
 Label175:
         Execute_HF_174()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.0','174')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.0','174')"
         Create_DB_Version()
 
 Label176:
         Execute_HF_175()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.0','175')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.0','175')"
         Create_DB_Version()
 
 Label177:
         Execute_HF_176()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.0','176')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.0','176')"
         Create_DB_Version()
 
 Label178:
         Execute_HF_177()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.0','177')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.0','177')"
         Create_DB_Version()
 
 Label179:
         Execute_HF_178()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.2','178')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.2','178')"
         Create_DB_Version()
 
 Label180:
         Execute_HF_179()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.2','179')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.2','179')"
         Create_DB_Version()
 
 Label181:
         Execute_HF_180()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.2','180')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.2','180')"
         Create_DB_Version()
 
 Label182:
         Execute_HF_181()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.4','181')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.4','181')"
         Create_DB_Version()
 
 Label183:
         Execute_HF_182()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.4','182')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.4','182')"
         Create_DB_Version()
 
 Label184:
         Execute_HF_183()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.4','183')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.4','183')"
         Create_DB_Version()
 
 Label185:
         Execute_HF_184()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.6','184')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.6','184')"
         Create_DB_Version()
 
 Label186:
         Execute_HF_185()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.6','185')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.6','185')"
         Create_DB_Version()
 
 Label187:
         Execute_HF_186()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.8.7','186')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.7','186')"
         Create_DB_Version()
 
 Label188:
         Execute_HF_187()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.0.0','187')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.0.0','187')"
         Create_DB_Version()
 
 Label189:
         Execute_HF_188()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.0.0','188')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.0.0','188')"
         Create_DB_Version()
 
 Label190:
         Execute_HF_189()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.0.0','189')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.0.0','189')"
         Create_DB_Version()
 
 Label191:
         Execute_HF_190()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.0.0','190')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.0.0','190')"
         Create_DB_Version()
 
 Label192:
         Execute_HF_191()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.0.0','191')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.0.0','191')"
         Create_DB_Version()
 
 Label193:
         Execute_HF_192()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','192')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','192')"
         Create_DB_Version()
 
 Label194:
         Execute_HF_193()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','193')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','193')"
         Create_DB_Version()
 
 Label195:
         Execute_HF_194()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','194')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','194')"
         Create_DB_Version()
 
 Label196:
         Execute_HF_195()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','195')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','195')"
         Create_DB_Version()
 
 Label197:
         Execute_HF_196()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','196')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','196')"
         Create_DB_Version()
 
 Label198:
         Execute_HF_197()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','197')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','197')"
         Create_DB_Version()
 
 Label199:
         Execute_HF_198()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','198')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','198')"
         Create_DB_Version()
 
 Label200:
         Execute_HF_199()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1.0','199')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.1.0','199')"
         Create_DB_Version()
 
 Label201:
         Execute_HF_200()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2.0','200')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.2.0','200')"
         Create_DB_Version()
 
 Label202:
         Execute_HF_201()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2.0','201')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.2.0','201')"
         Create_DB_Version()
 
 Label203:
         Execute_HF_202()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2.0','202')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.2.0','202')"
         Create_DB_Version()
 
 Label204:
         Execute_HF_203()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2.0','203')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.2.0','203')"
         Create_DB_Version()
 
 Label205:
         Execute_HF_204()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2.1','204')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.2.1','204')"
         Create_DB_Version()
 
 Label206:
         Execute_HF_205()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2.1','205')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.2.1','205')"
         Create_DB_Version()
 
 Label207:
         Execute_HF_206()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','206')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','206')"
         Create_DB_Version()
 
 Label208:
         Execute_HF_207()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','207')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','207')"
         Create_DB_Version()
 
 Label209:
         Execute_HF_208()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','208')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','208')"
         Create_DB_Version()
 
 Label210:
         Execute_HF_209()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','209')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','209')"
         Create_DB_Version()
 
 Label211:
         Execute_HF_210()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','210')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','210')"
         Create_DB_Version()
 
 Label212:
         Execute_HF_211()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','211')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','211')"
         Create_DB_Version()
 
 Label213:
         Execute_HF_212()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.3.0','212')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.3.0','212')"
         Create_DB_Version()
 
 Label214:
         Execute_HF_213()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.4.0','213')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.4.0','213')"
         Create_DB_Version()
 
 Label215:
         Execute_HF_214()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.4.0','214')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.4.0','214')"
         Create_DB_Version()
 
 Label216:
         Execute_HF_215()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.4.0','215')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.4.0','215')"
         Create_DB_Version()
 
 Label217:
         Execute_HF_216()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.4.0','216')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.4.0','216')"
         Create_DB_Version()
 
 Label218:
         Execute_HF_217()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.5.0','217')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.5.0','217')"
         Create_DB_Version()
 
 Label219:
         Execute_HF_218()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.5.0','218')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.5.0','218')"
         Create_DB_Version()
 
 Label220:
         Execute_HF_219()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.0','219')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.0','219')"
         Create_DB_Version()
 
 Label221:
         Execute_HF_220()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.0','220')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.0','220')"
         Create_DB_Version()
 
 Label222:
         Execute_HF_221()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.2','221')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.2','221')"
         Create_DB_Version()
 
 Label223:
         Execute_HF_222()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.2','222')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.2','222')"
         Create_DB_Version()
 
 Label224:
         Execute_HF_223()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.2','223')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.2','223')"
         Create_DB_Version()
 
 Label225:
         Execute_HF_224()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','224')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','224')"
         Create_DB_Version()
 
 Label226:
         Execute_HF_225()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','225')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','225')"
         Create_DB_Version()
 
 Label227:
         Execute_HF_226()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','226')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','226')"
         Create_DB_Version()
 
 Label228:
         Execute_HF_227()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','227')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','227')"
         Create_DB_Version()
 
 Label229:
         Execute_HF_228()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','228')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','228')"
         Create_DB_Version()
 
 Label230:
         Execute_HF_229()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','229')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','229')"
         Create_DB_Version()
 
 Label231:
         Execute_HF_230()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','230')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','230')"
         Create_DB_Version()
 
 Label232:
         Execute_HF_231()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','231')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','231')"
         Create_DB_Version()
 
 Label233:
         Execute_HF_232()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.6.3','232')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.6.3','232')"
         Create_DB_Version()
 
 Label234:
         Execute_HF_233()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','233')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','233')"
         Create_DB_Version()
 
 Label235:
         Execute_HF_234()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','234')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','234')"
         Create_DB_Version()
 
 Label236:
         Execute_HF_235()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','235')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','235')"
         Create_DB_Version()
 
 Label237:
         Execute_HF_236()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','236')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236')"
         Create_DB_Version()
 
 Label238:
         Execute_HF_237()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','237')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','237')"
         Create_DB_Version()
 
 Label239:
         Execute_HF_238()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','238')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','238')"
         Create_DB_Version()
 
 Label240:
         Execute_HF_239()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','239')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','239')"
         Create_DB_Version()
 
 Label241:
         Execute_HF_240()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','240')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','240')"
         Create_DB_Version()
 
 Label242:
         Execute_HF_241()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','241')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','241')"
         Create_DB_Version()
 
 Label243:
         Execute_HF_242()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','242')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','242')"
         Create_DB_Version()
 
 Label244:
         Execute_HF_243()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','243')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','243')"
         Create_DB_Version()
 
 Label245:
         Execute_HF_244()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','244')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','244')"
         Create_DB_Version()
 
 Label246:
         Execute_HF_245()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','245')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','245')"
         Create_DB_Version()
 
 Label247:
         Execute_HF_246()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','246')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','246')"
         Create_DB_Version()
 
 Label248:
         Execute_HF_247()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.0','247')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','247')"
         Create_DB_Version()
 
 Label249:
         Execute_HF_248()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.3','248')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.3','248')"
         Create_DB_Version()
 
 Label250:
         Execute_HF_249()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.3','249')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.3','249')"
         Create_DB_Version()
 
 Label251:
         Execute_HF_250()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.3','250')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.3','250')"
         Create_DB_Version()
 
 Label252:
         Execute_HF_251()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.3','251')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.3','251')"
         Create_DB_Version()
 
 Label253:
         Execute_HF_252()
-        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.7.3','252')"
+        sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.3','252')"
         Create_DB_Version()
 
 ' Every path joins here: a finished step chain, a database already past the last step, and a
