@@ -12,6 +12,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         ' Taken once so the log row and both updates carry the same timestamp.
         Dim dtToday As Date = Date.Now
+        Dim Gold_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Gold_Ounce.Text, Gold_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
         ' This must run before the updates. They overwrite Gold_Ounce with the new price, so a log
         ' taken afterwards would show an Ounce_Difference of zero.
         sql = "INSERT INTO Inventory_Bulk_Price_Update_Log "
@@ -37,8 +42,6 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", dtToday)
-        ' Convert.ToDecimal throws on empty or non-numeric text. That happens here, before
-        ' anything is written.
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         If CB_ALL_DATES.Checked = False Then
