@@ -260,6 +260,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles B_Align_Costs.Click
         Dim Entry_Date As Date = Date.Now
+        Dim Gold_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Gold_Ounce.Text, Gold_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
 
         ' Both updates overwrite Gold_Ounce, so this log must run first: it is the only step that
         ' still sees each item's old ounce price and can record the difference. Entry_Date is
@@ -288,8 +293,6 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
-        ' Convert.ToDecimal throws on empty or non-numeric text, so nothing is written when the
-        ' price box is invalid.
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
 
@@ -415,6 +418,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
     ''' </summary>
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Dim Entry_Date As Date = Date.Now
+        Dim Gold_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Gold_Ounce.Text, Gold_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
         Dim Difference As String = "(((@T_Gold_Ounce - Gold_Ounce)*32*750/995000)*Weight_Gold)"
         Dim Filter As String = " WHERE Status='Pending' AND Delete_Flag='0' AND Weight_Gold<>0 "
         If CB_ALL_DATES.Checked = False Then Filter &= "AND Entry_Date BETWEEN @FromDate AND @ToDate "
