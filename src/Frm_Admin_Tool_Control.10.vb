@@ -7,6 +7,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         'FIXED PRICE PRODUCTION ITEMS 
         Dim d = Date.Now ' I decided to save $datetime in a var to be safe and make sure it's the same date in all queries
+        Dim Gold_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Gold_Ounce.Text, Gold_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
         ' Runs before both updates because it reads each item's old Gold_Ounce and costs. Once an
         ' update sets Gold_Ounce to the new price, the difference would be zero.
         sql = "INSERT INTO Inventory_Bulk_Price_Update_Log "
@@ -31,7 +36,6 @@ Partial Public Class Frm_Admin_Tool_Control
         ' The same timestamp is written as Entry_Date here and as Last_Modified below, which ties
         ' the log rows to the updates of this run.
         cmd.Parameters.AddWithValue("@Entry_Date", d)
-        ' Empty or non-numeric text throws here, before anything is written.
         cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         If CB_ALL_DATES.Checked = False Then
