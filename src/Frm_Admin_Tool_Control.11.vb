@@ -8,6 +8,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
 
         Dim E_Date = Date.Now
+        Dim Gold_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Gold_Ounce.Text, Gold_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
 
         sql = "INSERT INTO Inventory_Bulk_Price_Update_Log "
         sql += "SELECT ID, Barcode, @Entry_Date, Gold_Ounce, T_Total_Cost, T_Total_Selling, T_Equivalent_Gold_18K, "
