@@ -5,6 +5,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
     Private Sub Button11_Click_1(sender As Object, e As EventArgs) Handles B_Align_Silver_Cost_Selling.Click
         Dim date_now As Date = Date.Now
+        Dim Silver_Ounce_Value As Decimal
+        If Not Decimal.TryParse(T_Silver_Ounce.Text, Silver_Ounce_Value) Then
+            Cls_Other_Functions.LocalizedMsgBox("Invalid Value Given !")
+            Return
+        End If
         sql = "INSERT INTO Inventory_Bulk_Price_Update_Log "
         sql &= "SELECT ID, Barcode, @Entry_Date, NULL, T_Total_Cost, T_Total_Selling, G_Weight_Gold as T_Equivalent_Gold_18K, "
         sql &= "@T_Silver_Ounce - Silver_Ounce AS Ounce_Difference, "
