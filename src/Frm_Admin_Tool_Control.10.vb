@@ -36,7 +36,7 @@ Partial Public Class Frm_Admin_Tool_Control
         ' The same timestamp is written as Entry_Date here and as Last_Modified below, which ties
         ' the log rows to the updates of this run.
         cmd.Parameters.AddWithValue("@Entry_Date", d)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
@@ -74,7 +74,7 @@ Where Inventory_Type = 'Production' AND (Delete_Flag = '0') and T_Equivalent_Gol
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Last_Modified", d)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
@@ -116,7 +116,7 @@ Where Inventory_Type = 'Production' AND (Delete_Flag = '0') and T_Equivalent_Gol
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Last_Modified", d)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         ' If this conversion fails, the log insert and the local-currency update are already
         ' committed, since each statement runs on its own. Running again with the same price adds
         ' log rows but moves already-updated items by zero.

@@ -33,7 +33,7 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", E_Date)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
 

@@ -28,7 +28,7 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", date_now)
-        cmd.Parameters.AddWithValue("@T_Silver_Ounce", Convert.ToDecimal(T_Silver_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Silver_Ounce", Silver_Ounce_Value)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         If Not CB_ALL_DATES.Checked() Then

@@ -42,7 +42,7 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", dtToday)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
@@ -155,7 +155,7 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         ' Sent as a Date, like @Entry_Date in the log.
         cmd.Parameters.AddWithValue("@Last_Modified", dtToday)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
@@ -312,7 +312,7 @@ Partial Public Class Frm_Admin_Tool_Control
         ' warehouse.
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Last_Modified", dtToday)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))

@@ -293,7 +293,7 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
 
         If CB_ALL_DATES.Checked = False Then
@@ -343,7 +343,7 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
         ' Gold_Ounce receives the raw text, and SQL Server converts it to the column type. The
         ' formulas use the decimal @T_Gold_Ounce.
         cmd.Parameters.AddWithValue("@Gold_Ounce", T_Gold_Ounce.Text)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
@@ -393,7 +393,7 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         cmd.Parameters.AddWithValue("@Gold_Ounce", T_Gold_Ounce.Text)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
@@ -431,7 +431,7 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
                 "UPDATE Consignment_Details SET Gold_Ounce=@T_Gold_Ounce, Modified_By=@User, Cost_Price=Cost_Price+" & Difference & ", Price=Price+" & Difference & ", Total_Price=Total_Price+" & Difference & ", Final_Price=Final_Price+" & Difference & Filter}
             cmd = New SqlClient.SqlCommand(Statement, con)
             cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
-            cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+            cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
             cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))

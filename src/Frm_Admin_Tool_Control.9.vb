@@ -71,7 +71,7 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Entry_Date", DT)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
@@ -144,7 +144,7 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
@@ -258,7 +258,7 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Convert.ToDecimal(T_Gold_Ounce.Text))
+        cmd.Parameters.AddWithValue("@T_Gold_Ounce", Gold_Ounce_Value)
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
