@@ -326,10 +326,6 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
 
 
                     FlushMemory()
-                    ' The format flags go back to "0" after each save so the next row starts from
-                    ' JPEG.
-                    Png_Flag = "0"
-                    BMP_Flag = "0"
 
                 End If
             End If

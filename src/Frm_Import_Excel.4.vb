@@ -416,10 +416,6 @@ Partial Public Class Frm_Import_Excel
                     bmpImage.Dispose() ' This solved the memory leak.
 
                     Cls_Memory_Management.FlushMemory()
-                    ' The flags are form fields; they are also cleared at the start of each row, so
-                    ' a row that sets a flag while probing files but is not written leaves none.
-                    Png_Flag = "0"
-                    BMP_Flag = "0"
 
                 End If
 
@@ -615,8 +611,6 @@ Partial Public Class Frm_Import_Excel
                     bmpImage.Dispose() ' This solved the memory leak.
 
                     Cls_Memory_Management.FlushMemory()
-                    Png_Flag = "0"
-                    BMP_Flag = "0"
 
                 End If
 
