@@ -52,9 +52,13 @@ Partial Public Class Frm_LOGO
                     ' goes to the root folder.
                     folderPath = "C:\Backoffice\Images\" & categ & "\"
 
-                    If Not IO.Directory.Exists(folderPath) Then
-                        IO.Directory.CreateDirectory(folderPath)
-                    End If
+                    Try
+                        If Not IO.Directory.Exists(folderPath) Then
+                            IO.Directory.CreateDirectory(folderPath)
+                        End If
+                    Catch ex As Exception
+                        Continue For
+                    End Try
                 End If
 
                 Dim imagePath As String = IO.Path.Combine(folderPath, fileName & ".jpg")
@@ -118,6 +122,7 @@ Partial Public Class Frm_LOGO
     ''' the insert below, so the two agree.
     ''' </summary>
     Public Sub Inventory_SnapShot_Trigger()
+        Try
 
         sql = "Select Count(*) from Inventory_SnapShot Where Entry_Date ='" & Today & "' "
         cmd = New SqlClient.SqlCommand(sql, con)
@@ -425,6 +430,9 @@ Partial Public Class Frm_LOGO
             con.Close()
 
         End If
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     ''' <summary>
