@@ -113,15 +113,18 @@ Partial Public Class Frm_LOGO
         '                 Inserting Default data to table   Setup_Crystal_Reports()
         '=========================================================================================
         sql = "Select count(*) from Setup_Crystal_Reports "
-        ' Unlike the steps around it, this read has no Try. If the table does not exist, the
+        ' Unlike the steps around it, this read has no Catch. If the table does not exist, the
         ' exception leaves Execute_HF_93 here and none of the VELTENIX_Config steps run.
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         R = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(R)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(R)
+        Finally
+            con.Close()
+        End Try
         ' COUNT(*) always returns exactly one row, even for an empty table, so Rows(0) is always
         ' there to read. Defaults are written only when the table has no rows. Running this again
         ' on a filled table adds nothing and sets no HF_LOG insert for sub-step 2.
