@@ -139,7 +139,7 @@ Partial Public Class Frm_LOGO
             Dim add_column As SqlCommand = New SqlCommand("
            
         Update Production_Transactions
-            set  Operation_Day = @Operation_Day
+            set  Operation_Day = @Operation_Day where Operation_Day is Null
 
                 ", con)
             ' Today carries a midnight time, so the parameter is inferred as DateTime, for example
