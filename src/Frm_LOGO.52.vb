@@ -120,9 +120,10 @@ Partial Public Class Frm_LOGO
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.0.5','164','4','Failure')"
             Create_DB_Version()
         End Try
-        ' This count is outside any Try. If Setup_Diamond_Cut is missing, the exception leaves the
-        ' sub and none of the later steps run. It uses the class-level cmd and adp, not the local
-        ' cmd declared in each Try.
+        ' This count and the seeding share one Try. If Setup_Diamond_Cut is missing, the connection
+        ' is closed, seeding is skipped and the later steps still run. It uses the class-level cmd
+        ' and adp, not the local cmd declared in each Try.
+        Try
         sql = "Select count(*) from Setup_Diamond_Cut "
         Dim Data_set_Esc As DataTable
         cmd = New SqlClient.SqlCommand(sql, con)
@@ -199,6 +200,9 @@ SET IDENTITY_INSERT [dbo].[Setup_Diamond_Cut] OFF
                 Create_DB_Version()
             End Try
         End If
+        Catch
+            con.Close()
+        End Try
         ' Sales_Archive_Query is added and then filled in two steps, and both log under sub ID 5.
         Try
             con.Open()
