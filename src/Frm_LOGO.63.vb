@@ -90,7 +90,7 @@ and (T_Total_Diamonds_Stones <>'0' or T_Other7 <>'0')
 
                         ' Only live stone rows with a non-empty Carat count. The first column, the
                         ' cost sum, is the one compared with T_Total_Diamonds_Stones.
-                        sql = "  Select Sum(Total_Cost),Sum(Total_Selling),
+                        sql = "  Select ISNULL(Sum(Total_Cost),0),Sum(Total_Selling),
             SUM(CASE WHEN isnumeric(Carat) <> 0 Then CAST(Carat As float) Else 0 End),
         SUM(CASE WHEN isnumeric(Stones) <> 0 Then CAST(Stones As float) Else 0 End)
                             From Inventory_Stone_Details
