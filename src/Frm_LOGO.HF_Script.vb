@@ -149,11 +149,11 @@ CREATE NONCLUSTERED INDEX [I_Inv_ST_MID] ON [dbo].[Inventory]
 
         Try
             con.Open()
-            ' Numeric(18,0) holds whole numbers only. A value such as 1.75 is rounded to 2 when
-            ' stored.
+            ' Numeric(18,2) keeps two decimal places, matching the Carat column of
+            ' Transfer_Branch_Log_Gems.
             Dim cmd8 As New SqlCommand("
               Alter Table  Stones_Inventory
-              Add Carat_Pending Numeric(18,0)
+              Add Carat_Pending Numeric(18,2)
                 ", con)
             cmd8.ExecuteNonQuery()
             con.Close()

@@ -3727,7 +3727,7 @@ CREATE TABLE [dbo].[Stones_Inventory] (
     [Dimension_Length] nvarchar(50) NULL,
     [Dimension_Width] nvarchar(50) NULL,
     [Dimension_Depth] nvarchar(50) NULL,
-    [Carat_Pending] numeric(18,0) NULL,
+    [Carat_Pending] numeric(18,2) NULL,
     [Stones_Qty_Pending] numeric(18,0) NULL,
     [Sell_Stone_Per_Piece] char(10) NULL,
     [Unit] nvarchar(50) NULL,
