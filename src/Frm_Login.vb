@@ -421,9 +421,12 @@ Public Class Frm_Login
             adp = New SqlDataAdapter(cmd)
             Dim DT As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DT)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(DT)
+            Finally
+                con.Close()
+            End Try
             DG1.DataSource = DT
             Dim User_Count As Integer = DG1.Item(0, 0).Value
 
