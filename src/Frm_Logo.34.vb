@@ -170,7 +170,7 @@ Partial Public Class Frm_LOGO
 
             Dim Command As New SqlCommand("
               Update Stones_Inventory
-            Set  Unit ='ct'
+            Set  Unit ='ct' where Unit is null
 
                 ", con)
             Command.ExecuteNonQuery()
