@@ -81,15 +81,18 @@ Public Class Frm_LookUp_Client_PV
         If T_Payment_Number.Text <> "" Then
             cmd.Parameters.AddWithValue("@Receipt_Number", T_Payment_Number.Text)
         Else
-            cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text)
-            cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text)
+            cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@To_Date", DTP_To.Value.Date)
         End If
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Hides ID, mobile and address. They are still read from the row when a voucher is picked.
         DG.Columns(4).Visible = False
