@@ -33,9 +33,12 @@ Public Class Frm_LookUp_Orders
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)  'fill the datable 
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)  'fill the datable 
+            Finally
+                con.Close()
+            End Try
             DG_Open_Orders.DataSource = dt
             ' Index 0 is the designer's button column, so bound fields start at 1: Order# 1, Date
             ' 2, Name 3, ID 4, Account_Balance 6, Counter 10, a second Counter copy 14, Source 15.
@@ -110,7 +113,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
             ' Soft-deletes open zero-total orders on this counter that have no client and no live
             ' detail lines. These rows never match the update above, which needs at least one
             ' line.
-            sql = "update Order_Main  set delete_flag ='1', delete_date='" & Now & "', 
+            sql = "update Order_Main  set delete_flag ='1', delete_date=@Delete_Date, 
             delete_by= 'SYSADMIN' 
             where C_ID is null and O_Status ='0' and (I_ID is null or I_ID=0)  and delete_Flag='0'
             and ( total ='0.00' or total='0') and counter =@Counter  
@@ -118,6 +121,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
 			and Order_Main.Operation_Day=od.Operation_Day and Order_Main.Operation_Day_Order_ID=od.Operation_Day_Order_ID )"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Counter", If(Counter, ""))
+            cmd.Parameters.AddWithValue("@Delete_Date", Now)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
@@ -306,7 +310,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
                 End If
                 ' Comparing the balance text with 0 converts it to a number. Cash and card payment
                 ' are hidden for a non-zero balance when Cash_Payment_Non_Zero_Balance is "0".
-                If Frm_Main.Cash_Payment_Non_Zero_Balance = "0" And DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString() <> 0 Then
+                If Frm_Main.Cash_Payment_Non_Zero_Balance = "0" And DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString() <> "" AndAlso DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString() <> 0 Then
                     Frm_Operations_Sales_Order.B_Visa.Visible = False
                     Frm_Operations_Sales_Order.B_Cash.Visible = False
                     Frm_Operations_Sales_Order.P_VISA.Visible = False
@@ -321,7 +325,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
                 Frm_Operations_Sales_Order.T_S_Barcode.Focus()
                 Frm_Operations_Sales_Order.L_Balance.Text = "Balance " & Frm_Main.Main_Currency_Label & " " & DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString()
                 ' A non-zero balance is shown in red.
-                If DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString() <> 0 Then
+                If DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString() <> "" AndAlso DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString() <> 0 Then
                     Frm_Operations_Sales_Order.L_Balance.ForeColor = Color.Red
                 Else
                     Frm_Operations_Sales_Order.L_Balance.ForeColor = Color.Black
