@@ -19,7 +19,7 @@ Public Class Frm_LookUp_Quotation
         ' Column 0 is the SELL button column, so the query fields start at index 1: quotation
         ' number 1, date 2, client 3, total 4, warehouse 5, client ID 6, mobile 7, address 8,
         ' email 9, balance 10. The last grid row is never handed on, and a row must be selected.
-        If DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
+        If (e Is Nothing OrElse e.ColumnIndex = 0) AndAlso DG.SelectedRows.Count > 0 AndAlso DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
             If receiver = "Report" Then
                 Frm_Operations_Quotation_Order.Receiver = "Report"
                 Frm_Operations_Quotation_Order.CB_Warehouse.Text = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString
@@ -56,14 +56,17 @@ Public Class Frm_LookUp_Quotation
 
                 Frm_Operations_Sales_Order.T_S_Barcode.Focus()
                 Frm_Operations_Sales_Order.Show()
-                ' Detail lines are matched to the quotation through its date (grid column 2) and
-                ' warehouse, not through the quotation number.
+                ' Detail lines are matched to the selected quotation (grid column 1, date 2, warehouse
+                ' 5) through its order keys, as the quotation form saves them.
                 sql = "Select Barcode, Qty,Final_Price,od.Inventory_Type
 from Clients c, Quotation_Main S,Quotation_Details OD where  od.Entry_Date= O_Date and od.warehouse=s.warehouse
-and S.Delete_Flag='0' and Entry_Date = @Entry_Date
+and S.Delete_Flag='0' and Entry_Date = @Entry_Date and S.I_ID = @I_ID and S.Warehouse = @Warehouse
+and od.O_ID=S.O_ID and od.Operation_Day=S.Operation_Day and od.Operation_Day_Order_ID=S.Operation_Day_Order_ID and od.Shift_ID=S.Shift_ID and od.Counter=S.Counter
 and   C.ID = S.C_ID  "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Entry_Date", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@I_ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@Warehouse", DG.Item(5, DG.SelectedRows(0).Index).Value.ToString)
                 adp = New SqlDataAdapter(cmd)
                 Dim ds_Temp As New DataTable
                 con.Open()
@@ -124,6 +127,8 @@ and   C.ID = S.C_ID  "
                         ' Any failure in this block is reported as the item missing from
                         ' inventory.
                         Cls_Other_Functions.LocalizedMsgBox("Item " & Temp_Barcode & " Does not exist in Inventory")
+                    Finally
+                        con.Close()
                     End Try
 
                     ' Quantity goes back to 1 so the next line or manual entry starts from the
@@ -204,10 +209,13 @@ and   C.ID = S.C_ID  "
         cmd.Parameters.AddWithValue("@Client_Filter", T_Client_Filter.Text)
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
         adp = New SqlDataAdapter(cmd)
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds_Lookup)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds_Lookup)
+        Finally
+            con.Close()
+        End Try
         ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
         DG.DataSource = New DataView(ds_Lookup)
         ' Client ID, mobile, address and email stay in the table for the SELL handler but are
