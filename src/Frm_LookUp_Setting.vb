@@ -32,16 +32,19 @@ Public Class Frm_LookUp_Setting
         cmd = New SqlCommand(sql, con)
         ' Padding the times makes the range cover whole days, e.g. To 5/3 becomes 5/3 11:59:59 PM.
         ' All three parameters are always added, whichever query runs.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_To.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@I_ID", T_Invoice_Number.Text)
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Index 0 is the designer's SELECT button column, so bound columns start at 1: Invoice# 1,
         ' DATE 2, CLIENT 3, id 4 through Email 11. Hiding 4 to 11 leaves only SELECT, Invoice#,
