@@ -66,7 +66,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
         ' counter are then soft-deleted, so orders that have detail lines survive.
         sql = "update Consignment_Main  set delete_flag ='1', delete_date=@Delete_Date, 
             delete_by= 'SYSADMIN' 
-            where C_ID is null and O_Status ='0'
+            where C_ID is null and O_Status ='0' and isnull(delete_flag,'0') <> '1'
             and ( total ='0.00' or total='0') and counter =@Counter"
         cmd = New SqlCommand(sql, con)
         ' The delete date is stored as text in the current culture's date format.
@@ -165,7 +165,8 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
 
             End If
 
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message)
         End Try
     End Sub
 
