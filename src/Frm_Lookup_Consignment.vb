@@ -78,8 +78,8 @@ Public Class Frm_Lookup_Consignment
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -118,10 +118,13 @@ Public Class Frm_Lookup_Consignment
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         ' Fill leaves an already-open connection open, so the Close below is needed.
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Hides id through Email (grid indexes 4 to 9) but keeps them readable for the click
         ' handler; changing the SELECT list shifts these indexes in both places.
