@@ -77,10 +77,13 @@ Public Class Frm_Lookup_Inventory_Items
         cmd.Parameters.AddWithValue("@Description", T_Description.Text)
         adp = New SqlDataAdapter(cmd)
         Dim tab As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tab)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tab)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tab
         ' Column 1 holds the image path, which row selection still reads though it is hidden.
         DG.Columns(1).Visible = False
