@@ -62,9 +62,12 @@ Public Class Frm_Lookup_Inventory_Search
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         DG.Rows(0).Selected = False
         ' These indices rely on the column order in the select above.
@@ -155,6 +158,7 @@ Public Class Frm_Lookup_Inventory_Search
             DG_Temp.DataSource = dt2
             S_CT_ID = DG_Temp.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             S_CT_ID = ""
 
         End Try
