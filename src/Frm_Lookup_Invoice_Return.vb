@@ -127,10 +127,13 @@ Public Class Frm_Lookup_Invoice_Return
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
 
-            con.Close()
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' The hidden indexes are client id, mobile, address, the blank column and email,
             ' counted with the button column at 0.
@@ -164,10 +167,13 @@ Public Class Frm_Lookup_Invoice_Return
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
 
-            con.Close()
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             DG.Columns("C_ID").Visible = False
         End If
