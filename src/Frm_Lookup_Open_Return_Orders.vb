@@ -78,9 +78,12 @@ Public Class Frm_Lookup_Open_Return_Orders
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If DG.Rows.Count > 0 Then
             ' Clears the selection that binding puts on the first row.
