@@ -134,9 +134,12 @@ Public Class Frm_Lookup_PV
         adp = New SqlDataAdapter(cmd)
         Dim Data As DataTable = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Data)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Data)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = Data
 
         ' With the SELECT column first, these hide ID, mobile and MOF; the values stay in the
