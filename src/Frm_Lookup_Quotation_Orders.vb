@@ -121,7 +121,8 @@ Public Class Frm_Lookup_Quotation_Orders
                 Frm_Operations_Quotation_Order.L_Balance.Text = "Balance " & Frm_Main.Main_Currency_Label & " " & DG_Open_Orders.Item(6, DG_Open_Orders.SelectedRows(0).Index).Value.ToString
                 Me.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
