@@ -35,9 +35,12 @@ Public Class Frm_Lookup_Setting_Invoice_Return
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Column 0 is the designer's SELECT button column, so each query column sits one index
         ' higher. Index 4 is C.id and 12 is email, so reordering the SELECT list breaks these
@@ -68,8 +71,8 @@ Public Class Frm_Lookup_Setting_Invoice_Return
                     .T_Return_Number.Text = DG.Item(11, DG.SelectedRows(0).Index).Value.ToString
                     .Show()
                     Me.Close()
-                Catch
-
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
             End With
         End If
