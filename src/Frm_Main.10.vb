@@ -89,6 +89,11 @@ Partial Public Class Frm_Main
                 con.Close()
                 '********************
             Catch
+                Try
+                    con.Close()
+                Catch
+
+                End Try
                 L_Connection.Text = "Balance Not-Connected"
                 L_Connection.Visible = True
             End Try
@@ -105,10 +110,13 @@ Partial Public Class Frm_Main
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt_Temp As New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_Temp)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_Temp)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt_Temp
         ' RowCount includes the grid's empty new-row line when adding rows is allowed, so a count
         ' of 1 is read as no open day.
