@@ -689,11 +689,11 @@ Partial Public Class Frm_Main
             If Currency_Control = "Multiply" Then
 
                 T_Cost_Price_Sec.Text = Math.Round(T_Cost_Price.Text / LBP_RATE_SELL, 2)
-                T_Selling_Price_Sec.Text = Math.Round(T_Selling_Price.Text / LBP_RATE_SELL, 2)
+                T_Selling_Price_Sec.Text = Math.Round(T_Selling_Price.Text.Split("/"c)(0) / LBP_RATE_SELL, 2)
             Else
 
                 T_Cost_Price_Sec.Text = Math.Round(T_Cost_Price.Text * LBP_RATE_SELL, 2)
-                T_Selling_Price_Sec.Text = Math.Round(T_Selling_Price.Text * LBP_RATE_SELL, 2)
+                T_Selling_Price_Sec.Text = Math.Round(T_Selling_Price.Text.Split("/"c)(0) * LBP_RATE_SELL, 2)
             End If
         End If
     End Sub
