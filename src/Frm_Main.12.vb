@@ -125,7 +125,7 @@ Partial Public Class Frm_Main
                     Temp_ID = T_O_Number.Text.Substring(1)
 
                     Order_Key = T_O_Number.Text.Substring(1).ToString
-                    sql = "Select o.Status, C.Name, C.Account_Balance, 'Production Order' AS Expr1, o.T_Total_Selling, o.Delivery_Status, o.Delivered_To, o.Delivered_By, o.Delivered_Time, o.Delivery_Notes,O.Image2 " & _
+                    sql = "Select o.Status, C.Name, C.Account_Balance, 'Production Order' AS Expr1, o.T_Total_Selling, o.Delivery_Status, o.Delivered_To, o.Delivered_By, o.Delivered_Time, o.Delivery_Notes,'',C.ID,C.Mobile,O.Image2 " & _
                      " FROM   Production_Order o, Clients C " & _
                      " where c_ID = C.ID and O.ID = @Order_Key "
                 End If
@@ -166,7 +166,9 @@ Partial Public Class Frm_Main
                     ' picture is left empty rather than failing the whole lookup.
                     Try
                         Dim tmpStr As New MemoryStream(CType(tbl.Rows(0)("Image2"), Byte()))
-                        PB_Image2.BackgroundImage = Image.FromStream(tmpStr)
+                        Using tmpImg As Image = Image.FromStream(tmpStr)
+                            PB_Image2.BackgroundImage = New Bitmap(tmpImg)
+                        End Using
                         PB_Image2.BackgroundImageLayout = ImageLayout.Zoom
                         tmpStr.Dispose()
                     Catch
@@ -175,12 +177,14 @@ Partial Public Class Frm_Main
 
 
                     ' A pending order has no delivery yet, so the delivered-by and delivery-time
-                    ' labels are hidden and the recipient and notes boxes are emptied. Only a
-                    ' delivered order's panel is enabled, and only for the Admin profile.
+                    ' labels are hidden and the recipient and notes boxes are emptied; its panel is
+                    ' enabled to record the delivery. A delivered order's panel is enabled only for
+                    ' the Admin profile.
                     If DG_Temp.Item(5, 0).Value.ToString = "Pending" Then
 
                         L_O_D_Delivered_By.Visible = False
                         L_O_D_Delivery_Time.Visible = False
+                        P_O_Delivery.Enabled = True
                         T_O_D_Delivered_To.Clear()
                         T_O_D_Notes.Clear()
 
@@ -219,6 +223,7 @@ Partial Public Class Frm_Main
 
                 End If
             Catch
+                con.Close()
                 Cls_Other_Functions.LocalizedMsgBox("Order doesn't exist", MsgBoxStyle.Information, "")
             End Try
         End If
