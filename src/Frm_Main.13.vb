@@ -53,7 +53,7 @@ Partial Public Class Frm_Main
                         Frm_Operations_Inventory_Maintenance_Production.CB_Warehouse_Search.Text = t.Rows(0).ItemArray(1).trim
                         Frm_Operations_Inventory_Maintenance_Production.B_Search_Click(Nothing, Nothing)
                         ' This assumes the search found at least one row. If the grid is empty,
-                        ' this line throws and the Catch below ends the click without a message.
+                        ' this line throws and the Catch below ends the click with the error message.
                         Frm_Operations_Inventory_Maintenance_Production.DG.Rows(0).Selected = True
                         Frm_Operations_Inventory_Maintenance_Production.DG_CellContentClick(Nothing, Nothing)
                         Frm_Operations_Inventory_Maintenance_Production.B_PRINT_ITEM_DETAILS_Click(Nothing, Nothing)
@@ -64,12 +64,13 @@ Partial Public Class Frm_Main
                 End If
 
             Catch ex As Exception
-                ' Every error in the block is swallowed with no message. Only the connection is
-                ' closed, and a failure to close is ignored as well.
+                ' Any error in the block closes the connection and shows the error message. A
+                ' failure to close is ignored.
                 Try
                     con.Close()
                 Catch
                 End Try
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message)
 
             End Try
 
@@ -195,8 +196,11 @@ Partial Public Class Frm_Main
             ' each machine's regional settings.
             cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now))
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             Cls_Other_Functions.LocalizedMsgBox("System will install the latest version on the next restart!")
 
@@ -265,6 +269,7 @@ Partial Public Class Frm_Main
                     con.Close()
                 Catch
                 End Try
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message)
 
             End Try
 
@@ -307,6 +312,7 @@ Partial Public Class Frm_Main
                     con.Close()
                 Catch
                 End Try
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message)
 
             End Try
 
@@ -348,6 +354,7 @@ Partial Public Class Frm_Main
                     con.Close()
                 Catch
                 End Try
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message)
 
             End Try
         End If
