@@ -265,11 +265,12 @@ Partial Public Class Frm_Main
                 Cls_Other_Functions.LocalizedMsgBox("Option Not Configured, Contact Support")
                 Exit Sub
             Else
-                ' A failure to start the update location is swallowed. The stop warning below is
-                ' shown whether or not it started.
+                ' The stop warning is shown only when the update location started.
                 Try
                     Diagnostics.Process.Start(Application_Update_Location)
                 Catch
+                    Cls_Other_Functions.LocalizedMsgBox("Update Could Not Be Started, Contact Support")
+                    Exit Sub
                 End Try
                 Cls_Other_Functions.LocalizedMsgBox("System will stop in while to perform the update !")
             End If
@@ -298,9 +299,12 @@ Partial Public Class Frm_Main
         ' ExecuteNonQuery needs an open connection. Fill leaves a connection it found open still
         ' open, hence the explicit Close after it.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dsResult)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dsResult)
+        Finally
+            con.Close()
+        End Try
         ' The values are read back by column position, so the grid columns must follow the order
         ' of the select list: orders_1, orders_2, Cashier, Barcode_Printer, COM_PORT, Camera.
         DG_Temp.DataSource = dsResult
@@ -424,9 +428,12 @@ Partial Public Class Frm_Main
         Dim dsResult As New DataTable
         Dim Account_Balance As String
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dsResult)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dsResult)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dsResult
         ' A NULL balance becomes an empty string through ToString. The same text is used as the
         ' starting balance and as the displayed balance.
