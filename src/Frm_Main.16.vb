@@ -33,7 +33,9 @@ Partial Public Class Frm_Main
                                            ' remaining rows still load.
                                            Try
                                                Dim s As New System.IO.MemoryStream(CType(row("Ad_Image"), Byte()))
-                                               imageList.Add(New AdImage(row("Title").ToString(), Image.FromStream(s)))
+                                               Using img As Image = Image.FromStream(s)
+                                                   imageList.Add(New AdImage(row("Title").ToString(), New Bitmap(img)))
+                                               End Using
                                                s.Dispose()
                                            Catch ex As Exception
                                            End Try
