@@ -310,10 +310,16 @@ Partial Public Class Frm_Main
     Private Sub T_Discount_TextChanged(sender As Object, e As EventArgs) Handles T_Discount.TextChanged
         ' If either box is empty, the result box is cleared instead of computed.
         If T_Discount.Text <> "" And T_Selling_Price.Text <> "" Then
-            ' The boxes' text is converted to numbers implicitly, using the current culture. For
+            ' The boxes' text is parsed as numbers using the current culture. For
             ' example, a selling price of 200 with a discount of 15 gives 200 - (15 * 0.01 * 200)
-            ' = 170. Non-numeric text in either box throws here, because this handler has no Try.
-            T_Check_Selling_Price.Text = T_Selling_Price.Text - (T_Discount.Text * 0.01 * T_Selling_Price.Text)
+            ' = 170. Non-numeric text in either box clears the result box.
+            Dim discount As Double
+            Dim price As Double
+            If Double.TryParse(T_Discount.Text, discount) AndAlso Double.TryParse(T_Selling_Price.Text, price) Then
+                T_Check_Selling_Price.Text = price - (discount * 0.01 * price)
+            Else
+                T_Check_Selling_Price.Clear()
+            End If
         Else
             T_Check_Selling_Price.Clear()
         End If
@@ -324,6 +330,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub CB_Template_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Template.SelectedIndexChanged
+        Dim previousTemplateID = Layout_Template_ID
         Try
 
 
@@ -340,7 +347,12 @@ Partial Public Class Frm_Main
 
             End If
         Catch ex As Exception
-
+            ' With no item selected (the login binding the list or picking an unlisted ID) there
+            ' is no layout to report on.
+            If CB_Template.SelectedItem IsNot Nothing Then
+                Layout_Template_ID = previousTemplateID
+                MsgBox(ex.Message)
+            End If
         End Try
     End Sub
 
