@@ -75,7 +75,7 @@ Partial Public Class Frm_Main
 
             End If
             System.Threading.Thread.Sleep(5000)
-            ' If any copy throws, control jumps to the Catch, and the restart below does not run.
+            ' If any copy throws, control jumps to the Catch, which starts the service again.
             System.IO.File.Copy(Source & LDF, PC_Drive_Directory & LDF, True)
             System.IO.File.Copy(Source & MDF, PC_Drive_Directory & MDF, True)
 
@@ -108,6 +108,13 @@ Partial Public Class Frm_Main
 
         Catch ex As Exception
 
+            Try
+                service.Refresh()
+                If service.Status = ServiceControllerStatus.Stopped Then
+                    service.Start()
+                End If
+            Catch
+            End Try
 
             Cls_Other_Functions.LocalizedMsgBox("Database Backup Failed", MsgBoxStyle.Information, "")
 
@@ -128,9 +135,12 @@ Partial Public Class Frm_Main
         ' con is not assigned in this method and must already hold a connection. If the table is
         ' empty, reading row 0 below fails.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Data_temp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Data_temp)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = Data_temp
         LBP_RATE_SELL = DG_Temp.Item(0, 0).Value
         LBP_RATE_Buy = DG_Temp.Item(1, 0).Value
@@ -175,9 +185,12 @@ Partial Public Class Frm_Main
         Dim cmds As New SqlCommand(sql, cons)
         adp = New SqlDataAdapter(cmds)
         cons.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Data_Temp)
-        cons.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Data_Temp)
+        Finally
+            cons.Close()
+        End Try
         CB_Template.DataSource = Data_Temp
         CB_Template.DisplayMember = Data_Temp.Columns("Template_Name").ToString
         CB_Template.ValueMember = Data_Temp.Columns("ID").ToString
