@@ -387,7 +387,7 @@ FROM (
             MI_Inventory_Transfers.Visible = True
         Else
             MI_Setup_Warehouses.Visible = False
-            MI_Warehouse_Fund_Statement.Enabled = False
+            MI_Warehouse_Fund_Statement.Visible = False
 
             MI_Inventory_Transfers.Visible = False
         End If
