@@ -347,14 +347,17 @@ FROM     Setup_Crystal_Reports Where Counter = @Counter"
         ' empty string match.
         cmd.Parameters.AddWithValue("@Counter", If(Counter, ""))
         adp = New SqlDataAdapter(cmd)
-        ' This query sits outside the Try, so a failure here goes to the caller instead of showing
-        ' the support message.
+        ' This query sits outside the Try with the Catch, so a failure here goes to the caller
+        ' instead of showing the support message.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        ' Each workstation is identified by Counter. If no row matches, the filled table is simply
-        ' empty and no error is raised.
-        adp.Fill(ds_CrystalReports)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            ' Each workstation is identified by Counter. If no row matches, the filled table is simply
+            ' empty and no error is raised.
+            adp.Fill(ds_CrystalReports)
+        Finally
+            con.Close()
+        End Try
 
     End Sub
 
