@@ -26,7 +26,7 @@ Partial Public Class Frm_Main
     ''' the value deletes just the key.
     ''' </summary>
     Private Declare Function WriteProfileString Lib "kernel32" Alias "WriteProfileStringA" _
-    (ByVal lpszSection As String, ByVal lpszKeyName As String, ByVal lpszString As String) As Long
+    (ByVal lpszSection As String, ByVal lpszKeyName As String, ByVal lpszString As String) As Integer
     ''' <summary>
     ''' Sent to HWND_BROADCAST with WM_WININICHANGE after a profile write, so that running top-level
     ''' windows reload the changed section; lparam carries the section name. Send it only after
@@ -34,7 +34,7 @@ Partial Public Class Frm_Main
     ''' waits until every top-level window has handled the message, so one unresponsive window
     ''' stalls this thread.
     ''' </summary>
-    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Long, ByVal wMsg As Long, ByVal wParam As Long, ByVal lparam As String) As Long
+    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lparam As String) As IntPtr
     ''' <summary>
     ''' The trailing &amp; makes this literal a Long, so its value is 65535 and not a sign-extended
     ''' -1. Keep the suffix so the broadcast handle stays the positive value the call expects.
