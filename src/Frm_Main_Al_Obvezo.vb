@@ -605,8 +605,7 @@ MessageBoxButtons.YesNo) = DialogResult.Yes Then
             File.Copy(Source & LDF, USB_Drive_Directory & LDF, True)
             File.Copy(Source & MDF, USB_Drive_Directory & MDF, True)
             service.Refresh()
-            ' If any copy throws, control jumps to the Catch and these restart steps are skipped,
-            ' so the instance is left stopped.
+            ' If any copy throws, control jumps to the Catch, which starts the instance again.
             If service.Status = ServiceControllerStatus.Stopped Then
                 service.Start()
             End If
@@ -617,6 +616,9 @@ MessageBoxButtons.YesNo) = DialogResult.Yes Then
             While True
                 If service.Status = ServiceControllerStatus.Running Then
                     Exit While
+                ElseIf service.Status = ServiceControllerStatus.Stopped Then
+                    Call LocalizedMsgBox("Database Backup Failed", vbInformation, "")
+                    Exit Sub
                 Else
                     service.Refresh()
                 End If
@@ -624,6 +626,13 @@ MessageBoxButtons.YesNo) = DialogResult.Yes Then
 
             Call LocalizedMsgBox("Database Backup succeeded", vbInformation, "")
         Catch ex As Exception
+            Try
+                service.Refresh()
+                If service.Status = ServiceControllerStatus.Stopped Then
+                    service.Start()
+                End If
+            Catch
+            End Try
             Call LocalizedMsgBox("Database Backup Failed", vbInformation, "")
         End Try
 
