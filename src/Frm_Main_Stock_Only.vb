@@ -148,8 +148,11 @@ Public Class Frm_Main_Stock_Only
             sql = "Update Inventory set Qty_Inv = Qty"
             cmd = New SqlCommand(sql, con)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
 
             ' Marks every validation row, not just the open ones, so a later count starts from no
@@ -157,8 +160,11 @@ Public Class Frm_Main_Stock_Only
             sql = "Update Inventory_Validation set Delete_Flag = '1' "
             cmd = New SqlCommand(sql, con)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             Cls_Other_Functions.LocalizedMsgBox("Inventory Validation Reset Successfully done.", MsgBoxStyle.Information, "")
 
@@ -262,40 +268,44 @@ Public Class Frm_Main_Stock_Only
 
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_TEMP.DataSource = dt
         ' Grid column indexes follow the column order of the SELECT above, so adding, removing or
-        ' reordering a selected column shifts every assignment below. Row 0 must exist: an empty
-        ' Exchange_Rates table leaves no row to read, and a NULL column value cannot convert to
+        ' reordering a selected column shifts every assignment below. An empty Exchange_Rates
+        ' table leaves the rate fields unset, and a NULL column value is read as an empty
         ' String.
-        LBP_RATE_SELL = DG_TEMP.Item(0, 0).Value
-        LBP_RATE_Buy = DG_TEMP.Item(1, 0).Value
-        EURO_RATE_SELL = DG_TEMP.Item(2, 0).Value
-        EURO_RATE_BUY = DG_TEMP.Item(3, 0).Value
+        If dt.Rows.Count = 0 Then Exit Sub
+        LBP_RATE_SELL = Convert.ToString(DG_TEMP.Item(0, 0).Value)
+        LBP_RATE_Buy = Convert.ToString(DG_TEMP.Item(1, 0).Value)
+        EURO_RATE_SELL = Convert.ToString(DG_TEMP.Item(2, 0).Value)
+        EURO_RATE_BUY = Convert.ToString(DG_TEMP.Item(3, 0).Value)
 
-        Gold_Buying_18K_Real = DG_TEMP.Item(4, 0).Value
-        Gold_Buying_21K_Real = DG_TEMP.Item(5, 0).Value
-        Gold_Buying_14K_Real = DG_TEMP.Item(6, 0).Value
-        Gold_Buying_24K_Real = DG_TEMP.Item(7, 0).Value
-        Gold_Buying_22K_Real = DG_TEMP.Item(8, 0).Value
+        Gold_Buying_18K_Real = Convert.ToString(DG_TEMP.Item(4, 0).Value)
+        Gold_Buying_21K_Real = Convert.ToString(DG_TEMP.Item(5, 0).Value)
+        Gold_Buying_14K_Real = Convert.ToString(DG_TEMP.Item(6, 0).Value)
+        Gold_Buying_24K_Real = Convert.ToString(DG_TEMP.Item(7, 0).Value)
+        Gold_Buying_22K_Real = Convert.ToString(DG_TEMP.Item(8, 0).Value)
 
-        Gold_Buying_18K = DG_TEMP.Item(9, 0).Value
-        Gold_Buying_21K = DG_TEMP.Item(10, 0).Value
-        Gold_Buying_14K = DG_TEMP.Item(11, 0).Value
-        Gold_Buying_24K = DG_TEMP.Item(12, 0).Value
-        Gold_Buying_22K = DG_TEMP.Item(13, 0).Value
+        Gold_Buying_18K = Convert.ToString(DG_TEMP.Item(9, 0).Value)
+        Gold_Buying_21K = Convert.ToString(DG_TEMP.Item(10, 0).Value)
+        Gold_Buying_14K = Convert.ToString(DG_TEMP.Item(11, 0).Value)
+        Gold_Buying_24K = Convert.ToString(DG_TEMP.Item(12, 0).Value)
+        Gold_Buying_22K = Convert.ToString(DG_TEMP.Item(13, 0).Value)
 
-        Gold_Selling_18K = DG_TEMP.Item(14, 0).Value
-        Gold_Selling_21K = DG_TEMP.Item(15, 0).Value
-        Gold_Selling_14K = DG_TEMP.Item(16, 0).Value
-        Gold_Selling_24K = DG_TEMP.Item(17, 0).Value
-        Gold_Selling_22K = DG_TEMP.Item(18, 0).Value
-        Gold_Ounce = DG_TEMP.Item(19, 0).Value
-        Silver_925_Buying = DG_TEMP.Item(20, 0).Value
-        Silver_925_Selling = DG_TEMP.Item(21, 0).Value
-        Silver_Ounce = DG_TEMP.Item(22, 0).Value
+        Gold_Selling_18K = Convert.ToString(DG_TEMP.Item(14, 0).Value)
+        Gold_Selling_21K = Convert.ToString(DG_TEMP.Item(15, 0).Value)
+        Gold_Selling_14K = Convert.ToString(DG_TEMP.Item(16, 0).Value)
+        Gold_Selling_24K = Convert.ToString(DG_TEMP.Item(17, 0).Value)
+        Gold_Selling_22K = Convert.ToString(DG_TEMP.Item(18, 0).Value)
+        Gold_Ounce = Convert.ToString(DG_TEMP.Item(19, 0).Value)
+        Silver_925_Buying = Convert.ToString(DG_TEMP.Item(20, 0).Value)
+        Silver_925_Selling = Convert.ToString(DG_TEMP.Item(21, 0).Value)
+        Silver_Ounce = Convert.ToString(DG_TEMP.Item(22, 0).Value)
 
     End Sub
 
