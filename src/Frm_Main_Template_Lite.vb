@@ -316,9 +316,12 @@ Public Class Frm_Main_Template_Lite
         adp = New SqlDataAdapter(cmd)
         Dim dTable As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dTable)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dTable)
+        Finally
+            con.Close()
+        End Try
         ' DG_TEMP is a hidden grid used only to hold the result. Reading row 0 fails if
         ' Exchange_Rates has no rows.
         DG_TEMP.DataSource = dTable
@@ -471,6 +474,13 @@ Public Class Frm_Main_Template_Lite
             End While
             Cls_Other_Functions.LocalizedMsgBox("Database Backup succeeded", MsgBoxStyle.Information, "")
         Catch ex As Exception
+            Try
+                service.Refresh()
+                If service.Status = ServiceProcess.ServiceControllerStatus.Stopped Then
+                    service.Start()
+                End If
+            Catch
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Database Backup Failed", MsgBoxStyle.Information, "")
         End Try
     End Sub
