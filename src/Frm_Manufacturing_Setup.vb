@@ -76,16 +76,20 @@ Public Class Frm_Manufacturing_Setup
             Type = "Other"
         End If
         sql = "insert into Setup_Manufacturing_Items (Description,Group_Name,Type,Carats,Weight,Delete_Flag,Last_Modified) values 
-                (@Description,@Group_Name,@Type,@Carats,@Weight,'0','" & Now & "')"
+                (@Description,@Group_Name,@Type,@Carats,@Weight,'0',@Last_Modified)"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Description", T_Description.Text)
         cmd.Parameters.AddWithValue("@Group_Name", T_Group_Name.Text)
         cmd.Parameters.AddWithValue("@Type", Type)
         cmd.Parameters.AddWithValue("@Carats", T_Carats.Text)
         cmd.Parameters.AddWithValue("@Weight", T_Weight.Text)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        cmd.Parameters.AddWithValue("@Last_Modified", Now)
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
 
         load_grid()
@@ -127,7 +131,7 @@ Public Class Frm_Manufacturing_Setup
             ,Type=@Type
             ,Carats=@Carats
                         ,Weight=@Weight
-            ,Last_Modified='" & Now & "'
+            ,Last_Modified=@Last_Modified
                 where id  = @ID 
 "
             cmd = New SqlCommand(sql, con)
@@ -136,6 +140,7 @@ Public Class Frm_Manufacturing_Setup
             cmd.Parameters.AddWithValue("@Type", Type)
             cmd.Parameters.AddWithValue("@Carats", T_Carats.Text)
             cmd.Parameters.AddWithValue("@Weight", T_Weight.Text)
+            cmd.Parameters.AddWithValue("@Last_Modified", Now)
             ' The ID comes from the hidden column of the selected row, so a row must be selected.
             cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
             con.Open()
@@ -233,8 +238,11 @@ Public Class Frm_Manufacturing_Setup
             If T_Carats.Text <> "" Then
                 ' Weight for stones is carats divided by 5, rounded to two places; for example
                 ' 12.34 ct gives 2.468, which becomes 2.47. This runs only while Stones is
-                ' selected, and CDbl throws on non-numeric text.
-                T_Weight.Text = Math.Round(CDbl(T_Carats.Text) / 5, 2)
+                ' selected, and text that is not a number is skipped.
+                Dim Carats As Double
+                If Double.TryParse(T_Carats.Text, Carats) Then
+                    T_Weight.Text = Math.Round(Carats / 5, 2)
+                End If
             End If
 
         End If
