@@ -142,12 +142,12 @@ order by ID asc
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
+            PB_Gallery1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
         End Try
@@ -207,7 +207,7 @@ order by ID asc
                     'DB saved Image 
                     Try
                         Dim mstream As New System.IO.MemoryStream(CType(dt.Rows(0)("Image_DB"), [Byte]()))
-                        PB_Gallery1.BackgroundImage = Image.FromStream(mstream)
+                        PB_Gallery1.BackgroundImage = New Bitmap(Image.FromStream(mstream))
                         mstream.Dispose()
                     Catch
                         PB_Gallery1.BackgroundImage = Nothing
@@ -344,7 +344,10 @@ order by ID asc
         Dim mstream2 As System.IO.MemoryStream
         mstream2 = New System.IO.MemoryStream()
         Try
-            Dim img2 As New Bitmap(PictureBox1.BackgroundImage)
+            Dim img2 As Bitmap
+            Using src As Image = Image.FromFile(Directory_Attachment)
+                img2 = New Bitmap(src)
+            End Using
             Dim resizedImg2 As Image
 
             If Not Frm_Main.Compress_Images = "1" Then
@@ -614,7 +617,7 @@ order by ID asc
                 If Not Template Is Nothing Then
                     mstream = New System.IO.MemoryStream()
                     Template.Serialize(mstream)
-                    cmd.Parameters.Add("@ThumbImp", SqlDbType.VarBinary).Value = mstream.GetBuffer()
+                    cmd.Parameters.Add("@ThumbImp", SqlDbType.VarBinary).Value = mstream.ToArray()
                 End If
                 cmd.Parameters.Add("@Mobile", SqlDbType.VarChar).Value = T_Phone_Number.Text
                 cmd.Parameters.Add("@Rate_Hour", SqlDbType.VarChar).Value = T_Rate_Hour.Text
@@ -751,6 +754,7 @@ order by ID asc
             Else
                 File_Name = "Empty.jpg"
                 Image_Directory = "C:\Backoffice\Gallery\"
+                User_Directory = "C:\Backoffice\Gallery\"
             End If
             If Not Template Is Nothing Then
                 sql = "Update Users set image_DB=@Image_DB,Password=@UserPwd,Profile=@Profile,Code= @Code,ThumbImp=@ThumbImp, Mobile=@Mobile,Rate_Hour=@Rate_Hour,Annual_Leave=@Annual_Leave,Emergency_Contact=@Emergency_Contact, Active_Date=@Active_Date,Image_File_Name=@Image_File_Name,Image_File_Directory=@Image_File_Directory  
@@ -775,7 +779,7 @@ order by ID asc
             If Not Template Is Nothing Then
                 mstream = New System.IO.MemoryStream()
                 Template.Serialize(mstream)
-                cmd.Parameters.Add("@ThumbImp", SqlDbType.VarBinary).Value = mstream.GetBuffer()
+                cmd.Parameters.Add("@ThumbImp", SqlDbType.VarBinary).Value = mstream.ToArray()
             End If
             cmd.Parameters.Add("@Mobile", SqlDbType.VarChar).Value = T_Phone_Number.Text
             cmd.Parameters.Add("@Rate_Hour", SqlDbType.VarChar).Value = T_Rate_Hour.Text
