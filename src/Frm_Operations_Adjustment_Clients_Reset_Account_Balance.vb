@@ -40,9 +40,12 @@ Public Class Frm_Operations_Adjustment_Clients_Reset_Account_Balance
             cmd.Parameters.AddWithValue("@AmountFrom", T_AMOUNT_FROM.Text)
             cmd.Parameters.AddWithValue("@AmountTo", T_AMOUNT_TO.Text)
 
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Amounts are reset to 0")
 
         End If
