@@ -66,6 +66,11 @@ FROM     Loyalty_History  Where C_ID =@C_ID order by id asc
             Exit Sub
         End If
 
+        If C_ID = "" Then
+            Cls_Other_Functions.LocalizedMsgBox("Client is mandatory", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
+
         ' The newest row by id holds the running balance, so rows must keep being added in id
         ' order. With no history the balance starts at 0.
         sql = "Select top 1 Balance_After from    Loyalty_History where C_ID=@C_ID order by id desc "
@@ -75,9 +80,12 @@ FROM     Loyalty_History  Where C_ID =@C_ID order by id asc
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         Dim bal As String
 
         If DT.Rows.Count > 0 Then
@@ -108,8 +116,11 @@ FROM     Loyalty_History  Where C_ID =@C_ID order by id asc
         cmd.Parameters.AddWithValue("@Balance_Before", bal)
         cmd.Parameters.AddWithValue("@Balance_After", New_Bal)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         If CB_SMS.Checked = True Then
 
             Dim Message As String = "Dear " & T_Client_Name.Text & vbNewLine & "Your loyalty points balance is :" & New_Bal
@@ -117,7 +128,7 @@ FROM     Loyalty_History  Where C_ID =@C_ID order by id asc
 
             ' Only 8-character numbers get a text message. A leading 0 is dropped and 961 is put
             ' in front, so 03123456 becomes 9613123456.
-            If Mobile.Length = 8 Then
+            If Mobile IsNot Nothing AndAlso Mobile.Length = 8 Then
 
                 If ReciverNumber.StartsWith("0") Then
                     ReciverNumber = ReciverNumber.Substring(1)
