@@ -41,6 +41,11 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
     End Sub
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then
+            Exit Sub
+        End If
+        DG.ClearSelection()
+        DG.Rows(e.RowIndex).Selected = True
 
         ' DefaultButton2 makes No the default, so pressing Enter does not delete.
         Dim Confirm = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the selected transaction ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Delete !")
@@ -191,8 +196,8 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 Dim Temp_WT As String = DG_TEMP.Item(1, 0).Value.ToString
                 Dim Temp_Carat As String
                 Temp_Carat = qty * CDbl(DG_TEMP.Item(1, 0).Value.ToString)
-                Dim New_Qty As String = Temp_Carat - CDbl(DG_TEMP.Item(0, 0).Value.ToString)
-                Dim New_Weight As String = qty - DG_TEMP.Item(2, 0).Value.ToString
+                Dim New_Qty As String = CDbl(DG_TEMP.Item(0, 0).Value.ToString) - CDbl(Temp_Carat)
+                Dim New_Weight As String = CDbl(DG_TEMP.Item(2, 0).Value.ToString) - CDbl(qty)
 
                 sql = "Update Stones_Inventory set Carat = @Carat,Stones_Qty =@Stones_Qty  where barcode=@Barcode and warehouse=@Warehouse"
                 cmd = New SqlClient.SqlCommand(sql, con)
