@@ -112,11 +112,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','10','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','10','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -178,11 +178,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','8','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','9','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','8','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','54','9','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -284,11 +284,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','5','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','6','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','5','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.5.0','55','6','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -409,11 +409,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','7','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','7','Failure')"
             Call Create_DB_Version()
         End Try
 
@@ -429,11 +429,11 @@ Partial Public Class Frm_LOGO
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Ok')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','8','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             Me.con.Close()
-            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','4','Failure')"
+            Me.sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.8.6.0','56','8','Failure')"
             Call Create_DB_Version()
         End Try
 
