@@ -200,12 +200,12 @@ Partial Public Class Frm_LOGO
             con.Close()
 
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0','2','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0','2','10','Ok')"
 
             Create_DB_Version()
         Catch
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0','2','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0','2','10','FAILURE')"
 
             Create_DB_Version()
 
@@ -282,9 +282,9 @@ Partial Public Class Frm_LOGO
 
             con.Open()
             ' Seeds selling with cost, so 800.00 cost gives 800.00 selling. Rows with a null cost
-            ' keep a null T_Overall_Selling. There is no null guard on T_Overall_Selling, so every
-            ' run copies cost over selling again.
-            Dim c_04 As SqlCommand = New SqlCommand("Update  Inventory set T_Overall_Selling = T_Overall_Cost where t_Overall_Cost is not null ", con)
+            ' keep a null T_Overall_Selling. Only rows with a null T_Overall_Selling are seeded, so
+            ' a rerun keeps selling values already set.
+            Dim c_04 As SqlCommand = New SqlCommand("Update  Inventory set T_Overall_Selling = T_Overall_Cost where t_Overall_Cost is not null and T_Overall_Selling is null ", con)
             c_04.ExecuteNonQuery()
             con.Close()
 
