@@ -21,13 +21,13 @@ Partial Public Class Frm_LOGO
                       ", con)
             COMMAND.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.7','186','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.5','186','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Calling Close on a SqlConnection that never opened does nothing. So it is also
             ' harmless when the step failed inside Open.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.7','186','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.8.5','186','1','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -148,11 +148,14 @@ CREATE TABLE [dbo].[VELTENIX_Layout_Config](
             ' batch turns it OFF at the end because only one table per session can have it ON at a
             ' time.
             Dim COMMAND As New SqlClient.SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[VELTENIX_Layout_Config] WHERE [ID] IN (1, 2, 3))
+BEGIN
  SET IDENTITY_INSERT [dbo].[VELTENIX_Layout_Config] ON 
 INSERT [dbo].[VELTENIX_Layout_Config] ([ID], [Template_Name], [Entry_Date], [Last_Modified], [Created_By], [Modified_By], [Counter], [Delete_Flag], [Delete_Date], [Delete_User], [Bts_CB_Font], [Bts_CB_Bold], [Bts_CB_Italic], [Bts_CB_Font_Size], [Bts_CB_ForeColor], [Bts_CB_BackColor], [L_RB_Font], [L_RB_Bold], [L_RB_Italic], [L_RB_Font_Size], [L_RB_ForeColor], [L_RB_BackColor], [T_Font], [T_Bold], [T_Italic], [T_Font_Size], [T_ForeColor], [T_BackColor], [M_Font], [M_Bold], [M_Italic], [M_Font_Size], [M_ForeColor], [M_BackColor], [Frm_BackColor]) VALUES (CAST(1 AS Numeric(18, 0)), N'Traditional', CAST(N'2024-10-15T10:29:59.000' AS DateTime), CAST(N'2024-10-15T12:46:06.000' AS DateTime), N'SUPPORT', N'SUPPORT', N'Support', N'0         ', NULL, NULL, N'Gotham Bold', N'0         ', N'0         ', N'9         ', N'fffff8f8', N'ffdd0000', N'Arial', N'0         ', N'0         ', N'9         ', N'000000', N'fffff8f8', N'Gotham Bold', N'0         ', N'0         ', N'10        ', N'000000', N'fffff8f8', N'Gotham Bold', N'0         ', N'0         ', N'15        ', N'000000', N'0', N'fffff8f8')
 INSERT [dbo].[VELTENIX_Layout_Config] ([ID], [Template_Name], [Entry_Date], [Last_Modified], [Created_By], [Modified_By], [Counter], [Delete_Flag], [Delete_Date], [Delete_User], [Bts_CB_Font], [Bts_CB_Bold], [Bts_CB_Italic], [Bts_CB_Font_Size], [Bts_CB_ForeColor], [Bts_CB_BackColor], [L_RB_Font], [L_RB_Bold], [L_RB_Italic], [L_RB_Font_Size], [L_RB_ForeColor], [L_RB_BackColor], [T_Font], [T_Bold], [T_Italic], [T_Font_Size], [T_ForeColor], [T_BackColor], [M_Font], [M_Bold], [M_Italic], [M_Font_Size], [M_ForeColor], [M_BackColor], [Frm_BackColor]) VALUES (CAST(2 AS Numeric(18, 0)), N'Lite', CAST(N'2024-10-15T10:29:59.000' AS DateTime), CAST(N'2024-10-15T12:19:30.000' AS DateTime), N'SUPPORT', N'SUPPORT', N'Support', N'0         ', NULL, NULL, N'Arial', N'0         ', N'0         ', N'8         ', N'fffff8f8', N'ff888888', N'Arial', N'0         ', N'0         ', N'8         ', N'000000', N'fffff8f8', N'Arial', N'0         ', N'0         ', N'8         ', N'000000', N'fffff8f8', N'Dubai Light', N'0         ', N'0         ', N'10        ', N'000000', N'0', N'fffff8f8')
 INSERT [dbo].[VELTENIX_Layout_Config] ([ID], [Template_Name], [Entry_Date], [Last_Modified], [Created_By], [Modified_By], [Counter], [Delete_Flag], [Delete_Date], [Delete_User], [Bts_CB_Font], [Bts_CB_Bold], [Bts_CB_Italic], [Bts_CB_Font_Size], [Bts_CB_ForeColor], [Bts_CB_BackColor], [L_RB_Font], [L_RB_Bold], [L_RB_Italic], [L_RB_Font_Size], [L_RB_ForeColor], [L_RB_BackColor], [T_Font], [T_Bold], [T_Italic], [T_Font_Size], [T_ForeColor], [T_BackColor], [M_Font], [M_Bold], [M_Italic], [M_Font_Size], [M_ForeColor], [M_BackColor], [Frm_BackColor]) VALUES (CAST(3 AS Numeric(18, 0)), N'Dark', CAST(N'2024-10-15T10:29:59.000' AS DateTime), CAST(N'2024-10-15T12:31:30.000' AS DateTime), N'SUPPORT', N'SUPPORT', N'Support', N'0         ', NULL, NULL, N'Arial', N'0         ', N'0         ', N'8         ', N'000000', N'ffd4d4d4', N'Arial', N'0         ', N'0         ', N'8         ', N'FFFFFF', N'808080', N'Arial', N'0         ', N'0         ', N'8         ', N'FFFFFF', N'808080', N'Dubai Light', N'0         ', N'0         ', N'10        ', N'ff000000', N'808080', N'808080')
 SET IDENTITY_INSERT [dbo].[VELTENIX_Layout_Config] OFF
+END
 
                       ", con)
             COMMAND.ExecuteNonQuery()
