@@ -323,11 +323,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "141" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "141" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
 
@@ -347,11 +347,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "142" & "','" & "1" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "142" & "','" & "1" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -376,11 +376,11 @@ Partial Public Class Frm_LOGO
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "142" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "141" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.4" & "','" & "142" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
