@@ -99,6 +99,7 @@ Partial Public Class Frm_LOGO
             Dim Add_Table_Column As New SqlCommand(" 
             Update Setup_Crystal_Reports
             Set Polish_Report = 'CR_Polish_Report.rpt'
+                where Polish_Report is Null
                 ", con)
             Add_Table_Column.ExecuteNonQuery()
             con.Close()
