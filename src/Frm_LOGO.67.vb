@@ -74,7 +74,7 @@ Partial Public Class Frm_LOGO
             con.Open()
             Dim Comm_Q_231_4 As New SqlCommand(" 
             Update Clients
-            Set Default_Loss_Percentage='' WHERE Default_Loss_Percentage is NULL
+            Set Default_Loss_Percentage='0' WHERE Default_Loss_Percentage is NULL
                 ", con)
             Comm_Q_231_4.ExecuteNonQuery()
             con.Close()
@@ -104,7 +104,7 @@ Partial Public Class Frm_LOGO
             con.Open()
             Dim Comm_Q_231_6 As New SqlCommand(" 
             Update Clients
-            Set Default_Labor_Per_Gram='' WHERE Default_Labor_Per_Gram is NULL
+            Set Default_Labor_Per_Gram='0' WHERE Default_Labor_Per_Gram is NULL
                 ", con)
             Comm_Q_231_6.ExecuteNonQuery()
             con.Close()
@@ -295,7 +295,7 @@ Partial Public Class Frm_LOGO
             con.Open()
             Dim Comm_Q_231_18 As New SqlCommand(" 
             Update Setup_Products
-            Set Loss_Percentage='' WHERE Loss_Percentage is NULL
+            Set Loss_Percentage='0' WHERE Loss_Percentage is NULL
                 ", con)
             Comm_Q_231_18.ExecuteNonQuery()
             con.Close()
@@ -325,7 +325,7 @@ Partial Public Class Frm_LOGO
             con.Open()
             Dim Comm_Q_231_20 As New SqlCommand(" 
             Update Setup_Products
-            Set Labor_Per_Gram='' WHERE Labor_Per_Gram is NULL
+            Set Labor_Per_Gram='0' WHERE Labor_Per_Gram is NULL
                 ", con)
             Comm_Q_231_20.ExecuteNonQuery()
             con.Close()
@@ -387,7 +387,7 @@ Partial Public Class Frm_LOGO
             con.Open()
             Dim Comm_Q_231_24 As New SqlCommand(" 
             Update Setup_Products
-            Set Alloy_Price_Per_Gram='' WHERE Alloy_Price_Per_Gram is NULL
+            Set Alloy_Price_Per_Gram='0' WHERE Alloy_Price_Per_Gram is NULL
                 ", con)
             Comm_Q_231_24.ExecuteNonQuery()
             con.Close()
