@@ -140,7 +140,7 @@ Partial Public Class Frm_LOGO
         End If
 
 
-        ' This count query sits outside any Try. If VELTENIX_Controls_Config does not exist, because
+        ' This count query has no Catch. If VELTENIX_Controls_Config does not exist, because
         ' the CREATE above failed for a reason other than the table already existing, the
         ' exception leaves the method. In that case no seeding or flag step runs, and none of them
         ' is logged.
@@ -155,7 +155,11 @@ Partial Public Class Frm_LOGO
         ' once by Fill, which loads the count into dt. Fill leaves con open because it was already
         ' open when Fill started. The explicit Close is therefore needed before the next step
         ' calls Open.
-        con.Open() : adp.SelectCommand.ExecuteNonQuery() : adp.Fill(dt) : con.Close()
+        Try
+            con.Open() : adp.SelectCommand.ExecuteNonQuery() : adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         ' COUNT(*) always returns exactly one row, so Rows(0) exists even when the table is empty.
         ' The value is a boxed Integer and is compared with 0 by late binding. Seeding runs only
@@ -1315,11 +1319,11 @@ select distinct Counter from License
                 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','63','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','64','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','63','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','64','Failure')"
             Create_DB_Version()
         End Try
 
@@ -1333,11 +1337,11 @@ select distinct Counter from License
                 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','63','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','65','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','63','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.1.7.0','236','65','Failure')"
             Create_DB_Version()
         End Try
 
