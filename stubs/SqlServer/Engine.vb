@@ -650,7 +650,26 @@ Friend Class EngineSession
                 bound(kv.Key.ToLowerInvariant()) = ParamValue(kv.Value)
             Next
         End If
-        For Each st In stmts
+        Dim skipTo = -1
+        For n = 0 To stmts.Count - 1
+            Dim st = stmts(n)
+            If n <= skipTo Then Continue For
+            ' IF <condition> [BEGIN ... END]: the condition runs as a SELECT; when it is false, the next statement,
+            ' or the block up to the statement that ends with END, is skipped.
+            If st(0).IsW("IF") Then
+                Dim b = st.FindIndex(Function(x) x.IsW("BEGIN"))
+                Dim test = Run(TSql.Translate(TSql.Tokenize("SELECT CASE WHEN " & TSql.Emit(st, 1, If(b < 0, st.Count, b)) & " THEN 1 ELSE 0 END"), _engine.Catalog), bound)
+                If test.ErrorMessage IsNot Nothing Then results.Add(test) : Exit For
+                Dim last = n + 1
+                If b >= 0 Then
+                    last = n
+                    While last < stmts.Count - 1 AndAlso Not stmts(last)(stmts(last).Count - 1).IsW("END") : last += 1 : End While
+                    stmts(last).RemoveAt(stmts(last).Count - 1)
+                End If
+                If CLng(test.Rows(0)(0)) = 0 Then skipTo = last
+                Continue For
+            End If
+            If st.Count = 0 Then Continue For
             Dim original = TSql.Emit(st)
             Dim plan As Plan
             Try
