@@ -84,13 +84,13 @@ Partial Public Class Frm_LOGO
             Call Create_DB_Version()
         End Try
 
-        ' This has no WHERE clause, so every Inventory row gets a wholesale selling price equal to
-        ' T_Total_Selling. A rerun overwrites any wholesale values entered since.
+        ' Only rows with no wholesale selling price get one equal to T_Total_Selling, so a rerun
+        ' keeps wholesale values entered since.
         Try
             Me.con.Open()
             Dim cmd As SqlCommand = New SqlCommand("
                Update Inventory
-               Set T_Total_Selling_WS = T_Total_Selling
+               Set T_Total_Selling_WS = T_Total_Selling where T_Total_Selling_WS is null
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
@@ -102,13 +102,13 @@ Partial Public Class Frm_LOGO
             Call Create_DB_Version()
         End Try
 
-        ' Like the step above, this copies the retail percentage into every Inventory row,
-        ' overwriting existing wholesale percentages on each run.
+        ' Like the step above, this copies the retail percentage into rows with no wholesale
+        ' percentage yet.
         Try
             Me.con.Open()
             Dim cmd As SqlCommand = New SqlCommand("
                Update Inventory
-               Set T_Profit_Percentage_WS = T_Profit_Percentage
+               Set T_Profit_Percentage_WS = T_Profit_Percentage where T_Profit_Percentage_WS is null
                 ", Me.con)
             cmd.ExecuteNonQuery()
             Me.con.Close()
