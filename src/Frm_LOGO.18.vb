@@ -366,13 +366,12 @@ Partial Public Class Frm_LOGO
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.6.4.4','32','1','Failure')"
             Create_DB_Version()
         End Try
-        ' There is no WHERE clause, so every VELTENIX_Config row is set to '0' on each run, not only
-        ' rows where the value is null.
+        ' Only rows where the value is null are set to '0', so a rerun keeps a setting already made.
         Try
             con.Open()
             Dim Sql_Text As New SqlClient.SqlCommand("
     Update VELTENIX_Config
-   Set Adjustment_Auto_Check ='0'
+   Set Adjustment_Auto_Check ='0' where Adjustment_Auto_Check is null
  
 ", con)
             Sql_Text.ExecuteNonQuery()
