@@ -39,4 +39,24 @@ Public Class StartTests
         Assert.Equal(15, logged.Rows.Count)
         Assert.All(logged.Rows.Cast(Of DataRow), Sub(r) Assert.InRange(CDate(r(0)), Now.AddMinutes(-5), Now.AddMinutes(1)))
     End Sub
+
+    <Fact>
+    Public Sub Hotfix_3_run_again_keeps_the_selling_prices_already_set()
+        Dim barcode As String = Session.Unique("HF3")
+        Session.Table("insert into Inventory (Barcode, Delete_Flag, T_Overall_Cost, T_Overall_Selling) values (@p0, '0', 800, 950)", barcode)
+        Dim logo As New Frm_LOGO()
+        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
+        logo.Execute_HF_3()
+        logo.Dispose()
+        Assert.Equal(950D, CDec(Session.Scalar("select T_Overall_Selling from Inventory where Barcode = @p0", barcode)))
+    End Sub
+
+    <Fact>
+    Public Sub Hotfix_99_widens_the_item_sheet_columns_and_logs_under_99()
+        Dim logo As New Frm_LOGO()
+        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
+        logo.Execute_HF_99()
+        logo.Dispose()
+        Assert.Equal("Ok", Session.Scalar("select Status from HF_LOG where HF_ID = 99 and HF_SUB_ID = 1").ToString().Trim())
+    End Sub
 End Class
