@@ -59,4 +59,16 @@ Public Class StartTests
         logo.Dispose()
         Assert.Equal("Ok", Session.Scalar("select Status from HF_LOG where HF_ID = 99 and HF_SUB_ID = 1").ToString().Trim())
     End Sub
+
+    <Fact>
+    Public Sub Hotfix_218_balances_a_stone_master_without_live_stones()
+        ' A Diamond PO item with 500 of stones whose stone master holds no stone lines yet.
+        Dim master As String = Session.Scalar("insert into Inventory_Stone_Main (Dummy) values (''); select scope_identity()").ToString
+        Session.Scalar("insert into Inventory (Barcode, Warehouse, Inventory_Type, Delete_Flag, T_Total_Diamonds_Stones, T_Other7, Inv_ST_MID) values (@p0, 'MAIN', 'Diamond PO', '0', 500, 0, @p1)", "HF218-" & master, master)
+        Dim logo As New Frm_LOGO()
+        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
+        logo.Execute_HF_218()
+        logo.Dispose()
+        Assert.Equal(500D, CDec(Session.Scalar("select sum(Total_Cost) from Inventory_Stone_Details where Inv_ST_MID = @p0 and Description = 'Stones'", master)))
+    End Sub
 End Class
