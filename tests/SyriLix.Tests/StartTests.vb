@@ -71,4 +71,16 @@ Public Class StartTests
         logo.Dispose()
         Assert.Equal(500D, CDec(Session.Scalar("select sum(Total_Cost) from Inventory_Stone_Details where Inv_ST_MID = @p0 and Description = 'Stones'", master)))
     End Sub
+
+    <Fact>
+    Public Sub Hotfix_87_keeps_a_stone_unit_set_by_the_user()
+        ' Hotfix 87 adds Stones_Inventory.Unit and fills it with 'ct'; run again, it leaves a unit already chosen alone.
+        Dim barcode As String = "HF87-" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Session.Scalar("insert into Stones_Inventory (Barcode, Carat, Unit, Warehouse, Delete_Flag) values (@p0, 1, 'pcs', 'MAIN', '0')", barcode)
+        Dim logo As New Frm_LOGO()
+        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
+        logo.Execute_HF_87()
+        logo.Dispose()
+        Assert.Equal("pcs", Session.Scalar("select Unit from Stones_Inventory where Barcode=@p0", barcode).ToString)
+    End Sub
 End Class
