@@ -445,9 +445,12 @@ Public Class Frm_Login
                 adp = New SqlDataAdapter(cmd)
                 Dim DT2 As New DataTable
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DT2)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(DT2)
+                Finally
+                    con.Close()
+                End Try
                 DG1.DataSource = DT2
 
                 User_ID = DT2.Rows(0)("ID").ToString
@@ -463,9 +466,12 @@ Public Class Frm_Login
                 adp = New SqlDataAdapter(cmd)
                 Dim DT8 As New DataTable
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DT8)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(DT8)
+                Finally
+                    con.Close()
+                End Try
                 DG1.DataSource = DT8
 
                 ' Only the first row of veltenix_app_config is read. An empty table or a null value
@@ -551,9 +557,12 @@ Public Class Frm_Login
             adp = New SqlDataAdapter(cmd)
             Dim DT As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DT)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(DT)
+            Finally
+                con.Close()
+            End Try
             DG1.DataSource = DT
             Dim User_Count As Integer = DG1.Item(0, 0).Value
 
@@ -569,9 +578,12 @@ Public Class Frm_Login
                 adp = New SqlDataAdapter(cmd)
                 Dim DT2 As New DataTable
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DT2)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(DT2)
+                Finally
+                    con.Close()
+                End Try
                 DG1.DataSource = DT2
 
                 User_ID = DT2.Rows(0)("ID").ToString
