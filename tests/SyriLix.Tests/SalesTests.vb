@@ -620,6 +620,35 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J28 Quotation Actions: of two quotations saved with the same date, selling one puts only its own line on Sales New.</summary>
+    <Fact>
+    Public Sub Quotation_sold_takes_only_its_own_lines()
+        Login()
+        Dim client As String = Unique("SAME DATE QUOTE CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim first As String = Intake(d, "2"), second As String = Intake(d, "2")
+            For Each item As String In {first, second}
+                NoErrors(Sub() NewQuotation(client, item).B_Credit_Order.PerformClick())
+                ClosePrints()
+            Next
+            Dim day As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", first)
+            Dim other As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", second)
+            Scalar("update Quotation_Main set O_Date=@p0 where O_Date=@p1", day, other)
+            Scalar("update Quotation_Details set Entry_Date=@p0 where Entry_Date=@p1", day, other)
+            Dim number As String = Scalar("select I_ID from Quotation_Main where O_Date=@p0 and I_ID<>0 order by I_ID", day).ToString
+            Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
+            NoErrors(Sub() lk.Show())
+            lk.T_Invoice_Number.Text = number
+            NoErrors(Sub() lk.Button1_Click(Nothing, Nothing))
+            lk.DG.ClearSelection()
+            lk.DG.Rows(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            Assert.Equal({first}, Table("select Barcode from Order_Details where Barcode in (@p0, @p1) and Delete_Flag='0'", first, second).Rows.Cast(Of DataRow).Select(Function(r) r("Barcode").ToString))
+            Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single().Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J28 with allowed discounts enforced (and the discount button enabled): a quoted piece allowed 5 % is refused 10 %; once an admin approves in the
     ''' approval popup the quotation opened, the 10 % is taken.
