@@ -183,6 +183,7 @@ and   C.ID = S.C_ID  "
     C.Mobile,C.address,C.Email,account_balance
     from Clients c, Quotation_Main S,Quotation_Details OD 
     where  od.Entry_Date= O_Date  and od.warehouse=s.warehouse
+    and od.O_ID=S.O_ID and od.Operation_Day=S.Operation_Day and od.Operation_Day_Order_ID=S.Operation_Day_Order_ID and od.Shift_ID=S.Shift_ID and od.Counter=S.Counter
     and   C.ID = S.C_ID  
     and S.Delete_Flag='0'"
 
@@ -202,8 +203,8 @@ and   C.ID = S.C_ID  "
         sql = sql & " Order by O_Date Desc"
         cmd = New SqlCommand(sql, con)
         ' These bounds cover the whole days from the start of From to the last second of To.
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' Every parameter is always added. Those whose clause was not appended go unreferenced.
         cmd.Parameters.AddWithValue("@I_ID", T_Invoice_Number.Text)
         cmd.Parameters.AddWithValue("@Client_Filter", T_Client_Filter.Text)
