@@ -113,8 +113,8 @@ Public Class Frm_Lookup_Consignment
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
         cmd.Parameters.AddWithValue("@Client", T_Client_Filter.Text)
         ' Padding both ends to whole days makes the From and To days fully included.
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         ' Fill leaves an already-open connection open, so the Close below is needed.
