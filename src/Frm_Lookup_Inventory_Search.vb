@@ -53,9 +53,9 @@ Public Class Frm_Lookup_Inventory_Search
 
         If CB_ALL_DATES.Checked <> True Then
             sql &= "  and entry_date between @From and @To "
-            prms.Add(New SqlParameter("@From", DTP_From.Text & " 00:00:00 AM"))
+            prms.Add(New SqlParameter("@From", DTP_From.Value.Date))
             ' BETWEEN includes both ends, so ending at 11:59:59 PM takes in the whole last day.
-            prms.Add(New SqlParameter("@To", DTP_TO.Text & " 11:59:59 PM"))
+            prms.Add(New SqlParameter("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59))))
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddRange(prms.ToArray())
