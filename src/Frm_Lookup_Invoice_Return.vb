@@ -122,8 +122,8 @@ Public Class Frm_Lookup_Invoice_Return
             cmd.Parameters.AddWithValue("@Invoice_Number", T_Invoice_Number.Text)
             ' BETWEEN is inclusive, so the range runs from midnight of the From day to the last
             ' whole second of the To day.
-            cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-            cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text & " 11:59:59 PM")
+            cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@To_Date", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
@@ -160,8 +160,8 @@ Public Class Frm_Lookup_Invoice_Return
             End If
 
             cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-            cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text & " 11:59:59 PM")
+            cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@To_Date", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Return_Number", T_Invoice_Number.Text)
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlDataAdapter(cmd)
