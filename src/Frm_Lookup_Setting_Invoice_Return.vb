@@ -29,8 +29,8 @@ Public Class Frm_Lookup_Setting_Invoice_Return
         cmd = New SqlClient.SqlCommand(sql, con)
         ' All three parameters are always added. Only the ones named in the chosen query text are
         ' used.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_To.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Invoice", T_Invoice_Number.Text)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
