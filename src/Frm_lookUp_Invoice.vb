@@ -232,8 +232,8 @@ Public Class Frm_lookUp_Invoice
             cmd = New SqlCommand(sql, con)
             ' Each day bound is widened to the whole day, from midnight to 11:59:59 PM. Every
             ' parameter is bound even when its clause was not appended.
-            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Invoice_Number", T_Invoice_Number.Text)
             adp = New SqlDataAdapter(cmd)
             Dim dt_Sales As New DataTable
@@ -324,8 +324,8 @@ and S.Delete_Flag='0' and S.I_ID<>'0' "
 
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Invoice_Number", T_Invoice_Number.Text)
             cmd.Parameters.AddWithValue("@Client_Filter", T_Client_Filter.Text)
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
