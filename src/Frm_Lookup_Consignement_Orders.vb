@@ -69,8 +69,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
             where C_ID is null and O_Status ='0' and isnull(delete_flag,'0') <> '1'
             and ( total ='0.00' or total='0') and counter =@Counter"
         cmd = New SqlCommand(sql, con)
-        ' The delete date is stored as text in the current culture's date format.
-        cmd.Parameters.AddWithValue("@Delete_Date", CStr(Now))
+        cmd.Parameters.AddWithValue("@Delete_Date", Now)
         ' A null counter becomes an empty string, which matches only orders whose counter is
         ' empty.
         cmd.Parameters.AddWithValue("@Counter", If(Counter, ""))
