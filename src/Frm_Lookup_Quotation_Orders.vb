@@ -33,12 +33,13 @@ Public Class Frm_Lookup_Quotation_Orders
             P_Admin.Visible = True
         End If
         ' Delete Empty Orders
-        sql = "update Quotation_Main  set delete_flag ='1', delete_date='" & Now() & "', 
+        sql = "update Quotation_Main  set delete_flag ='1', delete_date=@Delete_Date, 
             delete_by= '" & "SYSADMIN" & "' 
-            where C_ID is null and O_Status ='0'
+            where C_ID is null and O_Status ='0' and isnull(delete_flag,'0') <> '1'
             and ( total ='0.00' or total='0') and counter =@Counter"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", If(Counter, ""))
+        cmd.Parameters.AddWithValue("@Delete_Date", Now)
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
