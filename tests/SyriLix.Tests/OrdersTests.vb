@@ -400,6 +400,24 @@ Public Class OrdersTests
         Assert.Equal(saved, CDate(Scalar("select Entry_Date from Z_Setting_Invoice where R_ID=@p0", number)))
     End Sub
 
+    ''' <summary>J39 Reprint Order Return: a search on a mistyped number (a letter in it) fails, and the search on the right number then lists the return.</summary>
+    <Fact>
+    Public Sub Setting_return_look_up_searches_again_after_a_failed_search()
+        Login()
+        Dim cid As String = NewClient(Unique("RETURN AGAIN CLIENT"), "0")
+        Dim number As String = CStr(800000 + New Random().Next(99999))
+        Table("insert into Setting_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Subtotal, Discount, Total) values (@p0, @p0, @p1, @p2, '10', '0', 10)", number, Today, cid)
+        Forms.Frm_Main.ReprintOrderReturnToolStripMenuItem.PerformClick()
+        Dialogs.Pump()
+        Dim lk As Frm_Lookup_Setting_Invoice_Return = Application.OpenForms.OfType(Of Frm_Lookup_Setting_Invoice_Return).Single()
+        lk.T_Invoice_Number.Text = number & "A"
+        Assert.ThrowsAny(Of Exception)(Sub() Click(lk.B_Search))
+        lk.T_Invoice_Number.Text = number
+        Click(lk.B_Search)
+        Assert.Equal(number, lk.DG.Rows(0).Cells("Invoice#").Value.ToString)
+        lk.Close()
+    End Sub
+
     ''' <summary>
     ''' J40: a new special order for a client is created with a cash down payment, whose receipt shows the client, the
     ''' amount and the balance after it (its details page and the line's gold page shown); a gold line
