@@ -238,9 +238,12 @@ Public Class Frm_lookUp_Invoice
             adp = New SqlDataAdapter(cmd)
             Dim dt_Sales As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt_Sales)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt_Sales)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt_Sales
             DG.Columns(4).Visible = False
             DG.Columns(5).Visible = False
@@ -334,9 +337,12 @@ and S.Delete_Flag='0' and S.I_ID<>'0' "
             adp = New SqlDataAdapter(cmd)
             Dim dt_Sales As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt_Sales)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt_Sales)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt_Sales
 
             ' Indices follow the select order shifted by one, because the SELECT button column
