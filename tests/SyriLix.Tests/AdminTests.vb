@@ -65,7 +65,8 @@ Public Class AdminTests
     ''' <summary>
     ''' J02: the home panel's item check shows a gold piece's price (its labour and the day's gram price were two strings
     ''' joined, "10.00" and "48.22", so the check failed; the margin setting was not seeded) and judges a price under cost;
-    ''' the repair order check finds an order by its number and saves its delivery.
+    ''' the repair order check finds an order by its number and saves its delivery (its panel open to a pending order);
+    ''' a production order is found by its P number.
     ''' </summary>
     <Fact>
     Public Sub J02_home_panel_checks_an_items_price_and_delivers_a_repair_order()
@@ -84,9 +85,15 @@ Public Class AdminTests
             main.T_O_Number.Text = "R" & order
             Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
             Assert.Equal("Delivery Status: Pending", main.L_O_Delivery_Status.Text)
+            Assert.True(main.P_O_Delivery.Enabled)
             main.T_O_D_Delivered_To.Text = "SELF"
             Raise(main, "Button4_Click_1")
             Assert.Empty(d.Shown)
+            Dim client As String = Unique("PRODUCTION CLIENT")
+            main.T_O_Number.Text = "P" & Scalar("insert into Production_Order (C_ID, Status, T_Total_Selling, Delivery_Status, Delete_Flag) values (@p0, 'New', 75, 'Pending', '0'); select scope_identity()", NewClient(client, "0")).ToString
+            Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Assert.Empty(d.Shown)
+            Assert.Equal("Client: " & client, main.L_O_Client.Text)
         End Using
         Assert.Equal("SELF", Scalar("select Delivered_To from Product where ID=@p0", order).ToString)
     End Sub
