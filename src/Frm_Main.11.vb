@@ -86,7 +86,9 @@ Partial Public Class Frm_Main
         If Images_Location = "DB" Then
             Try
                 Dim mstream As New System.IO.MemoryStream((CType(dsResult.Rows(RowCount)("Image_DB"), Byte())))
-                PB_Gallery1.BackgroundImage = System.Drawing.Image.FromStream(mstream)
+                Using tmpImg As Image = System.Drawing.Image.FromStream(mstream)
+                    PB_Gallery1.BackgroundImage = New Bitmap(tmpImg)
+                End Using
                 mstream.Dispose()
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
