@@ -98,6 +98,9 @@ Partial Public Class Frm_Main
                 If (service.Status = ServiceControllerStatus.Running) Then
 
                     Exit Do
+                ElseIf service.Status = ServiceControllerStatus.Stopped Then
+                    Cls_Other_Functions.LocalizedMsgBox("Database Backup Failed", MsgBoxStyle.Information, "")
+                    Exit Sub
                 End If
                 service.Refresh()
 
