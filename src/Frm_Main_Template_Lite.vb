@@ -461,8 +461,8 @@ Public Class Frm_Main_Template_Lite
             IO.File.Copy(Source + LDF, USB_Drive_Directory + LDF, True)
             IO.File.Copy(Source + MDF, USB_Drive_Directory + MDF, True)
 
-            ' The service is started only if it reports Stopped. The loop below then waits, with
-            ' no timeout, until it reports Running before the success message is shown.
+            ' The service is started only if it reports Stopped. The loop below then waits until it
+            ' reports Running before the success message is shown, or Stopped if it failed to start.
             service.Refresh()
             If service.Status = ServiceProcess.ServiceControllerStatus.Stopped Then
                 service.Start()
@@ -470,6 +470,10 @@ Public Class Frm_Main_Template_Lite
             service.Refresh()
 
             While Not service.Status = ServiceProcess.ServiceControllerStatus.Running
+                If service.Status = ServiceProcess.ServiceControllerStatus.Stopped Then
+                    Cls_Other_Functions.LocalizedMsgBox("Database Backup Failed", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 service.Refresh()
             End While
             Cls_Other_Functions.LocalizedMsgBox("Database Backup succeeded", MsgBoxStyle.Information, "")
