@@ -136,7 +136,7 @@ Partial Public Class Frm_Main
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim Data_temp As New DataTable
         ' con is not assigned in this method and must already hold a connection. If the table is
-        ' empty, reading row 0 below fails.
+        ' empty, the rates keep their values.
         con.Open()
         Try
             adp.SelectCommand.ExecuteNonQuery()
@@ -145,6 +145,7 @@ Partial Public Class Frm_Main
             con.Close()
         End Try
         DG_Temp.DataSource = Data_temp
+        If Data_temp.Rows.Count = 0 Then Exit Sub
         LBP_RATE_SELL = DG_Temp.Item(0, 0).Value
         LBP_RATE_Buy = DG_Temp.Item(1, 0).Value
         EURO_RATE_SELL = DG_Temp.Item(2, 0).Value
