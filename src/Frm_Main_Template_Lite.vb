@@ -322,9 +322,10 @@ Public Class Frm_Main_Template_Lite
         Finally
             con.Close()
         End Try
-        ' DG_TEMP is a hidden grid used only to hold the result. Reading row 0 fails if
-        ' Exchange_Rates has no rows.
+        ' DG_TEMP is a hidden grid used only to hold the result. If Exchange_Rates has no rows,
+        ' the rates stay unset.
         DG_TEMP.DataSource = dTable
+        If dTable.Rows.Count = 0 Then Exit Sub
         ' Item(column, row). Column 0 is LBP_Rate_Sell, the first field in the SELECT list.
         LBP_RATE_SELL = DG_TEMP.Item(0, 0).Value
         LBP_RATE_Buy = DG_TEMP.Item(1, 0).Value
