@@ -445,6 +445,7 @@ Public Class Frm_Main_Al_Obvezo
         adp.Fill(dt)
         con.Close()
         DG_TEMP.DataSource = dt
+        If dt.Rows.Count = 0 Then Exit Sub
         ' DG_TEMP.Item takes (column, row), and row 0 is the single newest row. A NULL in that row
         ' cannot be converted to String and fails the assignment.
         LBP_RATE_SELL = DG_TEMP.Item(0, 0).Value
