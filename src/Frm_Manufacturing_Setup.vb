@@ -143,9 +143,12 @@ Public Class Frm_Manufacturing_Setup
             cmd.Parameters.AddWithValue("@Last_Modified", Now)
             ' The ID comes from the hidden column of the selected row, so a row must be selected.
             cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Call Cls_Other_Functions.LocalizedMsgBox("Entry successfully Updated ", vbInformation, "")
 
             load_grid()
