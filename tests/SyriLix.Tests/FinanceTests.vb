@@ -854,6 +854,36 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' Adjustments RV / PV, Invoice Returns: revoking the return of 2 stones of 0.5 ct takes them back out of the stone
+    ''' stock, 10 ct / 20 stones become 9 ct / 18 (the subtractions were reversed: -9 ct, -18 stones).
+    ''' </summary>
+    <Fact>
+    Public Sub Stones_invoice_return_revoked_takes_the_stones_out_of_stock()
+        Login()
+        Dim name As String = Unique("STONE RETURN"), barcode As String = Unique("STR")
+        Dim id As String = NewClient(name, "0")
+        Table("insert into Stones_Inventory (Barcode, Carat, Stone_Size, Stones_Qty, Warehouse, Delete_Flag) values (@p0, 10, '0.5', 20, 'MAIN', '0')", barcode)
+        Dim od As String = Scalar("insert into Order_Details (Barcode, Inventory_Type, Qty_R) values (@p0, 'Stones', 0); select scope_identity()", barcode).ToString
+        Dim number As Integer = New Random().Next(800000000, 900000000)
+        Table("insert into Order_Return (Return_Number, C_ID, Warehouse, Entry_Date) values (@p0, @p1, 'MAIN', getdate()); insert into Order_Return_Details (Return_Number, OD_ID, Description, Price, Qty, Final_Price, Entry_Date, Warehouse, Delete_Flag) values (@p0, @p2, 'RUBY', 50, 2, 100, getdate(), 'MAIN', '0')", number, id, od)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.AdjustmentRCPVGoldPurchaseToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            Dim adj As Frm_Operations_Adjustment_RV_PV = Application.OpenForms.OfType(Of Frm_Operations_Adjustment_RV_PV).Single()
+            adj.RB_Invoice_Returns.Checked = True
+            Click(adj.B_Search)
+            Dim row As DataGridViewRow = adj.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = barcode)
+            adj.DG.ClearSelection()
+            row.Selected = True
+            Raise(adj, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+            Dialogs.Pump()
+            adj.Close()
+            Assert.Contains("Adjusted Successfully", d.Shown)
+        End Using
+        Assert.Equal({9D, 18D}, Table("select Carat, Stones_Qty from Stones_Inventory where Barcode=@p0", barcode).Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
+    End Sub
+
+    ''' <summary>
     ''' J47: a purchase saved with Settle Payment opens the supplier's payment voucher; its A4 print carries the supplier's
     ''' mobile and address (the voucher was handed the phone as mobile and the mobile as address, one column off).
     ''' </summary>
