@@ -190,6 +190,28 @@ Public Class AdminTests
         End Using
     End Sub
 
+    ''' <summary>User Details > Update of a user with no picture stores the gallery's placeholder path, as the new user's save does (it stored the users' folder).</summary>
+    <Fact>
+    Public Sub J03_user_updated_without_a_picture_stores_the_placeholder_path()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1P" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
+            MainWindow.NewUser(main, name, "pw1", "Sales")
+            Dim maint As Frm_User_Maintenance = MainWindow.Opened(Sub() main.MI_User_Maintenance.PerformClick()).OfType(Of Frm_User_Maintenance).Single()
+            maint.T_Search.Text = name
+            maint.DG.Rows(0).Selected = True
+            Dim form As Frm_New_User = MainWindow.Opened(Sub() maint.B_Details.PerformClick()).OfType(Of Frm_New_User).Single()
+            form.B_Update.PerformClick()
+            Dialogs.Pump(100)
+            Assert.Equal("C:\Backoffice\Gallery\Empty.jpg", Session.Scalar("select Image_File_Directory from Users where User_Name=@p0", name))
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_FaceDetection).ToList()
+                f.Dispose()
+            Next
+            maint.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Issue9_change_password_takes_at_the_next_login_and_About_opens()
         Using d As New Dialogs
