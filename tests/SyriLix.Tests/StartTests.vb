@@ -27,10 +27,7 @@ Public Class StartTests
         Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
         Try
-            Dim logo As New Frm_LOGO()
-            GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
-            logo.Execute_HF_45()
-            logo.Dispose()
+            Run_Hotfix(Sub(logo) logo.Execute_HF_45())
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
@@ -44,19 +41,13 @@ Public Class StartTests
     Public Sub Hotfix_3_run_again_keeps_the_selling_prices_already_set()
         Dim barcode As String = Session.Unique("HF3")
         Session.Table("insert into Inventory (Barcode, Delete_Flag, T_Overall_Cost, T_Overall_Selling) values (@p0, '0', 800, 950)", barcode)
-        Dim logo As New Frm_LOGO()
-        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
-        logo.Execute_HF_3()
-        logo.Dispose()
+        Run_Hotfix(Sub(logo) logo.Execute_HF_3())
         Assert.Equal(950D, CDec(Session.Scalar("select T_Overall_Selling from Inventory where Barcode = @p0", barcode)))
     End Sub
 
     <Fact>
     Public Sub Hotfix_99_widens_the_item_sheet_columns_and_logs_under_99()
-        Dim logo As New Frm_LOGO()
-        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
-        logo.Execute_HF_99()
-        logo.Dispose()
+        Run_Hotfix(Sub(logo) logo.Execute_HF_99())
         Assert.Equal("Ok", Session.Scalar("select Status from HF_LOG where HF_ID = 99 and HF_SUB_ID = 1").ToString().Trim())
     End Sub
 
@@ -65,22 +56,24 @@ Public Class StartTests
         ' A Diamond PO item with 500 of stones whose stone master holds no stone lines yet.
         Dim master As String = Session.Scalar("insert into Inventory_Stone_Main (Dummy) values (''); select scope_identity()").ToString
         Session.Scalar("insert into Inventory (Barcode, Warehouse, Inventory_Type, Delete_Flag, T_Total_Diamonds_Stones, T_Other7, Inv_ST_MID) values (@p0, 'MAIN', 'Diamond PO', '0', 500, 0, @p1)", "HF218-" & master, master)
-        Dim logo As New Frm_LOGO()
-        GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
-        logo.Execute_HF_218()
-        logo.Dispose()
+        Run_Hotfix(Sub(logo) logo.Execute_HF_218())
         Assert.Equal(500D, CDec(Session.Scalar("select sum(Total_Cost) from Inventory_Stone_Details where Inv_ST_MID = @p0 and Description = 'Stones'", master)))
     End Sub
 
     <Fact>
     Public Sub Hotfix_87_keeps_a_stone_unit_set_by_the_user()
         ' Hotfix 87 adds Stones_Inventory.Unit and fills it with 'ct'; run again, it leaves a unit already chosen alone.
-        Dim barcode As String = "HF87-" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim barcode As String = Session.Unique("HF87")
         Session.Scalar("insert into Stones_Inventory (Barcode, Carat, Unit, Warehouse, Delete_Flag) values (@p0, 1, 'pcs', 'MAIN', '0')", barcode)
+        Run_Hotfix(Sub(logo) logo.Execute_HF_87())
+        Assert.Equal("pcs", Session.Scalar("select Unit from Stones_Inventory where Barcode=@p0", barcode).ToString)
+    End Sub
+
+    ' Runs one hotfix of the start on the test database, as Frm_LOGO's load does.
+    Private Shared Sub Run_Hotfix(run As Action(Of Frm_LOGO))
         Dim logo As New Frm_LOGO()
         GetType(Frm_LOGO).GetField("con", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(logo, New SqlConnection(ConfigurationManager.AppSettings.Get(0)))
-        logo.Execute_HF_87()
+        run(logo)
         logo.Dispose()
-        Assert.Equal("pcs", Session.Scalar("select Unit from Stones_Inventory where Barcode=@p0", barcode).ToString)
     End Sub
 End Class
