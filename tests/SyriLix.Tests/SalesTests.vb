@@ -8,6 +8,11 @@ Friend Module SalesSteps
         Dim so As Frm_Operations_Sales_Order = NewSale(client, {barcode}.Concat(more).ToArray())
         so.CB_Print_A4.Checked = printA4
         d.Answer = DialogResult.Yes
+        PayCash(so)
+    End Sub
+
+    ''' <summary>Cash on an open Sales New, and the receipt vouchers it opens closed.</summary>
+    Public Sub PayCash(so As Frm_Operations_Sales_Order)
         so.B_Cash.PerformClick()
         Dialogs.Pump(800)
         For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
@@ -610,11 +615,7 @@ Public Class SalesTests
             Dim sold As DataRow = Table("select Qty, Final_Price, Item_Discount from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode).Rows(0)
             Assert.Equal({2D, CDec(quoted("Final_Price")), 0D}, {CDec(sold("Qty")), CDec(sold("Final_Price")), CDec(sold("Item_Discount"))})
             Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
-            NoErrors(Sub() so.B_Cash.PerformClick())
-            Dialogs.Pump(800)
-            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
-                f.Close()
-            Next
+            NoErrors(Sub() PayCash(so))
             ClosePrints()
             Assert.False(so.Visible, String.Join("|", d.Shown))
         End Using
@@ -645,7 +646,10 @@ Public Class SalesTests
             lk.DG.Rows(0).Selected = True
             NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
             Assert.Equal({first}, Table("select Barcode from Order_Details where Barcode in (@p0, @p1) and Delete_Flag='0'", first, second).Rows.Cast(Of DataRow).Select(Function(r) r("Barcode").ToString))
-            Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single().Close()
+            Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
+            NoErrors(Sub() PayCash(so))
+            ClosePrints()
+            Assert.False(so.Visible, String.Join("|", d.Shown))
         End Using
     End Sub
 
