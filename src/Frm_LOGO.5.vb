@@ -23,7 +23,7 @@ Partial Public Class Frm_LOGO
             ' The log row is built into sql_Statement and then Create_DB_Version is called. Every
             ' Ok and FAILURE branch sets sql_Statement just before that call.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','1','Ok')"
+                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','1','Ok')"
             Create_DB_Version()
 
         Catch
@@ -32,7 +32,7 @@ Partial Public Class Frm_LOGO
             ' Running the routine a second time therefore logs FAILURE for those steps, while the
             ' UPDATE steps log Ok and touch no rows.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','1','FAILURE')"
+                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','1','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -45,12 +45,12 @@ Partial Public Class Frm_LOGO
             cmd_HF_4_2.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','2','Ok')"
+                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','2','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','2','FAILURE')"
+                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','2','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -61,12 +61,12 @@ Partial Public Class Frm_LOGO
             cmd_HF_4_3.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','3','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','3','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','3','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','3','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -82,12 +82,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_4.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','4','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','4','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','4','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','4','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -98,12 +98,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_5.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','5','Ok')"
+                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','5','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','5','FAILURE')"
+                " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','5','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -114,12 +114,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_6.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','6','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','6','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','6','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','6','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -130,12 +130,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_7.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','7','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','7','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','7','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','7','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -146,12 +146,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','8','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','8','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','8','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','8','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -164,12 +164,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             ' This step logs HF_SUB_ID '10', and the Order_Return_Details update below logs '9'.
             ' When reading HF_LOG, the sub-IDs do not follow the step order here.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','10','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','10','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','10','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','10','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -185,12 +185,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_10.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','9','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','9','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','9','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','9','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -201,12 +201,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_11.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','11','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','11','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','11','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','11','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -217,12 +217,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_12.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','12','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','12','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','12','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','12','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -233,12 +233,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_13.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','13','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','13','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','13','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','13','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -249,12 +249,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_14.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','14','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','14','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','14','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','14','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -270,12 +270,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_15.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','15','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','15','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','15','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','15','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -286,12 +286,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_16.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','16','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','16','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','16','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','16','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -301,15 +301,15 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             Dim cmd_HF_4_17 As New SqlCommand("Alter Table Inventory Add Collection nvarchar(50) ", con)
             cmd_HF_4_17.ExecuteNonQuery()
             con.Close()
-            ' This step logs the same HF_SUB_ID '16' as the Purchase_Order_Details step above.
-            ' From here on, each HF_SUB_ID is one less than the step number in the comments.
+            ' This step logs HF_SUB_ID '30', the next id the hotfix leaves free. From here on,
+            ' each HF_SUB_ID is one less than the step number in the comments.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-            " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','16','Ok')"
+            " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','30','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','16','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','30','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -327,12 +327,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_18.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','17','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','17','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','17','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','17','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -346,12 +346,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_19.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','18','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','18','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','18','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','18','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -372,12 +372,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_20.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','19','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','19','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','19','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','19','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -388,12 +388,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_21.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','20','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','20','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','20','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','20','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -404,12 +404,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_22.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','21','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','21','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','21','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','21','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -420,12 +420,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_23.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','22','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','22','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','22','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','22','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -436,12 +436,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_24.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','23','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','23','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','23','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','23','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -452,12 +452,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_25.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','24','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','24','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','24','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','24','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -473,12 +473,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_26.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','25','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','25','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','25','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','25','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -490,12 +490,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_27.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','26','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','26','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','26','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','26','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -507,12 +507,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_28.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','27','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','27','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','27','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','27','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -524,12 +524,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_29.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','28','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','28','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','28','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','28','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -552,12 +552,12 @@ Order_Details set VAT_AMOUNT='0', VAT_Percentage='0' where VAT_Amount is null ",
             cmd_HF_4_30.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','29','Ok')"
+              " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','29','Ok')"
             Create_DB_Version()
 
         Catch
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status)" &
-             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','3','29','FAILURE')"
+             " values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','29','FAILURE')"
             Create_DB_Version()
 
         End Try
