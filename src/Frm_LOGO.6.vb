@@ -15,10 +15,10 @@ Partial Public Class Frm_LOGO
             ' Now is turned into ISO 8601 text with the invariant culture before SQL Server parses it
             ' into Entry_Date. The log insert is placed in sql_Statement just before
             ' Create_DB_Version is called.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','4','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -82,15 +82,14 @@ Partial Public Class Frm_LOGO
             con.Open()
             ' Must run after the Category column add above, or the column does not exist yet. Rows
             ' saved before the column existed get 'Repair Order'; later rows keep any value
-            ' already set. This step logs under the same HF_ID 5 / HF_SUB_ID 5 pair as the column
-            ' add, so two log rows share that pair.
+            ' already set. This step logs under HF_SUB_ID 9, apart from the column add's 5.
             Dim cmd As New SqlCommand("Update product set Category = 'Repair Order' where category is null ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.2.0.1','5','9','FAILURE')"
             Create_DB_Version()
         End Try
 
