@@ -167,13 +167,12 @@ Partial Public Class Frm_LOGO
  ", con)
             cmd4DEPI.ExecuteNonQuery()
             con.Close()
-            ' This step logs sub step 9, the same number as the Expected_Delivery_Date step above.
-            ' Its HF_LOG rows are told apart from that step's only by Entry_Date.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.0','7','9','Ok')"
+            ' This step logs sub step 12, apart from the Expected_Delivery_Date step above.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.0','7','12','Ok')"
 
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.0','7','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.3.0.0','7','12','FAILURE')"
             Create_DB_Version()
         End Try
         Try
