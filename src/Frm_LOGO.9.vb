@@ -329,13 +329,13 @@ Partial Public Class Frm_LOGO
                         Add Weight_Platinum numeric(18,2) ", con)
             cmdAccount.ExecuteNonQuery()
             con.Close()
-            ' The sub-id 19.1 places this step between 19 and 20 without renumbering the steps
-            ' that follow.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.0','14','19.1','Ok')"
+            ' HF_SUB_ID is numeric(18,0), so a fraction such as 19.1 would be stored as 19. This
+            ' step therefore takes 24, the next id the hotfix leaves free.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.0','14','24','Ok')"
             Create_DB_Version()
         Catch
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.0','14','19.1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.4.0.0','14','24','FAILURE')"
             Create_DB_Version()
 
         End Try
