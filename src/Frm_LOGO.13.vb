@@ -15,7 +15,7 @@ Partial Public Class Frm_LOGO
     Inherits Form
 
     ''' <summary>
-    ''' Runs schema upgrade 18 and 19 as independent steps. Each step has its own Try, so a failing
+    ''' Runs schema upgrade 18 as independent steps. Each step has its own Try, so a failing
     ''' step, such as an ALTER whose column already exists on a rerun, is logged as Failure and the
     ''' remaining steps still run. On entry, con must already be assigned and closed, because every
     ''' step begins with con.Open().
@@ -99,8 +99,8 @@ Partial Public Class Frm_LOGO
 
         Try
 
-            ' The Z_Invoice_Details steps log HF_SUB_ID 1 to 3, the same values as the Z_Barcode
-            ' steps, so HF_LOG tells them apart only by order and entry time.
+            ' The Z_Invoice_Details steps log HF_SUB_ID 13 to 15, apart from the Z_Barcode steps'
+            ' 1 to 3.
             con.Open()
             sql = "
         Alter Table Z_Invoice_Details
@@ -111,13 +111,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','13','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','13','Failure')"
             Create_DB_Version()
 
         End Try
@@ -134,13 +134,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','14','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','2','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','14','Failure')"
             Create_DB_Version()
 
         End Try
@@ -157,13 +157,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','15','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','3','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.0','18','15','Failure')"
             Create_DB_Version()
 
         End Try
@@ -396,14 +396,13 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
 
-            ' This step is logged under HF_ID 19, not 18.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','19','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','16','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','19','12','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.5.0.2','18','16','Failure')"
             Create_DB_Version()
 
         End Try
