@@ -129,12 +129,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','2','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','2','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','6','Failure')"
             Create_DB_Version()
         End Try
 
@@ -148,12 +148,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','3','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','3','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','7','Failure')"
             Create_DB_Version()
         End Try
 
@@ -226,12 +226,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','8','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','8','Failure')"
             Create_DB_Version()
         End Try
 
@@ -302,12 +302,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','9','Failure')"
             Create_DB_Version()
         End Try
 
@@ -339,12 +339,12 @@ SET IDENTITY_INSERT [dbo].[Setup_Sales_Simulation_Prices] OFF
             com.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Ok')"
+                          & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','10','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) " _
-                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','5','Failure')"
+                         & "values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','5.10.5.0','112','10','Failure')"
             Create_DB_Version()
         End Try
 
