@@ -98,11 +98,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command3.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "2" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "2" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -114,11 +114,11 @@ Partial Public Class Frm_LOGO
                       ", con)
             command4.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "3" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.1" & "','" & "136" & "','" & "3" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
@@ -244,11 +244,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "3" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "3" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -278,11 +278,11 @@ Partial Public Class Frm_LOGO
             command5.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "4" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "2" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "4" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
         Try
@@ -298,11 +298,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Ok" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "5" & "','" & "Ok" & "')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "1" & "','" & "Failure" & "')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "5.10.7.3" & "','" & "140" & "','" & "5" & "','" & "Failure" & "')"
             Create_DB_Version()
         End Try
     End Sub
