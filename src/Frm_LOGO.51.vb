@@ -10,7 +10,7 @@ Partial Public Class Frm_LOGO
     ''' <summary>
     ''' Runs each schema step in its own Try block. A failed step logs Failure and execution moves
     ''' on, so one error never stops the later steps. Entries from this routine are written with
-    ''' HF_ID 160.
+    ''' HF_ID 161.
     ''' </summary>
     Sub Execute_HF_161()
         Try
@@ -26,7 +26,7 @@ Partial Public Class Frm_LOGO
             ' The log row is built into sql_Statement before Create_DB_Version is called. Now goes
             ' into the text in ISO 8601 format with the invariant culture.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "1" & "','" & "Ok" &
+                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
                                     "')"
             Create_DB_Version()
         Catch
@@ -34,7 +34,7 @@ Partial Public Class Frm_LOGO
             ' that is already open cannot be opened again.
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                  "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "1" & "','" & "Failure" &
+                                  "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
                                   "')"
             Create_DB_Version()
             Exit Try
@@ -53,13 +53,13 @@ Partial Public Class Frm_LOGO
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "2" & "','" & "Ok" &
+                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Ok" &
                                     "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                  "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "2" & "','" & "Failure" &
+                                  "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Failure" &
                                   "')"
             Create_DB_Version()
             Exit Try
@@ -80,13 +80,13 @@ Partial Public Class Frm_LOGO
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "3" & "','" & "Ok" &
+                                    "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "3" & "','" & "Ok" &
                                     "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "3" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "3" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -130,13 +130,13 @@ SET IDENTITY_INSERT Transfer_Branch_Log_O_ID ON
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "4" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "4" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "4" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "4" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -155,13 +155,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "5" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "5" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -177,15 +177,14 @@ CREATE TABLE [dbo].[Setup_Origin](
             ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "9" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "9" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -200,15 +199,14 @@ CREATE TABLE [dbo].[Setup_Origin](
             ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "10" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "10" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -223,15 +221,14 @@ CREATE TABLE [dbo].[Setup_Origin](
             ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "11" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "11" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -249,13 +246,13 @@ CREATE TABLE [dbo].[Setup_Origin](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "12" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "12" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -273,15 +270,14 @@ CREATE TABLE [dbo].[Setup_Location](
 ) ON [PRIMARY]                   ", con)
             cmd8.ExecuteNonQuery()
             con.Close()
-            ' Logged with sub ID 5, the same as the Setup_Origin step.
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "13" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "5" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "13" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -296,13 +292,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "6" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "6" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -317,13 +313,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "14" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "6" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "14" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -339,13 +335,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "7" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "7" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "7" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "7" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -361,13 +357,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "8" & "','" & "Ok" &
+                                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "8" & "','" & "Ok" &
                                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "160" & "','" & "8" & "','" & "Failure" &
+                                 "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "8" & "','" & "Failure" &
                                  "')"
             Create_DB_Version()
             Exit Try
@@ -375,7 +371,7 @@ CREATE TABLE [dbo].[Setup_Location](
     End Sub
 
     ''' <summary>
-    ''' Creates the gem transfer ID counter table and seeds it. Entries are written with HF_ID 161.
+    ''' Creates the gem transfer ID counter table and seeds it. Entries are written with HF_ID 162.
     ''' </summary>
     Sub Execute_HF_162()
         Dim tr_trans As String
@@ -393,13 +389,13 @@ CREATE TABLE [dbo].[Setup_Location](
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                     "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
+                     "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "162" & "','" & "1" & "','" & "Ok" &
                      "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                         "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
+                         "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "162" & "','" & "1" & "','" & "Failure" &
                          "')"
             Create_DB_Version()
             Exit Try
@@ -437,13 +433,13 @@ SET IDENTITY_INSERT Transfer_Branch_Log_Gems_O_ID ON
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                               "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Ok" &
+                               "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "162" & "','" & "2" & "','" & "Ok" &
                                "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                             "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "2" & "','" & "Failure" &
+                             "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "162" & "','" & "2" & "','" & "Failure" &
                              "')"
             Create_DB_Version()
             Exit Try
@@ -461,13 +457,13 @@ SET IDENTITY_INSERT Transfer_Branch_Log_Gems_O_ID ON
             cmd8.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Ok" &
+                   "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "163" & "','" & "1" & "','" & "Ok" &
                    "')"
             Create_DB_Version()
         Catch
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (" &
-                         "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "161" & "','" & "1" & "','" & "Failure" &
+                         "'" & Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','" & "6.0.0.5" & "','" & "163" & "','" & "1" & "','" & "Failure" &
                          "')"
             Create_DB_Version()
             Exit Try
