@@ -8,11 +8,6 @@ Friend Module SalesSteps
         Dim so As Frm_Operations_Sales_Order = NewSale(client, {barcode}.Concat(more).ToArray())
         so.CB_Print_A4.Checked = printA4
         d.Answer = DialogResult.Yes
-        PayCash(so)
-    End Sub
-
-    ''' <summary>Cash on an open Sales New, and the receipt vouchers it opens closed.</summary>
-    Public Sub PayCash(so As Frm_Operations_Sales_Order)
         so.B_Cash.PerformClick()
         Dialogs.Pump(800)
         For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
@@ -587,7 +582,8 @@ Public Class SalesTests
 
     ''' <summary>
     ''' J28 Quotation Actions: a quotation of a piece taken twice, sold from the quotations list, goes onto Sales New at the
-    ''' quoted line total (Final_Price, already qty times the unit price) with no discount added, and is sold for cash.
+    ''' quoted line total (Final_Price, already qty times the unit price) with no discount added, without the line of another
+    ''' quotation of the same date, and is sold for cash.
     ''' </summary>
     <Fact>
     Public Sub Quotation_sold_through_quotation_actions_keeps_its_line_price()
@@ -595,12 +591,19 @@ Public Class SalesTests
         Dim client As String = Unique("QUOTE SALE CLIENT")
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim barcode As String = Intake(d, "2")
+            Dim barcode As String = Intake(d, "2"), other As String = Intake(d, "2")
+            NoErrors(Sub() NewQuotation(client, other).B_Credit_Order.PerformClick())
+            ClosePrints()
             Scalar("update Inventory set Qty=2 where Barcode=@p0", barcode) ' two of the piece in stock
             Forms.Frm_Operations_Quotation_Order.T_Qty.Text = "2"
             Dim qo As Frm_Operations_Quotation_Order = NewQuotation(client, barcode)
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             ClosePrints()
+            ' The other quotation is given the same date: its line stays off this sale (issue 46).
+            Dim day As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", barcode)
+            Dim otherDay As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", other)
+            Scalar("update Quotation_Main set O_Date=@p0 where O_Date=@p1", day, otherDay)
+            Scalar("update Quotation_Details set Entry_Date=@p0 where Entry_Date=@p1", day, otherDay)
             Dim quoted As DataRow = Table("select Qty, Final_Price from Quotation_Details where Barcode=@p0 and Delete_Flag='0'", barcode).Rows(0)
             Assert.Equal(2D, CDec(quoted("Qty")))
             Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
@@ -614,40 +617,13 @@ Public Class SalesTests
             Assert.Equal({"Finalize the Order from Sales Page"}, d.Shown)
             Dim sold As DataRow = Table("select Qty, Final_Price, Item_Discount from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode).Rows(0)
             Assert.Equal({2D, CDec(quoted("Final_Price")), 0D}, {CDec(sold("Qty")), CDec(sold("Final_Price")), CDec(sold("Item_Discount"))})
+            Assert.Equal(0, CInt(Scalar("select count(*) from Order_Details where Barcode=@p0", other)))
             Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
-            NoErrors(Sub() PayCash(so))
-            ClosePrints()
-            Assert.False(so.Visible, String.Join("|", d.Shown))
-        End Using
-    End Sub
-
-    ''' <summary>J28 Quotation Actions: of two quotations saved with the same date, selling one puts only its own line on Sales New.</summary>
-    <Fact>
-    Public Sub Quotation_sold_takes_only_its_own_lines()
-        Login()
-        Dim client As String = Unique("SAME DATE QUOTE CLIENT")
-        NewClient(client, "0")
-        Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim first As String = Intake(d, "2"), second As String = Intake(d, "2")
-            For Each item As String In {first, second}
-                NoErrors(Sub() NewQuotation(client, item).B_Credit_Order.PerformClick())
-                ClosePrints()
+            NoErrors(Sub() so.B_Cash.PerformClick())
+            Dialogs.Pump(800)
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).ToList()
+                f.Close()
             Next
-            Dim day As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", first)
-            Dim other As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", second)
-            Scalar("update Quotation_Main set O_Date=@p0 where O_Date=@p1", day, other)
-            Scalar("update Quotation_Details set Entry_Date=@p0 where Entry_Date=@p1", day, other)
-            Dim number As String = Scalar("select I_ID from Quotation_Main where O_Date=@p0 and I_ID<>0 order by I_ID", day).ToString
-            Dim lk As Frm_LookUp_Quotation = Forms.Frm_LookUp_Quotation
-            NoErrors(Sub() lk.Show())
-            lk.T_Invoice_Number.Text = number
-            NoErrors(Sub() lk.Button1_Click(Nothing, Nothing))
-            lk.DG.ClearSelection()
-            lk.DG.Rows(0).Selected = True
-            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
-            Assert.Equal({first}, Table("select Barcode from Order_Details where Barcode in (@p0, @p1) and Delete_Flag='0'", first, second).Rows.Cast(Of DataRow).Select(Function(r) r("Barcode").ToString))
-            Dim so As Frm_Operations_Sales_Order = Application.OpenForms.OfType(Of Frm_Operations_Sales_Order).Single()
-            NoErrors(Sub() PayCash(so))
             ClosePrints()
             Assert.False(so.Visible, String.Join("|", d.Shown))
         End Using
