@@ -265,11 +265,12 @@ Partial Public Class Frm_Main
                 Cls_Other_Functions.LocalizedMsgBox("Option Not Configured, Contact Support")
                 Exit Sub
             Else
-                ' The stop warning is shown only when the update location started.
+                ' The stop warning is shown only when the update location started; otherwise the user is
+                ' told as for a missing location.
                 Try
                     Diagnostics.Process.Start(Application_Update_Location)
                 Catch
-                    Cls_Other_Functions.LocalizedMsgBox("Update Could Not Be Started, Contact Support")
+                    Cls_Other_Functions.LocalizedMsgBox("Option Not Configured, Contact Support")
                     Exit Sub
                 End Try
                 Cls_Other_Functions.LocalizedMsgBox("System will stop in while to perform the update !")

@@ -339,11 +339,11 @@ FROM     VELTENIX_Controls_Config where counter=@Counter "
             If usr_Confirmation = System.Windows.Forms.DialogResult.Yes Then
                 Try
                     ' A missing or invalid Application_Update_Location makes Process.Start throw.
-                    ' In that case the download notice is skipped and the user is told the update did not start.
+                    ' In that case the download notice is skipped and the user is told, as for a missing location.
                     Process.Start(Application_Update_Location)
                     Cls_Other_Functions.LocalizedMsgBox("Once the Download is finished, the system will be stopped automatically. In the meantime do not work on the system.")
-                Catch ex As Exception
-                    MessageBox.Show("The update could not be started: " & ex.Message)
+                Catch
+                    Cls_Other_Functions.LocalizedMsgBox("Option Not Configured, Contact Support")
                 End Try
 
             End If
