@@ -55,7 +55,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
             ' used. If the table is empty, reading row 0 throws and the whole operation rolls
             ' back.
             sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,
-            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_995,Safe_Gold_22k,Safe_Secondary from funds order by id desc"
+            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_995,Safe_Gold_22k,Safe_Secondary from funds with (tablockx, holdlock) order by id desc"
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
@@ -249,7 +249,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
         Catch ex As Exception
             ' Rolls back all the writes above, including the delete flag and the new funds row.
-            If transaction IsNot Nothing Then
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                 transaction.Rollback() ' roll back if an error occurs
             End If
             If con.State = ConnectionState.Open Then
