@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
 Partial Public Class Frm_Operations_Adjustment_RV_PV
     Inherits System.Windows.Forms.Form
 
@@ -35,9 +36,9 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
         G_Paid = DG.Item(10, DG.SelectedRows(0).Index).Value.ToString
         ' Entry_Date stamps the fund and warehouse statement rows. Supplier statement, Funds and
         ' Bank_History rows take their own Now.
-        Entry_Date = Now
+        Entry_Date = Now.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
         Warehouse1 = DG.Item(11, DG.SelectedRows(0).Index).Value.ToString
-        Entry_Date = Now
+        Entry_Date = Now.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
         Source_Name = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
 
         ' These three are read by column name, unlike the positional reads above, so they survive
@@ -1013,7 +1014,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
         Catch ex As Exception
 
             ' Undoes every write in this call, including the Cancel_Flag update.
-            If Not transaction Is Nothing Then transaction.Rollback()
+            If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then transaction.Rollback()
 
             If con.State = ConnectionState.Open Then con.Close()
 
@@ -1041,7 +1042,11 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
     Private Sub Bind_Values(command As SqlCommand, ParamArray values() As Object)
         For i As Integer = 0 To values.Length - 1
             Dim v As Object = values(i)
-            command.Parameters.Add("@p" & i.ToString(), SqlDbType.NVarChar).Value = If(v Is Nothing OrElse TypeOf v Is DBNull, "", CStr(v))
+            If TypeOf v Is Date Then
+                command.Parameters.Add("@p" & i.ToString(), SqlDbType.DateTime).Value = v
+            Else
+                command.Parameters.Add("@p" & i.ToString(), SqlDbType.NVarChar).Value = If(v Is Nothing OrElse TypeOf v Is DBNull, "", Convert.ToString(v, CultureInfo.InvariantCulture))
+            End If
         Next
     End Sub
 
