@@ -32,10 +32,13 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim t As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = t
             DG.Columns("Secondary_Amount").Visible = False
             DG.Columns("Main_Amount").Visible = False
