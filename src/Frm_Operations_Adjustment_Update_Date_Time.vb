@@ -57,7 +57,7 @@ Public Class Frm_Operations_Adjustment_Update_Date_Time
 
     Public Sub ResetSystemTime()
         Try
-            Dim proc As New Process()
+            Using proc As New Process()
             proc.StartInfo.FileName = "cmd.exe"
             proc.StartInfo.Arguments = "/C w32tm /resync"
             proc.StartInfo.CreateNoWindow = True
@@ -77,6 +77,7 @@ Public Class Frm_Operations_Adjustment_Update_Date_Time
             Else
                 Cls_Other_Functions.LocalizedMsgBox("Failed to reset system time.", MsgBoxStyle.Information, "")
             End If
+            End Using
 
         Catch
         End Try
