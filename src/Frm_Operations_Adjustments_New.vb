@@ -1,13 +1,14 @@
 Imports System.Data.SqlClient
 Public Class Frm_Operations_Adjustments_New
     ''' <summary>
-    ''' One connection and command are shared by all steps. Each step opens and closes the
-    ''' connection around its own command.
+    ''' One connection and command are shared by all steps. A save opens the connection once
+    ''' and runs all of its steps in one transaction.
     ''' </summary>
     Dim sql As String
     Dim con As SqlConnection
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
+    Dim tx As SqlTransaction
     Dim sender As Integer
     Dim Skip_Close_Confirmation As Integer
     Dim DR As String
@@ -60,7 +61,7 @@ Dont_Prompt_Close_Confirmation:
         If A_ID = "" Then
             A_ID = "1"
         Else
-            ' The new id is taken once, when the form opens. It is then written as A_ID in
+            ' The id is taken here and again, under lock, at save. It is then written as A_ID in
             ' Adjustments and as R_ID in the statement row. Both writes must keep using this same
             ' value.
             A_ID = CInt(A_ID) + 1
@@ -183,6 +184,14 @@ Dont_Prompt_Close_Confirmation:
             Exit Sub
         End If
 
+        con.Open()
+        Try
+        tx = con.BeginTransaction()
+        ' The id is read again under lock, so two forms opened together cannot save the same id.
+        cmd = New SqlCommand(" select max(A_ID) FROM Adjustments WITH (UPDLOCK, HOLDLOCK) ", con, tx)
+        Dim Max_ID As Object = cmd.ExecuteScalar()
+        If IsDBNull(Max_ID) Then A_ID = "1" Else A_ID = CInt(Max_ID.ToString) + 1
+
 
         ' Clients: debit adds to the balance, credit subtracts. Money and gold use separate
         ' columns, both read here.
@@ -193,10 +202,9 @@ Dont_Prompt_Close_Confirmation:
             AddParameter("@Ref_ID", Ref_ID)
             adp = New SqlDataAdapter(cmd)
             Dim ts As New DataTable
-            con.Open()
+            cmd.Transaction = tx
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(ts)
-            con.Close()
             ' If no client matches Ref_ID, Rows(0) throws here, before any write.
             Balance_Before = ts.Rows(0).ItemArray(0)
             Balance_Before_Gold = ts.Rows(0).ItemArray(1)
@@ -216,9 +224,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Now", CStr(Now))
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
                 If CB_Type.Text = "Client - Money" Then
                     ' Client statement rows are dated with the current time, while other ledgers
                     ' and Adjustments use the picked adjustment date.
@@ -240,9 +247,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
             ElseIf RB_CR.Checked = True Then
                 If CB_Type.Text = "Client - Money" Then
                     ' Subtraction between Strings converts both sides to Double, so no CDbl is
@@ -259,9 +265,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Now", CStr(Now))
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
                 If CB_Type.Text = "Client - Money" Then
                     sql = " Insert Into Client_Statement ( Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority)" &
                    " values (@Reason,@Now,'0',@Amount,@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
@@ -278,9 +283,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
             End If
 
 
@@ -292,10 +296,9 @@ Dont_Prompt_Close_Confirmation:
             AddParameter("@Ref_ID", Ref_ID)
             adp = New SqlDataAdapter(cmd)
             Dim ds As New DataTable
-            con.Open()
+            cmd.Transaction = tx
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(ds)
-            con.Close()
             Balance_Before = ds.Rows(0).ItemArray(0)
             Ref = "Others"
             ' For other accounts the sign is reversed from clients: debit subtracts and credit
@@ -306,9 +309,8 @@ Dont_Prompt_Close_Confirmation:
                 cmd = New SqlCommand(sql, con)
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
                 sql = " Insert Into Other_Account_Statement (Remarks, Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,Priority)" &
                      " values (@Reason,@Entry_Date,@Amount,'0',@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
                 cmd = New SqlCommand(sql, con)
@@ -319,18 +321,16 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
             ElseIf RB_CR.Checked = True Then
                 Balance_After = CDbl(Balance_Before) + CDbl(T_Amount.Text)
                 sql = "Update Other_Accounts set account_balance= @Balance_After where id= @Ref_ID"
                 cmd = New SqlCommand(sql, con)
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
                 sql = " Insert Into Other_Account_Statement (Remarks, Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,Priority)" &
                     " values (@Reason,@Entry_Date,'0',@Amount,@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
                 cmd = New SqlCommand(sql, con)
@@ -341,9 +341,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
 
             End If
 
@@ -359,9 +358,8 @@ Dont_Prompt_Close_Confirmation:
                 cmd = New SqlCommand(sql, con)
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
                 ' Column mapping: @A_ID goes into R_ID. @Ref_ID fills both S_ID and A_ID.
                 sql = " Insert Into Bank_History ( Name,Employee,warehouse, Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Modified_By ) " &
                       "values (@Name,@Employee,'',@Reason,@Entry_Date,@Amount,'0',@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,@Ref_ID,@Modified_By)"
@@ -376,9 +374,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
                 AddParameter("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
 
 
             ElseIf RB_CR.Checked = True Then
@@ -387,9 +384,8 @@ Dont_Prompt_Close_Confirmation:
                 cmd = New SqlCommand(sql, con)
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
                 sql = " Insert Into Bank_History ( Name,Employee,warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Modified_By) " &
                       "values (@Name,@Employee,'',@Reason,@Entry_Date,'0',@Amount,@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,@Ref_ID,@Modified_By)"
                 cmd = New SqlCommand(sql, con)
@@ -403,9 +399,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
                 AddParameter("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
 
             End If
         ElseIf CB_Type.Text = "Supplier - Money" Or CB_Type.Text = "Supplier - Gold" Then
@@ -415,10 +410,9 @@ Dont_Prompt_Close_Confirmation:
             AddParameter("@Ref_ID", Ref_ID)
             adp = New SqlDataAdapter(cmd)
             Dim sd As New DataTable
-            con.Open()
+            cmd.Transaction = tx
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(sd)
-            con.Close()
             Balance_Before = sd.Rows(0).ItemArray(0)
             Balance_Before_Gold = sd.Rows(0).ItemArray(1)
             Ref = "Supplier"
@@ -444,9 +438,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Balance_After_Gold", Balance_After_Gold)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
 
                 If CB_Type.Text = "Supplier - Money" Then
                     sql = " Insert Into Supplier_Statement (Remarks, Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority)" &
@@ -466,9 +459,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After_Gold", Balance_After_Gold)
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
 
 
             ElseIf RB_CR.Checked = True Then
@@ -486,9 +478,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After", Balance_After)
                 AddParameter("@Balance_After_Gold", Balance_After_Gold)
                 AddParameter("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
 
                 If CB_Type.Text = "Supplier - Money" Then
                     sql = " Insert Into Supplier_Statement (Remarks, Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority)" &
@@ -509,9 +500,8 @@ Dont_Prompt_Close_Confirmation:
                 AddParameter("@Balance_After_Gold", Balance_After_Gold)
                 AddParameter("@Ref_ID", Ref_ID)
                 AddParameter("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
-                con.Close()
             End If
 
 
@@ -541,9 +531,16 @@ Dont_Prompt_Close_Confirmation:
         AddParameter("@Ref_ID", Ref_ID)
         AddParameter("@Now", CStr(Now))
         AddParameter("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-        con.Open()
+        cmd.Transaction = tx
         cmd.ExecuteNonQuery()
-        con.Close()
+        tx.Commit()
+        Catch
+            If tx IsNot Nothing Then tx.Rollback()
+            Throw
+        Finally
+            tx = Nothing
+            con.Close()
+        End Try
         ' Set only after all writes succeed, so the closing prompt is skipped after a save but
         ' still shown otherwise.
         Skip_Close_Confirmation = 1
