@@ -82,7 +82,9 @@ Public Class Frm_Operations_Appraisal
                 ' A NULL Image_DB fails the Byte() cast. The Catch then shows no picture, so a
                 ' missing photo does not stop the form from loading.
                 Dim MStream As New MemoryStream(CType(dt.Rows(0)("Image_DB"), Byte()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(MStream)
+                Using Stored_Image As Image = Image.FromStream(MStream)
+                    PB_Gallery1.BackgroundImage = New Drawing.Bitmap(Stored_Image)
+                End Using
                 MStream.Dispose()
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
@@ -363,7 +365,7 @@ Public Class Frm_Operations_Appraisal
 
             End Try
         Catch
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
         Try
@@ -389,7 +391,7 @@ Public Class Frm_Operations_Appraisal
 
             End Try
         Catch
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
         Try
@@ -418,7 +420,7 @@ Public Class Frm_Operations_Appraisal
 
             End Try
         Catch
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
         ' The stone list is cleared before the query, so a failed query leaves it empty.
@@ -448,7 +450,7 @@ Public Class Frm_Operations_Appraisal
 
             End Try
         Catch
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
     End Sub
@@ -1067,6 +1069,10 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
     End Sub
 
     Private Sub B_Create_Appraisal_Click(sender As Object, e As EventArgs) Handles B_Create_Appraisal.Click
+        ' Restored if a new appraisal is rolled back.
+        Dim Creating As Boolean = False
+        Dim Previous_A_ID As String = A_ID
+        Dim Previous_Caption As String = B_Create_Appraisal.Text
         Try
             If con.State = ConnectionState.Open Then
                 con.Close()
@@ -1077,15 +1083,17 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
             Transaction_Failed = "0"
             ' Inserts when there is no A_ID yet or the button still shows the English "CREATE
             ' APPRAISAL" caption. Otherwise it updates the existing Appraisal_Main row. The
-            ' caption is switched to "UPDATE DETAILS" in both branches, so later clicks always
-            ' update.
+            ' caption is switched to "UPDATE DETAILS" in both branches, so later clicks update,
+            ' unless a new appraisal is rolled back.
             If A_ID = "" Or B_Create_Appraisal.Text.ToUpper = "CREATE APPRAISAL" Then
                 If C_ID = "" Then
                     Cls_Other_Functions.LocalizedMsgBox("Client Selection is mandatory")
+                    Transaction_Failed = "1"
                     Exit Sub
                 End If
                 If T_Appraisal_Details.Text = "" Then
                     Cls_Other_Functions.LocalizedMsgBox("Appraisal Details is mandatory")
+                    Transaction_Failed = "1"
                     Exit Sub
                 End If
                 If T_PRICE.Text = "" Then
@@ -1096,6 +1104,7 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
                 If T_Weight_Gold.Text = "" Then
                     T_Weight_Gold.Text = "0"
                 End If
+                Creating = True
                 B_Create_Appraisal.Text = "UPDATE DETAILS"
                 sql = "Insert into Appraisal_Main ( Entry_Date,Last_Modified, Modified_By, C_ID, Appraisal_Details, 
                     Appraisal_Remarks, Weight_Gold,Price)
@@ -1131,6 +1140,8 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
                         CompressedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(I1, 1.0, 500)
                     End If
                     CompressedImage.Save(MS1, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    I1.Dispose()
+                    CompressedImage.Dispose()
 
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = A_ID
@@ -1175,10 +1186,12 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
             Else
                 If C_ID = "" Then
                     Cls_Other_Functions.LocalizedMsgBox("Client Selection is mandatory")
+                    Transaction_Failed = "1"
                     Exit Sub
                 End If
                 If T_Appraisal_Details.Text = "" Then
                     Cls_Other_Functions.LocalizedMsgBox("Appraisal Details is mandatory")
+                    Transaction_Failed = "1"
                     Exit Sub
                 End If
                 If T_PRICE.Text = "" Then
@@ -1205,6 +1218,8 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
                         CompressedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(I1, 1.0, 500)
                     End If
                     CompressedImage.Save(MS1, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    I1.Dispose()
+                    CompressedImage.Dispose()
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = A_ID
                     cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = MS1.ToArray()
@@ -1245,6 +1260,13 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
 
         Catch ex As Exception
             If transaction IsNot Nothing Then transaction.Rollback()
+            If Creating Then
+                A_ID = Previous_A_ID
+                B_Create_Appraisal.Text = Previous_Caption
+                Panel1.Enabled = A_ID <> ""
+                B_Save_Print.Enabled = A_ID <> ""
+                B_Push_To_Sales.Enabled = A_ID <> ""
+            End If
             If con.State = ConnectionState.Open Then con.Close()
             Transaction_Failed = "1"
             Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
@@ -1275,7 +1297,9 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
         Try
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
+            Using Loaded_Image As Image = System.Drawing.Image.FromFile(Directory)
+                PB_Gallery1.BackgroundImage = New Drawing.Bitmap(Loaded_Image)
+            End Using
 
 
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
