@@ -133,6 +133,7 @@ Public Class Frm_Operations_Attendance_Log
     Private Sub Init()
         '' Finger Print init ... Begin ...
         Try
+            Stop_Capture()
             Capturer = New DPFP.Capture.Capture                      ' Create a capture operation.
             Enroller = New DPFP.Processing.Enrollment                         ' Create an enrollment.
             Verificator = New DPFP.Verification.Verification                  ' Create a verification engine.
@@ -173,21 +174,23 @@ Public Class Frm_Operations_Attendance_Log
     ''' and loads their status.
     ''' </summary>
     Private Sub Process_Login(ByVal Sample As DPFP.Sample)
-        DrawPicture(ConvertSampleToBitmap(Sample))
+        Invoke(New FunctionCall(Sub() DrawPicture(ConvertSampleToBitmap(Sample))))
         Dim features As DPFP.FeatureSet = ExtractFeatures(Sample, DPFP.Processing.DataPurpose.Verification)
 
         If (Not features Is Nothing) Then
             Dim result As DPFP.Verification.Verification.Result = New DPFP.Verification.Verification.Result()
+            Dim fpSql As String = ""
             ' Invoke runs this block on the form's UI thread, which is the thread that owns the
             ' controls.
             Invoke(New FunctionCall(Sub()
-                                        sql = "select ThumbImp, User_name,ID,Image_File_Directory from users ;"
+                                        fpSql = "select ThumbImp, User_name,ID,Image_File_Directory from users where delete_Flag='0' ;"
                                         'Read the database for matching
                                     End Sub))
-            cmd = New SqlCommand(sql, con)
+            Dim fpCon As New SqlConnection(ConfigurationManager.AppSettings.Get(0))
+            Dim fpCmd As New SqlCommand(fpSql, fpCon)
 
-            con.Open()
-            Dim da1 As SqlDataReader = cmd.ExecuteReader
+            fpCon.Open()
+            Dim da1 As SqlDataReader = fpCmd.ExecuteReader
             If da1.HasRows Then
                 While da1.Read
                     If Not da1.IsDBNull(0) Then
@@ -216,11 +219,10 @@ Public Class Frm_Operations_Attendance_Log
                                                                          PB_Gallery1.BackgroundImage = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
                                                                          PB_Gallery1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
                                                                      End Try
-                                                                     ' The reader's connection has to be closed here
-                                                                     ' because Load_Status opens the same connection
-                                                                     ' again. Opening a connection that is already open
-                                                                     ' throws.
-                                                                     con.Close()
+                                                                     ' The reader's connection is closed here, since the
+                                                                     ' scan ends with this match. Load_Status uses the
+                                                                     ' form's own connection.
+                                                                     fpCon.Close()
                                                                      Load_Status()
                                                                  End Sub
 
@@ -231,12 +233,12 @@ Public Class Frm_Operations_Attendance_Log
                 End While
             Else
                 Cls_Other_Functions.LocalizedMsgBox("No rows found.")
-                con.Close()
+                fpCon.Close()
             End If
             da1.Close()
             ' Reached only when no stored template verified against the sample.
             Cls_Other_Functions.LocalizedMsgBox("Finger Print not found.")
-            con.Close()
+            fpCon.Close()
 
         End If
     End Sub
@@ -305,8 +307,9 @@ Public Class Frm_Operations_Attendance_Log
         If A_ID <> "" Then
             Dim Today_stamp As String = Now
             ' After a check out, a further check in starts a new row, giving the day a second
-            ' in/out pair. Otherwise the latest row is updated in place.
-            If Status = "Check Out" Then
+            ' in/out pair. A user with no row for the day also gets a new row. Otherwise the
+            ' latest row is updated in place.
+            If Status = "Check Out" OrElse A_ID = "0" Then
                 sql = "Insert into Attendance_Log (Warehouse,Operation_Day,U_ID,Status,Modified_By,Entry_Date,Check_In_Date)  values (@Warehouse,@Operation_Day,@U_ID,@Status,@Modified_By,@Entry_Date,@Check_In_Date) "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
