@@ -98,13 +98,24 @@ Public Class Frm_Operations_Bulk_Price_Update_By_Category
                 Cls_Other_Functions.LocalizedMsgBox("Percent Amount is mandatory")
                 Exit Sub
             End If
+            If Not IsNumeric(T_Modified_Weight.Text) Then
+                Cls_Other_Functions.LocalizedMsgBox("Percent Amount must be a number")
+                Exit Sub
+            End If
+            If DG_Temp.Columns.Count < 3 Then
+                Cls_Other_Functions.LocalizedMsgBox("Please load the items first")
+                Exit Sub
+            End If
             Dim i As Integer = 0
             ' The grid's last row is the empty new-row placeholder, so the loop stops one short of
             ' Rows.Count. Columns 0 and 2 hold ID and G_Labor_Selling_Fixed only while the grid
             ' shows the rows from B_Add_QTY_Click.
             Do While i < DG_Temp.Rows.Count - 1
                 Dim Price_New As Double
-                Price_New = DG_Temp.Item(2, i).Value.ToString
+                If Not Double.TryParse(DG_Temp.Item(2, i).Value.ToString, Price_New) Then
+                    i = i + 1
+                    Continue Do
+                End If
                 ' Ceiling rounds up even on a decrease: 125 less 10% is 112.5, saved as 113.
                 Price_New = Math.Ceiling(Price_New - ((Price_New * 0.01) * T_Modified_Weight.Text))
                 sql = " Update Inventory set G_Labor_Selling_Fixed = @Price where id =@ID "
@@ -135,6 +146,10 @@ Public Class Frm_Operations_Bulk_Price_Update_By_Category
         If Response = vbYes Then ' User chose Yes.
             If T_Modified_Weight.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Percent Amount is mandatory")
+                Exit Sub
+            End If
+            If DG_Temp.Columns.Count < 3 Then
+                Cls_Other_Functions.LocalizedMsgBox("Please load the items first")
                 Exit Sub
             End If
             Dim i As Integer = 0
