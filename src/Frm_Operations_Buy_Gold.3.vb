@@ -83,7 +83,7 @@ Partial Public Class Frm_Operations_Buy_Gold
                             cmd.Transaction = transaction
                             cmd.ExecuteNonQuery()
 
-                        ElseIf T_Weight.Text <> ItemWeight And Item_Type = "Piece" Then
+                        ElseIf T_Weight.Text <> "" And Item_Type = "Piece" Then
 
                             ' A piece item's entered weight must be a whole multiple of its unit
                             ' weight. For example, a unit of 2.5 with 7.5 entered gives 3 pieces
@@ -205,12 +205,15 @@ Partial Public Class Frm_Operations_Buy_Gold
                     cmd.Transaction = transaction
 
                     cmd.ExecuteNonQuery()
+                    reducedOnce.Dispose()
+                    bm.Dispose()
+                    mStream.Dispose()
                 End If
                 transaction.Commit()
             Catch ex As Exception
                 ' The rollback runs before the close. Transaction_Failed = "1" stops the grid
                 ' reload below.
-                If transaction IsNot Nothing Then transaction.Rollback()
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
                 If con.State = ConnectionState.Open Then con.Close()
                 Transaction_Failed = "1"
                 Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
@@ -525,6 +528,7 @@ Partial Public Class Frm_Operations_Buy_Gold
 
             Else
                 e.Cancel = True
+                Exit Sub
             End If
 
         End If
