@@ -126,9 +126,12 @@ Partial Public Class Frm_Operations_Buy_Gold
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim ds As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = ds
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Details, "Image_DB")
         DG_Details.Columns(0).Width = 100
@@ -222,14 +225,17 @@ Partial Public Class Frm_Operations_Buy_Gold
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
-        ' A cancelled dialog or a non-image file makes FromFile throw, and the error is ignored.
-        ' Directory and File_Name are already overwritten by then.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+        ' A non-image file makes FromFile throw, and the error is ignored. Directory and
+        ' File_Name are set only after the image has loaded.
         Try
+            Dim Img As Image = Image.FromFile(OpenFileDialog1.FileName)
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
+            Dim Old_Image As Image = PB_Gallery1.BackgroundImage
+            PB_Gallery1.BackgroundImage = Img
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
         End Try
@@ -245,12 +251,12 @@ Partial Public Class Frm_Operations_Buy_Gold
         If Confirm = MsgBoxResult.Yes Then
             Dim Barcode As String
             Try
-                ' A transaction is begun only when the connection is closed. If the connection is
-                ' already open, whatever transaction this field already holds is reused.
+                ' The connection is opened when closed, and a new transaction is begun for every
+                ' delete.
                 If con.State = ConnectionState.Closed Then
                     con.Open()
-                    transaction = con.BeginTransaction()
                 End If
+                transaction = con.BeginTransaction()
                 ' Reset before the work and set to "1" in the Catch. The grid is reloaded only
                 ' when this is still "0".
                 Transaction_Failed = "0"
@@ -360,8 +366,8 @@ G_Weight_Gold,Entry_Date, Source,Weight_Gold,Stock_Qty) values (  @Warehouse,@Em
                     cmd.ExecuteNonQuery()
 
                 End If
-                Call Cls_Other_Functions.LocalizedMsgBox("Entry Successfully Deleted.", MsgBoxStyle.Information)
                 transaction.Commit()
+                Call Cls_Other_Functions.LocalizedMsgBox("Entry Successfully Deleted.", MsgBoxStyle.Information)
 
             Catch ex As Exception
                 If transaction IsNot Nothing Then
