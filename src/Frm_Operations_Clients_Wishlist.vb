@@ -39,11 +39,12 @@ Public Class Frm_Operations_Clients_Wishlist
                     T_Barcode.Focus()
                     Exit Sub
                 End If
-                ' This checks every client's wishlist, not just C_ID's, so a barcode listed by any
-                ' client is rejected.
-                sql = " select count(ID) FROM Clients_Wishlist where Barcode=@Barcode and delete_flag='0' "
+                ' This checks only C_ID's wishlist, so a barcode listed by another client is not
+                ' rejected.
+                sql = " select count(ID) FROM Clients_Wishlist where Barcode=@Barcode and C_ID=@C_ID and delete_flag='0' "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text.ToString)
+                cmd.Parameters.AddWithValue("@C_ID", If(C_ID, ""))
                 adp = New SqlDataAdapter(cmd)
                 Dim dt2 As New DataTable
                 con.Open()
@@ -67,7 +68,10 @@ Public Class Frm_Operations_Clients_Wishlist
                 Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
                 load_grid()
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
     End Sub
     Sub load_grid()
@@ -92,6 +96,9 @@ Public Class Frm_Operations_Clients_Wishlist
     End Sub
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.ColumnIndex < 0 OrElse Not TypeOf DG.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then
+            Exit Sub
+        End If
         ' The grid's last row is the blank new-row placeholder, which has no ID, so clicks on it
         ' do nothing.
         If DG.SelectedRows(0).Index = DG.RowCount - 1 Then
@@ -113,7 +120,10 @@ Public Class Frm_Operations_Clients_Wishlist
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
         ' The grid is reloaded whether or not the delete ran.
         load_grid()
