@@ -142,10 +142,13 @@ Partial Public Class Frm_Operations_Consignment_Order
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt_Location As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_Location)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_Location)
+        Finally
+            con.Close()
+        End Try
 
 
         DG_Temp.DataSource = dt_Location
