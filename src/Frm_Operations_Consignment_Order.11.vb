@@ -107,9 +107,12 @@ Partial Public Class Frm_Operations_Consignment_Order
         cmd.Parameters.AddWithValue("@Shift_ID", If(Shift_ID, String.Empty))
         adp = New SqlDataAdapter(cmd)
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dsDetails)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dsDetails)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = dsDetails
         Rows_Count = dsDetails.Rows.Count
         With DG_Details
