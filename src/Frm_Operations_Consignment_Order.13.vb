@@ -19,6 +19,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             ' A connection left open from earlier is closed first, so the transaction always
             ' starts on a freshly opened connection.
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             Transaction_Failed = "0"
@@ -201,8 +202,8 @@ Partial Public Class Frm_Operations_Consignment_Order
                     If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                         If DG_Main.Item("Shopify_Variant_ID", DG_Main.SelectedRows(0).Index).Value.ToString = "" Then
                         Else
-                            ' The quantity sent is the value in the selected grid row's QTY cell.
-                            Dim log1 As Boolean = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Main.Item("Shopify_Variant_ID", DG_Main.SelectedRows(0).Index).Value.ToString, DG_Main.Item("QTY", DG_Main.SelectedRows(0).Index).Value.ToString)
+                            ' The quantity sent is the stock left after the deduction above.
+                            Dim log1 As Boolean = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Main.Item("Shopify_Variant_ID", DG_Main.SelectedRows(0).Index).Value.ToString, If(Bulk_Qty, ""))
                         End If
                     ElseIf Frm_Main.Website_Integration_Type.ToUpper = "WOOCOMMERCE" Then
                     End If
@@ -362,10 +363,13 @@ Partial Public Class Frm_Operations_Consignment_Order
         cmd.Parameters.AddWithValue("@Stock_Id", If(Stock_Id, ""))
         adp = New SqlDataAdapter(cmd)
         Dim DT2 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT2)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT2)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = DT2
         ' The DG_Temp column order follows the SELECT above: 0 is Carat, 1 is Stones_Qty and 2 is
         ' the discounted price per carat.
@@ -383,6 +387,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             cmd.ExecuteNonQuery()
             con.Close()
         Catch
+            con.Close()
         End Try
         sql = ("insert into Z_Barcode (Counter,Barcode,Price,Weight_Diamond,Description) values (@Counter,@Barcode,@Price,@Weight_Diamond,@Description)")
         cmd = New SqlCommand(sql, con)
@@ -412,9 +417,11 @@ Partial Public Class Frm_Operations_Consignment_Order
                 ' position, and the result is compared as a number. Example: "1" followed by "5"
                 ' gives 15, which is allowed, while "10" followed by "1" gives 101, which is
                 ' rejected.
-                If Me.T_Item_Discount.Text & e.KeyChar.ToString <= 100 Then
+                Dim Discount_Value As Double
+                If Double.TryParse("0" & Me.T_Item_Discount.Text & e.KeyChar.ToString, Discount_Value) AndAlso Discount_Value <= 100 Then
                     e.Handled = False
                     Check_Stop_Discount = "0"
+                    Check_Trigger = "0"
 
                 Else
                     e.Handled = True
