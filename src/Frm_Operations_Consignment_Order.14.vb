@@ -38,13 +38,16 @@ Partial Public Class Frm_Operations_Consignment_Order
                 VAT_Percentage = DG_Details.Item(32, DG_Details.SelectedRows(0).Index).Value.ToString
                 T_Price_TTC.Clear()
             End If
-        Catch
+        Catch ex As Exception
             ' If something goes wrong 
+            P_Discount.Visible = False
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         ' This runs after the Try, whether or not the row above was loaded.
         If CB_Split_Charges.Checked = True Then
             P_Split_Item_Discount.Visible = True
-            T_New_Money_Price.Text = DG_Details.Item(29, DG_Details.SelectedRows(0).Index).Value.ToString
+            T_New_Money_Price.Text = Convert.ToString(DG_Details.Item(29, DG_Details.SelectedRows(0).Index).Value)
         Else
             P_Split_Item_Discount.Visible = False
         End If
@@ -82,9 +85,12 @@ Partial Public Class Frm_Operations_Consignment_Order
         cmd.Parameters.AddWithValue("@modified_by", Frm_Login.T_USER.Text.ToUpper)
         ' The row to update is identified by column 1 of the first grid row.
         cmd.Parameters.AddWithValue("@id", DG_Details.Item(1, 0).Value.ToString())
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Reloading makes the grid show the values just saved.
         Load_Order_Items()
     End Sub
