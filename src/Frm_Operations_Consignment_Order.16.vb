@@ -35,9 +35,12 @@ Partial Public Class Frm_Operations_Consignment_Order
             adp = New SqlDataAdapter(cmd)
             Dim dt_Rapnet As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt_Rapnet)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt_Rapnet)
+            Finally
+                con.Close()
+            End Try
             ' Only the first matching band is used. When no band matches, the price is set to an
             ' empty string.
             If dt_Rapnet.Rows.Count > 0 Then
@@ -97,12 +100,20 @@ Partial Public Class Frm_Operations_Consignment_Order
         adp = New SqlDataAdapter(cmd)
         Dim dt_Item_Result As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_Item_Result)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_Item_Result)
+        Finally
+            con.Close()
+        End Try
         DG_Main.DataSource = dt_Item_Result
         ' This needs at least one grid row. Rows(0) throws if the grid has none.
         DG_Main.Rows(0).Selected = False
+        Dim i As Integer = 0
+        Do
+            DG_Main.Columns(i).Visible = True
+            i += 1
+        Loop Until i = DG_Main.Columns.Count - 1
         If RB_Gems_Inventory.Checked = True Then
             DG_Main.Columns("NoStones_Flag").Visible = False
             DG_Main.Columns("Finish_Cut").Visible = False
@@ -119,11 +130,6 @@ Partial Public Class Frm_Operations_Consignment_Order
             End If
         End If
 
-        Dim i As Integer = 0
-        Do
-            DG_Main.Columns(i).Visible = True
-            i += 1
-        Loop Until i = DG_Main.Columns.Count - 1
         P_Description.Visible = False
         P_Bulk.Visible = False
         B_Proceed.Text = "PROCEED"
@@ -138,6 +144,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             ' A connection left open elsewhere is closed first, so the transaction starts on a
             ' fresh Open.
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction()
             Transaction_Failed = "0"
@@ -164,7 +171,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             ' example, a highest of 41 gives 42. If no such row exists, MAX returns NULL and I_ID
             ' becomes NULL. The number is computed inside the open transaction, and it is read
             ' back just below.
-            sql = " Update Consignment_Main set   I_ID = (Select MAX (I_ID) from Consignment_Main where delete_Flag='0') +1                  
+            sql = " Update Consignment_Main set   I_ID = (Select MAX (I_ID) from Consignment_Main WITH (UPDLOCK, HOLDLOCK) where delete_Flag='0') +1                  
             ,Remarks=@Remarks
         ,Source=@Source,
         Split_Flag=@Split_Flag, 
