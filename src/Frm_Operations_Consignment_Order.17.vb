@@ -344,10 +344,13 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             Inventory_Type = DG_Details.Item(12, s).Value.ToString
             Stock_Id = DG_Details.Item(2, s).Value.ToString
 
+            Dim Old_Image As Image = PictureBox1.BackgroundImage
             If Frm_Main.Images_Location = "DB" Then
                 Try
                     Dim cc2 = New MemoryStream(CType(dsDetails.Rows(s)("Image_DB"), Byte()))
-                    PictureBox1.BackgroundImage = System.Drawing.Image.FromStream(cc2)
+                    Using cc2_Image As Image = System.Drawing.Image.FromStream(cc2)
+                        PictureBox1.BackgroundImage = New Bitmap(cc2_Image)
+                    End Using
                     cc2.Dispose()
                 Catch
                     PictureBox1.BackgroundImage = Nothing
@@ -356,13 +359,16 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             Else
                 Try
 
-                    PictureBox1.BackgroundImage = System.Drawing.Image.FromFile(DG_Details.Item(24, s).Value.ToString)
+                    Using File_Image As Image = System.Drawing.Image.FromFile(DG_Details.Item(24, s).Value.ToString)
+                        PictureBox1.BackgroundImage = New Bitmap(File_Image)
+                    End Using
 
                 Catch
 
                     PictureBox1.BackgroundImage = Nothing
                 End Try
             End If
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
             ' Every detail row gets an image blob. If the source image is missing or unreadable,
             ' BackgroundImage is Nothing, the Bitmap constructor throws, and the Catch writes a
             ' 100x100 white JPEG instead.
@@ -379,6 +385,8 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 End If
 
                 FinalBmp.Save(imageStream, Imaging.ImageFormat.Jpeg)
+                FinalBmp.Dispose()
+                bmp1.Dispose()
             Catch
                 ' Set no image if appropriate
                 Dim bmp1 As New Bitmap(100, 100)
@@ -386,6 +394,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                     g.Clear(Color.White)
                 End Using
                 bmp1.Save(imageStream, Imaging.ImageFormat.Jpeg)
+                bmp1.Dispose()
             End Try
 
             ' 11/12/2018
@@ -468,9 +477,12 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
 
 
 
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             Else
                 sql = "insert into Z_Invoice_Details ( location,Weight_995,Employee,Barcode2,Counter, Image,Barcode, Description, Price, Qty, Total_Price, Item_Discount, 
                         Final_Price, Weight_Gold, Weight_Diamond_A, Weight_Diamond_B, Weight_SO,Weight_String,
