@@ -25,27 +25,30 @@ Partial Public Class Frm_Operations_Consignment_Order
         Col1 = "Text" : Col2 = "Text"
         Col3 = "Text" : Col4 = "Text"
         Col5 = "Text" : Col6 = "Text"
-        ' Every slot c1 to c6 is inner-joined to setup_description, so a row with any slot id
-        ' lacking a description is dropped. The click handler maps display position to stored row
-        ' number, which holds only while every row in the block survives this join.
+        ' Every slot c1 to c6 is left-joined to setup_description, so a row with any slot id
+        ' lacking a description is kept with an empty slot. The click handler maps display position
+        ' to stored row number, which holds because every row in the block survives this join.
         sql = " SELECT SD1.Description,SD2.Description,SD3.Description,SD4.Description,
         SD5.Description,SD6.Description,
         sd1.fore_Color,Sd1.Back_color,sd2.fore_Color,Sd2.Back_color,sd3.fore_Color,Sd3.Back_color,
         sd4.fore_Color,
         Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,sd6.fore_Color,Sd6.Back_color
-        FROM DA_FAST_SALES DA, setup_description SD1, setup_description SD2, setup_description SD3, 
-        setup_description SD4, setup_description SD5, setup_description SD6
-        where type=@Type and sd1.id=c1 and sd2.id=c2 and sd3.id=c3 
-        and sd4.id=c4 and sd5.id=c5 and sd6.id=c6  order by row asc "
+        FROM DA_FAST_SALES DA LEFT JOIN setup_description SD1 ON sd1.id=c1 LEFT JOIN setup_description SD2 ON sd2.id=c2
+        LEFT JOIN setup_description SD3 ON sd3.id=c3 LEFT JOIN setup_description SD4 ON sd4.id=c4
+        LEFT JOIN setup_description SD5 ON sd5.id=c5 LEFT JOIN setup_description SD6 ON sd6.id=c6
+        where type=@Type order by row asc "
         'Col 1
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Type", CStr(Price_Type))
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt_table1 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_table1)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_table1)
+        Finally
+            con.Close()
+        End Try
 
         DG_Menu.DataSource = dt_table1
         DG_Menu.Columns(0).Width = "200"
@@ -169,6 +172,8 @@ Partial Public Class Frm_Operations_Consignment_Order
             Service_ID = dt_table1.Rows(0).ItemArray(0).ToString.Trim
         Catch
             Service_ID = ""
+        Finally
+            con.Close()
         End Try
 
         ' An id of "0" marks an empty button slot.
