@@ -133,7 +133,7 @@ Partial Public Class Frm_Operations_Consignment_Order
 
         ' The unit price is the rate times the weight plus loss, plus the fixed selling price. For
         ' example, 60 * (10 + 0.2) = 612, plus the fixed price.
-        Price = CDbl(Price) * (CDbl(Gold_Weight) + (CDbl(Gold_Weight) * CDbl(Loss) * 0.01)) + CDbl(Fixed_Selling_Price) 'ok
+        Price = CDbl(Price) * (CDbl(Gold_Weight) + (CDbl(Gold_Weight) * If(Loss <> "", CDbl(Loss), 0) * 0.01)) + CDbl(Fixed_Selling_Price) 'ok
         ' The labor amount uses the weight without loss but is multiplied by quantity. Price is
         ' multiplied by quantity later, at Total_Price.
         Money_Selling_Price = ((CDbl(Calculated_Labor_Selling_Price) * CDbl(Gold_Weight)) + CDbl(Fixed_Selling_Price)) * CDbl(T_Qty.Text) 'ok
@@ -247,14 +247,14 @@ Partial Public Class Frm_Operations_Consignment_Order
                 ' Worked example: a value of 1000 for 20K gives 1000 * 0.032 * 20 / 23.88 = 26.80
                 ' per gram.
                 Cost_Price = CDbl(Gold_Labor_Cost_Price_Gram) + (CDbl(PercentageSelected) * 0.032 * CInt(S) / 23.88)
-                Buying_Price_Gram = Frm_Main.Gold_Buying_9K_Real
+                Buying_Price_Gram = (CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(S)) / 18
             End If
         End If
 
         Calculated_Labor_Cost_Price = Gold_Labor_Cost_Price_Gram
         ' This turns the per-gram cost into the line cost, using the same loss weighting as Price.
         ' It is not multiplied by quantity.
-        Cost_Price = CDbl(Cost_Price) * (CDbl(Gold_Weight) + (CDbl(Gold_Weight) * 0.01 * CDbl(Loss))) + CDbl(Fixed_Cost_Price)
+        Cost_Price = CDbl(Cost_Price) * (CDbl(Gold_Weight) + (CDbl(Gold_Weight) * 0.01 * If(Loss <> "", CDbl(Loss), 0))) + CDbl(Fixed_Cost_Price)
         Cost_Extra = "0"
 
 
