@@ -61,7 +61,7 @@ Partial Public Class Frm_Operations_Consignment_Order
         End If
         ' Gives the price of one piece: the per-gram rate times weight including wastage, plus the
         ' fixed charge. For example, 330 * (10 + 0.2) + 50 = 3416.
-        Price = Price * (Gold_Weight + Gold_Weight * Loss * 0.01) + Fixed_Selling_Price
+        Price = Price * (Gold_Weight + If(Loss <> "", Gold_Weight * Loss * 0.01, 0)) + Fixed_Selling_Price
         ' Holds only labour and fixed charges for the whole quantity, with no metal value.
         Money_Selling_Price = ((Gold_Labor_Selling_Price_Gram * Gold_Weight) + Fixed_Selling_Price) * T_Qty.Text
 
@@ -170,11 +170,11 @@ Partial Public Class Frm_Operations_Consignment_Order
                 Dim buying_Price As String
                 buying_Price = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (B_Price * 0.032 * CInt(buying_Price) / 23.88)
-                Buying_Price_Gram = (Frm_Main.Gold_Buying_9K_Real)
+                Buying_Price_Gram = (Frm_Main.Gold_Buying_18K_Real * (CInt(buying_Price)) / 18)
             End If
         End If
         ' Cost uses the same wastage rule as the selling price, plus the fixed cost.
-        Cost_Price = Cost_Price * (Gold_Weight + Gold_Weight * 0.01 * Loss) + Fixed_Cost_Price
+        Cost_Price = Cost_Price * (Gold_Weight + If(Loss <> "", Gold_Weight * 0.01 * Loss, 0)) + Fixed_Cost_Price
         Cost_Extra = "0"
         '****************************************************************************************
         Total_Price = Price * T_Qty.Text
@@ -197,9 +197,12 @@ Partial Public Class Frm_Operations_Consignment_Order
         adp = New SqlDataAdapter(cmd)
         dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
         S_ID = DG_Temp.Item(0, 0).Value.ToString
         ' This must run after pricing, because both price and cost use Gold_Weight. Afterwards
