@@ -98,7 +98,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             Weight_995 = Weight_995 * 995 / Frm_Main.Main_Gold_Fund_Type
         End If
         ''''' Adjusting Price taking into consideration Loss
-        Price = Price * (Gold_Weight + Gold_Weight * Loss * 0.01) + Fixed_Selling_Price
+        Price = Price * (Gold_Weight + Gold_Weight * If(Loss = "", "0", Loss) * 0.01) + Fixed_Selling_Price
         ' Only labour and the fixed price count here, and only this figure is multiplied by
         ' quantity.
         Money_Selling_Price = ((Gold_Labor_Selling_Price_Gram * Gold_Weight) + Fixed_Selling_Price) * T_Qty.Text
@@ -177,7 +177,7 @@ Partial Public Class Frm_Operations_Consignment_Order
         End If
 
         ' Cost uses the same weight-with-loss rule as the price, but no margin or discount.
-        Cost_Price = Cost_Price * (Gold_Weight + (Gold_Weight * 0.01 * Loss)) + Fixed_Cost_Price
+        Cost_Price = Cost_Price * (Gold_Weight + (Gold_Weight * 0.01 * If(Loss = "", "0", Loss))) + Fixed_Cost_Price
         Cost_Extra = "0"
         Total_Price = CDbl(Price)
         Item_Discount = Client_Discount  ''''' Get Total Discount
