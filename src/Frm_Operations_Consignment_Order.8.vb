@@ -56,8 +56,8 @@ Partial Public Class Frm_Operations_Consignment_Order
 
     ''' <summary>
     ''' Rewrites VAT_Amount on every listed line using one of two bases: Money_Selling_Price when
-    ''' checked, final_price when unchecked. Nothing is written when Receiver is "Report". Any
-    ''' exception is swallowed.
+    ''' checked, final_price when unchecked. Nothing is written when Receiver is "Report". A
+    ''' failed update closes the connection and is shown to the user.
     ''' </summary>
     Private Sub CB_Split_Charges_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Split_Charges.CheckedChanged
         Try
@@ -76,7 +76,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                         cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Details(1, i).Value.ToString
                         ' Each row is committed on its own open/close with no transaction. If a
                         ' later row throws, the rows already updated keep their new VAT, and the
-                        ' exception is swallowed below.
+                        ' exception is reported below.
                         con.Open()
                         cmd.ExecuteNonQuery()
                         con.Close()
@@ -105,7 +105,10 @@ Partial Public Class Frm_Operations_Consignment_Order
 
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then
+                con.Close()
+                MsgBox(ex.Message)
+            End If
         End Try
     End Sub
 
@@ -220,17 +223,23 @@ Partial Public Class Frm_Operations_Consignment_Order
                 ' This throws if the query returned no row or a null value. The Catch then clears
                 ' the picture, and the blank fallback below is used.
                 Dim ms As New MemoryStream(CType(dt.Rows(0).ItemArray(0), Byte()))
-                PictureBox1.BackgroundImage = Image.FromStream(ms)
+                Using img As Image = Image.FromStream(ms)
+                    PictureBox1.BackgroundImage = New Bitmap(img)
+                End Using
                 ms.Dispose()
             Catch
                 PictureBox1.BackgroundImage = Nothing
             End Try
         Else
+            Dim oldImage As Image = PictureBox1.BackgroundImage
             Try
-                PictureBox1.BackgroundImage = Image.FromFile(Image_Path)
+                Using img As Image = Image.FromFile(Image_Path)
+                    PictureBox1.BackgroundImage = New Bitmap(img)
+                End Using
             Catch
                 PictureBox1.BackgroundImage = Nothing
             End Try
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
         Dim imageData As MemoryStream = New MemoryStream()
         Try
