@@ -13,10 +13,11 @@ Partial Public Class Frm_Operations_Consignment_Order
                 ' Every command below must have its Transaction set to this transaction. SqlClient
                 ' refuses to run a command on a connection that has a pending local transaction
                 ' unless the command is enlisted in it.
+                transaction = Nothing
                 If con.State = ConnectionState.Closed Then
                     con.Open()
-                    transaction = con.BeginTransaction()
                 End If
+                transaction = con.BeginTransaction()
                 ' This flag is reset on each delete. It decides below whether the grid is
                 ' reloaded.
                 Transaction_Failed = "0"
@@ -328,23 +329,25 @@ Partial Public Class Frm_Operations_Consignment_Order
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Item_Discount", SqlDbType.VarChar).Value = T_Item_Discount.Text
             cmd.Parameters.Add("@Final_Price", SqlDbType.VarChar).Value = T_New_Price.Text
-            ' Price and discount are parsed with the invariant culture, so "1200.50" is accepted
-            ' in any locale. A comma decimal such as "1200,50" throws FormatException, and this
-            ' handler does not catch it.
-            cmd.Parameters.Add("@New_Price", SqlDbType.Decimal).Value = Decimal.Parse(T_New_Price.Text, NumberStyles.Float, CultureInfo.InvariantCulture)
+            ' Price and discount are parsed with the current culture, the same culture that the
+            ' CDbl checks above use.
+            cmd.Parameters.Add("@New_Price", SqlDbType.Decimal).Value = Decimal.Parse(T_New_Price.Text, NumberStyles.Float, CultureInfo.CurrentCulture)
             cmd.Parameters.Add("@Modified_By", SqlDbType.VarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_Description.Text
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Details.Item(1, DG_Details.SelectedRows(0).Index).Value.ToString
             If Inventory_Type <> "Stones" Then
                 ' Only the non-stones statement references @Discount_Value, so the parameter is
                 ' added only in that case.
-                cmd.Parameters.Add("@Discount_Value", SqlDbType.Decimal).Value = Decimal.Parse(T_Item_Discount.Text, NumberStyles.Float, CultureInfo.InvariantCulture)
+                cmd.Parameters.Add("@Discount_Value", SqlDbType.Decimal).Value = Decimal.Parse(T_Item_Discount.Text, NumberStyles.Float, CultureInfo.CurrentCulture)
             End If
             ' This update runs without a transaction. Open throws if the shared connection is
             ' already open, so every other handler must leave it closed.
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Load_Order_Items()
         End If
         P_Discount.Visible = False
@@ -395,6 +398,10 @@ Partial Public Class Frm_Operations_Consignment_Order
                 con.Close()
             End If
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then
+                con.Close()
+            End If
+            Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
         End Try
         Frm_Main.Load_Orders_Counter()
     End Sub
