@@ -54,20 +54,24 @@ Public Class Frm_Operations_Create_Return_Barcode_Label
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            cmd.Transaction = tr
+            cmd.ExecuteNonQuery()
 
-        sql = "insert into  Z_Barcode_Return(Counter,Barcode,Description,Weight_Gold) Values (@Counter,@Barcode,@Description,@Weight_Gold)"
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
-        cmd.Parameters.AddWithValue("@Barcode", T_Ref_Number.Text)
-        cmd.Parameters.AddWithValue("@Description", T_DESCRIPTION.Text)
-        ' The Weight_Gold column receives the expiry date as the picker's display text, not a date
-        ' value.
-        cmd.Parameters.AddWithValue("@Weight_Gold", DTP_Expiry_Date.Text)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+            sql = "insert into  Z_Barcode_Return(Counter,Barcode,Description,Weight_Gold) Values (@Counter,@Barcode,@Description,@Weight_Gold)"
+            cmd = New SqlCommand(sql, con, tr)
+            cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
+            cmd.Parameters.AddWithValue("@Barcode", T_Ref_Number.Text)
+            cmd.Parameters.AddWithValue("@Description", T_DESCRIPTION.Text)
+            ' The Weight_Gold column receives the expiry date as the picker's display text, not a date
+            ' value.
+            cmd.Parameters.AddWithValue("@Weight_Gold", DTP_Expiry_Date.Text)
+            cmd.ExecuteNonQuery()
+            tr.Commit()
+        Finally
+            con.Close()
+        End Try
 
         PrintJobStatusMonitor.Receiver = "R"
         PrintJobStatusMonitor.Show()
