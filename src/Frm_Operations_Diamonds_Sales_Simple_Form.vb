@@ -72,16 +72,19 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
                 Using img As Bitmap = CType(Image.FromFile(Directory), Bitmap) ''' declare existing file path
                     ' The photo is always stretched to exactly 500x374 with no aspect-ratio
                     ' correction, so a 4000x3000 shot barely changes shape but a 3000x4000
-                    ' portrait is squashed. Any failure here is swallowed and the row below is
-                    ' still written.
+                    ' portrait is squashed. Any failure here stops the save before the row below
+                    ' is written.
                     Using Resized As Bitmap = New Bitmap(CType(img, Image), 500, 374) ''' return image with new size
-                        ' The gallery file keeps the picked file's own name, so a later item whose
-                        ' photo has the same name overwrites this one's file.
+                        ' The gallery file gets a new unique name, so items whose photos share a
+                        ' name keep separate files.
+                        File_Name = Guid.NewGuid().ToString("N") & Path.GetExtension(File_Name)
                         Resized.Save(Path.Combine(OutputFolderPath, File_Name), ImageFormat.Jpeg) ''' Declare new location and save
 
                     End Using
                 End Using
             Catch
+                MsgBox("Image could not be saved!")
+                Exit Sub
             End Try
         End If
 
@@ -95,10 +98,13 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
         cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
         adp = New SqlDataAdapter(cmd)
         Temp_count = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Temp_count)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Temp_count)
+        Finally
+            con.Close()
+        End Try
         If Temp_count.Rows(0).ItemArray(0) > 0 Then
             MsgBox("Barcode Already Exist!")
             Exit Sub
@@ -129,9 +135,12 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
         cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = T_Price.Text
         cmd.Parameters.Add("@Notes", SqlDbType.NVarChar).Value = T_Notes.Text
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The card-with-price option wins over the plain card option. If neither is checked, the
         ' A4 layout is used.
         If (CB_CARD_PRICE.Checked) Then
@@ -205,7 +214,18 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
         End If
 
 
-        ' Unlike Save, no duplicate-barcode count runs before this update.
+        ' As in Save, a barcode already used by any other row is refused.
+        Dim Temp_count As New DataTable
+        sql = "  Select Count(ID) From Diamonds_Sales_Template where barcode =@Barcode and ID <> @ID "
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
+        cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = ID
+        adp = New SqlDataAdapter(cmd)
+        adp.Fill(Temp_count)
+        If Temp_count.Rows(0).ItemArray(0) > 0 Then
+            MsgBox("Barcode Already Exist!")
+            Exit Sub
+        End If
         sql = " Update Diamonds_Sales_Template set  Status =@Status,Barcode=@Barcode,
             Entry_Date_Time=@Entry_Date_Time,Entry_Date=@Entry_Date,
                 Client_Name=@Client_Name,Mobile=@Mobile,Description=@Description,Weight=@Weight,
@@ -239,9 +259,12 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
         ' Every update writes Delete_Flag "0", which also brings back a soft-deleted row with this
         ' ID.
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         If (CB_CARD_PRICE.Checked) Then
             Frm_Print_Diamonds_Sales_Template.Reicever_Print = "Card Price"
         Else
@@ -259,20 +282,18 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The filter is assigned after the dialog has already been shown, so it only applies from
         ' the next opening.
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
-            ' Directory and File_Name are overwritten before the image is read. A cancelled or
-            ' unreadable pick therefore still replaces them, and an empty name makes Save or
-            ' Update record the placeholder.
+            ' Directory and File_Name are overwritten before the image is read. An unreadable
+            ' pick therefore still replaces them.
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
             PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
-            Exit Sub
         End Try
     End Sub
     Private Sub B_Capture_Image_Click(sender As Object, e As EventArgs) Handles B_Capture_Image.Click
@@ -288,9 +309,12 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
          "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = ID
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Me.Close()
         End If
     End Sub
@@ -366,10 +390,11 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
             End If
             File.Copy(Directory, "\\server\Gallery\Temp.jpg")
         Catch
+            Exit Sub
         End Try
 
         Try
-            ' If the copy failed, whatever Temp.jpg remains is shown, or nothing at all.
+            ' This is reached only when the copy succeeded.
             PB_Gallery1.Load("\\server\Gallery\Temp.jpg")
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
