@@ -179,7 +179,9 @@ Public Class Frm_Operations_Employee_Work_Logging
             ' If the cell is empty or not a byte array, the Catch blanks PB_Temp so no earlier
             ' image is carried over.
             Dim ms As New System.IO.MemoryStream(DirectCast(DG.Item("Image_DB", DG.SelectedRows(0).Index).Value, Byte()))
-            PB_Temp.BackgroundImage = Image.FromStream(ms)
+            Using img As Image = Image.FromStream(ms)
+                PB_Temp.BackgroundImage = New Bitmap(img)
+            End Using
             PB_Temp.BackgroundImageLayout = ImageLayout.Zoom
             ms.Dispose()
         Catch
@@ -226,13 +228,16 @@ Public Class Frm_Operations_Employee_Work_Logging
                 sql = " Update Employee_Work_Logging set Delete_Flag='1',Delete_User=@Delete_User,
                     Delete_Date =@Delete_Date where ID =@ID "
                 con.Open()
-                cmd = New SqlClient.SqlCommand(sql, con)
-                cmd.Parameters.Add("@Delete_User", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
-                cmd.Parameters.Add("@Delete_Date", SqlDbType.NVarChar).Value = CStr(Now)
-                ' The hidden ID column of the selected row identifies the entry to flag.
-                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd = New SqlClient.SqlCommand(sql, con)
+                    cmd.Parameters.Add("@Delete_User", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text
+                    cmd.Parameters.Add("@Delete_Date", SqlDbType.NVarChar).Value = CStr(Now)
+                    ' The hidden ID column of the selected row identifies the entry to flag.
+                    cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 Call B_Search_Click(Nothing, Nothing)
             End If
         End If
