@@ -2,6 +2,7 @@ Imports System
 Imports System.Data
 Imports System.Data.SqlClient
 Imports System.Configuration
+Imports System.Globalization
 ''' <summary>
 ''' Records an expense against the account chosen through the lookup form. A save inserts the
 ''' expense, raises the account balance and writes or adjusts a statement row, all in one
@@ -185,7 +186,7 @@ Public Class Frm_Operations_Expenses_New
         ' Binding a DataSource changes the selected item, so the default warehouse is set again
         ' after binding.
         CB_Warehouse.Text = Frm_Main.Default_Warehouse.ToString
-        If Frm_Main.Gen_Update_Warehouse = "OFF" Then
+        If Frm_Main.Gen_Update_Warehouse = "OFF" And Not Frm_Main.Dynamic_Warehouse = 1 Then
             CB_Warehouse.Enabled = False
         Else
             CB_Warehouse.Enabled = True
@@ -230,6 +231,8 @@ Public Class Frm_Operations_Expenses_New
                 T_AMOUNT_USD.Text = "0"
             End If
 
+            transaction = Nothing
+            Try
             ' In "Multiply" mode the secondary amount is multiplied by the rate; otherwise it is
             ' divided by it. Either way the main amount is added and the total is rounded to 3
             ' decimals. Example (divide): 150000 / 15000 + 5 = 15.
@@ -253,7 +256,6 @@ Public Class Frm_Operations_Expenses_New
 
             '-------------------------------------------------- Inserting Transaction-------------
 
-            Try
                 ' BeginTransaction needs a freshly opened connection, so any connection left open
                 ' is closed first.
                 If con.State = ConnectionState.Open Then con.Close()
@@ -332,7 +334,7 @@ Public Class Frm_Operations_Expenses_New
 
                 ' Runs inside the same transaction as the expense insert, so if anything fails the
                 ' balance change and the expense row roll back together.
-                sql = " Update Other_Accounts set Account_Balance = Account_Balance +" & Expense_Amount & " where ID=@ID"
+                sql = " Update Other_Accounts set Account_Balance = Account_Balance +" & Expense_Amount.ToString(CultureInfo.InvariantCulture) & " where ID=@ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Transaction = transaction
                 cmd.Parameters.AddWithValue("@ID", T_S_ID.Text)
@@ -343,7 +345,7 @@ Public Class Frm_Operations_Expenses_New
                     ' When editing, the old amount is backed out of the stored balance_after and
                     ' the new amount is added, e.g. 200 - 50 + 70 = 220.
                     sql = " Update Other_Account_Statement set Credit=@Credit ,
-                balance_after= balance_after -" & Old_Expense_Amount & " + " & Expense_Amount & " 
+                balance_after= balance_after -" & Old_Expense_Amount.ToString(CultureInfo.InvariantCulture) & " + " & Expense_Amount.ToString(CultureInfo.InvariantCulture) & " 
                    where S_ID=@S_ID and Reference='EXPENSE' and R_ID =@R_ID "
                     cmd = New SqlCommand(sql, con)
                     cmd.Transaction = transaction
@@ -387,6 +389,8 @@ Public Class Frm_Operations_Expenses_New
                 ' message and keeps the entered values for a retry.
                 If con.State = ConnectionState.Open Then con.Close()
                 Transaction_Failed = "1"
+                B_Save.Visible = True
+                B_Save1.Visible = True
                 Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
             Finally
                 If con.State = ConnectionState.Open Then con.Close()
@@ -460,6 +464,7 @@ Public Class Frm_Operations_Expenses_New
                 B_Save1.Visible = True
                 T_E_ID.Clear()
                 T_Name.Clear()
+                T_S_ID.Clear()
             End If
         End If
     End Sub
