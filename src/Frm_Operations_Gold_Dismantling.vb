@@ -18,6 +18,7 @@ Public Class Frm_Operations_Gold_Dismantling
     Public dsItem As New DataTable
     Public dsD As New DataTable
     Dim New_Qty, Labor_Cost_Gram, Labor_Cost_Fixed, Overall_Cost, Labor_Cost_Total, Total_Weight, Total_Qty, Item_Type, Inventory_Type As String
+    Dim Searched_Barcode As String
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Search_Item()
@@ -63,6 +64,10 @@ Public Class Frm_Operations_Gold_Dismantling
         End If
     End Sub
     Private Sub B_Dismantle_Click(sender As Object, e As EventArgs) Handles B_Dismantle.Click
+        If Me.T_BARCODE.Text <> Searched_Barcode Then
+            LocalizedMsgBox("Search the barcode before dismantling")
+            Exit Sub
+        End If
         ' Only the first mapping row for the warehouse is used. Without one, nothing is
         ' dismantled.
         sql = " Select Gold18K, Gold14K, Gold21K, Gold22K, Gold24K, Gold995,Gems,Silver
@@ -105,6 +110,18 @@ Public Class Frm_Operations_Gold_Dismantling
             GD_Barcode = dsD.Rows(0)("Gold18K").ToString
         End If
         GD_Barcode = GD_Barcode.Trim
+        If T_Carat.Text <> "" And T_Carat.Text <> "0" Then
+            cmd = New SqlCommand("Select Carat from Stones_Inventory where barcode=@Barcode and Warehouse=@Warehouse", con)
+            cmd.Parameters.AddWithValue("@Barcode", dsD.Rows(0)("Gems").ToString)
+            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+            adp = New SqlDataAdapter(cmd)
+            Dim dsGems As New DataTable
+            adp.Fill(dsGems)
+            If dsGems.Rows.Count = 0 Then
+                LocalizedMsgBox("Gems barcode doesn't exist in this warehouse")
+                Exit Sub
+            End If
+        End If
         ' The gold merge is skipped only for empty text or the exact text "0".
         If T_WeightGold.Text <> "" And T_WeightGold.Text <> "0" Then
             sql = "Select G_Weight_Gold from Inventory where 
@@ -133,8 +150,11 @@ Public Class Frm_Operations_Gold_Dismantling
             cmd.Parameters.AddWithValue("@Barcode", GD_Barcode)
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' G_Weight_Gold logs the weight added and Weight_Gold logs the new balance. Qty and
             ' Stock_Qty are logged as '0'.
             sql = "Insert into inventory_Audit_log (Client,Warehouse,Employee,Remarks,Barcode, Description,
@@ -371,6 +391,7 @@ Public Class Frm_Operations_Gold_Dismantling
             ' Dismantling reads dsItem.Rows(0), so the button is enabled only after a search
             ' returns a row.
             B_Dismantle.Enabled = True
+            Searched_Barcode = Me.T_BARCODE.Text
             Me.T_WeightGold.Text = dsItem.Rows(0).Item("G_Weight_Gold").ToString
             Me.T_Stock_Type.Text = dsItem.Rows(0).Item("G_Stock_Type").ToString
             Me.T_Carat.Text = dsItem.Rows(0).Item("MD_Carat").ToString
@@ -382,11 +403,13 @@ Public Class Frm_Operations_Gold_Dismantling
             Overall_Cost = CType(dsItem.Rows(0).Item("T_Overall_Cost").ToString, String)
             If Inventory_Type = "Purchase Order" Then
                 ' The string fields are converted to numbers here. Example: 12 per gram × 5.2 g +
-                ' 30 fixed = 92.4. Any other inventory type leaves Labor_Cost_Total from an
-                ' earlier search, or Nothing on the first one.
-                Labor_Cost_Total = Labor_Cost_Gram * T_WeightGold.Text + Labor_Cost_Fixed
+                ' 30 fixed = 92.4. Any other inventory type leaves Labor_Cost_Total as
+                ' Nothing.
+                Labor_Cost_Total = If(Labor_Cost_Gram = "", "0", Labor_Cost_Gram) * T_WeightGold.Text + If(Labor_Cost_Fixed = "", "0", Labor_Cost_Fixed)
             ElseIf Inventory_Type = "Diamond PO" Or Inventory_Type = "Gold PO" Then
                 Labor_Cost_Total = Overall_Cost
+            Else
+                Labor_Cost_Total = Nothing
             End If
         End If
 
@@ -396,6 +419,7 @@ Public Class Frm_Operations_Gold_Dismantling
         Me.T_WeightGold.Clear()
         Me.T_Carat.Clear()
         Me.T_Stock_Type.Clear()
+        Me.B_Dismantle.Enabled = False
         Me.T_BARCODE.Focus()
     End Sub
 End Class
