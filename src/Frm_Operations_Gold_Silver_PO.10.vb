@@ -23,6 +23,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
         Dim Inventory_Barcode As String
         Dim Audit_Barcode As String
+        Dim Inventory_Created As Boolean = False
 
         Try
 
@@ -198,10 +199,10 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 ' Inventory_ID keeps this new ID. Until it is cleared, a later call on this form
                 ' takes the add-to-existing branch.
                 Inventory_ID = cmd.ExecuteScalar
+                Inventory_Created = True
 
-                ' The audit barcode is chosen by Existing_Barcode alone, not by
-                ' Existing_Barcode_Flag.
-                If Existing_Barcode = "1" Then
+                ' The audit barcode is chosen the same way as the inventory barcode above.
+                If Existing_Barcode = "1" Or Existing_Barcode_Flag = "1" Then
                     ' For a new item the stock totals equal the received amounts. That is why
                     ' Weight_Gold/G_Weight_Gold and Qty/Stock_Qty take the same parameters.
                     sql = "Insert into inventory_Audit_log (Cost_Price,Selling_Price,G_Weight_Gold,Client,External_URL,External_Ref_Number,Warehouse,Employee,Remarks,Barcode, Description, Qty, Entry_Date, Source,Weight_Gold,Stock_Qty) values (  @Cost_Price,@Selling_Price,@Weight_Gold, @Client,@External_URL,@External_Ref_Number,@Warehouse,@Employee,@Remarks,@Barcode,@Description,
@@ -312,8 +313,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         Catch ex As Exception
 
             ' A rollback needs the connection still open, so it must come before the Close below.
-            If Not (transaction Is Nothing) Then
+            If Not (transaction Is Nothing) AndAlso Not (transaction.Connection Is Nothing) Then
                 transaction.Rollback()
+            End If
+
+            If Inventory_Created Then
+                Inventory_ID = ""
             End If
 
             If con.State = ConnectionState.Open Then
@@ -365,9 +370,17 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                         sql = " delete Z_Barcode Where Counter=@Counter "
                         cmd = New SqlCommand(sql, con)
                         Add_Sql_Text_Parameter("@Counter", Frm_Main.Counter)
-                        con.Open()
-                        cmd.ExecuteNonQuery()
-                        con.Close()
+                        Try
+                            con.Open()
+                            cmd.ExecuteNonQuery()
+                        Catch ex As Exception
+                            Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
+                            Exit Sub
+                        Finally
+                            If con.State = ConnectionState.Open Then
+                                con.Close()
+                            End If
+                        End Try
 
                     End If
 
@@ -529,10 +542,15 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         Dim table As DataTable = New DataTable()
         ' Fill finds the connection already open and leaves it open, so the Close below is
         ' required.
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(table)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(table)
+        Finally
+            If con.State = ConnectionState.Open Then
+                con.Close()
+            End If
+        End Try
 
         DG_Summary.DataSource = table
 
