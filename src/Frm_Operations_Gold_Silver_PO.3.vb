@@ -34,12 +34,14 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 e.Cancel = True
             End If
         End If
-        ' This runs even when the close was cancelled above. Errors from closing the port are
+        ' This runs only when the close goes ahead. Errors from closing the port are
         ' ignored.
-        Try
-            comPort1.Close()
-        Catch
-        End Try
+        If Not e.Cancel Then
+            Try
+                comPort1.Close()
+            Catch
+            End Try
+        End If
     End Sub
     Private Sub Frm_Operations_PO_Gold_Monture_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
@@ -274,9 +276,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp = New SqlDataAdapter(cmd)
         Dim dt_Inv As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_Inv)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_Inv)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt_Inv
 
         Prefix = ""
@@ -314,7 +319,9 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 ' A NULL or non-byte Image_DB fails the cast and lands in the Catch, which leaves
                 ' the picture empty.
                 Dim ms As New MemoryStream(CType(DG_Temp.Item(22, 0).Value, Byte()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                Using img As Image = Image.FromStream(ms)
+                    PB_Gallery1.BackgroundImage = New Bitmap(img)
+                End Using
                 ms.Dispose()
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
