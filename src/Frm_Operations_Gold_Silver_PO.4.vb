@@ -54,7 +54,9 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             Try
 
                 Dim ms1 As New System.IO.MemoryStream(DirectCast(DG_Temp.Item(22, 0).Value, Byte()))
-                PB_Gallery1.BackgroundImage = System.Drawing.Bitmap.FromStream(ms1)
+                Using fromDb As System.Drawing.Image = System.Drawing.Bitmap.FromStream(ms1)
+                    PB_Gallery1.BackgroundImage = New System.Drawing.Bitmap(fromDb)
+                End Using
                 ms1.Dispose()
             Catch
                 ' Missing or unreadable image bytes leave the picture box empty.
@@ -426,13 +428,15 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         ' the previous picture and path unchanged.
         Try
             ' The dialog returns the complete path of the selected file
+            Using loaded As System.Drawing.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                PB_Gallery1.BackgroundImage = New Bitmap(loaded)
+                ' Store the original image and reset crop state
+                originalImage = New Bitmap(loaded)
+            End Using
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
-            ' Store the original image and reset crop state
-            originalImage = New Bitmap(Image.FromFile(Directory))
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery1.Refresh()
@@ -608,6 +612,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
             End If
         Catch
+            con.Close()
         End Try
     End Sub
 End Class
