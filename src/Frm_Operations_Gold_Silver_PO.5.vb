@@ -31,8 +31,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         ' The rounded weight is written back to the textbox, so Weight_Gold, Line6 and the VELTENIX
         ' print all use it. An empty or non-numeric weight throws here.
         T_Weight.Text = Math.Round(CDbl(T_Weight.Text), 2)
-        ' The counter's queue is cleared unless printing is External. Any failure here is
-        ' swallowed and new rows are still added.
+        ' The counter's queue is cleared unless printing is External. Any failure here stops
+        ' the print before new rows are added.
         Try
 
             If Not Frm_Main.Barcode_Print_From = "External" Then
@@ -45,6 +45,10 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             End If
 
         Catch
+            Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
+            Exit Sub
+        Finally
+            con.Close()
         End Try
 
         If T_Labor_Cost_Price_Fixed.Text = "" Then T_Labor_Cost_Price_Fixed.Text = "0"
@@ -104,9 +108,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             Add_Param("@Color", CB_COLOR.Text)
             Add_Param("@Size", CB_SIZE.Text)
             Add_Param("@Remarks", T_Remarks.Text)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         ElseIf Other_Stock = "1" Then
             Dim NumerOfCOpies As String
             ' One row per unit of T_Qty only when Print_All_Barcode is "1". A non-numeric quantity
