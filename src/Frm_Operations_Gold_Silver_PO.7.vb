@@ -65,22 +65,24 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             sql = " Update Purchase_ORder_Details set
                             Image_DB=@Image_DB
                             Where ID=@ID  "
-            Dim MS As New IO.MemoryStream()
-            Dim bmp As New Bitmap(PB_Gallery1.BackgroundImage)
-            Dim Image_Process As Image
-            If Frm_Main.Compress_Images <> "1" Then
-                Image_Process = Cls_Other_Functions.ResizeAndPadImage(bmp, 1.0)
-            Else
-                Image_Process = Cls_Other_Functions.ResizeAndPadImageWithCompression(bmp, 1.0, 200)
-            End If
+            Using MS As New IO.MemoryStream(), bmp As New Bitmap(PB_Gallery1.BackgroundImage)
+                Dim Image_Process As Image
+                If Frm_Main.Compress_Images <> "1" Then
+                    Image_Process = Cls_Other_Functions.ResizeAndPadImage(bmp, 1.0)
+                Else
+                    Image_Process = Cls_Other_Functions.ResizeAndPadImageWithCompression(bmp, 1.0, 200)
+                End If
 
-            Image_Process.Save(MS, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Using Image_Process
+                    Image_Process.Save(MS, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
 
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = POD_ID
-            cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = MS.ToArray()
-            cmd.Transaction = transaction
-            cmd.ExecuteNonQuery()
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = POD_ID
+                cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = MS.ToArray()
+                cmd.Transaction = transaction
+                cmd.ExecuteNonQuery()
+            End Using
             GC.Collect()
             GC.WaitForPendingFinalizers()
         End If
@@ -253,7 +255,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                         cmd.Parameters.AddWithValue("@Description", Description)
                         cmd.Parameters.AddWithValue("@Qty", Qty)
                         cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
-                        cmd.Parameters.AddWithValue("@Weight_Gold", T_Weight.Text)
+                        cmd.Parameters.AddWithValue("@Weight_Gold", Weight_Gold)
                         cmd.Parameters.AddWithValue("@Stock_Qty", Qty)
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
@@ -476,9 +478,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         adp = New SqlDataAdapter(cmd)
         Dim mdt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(mdt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(mdt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = mdt
         If DG_Temp.Item(0, 0).Value > 0 Then
             Cls_Other_Functions.LocalizedMsgBox("Barcode already exists. Update the item from inventory maintenance", MsgBoxStyle.Information, "")
@@ -533,7 +538,11 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
             ' Example: cost 3 and increase 2 give a selling price of 5. A later edit to the cost
             ' field recalculates by the rule above and replaces this value.
-            T_Labor_Selling_Price_USD.Text = CDbl(T_Labor_Cost_Price_Usd.Text) + CDbl(T_Profit_Increase.Text)
+            Dim Cost_Value As Double
+            Dim Increase_Value As Double
+            If Double.TryParse(T_Labor_Cost_Price_Usd.Text, Cost_Value) AndAlso Double.TryParse(T_Profit_Increase.Text, Increase_Value) Then
+                T_Labor_Selling_Price_USD.Text = Cost_Value + Increase_Value
+            End If
 
         End If
 
@@ -568,13 +577,15 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ' This maps the selection from control pixels to image pixels. Example: a 2000x1000
             ' image in a 500x250 box gives a scale of 4, so a selection at 100,50 sized 200x100
             ' becomes 400,200 sized 800x400.
-            Dim scaleX As Double = original.Width / PB_Gallery1.Width
-            Dim scaleY As Double = original.Height / PB_Gallery1.Height
+            Dim scaleX As Double = Math.Max(original.Width / PB_Gallery1.ClientSize.Width, original.Height / PB_Gallery1.ClientSize.Height)
+            Dim scaleY As Double = scaleX
+            Dim offsetX As Double = (PB_Gallery1.ClientSize.Width - original.Width / scaleX) / 2
+            Dim offsetY As Double = (PB_Gallery1.ClientSize.Height - original.Height / scaleY) / 2
 
             ' Adjust crop rectangle to original image dimensions
             Dim cropRectOriginal As New Rectangle(
-            CInt(cropRect.X * scaleX),
-            CInt(cropRect.Y * scaleY),
+            CInt((cropRect.X - offsetX) * scaleX),
+            CInt((cropRect.Y - offsetY) * scaleY),
             CInt(cropRect.Width * scaleX),
             CInt(cropRect.Height * scaleY)
         )
@@ -634,6 +645,9 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ' OpenSerialPort opens the port first, and the settings below are applied to the
             ' already open port. A bad port name or a non-numeric rate lands in the Catch, which
             ' reports the scale as not connected and leaves the timer stopped.
+            If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then
+                comPort1.Close()
+            End If
             comPort1 = My.Computer.Ports.OpenSerialPort(Frm_Main.Com_Port)
             blOpen_C1 = comPort1.IsOpen
             blRtsEnabled_C1 = comPort1.RtsEnable
@@ -660,7 +674,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
             'SET PORT Stop Bits***************************************************************************
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = IO.Ports.StopBits.None
+                comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then
@@ -685,6 +699,9 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             Timer_Scale.Start()
 
         Catch
+            If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then
+                comPort1.Close()
+            End If
             Frm_Main.L_Connection.Text = "Balance Not-Connected"
 
             Frm_Main.L_Connection.Visible = True
