@@ -53,11 +53,15 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
         End If
     End Sub
     ''' <summary>
-    ''' This handler handles Platinum but not other karats. Fixed labour is added only when it is
+    ''' This handler handles Platinum and other karats. Fixed labour is added only when it is
     ''' present. A failure here leaves the previous estimate showing.
     ''' </summary>
     Private Sub T_Margin_Profit_Percentage_TextChanged(sender As Object, e As EventArgs) Handles T_Margin_Profit_Percentage.TextChanged
         Try
+            ' Writing "0" here raises the loss box's TextChanged event, which runs Cal_Selling.
+            If T_Loss_Percentage.Text = "" Then
+                T_Loss_Percentage.Text = "0"
+            End If
             If CB_Stock_Type.Text = "18K" Then
                 ' CDbl throws on an empty per-gram labour box, so the Catch skips the whole
                 ' calculation.
@@ -78,6 +82,10 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ElseIf CB_Stock_Type.Text = "24K" Then
                 Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_24K)
                 Selling_Price_Gram = Frm_Main.Gold_Selling_24K
+            ElseIf CB_Stock_Type.Text.Contains("K") Then
+                Dim KK As String = CB_Stock_Type.Text.Replace("K", "")
+                Price = T_Labor_Selling_Price_USD.Text + (Frm_Main.Gold_Selling_18K * CInt(KK) / 18)
+                Selling_Price_Gram = Frm_Main.Gold_Selling_18K
             ElseIf CB_Stock_Type.Text = "Silver" Then
                 Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Silver_925_Selling)
                 Selling_Price_Gram = Frm_Main.Silver_925_Selling
@@ -88,10 +96,6 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
             If Price = "" Then
                 Price = "0"
-            End If
-            ' Writing "0" here raises the loss box's TextChanged event, which runs Cal_Selling.
-            If T_Loss_Percentage.Text = "" Then
-                T_Loss_Percentage.Text = "0"
             End If
             Price = Price * (T_Weight.Text + (T_Weight.Text * 0.01 * T_Loss_Percentage.Text))
 
@@ -115,6 +119,11 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
     Public Sub Cal_Selling()
         Try
             Dim Lbr_Price As String
+            ' Writing "0" raises the loss box's TextChanged event, which calls Cal_Selling again.
+            ' The nested call sees "0" and does not recurse further.
+            If T_Loss_Percentage.Text = "" Then
+                T_Loss_Percentage.Text = "0"
+            End If
             If CB_Stock_Type.Text = "18K" Then
                 Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_18K)
                 Selling_Price_Gram = Frm_Main.Gold_Selling_18K
@@ -142,17 +151,15 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ElseIf CB_Stock_Type.Text = "Silver" Then
                 Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Silver_925_Selling)
                 Selling_Price_Gram = Frm_Main.Silver_925_Selling
+            ElseIf CB_Stock_Type.Text = "Platinum" Then
+                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Platinum_Selling)
+                Selling_Price_Gram = Frm_Main.Platinum_Selling
             End If
 
             ' Price is a field, so if no stock type matches it keeps the last computed value. Only
             ' an unset value compares equal to "" and becomes "0".
             If Price = "" Then
                 Price = "0"
-            End If
-            ' Writing "0" raises the loss box's TextChanged event, which calls Cal_Selling again.
-            ' The nested call sees "0" and does not recurse further.
-            If T_Loss_Percentage.Text = "" Then
-                T_Loss_Percentage.Text = "0"
             End If
             Lbr_Price = T_Labor_Selling_Price_Fixed.Text
             If Lbr_Price = "" Then
