@@ -154,7 +154,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             Else
 
                 File_Name = "Empty.jpg"
-                PO_Directory = "C\Backoffice\Gallery\"
+                PO_Directory = "C:\Backoffice\Gallery\"
 
             End If
 
