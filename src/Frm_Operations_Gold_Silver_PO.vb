@@ -96,19 +96,19 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
    ''' profile setting changed. SendMessage waits until each window has handled the message, so one
    ''' window that is not responding can hold up the caller.
    ''' </summary>
-   Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Long,
-                                                                           ByVal wMsg As Long, ByVal wParam As Long,
-                                                                           ByVal lparam As String) As Long
+   Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr,
+                                                                           ByVal wMsg As Integer, ByVal wParam As IntPtr,
+                                                                           ByVal lparam As String) As IntPtr
 
    ''' <summary>
-   ''' &amp;HFFFF&amp; is 65535 typed as Long. Win32 reads this handle value as "all top-level
+   ''' &amp;HFFFF is 65535 typed as Integer. Win32 reads this handle value as "all top-level
    ''' windows" rather than as one window.
    ''' </summary>
-   Const HWND_BROADCAST As Long = &HFFFF&
+   Const HWND_BROADCAST As Integer = &HFFFF
    ''' <summary>
    ''' &amp;H1A is the Win32 message number that announces a change to WIN.INI settings.
    ''' </summary>
-   Const WM_WININICHANGE As Long = &H1A
+   Const WM_WININICHANGE As Integer = &H1A
    Dim Total_Labor As String
    Dim Total_Gold As String
    Dim Line1 As String
