@@ -83,6 +83,7 @@ Public Class Frm_Operations_Instalment_Orders
             ' Column 0 is the designer's button column, so the bound I.ID column sits at index 1.
             I_ID = DG_Products.Item(1, DG_Products.SelectedRows.Item(0).Index).Value.ToString
             P_Paid_Amount.Visible = True
+            B_Delete.Visible = True
             B_Save.Text = "Update"
             TC_Production.Controls.Remove(TP_Summary)
             TC_Production.SelectTab(TP_Details)
@@ -190,14 +191,18 @@ Public Class Frm_Operations_Instalment_Orders
                 cmd.Parameters.AddWithValue("@Status", CB_Status.Text)
                 cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper)
                 cmd.Parameters.AddWithValue("@Counter", CStr(Frm_Main.Counter))
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
-                ' The new row is found by its entry date. If two orders share the same timestamp,
-                ' the first row returned supplies I_ID.
-                sql = "Select id from Instalments where entry_date=@Entry_Date"
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
+                ' The new row is found by its entry date and counter. If two orders from one counter
+                ' share the same timestamp, the first row returned supplies I_ID.
+                sql = "Select id from Instalments where entry_date=@Entry_Date and Counter=@Counter"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+                cmd.Parameters.AddWithValue("@Counter", CStr(Frm_Main.Counter))
                 adp = New SqlDataAdapter(cmd)
                 Dim dt2 As New DataTable
                 con.Open()
@@ -516,11 +521,11 @@ Public Class Frm_Operations_Instalment_Orders
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-            ' Unlike saving, the balance here is set to the value computed from the earlier read.
-            sql = " Update clients set Last_Transaction_Date=@Date,Account_Balance = @Balance_After  where ID=@C_ID"
+            ' Like saving, the balance here is lowered in SQL from its current value.
+            sql = " Update clients set Last_Transaction_Date=@Date,Account_Balance = Account_Balance - @Amount  where ID=@C_ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Date", CStr(Now()))
-            cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
+            cmd.Parameters.AddWithValue("@Amount", CDbl(T_Amount.Text))
             cmd.Parameters.AddWithValue("@C_ID", If(C_ID, ""))
             con.Open()
             cmd.ExecuteNonQuery()
