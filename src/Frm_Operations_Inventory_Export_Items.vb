@@ -277,7 +277,11 @@ Public Class Frm_Operations_Inventory_Export_Items
                 End If
             End If
             objWriter.Close()
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+            Exit Sub
+        Finally
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
 
         If (RB_Inventory_Type_Diamond.Checked And DG_Other.Rows.Count > 0) Then
@@ -353,7 +357,7 @@ Public Class Frm_Operations_Inventory_Export_Items
             End Try
         End If
 
-        ' Errors in the writing blocks above are caught without a message, so this message appears
+        ' Errors in the service and stone blocks above are caught without a message, so this message appears
         ' whatever happened there.
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         ' Opens the export folder in the shell.
@@ -671,9 +675,12 @@ Public Class Frm_Operations_Inventory_Export_Items
             Dim dt1 As New DataTable
 
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt1)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt1)
+            Finally
+                con.Close()
+            End Try
             DG_Main.DataSource = dt1
 
 
@@ -875,7 +882,7 @@ Public Class Frm_Operations_Inventory_Export_Items
                     G_Weight_Gold as [Gold_Weight], G_Tagged_Weight_Gold as [Tagged_Weight], G_Loss as [Loss], 
                 G_Labor_Cost_Price as [Labor_Cost_Gram],G_Labor_Cost_Fixed  as [Labor_Cost_Fixed], 
             G_Labor_Selling_Price  as [Labor_Selling_Gram], G_Labor_Selling_Fixed as [Labor_Selling_Fixed],            
-                Remarks, G_Color as Color, G_Size as Size
+                Remarks, G_Color as Color, G_Size as Size, T_Total_Cost as [Final_Cost_Price], T_Total_Selling as [Final_Selling_Price], ID
             From Inventory  Where delete_flag='0'  and  Inventory_Type='Purchase Order'
                             "
             Sql_Parameters.Clear()
@@ -991,8 +998,8 @@ Public Class Frm_Operations_Inventory_Export_Items
     ''' <summary>
     ''' Subtracts the exported row's Qty from the stored QTY of the same Inventory ID, then records
     ''' the change in inventory_Audit_log. DG_Main must have the columns ID, Qty, Final_Cost_Price,
-    ''' Final_Selling_Price, Remarks, Barcode, Description and Gold_Weight, which the diamond query
-    ''' provides.
+    ''' Final_Selling_Price, Remarks, Barcode, Description and Gold_Weight, which the diamond and gold
+    ''' queries provide.
     ''' </summary>
     Sub Deduct_Stock_Qty(Count As Integer)
         sql = " select   QTY
