@@ -135,6 +135,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
         CB_Warehouse.DataSource = Frm_Main.ds_User_Warehouses
         CB_Warehouse.DisplayMember = Frm_Main.ds_User_Warehouses.Columns.Item("Warehouse").ToString
         CB_Warehouse.Text = Frm_Main.Default_Warehouse.ToString
+        CB_S_Warehouse.BindingContext = New BindingContext()
         CB_S_Warehouse.DataSource = Frm_Main.ds_User_Warehouses
         CB_S_Warehouse.DisplayMember = Frm_Main.ds_User_Warehouses.Columns.Item("Warehouse").ToString
         ' The default is set again after binding, because assigning DataSource selects the first
@@ -312,6 +313,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             Catch ex As Exception
             End Try
         Catch ex As Exception
+            con.Close()
         End Try
 
         Try
@@ -386,6 +388,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             ' Any failure, including no matching row, leaves S_CT_ID empty rather than keeping the
             ' previous category's ID.
             S_CT_ID = ""
+            con.Close()
         End Try
     End Sub
 End Class
