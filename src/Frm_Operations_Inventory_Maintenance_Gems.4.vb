@@ -37,7 +37,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             ' The positional column indexes used after the fill depend on this select order, so
             ' new columns belong after the existing ones.
             sql = " SELECT 
-    '', 
+    " & If(Frm_Main.Images_Location = "DB", "''", "Image_File_Name") & ", 
     Image_File_Directory, 
     G.ID, 
     G.Barcode, 
@@ -127,7 +127,7 @@ WHERE
         If CB_S_Collection.Text <> "" Then sql = sql & " and Collection=@Collection "
         If CB_S_Origin.Text <> "" Then sql = sql & " and Origin=@Origin "
         If CB_S_Stone_Treatment.Text <> "" Then sql = sql & " and Stone_Treatment=@Stone_Treatment "
-        If CB_S_Clarity.Text <> "" Then sql = sql & " and Clarity=@Clarity "
+        If CB_S_Clarity.Text <> "" Then sql = sql & If(Frm_Main.Gems_Maintenance_Automatic_Rapnet = "0", " and Clarity=@Clarity ", " and G.Clarity=@Clarity ")
         If CB_ALL_DATES.Checked = False Then
             ' Both bounds are inclusive and cover the whole of each day, down to the last second.
             sql = sql & "  and entry_date between @Date_From and @Date_To "
@@ -399,7 +399,7 @@ WHERE
             Try
                 ' A NULL Image_DB cannot be cast to Byte(). The catch then clears the picture.
                 Dim memstreamtemp = New System.IO.MemoryStream(CType(dsimagetemp.Rows(0).Item("Image_DB"), Byte()))
-                PB_Gallery1.BackgroundImage = System.Drawing.Bitmap.FromStream(memstreamtemp)
+                PB_Gallery1.BackgroundImage = New Bitmap(System.Drawing.Bitmap.FromStream(memstreamtemp))
                 ' Reset the crop rectangle and crop mode
                 originalImage = New Bitmap(System.Drawing.Bitmap.FromStream(memstreamtemp))
                 ' originalImage is a copied Bitmap, so it does not depend on the stream disposed
