@@ -114,13 +114,15 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
         End If
         ' Image.FromFile throws if the file is missing, and it keeps the file locked while the
         ' image is in use.
+        Dim Old_Shape_Image As Image = PB_Shape.BackgroundImage
         PB_Shape.BackgroundImage = Image.FromFile(Shape_Directory)
+        If Old_Shape_Image IsNot Nothing Then Old_Shape_Image.Dispose()
         PB_Shape.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
     End Sub
 
     ''' <summary>
-    ''' Returns the item to its supplier. The four statements below each open and close the
-    ''' connection on their own and are not in one transaction, so each one commits independently.
+    ''' Returns the item to its supplier. The four statements below run on one connection in one
+    ''' transaction, so they commit together or not at all.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles B_Return_Supplier.Click
         Dim Answer = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to return the item to the supplier:" & T_Supplier_Name.Text & "?",
@@ -129,6 +131,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
         ' DefaultButton2 makes No the default, so pressing Enter does not return the item.
         If Answer = MsgBoxResult.Yes Then
+            transaction = Nothing
+            Try
             ' The row is kept and only flagged as returned and deleted. The delete date comes from
             ' Entry_Date, not the current time.
             sql = "update Stones_Inventory set Return_Flag='1',Delete_Flag='1',Delete_Date=@Delete_Date,Delete_By=@Delete_By   where ID =@ID "
@@ -137,8 +141,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             cmd.Parameters.Add("@Delete_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = If(Inventory_ID, "")
             con.Open()
+            transaction = con.BeginTransaction
+            cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
-            con.Close()
 
 
             ' The supplier balance drops by the item's total cost, e.g. 5000 − 1200 = 3800. The
@@ -149,9 +154,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Account_Balance", SqlDbType.NVarChar).Value = Supplier_Balance_Final
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = If(S_ID, "")
-            con.Open()
+            cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' Statement row for the return: the dollar debit is the total cost, and the gold
             ' columns are written with the same value before and after, because gold is unchanged.
@@ -164,14 +168,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             cmd.Parameters.Add("@Supplier_Gold", SqlDbType.NVarChar).Value = If(Supplier_Gold, "")
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = If(S_ID, "")
             cmd.Parameters.Add("@R_ID", SqlDbType.NVarChar).Value = T_Ref_Number.Text
-            con.Open()
+            cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
-            con.Close()
 
             sql = " Insert into Gems_Audit_Log (Warehouse,Description,Barcode,Entry_Date,Modified_By,Action,CT,Stones,CT_Balance,Stones_Balance) 
             Values (@Warehouse,@Description,@Barcode,@Entry_Date,@Modified_By,@Action,@CT,@Stones,@CT_Balance,@Stones_Balance) 
             "
-            con.Open()
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CStr(Now)
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
@@ -185,8 +187,16 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             cmd.Parameters.Add("@CT_Balance", SqlDbType.VarChar).Value = "0"
             cmd.Parameters.Add("@Stones_Balance", SqlDbType.VarChar).Value = "0"
             cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = CB_Warehouse.Text
+            cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
-            con.Close()
+            transaction.Commit()
+            Catch ex As Exception
+                If Not transaction Is Nothing Then transaction.Rollback()
+                Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
+                Exit Sub
+            Finally
+                If con.State = ConnectionState.Open Then con.Close()
+            End Try
 
 
             ' Refresh the search results first, then empty the entry fields.
@@ -295,12 +305,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
                      "Confirm Update !")
 
         If Answer = MsgBoxResult.Yes Then
-            ' New totals are the current stock plus the entered change, e.g. 2.5 ct + 0.75 ct =
-            ' 3.25 ct.
-            Dim New_Balance_CT As String = CDbl(T_Carat.Text) + CDbl(T_Modified_Carat_Weight.Text)
-            Dim New_Balance_Stones As String = CDbl(T_Stones_Count.Text) + CDbl(T_Modified_Stones_Qty.Text)
-
             Try
+                transaction = Nothing
+                ' New totals are the current stock plus the entered change, e.g. 2.5 ct + 0.75 ct =
+                ' 3.25 ct.
+                Dim New_Balance_CT As String = CDbl(T_Carat.Text) + CDbl(T_Modified_Carat_Weight.Text)
+                Dim New_Balance_Stones As String = CDbl(T_Stones_Count.Text) + CDbl(T_Modified_Stones_Qty.Text)
 
                 ' A transaction is begun only when this code opens the connection.
                 If con.State = ConnectionState.Closed Then
@@ -345,7 +355,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
                 cmd.ExecuteNonQuery()
 
                 ' The stock update and its log row commit together or not at all.
-                transaction.Commit()
+                If Not transaction Is Nothing Then transaction.Commit()
             Catch ex As Exception
                 If Not transaction Is Nothing Then transaction.Rollback()
                 If con.State = ConnectionState.Open Then con.Close()
