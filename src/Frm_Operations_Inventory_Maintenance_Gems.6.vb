@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
     Inherits System.Windows.Forms.Form
 
+    Private Audit_Row As Integer = -1
+
     Private Sub Button4_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
 
 
@@ -35,7 +37,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
         End Try
 
         Dim i As Integer = 0
-        Do
+        Do While i < DG.Rows.Count - 1
             ' The search fields are cleared for every row so values from the previous stone don't
             ' carry over.
             S_CT_ID = ""
@@ -177,13 +179,14 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
             ' This reads everything from the form fields, so every field for row i must be filled
             ' before this call.
+            Audit_Row = i
             INSERT_INTO_Z_BARCODE()
 
 
-            ' Do...Loop Until runs the body before testing, so row 0 is always loaded; the loop
-            ' then stops before the last grid row. With 5 rows, rows 0 to 3 are written.
+            ' The test runs before the body, so nothing is loaded when there is no data row; the loop
+            ' stops before the last grid row. With 5 rows, rows 0 to 3 are written.
             i = i + 1
-        Loop Until i = DG.Rows.Count - 1
+        Loop
 
 
         ' Printing starts only after every row's label record has been written.
@@ -200,9 +203,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             PrintJobStatusMonitor.Hide()
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
-                ' If the external program fails to start, this is ignored and nothing is reported.
+                ' If the external program fails to start, the error is shown to the user.
                 Process.Start(Frm_Main.Print_External_Location)
-            Catch
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
             ' VELTENIX prints one label from the values left in the fields and in Price by the last row
@@ -213,6 +217,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
     End Sub
     Sub INSERT_INTO_Z_BARCODE()
+        Dim Audit_Index As Integer = Audit_Row
+        Audit_Row = -1
 
         ' CDbl throws when the selling price field is empty or not numeric, and that ends the
         ' whole print loop.
@@ -312,9 +318,10 @@ VALUES (@TD_Percentage,
             "
         con.Open()
         cmd = New SqlClient.SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@TD_Percentage", DG.Item("TD_Percentage", DG.SelectedRows(0).Index).Value.ToString())
-        cmd.Parameters.AddWithValue("@Table_Percentage", DG.Item("Table_Percentage", DG.SelectedRows(0).Index).Value.ToString())
-        cmd.Parameters.AddWithValue("@Laser", DG.Item("Laser", DG.SelectedRows(0).Index).Value.ToString())
+        If Audit_Index < 0 Then Audit_Index = DG.SelectedRows(0).Index
+        cmd.Parameters.AddWithValue("@TD_Percentage", DG.Item("TD_Percentage", Audit_Index).Value.ToString())
+        cmd.Parameters.AddWithValue("@Table_Percentage", DG.Item("Table_Percentage", Audit_Index).Value.ToString())
+        cmd.Parameters.AddWithValue("@Laser", DG.Item("Laser", Audit_Index).Value.ToString())
         cmd.Parameters.AddWithValue("@Remarks", T_REMARKS.Text)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         ' The Description column takes the supplier name, not the stone description.
