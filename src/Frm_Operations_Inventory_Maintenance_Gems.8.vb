@@ -85,7 +85,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
         ' Every branch must name a file that exists, because Image.FromFile throws when the file
         ' is missing.
-        PB_Shape.BackgroundImage = Image.FromFile(Shape_Directory)
+        Dim oldShape As Image = PB_Shape.BackgroundImage
+        Using shapeImage As Image = Image.FromFile(Shape_Directory)
+            PB_Shape.BackgroundImage = New Bitmap(shapeImage)
+        End Using
+        If oldShape IsNot Nothing Then oldShape.Dispose()
         PB_Shape.BackgroundImageLayout = ImageLayout.Zoom
 
     End Sub
@@ -130,9 +134,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
                 adp = New SqlDataAdapter(cmd)
                 Dim dt As New DataTable
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(dt)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(dt)
+                Finally
+                    con.Close()
+                End Try
                 ' If no price band matches, the selling price keeps whatever it already held.
                 If dt.Rows.Count > 0 Then
                     T_Selling_Price_Carat.Text = dt.Rows(0).Item("caratprice").ToString
@@ -152,9 +159,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             adp = New SqlDataAdapter(cmd)
             Dim dt3 As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt3)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt3)
+            Finally
+                con.Close()
+            End Try
             DG_Temp.DataSource = dt3
             ' The first matching non-deleted category supplies the ID. If the query fails or
             ' returns no row, execution reaches the catch and CT_ID becomes empty.
@@ -272,7 +282,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
     ''' <summary>
     ''' Crops the selected area out of the full-size picture. The rectangle is drawn in box
-    ''' coordinates, so each edge is multiplied by the ratio of bitmap size to box size. For
+    ''' coordinates, so each edge is multiplied by the ratio of bitmap size to box size; under Zoom
+    ''' layout the letterbox offset is removed first and the larger ratio serves both axes. For
     ''' example, a 1200x900 bitmap in a 400x300 box gives a scale of 3, and a selection at (50,40)
     ''' sized 100x60 becomes (150,120) sized 300x180 in bitmap pixels.
     ''' </summary>
@@ -282,7 +293,15 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             Dim originalBitmap As Bitmap = CType(PB_Gallery1.BackgroundImage, Bitmap)
             Dim scaleX As Double = originalBitmap.Width / PB_Gallery1.Width
             Dim scaleY As Double = originalBitmap.Height / PB_Gallery1.Height
-            Dim adjustedCropRect As New Rectangle(CInt(cropRect.X * scaleX), CInt(cropRect.Y * scaleY),
+            Dim offsetX As Double = 0
+            Dim offsetY As Double = 0
+            If PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom Then
+                scaleX = Math.Max(originalBitmap.Width / PB_Gallery1.ClientSize.Width, originalBitmap.Height / PB_Gallery1.ClientSize.Height)
+                scaleY = scaleX
+                offsetX = (PB_Gallery1.ClientSize.Width - originalBitmap.Width / scaleX) / 2
+                offsetY = (PB_Gallery1.ClientSize.Height - originalBitmap.Height / scaleY) / 2
+            End If
+            Dim adjustedCropRect As New Rectangle(CInt((cropRect.X - offsetX) * scaleX), CInt((cropRect.Y - offsetY) * scaleY),
                                               CInt(cropRect.Width * scaleX), CInt(cropRect.Height * scaleY))
 
             ' The crop goes into a new bitmap, so originalImage is left as it was and Cancel can
