@@ -5,8 +5,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
 
     ''' <summary>
     ''' Fills every pick list from its Setup_ table. con must already hold a connection before this
-    ''' is called, and each block opens and closes it. An error from Open or Fill sits outside the
-    ''' Try blocks, so it reaches the caller and the later lists stay unfilled.
+    ''' is called, and each block opens and closes it. An error from Open or Fill is not caught
+    ''' here, so it reaches the caller and the later lists stay unfilled.
     ''' </summary>
     Public Sub load_drop_down_lists()
         CB_Category.Items.Clear()
@@ -19,10 +19,13 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        ' Fill leaves an already open connection open, so the Close below is what releases it.
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            ' Fill leaves an already open connection open, so the Close below is what releases it.
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' Rows are read back through DG_Temp. Every block rebinds it, so it ends up showing the
         ' last list loaded.
         DG_Temp.DataSource = dt
@@ -51,9 +54,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt2 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt2
         Try
 
@@ -72,9 +78,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt4 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt4)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt4)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt4
         Try
             Dim i As Integer = 0
@@ -91,9 +100,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt3 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt3)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt3)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt3
         Try
             Dim i As Integer = 0
@@ -110,9 +122,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt5 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt5)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt5)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt5
         Try
             Dim i As Integer = 0
@@ -129,9 +144,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt6 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt6)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt6)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt6
         Try
             Dim i As Integer = 0
@@ -148,9 +166,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt7 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt7)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt7)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt7
         Try
             Dim i As Integer = 0
@@ -167,9 +188,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         adp = New SqlDataAdapter(cmd)
         Dim dt8 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt8)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt8)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt8
         Try
             Dim i As Integer = 0
