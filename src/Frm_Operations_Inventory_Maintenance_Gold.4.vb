@@ -442,9 +442,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
 
-        ' A cancelled dialog leaves FileName empty, so FromFile throws and the current image and
-        ' path fields stay as they were.
-        OpenFileDialog1.ShowDialog()
+        ' A cancelled dialog leaves the current image and path fields as they were.
+        If OpenFileDialog1.ShowDialog() <> Winforms.DialogResult.OK Then
+            Exit Sub
+        End If
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
 
@@ -454,7 +455,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
             ' A separate bitmap copy is kept for cropping. Loading a new image resets any crop.
-            originalImage = New Bitmap(Image.FromFile(Directory))
+            Using tempImage As Image = Image.FromFile(Directory)
+                originalImage = New Bitmap(tempImage)
+            End Using
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery1.Refresh()
