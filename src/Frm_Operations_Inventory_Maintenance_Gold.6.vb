@@ -4,6 +4,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
     Inherits System.Windows.Forms.Form
 
     Sub Print_Barcode()
+        Try
 
         ' CDbl throws on an empty string, so blanks become "0" before the comparisons below.
         If T_Labor_Selling_Price_Fixed.Text = "" Then
@@ -52,6 +53,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
 
             Line4 = ""
 
+        End If
+
+        If T_Labor_Cost_Price_Usd.Text = "" Then
+            T_Labor_Cost_Price_Usd.Text = "0"
         End If
 
         Dim Line5 As String
@@ -229,7 +234,7 @@ Loss,Line4,Line5,Line1,Stock_Type,Color,Remarks) values (@Encoded_Barcode,@Origi
 
                 I = I + 1
 
-            Loop Until I = CInt(T_Qty_Print.Text)
+            Loop Until I >= CInt(T_Qty_Print.Text)
 
 
             ' One audit row covers the whole batch, and its Source records the count, e.g. "Print
@@ -255,7 +260,9 @@ Loss,Line4,Line5,Line1,Stock_Type,Color,Remarks) values (@Encoded_Barcode,@Origi
 
         End If
 
-
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub CB_Set_Pieces_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CB_Set_Pieces.KeyPress
@@ -274,6 +281,11 @@ Loss,Line4,Line5,Line1,Stock_Type,Color,Remarks) values (@Encoded_Barcode,@Origi
         Dim A As Object = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to return the item to the supplier:" & T_Supplier_Name.Text & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Delete !")
 
         If A = vbYes Then
+            Try
+
+            If T_Labor_Cost_Price_Usd.Text = "" Then
+                T_Labor_Cost_Price_Usd.Text = "0"
+            End If
 
             ' Both flags are set. The search filters on delete_flag='0', so a returned item stops
             ' appearing there.
@@ -333,6 +345,9 @@ Loss,Line4,Line5,Line1,Stock_Type,Color,Remarks) values (@Encoded_Barcode,@Origi
             B_Search_Click(Nothing, Nothing)
             Clear_Fields()
 
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 
