@@ -136,6 +136,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                     cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
+                    ms.Dispose()
+                    Final_Image.Dispose()
+                    bmp.Dispose()
 
                 Else
                     sql = " Update Inventory set
@@ -156,6 +159,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                     cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
+                    ms.Dispose()
+                    Final_Image.Dispose()
+                    bmp.Dispose()
 
                 End If
 
@@ -513,12 +519,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         cmd.ExecuteNonQuery()
 
                         ' Adding the Value to the Second Supplier 
-                        If CB_Item_Type.Text <> "Bulk" Then
-                            Balance_After_Gold_E = CDbl(Balance_After_Gold_E) * CDbl(T_QTY.Text)
-                        End If
 
                         ' The new supplier's figure uses the new weight (here) and the new loss
-                        ' (at 480). No quantity factor is applied here.
+                        ' (at 480). The quantity factor is applied after the loss.
                         If CB_Stock_Type.Text = "18K" Then
                             Balance_After_Gold_E = CDbl(T_Weight_Gold.Text) * CDbl(Frm_Main.Stock_Type_18K_Value) / 995
                         ElseIf CB_Stock_Type.Text = "14K" Then
@@ -533,6 +536,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             Balance_After_Gold_E = CDbl(T_Weight_Gold.Text) * CDbl(Frm_Main.Stock_Type_24K_Value) / 995
                         ElseIf CB_Stock_Type.Text = "Silver" Then
                             Balance_After_Gold_E = T_Weight_Gold.Text
+                        ElseIf CB_Stock_Type.Text = "Platinum" Then
+                            Balance_After_Gold_E = T_Weight_Gold.Text
                         ElseIf CB_Stock_Type.Text.Contains("K") Then
                             Dim X_Karat As String
                             X_Karat = CB_Stock_Type.Text.Replace("K", "")
@@ -544,6 +549,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         End If
 
                         Balance_After_Gold_E = CDbl(Balance_After_Gold_E) + CDbl(Balance_After_Gold_E) * 0.01 * CDbl(T_Loss_Percentage.Text)
+
+                        If CB_Item_Type.Text <> "Bulk" Then
+                            Balance_After_Gold_E = CDbl(Balance_After_Gold_E) * CDbl(T_QTY.Text)
+                        End If
 
                         ' The new supplier is credited from Balance_Before_New and
                         ' Balance_Before_Gold_New. The dollar credit is Gold_Retur, which is
@@ -684,8 +693,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             ' credited. Otherwise the sign is flipped at 662 and the supplier is
                             ' debited.
                             If CDbl(Balance_After_Gold_Temp_1) > 0 Then
+                                Gold_Adj_New = Balance_After_Gold_Temp_1
                                 If CB_Stock_Type.Text = "Silver" Then
-                                    Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1) * CDbl(Frm_Main.Silver_925_Buying)
+                                    Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
                                     cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
@@ -699,7 +709,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                                     cmd.Parameters.AddWithValue("@Credit_Dollar", Balance_After_Gold_Temp_1 & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_Before_USD & "")
+                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
                                     cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
@@ -707,7 +717,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Transaction = transaction
                                     cmd.ExecuteNonQuery()
                                 ElseIf CB_Stock_Type.Text = "Platinum" Then
-                                    Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1) * CDbl(Frm_Main.Platinum_Buying)
+                                    Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
                                     cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
@@ -721,7 +731,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                                     cmd.Parameters.AddWithValue("@Credit_Dollar", Balance_After_Gold_Temp_1 & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_Before_USD & "")
+                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
                                     cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
@@ -760,8 +770,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 ' positive amount. For example, −3.2 becomes 3.2, and a gold
                                 ' balance of 50 drops to 46.8.
                                 Balance_After_Gold_Temp_1 = Balance_After_Gold_Temp_1 * -1
+                                Gold_Adj_Old = Balance_After_Gold_Temp_1
                                 If CB_Stock_Type.Text = "Silver" Then
-                                    Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1) * CDbl(Frm_Main.Silver_925_Buying)
+                                    Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1)
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
                                     cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
@@ -776,7 +787,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                                     cmd.Parameters.AddWithValue("@Debit_Dollar", Balance_After_Gold_Temp_1 & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_Before_USD & "")
+                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
                                     cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
@@ -784,7 +795,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Transaction = transaction
                                     cmd.ExecuteNonQuery()
                                 ElseIf CB_Stock_Type.Text = "Platinum" Then
-                                    Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1) * CDbl(Frm_Main.Platinum_Buying)
+                                    Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1)
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
                                     cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
@@ -799,7 +810,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                                     cmd.Parameters.AddWithValue("@Debit_Dollar", Balance_After_Gold_Temp_1 & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_Before_USD & "")
+                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
                                     cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
@@ -858,9 +869,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         ' USD
                         Gold_Adj_Old = "0"
                         Gold_Adj_New = "0"
-                        ' The USD test compares per-gram labour × qty × weight + fixed labour,
+                        ' The USD test compares per-gram labour × qty × weight + fixed labour × qty,
                         ' before and after.
-                        If Not (CDbl(T_Labor_Cost_Price_Usd.Text) * CDbl(T_QTY.Text) * CDbl(T_Weight_Gold.Text) + CDbl(T_Labor_Cost_Price_Fixed.Text) = CDbl(Labor_Cost_Price_Usd_Old) * CDbl(Gold_Old) * CDbl(Qty_Old) + CDbl(Labor_Cost_Price_Fixed)) Then
+                        If Not (CDbl(T_Labor_Cost_Price_Usd.Text) * CDbl(T_QTY.Text) * CDbl(T_Weight_Gold.Text) + CDbl(T_Labor_Cost_Price_Fixed.Text) * CDbl(T_QTY.Text) = CDbl(Labor_Cost_Price_Usd_Old) * CDbl(Gold_Old) * CDbl(Qty_Old) + CDbl(Labor_Cost_Price_Fixed) * CDbl(Qty_Old)) Then
 
                             ' Calculate Adjustment after Conversion
                             If CB_Item_Type.Text <> "Bulk" Then
@@ -976,7 +987,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
             ' Any exception, including a conversion error from a text box, undoes every write in
             ' this transaction. Transaction_Failed is then set so the success steps below are
             ' skipped.
-            If transaction IsNot Nothing Then
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                 transaction.Rollback()
             End If
             If con.State = ConnectionState.Open Then con.Close()
