@@ -20,7 +20,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' When Gold_External_Calculation is "1", OrElse skips the grid check and the existing
             ' Equivalent_* values are priced as they stand. Otherwise a selected grid row must
             ' exist.
-            If Gold_External_Calculation = "1" OrElse (CB_Fixed_Cost_Price.Checked = False And DG.Item("Inventory_Type", DG.SelectedRows.Item(0).Index).Value.ToString <> "Production") Then
+            If Gold_External_Calculation = "1" OrElse (CB_Fixed_Cost_Price.Checked = False AndAlso DG.Item("Inventory_Type", DG.SelectedRows.Item(0).Index).Value.ToString <> "Production") Then
                 If Gold_External_Calculation <> "1" Then
                     Equivalent_18K = "0"
                     Equivalent_Silver = "0"
@@ -145,10 +145,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                     Overall_Selling = CDbl(Overall_Selling) + Total_Services_Selling
                 End If
 
-                ' This choice depends on Conf_Margin_Profit. The before-uplift and label totals
-                ' below depend on Currency_Control.
+                ' This choice, like the before-uplift and label totals below, depends on
+                ' Currency_Control.
                 If CB_Prices_Secondary_Currency.Checked Then
-                    If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                    If Frm_Main.Currency_Control = "Multiply" Then
                         T_Cost_Raw_Material.Text = (Equivalent_18K * (Gold_Buying_18K_Real / Frm_Main.LBP_RATE_Buy)) + (Equivalent_Silver * (Frm_Main.Silver_925_Buying / Frm_Main.LBP_RATE_Buy)) + (Equivalent_Platinum * (Frm_Main.Platinum_Buying / Frm_Main.LBP_RATE_Buy))
                     Else
                         T_Cost_Raw_Material.Text = (Equivalent_18K * Frm_Main.LBP_RATE_Buy * Gold_Buying_18K_Real) + (Equivalent_Silver * Frm_Main.Silver_925_Buying * Frm_Main.LBP_RATE_Buy) + (Equivalent_Platinum * Frm_Main.Platinum_Buying * Frm_Main.LBP_RATE_Buy)
@@ -196,7 +196,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                     End If
                     T_P_Selling_Price.Text = Math.Round(CDbl(T_P_Selling_Price.Text), 2)
                 End If
-            ElseIf CB_Fixed_Cost_Price.Checked = False And DG.Item("Inventory_Type", DG.SelectedRows.Item(0).Index).Value.ToString = "Production" Then
+            ElseIf CB_Fixed_Cost_Price.Checked = False AndAlso DG.Item("Inventory_Type", DG.SelectedRows.Item(0).Index).Value.ToString = "Production" Then
                 ' Production items reuse the current Equivalent_* values and T_P_Overall_Cost, and
                 ' they are priced only in the primary currency.
                 T_P_Total_Cost.Text = T_P_Overall_Cost.Text + (Equivalent_18K * Gold_Buying_18K_Real) + ((Equivalent_Silver * Frm_Main.Silver_925_Buying) + (Equivalent_Platinum * Frm_Main.Platinum_Buying))
