@@ -85,8 +85,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
             ' When the dialog is cancelled, FileName is empty and FromFile throws. The catch
@@ -97,7 +97,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             ' Keeps a separate bitmap copy as the crop source, and any earlier crop selection is
             ' reset.
-            originalImage = New Bitmap(Image.FromFile(Directory))
+            Using srcImage As Image = Image.FromFile(Directory)
+                originalImage = New Bitmap(srcImage)
+            End Using
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery1.Refresh()
@@ -139,6 +141,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             cmd.ExecuteNonQuery()
             con.Close()
         Catch
+        Finally
+            con.Close()
         End Try
 
         ' Blank weights become "0" so the CDbl calls below do not throw.
@@ -158,7 +162,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
         ' A weight of zero is left off the tag. Both non-zero gives e.g. Silver 2.5 and Gold 1.25
         ' → "S:2.5(g) - G:1.25(g)". Any stock type other than Silver or Platinum is labelled "G:".
-        ' If both are zero, GoldW is not reassigned and keeps its value from an earlier print.
+        ' If both are zero, GoldW stays empty.
+        GoldW = ""
         If Not T_Tagged_Weight_Gold.Text = "" And Not CDbl(T_Tagged_Weight_Gold.Text) = 0 And Not T_Tagged_Weight_Gold2.Text = "" And Not CDbl(T_Tagged_Weight_Gold2.Text) = 0 Then
             If CB_Stock_Type.Text = "Silver" Then
                 Part1 = "S:"
@@ -220,9 +225,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         ' CInt rounds the total cost to a whole number, with halves going to the even number (12.5
         ' → 12, 13.5 → 14). It throws if the text is blank or not numeric.
         cmd.Parameters.AddWithValue("@Line4", Replace(CInt(T_P_Total_Cost.Text), ".00", ""))
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' With any other setting the row is still inserted, but nothing is sent to a printer.
         If Frm_Main.Barcode_Print_From = "Bartender" Then
             PrintJobStatusMonitor.Receiver = "Diamond"
