@@ -146,6 +146,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
                         cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray()
+                        img.Dispose()
+                        bm.Dispose()
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
                     Else
@@ -164,6 +166,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inv_Id
                         cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray()
+                        img.Dispose()
+                        bm.Dispose()
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
                         ms.Flush()
@@ -177,9 +181,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 ' is not numeric, which ends in the rollback.
                 If Frm_Main.Sync_Website_Qty = "1" Then
                     If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                        Exit Sub
-                    End If
-                    If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                    ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                         If Not String.IsNullOrEmpty(T_Variant_ID.Text) Then
 
                             Dim success As Boolean = UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, T_Variant_ID.Text, CInt(T_QTY.Text))
@@ -207,6 +209,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
                         cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms.ToArray()
+                        img.Dispose()
+                        bm.Dispose()
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
 
@@ -226,6 +230,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inv_Id
                         cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms.ToArray()
+                        img.Dispose()
+                        bm.Dispose()
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
                         ms.Flush()
