@@ -57,8 +57,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
 
-                If Frm_Main.Sync_Website_Qty = "1" Then
-                    If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then Return
+                If Frm_Main.Sync_Website_Qty = "1" AndAlso Not (Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "") Then
                     If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                         If Not String.IsNullOrEmpty(T_Variant_ID.Text) Then
                             ' On delete, the Shopify variant stock is set to 0. This runs before
@@ -166,7 +165,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
 
                 ' The rollback runs before the connection closes. Closing first would leave
                 ' nothing to roll back on this connection.
-                If transaction IsNot Nothing Then transaction.Rollback()
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
                 If con.State = ConnectionState.Open Then con.Close()
                 Transaction_Failed = "1"
                 LocalizedMsgBox("Operation Failed.")
@@ -475,8 +474,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
 
-                If Frm_Main.Sync_Website_Qty = "1" Then
-                    If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then Return
+                If Frm_Main.Sync_Website_Qty = "1" AndAlso Not (Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "") Then
                     If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                         If Not String.IsNullOrEmpty(T_Variant_ID.Text) Then
                             ' Shopify receives the absolute new total, not the amount added.
