@@ -88,10 +88,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             If Frm_Main.Sync_Website_Qty = "1" Then
 
                 If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                    Exit Sub
-                End If
-
-                If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                    ' Website settings are incomplete, so only the local deduction is committed.
+                ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                     ' Shopify is updated only for items that have a variant ID.
                     If Not String.IsNullOrEmpty(T_Variant_ID.Text) Then
 
@@ -202,8 +200,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
     Private Sub B_Upload_Image2_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image2.Click
 
-        OpenFileDialog2.ShowDialog()
         OpenFileDialog2.Filter = "Image (*.*) |*.*"
+        OpenFileDialog2.ShowDialog()
 
         Try
             Directory2 = OpenFileDialog2.FileName
@@ -211,7 +209,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PB_Gallery2.BackgroundImage = Image.FromFile(Directory2)
             PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
 
-            originalImage = New Bitmap(Image.FromFile(Directory))
+            Using tempImage As Image = Image.FromFile(Directory)
+                originalImage = New Bitmap(tempImage)
+            End Using
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery2.Refresh()
@@ -378,16 +378,19 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
         If Not T_WEIGHT_BEFORE_LOSS_A.Text = "" Then
             If Not T_Weight_Gold.Text = "" Then
-                ' The ratio is rounded to 2 places before scaling, so the result moves in
-                ' whole-percent steps. For example, 10.5 before and 10 after gives 1.05, so T_Loss
-                ' is 5.
-                T_Loss.Text = Math.Round(T_WEIGHT_BEFORE_LOSS_A.Text / T_Weight_Gold.Text, 2)
-                T_Loss.Text = Math.Round((T_Loss.Text - 1) * 100, 2)
+                Try
+                    ' The ratio is rounded to 2 places before scaling, so the result moves in
+                    ' whole-percent steps. For example, 10.5 before and 10 after gives 1.05, so T_Loss
+                    ' is 5.
+                    T_Loss.Text = Math.Round(T_WEIGHT_BEFORE_LOSS_A.Text / T_Weight_Gold.Text, 2)
+                    T_Loss.Text = Math.Round((T_Loss.Text - 1) * 100, 2)
 
-                ' With the same weights, 10 / 10.5 = 0.952 rounds to 0.95, so the production loss
-                ' is 5.
-                T_LOSS_PROD_A.Text = Math.Round(T_Weight_Gold.Text / T_WEIGHT_BEFORE_LOSS_A.Text, 2)
-                T_LOSS_PROD_A.Text = Math.Round((1 - T_LOSS_PROD_A.Text) * 100, 2)
+                    ' With the same weights, 10 / 10.5 = 0.952 rounds to 0.95, so the production loss
+                    ' is 5.
+                    T_LOSS_PROD_A.Text = Math.Round(T_Weight_Gold.Text / T_WEIGHT_BEFORE_LOSS_A.Text, 2)
+                    T_LOSS_PROD_A.Text = Math.Round((1 - T_LOSS_PROD_A.Text) * 100, 2)
+                Catch
+                End Try
             End If
         End If
 
