@@ -33,12 +33,18 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             End If
             ' The image is always stored as JPEG, whatever format it had on screen.
             NewImage.Save(ms, ImageFormat.Jpeg)
-            con.Open()
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inv_Id
-            cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray
-            cmd.ExecuteNonQuery()
-            con.Close()
+            NewImage.Dispose()
+            BitImage.Dispose()
+            Try
+                con.Open()
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inv_Id
+                cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+                ms.Dispose()
+            End Try
         End If
 
         If PB_Gallery2.BackgroundImage IsNot Nothing Then
@@ -56,12 +62,17 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 NewImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(BitImage, 1.0, 500)
             End If
             NewImage.Save(ms, ImageFormat.Jpeg)
-            con.Open()
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inv_Id
-            cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms.ToArray
-            cmd.ExecuteNonQuery()
-            con.Close()
+            NewImage.Dispose()
+            BitImage.Dispose()
+            Try
+                con.Open()
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inv_Id
+                cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms.ToArray
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ms.Flush()
             ms.Dispose()
         End If
@@ -85,6 +96,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' matches, the index access throws and CT_ID becomes "".
             CT_ID = DG_Temp.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             CT_ID = ""
         End Try
 
@@ -145,7 +157,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 ' are summed. With the secondary-currency box checked, the rates also pass through
                 ' Frm_Main.LBP_RATE_Buy.
                 If CB_Prices_Secondary_Currency.Checked Then
-                    If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                    If Frm_Main.Currency_Control = "Multiply" Then
                         Secondary_Selling_Price_WS = CDbl(Equivalent_18K) * (CDbl(Gold_Selling_18K) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(Equivalent_Silver) * (CDbl(Frm_Main.Silver_925_Selling) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(Equivalent_Platinum) * (CDbl(Frm_Main.Platinum_Selling) / CDbl(Frm_Main.LBP_RATE_Buy))
                     Else
                         Secondary_Selling_Price_WS = CDbl(Equivalent_18K) * CDbl(Frm_Main.LBP_RATE_Buy) * CDbl(Gold_Selling_18K) + CDbl(Equivalent_Silver) * CDbl(Frm_Main.Silver_925_Selling) * CDbl(Frm_Main.LBP_RATE_Buy) + CDbl(Equivalent_Platinum) * CDbl(Frm_Main.Platinum_Selling) * CDbl(Frm_Main.LBP_RATE_Buy)
