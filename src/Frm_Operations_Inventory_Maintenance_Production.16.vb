@@ -10,6 +10,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
     ''' other certificate fields come from this form's controls.
     ''' </summary>
     Sub Print_Certificate()
+        Try
 
         Entry_Date = Now()
         Dim Ingredients, Ingredients2, Ingredients22 As String
@@ -94,6 +95,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             End If
 
             Image.Save(MS, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Image.Dispose()
+            I.Dispose()
 
         Catch
             Dim I As Bitmap = New Bitmap(100, 100) ' Change the dimensions as needed
@@ -102,6 +105,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 g.Clear(Color.White) ' Change the background color as needed
             End Using
             I.Save(MS, System.Drawing.Imaging.ImageFormat.Jpeg)
+            I.Dispose()
         End Try
 
         If Receiver = "Diamond PO" Or Receiver = "Gold PO" Then
@@ -748,7 +752,13 @@ Stone_Type,Stone_Size,Stones_Qty) values (@External_Ref_Number,@Category,@Collec
             Frm_Print_Certificate_Dynamic.Print_On_Card = "0"
         End If
 
+        MS.Dispose()
         Frm_Print_Certificate_Dynamic.Show()
 
+        Finally
+            If con.State <> ConnectionState.Closed Then
+                con.Close()
+            End If
+        End Try
     End Sub
 End Class
