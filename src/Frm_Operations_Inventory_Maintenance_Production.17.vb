@@ -97,7 +97,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         Try
             ' An empty URL clears the picture; any failure here is swallowed.
             If T_External_URL.Text = "" Then
-                PB_QR_CODE.Load(Nothing)
+                PB_QR_CODE.Image = Nothing
             Else
                 Dim gen = New QRCoder.QRCodeGenerator()
                 ' Q level lets about a quarter of the code be damaged and still scan.
