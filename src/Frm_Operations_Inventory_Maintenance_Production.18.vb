@@ -35,7 +35,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         Catch
         End Try
         Dim i As Integer = 0
-        Do
+        Do While i < DG.RowCount AndAlso Not DG.Rows(i).IsNewRow
             Try
                 ' Grid columns are read by position, so every index must match the grid's column
                 ' order. The checkboxes are set for each row because the steps below read them
@@ -255,6 +255,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 End If
 
             Catch
+                con.Close()
             End Try
             ' These columns are read outside any Try. A grid with fewer than 79 columns, or a cell
             ' holding Nothing here, throws and ends the whole print run.
@@ -304,6 +305,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             Line9 = ""
             Line10 = ""
             Total_Diamond_Weight = ""
+            GoldW = ""
             ' CDbl("") throws, so an empty weight becomes "0" before rounding. The later
             ' comparisons with 0 convert the text back to a number.
             If T_Tagged_Weight_Gold.Text = "" Then
@@ -797,7 +799,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             cmd.ExecuteNonQuery()
             con.Close()
             i = i + 1
-        Loop Until i = DG.RowCount - 1
+        Loop
         ' Any other Barcode_Print_From value inserts the rows but starts no printing.
         If Frm_Main.Barcode_Print_From = "Bartender" Then
             If CB_Prices_Secondary_Currency.Checked = True Then
