@@ -488,7 +488,7 @@ Partial Class Frm_Operations_Inventory_Maintenance_Production
         '
         Me.CB_COLOR.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_COLOR.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_COLOR.ForeColor = System.Drawing.Color.White
+        Me.CB_COLOR.ForeColor = System.Drawing.Color.Black
         Me.CB_COLOR.FormattingEnabled = True
         Me.CB_COLOR.Items.AddRange(New Object() {"White", "Gold", "Pink", "2 Colors", "3 Colors"})
         Me.CB_COLOR.Location = New System.Drawing.Point(890, 22)
