@@ -128,6 +128,8 @@ Values
                         ThumbnailImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(bm, 1.0, 500)
                     End If
                     ThumbnailImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                    ThumbnailImage.Dispose()
+                    bm.Dispose()
                 Catch
                     ' Save an empty image if the picture can't be processed
                     Dim emptyImage As New Bitmap(100, 100)
@@ -135,6 +137,7 @@ Values
                         g.Clear(Color.White)
                     End Using
                     emptyImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                    emptyImage.Dispose()
                 End Try
 
                 Dim ms2 As New MemoryStream()
@@ -147,6 +150,8 @@ Values
                         ThumbnailImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(bm, 1.0, 500)
                     End If
                     ThumbnailImage.Save(ms2, Drawing.Imaging.ImageFormat.Jpeg)
+                    ThumbnailImage.Dispose()
+                    bm.Dispose()
                 Catch
                     ' Save an empty image if the picture can't be processed
                     Dim emptyImage As New Bitmap(100, 100)
@@ -154,6 +159,7 @@ Values
                         g.Clear(Color.White)
                     End Using
                     emptyImage.Save(ms2, Drawing.Imaging.ImageFormat.Jpeg)
+                    emptyImage.Dispose()
                 End Try
 
                 Dim ms3 As New MemoryStream()
@@ -167,6 +173,7 @@ Values
                     Dim qrCode As New QRCode(qrCodeData)
                     Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
                     qrCodeImage.Save(ms3, Drawing.Imaging.ImageFormat.Jpeg)
+                    qrCodeImage.Dispose()
                 Catch
                     ' Save an empty image if the QR code can't be generated
                     Dim emptyImage As New Bitmap(100, 100)
@@ -174,11 +181,11 @@ Values
                         g.Clear(Color.White)
                     End Using
                     emptyImage.Save(ms3, Drawing.Imaging.ImageFormat.Jpeg)
+                    emptyImage.Dispose()
                 End Try
 
                 ' The connection is opened only after the images are ready, so it isn't held
                 ' during image work.
-                con.Open()
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray()
                 cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms2.ToArray()
@@ -259,8 +266,12 @@ Values
                 cmd.Parameters.Add("@Gold995", SqlDbType.NVarChar).Value = Equivalent_18K * 750 / 995
                 cmd.Parameters.Add("@OverallSelling", SqlDbType.NVarChar).Value = T_P_Overall_Selling.Text
 
-                cmd.ExecuteNonQuery()
-                con.Close()
+                con.Open()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 I_Counter = I_Counter + 1
             Loop Until I_Counter = tbl_Stones.Rows.Count
@@ -300,6 +311,8 @@ Values
                     ThumbnailImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(bm, 1.0, 500)
                 End If
                 ThumbnailImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                ThumbnailImage.Dispose()
+                bm.Dispose()
             Catch
                 ' Save an empty image if the picture can't be processed
                 Dim emptyImage As New Bitmap(100, 100)
@@ -307,6 +320,7 @@ Values
                     g.Clear(Color.White)
                 End Using
                 emptyImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                emptyImage.Dispose()
             End Try
 
             Dim ms2 As New MemoryStream()
@@ -319,6 +333,8 @@ Values
                     ThumbnailImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(bm, 1.0, 500)
                 End If
                 ThumbnailImage.Save(ms2, Drawing.Imaging.ImageFormat.Jpeg)
+                ThumbnailImage.Dispose()
+                bm.Dispose()
             Catch
                 ' Save an empty image if the picture can't be processed
                 Dim emptyImage As New Bitmap(100, 100)
@@ -326,6 +342,7 @@ Values
                     g.Clear(Color.White)
                 End Using
                 emptyImage.Save(ms2, Drawing.Imaging.ImageFormat.Jpeg)
+                emptyImage.Dispose()
             End Try
 
             Dim ms3 As New MemoryStream()
@@ -336,6 +353,7 @@ Values
                 Dim qrCode As New QRCode(qrCodeData)
                 Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
                 qrCodeImage.Save(ms3, Drawing.Imaging.ImageFormat.Jpeg)
+                qrCodeImage.Dispose()
             Catch
                 ' Save an empty image if the QR code can't be generated
                 Dim emptyImage As New Bitmap(100, 100)
@@ -343,9 +361,9 @@ Values
                     g.Clear(Color.White)
                 End Using
                 emptyImage.Save(ms3, Drawing.Imaging.ImageFormat.Jpeg)
+                emptyImage.Dispose()
             End Try
 
-            con.Open()
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray()
             cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms2.ToArray()
@@ -369,6 +387,7 @@ Values
             Else
                 cmd.Parameters.Add("@Gross_Weight", SqlDbType.NVarChar).Value = T_Tagged_Weight_Gold.Text
             End If
+            If T_Weight_Gold.Text = "" Then T_Weight_Gold.Text = "0"
             If T_Weight_Gold2.Text <> "" Then
                 cmd.Parameters.Add("@Weight", SqlDbType.NVarChar).Value = Math.Round(CDbl(T_Weight_Gold.Text) + CDbl(T_Weight_Gold2.Text), 2)
             Else
@@ -403,12 +422,17 @@ Values
             cmd.Parameters.Add("@Service_Selling_Carat", SqlDbType.NVarChar).Value = "0"
             cmd.Parameters.Add("@Service_Selling_Price", SqlDbType.NVarChar).Value = "0"
 
-            ' Unlike the loop branch, an empty Equivalent_18K is not replaced by "0" first.
+            ' As in the loop branch, an empty Equivalent_18K is replaced by "0" first.
+            If Equivalent_18K = "" Then Equivalent_18K = "0"
             cmd.Parameters.Add("@Gold995", SqlDbType.NVarChar).Value = Equivalent_18K * 750 / 995
             cmd.Parameters.Add("@OverallSelling", SqlDbType.NVarChar).Value = T_P_Overall_Selling.Text
 
-            cmd.ExecuteNonQuery()
-            con.Close()
+            con.Open()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
 
         ' "1" after trimming opens the dynamic layout. Either form receives the barcode and
