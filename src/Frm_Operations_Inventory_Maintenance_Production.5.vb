@@ -103,6 +103,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
         End Try
 
+        CB_Brand.Items.Clear()
         sql = " select Brand FROM Setup_Brand where delete_Flag='0' Order by Brand asc "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
@@ -123,6 +124,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         End Try
 
 
+        CB_Origin.Items.Clear()
         sql = " select Origin FROM Setup_Origin where delete_Flag='0' Order by Origin asc "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
@@ -326,8 +328,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         cmd.Parameters.AddWithValue("@Line5", T_Line5.Text)
         cmd.Parameters.AddWithValue("@Line6", T_Line6.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         'AUDIT LOGS
         sql = "Insert into inventory_Audit_log (Cost_Price,Selling_Price,External_URL,External_Ref_Number,Warehouse,Employee,Remarks,Barcode, Description, Qty, Entry_Date, Source,
