@@ -62,7 +62,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         'Reset Z_Barcode
         Try
             ' Clears earlier rows for this Counter so the print route only sees rows from this
-            ' print. Any failure here is swallowed and printing continues.
+            ' print. Any failure here closes the connection, reports it and stops the print.
             sql = " delete Z_Barcode Where Counter=@Counter "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
@@ -70,6 +70,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             cmd.ExecuteNonQuery()
             con.Close()
         Catch
+            con.Close()
+            LocalizedMsgBox("Operation Failed.")
+            Exit Sub
         End Try
 
         ' Empty weights become "0" so the Double conversions below do not throw.
@@ -612,7 +615,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 cmd.ExecuteNonQuery()
                 con.Close()
                 i = i + 1
-            Loop Until i = CType(T_Qty_Print.Text, Integer)
+            Loop Until i >= CType(T_Qty_Print.Text, Integer)
             sql = "Insert into inventory_Audit_log (Cost_Price,Selling_Price,External_URL,External_Ref_Number,Warehouse,Employee,Remarks,Barcode, Description, Qty, Entry_Date, Source,
                         Weight_Gold,Weight_Silver,Weight_Platinum,Stock_Qty) values (  @Cost_Price,@Selling_Price,@External_URL,@External_Ref_Number,@Warehouse,@Employee,@Remarks,@Barcode,
                     @Description,'0',@Entry_Date,@Source,@Weight_Gold,
@@ -700,10 +703,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             cmd.Parameters.AddWithValue("@Total_Diamond_Weight", Total_Diamond_Weight & "")
         Else
             ' In non-detail mode, Line4 carries the total cost as a whole number and Line5 the
-            ' doubled price. Both are converted with rounding, so 250.8 becomes 251. Empty or
-            ' non-numeric text throws here and the insert is not run.
+            ' doubled price. Both are converted with rounding, so 250.8 becomes 251. An empty
+            ' Line5 is passed as "". Empty or non-numeric total cost text throws here and the
+            ' insert is not run.
             cmd.Parameters.AddWithValue("@Line4", Replace(CType(T_P_Total_Cost.Text, Integer), ".00", ""))
-            cmd.Parameters.AddWithValue("@Line5", Replace(CType(Line5, Integer), ".00", ""))
+            cmd.Parameters.AddWithValue("@Line5", If(Line5 & "" = "", "", Replace(CType(Line5, Integer), ".00", "")))
         End If
         cmd.Parameters.AddWithValue("@Stock_Type", CB_Stock_Type.Text)
         cmd.Parameters.AddWithValue("@Color", CB_COLOR.Text)
