@@ -94,7 +94,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         End If
 
         If T_Parcel.Text <> "" Then
-            sql = sql & "and Barcode in (select barcode from inventory_stone_details where import_barcode=@Parcel1 and delete_flag='0')"
+            sql = sql & " and Barcode in (select barcode from inventory_stone_details where import_barcode=@Parcel1 and delete_flag='0')"
             prms.Add(New SqlParameter("@Parcel1", T_Parcel.Text))
         End If
 
@@ -104,7 +104,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' Sums carat per barcode over White Diamond stones only, with an empty carat counted
             ' as 0. BETWEEN is inclusive, and a barcode with no matching stone rows never
             ' qualifies.
-            sql = sql & "and Barcode in (SELECT isd.Barcode
+            sql = sql & " and Barcode in (SELECT isd.Barcode
                       FROM inventory_stone_details isd
                       WHERE isd.delete_flag = '0'
                         AND isd.Stone_Type = 'White Diamond'
@@ -118,7 +118,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
             ' Same as the diamond range but over every stone type other than White Diamond. Both
             ' bounds must be filled for either range to apply.
-            sql = sql & "and Barcode in (SELECT isd.Barcode
+            sql = sql & " and Barcode in (SELECT isd.Barcode
                       FROM inventory_stone_details isd
                       WHERE isd.delete_flag = '0'
                         AND isd.Stone_Type <> 'White Diamond'
