@@ -194,13 +194,15 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
                 Try
                     Dim ms As New MemoryStream(CType(DG("Image_DB", DG.SelectedRows(0).Index).Value, Byte()))
-                    PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                    Dim Loaded_Image As Image = Image.FromStream(ms)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
                     PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                     ' Keeps a separate bitmap for cropping and resets any previous crop selection.
-                    originalImage = New Bitmap(Bitmap.FromStream(ms))
+                    originalImage = New Bitmap(Loaded_Image)
                     cropRect = Rectangle.Empty
                     isCropMode = False
                     PB_Gallery1.Refresh()
+                    Loaded_Image.Dispose()
                     ms.Dispose()
                 Catch
                     PB_Gallery1.BackgroundImage = Nothing
@@ -232,6 +234,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
             Else
 
+                Dim Old_Image As Image = PB_Gallery1.BackgroundImage
                 Try
                     PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
                     PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
@@ -241,6 +244,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                     PB_Gallery1.BackgroundImage = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
                     PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 End Try
+                If Old_Image IsNot Nothing Then Old_Image.Dispose()
 
             End If
 
@@ -321,8 +325,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' Raw metal cost is each equivalent weight times its buying rate. For example,
             ' Equivalent_18K 10 at a gold rate of 60 with no silver or platinum gives 600. With
             ' secondary currency, "Multiplier" divides each rate by LBP_RATE_Buy (rate 2 gives
-            ' 300), and any other setting multiplies by it (1200). A conversion error leaves the
-            ' previous text in place.
+            ' 300), and any other setting multiplies by it (1200). A conversion error clears the
+            ' field.
             Try
 
                 If CB_Prices_Secondary_Currency.Checked Then
@@ -344,7 +348,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 End If
 
             Catch
-
+                T_Cost_Raw_Material.Text = ""
             End Try
 
 
