@@ -149,6 +149,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' empty grid throws and the Catch sets S_CT_ID to "".
             S_CT_ID = DG_Temp.Item(0, 0).Value.ToString
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
             S_CT_ID = ""
         End Try
     End Sub
@@ -165,10 +166,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 Dim Equivalent_Prices As String
 
                 ' With the secondary currency checked, each metal's selling price is scaled by
-                ' Frm_Main.LBP_RATE_Buy. Multiplier mode divides by the rate and percentage mode
-                ' multiplies by it.
+                ' Frm_Main.LBP_RATE_Buy. Multiply mode divides by the rate and any other
+                ' Currency_Control setting multiplies by it.
                 If CB_Prices_Secondary_Currency.Checked = True Then
-                    If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                    If Frm_Main.Currency_Control = "Multiply" Then
                         Equivalent_Prices = (CDbl(Equivalent_18K) * (CDbl(Gold_Selling_18K) / CDbl(Frm_Main.LBP_RATE_Buy))) + (CDbl(Equivalent_Silver) * (CDbl(Frm_Main.Silver_925_Selling) / CDbl(Frm_Main.LBP_RATE_Buy))) + (CDbl(Equivalent_Platinum) * (CDbl(Frm_Main.Platinum_Selling) / CDbl(Frm_Main.LBP_RATE_Buy)))
                     Else
                         Equivalent_Prices = (CDbl(Equivalent_18K) * CDbl(Frm_Main.LBP_RATE_Buy) * CDbl(Gold_Selling_18K)) + (CDbl(Equivalent_Silver) * CDbl(Frm_Main.Silver_925_Selling) * CDbl(Frm_Main.LBP_RATE_Buy)) + (CDbl(Equivalent_Platinum) * CDbl(Frm_Main.Platinum_Selling) * CDbl(Frm_Main.LBP_RATE_Buy))
