@@ -754,7 +754,7 @@ Partial Class Frm_Operations_Inventory_Maintenance_Production
         '
         Me.CB_LOCATION.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_LOCATION.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_LOCATION.ForeColor = System.Drawing.Color.White
+        Me.CB_LOCATION.ForeColor = System.Drawing.Color.Black
         Me.CB_LOCATION.FormattingEnabled = True
         Me.CB_LOCATION.Location = New System.Drawing.Point(1038, 163)
         Me.CB_LOCATION.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
