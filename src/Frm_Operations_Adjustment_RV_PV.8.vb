@@ -65,10 +65,13 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim t As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = t
             DG.Columns("Secondary_Amount").Visible = False
             DG.Columns("Main_Amount").Visible = False
@@ -93,10 +96,13 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim t As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = t
             ' Indexes follow this SELECT's column order: 7 is Receipt_Number, 1 is Name and 9 is
             ' Amount_Gold. The alias [Secondary Amount] has a space, so it can be reached by index
@@ -130,10 +136,13 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim t As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = t
             DG.Columns("Secondary_Amount").Visible = False
             DG.Columns("Main_Amount").Visible = False
@@ -159,10 +168,13 @@ GPP.Revenue, gpp.Remarks,gp.modified_by as [Employee],gpp.C_ID FROM Clients C, G
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim t As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = t
             ' With an empty result Rows(0) throws, so this line expects at least one match.
             DG.Rows(0).Selected = False
@@ -188,10 +200,13 @@ GPP.Revenue, gpp.Remarks,gp.modified_by as [Employee],gpp.C_ID FROM Clients C, G
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim t As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = t
             ' With an empty result Rows(0) throws, so this line expects at least one match.
             DG.Rows(0).Selected = False
