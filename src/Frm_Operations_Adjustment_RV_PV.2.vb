@@ -292,7 +292,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
         Catch ex As Exception
             ' Undoes every step above, so stock, the return flag, the audit log and the balance
             ' change together or not at all.
-            If transaction IsNot Nothing Then
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                 transaction.Rollback()
             End If
             If con.State = ConnectionState.Open Then
