@@ -66,7 +66,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
                 '3.UPDATE SAFE
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DT_FUNDS As New DataTable
@@ -275,7 +275,7 @@ Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Fund
                 cmd.ExecuteNonQuery()
                 '3.UPDATE SAFE
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, 
-Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DT_FUNDS As New DataTable
@@ -383,7 +383,7 @@ Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Fund
 
                 '3.UPDATE SAFE
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DT_FUNDS As New DataTable
@@ -465,7 +465,7 @@ Safe_Cheques,Cashier_Cheques,Last_modified,Modified_By) values ('" & Safe_Usd_Be
 
                 '3.UPDATE SAFE
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DT_FUNDS As New DataTable
@@ -552,7 +552,7 @@ Safe_Cheques,Cashier_Cheques,Last_modified,Modified_By) values ('" & Safe_Usd_Be
 
                 '3.UPDATE SAFE
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DT_FUNDS As New DataTable
@@ -659,7 +659,7 @@ Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Fund
             End If
             Transaction.Commit()
         Catch ex As Exception
-            If Transaction IsNot Nothing Then Transaction.Rollback()
+            If Transaction IsNot Nothing AndAlso Transaction.Connection IsNot Nothing Then Transaction.Rollback()
             If con.State = ConnectionState.Open Then con.Close()
             Transaction_Failed = "1"
             Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
