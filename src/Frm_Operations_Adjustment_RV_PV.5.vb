@@ -222,7 +222,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
                 'Update Funds:
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim dt_Funds As New DataTable
@@ -431,7 +431,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 If A_ID = "0" Then
                     'Update Funds:
                     sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, 
-                    Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K, Safe_Secondary   from Funds order by ID desc"
+                    Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K, Safe_Secondary   from Funds with (tablockx, holdlock) order by ID desc"
                     cmd = New SqlCommand(sql, con)
                     adp = New SqlDataAdapter(cmd)
                     Dim dt_Funds As New DataTable
@@ -606,7 +606,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
         Catch ex As Exception
             ' Everything done inside the transaction is undone. Setting "1" stops the success
             ' message from showing.
-            If Not transaction Is Nothing Then transaction.Rollback()
+            If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then transaction.Rollback()
             If con.State = ConnectionState.Open Then con.Close()
             Transaction_Failed = "1"
             Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
