@@ -211,7 +211,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 ' balances, and only that first row is read. The cell indexes below follow this
                 ' select list, so changing its order changes which balance is read.
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, 
-                Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K ,Safe_Secondary from Funds order by ID desc"
+                Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K ,Safe_Secondary from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 dt = New DataTable
@@ -411,7 +411,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
                 ' The same newest-snapshot read as the cash path. The same cell indexes apply.
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K ,Safe_Secondary from Funds order by ID desc"
+            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K ,Safe_Secondary from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 dt = New DataTable
@@ -572,7 +572,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
         Catch ex As Exception
             ' The rollback undoes the cancel flag and every balance and statement row written
             ' before the failure.
-            If Not transaction Is Nothing Then
+            If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                 transaction.Rollback()
 
             End If
