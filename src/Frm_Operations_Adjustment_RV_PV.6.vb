@@ -123,7 +123,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 ' row instead of updating one. Only row 0, the highest ID, is read; the other rows
                 ' from TOP (5) are not used. An empty Funds table makes the cell read throw, which
                 ' rolls everything back.
-                sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+                sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim ds_F As New DataTable
@@ -401,7 +401,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 ' The Funds snapshot is read only after the warehouse update. The two touch
                 ' different tables, so the order does not change either result.
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-                Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K, Safe_Secondary  from Funds order by ID desc"
+                Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K, Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim dt_Funds As New DataTable
@@ -551,7 +551,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
 
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-        Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+        Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DF_GG As New DataTable
@@ -633,7 +633,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
                 cmd.ExecuteNonQuery()
 
 
-                sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, " & vbCrLf & "            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K ,Safe_Secondary from Funds order by ID desc"
+                sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995, " & vbCrLf & "            Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K ,Safe_Secondary from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DF_GC As New DataTable
@@ -826,7 +826,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
 
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-        Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+        Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DF_CG As New DataTable
@@ -905,7 +905,7 @@ Partial Public Class Frm_Operations_Adjustment_RV_PV
 
 
                 sql = "Select TOP (5) Safe_Usd, Safe_Gold_18K,Safe_Gold_21K,Safe_Gold_14K,Safe_Gold_24K,Safe_Gold_995,
-                Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds order by ID desc"
+                Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Funds with (tablockx, holdlock) order by ID desc"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim DF_GQ As New DataTable
