@@ -469,6 +469,39 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J49: two client adjustments opened before either is saved each get their own adjustment id, on the adjustment row
+    ''' and its statement line (both took the id that followed the highest when they opened, and saved the same one).
+    ''' </summary>
+    <Fact>
+    Public Sub J49_client_adjustments_opened_together_get_their_own_ids()
+        Login()
+        Dim name As String = Unique("ADJ TWICE")
+        Dim id As String = NewClient(name, "100")
+        Dim reasons As String() = {Unique("FIRST"), Unique("SECOND")}
+        Using d As New Dialogs
+            Dim adjs As Frm_Operations_Adjustments_New() = {New Frm_Operations_Adjustments_New, New Frm_Operations_Adjustments_New}
+            For Each adj As Frm_Operations_Adjustments_New In adjs
+                adj.Show()
+            Next
+            Dialogs.Pump()
+            For i As Integer = 0 To 1
+                Choose(adjs(i).CB_Type, "Client - Money")
+                adjs(i).Ref_ID = id
+                adjs(i).T_Name.Text = name
+                adjs(i).RB_CR.Checked = True
+                adjs(i).T_Amount.Text = "10"
+                adjs(i).T_Reason.Text = reasons(i)
+                Click(adjs(i).B_Saveandclose)
+            Next
+            Assert.Empty(d.Shown)
+        End Using
+        Dim ids As String() = reasons.Select(Function(r) Scalar("select A_ID from Adjustments where Reason=@p0", r).ToString).ToArray()
+        Assert.NotEqual(ids(0), ids(1))
+        Assert.Equal(ids, reasons.Select(Function(r) Scalar("select R_ID from Client_Statement where C_ID=@p0 and Remarks=@p1", id, r).ToString).ToArray())
+        Assert.Equal(80D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
+    End Sub
+
+    ''' <summary>
     ''' J51: End Of Day from the main window's day menu is refused while a sales order of the day is open; with the
     ''' order closed it closes the day, records its summary, exports it (END_DAY_&lt;date&gt;.pdf in
     ''' C:\Backoffice\End_Day_Summary_Report\, issue 26) and, with the summary SMS switched on, sends the summary by SMS
