@@ -148,6 +148,10 @@ Public Class Frm_Operations_Bulk_Price_Update_By_Category
                 Cls_Other_Functions.LocalizedMsgBox("Percent Amount is mandatory")
                 Exit Sub
             End If
+            If Not IsNumeric(T_Modified_Weight.Text) Then
+                Cls_Other_Functions.LocalizedMsgBox("Percent Amount must be a number")
+                Exit Sub
+            End If
             If DG_Temp.Columns.Count < 3 Then
                 Cls_Other_Functions.LocalizedMsgBox("Please load the items first")
                 Exit Sub
@@ -155,7 +159,10 @@ Public Class Frm_Operations_Bulk_Price_Update_By_Category
             Dim i As Integer = 0
             Do While i < DG_Temp.Rows.Count - 1
                 Dim Price_New As Double
-                Price_New = DG_Temp.Item(2, i).Value.ToString
+                If Not Double.TryParse(DG_Temp.Item(2, i).Value.ToString, Price_New) Then
+                    i = i + 1
+                    Continue Do
+                End If
                 ' Ceiling rounds up: 125 plus 10% is 137.5, saved as 138.
                 Price_New = Math.Ceiling(Price_New + ((Price_New * 0.01) * T_Modified_Weight.Text))
                 sql = " Update Inventory set G_Labor_Selling_Fixed = @Price where id =@ID "
