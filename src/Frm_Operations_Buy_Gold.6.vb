@@ -370,7 +370,7 @@ G_Weight_Gold,Entry_Date, Source,Weight_Gold,Stock_Qty) values (  @Warehouse,@Em
                 Call Cls_Other_Functions.LocalizedMsgBox("Entry Successfully Deleted.", MsgBoxStyle.Information)
 
             Catch ex As Exception
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then
