@@ -24,14 +24,14 @@ Partial Public Class Frm_Operations_Buy_Gold
             Cls_Other_Functions.LocalizedMsgBox("Barcode is mandatory", vbInformation, "")
         Else
             Try
-                ' The transaction begins only when this call opens the connection. Every command
+                ' A new transaction is begun for every add. Every command
                 ' below is enlisted through cmd.Transaction, and the single Commit comes after the
                 ' image update, so stock changes, the audit row and the detail row are kept or
                 ' dropped together.
                 If con.State = ConnectionState.Closed Then
                     con.Open()
-                    transaction = con.BeginTransaction()
                 End If
+                transaction = con.BeginTransaction()
                 Transaction_Failed = "0"
 
                 Dim Profit, Other_Buying_Price As String
