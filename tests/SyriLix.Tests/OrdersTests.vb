@@ -1015,6 +1015,31 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J43 rule: Save and Print of a created appraisal whose details were emptied is refused (details are mandatory), and
+    ''' no certificate is shown (it was printed, though nothing was saved).
+    ''' </summary>
+    <Fact>
+    Public Sub J43_appraisal_without_details_is_not_printed()
+        Login()
+        Dim client As String = Unique("APPR2 CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim ap As Frm_Operations_Appraisal = Forms.Frm_Operations_Appraisal
+            Assert.Empty(OpenForm(ap))
+            Click(ap.BP_Load_Client)
+            PickInLookUp(client)
+            ap.T_Appraisal_Details.Text = Unique("18K RING")
+            Click(ap.B_Create_Appraisal)
+            Assert.True(ap.B_Save_Print.Enabled)
+            ap.T_Appraisal_Details.Text = ""
+            Click(ap.B_Save_Print)
+            Assert.Equal({"Appraisal Details is mandatory"}, d.Shown)
+            Assert.Empty(Application.OpenForms.OfType(Of Frm_Print_Certificate_Dynamic))
+            ap.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J50: [GOLD PURCHASE]: 10 g of 18K bought from a client (line added, purchase saved): the purchase and its line
     ''' are stored, the client's account is credited the total on a statement line, and the safe's 18K gold rises by
     ''' the weight (new Funds row, fund statement line); Gold Fixing lists it as pending and fixes its ounce price.
@@ -1237,6 +1262,39 @@ Public Class OrdersTests
             Assert.Equal(0, CInt(Scalar("select count(*) from Gold_Purchase_Details where C_ID=@p0", cid)))
             Assert.Equal(0, CInt(Scalar("select count(*) from Gold_Purchase where C_ID=@p0", cid)))
             Assert.Equal(25D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+            bg.Close()
+            Dialogs.Pump()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J50 rule: a line bought onto a stock piece (its barcode) whose weight is the piece's own weight adds one piece to
+    ''' the stock quantity, as a weight of two pieces adds two (the stock stayed when the weights were the same).
+    ''' </summary>
+    <Fact>
+    Public Sub J50_gold_purchase_of_one_stock_piece_adds_it_to_the_stock()
+        Login()
+        Dim client As String = Unique("GP4 CLIENT")
+        NewClient(client, "0")
+        Dim barcode As String = Unique("GPP")
+        Table("insert into Inventory (Barcode, Description, Qty, G_Weight_Gold, G_Item_Type, G_Stock_Type, Warehouse, Inventory_Type, Delete_Flag) values (@p0, 'RING', 3, 2.5, 'Piece', '18K', 'MAIN', 'Purchase Order', '0')", barcode)
+        Dim pieceWeight As String = Scalar("select G_Weight_Gold from Inventory where Barcode=@p0", barcode).ToString
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Gold_Purchase_Click_1")
+            Dialogs.Pump()
+            Dim bg As Frm_Operations_Buy_Gold = Forms.Frm_Operations_Buy_Gold
+            Click(bg.BP_utton2)
+            PickInLookUp(client)
+            For Each weight As String In {pieceWeight, "5"}
+                Choose(bg.CB_Stock_Type, "18K")
+                bg.T_Description.Text = "ring"
+                bg.T_Barcode.Text = barcode
+                bg.T_Weight.Text = weight
+                bg.T_Buying_Price_Main.Text = "60"
+                Click(bg.B_Add)
+            Next
+            Assert.Empty(d.Shown)
+            Assert.Equal(6D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
             bg.Close()
             Dialogs.Pump()
         End Using
