@@ -870,6 +870,8 @@ Where ID=@ID
                 CompressedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(I, 1.0, 500)
             End If
             CompressedImage.Save(MS, System.Drawing.Imaging.ImageFormat.Jpeg)
+            I.Dispose()
+            CompressedImage.Dispose()
         Catch
             ' With no picture, PB_Gallery1.BackgroundImage is Nothing and the Bitmap constructor
             ' throws. A 100x100 white JPEG is stored instead, so Image_DB in Z_Certificate always
