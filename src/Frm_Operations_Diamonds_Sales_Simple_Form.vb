@@ -205,6 +205,9 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
                     ' itself. Image.FromFile keeps that file locked, so saving over it fails
                     ' silently and the existing gallery file is left as it is.
                     Using Resized As Bitmap = New Bitmap(CType(img, Image), 500, 374) ''' return image with new size
+                        If Directory <> OutputFolderPath & File_Name Then
+                            File_Name = Guid.NewGuid().ToString("N") & Path.GetExtension(File_Name)
+                        End If
                         Resized.Save(Path.Combine(OutputFolderPath, File_Name), ImageFormat.Jpeg) ''' Declare new location and save
 
                     End Using
