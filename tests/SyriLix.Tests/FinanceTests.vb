@@ -209,6 +209,41 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J48: Save &amp; New clears the account, so a next entry saved without picking one is refused rather than posted to the
+    ''' previous account; a save with the rate box emptied fails with a message and shows the save buttons again.
+    ''' </summary>
+    <Fact>
+    Public Sub Expense_save_and_new_clears_the_account()
+        Login()
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '100', '0'); select scope_identity()", Unique("EXP NEXT")).ToString
+        Dim first As String = Unique("EXPENSE FIRST"), second As String = Unique("EXPENSE SECOND")
+        Using d As New Dialogs
+            Dim ex As Frm_Operations_Expenses_New = Forms.Frm_Operations_Expenses_New
+            ex.Receiver = "NEW"
+            ex.Show()
+            Dialogs.Pump()
+            For Each f As Form In Application.OpenForms.OfType(Of Frm_LookUp).ToList() : f.Hide() : Next
+            ex.CB_Settle_Payment.Checked = False
+            ex.T_S_ID.Text = acc
+            ex.CB_Expense_Type.Text = "Payroll"
+            ex.T_Remarks.Text = first
+            ex.T_AMOUNT_USD.Text = "40"
+            Click(ex.B_Save1)
+            ex.T_Remarks.Text = second
+            ex.T_AMOUNT_USD.Text = "25"
+            Click(ex.B_Save1)
+            ex.T_S_ID.Text = acc
+            ex.T_Exchange_Rate.Text = ""
+            Click(ex.B_Save)
+            Assert.True(ex.B_Save.Visible And ex.B_Save1.Visible)
+            ex.Close()
+            Assert.Equal({"Expense Item Successfully Saved", "Supplier is mandatory", "Operation Failed."}, d.Shown.ToArray())
+        End Using
+        Assert.Equal(140D, CDec(Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc)))
+        Assert.Equal(0, CInt(Scalar("select count(*) from Expenses where Remarks=@p0", second)))
+    End Sub
+
+    ''' <summary>
     ''' J52 + issues 8, 10: Setup Funds opens on its summary with the fund balances of the newest Funds row; a
     ''' transfer from the safe to the cashier saves a new Funds row and the two statement lines, and the summary
     ''' shows the new balances.
