@@ -161,6 +161,31 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
+    ''' J12 wishlist: an item on one client's wishlist can be put on another client's too (any client's entry refused it);
+    ''' the same item twice on one wishlist is still refused.
+    ''' </summary>
+    <Fact>
+    Public Sub J12_wishlist_takes_an_item_another_client_wishes_for()
+        Session.Login()
+        Dim barcode As String = "W" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper
+        Session.Table("insert into Inventory (Barcode, Description, Qty, Delete_Flag) values (@p0, 'WISHED RING', 1, '0')", barcode)
+        Using d As New Dialogs
+            For Each client As String In {Session.NewClient(Session.Unique("WISH A"), "0"), Session.NewClient(Session.Unique("WISH B"), "0")}
+                Dim f As New Frm_Operations_Clients_Wishlist With {.C_ID = client}
+                Assert.Empty(StockSteps.OpenForm(f))
+                For i As Integer = 1 To 2
+                    f.T_Barcode.Text = barcode
+                    f.B_Add.PerformClick()
+                Next
+                Dialogs.Pump()
+                f.Close()
+            Next
+            Assert.Equal({"Entry successfully Saved", "Item Already Exists!", "Entry successfully Saved", "Item Already Exists!"}, d.Shown)
+        End Using
+        Assert.Equal(2, CInt(Session.Scalar("select count(*) from Clients_Wishlist where Barcode=@p0 and Delete_Flag='0'", barcode)))
+    End Sub
+
+    ''' <summary>
     ''' J12 anniversary types: a type added is picked from the list back into its box and renamed by Update (the
     ''' pick and the rename once read the hidden ID column instead of the type).
     ''' </summary>
