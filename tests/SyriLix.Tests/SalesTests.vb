@@ -1145,6 +1145,30 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J32: a diamond sales sheet opened for update refuses a barcode that another sheet already has, as a new sheet's save
+    ''' does (the update stored the duplicate).
+    ''' </summary>
+    <Fact>
+    Public Sub Diamond_sales_sheet_update_refuses_a_barcode_in_use()
+        Login()
+        Dim taken As String = Unique("DST").Replace(" ", ""), own As String = Unique("DST").Replace(" ", "")
+        Dim id As String = ""
+        For Each barcode As String In {taken, own}
+            id = Scalar("insert into Diamonds_Sales_Template (Barcode, Status, Entry_Date_Time, Entry_Date, Client_Name, Description, Weight, Gold_Karat, Diamond_Weight, Price, File_Name, File_Directory, Delete_Flag) values (@p0, 'Available', @p1, @p2, '', 'RING', 3, 18, 0.5, 900, '', '', '0'); select scope_identity()", barcode, CStr(Now), Today.ToShortDateString).ToString
+        Next
+        Using d As New Dialogs
+            Dim f As New Frm_Operations_Diamonds_Sales_Simple_Form With {.Receiver = "Update", .ID = id}
+            Assert.Empty(OpenForm(f))
+            f.T_Barcode.Text = taken
+            f.B_Update.PerformClick()
+            Dialogs.Pump()
+            Assert.Equal({"Barcode Already Exist!"}, d.Shown)
+            f.Close()
+        End Using
+        Assert.Equal(own, Scalar("select Barcode from Diamonds_Sales_Template where ID=@p0", id).ToString)
+    End Sub
+
+    ''' <summary>
     ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
     ''' (entered negative), both listed, saved: the transaction holds both lines and its totals, and the client's money and gold balances
     ''' move by them (30, 7.54), with a statement line. Client Statement opens the client's 995 statement when 995
