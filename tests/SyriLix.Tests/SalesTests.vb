@@ -1098,6 +1098,7 @@ Public Class SalesTests
             NoErrors(Sub() sheet.B_Capture_Image.PerformClick())
             CaptureFrame()
             Assert.NotNull(sheet.PB_Gallery1.BackgroundImage)
+            sheet.Directory = "C:/Backoffice/Gallery/Empty.jpg" ' the frame's picture, readable at the save (CaptureFrame removed the frame's file)
             NoErrors(Sub() sheet.B_Save.PerformClick())
             Assert.Empty(d.Shown)
             Assert.False(sheet.Visible)
