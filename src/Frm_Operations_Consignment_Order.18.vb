@@ -177,6 +177,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                 Stock_Id = DG_Details.Item(2, i).Value.ToString()
                 ' Inventory_Type from column 12 picks the table; any type not listed reads
                 ' Stones_Inventory.
+                Dim Old_Image As Image = PictureBox1.BackgroundImage
                 If Frm_Main.Images_Location = "DB" Then
                     If Inventory_Type = "Purchase Order" Or Inventory_Type = "Production" Or Inventory_Type = "Diamond PO" Or Inventory_Type = "Gold PO" Then
                         sql = "Select Image_DB from Inventory where ID = @Stock_Id "
@@ -198,18 +199,23 @@ Partial Public Class Frm_Operations_Consignment_Order
                         ' must list rows in the same order as DG_Details. A DBNull or missing
                         ' column fails the cast and leaves no picture.
                         Dim ms As New MemoryStream(CType(dsDetails.Rows(i)("Image_DB"), Byte()))
-                        PictureBox1.BackgroundImage = Image.FromStream(ms)
+                        Using ms_Image As Image = Image.FromStream(ms)
+                            PictureBox1.BackgroundImage = New Bitmap(ms_Image)
+                        End Using
                         ms.Dispose()
                     Catch
                         PictureBox1.BackgroundImage = Nothing
                     End Try
                 Else
                     Try
-                        PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item(24, i).Value.ToString())
+                        Using File_Image As Image = Image.FromFile(DG_Details.Item(24, i).Value.ToString())
+                            PictureBox1.BackgroundImage = New Bitmap(File_Image)
+                        End Using
                     Catch
                         PictureBox1.BackgroundImage = Nothing
                     End Try
                 End If
+                If Old_Image IsNot Nothing Then Old_Image.Dispose()
                 Dim tms As New MemoryStream()
 
                 Try
@@ -226,6 +232,8 @@ Partial Public Class Frm_Operations_Consignment_Order
 
                     End If
                     Resize_Image.Save(tms, ImageFormat.Jpeg)
+                    Resize_Image.Dispose()
+                    originalBitmap.Dispose()
 
                 Catch
                     Dim blankBitmap As New Bitmap(100, 100)
@@ -233,6 +241,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                         g.Clear(Color.White)
                     End Using
                     blankBitmap.Save(tms, ImageFormat.Jpeg)
+                    blankBitmap.Dispose()
 
                 End Try
 
