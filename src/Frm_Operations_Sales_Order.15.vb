@@ -129,7 +129,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
         ' Per-piece price: rate × (weight plus loss) + fixed selling price; for example 250 × (10
         ' + 0.2) + 100 = 2650. Quantity is applied later.
-        Price = Price * (Gold_Weight + (Gold_Weight * Loss * 0.01)) + Fixed_Selling_Price
+        Price = Price * (Gold_Weight + If(Loss <> "", Gold_Weight * Loss * 0.01, 0)) + Fixed_Selling_Price
 
 
         ' Labour portion only, without the loss weight, already multiplied by quantity.
@@ -228,13 +228,13 @@ Partial Public Class Frm_Operations_Sales_Order
             ElseIf Stock_Type.Contains("K") Then
                 Dim Karat As String = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (Pure_Gold_Percentage * 0.032 * CInt(Karat) / 23.88)
-                Buying_Price_Gram = Frm_Main.Gold_Buying_9K_Real
+                Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(Karat) / 18
             End If
         End If
 
         Calculated_Labor_Cost_Price = Gold_Labor_Cost_Price_Gram
         ' Cost is per piece and is not multiplied by quantity, unlike Total_Price.
-        Cost_Price = Cost_Price * (Gold_Weight + (Gold_Weight * 0.01 * Loss)) + Fixed_Cost_Price
+        Cost_Price = Cost_Price * (Gold_Weight + If(Loss <> "", Gold_Weight * 0.01 * Loss, 0)) + Fixed_Cost_Price
         Cost_Extra = "0"
         Total_Price = Price * T_Qty.Text
         If Frm_Main.Inventory_Discount_Type = "DEFAULT DISC" Then Item_Discount = Default_Discount
