@@ -89,7 +89,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
         ' The per-gram rate applies to the weight including loss, then the fixed price is added.
         ' For example, a rate of 200, 10 g and a Loss of 5 give 2100 + Fixed_Selling_Price.
-        Price = Price * (Gold_Weight + Gold_Weight * Loss * 0.01) + Fixed_Selling_Price
+        Price = Price * (Gold_Weight + If(Loss <> "", Gold_Weight * Loss * 0.01, 0)) + Fixed_Selling_Price
 
         ' Covers only labour and the fixed price, and is already multiplied by quantity, unlike
         ' Price, which is still per unit here.
@@ -230,13 +230,13 @@ Partial Public Class Frm_Operations_Sales_Order
                 W = Stock_Type.Replace("K", "")
 
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (W_A * 0.032 * CInt(W) / 23.88)
-                Buying_Price_Gram = Frm_Main.Gold_Buying_9K_Real
+                Buying_Price_Gram = (Frm_Main.Gold_Buying_18K_Real * CInt(W) / 18)
             End If
 
         End If
 
         ' The cost uses the same loss-adjusted weight as the selling price.
-        Cost_Price = Cost_Price * (Gold_Weight + (Gold_Weight * 0.01 * Loss)) + Fixed_Cost_Price
+        Cost_Price = Cost_Price * (Gold_Weight + If(Loss <> "", Gold_Weight * 0.01 * Loss, 0)) + Fixed_Cost_Price
         Cost_Extra = "0"
 
         Total_Price = Price * T_Qty.Text
