@@ -73,7 +73,7 @@ Partial Public Class Frm_Operations_Sales_Order
         ' The per-gram rate (labour plus metal) is charged on the weight plus loss, then the fixed
         ' selling price is added. Example: rate 60, 10 g, loss 2 gives 60 * 10.2 = 612 plus the
         ' fixed price.
-        Price = CDbl(Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * CDbl(Loss) * 0.01) + CDbl(Fixed_Selling_Price)
+        Price = CDbl(Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * If(Loss <> "", CDbl(Loss), 0) * 0.01) + CDbl(Fixed_Selling_Price)
         ' Covers labour and the fixed price only, with no metal, and multiplies by quantity,
         ' whereas Price does not.
         Money_Selling_Price = (CDbl(Gold_Labor_Selling_Price_Gram) * CDbl(Gold_Weight) + CDbl(Fixed_Selling_Price)) * CDbl(T_Qty.Text)
@@ -128,7 +128,7 @@ Partial Public Class Frm_Operations_Sales_Order
             Cost_Price = CDbl(Gold_Labor_Cost_Price_Gram) + CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(Carat_Gold) / 18
             Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(Carat_Gold) / 18
         End If
-        Cost_Price = CDbl(Cost_Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * 0.01 * CDbl(Loss)) + CDbl(Fixed_Cost_Price)
+        Cost_Price = CDbl(Cost_Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * 0.01 * If(Loss <> "", CDbl(Loss), 0)) + CDbl(Fixed_Cost_Price)
         Cost_Extra = "0"
         Total_Price = CDbl(Price)
         Item_Discount = Client_Discount
