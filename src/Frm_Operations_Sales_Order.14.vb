@@ -56,11 +56,13 @@ Partial Public Class Frm_Operations_Sales_Order
        Or Asc(e.KeyChar) = 46 Then
                 ' Checks the text as it would be with this key added, which keeps the discount at
                 ' 100 or below.
-                If CDbl(T_Item_Discount.Text & e.KeyChar.ToString) <= 100 Then
+                Dim Discount_Value As Double
+                If Double.TryParse("0" & T_Item_Discount.Text & e.KeyChar.ToString, Discount_Value) AndAlso Discount_Value <= 100 Then
                     e.Handled = False
                     ' Typing in the discount hands control back to the discount handler, so it
                     ' drives the new price again.
                     Check_Stop_Discount = "0"
+                    Check_Trigger = "0"
                 Else
                     e.Handled = True
                 End If
