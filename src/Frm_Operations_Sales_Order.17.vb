@@ -236,13 +236,13 @@ Partial Public Class Frm_Operations_Sales_Order
                             Overall_Cost = Math.Round(CDbl(Overall_Cost) * CDbl(Frm_Main.LBP_RATE_SELL), 2)
                             Price = Math.Round(CDbl(Price) * CDbl(Frm_Main.LBP_RATE_SELL), 2)
                             Overall_Selling = Math.Round(CDbl(Overall_Selling) * CDbl(Frm_Main.LBP_RATE_SELL), 2)
-                            Price_WS = Math.Round(CDbl(Price_WS) * CDbl(Frm_Main.LBP_RATE_SELL), 2)
+                            If Price_WS <> "" Then Price_WS = Math.Round(CDbl(Price_WS) * CDbl(Frm_Main.LBP_RATE_SELL), 2)
                         Else
                             Total_Labor = Math.Round(CDbl(Total_Labor) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
                             Total_Diamonds_Stones = Math.Round(CDbl(Total_Diamonds_Stones) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
                             Overall_Cost = Math.Round(CDbl(Overall_Cost) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
                             Price = Math.Round(CDbl(Price) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
-                            Price_WS = Math.Round(CDbl(Price_WS) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
+                            If Price_WS <> "" Then Price_WS = Math.Round(CDbl(Price_WS) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
                             Overall_Selling = Math.Round(CDbl(Overall_Selling) / CDbl(Frm_Main.LBP_RATE_SELL), 2)
                         End If
                     End If
@@ -675,7 +675,7 @@ From
                 ElseIf T_Stone_Qty.Text = "" And DG_Main.Item(12, DG_Main.SelectedRows(0).Index).Value.ToString.Trim = "0" And Certificate_Flag <> "1" And Sell_Stone_Per_Piece <> "1" Then
                     Cls_Other_Functions.LocalizedMsgBox("Stone Qty is mandatory", MsgBoxStyle.Information, "")
                     Exit Sub
-                ElseIf CDbl(T_Carat.Text) > CDbl(DG_Main.Item(7, DG_Main.SelectedRows(0).Index).Value.ToString) And Sell_Stone_Per_Piece <> "1" Then
+                ElseIf Sell_Stone_Per_Piece <> "1" AndAlso IsNumeric(T_Carat.Text) AndAlso CDbl(T_Carat.Text) > CDbl(DG_Main.Item(7, DG_Main.SelectedRows(0).Index).Value.ToString) Then
                     Cls_Other_Functions.LocalizedMsgBox("Carat selected is not available in stock", MsgBoxStyle.Information, "")
                     Exit Sub
                 Else
