@@ -119,6 +119,11 @@ Partial Public Class Frm_Operations_Sales_Order
         con.Close()
         DG_Main.DataSource = ds
         DG_Main.Rows(0).Selected = False
+        Dim i As Integer = 0
+        Do
+            DG_Main.Columns(i).Visible = True
+            i += 1
+        Loop Until i = DG_Main.Columns.Count - 1
         ' These column settings apply only to the gems grid, because the general stock query has
         ' none of these columns.
         If RB_Gems_Inventory.Checked = True Then
@@ -136,11 +141,6 @@ Partial Public Class Frm_Operations_Sales_Order
             End If
         End If
 
-        Dim i As Integer = 0
-        Do
-            DG_Main.Columns(i).Visible = True
-            i += 1
-        Loop Until i = DG_Main.Columns.Count - 1
         P_Description.Visible = False
         P_Bulk.Visible = False
         B_Proceed.Text = "Proceed"
