@@ -17,6 +17,7 @@ Partial Public Class Frm_Operations_Sales_Order
             ' BeginTransaction needs an open connection, and every statement below shares this one
             ' transaction.
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             ' Reset so this call's result is all that shows; the Catch sets it to "1".
