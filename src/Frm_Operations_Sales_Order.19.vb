@@ -59,6 +59,7 @@ Partial Public Class Frm_Operations_Sales_Order
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
 
@@ -130,7 +131,7 @@ Partial Public Class Frm_Operations_Sales_Order
             If I_ID = CDbl(0) Then
                 ' The new invoice number is the current highest I_ID plus one, taken inside this
                 ' transaction. For example, a highest I_ID of 4512 gives 4513.
-                sql = " Update Order_Main set  O_Date=@O_Date, I_ID = (Select MAX (I_ID) from Order_Main ) +1                  
+                sql = " Update Order_Main set  O_Date=@O_Date, I_ID = (Select MAX (I_ID) from Order_Main WITH (UPDLOCK, HOLDLOCK) ) +1                  
             ,Remarks=@Remarks
         ,Source=@Source,
         Split_Flag=@Split_Flag, 
