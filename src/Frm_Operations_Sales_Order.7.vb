@@ -21,13 +21,14 @@ Partial Public Class Frm_Operations_Sales_Order
         If result = MsgBoxResult.Yes Then
 
             Try
-                ' The transaction is begun only when this handler opens the connection. Every
+                ' The transaction is begun here, on the connection opened if it was closed. Every
                 ' command below is bound to it, so the soft delete, the stock return and the audit
                 ' rows commit or roll back together.
+                transaction = Nothing
                 If con.State = ConnectionState.Closed Then
                     con.Open()
-                    transaction = con.BeginTransaction
                 End If
+                transaction = con.BeginTransaction
                 'IMPORTANT FOR TRANSACTIONS
 
                 Transaction_Failed = "0"
