@@ -354,11 +354,14 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             Stock_Id = DG_Details.Item(2, I).Value.ToString
             ' With "DB", image bytes come from the table row. Otherwise, Image_File_Directory is treated
             ' as a file path. Any failure leaves no image.
+            Dim Old_Image As Image = PictureBox1.BackgroundImage
             If Frm_Main.Images_Location = "DB" Then
 
                 Try
                     Dim ms As New MemoryStream(CType(dsDetails.Rows(I)("Image_DB"), Byte()))
-                    PictureBox1.BackgroundImage = Image.FromStream(ms)
+                    Using ms_Image As Image = Image.FromStream(ms)
+                        PictureBox1.BackgroundImage = New Bitmap(ms_Image)
+                    End Using
                     ms.Dispose()
                 Catch ex As Exception
                     PictureBox1.BackgroundImage = Nothing
@@ -366,12 +369,15 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
 
             Else
                 Try
-                    PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item("Image_File_Directory", I).Value.ToString)
+                    Using File_Image As Image = Image.FromFile(DG_Details.Item("Image_File_Directory", I).Value.ToString)
+                        PictureBox1.BackgroundImage = New Bitmap(File_Image)
+                    End Using
                 Catch ex As Exception
                     PictureBox1.BackgroundImage = Nothing
                 End Try
 
             End If
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
             ' If no image loads, PictureBox1.BackgroundImage is Nothing and the Bitmap constructor
             ' throws. The catch then writes a 100x100 white JPEG, so Image_DB always receives some
             ' bytes.
@@ -389,6 +395,8 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 End If
 
                 paddedImage.Save(ms1, System.Drawing.Imaging.ImageFormat.Jpeg)
+                paddedImage.Dispose()
+                originalImage.Dispose()
 
             Catch ex As Exception
                 Dim blankImage As New Bitmap(100, 100)
@@ -396,6 +404,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                     gfx.Clear(Color.White)
                 End Using
                 blankImage.Save(ms1, System.Drawing.Imaging.ImageFormat.Jpeg)
+                blankImage.Dispose()
             End Try
 
             Dim Clarity As String = dsDetails.Rows(I)("Clarity").ToString
