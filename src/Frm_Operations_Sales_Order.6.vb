@@ -128,7 +128,9 @@ Partial Public Class Frm_Operations_Sales_Order
                 ' a NULL image, leaves the picture empty.
                 Dim Stream As New MemoryStream(CType(ds.Rows(0).ItemArray(0), Byte()))
 
-                PictureBox1.BackgroundImage = System.Drawing.Image.FromStream(Stream)
+                Using Stream_Image As Image = System.Drawing.Image.FromStream(Stream)
+                    PictureBox1.BackgroundImage = New Bitmap(Stream_Image)
+                End Using
                 Stream.Dispose()
             Catch ex As Exception
                 PictureBox1.BackgroundImage = Nothing
@@ -136,12 +138,16 @@ Partial Public Class Frm_Operations_Sales_Order
         Else
             ' In this branch Cert_Stock_Type, Cert_Weight and Appraisal_Details are not set by
             ' this method, so the later inserts use whatever values they already held.
+            Dim Old_Image As Image = PictureBox1.BackgroundImage
             Try
 
-                PictureBox1.BackgroundImage = System.Drawing.Image.FromFile(Image_Str)
+                Using File_Image As Image = System.Drawing.Image.FromFile(Image_Str)
+                    PictureBox1.BackgroundImage = New Bitmap(File_Image)
+                End Using
             Catch ex As Exception
                 PictureBox1.BackgroundImage = Nothing
             End Try
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
         End If
 
         ' str ends up holding a JPEG in every case, so @Image_DB below always receives bytes. When
