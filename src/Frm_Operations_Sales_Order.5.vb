@@ -198,7 +198,10 @@ Partial Public Class Frm_Operations_Sales_Order
             End If
 
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then
+                con.Close()
+                LocalizedMsgBox(ex.Message)
+            End If
         End Try
     End Sub
 
