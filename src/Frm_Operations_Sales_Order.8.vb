@@ -171,7 +171,10 @@ Partial Public Class Frm_Operations_Sales_Order
                 con.Close()
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then
+                con.Close()
+            End If
+            LocalizedMsgBox("Operation Failed.")
         End Try
 
         ' The counter returns to this machine's configured value before the order counts are
