@@ -852,6 +852,23 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J29 with a piece whose loss was left empty (stock taken in without one): the consignment takes it at the price of the same piece with no loss (issue 48: the empty loss threw and the line was not added).</summary>
+    <Fact>
+    Public Sub Consignment_takes_a_piece_without_loss()
+        Login()
+        Dim client As String = Unique("NO LOSS CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim withLoss As String = Intake(d, "2"), noLoss As String = Intake(d, "2")
+            Scalar("update Inventory set G_Loss=NULL where Barcode=@p0", noLoss)
+            Consign(client, withLoss, noLoss)
+            Dim price = Function(b As String) CDec(Scalar("select Final_Price from Consignment_Details where Barcode=@p0 and Delete_Flag='0'", b))
+            Assert.True(price(withLoss) > 0D)
+            Assert.Equal(price(withLoss), price(noLoss))
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", noLoss)))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J26, J29 with invoices that may span warehouses (setting Invoice_Contain_Multiple_Warehouses): Re-Print Invoice and
     ''' Re-Print Consignment, which then load the lines of every counter, open the invoice and the memo with their line.
