@@ -145,6 +145,24 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J26 with a piece whose loss was left empty (stock taken in without one): Sales New takes it at the price of the same piece with no loss (issue 48: the empty loss threw and the line was not added).</summary>
+    <Fact>
+    Public Sub Sales_order_takes_a_piece_without_loss()
+        Login()
+        Dim client As String = Unique("SO NO LOSS")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim withLoss As String = Intake(d, "2"), noLoss As String = Intake(d, "2")
+            Scalar("update Inventory set G_Loss=NULL where Barcode=@p0", noLoss)
+            Dim so As Frm_Operations_Sales_Order = NewSale(client, withLoss, noLoss)
+            Dim price = Function(b As String) CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0 and Delete_Flag='0'", b))
+            Assert.True(price(withLoss) > 0D)
+            Assert.Equal(price(withLoss), price(noLoss))
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", noLoss)))
+            so.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J26: an order settled by MIXED PAYMENT, half cash and half by card in its popup: the invoice is saved, the client owes
     ''' nothing, and the receipt voucher the popup fills banks the card half less the card's rate.
