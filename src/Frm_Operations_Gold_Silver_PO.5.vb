@@ -154,9 +154,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 Add_Param("@Size", CB_SIZE.Text)
                 Add_Param("@Remarks", T_Remarks.Text)
                 Add_Param("@Line7", Line2.Replace("L:", ""))
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 index += 1
             Loop Until index >= CDbl(NumerOfCOpies)
         Else
@@ -203,9 +206,12 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                 Add_Param("@Color", CB_COLOR.Text)
                 Add_Param("@Size", CB_SIZE.Text)
                 Add_Param("@Remarks", T_Remarks.Text)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 index += 1
             Loop Until index >= CDbl(NumerOfCopies)
         End If
