@@ -336,7 +336,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
                 Catch ex As Exception
 
-                    If Not transaction Is Nothing Then
+                    If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                         transaction.Rollback()
                     End If
                     If con.State = ConnectionState.Open Then
