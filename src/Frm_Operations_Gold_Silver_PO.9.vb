@@ -207,7 +207,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
         Catch ex As Exception
 
-            If transaction IsNot Nothing Then transaction.Rollback()
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
             If con.State = ConnectionState.Open Then con.Close()
             Transaction_Failed = "1"
 
