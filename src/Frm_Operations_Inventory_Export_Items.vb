@@ -963,9 +963,12 @@ Public Class Frm_Operations_Inventory_Export_Items
             cmd.CommandTimeout = 360
             Dim dt2 As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt2)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt2)
+            Finally
+                con.Close()
+            End Try
             DG_Main.DataSource = dt2
 
         End If
