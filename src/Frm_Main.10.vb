@@ -50,10 +50,9 @@ Partial Public Class Frm_Main
                     comPort1.Parity = System.IO.Ports.Parity.Mark
                 End If
 
-                ' Unrecognised text leaves the stop bits unchanged. SerialPort rejects
-                ' StopBits.None with ArgumentOutOfRangeException, which also lands in the Catch.
+                ' Unrecognised text leaves the stop bits unchanged.
                 If StopBits = "None" Then
-                    comPort1.StopBits = System.IO.Ports.StopBits.None
+                    comPort1.StopBits = System.IO.Ports.StopBits.One
                 ElseIf StopBits = "One" Then
                     comPort1.StopBits = System.IO.Ports.StopBits.One
                 ElseIf StopBits = "OnePointFive" Then
