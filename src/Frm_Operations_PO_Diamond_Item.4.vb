@@ -453,10 +453,9 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             Else : comPort1.Parity = Parity.Mark
             End If
 
-            ' The serial port rejects StopBits.None with an exception, so "None" ends in the
-            ' Catch. Unrecognized values keep the port's current stop bits.
+            ' Unrecognized values keep the port's current stop bits.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = StopBits.None
+                comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then
