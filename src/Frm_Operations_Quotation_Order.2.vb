@@ -50,7 +50,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             ' SerialPort rejects StopBits.None when it is set, so that setting ends in the Catch.
             ' Unmatched StopBits or Handshake text leaves the port's current value.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = IO.Ports.StopBits.None
+                comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then
