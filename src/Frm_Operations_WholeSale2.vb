@@ -487,9 +487,7 @@ Public Class Frm_Operations_WholeSale2
                 comPort1.Parity = Parity.Mark
             End If
             If Frm_Main.StopBits = "None" Then
-                ' SerialPort rejects StopBits.None with an exception, which lands in the Catch and
-                ' marks the scale not connected.
-                comPort1.StopBits = StopBits.None
+                comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then
