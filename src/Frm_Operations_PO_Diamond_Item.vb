@@ -224,6 +224,6 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
     ''' goes to every top-level window, so one window that stops responding also stalls this form's
     ''' UI thread. The "A" alias passes the String argument as ANSI text.
     ''' </summary>
-    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Long, ByVal wMsg As Long, ByVal wParam As Long, ByVal lparam As String) As Long
+    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lparam As String) As IntPtr
 
 End Class
