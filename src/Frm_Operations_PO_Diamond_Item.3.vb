@@ -21,12 +21,14 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
                 End If
             End If
         End If
-        ' Runs even when the close was cancelled above. Any exception, including comPort1 being
+        ' Runs only when the close goes ahead. Any exception, including comPort1 being
         ' Nothing, is swallowed.
-        Try
-            comPort1.Close()
-        Catch ex As Exception
+        If Not e.Cancel Then
+            Try
+                comPort1.Close()
+            Catch ex As Exception
 
-        End Try
+            End Try
+        End If
     End Sub
 End Class
