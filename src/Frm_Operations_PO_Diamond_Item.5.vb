@@ -102,7 +102,9 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             Try
 
                 Dim ms As New MemoryStream(CType(DG_Temp.Item(58, 0).Value, Byte()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                Using img As Image = Image.FromStream(ms)
+                    PB_Gallery1.BackgroundImage = New Bitmap(img)
+                End Using
                 ms.Dispose()
             Catch
 
