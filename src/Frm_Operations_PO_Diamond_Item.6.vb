@@ -108,7 +108,9 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
                 ' A NULL Image_DB cannot be cast to a byte array. The catch then clears the
                 ' picture instead of failing the load.
                 Dim ms As New MemoryStream(DirectCast(DG_Temp(58, 0).Value, [Byte]()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                Using img As Image = Image.FromStream(ms)
+                    PB_Gallery1.BackgroundImage = New Bitmap(img)
+                End Using
                 ms.Dispose()
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
