@@ -89,15 +89,16 @@ Partial Public Class Frm_Operations_PO_Gems
         ' Any load failure, such as a file that is not an image, is swallowed and the current
         ' picture stays.
         Try
+            Using loaded As Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' Display the image in PictureBox
+                PB_Gallery1.BackgroundImage = New Bitmap(loaded)
+                ' Load the original image
+                originalImage = New Bitmap(loaded)
+            End Using
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-
-            ' Display the image in PictureBox
-            PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
-            ' Load the original image
-            originalImage = New Bitmap(Image.FromFile(Directory))
             ' Crop state is reset so a crop area from an earlier picture is not applied to the new
             ' one.
             cropRect = Rectangle.Empty
