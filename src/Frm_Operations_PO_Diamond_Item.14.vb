@@ -25,18 +25,18 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
+            ' If the dialog is cancelled, FileName is empty and FromFile throws. The empty Catch
+            ' then leaves the current picture and path in place.
+            Using loaded As Image = System.Drawing.Bitmap.FromFile(OpenFileDialog1.FileName)
+                PB_Gallery1.BackgroundImage = New Bitmap(loaded)
+                ' The working copy is made from a new Bitmap, and the crop state is reset so that an
+                ' earlier crop rectangle is not applied to the new image.
+                originalImage = New Bitmap(loaded)
+            End Using
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-
-
-            ' If the dialog is cancelled, FileName is empty and FromFile throws. The empty Catch
-            ' then leaves the current picture in place.
-            PB_Gallery1.BackgroundImage = System.Drawing.Bitmap.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
-            ' The working copy is made from a new Bitmap, and the crop state is reset so that an
-            ' earlier crop rectangle is not applied to the new image.
-            originalImage = New Bitmap(Bitmap.FromFile(Directory))
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery1.Refresh()
