@@ -84,8 +84,8 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         T_External_Ref_Number.Text = r("External_Ref_Number").ToString
         Try
             If Frm_Main.Images_Location = "DB" Then
-                Using ms As New MemoryStream(CType(r("Image_DB"), Byte()))
-                    PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                Using ms As New MemoryStream(CType(r("Image_DB"), Byte())), img As Image = Image.FromStream(ms)
+                    PB_Gallery1.BackgroundImage = New Bitmap(img)
                 End Using
             Else
                 PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
