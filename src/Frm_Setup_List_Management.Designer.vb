@@ -44,7 +44,7 @@ Partial Class Frm_Setup_List_Management
         '
         Me.CB_List.BackColor = System.Drawing.Color.White
         Me.CB_List.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CB_List.ForeColor = System.Drawing.Color.White
+        Me.CB_List.ForeColor = System.Drawing.Color.Black
         Me.CB_List.FormattingEnabled = True
         Me.CB_List.Items.AddRange(New Object() {"", "GOLD", "DIAMONDS", "STONES"})
         Me.CB_List.Location = New System.Drawing.Point(126, 22)
