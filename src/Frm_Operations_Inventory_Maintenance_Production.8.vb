@@ -324,14 +324,14 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
             ' Raw metal cost is each equivalent weight times its buying rate. For example,
             ' Equivalent_18K 10 at a gold rate of 60 with no silver or platinum gives 600. With
-            ' secondary currency, "Multiplier" divides each rate by LBP_RATE_Buy (rate 2 gives
-            ' 300), and any other setting multiplies by it (1200). A conversion error clears the
-            ' field.
+            ' secondary currency, Currency_Control "Multiply" divides each rate by LBP_RATE_Buy
+            ' (rate 2 gives 300), and any other setting multiplies by it (1200). A conversion
+            ' error clears the field.
             Try
 
                 If CB_Prices_Secondary_Currency.Checked Then
 
-                    If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                    If Frm_Main.Currency_Control = "Multiply" Then
 
                         T_Cost_Raw_Material.Text = ((Equivalent_18K) * (Gold_Buying_18K_Real / Frm_Main.LBP_RATE_Buy) + Equivalent_Silver * (Frm_Main.Silver_925_Buying / Frm_Main.LBP_RATE_Buy) + Equivalent_Platinum * (Frm_Main.Platinum_Buying / Frm_Main.LBP_RATE_Buy))
 
@@ -361,7 +361,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 If Not CB_Skip.Checked Then
                     If CB_Prices_Secondary_Currency.Checked Then
 
-                        If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                        If Frm_Main.Currency_Control = "Multiply" Then
 
                             T_P_TOTAL_COST_BEFORE_UPLIFT.Text = CDbl(T_P_Overall_Cost.Text) + (Equivalent_18K) * (Gold_Buying_18K_Real / Frm_Main.LBP_RATE_Buy) + Equivalent_Silver * (Frm_Main.Silver_925_Buying / Frm_Main.LBP_RATE_Buy) + Equivalent_Platinum * (Frm_Main.Platinum_Buying / Frm_Main.LBP_RATE_Buy)
 
@@ -528,7 +528,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
                         If CB_Prices_Secondary_Currency.Checked Then
 
-                            If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                            If Frm_Main.Currency_Control = "Multiply" Then
                                 Selling_Su = CDbl(T_P_Overall_Selling.Text) + (Equivalent_18K) * (Gold_Selling_18K / Frm_Main.LBP_RATE_SELL) + Equivalent_Silver * (Frm_Main.Silver_925_Selling / Frm_Main.LBP_RATE_SELL) + Equivalent_Platinum * (Frm_Main.Platinum_Selling / Frm_Main.LBP_RATE_SELL)
 
                             Else
@@ -574,8 +574,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             Else
 
                 ' Non-production items add metal at buying rates to the overall selling figure and
-                ' show the result as "T.Selling". Here the currency branch depends on
-                ' Currency_Control rather than Conf_Margin_Profit.
+                ' show the result as "T.Selling".
                 Dim Total_Overall_Cost As String
 
                 If Not CB_Skip.Checked Then
