@@ -487,7 +487,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
         Try
             If CB_Prices_Secondary_Currency.Checked Then
-                If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                If Frm_Main.Currency_Control = "Multiply" Then
                     Gold_Total_Selling = Equivalent_18K * (Gold_Selling_18K / Frm_Main.LBP_RATE_Buy) + Equivalent_Silver * (Frm_Main.Silver_925_Selling / Frm_Main.LBP_RATE_Buy) + Equivalent_Platinum * (Frm_Main.Platinum_Selling / Frm_Main.LBP_RATE_Buy)
                 Else
                     Gold_Total_Selling = Equivalent_18K * Frm_Main.LBP_RATE_Buy * Gold_Selling_18K + Equivalent_Silver * Frm_Main.Silver_925_Selling * Frm_Main.LBP_RATE_Buy + Equivalent_Platinum * Frm_Main.Platinum_Selling * Frm_Main.LBP_RATE_Buy
