@@ -117,11 +117,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 ' unchanged.
                 If CB_Fixed_Cost_Price.Checked = False Then
                     If CB_Prices_Secondary_Currency.Checked = True Then
-                        ' Here Conf_Margin_Profit, not Currency_Control, decides whether the metal
-                        ' rates are divided or multiplied by LBP_RATE_Buy. Without
-                        ' secondary-currency prices, the cost is the overall cost plus each
-                        ' equivalent weight times its buying rate: 100 + 5 × 60 = 400.
-                        If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                        ' Currency_Control decides whether the metal rates are divided or multiplied
+                        ' by LBP_RATE_Buy. Without secondary-currency prices, the cost is the
+                        ' overall cost plus each equivalent weight times its buying rate: 100 + 5 ×
+                        ' 60 = 400.
+                        If Frm_Main.Currency_Control = "Multiply" Then
                             T_P_Total_Cost.Text = CDbl(T_P_Overall_Cost.Text + CDbl(Equivalent_18K) * (CDbl(Gold_Buying_18K_Real) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(Equivalent_Silver) * (CDbl(Frm_Main.Silver_925_Buying) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(Equivalent_Platinum) * (CDbl(Frm_Main.Platinum_Buying) / CDbl(Frm_Main.LBP_RATE_Buy)))
                         Else
                             T_P_Total_Cost.Text = CDbl(T_P_Overall_Cost.Text + CDbl(Equivalent_18K) * CDbl(Frm_Main.LBP_RATE_Buy) * CDbl(Gold_Buying_18K_Real) + CDbl(Equivalent_Silver) * CDbl(Frm_Main.Silver_925_Buying) * CDbl(Frm_Main.LBP_RATE_Buy) + CDbl(Equivalent_Platinum) * CDbl(Frm_Main.Platinum_Buying) * CDbl(Frm_Main.LBP_RATE_Buy))
@@ -221,7 +221,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                             If CB_Fixed_Selling_Price.Checked = False Then
                                 Dim Overall_Selling As String
                                 If CB_Prices_Secondary_Currency.Checked = True Then
-                                    If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                                    If Frm_Main.Currency_Control = "Multiply" Then
                                         Overall_Selling = CDbl(T_P_Overall_Selling.Text + CDbl(Equivalent_18K) * (CDbl(Gold_Selling_18K) / CDbl(Frm_Main.LBP_RATE_SELL)) + CDbl(Equivalent_Silver) * (CDbl(Frm_Main.Silver_925_Selling) / CDbl(Frm_Main.LBP_RATE_SELL)) + CDbl(Equivalent_Platinum) * (CDbl(Frm_Main.Platinum_Selling) / CDbl(Frm_Main.LBP_RATE_SELL)))
                                     Else
                                         Overall_Selling = CDbl(T_P_Overall_Selling.Text + CDbl(Equivalent_18K) * CDbl(Gold_Selling_18K) * CDbl(Frm_Main.LBP_RATE_SELL) + CDbl(Equivalent_Silver) * CDbl(Frm_Main.LBP_RATE_SELL) * CDbl(Frm_Main.Silver_925_Selling) + CDbl(Equivalent_Platinum) * CDbl(Frm_Main.LBP_RATE_SELL) * CDbl(Frm_Main.Platinum_Selling))
