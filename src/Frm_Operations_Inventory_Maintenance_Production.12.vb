@@ -1095,7 +1095,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
             Catch ex As Exception
                 ' Rolls back every database write made so far in this save. Store quantities and
                 ' prices already sent stay as they are.
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then con.Close()
