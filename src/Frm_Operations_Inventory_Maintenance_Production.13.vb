@@ -488,7 +488,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
                 transaction.Commit()
 
             Catch ex As Exception
-                If transaction IsNot Nothing Then transaction.Rollback()
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
                 If con.State = ConnectionState.Open Then con.Close()
                 Transaction_Failed = "1"
                 LocalizedMsgBox("Operation Failed.")
