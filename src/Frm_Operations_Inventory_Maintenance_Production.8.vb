@@ -223,8 +223,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
                 Try
                     Dim ms As New MemoryStream(CType(t2.Rows(0).ItemArray(0), Byte()))
-                    PB_Gallery2.BackgroundImage = Image.FromStream(ms)
+                    Dim Loaded_Image As Image = Image.FromStream(ms)
+                    PB_Gallery2.BackgroundImage = New Bitmap(Loaded_Image)
                     PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
+                    Loaded_Image.Dispose()
                     ms.Dispose()
 
                 Catch
