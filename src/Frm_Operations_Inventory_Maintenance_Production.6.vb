@@ -87,8 +87,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         T_Tagged_Weight_Gold.Text = Math.Round(CType(T_Tagged_Weight_Gold.Text, Double), 2)
         T_Tagged_Weight_Gold2.Text = Math.Round(CType(T_Tagged_Weight_Gold2.Text, Double), 2)
         ' The comparisons against 0 are numeric, made on the already-rounded text. When
-        ' neither weight is non-zero, no branch runs and GoldW keeps whatever value it already
-        ' had.
+        ' neither weight is non-zero, no branch runs and GoldW stays empty.
+        GoldW = ""
         If T_Tagged_Weight_Gold.Text <> "" And T_Tagged_Weight_Gold.Text <> 0 And T_Tagged_Weight_Gold2.Text <> "" And T_Tagged_Weight_Gold2.Text <> 0 Then
             If CB_Stock_Type.Text = "Silver" Then
                 Part1 = "S:"
