@@ -33,6 +33,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             cmd.ExecuteNonQuery()
             con.Close()
         Catch
+        Finally
+            con.Close()
         End Try
         Dim i As Integer = 0
         Do While i < DG.RowCount AndAlso Not DG.Rows(i).IsNewRow
