@@ -136,9 +136,9 @@ Partial Public Class Frm_Operations_Quotation_Order
         End If
         Dim gold As String = Frm_Main.Main_Gold_Fund_Type
 
-        ' Price per piece = per-gram price × (weight plus the loss %) + fixed price. Loss must be
-        ' numeric here, because CDbl of an empty string throws.
-        Price = CDbl(Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * CDbl(Loss) * 0.01) + CDbl(Fixed_Selling_Price)
+        ' Price per piece = per-gram price × (weight plus the loss %) + fixed price. An empty loss
+        ' adds nothing.
+        Price = CDbl(Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * If(Loss <> "", CDbl(Loss), 0) * 0.01) + CDbl(Fixed_Selling_Price)
         ' Labour money uses the weight without loss and covers the whole quantity.
         Money_Selling_Price = (CDbl(Calculated_Labor_Selling_Price) * CDbl(Gold_Weight) + CDbl(Fixed_Selling_Price)) * CDbl(T_Qty.Text)
 
@@ -276,7 +276,7 @@ Partial Public Class Frm_Operations_Quotation_Order
 
         ' Cost covers one piece (weight plus loss % and fixed cost) and is not multiplied by
         ' quantity.
-        Cost_Price = CDbl(Cost_Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * 0.01 * CDbl(Loss)) + CDbl(Fixed_Cost_Price)
+        Cost_Price = CDbl(Cost_Price) * (CDbl(Gold_Weight) + CDbl(Gold_Weight) * 0.01 * If(Loss <> "", CDbl(Loss), 0)) + CDbl(Fixed_Cost_Price)
 
         Cost_Extra = "0"
 
