@@ -64,7 +64,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         End If
         ' Per-gram price times the weight plus loss, plus the fixed amount. With 50 per gram,
         ' weight 10 and Loss 2, this is 50 * 10.2 = 510 before Fixed_Selling_Price.
-        Price = Price * (Gold_Weight + (Gold_Weight * Loss * 0.01)) + Fixed_Selling_Price
+        Price = Price * (Gold_Weight + If(Loss <> "", Gold_Weight * Loss * 0.01, 0)) + Fixed_Selling_Price
         ' This labour-only amount already includes quantity, while Price stays per unit until
         ' Total_Price.
         Money_Selling_Price = (Gold_Labor_Selling_Price_Gram * Gold_Weight + Fixed_Selling_Price) * T_Qty.Text
@@ -177,11 +177,11 @@ Partial Public Class Frm_Operations_Quotation_Order
             ElseIf Stock_Type.Contains("K") = True Then
                 Dim Value = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (weight24 * 0.032) * CInt(Value) / 23.88
-                Buying_Price_Gram = Frm_Main.Gold_Buying_9K_Real
+                Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(Value) / 18
 
             End If
         End If
-        Cost_Price = (Cost_Price * (Gold_Weight + ((Gold_Weight * 0.01) * Loss))) + Fixed_Cost_Price
+        Cost_Price = (Cost_Price * (Gold_Weight + If(Loss <> "", (Gold_Weight * 0.01) * Loss, 0))) + Fixed_Cost_Price
         Cost_Extra = "0"
         Total_Price = Price * T_Qty.Text
         ' Same discount precedence as on the selling side.
