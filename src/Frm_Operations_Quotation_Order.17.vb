@@ -78,7 +78,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         End If
         ' Loss also increases the charged weight. The fixed amount is added once. For example, 50
         ' per gram on 10 g with a loss of 5 gives 525 plus the fixed amount.
-        Price = Price * (Gold_Weight + (Gold_Weight * Loss * 0.01)) + Fixed_Selling_Price
+        Price = Price * (Gold_Weight + If(Loss <> "", Gold_Weight * Loss * 0.01, 0)) + Fixed_Selling_Price
 
         ' This is the labour-only amount. Unlike Price, it is multiplied by T_Qty.
         Money_Selling_Price = ((Gold_Labor_Selling_Price_Gram * Gold_Weight) + Fixed_Selling_Price) * T_Qty.Text
@@ -135,7 +135,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(Gold_Carat) / 18
         End If
         ' Cost uses the same weight-with-loss formula, but it gets no margin and no discount.
-        Cost_Price = Cost_Price * (Gold_Weight + (Gold_Weight * 0.01 * Loss)) + Fixed_Cost_Price
+        Cost_Price = Cost_Price * (Gold_Weight + If(Loss <> "", Gold_Weight * 0.01 * Loss, 0)) + Fixed_Cost_Price
 
         Cost_Extra = "0"
 
