@@ -119,7 +119,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             End If
             If CB_Fixed_Cost_Price.Checked = CheckState.Unchecked Then
                 If CB_Prices_Secondary_Currency.Checked = True Then
-                    If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
+                    If Frm_Main.Currency_Control = "Multiply" Then
                         A = (CDbl(T_P_Equivalent_Gold_18K.Text) * (CDbl(Gold_Selling_18K) / CDbl(Frm_Main.LBP_RATE_Buy))) +
                     (CDbl(T_P_Equivalent_Silver_952.Text) * (CDbl(Frm_Main.Silver_925_Selling) / CDbl(Frm_Main.LBP_RATE_Buy))) +
                     (CDbl(T_P_Equivalent_Platinum.Text) * (CDbl(Frm_Main.Platinum_Selling) / CDbl(Frm_Main.LBP_RATE_Buy)))
