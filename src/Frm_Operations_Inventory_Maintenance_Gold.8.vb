@@ -527,16 +527,23 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
 
             ' Calculate scaling factors based on the PictureBox dimensions
             Dim scaleX As Double = originalBitmap.Width / PB_Gallery1.Width
-            ' The mapping assumes the image fills the box on both axes. For example, a 2000 px
-            ' wide image in a 500 px box gives scaleX 4, so a selection at x 50, width 100 reads
-            ' source x 200, width 400. With Zoom letterboxing it matches only when the aspect
-            ' ratios agree.
+            ' For example, a 2000 px wide image in a 500 px box gives scaleX 4, so a selection at
+            ' x 50, width 100 reads source x 200, width 400. Under Zoom the letterbox offset is
+            ' removed first and the larger ratio serves both axes.
             Dim scaleY As Double = originalBitmap.Height / PB_Gallery1.Height
+            Dim offsetX As Double = 0
+            Dim offsetY As Double = 0
+            If PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom Then
+                scaleX = Math.Max(originalBitmap.Width / PB_Gallery1.ClientSize.Width, originalBitmap.Height / PB_Gallery1.ClientSize.Height)
+                scaleY = scaleX
+                offsetX = (PB_Gallery1.ClientSize.Width - originalBitmap.Width / scaleX) / 2
+                offsetY = (PB_Gallery1.ClientSize.Height - originalBitmap.Height / scaleY) / 2
+            End If
 
             ' Adjust the crop rectangle to match the image scaling
             Dim adjustedRect As New Rectangle(
-            CInt(cropRect.X * scaleX),
-            CInt(cropRect.Y * scaleY),
+            CInt((cropRect.X - offsetX) * scaleX),
+            CInt((cropRect.Y - offsetY) * scaleY),
             CInt(cropRect.Width * scaleX),
             CInt(cropRect.Height * scaleY)
             )
