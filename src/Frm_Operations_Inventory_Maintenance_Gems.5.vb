@@ -390,6 +390,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
         If Answer = MsgBoxResult.Yes Then
             Try
+                transaction = Nothing
                 If con.State = ConnectionState.Closed Then
                     con.Open()
                     transaction = con.BeginTransaction
@@ -428,7 +429,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
                 ' The deduction and its log row commit as one unit. Any exception rolls both back.
-                transaction.Commit()
+                If Not transaction Is Nothing Then transaction.Commit()
             Catch ex As Exception
                 If Not transaction Is Nothing Then transaction.Rollback()
                 If con.State = ConnectionState.Open Then con.Close()
