@@ -249,7 +249,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
             Catch ex As Exception
 
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then
@@ -334,7 +334,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
             Catch ex As Exception
 
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then
