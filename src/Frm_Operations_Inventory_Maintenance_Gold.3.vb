@@ -240,7 +240,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         ' together. Any exception before this point rolls all of them back.
                         transaction.Commit()
                     Catch ex As Exception
-                        If Not transaction Is Nothing Then
+                        If Not transaction Is Nothing AndAlso transaction.Connection IsNot Nothing Then
                             transaction.Rollback()
                         End If
                         ' The Finally block checks the state again, so this close does not make
