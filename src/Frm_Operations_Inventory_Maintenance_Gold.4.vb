@@ -266,7 +266,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
 
             Catch ex As Exception
                 ' Rollback the transaction on error
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then
