@@ -287,7 +287,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                 End If
                 transaction.Commit()
             Catch ex As Exception
-                If transaction IsNot Nothing Then transaction.Rollback()
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
                 If con.State = ConnectionState.Open Then con.Close()
                 Transaction_Failed = "1"
                 Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
