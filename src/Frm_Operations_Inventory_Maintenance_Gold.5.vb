@@ -150,8 +150,6 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         CB_Warehouse_Search.Items.Clear()
         CB_Warehouse.Items.Clear()
 
-        ' Both combos bind to the same table on one form, so they share one position in the form's
-        ' BindingContext. Picking an entry in one moves the other to the same entry.
         CB_Warehouse.DataSource = Frm_Main.ds_User_Warehouses
 
         CB_Warehouse.DisplayMember = Frm_Main.ds_User_Warehouses.Columns("Warehouse").ToString
@@ -161,6 +159,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         CB_Warehouse.Text = Frm_Main.Default_Warehouse.ToString()
 
         CB_Warehouse_Search.Items.Clear()
+        CB_Warehouse_Search.BindingContext = New BindingContext()
         CB_Warehouse_Search.DataSource = Frm_Main.ds_User_Warehouses
         CB_Warehouse_Search.DisplayMember = Frm_Main.ds_User_Warehouses.Columns("Warehouse").ToString
         CB_Warehouse_Search.Text = Frm_Main.Default_Warehouse.ToString()
