@@ -387,8 +387,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
                 Process.Start(Frm_Main.Print_External_Location)
-            Catch
-
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         End If
 
