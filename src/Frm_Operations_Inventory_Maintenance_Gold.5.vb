@@ -627,9 +627,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
             PrintJobStatusMonitor.Hide()
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
-                ' If the external program fails to start, nothing is shown to the user.
+                ' If the external program fails to start, the error is shown to the user.
                 Process.Start(Frm_Main.Print_External_Location)
-            Catch
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         End If
 
