@@ -386,8 +386,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             PB_Gallery1.BackgroundImage = Bitmap.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             ' A separate copy is kept as the crop source, and the crop state is reset for the new
-            ' picture. Files opened with FromFile stay locked while those images live.
-            originalImage = New Bitmap(Image.FromFile(Directory))
+            ' picture. A file opened with FromFile stays locked while that image lives.
+            Using tempImage As Image = Image.FromFile(Directory)
+                originalImage = New Bitmap(tempImage)
+            End Using
             cropRect = Rectangle.Empty
             isCropMode = False
 
