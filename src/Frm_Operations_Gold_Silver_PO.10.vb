@@ -433,11 +433,11 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
                     If Frm_Main.Barcode_Print_From = "External" Then
 
                         Try
-                            ' Failures to start the external print program are ignored, so the
-                            ' saved order is never blocked by it.
+                            ' A failure to start the external print program is shown; the saved
+                            ' order stands.
                             Process.Start(Frm_Main.Print_External_Location)
-                        Catch
-
+                        Catch ex As Exception
+                            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
                         End Try
 
                     End If
@@ -471,8 +471,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
                             Try
                                 Process.Start(Frm_Main.Print_External_Location)
-                            Catch
-
+                            Catch ex As Exception
+                                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
                             End Try
 
                         End If
@@ -506,8 +506,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
                             Try
                                 Process.Start(Frm_Main.Print_External_Location)
-                            Catch
-
+                            Catch ex As Exception
+                                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
                             End Try
 
                         End If
