@@ -288,14 +288,14 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
                 If Frm_Main.Barcode_Print_From = "External" Then
 
-                    ' A failure to launch the external printer is ignored, so the success message
+                    ' A failure to launch the external printer is shown, and the success message
                     ' and grid refresh still run.
                     Try
 
                         Process.Start(Frm_Main.Print_External_Location)
 
                     Catch ex As Exception
-
+                        Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
                     End Try
 
                 End If
