@@ -548,8 +548,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
                 Process.Start(Frm_Main.Print_External_Location)
 
-            Catch
-
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
 
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
