@@ -237,10 +237,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PrintJobStatusMonitor.Show()
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
-                ' A failure to start the external program is swallowed, so the user gets no
-                ' message.
+                ' A failure to start the external program is shown to the user.
                 Process.Start(Frm_Main.Print_External_Location)
-            Catch
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
             Cls_Print_PRN_File.Print_PRN(T_Barcode.Text, Price, GoldW, T_Line4.Text, T_Line5.Text, T_Line6.Text, T_Barcode.Text, T_External_URL.Text)
