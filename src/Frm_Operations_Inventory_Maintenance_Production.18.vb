@@ -814,10 +814,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PrintJobStatusMonitor.Show()
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
-                ' If the external tool cannot be started, the error is ignored and the rows stay
+                ' If the external tool cannot be started, the error is shown and the rows stay
                 ' in Z_Barcode.
                 Process.Start(Frm_Main.Print_External_Location)
-            Catch
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         End If
     End Sub
