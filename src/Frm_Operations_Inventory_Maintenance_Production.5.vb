@@ -368,12 +368,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PrintJobStatusMonitor.Show()
             PrintJobStatusMonitor.Hide()
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
-            ' Failures to start the external tool are swallowed. The queue and audit rows stay
+            ' Failures to start the external tool are shown. The queue and audit rows stay
             ' written.
             Try
                 Process.Start(Frm_Main.Print_External_Location)
-            Catch
-
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
             Call Cls_Print_PRN_File.Print_PRN(T_Line1.Text, T_Line2.Text, T_Line3.Text, T_Line4.Text, T_Line5.Text, T_Line6.Text, T_Line1.Text, T_External_URL.Text)
