@@ -651,10 +651,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PrintJobStatusMonitor.Show()
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
-                ' Launches the configured external path. Failures are ignored and nothing is
-                ' reported.
+                ' Launches the configured external path. A failure is shown.
                 Diagnostics.Process.Start(Frm_Main.Print_External_Location)
-            Catch
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
             ' Only the price, gold weight and Line1 to Line3 reach this route. Line4 to Line10
