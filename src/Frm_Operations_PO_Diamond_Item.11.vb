@@ -661,11 +661,11 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
-                ' A failure to start the external program is ignored, and the staged rows stay in
+                ' A failure to start the external program is shown, and the staged rows stay in
                 ' Z_Barcode.
                 Process.Start(Frm_Main.Print_External_Location)
             Catch ex As Exception
-
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
 
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
