@@ -519,7 +519,8 @@ External_URL, Virtual_Cost_Price,Weight_Colored_Stone)" &
         ElseIf Frm_Main.Barcode_Print_From = "External" Then
             Try
                 System.Diagnostics.Process.Start(Frm_Main.Print_External_Location)
-            Catch
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
             End Try
         ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
             ' This route takes T_Carat with a "(ct)" suffix, not the Carat variable, so the
