@@ -178,10 +178,10 @@ Partial Public Class Frm_Operations_Production_Order
                 PrintJobStatusMonitor.Hide()
             ElseIf Frm_Main.Barcode_Print_From = "External" Then
                 Try
-                    ' If the external program cannot be started, the exception is swallowed and
-                    ' the user gets no message.
+                    ' If the external program cannot be started, the exception is shown.
                     Process.Start(Frm_Main.Print_External_Location)
-                Catch
+                Catch ex As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "Print")
                 End Try
             ElseIf Frm_Main.Barcode_Print_From = "VELTENIX" Then
                 ' Line1 is passed twice, as the first argument and again in the seventh position.
