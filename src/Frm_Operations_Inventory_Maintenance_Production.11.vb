@@ -86,11 +86,12 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
-        OpenFileDialog1.ShowDialog()
+        ' A cancelled dialog leaves the current picture and its path as they were.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
 
         Try
-            ' When the dialog is cancelled, FileName is empty and FromFile throws. The catch
-            ' leaves the current picture unchanged.
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
             PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
