@@ -232,15 +232,23 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
             ' compute the scaling factor
             Dim scaleX As Double = pictureBitmap.Width / PB_Gallery1.Width
-            ' Control pixels are mapped to image pixels as if the image spans the whole control.
-            ' For example, a 1200x800 image in a 300x200 box gives a scale of 4, so a selection of
-            ' (10,20,50,30) becomes (40,80,200,120).
+            ' Control pixels are mapped to image pixels. For example, a 1200x800 image in a 300x200
+            ' box gives a scale of 4, so a selection of (10,20,50,30) becomes (40,80,200,120). Under
+            ' Zoom the letterbox offset is removed first and the larger ratio serves both axes.
             Dim scaleY As Double = pictureBitmap.Height / PB_Gallery1.Height
+            Dim offsetX As Double = 0
+            Dim offsetY As Double = 0
+            If PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom Then
+                scaleX = Math.Max(pictureBitmap.Width / PB_Gallery1.ClientSize.Width, pictureBitmap.Height / PB_Gallery1.ClientSize.Height)
+                scaleY = scaleX
+                offsetX = (PB_Gallery1.ClientSize.Width - pictureBitmap.Width / scaleX) / 2
+                offsetY = (PB_Gallery1.ClientSize.Height - pictureBitmap.Height / scaleY) / 2
+            End If
 
             ' scale the cropping rectangle to match the actual size of the image
             Dim scaledCrop As Rectangle = New Rectangle(
-            CInt(cropRect.X * scaleX),
-            CInt(cropRect.Y * scaleY),
+            CInt((cropRect.X - offsetX) * scaleX),
+            CInt((cropRect.Y - offsetY) * scaleY),
             CInt(cropRect.Width * scaleX),
             CInt(cropRect.Height * scaleY)
             )
