@@ -145,7 +145,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J26 with a piece whose loss was left empty (stock taken in without one): Sales New takes it at the price of the same piece with no loss (issue 48: the empty loss threw and the line was not added).</summary>
+    ''' <summary>J26 with a piece whose loss was left empty (stock taken in without one): Sales New takes it at the price of the same piece with no loss (issue 48: the empty loss threw and the line was not added), and sells it for cash.</summary>
     <Fact>
     Public Sub Sales_order_takes_a_piece_without_loss()
         Login()
@@ -154,12 +154,11 @@ Public Class SalesTests
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim withLoss As String = Intake(d, "2"), noLoss As String = Intake(d, "2")
             Scalar("update Inventory set G_Loss=NULL where Barcode=@p0", noLoss)
-            Dim so As Frm_Operations_Sales_Order = NewSale(client, withLoss, noLoss)
+            SellForCash(d, client, withLoss, False, noLoss)
             Dim price = Function(b As String) CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0 and Delete_Flag='0'", b))
             Assert.True(price(withLoss) > 0D)
             Assert.Equal(price(withLoss), price(noLoss))
             Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", noLoss)))
-            so.Close()
         End Using
     End Sub
 
@@ -479,7 +478,8 @@ Public Class SalesTests
 
     ''' <summary>
     ''' J28: New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
-    ''' numbered, both lines written and its total their sum, the stock untouched, its A4 print shows the lines, and
+    ''' numbered, both lines written (one piece's loss left empty) and its total their sum, the stock untouched, its A4
+    ''' print shows the lines, and
     ''' Re-Print Quotation lists it by an item's barcode (after a search that found none).
     ''' </summary>
     <Fact>
@@ -489,6 +489,7 @@ Public Class SalesTests
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "4"), second As String = Intake(d, "2")
+            Scalar("update Inventory set G_Loss=NULL where Barcode=@p0", second) ' a piece whose loss was left empty
             d.Shown.Clear()
             Dim qo As Frm_Operations_Quotation_Order = Forms.Frm_Operations_Quotation_Order
             qo.Receiver = "New Order"
