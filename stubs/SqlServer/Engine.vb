@@ -653,7 +653,7 @@ Friend Class EngineSession
         Dim skipTo = -1
         For n = 0 To stmts.Count - 1
             Dim st = stmts(n)
-            If n <= skipTo Then Continue For
+            If n <= skipTo OrElse st.Count = 0 Then Continue For
             ' IF <condition> [BEGIN ... END]: the condition runs as a SELECT; when it is false, the next statement,
             ' or the block up to the statement that ends with END, is skipped.
             If st(0).IsW("IF") Then
@@ -669,7 +669,6 @@ Friend Class EngineSession
                 If CLng(test.Rows(0)(0)) = 0 Then skipTo = last
                 Continue For
             End If
-            If st.Count = 0 Then Continue For
             Dim original = TSql.Emit(st)
             Dim plan As Plan
             Try
