@@ -47,7 +47,6 @@ Partial Public Class Frm_Operations_Quotation_Order
                 comPort1.Parity = IO.Ports.Parity.Mark
             End If
 
-            ' SerialPort rejects StopBits.None when it is set, so that setting ends in the Catch.
             ' Unmatched StopBits or Handshake text leaves the port's current value.
             If Frm_Main.StopBits = "None" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
