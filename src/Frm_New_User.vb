@@ -207,7 +207,9 @@ order by ID asc
                     'DB saved Image 
                     Try
                         Dim mstream As New System.IO.MemoryStream(CType(dt.Rows(0)("Image_DB"), [Byte]()))
-                        PB_Gallery1.BackgroundImage = New Bitmap(Image.FromStream(mstream))
+                        Using Loaded_Image As Image = Image.FromStream(mstream)
+                            PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
+                        End Using
                         mstream.Dispose()
                     Catch
                         PB_Gallery1.BackgroundImage = Nothing
