@@ -534,9 +534,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             Balance_After_Gold_E = CDbl(T_Weight_Gold.Text) * CDbl(Frm_Main.Stock_Type_22K_Value) / 995
                         ElseIf CB_Stock_Type.Text = "24K" Then
                             Balance_After_Gold_E = CDbl(T_Weight_Gold.Text) * CDbl(Frm_Main.Stock_Type_24K_Value) / 995
-                        ElseIf CB_Stock_Type.Text = "Silver" Then
-                            Balance_After_Gold_E = T_Weight_Gold.Text
-                        ElseIf CB_Stock_Type.Text = "Platinum" Then
+                        ElseIf CB_Stock_Type.Text = "Silver" OrElse CB_Stock_Type.Text = "Platinum" Then
                             Balance_After_Gold_E = T_Weight_Gold.Text
                         ElseIf CB_Stock_Type.Text.Contains("K") Then
                             Dim X_Karat As String
@@ -694,7 +692,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             ' debited.
                             If CDbl(Balance_After_Gold_Temp_1) > 0 Then
                                 Gold_Adj_New = Balance_After_Gold_Temp_1
-                                If CB_Stock_Type.Text = "Silver" Then
+                                If CB_Stock_Type.Text = "Silver" OrElse CB_Stock_Type.Text = "Platinum" Then
                                     Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
@@ -716,29 +714,6 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
                                     cmd.Transaction = transaction
                                     cmd.ExecuteNonQuery()
-                                ElseIf CB_Stock_Type.Text = "Platinum" Then
-                                    Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
-                                    sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
-                                    cmd = New SqlCommand(sql, con)
-                                    cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
-                                    cmd.Parameters.AddWithValue("@Account_Balance", Balance_After_USD & "")
-                                    cmd.Parameters.AddWithValue("@ID", S_ID & "")
-                                    cmd.Transaction = transaction
-                                    cmd.ExecuteNonQuery()
-
-                                    sql = " Insert Into Supplier_Statement ( Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Entry_Date,'0',@Credit_Dollar,@Balance_Before_Dollar,@Balance_After_Dollar,'0','0',@Balance_Before_Grams,@Balance_After_Grams,'INV MAIN PO',@S_ID,@R_ID,'5')"
-                                    cmd = New SqlCommand(sql, con)
-                                    cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
-                                    cmd.Parameters.AddWithValue("@Credit_Dollar", Balance_After_Gold_Temp_1 & "")
-                                    cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
-                                    cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
-                                    cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
-                                    cmd.Transaction = transaction
-                                    cmd.ExecuteNonQuery()
-
                                 Else
                                     ' For gold types, only the gold balance moves. For example, 50
                                     ' g + 10.4 gives 60.4. Both dollar columns of the statement
@@ -771,7 +746,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 ' balance of 50 drops to 46.8.
                                 Balance_After_Gold_Temp_1 = Balance_After_Gold_Temp_1 * -1
                                 Gold_Adj_Old = Balance_After_Gold_Temp_1
-                                If CB_Stock_Type.Text = "Silver" Then
+                                If CB_Stock_Type.Text = "Silver" OrElse CB_Stock_Type.Text = "Platinum" Then
                                     Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1)
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
@@ -794,30 +769,6 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
                                     cmd.Transaction = transaction
                                     cmd.ExecuteNonQuery()
-                                ElseIf CB_Stock_Type.Text = "Platinum" Then
-                                    Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1)
-                                    sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
-                                    cmd = New SqlCommand(sql, con)
-                                    cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
-                                    cmd.Parameters.AddWithValue("@Account_Balance", Balance_After_USD & "")
-                                    cmd.Parameters.AddWithValue("@ID", S_ID & "")
-                                    cmd.Transaction = transaction
-                                    cmd.ExecuteNonQuery()
-
-
-                                    sql = " Insert Into Supplier_Statement ( Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values (@Entry_Date,@Debit_Dollar,'0',@Balance_Before_Dollar,@Balance_After_Dollar,'0','0',@Balance_Before_Grams,@Balance_After_Grams,'INV MAIN PO',@S_ID,@R_ID,'5')"
-                                    cmd = New SqlCommand(sql, con)
-                                    cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
-                                    cmd.Parameters.AddWithValue("@Debit_Dollar", Balance_After_Gold_Temp_1 & "")
-                                    cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
-                                    cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
-                                    cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
-                                    cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
-                                    cmd.Transaction = transaction
-                                    cmd.ExecuteNonQuery()
-
                                 Else
 
                                     Balance_After_Gold = CDbl(Balance_Before_Gold) - CDbl(Balance_After_Gold_Temp_1)
