@@ -387,9 +387,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             ' A separate copy is kept as the crop source, and the crop state is reset for the new
             ' picture. A file opened with FromFile stays locked while that image lives.
-            Using tempImage As Image = Image.FromFile(Directory)
-                originalImage = New Bitmap(tempImage)
-            End Using
+            originalImage = New Bitmap(PB_Gallery1.BackgroundImage)
             cropRect = Rectangle.Empty
             isCropMode = False
 

@@ -455,9 +455,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
             ' A separate bitmap copy is kept for cropping. Loading a new image resets any crop.
-            Using tempImage As Image = Image.FromFile(Directory)
-                originalImage = New Bitmap(tempImage)
-            End Using
+            originalImage = New Bitmap(PB_Gallery1.BackgroundImage)
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery1.Refresh()

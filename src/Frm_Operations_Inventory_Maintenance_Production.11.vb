@@ -98,9 +98,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             ' Keeps a separate bitmap copy as the crop source, and any earlier crop selection is
             ' reset.
-            Using srcImage As Image = Image.FromFile(Directory)
-                originalImage = New Bitmap(srcImage)
-            End Using
+            originalImage = New Bitmap(PB_Gallery1.BackgroundImage)
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery1.Refresh()
