@@ -399,9 +399,11 @@ WHERE
             Try
                 ' A NULL Image_DB cannot be cast to Byte(). The catch then clears the picture.
                 Dim memstreamtemp = New System.IO.MemoryStream(CType(dsimagetemp.Rows(0).Item("Image_DB"), Byte()))
-                PB_Gallery1.BackgroundImage = New Bitmap(System.Drawing.Bitmap.FromStream(memstreamtemp))
-                ' Reset the crop rectangle and crop mode
-                originalImage = New Bitmap(System.Drawing.Bitmap.FromStream(memstreamtemp))
+                Using Loaded_Image As Image = System.Drawing.Bitmap.FromStream(memstreamtemp)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
+                    ' Reset the crop rectangle and crop mode
+                    originalImage = New Bitmap(Loaded_Image)
+                End Using
                 ' originalImage is a copied Bitmap, so it does not depend on the stream disposed
                 ' below.
                 cropRect = Rectangle.Empty
