@@ -201,6 +201,7 @@ Partial Public Class Frm_Operations_Consignment_Order
         Else : Price_Statment = ""
         End If
         '--------------------End Check Price Status ------------------
+        Dim oldImage As Image = PictureBox1.BackgroundImage
         If Frm_Main.Images_Location = "DB" Then
 
             ' These four inventory types keep their image in Inventory; every other type reads it
@@ -231,7 +232,6 @@ Partial Public Class Frm_Operations_Consignment_Order
                 PictureBox1.BackgroundImage = Nothing
             End Try
         Else
-            Dim oldImage As Image = PictureBox1.BackgroundImage
             Try
                 Using img As Image = Image.FromFile(Image_Path)
                     PictureBox1.BackgroundImage = New Bitmap(img)
@@ -239,8 +239,8 @@ Partial Public Class Frm_Operations_Consignment_Order
             Catch
                 PictureBox1.BackgroundImage = Nothing
             End Try
-            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Dim imageData As MemoryStream = New MemoryStream()
         Try
             ' If no image loaded, BackgroundImage is Nothing and this throws. The Catch then
