@@ -88,6 +88,7 @@ Partial Public Class Frm_Operations_Sales_Order
             Price_String2 = ""
 
         End If
+        Dim Old_Image As Image = PictureBox1.BackgroundImage
         If Frm_Main.Images_Location = "DB" Then
             ' Stock from orders or production is read from Inventory; any other type is read from
             ' Stones_Inventory, where Appraisal_Details is assembled in SQL.
@@ -138,7 +139,6 @@ Partial Public Class Frm_Operations_Sales_Order
         Else
             ' In this branch Cert_Stock_Type, Cert_Weight and Appraisal_Details are not set by
             ' this method, so the later inserts use whatever values they already held.
-            Dim Old_Image As Image = PictureBox1.BackgroundImage
             Try
 
                 Using File_Image As Image = System.Drawing.Image.FromFile(Image_Str)
@@ -147,8 +147,8 @@ Partial Public Class Frm_Operations_Sales_Order
             Catch ex As Exception
                 PictureBox1.BackgroundImage = Nothing
             End Try
-            If Old_Image IsNot Nothing Then Old_Image.Dispose()
         End If
+        If Old_Image IsNot Nothing Then Old_Image.Dispose()
 
         ' str ends up holding a JPEG in every case, so @Image_DB below always receives bytes. When
         ' there is no picture, New Bitmap(Nothing) throws and a 100 by 100 white JPEG is stored
