@@ -47,16 +47,19 @@ Partial Public Class Frm_LOGO
         End Try
 
         ' Payroll is inserted only when no row has that expense name, so running again adds no
-        ' duplicate. Unlike the steps around it, this count is outside any Try, so a database
+        ' duplicate. Unlike the steps around it, this count has no Catch, so a database
         ' error here leaves the method.
         sql = "Select Count(*) from  Setup_Expense where Expense='Payroll' "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         dt = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' Count(*) always returns exactly one row, so Rows(0) exists even when the table is empty.
         If dt.Rows(0).ItemArray(0) = 0 Then
             Try
@@ -182,16 +185,19 @@ Partial Public Class Frm_LOGO
             Create_DB_Version()
         End Try
         ' Filters are seeded only when the table is empty, so a rerun never adds a second set.
-        ' This count is outside any Try, so an error here, such as a missing table, leaves the
+        ' This count has no Catch, so an error here, such as a missing table, leaves the
         ' method.
         sql = "Select Count(*) from  Setup_Balance_Filters "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         dt = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' Twelve rows are inserted in this order: nine single spaces, then 'S', 'g' and 'N'. In a
         ' newly created table IDENTITY(1, 1) gives them IDs 1 to 12, so the letters get 10, 11 and
         ' 12. Each insert has its own Try, so one failure does not stop the rest, and the table
