@@ -1867,16 +1867,19 @@ Label254:
             End Try
         End Try
 
-        ' Unlike the blocks above, this query has no Try. A failure here ends the load handler.
+        ' Unlike the blocks above, this query has no Catch. A failure here ends the load handler.
         sql = " select Auto_Download_Images,Download_Images_Grouped_By_Category FROM License where counter=@Counter "
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", If(Counter, ""))
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim DT_Auto As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_Auto)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_Auto)
+        Finally
+            con.Close()
+        End Try
         DG_TEMP.DataSource = DT_Auto
 
         ' If no License row exists for Counter, both settings keep their previous values.
