@@ -55,6 +55,25 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
             Cls_Other_Functions.LocalizedMsgBox("Price is mandatory")
             Return
         End If
+        Dim Temp_count As DataTable
+        ' Soft-deleted rows are counted too, so a deleted item's barcode cannot be reused. An
+        ' empty barcode is accepted once only.
+        sql = "  Select Count(ID) From Diamonds_Sales_Template where barcode =@Barcode "
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
+        adp = New SqlDataAdapter(cmd)
+        Temp_count = New DataTable
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Temp_count)
+        Finally
+            con.Close()
+        End Try
+        If Temp_count.Rows(0).ItemArray(0) > 0 Then
+            MsgBox("Barcode Already Exist!")
+            Exit Sub
+        End If
         ' Comparing Nothing with "" is True in VB, so an unset File_Name also takes the
         ' placeholder branch.
         If File_Name = "" Then
@@ -90,25 +109,6 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
 
 
 
-        Dim Temp_count As DataTable
-        ' Soft-deleted rows are counted too, so a deleted item's barcode cannot be reused. An
-        ' empty barcode is accepted once only.
-        sql = "  Select Count(ID) From Diamonds_Sales_Template where barcode =@Barcode "
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
-        adp = New SqlDataAdapter(cmd)
-        Temp_count = New DataTable
-        Try
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(Temp_count)
-        Finally
-            con.Close()
-        End Try
-        If Temp_count.Rows(0).ItemArray(0) > 0 Then
-            MsgBox("Barcode Already Exist!")
-            Exit Sub
-        End If
         sql = " Insert into Diamonds_Sales_Template (Barcode, Status,Entry_Date_Time,Entry_Date,Client_Name,Mobile,Description,Weight,Gold_Karat,Diamond_Weight,Price,Notes,File_Name,File_Directory,Delete_Flag ) values 
             ( @Barcode,@Status,@Entry_Date_Time,@Entry_Date,@Client_Name,@Mobile,@Description,@Weight,@Gold_Karat,@Diamond_Weight,@Price,@Notes,@File_Name,@File_Directory,@Delete_Flag ) 
 "
@@ -188,6 +188,18 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
             Status = "Available"
         End If
 
+        ' As in Save, a barcode already used by any other row is refused.
+        Dim Temp_count As New DataTable
+        sql = "  Select Count(ID) From Diamonds_Sales_Template where barcode =@Barcode and ID <> @ID "
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
+        cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = ID
+        adp = New SqlDataAdapter(cmd)
+        adp.Fill(Temp_count)
+        If Temp_count.Rows(0).ItemArray(0) > 0 Then
+            MsgBox("Barcode Already Exist!")
+            Exit Sub
+        End If
         If File_Name = "" Then
             Directory = "\\server\Gallery\Empty.jpg"
             File_Name = "Empty.jpg"
@@ -217,18 +229,6 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
         End If
 
 
-        ' As in Save, a barcode already used by any other row is refused.
-        Dim Temp_count As New DataTable
-        sql = "  Select Count(ID) From Diamonds_Sales_Template where barcode =@Barcode and ID <> @ID "
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode.Text
-        cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = ID
-        adp = New SqlDataAdapter(cmd)
-        adp.Fill(Temp_count)
-        If Temp_count.Rows(0).ItemArray(0) > 0 Then
-            MsgBox("Barcode Already Exist!")
-            Exit Sub
-        End If
         sql = " Update Diamonds_Sales_Template set  Status =@Status,Barcode=@Barcode,
             Entry_Date_Time=@Entry_Date_Time,Entry_Date=@Entry_Date,
                 Client_Name=@Client_Name,Mobile=@Mobile,Description=@Description,Weight=@Weight,
