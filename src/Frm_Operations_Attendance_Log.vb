@@ -179,13 +179,8 @@ Public Class Frm_Operations_Attendance_Log
 
         If (Not features Is Nothing) Then
             Dim result As DPFP.Verification.Verification.Result = New DPFP.Verification.Verification.Result()
-            Dim fpSql As String = ""
-            ' Invoke runs this block on the form's UI thread, which is the thread that owns the
-            ' controls.
-            Invoke(New FunctionCall(Sub()
-                                        fpSql = "select ThumbImp, User_name,ID,Image_File_Directory from users where delete_Flag='0' ;"
-                                        'Read the database for matching
-                                    End Sub))
+            'Read the database for matching
+            Dim fpSql As String = "select ThumbImp, User_name,ID,Image_File_Directory from users where delete_Flag='0' ;"
             Dim fpCon As New SqlConnection(ConfigurationManager.AppSettings.Get(0))
             Dim fpCmd As New SqlCommand(fpSql, fpCon)
 
