@@ -8,7 +8,6 @@ Public Class Frm_Operations_Adjustments_New
     Dim con As SqlConnection
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
-    Dim tx As SqlTransaction
     Dim sender As Integer
     Dim Skip_Close_Confirmation As Integer
     Dim DR As String
@@ -45,27 +44,6 @@ Dont_Prompt_Close_Confirmation:
         ' config file.
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
         Skip_Close_Confirmation = 0
-
-        sql = " select max(A_ID) FROM Adjustments "
-        cmd = New SqlCommand(sql, con)
-        adp = New SqlDataAdapter(cmd)
-        Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
-        DG_DROP.DataSource = dt
-        ' The hidden grid is only a way to read the single MAX value. On an empty table MAX is
-        ' NULL, which gives "" here; otherwise 41 becomes 42.
-        A_ID = DG_DROP.Item(0, 0).Value.ToString
-        If A_ID = "" Then
-            A_ID = "1"
-        Else
-            ' The id is taken here and again, under lock, at save. It is then written as A_ID in
-            ' Adjustments and as R_ID in the statement row. Both writes must keep using this same
-            ' value.
-            A_ID = CInt(A_ID) + 1
-        End If
 
     End Sub
 
@@ -184,10 +162,13 @@ Dont_Prompt_Close_Confirmation:
             Exit Sub
         End If
 
+        Dim tx As SqlTransaction = Nothing
         con.Open()
         Try
         tx = con.BeginTransaction()
-        ' The id is read again under lock, so two forms opened together cannot save the same id.
+        ' The id is taken at save, under lock, so two forms opened together cannot save the same
+        ' id. It is written as A_ID in Adjustments and as R_ID in the statement rows; on an empty
+        ' table it is 1.
         cmd = New SqlCommand(" select max(A_ID) FROM Adjustments WITH (UPDLOCK, HOLDLOCK) ", con, tx)
         Dim Max_ID As Object = cmd.ExecuteScalar()
         If IsDBNull(Max_ID) Then A_ID = "1" Else A_ID = CInt(Max_ID.ToString) + 1
@@ -538,7 +519,6 @@ Dont_Prompt_Close_Confirmation:
             If tx IsNot Nothing Then tx.Rollback()
             Throw
         Finally
-            tx = Nothing
             con.Close()
         End Try
         ' Set only after all writes succeed, so the closing prompt is skipped after a save but
