@@ -3,8 +3,6 @@ Imports System.Data.SqlClient
 Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
     Inherits System.Windows.Forms.Form
 
-    Private Audit_Row As Integer = -1
-
     Private Sub Button4_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
 
 
@@ -179,8 +177,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
             ' This reads everything from the form fields, so every field for row i must be filled
             ' before this call.
-            Audit_Row = i
-            INSERT_INTO_Z_BARCODE()
+            INSERT_INTO_Z_BARCODE(i)
 
 
             ' The test runs before the body, so nothing is loaded when there is no data row; the loop
@@ -216,10 +213,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
 
     End Sub
-    Sub INSERT_INTO_Z_BARCODE()
-        Dim Audit_Index As Integer = Audit_Row
-        Audit_Row = -1
-
+    ''' <summary>Audit_Index is the printed grid row; without it the audit reads the selected row.</summary>
+    Sub INSERT_INTO_Z_BARCODE(Optional Audit_Index As Integer = -1)
         ' CDbl throws when the selling price field is empty or not numeric, and that ends the
         ' whole print loop.
         Price = Math.Round(CDbl(T_Selling_Price_Carat.Text), 2)
