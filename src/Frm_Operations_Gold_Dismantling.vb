@@ -110,12 +110,13 @@ Public Class Frm_Operations_Gold_Dismantling
             GD_Barcode = dsD.Rows(0)("Gold18K").ToString
         End If
         GD_Barcode = GD_Barcode.Trim
+        ' The Gems bulk row is read before anything is written; the carat merge below adds to it.
+        Dim dsGems As New DataTable
         If T_Carat.Text <> "" And T_Carat.Text <> "0" Then
             cmd = New SqlCommand("Select Carat from Stones_Inventory where barcode=@Barcode and Warehouse=@Warehouse", con)
             cmd.Parameters.AddWithValue("@Barcode", dsD.Rows(0)("Gems").ToString)
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             adp = New SqlDataAdapter(cmd)
-            Dim dsGems As New DataTable
             adp.Fill(dsGems)
             If dsGems.Rows.Count = 0 Then
                 LocalizedMsgBox("Gems barcode doesn't exist in this warehouse")
@@ -179,19 +180,7 @@ Public Class Frm_Operations_Gold_Dismantling
         ' the Gems bulk barcode.
         If T_Carat.Text <> "" And T_Carat.Text <> "0" Then
             GD_Barcode = dsD.Rows(0)("Gems").ToString
-            sql = "Select Carat from Stones_Inventory 
-            where barcode=@Barcode 
-            and Warehouse=@Warehouse"
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Barcode", GD_Barcode)
-            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-            adp = New SqlDataAdapter(cmd)
-            Dim dsGD As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dsGD)
-            con.Close()
-            Dim Gold_On_Hand As String = dsGD.Rows(0).ItemArray(0)
+            Dim Gold_On_Hand As String = dsGems.Rows(0).ItemArray(0)
             Dim New_Qty_of_Dismentled_Gold As Object = dsItem.Rows(0).Item("MD_Carat")
             ' Example: 0.75 ct added to 20 ct on hand writes back 20.75 ct.
             Dim Total_Weight_After_Dismentle As String = CDbl(New_Qty_of_Dismentled_Gold) + CDbl(Gold_On_Hand)  ' this qty in dsitem is the Qty And Weight data of  the barcode to be dismantled
