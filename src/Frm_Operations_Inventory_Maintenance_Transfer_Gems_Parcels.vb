@@ -30,13 +30,14 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
 
 
         CB_Warehouse_From.Items.Clear()
-        ' Both combos bind to the same DataTable, so they share one CurrencyManager. Picking a row
-        ' in one moves the other unless the Text assignment below differs.
+        ' Both combos bind to the same DataTable. The To combo has its own BindingContext, so each
+        ' combo keeps its own position.
         CB_Warehouse_From.DataSource = Frm_Main.ds_User_Warehouses
         CB_Warehouse_From.DisplayMember = Frm_Main.ds_User_Warehouses.Columns("Warehouse").ToString
         CB_Warehouse_From.Text = Frm_Main.Default_Warehouse.ToString
 
         CB_Warehouse_To.Items.Clear()
+        CB_Warehouse_To.BindingContext = New BindingContext()
         CB_Warehouse_To.DataSource = Frm_Main.ds_User_Warehouses
         CB_Warehouse_To.DisplayMember = Frm_Main.ds_User_Warehouses.Columns("Warehouse").ToString
         CB_Warehouse_To.Text = Frm_Main.Default_Warehouse.ToString
@@ -76,7 +77,8 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
         End If
 
         ' The current-carat boxes are read-only and filled only by a search. If one is empty, that
-        ' side was never found. Editing a barcode after its search leaves the old value in place.
+        ' side was never found. Editing a barcode or warehouse clears its value, so it must be searched
+        ' again.
         If T_Current_Carats_To.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Barcode To Is Not Searched Yet")
             Exit Sub
@@ -88,8 +90,13 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
         End If
 
 
-        ' Only the upper bound is checked, so zero or negative amounts pass. CDbl uses the current
-        ' culture, and non-numeric text throws here, outside the Try.
+        ' The amount must be a number greater than zero and no more than the available amount.
+        ' CDbl uses the current culture.
+        If Not IsNumeric(T_Carat_Transfer.Text) OrElse CDbl(T_Carat_Transfer.Text) <= 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Carat Amount Must Be Greater Than Zero")
+            Exit Sub
+        End If
+
         If CDbl(T_Carat_Transfer.Text) > CDbl(T_Current_Carats_From.Text) Then
             Cls_Other_Functions.LocalizedMsgBox("Carat Amount To Transfer > Available Amount")
             Exit Sub
@@ -122,13 +129,14 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
 
                 Transaction_Failed = "0"
 
-                ' The update matches on Barcode alone, unlike the search. It changes every row
-                ' with that barcode, whatever its warehouse or delete flag.
+                ' The update matches the same active row as the search: barcode, warehouse and
+                ' delete flag.
                 sql = "Update Stones_Inventory set Carat = Carat + @Carat
-                    where Barcode = @Barcode "
+                    where Barcode = @Barcode and warehouse=@Warehouse and delete_Flag='0' "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Carat", SqlDbType.NVarChar).Value = T_Carat_Transfer.Text
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode_To.Text
+                cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse_To.Text
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
 
@@ -163,10 +171,11 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
 
 
                 sql = "Update Stones_Inventory set Carat = Carat - @Carat
-                    where Barcode = @Barcode "
+                    where Barcode = @Barcode and warehouse=@Warehouse and delete_Flag='0' "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Carat", SqlDbType.NVarChar).Value = T_Carat_Transfer.Text
                 cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = T_Barcode_From.Text
+                cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse_From.Text
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
 
@@ -197,7 +206,9 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
 
 
                 ' Transaction_Failed is only set to "1" in Catch, so it is always "0" here. The
-                ' success message and clearing of the fields run before Commit.
+                ' success message and clearing of the fields run after Commit.
+                transaction.Commit()
+
                 If Transaction_Failed = "0" Then
 
                     Cls_Other_Functions.LocalizedMsgBox("Carats Transfered Succcessfully", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
@@ -210,8 +221,6 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
 
                 End If
 
-
-                transaction.Commit()
 
             Catch ex As Exception
 
@@ -253,10 +262,13 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
         ' The timeout is in seconds, so 360 allows six minutes.
         cmd.CommandTimeout = 360
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
 
         ' Clearing the fields on a miss keeps B_Transfer blocked by its "Not Searched Yet" check.
@@ -288,10 +300,13 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
         adp = New SqlClient.SqlDataAdapter(cmd)
         cmd.CommandTimeout = 360
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
 
         If dt.Rows.Count = 0 Then
@@ -304,5 +319,13 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
             T_Current_Carats_To.Text = dt.Rows(0).ItemArray(2).ToString
         End If
 
+    End Sub
+
+    Private Sub T_Barcode_From_TextChanged(sender As Object, e As EventArgs) Handles T_Barcode_From.TextChanged, CB_Warehouse_From.TextChanged
+        T_Current_Carats_From.Clear()
+    End Sub
+
+    Private Sub T_Barcode_To_TextChanged(sender As Object, e As EventArgs) Handles T_Barcode_To.TextChanged, CB_Warehouse_To.TextChanged
+        T_Current_Carats_To.Clear()
     End Sub
 End Class
