@@ -41,9 +41,12 @@ Public Class Frm_Operations_Inventory_Sanity_Checking
         'Fill Data Gridview
         Dim data As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(data)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(data)
+        Finally
+            con.Close()
+        End Try
 
         'Populate DataGridview
         DG.DataSource = data
