@@ -36,7 +36,7 @@ Public Class Frm_Operations_Inventory_Validation_Archive
         End If
 
         If CB_ALL_DATES.Checked = False Then
-            sql &= "  and entry_date between @DateFrom and @DateTo "
+            sql &= "  and entry_date >= @DateFrom and entry_date < @DateTo "
         End If
 
 
@@ -51,20 +51,22 @@ Public Class Frm_Operations_Inventory_Validation_Archive
         End If
         If CB_ALL_DATES.Checked = False Then
             cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Value.Date)
-            ' The end date is moved to its last second, so To = 5 March becomes 5 March 23:59:59
-            ' and the whole last day is included.
-            cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
+            ' The end date is moved to the start of the next day, so To = 5 March becomes 6 March 00:00
+            ' (exclusive) and the whole last day is included.
+            cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Value.Date.AddDays(1))
         End If
         adp = New SqlDataAdapter(cmd)
         cmd.CommandTimeout = 400
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
 
-        adp.Fill(dt)
-
-        con.Close()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
 
         DG.DataSource = dt
