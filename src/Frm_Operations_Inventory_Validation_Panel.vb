@@ -59,9 +59,12 @@ Public Class Frm_Operations_Inventory_Validation_Panel
 
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG1.DataSource = dt
         ' Columns 3 and 4 are the gold weight and the 995 weight. This depends on the SELECT
         ' order, which the totals loop also relies on.
@@ -124,9 +127,12 @@ Public Class Frm_Operations_Inventory_Validation_Panel
 
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG1.DataSource = dt
         DG1.Columns(3).DefaultCellStyle.Format = "N2"
         DG1.Columns(4).DefaultCellStyle.Format = "N2"
