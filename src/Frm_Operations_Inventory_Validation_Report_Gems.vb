@@ -171,6 +171,7 @@ Public Class Frm_Operations_Inventory_Validation_Report_Gems
             CT_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch ex As Exception
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
@@ -253,10 +254,13 @@ Public Class Frm_Operations_Inventory_Validation_Report_Gems
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim Lab_Inventory As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Lab_Inventory)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Lab_Inventory)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = Lab_Inventory
         ' The quantity column is hidden but is still summed below into the hidden T_Total_Qty box.
         DG.Columns("Stones_Qty_Inv").Visible = False
