@@ -43,6 +43,7 @@ Public Class Frm_Operations_Inventory_Validation_Reset
 
                 ' Finally closes the connection, so each click reopens it and starts a new
                 ' transaction.
+                transaction = Nothing
                 If con.State = ConnectionState.Closed Then
                     con.Open()
                     transaction = con.BeginTransaction
