@@ -59,10 +59,13 @@ Public Class Frm_Operations_Layaway_Management
         End If
         adp = New SqlDataAdapter(cmd)
         Dim DS As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DS)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DS)
+        Finally
+            con.Close()
+        End Try
         dg.DataSource = DS
         ' These names must match the SELECT column names.
         dg.Columns("ID").Visible = False
@@ -128,7 +131,7 @@ Public Class Frm_Operations_Layaway_Management
             Me.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
