@@ -51,6 +51,9 @@ Public Class Frm_Operations_Manufacturing
         T_Client_Notes.Clear()
         ' The Integer MO_ID becomes 0.
         MO_ID = Nothing
+        Directory = ""
+        File_Name = ""
+        If PB_Gallery1.BackgroundImage IsNot Nothing Then PB_Gallery1.BackgroundImage.Dispose()
         PB_Gallery1.BackgroundImage = Nothing
 
     End Sub
@@ -102,8 +105,12 @@ Public Class Frm_Operations_Manufacturing
         con.Open()
         ' SCOPE_IDENTITY returns the new Manufacturing ID. It must be set before
         ' Create_Image_Manufacturing_Order, which names the folder after it.
-        MO_ID = cmd.ExecuteScalar()
-        con.Close()
+        Try
+            MO_ID = cmd.ExecuteScalar()
+        Finally
+            con.Close()
+        End Try
+        B_Start_Order.Visible = False
         If File_Name <> "" Then
             Create_Image_Manufacturing_Order()
         End If
@@ -169,11 +176,19 @@ Public Class Frm_Operations_Manufacturing
             ' File_Name is then empty too, so B_Start_Order_Click copies no image.
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
+            Show_Gallery_Image()
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
         End Try
 
+    End Sub
+
+    Private Sub Show_Gallery_Image()
+        Dim Old_Image = PB_Gallery1.BackgroundImage
+        Using Img = System.Drawing.Image.FromFile(Directory)
+            PB_Gallery1.BackgroundImage = New System.Drawing.Bitmap(Img)
+        End Using
+        If Old_Image IsNot Nothing Then Old_Image.Dispose()
     End Sub
 
     Private Sub B_Capture_Image_Click(sender As Object, e As EventArgs) Handles B_Capture_Image.Click
@@ -182,8 +197,8 @@ Public Class Frm_Operations_Manufacturing
     End Sub
 
     Private Sub B_Open_Form_Click(sender As Object, e As EventArgs) Handles B_Open_Form.Click
-        ' This checks the worker name, not Worker_ID.
-        If CB_Worker_Details.Text = "" Then
+        ' This checks the worker name and Worker_ID.
+        If CB_Worker_Details.Text = "" OrElse Worker_ID = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Worker Selection Is mandatory")
             Exit Sub
         End If
@@ -278,7 +293,7 @@ Public Class Frm_Operations_Manufacturing
 
         Try
 
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
+            Show_Gallery_Image()
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
         End Try
@@ -402,7 +417,9 @@ Public Class Frm_Operations_Manufacturing
             Catch
             End Try
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -427,6 +444,8 @@ Public Class Frm_Operations_Manufacturing
             con.Close()
             If Dt.Rows.Count > 0 Then
                 Worker_ID = Dt.Rows(0).Item(0).ToString
+            Else
+                Worker_ID = ""
             End If
         Catch
             Worker_ID = ""
