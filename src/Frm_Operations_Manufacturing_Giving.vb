@@ -64,6 +64,7 @@ Public Class Frm_Operations_Manufacturing_Giving
             Catch
             End Try
         Catch
+            con.Close()
         End Try
     End Sub
 
@@ -101,7 +102,7 @@ Public Class Frm_Operations_Manufacturing_Giving
                                         If CB_Stock_Type.Text = "" And RB_Gold_Item.Checked = True Then
                                             LocalizedMsgBox("Stock Type is mandatory", MsgBoxStyle.Information, "")
                                         Else
-                                            If T_Derived_Weight_18K.Text = "" Then
+                                            If T_Derived_Weight_18K.Text = "" And CB_Stock_Type.Text <> "" Then
                                                 LocalizedMsgBox("Derived Weight is mandatory", MsgBoxStyle.Information, "")
                                             Else
                                                 ' The cost per piece is derived before the blanks
@@ -244,6 +245,7 @@ Public Class Frm_Operations_Manufacturing_Giving
                 Worker_ID = dt.Rows(0).ItemArray(0).ToString
             End If
         Catch
+            If con IsNot Nothing Then con.Close()
             Worker_ID = ""
         End Try
     End Sub
@@ -266,6 +268,7 @@ Public Class Frm_Operations_Manufacturing_Giving
                 Worker_ID = dt.Rows(0).ItemArray(0).ToString
             End If
         Catch
+            If con IsNot Nothing Then con.Close()
             Worker_ID = ""
         End Try
     End Sub
@@ -285,7 +288,10 @@ Public Class Frm_Operations_Manufacturing_Giving
     ''' Typed stock types recalculate as well as list picks.
     ''' </summary>
     Private Sub CB_Stock_Type_TextChanged(sender As Object, e As EventArgs) Handles CB_Stock_Type.TextChanged
-        Check_Weight()
+        Select Case CB_Stock_Type.Text
+            Case "18K", "14K", "21K", "22K", "24K"
+                Check_Weight()
+        End Select
     End Sub
 
     ''' <summary>
@@ -295,7 +301,7 @@ Public Class Frm_Operations_Manufacturing_Giving
     ''' value.
     ''' </summary>
     Sub Check_Weight()
-        If T_Weight.Text = "" Then
+        If T_Weight.Text = "" Or Not IsNumeric(T_Weight.Text) Then
             T_Derived_Weight_18K.Clear()
         Else
             If CB_Stock_Type.Text <> "18K" And CB_Stock_Type.Text <> "14K" And CB_Stock_Type.Text <> "21K" And CB_Stock_Type.Text <> "22K" And CB_Stock_Type.Text <> "24K" Then
@@ -333,7 +339,9 @@ Public Class Frm_Operations_Manufacturing_Giving
             P_PROD1.Visible = False
             B_Add.Enabled = True
             Try
+                Dim Old_Image As Image = PB_Gallery1.BackgroundImage
                 PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
+                If Old_Image IsNot Nothing Then Old_Image.Dispose()
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             Catch
             End Try
@@ -382,7 +390,7 @@ Values (@MO_ID,@Delete_Flag,@Entry_Date,@Modified_By,@Type,@Start_Time,@Status,@
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         ' The last grid row is ignored, because with user-added rows enabled by default it is the
         ' blank new row and has no ID.
-        If DG.SelectedRows.Item(0).Index = DG.RowCount - 1 Then
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 OrElse e.RowIndex = DG.RowCount - 1 Then
         Else
             ' Deletion is soft: the flag becomes "1", and the reload filter on Delete_Flag='0'
             ' drops the line.
@@ -395,7 +403,7 @@ Values (@MO_ID,@Delete_Flag,@Entry_Date,@Modified_By,@Type,@Start_Time,@Status,@
                 cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "1"
                 cmd.Parameters.Add("@Delete_Date", SqlDbType.NVarChar).Value = CStr(Now)
                 cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
-                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, e.RowIndex).Value.ToString
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
@@ -451,6 +459,8 @@ Values (@MO_ID,@Delete_Flag,@Entry_Date,@Modified_By,@Type,@Start_Time,@Status,@
             Catch
             End Try
         Catch
+            ' Check_Type also runs from InitializeComponent, before Load makes con.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -490,6 +500,7 @@ Values (@MO_ID,@Delete_Flag,@Entry_Date,@Modified_By,@Type,@Start_Time,@Status,@
 
             End Try
         End If
+        T_Price_TextChanged(Nothing, Nothing)
     End Sub
 
     ''' <summary>
@@ -527,6 +538,7 @@ Values (@MO_ID,@Delete_Flag,@Entry_Date,@Modified_By,@Type,@Start_Time,@Status,@
                 End If
             End If
         Catch
+            con.Close()
         End Try
     End Sub
 
