@@ -42,7 +42,9 @@ Public Class Frm_Operations_Manufacturing_Receiving
                 Loop Until i = Table.Rows.Count
             Catch
             End Try
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -107,8 +109,11 @@ Public Class Frm_Operations_Manufacturing_Receiving
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
         cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Load_Receiving_Details()
         ' Clearing the description also raises TextChanged, but Retrieve_Item_Cost exits on empty
         ' text.
@@ -236,9 +241,12 @@ Where Delete_Flag ='0'
         adp = New SqlDataAdapter(cmd)
         Dim Table As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Table)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Table)
+        Finally
+            con.Close()
+        End Try
         ' If the same description was given more than once on this order, a popup is shown so the
         ' user can pick which line to use. If exactly one line matches, its values are filled in
         ' directly. If none match, the cost and weight fields are left unchanged for manual entry.
@@ -281,10 +289,11 @@ Where Delete_Flag ='0'
     End Sub
 
     Private Sub T_Labor_Value_Hour_TextChanged(sender As Object, e As EventArgs) Handles T_Labor_Value_Hour.TextChanged
-        If T_Total_Mins.Text <> "" And T_Labor_Value_Hour.Text <> "" Then
+        Dim Mins, Rate As Double
+        If Double.TryParse(T_Total_Mins.Text, Mins) AndAlso Double.TryParse(T_Labor_Value_Hour.Text, Rate) Then
             ' For example, 90 minutes at 30 per hour gives 90 / 60 * 30 = 45. This recalculates
             ' only when the rate changes, not when the minutes change.
-            T_Total_Labor_Cost.Text = Math.Round(T_Total_Mins.Text / 60 * T_Labor_Value_Hour.Text, 2)
+            T_Total_Labor_Cost.Text = Math.Round(Mins / 60 * Rate, 2)
         End If
     End Sub
 
