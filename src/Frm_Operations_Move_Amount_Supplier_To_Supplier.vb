@@ -59,7 +59,7 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
             Cls_Other_Functions.LocalizedMsgBox("Supplier To is mandatory")
             Exit Sub
         End If
-        If T_AMOUNT_usd.Text = "" Then
+        If T_AMOUNT_usd.Text = "" Or T_AMOUNT_usd.Text = "." Then
             Cls_Other_Functions.LocalizedMsgBox("Money Amount is mandatory")
             Exit Sub
         End If
@@ -78,8 +78,8 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
         cmd.Parameters.AddWithValue("@ID", CStr(S_ID_From))
         adp = New SqlDataAdapter(cmd)
         Dim table As New DataTable
-        ' Every step opens and closes the connection itself, so it must be closed again before the
-        ' next step calls Open.
+        ' This lookup opens and closes the connection itself; the writes below share one open
+        ' connection and one transaction.
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(table)
@@ -92,15 +92,18 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
         Dim res, res_Gold As Double
         ' For example, a balance of 1500 less 250.5 gives 1249.5, and gold of 100.25 less 10.125
         ' gives 90.125, which rounds to 90.12.
-        res = CDbl(x1) - CDbl(T_AMOUNT_usd.Text)
+        res = CDbl(x1) - Double.Parse(T_AMOUNT_usd.Text, System.Globalization.CultureInfo.InvariantCulture)
         res = Math.Round(res, 2)
 
-        res_Gold = CDbl(x3) - CDbl(T_Gold_995.Text)
+        res_Gold = CDbl(x3) - Double.Parse(T_Gold_995.Text, System.Globalization.CultureInfo.InvariantCulture)
         res_Gold = Math.Round(res_Gold, 2)
 
         ' Now is turned into text in the current culture's format, and both statement lines get
         ' this same value.
         Dim d As String = Now
+        con.Open()
+        Dim tran As SqlTransaction = con.BeginTransaction()
+        Try
 
 
         ' The debit line carries a zero credit, the reference 'Supp Move From', R_ID '-' and
@@ -121,9 +124,8 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
         cmd.Parameters.AddWithValue("@Before_Grams", x3)
         cmd.Parameters.AddWithValue("@After_Grams", res_Gold)
         cmd.Parameters.AddWithValue("@S_ID", CStr(S_ID_From))
-        con.Open()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
         'update balance of supplier debited
 
         sql = "Update Suppliers set account_balance =@Balance,
@@ -132,27 +134,25 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
         cmd.Parameters.AddWithValue("@Balance", res)
         cmd.Parameters.AddWithValue("@Balance_Gold", res_Gold)
         cmd.Parameters.AddWithValue("@ID", CStr(S_ID_From))
-        con.Open()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
         'statement credit  to supplier add amount
         sql = "Select Account_Balance,Account_Balance_Gold from Suppliers where ID=@ID "
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@ID", CStr(S_ID_To))
         adp = New SqlDataAdapter(cmd)
         Dim table2 As New DataTable
-        con.Open()
+        cmd.Transaction = tran
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(table2)
-        con.Close()
         Dim x2 As String = table2.Rows(0).ItemArray(0).ToString
         Dim x4 As String = table2.Rows(0).ItemArray(1).ToString
 
         ' Here the amounts are added, since this supplier is credited.
-        res = CDbl(x2) + CDbl(T_AMOUNT_usd.Text)
+        res = CDbl(x2) + Double.Parse(T_AMOUNT_usd.Text, System.Globalization.CultureInfo.InvariantCulture)
         res = Math.Round(res, 2)
 
-        res_Gold = CDbl(x4) + CDbl(T_Gold_995.Text)
+        res_Gold = CDbl(x4) + Double.Parse(T_Gold_995.Text, System.Globalization.CultureInfo.InvariantCulture)
         res_Gold = Math.Round(res_Gold, 2)
 
         sql = " Insert Into Supplier_Statement ( Remarks,Entry_date,Debit_Dollar,Credit_Dollar,balance_before_Dollar,balance_after_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,Reference,S_ID,R_ID,Priority) values " &
@@ -167,18 +167,23 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
         cmd.Parameters.AddWithValue("@Before_Grams", x4)
         cmd.Parameters.AddWithValue("@After_Grams", res_Gold)
         cmd.Parameters.AddWithValue("@S_ID", CStr(S_ID_To))
-        con.Open()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
 
         sql = "Update Suppliers set account_balance =@Balance, account_balance_Gold =@Balance_Gold where id= @ID"
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Balance", res)
         cmd.Parameters.AddWithValue("@Balance_Gold", res_Gold)
         cmd.Parameters.AddWithValue("@ID", CStr(S_ID_To))
-        con.Open()
+        cmd.Transaction = tran
         cmd.ExecuteNonQuery()
-        con.Close()
+        tran.Commit()
+        Catch
+            tran.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Move Successfully Done")
 
