@@ -26,6 +26,7 @@ Public Class Frm_Operations_Online_Order
     Public File_Name As String
     Public Country As String
     Dim Discount_Flag As String
+    Dim Items_Total As Double
     Dim OpenFileDialog1 As New OpenFileDialog
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BP_utton2.Click
@@ -63,12 +64,14 @@ Public Class Frm_Operations_Online_Order
         Frm_Print_Online_Order.Show()
     End Sub
     ''' <summary>
-    ''' Each change of the charge adds the whole charge to the current total, e.g. total 100 and
-    ''' charge set to "4" gives 104. Empty text in either box skips the addition.
+    ''' Each change of the charge sets the total to the items' total plus the charge, e.g. items
+    ''' worth 100 and charge set to "4" give 104. An empty charge counts as 0. An empty total box
+    ''' or a charge that is not a number leaves the total as shown.
     ''' </summary>
     Private Sub T_Delivery_Charge_TextChanged(sender As Object, e As EventArgs) Handles T_Delivery_Charge.TextChanged
-        If Not T_Delivery_Charge.Text = "" And Not T_Total.Text = "" Then
-            T_Total.Text = CDbl(T_Delivery_Charge.Text) + CDbl(T_Total.Text)
+        Dim Charge As Double = 0
+        If Not T_Total.Text = "" And (T_Delivery_Charge.Text = "" OrElse Double.TryParse(T_Delivery_Charge.Text, Charge)) Then
+            T_Total.Text = Items_Total + Charge
         End If
     End Sub
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
@@ -98,7 +101,7 @@ Public Class Frm_Operations_Online_Order
         Try
             ' A missing image (DBNull) fails the cast, and the catch clears the picture.
             Dim mstream As New System.IO.MemoryStream(CType(DG.Item("Image", DG.SelectedRows(0).Index).Value, Byte()))
-            Me.PB_Image.BackgroundImage = System.Drawing.Image.FromStream(mstream)
+            Me.PB_Image.BackgroundImage = New Bitmap(System.Drawing.Image.FromStream(mstream))
             mstream.Dispose()
         Catch
             Me.PB_Image.BackgroundImage = Nothing
@@ -327,11 +330,11 @@ Public Class Frm_Operations_Online_Order
         CType(DG.Columns("Image"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
         DG.Columns("ID").Visible = False
 
-        ' This runs only when at least one non-deleted item exists, so Sum is not NULL here. With
-        ' no items the stored total and charge stay as they were.
-        If dt.Rows.Count > 0 Then
+        ' This runs for any saved order. With no items the sum is taken as 0, so the total and
+        ' charge are still recomputed and stored.
+        If Not T_Order_Number.Text = "" Then
 
-            sql = " select Sum(Price) 
+            sql = " select IsNull(Sum(Price), 0) 
             FROM Online_Order_Details where O_ID=@O_ID 
              and delete_Flag='0'   "
             cmd = New SqlCommand(sql, con)
@@ -343,6 +346,7 @@ Public Class Frm_Operations_Online_Order
             adp.Fill(dt2)
             con.Close()
             If dt2.Rows.Count > 0 Then
+                Items_Total = CDbl(dt2.Rows(0).ItemArray(0))
                 ' Orders of 200 or more pay no delivery. Below that the charge is 4 for Nour,
                 ' Aramex and Website, the one typed for the order for DHL, and 0 for any other
                 ' company. E.g. items worth 150 via Aramex give charge 4 and total 154. Via DHL
@@ -353,10 +357,8 @@ Public Class Frm_Operations_Online_Order
                 ElseIf CB_DeliveredBy.Text = "DHL" Then
                     Me.T_Total.Text = dt2.Rows(0).ItemArray(0) + CDbl(Me.T_Delivery_Charge.Text)
                 Else
-                    ' The charge is written before the total because setting T_Delivery_Charge
-                    ' fires its TextChanged handler, which adds the charge to whatever total is
-                    ' shown. The next line then overwrites that sum. Writing the total first could
-                    ' add the charge twice, e.g. 150 + 4 shown as 158.
+                    ' Setting T_Delivery_Charge fires its TextChanged handler, which sets the
+                    ' total to Items_Total plus the charge. The next line then writes the same sum.
                     Me.T_Delivery_Charge.Text = "4"
                     Me.T_Total.Text = dt2.Rows(0).ItemArray(0) + 4
                     If CB_DeliveredBy.Text <> "Nour" And CB_DeliveredBy.Text <> "Aramex" And CB_DeliveredBy.Text <> "Website" Then
@@ -447,17 +449,17 @@ Public Class Frm_Operations_Online_Order
             B_Delete.Visible = True
         ElseIf Receiver = "Existing" Then
             Me.DTP_Date.Enabled = False
-            ' This update leaves Delivery_Charge, Source and Entry_Date as stored. The charge is
-            ' otherwise saved only by the insert and by load_grid.
+            ' This update leaves Source and Entry_Date as stored, and saves the charge shown.
             sql = "Update Online_Order_Main SET Other1=@Other1,Other2=@Other2,
                         Remarks=@Remarks,Website_Order_Number=@Website_Order_Number,
-             Status=@Status,Total=@Total, C_ID=@C_ID,Delivery_Company=@Delivery_Company,
+             Status=@Status,Total=@Total,Delivery_Charge=@Delivery_Charge, C_ID=@C_ID,Delivery_Company=@Delivery_Company,
             Payment_method=@Payment_method,Package_Color=@Package_Color, 
                     Last_Modified=@Last_Modified WHERE ID=@O_ID"
             con.Open()
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Status", SqlDbType.NVarChar).Value = CB_Status.Text
             cmd.Parameters.Add("@Total", SqlDbType.NVarChar).Value = T_Total.Text
+            cmd.Parameters.Add("@Delivery_Charge", SqlDbType.NVarChar).Value = T_Delivery_Charge.Text
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
             cmd.Parameters.Add("@Delivery_Company", SqlDbType.NVarChar).Value = CB_DeliveredBy.Text
             cmd.Parameters.Add("@Payment_method", SqlDbType.NVarChar).Value = CB_Payment_Method.Text
@@ -505,6 +507,7 @@ Values (@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
                 @Price,@Carat,@Color,@Size,@Delete_Flag,@description,@Chain_Type,@Discount_flag); SELECT SCOPE_IDENTITY()
                            "
         con.Open()
+        Try
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@O_ID", SqlDbType.NVarChar).Value = T_Order_Number.Text
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CStr(DateAndTime.Now)
@@ -522,7 +525,9 @@ Values (@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
         OD_ID = cmd.ExecuteScalar
 
 
-        con.Close()
+        Finally
+            con.Close()
+        End Try
 
         ' The picture is stored by a second statement keyed on the identity returned from the
         ' insert. With no picture, Image_DB is left unset.
@@ -604,12 +609,14 @@ Values (@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
                     Me.PB_Image.BackgroundImage = Nothing
                 End Try
 
-                ' An empty or non-numeric T_Total_Selling makes Double.Parse throw, and nothing
-                ' here catches it. Parsing follows the current culture. CInt rounds halves to
-                ' even, so 12.5 gives 12 and 13.5 gives 14.
-                Dim dbl As Double = Double.Parse(dt.Rows(0).Item("T_Total_Selling").ToString)
-                Dim i As Integer = CInt(dbl)
-                Me.T_Price.Text = i.ToString
+                ' An empty or non-numeric T_Total_Selling leaves the price as it was. Parsing
+                ' follows the current culture. CInt rounds halves to even, so 12.5 gives 12 and
+                ' 13.5 gives 14.
+                Dim dbl As Double
+                If Double.TryParse(dt.Rows(0).Item("T_Total_Selling").ToString, dbl) Then
+                    Dim i As Integer = CInt(dbl)
+                    Me.T_Price.Text = i.ToString
+                End If
 
                 Me.T_Description.Text = dt.Rows(0).Item("Category").ToString
                 Me.CB_SIZE.Text = dt.Rows(0).Item("G_Size").ToString
