@@ -514,6 +514,8 @@ Partial Public Class Frm_Operations_Orders
             End If
 
             img.Save(strm, Drawing.Imaging.ImageFormat.Jpeg)
+            img.Dispose()
+            bPic.Dispose()
 
             con.Open()
             cmd = New SqlCommand(sql, con)
@@ -521,6 +523,7 @@ Partial Public Class Frm_Operations_Orders
             cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = strm.ToArray
             cmd.ExecuteNonQuery()
             con.Close()
+            strm.Dispose()
 
         End If
 
