@@ -14,15 +14,17 @@ Partial Public Class Frm_Operations_Orders
             Exit Sub
         End If
 
-        sql = "Select Account_balance from clients where id=@Client_Id"
-        cmd = New SqlCommand(sql, con)
+        Dim tr As SqlTransaction
+        con.Open()
+        tr = con.BeginTransaction()
+        Try
+        sql = "Select Account_balance from clients with (updlock, rowlock) where id=@Client_Id"
+        cmd = New SqlCommand(sql, con, tr)
         cmd.Parameters.Add("@Client_Id", SqlDbType.NVarChar).Value = If(Client_Id, "")
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
-        con.Close()
         DG_Temp.DataSource = dt
         ' If no client row matches Client_Id, this indexer throws and nothing is posted.
         Balance_Before = DG_Temp.Item(0, 0).Value.ToString
@@ -50,7 +52,7 @@ Partial Public Class Frm_Operations_Orders
             sql = " Insert Into Client_Statement ( warehouse,Remarks, Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (@Warehouse,@Remarks,@Entry_Date,@Debit,'0',@Balance_Before,@Balance_After,'Manufacturing Order',@C_ID,@R_ID,'2')"
         End If
 
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tr)
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
         cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = Remark
         ' The date is stored as text in the current culture's format.
@@ -61,20 +63,23 @@ Partial Public Class Frm_Operations_Orders
         cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = If(Client_Id, "")
         ' Holds the same reference and ID as the remark, with a differently spaced separator.
         cmd.Parameters.Add("@R_ID", SqlDbType.NVarChar).Value = T_Ref_Number.Text & " - ID:" & P_ID
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         ' Runs after the statement insert and writes the same Balance_After, so the client's
-        ' balance and the newest statement row agree. The two writes are separate commands with no
-        ' shared transaction.
+        ' balance and the newest statement row agree. The balance read and the two writes share
+        ' one transaction.
         sql = " Update clients set Account_Balance = @Account_Balance where ID=@Client_Id"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tr)
         cmd.Parameters.Add("@Account_Balance", SqlDbType.NVarChar).Value = Balance_After
         cmd.Parameters.Add("@Client_Id", SqlDbType.NVarChar).Value = If(Client_Id, "")
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
+        tr.Commit()
+        Catch
+            tr.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
 
     End Sub
 
@@ -430,13 +435,15 @@ Partial Public Class Frm_Operations_Orders
             Catch
 
             End Try
+            Cls_Other_Functions.LocalizedMsgBox("The selected entry could not be updated")
+            Exit Sub
         End Try
         T_Weight.Clear()
         T_Cost_Price_Gold.Clear()
         T_Selling_Price_Gold.Clear()
         Import_Flag_Gold = ""
         Import_Flag_Gold = ""
-        ' Runs whether or not the update succeeded, so the grid always shows what is stored.
+        ' Runs after a successful update, so the grid shows what is stored.
         Load_Details()
         B_UPDATE_ROW.Visible = False
         B_DELETE_ROW.Visible = False
