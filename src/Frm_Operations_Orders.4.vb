@@ -23,8 +23,8 @@ Partial Public Class Frm_Operations_Orders
 
     Private Sub B_Update_Gems_Click(sender As Object, e As EventArgs) Handles B_Update_Gems.Click
         ' Updates the gem line selected in DG_Gems from the gem fields. Any exception, including
-        ' having no selected row, is swallowed after closing the connection. The fields are then
-        ' cleared and the buttons hidden either way.
+        ' having no selected row, is shown after closing the connection and the fields are kept.
+        ' After a successful update the fields are cleared and the buttons hidden.
         Try
             ' Carat is the only required gem field. Exit Sub skips the clearing below, so the
             ' entered values stay on screen for correction.
@@ -85,9 +85,11 @@ Partial Public Class Frm_Operations_Orders
                 con.Close()
             Catch
             End Try
+            LocalizedMsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' This runs whether or not the update succeeded.
+        ' This runs only when the update succeeded.
         T_Carat.Clear()
 
         CB_Clarity.Text = ""
@@ -139,6 +141,7 @@ Partial Public Class Frm_Operations_Orders
                 con.Close()
             Catch
             End Try
+            LocalizedMsgBox(ex.Message)
         End Try
 
         ' The service fields are cleared whether the answer was Yes or No and whether the delete
@@ -197,6 +200,8 @@ Partial Public Class Frm_Operations_Orders
                 con.Close()
             Catch
             End Try
+            LocalizedMsgBox(ex.Message)
+            Exit Sub
         End Try
 
         CB_Type_Of_Service.Text = ""
@@ -448,8 +453,11 @@ Partial Public Class Frm_Operations_Orders
         cmd.Parameters.Add("@Source", SqlDbType.NVarChar).Value = Source
         cmd.Parameters.Add("@Import_From", SqlDbType.NVarChar).Value = Import_From_Gold
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         T_Weight.Clear()
         T_Cost_Price_Gold.Clear()
         T_Selling_Price_Gold.Clear()
@@ -563,15 +571,15 @@ Partial Public Class Frm_Operations_Orders
         con.Close()
 
         ' An order with no live lines yields NULL sums. CStr then throws, and the Catch writes "0"
-        ' only into boxes that are empty.
+        ' into both boxes.
         Try
             If Dt_Total.Rows.Count > 0 Then
                 T_Total_Cost_Price.Text = CStr(Dt_Total.Rows(0).ItemArray(0))
                 T_Total_Selling_Price.Text = CStr(Dt_Total.Rows(0).ItemArray(1))
             End If
         Catch ex As Exception
-            If T_Total_Cost_Price.Text = "" Then T_Total_Cost_Price.Text = "0"
-            If T_Total_Selling_Price.Text = "" Then T_Total_Selling_Price.Text = "0"
+            T_Total_Cost_Price.Text = "0"
+            T_Total_Selling_Price.Text = "0"
         End Try
 
         ' The row buttons stay hidden after each reload until a row is chosen again.
