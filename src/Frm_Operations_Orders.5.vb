@@ -86,6 +86,9 @@ Partial Public Class Frm_Operations_Orders
                 cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = PIC.ToArray
                 cmd.ExecuteNonQuery()
                 con.Close()
+                Resized_Image.Dispose()
+                bmp.Dispose()
+                PIC.Dispose()
 
             End If
             Load_Details()
@@ -131,6 +134,9 @@ Partial Public Class Frm_Operations_Orders
                 cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = PIC.ToArray
                 cmd.ExecuteNonQuery()
                 con.Close()
+                Resized_Image.Dispose()
+                bmp.Dispose()
+                PIC.Dispose()
             End If
 
         End If
@@ -296,10 +302,13 @@ Partial Public Class Frm_Operations_Orders
                     ' Repair_Days. With Repair_Days = 7, a date 8 days old turns grey and one 7
                     ' days old does not. CDate parses the text under the current culture, so it
                     ' must be in the same format it was written in.
-                    If CDate(DG_Products(5, i).Value.ToString) < Today.AddDays(-CInt(Repair_Days)) Then
-                        DG_Products.Rows.Item(i).DefaultCellStyle.BackColor = Color.LightGray
-                        DG_Products.Rows.Item(i).DefaultCellStyle.ForeColor = Color.Black
-                    End If
+                    Try
+                        If CDate(DG_Products(5, i).Value.ToString) < Today.AddDays(-CInt(Repair_Days)) Then
+                            DG_Products.Rows.Item(i).DefaultCellStyle.BackColor = Color.LightGray
+                            DG_Products.Rows.Item(i).DefaultCellStyle.ForeColor = Color.Black
+                        End If
+                    Catch
+                    End Try
                 End If
                 i += 1
             Loop Until i = DG_Products.RowCount - 1
