@@ -625,7 +625,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
                 cmd.Parameters.AddWithValue("@Line4", Replace(CInt(T_P_Total_Cost.Text), ".00", ""))
                 ' CInt rounds halves to the even integer, so 1225.5 becomes 1226 and 1234.5
                 ' becomes 1234.
-                cmd.Parameters.AddWithValue("@Line5", Replace(CInt(Line5), ".00", ""))
+                cmd.Parameters.AddWithValue("@Line5", If(Line5 = "", "", Replace(CInt(Line5), ".00", "")))
             End If
             cmd.Parameters.AddWithValue("@Stock_Type", CB_Stock_Type_A.Text)
             cmd.Parameters.AddWithValue("@Color", CB_COLOR.Text)
@@ -633,10 +633,13 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             cmd.Parameters.AddWithValue("@Remarks", T_Remarks.Text)
             cmd.Parameters.AddWithValue("@Set_Pieces", T_Default_Discount.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             i00 = i00 + 1
-        Loop Until i00 = CInt(T_Qty.Text)
+        Loop Until i00 >= CInt(T_Qty.Text)
 
         ' The print route starts only after every copy row is written for this counter.
         If Frm_Main.Barcode_Print_From = "Bartender" Then
