@@ -171,9 +171,12 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         cmd.CommandTimeout = 360
         Dim dt2 = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt2
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         DG.Columns(0).Width = 100
@@ -199,15 +202,16 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         ' the first read, and the Catch leaves both totals at "0".
         Try
             Dim i As Integer = 0
+            Dim Cell_Value As Double
             Do
                 If Frm_Main.Images_Location = "Local" Then
                     Dim Picture As String = PO_Directory + DG.Item(3, i).Value.ToString
                     DG.Rows(i).Cells(1).Value = Image.FromFile(DG.Item(3, i).Value.ToString)
                 End If
                 ' The running total is stored as text and converted back on each pass. A
-                ' non-numeric cell ends the loop, and the Catch keeps the partial sums.
-                T_Total_Cost.Text = CDbl(T_Total_Cost.Text) + CDbl(DG.Item(32, i).Value.ToString)
-                T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG.Item(9, i).Value.ToString)
+                ' blank or non-numeric cell adds nothing to its total.
+                If Double.TryParse(DG.Item(32, i).Value.ToString, Cell_Value) Then T_Total_Cost.Text = CDbl(T_Total_Cost.Text) + Cell_Value
+                If Double.TryParse(DG.Item(9, i).Value.ToString, Cell_Value) Then T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + Cell_Value
                 i += 1
             Loop Until i = DG.Rows.Count - 1
         Catch
