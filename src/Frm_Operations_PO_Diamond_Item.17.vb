@@ -33,6 +33,8 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             ' closes after saving.
             B_Save.Visible = False
 
+            Try
+
             If CB_Add_Cost_To_Supplier.Checked Then
 
                 ' The client branch runs only when C_ID is non-empty, is not "0", and suppliers
@@ -213,6 +215,11 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+
+            Catch ex As Exception
+                con.Close()
+                Throw
+            End Try
 
             ' The flag is set before the print forms open and before Close.
             Save_Flag = "1"
@@ -770,7 +777,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
             ' Update the cropping rectangle
             Dim width As Integer = e.X - startPoint.X
             Dim height As Integer = e.Y - startPoint.Y
-            cropRect = New Rectangle(startPoint.X, startPoint.Y, width, height)
+            cropRect = New Rectangle(Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(width), Math.Abs(height))
             PB_Gallery1.Refresh()
         End If
     End Sub
@@ -781,7 +788,7 @@ balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_befo
             ' Update the cropping rectangle
             Dim width As Integer = e.X - startPoint.X
             Dim height As Integer = e.Y - startPoint.Y
-            cropRect = New Rectangle(startPoint.X, startPoint.Y, width, height)
+            cropRect = New Rectangle(Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(width), Math.Abs(height))
             PB_Gallery2.Refresh()
         End If
     End Sub
