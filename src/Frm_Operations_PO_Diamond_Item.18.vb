@@ -18,11 +18,19 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             ' 400x300 box gives scales of 5 and 5. A selection at (40,30) of 100x60 then becomes
             ' (200,150) of 500x300 in image pixels.
             Dim scaleY As Double = CDbl(originalBmp.Height) / PB_Gallery1.Height
+            Dim offsetX As Double = 0
+            Dim offsetY As Double = 0
+            If PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom Then
+                scaleX = Math.Max(scaleX, scaleY)
+                scaleY = scaleX
+                offsetX = (PB_Gallery1.Width - originalBmp.Width / scaleX) / 2
+                offsetY = (PB_Gallery1.Height - originalBmp.Height / scaleY) / 2
+            End If
 
             ' Map cropRect from UI pixels to original image pixels
             Dim adjustedRect As New Rectangle(
-                CInt(cropRect.X * scaleX),
-                CInt(cropRect.Y * scaleY),
+                CInt((cropRect.X - offsetX) * scaleX),
+                CInt((cropRect.Y - offsetY) * scaleY),
                 CInt(cropRect.Width * scaleX),
                 CInt(cropRect.Height * scaleY)
             )
@@ -39,6 +47,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
             ' Set cropped image in the PictureBox
             PB_Gallery1.BackgroundImage = croppedBmp
+            If Not Object.ReferenceEquals(originalBmp, originalImage) Then originalBmp.Dispose()
             ' Zoom fits the smaller cropped bitmap into the box and keeps its aspect ratio.
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             ' Crop mode and the selection are reset only after a successful crop. If the guard
@@ -63,11 +72,19 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             ' Calculate the scale between the original image and the PictureBox
             Dim scaleX As Double = CDbl(originalBmp.Width) / PB_Gallery2.Width
             Dim scaleY As Double = CDbl(originalBmp.Height) / PB_Gallery2.Height
+            Dim offsetX As Double = 0
+            Dim offsetY As Double = 0
+            If PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom Then
+                scaleX = Math.Max(scaleX, scaleY)
+                scaleY = scaleX
+                offsetX = (PB_Gallery2.Width - originalBmp.Width / scaleX) / 2
+                offsetY = (PB_Gallery2.Height - originalBmp.Height / scaleY) / 2
+            End If
 
             ' Map cropRect from UI pixels to original image pixels
             Dim adjustedRect As New Rectangle(
-                CInt(cropRect.X * scaleX),
-                CInt(cropRect.Y * scaleY),
+                CInt((cropRect.X - offsetX) * scaleX),
+                CInt((cropRect.Y - offsetY) * scaleY),
                 CInt(cropRect.Width * scaleX),
                 CInt(cropRect.Height * scaleY)
             )
@@ -80,6 +97,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
             ' Set cropped image in the PictureBox
             PB_Gallery2.BackgroundImage = croppedBmp
+            If Not Object.ReferenceEquals(originalBmp, originalImage) Then originalBmp.Dispose()
             PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
             ' This clears the crop state shared with gallery 1.
             isCropMode = False
