@@ -429,11 +429,13 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         End Try
     End Sub
     Sub Check_Scale_Connectivity() 'Initialize the connectivity to the device
+        Dim Opened_Port As SerialPort = Nothing
         Try
 
             ' The port is opened first and configured afterwards. Any failure here, from opening
             ' or from any setting, ends in the Catch and marks the balance as not connected.
             comPort1 = My.Computer.Ports.OpenSerialPort(Frm_Main.Com_Port)
+            Opened_Port = comPort1
 
             blOpen_C1 = comPort1.IsOpen
             blRtsEnabled_C1 = comPort1.RtsEnable
@@ -480,6 +482,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
         Catch
 
+            If Opened_Port IsNot Nothing Then Opened_Port.Close()
             Frm_Main.L_Connection.Text = "Balance Not-Connected" 'Connection to Balance
             Frm_Main.L_Connection.Visible = True
 
