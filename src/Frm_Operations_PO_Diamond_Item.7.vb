@@ -381,6 +381,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         'REFERENCE NUMBER CONTROL
         Try
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
 
             con.Open()
             ' The transaction only covers the duplicate check. Transaction_Failed is reset here
@@ -446,11 +447,12 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
                     adp.Fill(dt2)
                     con.Close()
                     DG_Temp.DataSource = dt2
-                    T_Ref_Number.Text = CInt(DG_Temp(0, 0).Value.ToString()) + 1
+                    If IsDBNull(dt2.Rows(0).ItemArray(0)) Then T_Ref_Number.Text = "101" Else T_Ref_Number.Text = CInt(DG_Temp(0, 0).Value.ToString()) + 1
                 Catch
 
-                    T_Ref_Number.Text = "101"
                     con.Close()
+                    LocalizedMsgBox("Operation Failed.")
+                    Exit Sub
 
                 End Try
 
