@@ -128,13 +128,16 @@ Values
                     Else
                         resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
                     End If
-                    originalImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+                    resizedImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+                    resizedImage.Dispose()
+                    originalImage.Dispose()
                 Catch
                     Dim placeholderImage As New Bitmap(100, 100)
                     Using g As Graphics = Graphics.FromImage(placeholderImage)
                         g.Clear(Color.White) ' or any default color you want for the placeholder
                     End Using
                     placeholderImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+                    placeholderImage.Dispose()
                 End Try
 
                 Dim ms1 As New MemoryStream()
@@ -148,12 +151,15 @@ Values
                         resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
                     End If
                     resizedImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
+                    resizedImage.Dispose()
+                    originalImage.Dispose()
                 Catch
                     Dim placeholderImage As New Bitmap(100, 100)
                     Using g As Graphics = Graphics.FromImage(placeholderImage)
                         g.Clear(Color.White) ' or any default color you want for the placeholder
                     End Using
                     placeholderImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
+                    placeholderImage.Dispose()
                 End Try
 
                 Dim ms As New MemoryStream()
@@ -167,15 +173,18 @@ Values
                     Dim qrCode As New QRCoder.QRCode(qrData)
                     Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
                     qrCodeImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                    qrCodeImage.Dispose()
                 Catch
                     Dim placeholderImage As New Bitmap(100, 100)
                     Using g As Graphics = Graphics.FromImage(placeholderImage)
                         g.Clear(Color.White) ' or any default color you want for the placeholder
                     End Using
                     placeholderImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                    placeholderImage.Dispose()
                 End Try
 
                 Con.Open()
+                Try
                 Cmd = New SqlCommand(sql, Con)
 
                 Cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms0.ToArray()
@@ -265,7 +274,9 @@ Values
                 Cmd.Parameters.Add("@G_Tagged_Weight", SqlDbType.NVarChar).Value = T_Tagged_Weight_A.Text
 
                 Cmd.ExecuteNonQuery()
-                Con.Close()
+                Finally
+                    Con.Close()
+                End Try
 
                 ' SS indexes St and stops at its row count, so each component row is inserted
                 ' exactly once.
@@ -299,7 +310,7 @@ Values
                 Dim originalImage As New Bitmap(PB_Gallery1.BackgroundImage)
 
                 Dim resizedImage As Image
-                If Frm_Main.Compress_Images <> "1" Then
+                If Frm_Main.Compress_Images.Trim() <> "1" Then
                     resizedImage = Cls_Other_Functions.ResizeAndPadImage(originalImage, 1)
                 Else
                     resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
