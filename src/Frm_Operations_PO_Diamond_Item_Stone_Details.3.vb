@@ -54,6 +54,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item_Stone_Details
         If Import_Carat_Flag <> "1" Then
             Import_Carat_Flag = "0"
         End If
+        transaction = Nothing
         Try
             ' A connection left open by an earlier call is closed first, so the new transaction
             ' starts on a freshly opened connection.
@@ -328,7 +329,7 @@ Inventory_ID, Barcode, Description,
             transaction.Commit()
         Catch ex As Exception
             ' The transaction field is Nothing when the failure happens before BeginTransaction
-            ' has ever run, for example when the connection fails to open.
+            ' has run in this call, for example when the connection fails to open.
             If transaction IsNot Nothing Then
                 transaction.Rollback()
             End If
