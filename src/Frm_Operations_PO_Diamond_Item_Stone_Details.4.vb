@@ -56,8 +56,9 @@ Partial Public Class Frm_Operations_PO_Diamond_Item_Stone_Details
                                 adp.Fill(S_Supplier)
 
                                 Supplier_C_ID_Stones = S_Supplier.Rows(0)("C_ID").ToString.Trim
-                                Supplier_C_ID_Stones = "0"
+                                If Supplier_C_ID_Stones = "" Then Supplier_C_ID_Stones = "0"
                             Catch
+                                Supplier_C_ID_Stones = "0"
                             End Try
 
                         Else
