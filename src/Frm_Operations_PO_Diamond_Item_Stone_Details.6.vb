@@ -40,10 +40,11 @@ Partial Public Class Frm_Operations_PO_Diamond_Item_Stone_Details
 
     Private Sub T_Total_Selling_TextChanged(sender As Object, e As EventArgs) Handles T_Total_Selling.TextChanged
         ' The reverse of the selling handler, run only while the flag is 0. In per-piece mode it
-        ' divides by T_Stones_Count, yet only T_Carat is checked for blank here.
+        ' divides by T_Stones_Count and does nothing while that is blank.
         If T_Carat.Text <> "" And T_Total_Selling.Text <> "" And Check_Stop_Price_Carat_Cost = 0 Then
 
             If Sell_Stone_Per_Piece = "1" Then
+                If T_Stones_Count.Text = "" Then Exit Sub
                 T_Selling_Price_Carat.Text = T_Total_Selling.Text / T_Stones_Count.Text
             Else
                 T_Selling_Price_Carat.Text = T_Total_Selling.Text / T_Carat.Text
@@ -85,6 +86,7 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
         Where ID=@ID
     
                 "
+            Try
             con.Open()
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Inv_ST_MID", SqlDbType.NVarChar).Value = Inv_ST_MID
@@ -131,7 +133,9 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
             ' A grid row must be selected. SelectedRows(0) throws when none is.
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
             cmd.ExecuteNonQuery()
-            con.Close()
+            Finally
+                con.Close()
+            End Try
 
             ' Grid and totals are reloaded before the fields are cleared, so the saved values show
             ' at once.
