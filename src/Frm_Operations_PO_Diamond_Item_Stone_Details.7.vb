@@ -188,8 +188,8 @@ Partial Public Class Frm_Operations_PO_Diamond_Item_Stone_Details
                     Frm_Operations_Inventory_Maintenance_Production.Total_Services_Selling = T_Total_Service_Selling.Text
                 End If
 
+                Frm_Operations_Inventory_Maintenance_Production.Cal_Total_Cost()
             End If
-            Frm_Operations_Inventory_Maintenance_Production.Cal_Total_Cost()
 
             If Receiver = "Diamond PO" Then
                 ' And binds tighter than Or, so this reads (Added_S_ID <> "" And CB_S_Add_Cost
