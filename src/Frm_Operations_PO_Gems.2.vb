@@ -144,6 +144,7 @@ Partial Public Class Frm_Operations_PO_Gems
             Catch
             End Try
         Catch
+            con.Close()
         End Try
 
         Try
@@ -364,6 +365,7 @@ Partial Public Class Frm_Operations_PO_Gems
         Catch
             CB_Category.Text = ""
             CT_ID = ""
+            Prefix = ""
         End Try
 
         ' The license prefix goes in front of the category prefix, and the stock lookup below
