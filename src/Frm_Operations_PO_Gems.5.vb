@@ -124,6 +124,7 @@ Partial Public Class Frm_Operations_PO_Gems
 
                 ' The connection is closed and reopened so the transaction always starts on a
                 ' freshly opened connection.
+                transaction = Nothing
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
@@ -261,11 +262,10 @@ Partial Public Class Frm_Operations_PO_Gems
 
                     Update_DB_IMAGE_PO()
 
-                    ' The merged totals come from Existing_CT and Existing_ST as held on the
-                    ' form, not from the row read below. The merged counts are these totals,
-                    ' so 1.5 ct added to 2 ct gives a carat balance of 3.5. These totals are
-                    ' also logged as the balances in the audit row.
-                    Dim Total_Ct As String = CDbl(Me.T_Carat.Text) + CDbl(Existing_CT)
+                    ' The merged stone total comes from Existing_ST as held on the form; the
+                    ' merged carat is taken from the row read below. So 1.5 ct added to 2 ct
+                    ' gives a carat balance of 3.5. These totals are also logged as the
+                    ' balances in the audit row.
                     Dim Total_ST As String = CDbl(Me.T_Stones_Count.Text) + CDbl(Existing_ST)
                     ' getting existing values
                     sql = " Select Carat,Purchase_Price_Carat, Discount_Cost, 
@@ -286,15 +286,15 @@ Partial Public Class Frm_Operations_PO_Gems
                     Dim EX_Discount_Cost As String = Dataset5.Rows(0)("Discount_Cost")
                     Dim EX_selling_Price_Carat_After_Discount As String = Dataset5.Rows(0)("Purchase_Price_Carat_After_Discount")
 
-                    Dim New_Carat As String = Total_Ct
+                    Dim New_Carat As String = CDbl(EX_Carat) + CDbl(Me.T_Carat.Text)
                     Dim New_Carat_Price As String = CDbl(EX_Purchase_Price_Carat) + CDbl(Me.T_Purchase_Price_Carat.Text)
                     Dim New_Discount As String = CDbl(EX_Discount_Cost) + CDbl(Me.T_Purchase_Discount.Text)
                     Dim New_Carat_Price_After_Discount As String = CDbl(EX_selling_Price_Carat_After_Discount) + CDbl(Me.Pruchase_Price_Carat_After_Discount)
 
                     ' Weighted average cost per carat after the merge. Example: 2 ct held at
                     ' 100 plus 3 ct bought at 200 gives (2*100 + 3*200) / 5 = 160. The divisor
-                    ' is New_Carat, which comes from Existing_CT, while the existing weight in
-                    ' the numerator is EX_Carat as just read. A zero divisor raises no error
+                    ' is New_Carat, built from EX_Carat as just read, the same existing weight
+                    ' as in the numerator. A zero divisor raises no error
                     ' in Double arithmetic; the result becomes NaN or infinity and is sent as
                     ' text.
                     Dim WaP_price_Carat As String = ((CDbl(EX_Purchase_Price_Carat) * CDbl(EX_Carat)) + (CDbl(Me.T_Purchase_Price_Carat.Text) * CDbl(Me.T_Carat.Text))) / CDbl(New_Carat)
@@ -600,11 +600,12 @@ Partial Public Class Frm_Operations_PO_Gems
                     ' The stone image is made only for local storage with a real file.
                     ' Otherwise the placeholder name is kept.
                     If Frm_Main.Images_Location = "Local" Then
+                        Stone_Directory = Frm_Main.Stones_Directory
                         If File_Name <> "" And File_Name <> "Empty.jpg" Then
                             Create_Image_Stone_Inventory()
                         Else
                             File_Name = "Empty.jpg"
-                            PO_Directory = "C:\Backoffice\Gallery\"
+                            Stone_Directory = "C:\Backoffice\Gallery\"
                         End If
                     End If
 
