@@ -68,15 +68,18 @@ Partial Public Class Frm_Operations_PO_Gems
         If PB_Gallery1.BackgroundImage IsNot Nothing AndAlso cropRect.Width > 0 AndAlso cropRect.Height > 0 Then
             Dim originalImage As Bitmap = CType(PB_Gallery1.BackgroundImage, Bitmap)
 
-            ' cropRect is in control pixels; each axis is scaled to image pixels on its own.
+            ' cropRect is in control pixels; the Zoom letterbox offset is removed and one scale,
+            ' the same for both axes, converts it to image pixels.
             ' Example: a 2000x1000 image in a 400x200 box gives scale 5, so a drag rectangle
             ' (40,20,100,50) crops (200,100,500,250).
-            Dim scaleX = CDbl(originalImage.Width) / CDbl(PB_Gallery1.Width)
-            Dim scaleY = CDbl(originalImage.Height) / CDbl(PB_Gallery1.Height)
+            Dim scaleX = Math.Max(CDbl(originalImage.Width) / CDbl(PB_Gallery1.ClientSize.Width), CDbl(originalImage.Height) / CDbl(PB_Gallery1.ClientSize.Height))
+            Dim scaleY = scaleX
+            Dim offsetX = (PB_Gallery1.ClientSize.Width - originalImage.Width / scaleX) / 2
+            Dim offsetY = (PB_Gallery1.ClientSize.Height - originalImage.Height / scaleY) / 2
 
             Dim rect As New Rectangle With {
-                               .X = CInt(cropRect.X * scaleX),
-                               .Y = CInt(cropRect.Y * scaleY),
+                               .X = CInt((cropRect.X - offsetX) * scaleX),
+                               .Y = CInt((cropRect.Y - offsetY) * scaleY),
                                .Width = CInt(cropRect.Width * scaleX),
                                .Height = CInt(cropRect.Height * scaleY)
                                            }
@@ -171,10 +174,10 @@ Partial Public Class Frm_Operations_PO_Gems
 
                         RichTextBox1.Text = JsonConvert.SerializeObject(jsonObject, Formatting.Indented)
                         Dim rootObject As GIAReport = JsonConvert.DeserializeObject(Of GIAReport)(Me.RichTextBox1.Text)
-                        ' Replace is case-sensitive, so three spellings are stripped. "Carats"
-                        ' goes before "Carat" so no stray "s" is left; "1.01 Carats" becomes
+                        ' Replace is case-sensitive, so four spellings are stripped. Plurals
+                        ' go before singulars so no stray "s" is left; "1.01 Carats" becomes
                         ' "1.01".
-                        T_Carat.Text = rootObject.WEIGHT.ToString.Replace("carat", "").Trim()
+                        T_Carat.Text = rootObject.WEIGHT.ToString.Replace("carats", "").Replace("carat", "").Trim()
                         T_Carat.Text = T_Carat.Text.Replace("Carats", "").Trim()
                         T_Carat.Text = T_Carat.Text.Replace("Carat", "").Trim()
                         CB_Cut.Text = rootObject.SHAPE
@@ -224,15 +227,17 @@ Partial Public Class Frm_Operations_PO_Gems
                         LabelPleaseWait.Visible = False
 
                         ' The main image is tried first and the plot image second. If both fail,
-                        ' the picture box keeps its previous image and no error is shown.
+                        ' the picture box is cleared and an error is shown.
                         Try
                             Using client As New WebClient()
-                                ' DownloadData blocks the calling thread until the whole image
+                                ' The main image is awaited without blocking the form while it
                                 ' arrives.
-                                Dim imageData As Byte() = client.DownloadData(rootObject.PROPIMG)
+                                Dim imageData As Byte() = Await client.DownloadDataTaskAsync(rootObject.PROPIMG)
 
                                 Using memoryStream As New MemoryStream(imageData)
-                                    PB_Gallery1.BackgroundImage = Image.FromStream(memoryStream)
+                                    Using loadedImage As Image = Image.FromStream(memoryStream)
+                                        PB_Gallery1.BackgroundImage = New Bitmap(loadedImage)
+                                    End Using
                                     PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                                 End Using
                             End Using
@@ -242,11 +247,15 @@ Partial Public Class Frm_Operations_PO_Gems
                                     Dim imageData As Byte() = client.DownloadData(rootObject.PLOTIMG)
 
                                     Using memoryStream As New MemoryStream(imageData)
-                                        PB_Gallery1.BackgroundImage = Image.FromStream(memoryStream)
+                                        Using loadedImage As Image = Image.FromStream(memoryStream)
+                                            PB_Gallery1.BackgroundImage = New Bitmap(loadedImage)
+                                        End Using
                                         PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                                     End Using
                                 End Using
                             Catch
+                                PB_Gallery1.BackgroundImage = Nothing
+                                MessageBox.Show("The report image could not be downloaded.")
                             End Try
                         End Try
 
@@ -254,9 +263,10 @@ Partial Public Class Frm_Operations_PO_Gems
                 End If
 
             Catch ex As Exception
-                ' A parse failure is only logged, and fields filled before the failure keep their
-                ' new values.
+                ' A parse failure is logged and shown, and fields filled before the failure keep
+                ' their new values.
                 Console.WriteLine("Error reading response content: " & ex.Message)
+                MessageBox.Show($"Error reading the report: {ex.Message}")
             End Try
         End If
     End Function
