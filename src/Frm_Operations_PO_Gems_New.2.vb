@@ -103,16 +103,16 @@ Partial Public Class Frm_Operations_PO_Gems
 
 
         ' CBool accepts "True"/"False" or any number, with nonzero meaning True, so "1" checks the
-        ' box. A null column gives an empty string, which throws instead of unchecking.
-        If CBool(dt4.Rows.Item(0).Item("Sell_Stone_Per_Piece").ToString().Trim()) = True Then
+        ' box. A null column gives an empty string, which leaves the box unchecked.
+        If dt4.Rows.Item(0).Item("Sell_Stone_Per_Piece").ToString().Trim() <> "" AndAlso CBool(dt4.Rows.Item(0).Item("Sell_Stone_Per_Piece").ToString().Trim()) = True Then
             CB_Sell_By_Piece.Checked = True
         Else
             CB_Sell_By_Piece.Checked = False
         End If
 
 
-        ' Same conversion rule as Sell_Stone_Per_Piece: an empty Parcel value throws.
-        If CBool(dt4.Rows.Item(0).Item("Parcel").ToString().Trim()) = True Then
+        ' Same conversion rule as Sell_Stone_Per_Piece: an empty Parcel value leaves the box unchecked.
+        If dt4.Rows.Item(0).Item("Parcel").ToString().Trim() <> "" AndAlso CBool(dt4.Rows.Item(0).Item("Parcel").ToString().Trim()) = True Then
             CB_Parcel.Checked = True
 
         Else
@@ -126,7 +126,9 @@ Partial Public Class Frm_Operations_PO_Gems
                 ' picture empty.
                 Dim Data2 As Byte() = dt4.Rows.Item(0).Item("Image_DB")
                 Dim ImageStream1 As New MemoryStream(Data2)
-                PB_Gallery1.BackgroundImage = Image.FromStream(ImageStream1)
+                Using Img1 As Image = Image.FromStream(ImageStream1)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Img1)
+                End Using
                 ImageStream1.Dispose()
 
             Catch ex As Exception
