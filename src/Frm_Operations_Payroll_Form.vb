@@ -176,8 +176,11 @@ Public Class Frm_Operations_Payroll_Form
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.VarChar).Value = "0"
 
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Load_Payroll_Details_Earnings_Deductions()
     End Sub
@@ -227,8 +230,9 @@ Public Class Frm_Operations_Payroll_Form
     End Sub
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Others.CellContentClick
+        If e.ColumnIndex <> 0 OrElse e.RowIndex < 0 Then Exit Sub
         ' The last grid row is the empty new-row placeholder, which has no ID to delete.
-        If DG_Others.SelectedRows(0).Index = DG_Others.RowCount - 1 Then Exit Sub
+        If e.RowIndex = DG_Others.RowCount - 1 Then Exit Sub
         If LocalizedMsgBox("Are you sure you want to delete the entry?", MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirm !") = vbYes Then
             sql = " Update Payroll_Details_Earnings_Deductions set Delete_Flag=@Delete_Flag, Delete_Date=@Delete_Date,Delete_User=@Delete_User
                     Where ID=@ID
@@ -237,7 +241,7 @@ Public Class Frm_Operations_Payroll_Form
             cmd.Parameters.Add("@Delete_Date", SqlDbType.VarChar).Value = CStr(Now)
             cmd.Parameters.Add("@Delete_User", SqlDbType.VarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@Delete_Flag", SqlDbType.VarChar).Value = "1"
-            cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = DG_Others(1, DG_Others.SelectedRows(0).Index).Value.ToString
+            cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = DG_Others(1, e.RowIndex).Value.ToString
 
             con.Open()
             cmd.ExecuteNonQuery()
@@ -362,6 +366,9 @@ Public Class Frm_Operations_Payroll_Form
                 E_ID = "1"
             End Try
 
+            con.Open()
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            Try
             ' The payroll is marked Finished with the new E_ID before the expense row exists.
             sql = " Update Payroll_Details set Total_Earnings=@Total_Earnings,Total_Deductions=@Total_Deductions,
                 Total_Net=@Total_Net,Modified_By=@Modified_By,Last_Modified=@Last_Modified,Status=@Status,E_ID=@E_ID
@@ -376,9 +383,8 @@ Public Class Frm_Operations_Payroll_Form
             cmd.Parameters.Add("@PD_ID", SqlDbType.VarChar).Value = PD_ID
             cmd.Parameters.Add("@E_ID", SqlDbType.VarChar).Value = E_ID
             cmd.Parameters.Add("@Status", SqlDbType.VarChar).Value = "Finished"
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             'Credit the Expenses
             sql = " Insert into Expenses (Operation_Day,Operation_Day_Order_Id,Shift_Id,Counter,E_ID,Entry_Date, Value_Date,Delete_Flag) 
@@ -393,9 +399,8 @@ Public Class Frm_Operations_Payroll_Form
             cmd.Parameters.Add("@Counter", SqlDbType.VarChar).Value = If(Frm_Main.Counter, "")
             cmd.Parameters.Add("@E_ID", SqlDbType.VarChar).Value = E_ID
             cmd.Parameters.Add("@Payroll_Date", SqlDbType.VarChar).Value = Payroll_Date
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             'Complete data in Expenses
             sql = "update expenses set warehouse=@Warehouse, modified_by=@Modified_By, Amount_USD=@Total_Net, Amount_LBP='0',Rate=@Rate, Total=@Total_Net,Expense_Type='Payroll',Remarks=@Remarks,S_ID=@S_ID where E_id=@E_ID"
@@ -408,9 +413,8 @@ Public Class Frm_Operations_Payroll_Form
             cmd.Parameters.Add("@Remarks", SqlDbType.VarChar).Value = T_Month.Text & "-" & T_Year.Text
             cmd.Parameters.Add("@S_ID", SqlDbType.VarChar).Value = If(A_ID, "")
             cmd.Parameters.Add("@E_ID", SqlDbType.VarChar).Value = E_ID
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             'find value of account
             Dim OldBlc, NewBLc As String
@@ -419,10 +423,9 @@ Public Class Frm_Operations_Payroll_Form
             cmd.Parameters.Add("@A_ID", SqlDbType.VarChar).Value = If(A_ID, "")
             adp = New SqlDataAdapter(cmd)
             Dim myData As New DataTable
-            con.Open()
+            cmd.Transaction = tr
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(myData)
-            con.Close()
             ' Read before the increment so the statement row can record the balance both before
             ' and after.
             OldBlc = myData.Rows(0).ItemArray(0)
@@ -432,9 +435,8 @@ Public Class Frm_Operations_Payroll_Form
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Amount", SqlDbType.Decimal).Value = CDec(T_Total_Net.Text)
             cmd.Parameters.Add("@A_ID", SqlDbType.VarChar).Value = If(A_ID, "")
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' Mirrors the SQL increment above, e.g. old balance 2000 plus net 1500 gives 3500.
             NewBLc = CDbl(OldBlc) + CDbl(T_Total_Net.Text)
@@ -448,9 +450,13 @@ Public Class Frm_Operations_Payroll_Form
             cmd.Parameters.Add("@Balance_After", SqlDbType.VarChar).Value = NewBLc
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = If(A_ID, "")
             cmd.Parameters.Add("@R_ID", SqlDbType.VarChar).Value = E_ID
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
+                tr.Commit()
+            Finally
+                ' Closing with the transaction still pending rolls it back.
+                con.Close()
+            End Try
 
             Frm_Operations_Payroll_Module.Load_Employee_Status()
 
