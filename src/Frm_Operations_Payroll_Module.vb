@@ -64,11 +64,11 @@ Public Class Frm_Operations_Payroll_Module
             Frm_Operations_Payroll_Form.T_Month.Text = DDMonth.Text
             Frm_Operations_Payroll_Form.T_Year.Text = DDYear.Text
 
-            Frm_Operations_Payroll_Form.T_Employee_Name.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Name")
-            Frm_Operations_Payroll_Form.T_SSN.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("SSN")
-            Frm_Operations_Payroll_Form.T_Job_Title.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Job_Title")
-            Frm_Operations_Payroll_Form.T_Email.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Email")
-            Frm_Operations_Payroll_Form.T_Phone_Number.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Phone_Number")
+            Frm_Operations_Payroll_Form.T_Employee_Name.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Name").ToString()
+            Frm_Operations_Payroll_Form.T_SSN.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("SSN").ToString()
+            Frm_Operations_Payroll_Form.T_Job_Title.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Job_Title").ToString()
+            Frm_Operations_Payroll_Form.T_Email.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Email").ToString()
+            Frm_Operations_Payroll_Form.T_Phone_Number.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Phone_Number").ToString()
             Frm_Operations_Payroll_Form.Status = dsE.Rows(DG.SelectedRows(0).Index).Item("Status")
 
             Frm_Operations_Payroll_Form.T_Basic_Salary.Text = dsE.Rows(DG.SelectedRows(0).Index).Item("Basic_Salary")
@@ -100,7 +100,8 @@ Public Class Frm_Operations_Payroll_Module
             ' with this entry's values.
             Frm_Operations_Payroll_Form.Show()
         End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub B_Retrieve_Salaries_Click(sender As Object, e As EventArgs) Handles B_Retrieve_Salaries.Click
@@ -157,7 +158,7 @@ Public Class Frm_Operations_Payroll_Module
 
         '--- Insert Statement for the Payroll Details 
             sql = "Select U.ID,U.Basic_Salary,U.Rate_Hour,u.Hour_Month,u.Overtime_Flag,
-        u.Overtime_Rate_Hour , (Select sum(datediff(mi, Check_In_Date, Check_Out_Date)/60) 
+        u.Overtime_Rate_Hour , (Select sum(datediff(mi, Check_In_Date, Check_Out_Date))/60 
                           from Attendance_Log AL where
             Operation_Day between @From_Date 
             and @To_Date
@@ -175,9 +176,8 @@ Public Class Frm_Operations_Payroll_Module
             con.Close()
             '--- For Loop For all Employees having salary flag is 1
             Dim i As Integer = 0
-            ' The test comes after the body, so ds must hold at least one row when this loop
-            ' starts.
-            Do
+            ' The test comes before the body, so an empty ds skips this loop.
+            Do While i < ds.Rows.Count
                 Dim B_Salary As String
                 B_Salary = ds.Rows(i).Item("Basic_Salary").ToString
                 ' Empty or NULL columns are replaced with a literal "0" so every detail row gets
@@ -225,7 +225,7 @@ Public Class Frm_Operations_Payroll_Module
                 con.Close()
 
                 i = i + 1
-            Loop Until i = ds.Rows.Count
+            Loop
 
 
         Else
@@ -270,7 +270,7 @@ Public Class Frm_Operations_Payroll_Module
         DG.DataSource = New DataView(dsE)
 
         Try
-            DG.SelectedRows(0).Selected = False
+            If DG.SelectedRows.Count > 0 Then DG.SelectedRows(0).Selected = False
 
             ' Grid column 0 is the designer's Select button, so each query column sits one
             ' position later: 14 to 20 are Email, Job_Title, SSN, PD_ID, P_ID, A_ID and E_ID.
