@@ -90,9 +90,9 @@ Public Class Frm_Operations_Polish_Discount
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
 
-        Dim pp As String = DG.Item(6, DG.SelectedRows(0).Index).Value.ToString.Trim
         ' Clicking the blank placeholder row does nothing.
         If DG.SelectedRows(0).Index = DG.RowCount - 1 Then Exit Sub
+        Dim pp As String = DG.Item(6, DG.SelectedRows(0).Index).Value.ToString.Trim
         If DG.Item(6, DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
             Cls_Other_Functions.LocalizedMsgBox("Client Already got a discount on this Order", MsgBoxStyle.Information, "")
             Exit Sub
@@ -113,14 +113,16 @@ Public Class Frm_Operations_Polish_Discount
         Balance_After = Balance_Before - Applied_Discount
         Entry_Date = Now
         '======================= INSERT D_ID ============================
-        sql = " select max(D_ID) FROM Polish_Discount_Promotion "
+        sql = " select max(D_ID) FROM Polish_Discount_Promotion with (updlock, holdlock) "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
+        Dim tr As SqlTransaction = con.BeginTransaction()
+        cmd.Transaction = tr
+        Try
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
-        con.Close()
         ' The hidden grid is used only to read the single value returned.
         DG_Temp.DataSource = dt
         D_ID = DG_Temp.Item(0, 0).Value.ToString
@@ -142,8 +144,14 @@ Public Class Frm_Operations_Polish_Discount
         cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
         cmd.Parameters.AddWithValue("@O_ID", O_ID)
         cmd.Parameters.AddWithValue("@Total_Amount", Total)
-        con.Open()
+        cmd.Transaction = tr
         cmd.ExecuteNonQuery()
+        tr.Commit()
+        Catch
+            tr.Rollback()
+            con.Close()
+            Throw
+        End Try
         con.Close()
 
         sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,account_balance= @Balance_After where id= @C_ID"
