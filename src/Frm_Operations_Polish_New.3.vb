@@ -48,6 +48,7 @@ Partial Public Class Frm_Operations_Polish_New
         Try
             T_D_ID.Text = DG_TEMP.Item(0, 0).Value.ToString.Trim
         Catch ex As Exception
+            T_D_ID.Text = ""
 
         End Try
 
@@ -297,7 +298,7 @@ ORDER BY NEWID()"
                     ' Column 6 is Pending_Qty, so the ticket shows what is still pending, not the
                     ' original Qty.
                     cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(5, x).Value.ToString
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
                     cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
                     con.Open()
                     cmd.ExecuteNonQuery()
@@ -312,7 +313,7 @@ ORDER BY NEWID()"
                     cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(2, x).Value.ToString
                     cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(3, x).Value.ToString
                     cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(5, x).Value.ToString
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
                     cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
                     cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
                     con.Open()
@@ -330,7 +331,7 @@ ORDER BY NEWID()"
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(2, x).Value.ToString
                 cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(3, x).Value.ToString
                 cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(5, x).Value.ToString
+                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
                 cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
 
                 Dim MemoryStream9 As New MemoryStream
@@ -345,15 +346,18 @@ ORDER BY NEWID()"
 
                     TargetImage.Save(MemoryStream9, System.Drawing.Imaging.ImageFormat.Jpeg)
                     cmd.Parameters.Add("@image_DB", SqlDbType.Image).Value = MemoryStream9.ToArray()
+                    TargetImage.Dispose()
+                    bitmapUri.Dispose()
                 Else
                     cmd.Parameters.Add("@image_DB", SqlDbType.Image).Value = New Byte() {}
                 End If
+                MemoryStream9.Dispose()
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
 
 
-                sql = "insert into Polish_Pending_Order_Sent (P_ID,C_ID,Client,Entry_Date,Description,Price,Qty,Total_Price,Remarks) values (@P_ID,@C_ID,@Client,@Entry_Date,@Description,@Price,@Qty,@Total_Price,@Remarks)"
+                sql = "insert into Polish_Pending_Order_Sent (P_ID,C_ID,Client,Entry_Date,Description,Price,Qty,Total_Price,Remarks,Employee) values (@P_ID,@C_ID,@Client,@Entry_Date,@Description,@Price,@Qty,@Total_Price,@Remarks,@Employee)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@P_ID", SqlDbType.NVarChar).Value = P_ID
                 cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = T_C_ID.Text
@@ -362,8 +366,9 @@ ORDER BY NEWID()"
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(2, x).Value.ToString
                 cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(3, x).Value.ToString
                 cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(5, x).Value.ToString
+                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
                 cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
+                cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
