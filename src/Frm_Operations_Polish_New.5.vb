@@ -56,6 +56,8 @@ Partial Public Class Frm_Operations_Polish_New
             con.Close()
         Catch
 
+        Finally
+            con.Close()
         End Try
         'INSERT DATA INTO Z_Barcode Line1=Client_Name,Line2=Order ID,Line3=Total,Line4=Balance,Line5=Entry Date
         sql = "insert into Z_Barcode ( Line1,Line2,Line3,Line4,Line5) values (@Line1,@Line2,@Line3,@Line4,@Line5)"
@@ -67,8 +69,11 @@ Partial Public Class Frm_Operations_Polish_New
         cmd.Parameters.AddWithValue("@Line4", T_Balance.Text)
         cmd.Parameters.AddWithValue("@Line5", T_Entry_Date_Time.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         PrintJobStatusMonitor.Receiver = "Polish"
         PrintJobStatusMonitor.Show()
         PrintJobStatusMonitor.Hide()
@@ -214,6 +219,8 @@ Partial Public Class Frm_Operations_Polish_New
             If temp.Rows.Count > 0 Then E_ID = temp.Rows(0)("ID") Else E_ID = ""
         Catch
             E_ID = ""
+        Finally
+            con.Close()
         End Try
 
     End Sub
