@@ -46,10 +46,12 @@ Public Class Frm_Operations_Polish_Order_Extended_Screen
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_1_Hour.DataSource = dt
         DG_1_Hour.Columns.Item("ID").Width = 50
         DG_1_Hour.Columns.Item("Qty").Width = 50
@@ -69,9 +71,9 @@ Public Class Frm_Operations_Polish_Order_Extended_Screen
             Dim i As Integer = 0
             Do
                 ' A 1 Hour order turns red only once it is more than 15 minutes past its finish
-                ' time. A null or unparsable finish time, or an empty grid, throws, and the Catch
-                ' stops styling the rows that remain.
-                If CDate(DG_1_Hour("P_Finish_Time", i).Value) < Now.AddMinutes(-15) Then
+                ' time. A null finish time is skipped; an unparsable finish time, or an empty grid,
+                ' throws, and the Catch stops styling the rows that remain.
+                If Not IsDBNull(DG_1_Hour("P_Finish_Time", i).Value) AndAlso CDate(DG_1_Hour("P_Finish_Time", i).Value) < Now.AddMinutes(-15) Then
                     DG_1_Hour.Rows(i).DefaultCellStyle.BackColor = Color.IndianRed
                     DG_1_Hour.Rows(i).DefaultCellStyle.ForeColor = Color.White
                 End If
