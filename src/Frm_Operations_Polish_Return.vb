@@ -277,7 +277,7 @@ Public Class Frm_Operations_Polish_Return
 
             ' The requested quantity may not exceed Qty_R, the quantity still returnable on that
             ' invoice line.
-            If CInt(T_Item_Qty.Text) > CInt(DG_Buffer(4, DG_Buffer.SelectedRows(0).Index).Value.ToString) Then
+            If CDbl(T_Item_Qty.Text) > CDbl(DG_Buffer(4, DG_Buffer.SelectedRows(0).Index).Value.ToString) Then
                 Cls_Other_Functions.LocalizedMsgBox("Return Qty Can't be greater than Remaining QTY", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
@@ -343,7 +343,7 @@ Public Class Frm_Operations_Polish_Return
 
     Private Sub B_Save_Close_Click(sender As Object, e As EventArgs) Handles B_Save_Close.Click
         ' The button is hidden first so a second click can't save twice. If an error is caught
-        ' below, it is not shown again.
+        ' below, it is reported and the button is shown again unless the return was saved.
         B_Save_Close.Visible = False
         Try
             If Receiver = "PRINT" Then
@@ -366,8 +366,10 @@ Public Class Frm_Operations_Polish_Return
                     Me.Close()
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            If save = 0 Or Receiver = "PRINT" Then B_Save_Close.Visible = True
         End Try
 
     End Sub
@@ -488,11 +490,13 @@ Public Class Frm_Operations_Polish_Return
                 con.Close()
                 i += 1
             Loop Until i = DG_Return_Details.Rows.Count - 1
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            Exit Sub
         End Try
 
-        ' The print form is shown even if staging failed, because errors in the block above are
-        ' caught silently.
+        ' The print form is shown only when staging in the block above has finished without error.
         Frm_Print_Polish_Return.Show()
     End Sub
 
