@@ -93,10 +93,13 @@ Public Class Frm_Operations_Print_Barcode
         cmd.Parameters.AddWithValue("@Category", CB_Category.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt5 As New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt5)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt5)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt5
         ' Only the first matching row is used. C_ID must be set here before the sub-category query
         ' below.
@@ -138,7 +141,7 @@ Public Class Frm_Operations_Print_Barcode
         con.Close()
         DG_Temp.DataSource = dt8
         ' SC_ID comes from the first matching row only.
-        SC_ID = DG_Temp.Item(0, 0).Value.ToString()
+        SC_ID = Convert.ToString(DG_Temp.Item(0, 0).Value)
 
 
     End Sub
