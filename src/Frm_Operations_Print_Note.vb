@@ -49,13 +49,12 @@ Public Class Frm_Operations_Print_Note
                     ' \r.
                     T_NOTE.Text = T_NOTE.Text.Replace(vbCr, "").Replace(vbLf, "").Replace("\n", "").Replace("\r", "")
                     Dim I As Integer = 0
-                    Do
-                        ' The Do loop reads Rows(0) before checking the count, so an empty filter
-                        ' table throws here. The Catch then leaves the note with only its line
-                        ' breaks removed.
+                    Do While I < Frm_Main.ds_Balance_Filters.Rows.Count
+                        ' The count is checked before each row is read, so an empty filter
+                        ' table removes nothing and the note is still trimmed.
                         T_NOTE.Text = T_NOTE.Text.Replace(Frm_Main.ds_Balance_Filters.Rows(I).ItemArray(0).ToString, "")
                         I += 1
-                    Loop Until I = Frm_Main.ds_Balance_Filters.Rows.Count
+                    Loop
                     T_NOTE.Text = T_NOTE.Text.Trim()
                 End If
             Catch
@@ -81,16 +80,22 @@ Public Class Frm_Operations_Print_Note
         sql = " Delete Z_Polish  "
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         sql = "Insert into Z_Polish (Entry_Date,Description) values  (@Entry_Date,@Description )"
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_NOTE.Text
-        ' The date is stored as text in the current culture's format.
-        cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CStr(Now)
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_NOTE.Text
+            ' The date is stored as text in the current culture's format.
+            cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CStr(Now)
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Print_Note()
     End Sub
     Sub Print_Note()
@@ -109,7 +114,7 @@ Public Class Frm_Operations_Print_Note
             Dim s122 As New Printing.PageSettings
             s12.PrinterName = Frm_Main.Printer_Cashier
             ' The Do loop runs at least once, so "0" or a negative value prints one copy. "3"
-            ' prints three. Non-numeric text throws in CInt after the first copy.
+            ' prints three. Non-numeric text prints one copy.
             If T_QTY.Text = "" Or T_QTY.Text = "1" Then
                 Rpt.PrintToPrinter(s12, s122, False)
             Else
@@ -117,7 +122,7 @@ Public Class Frm_Operations_Print_Note
                 Do
                     Rpt.PrintToPrinter(s12, s122, False)
                     I += 1
-                Loop Until I >= CInt(T_QTY.Text)
+                Loop Until I >= CInt(Val(T_QTY.Text))
             End If
             If Rpt IsNot Nothing Then
                 Rpt.Dispose()
