@@ -10,16 +10,19 @@ Partial Public Class Frm_Operations_Production
         If dr_veh = MsgBoxResult.Yes Then
             Dim qty = T_Qty.Text
             ' An empty quantity counts as one. Quantities of 0 and 1 both delete a single item;
-            ' any other value calls Delete_Gold_Item that many times.
+            ' any other positive whole number calls Delete_Gold_Item that many times, and any
+            ' other text calls it none.
             If qty = "" Then qty = "1"
             If qty = "1" Or qty = "0" Then
                 Delete_Gold_Item()
             Else
                 Dim i As Integer = 0
-                Do
+                Dim n As Integer = 0
+                Integer.TryParse(qty, n)
+                Do While i < n
                     Delete_Gold_Item()
                     i = i + 1
-                Loop Until i = CInt(qty)
+                Loop
 
             End If
 
