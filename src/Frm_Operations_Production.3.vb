@@ -38,6 +38,7 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
         Where ID=@ID
     
                 "
+        Try
         con.Open()
 
         cmd = New SqlCommand(sql, con)
@@ -77,7 +78,9 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
         cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Stones.Item("ID", DG_Stones.SelectedRows(0).Index).Value.ToString
         cmd.ExecuteNonQuery()
 
-        con.Close()
+        Finally
+            con.Close()
+        End Try
 
         Load_Details_Stones()
         ' After saving, the buttons are hidden and the fields cleared, so a row must be selected
@@ -150,8 +153,12 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
                                 adp.SelectCommand.ExecuteNonQuery()
                                 adp.Fill(Supplier_Table)
                                 Supplier_C_ID_Stones = Supplier_Table.Rows(0)("C_ID").ToString.Trim
+                                ' B_Add_Click charges a linked client only when Supplier_C_ID_Stones
+                                ' is set, which the supplier look-up does not do, so the charge and
+                                ' its reversal are on the supplier's own account.
                                 Supplier_C_ID_Stones = "0"
                             Catch ex As Exception
+                                Throw
                             End Try
                         Else
                             Supplier_C_ID_Stones = "0"
