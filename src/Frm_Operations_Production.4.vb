@@ -280,7 +280,10 @@ Inventory_ID, Barcode, Description,
 
             Catch ex As Exception
                 If transaction IsNot Nothing Then
-                    transaction.Rollback()
+                    Try
+                        transaction.Rollback()
+                    Catch
+                    End Try
                 End If
                 If con.State = ConnectionState.Open Then con.Close()
                 ' The failure flag stops the grid refresh and field clearing below, so the user's
@@ -312,7 +315,8 @@ Inventory_ID, Barcode, Description,
             T_Setting_Price_Per_Stone.Visible = True
             T_Settings_Stones_Count.Text = T_Total_Stones.Text
         ElseIf CB_SERVICE_TYPE.Text = "Labor" Then
-            L_Settings_Stones_Count.Visible = True
+            L_Settings_Stones_Count.Visible = False
+            T_Settings_Stones_Count.Visible = False
             L_Setting_Price_Per_Stone.Text = "Labor Price / Gram"
             L_Setting_Price_Per_Stone.Visible = True
             T_Setting_Price_Per_Stone.Visible = True
@@ -341,9 +345,12 @@ Inventory_ID, Barcode, Description,
         Dim sda As New DataTable
         ' This open is outside any Try, so a connection error propagates to the caller.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(sda)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(sda)
+        Finally
+            con.Close()
+        End Try
         If sda.Rows.Count > 0 Then
             S_ID = sda.Rows(0).ItemArray(0)
             T_Service_Supplier_Name.Text = sda.Rows(0).ItemArray(1)
@@ -360,15 +367,18 @@ Inventory_ID, Barcode, Description,
                     adp.Fill(sda2)
                     con.Close()
                     ' S_ID is set before the name lookup. If the default supplier has no row,
-                    ' Rows(0) throws into the empty Catch, leaving S_ID set and the old name
-                    ' shown.
+                    ' Rows(0) throws and the Catch clears S_ID and prompts for a supplier.
                     S_ID = Frm_Main.Repair_Order_Default_S_ID
                     T_Service_Supplier_Name.Text = sda2.Rows(0).ItemArray(0)
                 Else
                     S_ID = ""
                     T_Service_Supplier_Name.Text = "Select Supplier"
                 End If
-            Catch : End Try
+            Catch
+                If con.State = ConnectionState.Open Then con.Close()
+                S_ID = ""
+                T_Service_Supplier_Name.Text = "Select Supplier"
+            End Try
 
         End If
     End Sub
