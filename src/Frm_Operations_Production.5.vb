@@ -16,6 +16,7 @@ Partial Public Class Frm_Operations_Production
             Try
                 ' Closing first means Open never fails on an already open connection, so the
                 ' transaction below always starts on a fresh one.
+                transaction = Nothing
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
@@ -243,9 +244,12 @@ and ID.S_ID=S.ID
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Services.DataSource = dt
         ' Column indexes follow the select list: 0 is ID, 1 is Entry_Date and 10 is S_ID.
         ' Reordering the select changes which columns get resized or hidden.
