@@ -11,7 +11,7 @@ Partial Public Class Frm_Operations_Production
         End If
         ' A supplier is required only when the cost is charged to one and the item is not imported
         ' stock.
-        If S_ID = "" And CB_G_Add_Cost.Checked = True And Imported_Barcode = "" Then
+        If S_ID = "" And CB_G_Add_Cost.Checked = True And (Imported_Barcode = "" Or Imported_Barcode = "0") Then
             LocalizedMsgBox("Supplier is mandatory")
             Exit Sub
         End If
@@ -30,6 +30,7 @@ Partial Public Class Frm_Operations_Production
         Try
 
             ' Reopening the connection ensures BeginTransaction always runs on a fresh connection.
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             transaction = con.BeginTransaction()
@@ -38,7 +39,7 @@ Partial Public Class Frm_Operations_Production
             Transaction_Failed = "0"
 
             'update supplier account , and insert statement 
-            If Imported_Barcode = "" And CB_G_Add_Cost.Checked Then
+            If (Imported_Barcode = "" Or Imported_Barcode = "0") And CB_G_Add_Cost.Checked Then
 
                 ' get supplier old balance
                 sql = "Select Account_Balance,Account_Balance_Gold from suppliers where ID=@ID"
@@ -65,8 +66,8 @@ Partial Public Class Frm_Operations_Production
                     Try
 
                         ' Any conversion failure in this block, such as a karat text that is not a
-                        ' number or a non-numeric loss, sets the gold charge to 0 and continues,
-                        ' so labor is still charged. Example: a 10 g 18K line gives 10 * 18 * 1000
+                        ' number or a non-numeric loss, is raised so the outer Catch rolls back
+                        ' the whole add. Example: a 10 g 18K line gives 10 * 18 * 1000
                         ' / 24 / Main_Gold_Fund_Type, which is 7500 / Main_Gold_Fund_Type grams; a
                         ' loss of 5 then multiplies that by 1.05.
                         Debit_Grams = T_Weight_Gold.Text * (CInt(Karat) * 1000 / 24 / Frm_Main.Main_Gold_Fund_Type)
@@ -74,6 +75,7 @@ Partial Public Class Frm_Operations_Production
 
                     Catch
                         Debit_Grams = "0"
+                        Throw
                     End Try
                 ElseIf CB_Stock_Type.Text = "Silver" Then
 
@@ -278,9 +280,9 @@ Weight, Stock_Type, Labor_Gram, Labor_Fixed, Loss, Gold_Flag, Imported_Barcode,N
         If (DG_Gold.Item("Stock_Type", DG_Gold.SelectedRows(0).Index).Value.ToString).Contains("K") Then
             Dim New_Weight As String = (DG_Gold.Item("Weight", DG_Gold.SelectedRows(0).Index).Value.ToString)
             ' Recomputed from the grid row, not read back from the statement entry. Example: 10 g
-            ' of 18K is 10 * (1000 * 18 / 24) / 995 = 7500 / 995 ≈ 7.538 g, and a loss of 5 makes
-            ' it ≈ 7.915 g.
-            New_Weight = (CDbl(New_Weight) * (1000 * CDbl(DG_Gold.Item("Stock_Type", DG_Gold.SelectedRows(0).Index).Value.ToString().Replace("K", "")) / 24) / 995)
+            ' of 18K is 10 * (1000 * 18 / 24) / Main_Gold_Fund_Type = 7500 / Main_Gold_Fund_Type
+            ' grams, and a loss of 5 multiplies that by 1.05.
+            New_Weight = (CDbl(New_Weight) * (1000 * CDbl(DG_Gold.Item("Stock_Type", DG_Gold.SelectedRows(0).Index).Value.ToString().Replace("K", "")) / 24) / Frm_Main.Main_Gold_Fund_Type)
             New_Weight = CDbl(New_Weight) + (CDbl(New_Weight) * 0.01 * CDbl(DG_Gold.Item("Loss", DG_Gold.SelectedRows(0).Index).Value.ToString))
 
             Amount_Grams = New_Weight
@@ -346,7 +348,7 @@ Weight, Stock_Type, Labor_Gram, Labor_Fixed, Loss, Gold_Flag, Imported_Barcode,N
                     sql = " Insert Into Supplier_Statement ( Entry_date,Debit_Dollar,Credit_Dollar,
 balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,
 Reference,S_ID,R_ID,Priority,Remarks) values (@Entry_Date,@Debit_Dollar,'0',@Balance_Before_Dollar,
-                 @Balance_After_Dollar,'0',@Credit_Grams,
+                 @Balance_After_Dollar,@Credit_Grams,'0',
                  @Balance_Before_Grams,@Balance_After_Grams
                  ,'Delete Service Gold Production',@S_ID,@R_ID,'2',@Remarks)"
                     cmd = New SqlCommand(sql, con)
