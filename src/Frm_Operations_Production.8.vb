@@ -55,6 +55,7 @@ Partial Public Class Frm_Operations_Production
                 ' stays unset.
                 Production_Default_Supplier_Name = DT.Rows(0).ItemArray(0)
             Catch
+                con.Close()
             End Try
         End If
 
