@@ -176,9 +176,12 @@ Partial Public Class Frm_Operations_Production_Dashboard
         adp = New SqlDataAdapter(cmd)
         Dim dtblData = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtblData)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtblData)
+        Finally
+            con.Close()
+        End Try
         DG_Employee_Details.DataSource = dtblData
         Cls_Grid_Picture_Column.Add(DG_Employee_Details, "Image_DB")
 
