@@ -90,7 +90,9 @@ Partial Public Class Frm_Operations_Production_Dashboard
         ' then cleared rather than left from the previous row.
         Try
             Dim ms As New System.IO.MemoryStream(CType(DG_Employee_Details("Image_DB", DG_Employee_Details.SelectedRows(0).Index).Value, Byte()))
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromStream(ms)
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                PB_Gallery1.BackgroundImage = New Bitmap(img)
+            End Using
             ms.Dispose()
         Catch
             PB_Gallery1.BackgroundImage = Nothing
