@@ -434,9 +434,12 @@ Public Class Frm_Operations_Production_Gold
             Add_Parameter(cmd, "@Line5", Line5)
             Add_Parameter(cmd, "@Line6", Line6)
             Add_Parameter(cmd, "@Status", CB_Status.Text)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' This refreshes the order's list before this form closes, so the new row appears
             ' there.
             Call Frm_Operations_Production_Order.Load_PO_Details()
@@ -641,6 +644,9 @@ Public Class Frm_Operations_Production_Gold
     ''' while a blank weight leaves the after-loss boxes as they were.
     ''' </summary>
     Public Sub Cal_Loss()
+        If (T_Weight.Text <> "" And Not IsNumeric(T_Weight.Text)) Or (T_Loss.Text <> "" And Not IsNumeric(T_Loss.Text)) Or (T_Loss_Selling.Text <> "" And Not IsNumeric(T_Loss_Selling.Text)) Then
+            Exit Sub
+        End If
 
         If T_Weight.Text <> "" Then
             If T_Loss.Text = "" Then
@@ -653,7 +659,7 @@ Public Class Frm_Operations_Production_Gold
         If Loss_Lock <> "1" Then
             ' This is skipped once T_Weight_After has been double-clicked, so a typed total is
             ' kept.
-            If T_Weight_Before.Text <> "" Then
+            If T_Weight_Before.Text <> "" And IsNumeric(T_Weight_Gold_After.Text) Then
                 T_Weight_After.Text = Math.Round(CDbl(T_Weight_Before.Text) + CDbl(T_Weight_Gold_After.Text), 2)
             End If
         End If
@@ -885,8 +891,6 @@ Public Class Frm_Operations_Production_Gold
     ''' credit on save and blocks closing until the form is saved.
     ''' </summary>
     Public Sub Import_Gold()
-        ' The button is hidden before any check and stays hidden on the early exits below.
-        BP_Import_Item.Visible = False
         ' Counted items need a Qty above 0, while Bulk items are returned at any Qty. The grid
         ' reads below go by column position: 0 is the weight, 9 the item type, and 10 and 11 the
         ' selling labour. The column order must therefore stay as it is.
@@ -922,6 +926,8 @@ Public Class Frm_Operations_Production_Gold
             Call Cls_Other_Functions.LocalizedMsgBox(("Weight to Import is mandatory as item is of type Bulk"), vbInformation, "")
             Exit Sub
         End If
+        ' The button is hidden once the checks above have passed.
+        BP_Import_Item.Visible = False
         ' A Bulk item gives out only the typed weight. For example, 50 g in stock with 12 g
         ' imported leaves 38 g, and the stock row loses the 12 g as well as one Qty.
         If Item_Type = "Bulk" Then
