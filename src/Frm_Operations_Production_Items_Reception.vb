@@ -126,9 +126,12 @@ Public Class Frm_Operations_Production_Items_Reception
                 cmd.Parameters.AddWithValue("@QTY", Total_Qty)
                 cmd.Parameters.AddWithValue("@G_Weight_Gold", Total_Gold)
                 cmd.Parameters.AddWithValue("@Id", Inventory_Id)
+                Dim tran As SqlTransaction = Nothing
                 con.Open()
+                Try
+                tran = con.BeginTransaction()
+                cmd.Transaction = tran
                 cmd.ExecuteNonQuery()
-                con.Close()
 
                 '------------------------------- Insert Inventory Audit--------------------------------------
                 Dim Remarkss As String = T_NOTES.Text
@@ -157,9 +160,15 @@ Public Class Frm_Operations_Production_Items_Reception
                 cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                 cmd.Parameters.AddWithValue("@Weight_Gold", Total_Gold)
                 cmd.Parameters.AddWithValue("@Stock_Qty", Total_Qty)
-                con.Open()
+                cmd.Transaction = tran
                 cmd.ExecuteNonQuery()
-                con.Close()
+                tran.Commit()
+                Catch
+                    If tran IsNot Nothing Then tran.Rollback()
+                    Throw
+                Finally
+                    con.Close()
+                End Try
             End If
 
 
