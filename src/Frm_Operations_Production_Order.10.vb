@@ -87,21 +87,24 @@ Partial Public Class Frm_Operations_Production_Order
         End Try
         cmd.Parameters.Add("@Status5", SqlDbType.NVarChar).Value = Value_Temp
         cmd.Parameters.Add("@Status5_Flag", SqlDbType.NVarChar).Value = "0"
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Load_Local_Status_Grid()
         Load_QR_Code()
     End Sub
     Public Sub Load_QR_Code()
 
-        MyURLLINK = "http://orders.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=PO-" & T_PO_Number.Text
+        MyURLLINK = "http://orders.example/track.aspx?Shop_Name=" & System.Net.WebUtility.UrlEncode(Frm_Main.Business_Name) & "&Order_Number=PO-" & T_PO_Number.Text
         Try
             ' If shortening fails, the full tracking URL is encoded instead.
             MyURLLINK = ShrinkURL(MyURLLINK)
         Catch
-            MyURLLINK = "http://orders.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=PO-" & T_PO_Number.Text
+            MyURLLINK = "http://orders.example/track.aspx?Shop_Name=" & System.Net.WebUtility.UrlEncode(Frm_Main.Business_Name) & "&Order_Number=PO-" & T_PO_Number.Text
         End Try
 
         Try
@@ -494,7 +497,9 @@ Partial Public Class Frm_Operations_Production_Order
                 ' Image_DB is reached through the last increment: i is 26 here, so i+1 is column
                 ' 27 of the SELECT list.
                 MS = New IO.MemoryStream(DirectCast(DG_Temp.Item(i + 1, 0).Value, Byte()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(MS)
+                Using Img As Image = Image.FromStream(MS)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Img)
+                End Using
                 MS.Dispose()
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
