@@ -79,6 +79,7 @@ Partial Public Class Frm_Operations_Production_Order
             DG_Temp.DataSource = dt
         Catch
             con.Close()
+            DG_Temp.DataSource = Nothing
 
         End Try
         CB_Product.Items.Clear()
@@ -126,7 +127,7 @@ Partial Public Class Frm_Operations_Production_Order
     ''' </summary>
     Private Sub OnDrawItem(sender As Object, e As DrawItemEventArgs) Handles CB_Product.DrawItem
 
-        If TypeOf (sender) Is ComboBox Then
+        If TypeOf (sender) Is ComboBox AndAlso e.Index >= 0 Then
             Dim combo As ComboBox = CType(sender, ComboBox)
 
             Dim Text As String = combo.GetItemText(combo.Items(e.Index))
@@ -259,9 +260,12 @@ Partial Public Class Frm_Operations_Production_Order
         cmd.Parameters.AddWithValue("@Expected_End_Date", DTP_Expected_Delivery_Date.Text)
         cmd.Parameters.AddWithValue("@PO_Number", T_PO_Number.Text)
         cmd.Parameters.AddWithValue("@Shop_Name", If(Frm_Main.Business_Name, ""))
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Reloads the grid so it shows the flag just written.
         Load_Local_Status_Grid()
         CB_Status_Online.Visible = False
@@ -331,9 +335,12 @@ Partial Public Class Frm_Operations_Production_Order
             cmd2.Parameters.AddWithValue("@Status5_Flag", dt.Rows(0).Item("Status5_Flag").ToString)
             cmd2.Parameters.AddWithValue("@PO_Number", T_PO_Number.Text)
             cmd2.Parameters.AddWithValue("@Shop_Name", If(Frm_Main.Business_Name, ""))
-            con2.Open()
-            cmd2.ExecuteNonQuery()
-            con2.Close()
+            Try
+                con2.Open()
+                cmd2.ExecuteNonQuery()
+            Finally
+                con2.Close()
+            End Try
             Send_Notification()
 
             'update post status
@@ -390,6 +397,16 @@ Partial Public Class Frm_Operations_Production_Order
             P_RED_GREEN.BackColor = Drawing.Color.ForestGreen
 
             Send_Notification()
+            sql = " Update  Tracking_Details Set
+               Post_Status='1'
+                    Where Order_Number ='PO-' + @PO_Number
+            and Shop_Name= @Shop_Name "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@PO_Number", T_PO_Number.Text)
+            cmd.Parameters.AddWithValue("@Shop_Name", If(Frm_Main.Business_Name, ""))
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
         End If
 
@@ -397,13 +414,13 @@ Partial Public Class Frm_Operations_Production_Order
     Sub Send_Notification()
 
         'Generate Tracking URL
-        MyURLLINK = "http://shipstatus.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=PO-" & T_PO_Number.Text
+        MyURLLINK = "http://shipstatus.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(If(Frm_Main.Business_Name, "")) & "&Order_Number=PO-" & Uri.EscapeDataString(T_PO_Number.Text)
         ' If shortening fails, the full URL is kept, so a link is always sent. The shop name and
-        ' number are inserted as typed.
+        ' number are URL-encoded.
         Try
             MyURLLINK = Cls_Other_Functions.ShrinkURL(MyURLLINK)
         Catch
-            MyURLLINK = "http://shipstatus.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=PO-" & T_PO_Number.Text
+            MyURLLINK = "http://shipstatus.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(If(Frm_Main.Business_Name, "")) & "&Order_Number=PO-" & Uri.EscapeDataString(T_PO_Number.Text)
         End Try
         'Send Notification
         If CB_Email_Notification.Checked = True Then
