@@ -74,10 +74,13 @@ Partial Public Class Frm_Operations_Production_Order
         cmd.Parameters.AddWithValue("@PO_ID", T_PO_Number.Text)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim sa As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(sa)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(sa)
+        Finally
+            con.Close()
+        End Try
         ' Rows(0) is read unchecked, so the order needs at least one metal row. This gives e.g.
         ' "Wt:12.5 " followed by the stock type.
         T_Line3.Text = "Wt:" + T_Total_18K.Text + " " + sa.Rows(0).ItemArray(0)
@@ -177,13 +180,17 @@ Partial Public Class Frm_Operations_Production_Order
             ' The component row is flagged deleted with a timestamp rather than removed. Queries
             ' filtering on delete_Flag='0' then stop counting it, and the component is re-entered
             ' through its own form.
-            sql = "Update Production_Details set Delete_Flag='1', Delete_Date='" + Now() + "' where id = @ID "
+            sql = "Update Production_Details set Delete_Flag='1', Delete_Date=@Delete_Date where id = @ID "
 
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@ID", DG_Product_Details.Item(1, DG_Product_Details.SelectedRows.Item(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            cmd.Parameters.AddWithValue("@Delete_Date", Now())
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' Edit_Order runs once unless multiple-quantity handling is on ("1") and the quantity
             ' is other than 1 or blank. In that case T_QTY must hold a positive whole number, and
             ' Edit_Order runs that many times, e.g. 3 times for a quantity of 3.
