@@ -6,8 +6,7 @@ Partial Public Class Frm_Operations_Production_Order
 
     ''' <summary>
     ''' Saves the order in two updates: header fields first, then costs and totals. Nothing runs
-    ''' without a PO_ID. Any error is swallowed after closing the connection, so the caller is never
-    ''' told the save failed.
+    ''' without a PO_ID. Any error closes the connection and is then passed on to the caller.
     ''' </summary>
     Sub Update_PO_Details()
         Try
@@ -147,13 +146,15 @@ Partial Public Class Frm_Operations_Production_Order
                 con.Close()
             Catch ex2 As Exception
             End Try
+            Throw
         End Try
     End Sub
     ''' <summary>
     ''' Posts this order's charge to the client's account. It adds one Client_Statement row, then
-    ''' updates the client's balances. There is no Try here, so errors reach the caller.
+    ''' updates the client's balances. There is no Catch here, so errors reach the caller.
     ''' </summary>
     Sub Save_Client()
+        Try
         sql = "Select Account_balance,Mobile,Address,Account_Balance_Gold from clients where id=@C_ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@C_ID", C_ID)
@@ -241,6 +242,9 @@ Partial Public Class Frm_Operations_Production_Order
             con.Close()
         End If
 
+        Finally
+            con.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Texts the client the charge and their balances. Every failure, including a short number,
