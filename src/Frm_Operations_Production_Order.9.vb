@@ -75,9 +75,12 @@ Partial Public Class Frm_Operations_Production_Order
         adp = New SqlDataAdapter(cmd)
         Dim dt_SO As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_SO)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_SO)
+        Finally
+            con.Close()
+        End Try
         DG_Products.DataSource = dt_SO
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB")
         DG_Products.Columns(12).Visible = False
@@ -109,13 +112,13 @@ Partial Public Class Frm_Operations_Production_Order
                             ' such as a missing file, also falls back to it.
                             If DG_Products.Item(11, SR).Value.ToString = "Empty.jpg" Or
                     DG_Products.Item(11, SR).Value.ToString = "" Then
-                                DG_Products.Rows(SR).Cells(1).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                                DG_Products.Rows(SR).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                             Else
-                                DG_Products.Rows(SR).Cells(1).Value = Image.FromFile(DG_Products.Item(12, SR).Value.ToString)
+                                DG_Products.Rows(SR).Cells(1).Value = Load_Image_Copy(DG_Products.Item(12, SR).Value.ToString)
                             End If
 
                         Catch
-                            DG_Products.Rows(SR).Cells(1).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                            DG_Products.Rows(SR).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                         End Try
                     End If
                     'Condition Date
@@ -222,9 +225,10 @@ Partial Public Class Frm_Operations_Production_Order
 
         Try
             ' With no matching lines SUM returns NULL. Converting that to text throws, so the box
-            ' keeps its previous value.
+            ' is reset to 0.
             T_Total_Gold_Used.Text = dt_Gold.Rows(0).ItemArray(0)
         Catch
+            T_Total_Gold_Used.Text = "0"
         End Try
 
         ' Carat total covers diamonds and coloured stones only, and no supplier filter applies
@@ -505,8 +509,7 @@ values (@PO_ID) ; SELECT SCOPE_IDENTITY()"
             sql = " Update Production_Order set
                             Image_DB=@Image_DB
                             Where ID=@ID  "
-            Dim imageStream As New MemoryStream()
-            Dim imagebmp As New Bitmap(PB_Gallery1.BackgroundImage)
+            Using imageStream As New MemoryStream(), imagebmp As New Bitmap(PB_Gallery1.BackgroundImage)
             Dim resized_image As Image
             ' Check if the image needs to be compressed
             If Frm_Main.Compress_Images <> "1" Then
@@ -515,13 +518,21 @@ values (@PO_ID) ; SELECT SCOPE_IDENTITY()"
                 resized_image = Cls_Other_Functions.ResizeAndPadImageWithCompression(imagebmp, 1, 500)
             End If
             resized_image.Save(imageStream, System.Drawing.Imaging.ImageFormat.Jpeg)
+            resized_image.Dispose()
             con.Open()
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = PO_ID
             cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = imageStream.ToArray()
             cmd.ExecuteNonQuery()
             con.Close()
+            End Using
         End If
     End Sub
+
+    Private Function Load_Image_Copy(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
 
 End Class
