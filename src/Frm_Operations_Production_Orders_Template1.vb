@@ -79,14 +79,17 @@ Public Class Frm_Operations_Production_Orders_Template1
 
     Private Sub T_Ordered_QTY_TextChanged(sender As Object, e As EventArgs) Handles T_Ordered_QTY.TextChanged
         If (T_Available_QTY.Text <> "") And (T_Ordered_QTY.Text <> "") Then
-            If CInt(T_Available_QTY.Text) < CInt(T_Ordered_QTY.Text) Then
-                ' Only the shortfall is produced. For example, 3 available and 5 ordered gives 2,
-                ' and 5 available and 3 ordered gives 0. This only reruns when the ordered
-                ' quantity changes, and both boxes must hold numbers for CInt.
-                T_QTY_To_Produce.Text = CInt(T_Ordered_QTY.Text) - CInt(T_Available_QTY.Text)
-            Else
-                T_QTY_To_Produce.Text = "0"
-            End If
+            Try
+                If CInt(T_Available_QTY.Text) < CInt(T_Ordered_QTY.Text) Then
+                    ' Only the shortfall is produced. For example, 3 available and 5 ordered gives 2,
+                    ' and 5 available and 3 ordered gives 0. This only reruns when the ordered
+                    ' quantity changes, and both boxes must hold numbers for CInt.
+                    T_QTY_To_Produce.Text = CInt(T_Ordered_QTY.Text) - CInt(T_Available_QTY.Text)
+                Else
+                    T_QTY_To_Produce.Text = "0"
+                End If
+            Catch ex As InvalidCastException
+            End Try
         End If
     End Sub
 
@@ -204,25 +207,30 @@ Public Class Frm_Operations_Production_Orders_Template1
             cmd.Parameters.AddWithValue("@ID", DG.Item(0, 0).Value.ToString)
 
             con.Open()
-            Dim reader As SqlDataReader = cmd.ExecuteReader()
+            Dim reader As SqlDataReader = Nothing
+            Try
+                reader = cmd.ExecuteReader()
 
 
-            If reader.HasRows Then
-                While reader.Read()
-                    If reader.IsDBNull(0) = False Then
+                If reader.HasRows Then
+                    While reader.Read()
+                        If reader.IsDBNull(0) = False Then
 
 
-                        ' GetStream reads the column through the open reader, so con must stay
-                        ' open until the template is built.
-                        Dim votersFingers As New DPFP.Template(reader.GetStream(0))
-                        If Not votersFingers Is Nothing Then
-                            Frm_Accounts_Client_New.Template = votersFingers
+                            ' GetStream reads the column through the open reader, so con must stay
+                            ' open until the template is built.
+                            Dim votersFingers As New DPFP.Template(reader.GetStream(0))
+                            If Not votersFingers Is Nothing Then
+                                Frm_Accounts_Client_New.Template = votersFingers
+                            End If
+
                         End If
-
-                    End If
-                End While
-            End If
-            con.Close()
+                    End While
+                End If
+            Finally
+                If reader IsNot Nothing Then reader.Close()
+                con.Close()
+            End Try
 
             Frm_Accounts_Client_New.Show()
         End If
