@@ -113,6 +113,7 @@ Public Class Frm_Operations_Production_Others
         cmd.Parameters.AddWithValue("@Description", T_Description.Text)
         cmd.Parameters.AddWithValue("@Stones_Qty", T_Number_Stone.Text)
         cmd.Parameters.AddWithValue("@Status", CB_Status.Text)
+        Try
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
@@ -126,8 +127,11 @@ Public Class Frm_Operations_Production_Others
             Do
                 Call Supplier_Balance_Update()
                 counter = counter + 1
-            Loop Until counter = CInt(Frm_Operations_Production_Order.T_QTY.Text)
+            Loop Until counter >= CInt(Frm_Operations_Production_Order.T_QTY.Text)
         End If
+        Finally
+            con.Close()
+        End Try
         ' The order's detail list is reloaded before closing so the new line shows up.
         Call Frm_Operations_Production_Order.Load_PO_Details()
         Me.Close()
