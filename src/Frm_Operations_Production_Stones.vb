@@ -436,7 +436,9 @@ Public Class Frm_Operations_Production_Stones
         End If
         ' Image.FromFile throws when the file is missing, so each listed name needs its .png, and
         ' so does Other.png.
+        Dim Old_Shape_Image As Image = PB_Shape.BackgroundImage
         PB_Shape.BackgroundImage = Image.FromFile(Shape_Directory)
+        If Old_Shape_Image IsNot Nothing Then Old_Shape_Image.Dispose()
         PB_Shape.BackgroundImageLayout = ImageLayout.Zoom
     End Sub
 
@@ -482,7 +484,6 @@ Public Class Frm_Operations_Production_Stones
     ''' non-deleted rows with carat above 0 are found.
     ''' </summary>
     Sub Import_Gems()
-        BP_Import.Visible = False
         If T_Import_Ref_Number.Text <> "" And T_Import_Carat.Text <> "" Then
             sql = " select   Carat, Cut, Clarity, Color,Stone_Size, Stones_Qty, Purchase_Price_Carat, Discount_Cost, Stone_Cost_Price,Certificate_Flag, Certificate_Type, 
                  Certificate_Number, Cachette_Number,S_ID,Barcode,NoStones_Flag,
@@ -504,6 +505,7 @@ Public Class Frm_Operations_Production_Stones
         End If
         ' Each statement opens, runs and commits on its own. If the Catch below swallows an
         ' exception, stock and audit rows already written stay in place.
+        Dim Stock_Deducted As Boolean = False
         Try
             ' The grid's default new-row placeholder counts as a row, so RowCount = 1 means the
             ' lookup found nothing and RowCount > 1 means at least one match.
@@ -561,6 +563,7 @@ Public Class Frm_Operations_Production_Stones
                     cmd.Parameters.AddWithValue("@Barcode", BARCODE)
                     con.Open()
                     cmd.ExecuteNonQuery()
+                    Stock_Deducted = True
                     con.Close()
                     ' Read back after the update so the audit row and the message show the
                     ' post-deduction balance. For example, 5.00 ct in stock with 1.25 ct imported
@@ -606,6 +609,7 @@ Public Class Frm_Operations_Production_Stones
                     cmd.Parameters.AddWithValue("@Barcode", BARCODE)
                     con.Open()
                     cmd.ExecuteNonQuery()
+                    Stock_Deducted = True
                     con.Close()
                     sql = "Select Carat,Stones_Qty,Warehouse from Stones_Inventory where Barcode =@Barcode "
                     cmd = New SqlCommand(sql, con)
@@ -669,12 +673,21 @@ Public Class Frm_Operations_Production_Stones
                 ' Locking the panels keeps the saved row matching what was deducted from stock.
                 P_Import.Enabled = False
                 BP_Import.Enabled = False
+                BP_Import.Visible = False
                 P_CS.Enabled = False
                 ' "1" blocks closing until saved and skips the supplier credit on save.
                 Import_Flag = "1"
             End If
         Catch
-
+            con.Close()
+            If Stock_Deducted Then
+                P_Import.Enabled = False
+                BP_Import.Enabled = False
+                BP_Import.Visible = False
+                P_CS.Enabled = False
+                Import_Flag = "1"
+                Cls_Other_Functions.LocalizedMsgBox("Stock for " & BARCODE & " has been deducted but the import did not complete. Save the order to record it.")
+            End If
         End Try
 
 
