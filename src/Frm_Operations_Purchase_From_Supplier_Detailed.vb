@@ -98,7 +98,7 @@ Public Class Frm_Operations_Purchase_From_Supplier_Detailed
 
                 Else
                     ' This covers 8K, 10K, 16K, 17K and any typed "nK". If the text does not
-                    ' parse, CInt throws and the empty Catch keeps the previous values.
+                    ' parse, CInt throws and the Catch clears the derived values.
                     Dim Kr As String = CB_Stock_Type.Text.Replace("K", "")
                     T_Weight_995.Text = Math.Round((T_Weight.Text * CInt(Kr) / 24 * 1000 / 995), 2)
 
@@ -109,7 +109,8 @@ Public Class Frm_Operations_Purchase_From_Supplier_Detailed
                 T_Total_Labor.Text = Math.Round((T_Weight.Text * T_Labor.Text), 2)
             End If
         Catch ex As Exception
-
+            T_Weight_995.Clear()
+            T_Total_Labor.Clear()
         End Try
 
 
@@ -120,7 +121,12 @@ Public Class Frm_Operations_Purchase_From_Supplier_Detailed
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If C_ID = "" Or DG_Details.RowCount <= 1 Then
+            LocalizedMsgBox("Supplier and at least one item are mandatory", vbInformation, "")
+            Exit Sub
+        End If
         If LocalizedMsgBox("Are you sure you want to save ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm !") = vbYes Then
+            Try
 
             ' The save runs in this order: main row, its ID, stamping the detail rows, supplier
             ' balances, statement line, then the placeholder purchase row. Each command opens and
@@ -238,6 +244,9 @@ Value_Date =@Value_Date where E_id=@E_id"
             Frm_Print_Purchase_From_Supplier_Detailed.Show()
 
             Me.Close()
+            Finally
+                con.Close()
+            End Try
 
         End If
 
@@ -475,8 +484,8 @@ values ( @Operation_Day,@Operation_Day_Order_Id,@Shift_Id,@Counter,
         con.Close()
         If DT1.Rows.Count > 0 Then
             ' These sums feed the save step as the purchase totals and the supplier debit.
-            T_Total_Operation_Gold.Text = DT1.Rows(0).ItemArray(0)
-            T_Total_Operation_Labor.Text = DT1.Rows(0).ItemArray(1)
+            T_Total_Operation_Gold.Text = DT1.Rows(0).ItemArray(0).ToString
+            T_Total_Operation_Labor.Text = DT1.Rows(0).ItemArray(1).ToString
         End If
 
     End Sub
