@@ -18,12 +18,6 @@ Partial Public Class Frm_Operations_Quotation_Order
             Gold_Weight = T_Weight.Text
         End If
 
-        ' In this mode the textbox holds labour per gram only, so the 18K selling rate is added to
-        ' it, whatever the stock type.
-        If Wholesaler = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All.Trim = "1" Then
-            Price = CDbl(T_SELLING_PRICE_PER_GRAM.Text) + CDbl(Frm_Main.Gold_Selling_18K)
-        End If
-
         If Stock_Type = "18K" Then
             Selling_Price_Gram = Frm_Main.Gold_Selling_18K
             If Wholesaler.Trim = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All.Trim = "1" Then
@@ -122,6 +116,11 @@ Partial Public Class Frm_Operations_Quotation_Order
             ' g of 10K gives ≈ 4.19 g.
             Weight_995 = CDbl(Weight_995) + CDbl(Gold_Weight) * CInt(gs) / 23.88
 
+        End If
+        ' In this mode the textbox holds labour per gram only, so the stock's own selling rate is
+        ' added to it.
+        If Wholesaler = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All.Trim = "1" Then
+            Price = CDbl(T_SELLING_PRICE_PER_GRAM.Text) + CDbl(Selling_Price_Gram)
         End If
         ' Loss is a percentage added on top. For example, 7.54 g with Loss 5 gives ≈ 7.92 g.
         If Loss <> "" Then
