@@ -160,7 +160,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             ElseIf T_Stone_Qty.Text = "" And DG_Main.Item(12, DG_Main.SelectedRows(0).Index).Value.ToString.Trim = "0" And Certificate_Flag <> "1" And Sell_Stone_Per_Piece <> "1" Then
                 LocalizedMsgBox("Stone Qty is mandatory", vbInformation, "")
                 Exit Sub
-            ElseIf Sell_Stone_Per_Piece <> "1" AndAlso CDbl(T_Carat.Text) > CDbl(DG_Main.Item(7, DG_Main.SelectedRows(0).Index).Value.ToString) Then
+            ElseIf Sell_Stone_Per_Piece <> "1" AndAlso IsNumeric(T_Carat.Text) AndAlso CDbl(T_Carat.Text) > CDbl(DG_Main.Item(7, DG_Main.SelectedRows(0).Index).Value.ToString) Then
                 LocalizedMsgBox("Carat selected is not available in stock", vbInformation, "")
                 Exit Sub
 
@@ -247,6 +247,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 ' no matching list row, the stock's selling price per carat is used instead.
                 ' Example: 1,200 per carat × 0.75 ct = 900.
                 If Frm_Main.Sell_Certified_Stones_Rap_Net_Price.Trim = "1" And Certificate_Flag = "1" Then
+                    Rapnet_Selling_Price_Carat = ""
                     Retrieve_Rappaport_Price()
                     If Rapnet_Selling_Price_Carat <> "" Then
                         Price = CDbl(Rapnet_Selling_Price_Carat) * CDbl(T_Carat.Text)
