@@ -139,6 +139,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             If Equivalent_Platinum = "" Then
                 Equivalent_Platinum = "0"
             End If
+            If Equivalent_Silver_952 = "" Then
+                Equivalent_Silver_952 = "0"
+            End If
             Fixed_Selling_Price_Flag = DG_Main.Item(30, DG_Main.SelectedRows(0).Index).Value.ToString.Trim
             ' Converts the 18K weight to 995 fine gold. For example, 10 g 18K gives 10 × 750 / 995
             ' ≈ 7.54 g. With a fund type of 999, that becomes 7.54 × 995 / 999 ≈ 7.51 g. A fund
@@ -309,9 +312,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Try
                     ' The tagged weight in column 13 is preferred over column 1. If the tagged
                     ' weight is empty and column 1 is positive but weights are hidden, the
-                    ' line3–line6 text is kept. A non-numeric or null weight drops into the Catch,
+                    ' line3–line6 text is kept. A non-numeric weight drops into the Catch,
                     ' which blanks the description.
-                    If DG_Temp.Item(13, 0).Value.ToString > 0 Then
+                    If DG_Temp.Item(13, 0).Value.ToString <> "" AndAlso DG_Temp.Item(13, 0).Value.ToString > 0 Then
                         If Frm_Main.Show_Weight_Gold_Sales_Invoice.Trim = "1" Then
                             Invoice_Text = DG_Temp.Item(0, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(13, 0).Value.ToString), 2) & "g"
                         Else
