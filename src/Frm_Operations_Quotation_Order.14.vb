@@ -61,6 +61,11 @@ Partial Public Class Frm_Operations_Quotation_Order
         con.Close()
         DG_Main.DataSource = dt
         DG_Main.Rows(0).Selected = False
+        Dim i As Integer = 0
+        Do
+            DG_Main.Columns(i).Visible = True
+            i = i + 1
+        Loop Until i = DG_Main.Columns.Count
 
         If RB_Gems_Inventory.Checked = True Then
             DG_Main.Columns("NoStones_Flag").Visible = False
@@ -79,11 +84,6 @@ Partial Public Class Frm_Operations_Quotation_Order
             End If
 
         End If
-        Dim i As Integer = 0
-        Do
-            DG_Main.Columns(i).Visible = True
-            i = i + 1
-        Loop Until i = DG_Main.Columns.Count - 1
 
         P_Description.Visible = False
         P_Bulk.Visible = False
@@ -232,6 +232,10 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Add_Quotation_Main_Parameters(cmd, Split_Charges)
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
+                cmd = New SqlCommand("Select I_ID from Quotation_Main where  O_ID =@O_ID and Operation_Day=@Operation_Day and operation_day_order_id=@Operation_Day_Order_ID and Shift_ID=@Shift_ID and counter=@Counter", con)
+                Add_Order_Key_Parameters(cmd)
+                cmd.Transaction = transaction
+                I_ID = cmd.ExecuteScalar()
             Else
                 sql = " Update Quotation_Main set  O_Date=@Entry_date                 
             ,Remarks=@Remarks
