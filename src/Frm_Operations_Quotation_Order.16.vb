@@ -110,11 +110,23 @@ Partial Public Class Frm_Operations_Quotation_Order
 
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
     End Sub
 
+    Private Function Load_Image_Copy(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
+
+    ' The new row's placeholder is a shared image, so it is never disposed.
+    Private Sub Dispose_Grid_Images()
+        For Each r As DataGridViewRow In DG_Main.Rows
+            If Not r.IsNewRow AndAlso r.Cells.Count > 1 AndAlso TypeOf r.Cells(1).Value Is Image Then CType(r.Cells(1).Value, Image).Dispose()
+        Next
+    End Sub
 
     Private Sub RB_Gold_Finished_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Jewelry_Inventory.CheckedChanged
         RB_Check()
@@ -203,7 +215,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         Else
             sql = " select   Image_File_Name, Image_File_Directory,  "
         End If
-        ' Later code addresses DG_Main columns by position (1, 2, 3, 4, 7, 16, 17, 25, 26), so the
+        ' Later code addresses DG_Main columns by position (1, 2, 3, 4, 7), so the
         ' two image columns must stay first and this select order must not change.
         sql &= " i.ID,Barcode, Category,  Description,Inventory_Type,G_Item_Type,
                 Qty,G_Stock_Type,G_Weight_Gold,G_Loss,MD_Carat, OD_Carat, CS_Carat,  G_Labor_Cost_Fixed, G_Labor_Cost_Price, G_Labor_Selling_Fixed, G_Labor_Selling_Price,G_Margin_Profit,   T_Equivalent_Gold_18K,T_Equivalent_Silver_952, T_Total_Labor, T_Total_Diamonds_Stones, T_Overall_Cost,
@@ -288,6 +300,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(tb)
         con.Close()
+        Dispose_Grid_Images()
         DG_Main.DataSource = tb
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
 
@@ -310,9 +323,9 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
                                 ' A file that cannot be read leaves that cell empty and moves to
                                 ' the next row.
                                 If DG_Main.Item(2, rc).Value.ToString = "Empty.jpg" Then
-                                    DG_Main.Rows(rc).Cells(1).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                                    DG_Main.Rows(rc).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                                 Else
-                                    DG_Main.Rows(rc).Cells(1).Value = Image.FromFile(DG_Main.Item(3, rc).Value.ToString)
+                                    DG_Main.Rows(rc).Cells(1).Value = Load_Image_Copy(DG_Main.Item(3, rc).Value.ToString)
                                 End If
                             Catch
 
@@ -335,12 +348,12 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
 
         DG_Main.Columns("G_Color").Visible = False
         DG_Main.Columns("G_Size").Visible = False
-        ' Positions 16, 17, 25 and 26 are the cost columns of the select list.
+        ' The cost columns of the select list are hidden by name.
         If Frm_Main.Gen_Show_Cost_Price = "OFF" Then
-            DG_Main.Columns(16).Visible = False
-            DG_Main.Columns(17).Visible = False
-            DG_Main.Columns(25).Visible = False
-            DG_Main.Columns(26).Visible = False
+            DG_Main.Columns("G_Labor_Cost_Fixed").Visible = False
+            DG_Main.Columns("G_Labor_Cost_Price").Visible = False
+            DG_Main.Columns("T_Overall_Cost").Visible = False
+            DG_Main.Columns("T_Total_Cost").Visible = False
         End If
     End Sub
 
