@@ -11,7 +11,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     ''' </summary>
     Sub Sell_Purchase_Order_Bulk()
 
-        T_Weight.Text.Replace(vbNewLine, "")
+        T_Weight.Text = T_Weight.Text.Replace(vbNewLine, "")
         Gold_Weight = T_Weight.Text
 
         Weight_995 = "0"
