@@ -359,7 +359,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         con.Close()
 
         If Not dt00.Rows.Count > 0 Then Exit Sub
-        ' Dynamic_Pricing must be text that CBool accepts, such as True, False or a number.
+        ' Dynamic_Pricing is empty, which counts as fixed pricing, or text that CBool accepts, such as True, False or a number.
         Dynamic_Pricing = dt00.Rows(0).Item("Dynamic_Pricing").ToString.Trim
 
         ' When Link_Stock is "1", the item is sold from inventory by its barcode instead of as a
@@ -387,7 +387,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         Else  ''Not Linked With Stock
             ' A Stock_Id of 0 marks a line that is not drawn from inventory.
             Stock_Id = 0
-            If CBool(Dynamic_Pricing) Then  ''Dynamic Pricing'
+            If Dynamic_Pricing <> "" AndAlso CBool(Dynamic_Pricing) Then  ''Dynamic Pricing'
                 ' No price is set on this path. P_Dynamic_Pricing is shown so the price can be
                 ' entered there.
                 Barcode = "OTHER"
