@@ -3,6 +3,10 @@ Partial Public Class Frm_Operations_Quotation_Order
     Inherits System.Windows.Forms.Form
 
     Sub Sell_Service()
+        If Not IsNumeric(T_Qty.Text) Then
+            LocalizedMsgBox("Qty should be a number")
+            Exit Sub
+        End If
         Inventory_Type = "Service"
         Item_Type = "Service"
         If Stock_Purity = "" Then
@@ -13,7 +17,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         Selling_Price_Gram = Frm_Main.Gold_Selling_18K
         Bulk_Weight_String = ""
         Invoice_Text = Bulk_Weight_String
-        ' An empty or non-numeric quantity makes CDbl throw.
+        ' An empty or non-numeric quantity is rejected at the start, before CDbl.
         Total_Price = CDbl(Price) * CDbl(T_Qty.Text)
         If T_DP_Gold.Text <> "" And T_DP_Gold.Text <> "0" Then
             Try
