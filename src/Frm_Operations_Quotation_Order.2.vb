@@ -73,6 +73,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             Timer_Scale.Start()
 
         Catch ex As Exception
+            If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then comPort1.Close()
             Frm_Main.L_Connection.Text = "Balance Not-Connected"
             Frm_Main.L_Connection.Visible = True
         End Try
@@ -162,10 +163,13 @@ Partial Public Class Frm_Operations_Quotation_Order
             Dim dt As New DataTable
             ' The connection is opened and closed by hand because Fill leaves an already-open
             ' connection open.
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Main.DataSource = dt
             If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
             ds_Gems.Clear()
@@ -249,7 +253,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     End Sub
     Private Sub T_Price_Secondary_TextChanged(sender As Object, e As EventArgs) Handles T_Price_Secondary.TextChanged
 
-        If T_Price_Secondary.Text <> "" Then
+        If IsNumeric(T_Price_Secondary.Text) Then
 
             Dim V As String = Frm_Main.LBP_RATE_SELL
             If Frm_Main.Currency_Control = "Multiply" Then
