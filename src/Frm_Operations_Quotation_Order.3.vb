@@ -12,8 +12,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             If P3 = vbYes Then
                 Dim i As Integer
                 Dim New_Total As String = T_NEW_TOTAL.Text
+                Dim Failed_Rows As Integer = 0
                 i = 0
-                Do
+                Do While i < DG_Details.Rows.Count - 1
                     ' An error on any row is swallowed and the loop moves on to the next row.
                     Try
                         ' The row is selected before the handlers are called, so that they act on
@@ -28,9 +29,13 @@ Partial Public Class Frm_Operations_Quotation_Order
                         T_Item_Discount.Text = Math.Round(((Total_Price) - (T_New_Price.Text)) / (0.01 * Total_Price), 2)
                         B_Set_Discount_Click(Nothing, Nothing)
                     Catch
+                        Failed_Rows = Failed_Rows + 1
                     End Try
                     i = i + 1
-                Loop Until i = DG_Details.Rows.Count - 1
+                Loop
+                If Failed_Rows > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("The Discount could not be applied to some items")
+                End If
             End If
         End If
     End Sub
@@ -205,6 +210,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 P_Split_Charges.Visible = False
             End If
         Catch
+            ' An order with no items reads the placeholder row and ends here with nothing to update.
+            If con.State = ConnectionState.Open Then con.Close()
+            If DG_Details.RowCount > 1 Then Cls_Other_Functions.LocalizedMsgBox("VAT could not be updated for all items")
         End Try
     End Sub
 
