@@ -15,9 +15,12 @@ Partial Public Class Frm_Operations_Quotation_Order
     ''' Clears this Counter's certificate rows, then writes one or more Z_Certificate rows, plus
     ''' Z_Certificate_Details lines on the stone-detail path, for the selected grid item. It then
     ''' opens the dynamic or fixed print form, which reads these rows. Each command opens and closes
-    ''' con itself, so con must be closed on entry.
+    ''' con itself, and con is closed on entry if it was left open.
     ''' </summary>
     Sub Print_Certificate()
+        If con.State <> ConnectionState.Closed Then
+            con.Close()
+        End If
         ' Both tables are cleared by Counter first, so the print layout shows only this item.
         sql = " Delete  Z_Certificate where counter= @Counter "
         cmd = New SqlClient.SqlCommand(sql, con)
@@ -86,6 +89,11 @@ Partial Public Class Frm_Operations_Quotation_Order
             Price_Text = ""
         End If
         Dim dt As DataTable
+        If PictureBox1.BackgroundImage IsNot Nothing Then
+            Dim Old_Image As Image = PictureBox1.BackgroundImage
+            PictureBox1.BackgroundImage = Nothing
+            Old_Image.Dispose()
+        End If
         If Frm_Main.Images_Location = "DB" Then
 
 
@@ -123,7 +131,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 ' Column 0 is Image_DB in both queries. A NULL or missing blob makes the cast
                 ' fail, and the picture is cleared instead.
                 Dim Pic_DB_stream As New System.IO.MemoryStream(CType(dt.Rows(0).ItemArray(0), Byte()))
-                PictureBox1.BackgroundImage = Image.FromStream(Pic_DB_stream)
+                Using Pic_DB_image As Image = Image.FromStream(Pic_DB_stream)
+                    PictureBox1.BackgroundImage = New Bitmap(Pic_DB_image)
+                End Using
                 Pic_DB_stream.Dispose()
             Catch
 
@@ -134,7 +144,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             'Casing it in a try catch so that if the image has been renamed or whatever it doesnt crash the program
 
             Try
-                PictureBox1.BackgroundImage = Image.FromFile(Image_Text)
+                Using File_Image As Image = Image.FromFile(Image_Text)
+                    PictureBox1.BackgroundImage = New Bitmap(File_Image)
+                End Using
             Catch
                 PictureBox1.BackgroundImage = Nothing
             End Try
@@ -146,23 +158,26 @@ Partial Public Class Frm_Operations_Quotation_Order
         Try
             ' With no picture loaded, New Bitmap(Nothing) throws and the catch writes a 100x100
             ' white JPEG. Image_DB is therefore never an empty byte array.
-            Dim fs As Bitmap = New Bitmap(PictureBox1.BackgroundImage)
+            Using fs As Bitmap = New Bitmap(PictureBox1.BackgroundImage)
 
             If Frm_Main.Compress_Images = "1" Then
                 ' The image is forced to 500x400 whatever its aspect ratio, so non-5:4 images are
                 ' stretched.
-                Dim newImage As Bitmap = New Bitmap(fs, 500, 400)
-                newImage.Save(ImagebyteAre, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Using newImage As Bitmap = New Bitmap(fs, 500, 400)
+                    newImage.Save(ImagebyteAre, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
             Else
                 fs.Save(ImagebyteAre, System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
+            End Using
 
         Catch
-            Dim img As Drawing.Bitmap = New Drawing.Bitmap(100, 100)
-            Using g As Graphics = Graphics.FromImage(img)
-                g.Clear(Color.White)
+            Using img As Drawing.Bitmap = New Drawing.Bitmap(100, 100)
+                Using g As Graphics = Graphics.FromImage(img)
+                    g.Clear(Color.White)
+                End Using
+                img.Save(ImagebyteAre, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using
-            img.Save(ImagebyteAre, System.Drawing.Imaging.ImageFormat.Jpeg)
 
         End Try
         If Inventory_Type = "Diamond PO" Or Inventory_Type = "Gold PO" Then
@@ -201,8 +216,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                         '' as [Dimensions], '' as [Certificate_Number], '' as [Approximate_Weight], '' as [Certificate_Number]
                         FROM     Inventory_Stone_Details 
                         Where  Delete_Flag='0' and Inv_ST_MID in (Select Inv_ST_MID from Inventory where ID=@Stock_Id ) 
-                    Group by   Appraisal_Remarks,Appraisal_Details,  Cut, Clarity, Color,Stone_Type,
-                        Dimensions, Certificate_Number, Approximate_Weight,Certificate_Number
+                    Group by   Appraisal_Remarks,Appraisal_Details, Stone_Type
                 "
                 ElseIf Frm_Main.Group_Stones_Label_Certificate_By_Type_Only.Trim = "1" And Frm_Main.Apply_Grouping_On_Apprisal = "1" Then
                     ' This mode sums like the one above but keeps Cut in the output.
@@ -453,13 +467,13 @@ Partial Public Class Frm_Operations_Quotation_Order
                 ' The text is compared with a number, so VB converts it to a numeric value first.
                 ' Metals with weight 0 are left out. Certificate_Text is rebuilt here and replaces
                 ' the Invoice_Text value read earlier.
-                If DG_Details.Item("Weight_Gold", DG_Details.SelectedRows(0).Index).Value.ToString > 0 Then
+                If IsNumeric(DG_Details.Item("Weight_Gold", DG_Details.SelectedRows(0).Index).Value.ToString) AndAlso DG_Details.Item("Weight_Gold", DG_Details.SelectedRows(0).Index).Value.ToString > 0 Then
                     Certificate_Text = Certificate_Text & "Weight Gold      :      " & DG_Details.Item("Weight_Gold", DG_Details.SelectedRows(0).Index).Value.ToString & "(g)" & vbNewLine
                 End If
-                If DG_Details.Item("Weight_Silver", DG_Details.SelectedRows(0).Index).Value.ToString > 0 Then
+                If IsNumeric(DG_Details.Item("Weight_Silver", DG_Details.SelectedRows(0).Index).Value.ToString) AndAlso DG_Details.Item("Weight_Silver", DG_Details.SelectedRows(0).Index).Value.ToString > 0 Then
                     Certificate_Text = Certificate_Text & "Weight Silver:" & DG_Details.Item("Weight_Silver", DG_Details.SelectedRows(0).Index).Value.ToString & "(g)" & vbNewLine
                 End If
-                If DG_Details.Item("Weight_Platinum", DG_Details.SelectedRows(0).Index).Value.ToString > 0 Then
+                If IsNumeric(DG_Details.Item("Weight_Platinum", DG_Details.SelectedRows(0).Index).Value.ToString) AndAlso DG_Details.Item("Weight_Platinum", DG_Details.SelectedRows(0).Index).Value.ToString > 0 Then
                     Certificate_Text = Certificate_Text & "Weight Platinum:" & DG_Details.Item("Weight_Platinum", DG_Details.SelectedRows(0).Index).Value.ToString & "(g)" & vbNewLine
                 End If
 
