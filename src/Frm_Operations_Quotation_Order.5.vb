@@ -162,8 +162,11 @@ Partial Public Class Frm_Operations_Quotation_Order
         cmd.Parameters.AddWithValue("@Unit_Price_Base", CDec(T_New_Price.Text))
         cmd.Parameters.AddWithValue("@ID", DG_Details("ID", DG_Details.SelectedRows(0).Index).Value.ToString)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call Load_Order_Items()
         P_Discount.Visible = False
         P_Description.Visible = False
