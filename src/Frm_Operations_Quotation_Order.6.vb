@@ -302,7 +302,10 @@ Partial Public Class Frm_Operations_Quotation_Order
             Entry_date = Now
             ' The header row is written before any item exists. Its totals, status, payment,
             ' delete and I_ID fields all start at '0'.
-            sql = " Insert into Quotation_Main (Remarks,Shopify_Order_Name,Shopify_Order_Id,warehouse,O_Id,O_Date,O_Status,Subtotal,Discount,Total,Operation_Day,Operation_Day_Order_ID, Shift_ID,I_ID,Payment_Flag,Delete_Flag,Counter,Employee) values ( @Remarks, @Shopify_Order_Name, @Shopify_Order_Id, @Warehouse, @O_Id, @O_Date,'0','0','0','0', @Operation_Day, @Operation_Day_Order_ID, @Shift_ID,'0','0','0', @Counter, @Employee)"
+            ' The number is taken again inside the insert, under a held lock, so two counters opening
+            ' an order at once cannot both take the same maximum.
+            sql = " Insert into Quotation_Main (Remarks,Shopify_Order_Name,Shopify_Order_Id,warehouse,O_Id,O_Date,O_Status,Subtotal,Discount,Total,Operation_Day,Operation_Day_Order_ID, Shift_ID,I_ID,Payment_Flag,Delete_Flag,Counter,Employee) select @Remarks, @Shopify_Order_Name, @Shopify_Order_Id, @Warehouse, isnull(max(O_ID), 0) + 1, @O_Date,'0','0','0','0', @Operation_Day, @Operation_Day_Order_ID, @Shift_ID,'0','0','0', @Counter, @Employee from Quotation_Main with (updlock, holdlock) where Operation_Day = @Operation_Day and Operation_Day_Order_Id = @Operation_Day_Order_ID
+            select O_ID from Quotation_Main where ID = scope_identity() "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Remarks", T_INVOICE_REMARKS.Text)
             cmd.Parameters.AddWithValue("@Shopify_Order_Name", If(Shopify_Order_Name, ""))
@@ -317,8 +320,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             ' The employee is stored in upper case, taken from the login form's user box.
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text.ToUpper)
             con.Open()
-            cmd.ExecuteNonQuery()
+            O_ID = cmd.ExecuteScalar().ToString()
             con.Close()
+            L_Order_Number.Text = "ORDER#" & O_ID
             '*********REPAIR ORDER PUSH ITEM
             'IF REPAIR FLAG=1 OR REMODEL FLAG=1 OR CUSTOM REMODEL FLAG=2 (On Sales Order Recall )
             If Repair_Order_Flag <> "1" And Order_Return_Flag <> "1" And Remodel_Order_Flag <> "1" And Remodel_Order_Flag <> "2" Then
