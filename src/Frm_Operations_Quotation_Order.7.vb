@@ -119,9 +119,12 @@ Partial Public Class Frm_Operations_Quotation_Order
         adp = New SqlClient.SqlDataAdapter(cmd)
         Rows_Count = 0
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dsDetails)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dsDetails)
+        Finally
+            con.Close()
+        End Try
         ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
         DG_Details.DataSource = New DataView(dsDetails)
         Try
