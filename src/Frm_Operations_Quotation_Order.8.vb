@@ -399,9 +399,12 @@ Partial Public Class Frm_Operations_Quotation_Order
         ' Each step in this method opens and closes the connection on its own, with no
         ' transaction, so the delete can succeed while the insert fails.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = DT
 
         ' Column 2 is the price per carat after discount, prefixed with the currency label with no
@@ -423,7 +426,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             con.Close()
 
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
         sql = "insert into Z_Barcode (Counter, Barcode,Price,Weight_Diamond,Description) values (@Counter,@Barcode,@Price,@Weight_Diamond,@Description)"
@@ -450,12 +453,13 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Dim Test As Double
                 ' The candidate value is the current text with the key appended at the end. "10"
                 ' plus "5" gives 105, which is over 100 and rejected.
-                Test = T_Item_Discount.Text & e.KeyChar
-                If Test <= 100 Then
+                ' A leading 0 is added so a first decimal point reads as 0. A second point is rejected.
+                If Double.TryParse("0" & T_Item_Discount.Text & e.KeyChar, Test) AndAlso Test <= 100 Then
                     e.Handled = False
                     ' An accepted discount digit hands control back to the discount box, so its
                     ' TextChanged recalculates the new price.
                     Check_Stop_Discount = "0"
+                    Check_Trigger = "0"
                 Else
                     e.Handled = True
 
