@@ -65,7 +65,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 P_Split_Charges.Visible = True
                 P_Split_Item_Discount.Visible = True
 
-                T_New_Money_Price.Text = DG_Details.Item("Money_Selling_Price", DG_Details.SelectedRows(0).Index).Value.ToString
+                If DG_Details.SelectedRows.Count > 0 Then
+                    T_New_Money_Price.Text = DG_Details.Item("Money_Selling_Price", DG_Details.SelectedRows(0).Index).Value.ToString
+                End If
 
             Else
                 P_Split_Item_Discount.Visible = False
@@ -104,8 +106,11 @@ Partial Public Class Frm_Operations_Quotation_Order
         cmd.Parameters.AddWithValue("@ID", DG_Details.Item("ID", 0).Value.ToString)
         ' The connection must already be set and closed, since Open fails on an open connection.
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' Reloading makes the grid show the values just saved.
         Load_Order_Items()
