@@ -23,7 +23,13 @@ Partial Public Class Frm_Operations_Remodel
 
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
+            Dim Old_Image As Image = PB_Gallery1.BackgroundImage
+            Using Loaded_Image As Image = Image.FromFile(Directory)
+                PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
+            End Using
+            If Old_Image IsNot Nothing Then
+                Old_Image.Dispose()
+            End If
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
         Catch
@@ -132,14 +138,19 @@ Partial Public Class Frm_Operations_Remodel
                 con.Close()
                 DG_Temp.DataSource = DTM
                 ' The single cell holds Max(ref). It is NULL when no product has this prefix yet,
-                ' and CInt then throws into the catch below.
-                Next_Ref = CInt(DG_Temp.Item(0, 0).Value.ToString) + 1
+                ' and the first reference for a prefix is then 101.
+                If IsDBNull(DG_Temp.Item(0, 0).Value) Then
+                    Next_Ref = "101"
+                Else
+                    Next_Ref = CInt(DG_Temp.Item(0, 0).Value.ToString) + 1
+                End If
 
             Catch
-                ' The first reference for a prefix is 101. Any failure of the lookup also lands
-                ' here.
-                Next_Ref = "101"
+                ' A failed lookup proposes no reference.
                 con.Close()
+                T_Ref_Number.Clear()
+                Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
+                Exit Sub
             End Try
 
             ' The shown reference is prefix plus number. For example, a stored maximum of 145 with
@@ -163,6 +174,7 @@ Partial Public Class Frm_Operations_Remodel
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
+                transaction = Nothing
                 con.Open()
                 transaction = con.BeginTransaction()
                 Transaction_Failed = "0"
