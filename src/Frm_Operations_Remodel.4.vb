@@ -16,6 +16,7 @@ Partial Public Class Frm_Operations_Remodel
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             ' This flag is read after End Try to decide whether the follow-up steps run.
@@ -63,9 +64,12 @@ Partial Public Class Frm_Operations_Remodel
                 End If
 
                 Image1.Save(MS2, Imaging.ImageFormat.Jpeg)
+                Image1.Dispose()
+                Bmp.Dispose()
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = P_ID
                 cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = MS2.ToArray
+                MS2.Dispose()
                 cmd.Transaction = transaction
                 cmd.ExecuteNonQuery()
             End If
@@ -100,16 +104,19 @@ Partial Public Class Frm_Operations_Remodel
 
 
                 ' Each sender edits SMS_BODY in place by adding the greeting and the balance
-                ' lines. The order of these three calls therefore sets the text that each later
-                ' channel starts from.
-                SMS_BODY = "Your Remodel Order Is ready, you may come And pick it up."
+                ' lines. SMS_BODY is therefore reset before each call so that every channel
+                ' starts from the same text.
+                Dim Ready_Body As String = "Your Remodel Order Is ready, you may come And pick it up."
+                SMS_BODY = Ready_Body
                 If CB_Send_SMS.Checked = True Then
                     Send_SMS_To_Client()
                 End If
                 If CB_Send_Whatsapp.Checked = True Then
+                    SMS_BODY = Ready_Body
                     Send_Whatsapp_To_Client()
                 End If
                 If CB_Send_EMAIL.Checked = True Then
+                    SMS_BODY = Ready_Body
                     Send_Email_To_Client()
                 End If
             End If
