@@ -44,6 +44,7 @@ Partial Public Class Frm_Operations_Remodel
         If ckk = vbYes Then
             Try
                 If con.State = ConnectionState.Open Then con.Close()
+                transaction = Nothing
                 con.Open()
                 transaction = con.BeginTransaction
                 Transaction_Failed = "0"
@@ -86,7 +87,7 @@ Partial Public Class Frm_Operations_Remodel
                 T_Cost_Price_Gold.Clear()
                 T_Selling_Price_Gold.Clear()
                 Import_Flag_Gold = ""
-                Import_Flag_Gold = ""
+                Import_From_Gold = ""
                 B_DELETE_ROW.Visible = False
                 B_UPDATE_ROW.Visible = False
 
@@ -161,7 +162,7 @@ Partial Public Class Frm_Operations_Remodel
             T_Cost_Price_Gold.Clear()
             T_Selling_Price_Gold.Clear()
             Import_Flag_Gold = ""
-            Import_Flag_Gold = ""
+            Import_From_Gold = ""
             Load_Details()
             B_UPDATE_ROW.Visible = False
             B_DELETE_ROW.Visible = False
