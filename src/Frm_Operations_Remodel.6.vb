@@ -356,13 +356,13 @@ Partial Public Class Frm_Operations_Remodel
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt_Sum)
         con.Close()
-        ' For an order with no lines, Sum returns one row of NULLs, and assigning DBNull to Text
-        ' throws. The Catch writes "0" only into boxes that are empty, so a box that already holds
-        ' a value keeps it.
+        ' For an order with no lines, Sum returns one row of NULLs, which are shown as "0". On any
+        ' other failure the Catch writes "0" only into boxes that are empty, so a box that already
+        ' holds a value keeps it.
         Try
             If dt_Sum.Rows.Count > 0 Then
-                T_Total_Cost_Price.Text = dt_Sum.Rows(0).ItemArray(0)
-                T_Total_Selling_Price.Text = dt_Sum.Rows(0).ItemArray(1)
+                T_Total_Cost_Price.Text = If(IsDBNull(dt_Sum.Rows(0).ItemArray(0)), "0", dt_Sum.Rows(0).ItemArray(0).ToString)
+                T_Total_Selling_Price.Text = If(IsDBNull(dt_Sum.Rows(0).ItemArray(1)), "0", dt_Sum.Rows(0).ItemArray(1).ToString)
             End If
         Catch
             If T_Total_Cost_Price.Text = "" Then
@@ -453,6 +453,9 @@ Partial Public Class Frm_Operations_Remodel
                     cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms_DB.ToArray()
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
+                    newImage.Dispose()
+                    b.Dispose()
+                    ms_DB.Dispose()
                 End If
             Else
                 ' Warehouse, Ref, Qty and Type are fixed at creation and are never changed by this
@@ -491,6 +494,9 @@ Partial Public Class Frm_Operations_Remodel
                     cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms_DB.ToArray()
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
+                    newImage.Dispose()
+                    b.Dispose()
+                    ms_DB.Dispose()
                 End If
             End If
 
