@@ -113,10 +113,13 @@ Partial Public Class Frm_Operations_Remodel
         cmd.Parameters.AddWithValue("@MO_Serial", T_MO_Serial.Text)
         adp = New SqlDataAdapter(cmd)
         Dim ds_Main As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds_Main)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds_Main)
+        Finally
+            con.Close()
+        End Try
         DG_Products.DataSource = ds_Main
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1): add it empty.
         Cls_Grid_Picture_Column.Add(DG_Products, "Image_DB")
@@ -335,6 +338,7 @@ Partial Public Class Frm_Operations_Remodel
             Catch
             End Try
         Catch
+            con.Close()
         End Try
 
         Try
