@@ -36,8 +36,9 @@ Partial Public Class Frm_Operations_Repair_Order
                 cmd.ExecuteNonQuery()
 
                 ' Here we search if the item is partial to delete the payment of supplier and change its balance
+                Dim i As Integer = 0
                 Try 'try if item is partial
-                    Dim i As Integer = 0
+                    i = 0
 
                     ' The body runs before the test, so row 0 is always read, and the last grid
                     ' row is never processed. With 3 rows, i takes the values 0 and 1.
@@ -72,13 +73,13 @@ Partial Public Class Frm_Operations_Repair_Order
 
                         ' The string fields are converted to numbers implicitly. For example, a
                         ' balance of 500 minus a supplier USD of 120 leaves 380. A blank or
-                        ' non-numeric field throws and ends the loop.
+                        ' non-numeric field throws, and the whole delete is rolled back.
                         Supplier_Balance_USD_After = Supplier_Balance_USD_Before - T_Supplier_USD.Text
 
                         Supplier_Balance_Gold_After = Supplier_Balance_Gold_Before - T_Supplier_Gold_24.Text
 
                         Try
-                            Remark = DG_Product_Details.Item("Product", 0).Value.ToString & " - " & DG_Product_Details.Item("Description", 0).Value.ToString
+                            Remark = DG_Product_Details.Item("Product", i).Value.ToString & " - " & DG_Product_Details.Item("Description", i).Value.ToString
                         Catch ex As Exception
                             Remark = ""
                         End Try
@@ -115,7 +116,11 @@ Partial Public Class Frm_Operations_Repair_Order
                     Loop Until (i = DG_Product_Details.RowCount - 1)
 
                 Catch ex As Exception
-
+                    ' A failure on a real detail row must reach the outer Catch so the
+                    ' transaction is rolled back.
+                    If i < DG_Product_Details.RowCount - 1 Then
+                        Throw
+                    End If
                 End Try
 
 
@@ -241,10 +246,17 @@ Partial Public Class Frm_Operations_Repair_Order
         Cmd.Parameters.AddWithValue("@Type_Service", CB_Type_Of_Service.Text)
         Adp = New SqlDataAdapter(Cmd)
         Dim dt22 As New DataTable
-        Con.Open()
-        Adp.SelectCommand.ExecuteNonQuery()
-        Adp.Fill(dt22)
-        Con.Close()
+        Try
+            If Con.State = ConnectionState.Open Then
+                Con.Close()
+            End If
+            Con.Open()
+            Adp.SelectCommand.ExecuteNonQuery()
+            Adp.Fill(dt22)
+        Catch ex As Exception
+        Finally
+            Con.Close()
+        End Try
 
         DG_Temp.DataSource = dt22
         Try
@@ -423,7 +435,7 @@ Partial Public Class Frm_Operations_Repair_Order
 
     End Sub
 
-    Private Sub TP_Reception_TabIndexChanged(sender As Object, e As EventArgs) Handles TP_Reception.TabIndexChanged
+    Private Sub TP_Reception_TabIndexChanged(sender As Object, e As EventArgs) Handles TP_Reception.Enter
         B_Refresh_Click(Nothing, Nothing)
     End Sub
 
