@@ -43,8 +43,9 @@ Partial Public Class Frm_Operations_Repair_Order
                 Else
                     VAT_Percentage = dt.Rows(0)("VAT")
                 End If
-            Catch
+            Catch ex As Exception
                 VAT_Percentage = "0"
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
 
             End Try
         Else
@@ -222,14 +223,16 @@ Partial Public Class Frm_Operations_Repair_Order
 
         'Delete old Images 
 
+        If Directory <> Store_Directory & File_Name Then
         Try
             ' Every file in the order's folder is removed first, so only one image is kept per
             ' order. Delete errors are swallowed and the save below still runs.
             For Each Delete_Files As String In My.Computer.FileSystem.GetFiles(Store_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(Delete_Files, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(Delete_Files, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             Next
         Catch
         End Try
+        End If
 
         'Save Image 
 
@@ -407,6 +410,7 @@ Partial Public Class Frm_Operations_Repair_Order
             End Try
 
         Catch
+            con.Close()
         End Try
     End Sub
 
