@@ -32,6 +32,7 @@ Partial Public Class Frm_Operations_Repair_Order
                     VAT_Percentage = dt.Rows(0).Item("VAT")
                 End If
             Catch
+                con.Close()
                 VAT_Percentage = "0"
             End Try
         Else
@@ -133,9 +134,13 @@ Partial Public Class Frm_Operations_Repair_Order
                 ' The path is Repair_Order_Directory, the product ID, a backslash and the file
                 ' name, so the directory setting needs its trailing separator. For example,
                 ' "D:\Repairs\" with ID 57 and "ring.jpg" gives "D:\Repairs\57\ring.jpg". A
-                ' missing file is not caught here, and Image.FromFile keeps the file locked while
-                ' the image is in use.
-                PB_Gallery1.BackgroundImage = Image.FromFile(Store_Directory & P_ID & "\" & File_Name)
+                ' missing file leaves the picture blank, and Image.FromFile keeps the file locked
+                ' while the image is in use.
+                If IO.File.Exists(Store_Directory & P_ID & "\" & File_Name) Then
+                    PB_Gallery1.BackgroundImage = Image.FromFile(Store_Directory & P_ID & "\" & File_Name)
+                Else
+                    PB_Gallery1.BackgroundImage = Nothing
+                End If
                 Directory = Store_Directory & P_ID & "\" & File_Name
             Else
                 PB_Gallery1.BackgroundImage = Nothing
@@ -145,7 +150,9 @@ Partial Public Class Frm_Operations_Repair_Order
             ' load.
             Try
                 Dim ms = New IO.MemoryStream(CType(DG_Temp.Item(22, 0).Value, Byte()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                Using img = Image.FromStream(ms)
+                    PB_Gallery1.BackgroundImage = New Bitmap(img)
+                End Using
                 ms.Dispose()
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
