@@ -95,6 +95,8 @@ Partial Public Class Frm_Operations_Repair_Order
                     End If
 
                     Img1.Save(bytedata, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Img1.Dispose()
+                    bitmpa.Dispose()
                 Catch
 
                     Dim bmp As New Bitmap(100, 100)
@@ -109,6 +111,7 @@ System.Drawing.Graphics.FromImage(bmp)
                         g.Clear(Color.White)
                     End Using
                     bmp.Save(bytedata, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    bmp.Dispose()
 
                 End Try
 
@@ -136,9 +139,9 @@ System.Drawing.Graphics.FromImage(bmp)
 
             transaction.Commit()
         Catch ex As Exception
-            ' transaction is a shared field, and rollback is skipped only when it was never
-            ' assigned.
-            If Not transaction Is Nothing Then
+            ' transaction is a shared field, and rollback is skipped when it was never
+            ' assigned or has already completed.
+            If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                 transaction.Rollback()
             End If
             If con.State = ConnectionState.Open Then con.Close()
@@ -148,9 +151,9 @@ System.Drawing.Graphics.FromImage(bmp)
             If con.State = ConnectionState.Open Then con.Close()
         End Try
 
-        ' Save_Client runs whenever the status is "Finished", before Transaction_Failed is
-        ' checked. The notifications and the receipt wait for the check.
-        If CB_Product_Status.Text = "Finished" Then
+        ' Save_Client runs when the status is "Finished" and the save above committed. The
+        ' notifications and the receipt wait for the check.
+        If CB_Product_Status.Text = "Finished" And Transaction_Failed = "0" Then
             Save_Client()
             ' Save_Client's posting branch resets and may set Transaction_Failed itself. So a
             ' failed billing transaction also suppresses the notifications and the receipt.
@@ -337,11 +340,11 @@ System.Drawing.Graphics.FromImage(bmp)
                 Exit Sub
 
             Else
-                ' The loop body runs before the test, so rows are visited from 0 while r stays
+                ' The test runs before the loop body, so rows are visited from 0 while r stays
                 ' below Rows.Count - 1. With 4 rows, rows 0, 1 and 2 are checked and the last
                 ' one is not. Rows with Billed_Flag "1" are skipped.
                 Dim r As Integer
-                Do
+                Do While r < DG_Product_Details.Rows.Count - 1
 
 
                     SelectRow = r
@@ -353,7 +356,7 @@ System.Drawing.Graphics.FromImage(bmp)
                     End If
                     r = r + 1
 
-                Loop Until r = DG_Product_Details.Rows.Count - 1
+                Loop
 
 
             End If
@@ -536,6 +539,8 @@ System.Drawing.Graphics.FromImage(bmp)
 End_Sub:
 
         Catch
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
 
