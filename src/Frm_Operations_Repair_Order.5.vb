@@ -2,6 +2,8 @@ Imports System.Data.SqlClient
 Partial Public Class Frm_Operations_Repair_Order
     Inherits System.Windows.Forms.Form
 
+    Private Repair_Saved As Boolean
+
 
 
     Private Sub CB_Product_Status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Product_Status.SelectedIndexChanged
@@ -46,7 +48,10 @@ Partial Public Class Frm_Operations_Repair_Order
         ' Each blank-to-"0" assignment above raises that box's TextChanged, which calls this
         ' method again. The nested call ends because every box it checks is already filled or gets
         ' filled before it recurses.
-        T_Total_Cost_Price.Text = CDbl(T_Cost_Price_Diamonds.Text) + CDbl(T_Cost_Price_Stones.Text) + CDbl(T_Cost_Price_Labor.Text) + CDbl(T_Additional_Cost.Text)
+        Try
+            T_Total_Cost_Price.Text = CDbl(T_Cost_Price_Diamonds.Text) + CDbl(T_Cost_Price_Stones.Text) + CDbl(T_Cost_Price_Labor.Text) + CDbl(T_Additional_Cost.Text)
+        Catch
+        End Try
         If T_Total_Cost_Price.Text = "" Then T_Total_Cost_Price.Text = "0"
     End Sub
     Private Sub T_Weight_After_TextChanged(sender As Object, e As EventArgs) Handles T_Weight_After.TextChanged
@@ -55,7 +60,10 @@ Partial Public Class Frm_Operations_Repair_Order
             ' 2.5. It is recalculated only when the after-weight changes, both weights are filled
             ' and the automatic setting is "1". Editing the before-weight alone does not
             ' recalculate it.
-            T_Supplier_Gold_18.Text = CDbl(T_Weight_After.Text) - CDbl(T_Weight_Before2.Text)
+            Try
+                T_Supplier_Gold_18.Text = CDbl(T_Weight_After.Text) - CDbl(T_Weight_Before2.Text)
+            Catch
+            End Try
         End If
     End Sub
 
@@ -234,6 +242,7 @@ Partial Public Class Frm_Operations_Repair_Order
         End If
     End Sub
     Sub Save_Repair()
+        Repair_Saved = False
         Dim msg, style, response, title
         msg = "Are you sure you want to Update the Product Entry ?"    ' Define message.
         style = vbYesNo + vbCritical + vbDefaultButton2    ' Define buttons.
@@ -259,6 +268,7 @@ Partial Public Class Frm_Operations_Repair_Order
             End If
 
             Update_Product()
+            Repair_Saved = True
 
         End If
     End Sub
@@ -403,11 +413,16 @@ Repeat:
                 Exit Sub
             End If
 
-            ' Me.Close runs even when Save_Repair returns early because the user answered No or a
-            ' mandatory check failed.
+            ' Me.Close runs only when Save_Repair went through to Update_Product; otherwise the
+            ' push flag returns to its earlier value and the form stays open.
+            Dim Old_Push_To_Sales = Push_To_Sales
             Push_To_Sales = "1"
             Save_Repair()
-            Me.Close()
+            If Repair_Saved Then
+                Me.Close()
+            Else
+                Push_To_Sales = Old_Push_To_Sales
+            End If
         End If
     End Sub
 
@@ -481,10 +496,13 @@ Repeat:
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@PD_ID", If(PD_ID, ""))
         con.Open()
+        Try
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-        con.Close()
+        Finally
+            con.Close()
+        End Try
 
         Load_Product_Details()
 
