@@ -418,9 +418,12 @@ Warehouse,User_name,Ref_Number,Entry_Date, Name, Mobile, Address, Repair_Image)
         ' Repair_Image always gets bytes: the resized photo, or the 100x100 white JPEG when there
         ' is no photo or loading it fails.
         cmd.Parameters.Add("@Repair_Image", SqlDbType.Image).Value = ImageStream2.ToArray()
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Print_MO.receiver = "Order Print"
         Frm_Print_MO.Category = CB_Category.Text
         Frm_Print_MO.Show()
@@ -553,7 +556,7 @@ Warehouse,User_name,Ref_Number,Entry_Date, Name, Mobile, Address, Repair_Image)
                 transaction.Commit()
 
             Catch ex As Exception
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then
@@ -595,8 +598,11 @@ Warehouse,User_name,Ref_Number,Entry_Date, Name, Mobile, Address, Repair_Image)
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
-        ' Row 0 must exist. A blank or unknown Client_Id makes this line throw before anything is
-        ' printed.
+        ' Row 0 must exist. A blank or unknown Client_Id shows a message and nothing is printed.
+        If dt.Rows.Count = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Client is mandatory", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
         Balance_After = dt.Rows(0)("Account_Balance")
         Balance_After_Gold = dt.Rows(0)("Account_Balance_Gold")
         ' The balances are set before Print_Repair_Order runs, and the receiver is set before the
