@@ -121,6 +121,7 @@ Public Class Frm_Operations_Inventory_Maintenance_Transfer_Gems_Parcels
 
                 ' A transaction is begun only when the connection was closed. Finally closes it
                 ' after every attempt, so each confirmed transfer starts its own transaction.
+                transaction = Nothing
                 If con.State = ConnectionState.Closed Then
                     con.Open()
                     transaction = con.BeginTransaction()
