@@ -199,6 +199,7 @@ Public Class Frm_Operations_Inventory_Validation_Report_Gems
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch ex As Exception
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
@@ -317,6 +318,7 @@ Public Class Frm_Operations_Inventory_Validation_Report_Gems
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch ex As Exception
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
