@@ -162,19 +162,25 @@ Public Class Frm_Operations_Layaway_Management
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim Ds As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Ds)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Ds)
+        Finally
+            con.Close()
+        End Try
         dg.DataSource = Ds
 
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         dg.DataSource = DT
 
     End Sub
