@@ -63,7 +63,7 @@ Public Class Frm_Operations_Move_Amount_Supplier_To_Supplier
             Cls_Other_Functions.LocalizedMsgBox("Money Amount is mandatory")
             Exit Sub
         End If
-        If T_Gold_995.Text = "" Then
+        If T_Gold_995.Text = "" Or T_Gold_995.Text = "." Then
             Cls_Other_Functions.LocalizedMsgBox("Gold Amount is mandatory")
             Exit Sub
         End If
