@@ -170,10 +170,11 @@ Public Class Frm_Operations_Online_Order
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_Description.Text
             cmd.Parameters.Add("@Chain_Type", SqlDbType.NVarChar).Value = CB_Chain_Type.Text
             cmd.Parameters.Add("@Discount_flag", SqlDbType.NVarChar).Value = Discount_Flag
-            cmd.ExecuteNonQuery()
-
-
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' The image is written only when a picture is shown, so an empty picture box keeps the
             ' stored image.
             If Not PB_Image.BackgroundImage Is Nothing Then
@@ -439,8 +440,11 @@ Public Class Frm_Operations_Online_Order
             cmd.Parameters.Add("@Other2", SqlDbType.NVarChar).Value = Me.T_Other2.Text
             cmd.Parameters.Add("@Last_Modified", SqlDbType.NVarChar).Value = CStr(DateAndTime.Now)
             cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
-            Me.T_Order_Number.Text = cmd.ExecuteScalar
-            con.Close()
+            Try
+                Me.T_Order_Number.Text = cmd.ExecuteScalar
+            Finally
+                con.Close()
+            End Try
             ' Item entry stays disabled until an order number exists, because every item row is
             ' stored under T_Order_Number.
             Me.P_Details.Enabled = True
@@ -470,8 +474,11 @@ Public Class Frm_Operations_Online_Order
             cmd.Parameters.Add("@Other2", SqlDbType.NVarChar).Value = Me.T_Other2.Text
             cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = Me.T_Remarks.Text
             cmd.Parameters.Add("@Website_Order_Number", SqlDbType.NVarChar).Value = Me.T_Website_Order_ID.Text
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Frm_Lookup_Online_Orders.B_Load_Order_Click(Nothing, Nothing)
             Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
         End If
@@ -603,7 +610,7 @@ Values (@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
             If dt.Rows.Count > 0 Then
                 Try
                     Dim mstream As New System.IO.MemoryStream(CType(DG_Temp.Item(0, 0).Value, Byte()))
-                    Me.PB_Image.BackgroundImage = System.Drawing.Image.FromStream(mstream)
+                    Me.PB_Image.BackgroundImage = New Bitmap(System.Drawing.Image.FromStream(mstream))
                     mstream.Dispose()
                 Catch
                     Me.PB_Image.BackgroundImage = Nothing
