@@ -384,6 +384,34 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
+    ''' J34 + issue 50: an open DHL order (an item of 150, charge 10, total 160) whose charge is retyped as 12, key by key, is
+    ''' updated with that charge and a total of 162 (each keystroke added the charge to the total; the update left the charge).
+    ''' </summary>
+    <Fact>
+    Public Sub J34_retyped_charge_is_counted_once_and_saved()
+        Login()
+        Using d As New Dialogs
+            Dim order As String = Scalar("insert into Online_Order_Main (C_ID, Entry_Date, Status, Total, Delivery_Charge, Source, Delivery_Company, Payment_method, Delete_Flag) values (@p0, @p1, 'New', 160, 10, 'Website', 'DHL', 'COD', '0'); select scope_identity()", NewClient(Unique("DHL RETYPE"), "0"), Now).ToString
+            Scalar("insert into Online_Order_Details (O_ID, Entry_Date, Barcode, Item_Type, Price, Delete_Flag) values (@p0, @p1, 'NEW', 'New', 150, '0')", order, Now)
+            Dim list As Frm_Lookup_Online_Orders = Forms.Frm_Lookup_Online_Orders
+            list.Show()
+            Dialogs.Pump()
+            list.T_Order_Number.Text = order
+            NoErrors(Sub() list.B_Load_Order.PerformClick())
+            list.DG.Rows(0).Selected = True
+            NoErrors(Sub() list.DG_CellContentClick(Nothing, Nothing))
+            Dim oo As Frm_Operations_Online_Order = Application.OpenForms.OfType(Of Frm_Operations_Online_Order).Single()
+            oo.T_Delivery_Charge.Text = "1"
+            oo.T_Delivery_Charge.Text = "12"
+            NoErrors(Sub() oo.B_Create_Order.PerformClick())
+            Dim saved As DataRow = Table("select Total, Delivery_Charge from Online_Order_Main where ID=@p0", order).Rows(0)
+            Assert.Equal({162D, 12D}, {CDec(saved("Total")), CDec(saved("Delivery_Charge"))})
+            oo.Close()
+            list.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J34: the online orders list and the online orders report (orders, their lines, their items) find a client's order by
     ''' the client's name typed in "Client Name or Mobile" (the name was looked for in Clients.Client_Name, which nothing fills).
     ''' </summary>
