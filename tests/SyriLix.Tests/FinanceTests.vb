@@ -674,6 +674,31 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J46 + issue 50: Move Amount Supplier To Supplier refuses an amount of only a period, then moves 100.5 and 2.25 g from
+    ''' one supplier to the other, with a statement line on each side.
+    ''' </summary>
+    <Fact>
+    Public Sub Move_amount_between_suppliers_refuses_a_lone_period()
+        Login()
+        Dim ids As String() = {NewSupplier(Unique("MV FROM")), NewSupplier(Unique("MV TO"))}
+        Using d As New Dialogs
+            Dim f As New Frm_Operations_Move_Amount_Supplier_To_Supplier()
+            Assert.Empty(OpenForm(f))
+            f.S_ID_From = ids(0)
+            f.S_ID_To = ids(1)
+            f.T_Remarks.Text = "MOVE"
+            For Each amounts In {(".", "1"), ("100.5", "."), ("100.5", "2.25")}
+                f.T_AMOUNT_usd.Text = amounts.Item1
+                f.T_Gold_995.Text = amounts.Item2
+                f.B_RefNumber_Get.PerformClick()
+            Next
+            Assert.Equal({"Money Amount is mandatory", "Gold Amount is mandatory", "Move Successfully Done"}, d.Shown)
+        End Using
+        Assert.Equal({"-100.5|-2.25", "100.5|2.25"}, Table("select Account_Balance, Account_Balance_Gold from Suppliers where ID in (@p0, @p1) order by ID", ids(0), ids(1)).Rows.Cast(Of DataRow).Select(Function(r) $"{CDbl(r(0))}|{CDbl(r(1))}").ToArray())
+        Assert.Equal(2, CInt(Scalar("select count(*) from Supplier_Statement where S_ID in (@p0, @p1)", ids(0), ids(1))))
+    End Sub
+
+    ''' <summary>
     ''' J46: the client's 995 and silver statements printed A4 stage every line for the print, a gold-only line (no money
     ''' balance) and a money line of 1,000 and more as the grid shows them (formatted text, as the print's table types them)
     ''' (the silver statement staged nothing). The silver statement, open, refuses a second client picked from the look-up (the
