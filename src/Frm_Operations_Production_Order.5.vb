@@ -386,7 +386,7 @@ Partial Public Class Frm_Operations_Production_Order
                 Do
                     Delete_Order()
                     i += 1
-                Loop Until i = CInt(T_QTY.Text)
+                Loop Until i >= CInt(T_QTY.Text)
             End If
             Cls_Other_Functions.LocalizedMsgBox("Deleted Successfully")
             ' The grid is reloaded after the delete so the flagged row no longer appears.
