@@ -192,8 +192,8 @@ Partial Public Class Frm_Operations_Production_Order
                 con.Close()
             End Try
             ' Edit_Order runs once unless multiple-quantity handling is on ("1") and the quantity
-            ' is other than 1 or blank. In that case T_QTY must hold a positive whole number, and
-            ' Edit_Order runs that many times, e.g. 3 times for a quantity of 3.
+            ' is other than 1 or blank. In that case T_QTY must hold a whole number, and
+            ' Edit_Order runs that many times, at least once, e.g. 3 times for a quantity of 3.
             If (T_QTY.Text = "1") Or (T_QTY.Text = "") Or (Frm_Main.Production_Multiple_QTY_Handling <> "1") Then
                 Edit_Order()
             Else
@@ -201,7 +201,7 @@ Partial Public Class Frm_Operations_Production_Order
                 Do
                     Edit_Order()
                     t = t + 1
-                Loop Until t = CInt(T_QTY.Text)
+                Loop Until t >= CInt(T_QTY.Text)
             End If
             ' Checked again after Edit_Order has run. With one row left, no component form is
             ' opened.
