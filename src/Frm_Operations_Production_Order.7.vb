@@ -73,7 +73,7 @@ Partial Public Class Frm_Operations_Production_Order
                         Do
                             Save_Client()
                             A1 += 1
-                        Loop Until A1 = CInt(T_QTY.Text)
+                        Loop Until A1 >= CInt(T_QTY.Text)
                     End If
                     If CB_Send_SMS.Checked Then
                         Send_SMS_To_Client()
