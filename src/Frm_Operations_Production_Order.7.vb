@@ -476,6 +476,9 @@ Transferred_by,TO_ID,Source, Target, Barcode, Description, Entry_Date, Weight, Q
 
             cmd.ExecuteNonQuery()
             con.Close()
+            resizedImage.Dispose()
+            objBitmap.Dispose()
+            stream.Dispose()
         End If
 
     End Sub
