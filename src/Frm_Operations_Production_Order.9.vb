@@ -273,6 +273,7 @@ Partial Public Class Frm_Operations_Production_Order
         Try
             T_Total_CT.Text = dt_CT_Weight.Rows(0).ItemArray(0)
         Catch
+            T_Total_CT.Text = "0"
         End Try
 
     End Sub
