@@ -388,9 +388,12 @@ Partial Public Class Frm_Operations_Production_Order
                                                "Status4", "Status4_Flag", "Status5", "Status5_Flag"}
                 cmd2.Parameters.AddWithValue("@" & Column_Name, dt.Rows(0).Item(Column_Name).ToString)
             Next
-            con2.Open()
-            cmd2.ExecuteNonQuery()
-            con2.Close()
+            Try
+                con2.Open()
+                cmd2.ExecuteNonQuery()
+            Finally
+                con2.Close()
+            End Try
 
             'Update post status
             Post_Status = "1"
