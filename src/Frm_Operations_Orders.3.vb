@@ -380,12 +380,13 @@ Partial Public Class Frm_Operations_Orders
                 con.Close()
                 Load_Details()
             End If
-        Catch
+        Catch ex As Exception
             Try
                 con.Close()
             Catch
 
             End Try
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
         T_Weight.Clear()
         T_Cost_Price_Gold.Clear()
@@ -493,12 +494,13 @@ Partial Public Class Frm_Operations_Orders
 
                 Load_Details()
             End If
-        Catch
+        Catch ex As Exception
             Try
                 con.Close()
             Catch
 
             End Try
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
         T_Carat.Clear()
         CB_Clarity.Text = ""
