@@ -230,7 +230,9 @@ Partial Public Class Frm_Operations_Orders
         ' Image_DB may be NULL or not a readable image; either case leaves the picture empty.
         Try
             Dim ms As New MemoryStream(CType(DG_Temp(13, 0).Value, Byte()))
-            PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+            Using Img As Image = Image.FromStream(ms)
+                PB_Gallery1.BackgroundImage = New Bitmap(Img)
+            End Using
             ms.Dispose()
         Catch ex As Exception
             PB_Gallery1.BackgroundImage = Nothing
