@@ -998,6 +998,33 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J47 detailed: Purchase From Supplier Detailed with its only item deleted (its NULL totals threw) is refused by Save
+    ''' ("Supplier and at least one item are mandatory"); no purchase is stored (the main row was, then the save threw).
+    ''' </summary>
+    <Fact>
+    Public Sub Detailed_purchase_with_its_only_item_deleted_is_not_saved()
+        Login()
+        Dim name As String = Unique("DETAIL SUPP")
+        Dim sid As String = NewSupplier(name)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            NoErrors(Sub() Raise(Forms.Frm_Main, "MI_Purchase_From_Supplier_Details_Click"))
+            PickInLookUp(name)
+            Dim po As Frm_Operations_Purchase_From_Supplier_Detailed = Forms.Frm_Operations_Purchase_From_Supplier_Detailed
+            Choose(po.CB_Stock_Type, "18K")
+            po.T_Description.Text = "SCRAP RING"
+            po.T_Weight.Text = "10"
+            po.T_Labor.Text = "3"
+            NoErrors(Sub() Click(po.B_Add))
+            po.DG_Details.Rows(0).Selected = True
+            NoErrors(Sub() Raise(po, "DG_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+            NoErrors(Sub() Click(po.Button1))
+            Assert.Contains("Supplier and at least one item are mandatory", d.Shown)
+            po.Close()
+        End Using
+        Assert.Equal(0, CInt(Scalar("select count(*) from Supplier_Purchase_Main where S_ID=@p0", sid)))
+    End Sub
+
+    ''' <summary>
     ''' J44 + J45: a voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
     ''' voucher of 100 cash and 50 by cheque, a client, a supplier and an expense payment voucher of 60 cash and 40 from a
     ''' bank account (the words were those of the cash alone).

@@ -943,6 +943,29 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>J42 rule: a manufacturing order's only line (a gems line of cost 40) deleted leaves its totals at 0 (they kept 40).</summary>
+    <Fact>
+    Public Sub J42_manufacturing_order_totals_are_zero_after_its_only_line_is_deleted()
+        Login()
+        Dim client As String = Unique("MO2 CLIENT")
+        Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", NewClient(client, "0"), Unique("RING ORDER"), Now)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            NoErrors(Sub() Raise(Forms.Frm_Main, "Button3_Click_2"))
+            Dim orders As Frm_Operations_Orders = Forms.Frm_Operations_Orders
+            orders.T_Name_Mobile.Text = client
+            NoErrors(Sub() Click(orders.B_Search_Remodel))
+            orders.T_Carat.Text = "1"
+            orders.T_Cost_Price_Stones.Text = "40"
+            orders.T_Selling_Price_Stones.Text = "60"
+            NoErrors(Sub() Click(orders.B_Add))
+            Assert.Equal(40D, CDec(orders.T_Total_Cost_Price.Text))
+            orders.DG_Gems.Rows(0).Selected = True
+            NoErrors(Sub() Click(orders.B_Delete_Gems))
+            Assert.Equal({"0", "0"}, {orders.T_Total_Cost_Price.Text, orders.T_Total_Selling_Price.Text})
+            orders.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
     ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
