@@ -295,6 +295,7 @@ Partial Public Class Frm_Operations_Remodel
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction()
             Transaction_Failed = "0"
@@ -405,6 +406,7 @@ Partial Public Class Frm_Operations_Remodel
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction()
             Transaction_Failed = "0"
