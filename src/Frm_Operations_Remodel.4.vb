@@ -192,6 +192,7 @@ Partial Public Class Frm_Operations_Remodel
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
+                transaction = Nothing
                 con.Open()
 
                 transaction = con.BeginTransaction
@@ -446,6 +447,8 @@ Partial Public Class Frm_Operations_Remodel
 
 
         Catch
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
     End Sub
 
@@ -494,6 +497,8 @@ Partial Public Class Frm_Operations_Remodel
 
 
         Catch
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
     End Sub
 
