@@ -120,6 +120,7 @@ Partial Public Class Frm_Operations_Remodel
         End If
         Try
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             Transaction_Failed = "0"
@@ -179,6 +180,7 @@ Partial Public Class Frm_Operations_Remodel
         If ckk = vbYes Then
             Try
                 If con.State = ConnectionState.Open Then con.Close()
+                transaction = Nothing
                 con.Open()
                 transaction = con.BeginTransaction
                 Transaction_Failed = "0"
@@ -273,6 +275,7 @@ Partial Public Class Frm_Operations_Remodel
 
         Try
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             Transaction_Failed = "0"
@@ -349,6 +352,7 @@ Partial Public Class Frm_Operations_Remodel
         If ckk = vbYes Then
             Try
                 If con.State = ConnectionState.Open Then con.Close()
+                transaction = Nothing
                 con.Open()
                 transaction = con.BeginTransaction
                 Transaction_Failed = "0"
@@ -397,6 +401,7 @@ Partial Public Class Frm_Operations_Remodel
         Try
 
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             Transaction_Failed = "0"
