@@ -204,6 +204,7 @@ Partial Public Class Frm_Operations_Remodel
             ' The shared connection is closed and reopened so the new transaction starts on a
             ' fresh open.
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             Transaction_Failed = "0"
@@ -384,6 +385,7 @@ Partial Public Class Frm_Operations_Remodel
     Private Sub B_Create_Product_Click(sender As Object, e As EventArgs) Handles B_Create_Product.Click
         Try
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction
             Transaction_Failed = "0"
