@@ -59,7 +59,9 @@ Partial Public Class Frm_Operations_Remodel
             ' A NULL or unreadable image fails the cast or the decode and clears the picture
             ' instead of raising an error.
             Dim ms1 As New MemoryStream(DirectCast(DG_Temp.Item(13, 0).Value, Byte()))
-            PB_Gallery1.BackgroundImage = Image.FromStream(ms1)
+            Using img = Image.FromStream(ms1)
+                PB_Gallery1.BackgroundImage = New Bitmap(img)
+            End Using
             ms1.Dispose()
         Catch
 
@@ -368,6 +370,7 @@ Partial Public Class Frm_Operations_Remodel
             Catch
             End Try
         Catch
+            con.Close()
         End Try
         CB_Stone_Name.Items.Clear()
         Try
@@ -395,6 +398,7 @@ Partial Public Class Frm_Operations_Remodel
             Catch
             End Try
         Catch
+            con.Close()
         End Try
     End Sub
     Private Sub T_Name_Mobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Name_Mobile.KeyPress
