@@ -350,7 +350,7 @@ Estimated_Selling_Price,Deposit,Vat_Percentage,VAT_Amount,Total_TTC,Bill_Flag) v
             '---------------------
             transaction.Commit()   'Commit the transaction
         Catch ex As Exception                                             'Catch any errors 
-            If transaction IsNot Nothing Then                             'if transaction fails then 
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then 'if transaction fails then 
                 transaction.Rollback()                                    'Roll it back
             End If
 
