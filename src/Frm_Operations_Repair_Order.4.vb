@@ -444,7 +444,7 @@ System.Drawing.Graphics.FromImage(bmp)
                 cmd.ExecuteNonQuery()
                 transaction.Commit()
             Catch ex As Exception
-                If Not transaction Is Nothing Then
+                If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then con.Close()
@@ -599,6 +599,8 @@ End_Sub:
 End_Sub:
 
         Catch
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
 
