@@ -233,7 +233,7 @@ Partial Public Class Frm_Operations_Repair_Order
 
             transaction.Commit()
         Catch ex As Exception
-            If Not transaction Is Nothing Then
+            If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                 transaction.Rollback()
             End If
             If con.State = ConnectionState.Open Then con.Close()
@@ -338,7 +338,7 @@ Partial Public Class Frm_Operations_Repair_Order
                 transaction.Commit()
 
             Catch ex As Exception
-                If Not transaction Is Nothing Then
+                If Not transaction Is Nothing AndAlso Not transaction.Connection Is Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then con.Close()
