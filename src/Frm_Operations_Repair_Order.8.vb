@@ -373,8 +373,10 @@ Partial Public Class Frm_Operations_Repair_Order
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
             ' A cancelled dialog leaves FileName empty, so FromFile throws and the current picture
-            ' is kept. The loaded file stays locked while the image is in use.
-            PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
+            ' is kept. The picture is a copy, so the file is not kept locked.
+            Using Loaded_Image As Image = Image.FromFile(Directory)
+                PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
+            End Using
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
         End Try
