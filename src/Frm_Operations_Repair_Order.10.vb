@@ -129,7 +129,7 @@ Partial Public Class Frm_Operations_Repair_Order
             Catch ex As Exception
 
                 ' Rollback undoes the soft delete and every reversal made before the failure.
-                If transaction IsNot Nothing Then
+                If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
 
