@@ -213,6 +213,41 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J37: a repair order with two lines of one supplier, deleted, reverses each line under its own product and description.
+    ''' </summary>
+    <Fact>
+    Public Sub J37_repair_order_deleted_reverses_each_line_under_its_own_product()
+        Login()
+        Dim client As String = Unique("RO3 CLIENT"), supplier As String = Unique("RO3 SUPP")
+        Dim cid As String = NewClient(client, "0"), sid As String = NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
+            ro.Show()
+            Dialogs.Pump()
+            Click(ro.B_New)
+            Click(ro.BP_Load_Client)
+            PickInLookUp(client)
+            Choose(ro.CB_Category, "Repair Order")
+            ro.CB_Warehouse.Text = "MAIN"
+            ro.CB_Product_Name.Text = "Ring"
+            Click(ro.B_Create_Product)
+            For Each line As String() In {({"Ring", "resize"}), ({"Chain", "clean"})}
+                ro.CB_Type_Of_Service.Text = "Resize"
+                Click(ro.BP_Select)
+                PickInLookUp(supplier)
+                ro.CB_Product.Text = line(0)
+                ro.T_Description.Text = line(1)
+                Click(ro.Button4)
+            Next
+            Raise(ro, "Button6_Click")
+            Dim remarks = Table("select Remarks from Supplier_Statement where Reference='RO DELETE' and S_ID=@p0 order by Remarks", sid).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)
+            Assert.Equal({"Chain - clean", "Ring - resize"}, remarks)
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+            ro.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J38: a service set up in Polish > Setup Services at its price is mapped on a button in Setup Services Mapping;
     ''' Polish > Polish Orders (named after the seed's service module) picks the client in the look-up; the service
     ''' picked on the fast grid becomes a pending line, the order is sent (ticket rows), the pending line is finalised
@@ -1179,6 +1214,29 @@ Public Class OrdersTests
             Assert.Equal(client, rm.T_Client_Name.Text)
             Assert.Equal(job, rm.T_Description_Job.Text)
             Assert.Empty(d.Shown)
+            rm.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J37 remodels: deleting the one line of a remodel order sets its totals back to 0.
+    ''' </summary>
+    <Fact>
+    Public Sub J37_remodel_totals_back_to_0_when_its_last_line_is_deleted()
+        Login()
+        Dim client As String = Unique("REMODEL3 CLIENT")
+        Dim pid As Object = Scalar("insert into product (Client_ID, Ref_Number, Description, Qty, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'RM', 'resize', 1, 'Pending', 'Remodel Order', '0', 'MAIN', @p1); select scope_identity()", NewClient(client, "0"), Now)
+        Table("insert into Remodel_Details (RM_ID, Type, Stock_Type, Weight, Cost_Price, Selling_Price, Import_Flag, Delete_Flag) values (@p0, 'Row Material', 'Gold', 2, 40, 90, '0', '0')", pid)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Raise(Forms.Frm_Main, "B_Instalments_Click_1")
+            Dim rm As Frm_Operations_Remodel = Forms.Frm_Operations_Remodel
+            rm.T_Name_Mobile.Text = client
+            Click(rm.B_Search_Remodel)
+            Assert.Equal(90D, CDec(rm.T_Total_Selling_Price.Text))
+            rm.DG_GOLD.Rows(0).Selected = True
+            Raise(rm, "B_DELETE_ROW_Click")
+            Assert.Equal({"0", "0"}, {rm.T_Total_Cost_Price.Text, rm.T_Total_Selling_Price.Text})
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
             rm.Close()
         End Using
     End Sub
