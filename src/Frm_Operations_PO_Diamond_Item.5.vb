@@ -37,10 +37,13 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
         cmd.Parameters.AddWithValue("@Barcode", If(Existing_Barcode, ""))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_Temp.DataSource = dt
         Cls_Grid_Picture_Column.Add(DG_Temp, "Image_DB")
@@ -239,11 +242,14 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             ' this insert, not one made by a trigger, and the cloned rows below hang off it.
             sql = "Insert into Inventory_Stone_main (Dummy) values('')  ; SELECT SCOPE_IDENTITY()"
             cmd = New SqlCommand(sql, con)
-            con.Open()
-            ' ExecuteScalar returns the identity as a number, and it is kept here as text for the
-            ' parameters below.
-            Inv_ST_MID = cmd.ExecuteScalar
-            con.Close()
+            Try
+                con.Open()
+                ' ExecuteScalar returns the identity as a number, and it is kept here as text for the
+                ' parameters below.
+                Inv_ST_MID = cmd.ExecuteScalar
+            Finally
+                con.Close()
+            End Try
 
             ' This local Entry_Date hides the field of the same name. It is formatted from Now
             ' using the current culture, and both copies share it.
@@ -270,9 +276,12 @@ FROM       Inventory_Service_Details Where Inv_ST_MID =@Existing_ST_MID "
             cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
             cmd.Parameters.AddWithValue("@Barcode", L_Reference.Text)
             cmd.Parameters.AddWithValue("@Existing_ST_MID", Existing_ST_MID)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' Same copy for stone rows. Inventory_ID is carried over from the source rows and is
             ' not replaced.
@@ -297,9 +306,12 @@ FROM     Inventory_Stone_Details Where Inv_ST_MID =@Existing_ST_MID "
             cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
             cmd.Parameters.AddWithValue("@Barcode", L_Reference.Text)
             cmd.Parameters.AddWithValue("@Existing_ST_MID", Existing_ST_MID)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
 
         End If
