@@ -345,10 +345,12 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             File_Name2 = OpenFileDialog2.SafeFileName
 
 
-            PB_Gallery2.BackgroundImage = System.Drawing.Bitmap.FromFile(Directory2)
-            PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
+            Using img2 As Image = System.Drawing.Bitmap.FromFile(Directory2)
+                PB_Gallery2.BackgroundImage = New Bitmap(img2)
+                PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
 
-            originalImage = New Bitmap(Bitmap.FromFile(Directory))
+                originalImage = New Bitmap(img2)
+            End Using
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery2.Refresh()
