@@ -489,11 +489,12 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
                         ' The maximum is re-read after every insert so the next piece takes the
                         ' following number. For example, with quantity 3 and a stored maximum of
                         ' 250, the pieces are offered 251, 252 and 253.
-                        T_Ref_Number.Text = CInt(DG_Temp(0, 0).Value.ToString()) + 1
+                        If IsDBNull(dt2.Rows(0).ItemArray(0)) Then T_Ref_Number.Text = "101" Else T_Ref_Number.Text = CInt(DG_Temp(0, 0).Value.ToString()) + 1
                     Catch
 
-                        T_Ref_Number.Text = "101"
                         con.Close()
+                        LocalizedMsgBox("Operation Failed.")
+                        Exit Sub
 
                     End Try
                     n = n + 1
