@@ -316,12 +316,15 @@ Values
                     resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
                 End If
                 resizedImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+                resizedImage.Dispose()
+                originalImage.Dispose()
             Catch
                 Dim placeholderImage As New Bitmap(100, 100)
                 Using g As Graphics = Graphics.FromImage(placeholderImage)
                     g.Clear(Color.White) ' or any default color you want for the placeholder
                 End Using
                 placeholderImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+                placeholderImage.Dispose()
             End Try
 
             Dim ms1 As New MemoryStream()
@@ -335,12 +338,15 @@ Values
                     resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
                 End If
                 resizedImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
+                resizedImage.Dispose()
+                originalImage.Dispose()
             Catch
                 Dim placeholderImage As New Bitmap(100, 100)
                 Using g As Graphics = Graphics.FromImage(placeholderImage)
                     g.Clear(Color.White) ' or any default color you want for the placeholder
                 End Using
                 placeholderImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
+                placeholderImage.Dispose()
             End Try
 
             ' Same QR generation and fallback as in the loop branch.
@@ -351,15 +357,18 @@ Values
                 Dim qrCode As New QRCoder.QRCode(qrData)
                 Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
                 qrCodeImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                qrCodeImage.Dispose()
             Catch
                 Dim placeholderImage As New Bitmap(100, 100)
                 Using g As Graphics = Graphics.FromImage(placeholderImage)
                     g.Clear(Color.White) ' or any default color you want for the placeholder
                 End Using
                 placeholderImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+                placeholderImage.Dispose()
             End Try
 
             Con.Open()
+            Try
             Cmd = New SqlCommand(sql, Con)
 
             Cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms0.ToArray()
@@ -434,7 +443,9 @@ Values
             Cmd.Parameters.Add("@G_Tagged_Weight", SqlDbType.NVarChar).Value = T_Tagged_Weight_A.Text
 
             Cmd.ExecuteNonQuery()
-            Con.Close()
+            Finally
+                Con.Close()
+            End Try
 
         End If
         ' "1" selects the dynamic layout. Both print forms are given Barcode and Warehouse before
