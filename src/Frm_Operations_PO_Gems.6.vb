@@ -28,6 +28,8 @@ Partial Public Class Frm_Operations_PO_Gems
                 rescizedPaddedImage = ResizeAndPadImageWithCompression(sourceImage, 1, 500)
             End If
             rescizedPaddedImage.Save(imageStream, ImageFormat.Jpeg)
+            rescizedPaddedImage.Dispose()
+            sourceImage.Dispose()
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Inventory_ID
             cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = imageStream.ToArray()
@@ -75,6 +77,8 @@ Partial Public Class Frm_Operations_PO_Gems
                 rescizedPaddedImage = ResizeAndPadImageWithCompression(sourceImage, 1, 500)
             End If
             rescizedPaddedImage.Save(imageStream, ImageFormat.Jpeg)
+            rescizedPaddedImage.Dispose()
+            sourceImage.Dispose()
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = POD_ID
             cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = imageStream.ToArray()
@@ -123,6 +127,10 @@ Partial Public Class Frm_Operations_PO_Gems
             DG_TEMP.DataSource = dt
             T_Cachette_Number.Text = CStr(CInt(DG_TEMP.Item(0, 0).Value.ToString) + 1)
 
+        Catch ex As SqlException
+            con.Close()
+            LocalizedMsgBox("Operation Failed.")
+            Exit Sub
         Catch
             T_Cachette_Number.Text = "101"
             con.Close()
@@ -434,9 +442,12 @@ Partial Public Class Frm_Operations_PO_Gems
                 Dim dt As New DataTable
 
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(dt)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(dt)
+                Finally
+                    con.Close()
+                End Try
                 ' With no matching row, the price boxes keep their current values. With several
                 ' matches, the first row returned is used.
                 If dt.Rows.Count > 0 Then
