@@ -6,6 +6,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item_Stone_Details
         If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Delete !") = MsgBoxResult.Yes Then
             Try
                 If con.State = ConnectionState.Closed Then
+                    transaction = Nothing
                     con.Open()
                     transaction = con.BeginTransaction
                 End If
