@@ -39,6 +39,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item_Stone_Details
             T_Service_Selling.Text = T_Service_Cost.Text
         End If
 
+        transaction = Nothing
         Try
             ' The connection is a shared field, so it is closed first and Open is never called on
             ' a connection that is already open.
@@ -314,6 +315,7 @@ Reference,S_ID,R_ID,Priority,Remarks) values (@Entry_date,'0',@Credit_Dollar,@Ba
             S_ID = DG_Services("S_ID", DG_Services.SelectedRows(0).Index).Value.ToString()  'supplier ID
             ' This is the per-unit cost as stored when the service was added.
             Dim Marked_Value = DG_Services("Total_Cost", DG_Services.SelectedRows(0).Index).Value.ToString()   'Added Cost
+            transaction = Nothing
             Try
 
                 If con.State = ConnectionState.Open Then con.Close()
