@@ -129,6 +129,7 @@ Partial Public Class Frm_Operations_Polish_New
 
         Catch ex As Exception
             E_ID = ""
+            con.Close()
         End Try
     End Sub
 
