@@ -219,6 +219,8 @@ Where Delete_Flag ='0'
             Catch
             End Try
         Catch
+            ' Check_Type also runs from InitializeComponent, before Load makes con.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
     Private Sub CB_Description_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Description.SelectedIndexChanged
