@@ -92,17 +92,19 @@ Public Class Frm_Operations_Polish_Order_Extended_Screen
         adp = New SqlDataAdapter(cmd)
         Dim dt2 As New DataTable
         con.Open()
-
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            con.Close()
+        End Try
         DG_2_Hours.DataSource = dt2
         Try
             Dim i As Integer = 0
             Do
                 ' 2 Hours orders get 30 minutes of grace: with a finish time of 10:00, the row
                 ' turns red from 10:30 onward.
-                If CDate(DG_2_Hours("P_Finish_Time", i).Value) < Now.AddMinutes(-30) Then
+                If Not IsDBNull(DG_2_Hours("P_Finish_Time", i).Value) AndAlso CDate(DG_2_Hours("P_Finish_Time", i).Value) < Now.AddMinutes(-30) Then
                     DG_2_Hours.Rows(i).DefaultCellStyle.BackColor = Color.Red
                     DG_2_Hours.Rows(i).DefaultCellStyle.ForeColor = Color.White
                 End If
@@ -137,17 +139,19 @@ Public Class Frm_Operations_Polish_Order_Extended_Screen
         adp = New SqlDataAdapter(cmd)
         Dim dt3 As New DataTable
         con.Open()
-
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt3)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt3)
+        Finally
+            con.Close()
+        End Try
         DG_Today.DataSource = dt3
 
         Try
             Dim i As Integer = 0
             Do
                 ' Today orders get no grace and turn red as soon as the finish time has passed.
-                If CDate(DG_Today("P_Finish_Time", i).Value) < Now Then
+                If Not IsDBNull(DG_Today("P_Finish_Time", i).Value) AndAlso CDate(DG_Today("P_Finish_Time", i).Value) < Now Then
                     DG_Today.Rows(i).DefaultCellStyle.BackColor = Color.IndianRed
                     DG_Today.Rows(i).DefaultCellStyle.ForeColor = Color.White
                 End If
@@ -181,10 +185,12 @@ Public Class Frm_Operations_Polish_Order_Extended_Screen
         adp = New SqlDataAdapter(cmd)
         Dim dt4 As New DataTable
         con.Open()
-
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt4)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt4)
+        Finally
+            con.Close()
+        End Try
         ' One row per entry date and client, with quantities summed across all turnaround types.
         ' For example, 3 and 4 for the same client and date show as 7.
         DG_All_Dates.DataSource = dt4
