@@ -113,10 +113,13 @@ Public Class Frm_Operations_Print_Barcode
         cmd.Parameters.AddWithValue("@C_ID", C_ID)
         adp = New SqlDataAdapter(cmd)
         Dim dt2 As New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt2
         Try
             Dim i As Integer = 0
@@ -135,10 +138,13 @@ Public Class Frm_Operations_Print_Barcode
         cmd.Parameters.AddWithValue("@C_ID", C_ID)
         adp = New SqlDataAdapter(cmd)
         Dim dt8 As New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt8)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt8)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt8
         ' SC_ID comes from the first matching row only.
         SC_ID = Convert.ToString(DG_Temp.Item(0, 0).Value)
