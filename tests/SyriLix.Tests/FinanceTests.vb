@@ -651,6 +651,35 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' J53: an employee with no phone number opens on the payroll (the NULL phone threw and no payroll form opened).
+    ''' </summary>
+    <Fact>
+    Public Sub Payroll_opens_for_an_employee_without_a_phone_number()
+        Login()
+        Dim first As String = Unique("EMP")
+        NewEmployee(first)
+        Table("update Users set Phone_Number=NULL where User_Name=@p0", first)
+        Using d As New Dialogs
+            Dim pm As Frm_Operations_Payroll_Module = Forms.Frm_Operations_Payroll_Module
+            pm.Show()
+            Dialogs.Pump()
+            pm.DDMonth.SelectedIndex = 9
+            pm.DDYear.SelectedIndex = 16
+            Click(pm.B_Retrieve_Salaries)
+            Dim row As DataGridViewRow = pm.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Name").Value.ToString.StartsWith(first))
+            pm.DG.ClearSelection()
+            row.Selected = True
+            Raise(pm, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
+            Dialogs.Pump()
+            Dim pf As Frm_Operations_Payroll_Form = Application.OpenForms.OfType(Of Frm_Operations_Payroll_Form).Single()
+            Assert.StartsWith(first, pf.T_Employee_Name.Text)
+            pf.Close()
+            pm.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J46: a supplier's statement (menu look-up) after money adjustments of 200 credit and 50 debit: Search totals the debits,
     ''' the credits and their balance (the balance stayed 0, though the 18K search and the A4 print's header show it).
     ''' </summary>
