@@ -1002,6 +1002,40 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J42: a started manufacturing order can't be started again (Start Order stayed, a second click stored a second
+    ''' order), and a stone is given without a stock type, its weight as its derived weight ('Derived Weight is mandatory').
+    ''' </summary>
+    <Fact>
+    Public Sub J42_manufacturing_order_started_once_and_a_stone_given_without_stock_type()
+        Login()
+        Dim worker As String = Unique("WORKER"), item As String = Unique("RUBY")
+        Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Manufacturing_Items (Description, Type, Weight, Delete_Flag) values (@p1, 'Precious Stones', 0.5, '0')", worker, item)
+        Using d As New Dialogs
+            Dim mo As New Frm_Operations_Manufacturing
+            Assert.Empty(OpenForm(mo))
+            Click(mo.B_New)
+            mo.T_Description.Text = Unique("RING ORDER")
+            Click(mo.B_Start_Order)
+            Assert.False(mo.B_Start_Order.Visible)
+            mo.CB_Worker_Details.Text = worker
+            mo.RB_Giving.Checked = True
+            Click(mo.B_Open_Form)
+            Dim giving As Frm_Operations_Manufacturing_Giving = Forms.Frm_Operations_Manufacturing_Giving
+            Dialogs.Pump()
+            giving.RB_Stones.Checked = True
+            giving.CB_Stock_Type.Text = ""
+            giving.CB_Description.Text = item
+            giving.T_Qty.Text = "2"
+            giving.T_Weight.Text = "1"
+            Click(giving.B_Add)
+            Assert.Empty(d.Shown)
+            Assert.Equal(1D, CDec(Scalar("select Derived_Weight from Manufacturing_Giving_Details where Description=@p0", item)))
+            giving.Close()
+            mo.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
     ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
     ''' the certificate exports to a PDF holding the appraisal; Send by Email mails it to the appraisal's client, named by
