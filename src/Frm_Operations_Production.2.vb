@@ -28,6 +28,7 @@ Partial Public Class Frm_Operations_Production
 
             Try
                 If con.State = ConnectionState.Closed Then
+                    transaction = Nothing
                     con.Open()
                     transaction = con.BeginTransaction
                 End If
@@ -101,6 +102,7 @@ Partial Public Class Frm_Operations_Production
             ' Balance update, statement row and service row share this one transaction, so they
             ' commit or roll back together. An open connection is closed first so the transaction
             ' starts on a fresh one.
+            transaction = Nothing
             con.Open() : transaction = con.BeginTransaction
             Transaction_Failed = "0"
 
