@@ -102,6 +102,7 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
         If LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Delete !") = MsgBoxResult.Yes Then
             Try
                 If con.State = ConnectionState.Closed Then
+                    transaction = Nothing
                     con.Open()
                     transaction = con.BeginTransaction()
                 End If
