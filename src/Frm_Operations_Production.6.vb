@@ -306,6 +306,7 @@ Weight, Stock_Type, Labor_Gram, Labor_Fixed, Loss, Gold_Flag, Imported_Barcode,N
             ' A new transaction is begun only when the connection is closed. If it is already
             ' open, the existing transaction field is used.
             If con.State = ConnectionState.Closed Then
+                transaction = Nothing
                 con.Open()
                 transaction = con.BeginTransaction()
             End If
