@@ -341,12 +341,11 @@ Public Class Frm_Operations_Production_Gold
                     Supplier_Balance_Update()
                 Else
                     Dim Int_QTY As Integer = 0
-                    ' The body runs once before the test, so QTY must be a whole number of at
-                    ' least 1 on this path.
+                    ' The body runs once before the test, so a QTY of 0 or less credits once.
                     Do
                         Supplier_Balance_Update()
                         Int_QTY += 1
-                    Loop Until Int_QTY = CInt(Frm_Operations_Production_Order.T_QTY.Text)
+                    Loop Until Int_QTY >= CInt(Frm_Operations_Production_Order.T_QTY.Text)
                 End If
             End If
 
@@ -881,7 +880,7 @@ Public Class Frm_Operations_Production_Gold
                 Do
                     Import_Gold()
                     Int_QTY += 1
-                Loop Until Int_QTY = CInt(Frm_Operations_Production_Order.T_QTY.Text)
+                Loop Until Int_QTY >= CInt(Frm_Operations_Production_Order.T_QTY.Text)
             End If
         End If
     End Sub
