@@ -494,7 +494,7 @@ Weight, Stock_Type, Labor_Gram, Labor_Fixed, Loss, Gold_Flag, Imported_Barcode,N
                     sql = " Insert Into Supplier_Statement ( Entry_date,Debit_Dollar,Credit_Dollar,
 balance_before_Dollar,Balance_After_Dollar,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams,
 Reference,S_ID,R_ID,Priority,Remarks) values (@Entry_date,@Debit_Dollar,'0',@balance_before_Dollar,
-                 @Balance_After_Dollar,'0',@Credit_Grams,
+                 @Balance_After_Dollar,@Credit_Grams,'0',
                  @balance_before_Grams,@balance_after_Grams
                  ,'Delete Service Gold',@S_ID,@R_ID,'2',@Remarks)"
                     cmd = New SqlCommand(sql, con)
