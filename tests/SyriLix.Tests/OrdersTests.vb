@@ -793,6 +793,52 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41 on Production Module3 with the main gold fund at 999: an 18K gold line of 10 g charged to its supplier adds
+    ''' 7500 / 999 = 7.51 g to the supplier's gold, and the line deleted takes the same grams back, as a debit on the
+    ''' statement.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_module3_gold_line_deleted_gives_the_fund_grams_back()
+        Login()
+        Dim kept As String() = {Forms.Frm_Main.Default_Production_Module, Forms.Frm_Main.Main_Gold_Fund_Type}
+        Dim client As String = Unique("PROD3G CLIENT"), supplier As String = Unique("PROD3G SUPP")
+        NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Dim grams As Func(Of Decimal) = Function() Math.Round(CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", sid)), 2)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.Default_Production_Module = "Module3"
+            Forms.Frm_Main.Main_Gold_Fund_Type = "999"
+            Try
+                Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+                Dialogs.Pump()
+                Dim pr As Frm_Operations_Production = Forms.Frm_Operations_Production
+                Click(pr.B_New)
+                Click(pr.BP_Load_Client)
+                PickInLookUp(client)
+                pr.T_Description.Text = Unique("PENDANT")
+                Click(pr.B_Create_Order)
+                Click(pr.BP_loup)
+                PickInLookUp(supplier)
+                Choose(pr.CB_Stock_Type, "18K")
+                pr.T_Weight_Gold.Text = "10"
+                pr.CB_G_Add_Cost.Checked = True
+                NoErrors(Sub() Click(pr.B_ADD_GOLD))
+                Assert.Equal(7.51D, grams())
+                pr.DG_Gold.Rows(0).Selected = True
+                NoErrors(Sub() Raise(pr, "DG_Gold_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+                Assert.Equal(0D, grams())
+                Dim undo As DataRow = Table("select Debit_Grams, Credit_Grams from Supplier_Statement where S_ID=@p0 and Reference='Delete Service Gold Production'", sid).Rows(0)
+                Assert.Equal({7.51D, 0D}, {Math.Round(CDec(undo(0)), 2), CDec(undo(1))})
+                pr.Close()
+            Finally
+                Forms.Frm_Main.Default_Production_Module = kept(0)
+                Forms.Frm_Main.Main_Gold_Fund_Type = kept(1)
+            End Try
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41 on Production Module2 (Frm_Operations_Production_Module2), Prod Module2 Convert 995 on: a manufacturer found
     ''' by name takes 10.00 g of 18K casting in and gives 9.80 g of 22K casting out, both by description (no barcode) with
     ''' the EMPLOYEE picked. Each is listed on the form (DIFF 0.20, an exact decimal as on SQL Server) and in the supplier
