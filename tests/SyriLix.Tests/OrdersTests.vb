@@ -721,6 +721,30 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41 rule: a stone import by a barcode that is not in stock says so and leaves IMPORT on the stone line's page, so the
+    ''' barcode can be corrected and the import tried again.
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_stone_import_of_an_unknown_barcode_can_be_retried()
+        Login()
+        Dim client As String = Unique("PROD6 CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, Unique("STUD"))
+            Choose(po.CB_Product_Detail_Type, "White Diamond")
+            Click(po.B_Add)
+            Dim stone As Frm_Operations_Production_Stones = Forms.Frm_Operations_Production_Stones
+            stone.T_Import_Ref_Number.Text = Unique("NOSTOCK")
+            stone.T_Import_Carat.Text = "0.5"
+            Click(stone.BP_Import)
+            Assert.Contains("Item doesn't exist", d.Shown)
+            Assert.True(stone.BP_Import.Visible)
+            stone.Close()
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41 on Production Module3 (Frm_Operations_Production): NEW opens the order's page, and the order is made for the
     ''' client picked in its look-up. A stone line (0.5 ct, 100), an 18K gold line (20 fixed labour) and a service (30), each
     ''' of the supplier picked in its own look-up, charge that supplier and are listed with its name; the gold line deleted
