@@ -178,7 +178,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Dim Value = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (weight24 * 0.032) * CInt(Value) / 23.88
                 Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(Value) / 18
-
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
         End If
         Cost_Price = (Cost_Price * (Gold_Weight + If(Loss <> "", (Gold_Weight * 0.01) * Loss, 0))) + Fixed_Cost_Price
