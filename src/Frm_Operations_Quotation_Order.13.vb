@@ -335,7 +335,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 ' unchanged.
                 Try
                     If Frm_Main.Show_Weight_Gold_Sales_Invoice.Trim = "1" Then
-                        If DG_Temp.Item(14, 0).Value.ToString > 0 Then
+                        If DG_Temp.Item(14, 0).Value.ToString <> "" AndAlso DG_Temp.Item(14, 0).Value.ToString > 0 Then
                             Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(2, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(14, 0).Value.ToString), 2) & "g"
                         ElseIf DG_Temp.Item(3, 0).Value.ToString > 0 Then
                             Invoice_Text = Invoice_Text & " / " & DG_Temp.Item(2, 0).Value.ToString & " " & Math.Round(CDbl(DG_Temp.Item(3, 0).Value.ToString), 2) & "g"
