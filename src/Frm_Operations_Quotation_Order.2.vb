@@ -170,6 +170,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             Finally
                 con.Close()
             End Try
+            Dispose_Grid_Images()
             DG_Main.DataSource = dt
             If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
             ds_Gems.Clear()
@@ -196,9 +197,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                                 ' Rows marked "Empty.jpg" get the shared gallery placeholder;
                                 ' other rows load the path held in column 3.
                                 If DG_Main.Item(2, xx).Value.ToString = "Empty.jpg" Then
-                                    DG_Main.Rows(xx).Cells(1).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                                    DG_Main.Rows(xx).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                                 Else
-                                    DG_Main.Rows(xx).Cells(1).Value = Image.FromFile(DG_Main.Item(3, xx).Value.ToString)
+                                    DG_Main.Rows(xx).Cells(1).Value = Load_Image_Copy(DG_Main.Item(3, xx).Value.ToString)
                                 End If
                             Catch
                             End Try
