@@ -368,19 +368,28 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
 
 
             'Get Image From DB or Path
+            If PictureBox1.BackgroundImage IsNot Nothing Then
+                Dim Old_Image As Image = PictureBox1.BackgroundImage
+                PictureBox1.BackgroundImage = Nothing
+                Old_Image.Dispose()
+            End If
             If Frm_Main.Images_Location = "DB" Then
                 ' The picture comes either from the Image_DB bytes of the line or from the file
                 ' path in Image_File_Directory. Any failure leaves no picture, which is handled below.
                 Try
                     Dim MS2 As New MemoryStream(DirectCast(dsDetails.Rows(i).Item("Image_DB"), Byte()))
-                    PictureBox1.BackgroundImage = Image.FromStream(MS2)
+                    Using Pic_DB_image As Image = Image.FromStream(MS2)
+                        PictureBox1.BackgroundImage = New Bitmap(Pic_DB_image)
+                    End Using
                     MS2.Dispose()
                 Catch
                     PictureBox1.BackgroundImage = Nothing
                 End Try
             Else
             Try
-                PictureBox1.BackgroundImage = Image.FromFile(DG_Details.Item("Image_File_Directory", i).Value.ToString)
+                Using File_Image As Image = Image.FromFile(DG_Details.Item("Image_File_Directory", i).Value.ToString)
+                    PictureBox1.BackgroundImage = New Bitmap(File_Image)
+                End Using
 
             Catch
                     PictureBox1.BackgroundImage = Nothing
@@ -391,7 +400,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             ' throw, and the catch then stores a plain 100x100 white image.
             Dim ms3 As New MemoryStream()
             Try
-                Dim bmPhoto As New Bitmap(PictureBox1.BackgroundImage)
+                Using bmPhoto As New Bitmap(PictureBox1.BackgroundImage)
                 
                 ' Compress the image if the setting is enabled
                 Dim processedImage As Image
@@ -402,12 +411,15 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 End If
                 
                 processedImage.Save(ms3, System.Drawing.Imaging.ImageFormat.Jpeg)
+                processedImage.Dispose()
+                End Using
             Catch ex As Exception
-                Dim emptyImage As New Bitmap(100, 100)
+                Using emptyImage As New Bitmap(100, 100)
                 Using g As Graphics = Graphics.FromImage(emptyImage)
                     g.Clear(Color.White) ' You can choose any color
                 End Using
                 emptyImage.Save(ms3, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
 
             End Try
 
