@@ -18,11 +18,6 @@ Partial Public Class Frm_Operations_Sales_Order
         Weight_995 = "0"
         Price = T_SELLING_PRICE_PER_GRAM.Text
         If Item_Type = "Bulk" Then Gold_Weight = T_Weight.Text
-        ' In this mode the textbox holds labour only, so the 18K selling rate is added to reach a
-        ' full per-gram price.
-        If Wholesaler = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All.Trim = "1" Then
-            Price = CDbl(T_SELLING_PRICE_PER_GRAM.Text) + CDbl(Frm_Main.Gold_Selling_18K)
-        End If
 
         '---------------------------------------------------------------------------------
         Dim Stock_Id_Det As String
@@ -119,6 +114,11 @@ Partial Public Class Frm_Operations_Sales_Order
             Weight_995 += Gold_Weight * CInt(Karat) / 23.88
         End If
 
+        ' In this mode the textbox holds labour only, so the stock's own selling rate is added to
+        ' reach a full per-gram price.
+        If Wholesaler = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All.Trim = "1" Then
+            Price = CDbl(T_SELLING_PRICE_PER_GRAM.Text) + CDbl(Selling_Price_Gram)
+        End If
         ' Loss is a percentage of extra metal; for example 5 g with Loss 2 becomes 5.1 g. An empty
         ' Loss skips this step.
         If Not Loss = "" Then Weight_995 += Weight_995 * Loss * 0.01
