@@ -29,11 +29,6 @@ Partial Public Class Frm_Operations_Consignment_Order
             Gold_Weight = T_Weight.Text 'OK
         End If
 
-        ' In this mode the entered rate is labor only, so the 18K selling rate is added to get the
-        ' full per-gram price.
-        If Wholesaler = "1" Or Trim(Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All) = "1" Then
-            Price = CDbl(T_SELLING_PRICE_PER_GRAM.Text) + CDbl(Frm_Main.Gold_Selling_18K)
-        End If
         If Stock_Type = "18K" Then
             Selling_Price_Gram = Frm_Main.Gold_Selling_18K
             If Trim(Wholesaler) = "1" Or Trim(Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All) = "1" Then
@@ -117,6 +112,11 @@ Partial Public Class Frm_Operations_Consignment_Order
             Weight_995 = CDbl(Weight_995) + (CDbl(Gold_Weight) * CInt(S)) / 23.88
         End If
 
+        ' In this mode the entered rate is labor only, so the stock's own selling rate is added to
+        ' get the full per-gram price.
+        If Wholesaler = "1" Or Trim(Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All) = "1" Then
+            Price = CDbl(T_SELLING_PRICE_PER_GRAM.Text) + CDbl(Selling_Price_Gram)
+        End If
         ' Loss is a percentage of weight: 7.54 g with a loss of 2 becomes 7.69 g.
         If Loss <> "" Then
             Weight_995 = CDbl(Weight_995) + (CDbl(Weight_995) * CDbl(Loss) * 0.01)
