@@ -220,8 +220,7 @@ Partial Public Class Frm_Operations_Sales_Order
                     '' as [Dimensions], '' as [Certificate_Number], '' as [Approximate_Weight], '' as [Certificate_Number]
                     FROM     Inventory_Stone_Details 
                     Where  Delete_Flag='0' and Inv_ST_MID in (Select Inv_ST_MID from Inventory where ID=@Stock_Id ) 
-                Group by   Appraisal_Remarks,Appraisal_Details,  Cut, Clarity, Color,Stone_Type,
-                    Dimensions, Certificate_Number, Approximate_Weight,Certificate_Number
+                Group by   Appraisal_Remarks,Appraisal_Details, Stone_Type
             "
                 ElseIf Frm_Main.Group_Stones_Label_Certificate_By_Type_Only.Trim = "1" And Frm_Main.Apply_Grouping_On_Apprisal = "1" Then
                     sql = "Select  Appraisal_Remarks,Appraisal_Details, 
