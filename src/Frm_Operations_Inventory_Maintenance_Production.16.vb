@@ -137,8 +137,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 ' non-numeric values counted as 0, e.g. carats "0.5", "0.25" and "n/a" sum to
                 ' 0.75.
                 If Frm_Main.Group_Stones_By_Name.Trim = "1" And Frm_Main.Apply_Grouping_On_Apprisal = "1" Then
-                    ' Cut, Clarity and Color stay in GROUP BY, so stones that differ in them
-                    ' remain on separate lines even though those columns come back blank.
+                    ' Stones group by remarks, details and type only, as Cut, Clarity and Color come back blank.
                     ' Approximate_Weight also comes back blank, so every line gets the "known
                     ' weight" wording.
                     sql = " Select  Appraisal_Remarks,Appraisal_Details, 
@@ -148,8 +147,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                     '' as [Dimensions], '' as [Certificate_Number], '' as [Approximate_Weight], '' as [Certificate_Number]
                     FROM     Inventory_Stone_Details 
                     Where  Delete_Flag='0' and Inv_ST_MID in (Select Inv_ST_MID from Inventory where ID=@ID ) 
-                Group by   Appraisal_Remarks,Appraisal_Details,  Cut, Clarity, Color,Stone_Type,
-                    Dimensions, Certificate_Number, Approximate_Weight,Certificate_Number
+                Group by   Appraisal_Remarks,Appraisal_Details, Stone_Type
             "
                 Else
 
