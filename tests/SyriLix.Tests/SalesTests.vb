@@ -549,6 +549,22 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J28: a new quotation, closed, writes its client statement line under the number it was just given, not 0.</summary>
+    <Fact>
+    Public Sub Quotation_statement_line_carries_its_new_number()
+        Login()
+        Dim client As String = Unique("QUOTE NUMBER CLIENT")
+        Dim clientId As String = NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            NoErrors(Sub() NewQuotation(client, barcode).B_Credit_Order.PerformClick())
+            Dim number As String = Scalar("select m.I_ID from Quotation_Main m, Quotation_Details d where d.Barcode=@p0 and d.Entry_Date=m.O_Date", barcode).ToString
+            Assert.NotEqual("0", number)
+            Assert.Equal(number, Scalar("select R_ID from Client_Statement where C_ID=@p0 and Reference='Quotation Order'", clientId).ToString)
+            ClosePrints()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J28 Quotation > Open Orders: a new quotation with an item, closed unsaved, is kept for its client and listed; a click
     ''' reopens it with its line, and closing it then numbers it.
