@@ -52,7 +52,7 @@ Partial Public Class Frm_Main
 
                 ' Unrecognised text leaves the stop bits unchanged.
                 If StopBits = "None" Then
-                    comPort1.StopBits = System.IO.Ports.StopBits.One
+                    comPort1.StopBits = System.IO.Ports.StopBits.None
                 ElseIf StopBits = "One" Then
                     comPort1.StopBits = System.IO.Ports.StopBits.One
                 ElseIf StopBits = "OnePointFive" Then

@@ -86,6 +86,8 @@ Partial Public Class Frm_Main
             DataBits = DG_TEMP.Item("DataBits", 0).Value.ToString
             Parity = DG_TEMP.Item("Parity", 0).Value.ToString
             StopBits = DG_TEMP.Item("StopBits", 0).Value.ToString
+            ' SerialPort refuses StopBits.None, so a stored None is taken as one stop bit for every port.
+            If StopBits = "None" Then StopBits = "One"
             Handshake = DG_TEMP.Item("Handshake", 0).Value.ToString
         Catch
         End Try

@@ -395,7 +395,7 @@ Partial Public Class Frm_Operations_Buy_Gold
             End If
 
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = StopBits.One
+                comPort1.StopBits = StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

@@ -674,7 +674,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
             'SET PORT Stop Bits***************************************************************************
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = IO.Ports.StopBits.One
+                comPort1.StopBits = IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

@@ -457,7 +457,7 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
             ' Unrecognized values keep the port's current stop bits.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = StopBits.One
+                comPort1.StopBits = StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

@@ -1362,7 +1362,7 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By,Employee)
             End If
 
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = IO.Ports.StopBits.One
+                comPort1.StopBits = IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

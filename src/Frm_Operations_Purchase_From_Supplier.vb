@@ -413,7 +413,7 @@ Public Class Frm_Operations_Purchase_From_Supplier
 
 
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = StopBits.One
+                comPort1.StopBits = StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

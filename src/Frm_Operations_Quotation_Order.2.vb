@@ -49,7 +49,7 @@ Partial Public Class Frm_Operations_Quotation_Order
 
             ' Unmatched StopBits or Handshake text leaves the port's current value.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = IO.Ports.StopBits.One
+                comPort1.StopBits = IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

@@ -51,7 +51,7 @@ Partial Public Class Frm_Operations_Sales_Order
             ' An unmatched stop bits or handshake value leaves the port's current setting
             ' unchanged.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = StopBits.One
+                comPort1.StopBits = StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

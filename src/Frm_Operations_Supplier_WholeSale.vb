@@ -352,7 +352,7 @@ Public Class Frm_Operations_Supplier_WholeSale
 
             ' StopBits and Handshake names not listed leave the port's existing setting.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = System.IO.Ports.StopBits.One
+                comPort1.StopBits = System.IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = System.IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

@@ -158,7 +158,7 @@ Public Class Frm_Operations_WholeSale1
 
             ' StopBits and Handshake values that match no branch leave the port's current setting.
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = IO.Ports.StopBits.One
+                comPort1.StopBits = IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

@@ -404,7 +404,7 @@ Public Class Frm_Operations_Whole_Sales_RV
                 comPort1.Parity = System.IO.Ports.Parity.Mark
             End If
             If Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = System.IO.Ports.StopBits.One
+                comPort1.StopBits = System.IO.Ports.StopBits.None
             ElseIf Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = System.IO.Ports.StopBits.One
             ElseIf Frm_Main.StopBits = "OnePointFive" Then

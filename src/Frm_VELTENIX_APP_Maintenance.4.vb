@@ -338,7 +338,7 @@ set Image_DB2=cast(Image_DB as varbinary(max)) where ID = @ID "
             ' StopBits and Handshake have no Else branch, so an unrecognised name leaves the
             ' port's existing value in place.
             If My.Forms.Frm_Main.StopBits = "None" Then
-                comPort1.StopBits = System.IO.Ports.StopBits.One
+                comPort1.StopBits = System.IO.Ports.StopBits.None
             ElseIf My.Forms.Frm_Main.StopBits = "One" Then
                 comPort1.StopBits = System.IO.Ports.StopBits.One
             ElseIf My.Forms.Frm_Main.StopBits = "OnePointFive" Then
