@@ -384,6 +384,15 @@ Public Class Cls_Other_Functions
 
 
     ''' <summary>
+    ''' Loads the picture at path as a copy, so the file is not kept open.
+    ''' </summary>
+    Public Shared Function Load_Image_Copy(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
+
+    ''' <summary>
     ''' The result is always square because the longer side sets both sides; e.g. 300 x 500 gives
     ''' 500 x 500 with the image at x = 100.
     ''' </summary>

@@ -185,9 +185,7 @@ Public Class Frm_Operations_Manufacturing
 
     Private Sub Show_Gallery_Image()
         Dim Old_Image = PB_Gallery1.BackgroundImage
-        Using Img = System.Drawing.Image.FromFile(Directory)
-            PB_Gallery1.BackgroundImage = New System.Drawing.Bitmap(Img)
-        End Using
+        PB_Gallery1.BackgroundImage = Load_Image_Copy(Directory)
         If Old_Image IsNot Nothing Then Old_Image.Dispose()
     End Sub
 

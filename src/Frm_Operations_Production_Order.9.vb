@@ -530,10 +530,4 @@ values (@PO_ID) ; SELECT SCOPE_IDENTITY()"
         End If
     End Sub
 
-    Private Function Load_Image_Copy(path As String) As Image
-        Using img As Image = Image.FromFile(path)
-            Return New Bitmap(img)
-        End Using
-    End Function
-
 End Class

@@ -387,9 +387,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
                 End Try
             Else
             Try
-                Using File_Image As Image = Image.FromFile(DG_Details.Item("Image_File_Directory", i).Value.ToString)
-                    PictureBox1.BackgroundImage = New Bitmap(File_Image)
-                End Using
+                PictureBox1.BackgroundImage = Load_Image_Copy(DG_Details.Item("Image_File_Directory", i).Value.ToString)
 
             Catch
                     PictureBox1.BackgroundImage = Nothing

@@ -115,12 +115,6 @@ Partial Public Class Frm_Operations_Quotation_Order
 
     End Sub
 
-    Private Function Load_Image_Copy(path As String) As Image
-        Using img As Image = Image.FromFile(path)
-            Return New Bitmap(img)
-        End Using
-    End Function
-
     ' The new row's placeholder is a shared image, so it is never disposed.
     Private Sub Dispose_Grid_Images()
         For Each r As DataGridViewRow In DG_Main.Rows

@@ -144,9 +144,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             'Casing it in a try catch so that if the image has been renamed or whatever it doesnt crash the program
 
             Try
-                Using File_Image As Image = Image.FromFile(Image_Text)
-                    PictureBox1.BackgroundImage = New Bitmap(File_Image)
-                End Using
+                PictureBox1.BackgroundImage = Load_Image_Copy(Image_Text)
             Catch
                 PictureBox1.BackgroundImage = Nothing
             End Try

@@ -24,9 +24,7 @@ Partial Public Class Frm_Operations_Remodel
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
             Dim Old_Image As Image = PB_Gallery1.BackgroundImage
-            Using Loaded_Image As Image = Image.FromFile(Directory)
-                PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
-            End Using
+            PB_Gallery1.BackgroundImage = Load_Image_Copy(Directory)
             If Old_Image IsNot Nothing Then
                 Old_Image.Dispose()
             End If

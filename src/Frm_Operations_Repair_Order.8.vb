@@ -374,9 +374,7 @@ Partial Public Class Frm_Operations_Repair_Order
             File_Name = OpenFileDialog1.SafeFileName
             ' A cancelled dialog leaves FileName empty, so FromFile throws and the current picture
             ' is kept. The picture is a copy, so the file is not kept locked.
-            Using Loaded_Image As Image = Image.FromFile(Directory)
-                PB_Gallery1.BackgroundImage = New Bitmap(Loaded_Image)
-            End Using
+            PB_Gallery1.BackgroundImage = Load_Image_Copy(Directory)
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
         Catch
         End Try
