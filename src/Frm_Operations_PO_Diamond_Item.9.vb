@@ -113,8 +113,8 @@ Values
 
 "
 
-                ' The images are rebuilt on every pass, so each row gets its own copy of the same
-                ' bytes. If there is no gallery image or anything else throws, a 100x100 white
+                ' The picture is rebuilt on every pass, and the same bytes go into both image
+                ' columns. If there is no gallery image or anything else throws, a 100x100 white
                 ' JPEG is stored instead, so the image columns always receive a picture.
                 Dim ms0 As New MemoryStream()
                 Try
@@ -137,28 +137,6 @@ Values
                         g.Clear(Color.White) ' or any default color you want for the placeholder
                     End Using
                     placeholderImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
-                    placeholderImage.Dispose()
-                End Try
-
-                Dim ms1 As New MemoryStream()
-                Try
-                    Dim originalImage As New Bitmap(PB_Gallery1.BackgroundImage)
-
-                    Dim resizedImage As Image
-                    If Frm_Main.Compress_Images.Trim() <> "1" Then
-                        resizedImage = Cls_Other_Functions.ResizeAndPadImage(originalImage, 1)
-                    Else
-                        resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
-                    End If
-                    resizedImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
-                    resizedImage.Dispose()
-                    originalImage.Dispose()
-                Catch
-                    Dim placeholderImage As New Bitmap(100, 100)
-                    Using g As Graphics = Graphics.FromImage(placeholderImage)
-                        g.Clear(Color.White) ' or any default color you want for the placeholder
-                    End Using
-                    placeholderImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
                     placeholderImage.Dispose()
                 End Try
 
@@ -188,7 +166,7 @@ Values
                 Cmd = New SqlCommand(sql, Con)
 
                 Cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms0.ToArray()
-                Cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms1.ToArray()
+                Cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms0.ToArray()
                 Cmd.Parameters.Add("@QR_Code", SqlDbType.Image).Value = ms.ToArray()
 
 
@@ -327,29 +305,6 @@ Values
                 placeholderImage.Dispose()
             End Try
 
-            Dim ms1 As New MemoryStream()
-            Try
-                Dim originalImage As New Bitmap(PB_Gallery1.BackgroundImage)
-
-                Dim resizedImage As Image
-                If Frm_Main.Compress_Images.Trim() <> "1" Then
-                    resizedImage = Cls_Other_Functions.ResizeAndPadImage(originalImage, 1)
-                Else
-                    resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
-                End If
-                resizedImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
-                resizedImage.Dispose()
-                originalImage.Dispose()
-            Catch
-                Dim placeholderImage As New Bitmap(100, 100)
-                Using g As Graphics = Graphics.FromImage(placeholderImage)
-                    g.Clear(Color.White) ' or any default color you want for the placeholder
-                End Using
-                placeholderImage.Save(ms1, Drawing.Imaging.ImageFormat.Jpeg)
-                placeholderImage.Dispose()
-            End Try
-
-            ' Same QR generation and fallback as in the loop branch.
             Dim ms As New MemoryStream()
             Try
                 Dim qrGenerator As New QRCoder.QRCodeGenerator()
@@ -372,7 +327,7 @@ Values
             Cmd = New SqlCommand(sql, Con)
 
             Cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms0.ToArray()
-            Cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms1.ToArray()
+            Cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms0.ToArray()
             Cmd.Parameters.Add("@QR_Code", SqlDbType.Image).Value = ms.ToArray()
 
 
