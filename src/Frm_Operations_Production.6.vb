@@ -63,20 +63,13 @@ Partial Public Class Frm_Operations_Production
                 'calculate add cost for supplier 
                 If CB_Stock_Type.Text.Contains("K") Then
                     Dim Karat As String = CB_Stock_Type.Text.Replace("K", "").Trim
-                    Try
-
-                        ' Any conversion failure in this block, such as a karat text that is not a
-                        ' number or a non-numeric loss, is raised so the outer Catch rolls back
-                        ' the whole add. Example: a 10 g 18K line gives 10 * 18 * 1000
-                        ' / 24 / Main_Gold_Fund_Type, which is 7500 / Main_Gold_Fund_Type grams; a
-                        ' loss of 5 then multiplies that by 1.05.
-                        Debit_Grams = T_Weight_Gold.Text * (CInt(Karat) * 1000 / 24 / Frm_Main.Main_Gold_Fund_Type)
-                        Debit_Grams = CDbl(Debit_Grams) + (CDbl(Debit_Grams) * 0.01 * (T_Loss_Percentage.Text))
-
-                    Catch
-                        Debit_Grams = "0"
-                        Throw
-                    End Try
+                    ' Any conversion failure here, such as a karat text that is not a
+                    ' number or a non-numeric loss, is raised so the outer Catch rolls back
+                    ' the whole add. Example: a 10 g 18K line gives 10 * 18 * 1000
+                    ' / 24 / Main_Gold_Fund_Type, which is 7500 / Main_Gold_Fund_Type grams; a
+                    ' loss of 5 then multiplies that by 1.05.
+                    Debit_Grams = T_Weight_Gold.Text * (CInt(Karat) * 1000 / 24 / Frm_Main.Main_Gold_Fund_Type)
+                    Debit_Grams = CDbl(Debit_Grams) + (CDbl(Debit_Grams) * 0.01 * (T_Loss_Percentage.Text))
                 ElseIf CB_Stock_Type.Text = "Silver" Then
 
                     ' Adding a String to a Double here gives a numeric sum. Example: 10 g with a
