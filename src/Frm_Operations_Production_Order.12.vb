@@ -348,17 +348,6 @@ Partial Public Class Frm_Operations_Production_Order
             ' Post_Status is set to '1' on con only after the con2 write and the notification have
             ' returned without error.
             P_RED_GREEN.BackColor = Drawing.Color.ForestGreen
-            sql = " Update  Tracking_Details Set
-               Post_Status='1'
-                    Where Order_Number ='PO-' + @PO_Number
-            and Shop_Name= @Shop_Name "
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@PO_Number", T_PO_Number.Text)
-            cmd.Parameters.AddWithValue("@Shop_Name", If(Frm_Main.Business_Name, ""))
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
         Else 'Insert
             sql = " insert into   Tracking_Details (Shop_Name, Order_Number, Start_Date, Expected_End_Date,
                     Order_Description, Status1, 
@@ -400,18 +389,18 @@ Partial Public Class Frm_Operations_Production_Order
             P_RED_GREEN.BackColor = Drawing.Color.ForestGreen
 
             Send_Notification()
-            sql = " Update  Tracking_Details Set
+        End If
+        sql = " Update  Tracking_Details Set
                Post_Status='1'
                     Where Order_Number ='PO-' + @PO_Number
             and Shop_Name= @Shop_Name "
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@PO_Number", T_PO_Number.Text)
-            cmd.Parameters.AddWithValue("@Shop_Name", If(Frm_Main.Business_Name, ""))
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
-        End If
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@PO_Number", T_PO_Number.Text)
+        cmd.Parameters.AddWithValue("@Shop_Name", If(Frm_Main.Business_Name, ""))
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
+        Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
 
     End Sub
     Sub Send_Notification()
