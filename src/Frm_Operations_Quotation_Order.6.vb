@@ -311,7 +311,6 @@ Partial Public Class Frm_Operations_Quotation_Order
             cmd.Parameters.AddWithValue("@Shopify_Order_Name", If(Shopify_Order_Name, ""))
             cmd.Parameters.AddWithValue("@Shopify_Order_Id", If(Shopify_Order_ID, ""))
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-            cmd.Parameters.AddWithValue("@O_Id", If(O_ID, ""))
             cmd.Parameters.AddWithValue("@O_Date", If(Entry_date, ""))
             cmd.Parameters.AddWithValue("@Operation_Day", If(Operation_Day, ""))
             cmd.Parameters.AddWithValue("@Operation_Day_Order_ID", If(Operation_Day_Order_ID, ""))
