@@ -38,8 +38,6 @@ Partial Public Class Frm_Operations_Repair_Order
                 ' Here we search if the item is partial to delete the payment of supplier and change its balance
                 Dim i As Integer = 0
                 Try 'try if item is partial
-                    i = 0
-
                     ' The body runs before the test, so row 0 is always read, and the last grid
                     ' row is never processed. With 3 rows, i takes the values 0 and 1.
                     Do

@@ -221,23 +221,19 @@ Partial Public Class Frm_Operations_Repair_Order
             IO.Directory.CreateDirectory(Store_Directory)
         End If
 
-        'Delete old Images 
-
+        ' Nothing is deleted or saved when the chosen image path is already the stored file's path.
         If Directory <> Store_Directory & File_Name Then
-        Try
-            ' Every file in the order's folder is removed first, so only one image is kept per
-            ' order. Delete errors are swallowed and the save below still runs.
-            For Each Delete_Files As String In My.Computer.FileSystem.GetFiles(Store_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(Delete_Files, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
-            Next
-        Catch
-        End Try
-        End If
+            'Delete old Images 
+            Try
+                ' Every file in the order's folder is removed first, so only one image is kept per
+                ' order. Delete errors are swallowed and the save below still runs.
+                For Each Delete_Files As String In My.Computer.FileSystem.GetFiles(Store_Directory, "*.*")
+                    My.Computer.FileSystem.DeleteFile(Delete_Files, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Next
+            Catch
+            End Try
 
-        'Save Image 
-
-        If Directory <> Store_Directory & File_Name Then
-            ' The save is skipped when the chosen image path is already the stored file's path.
+            'Save Image 
             Cls_Image_Compress_Save.Image_Compress_Save(Directory, Store_Directory, File_Name)
         End If
 
