@@ -184,8 +184,6 @@ Values
                     emptyImage.Dispose()
                 End Try
 
-                ' The connection is opened only after the images are ready, so it isn't held
-                ' during image work.
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Image_DB", SqlDbType.Image).Value = ms.ToArray()
                 cmd.Parameters.Add("@Image_DB2", SqlDbType.Image).Value = ms2.ToArray()
@@ -266,6 +264,8 @@ Values
                 cmd.Parameters.Add("@Gold995", SqlDbType.NVarChar).Value = Equivalent_18K * 750 / 995
                 cmd.Parameters.Add("@OverallSelling", SqlDbType.NVarChar).Value = T_P_Overall_Selling.Text
 
+                ' The connection is opened only after the images are ready, so it isn't held
+                ' during image work.
                 con.Open()
                 Try
                     cmd.ExecuteNonQuery()
