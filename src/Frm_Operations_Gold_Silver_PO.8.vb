@@ -62,37 +62,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             If T_Loss_Percentage.Text = "" Then
                 T_Loss_Percentage.Text = "0"
             End If
-            If CB_Stock_Type.Text = "18K" Then
-                ' CDbl throws on an empty per-gram labour box, so the Catch skips the whole
-                ' calculation.
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_18K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_18K
-            ElseIf CB_Stock_Type.Text = "14K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_14K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_14K
-            ElseIf CB_Stock_Type.Text = "9K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_9K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_9K
-            ElseIf CB_Stock_Type.Text = "21K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_21K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_21K
-            ElseIf CB_Stock_Type.Text = "22K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_22K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_22K
-            ElseIf CB_Stock_Type.Text = "24K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_24K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_24K
-            ElseIf CB_Stock_Type.Text.Contains("K") Then
-                Dim KK As String = CB_Stock_Type.Text.Replace("K", "")
-                Price = T_Labor_Selling_Price_USD.Text + (Frm_Main.Gold_Selling_18K * CInt(KK) / 18)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_18K
-            ElseIf CB_Stock_Type.Text = "Silver" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Silver_925_Selling)
-                Selling_Price_Gram = Frm_Main.Silver_925_Selling
-            ElseIf CB_Stock_Type.Text = "Platinum" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Platinum_Selling)
-                Selling_Price_Gram = Frm_Main.Platinum_Selling
-            End If
+            Set_Gram_Price()
 
             If Price = "" Then
                 Price = "0"
@@ -124,37 +94,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             If T_Loss_Percentage.Text = "" Then
                 T_Loss_Percentage.Text = "0"
             End If
-            If CB_Stock_Type.Text = "18K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_18K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_18K
-            ElseIf CB_Stock_Type.Text = "14K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_14K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_14K
-            ElseIf CB_Stock_Type.Text = "9K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_9K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_9K
-            ElseIf CB_Stock_Type.Text = "21K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_21K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_21K
-            ElseIf CB_Stock_Type.Text = "22K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_22K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_22K
-            ElseIf CB_Stock_Type.Text = "24K" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_24K)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_24K
-            ElseIf CB_Stock_Type.Text.Contains("K") Then
-                Dim KK As String = CB_Stock_Type.Text.Replace("K", "")
-                ' Any other karat is scaled from the 18K rate. With an 18K rate of 90, "10K" gives
-                ' 90 * 10 / 18 = 50 per gram. Selling_Price_Gram still holds the 18K rate.
-                Price = T_Labor_Selling_Price_USD.Text + (Frm_Main.Gold_Selling_18K * CInt(KK) / 18)
-                Selling_Price_Gram = Frm_Main.Gold_Selling_18K
-            ElseIf CB_Stock_Type.Text = "Silver" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Silver_925_Selling)
-                Selling_Price_Gram = Frm_Main.Silver_925_Selling
-            ElseIf CB_Stock_Type.Text = "Platinum" Then
-                Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Platinum_Selling)
-                Selling_Price_Gram = Frm_Main.Platinum_Selling
-            End If
+            Set_Gram_Price()
 
             ' Price is a field, so if no stock type matches it keeps the last computed value. Only
             ' an unset value compares equal to "" and becomes "0".
@@ -191,6 +131,44 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ' estimate.
             T_Estimated_Selling_Price.Text = ""
         End Try
+    End Sub
+    ''' <summary>
+    ''' Sets the per-gram Price (labour plus metal rate) and Selling_Price_Gram for the stock type.
+    ''' CDbl throws on an empty per-gram labour box, so the caller's Catch skips the whole
+    ''' calculation. An unmatched stock type leaves both as they were.
+    ''' </summary>
+    Private Sub Set_Gram_Price()
+        If CB_Stock_Type.Text = "18K" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_18K)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_18K
+        ElseIf CB_Stock_Type.Text = "14K" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_14K)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_14K
+        ElseIf CB_Stock_Type.Text = "9K" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_9K)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_9K
+        ElseIf CB_Stock_Type.Text = "21K" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_21K)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_21K
+        ElseIf CB_Stock_Type.Text = "22K" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_22K)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_22K
+        ElseIf CB_Stock_Type.Text = "24K" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_24K)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_24K
+        ElseIf CB_Stock_Type.Text.Contains("K") Then
+            Dim KK As String = CB_Stock_Type.Text.Replace("K", "")
+            ' Any other karat is scaled from the 18K rate. With an 18K rate of 90, "10K" gives
+            ' 90 * 10 / 18 = 50 per gram. Selling_Price_Gram still holds the 18K rate.
+            Price = T_Labor_Selling_Price_USD.Text + (Frm_Main.Gold_Selling_18K * CInt(KK) / 18)
+            Selling_Price_Gram = Frm_Main.Gold_Selling_18K
+        ElseIf CB_Stock_Type.Text = "Silver" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Silver_925_Selling)
+            Selling_Price_Gram = Frm_Main.Silver_925_Selling
+        ElseIf CB_Stock_Type.Text = "Platinum" Then
+            Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Platinum_Selling)
+            Selling_Price_Gram = Frm_Main.Platinum_Selling
+        End If
     End Sub
     Private Sub T_Qty_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Qty.KeyPress
         If Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 8 Then
