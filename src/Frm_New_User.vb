@@ -347,9 +347,7 @@ order by ID asc
         mstream2 = New System.IO.MemoryStream()
         Try
             Dim img2 As Bitmap
-            Using src As Image = Image.FromFile(Directory_Attachment)
-                img2 = New Bitmap(src)
-            End Using
+            img2 = Load_Image_Copy(Directory_Attachment)
             Dim resizedImg2 As Image
 
             If Not Frm_Main.Compress_Images = "1" Then

@@ -359,9 +359,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
             Else
                 Try
 
-                    Using File_Image As Image = System.Drawing.Image.FromFile(DG_Details.Item(24, s).Value.ToString)
-                        PictureBox1.BackgroundImage = New Bitmap(File_Image)
-                    End Using
+                    PictureBox1.BackgroundImage = Load_Image_Copy(DG_Details.Item(24, s).Value.ToString)
 
                 Catch
 

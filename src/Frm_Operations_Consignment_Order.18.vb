@@ -208,9 +208,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                     End Try
                 Else
                     Try
-                        Using File_Image As Image = Image.FromFile(DG_Details.Item(24, i).Value.ToString())
-                            PictureBox1.BackgroundImage = New Bitmap(File_Image)
-                        End Using
+                        PictureBox1.BackgroundImage = Load_Image_Copy(DG_Details.Item(24, i).Value.ToString())
                     Catch
                         PictureBox1.BackgroundImage = Nothing
                     End Try

@@ -233,9 +233,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             End Try
         Else
             Try
-                Using img As Image = Image.FromFile(Image_Path)
-                    PictureBox1.BackgroundImage = New Bitmap(img)
-                End Using
+                PictureBox1.BackgroundImage = Load_Image_Copy(Image_Path)
             Catch
                 PictureBox1.BackgroundImage = Nothing
             End Try

@@ -86,9 +86,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
         ' Every branch must name a file that exists, because Image.FromFile throws when the file
         ' is missing.
         Dim oldShape As Image = PB_Shape.BackgroundImage
-        Using shapeImage As Image = Image.FromFile(Shape_Directory)
-            PB_Shape.BackgroundImage = New Bitmap(shapeImage)
-        End Using
+        PB_Shape.BackgroundImage = Load_Image_Copy(Shape_Directory)
         If oldShape IsNot Nothing Then oldShape.Dispose()
         PB_Shape.BackgroundImageLayout = ImageLayout.Zoom
 

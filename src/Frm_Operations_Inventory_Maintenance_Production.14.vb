@@ -209,9 +209,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PB_Gallery2.BackgroundImage = Image.FromFile(Directory2)
             PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
 
-            Using tempImage As Image = Image.FromFile(Directory)
-                originalImage = New Bitmap(tempImage)
-            End Using
+            originalImage = Load_Image_Copy(Directory)
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery2.Refresh()

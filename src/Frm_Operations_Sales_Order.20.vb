@@ -369,9 +369,7 @@ SUM(CAST(CS_Stones_Qty AS numeric(18, 2))),'','',''
 
             Else
                 Try
-                    Using File_Image As Image = Image.FromFile(DG_Details.Item("Image_File_Directory", I).Value.ToString)
-                        PictureBox1.BackgroundImage = New Bitmap(File_Image)
-                    End Using
+                    PictureBox1.BackgroundImage = Load_Image_Copy(DG_Details.Item("Image_File_Directory", I).Value.ToString)
                 Catch ex As Exception
                     PictureBox1.BackgroundImage = Nothing
                 End Try

@@ -141,9 +141,7 @@ Partial Public Class Frm_Operations_Sales_Order
             ' this method, so the later inserts use whatever values they already held.
             Try
 
-                Using File_Image As Image = System.Drawing.Image.FromFile(Image_Str)
-                    PictureBox1.BackgroundImage = New Bitmap(File_Image)
-                End Using
+                PictureBox1.BackgroundImage = Load_Image_Copy(Image_Str)
             Catch ex As Exception
                 PictureBox1.BackgroundImage = Nothing
             End Try
