@@ -102,6 +102,7 @@ Partial Public Class Frm_Operations_Repair_Order
         If T_Supplier_Gold_24.Text = "" Then T_Supplier_Gold_24.Text = "0"
         If T_Supplier_USD.Text = "" Then T_Supplier_USD.Text = "0"
         If T_Item_Cost_Price.Text = "" Then T_Item_Cost_Price.Text = "0"
+        If T_Item_Selling_Price_USD.Text = "" Then T_Item_Selling_Price_USD.Text = "0"
 
         'multiply by -1 in case of return
         If CB_Return.Checked Then
@@ -391,8 +392,11 @@ Partial Public Class Frm_Operations_Repair_Order
             cmd.Parameters.AddWithValue("@Expected_Delivery_Date", DTP_Expected_Delivery_Date.Text)
             cmd.Parameters.AddWithValue("@id", CStr(P_ID))
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
         CB_Status_Online.Visible = False
     End Sub
@@ -538,6 +542,17 @@ Partial Public Class Frm_Operations_Repair_Order
             Post_Status = "1"
             P_RED_GREEN.BackColor = Color.ForestGreen
 
+            sql = " Update  Tracking_Details Set
+               Post_Status='1'
+                    Where Order_Number=@Order_Number 
+            and Shop_Name= @Shop_Name "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
+            cmd.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+
             'send notification
             'call the Function
             Send_Notification()
@@ -551,13 +566,13 @@ Partial Public Class Frm_Operations_Repair_Order
     Sub Send_Notification()
 
         ' Shop name and order number identify the order on the tracking page.
-        MyURLLINK = "http://ordertracking.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=" & T_Ref_Number.Text
+        MyURLLINK = "http://ordertracking.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(Frm_Main.Business_Name) & "&Order_Number=" & Uri.EscapeDataString(T_Ref_Number.Text)
 
         Try
             ' If shortening throws, the full link is used instead.
             MyURLLINK = Cls_Other_Functions.ShrinkURL(MyURLLINK)
         Catch ex As Exception
-            MyURLLINK = "http://ordertracking.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=" & T_Ref_Number.Text
+            MyURLLINK = "http://ordertracking.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(Frm_Main.Business_Name) & "&Order_Number=" & Uri.EscapeDataString(T_Ref_Number.Text)
         End Try
 
 
