@@ -103,7 +103,10 @@ Partial Public Class Frm_Operations_Repair_Order
         ' For the two business names listed, this adds 5 per unit of weight. Example: a weight of
         ' 10 adds 50. It is skipped when the weight box is empty.
         If T_Supplier_Gold_18.Text <> "" And (Frm_Main.Business_Name = "Northgate Boutique" Or Frm_Main.Business_Name = "Riverside Boutique") Then
-            Gold_Usd = CDbl(Gold_Usd) + T_Supplier_Gold_18.Text * 5
+            Try
+                Gold_Usd = CDbl(Gold_Usd) + T_Supplier_Gold_18.Text * 5
+            Catch
+            End Try
         End If
 
 
@@ -165,9 +168,8 @@ Partial Public Class Frm_Operations_Repair_Order
                     adp.SelectCommand.ExecuteNonQuery()
                     adp.Fill(O)
                     con.Close()
-                    ' When the default supplier id has no row, this throws, and the empty Catch
-                    ' leaves S_ID and the supplier name as they were, because S_ID is assigned
-                    ' only after this line.
+                    ' When the default supplier id has no row, this throws, and the Catch clears
+                    ' S_ID and the supplier name.
                     Repairs_Default_Supplier_Name = O.Rows(0).ItemArray(0)
                     S_ID = Repairs_Default_S_ID
                     T_Supplier_Name.Text = Repairs_Default_Supplier_Name
@@ -176,7 +178,8 @@ Partial Public Class Frm_Operations_Repair_Order
                     T_Supplier_Name.Text = "No Supplier"
                 End If
             Catch
-
+                S_ID = ""
+                T_Supplier_Name.Text = "No Supplier"
             End Try
         End If
     End Sub
@@ -283,6 +286,7 @@ Partial Public Class Frm_Operations_Repair_Order
                     Dim qrCode As New QRCode(qrCodeData)
                     Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
                     qrCodeImage.Save(QR_Code_Image, Imaging.ImageFormat.Jpeg)
+                    qrCodeImage.Dispose()
                 Catch
                 End Try
                 Dim Image_Repair As MemoryStream
@@ -303,6 +307,8 @@ Partial Public Class Frm_Operations_Repair_Order
 
                     End If
                     resizedImage.Save(Image_Repair, Imaging.ImageFormat.Jpeg)
+                    resizedImage.Dispose()
+                    Grb.Dispose()
                 Catch
                     Dim emptyBitmap As Bitmap = New Bitmap(100, 100)
                     Using g As Graphics = Graphics.FromImage(emptyBitmap)
@@ -318,8 +324,9 @@ Partial Public Class Frm_Operations_Repair_Order
                 con.Close()
                 INCH_SUP = INCH_SUP + 1
             Loop Until INCH_SUP = DG_Product_Details.RowCount - 1
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox("The repair order ticket could not be fully prepared: " & ex.Message)
         End Try
 
     End Sub
