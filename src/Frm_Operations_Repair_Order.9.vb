@@ -139,6 +139,11 @@ Job_Charge,Product_Weight,P.Category,p.Entry_Date as [Received_Date],
                                     Calc = "0"
                                 End If
                             End If
+
+                            If Calc = "1" Then
+                                DG_Products.Rows(i).DefaultCellStyle.BackColor = Color.Red
+                                DG_Products.Rows(i).DefaultCellStyle.ForeColor = Color.White
+                            End If
                         Catch
 
                         End Try
@@ -290,9 +295,9 @@ Job_Charge,Product_Weight,P.Category,p.Entry_Date as [Received_Date],
                         If Frm_Main.Images_Location = "Local" Then
                             Try
                                 ' The path is the directory, then a folder named from column 2,
-                                ' then a file named from "Finished Count". Any load failure falls
+                                ' then a file named from "Image". Any load failure falls
                                 ' back to the fixed placeholder image.
-                                DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Frm_Main.Repair_Order_Directory & DG_Products.Item(2, i).Value.ToString & "/" & DG_Products.Item("Finished Count", i).Value.ToString)
+                                DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Frm_Main.Repair_Order_Directory & DG_Products.Item(2, i).Value.ToString & "/" & DG_Products.Item("Image", i).Value.ToString)
                             Catch
                                 DG_Products.Rows(i).Cells(1).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
                             End Try
