@@ -89,9 +89,12 @@ Public Class Frm_Operations_Restore_Deleted_Inventory
         adp = New SqlDataAdapter(cmd)
         Dim dttt2 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dttt2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dttt2)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dttt2
         ' The designer's Restore button column is index 0, so bound columns start at 1: ID at 1,
@@ -112,6 +115,9 @@ Public Class Frm_Operations_Restore_Deleted_Inventory
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
 
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
+        DG.ClearSelection()
+        DG.Rows(e.RowIndex).Selected = True
 
         Try
 
@@ -185,8 +191,10 @@ Public Class Frm_Operations_Restore_Deleted_Inventory
                 ' Reloads with the current filters so the restored row drops out of the list.
                 Button2_Click(Nothing, Nothing)
             End If
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 End Class
