@@ -208,7 +208,7 @@ Partial Class Frm_Operations_Retrieve_Deleted_Orders
         '
         Me.T_Client_Name.BackColor = System.Drawing.Color.White
         Me.T_Client_Name.Font = New System.Drawing.Font("Gotham Bold", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.T_Client_Name.ForeColor = System.Drawing.Color.White
+        Me.T_Client_Name.ForeColor = System.Drawing.Color.Black
         Me.T_Client_Name.Location = New System.Drawing.Point(47, 82)
         Me.T_Client_Name.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.T_Client_Name.Name = "T_Client_Name"
