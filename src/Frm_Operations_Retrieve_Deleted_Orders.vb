@@ -31,10 +31,13 @@ Public Class Frm_Operations_Retrieve_Deleted_Orders
         cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
     End Sub
@@ -80,6 +83,9 @@ Public Class Frm_Operations_Retrieve_Deleted_Orders
             Exit Sub
         End If
 
+        If DG.SelectedRows.Count = 0 Then
+            Exit Sub
+        End If
         ' O_Status '0' takes the order out of the list query's O_Status='1' filter, so the refresh
         ' below drops it.
         sql = " Update Order_Main Set C_ID=@C_ID, Delete_Flag='0', O_Status='0' where id=@ID "
