@@ -202,9 +202,7 @@ Partial Public Class Frm_Operations_Return
 
                         If Frm_Main.Sync_Website_Qty = "1" Then
                             If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                                Exit Sub
-                            End If
-                            If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                            ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
 
                                 If Shopify_Variant_ID <> "" Then
                                     ' The store is sent the new absolute quantity, not the
@@ -327,9 +325,7 @@ Partial Public Class Frm_Operations_Return
 
                         If Frm_Main.Sync_Website_Qty = "1" Then
                             If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                                Exit Sub
-                            End If
-                            If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                            ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
 
                                 If DG_Return_Details.Item("Shopify_Variant_ID", DG_Return_Details.SelectedRows(0).Index).Value.ToString <> "" Then
                                     Dim result As Boolean = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Return_Details.Item("Shopify_Variant_ID", DG_Return_Details.SelectedRows(0).Index).Value.ToString, CInt(Qty_In_Stock))
