@@ -23,10 +23,13 @@ order by ID asc"
         cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, String.Empty))
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Buffer.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column) and can't show a NULL one: add it empty.
         Cls_Grid_Picture_Column.Add(DG_Buffer, "Image")
@@ -49,14 +52,15 @@ order by ID asc"
         DG_Buffer.Columns("TOTAL PRICE").DefaultCellStyle.Format = "N2"
         DG_Buffer.Columns("Price").DefaultCellStyle.Format = "N2"
         CType(DG_Buffer.Columns("Image"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
-        ' If no items remain open, row 0 does not exist. The labels then keep their earlier text
-        ' and visibility.
+        ' If no items remain open, row 0 does not exist. The labels are then hidden.
         Try
             L_Sold.Text = "Sold at Gold Ounce Price:" & DG_Buffer.Item(21, 0).Value.ToString.Trim
             L_Sold.Visible = True
             L_Current.Text = "Current Gold Ounce Price:" & Frm_Main.Gold_Ounce
             L_Current.Visible = True
         Catch ex As Exception
+            L_Sold.Visible = False
+            L_Current.Visible = False
         End Try
 
         sql = " select Count(ID)   FROM Order_Details where delete_flag='0' 
@@ -145,11 +149,11 @@ order by ord.ID asc"
 
     Public Sub Load_Return_Sum()
         Try
-            ' The last column adds VAT to the summed final price. It is NULL if either sum is
-            ' NULL.
-            sql = " select sum(final_price), Sum(Weight_995),
-        Sum(Money_Selling_Price),Sum(VAT_Amount),
-                        sum(final_price)+sum(VAT_Amount)  
+            ' The last column adds VAT to the summed final price. Each sum is 0 when no rows
+            ' match.
+            sql = " select isnull(sum(final_price),0), isnull(Sum(Weight_995),0),
+        isnull(Sum(Money_Selling_Price),0),isnull(Sum(VAT_Amount),0),
+                        isnull(sum(final_price),0)+isnull(sum(VAT_Amount),0)  
                 from Order_Return_Details where Entry_Date =@Return_Date and Warehouse=@Warehouse and delete_Flag='0' "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Return_Date", If(Return_Date, String.Empty))
@@ -160,8 +164,8 @@ order by ord.ID asc"
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
             con.Close()
-            ' With no matching rows the SUMs are NULL and this assignment throws. The empty Catch
-            ' then leaves every total box showing its previous value.
+            ' With no matching rows the SUMs come back as 0. If the query fails, the empty Catch
+            ' leaves every total box showing its previous value.
             T_Total.Text = dt.Rows(0).ItemArray(0)
             ' Rounds to whole units. For example, 1234.567 becomes 12.34567, then 12.35, then
             ' 1235. Math.Round uses banker's rounding by default, so exact midpoints go to the
