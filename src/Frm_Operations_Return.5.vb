@@ -801,7 +801,7 @@ G_Tagged_Weight_Gold, G_Tagged_Weight_Gold2, Appraisal_Remarks, Appraisal_Detail
                         cmd.Parameters.AddWithValue("@Entry_Date", If(Return_Date, ""))
                         cmd.Parameters.AddWithValue("@Description", DG_Buffer(3, DG_Buffer.SelectedRows(0).Index).Value.ToString())
                         cmd.Parameters.AddWithValue("@Price", Price_per_gram)
-                        cmd.Parameters.AddWithValue("@Qty", If(Qty, ""))
+                        cmd.Parameters.AddWithValue("@Qty", T_Qty.Text)
                         cmd.Parameters.AddWithValue("@Total_Price", Price_per_gram)
                         cmd.Parameters.AddWithValue("@Total_Cost", Cost_Price_GT)
                         cmd.Parameters.AddWithValue("@Item_Discount", If(Item_Discount, ""))
@@ -943,7 +943,7 @@ G_Tagged_Weight_Gold, G_Tagged_Weight_Gold2, Appraisal_Remarks, Appraisal_Detail
             Catch ex As Exception
                 ' Every write above shares this transaction, so none of the stock, log or return
                 ' rows stay behind after a failure.
-                If Not transaction Is Nothing Then
+                If Not transaction Is Nothing AndAlso transaction.Connection IsNot Nothing Then
                     transaction.Rollback()
                 End If
                 If con.State = ConnectionState.Open Then con.Close()
