@@ -381,11 +381,11 @@ Partial Public Class Frm_Operations_Return
             If Check_Stop_Discount = "0" Then
                 ' New price = total minus the discount percentage, e.g. 200 at 15 gives 200 -
                 ' 200*0.01*15 = 170. Text that is not a number, such as an empty box, drops to the
-                ' catch and shows T_Total instead.
+                ' catch and shows the line's undiscounted price instead.
                 T_New_Price.Text = CDbl(Total_Price) - CDbl(Total_Price) * 0.01 * CDbl(T_Item_Discount.Text)
             End If
         Catch
-            T_New_Price.Text = T_Total.Text
+            T_New_Price.Text = Total_Price
         End Try
     End Sub
     Private Sub T_New_Price_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_New_Price.KeyPress
@@ -425,8 +425,8 @@ Partial Public Class Frm_Operations_Return
         Dim a = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Selected Entry ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Update !")
         If a = MsgBoxResult.Yes Then
             ' Vat_Amount is computed in SQL from the row's own Vat_Percentage, e.g. 170 at 11
-            ' gives 18.7. The price is parsed with the invariant culture, so '.' is always the
-            ' decimal separator.
+            ' gives 18.7. The price is parsed with the current culture, the same culture that
+            ' formatted the price text.
             sql = " Update Order_return_Details set item_discount =@Item_Discount, 
                 final_price=@Final_Price, 
                 Vat_Amount=Vat_Percentage * 0.01 * @Final_Price_Value 
@@ -434,7 +434,7 @@ Partial Public Class Frm_Operations_Return
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Item_Discount", T_Item_Discount.Text)
             cmd.Parameters.AddWithValue("@Final_Price", T_New_Price.Text)
-            cmd.Parameters.Add("@Final_Price_Value", SqlDbType.Float).Value = Double.Parse(T_New_Price.Text, CultureInfo.InvariantCulture)
+            cmd.Parameters.Add("@Final_Price_Value", SqlDbType.Float).Value = Double.Parse(T_New_Price.Text, CultureInfo.CurrentCulture)
             cmd.Parameters.AddWithValue("@ID", DG_Return_Details.Item(1, DG_Return_Details.SelectedRows(0).Index).Value.ToString)
             con.Open()
             cmd.ExecuteNonQuery()
