@@ -34,16 +34,16 @@ Public Class Frm_Operations_Return_Special_Maintenance_Order
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click
         ' With no client chosen, finished orders for all clients are listed.
         If C_ID = "" Then
-            sql = "select p.ID, Entry_Date, C.Id as [Client_ID],C.Name, Product, Ref_Number, Qty, Description, Status,Account_Balance ,Account_Balance_Gold,Total_USD as [Total_" & Frm_Main.Main_Currency_Label & "],Total_USD_Only as [Total_" & Frm_Main.Main_Currency_Label & "_Only],Total_Gold, T_G_18K,T_G_24K,T_G_Labor,T_G_Total,T_D_CT,T_D_Price,T_D_Stones,T_D_Setting,T_D_Total,T_CS_CT,T_CS_Price,T_CS_Stones,T_CS_Setting,T_CS_Total,T_O_Pearl,T_O_Matrix,T_O_Other1,T_O_Other2,Total_Cost_USD as [Total_Cost_" & Frm_Main.Main_Currency_Label & "],Total_Cost_Gold from Special_Order P, Clients C where Type='Special Order' and C.ID = p.Client_ID and p.Entry_Date between @From and @To and  p.delete_flag='0' and p.status='Finished' order by P.id asc"
+            sql = "select p.ID, Entry_Date, C.Id as [Client_ID],C.Name, Product, Ref_Number, Qty, Description, Status,Account_Balance ,Account_Balance_Gold,Total_USD as [Total_" & Frm_Main.Main_Currency_Label & "],Total_USD_Only as [Total_" & Frm_Main.Main_Currency_Label & "_Only],Total_Gold, T_G_18K,T_G_24K,T_G_Labor,T_G_Total,T_D_CT,T_D_Price,T_D_Stones,T_D_Setting,T_D_Total,T_CS_CT,T_CS_Price,T_CS_Stones,T_CS_Setting,T_CS_Total,T_O_Pearl,T_O_Matrix,T_O_Other1,T_O_Other2,Total_Cost_USD as [Total_Cost_" & Frm_Main.Main_Currency_Label & "],Total_Cost_Gold from Special_Order P, Clients C where Type='Special Order' and C.ID = p.Client_ID and p.Entry_Date >= @From and p.Entry_Date < @To and  p.delete_flag='0' and p.status='Finished' order by P.id asc"
         Else
-            sql = "select p.ID, Entry_Date, C.Id as [Client_ID], C.Name, Product, Ref_Number, Qty, Description, Status,Account_Balance,Account_Balance_Gold,Total_USD as [Total_" & Frm_Main.Main_Currency_Label & "] ,Total_USD_Only as [Total_" & Frm_Main.Main_Currency_Label & "_Only],Total_Gold, T_G_18K,T_G_24K,T_G_Labor,T_G_Total,T_D_CT,T_D_Price,T_D_Stones,T_D_Setting,T_D_Total,T_CS_CT,T_CS_Price,T_CS_Stones,T_CS_Setting,T_CS_Total,T_O_Pearl,T_O_Matrix,T_O_Other1,T_O_Other2,Total_Cost_USD as [Total_Cost_" & Frm_Main.Main_Currency_Label & "],Total_Cost_Gold from Special_Order P, Clients C where Type='Special Order' and C.ID = p.Client_ID and p.status='Finished' and c.id=@C_ID and p.Entry_Date between @From and @To and  p.delete_flag='0' order by P.id asc"
+            sql = "select p.ID, Entry_Date, C.Id as [Client_ID], C.Name, Product, Ref_Number, Qty, Description, Status,Account_Balance,Account_Balance_Gold,Total_USD as [Total_" & Frm_Main.Main_Currency_Label & "] ,Total_USD_Only as [Total_" & Frm_Main.Main_Currency_Label & "_Only],Total_Gold, T_G_18K,T_G_24K,T_G_Labor,T_G_Total,T_D_CT,T_D_Price,T_D_Stones,T_D_Setting,T_D_Total,T_CS_CT,T_CS_Price,T_CS_Stones,T_CS_Setting,T_CS_Total,T_O_Pearl,T_O_Matrix,T_O_Other1,T_O_Other2,Total_Cost_USD as [Total_Cost_" & Frm_Main.Main_Currency_Label & "],Total_Cost_Gold from Special_Order P, Clients C where Type='Special Order' and C.ID = p.Client_ID and p.status='Finished' and c.id=@C_ID and p.Entry_Date >= @From and p.Entry_Date < @To and  p.delete_flag='0' order by P.id asc"
         End If
 
 
         cmd = New SqlCommand(sql, con)
-        ' The time bounds let BETWEEN include the whole of the To day.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        ' The upper bound is the start of the day after To, so the whole of the To day is included.
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1))
         If C_ID <> "" Then
             cmd.Parameters.AddWithValue("@C_ID", C_ID)
         End If
@@ -82,6 +82,7 @@ Public Class Frm_Operations_Return_Special_Maintenance_Order
             Total_USD = DG_Temp.Item(0, 0).Value.ToString
             Total_Gold = DG_Temp.Item(1, 0).Value.ToString
         Catch ex As Exception
+            con.Close()
             Total_USD = "0"
             Total_Gold = "0"
         End Try
@@ -119,28 +120,33 @@ Public Class Frm_Operations_Return_Special_Maintenance_Order
         cmd.Parameters.AddWithValue("@C_ID", C_ID)
         cmd.Parameters.AddWithValue("@R_ID", Ref_Number)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Dim tx As SqlTransaction = con.BeginTransaction()
+        Try
+            cmd.Transaction = tx
+            cmd.ExecuteNonQuery()
 
-        ' The statement insert, this balance update and the status change run as separate commands
-        ' with no shared transaction.
-        sql = " Update clients set Account_Balance = @Balance_After, Account_Balance_Gold =  @Balance_After_Gold where ID=@C_ID"
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
-        cmd.Parameters.AddWithValue("@Balance_After_Gold", Balance_After_Gold)
-        cmd.Parameters.AddWithValue("@C_ID", C_ID)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+            ' The statement insert, this balance update and the status change run in one
+            ' shared transaction.
+            sql = " Update clients set Account_Balance = @Balance_After, Account_Balance_Gold =  @Balance_After_Gold where ID=@C_ID"
+            cmd = New SqlCommand(sql, con, tx)
+            cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
+            cmd.Parameters.AddWithValue("@Balance_After_Gold", Balance_After_Gold)
+            cmd.Parameters.AddWithValue("@C_ID", C_ID)
+            cmd.ExecuteNonQuery()
 
-        ' Setting the order to Pending removes it from the search, which lists only Finished
-        ' orders.
-        sql = " Update Special_Order set Status='Pending' where id =@ID "
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+            ' Setting the order to Pending removes it from the search, which lists only Finished
+            ' orders.
+            sql = " Update Special_Order set Status='Pending' where id =@ID "
+            cmd = New SqlCommand(sql, con, tx)
+            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+            cmd.ExecuteNonQuery()
+            tx.Commit()
+        Catch
+            tx.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Order was successfully Revoked.", MsgBoxStyle.Information, "")
         Close()
     End Sub
