@@ -21,6 +21,8 @@ Partial Public Class Frm_Operations_Sales_Order
 
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Sub
 
