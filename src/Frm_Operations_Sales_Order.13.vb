@@ -344,7 +344,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
                             ElseIf DG_Main.Item("Shopify_Product_ID", DG_Main.SelectedRows(0).Index).Value.ToString <> "" Then
 
-                                Cls_Other_Functions.UpdateProductQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, "", DG_Main.Item("Shopify_Variant_ID", DG_Main.SelectedRows(0).Index).Value.ToString, Bulk_Qty)
+                                Cls_Other_Functions.UpdateProductQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Main.Item("Shopify_Product_ID", DG_Main.SelectedRows(0).Index).Value.ToString, "", Bulk_Qty)
                             End If
 
                         ElseIf Frm_Main.Website_Integration_Type.ToUpper = "WOOCOMMERCE" Then
