@@ -215,7 +215,7 @@ Partial Public Class Frm_Operations_Sales_Order
             Save_Invoice_Flag = "1"
 
             'Client Statement
-            sql = "Select Account_balance,Account_Balance_Gold from clients where id=@C_ID"
+            sql = "Select Account_balance,Account_Balance_Gold from clients with (updlock) where id=@C_ID"
             cmd = New SqlCommand(sql, con)
             Add_Text_Parameter(cmd, "@C_ID", C_ID)
             adp = New SqlDataAdapter(cmd)
@@ -424,7 +424,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 If IsNumeric(CB_Payment_Reminders.Text) Then
                     Dim t As Integer = 0
                     Dim Counter_DG_Items As Date = Today
-                    Do
+                    Do While t < CInt(CB_Payment_Reminders.Text)
                         Counter_DG_Items = CStr(Counter_DG_Items.AddMonths(1))
                         sql = " Insert into Payment_Reminders (Entry_Date,Reminder_Date,C_ID,Delete_Flag,Process_Flag)  Values (@Entry_Date,@Reminder_Date,@C_ID,@Delete_Flag,@Process_Flag)"
                         cmd = New SqlCommand(sql, con)
@@ -436,7 +436,7 @@ Partial Public Class Frm_Operations_Sales_Order
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
                         t += 1
-                    Loop Until t = CInt(CB_Payment_Reminders.Text)
+                    Loop
                 End If
             End If
 
@@ -479,8 +479,8 @@ Partial Public Class Frm_Operations_Sales_Order
                     ' is recorded against the updated debt.
                     Frm_Accounts_Client_Receipt_Voucher_995.Balance_Before = Balance_After
                     Frm_Accounts_Client_Receipt_Voucher_995.T_Account_USD.Text = Balance_After
-                    Frm_Accounts_Client_Receipt_Voucher_995.Balance_Before_Gold = Balance_Before_Gold
-                    Frm_Accounts_Client_Receipt_Voucher_995.T_Account_995.Text = Balance_Before_Gold
+                    Frm_Accounts_Client_Receipt_Voucher_995.Balance_Before_Gold = Balance_After_Gold
+                    Frm_Accounts_Client_Receipt_Voucher_995.T_Account_995.Text = Balance_After_Gold
                     Frm_Accounts_Client_Receipt_Voucher_995.RECEIVER = "NEW"
                     If Frm_Main.Sales_Order_RV_Automatic.Trim = "1" Then
                         Frm_Accounts_Client_Receipt_Voucher_995.CASH_Receiver = "True"
