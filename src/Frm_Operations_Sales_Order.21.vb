@@ -92,7 +92,7 @@ Partial Public Class Frm_Operations_Sales_Order
             End If
 
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
     End Sub
@@ -161,7 +161,7 @@ Partial Public Class Frm_Operations_Sales_Order
             Exchange_Expiry_Date = Frm_Main.Exchange_Days
             ' Inserts one label row per unit, so a detail row with QTY 3 gives three identical
             ' labels.
-            Do
+            Do While J < Val(DG_Details.Item("QTY", I).Value.ToString)
 
                 sql = "insert into  Z_Barcode_Return(Counter,Barcode,Description,Weight_Gold) Values (@Counter,@Barcode,@Description,@Weight_Gold)"
                 cmd = New SqlCommand(sql, con)
@@ -267,11 +267,16 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
 
         Dim DT As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
 
-
-        con.Close()
+        For Each R As DataGridViewRow In DG_Main.Rows
+            If Not R.IsNewRow AndAlso R.Cells.Count > 1 AndAlso TypeOf R.Cells(1).Value Is Image Then CType(R.Cells(1).Value, Image).Dispose()
+        Next
 
         DG_Main.DataSource = DT
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
@@ -308,9 +313,9 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
                             Try
                                 If DG_Main.Item(2, I).Value.ToString = "Empty.jpg" Then
 
-                                    DG_Main.Rows(I).Cells(1).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                                    DG_Main.Rows(I).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                                 Else
-                                    DG_Main.Rows(I).Cells(1).Value = Image.FromFile(DG_Main.Item(3, I).Value.ToString)
+                                    DG_Main.Rows(I).Cells(1).Value = Load_Image_Copy(DG_Main.Item(3, I).Value.ToString)
                                 End If
                             Catch
                             End Try
