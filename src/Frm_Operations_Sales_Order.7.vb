@@ -261,7 +261,7 @@ Partial Public Class Frm_Operations_Sales_Order
                     cmd.Parameters.Add("@Client", SqlDbType.NVarChar).Value = Replace(T_Client_Name.Text, "'", " ")
                     cmd.Parameters.Add("@Weight_Gold", SqlDbType.VarChar).Value = DG_Details.Item("Weight_Gold", DG_Details.SelectedRows(0).Index).Value.ToString
                     cmd.Parameters.Add("@Weight_Silver", SqlDbType.VarChar).Value = DG_Details.Item("Weight_Silver", DG_Details.SelectedRows(0).Index).Value.ToString
-                    cmd.Parameters.Add("@Weight_Platinum", SqlDbType.VarChar).Value = DG_Details.Item("Weight_Diamond_A", DG_Details.SelectedRows(0).Index).Value.ToString
+                    cmd.Parameters.Add("@Weight_Platinum", SqlDbType.VarChar).Value = DG_Details.Item("Weight_Platinum", DG_Details.SelectedRows(0).Index).Value.ToString
                     cmd.Parameters.Add("@Stock_Qty", SqlDbType.VarChar).Value = If(Stock_Qty_Now, "")
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
@@ -284,7 +284,7 @@ Partial Public Class Frm_Operations_Sales_Order
                                 Dim rrt = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString, CInt(Stock_Qty_Now))
 
                             ElseIf DG_Details.Item("Shopify_Product_ID", DG_Details.SelectedRows(0).Index).Value.ToString <> "" Then
-                                Cls_Other_Functions.UpdateProductQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, "", DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString, CInt(Stock_Qty_Now))
+                                Cls_Other_Functions.UpdateProductQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Product_ID", DG_Details.SelectedRows(0).Index).Value.ToString, "", CInt(Stock_Qty_Now))
                             End If
 
                         ElseIf Frm_Main.Website_Integration_Type.ToUpper = "WOOCOMMERCE" Then
