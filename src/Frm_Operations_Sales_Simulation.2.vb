@@ -54,8 +54,11 @@ Partial Public Class Frm_Operations_Sales_Simulation
             ' recomputed here.
             cmd.Parameters.Add("@Stones_Total_Price", SqlDbType.VarChar).Value = T_Stones_Total_Price.Text
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' The list is reloaded after the insert has run, so it includes the new row.
             Call Load_Stone_Details()
 
