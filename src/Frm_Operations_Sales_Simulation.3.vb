@@ -258,19 +258,25 @@ Partial Public Class Frm_Operations_Sales_Simulation
         cmd.Parameters.Add("@Total_Stone_Price", SqlDbType.VarChar).Value = T_Total_Stone_Price.Text
         cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = SS_ID
 
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Dim DT As New DataTable
         sql = "Select Account_Balance from Clients where Id=@Id "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@Id", SqlDbType.VarChar).Value = C_ID
         adp = New SqlDataAdapter(cmd)
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
 
         ' The quote total is posted as a debit with credit '0'. Reference 'Sales Simulation' and
         ' R_ID = SS_ID tie the statement line back to this quote.
@@ -292,9 +298,12 @@ Partial Public Class Frm_Operations_Sales_Simulation
         cmd.Parameters.Add("@balance_after", SqlDbType.VarChar).Value = DT.Rows(0).ItemArray(0).ToString
         cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
         cmd.Parameters.Add("@R_ID", SqlDbType.VarChar).Value = SS_ID
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Successfully Saved")
         Me.Close()
