@@ -98,7 +98,11 @@ FROM     Sales_Simulation Where ID = @ID "
             T_Total_stone.Text = dt.Rows(0)("Total_Stone").ToString
 
         Catch
+            Try
+                con.Close()
+            Catch
 
+            End Try
         End Try
     End Sub
 
@@ -480,11 +484,15 @@ FROM     Sales_Simulation Where ID = @ID "
     End Sub
 
     Private Sub T_FP_Discount_TextChanged(sender As Object, e As EventArgs) Handles T_FP_Discount.TextChanged
-        If T_FP_Total_Price.Text <> "" And T_FP_Discount.Text <> "" Then
-            ' The discount is a percentage of the total. A total of 1250 with discount 8 gives
-            ' 1250 - 1250 * 0.01 * 8 = 1150.
-            T_FP_Grand_Total.Text = Round(CDbl(T_FP_Total_Price.Text) - CDbl(T_FP_Total_Price.Text) * 0.01 * CDbl(T_FP_Discount.Text), 2)
-        End If
+        Try
+            If T_FP_Total_Price.Text <> "" And T_FP_Discount.Text <> "" Then
+                ' The discount is a percentage of the total. A total of 1250 with discount 8 gives
+                ' 1250 - 1250 * 0.01 * 8 = 1150.
+                T_FP_Grand_Total.Text = Round(CDbl(T_FP_Total_Price.Text) - CDbl(T_FP_Total_Price.Text) * 0.01 * CDbl(T_FP_Discount.Text), 2)
+            End If
+        Catch
+
+        End Try
     End Sub
 
     Private Sub B_Close_Click(sender As Object, e As EventArgs) Handles B_Close.Click
