@@ -12,8 +12,8 @@ Partial Public Class Frm_Operations_Sales_Simulation
             T_Setting_Total_Price.Text = "0"
             ' Each addition is rounded to 2 places, so sub-cent amounts drop out along the way.
             ' For example, 1.231 + 2.5 gives 3.73, and adding 0.004 after that still gives 3.73.
-            ' Text that is not a number makes CDbl throw, which leaves the total at the sum
-            ' reached so far.
+            ' Text that is not a number makes CDbl throw, and the total box is then left
+            ' empty.
             If T_Setting_07_Price.Text <> "" Then T_Setting_Total_Price.Text = Math.Round(CDbl(T_Setting_Total_Price.Text) + CDbl(T_Setting_07_Price.Text), 2)
             If T_Setting_02_Price.Text <> "" Then T_Setting_Total_Price.Text = Math.Round(CDbl(T_Setting_Total_Price.Text) + CDbl(T_Setting_02_Price.Text), 2)
             If T_Setting_05_Price.Text <> "" Then T_Setting_Total_Price.Text = Math.Round(CDbl(T_Setting_Total_Price.Text) + CDbl(T_Setting_05_Price.Text), 2)
@@ -22,6 +22,7 @@ Partial Public Class Frm_Operations_Sales_Simulation
             If T_Setting_20_Price.Text <> "" Then T_Setting_Total_Price.Text = Math.Round(CDbl(T_Setting_Total_Price.Text) + CDbl(T_Setting_20_Price.Text), 2)
             If T_Setting_A20_Price.Text <> "" Then T_Setting_Total_Price.Text = Math.Round(CDbl(T_Setting_Total_Price.Text) + CDbl(T_Setting_A20_Price.Text), 2)
         Catch ex As Exception
+            T_Setting_Total_Price.Text = ""
             Try
                 con.Close()
             Catch exs As Exception
@@ -46,6 +47,7 @@ Partial Public Class Frm_Operations_Sales_Simulation
             If T_Gold_18PRG_Price.Text <> "" Then T_Gold_Total_Price.Text = Math.Round(CDbl(T_Gold_Total_Price.Text) + CDbl(T_Gold_18PRG_Price.Text), 2)
             If T_Gold_Platinum_Price.Text <> "" Then T_Gold_Total_Price.Text = Math.Round(CDbl(T_Gold_Total_Price.Text) + CDbl(T_Gold_Platinum_Price.Text), 2)
         Catch ex As Exception
+            T_Gold_Total_Price.Text = ""
             Try
                 con.Close()
             Catch exs As Exception
