@@ -83,9 +83,12 @@ Public Class Frm_Operations_Scheduled_Messages
         cmd.CommandTimeout = 360
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' This clears the automatic first-row selection, so Send and Cancel act only on a row the
         ' user picks.
@@ -105,7 +108,7 @@ Public Class Frm_Operations_Scheduled_Messages
         Mobile = DG.Item("Mobile", DG.SelectedRows.Item(0).Index).Value.ToString
         Dim message_Type As String = DG.Item("Message_Type", DG.SelectedRows.Item(0).Index).Value.ToString
         If message_Type = "SMS" Then
-            Dim StatusMsg As String = Cls_Send_SMS_Broadnet.FnSendSMSType3("0", Mobile, Message_Body, Frm_Main.Sender_ID)
+            Dim StatusMsg As String = Cls_Send_SMS_Broadnet.FnSendSMSType3("0", Mobile, Message_Body, Sender_ID)
             sql = " Update Scheduled_Messages Set Process_Flag='1', Process_Date =@Process_Date,
                     Processed_By =@Processed_By
                     Where ID =@ID 
@@ -259,9 +262,9 @@ Public Class Frm_Operations_Scheduled_Messages
                     Dim Mobile As String = DG.Item("Mobile", x).Value.ToString
                     Dim message_Type As String = DG.Item("Message_Type", x).Value.ToString
                     If message_Type = "SMS" Then
-                        ' The SMS goes out before its row is updated, so if a later row fails and
-                        ' the transaction rolls back, messages already sent stay sent but their
-                        ' rows revert to Pending.
+                        ' The SMS goes out before its row is updated, and each row's update is
+                        ' committed at once, so a later failing row does not revert rows already
+                        ' sent to Pending.
                         Dim StatusMsg As String = Cls_Send_SMS_Broadnet.FnSendSMSType3("0", Mobile, Message_Body, Frm_Main.Sender_ID)
 
                         sql = " Update Scheduled_Messages Set Process_Flag='1', Process_Date =@Process_Date,
@@ -274,6 +277,8 @@ Public Class Frm_Operations_Scheduled_Messages
                         cmd.Parameters.AddWithValue("@ID", ID)
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
+                        transaction.Commit()
+                        transaction = con.BeginTransaction
                     ElseIf message_Type = "Whatsapp" Then
                     End If
 
