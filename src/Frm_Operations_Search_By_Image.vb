@@ -16,7 +16,9 @@ Public Class Frm_Operations_Search_By_Image
 
         If openFileDialog.ShowDialog() = DialogResult.OK Then
             ' Load the uploaded image into the PictureBox
-            PB_Gallery1.BackgroundImage = Image.FromFile(openFileDialog.FileName)
+            Dim previousImage As Image = PB_Gallery1.BackgroundImage
+            PB_Gallery1.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(openFileDialog.FileName)))
+            If previousImage IsNot Nothing Then previousImage.Dispose()
 
             ' Store the uploaded image path
             uploadedImagePath = openFileDialog.FileName
@@ -48,19 +50,26 @@ Public Class Frm_Operations_Search_By_Image
         startInfo.StandardOutputEncoding = Encoding.UTF8
         startInfo.StandardErrorEncoding = Encoding.UTF8
 
-        Dim process As New Process()
+        Using process As New Process()
         process.StartInfo = startInfo
 
         process.Start()
 
-        ' Both streams are read to the end before WaitForExit, because waiting first could block
-        ' once the script fills a redirected pipe.
+        ' The error stream is read in the background while standard output is read to the end, so that
+        ' neither redirected pipe can fill and block the script before WaitForExit.
+        Dim errorTask As Task(Of String) = process.StandardError.ReadToEndAsync()
         Dim output As String = process.StandardOutput.ReadToEnd()
-        Dim errorOutput As String = process.StandardError.ReadToEnd()
+        Dim errorOutput As String = errorTask.Result
         process.WaitForExit()
+
+        If process.ExitCode <> 0 Then
+            MessageBox.Show($"The image matching script failed (exit code {process.ExitCode}).{Environment.NewLine}{errorOutput}")
+            Return
+        End If
 
         ' Display results in DataGridView
         DisplayPythonResults(output)
+        End Using
     End Sub
 
     ' Display Python script results in DataGridView
@@ -84,7 +93,9 @@ Public Class Frm_Operations_Search_By_Image
 
             If data.Length = 2 Then ' Ensure there are exactly 2 elements
                 ' Convert the similarity value to percentage
-                Dim similarityPercentage As String = CStr(CDbl(data(1).Trim()) * 100)
+                Dim similarityValue As Double
+                If Not Double.TryParse(data(1).Trim(), System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, similarityValue) Then Continue For
+                Dim similarityPercentage As String = CStr(similarityValue * 100)
 
                 ' Check if the similarity percentage is numeric before adding
                 If IsNumeric(similarityPercentage) Then
