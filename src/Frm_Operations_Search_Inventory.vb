@@ -236,9 +236,9 @@ Public Class Frm_Operations_Search_Inventory
         Dim i As Int16 = 0
 
 
-        ' The body runs before the test, so row 0 is always processed. The loop stops before the
+        ' The test runs before the body, so a grid with no data rows processes nothing. The loop stops before the
         ' last grid row, which is the blank new-row line DG shows.
-        Do
+        Do While i < (DG.Rows.Count - 1)
 
 
             ' Image-catalog layouts leave out rows with no stored image. Every other layout takes
@@ -448,7 +448,7 @@ Public Class Frm_Operations_Search_Inventory
             End If
 
             i = i + 1
-        Loop Until i = (DG.Rows.Count - 1)
+        Loop
 
 
     End Sub
@@ -492,7 +492,9 @@ Public Class Frm_Operations_Search_Inventory
             File_Name = OpenFileDialog1.SafeFileName
             ' Image.FromFile keeps the file locked while the image is in use. A cancelled dialog
             ' leaves FileName empty, FromFile throws, and the previous picture stays.
+            Dim oldImage As Image = PB_Image.BackgroundImage
             PB_Image.BackgroundImage = Image.FromFile(Directory)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             PB_Image.BackgroundImageLayout = ImageLayout.Zoom
         Catch
@@ -766,10 +768,11 @@ Public Class Frm_Operations_Search_Inventory
                         If IsDBNull(row("Image_DB")) Then Continue For
                         Dim dbImageBytes As Byte() = DirectCast(row("Image_DB"), Byte())
                         Using stream As New System.IO.MemoryStream(dbImageBytes)
-                            Dim dbImage As Image = Image.FromStream(stream)
-                            Dim dbImageHash As String = GetImageHash(dbImage)
-                            Dim similarity As Double = CalculateSimilarity(inputImageHash, dbImageHash)
-                            row("Similarity") = similarity
+                            Using dbImage As Image = Image.FromStream(stream)
+                                Dim dbImageHash As String = GetImageHash(dbImage)
+                                Dim similarity As Double = CalculateSimilarity(inputImageHash, dbImageHash)
+                                row("Similarity") = similarity
+                            End Using
                         End Using
 
                     Next
