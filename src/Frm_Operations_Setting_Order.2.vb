@@ -226,8 +226,11 @@ Partial Public Class Frm_Operations_Setting_Order
         cmd.Parameters.AddWithValue("@Stone_Price", If(Stone_Price, ""))
         cmd.Parameters.AddWithValue("@Total_Price", If(Total_Price, ""))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Refreshes the invoice grid so the new line appears.
         Load_Invoice_Details()
 
