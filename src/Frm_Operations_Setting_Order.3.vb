@@ -187,9 +187,10 @@ Partial Public Class Frm_Operations_Setting_Order
         DG_Order_Items.DataSource = dt
         DG_Order_Items.Columns(10).Visible = False
         T_D_Charge.Text = "0"
+        Stone_Price = "0"
         Dim i As Integer = 0
         ' This loop has no Try, so an empty or non-numeric charge throws to the caller.
-        Do
+        Do While i < DG_Order_Items.Rows.Count - 1
             Dim y = DG_Order_Items.Item(9, i).Value.ToString.Trim
             If DG_Order_Items.Item(9, i).Value.ToString.Trim = "Completed" Then
                 DG_Order_Items.Rows(i).DefaultCellStyle.BackColor = Color.Red
@@ -199,9 +200,8 @@ Partial Public Class Frm_Operations_Setting_Order
                 DG_Order_Items.Rows(i).DefaultCellStyle.ForeColor = Color.Black
             End If
             T_D_Charge.Text = CDbl(T_D_Charge.Text) + CDbl(DG_Order_Items.Item(8, i).Value.ToString)
-            ' An empty stone price is skipped so CDbl does not fail. Stone_Price is not reset in
-            ' this method; the sum is added to whatever value it holds, and
-            ' Load_Order_Item_Details sets it to "0".
+            ' An empty stone price is skipped so CDbl does not fail. Stone_Price is reset to "0"
+            ' before the loop, so it holds only this order's stone prices.
             If Not DG_Order_Items.Item(11, i).Value.ToString = "" Then
                 Stone_Price = CDbl(Stone_Price) + CDbl(DG_Order_Items.Item(11, i).Value.ToString)
             End If
@@ -210,7 +210,7 @@ Partial Public Class Frm_Operations_Setting_Order
             Total_Price = CDbl(T_D_Charge.Text) + CDbl(Stone_Price)
             DG_Order_Items.Rows(i).Selected = False
             i += 1
-        Loop Until i = DG_Order_Items.Rows.Count - 1
+        Loop
     End Sub
     Private Sub T_D_Weight_After_TextChanged(sender As Object, e As EventArgs) Handles T_D_Weight_After.TextChanged
         Trigger_Weight_Loss()
@@ -227,6 +227,9 @@ Partial Public Class Frm_Operations_Setting_Order
         End If
         If T_D_Weight_CT.Text = "" Then
             T_D_Weight_CT.Text = "0"
+        End If
+        If T_D_Weight_After.Text = "." Then
+            Exit Sub
         End If
         ' Carats are turned into grams at 5 ct per gram, and the stone weight is added back so set
         ' stones don't count as metal lost. For example, before 10, after 10.5 and 5 ct give 1 g
@@ -269,7 +272,7 @@ Partial Public Class Frm_Operations_Setting_Order
                 Else
                     T_Qty_Used.Text = CInt(T_Qty_Used.Text) + CInt(DG_Order_Item_Details.Item(5, I).Value.ToString)
                 End If
-                Stone_Price = CInt(Stone_Price) + CInt(DG_Order_Item_Details.Item(8, I).Value.ToString)
+                Stone_Price = CDbl(Stone_Price) + CDbl(DG_Order_Item_Details.Item(8, I).Value.ToString)
                 I += 1
             Loop Until I = DG_Order_Item_Details.Rows.Count - 1
         Catch ex As Exception
@@ -337,7 +340,7 @@ Partial Public Class Frm_Operations_Setting_Order
         End If
     End Sub
     Sub Delete_Entry()
-        If Not DG_Invoice.SelectedRows(0).Index = DG_Invoice.RowCount - 1 And Not DG_Invoice.Item(1, DG_Invoice.SelectedRows(0).Index).Value.ToString = "Pending" Then
+        If Not DG_Invoice.SelectedRows(0).Index = DG_Invoice.RowCount - 1 And DG_Invoice.Item(10, DG_Invoice.SelectedRows(0).Index).Value.ToString = "Pending" Then
             Dim q = LocalizedMsgBox("Are you sure you want to Delete the selected Entry ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm Delete !")
             If q = vbYes Then
                 ' This is a soft delete. Load_Invoice_Details reads only Delete_Flag='0', so the
@@ -377,17 +380,16 @@ Partial Public Class Frm_Operations_Setting_Order
             End If
             Dim MID As String
             MID = Mobile
+            Dim Mobile_Number As String
             ' An 8-digit number starting with "03" loses its leading 0 before the prefix, so
             ' "03123456" becomes "9613123456". Any other 8-digit number is prefixed whole, so
             ' "71123456" becomes "96171123456".
             If Mobile.StartsWith("03") And Mobile.Length = 8 Then
-                Mobile = "961" & Mobile.Substring(1, 7)
+                Mobile_Number = "961" & Mobile.Substring(1, 7)
             ElseIf Mobile.Length = 8 Then
-                Mobile = "961" & Mobile
+                Mobile_Number = "961" & Mobile
             Else
-                ' Numbers of any other length are not sent. Mobile is overwritten with the
-                ' prefixed form, so a second call on the same order sees a longer number and exits
-                ' here.
+                ' Numbers of any other length are not sent.
                 Exit Sub
             End If
             If T_Client_Name.Text = "" Then
@@ -398,7 +400,7 @@ Partial Public Class Frm_Operations_Setting_Order
             ' SMS_Body is appended to, not reset, so each call adds another balance line to the
             ' earlier text.
             SMS_Body = SMS_Body & vbNewLine & "Balance: $" & Balance_After & vbNewLine
-            MID = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile, "Dear " & T_Client_Name.Text & " " & SMS_Body, Frm_Main.Sender_ID)
+            MID = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile_Number, "Dear " & T_Client_Name.Text & " " & SMS_Body, Frm_Main.Sender_ID)
         Catch
         End Try
     End Sub
@@ -411,7 +413,7 @@ Partial Public Class Frm_Operations_Setting_Order
         cmd.ExecuteNonQuery()
         con.Close()
         Dim I As Short = 0
-        Do
+        Do While I < DG_Invoice.Rows.Count - 1
             sql = "insert into Z_Setting_Invoice (O_ID,Description,Price,Stone_Price,Total_Price,Qty,C_ID,Client,Entry_Date,Subtotal,Discount,Total,Balance) values (@O_ID,@Description,@Price,@Stone_Price,@Total_Price,@Qty, @C_ID,@Client,@Entry_Date,@Subtotal,@Discount,@Total,@Balance)"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@O_ID", If(I_ID, ""))
@@ -431,7 +433,7 @@ Partial Public Class Frm_Operations_Setting_Order
             cmd.ExecuteNonQuery()
             con.Close()
             I += 1
-        Loop Until I = DG_Invoice.Rows.Count - 1
+        Loop
         ' A discount above 0 selects the layout that shows the discount.
         If CDbl(T_Discount.Text) > 0 Then
             Frm_Print_Setting_Invoice.Show()
