@@ -79,7 +79,7 @@ Partial Public Class Frm_Operations_Setting_Order
 
             Post_Status = "1"
             P_RED_GREEN.BackColor = Color.ForestGreen
-            ' This marks the row as posted over con. It is written only in the update branch.
+            ' This marks the row as posted over con. It is written in both branches.
             sql = " Update  Tracking_Details Set
                Post_Status='1'
                     Where Order_Number=@Order_Number 
@@ -135,6 +135,16 @@ Partial Public Class Frm_Operations_Setting_Order
             Post_Status = "1"
             P_RED_GREEN.BackColor = Color.ForestGreen
             Send_Notification()
+            sql = " Update  Tracking_Details Set
+               Post_Status='1'
+                    Where Order_Number=@Order_Number 
+            and Shop_Name= @Shop_Name "
+            cmd = New SqlClient.SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Order_Number", S_PID & "")
+            cmd.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name & "")
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
         End If
 
@@ -149,14 +159,14 @@ Partial Public Class Frm_Operations_Setting_Order
     Public Sub Send_Notification()
 
         ' The link carries the business name and order number that the tracking page looks up.
-        MyURLLINK = "http://order-tracking.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=" & S_PID
+        MyURLLINK = "http://order-tracking.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(Frm_Main.Business_Name & "") & "&Order_Number=" & Uri.EscapeDataString(S_PID & "")
 
         ' If shortening throws, the full unshortened link is rebuilt, so a notification still goes
         ' out.
         Try
             MyURLLINK = Cls_Other_Functions.ShrinkURL(MyURLLINK)
         Catch
-            MyURLLINK = "http://order-tracking.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=" & S_PID
+            MyURLLINK = "http://order-tracking.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(Frm_Main.Business_Name & "") & "&Order_Number=" & Uri.EscapeDataString(S_PID & "")
         End Try
 
         If CB_Email_Notification.Checked = True Then
@@ -586,6 +596,7 @@ Partial Public Class Frm_Operations_Setting_Order
             con.Close()
 
         Else
+            Total_Weight_Grams = T_D_Weight_Stone.Text / 5
             sql = " Insert into Setting_Order_Item_Details (S_ID,Type,OI_ID,O_ID,Entry_Date,C_ID, Shape,Qty,Size,Weight_Ct,Total_Weight_G,Delete_Flag,Price)  Values (@S_ID, 'QTY PROVIDED',@OI_ID, @O_ID,@Entry_Date,@C_ID,  @Shape,@Qty,@Size,@Weight_Ct,@Total_Weight_G,'0',@Price )"
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
