@@ -39,12 +39,11 @@ Partial Public Class Frm_Operations_Setting_Order
         End If
 
 
-        ' This timestamp is both stored on the row and used as the key to find the row again
-        ' below.
+        ' This timestamp is stored on the row.
         Entry_Date_Time = Now
         ' Qty_Used and Delete_Flag start at '0', and the close-order count only sees rows whose
         ' Delete_Flag is '0'.
-        sql = " Insert into Setting_Order_Items(O_ID,Entry_Date,Entry_Date_Time,C_ID,Description,Employee, Weight_Before,Weight_After,Weight_CT,Loss, Charge,Status,Qty_Used,Delete_Flag) values ( @O_ID, @Entry_Date, @Entry_Date_Time, @C_ID, @Description, @Employee, @Weight_Before, @Weight_After, @Weight_CT, @Loss, @Charge, @Status ,'0'  ,'0' ) "
+        sql = " Insert into Setting_Order_Items(O_ID,Entry_Date,Entry_Date_Time,C_ID,Description,Employee, Weight_Before,Weight_After,Weight_CT,Loss, Charge,Status,Qty_Used,Delete_Flag) values ( @O_ID, @Entry_Date, @Entry_Date_Time, @C_ID, @Description, @Employee, @Weight_Before, @Weight_After, @Weight_CT, @Loss, @Charge, @Status ,'0'  ,'0' ); Select SCOPE_IDENTITY() "
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@O_ID", T_O_ID.Text)
         cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, ""))
@@ -59,15 +58,17 @@ Partial Public Class Frm_Operations_Setting_Order
         cmd.Parameters.AddWithValue("@Charge", T_D_Charge.Text)
         cmd.Parameters.AddWithValue("@Status", CB_D_Status.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            Order_Item_ID = cmd.ExecuteScalar().ToString()
+        Finally
+            con.Close()
+        End Try
 
-        ' The row just inserted is found again only by the Entry_Date_Time value set before the
-        ' insert. That value must not change between the two statements, and the first id returned
+        ' The row just inserted is found again by the id returned from the insert, and that id
         ' is the one used.
-        sql = "Select id from Setting_order_items where entry_date_time=@Entry_Date_Time"
+        sql = "Select id from Setting_order_items where id=@ID"
         cmd = New SqlClient.SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Entry_Date_Time", If(Entry_Date_Time, ""))
+        cmd.Parameters.AddWithValue("@ID", If(Order_Item_ID, ""))
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
@@ -104,7 +105,7 @@ Partial Public Class Frm_Operations_Setting_Order
             ElseIf T_D_Weight_Before.Text = "" Then
                 LocalizedMsgBox("Weight is mandatory", MsgBoxStyle.Information, "")
                 Exit Sub
-            ElseIf CB_D_Status.Text = "Completed" And CInt(T_D_Weight_After.Text) = 0 Then
+            ElseIf CB_D_Status.Text = "Completed" AndAlso (T_D_Weight_After.Text = "" OrElse CInt(T_D_Weight_After.Text) = 0) Then
                 LocalizedMsgBox("Weight Can't be 0", MsgBoxStyle.Information, "")
                 Exit Sub
 
@@ -504,6 +505,11 @@ Partial Public Class Frm_Operations_Setting_Order
                 adp.SelectCommand.ExecuteNonQuery()
                 adp.Fill(DT)
                 con.Close()
+                If DT.Rows.Count = 0 Then
+                    LocalizedMsgBox("Invalid Barcode", MsgBoxStyle.Exclamation, "")
+                    T_Barcode_Order_Number.Clear()
+                    Exit Sub
+                End If
                 DG_Orders.DataSource = DT
                 DG_Orders.Columns(6).Visible = False
                 DG_Orders.Rows(0).Selected = False
