@@ -3,12 +3,12 @@ Partial Public Class Frm_Operations_Setting_Order
 
 #Region "QR Code"
     Public Sub Load_QR_Code()
-        MyURLLINK = "http://shopstatus.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=" & S_PID
+        MyURLLINK = "http://shopstatus.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(If(Frm_Main.Business_Name, "")) & "&Order_Number=" & S_PID
         Try
             MyURLLINK = Cls_Other_Functions.ShrinkURL(MyURLLINK)
         Catch ex As Exception
             ' A failed shortening falls back to the full link, so a code is still shown.
-            MyURLLINK = "http://shopstatus.example/track.aspx?Shop_Name=" & Frm_Main.Business_Name & "&Order_Number=" & S_PID
+            MyURLLINK = "http://shopstatus.example/track.aspx?Shop_Name=" & Uri.EscapeDataString(If(Frm_Main.Business_Name, "")) & "&Order_Number=" & S_PID
         End Try
         Try
             If MyURLLINK = "" Then
