@@ -317,8 +317,9 @@ Public Class Frm_Operations_Setting_Return
                     Me.Close()
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
