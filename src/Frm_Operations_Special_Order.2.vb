@@ -166,7 +166,10 @@ Partial Public Class Frm_Operations_Special_Order
             Catch : End Try
 
 
-        Catch : End Try
+        Catch ex As Exception
+            If con IsNot Nothing AndAlso con.State = ConnectionState.Open Then con.Close()
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub T_Barcode_KeyPress(sender As Object, e As KeyPressEventArgs) _
