@@ -227,16 +227,17 @@ Partial Public Class Frm_Operations_Special_Order
             End If
 
             Dim Mobile_Broadnet As String = Mobile
+            Dim Send_Main As Boolean = True
 
             ' Eight-digit numbers get the 961 prefix, and numbers starting with 03 drop their
             ' leading 0. For example, 03123456 becomes 9613123456 and 71123456 becomes
-            ' 96171123456. Any other length sends no message.
+            ' 96171123456. Any other length sends no message to the main number.
             If Mobile.StartsWith("03") And Mobile.Length = 8 Then
                 Mobile = "961" & Mobile.Substring(1, 7)
             ElseIf Mobile.Length = 8 Then
                 Mobile = "961" & Mobile
             Else
-                Exit Sub
+                Send_Main = False
             End If
             If RB_USD.Checked = True Then
                 ' In USD mode the message lists no gold charge, only the unchanged gold balance.
@@ -246,7 +247,9 @@ Partial Public Class Frm_Operations_Special_Order
             End If
             ' SMS_BODY is appended again at the end, so it appears twice in every message.
             Message_Body += SMS_BODY
-            Dim R_Broadnet As String = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile, Message_Body, Frm_Main.Sender_ID)
+            If Send_Main Then
+                Dim R_Broadnet As String = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile, Message_Body, Frm_Main.Sender_ID)
+            End If
         Catch ex As Exception
 
         End Try
@@ -280,7 +283,7 @@ Partial Public Class Frm_Operations_Special_Order
             End If
 
             ' Bulk_ID and Message_Body are the values left by Send_SMS_To_Client. Message_Body is
-            ' rebuilt there only when the main number passes its length check.
+            ' rebuilt there even when the main number fails its length check.
             Dim R_Broadnet_Secondary As String = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile2, Message_Body, Frm_Main.Sender_ID)
         Catch ex As Exception
 
