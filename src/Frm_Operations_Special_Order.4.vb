@@ -111,6 +111,10 @@ Partial Public Class Frm_Operations_Special_Order
 
         ' Only "GOLD" and "USD-CASH" write to the ledger. Any other DownPayment_Type writes
         ' nothing here but still prints.
+        Dim tr As SqlTransaction = Nothing
+        Try
+            con.Open()
+            tr = con.BeginTransaction()
         If DownPayment_Type = "GOLD" Then
             sql = "Insert into Client_Payment_Details (Receipt_Number,Entry_Date,Value_Date,Amount_Gold,Amount_USD,Amount_LBP,Rate,Payment_Type,C_ID,Operator) values ( @Receipt_Number,@Entry_Date,@Entry_Date,@Amount,'0','0','0','GOLD',@Client_Id,@Operator)"
             cmd = New SqlCommand(sql, con)
@@ -119,9 +123,8 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.Parameters.AddWithValue("@Amount", T_Down_Payment.Text)
             cmd.Parameters.AddWithValue("@Client_Id", If(Client_Id, ""))
             cmd.Parameters.AddWithValue("@Operator", Frm_Login.T_USER.Text.ToUpper)
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
 
             ' Both operands are text converted to numbers, so a balance of 120.5 g and a payment
@@ -132,9 +135,8 @@ Partial Public Class Frm_Operations_Special_Order
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Balance", If(Balance_After_Gold, ""))
             cmd.Parameters.AddWithValue("@Client_Id", If(Client_Id, ""))
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' A gold payment goes into CREDIT_grams and leaves the USD Debit and Credit at zero.
             ' R_ID ties the line to the receipt number.
@@ -149,9 +151,8 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.Parameters.AddWithValue("@Balance_After_Gold", If(Balance_After_Gold, ""))
             cmd.Parameters.AddWithValue("@Client_Id", If(Client_Id, ""))
             cmd.Parameters.AddWithValue("@Receipt_Number", If(Receipt_Number, ""))
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
         ElseIf DownPayment_Type = "USD-CASH" Then
             sql = "Insert into Client_Payment_Details (Receipt_Number,Entry_Date,Value_Date,Amount_Gold,Amount_USD,Amount_LBP,Rate,Payment_Type,C_ID,Operator) values ( @Receipt_Number,@Entry_Date,@Entry_Date,'0',@Amount,'0','0','CASH',@Client_Id,@Operator)"
@@ -161,9 +162,8 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.Parameters.AddWithValue("@Amount", T_Down_Payment.Text)
             cmd.Parameters.AddWithValue("@Client_Id", If(Client_Id, ""))
             cmd.Parameters.AddWithValue("@Operator", Frm_Login.T_USER.Text.ToUpper)
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' For example, 500 - 150 gives "350". The gold balance is carried over unchanged.
             Balance_After_USD = Balance_Before_USD - T_Down_Payment.Text
@@ -172,9 +172,8 @@ Partial Public Class Frm_Operations_Special_Order
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Balance", If(Balance_After_USD, ""))
             cmd.Parameters.AddWithValue("@Client_Id", If(Client_Id, ""))
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' A cash payment goes into the USD Credit column and leaves CREDIT_grams at zero.
             sql = " Insert Into Client_Statement ( Entry_date,Debit,Credit,Balance_Before,Balance_After,DEBIT_grams,CREDIT_grams,BALANCE_BEFORE_grams,BALANCE_AFTER_grams,Reference,C_ID,R_ID,Priority) values " +
@@ -188,10 +187,16 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.Parameters.AddWithValue("@Balance_After_Gold", If(Balance_After_Gold, ""))
             cmd.Parameters.AddWithValue("@Client_Id", If(Client_Id, ""))
             cmd.Parameters.AddWithValue("@Receipt_Number", If(Receipt_Number, ""))
-            con.Open()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
-            con.Close()
         End If
+            tr.Commit()
+        Catch
+            If tr IsNot Nothing Then tr.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
 
         ' Runs after all ledger writes, so the receipt shows the updated balances.
         Print_RV()
@@ -292,10 +297,12 @@ Partial Public Class Frm_Operations_Special_Order
             System.IO.Directory.CreateDirectory(Store_Directory)
         End If
         Try
-            ' All existing files in the folder are deleted first, so at most the new picture
-            ' remains. Delete errors are ignored.
+            ' All existing files in the folder except the chosen source are deleted first, so at
+            ' most the new picture remains. Delete errors are ignored.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Store_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(foundFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                If Not String.Equals(foundFile, Directory, StringComparison.OrdinalIgnoreCase) Then
+                    My.Computer.FileSystem.DeleteFile(foundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                End If
             Next
         Catch
         End Try
@@ -513,15 +520,17 @@ Partial Public Class Frm_Operations_Special_Order
         Dim i As Integer = 0
         Try
             ' The loop stops one row short of Rows.Count, leaving the grid's trailing row
-            ' untouched. An empty result or a missing file ends the loop through the catch, so
-            ' later rows get no picture.
+            ' untouched. An empty result ends the loop through the catch. A missing picture file
+            ' leaves only that row without a picture.
             Do
                 If DG_Products(12, i).Value.ToString = "Empty.bmp" Then
-                    ' Image.FromFile keeps each file open while its image is alive, so these files
-                    ' stay locked while the grid holds them.
-                    DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Store_Directory + "Empty.bmp")
+                    ' Each picture is copied into memory, so the files are not kept open by the grid.
+                    DG_Products.Rows(i).Cells(1).Value = Load_Image_Unlocked(Store_Directory + "Empty.bmp")
                 Else
-                    DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Store_Directory + DG_Products(2, i).Value.ToString + "\" + DG_Products(12, i).Value.ToString)
+                    Try
+                        DG_Products.Rows(i).Cells(1).Value = Load_Image_Unlocked(Store_Directory + DG_Products(2, i).Value.ToString + "\" + DG_Products(12, i).Value.ToString)
+                    Catch
+                    End Try
                 End If
 
                 DG_Products.Rows(i).Height = 90
@@ -538,6 +547,12 @@ Partial Public Class Frm_Operations_Special_Order
         DG_Products.Columns(5).Width = 120
         DG_Products.Columns(6).Width = 200
     End Sub
+
+    Private Function Load_Image_Unlocked(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
 
     Private Sub P_Details_Paint(sender As Object, e As PaintEventArgs) Handles P_Details.Paint
 
