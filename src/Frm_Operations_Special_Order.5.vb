@@ -7,9 +7,8 @@ Partial Public Class Frm_Operations_Special_Order
     ''' Pending with the SO prefix, reads its id back into P_ID and shows the product panel.
     ''' </summary>
     Private Sub B_Create_Product1_Click(sender As Object, e As EventArgs) Handles B_Create_Product1.Click
-        ' Set once per click. The same text is stored as the order's Entry_Date and then used as
-        ' the only key to read back the new row's id, so it must not change between the insert and
-        ' that lookup.
+        ' Set once per click. The same text is stored as the order's Entry_Date; the new row's id
+        ' is returned by the insert itself.
         Entry_Date = Now()
         If T_Description.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Description is mandatory", MsgBoxStyle.Information, "")
@@ -43,7 +42,7 @@ Partial Public Class Frm_Operations_Special_Order
             If File_Name = "" Then
                 File_Name = "Empty.bmp"
             End If
-            sql = "Insert into Special_Order (Type,Entry_Date,Prefix,Ref,Ref_Number,Client_ID,Product,Qty,Description,Image,Status,Delete_Flag,Estimated_Weight,Estimated_Selling_Price,DownPayment,DownPayment_Type,Payment_Flag) Values ( 'Special Order',@Entry_Date,'SO',@Ref,@Ref_Number,@Client_ID,@Product,@Qty,@Description,@Image,'Pending','0',@Estimated_Weight,@Estimated_Selling_Price,@DownPayment,@DownPayment_Type,'0')"
+            sql = "Insert into Special_Order (Type,Entry_Date,Prefix,Ref,Ref_Number,Client_ID,Product,Qty,Description,Image,Status,Delete_Flag,Estimated_Weight,Estimated_Selling_Price,DownPayment,DownPayment_Type,Payment_Flag) Values ( 'Special Order',@Entry_Date,'SO',@Ref,@Ref_Number,@Client_ID,@Product,@Qty,@Description,@Image,'Pending','0',@Estimated_Weight,@Estimated_Selling_Price,@DownPayment,@DownPayment_Type,'0'); Select SCOPE_IDENTITY()"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, ""))
             cmd.Parameters.AddWithValue("@Ref", If(Next_Ref, ""))
@@ -58,15 +57,15 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.Parameters.AddWithValue("@DownPayment", T_Down_Payment.Text)
             cmd.Parameters.AddWithValue("@DownPayment_Type", If(DownPayment_Type, ""))
             con.Open()
-            cmd.ExecuteNonQuery()
+            P_ID = cmd.ExecuteScalar().ToString
             con.Close()
             ' Cleared after the insert so a later order without a down payment does not carry this
             ' type.
             DownPayment_Type = ""
             'Get product ID
-            sql = "Select id from Special_Order where entry_date=@Entry_Date"
+            sql = "Select id from Special_Order where id=@ID"
             cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, ""))
+            cmd.Parameters.AddWithValue("@ID", If(P_ID, ""))
             adp = New SqlDataAdapter(cmd)
             Dim dta As DataTable = New DataTable
             con.Open()
@@ -251,8 +250,11 @@ Partial Public Class Frm_Operations_Special_Order
         cmd.Parameters.AddWithValue("@G_Total", T_G_Total.Text)
         cmd.Parameters.AddWithValue("@ID", If(PD_ID, ""))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         'Update Supplier account only if there is a change in Supplier USD or Supplier Gold
         Dim Gram_difference As String
         Dim Dollar_difference As String
@@ -312,7 +314,7 @@ Partial Public Class Frm_Operations_Special_Order
     ''' supplier's balances.
     ''' </summary>
     Private Sub B_Delete_Click(sender As Object, e As EventArgs) Handles B_Delete.Click
-        ' A failure after the soft delete ends the handler with no message. The entry stays
+        ' A failure after the soft delete ends the handler with a message. The entry stays
         ' flagged even if the statement line or balance update did not run.
         Try
             Dim Qu As Object
@@ -375,7 +377,8 @@ Partial Public Class Frm_Operations_Special_Order
                 Load_Product_Details()
                 P_Product_Details.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -523,7 +526,8 @@ Partial Public Class Frm_Operations_Special_Order
                 Load_Product_Details()
                 P_Product_Details.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Private Sub TP_Diamonds_Black_Click(sender As Object, e As EventArgs) Handles TP_Diamonds_Black.Click
