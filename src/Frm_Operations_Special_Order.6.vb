@@ -5,8 +5,8 @@ Partial Public Class Frm_Operations_Special_Order
 
     ''' <summary>
     ''' Saves the CS fields of detail row PD_ID. Any change in the CS supplier gold or dollar charge
-    ''' is then posted to the supplier statement and balance. With no Try here, a database or
-    ''' conversion error reaches the caller.
+    ''' is then posted to the supplier statement and balance. With no Catch here, a database or
+    ''' conversion error reaches the caller once the connection is closed.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         ' Blank boxes become "0" both on screen and in the saved row. The difference below and the
@@ -29,6 +29,7 @@ Partial Public Class Frm_Operations_Special_Order
         ' Every command opens and closes the connection by itself, and none share a transaction.
         ' An exception after this update leaves the saved line in place while the statement and
         ' supplier balance stay as they were.
+        Try
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
@@ -100,13 +101,16 @@ Partial Public Class Frm_Operations_Special_Order
             con.Close()
 
         End If
+        Finally
+            con.Close()
+        End Try
         Load_Product_Details()
         P_Product_Details.Visible = False
     End Sub
     ''' <summary>
     ''' After confirmation, flags detail row PD_ID as deleted and reverses its CS supplier gold and
-    ''' dollar charges against the supplier balance. The empty Catch swallows every exception, so a
-    ''' failure shows the user nothing.
+    ''' dollar charges against the supplier balance. Any exception closes the connection and is
+    ''' shown to the user.
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Try
@@ -119,6 +123,18 @@ Partial Public Class Frm_Operations_Special_Order
             Dim response_delete = Cls_Other_Functions.LocalizedMsgBox(msg_delete, style_delete, title_delete)
 
             If response_delete = MsgBoxResult.Yes Then
+                ' The amounts to reverse are read from the stored row, not from the boxes, and a
+                ' blank stored amount counts as "0".
+                sql = " select CS_Supp_USD,CS_Supp_Gold from Special_Order_Details where id=@id"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@id", PD_ID)
+                adp = New SqlDataAdapter(cmd)
+                Dim DS_stored As New DataTable
+                adp.Fill(DS_stored)
+                T_CS_Supplier_USD.Text = DS_stored.Rows(0)(0).ToString
+                T_CS_Supplier_Gold.Text = DS_stored.Rows(0)(1).ToString
+                If T_CS_Supplier_Gold.Text = "" Then T_CS_Supplier_Gold.Text = "0"
+                If T_CS_Supplier_USD.Text = "" Then T_CS_Supplier_USD.Text = "0"
                 ' The row is flagged rather than removed. It is stamped with the login name in
                 ' upper case and the current time as text.
                 sql = " update Special_Order_Details set delete_Flag='1',delete_user=@delete_user,delete_date=@delete_date  where id= @id"
@@ -130,8 +146,8 @@ Partial Public Class Frm_Operations_Special_Order
                 cmd.ExecuteNonQuery()
                 con.Close()
                 ' Only an exact "0" in both boxes skips the reversal, so "0.00" still posts a
-                ' statement row of zero. A blank box also passes this test and then throws in the
-                ' subtraction below. The empty Catch absorbs that after the row has already been
+                ' statement row of zero. A non-numeric amount passes this test and then throws in
+                ' the subtraction below. The Catch reports that after the row has already been
                 ' flagged deleted.
                 If T_CS_Supplier_Gold.Text <> "0" Or T_CS_Supplier_USD.Text <> "0" Then
 
@@ -152,8 +168,8 @@ Partial Public Class Frm_Operations_Special_Order
                     Supplier_Balance_Gold_Before = DG_Temp.Item(1, 0).Value.ToString
 
                     ' A deleted line is reversed by debiting its full amounts. With a balance of
-                    ' 500 and a line of 120 dollars, the after balance is 380. The amounts come
-                    ' from the text boxes at the moment of the click, not from the stored row.
+                    ' 500 and a line of 120 dollars, the after balance is 380. The amounts are the
+                    ' stored row's, loaded into the text boxes before the row was flagged.
                     Supplier_Balance_USD_After = Supplier_Balance_USD_Before - T_CS_Supplier_USD.Text
                     Supplier_Balance_Gold_After = Supplier_Balance_Gold_Before - T_CS_Supplier_Gold.Text
 
@@ -193,8 +209,9 @@ Partial Public Class Frm_Operations_Special_Order
             End If
 
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     ''' <summary>
@@ -293,6 +310,8 @@ Partial Public Class Frm_Operations_Special_Order
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
+                If T_O_Supplier_Gold.Text = "" Then T_O_Supplier_Gold.Text = "0"
+                If T_O_Supplier_USD.Text = "" Then T_O_Supplier_USD.Text = "0"
                 If T_O_Supplier_Gold.Text <> "0" Or T_O_Supplier_USD.Text <> "0" Then
 
 
@@ -347,8 +366,9 @@ Partial Public Class Frm_Operations_Special_Order
             End If
 
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     ''' <summary>
@@ -541,10 +561,9 @@ Partial Public Class Frm_Operations_Special_Order
 
     End Sub
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
+        ' The filter is assigned before the dialog is shown and lists common image types.
+        OpenFileDialog1.Filter = "Image (*.bmp;*.jpg;*.jpeg;*.png;*.gif;*.tif;*.tiff)|*.bmp;*.jpg;*.jpeg;*.png;*.gif;*.tif;*.tiff"
         OpenFileDialog1.ShowDialog()
-        ' The filter is assigned after the dialog has already been shown, so it applies from the
-        ' next opening. Its pattern accepts any file.
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
             ' Directory and File_Name are assigned before the image loads, so they keep the chosen
             ' path even if loading fails.
@@ -553,7 +572,9 @@ Partial Public Class Frm_Operations_Special_Order
             ' A cancelled dialog or a file that is not an image makes Image.FromFile throw. The
             ' empty Catch then leaves the current picture in place. A loaded file stays locked
             ' until its image is disposed.
+            Dim Old_Image = PB_Gallery1.BackgroundImage
             PB_Gallery1.BackgroundImage = Image.FromFile(Directory)
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
         Catch
