@@ -17,14 +17,15 @@ Partial Public Class Frm_Operations_Special_Order
     End Sub
     Sub Cal_CS_Setting()
         Try
-            ' Writing "0" into an empty box raises its TextChanged and reenters this method. The
-            ' nested pass finds that box filled, so the chain stops there.
-            If T_CS_Price_Stone.Text = "" Then T_CS_Price_Stone.Text = "0"
-            If T_CS_Stones.Text = "" Then T_CS_Stones.Text = "0"
+            ' An empty box counts as 0 here, and its text is left as the user typed it.
+            Dim Price_Stone As String = T_CS_Price_Stone.Text
+            Dim Stones As String = T_CS_Stones.Text
+            If Price_Stone = "" Then Price_Stone = "0"
+            If Stones = "" Then Stones = "0"
             ' Both texts convert to Double for the product, and the cost is rounded up to a whole
             ' unit. For example, 12.5 per stone × 3 stones = 37.5, shown as 38. If a text will not
             ' convert, the catch keeps the previous setting cost.
-            T_CS_Setting.Text = T_CS_Price_Stone.Text * T_CS_Stones.Text
+            T_CS_Setting.Text = Price_Stone * Stones
             T_CS_Setting.Text = Math.Ceiling(CDbl(T_CS_Setting.Text))
         Catch
         End Try
@@ -61,10 +62,13 @@ Partial Public Class Frm_Operations_Special_Order
         adp = New SqlDataAdapter(cmd)
         Dim tbl As New DataTable()
 
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tbl)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tbl)
+        Finally
+            con.Close()
+        End Try
         DG_Products.DataSource = tbl
         Try
 
@@ -78,9 +82,10 @@ Partial Public Class Frm_Operations_Special_Order
             ' from the directory root.
             Dim i As Integer = 0
             ' Do...Loop Until runs the body before testing, so an empty grid throws at once. Any
-            ' failure, such as a missing file, ends the loop at that row, and later rows get no
-            ' picture or 90-pixel height.
+            ' missing or unreadable file is reported and that row is left without a picture; any
+            ' other failure ends the loop at that row.
             Do
+                Try
                 If DG_Products.Item(12, i).Value.ToString = "Empty.bmp" Then
 
                     DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Store_Directory & "Empty.bmp")
@@ -90,6 +95,9 @@ Partial Public Class Frm_Operations_Special_Order
                     DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Store_Directory & DG_Products.Item(2, i).Value.ToString & "\" & DG_Products.Item(12, i).Value.ToString)
 
                 End If
+                Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is OutOfMemoryException OrElse TypeOf ex Is UnauthorizedAccessException
+                    MessageBox.Show(ex.Message)
+                End Try
                 DG_Products.Rows(i).Height = 90
                 i = i + 1
             Loop Until i = DG_Products.Rows.Count - 1
