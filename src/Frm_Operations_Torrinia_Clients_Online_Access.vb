@@ -33,10 +33,13 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
         Dim EDT3 As DataTable = New DataTable
         ' The shared connection is opened and closed around each command, because a second Open on
         ' an already open SqlConnection throws.
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(EDT3)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(EDT3)
+        Finally
+            con.Close()
+        End Try
 
         ' User names must be unique across all clients, so any match under a different Client_ID
         ' stops the save.
@@ -53,10 +56,13 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
         cmd.Parameters.AddWithValue("@User_Name", T_USER.Text)
         adp = New SqlDataAdapter(cmd)
         Dim EDT_4 As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(EDT_4)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(EDT_4)
+        Finally
+            con.Close()
+        End Try
 
         ' An existing name for this client turns Save into a password change instead of a second
         ' insert.
@@ -70,9 +76,12 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
             cmd.Parameters.AddWithValue("@Password", BCrypt.Net.BCrypt.HashPassword(T_PASSWORD.Text, BCrypt.Net.BCrypt.GenerateSalt(10)))
             cmd.Parameters.AddWithValue("@Client_ID", T_ID.Text)
             cmd.Parameters.AddWithValue("@User_Name", T_USER.Text)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Password Changed Successfully")
 
             Load_Grid()
@@ -88,10 +97,13 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
         cmd.Parameters.AddWithValue("@User_Name", T_USER.Text)
         adp = New SqlDataAdapter(cmd)
         Dim EDT2 As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(EDT2)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(EDT2)
+        Finally
+            con.Close()
+        End Try
 
         If EDT_4.Rows(0).ItemArray(0) > 0 Then
             Cls_Other_Functions.LocalizedMsgBox("User already exist for a different Client")
@@ -108,9 +120,12 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
         ' T_Name fills both name and Client_Name.
         cmd.Parameters.AddWithValue("@Client_Name", T_Name.Text)
         cmd.Parameters.AddWithValue("@Client_ID", T_ID.Text)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("User Created Successfully")
         Load_Grid()
@@ -140,10 +155,13 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
         cmd.Parameters.AddWithValue("@Client_ID", T_ID.Text)
         adp = New SqlDataAdapter(cmd)
         Dim EDT As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(EDT)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(EDT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = EDT
         ' ID stays in the data source but is hidden, because Update and Delete read it from the
         ' selected row.
@@ -187,9 +205,12 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Password", hash)
             cmd.Parameters.AddWithValue("@ID", DG.Item("ID", DG.SelectedRows.Item(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Client Successfully Deleted", vbInformation, "")
             Load_Grid()
             ' The reloaded grid replaces the rows, so the buttons are hidden until a row is picked
@@ -207,9 +228,12 @@ Public Class Frm_Operations_Torrinia_Clients_Online_Access
 
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@ID", DG.Item("ID", DG.SelectedRows.Item(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Client Successfully Deleted", vbInformation, "")
             Load_Grid()
             B_Update.Visible = False
