@@ -27,8 +27,7 @@ Public Class Frm_Operations_Transfer
         Operation_Day_Order_ID = Frm_Main.Operation_Day_Order_ID
         Shift_ID = Frm_Main.Shift_Id
         Counter = Frm_Main.Counter
-        ' Entry_date is taken once when the form loads, so every transfer and reversal made while
-        ' it stays open carries that same time.
+        ' Entry_date is set when the form loads and is taken again at each transfer and reversal.
         Entry_date = Now
     End Sub
     Private Sub B_Load_Client_Click(sender As Object, e As EventArgs) Handles BP_Load_Client.Click
@@ -108,6 +107,7 @@ Public Class Frm_Operations_Transfer
             LocalizedMsgBox("Qty not available", MsgBoxStyle.Information)
             Exit Sub
         End If
+        Entry_date = Now
 
         sql = "Insert into transfer_Details (C_ID,entry_Date, Barcode, Inventory_ID, Description,Qty,Total_USD, Total_995,Counter,Modified_By,Delete_Flag) values (  @C_ID,@Entry_Date,@Barcode,@Inventory_ID,@Description,@Qty,@Total_USD,@Total_995,@Counter,@Modified_By,'0')"
         cmd = New SqlCommand(sql, con)
@@ -125,19 +125,17 @@ Public Class Frm_Operations_Transfer
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        ' The new stock count comes from the value read before the insert and is written as an
-        ' absolute value.
+        ' Stock is reduced relative to its current value.
         Qty_New = CInt(Qty_New) - CInt(T_Qty.Text)
-        sql = "Update inventory set Qty = @Qty where id = @ID"
+        sql = "Update inventory set Qty = Qty - @Qty where id = @ID"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Qty", Qty_New)
+        cmd.Parameters.AddWithValue("@Qty", CInt(T_Qty.Text))
         cmd.Parameters.AddWithValue("@ID", ID_New)
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
 
-        ' These values only fill balance_before in the statement. The new balances are built from
-        ' the two text boxes, which must already hold the client's balances as numbers.
+        ' These values fill balance_before in the statement and are the base for the new balances.
         sql = "Select Account_Balance, Account_Balance_gold from clients where id=@C_ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@C_ID", C_ID)
@@ -153,8 +151,8 @@ Public Class Frm_Operations_Transfer
         Account_Balance = DG_Temp.Item(0, 0).Value.ToString
         Account_Balance_Gold = DG_Temp.Item(1, 0).Value.ToString
         ' A transfer raises both balances, and the statement records the same amounts as debits.
-        T_Balance_USD.Text = Math.Round(CDbl(T_Balance_USD.Text) + CDbl(Total_USD), 2)
-        T_Balance_995.Text = Math.Round(CDbl(T_Balance_995.Text) + CDbl(Total_995), 2)
+        T_Balance_USD.Text = Math.Round(CDbl(Account_Balance) + CDbl(Total_USD), 2)
+        T_Balance_995.Text = Math.Round(CDbl(Account_Balance_Gold) + CDbl(Total_995), 2)
 
         sql = "Update Clients set Account_Balance=@Account_Balance, Account_Balance_Gold=@Account_Balance_Gold where id =@C_ID"
         cmd = New SqlCommand(sql, con)
@@ -219,6 +217,7 @@ Public Class Frm_Operations_Transfer
         Delete_Confirmation = LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, "Confirm Delete !")
 
         If Delete_Confirmation = MsgBoxResult.Yes Then
+            Entry_date = Now
             sql = " Update transfer_Details set Delete_Flag='1',Delete_Date=@Delete_Date,Delete_User =@Delete_User,Modified_By=@Modified_By where ID= @ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Delete_Date", CStr(Now))
@@ -245,11 +244,10 @@ Public Class Frm_Operations_Transfer
             Account_Balance = DG_Temp.Item(0, 0).Value.ToString
             Account_Balance_Gold = DG_Temp.Item(1, 0).Value.ToString
             ' Subtracts the row's Total_USD and Total_995, undoing what the transfer added.
-            T_Balance_USD.Text = Math.Round((T_Balance_USD.Text) - DG.Item(7, DG.SelectedRows(0).Index).Value.ToString, 2)
-            T_Balance_995.Text = Math.Round((T_Balance_995.Text) - DG.Item(8, DG.SelectedRows(0).Index).Value.ToString, 2)
+            T_Balance_USD.Text = Math.Round(CDbl(Account_Balance) - CDbl(DG.Item(7, DG.SelectedRows(0).Index).Value.ToString), 2)
+            T_Balance_995.Text = Math.Round(CDbl(Account_Balance_Gold) - CDbl(DG.Item(8, DG.SelectedRows(0).Index).Value.ToString), 2)
 
-            ' Stock is restored relative to its current value, unlike the absolute write in the
-            ' transfer.
+            ' Stock is restored relative to its current value, as in the transfer.
             sql = "Update inventory set Qty = Qty + @Qty where id = @ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Qty", CDbl(Qty))
