@@ -233,6 +233,10 @@ Public Class Frm_Operations_Transfer_Gems_Between_Branches
                 End If
 
             End If
+            If T_Stones_Target.Text <> "" AndAlso CDbl(T_Stones_Target.Text) > Val(T_Stones_Source.Text) Then
+                LocalizedMsgBox("Error! Target Stones > Source Stones ")
+                Return
+            End If
             ' Comparing the text to the number 0 is numeric, so "0.00" is also rejected here.
             If T_CARAT_Target.Text <> "" AndAlso T_CARAT_Target.Text = 0 Then
                 LocalizedMsgBox("Error! Carat Should be greated than 0 ")
@@ -450,7 +454,7 @@ Shape_Directory, FL, Finish_Cut, Shades, Finish_Polish, Finish_Symmetry, NoStone
 
                 Else
 
-                    sql = "Update Stones_Inventory Set Warehouse=@Warehouse,
+                    sql = "Update Stones_Inventory Set Warehouse=@Warehouse,Carat_Pending='0',Stones_Qty_Pending='0',
             Carat = @CT,Stones_Qty =@Stones 
             where ID = N'" & Stock_ID & "'"
 
