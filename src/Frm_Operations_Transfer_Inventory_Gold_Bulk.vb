@@ -42,6 +42,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
     Dim Final_Price As String
 
     Private Sub T_Barcode_From_TextChanged(sender As Object, e As EventArgs) Handles T_Barcode_From.TextChanged
+        Inventory_ID_Source = ""
 
     End Sub
     ''' <summary>
@@ -57,7 +58,8 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
         End If
 
         ' Weight is required. Quantity is not, because an empty quantity becomes 0 below.
-        If T_Weight_Transfer.Text = "" Then
+        Dim Weight_Transfer_Value As Double
+        If T_Weight_Transfer.Text = "" OrElse Not Double.TryParse(T_Weight_Transfer.Text, Weight_Transfer_Value) OrElse Weight_Transfer_Value <= 0 Then
             Cls_Other_Functions.LocalizedMsgBox("Transfer Weight is mandatory")
             Exit Sub
         End If
@@ -78,6 +80,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
 
 
         Try
+            transaction = Nothing
             ' The connection must be newly opened before BeginTransaction.
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
@@ -124,6 +127,9 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
             'deduct inventory qty and weight
             Dim Qty_Check As String = CStr(CInt(T_Qty_From.Text) - CInt(T_Qty_Transfer.Text))
             Dim Weight_Check As String = CStr(CDbl(T_Weight_From.Text) - CDbl(T_Weight_Transfer.Text))
+            If Inventory_ID_Source = Inventory_ID_Target Or CInt(Qty_Check) < 0 Or CDbl(Weight_Check) < 0 Then
+                Throw New InvalidOperationException("Transfer is not available in the requested Barcode")
+            End If
             ' New source balance. For example, 10 pieces at 125.5 g less a transfer of 3 and 40.25
             ' g stores 7 and 85.25.
             sql = " Update Inventory set Qty = @Qty ,G_Weight_Gold = @G_Weight_Gold
@@ -239,6 +245,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
 
     End Sub
     Private Sub T_Barcode_To_TextChanged(sender As Object, e As EventArgs) Handles T_Barcode_To.TextChanged
+        Inventory_ID_Target = ""
 
     End Sub
 
@@ -247,7 +254,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
     ''' same barcode.
     ''' </summary>
     Private Sub CB_Warehouse_To_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Warehouse_To.SelectedIndexChanged
-        Search_Target_Barcode()
+        If T_Barcode_To.Text <> "" Then Search_Target_Barcode()
     End Sub
 
     Private Sub CB_Warehouse_From_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Warehouse_From.SelectedIndexChanged
@@ -352,6 +359,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse_From.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
+        If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
@@ -396,6 +404,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse_To.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
+        If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
