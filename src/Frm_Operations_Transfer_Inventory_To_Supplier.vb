@@ -51,6 +51,7 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
     End Sub
 
     Private Sub T_S_Barcode_TextChanged(sender As Object, e As EventArgs) Handles T_S_Barcode.TextChanged
+        Stock_Id = ""
 
     End Sub
 
@@ -65,6 +66,10 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
             Cls_Other_Functions.LocalizedMsgBox("USD Cost is mandatory")
         ElseIf T_Transfer_995_Cost.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("995 Cost is mandatory")
+        ElseIf String.IsNullOrEmpty(Stock_Id) Then
+            Cls_Other_Functions.LocalizedMsgBox("Retrieve the item before saving")
+        ElseIf Not IsNumeric(T_Transfer_Qty.Text) OrElse CDbl(T_Transfer_Qty.Text) <= 0 OrElse CDbl(T_Transfer_Qty.Text) > CDbl(Stock_Qty) Then
+            Cls_Other_Functions.LocalizedMsgBox("Transfer quantity must be above zero and not more than the stocked quantity")
         Else
             Save_Transfer()
             ' Reached only if Save_Transfer returns without an exception.
@@ -82,6 +87,10 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
             Cls_Other_Functions.LocalizedMsgBox("USD Cost is mandatory")
         ElseIf T_Transfer_995_Cost.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("995 Cost is mandatory")
+        ElseIf String.IsNullOrEmpty(Stock_Id) Then
+            Cls_Other_Functions.LocalizedMsgBox("Retrieve the item before saving")
+        ElseIf Not IsNumeric(T_Transfer_Qty.Text) OrElse CDbl(T_Transfer_Qty.Text) <= 0 OrElse CDbl(T_Transfer_Qty.Text) > CDbl(Stock_Qty) Then
+            Cls_Other_Functions.LocalizedMsgBox("Transfer quantity must be above zero and not more than the stocked quantity")
         Else
             Save_Transfer()
             Cls_Other_Functions.LocalizedMsgBox("Item Transfer was successful")
@@ -97,12 +106,13 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
     ''' later step throws, the earlier writes stay.
     ''' </summary>
     Public Sub Save_Transfer()
+        Try
         sql = "Update Inventory Set Qty=Qty-@Qty, 
             Modified_By=@Modified_By where ID=@ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Qty", T_Transfer_Qty.Text)
         cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-        ' Stock_Id is set only by Check_Item_Details and is not reset by Clear_Fields.
+        ' Stock_Id is set only by Check_Item_Details and is cleared when the barcode changes.
         cmd.Parameters.AddWithValue("@ID", If(Stock_Id, ""))
         con.Open()
         cmd.ExecuteNonQuery()
@@ -174,7 +184,9 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-
+        Finally
+            con.Close()
+        End Try
     End Sub
     Public Sub Clear_Fields()
         T_S_Barcode.Clear()
@@ -265,6 +277,7 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
         DG_MAIN.DataSource = Dt
         If Dt.Rows.Count = 0 Then
             Cls_Other_Functions.LocalizedMsgBox("Barcode Doesn't Exist")
+            Stock_Id = ""
         Else
             T_OverAll_Cost = Dt.Rows(0).Item("T_Overall_Cost").ToString
             Check_Item_Details()
@@ -297,11 +310,11 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
         ' Returns before any cost field is filled in.
         If Item_Type = "Bulk" And Inventory_Type = "Purchase Order" Then
             Cls_Other_Functions.LocalizedMsgBox("This option is not available for Bulk Items")
+            Stock_Id = ""
             Exit Sub
         End If
-        ' The text is converted to a number for this test, so an empty column value raises an
-        ' error here instead of reading as false.
-        If Fixed_Cost_Price_Flag = 1 Then
+        ' The text is read as a number for this test, so an empty column value reads as false.
+        If Val(Fixed_Cost_Price_Flag) = 1 Then
             ' Fixed-cost items take T_Total_Cost (column 23) as their money cost, carry no gold
             ' cost and default to a quantity of 1.
             T_Total_Cost_USD.Text = DG_MAIN.Item(23, 0).Value.ToString
