@@ -23,8 +23,8 @@ Public Class Frm_Operations_Transfer_Money_Between_Clients
             Exit Sub
         End If
 
-        ' Only emptiness is checked. Text that is not a number throws at the negation below.
-        If T_Amount.Text = "" Then
+        ' Empty or non-numeric text is rejected before the negation below.
+        If T_Amount.Text = "" OrElse Not IsNumeric(T_Amount.Text) Then
             LocalizedMsgBox("Amount is mandatory")
             Exit Sub
         End If
@@ -41,9 +41,12 @@ Public Class Frm_Operations_Transfer_Money_Between_Clients
 
         ' 1 ) Balance for client 1 
         sql = " Insert Into Client_Statement ( Warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams) values (@Warehouse,@Remarks,@Entry_date,'0',@Credit,@Balance_Before,@Balance_After,'Transfer From',@C_ID,'0','3','0','0',@Balance_Before_Grams,@Balance_After_Grams)"
-        ' The four writes open and close con separately, so a failure part way leaves the earlier
-        ' rows and balances written.
-        cmd = New SqlCommand(sql, con)
+        ' The four writes share one transaction on con, so a failure part way leaves none of
+        ' them written.
+        con.Open()
+        Dim tx As SqlTransaction = con.BeginTransaction()
+        Try
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         cmd.Parameters.AddWithValue("@Remarks", Remarks)
         cmd.Parameters.AddWithValue("@Entry_date", S_Date)
@@ -55,24 +58,20 @@ Public Class Frm_Operations_Transfer_Money_Between_Clients
         ' as "".
         cmd.Parameters.AddWithValue("@Balance_Before_Grams", If(Balance_From_Gold, ""))
         cmd.Parameters.AddWithValue("@Balance_After_Grams", If(Balance_From_Gold, ""))
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,
             account_balance = @Account_Balance
              where id= @ID"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Last_Transaction_Date", CStr(Now))
         cmd.Parameters.AddWithValue("@Account_Balance", New_Balance)
         cmd.Parameters.AddWithValue("@ID", C_ID_From)
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         ' 2 ) Balance for client 2 
         sql = " Insert Into Client_Statement ( Warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams) values (@Warehouse,@Remarks,@Entry_date,@Debit,'0',@Balance_Before,@Balance_After,'Transfer To',@C_ID,'0','3','0','0',@Balance_Before_Grams,@Balance_After_Grams)"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         cmd.Parameters.AddWithValue("@Remarks", Remarks)
         cmd.Parameters.AddWithValue("@Entry_date", S_Date)
@@ -82,20 +81,23 @@ Public Class Frm_Operations_Transfer_Money_Between_Clients
         cmd.Parameters.AddWithValue("@C_ID", C_ID_To)
         cmd.Parameters.AddWithValue("@Balance_Before_Grams", If(Balance_To_Gold, ""))
         cmd.Parameters.AddWithValue("@Balance_After_Grams", If(Balance_To_Gold, ""))
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,
             account_balance = @Account_Balance
              where id= @ID"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Last_Transaction_Date", CStr(Now))
         cmd.Parameters.AddWithValue("@Account_Balance", New_Balance2)
         cmd.Parameters.AddWithValue("@ID", C_ID_To)
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
+            tx.Commit()
+        Catch
+            tx.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
 
         LocalizedMsgBox("Transfer Done Successfully")
         Me.Close()
