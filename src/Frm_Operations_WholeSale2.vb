@@ -94,8 +94,8 @@ Public Class Frm_Operations_WholeSale2
     End Sub
     ''' <summary>
     ''' Recomputes net weight and labour from the inputs and runs on every input change. Non-numeric
-    ''' text makes the late-bound arithmetic throw. The empty Catch then leaves the boxes holding
-    ''' their previous values.
+    ''' text makes the late-bound arithmetic throw. The Catch then clears net weight and total
+    ''' labour.
     ''' </summary>
     Sub Check_Weight()
         Try
@@ -152,12 +152,14 @@ Public Class Frm_Operations_WholeSale2
             If CB_Money_Only.Checked = True And T_GOLD_OUNCE.Text <> "" And T_Labor.Text <> "" Then
                 Dim Old_Weight_995 As String = T_Weight_995.Text
                 T_Weight_995.Text = "0"
-                ' For example, at an 18K price of 50 and 7.69 g: 50 * 750 / 995 * 7.69 = 289.82,
+                ' For example, at an 18K price of 50 and 7.69 g: 50 * 995 / 750 * 7.69 = 510.10,
                 ' which is added to total labour.
-                Dim Old_G_Price_995_T As String = Math.Round(Frm_Main.Gold_Selling_18K * 750 / 995 * Old_Weight_995, 2)
+                Dim Old_G_Price_995_T As String = Math.Round(Frm_Main.Gold_Selling_18K * 995 / 750 * Old_Weight_995, 2)
                 T_Total_Labor.Text = CDbl(T_Total_Labor.Text) + CDbl(Old_G_Price_995_T)
             End If
         Catch
+            T_Weight_995.Clear()
+            T_Total_Labor.Clear()
         End Try
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -302,6 +304,14 @@ Public Class Frm_Operations_WholeSale2
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
             con.Close()
+            If dt.Rows.Count = 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Client Selection is mandatory", vbInformation, "")
+                Exit Sub
+            End If
+            If T_Total_Operation_Labor.Text = "" Or T_Total_Operation_Gold.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("No items added", vbInformation, "")
+                Exit Sub
+            End If
             DG_Temp.DataSource = dt
             ' Column 0 is the money balance and column 1 is the gold balance, as in the select
             ' list.
@@ -575,7 +585,6 @@ Public Class Frm_Operations_WholeSale2
                 @Total_Labor,@Delete_Flag,@Transaction_Type,@Gold_Factor,@Loss)
             "
             cmd = New SqlCommand(sql, con)
-            con.Open()
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
@@ -606,6 +615,7 @@ Public Class Frm_Operations_WholeSale2
 
             cmd.Parameters.Add("@Gold_Factor", SqlDbType.NVarChar).Value = T_Gold_Factor.Text
             cmd.Parameters.Add("@Loss", SqlDbType.NVarChar).Value = T_Loss.Text
+            con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
             Load_Details()
@@ -650,11 +660,10 @@ Public Class Frm_Operations_WholeSale2
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt1)
             con.Close()
-            ' With no live items the sums are NULL. Assigning them throws into the Catch, and the
-            ' total boxes keep their old text.
+            ' With no live items the sums are NULL, and the total boxes are emptied.
             If dt1.Rows.Count > 0 Then
-                T_Total_Operation_Gold.Text = dt1.Rows(0).ItemArray(0)
-                T_Total_Operation_Labor.Text = dt1.Rows(0).ItemArray(1)
+                T_Total_Operation_Gold.Text = If(IsDBNull(dt1.Rows(0).ItemArray(0)), "", dt1.Rows(0).ItemArray(0))
+                T_Total_Operation_Labor.Text = If(IsDBNull(dt1.Rows(0).ItemArray(1)), "", dt1.Rows(0).ItemArray(1))
             End If
         Catch
         End Try
@@ -694,6 +703,11 @@ Public Class Frm_Operations_WholeSale2
             End If
         End If
 
+    End Sub
+
+    Private Sub Frm_Operations_WholeSale2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Timer_Scale.Stop()
+        If comPort1 IsNot Nothing Then comPort1.Close()
     End Sub
 
 End Class
