@@ -46,41 +46,41 @@ Public Class Frm_Operations_WholeSale3
     End Sub
 
     ''' <summary>
-    ''' Maps the stock type to a purity in thousandths (18K is 750) and resets the target fineness
-    ''' to 995 for every listed gold and silver type. This replaces any 1000 set by
-    ''' Check_Conversion_Rate. "Other" sets both to 1 and the weight to 0. "Copper" and unlisted
+    ''' Maps the stock type to a purity in thousandths (18K is 750) and takes the target fineness
+    ''' from Check_Conversion_Rate for every listed gold and silver type, so returns keep 1000.
+    ''' "Other" sets both to 1 and the weight to 0. "Copper" and unlisted
     ''' text leave all three fields as they were.
     ''' </summary>
     Sub Check_Gold_Factor()
 
         If CB_Stock_Type.Text = "995" Then
             T_Gold_Factor.Text = "995"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "18K" Then
             T_Gold_Factor.Text = "750"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "14K" Then
             T_Gold_Factor.Text = "585"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "21K" Then
             T_Gold_Factor.Text = "875"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
 
         ElseIf CB_Stock_Type.Text = "22K" Then
             T_Gold_Factor.Text = "916"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "24K" Then
             T_Gold_Factor.Text = "999.99"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "Silver 925" Then
             T_Gold_Factor.Text = "925"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "Silver 980" Then
             T_Gold_Factor.Text = "980"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "Silver 995" Then
             T_Gold_Factor.Text = "995"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "Other" Then
             T_Gold_Factor.Text = "1"
             T_Conversion_Rate.Text = "1"
@@ -375,6 +375,9 @@ Public Class Frm_Operations_WholeSale3
         Check_Weight()
     End Sub
     Private Sub CB_Service_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles CB_Service.SelectedIndexChanged
+        If CB_Service.Focused AndAlso CB_Service.SelectedIndex >= 0 Then
+            CB_Service_SelectedIndexChanged(sender, e)
+        End If
     End Sub
     Private Sub CB_Service_SelectedIndexChanged(sender As Object, e As EventArgs)
         T_Description.Text = CB_Service.Text
@@ -861,7 +864,6 @@ Delete_Flag,Transaction_Type,Gold_Factor,Loss,Carat, Unit_Price,Weight_995_Silve
             "
 
             cmd = New SqlCommand(sql, con)
-            con.Open()
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
@@ -902,6 +904,7 @@ Delete_Flag,Transaction_Type,Gold_Factor,Loss,Carat, Unit_Price,Weight_995_Silve
             cmd.Parameters.Add("@Transaction_Type", SqlDbType.NVarChar).Value = DR_CR
             cmd.Parameters.Add("@Gold_Factor", SqlDbType.NVarChar).Value = T_Gold_Factor.Text
             cmd.Parameters.Add("@Loss", SqlDbType.NVarChar).Value = T_Loss.Text
+            con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
 
@@ -959,12 +962,11 @@ Delete_Flag,Transaction_Type,Gold_Factor,Loss,Carat, Unit_Price,Weight_995_Silve
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(DT_Sum_Operation)
             con.Close()
-            ' With no lines left the sums are NULL. The assignment throws, the Catch swallows it,
-            ' and the totals keep their previous values.
+            ' With no lines left the sums are NULL and the totals are shown as 0.
             If DT_Sum_Operation.Rows.Count > 0 Then
-                T_Total_Operation_Gold.Text = DT_Sum_Operation.Rows(0).ItemArray(0)
-                T_Total_Operation_Labor.Text = DT_Sum_Operation.Rows(0).ItemArray(1)
-                T_Total_Operation_Silver.Text = DT_Sum_Operation.Rows(0).ItemArray(2)
+                T_Total_Operation_Gold.Text = If(DT_Sum_Operation.Rows(0).IsNull(0), "0", CStr(DT_Sum_Operation.Rows(0).ItemArray(0)))
+                T_Total_Operation_Labor.Text = If(DT_Sum_Operation.Rows(0).IsNull(1), "0", CStr(DT_Sum_Operation.Rows(0).ItemArray(1)))
+                T_Total_Operation_Silver.Text = If(DT_Sum_Operation.Rows(0).IsNull(2), "0", CStr(DT_Sum_Operation.Rows(0).ItemArray(2)))
             End If
 
         Catch
@@ -1003,6 +1005,13 @@ Delete_Flag,Transaction_Type,Gold_Factor,Loss,Carat, Unit_Price,Weight_995_Silve
             Else
                 e.Cancel = True
             End If
+        End If
+    End Sub
+
+    Private Sub Frm_Operations_WholeSale3_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Timer_Scale.Stop()
+        If comPort1 IsNot Nothing Then
+            comPort1.Close()
         End If
     End Sub
 
