@@ -241,21 +241,26 @@ Public Class Frm_Operations_Whole_Sales_RV
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim mes, tit As Object
         Dim Style As Object
+        If C_ID = "" Or T_Total_Operation_Labor.Text = "" Or T_Total_Operation_Gold.Text = "" Then
+            Cls_Other_Functions.LocalizedMsgBox("Client Selection and at least one entry are mandatory", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
         mes = "Are you sure you want to save ?"
         Style = vbYesNo + vbCritical + vbDefaultButton2
         tit = "Confirm !"
         Dim response
         response = Cls_Other_Functions.LocalizedMsgBox(mes, Style, tit)
         If response = vbYes Then    ' User chose Yes.
-            sql = "Select Account_balance,Account_balance_Gold from clients where id=@C_ID"
-            cmd = New SqlCommand(sql, con)
+            con.Open()
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            Try
+            sql = "Select Account_balance,Account_balance_Gold from clients with (updlock) where id=@C_ID"
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
             adp = New SqlDataAdapter(cmd)
             Dim DT_Client_Balance As New DataTable
-            con.Open()
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(DT_Client_Balance)
-            con.Close()
             ' DG_Temp is indexed (column, row). Column 0 is Account_balance and column 1 is
             ' Account_balance_Gold, in the order of the SELECT.
             DG_Temp.DataSource = DT_Client_Balance
@@ -272,7 +277,7 @@ Public Class Frm_Operations_Whole_Sales_RV
     @Balance_Before,  @Balance_Before_Gold,  @Balance_After,  @Balance_After_Gold,
     @Warehouse, @Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Counter,@Entry_Date,@Value_Date,@C_ID,@Total_Labor
     ,@Total_Weight,'0',@Modified_By)      ; SELECT SCOPE_IDENTITY()"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Balance_Before
             cmd.Parameters.Add("@Balance_Before_Gold", SqlDbType.NVarChar).Value = Balance_Before_Gold
             cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = Balance_After
@@ -288,20 +293,16 @@ Public Class Frm_Operations_Whole_Sales_RV
             cmd.Parameters.Add("@Total_Labor", SqlDbType.NVarChar).Value = T_Total_Operation_Labor.Text
             cmd.Parameters.Add("@Total_Weight", SqlDbType.NVarChar).Value = T_Total_Operation_Gold.Text
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
-            con.Open()
             ' SCOPE_IDENTITY returns the id of the WholeSale_Main row inserted by this batch. It
             ' becomes WS_ID for the lines, the statement row and the printout.
             WS_ID = cmd.ExecuteScalar
-            con.Close()
             ' Links every line written under this form's Entry_Date to the new header. This must
             ' run after the header insert, because it needs WS_ID.
             sql = "Update WholeSale_Details set WS_ID=@WS_ID where entry_date =@Entry_Date "
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@WS_ID", SqlDbType.NVarChar).Value = WS_ID
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' The statement Credit gets the negative labor total and Credit_Grams the negative
             ' gold total. R_ID points back to the header.
@@ -309,7 +310,7 @@ Public Class Frm_Operations_Whole_Sales_RV
             C_ID,R_ID,Priority,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams) values (@Warehouse,@Entry_Date,'0',@Credit,@Balance_Before,
          @Balance_After,'Whole Sale Payment',
          @C_ID,@R_ID,'3','0',@Credit_Grams,@Balance_Before_Grams,@Balance_After_Grams)"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = DTP_Entry_Date.Text
             cmd.Parameters.Add("@Credit", SqlDbType.NVarChar).Value = T_Total_Operation_Labor.Text
@@ -320,18 +321,21 @@ Public Class Frm_Operations_Whole_Sales_RV
             cmd.Parameters.Add("@Credit_Grams", SqlDbType.NVarChar).Value = T_Total_Operation_Gold.Text
             cmd.Parameters.Add("@Balance_Before_Grams", SqlDbType.NVarChar).Value = Balance_Before_Gold
             cmd.Parameters.Add("@Balance_After_Grams", SqlDbType.NVarChar).Value = Balance_after_Gold
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
             sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,account_balance =@Balance_After,account_balance_Gold =@Balance_After_Gold  where id= @C_ID"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Last_Transaction_Date", SqlDbType.NVarChar).Value = CStr(Now)
             cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = Balance_After
             cmd.Parameters.Add("@Balance_After_Gold", SqlDbType.NVarChar).Value = Balance_after_Gold
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
-            con.Open()
             cmd.ExecuteNonQuery()
+            tr.Commit()
             con.Close()
+            Catch
+                tr.Rollback()
+                con.Close()
+                Throw
+            End Try
 
             ' Must be set before Me.Close, so FormClosing skips its prompt and does not
             ' soft-delete the lines just saved.
@@ -426,6 +430,9 @@ Public Class Frm_Operations_Whole_Sales_RV
             ' Polling starts only after the port opened and every setting was applied.
             Timer_Scale.Start()
         Catch
+            If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then
+                comPort1.Close()
+            End If
             Frm_Main.L_Connection.Text = "Balance Not-Connected"
             Frm_Main.L_Connection.Visible = True
         End Try
@@ -496,7 +503,6 @@ Public Class Frm_Operations_Whole_Sales_RV
                 @Total_Labor,@Delete_Flag,@Transaction_Type,@Gold_Factor,@Loss)
             "
         cmd = New SqlCommand(sql, con)
-        con.Open()
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
         cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
         cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
@@ -521,6 +527,7 @@ Public Class Frm_Operations_Whole_Sales_RV
         cmd.Parameters.Add("@Transaction_Type", SqlDbType.NVarChar).Value = Transaction_Type
         cmd.Parameters.Add("@Gold_Factor", SqlDbType.NVarChar).Value = T_Gold_Factor.Text
         cmd.Parameters.Add("@Loss", SqlDbType.NVarChar).Value = T_Loss.Text
+        con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
         Load_Details()
@@ -563,11 +570,10 @@ Public Class Frm_Operations_Whole_Sales_RV
             adp.Fill(Dt_Statement_Sum)
             con.Close()
 
-            ' SUM returns NULL when no lines match. Assigning DBNull to Text throws, the Catch
-            ' swallows it, and the totals keep their previous text.
+            ' SUM returns NULL when no lines match, and the totals are then left empty.
             If Dt_Statement_Sum.Rows.Count > 0 Then
-                T_Total_Operation_Gold.Text = Dt_Statement_Sum.Rows(0).ItemArray(0)
-                T_Total_Operation_Labor.Text = Dt_Statement_Sum.Rows(0).ItemArray(1)
+                T_Total_Operation_Gold.Text = Dt_Statement_Sum.Rows(0).ItemArray(0).ToString
+                T_Total_Operation_Labor.Text = Dt_Statement_Sum.Rows(0).ItemArray(1).ToString
             End If
         Catch
 
@@ -607,6 +613,13 @@ Public Class Frm_Operations_Whole_Sales_RV
             Else
                 e.Cancel = True
             End If
+        End If
+    End Sub
+
+    Private Sub Frm_Operations_Whole_Sales_RV_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Timer_Scale.Stop()
+        If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then
+            comPort1.Close()
         End If
     End Sub
 
