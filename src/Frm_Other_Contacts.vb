@@ -32,9 +32,12 @@ Public Class Frm_Other_Contacts
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' The grid keeps its blank new-entry row at the end, so one is subtracted: 5 numbers give
         ' RowCount 6 and a total of 5.
@@ -42,6 +45,7 @@ Public Class Frm_Other_Contacts
     End Sub
 
     Private Sub DG_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
         Try
             Select Case LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", vbYesNo + vbDefaultButton2 + vbCritical, "Confirm Delete !")
                 Case MsgBoxResult.Yes
@@ -53,15 +57,19 @@ Public Class Frm_Other_Contacts
                     cmd.Parameters.AddWithValue("@Delete_Date", CStr(Now))
                     ' Column 0 is the Delete button column from the designer, so the bound Mobile
                     ' column is at index 1.
-                    cmd.Parameters.AddWithValue("@Mobile", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    cmd.Parameters.AddWithValue("@Mobile", DG.Item(1, e.RowIndex).Value.ToString)
                     con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
                     LocalizedMsgBox("Deleted Successfully", vbInformation, "")
                     T_Mobile_Number.Clear()
                 Case Else
             End Select
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
         ' The grid reloads after No or a failed delete as well.
         Load_Grid()
