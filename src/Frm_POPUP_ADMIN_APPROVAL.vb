@@ -32,9 +32,12 @@ Public Class Frm_POPUP_ADMIN_APPROVAL
         adp = New SqlDataAdapter(cmd)
         Dim ds As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
         Dim i As Integer = 0
         ' With zero rows, Rows(0) throws and the empty Catch leaves the list empty.
         Try
@@ -71,9 +74,12 @@ Public Class Frm_POPUP_ADMIN_APPROVAL
             adp = New SqlDataAdapter(cmd)
             Dim ds1 As New DataTable()
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(ds1)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(ds1)
+            Finally
+                con.Close()
+            End Try
             Dim nbr As Integer
             nbr = CInt(ds1.Rows(0).ItemArray(0))
             ' Exactly one matching user is required. Zero or several matches count as invalid.
@@ -87,9 +93,12 @@ Public Class Frm_POPUP_ADMIN_APPROVAL
                 adp = New SqlDataAdapter(cmd)
                 Dim ds As New DataTable()
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(ds)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(ds)
+                Finally
+                    con.Close()
+                End Try
                 ' Only the profile text "Admin" may approve.
                 If ds.Rows(0).Item("Profile").ToString = "Admin" Then
                     Proceed_With_Approval()
@@ -112,9 +121,12 @@ Public Class Frm_POPUP_ADMIN_APPROVAL
             adp = New SqlDataAdapter(cmd)
             Dim ds2 As New DataTable()
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(ds2)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(ds2)
+            Finally
+                con.Close()
+            End Try
             Dim nbr As Integer
             nbr = CInt(ds2.Rows(0).ItemArray(0))
             ' The code must identify exactly one user that is not deleted.
@@ -126,9 +138,12 @@ Public Class Frm_POPUP_ADMIN_APPROVAL
                 adp = New SqlDataAdapter(cmd)
                 Dim ds As New DataTable()
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(ds)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(ds)
+                Finally
+                    con.Close()
+                End Try
                 If ds.Rows(0).Item("Profile").ToString = "Admin" Then
                     Proceed_With_Approval()
                 Else
