@@ -38,10 +38,13 @@ Public Class Frm_PopUp_Existing_Barcode
             Dim dt As New DataTable
             ' The connection is opened by hand, so Fill leaves it open and it has to be closed
             ' explicitly afterwards.
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Temp.DataSource = dt
             ' COUNT always returns exactly one row, so cell (0,0) exists even when nothing
             ' matches.
@@ -203,15 +206,17 @@ Public Class Frm_PopUp_Existing_Barcode
             con.Close()
             DG_Temp.DataSource = dt5
             ' With no rows, reading cell (0,0) throws and lands in the Catch, giving "Item Doesn't
-            ' exist." An exception from Load_Clone_Barcode shows the same message.
+            ' exist." An exception from Load_Clone_Barcode shows its own message.
             Try
                 ' The clone source is the barcode found for the model, not the typed text.
                 Frm_Operations_Gold_Silver_PO.Existing_Barcode = DG_Temp.Item(0, 0).Value.ToString
                 Frm_Operations_Gold_Silver_PO.Existing_Barcode_Flag = "0"
                 Frm_Operations_Gold_Silver_PO.Load_Clone_Barcode()
                 Me.Close()
-            Catch
+            Catch When dt5.Rows.Count = 0
                 Cls_Other_Functions.LocalizedMsgBox("Item Doesn't exist.")
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message)
             End Try
         ElseIf Receiver = "Gems" Then
             ' Gems are checked in Stones_Inventory, not Inventory.
