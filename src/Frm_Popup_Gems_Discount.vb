@@ -16,9 +16,9 @@ Public Class Frm_Popup_Gems_Discount
     End Sub
     Private Sub T_New_Price_TextChanged(sender As Object, e As EventArgs) Handles T_New_Price.TextChanged
 
-        ' An empty entry is skipped because CDbl cannot convert it. The previous total and
+        ' An empty or non-numeric entry is skipped because CDbl cannot convert it. The previous total and
         ' discount stay in place.
-        If T_New_Price.Text = "" Then
+        If T_New_Price.Text = "" OrElse Not IsNumeric(T_New_Price.Text) Then
         Else
 
             ' New total is carats times the discounted per-carat price, rounded to 2 places.
@@ -45,6 +45,7 @@ Public Class Frm_Popup_Gems_Discount
         If T_Total_Price_New.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Something Went wrong. Retry again")
             Me.Close()
+            Exit Sub
         End If
 
         Dim SAVE_AS As Object = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Selected Entry ?", 276, "Confirm Update !")
@@ -94,9 +95,12 @@ Public Class Frm_Popup_Gems_Discount
             cmd.Parameters.AddWithValue("@Unit_Price", U_Price)
             cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
             cmd.Parameters.AddWithValue("@ID", If(ID, ""))
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             If Receiver = "Consignment" Then
                 Frm_Operations_Consignment_Order.Load_Order_Items()
