@@ -151,7 +151,7 @@ Public Class Frm_Popup_Import_Stock
     End Sub
     ''' <summary>
     ''' Takes stones from Stones_Inventory by barcode, fills the receiving form, and writes a
-    ''' Production_Order_Audit row. Any failure after the lookup is swallowed by the empty Catch.
+    ''' Production_Order_Audit row. Any failure after the lookup is reported by the Catch.
     ''' </summary>
     Public Sub Import_Gems()
         ' Only a decimal point is rejected here; other non-numeric text fails later inside the
@@ -222,10 +222,10 @@ Public Class Frm_Popup_Import_Stock
                     LocalizedMsgBox("QTY Is mandatory")
                     Exit Sub
                 End If
-                ' Both boxes must hold numbers here. Empty or non-numeric text makes CDbl raise,
-                ' and the outer Catch ends the import with no message and nothing deducted. The
-                ' comparison covers one deduction round only.
-                If CDbl(T_QTY.Text) > CDbl(Stones_QTY) Or CDbl(T_Weight.Text) > CDbl(Carat) Then
+                ' The count box must hold a number here. Empty or non-numeric text makes CDbl raise,
+                ' and the outer Catch ends the import with nothing deducted. An empty weight is not
+                ' compared. The comparison covers one deduction round only.
+                If CDbl(T_QTY.Text) > CDbl(Stones_QTY) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) > CDbl(Carat)) Then
                     LocalizedMsgBox("QTY NOT AVAILABLE")
                     Exit Sub
                 End If
@@ -246,6 +246,11 @@ Public Class Frm_Popup_Import_Stock
             ElseIf Receiver = "Production Stone Details" And (Frm_Operations_Production.T_Qty.Text = "1" Or Frm_Operations_Production.T_Qty.Text = "" Or Frm_Operations_Production.T_Qty.Text = "0") Then
                 Deduct_Gems_Inventory()
             ElseIf Receiver = "Diamond PO-1" Or Receiver = "Diamond PO-2" Or Receiver = "Diamond PO-3" Or Receiver = "Diamond PO Details" Then
+                Dim Rounds As Integer = CInt(Frm_Operations_PO_Diamond_Item.T_Qty.Text)
+                If (Certificate_flag <> "1" AndAlso CDbl(T_QTY.Text) * Rounds > CDbl(Stones_QTY)) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) * Rounds > CDbl(Carat)) Then
+                    LocalizedMsgBox("QTY NOT AVAILABLE")
+                    Exit Sub
+                End If
                 Dim line_q As Integer = 0
                 Do
                     Deduct_Gems_Inventory()
@@ -530,6 +535,8 @@ Public Class Frm_Popup_Import_Stock
             ElseIf Receiver = "Manufacturing Details" Then
                 sql = "Insert into Production_Order_Audit(SO_ID,Entry_Date,Phase,Inventory_Type,Barcode,Modified_By) values ('0',@Entry_Date,'MANUFACTURING',@Inventory_Type,@Barcode,@Modified_By)"
                 Audit_Inventory_Type = "MF - " & Frm_Operations_Orders.T_Ref_Number.Text
+            Else
+                Exit Sub
             End If
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@SO_ID", If(PD_ID, ""))
@@ -540,7 +547,9 @@ Public Class Frm_Popup_Import_Stock
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
 
     End Sub
@@ -1031,6 +1040,7 @@ Public Class Frm_Popup_Import_Stock
         ' Import_Gold has filled DG_Temp, Stock_ID, Warehouse and Item_Type.
         Dim Qty_Current = DG_Temp.Item(7, 0).Value.ToString
         Qty_Current = CInt(Qty_Current) - 1
+        DG_Temp.Item(7, 0).Value = CInt(Qty_Current)
 
         ' Only Bulk items lose weight; the UPDATE subtracts T_Weight from G_Weight_Gold. A Piece
         ' keeps its stored weight and only its Qty changes.
@@ -1071,7 +1081,8 @@ Public Class Frm_Popup_Import_Stock
                 @Entry_Date,@Source,@Weight_Gold,@Stock_Qty )"
             Audit_Description = dte.Rows(0).ItemArray(2).ToString
             Audit_Source = "Inventory Import to Diamond PO"
-            Audit_Weight_Gold = dte.Rows(0).ItemArray(0).ToString & " " & External_Ref_Number & " " & Stock_Description
+            Audit_Remarks = External_Ref_Number & " " & Stock_Description
+            Audit_Weight_Gold = dte.Rows(0).ItemArray(0).ToString
             Audit_Stock_Qty = dte.Rows(0).ItemArray(1).ToString
         ElseIf Receiver = "Diamond PO Details Gold" Then
             sql = "Insert into inventory_Audit_log (Client,Warehouse,Employee,Remarks,Barcode, Description, 
