@@ -39,9 +39,12 @@ Public Class Frm_Popup_Manufacturing_Receiving_Cost_Retrieve
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_Details.DataSource = dt
         ' This only affects display: weight 10 over QTY 3 shows 3.33, but the copied text keeps
