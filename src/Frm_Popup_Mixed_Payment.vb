@@ -16,13 +16,12 @@ Public Class Frm_Popup_Mixed_Payment
     Sub Cal_Totals()
         Try
             Dim Count As Integer = 0
-            ' This total is an Integer, so each amount is converted to a whole number before it is
-            ' added.
-            Dim TOTAL_RECIVED As Integer = 0
-            Dim REMAINING_TOTAL, REMAINING_TOTAL_BALANCE As Double
+            ' This total is a Double, so amounts with cents are added as entered.
+            Dim TOTAL_RECIVED As Double = 0
+            Dim REMAINING_TOTAL As Double = Total_TTC, REMAINING_TOTAL_BALANCE As Double = TOTAL_BALANCE
             Do
                 ' A row counts only when it has both an amount and a payment type. With no such
-                ' rows, both remaining values stay 0.
+                ' rows, the remaining values stay at Total_TTC and TOTAL_BALANCE.
                 If DG.Item("AMOUNT", Count).Value.ToString.Trim <> "" Then
                     If DG.Item("PAYMENT TYPE", Count).Value.ToString.Trim <> "" Then
                         Try
@@ -54,6 +53,7 @@ Public Class Frm_Popup_Mixed_Payment
 
         If Frm_Operations_Sales_Order.DG_Details.RowCount = 1 Then
             LocalizedMsgBox("You Can't Close and empty Invoice", MsgBoxStyle.Information, "")
+            Exit Sub
         Else
 
             ' The default instance of the voucher form is filled in below, so no voucher may
@@ -111,7 +111,7 @@ Public Class Frm_Popup_Mixed_Payment
 
         End If
 
-        ' This also runs after the empty invoice message; only the voucher checks skip it.
+        ' This does not run after the empty invoice message or the voucher checks.
         Frm_Operations_Sales_Order.Close()
         Me.Close()
 
@@ -132,6 +132,7 @@ Public Class Frm_Popup_Mixed_Payment
         If Frm_Operations_Sales_Order.C_ID = "" Then
             LocalizedMsgBox("Need to Select the Client first")
             Me.Close()
+            Exit Sub
         End If
 
         'Cards
