@@ -66,9 +66,12 @@ Public Class Frm_Popup_Search_By_Stone
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Column 0 is the designer's "Select Item" button column, which is 22 wide at design time.
         DG.Columns.Item(0).Width = 120
