@@ -100,4 +100,11 @@ Public Class Frm_Print_Account_PV_A4
         CrystalReportViewer1.RefreshReport()
 
     End Sub
+
+    Private Sub Frm_Print_Account_PV_A4_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        For Each rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument In New CrystalDecisions.CrystalReports.Engine.ReportDocument() {objXrpFilter, objXrpFilter_EGP, objXrpFilter_IDR, objXrpFilter_CAD, objXrpFilter_AUD, objXrpFilter_QR, objXrpFilter_R, objXrpFilter_ZK}
+            rpt.Close()
+            rpt.Dispose()
+        Next
+    End Sub
 End Class
