@@ -34,8 +34,9 @@ Public Class Frm_Print_Account_PV_Receipt
         objXrpFilter.SetDataSource(objDataView)
 
 
+        Dim crReportDocument As ReportDocument = Nothing
         Try
-            Dim crReportDocument As New ReportDocument
+            crReportDocument = New ReportDocument
             ' Crystal_Report is joined to the file name with no separator, so it must end with
             ' one.
             crReportDocument.Load(Frm_Main.Crystal_Report & "CR_PV_Manager_Ex_DS.rpt")
@@ -54,6 +55,10 @@ Public Class Frm_Print_Account_PV_Receipt
             Me.Close()
 
         Catch ex As Exception
+            If crReportDocument IsNot Nothing Then
+                crReportDocument.Close()
+                crReportDocument.Dispose()
+            End If
 
             ' Any failure above, such as a missing .rpt file or printer, leaves the form open
             ' showing the embedded report instead.
