@@ -54,9 +54,9 @@ Public Class Frm_Print_Account_Statement
         If Not System.IO.Directory.Exists(folder) Then
             System.IO.Directory.CreateDirectory(folder)
         End If
-        ' The stamp comes from Operation_Day rather than the clock, so exports sharing that value
-        ' get the same file name.
-        Dim Report_Time As String = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+        ' The stamp takes the date from Operation_Day and the time from the clock, so each export
+        ' gets its own file name.
+        Dim Report_Time As String = CDate(Frm_Main.Operation_Day).ToString("yyyyMMdd") & DateTime.Now.ToString("HHmmssfff")
         folder = ("C:\Backoffice\Reports\" & "Account_Statement_" + Report_Time + ".pdf")
         Try
             Dim dest As New CrystalDecisions.Shared.DiskFileDestinationOptions
