@@ -67,4 +67,13 @@ Public Class Frm_Print_Audit_Log
         Process.Start(Frm_Main.Invoice_Directory)
 
     End Sub
+
+    Private Sub Frm_Print_Audit_Log_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+    End Sub
+
+    Private Sub Frm_Print_Audit_Log_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        objXrpFilter.Dispose()
+    End Sub
 End Class
