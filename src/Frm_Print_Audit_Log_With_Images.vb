@@ -82,7 +82,7 @@ Public Class Frm_Print_Audit_Log_With_Images
 
         ' Stops at the first row with no Barcode, such as the grid's blank new row. Any rows after
         ' it are left out.
-        Do While count < DG.Rows.Count And DG.Rows(count).Cells("Barcode").Value IsNot Nothing     'Read and count untill last entry in the datagridview
+        Do While count < DG.Rows.Count AndAlso DG.Rows(count).Cells("Barcode").Value IsNot Nothing     'Read and count untill last entry in the datagridview
             Dim Barcode As String = DG.Rows(count).Cells("Barcode").Value.ToString                                     'Setting variable Barcode = the value read from the datagridview for barcode column
             Dim Description As String = DG.Rows(count).Cells("Description").Value.ToString
             Dim Entry_Date As DateTime = Convert.ToDateTime(DG.Rows(count).Cells("Entry_Date").Value)
@@ -117,12 +117,16 @@ Public Class Frm_Print_Audit_Log_With_Images
                 End If
 
                 ' PB_TEMP is hidden. It only holds the last decoded photo.
+                Dim oldBmp As Image = PB_TEMP.BackgroundImage
                 PB_TEMP.BackgroundImage = bmp
+                If oldBmp IsNot Nothing Then oldBmp.Dispose()
                 PB_TEMP.BackgroundImageLayout = ImageLayout.Stretch
 
             Catch ex As Exception
                 'If a product was scan with an approved photo that was not uploaded
+                Dim oldImg As Image = PB_TEMP.BackgroundImage
                 PB_TEMP.BackgroundImage = Nothing
+                If oldImg IsNot Nothing Then oldImg.Dispose()
                 IMG = Nothing
 
             End Try
