@@ -78,7 +78,7 @@ Public Class Frm_Print_Cash_Dashboard
         dt.Rows.Add(total_USD_Cash, total_LBP_Cash, total_USD_Visa, total_LBP_Visa, total_USD_Cheques, total_LBP_Cheques, RV_Gold, PMT_USD_Cash, PMT_LBP_Cash, PMT_USD_Cheques, PMT_LBP_Cheques, PMT_GOLD)         'Adding row to the datatable
 
         ' Stops at the first row with no Payment_Type. Later rows are left out.
-        Do While count < DG_Client_PV.Rows.Count And DG_Client_PV.Rows(count).Cells("Payment_Type").Value IsNot Nothing             'Read and count untill last entry in the datagridview
+        Do While count < DG_Client_PV.Rows.Count AndAlso DG_Client_PV.Rows(count).Cells("Payment_Type").Value IsNot Nothing             'Read and count untill last entry in the datagridview
             Dim C_PV_PMT_Type As String = DG_Client_PV.Rows(count).Cells("Payment_Type").Value.ToString  'Setting variable value from the datagridview
             ' These grid column names contain spaces, unlike the report columns.
             Dim C_PV_USD As String = DG_Client_PV.Rows(count).Cells("Amount USD").Value.ToString
@@ -115,5 +115,12 @@ Public Class Frm_Print_Cash_Dashboard
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click     'Print Button
         Export_Report()
+    End Sub
+
+    Private Sub Frm_Print_Cash_Dashboard_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+        objXrpFilter = New ReportDocument
     End Sub
 End Class
