@@ -65,4 +65,13 @@ Public Class Frm_Print_Cash_Report
         System.Diagnostics.Process.Start(Frm_Main.Invoice_Directory)
     End Sub
 
+    Private Sub Frm_Print_Cash_Report_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+    End Sub
+
+    Private Sub Frm_Print_Cash_Report_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        objXrpFilter.Dispose()
+    End Sub
+
 End Class
