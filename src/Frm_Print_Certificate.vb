@@ -918,18 +918,21 @@ Public Class Frm_Print_Certificate
             ElseIf Frm_Main.Business_Name = "Lanrira Jewellery" Then
                 ' This keeps the same user check and Catch fallback as Load. It is reached for
                 ' both card and non-card mode.
+                Dim Lanrira_Exporting As Boolean = False
                 Try
                     If Frm_Login.T_USER.Text.ToUpper = "SELLEDOR" And Print_On_Card.Trim <> "1" Then
 
+                        Lanrira_Exporting = True
                         objXrpFilter_Lanrira.Export()
 
                     Else
 
+                        Lanrira_Exporting = True
                         objXrpFilter_Lanrira2.Export()
 
                     End If
 
-                Catch
+                Catch When Not Lanrira_Exporting
                     objXrpFilter_Lanrira.Export()
 
                 End Try
