@@ -38,8 +38,8 @@ Public Class Frm_Print_Check_Paid
 
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim crTest As ReportDocument = Nothing
         Try
-            Dim crTest As ReportDocument
             crTest = New ReportDocument
 
             ' The folder and file name are joined directly, so Crystal_Report must end with a path
@@ -55,8 +55,6 @@ Public Class Frm_Print_Check_Paid
 
             printerSettings.PrinterName = Frm_Main.Printer_Cashier
             crTest.PrintToPrinter(printerSettings, pageSettings, False)
-            crTest.Close()
-            crTest.Dispose()
             ' On success the form closes during Load and is never shown.
             Me.Close()
 
@@ -68,6 +66,11 @@ Public Class Frm_Print_Check_Paid
             Me.CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
 
+        Finally
+            If crTest IsNot Nothing Then
+                crTest.Close()
+                crTest.Dispose()
+            End If
         End Try
 
 
