@@ -43,6 +43,7 @@ Public Class Frm_Print_Client_PV
         Try
             Dim crTest As ReportDocument
             crTest = New ReportDocument
+            Try
 
             crTest.Load(Frm_Main.Crystal_Report & "CR_Client_PV_DS.rpt")
             crTest.SetDataSource(objDataView)
@@ -55,6 +56,10 @@ Public Class Frm_Print_Client_PV
             printerSettings.PrinterName = Frm_Main.Printer_Cashier
 
             crTest.PrintToPrinter(printerSettings, pageSettings, False)
+            Finally
+                crTest.Close()
+                crTest.Dispose()
+            End Try
 
             Me.Close()
 
