@@ -42,6 +42,11 @@ Public Class Frm_Print_Client_PV_A4
 
     End Sub
 
+    Private Sub Frm_Print_Client_PV_A4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
 
         ' Export_RV sets file_name_dir, which is the attachment sent below, so it has to run
