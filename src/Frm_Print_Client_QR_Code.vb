@@ -83,4 +83,10 @@ Public Class Frm_Print_Client_QR_Code
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_Client_QR_Code_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
