@@ -18,6 +18,9 @@ Public Class Frm_Print_Client_Statement_A4
             ' Export_PDF must run first: it sets file_name_dir, which is then sent as the
             ' attachment path.
             Export_PDF()
+            If Not File.Exists(file_name_dir) Then
+                Exit Sub
+            End If
             Dim Subject As String = Frm_Main.Business_Name & " - Statement Of Account"
             Dim Body As String
             Body = "Dear Client," + vbCrLf + vbCrLf +
@@ -25,11 +28,11 @@ Public Class Frm_Print_Client_Statement_A4
                 "Best Regards," + vbCrLf + vbCrLf + Frm_Main.Business_Name + vbCrLf + vbCrLf + vbCrLf + vbCrLf + vbCrLf +
             "       Powered by Contoso Apps www.contosoapps.example +10000000000"
             C_Send_Email.Fn_Send_Email("1", Subject, Body, file_name_dir, Email)
-            ' The form closes only after the send returns; if any step throws, the empty Catch
-            ' leaves the form open and shows nothing.
+            ' The form closes only after the send returns; if any step throws, the Catch
+            ' leaves the form open and shows the error.
             Me.Close()
-        Catch
-
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message)
         End Try
 
 
