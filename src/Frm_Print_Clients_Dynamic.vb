@@ -48,6 +48,11 @@ Public Class Frm_Print_Clients_Dynamic
 
     End Sub
 
+    Private Sub Frm_Print_Clients_Dynamic_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The folder is opened even when the export failed.
         Export_Report()
