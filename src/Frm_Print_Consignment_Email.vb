@@ -133,7 +133,7 @@ Public Class Frm_Print_Consignment_Email
     End Sub
     ''' <summary>
     ''' The export runs first so the attachment path already holds a current PDF. Any exception
-    ''' while sending ends in the empty Catch with no message shown.
+    ''' while sending is shown in a message box and not rethrown.
     ''' </summary>
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
         Export_Order()
@@ -142,7 +142,8 @@ Public Class Frm_Print_Consignment_Email
             Dim body As String = "Dear Client," & vbNewLine & vbNewLine & "Attached you may find your Consignment details in PDF format." & vbNewLine & vbNewLine & "Best Regards," & vbNewLine & vbNewLine & Frm_Main.Business_Name & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & "       Powered by BrimeLia www.brimelia.example +15550100000"
             ' Email is the recipient and must be set by the caller before the form is shown.
             C_Send_Email.Fn_Send_Email("1", subject, body, file_name_dir, Email)
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
     End Sub
 
