@@ -79,4 +79,10 @@ Public Class Frm_Print_Consignment_LBP
         End Try
 
     End Sub
+
+    Private Sub Frm_Print_Consignment_LBP_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
