@@ -110,9 +110,10 @@ Public Class Frm_Print_Consignment_No_Image_Email
                                       "Best Regards," & vbNewLine &
                                       vbNewLine &
                                       My.Forms.Frm_Main.Soft_Name & " Jewelry"
-            ' Any failure here is caught and no message is shown.
+            ' Any failure here is caught and shown to the user.
             C_Send_Email.Fn_Send_Email("1", subject_email, body_email, file_name_dir, Email)
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.ToString)
         End Try
 
     End Sub
