@@ -73,20 +73,24 @@ Public Class Frm_Print_Daily_Summary
         Dim dt = New DataTable()
         ' Fill leaves a connection it finds open still open, so it is closed explicitly below.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         Dim i As Integer = 0
-        Try
-            ' An empty mailing list makes Rows(0) throw and the empty Catch ends the loop; the
-            ' first failed send also skips every later address.
-            Do
+        ' An empty mailing list sends nothing; a failed send is reported and the remaining
+        ' addresses are still tried.
+        Do While i < dt.Rows.Count
+            Try
                 C_Send_Email.Fn_Send_Email("1", subject, "", destinationDir, dt.Rows(i).ItemArray(0).ToString)
-                i += 1
-            Loop Until i = dt.Rows.Count
-        Catch
-        End Try
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
+            i += 1
+        Loop
 
         Me.Close()
     End Sub
