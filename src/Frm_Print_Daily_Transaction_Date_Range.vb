@@ -39,9 +39,9 @@ Public Class Frm_Print_Daily_Transaction_Date_Range
         ' Binding happens before the Try so the viewer fallback in Catch has data.
         objXrpFilter.SetDataSource(objDataView)
 
-        Try
+        Dim oRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
 
-            Dim oRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Try
 
             oRpt = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' The path is plain concatenation, so Frm_Main.Crystal_Report must end with a path
@@ -58,6 +58,7 @@ Public Class Frm_Print_Daily_Transaction_Date_Range
             oRpt.PrintToPrinter(PrinterSettings, PageSettings, False)
             oRpt.Close()
             oRpt.Dispose()
+            oRpt = Nothing
 
             Me.Close()
 
@@ -65,6 +66,10 @@ Public Class Frm_Print_Daily_Transaction_Date_Range
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+            If oRpt IsNot Nothing Then
+                oRpt.Close()
+                oRpt.Dispose()
+            End If
         End Try
 
 
