@@ -39,9 +39,9 @@ Public Class Frm_Print_Daily_Transaction_Report
         ' Binding happens before the Try so the viewer fallback in Catch has data.
         objXrpFilter.SetDataSource(objDataView)
 
-        Try
+        Dim oRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
 
-            Dim oRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Try
 
             oRpt = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' The path is plain concatenation, so Frm_Main.Crystal_Report must end with a path
@@ -56,8 +56,6 @@ Public Class Frm_Print_Daily_Transaction_Report
             PrinterSettings.PrinterName = Frm_Main.Printer_Orders_2
 
             oRpt.PrintToPrinter(PrinterSettings, PageSettings, False)
-            oRpt.Close()
-            oRpt.Dispose()
 
             Me.Close()
 
@@ -65,6 +63,11 @@ Public Class Frm_Print_Daily_Transaction_Report
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+        Finally
+            If oRpt IsNot Nothing Then
+                oRpt.Close()
+                oRpt.Dispose()
+            End If
         End Try
 
 
