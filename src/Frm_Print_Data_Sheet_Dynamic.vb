@@ -18,6 +18,7 @@ Public Class Frm_Print_Data_Sheet_Dynamic
     Dim sql As String
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
+    Dim pdf_exported As Boolean
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -31,6 +32,7 @@ Public Class Frm_Print_Data_Sheet_Dynamic
     End Sub
 
     Sub Export_To_PDF()
+        pdf_exported = False
         file_name_dir = Frm_Main.Invoice_Directory
 
         If Not System.IO.Directory.Exists(file_name_dir) Then
@@ -57,9 +59,10 @@ Public Class Frm_Print_Data_Sheet_Dynamic
             End With
             'Export the report
             objXrpFilter.Export()
+            pdf_exported = True
         Catch ex As Exception
-            ' Export errors are only shown, not rethrown, so Button2 still goes on to send the
-            ' email.
+            ' Export errors are only shown, not rethrown; Button2 checks pdf_exported before
+            ' sending the email.
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
         Exit Sub
@@ -68,6 +71,7 @@ Public Class Frm_Print_Data_Sheet_Dynamic
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Export must come first, since it sets the file_name_dir that is attached.
         Export_To_PDF()
+        If Not pdf_exported Then Exit Sub
         Send_Email()
     End Sub
     Sub Send_Email()
@@ -77,26 +81,36 @@ Public Class Frm_Print_Data_Sheet_Dynamic
         adp = New SqlDataAdapter(cmd)
         Dim ds1 As New DataTable
         ' Fill leaves an already-open connection open, so it is closed explicitly below.
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds1)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds1)
+        Finally
+            con.Close()
+        End Try
 
         Dim x As Integer = 0
 
-        ' The Do body runs before the test, so an empty table throws at Rows(0). The empty Catch
-        ' swallows that, and any send failure skips the remaining addresses.
-        Try
-            Do
+        Dim send_failed As Boolean = False
+
+        ' Each address is tried on its own, so one failed send does not skip the rest.
+        Do While x < ds1.Rows.Count
+            Try
                 C_Send_Email.Fn_Send_Email("1", subject, "", file_name_dir, ds1.Rows(x).ItemArray(0).ToString())
-                x = x + 1
-            Loop Until x = ds1.Rows.Count
+            Catch ex As Exception
+                send_failed = True
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
+            x = x + 1
+        Loop
 
-        Catch
+        If ds1.Rows.Count = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("No email addresses found in email_library.")
+            Exit Sub
+        End If
 
-        End Try
-
-        ' The form closes whether or not every email went out.
+        ' The form closes only when every email went out.
+        If send_failed Then Exit Sub
         Me.Close()
     End Sub
 
