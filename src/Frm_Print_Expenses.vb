@@ -87,9 +87,9 @@ Public Class Frm_Print_Expenses
             objXrpFilter.Export()
 
         Catch ex As Exception
-            ' An export failure is only shown to the user. Mailing still runs with the same file
-            ' name.
+            ' An export failure is shown to the user and nothing is mailed.
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString())
+            Exit Sub
 
 
         End Try
@@ -108,15 +108,22 @@ Public Class Frm_Print_Expenses
         DG_TEMP.DataSource = adp_table
 
         Dim i As Integer = 0
-        Try
-            ' Any failure while sending ends the loop silently, and the addresses after the
-            ' failing one are not mailed.
-            Do
-                C_Send_Email.Fn_Send_Email("1", Subject, "", invoice_name, DG_TEMP(0, i).Value.ToString())
-                i = i + 1
-            Loop Until i = DG_TEMP.RowCount - 1
-        Catch ex As Exception
-        End Try
+        Dim addresses As Integer = 0
+        ' A failure for one address is shown to the user and sending continues with the next.
+        Do While i < DG_TEMP.RowCount
+            If Not DG_TEMP.Rows(i).IsNewRow Then
+                addresses = addresses + 1
+                Try
+                    C_Send_Email.Fn_Send_Email("1", Subject, "", invoice_name, DG_TEMP(0, i).Value.ToString())
+                Catch ex As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString())
+                End Try
+            End If
+            i = i + 1
+        Loop
+        If addresses = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("No email address found.")
+        End If
         ' Closing here ends the form, so callers get no result back from sending.
         Me.Close()
     End Sub
