@@ -50,6 +50,12 @@ Public Class Frm_Print_Expenses_Dynamic
 
     End Sub
 
+    Private Sub Frm_Print_Expenses_Dynamic_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
 
         Export_Report()
@@ -125,12 +131,13 @@ Public Class Frm_Print_Expenses_Dynamic
                 .DestinationOptions = oDiskOpt
                 .FormatOptions = oDocOpt
             End With
-            ' A fresh export runs before mailing. If it fails, the message is shown and the mails
-            ' still go out with this path attached.
+            ' A fresh export runs before mailing. If it fails, the message is shown and no mail
+            ' is sent.
             objXrpFilter.Export()
 
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         ' sending E-mail 
@@ -141,25 +148,32 @@ Public Class Frm_Print_Expenses_Dynamic
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         e = 0
 
         Try
-            ' The body runs before the count is checked, so with no addresses Rows(0) throws. The
-            ' empty Catch ends the loop, and a failed send skips every later address.
-            Do
+            ' The count is checked before each send, so no addresses means no sends. A failed send
+            ' shows its message and the loop goes on to the next address.
+            Do While e < dt.Rows.Count
 
-                Call C_Send_Email.Fn_Send_Email("1", BODY, "", dir, dt.Rows(e).ItemArray(0).ToString)
+                Try
+                    Call C_Send_Email.Fn_Send_Email("1", BODY, "", dir, dt.Rows(e).ItemArray(0).ToString)
+                Catch ex As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                End Try
 
                 e += 1
-            Loop Until e = dt.Rows.Count
+            Loop
 
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
 
         ' The form closes once mailing ends, whether or not any mail was sent.
