@@ -60,6 +60,7 @@ Public Class Frm_Print_Fund_Statement
             objXrpFilter.Export()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Dim body As String = "Dear Client," & vbCrLf & vbCrLf & "Attached you may find your Funds Statement in PDF format." & vbCrLf & vbCrLf & "Best Regards," & vbCrLf & vbCrLf & Frm_Main.Business_Name & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & "       Powered by Example Vendor www.vendor.example +10000000000"
@@ -72,21 +73,25 @@ Public Class Frm_Print_Fund_Statement
 
         Dim dt = New DataTable()
         ' Fill leaves a connection it finds open still open, so it is closed explicitly below.
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         Dim i As Integer = 0
-        Try
-            ' An empty mailing list makes Rows(0) throw and the empty Catch ends the loop; the
-            ' first failed send also skips every later address.
-            Do
+        ' An empty mailing list sends nothing; a failed send is reported and the remaining
+        ' addresses are still tried.
+        Do While i < dt.Rows.Count
+            Try
                 C_Send_Email.Fn_Send_Email("1", subject, body, destinationDir, dt.Rows(i).ItemArray(0).ToString)
-                i += 1
-            Loop Until i = dt.Rows.Count
-        Catch
-        End Try
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
+            i += 1
+        Loop
 
         Me.Close()
     End Sub
