@@ -31,8 +31,9 @@ Public Class Frm_Print_Funds_Transfer
         ' The compiled report gets the same rows and is the one shown on screen if printing fails.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim Report As ReportDocument = Nothing
         Try
-            Dim Report As New ReportDocument()
+            Report = New ReportDocument()
 
             ' The folder path is joined by plain concatenation, so it must end with a path
             ' separator.
@@ -57,6 +58,11 @@ Public Class Frm_Print_Funds_Transfer
             Me.Close()
 
         Catch ex As Exception
+
+            If Report IsNot Nothing Then
+                Report.Close()
+                Report.Dispose()
+            End If
 
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
