@@ -50,9 +50,9 @@ Public Class Frm_Print_Gold_Purchase
         adp.Fill(dt)
         con.Close()
         ' ItemArray indexes follow the SELECT list: 0 is the cash sum and 1 is the weight sum.
-        ' With no matching rows both sums are NULL, and converting DBNull to String throws here.
-        Total_Weights = dt.Rows(0).ItemArray(1)
-        Total_Cash = dt.Rows(0).ItemArray(0)
+        ' With no matching rows both sums are NULL, and Convert.ToString turns DBNull into an empty string.
+        Total_Weights = Convert.ToString(dt.Rows(0).ItemArray(1))
+        Total_Cash = Convert.ToString(dt.Rows(0).ItemArray(0))
 
         Dim DataTableHavingTotalValuesOfCashReport As New DataTable
         ' These column names and the table name below must match the fields defined in
