@@ -102,4 +102,10 @@ Public Class Frm_Print_Gold_Sales
 
     End Sub
 
+    Private Sub Frm_Print_Gold_Sales_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 End Class
