@@ -36,9 +36,10 @@ Public Class Frm_Print_Instalments
         ' This binding happens before Try, so the fallback preview still has data when the .rpt
         ' load or the print fails.
         objXrpFilter.SetDataSource(objDataView)
+        Dim CR_Instalment As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         Try
 
-            Dim CR_Instalment As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            CR_Instalment = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Crystal_Report must end with a path separator, because the file name is appended
             ' directly.
             CR_Instalment.Load(Frm_Main.Crystal_Report & "CR_Instalment.rpt")
@@ -50,8 +51,6 @@ Public Class Frm_Print_Instalments
             Dim pageSettings As New System.Drawing.Printing.PageSettings
             printerSettings.PrinterName = Frm_Main.Printer_Cashier
             CR_Instalment.PrintToPrinter(printerSettings, pageSettings, False)
-            CR_Instalment.Close()
-            CR_Instalment.Dispose()
             Me.Close()
             'Viewing 
         Catch
@@ -60,7 +59,17 @@ Public Class Frm_Print_Instalments
             CrystalReportViewer1.RefreshReport()
 
 
+        Finally
+            If CR_Instalment IsNot Nothing Then
+                CR_Instalment.Close()
+                CR_Instalment.Dispose()
+            End If
         End Try
+    End Sub
+
+    Private Sub Frm_Print_Instalments_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
     End Sub
 
 End Class
