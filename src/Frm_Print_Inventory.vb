@@ -78,10 +78,8 @@ Public Class Frm_Print_Inventory
                         sql += " + ' ' + @TagPrefix + RTRIM(cast(Temp.Stones as char))  "
                     End If
 
-                    ' This variant filters stone rows on the Inv_ST_MID value held by the
-                    ' production maintenance form, not on each item's barcode, and groups by
+                    ' This variant filters stone rows on each item's barcode and groups by
                     ' abbreviation only.
-                    dtSch.SelectCommand.Parameters.AddWithValue("@InvStMid", If(Frm_Operations_Inventory_Maintenance_Production.Inv_ST_MID, ""))
                     ' Carat or Stones values that isnumeric rejects count as 0, so they add
                     ' nothing to the sums instead of failing the float cast.
                     sql += " 
@@ -90,7 +88,7 @@ Public Class Frm_Print_Inventory
                  SUM(CASE WHEN isnumeric(Stones) <> 0 THEN CAST(stones AS float) ELSE 0 END) as [Stones]
                     , ISNULL(SS.Abbreviation,'')  as [Abbreviation]
                 		 FROM     Inventory_Stone_Details ID Left join Setup_Stone_Names SS On SS.Name = Id.Stone_Type       
-                        Where Inv_ST_MID =@InvStMid and ID.Delete_Flag ='0' 
+                        Where ID.Barcode =Z_Inventory.barcode and ID.Delete_Flag ='0' 
                         Group by Abbreviation
                              ) as Temp
                                 Order by Temp.carat Desc "
@@ -261,8 +259,9 @@ Public Class Frm_Print_Inventory
             ' row, and row_num % 4 picks the slot, with remainder 0 going to slot 4. For example,
             ' items 5 to 8 give group 1, where 5 % 4 = 1 fills slot 1 and 8 % 4 = 0 fills slot 4.
             ' MAX keeps the single non-null value per slot, so a last row with fewer than four
-            ' items leaves its trailing slots null. The stone text in sql is spliced in as the
-            ' derived table Temp, and Logo_Small is grouped so it can stay in the select list.
+            ' items leaves its trailing slots null. The stone text in sql runs per item as a
+            ' correlated subquery joined into one Stone_Details value, and Logo_Small is grouped
+            ' so it can stay in the select list.
             dtSch.SelectCommand.CommandText = "
 SELECT
   Logo_Small,	
@@ -289,9 +288,10 @@ FROM (
     [Description],
     [Image_DB],
      [External_Ref_Number],
+    (" & sql & " FOR XML PATH(''), TYPE).value('.', 'nvarchar(max)') AS [Stone_Details],
     ROW_NUMBER() OVER(ORDER BY ID) AS row_num
   FROM 
-    [Z_Inventory],[Display], (" & sql & ") as Temp
+    [Z_Inventory],[Display]
 ) AS subquery
 GROUP BY 
   FLOOR((row_num - 1) / 4),Logo_Small
@@ -582,6 +582,18 @@ GROUP BY
                 End If
 
 
+            ElseIf receiver = "Category" Then
+                With objXrpFilter_Category
+                    CrExportOptions = .ExportOptions
+                    With CrExportOptions
+                        .ExportDestinationType = ExportDestinationType.DiskFile
+                        .ExportFormatType = ExportFormatType.PortableDocFormat
+                        .DestinationOptions = CrDiskFileDestinationOptions
+                        .FormatOptions = CrFormatTypeOptions
+                    End With
+                    .Export()
+                End With
+
             ElseIf receiver = "Gold Report" Then
                 With objXrpFilter5
                     CrExportOptions = .ExportOptions
@@ -620,6 +632,11 @@ GROUP BY
     End Sub
 
     Private Sub Frm_Print_Inventory_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        CrystalReportViewer1.ReportSource = Nothing
+        For Each rpt As ReportDocument In New ReportDocument() {objXrpFilter, objXrpFilter1, objXrpFilter2, objXrpFilter2_DB, objXrpFilter4, objXrpFilter4_DB, objXrpFilter3, objXrpFilter5, objXrpFilter_Catalog_Images4, objXrpFilter_Catalog_Images4_Remarks, objXrpFilter_Catalog_PO, objXrpFilter_Catalog_ROW2, objXrpFilter_Catalog_WS, objXrpFilter_Catalog_Customs, objXrpFilter_Catalog_Lite, objXrpFilter_Category, objXrpFilter_Catalog_ElriRex}
+            rpt.Close()
+            rpt.Dispose()
+        Next
         Me.Dispose()
         GC.Collect()
     End Sub
