@@ -323,9 +323,7 @@ Description,G_Color,G_Size,G_Item_Type,  Image_File_Name, Image_File_Directory,D
                 If Frm_Main.Sync_Website_Qty = "1" Then
 
                     If Frm_Main.Website_Integration_URL = "" Or Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                        Exit Sub
-                    End If
-                    If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                    ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
 
                         If T_Variant_ID.Text <> "" Then
                             Dim product As Boolean = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, T_Variant_ID.Text, T_Qty.Text)
