@@ -285,9 +285,7 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                     If Frm_Main.Sync_Website_Qty = "1" Then
                         If Frm_Main.Website_Integration_URL = "" Or
                           Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                            Exit Sub
-                        End If
-                        If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                        ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                             If DG.Item("Shopify_Variant_ID", j).Value.ToString <> "" Then
                                 Dim Is_Synched = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG.Item("Shopify_Variant_ID", j).Value.ToString, CInt(StockQty))
                             End If
@@ -689,9 +687,7 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                 If Frm_Main.Sync_Website_Qty = "1" Then
                     If Frm_Main.Website_Integration_URL = "" Or
                       Frm_Main.Website_Integration_key = "" Or Frm_Main.Website_Integration_Secret = "" Then
-                        Exit Sub
-                    End If
-                    If Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
+                    ElseIf Frm_Main.Website_Integration_Type.ToUpper = "SHOPIFY" Then
                         If DG.Item("Shopify_Variant_ID", DG.SelectedRows(0).Index).Value.ToString <> "" Then
                             Dim Is_Synched = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG.Item("Shopify_Variant_ID", DG.SelectedRows(0).Index).Value.ToString, CInt(StockQty))
                         End If
