@@ -17,7 +17,7 @@ Public Class Frm_Operations_Retrieve_Deleted_Orders
                 O.O_Date, O.O_Status, O.Subtotal, O.Discount, O.Total,  O.C_ID, 
                   O.Modified_By, O.Counter,O.Employee, O.warehouse
                     from Order_Main O where O.O_Status='1' and O.delete_by = 'SYSADMIN' 
-                    and O.O_Date between @From_Date and @To_Date
+                    and O.O_Date >= @From_Date and O.O_Date < @To_Date
                 and 0 < (select Count(*) from Order_Details od 
                             where O.Operation_Day =od.Operation_Day and
                                 O.Operation_Day_Order_ID = Od.Operation_Day_Order_ID and 
@@ -26,9 +26,9 @@ Public Class Frm_Operations_Retrieve_Deleted_Orders
                                 o.O_Date=od.Entry_Date )"
         sql = sql & " order by O.id desc"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-        ' Both bounds are text, so the whole To day is included up to 11:59:59 PM.
-        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        ' The upper bound is the start of the day after To, so the whole of the To day is included.
+        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Value.Date.AddDays(1))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         Try
