@@ -663,9 +663,9 @@ from Production_Order where id =@ID and delete_flag='0'"
             End If
 
             If CB_ALL_DATES.Checked = False Then
-                ' BETWEEN is inclusive, so with the times appended below the To day counts up to
-                ' 11:59:59 PM.
-                sql = sql & "  and p.Entry_Date between @Date_From and @Date_To   "
+                ' The upper bound is the start of the day after To, so the whole of the To day is
+                ' included.
+                sql = sql & "  and p.Entry_Date >= @Date_From and p.Entry_Date < @Date_To   "
             End If
 
             'add condition if not empty for the order
@@ -691,7 +691,7 @@ from Production_Order where id =@ID and delete_flag='0'"
             End If
 
             If CB_ALL_DATES.Checked = False Then
-                sql = sql & "  and p.Entry_Date between @Date_From and @Date_To   "
+                sql = sql & "  and p.Entry_Date >= @Date_From and p.Entry_Date < @Date_To   "
             End If
 
             'add condition if not empty for the order
@@ -712,7 +712,7 @@ from Production_Order where id =@ID and delete_flag='0'"
 
 
             If CB_ALL_DATES.Checked = False Then
-                sql = sql & "  and p.Entry_Date between @Date_From and @Date_To   "
+                sql = sql & "  and p.Entry_Date >= @Date_From and p.Entry_Date < @Date_To   "
             End If
 
             'add condition if not empty for the order
@@ -732,10 +732,8 @@ from Production_Order where id =@ID and delete_flag='0'"
         ' and go unused.
         cmd.Parameters.AddWithValue("@Name_Mobile", T_Name_Mobile.Text)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-        ' The pickers use the short format, so Text is a date alone and the suffix turns it into
-        ' the start or end of that day.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.AddDays(1))
         cmd.Parameters.AddWithValue("@Order_ID", T_SO_Reference.Text)
         cmd.Parameters.AddWithValue("@Inv_Ref", T_Inv_Reference.Text)
         adp = New SqlDataAdapter(cmd)
