@@ -477,6 +477,54 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J27: a returned piece's line cancelled (CANCEL RETURN) on a shop that syncs its web stock but has no web shop
+    ''' settings: the cancellation is kept, the piece leaves stock again and the return line is deleted.
+    ''' </summary>
+    <Fact>
+    Public Sub Sales_return_cancelled_with_stock_sync_and_no_shop_settings()
+        Login()
+        Dim client As String = Unique("RETC CLIENT")
+        NewClient(client, "0")
+        Dim kept As String() = {Forms.Frm_Main.Sync_Website_Qty, Forms.Frm_Main.Website_Integration_URL}
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "1")
+            SellForCash(d, client, barcode, False)
+            Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
+            lk.receiver = "RETURN"
+            lk.Show()
+            Dialogs.Pump()
+            lk.T_Barcode.Text = barcode
+            lk.B_Search.PerformClick()
+            lk.DG.ClearSelection()
+            lk.DG.Rows(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+            ret.T_Item_Qty.Text = "1"
+            d.Answer = DialogResult.No
+            ret.DG_Buffer.ClearSelection()
+            ret.DG_Buffer.Rows(0).Selected = True
+            NoErrors(Sub() ret.DG_Buffer_CellContentClick(Nothing, Nothing))
+            Assert.Equal(1D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            d.Answer = DialogResult.Yes
+            d.Shown.Clear()
+            Forms.Frm_Main.Sync_Website_Qty = "1"
+            Forms.Frm_Main.Website_Integration_URL = ""
+            Try
+                ret.DG_Return_Details.Rows(0).Selected = True
+                Raise(ret, "DG_Return_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                NoErrors(Sub() Click(ret.B_Cancel_Return))
+            Finally
+                Forms.Frm_Main.Sync_Website_Qty = kept(0)
+                Forms.Frm_Main.Website_Integration_URL = kept(1)
+            End Try
+            Assert.Contains("Return Cancellation successfully done.", d.Shown)
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+            Assert.Equal("1", Scalar("select r.Delete_Flag from Order_Return_Details r, Order_Details o where r.OD_ID=o.ID and o.Barcode=@p0", barcode).ToString.Trim)
+            ret.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J28: New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
     ''' numbered, both lines written (one piece's loss left empty) and its total their sum, the stock untouched, its A4
     ''' print shows the lines, and
