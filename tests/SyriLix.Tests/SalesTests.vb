@@ -525,6 +525,53 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' J27: a stone sold through Sales New (2 ct, 1 stone) returned whole: the return line records the one stone returned,
+    ''' not the stones left in stock; the return is then cancelled.
+    ''' </summary>
+    <Fact>
+    Public Sub Sales_return_of_a_stone_records_the_stones_returned()
+        Login()
+        Dim client As String = Unique("GEM RET CLIENT")
+        NewClient(client, "0")
+        Dim barcode As String = NewStone()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+            so.Receiver = "New Order"
+            so.Show()
+            so.BP_Load_Client.PerformClick()
+            PickInLookUp(client)
+            so.RB_Gems_Inventory.Checked = True
+            so.T_Carat.Text = "2"
+            so.T_Stone_Qty.Text = "1"
+            AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
+            NoErrors(Sub() so.B_Credit_Order.PerformClick())
+            ClosePrints()
+            Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
+            lk.receiver = "RETURN"
+            lk.Show()
+            Dialogs.Pump()
+            lk.T_Barcode.Text = barcode
+            lk.B_Search.PerformClick()
+            lk.DG.ClearSelection()
+            lk.DG.Rows(0).Selected = True
+            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+            Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+            ret.T_Carat.Text = "2"
+            ret.T_Qty.Text = "1"
+            d.Answer = DialogResult.No
+            ret.DG_Buffer.ClearSelection()
+            ret.DG_Buffer.Rows(0).Selected = True
+            NoErrors(Sub() ret.DG_Buffer_CellContentClick(Nothing, Nothing))
+            Assert.Equal(1D, CDec(Scalar("select r.Qty from Order_Return_Details r, Order_Details o where r.OD_ID=o.ID and o.Barcode=@p0", barcode)))
+            d.Answer = DialogResult.Yes
+            ret.DG_Return_Details.Rows(0).Selected = True
+            Raise(ret, "DG_Return_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            NoErrors(Sub() Click(ret.B_Cancel_Return))
+            ret.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J28: New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
     ''' numbered, both lines written (one piece's loss left empty) and its total their sum, the stock untouched, its A4
     ''' print shows the lines, and
