@@ -32,6 +32,7 @@ Partial Public Class Frm_Operations_Sales_Order
             cmd.ExecuteNonQuery()
             con.Close()
         Catch
+            con.Close()
         End Try
         sql = "insert into Z_Barcode (Counter, Barcode,Price,Weight_Diamond,Description) values (@Counter,@Barcode,@Price,@Weight_Diamond,@Description)"
         cmd = New SqlCommand(sql, con)
