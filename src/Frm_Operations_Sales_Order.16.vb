@@ -231,6 +231,9 @@ Partial Public Class Frm_Operations_Sales_Order
 
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (W_A * 0.032 * CInt(W) / 23.88)
                 Buying_Price_Gram = (Frm_Main.Gold_Buying_18K_Real * CInt(W) / 18)
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
 
         End If
@@ -267,9 +270,12 @@ Partial Public Class Frm_Operations_Sales_Order
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
         S_ID = DG_Temp.Item(0, 0).Value.ToString()
 
