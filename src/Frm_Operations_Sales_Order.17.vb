@@ -256,6 +256,9 @@ Partial Public Class Frm_Operations_Sales_Order
                     If Equivalent_Platinum = "" Then
                         Equivalent_Platinum = "0"
                     End If
+                    If Equivalent_Silver_952 = "" Then
+                        Equivalent_Silver_952 = "0"
+                    End If
                     Fixed_Selling_Price_Flag = DG_Main.Item(30, DG_Main.SelectedRows(0).Index).Value.ToString.Trim
 
                     ' Converts the 18K equivalent weight to 995 fine weight, then to the
