@@ -52,9 +52,12 @@ Partial Public Class Frm_Operations_Sales_Order
             adp = New SqlDataAdapter(cmd)
             Dim ds = New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(ds)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(ds)
+            Finally
+                con.Close()
+            End Try
             If ds.Rows.Count > 0 Then
                 Rapnet_Selling_Price_Carat = ds.Rows(0)("caratprice").ToString
             Else
@@ -114,9 +117,12 @@ Partial Public Class Frm_Operations_Sales_Order
         adp = New SqlDataAdapter(cmd)
         Dim ds = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
         DG_Main.DataSource = ds
         DG_Main.Rows(0).Selected = False
         Dim i As Integer = 0
