@@ -205,9 +205,12 @@ Partial Public Class Frm_Operations_Sales_Order
             P_Description.Visible = False
             B_BILL_ITEM.Visible = False
             Load_Order_Items()
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Cls_Other_Functions.LocalizedMsgBox("Select The Item to update again!")
-
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
     End Sub
     Private Sub T_Carat_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Carat.KeyPress
