@@ -19,9 +19,9 @@ Partial Public Class Frm_Operations_Sales_Order
         ' allowance is configured, exceeding it is switched OFF and the order has no admin
         ' approval.
         If Inventory_Type = "Purchase Order" And Not Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold = 0 And Frm_Main.OP_Exceed_Allowed_Discount = "OFF" And Not Admin_Approval = "1" Then
-            ' The order is refused when the new price differs from Total_Price by more than the
+            ' The order is refused when the new price is below Total_Price by more than the
             ' allowed flat amount.
-            If T_New_Price.Text - Total_Price > Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold Then
+            If Total_Price - T_New_Price.Text > Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold Then
                 LocalizedMsgBox("You Have crossed the allowed discount")
                 Exit Sub
             End If
@@ -141,10 +141,10 @@ Partial Public Class Frm_Operations_Sales_Order
                                 End If
                             Else
                                 ' Outside Country mode, each row's own VAT_Percentage column
-                                ' supplies the rate. The net-profit test reads the selected row's
-                                ' flag and cost and the typed money price.
-                                If DG_Details.Item("Tax_On_Net_Profit", DG_Details.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
-                                    VAT_Amount = VAT_Percentage * 0.01 * (T_New_Money_Price.Text - DG_Details.Item("Cost_Price", DG_Details.SelectedRows(0).Index).Value.ToString.Trim)
+                                ' supplies the rate. The net-profit test reads each row's own
+                                ' flag, cost and money price.
+                                If DG_Details.Item("Tax_On_Net_Profit", i).Value.ToString.Trim = "1" Then
+                                    VAT_Amount = VAT_Percentage * 0.01 * (DG_Details.Item("Money_Selling_Price", i).Value.ToString - DG_Details.Item("Cost_Price", i).Value.ToString.Trim)
                                 Else
                                     If Frm_Main.Sales_VAT_Calculations = "1" Then
                                         VAT_Amount = DG_Details.Item("VAT_Percentage", i).Value.ToString * 0.01 * DG_Details.Item("Money_Selling_Price", i).Value.ToString
@@ -200,8 +200,8 @@ Partial Public Class Frm_Operations_Sales_Order
         Catch ex As Exception
             If con.State = ConnectionState.Open Then
                 con.Close()
-                LocalizedMsgBox(ex.Message)
             End If
+            LocalizedMsgBox(ex.Message)
         End Try
     End Sub
 
