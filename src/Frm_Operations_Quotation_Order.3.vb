@@ -98,7 +98,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             ' The flat discount limit applies only to Purchase Order inventory with a non-zero
             ' limit, with exceeding turned off and no admin approval.
             If Inventory_Type = "Purchase Order" And Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold <> 0 And Frm_Main.OP_Exceed_Allowed_Discount = "OFF" And Admin_Approval <> "1" Then
-                If (T_New_Price.Text - Total_Price > Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold) Then
+                If (Total_Price - T_New_Price.Text > Frm_Main.Allowed_Flat_Discount_Sales_Order_Gold) Then
                     Cls_Other_Functions.LocalizedMsgBox("You Have crossed the allowed discount")
                     Exit Sub
                 End If
