@@ -166,6 +166,8 @@ Partial Public Class Frm_Operations_Sales_Order
             End If
 
             resizedImage.Save(str, System.Drawing.Imaging.ImageFormat.Jpeg)
+            resizedImage.Dispose()
+            bmp.Dispose()
         Catch ex As Exception
             Dim whiteImage As New Bitmap(100, 100)
             Using g As Graphics = Graphics.FromImage(whiteImage)
@@ -173,6 +175,7 @@ Partial Public Class Frm_Operations_Sales_Order
             End Using
 
             whiteImage.Save(str, System.Drawing.Imaging.ImageFormat.Jpeg)
+            whiteImage.Dispose()
         End Try
 
         If Inventory_Type = "Diamond PO" Or Inventory_Type = "Gold PO" Then
