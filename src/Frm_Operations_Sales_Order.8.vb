@@ -111,8 +111,11 @@ Partial Public Class Frm_Operations_Sales_Order
         cmd.Parameters.AddWithValue("@Unit_Price", CDbl(T_New_Price.Text))
         cmd.Parameters.AddWithValue("@ID", DG_Details.Item("ID", DG_Details.SelectedRows(0).Index).Value.ToString())
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The grid is reloaded so it shows the saved values, then the edit panels are hidden.
         Load_Order_Items()
         P_Discount.Visible = False
@@ -189,6 +192,7 @@ Partial Public Class Frm_Operations_Sales_Order
         Try
             ' The reader is disconnected only if it was connected, so closing twice does not
             ' disconnect twice.
+            Dim wasConnected As Boolean = (rfidReaderConnectionStatus = True)
             If rfidReaderConnectionStatus = True Then
                 rfidReaderCommandResult = Reader.VH_DisconnectScannerUsb(rfidReaderHandle)
                 rfidReaderConnectionStatus = False
@@ -196,7 +200,7 @@ Partial Public Class Frm_Operations_Sales_Order
             End If
 
             Try
-                If rfidReaderConnectionStatus = True Then
+                If wasConnected Then
                     rfidReaderBackgroundWorker.CancelAsync()
                 End If
 
