@@ -540,7 +540,7 @@ Public Class Cls_Other_Functions
         Try
 
             ' Initialize RestClient
-            Dim client As New RestClient(shopifyUrl)
+            Dim client As New RestClient($"https://{shopifyUrl}")
 
             ' Get location ID (assuming you have one location)
             Dim request As New RestRequest("/admin/api/2024-01/locations.json", Method.GET)
@@ -562,6 +562,13 @@ Public Class Cls_Other_Functions
             Dim jsonResponse As JObject = JObject.Parse(response.Content)
             ' An empty locations array throws here, and the Catch turns that into False.
             Dim locationId As String = jsonResponse("locations")(0)("id").ToString()
+
+            ' With no variant ID, the product's first variant is the one whose quantity is set.
+            If variantId = "" Then
+                request = New RestRequest($"/admin/api/2024-01/products/{productId}/variants.json", Method.GET)
+                response = client.Execute(request)
+                variantId = JObject.Parse(response.Content)("variants")(0)("id").ToString()
+            End If
 
             ' Get inventory item ID of the product variant
             request = New RestRequest($"/admin/api/2024-01/variants/{variantId}.json", Method.GET)
