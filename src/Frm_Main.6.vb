@@ -85,6 +85,8 @@ Partial Public Class Frm_Main
             BaudRate = DG_TEMP.Item("BaudRate", 0).Value.ToString
             DataBits = DG_TEMP.Item("DataBits", 0).Value.ToString
             Parity = DG_TEMP.Item("Parity", 0).Value.ToString
+            ' An empty or unknown parity is taken as None for every port, not as Mark.
+            If Parity <> "Even" And Parity <> "Odd" And Parity <> "Space" And Parity <> "Mark" Then Parity = "None"
             StopBits = DG_TEMP.Item("StopBits", 0).Value.ToString
             ' SerialPort refuses StopBits.None, so a stored None is taken as one stop bit for every port.
             If StopBits = "None" Then StopBits = "One"
