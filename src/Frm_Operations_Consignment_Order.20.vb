@@ -70,7 +70,7 @@ Partial Public Class Frm_Operations_Consignment_Order
         DG_Menu.Columns(12).Visible = False : DG_Menu.Columns(13).Visible = False
         DG_Menu.Columns(14).Visible = False : DG_Menu.Columns(15).Visible = False
         DG_Menu.Columns(16).Visible = False : DG_Menu.Columns(17).Visible = False
-        DG_Menu.SelectedCells(0).Selected = False
+        If DG_Menu.SelectedCells.Count > 0 Then DG_Menu.SelectedCells(0).Selected = False
 
         Try
             ' The loop assumes ten rows. A missing row or a bad value throws, and the rows after

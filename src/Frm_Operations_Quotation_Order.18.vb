@@ -235,7 +235,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         DG_Menu.Columns.Item(15).Visible = False
         DG_Menu.Columns.Item(16).Visible = False
         DG_Menu.Columns.Item(17).Visible = False
-        DG_Menu.SelectedCells(0).Selected = False
+        If DG_Menu.SelectedCells.Count > 0 Then DG_Menu.SelectedCells(0).Selected = False
 
         Try
             ' Each page is expected to hold ten rows. If there are fewer, Rows(I) throws, and the

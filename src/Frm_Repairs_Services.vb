@@ -121,7 +121,7 @@ and sd5.id=c5 and sd6.id=c6 " &
         DG.Columns.Item(16).Visible = False
         DG.Columns.Item(17).Visible = False
         ' Clears the cell the grid selects on binding, so no tile looks picked.
-        DG.SelectedCells(0).Selected = False
+        If DG.SelectedCells.Count > 0 Then DG.SelectedCells(0).Selected = False
 
         Try
 
