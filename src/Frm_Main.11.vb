@@ -366,10 +366,10 @@ Partial Public Class Frm_Main
                     Buying_Price_Gram = Platinum_Buying
                 ElseIf Stock_Type.Contains("K") Then
                     Dim Stock_Type_Value = Stock_Type.Replace("K", "")
-                    ' Any other karat is scaled from Gold_Ounce by its number. Buying_Price_Gram
-                    ' takes the 9K rate whatever the karat.
+                    ' Any other karat is scaled from Gold_Ounce by its number, and its buying rate
+                    ' from the 18K rate.
                     Cost_Price = Gold_Labor_Cost_Price_Gram + (Gold_Ounce * 0.032 * CInt(Stock_Type_Value) / 23.88)
-                    Buying_Price_Gram = Gold_Buying_9K_Real
+                    Buying_Price_Gram = Gold_Buying_18K_Real * CInt(Stock_Type_Value) / 18
                 End If
             End If
 
