@@ -370,6 +370,9 @@ Partial Public Class Frm_Main
                     ' from the 18K rate.
                     Cost_Price = Gold_Labor_Cost_Price_Gram + (Gold_Ounce * 0.032 * CInt(Stock_Type_Value) / 23.88)
                     Buying_Price_Gram = Gold_Buying_18K_Real * CInt(Stock_Type_Value) / 18
+                Else
+                    Cost_Price = "0"
+                    Buying_Price_Gram = "0"
                 End If
             End If
 

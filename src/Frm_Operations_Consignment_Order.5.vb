@@ -248,6 +248,9 @@ Partial Public Class Frm_Operations_Consignment_Order
                 ' per gram.
                 Cost_Price = CDbl(Gold_Labor_Cost_Price_Gram) + (CDbl(PercentageSelected) * 0.032 * CInt(S) / 23.88)
                 Buying_Price_Gram = (CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(S)) / 18
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
         End If
 

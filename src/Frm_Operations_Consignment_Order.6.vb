@@ -171,6 +171,9 @@ Partial Public Class Frm_Operations_Consignment_Order
                 buying_Price = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (B_Price * 0.032 * CInt(buying_Price) / 23.88)
                 Buying_Price_Gram = (Frm_Main.Gold_Buying_18K_Real * (CInt(buying_Price)) / 18)
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
         End If
         ' Cost uses the same wastage rule as the selling price, plus the fixed cost.

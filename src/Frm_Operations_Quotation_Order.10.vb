@@ -267,6 +267,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Cost_Price = Gold_Labor_Cost_Price_Gram + Past_Gold_Labor_Cost * 0.032 * CInt(gs) / 23.88
                 Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(gs) / 18
 
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
             '==========================================================================================
         End If
