@@ -162,6 +162,21 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J26 with a fixed-price piece whose silver equivalent was left empty: Sales New takes it at its fixed price (the empty silver threw and the line was not added), and sells it for cash.</summary>
+    <Fact>
+    Public Sub Sales_order_takes_a_fixed_price_piece_without_silver()
+        Login()
+        Dim client As String = Unique("SO NO SILVER")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "3")
+            Scalar("update Inventory set Inventory_Type='Production', Fixed_Selling_Price='1', T_Equivalent_Gold_18K=3, T_Equivalent_Silver_952=NULL, T_Equivalent_Platinum=0, T_Total_Labor=30, T_Total_Diamonds_Stones=100, T_Overall_Cost=200, T_Total_Cost=200, T_Profit_Percentage=50, T_Total_Selling=300, T_Overall_Selling=300, T_Total_Selling_WS=300 where Barcode=@p0", barcode)
+            SellForCash(d, client, barcode, False)
+            Assert.Equal(300D, CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0 and Delete_Flag='0'", barcode)))
+            Assert.Equal(0D, CDec(Scalar("select Qty from Inventory where Barcode=@p0", barcode)))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J26: an order settled by MIXED PAYMENT, half cash and half by card in its popup: the invoice is saved, the client owes
     ''' nothing, and the receipt voucher the popup fills banks the card half less the card's rate.
