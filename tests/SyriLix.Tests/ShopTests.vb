@@ -234,6 +234,28 @@ Public Class ShopTests
         End Using
     End Sub
 
+    ''' <summary>J36 with the shop's quantity kept in step: a piece sold in Sales New whose item knows only its shop product (no variant id) sets that product's quantity to the stock left (the empty variant id was sent and nothing was set).</summary>
+    <Fact>
+    Public Sub J36_piece_sold_by_product_id_sets_the_shops_quantity()
+        UseShop()
+        Dim client As String = Unique("SHOP QTY")
+        NewClient(client, "0")
+        Dim sync As String = Forms.Frm_Main.Sync_Website_Qty
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim product As JObject = Call_Shop("POST", "products.json", New JObject From {{"product", New JObject From {{"title", "Ring " & barcode}, {"variants", New JArray(New JObject From {{"sku", barcode}})}}}})("product")
+            Call_Shop("POST", "inventory_levels/set.json", New JObject From {{"inventory_item_id", product("variants")(0)("inventory_item_id")}, {"location_id", Call_Shop("GET", "locations.json")("locations")(0)("id")}, {"available", 1}})
+            Scalar("update Inventory set Shopify_Product_ID=@p0, Shopify_Variant_ID='' where Barcode=@p1", product("id").ToString, barcode)
+            Forms.Frm_Main.Sync_Website_Qty = "1"
+            Try
+                SellForCash(d, client, barcode, False)
+            Finally
+                Forms.Frm_Main.Sync_Website_Qty = sync
+            End Try
+            Assert.Equal(0, CInt(Call_Shop("GET", $"variants/{product("variants")(0)("id")}.json")("variant")("inventory_quantity")))
+        End Using
+    End Sub
+
     ''' <summary>A click on an order's Select in the wholesale (Torrinia) orders list: the order opens on the details tab.</summary>
     Private Shared Sub OpenOrder(orders As Frm_Operations_Torrinia_Online_Integration, orderId As String)
         Dim row As DataGridViewRow = orders.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Order#").Value?.ToString = orderId)
