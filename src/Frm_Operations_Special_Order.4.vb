@@ -348,21 +348,14 @@ Partial Public Class Frm_Operations_Special_Order
         End Try
     End Sub
     Sub Cal_D_Total()
-        ' Writing "0" into a blank box fires that box's TextChanged again. The nested call finds
-        ' it filled and totals normally.
-        If T_D_Price.Text = "" Then T_D_Price.Text = "0"
-        If T_D_Setting.Text = "" Then T_D_Setting.Text = "0"
-        T_D_Total.Text = CDbl(T_D_Price.Text) + CDbl(T_D_Setting.Text)
+        ' A blank box counts as 0 here, and its text is left as the user typed it.
+        T_D_Total.Text = CDbl(If(T_D_Price.Text = "", "0", T_D_Price.Text)) + CDbl(If(T_D_Setting.Text = "", "0", T_D_Setting.Text))
     End Sub
     Sub Cal_BD_Total()
-        If T_BD_Price.Text = "" Then T_BD_Price.Text = "0"
-        If T_BD_Setting.Text = "" Then T_BD_Setting.Text = "0"
-        T_BD_Total.Text = CDbl(T_BD_Price.Text) + CDbl(T_BD_Setting.Text)
+        T_BD_Total.Text = CDbl(If(T_BD_Price.Text = "", "0", T_BD_Price.Text)) + CDbl(If(T_BD_Setting.Text = "", "0", T_BD_Setting.Text))
     End Sub
     Sub Cal_CS_Total()
-        If T_CS_Price.Text = "" Then T_CS_Price.Text = "0"
-        If T_CS_Setting.Text = "" Then T_CS_Setting.Text = "0"
-        T_CS_Total.Text = CDbl(T_CS_Price.Text) + CDbl(T_CS_Setting.Text)
+        T_CS_Total.Text = CDbl(If(T_CS_Price.Text = "", "0", T_CS_Price.Text)) + CDbl(If(T_CS_Setting.Text = "", "0", T_CS_Setting.Text))
     End Sub
     Private Sub T_CS_Price_CT_TextChanged(sender As Object, e As EventArgs) Handles T_CS_Price_CT.TextChanged
         Try

@@ -589,12 +589,15 @@ Partial Public Class Frm_Operations_Special_Order
     ''' </summary>
     Sub Cal_D_Setting()
         Try
-            ' Blank inputs are written back as "0", so the product is zero instead of an error.
-            If T_D_Price_Stone.Text = "" Then T_D_Price_Stone.Text = "0"
-            If T_D_Stones.Text = "" Then T_D_Stones.Text = "0"
+            ' Blank inputs count as "0", so the product is zero instead of an error. The boxes
+            ' keep the text as the user typed it.
+            Dim Price_Stone As String = T_D_Price_Stone.Text
+            Dim Stones As String = T_D_Stones.Text
+            If Price_Stone = "" Then Price_Stone = "0"
+            If Stones = "" Then Stones = "0"
             ' Multiplying the box texts converts them to Double. Non-numeric input throws here,
             ' before the setting box is assigned, so the box keeps its old value.
-            T_D_Setting.Text = T_D_Price_Stone.Text * T_D_Stones.Text
+            T_D_Setting.Text = Price_Stone * Stones
             ' Math.Ceiling rounds toward positive infinity, so a negative product such as -37.5
             ' becomes -37.
             T_D_Setting.Text = Math.Ceiling(CDbl(T_D_Setting.Text))

@@ -191,12 +191,14 @@ Partial Public Class Frm_Operations_Special_Order
 
     Sub Cal_BD_Setting()
         Try
-            If T_BD_Price_Stone.Text = "" Then T_BD_Price_Stone.Text = "0"
-            If T_BD_Stones.Text = "" Then T_BD_Stones.Text = "0"
+            Dim Price_Stone As String = T_BD_Price_Stone.Text
+            Dim Stones As String = T_BD_Stones.Text
+            If Price_Stone = "" Then Price_Stone = "0"
+            If Stones = "" Then Stones = "0"
             ' This is the same rule as Cal_CS_Setting: price per stone × stone count, rounded up.
             ' Each of the two writes to T_BD_Setting raises its TextChanged, so Cal_BD_Total runs
             ' twice per change.
-            T_BD_Setting.Text = T_BD_Price_Stone.Text * T_BD_Stones.Text
+            T_BD_Setting.Text = Price_Stone * Stones
             T_BD_Setting.Text = Math.Ceiling(CDbl(T_BD_Setting.Text))
         Catch
         End Try
