@@ -378,6 +378,7 @@ Partial Public Class Frm_Operations_Special_Order
                 P_Product_Details.Visible = False
             End If
         Catch ex As Exception
+            con.Close()
             Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
@@ -405,8 +406,11 @@ Partial Public Class Frm_Operations_Special_Order
         cmd.Parameters.AddWithValue("@D_Total", T_D_Total.Text)
         cmd.Parameters.AddWithValue("@ID", If(PD_ID, ""))
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         'Update Supplier account only if there is a change in Supplier USD or Supplier Gold
         Dim Gram_difference As String
         Dim Dollar_difference As String
@@ -527,6 +531,7 @@ Partial Public Class Frm_Operations_Special_Order
                 P_Product_Details.Visible = False
             End If
         Catch ex As Exception
+            con.Close()
             Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub

@@ -231,8 +231,11 @@ Partial Public Class Frm_Operations_Special_Order
         cmd.Parameters.AddWithValue("@O_Other2", T_O_Other2.Text)
         cmd.Parameters.AddWithValue("@id", PD_ID)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Compared against the same Supplier_Gold_Before and Supplier_USD_Before fields that the
         ' CS and BD saves use.
         If T_O_Supplier_Gold.Text <> Supplier_Gold_Before Or T_O_Supplier_USD.Text <> Supplier_USD_Before Then
@@ -389,8 +392,11 @@ Partial Public Class Frm_Operations_Special_Order
         cmd.Parameters.AddWithValue("@BD_Total", T_BD_Total.Text)
         cmd.Parameters.AddWithValue("@id", PD_ID)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         If T_BD_Supplier_Gold.Text <> Supplier_Gold_Before Or T_BD_Supplier_USD.Text <> Supplier_USD_Before Then
 
             Dim statement_gold As String = T_BD_Supplier_Gold.Text - Supplier_Gold_Before
