@@ -526,8 +526,9 @@ Partial Public Class Frm_Operations_Special_Order
             End If
 
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     ''' <summary>
