@@ -333,6 +333,9 @@ Partial Public Class Frm_Operations_Special_Order
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
+                ' The line's amounts as opened are reversed, not edits typed since.
+                T_G_Supplier_Gold.Text = Supplier_Gold_Before
+                T_G_Supplier_USD.Text = Supplier_USD_Before
                 'Insert Supplier Statement
                 If T_G_Supplier_Gold.Text <> "0" Or T_G_Supplier_USD.Text <> "0" Then
                     sql = " select account_balance,Account_Balance_Gold from Suppliers where ID=@S_ID"
@@ -486,6 +489,9 @@ Partial Public Class Frm_Operations_Special_Order
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
+                ' The line's amounts as opened are reversed, not edits typed since.
+                T_D_Supplier_Gold.Text = Supplier_Gold_Before
+                T_D_Supplier_USD.Text = Supplier_USD_Before
                 'Insert Supplier Statement
                 If T_D_Supplier_Gold.Text <> "0" Or T_D_Supplier_USD.Text <> "0" Then
                     sql = " select account_balance,Account_Balance_Gold from Suppliers where ID=@S_ID"

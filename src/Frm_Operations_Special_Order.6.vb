@@ -313,6 +313,9 @@ Partial Public Class Frm_Operations_Special_Order
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
+                ' The line's amounts as opened are reversed, not edits typed since.
+                T_O_Supplier_Gold.Text = Supplier_Gold_Before
+                T_O_Supplier_USD.Text = Supplier_USD_Before
                 If T_O_Supplier_Gold.Text = "" Then T_O_Supplier_Gold.Text = "0"
                 If T_O_Supplier_USD.Text = "" Then T_O_Supplier_USD.Text = "0"
                 If T_O_Supplier_Gold.Text <> "0" Or T_O_Supplier_USD.Text <> "0" Then
@@ -470,6 +473,9 @@ Partial Public Class Frm_Operations_Special_Order
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
+                ' The line's amounts as opened are reversed, not edits typed since.
+                T_BD_Supplier_Gold.Text = Supplier_Gold_Before
+                T_BD_Supplier_USD.Text = Supplier_USD_Before
                 If T_BD_Supplier_Gold.Text <> "0" Or T_BD_Supplier_USD.Text <> "0" Then
 
 
