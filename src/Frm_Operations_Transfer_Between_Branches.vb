@@ -1032,7 +1032,7 @@ ORDER BY
                 where ID = @ID"
                     Else
 
-                        sql = "Update Inventory Set Warehouse=@Warehouse,
+                        sql = "Update Inventory Set Warehouse=@Warehouse,Qty_Pending='0',Weight_Pending='0',
             Qty = @Qty_Target,G_Weight_Gold =@Weight_Target 
             where ID = @ID"
                     End If

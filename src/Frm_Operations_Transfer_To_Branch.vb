@@ -208,7 +208,7 @@ Public Class Frm_Operations_Transfer_To_Branch
                 ' Moves the copy to the target warehouse and gives it only the transferred
                 ' quantity. Its weight stays as copied from the source, which for these types
                 ' equals the locked target weight.
-                sql = "Update Inventory Set warehouse=@Warehouse,Qty = @Qty where ID = @ID"
+                sql = "Update Inventory Set warehouse=@Warehouse,Qty = @Qty,Qty_Pending='0',Weight_Pending='0' where ID = @ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse_Target.Text)
                 cmd.Parameters.AddWithValue("@Qty", T_Qty_Target.Text)
@@ -404,7 +404,7 @@ Public Class Frm_Operations_Transfer_To_Branch
                 con.Close()
 
                 ' Sets the copy's warehouse, quantity and weight to the transferred amounts only.
-                sql = "Update Inventory Set Warehouse=@Warehouse, Qty = @Qty,G_Weight_Gold =@G_Weight_Gold  where ID = @ID"
+                sql = "Update Inventory Set Warehouse=@Warehouse, Qty = @Qty,G_Weight_Gold =@G_Weight_Gold,Qty_Pending='0',Weight_Pending='0'  where ID = @ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse_Target.Text)
                 cmd.Parameters.AddWithValue("@Qty", T_Qty_Target.Text)
