@@ -1547,4 +1547,27 @@ Public Class OrdersTests
             report.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J40 rule: deleting a colour-stone line takes back its stored supplier charge, not an amount typed in its box and not
+    ''' saved (issue 52: the typed amount was taken from the supplier's balance).
+    ''' </summary>
+    <Fact>
+    Public Sub J40_special_order_line_delete_reverses_the_stored_supplier_charge()
+        Login()
+        Dim client As String = Unique("SO3 CLIENT"), supplier As String = Unique("SO3 SUPP")
+        NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim so As Frm_Operations_Special_Order = SpecialOrderLine(client, supplier, "Ring", "ruby ring", "Color Stones")
+            so.T_CS_Supplier_USD.Text = "200"
+            Click(so.Button7)
+            so.DG_Product_Details.Rows(0).Selected = True
+            Raise(so, "DataGridView1_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            so.T_CS_Supplier_USD.Text = "500"
+            Click(so.Button8)
+            Assert.Equal(0D, CDec(Scalar("select Account_Balance from Suppliers where ID=@p0", sid)))
+            so.Close()
+        End Using
+    End Sub
 End Class
