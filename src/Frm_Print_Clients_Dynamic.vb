@@ -66,9 +66,10 @@ Public Class Frm_Print_Clients_Dynamic
             Directory.CreateDirectory(dir_path)
         End If
         Dim date_ As String
-        ' The timestamp comes from the operation day, not the clock. This runs outside the Try, so
-        ' a value CDate cannot convert raises out of the click handler.
-        date_ = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+        ' The date comes from the operation day and the time from the clock, so each export gets its
+        ' own file name. This runs outside the Try, so a value CDate cannot convert raises out of
+        ' the click handler.
+        date_ = CDate(Frm_Main.Operation_Day).ToString("yyyyMMdd") & DateTime.Now.ToString("HHmmssfff")
         dir_path = "C:\Backoffice\Reports\Clients_" + date_ + ".pdf"
 
         Try
