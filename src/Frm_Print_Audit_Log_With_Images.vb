@@ -142,4 +142,10 @@ Public Class Frm_Print_Audit_Log_With_Images
         CrystalReportViewer1.Refresh()                                           'Refresh
         CrystalReportViewer1.RefreshReport()                                    'Refresh report
     End Sub
+
+    Private Sub Frm_Print_Audit_Log_With_Images_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
