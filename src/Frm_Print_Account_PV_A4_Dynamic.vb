@@ -77,4 +77,10 @@ Public Class Frm_Print_Account_PV_A4_Dynamic
         End Try
     End Sub
 
+    Private Sub Frm_Print_Account_PV_A4_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 End Class
