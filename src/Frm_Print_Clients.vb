@@ -44,4 +44,12 @@ Public Class Frm_Print_Clients
         Me.CrystalReportViewer1.Refresh()
         Me.CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_Clients_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+        objXrpFilter_Gold.Close()
+        objXrpFilter_Gold.Dispose()
+    End Sub
 End Class
