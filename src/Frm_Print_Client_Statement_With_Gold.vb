@@ -43,7 +43,7 @@ Public Class Frm_Print_Client_Statement_With_Gold
             ' The form closes only if sending returns without an exception.
             Me.Close()
         Catch ex As Exception
-
+            LocalizedMsgBox(ex.Message)
         End Try
     End Sub
     Sub Export_PDF()
