@@ -50,6 +50,24 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>Issue 52: the dashboard's cash report print opens with its totals (its payment grid has no blank new row).</summary>
+    <Fact>
+    Public Sub Dashboard_prints_the_cash_report()
+        Login()
+        Using d As New Dialogs
+            Dim dash As Frm_Dashboard = Forms.Frm_Dashboard
+            dash.Show()
+            Dialogs.Pump()
+            Click(dash.B_Cash_Report)
+            Dim cash As Frm_Print_Cash_Dashboard = Application.OpenForms.OfType(Of Frm_Print_Cash_Dashboard).Single()
+            Dim totals As TabPage = CType(cash.CrystalReportViewer1.Controls(0), TabControl).TabPages.Cast(Of TabPage).Single(Function(p) p.Text = "Cash_Dashboard")
+            Assert.Equal(dash.T_Total_USD_Cash.Text, CType(CType(totals.Controls(0), DataGridView).DataSource, DataView)(0)("T_Total_USD_Cash").ToString)
+            cash.Close()
+            dash.Hide()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J25: the inventory audit log with pictures lists a piece's intake line with its picture column; its print takes
     ''' the listed line.
