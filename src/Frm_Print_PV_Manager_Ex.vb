@@ -32,8 +32,8 @@ Public Class Frm_Print_PV_Manager_Ex
         '==============
         objXrpFilter.SetDataSource(objDataView)
         '===========================================
+        Dim rept As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim rept As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Crystal_Report must end with a path separator, since the file name is appended
             ' directly.
             rept.Load(Frm_Main.Crystal_Report & "CR_PV_Manager_Ex_DS.rpt")
@@ -54,6 +54,8 @@ Public Class Frm_Print_PV_Manager_Ex
             ' fallback.
             Me.Close()
         Catch
+            rept.Close()
+            rept.Dispose()
             Me.CrystalReportViewer1.ReportSource = objXrpFilter
             Me.CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
