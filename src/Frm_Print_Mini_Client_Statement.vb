@@ -37,8 +37,8 @@ Public Class Frm_Print_Mini_Client_Statement
 
         objDataView = New DataView(ds.Tables("Client_MS_DT"))
 
+        Dim objXrpFilter As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim objXrpFilter As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Only "Gold" picks the 995 layout. Any other value, including Nothing, prints the
             ' mini layout.
             If receiver = "Gold" Then
@@ -61,6 +61,8 @@ Public Class Frm_Print_Mini_Client_Statement
             Me.Close()
 
         Catch
+            objXrpFilter.Close()
+            objXrpFilter.Dispose()
         End Try
 
     End Sub

@@ -35,8 +35,8 @@ Public Class Frm_Print_PV_Manager
         objXrpFilter.SetDataSource(objDataView)
         ' Prints straight to the cashier printer and closes the form unseen. Any failure,
         ' including a missing .rpt file or printer, shows the report in the viewer instead.
+        Dim objXrpFilter1 As New ReportDocument
         Try
-            Dim objXrpFilter1 As New ReportDocument
 
             objXrpFilter1.Load(Frm_Main.Crystal_Report + "CR_PV_Manager_DS.rpt")
             objXrpFilter1.SetDataSource(objDataView)
@@ -50,6 +50,8 @@ Public Class Frm_Print_PV_Manager
             Me.Close()
 
         Catch ex As Exception
+            objXrpFilter1.Close()
+            objXrpFilter1.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
 

@@ -43,9 +43,9 @@ Public Class Frm_Print_Polish_No_Discount
         Else
             ' Other layouts load the report file from Frm_Main.Crystal_Report, which must end with
             ' a separator, and print straight to the cashier printer.
+            Dim rptDoc As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Try
                 ' Load the report file
-                Dim rptDoc As New CrystalDecisions.CrystalReports.Engine.ReportDocument
                 rptDoc.Load(Frm_Main.Crystal_Report & "CR_Polish_Invoice.rpt")
                 rptDoc.SetDataSource(objDataView)
                 rptDoc.Refresh()
@@ -67,6 +67,8 @@ Public Class Frm_Print_Polish_No_Discount
                 ' Closing from Load means the form is never seen when printing succeeds.
                 Me.Close()
             Catch ex As Exception
+                rptDoc.Close()
+                rptDoc.Dispose()
                 ' Any exception in the Try falls back to the compiled invoice bound above, so the
                 ' user can still print from the viewer.
                 CrystalReportViewer1.ReportSource = objXrpFilter

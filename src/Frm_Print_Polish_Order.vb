@@ -34,9 +34,9 @@ Public Class Frm_Print_Polish_Order
         objDataView = New DataView(ds.Tables("Polish_Pending_Order"))
         ' This is bound before the Try so the fallback viewer has data.
         objXrpFilter.SetDataSource(objDataView)
+        Dim rptDoc As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
             ' Load the report file
-            Dim rptDoc As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' The folder and file name are joined directly, so Crystal_Report must end with a
             ' separator.
             rptDoc.Load(Frm_Main.Crystal_Report & "CR_Polish_Order.rpt")
@@ -57,6 +57,8 @@ Public Class Frm_Print_Polish_Order
             ' Closing from Load means a successful print never shows the form.
             Me.Close()
         Catch ex As Exception
+            rptDoc.Close()
+            rptDoc.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()

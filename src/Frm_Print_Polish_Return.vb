@@ -36,8 +36,8 @@ Public Class Frm_Print_Polish_Return
             Me.CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
         Else
+            Dim cry As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
             Try
-                Dim cry As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
                 ' The .rpt file is loaded from the Crystal_Report folder on disk, and that path
                 ' must end with a separator.
                 cry.Load(Frm_Main.Crystal_Report & "CR_Polish_Return.rpt")
@@ -54,6 +54,8 @@ Public Class Frm_Print_Polish_Return
                 ' The form closes inside Load, so after a successful print it is never shown.
                 Me.Close()
             Catch ex As Exception
+                cry.Close()
+                cry.Dispose()
                 ' Any failure, such as a missing file or printer, falls back to showing the
                 ' built-in report.
                 Me.CrystalReportViewer1.ReportSource = objXrpFilter

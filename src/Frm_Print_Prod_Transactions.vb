@@ -67,8 +67,8 @@ Public Class Frm_Print_Prod_Transactions
         objXrpFilter.SetDataSource(objDataView)
         ' Any failure while loading the report file or printing falls through to showing the
         ' report in the viewer.
+        Dim myReportDocument As CrystalDecisions.CrystalReports.Engine.ReportDocument = New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim myReportDocument As CrystalDecisions.CrystalReports.Engine.ReportDocument = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Crystal_Report is joined without a separator, so it must end with one.
             myReportDocument.Load(Frm_Main.Crystal_Report & "CR_PROD_Transactions.rpt")
             myReportDocument.SetDataSource(objDataView)
@@ -87,6 +87,8 @@ Public Class Frm_Print_Prod_Transactions
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            myReportDocument.Close()
+            myReportDocument.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()

@@ -36,8 +36,8 @@ Public Class Frm_Print_Setting_Invoice
         objXrpFilter.SetDataSource(objDataView)
 
 
+        Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Loaded from a folder path that is concatenated directly, so Crystal_Report must end
             ' with a separator.
             report.Load(Frm_Main.Crystal_Report & "CR_Setting_Invoice.rpt")
@@ -58,6 +58,8 @@ Public Class Frm_Print_Setting_Invoice
             Me.Close()
 
         Catch
+            report.Close()
+            report.Dispose()
             ' Any failure while loading, binding or printing falls back to on-screen display.
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()

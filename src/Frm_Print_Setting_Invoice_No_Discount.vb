@@ -35,8 +35,8 @@ Public Class Frm_Print_Setting_Invoice_No_Discount
         ' This is bound before the Try so the on-screen fallback has data.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim objReportDoc As New ReportDocument
         Try
-            Dim objReportDoc As New ReportDocument
             ' Crystal_Report is joined without a separator, so it must end with one.
             objReportDoc.Load(Frm_Main.Crystal_Report & "CR_Setting_Invoice_No_Discount.rpt")
             objReportDoc.SetDataSource(objDataView)
@@ -53,6 +53,8 @@ Public Class Frm_Print_Setting_Invoice_No_Discount
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            objReportDoc.Close()
+            objReportDoc.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()

@@ -36,8 +36,8 @@ Public Class Frm_Print_Setting_Orders
         ' This is bound before the Try so the on-screen fallback has data.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim objReportDoc As New ReportDocument
         Try
-            Dim objReportDoc As New ReportDocument
             objReportDoc.Load(Frm_Main.Crystal_Report & "CR_Setting_Order.rpt")
             objReportDoc.SetDataSource(objDataView)
             objReportDoc.Refresh()
@@ -53,6 +53,8 @@ Public Class Frm_Print_Setting_Orders
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            objReportDoc.Close()
+            objReportDoc.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()

@@ -35,8 +35,8 @@ Public Class Frm_Print_Setting_Return
         ' This is bound before the Try so the on-screen fallback has data.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim objReportDoc As New ReportDocument
         Try
-            Dim objReportDoc As New ReportDocument
             objReportDoc.Load(Frm_Main.Crystal_Report & "CR_Setting_Invoice_Return.rpt")
             objReportDoc.SetDataSource(objDataView)
             objReportDoc.Refresh()
@@ -52,6 +52,8 @@ Public Class Frm_Print_Setting_Return
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            objReportDoc.Close()
+            objReportDoc.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()

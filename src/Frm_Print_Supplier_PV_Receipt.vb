@@ -29,8 +29,8 @@ Public Class Frm_Print_Supplier_PV_Receipt
         objXrpFilter.SetDataSource(objDataView)
 
 
+        Dim cryRpt As New ReportDocument
         Try
-            Dim cryRpt As New ReportDocument
             cryRpt.Load(Frm_Main.Crystal_Report & "CR_PV_Manager_DS.rpt")
             cryRpt.SetDataSource(objDataView)
             cryRpt.Refresh()
@@ -43,6 +43,8 @@ Public Class Frm_Print_Supplier_PV_Receipt
 
             Me.Close()
         Catch
+            cryRpt.Close()
+            cryRpt.Dispose()
             ' Any failure while loading or printing keeps the form open and shows the preloaded
             ' report on screen instead.
             Me.CrystalReportViewer1.ReportSource = objXrpFilter

@@ -29,8 +29,8 @@ Public Class Frm_Print_Supplier_Purchase
 
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Printing loads the .rpt file from disk, while the on-screen fallback uses the
             ' embedded report instead.
             cr.Load(Frm_Main.Crystal_Report + "CR_Supplier_Purchase.rpt")
@@ -50,6 +50,8 @@ Public Class Frm_Print_Supplier_Purchase
             Me.Close()
 
         Catch ex As Exception
+            cr.Close()
+            cr.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()

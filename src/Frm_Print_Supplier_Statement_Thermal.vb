@@ -54,9 +54,9 @@ Public Class Frm_Print_Supplier_Statement_Thermal
         objXrpFilter.SetDataSource(objDataView)
 
 
+        Dim R As New CrystalDecisions.CrystalReports.Engine.ReportDocument 'The Report I would like to print
         Try
 
-            Dim R As New CrystalDecisions.CrystalReports.Engine.ReportDocument 'The Report I would like to print
 
             ' The file name is appended directly, so Frm_Main.Crystal_Report must end with a path
             ' separator.
@@ -81,6 +81,8 @@ Public Class Frm_Print_Supplier_Statement_Thermal
             Me.Close()
 
         Catch ex As Exception 'CRYSTAL REPORT 
+            R.Close()
+            R.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
