@@ -97,8 +97,9 @@ Public Class Frm_Print_Consignment_No_Image_Email
 
 
         Catch ex As Exception
-            ' The error is shown, but execution still moves on to the email step.
+            ' The error is shown and no email is sent.
             LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Try

@@ -62,6 +62,7 @@ Public Class Frm_Print_Daily_Summary
             objXrpFilter.Export()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
         Dim subject As String = Frm_Main.Business_Name & " - End Day Summary Report"
 
