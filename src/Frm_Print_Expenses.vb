@@ -100,10 +100,12 @@ Public Class Frm_Print_Expenses
         adp = New SqlDataAdapter(cmd)
         Dim adp_table As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(adp_table)
-
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(adp_table)
+        Finally
+            con.Close()
+        End Try
         ' The hidden grid holds the address list, and the loop reads its first column.
         DG_TEMP.DataSource = adp_table
 

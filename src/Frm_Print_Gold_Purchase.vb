@@ -46,9 +46,12 @@ Public Class Frm_Print_Gold_Purchase
         Dim adp As New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' ItemArray indexes follow the SELECT list: 0 is the cash sum and 1 is the weight sum.
         ' With no matching rows both sums are NULL, and Convert.ToString turns DBNull into an empty string.
         Total_Weights = Convert.ToString(dt.Rows(0).ItemArray(1))
