@@ -118,4 +118,10 @@ Public Class Frm_Print_Consignment_No_Image_Email
         End Try
 
     End Sub
+
+    Private Sub Frm_Print_Consignment_No_Image_Email_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

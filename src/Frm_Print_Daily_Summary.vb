@@ -95,4 +95,10 @@ Public Class Frm_Print_Daily_Summary
 
         Me.Close()
     End Sub
+
+    Private Sub Frm_Print_Daily_Summary_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

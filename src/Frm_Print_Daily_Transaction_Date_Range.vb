@@ -74,4 +74,10 @@ Public Class Frm_Print_Daily_Transaction_Date_Range
 
 
     End Sub
+
+    Private Sub Frm_Print_Daily_Transaction_Date_Range_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -72,4 +72,10 @@ Public Class Frm_Print_Daily_Transaction_Report
 
 
     End Sub
+
+    Private Sub Frm_Print_Daily_Transaction_Report_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

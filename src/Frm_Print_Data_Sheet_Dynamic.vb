@@ -154,5 +154,9 @@ Public Class Frm_Print_Data_Sheet_Dynamic
         CrystalReportViewer1.RefreshReport()
     End Sub
 
-
+    Private Sub Frm_Print_Data_Sheet_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -129,4 +129,10 @@ Public Class Frm_Print_Expenses
         ' Closing here ends the form, so callers get no result back from sending.
         Me.Close()
     End Sub
+
+    Private Sub Frm_Print_Expenses_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

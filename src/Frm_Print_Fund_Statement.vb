@@ -98,4 +98,10 @@ Public Class Frm_Print_Fund_Statement
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Send_Email()
     End Sub
+
+    Private Sub Frm_Print_Fund_Statement_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -72,4 +72,9 @@ Public Class Frm_Print_Funds_Transfer
 
     End Sub
 
+    Private Sub Frm_Print_Funds_Transfer_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

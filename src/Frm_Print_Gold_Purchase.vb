@@ -114,4 +114,9 @@ and GP.ID=GPD.GP_ID  and GPD.Delete_Flag='0' and GPD.Entry_Date=@Entry_Date and 
 
     End Sub
 
+    Private Sub Frm_Print_Gold_Purchase_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
