@@ -1245,6 +1245,17 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>J50: the gold purchase slip for a time with no purchase on this counter (a reprint of another counter's) opens its preview with empty totals.</summary>
+    <Fact>
+    Public Sub J50_gold_purchase_slip_without_lines_on_this_counter_opens()
+        Login()
+        Dim slip As Frm_Print_Gold_Purchase = Forms.Frm_Print_Gold_Purchase
+        slip.Entry_Date = Now.AddYears(-20).ToString
+        NoErrors(Sub() slip.Show())
+        Assert.NotNull(slip.CrystalReportViewer1.ReportSource)
+        slip.Close()
+    End Sub
+
     ''' <summary>
     ''' J37 rules: an order can't be created without a client (nothing stored); a service picked on the repairs services
     ''' menu (double-click on TYPE OF SERVICE) fills the line with its price and shows its supplier on the line, not in
