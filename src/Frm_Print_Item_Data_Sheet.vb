@@ -76,24 +76,26 @@ Public Class Frm_Print_Item_Data_Sheet
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         Dim m As Integer = 0
 
-        Try
-            ' The body runs before the count is checked, so an empty email_library throws on
-            ' Rows(0). That is caught silently and nothing is sent. A failure on one address also
-            ' skips the rest.
-            Do
-
+        ' An empty email_library sends nothing; a failed send is reported and the remaining
+        ' addresses are still tried.
+        Do While m < dt.Rows.Count
+            Try
                 Call C_Send_Email.Fn_Send_Email("1", para_2, "", file_name_dir, dt.Rows(m).ItemArray(0).ToString)
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
 
-                m = m + 1
-            Loop Until m = dt.Rows.Count
-        Catch ex As Exception
-        End Try
+            m = m + 1
+        Loop
 
         ' The form closes whether or not any email went out.
         Me.Close()

@@ -245,21 +245,25 @@ Public Class Frm_Print_PandL
             adp = New SqlDataAdapter(cmd)
             Dim dta As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dta)
-            con.Close()
-            Dim i As Integer = 0
             Try
-                ' With no recipients, Rows(0) throws and the empty Catch ends the loop, so no mail
-                ' is sent. Any failed send also stops the loop and skips the remaining recipients.
-                Do
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dta)
+            Finally
+                con.Close()
+            End Try
+            Dim i As Integer = 0
+            ' With no recipients no mail is sent. A failed send is reported and the remaining
+            ' recipients are still tried.
+            Do While i < dta.Rows.Count
+                Try
                     ' file_name_dir holds the full PDF path only after Export_To_PDF has run, so
                     ' the export must come before this loop.
                     Fn_Send_Email("1", Subject, "", file_name_dir, dta.Rows(i).ItemArray(0).ToString)
-                    i += 1
-                Loop Until i = dta.Rows.Count
-            Catch
-            End Try
+                Catch ex As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                End Try
+                i += 1
+            Loop
 
             Frm_Dashboard.Close()
             Me.Close()

@@ -275,26 +275,26 @@ Public Class Frm_Print_Sales_Details
 
         ' The connection is opened here only; Load's Fill manages its own opening.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tab)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tab)
+        Finally
+            con.Close()
+        End Try
 
         Dim i As Integer = 0
-        Try
-            ' Because the loop body runs once before the count is checked, an empty table makes
-            ' Rows(0) throw. The empty Catch then swallows it and nothing is sent. A failure on
-            ' one address also silently skips the rest.
-            Do
-
+        ' An empty table sends nothing. A failure on one address is reported and the remaining
+        ' addresses are still tried.
+        Do While i < tab.Rows.Count
+            Try
                 ' The attachment path is the PDF name set by Export_Report just above.
                 Call C_Send_Email.Fn_Send_Email("1", Email_Subject, "", file_name_dir, tab.Rows(i).ItemArray(0).ToString)
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
 
-
-                i = i + 1
-            Loop Until i = tab.Rows.Count
-        Catch
-
-        End Try
+            i = i + 1
+        Loop
 
         ' Closing both forms ends the report flow after mailing, including the automatic-send
         ' case.

@@ -64,19 +64,22 @@ Public Class Frm_Print_Sales_Dynamic
         Dim dataTable2 As DataTable = New DataTable()
         ' Opening by hand makes Fill leave the connection open until it is closed below.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dataTable2)
-        con.Close()
-        Dim i As Integer = 0
         Try
-            ' The body runs before the count check. With no rows, Rows(0) throws into the empty
-            ' Catch, and the first failing send skips the rest.
-            Do
-                C_Send_Email.Fn_Send_Email("1", emailsubject, "", file_name_dir, dataTable2.Rows(i).ItemArray(0).ToString())
-                i += 1
-            Loop Until i = dataTable2.Rows.Count
-        Catch
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dataTable2)
+        Finally
+            con.Close()
         End Try
+        Dim i As Integer = 0
+        ' With no rows nothing is sent; a failing send is reported and the rest are still tried.
+        Do While i < dataTable2.Rows.Count
+            Try
+                C_Send_Email.Fn_Send_Email("1", emailsubject, "", file_name_dir, dataTable2.Rows(i).ItemArray(0).ToString())
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
+            i += 1
+        Loop
         Me.Close()
     End Sub
 
