@@ -265,7 +265,7 @@ Public Class Frm_Operations_Scheduled_Messages
                         ' The SMS goes out before its row is updated, and each row's update is
                         ' committed at once, so a later failing row does not revert rows already
                         ' sent to Pending.
-                        Dim StatusMsg As String = Cls_Send_SMS_Broadnet.FnSendSMSType3("0", Mobile, Message_Body, Frm_Main.Sender_ID)
+                        Dim StatusMsg As String = Cls_Send_SMS_Broadnet.FnSendSMSType3("0", Mobile, Message_Body, Sender_ID)
 
                         sql = " Update Scheduled_Messages Set Process_Flag='1', Process_Date =@Process_Date,
                     Processed_By =@Processed_By
