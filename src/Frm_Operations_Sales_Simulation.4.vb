@@ -137,7 +137,7 @@ FROM     Sales_Simulation Where ID = @ID "
         Try
             ' Starts from zero so each call rebuilds the sum from all parts instead of adding to
             ' the last result. Blank fields count as zero. A non-numeric field throws, and the
-            ' Catch leaves the partial sum in the box.
+            ' Catch leaves the box empty.
             T_FP_Total_Price.Text = "0"
             If T_Total_Stone_Price.Text <> "" Then
                 ' Each addition rounds to 2 decimals with Math.Round, which by default rounds
@@ -170,7 +170,7 @@ FROM     Sales_Simulation Where ID = @ID "
                 T_FP_Total_Price.Text = Round(CDbl(T_FP_Total_Price.Text) + CDbl(T_Notes_Extra_Price.Text), 2)
             End If
         Catch
-
+            T_FP_Total_Price.Text = ""
         End Try
     End Sub
 
