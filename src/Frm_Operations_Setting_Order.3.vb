@@ -228,7 +228,7 @@ Partial Public Class Frm_Operations_Setting_Order
         If T_D_Weight_CT.Text = "" Then
             T_D_Weight_CT.Text = "0"
         End If
-        If T_D_Weight_After.Text = "." Then
+        If T_D_Weight_After.Text = "." Or T_D_Weight_Before.Text = "." Then
             Exit Sub
         End If
         ' Carats are turned into grams at 5 ct per gram, and the stone weight is added back so set
