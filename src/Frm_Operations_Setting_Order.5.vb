@@ -154,8 +154,11 @@ Partial Public Class Frm_Operations_Setting_Order
             cmd.Parameters.AddWithValue("@ID", If(Order_Item_ID, ""))
 
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' A completed item has its Entry_Date_Time overwritten with the completion time before
             ' Add_To_Invoice runs. After this the column no longer holds the creation time.
