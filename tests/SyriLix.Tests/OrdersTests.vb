@@ -354,6 +354,38 @@ Public Class OrdersTests
         End Using
     End Sub
 
+    ''' <summary>J39: the first stone a supplier provides for a setting order's item is stored with its weight in grams (2.5 ct gives 0.5 g).</summary>
+    <Fact>
+    Public Sub J39_setting_order_provided_stone_is_stored_with_its_grams()
+        Login()
+        Dim client As String = Unique("SET3 CLIENT"), supplier As String = Unique("SET3 SUPPLIER")
+        NewClient(client, "0")
+        NewSupplier(supplier)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "B_Settings_Click")
+            Dialogs.Pump()
+            Dim so As Frm_Operations_Setting_Order = Forms.Frm_Operations_Setting_Order
+            Click(so.B_New)
+            PickInLookUp(client)
+            so.CB_D_Item_Description.Text = "Ring"
+            so.CB_D_Employee.Text = "ADMIN"
+            so.T_D_Weight_Before.Text = "4"
+            Click(so.B_Add_Item)
+            Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "Frm_Print_Setting_Orders").Close()
+            so.DG_Order_Items.Rows(0).Selected = True
+            Raise(so, "DG_Order_Items_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            Click(so.B_Load_Client)
+            PickInLookUp(supplier)
+            so.CB_D_Shape.Text = "ROUND"
+            so.T_D_Qty.Text = "2"
+            so.T_Stones_Price.Text = "100"
+            so.T_D_Weight_Stone.Text = "2.5"
+            Click(so.B_Add_Item_Details)
+            Assert.Equal(0.5D, CDec(Scalar("select Total_Weight_G from Setting_Order_Item_Details where OI_ID=@p0", so.Order_Item_ID)))
+            so.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J39 rule: the Setting Order page closed while its NEW's client look-up is still open, the client picked there
     ''' gets the new order on the page shown again; the page closed and opened again from the menu loads without an
