@@ -63,9 +63,8 @@ Public Class Frm_Print_Expenses
 
         ''start export
         Dim inv_date As String
-        ' The name depends only on Operation_Day, so sending twice for the same value overwrites
-        ' the earlier file.
-        inv_date = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+        ' The date comes from Operation_Day and the time from the clock, so each export gets its own file.
+        inv_date = CDate(Frm_Main.Operation_Day).ToString("yyyyMMdd") & DateTime.Now.ToString("HHmmssfff")
         Dim invoice_name As String = "C:\Backoffice\Expenses_Report\Exp_" + inv_date + ".pdf"
         Try
             Dim CrExportOptions As ExportOptions

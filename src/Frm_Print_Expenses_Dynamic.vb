@@ -80,9 +80,8 @@ Public Class Frm_Print_Expenses_Dynamic
             System.IO.Directory.CreateDirectory(dir)
         End If
 
-        ' The 14-digit stamp comes only from Operation_Day. When it holds no time part, HHmmss
-        ' gives "000000", so every export on one operation day overwrites the same file.
-        buffer = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+        ' The date comes from Operation_Day and the time from the clock, so each export gets its own file.
+        buffer = CDate(Frm_Main.Operation_Day).ToString("yyyyMMdd") & DateTime.Now.ToString("HHmmssfff")
 
         dir = "C:\Backoffice\Expenses_Report\Exp_" & buffer & ".pdf"
 
@@ -115,7 +114,7 @@ Public Class Frm_Print_Expenses_Dynamic
             System.IO.Directory.CreateDirectory(dir)
         End If
 
-        buffer = CDate(Frm_Main.Operation_Day).ToString("yyyyMMddHHmmss")
+        buffer = CDate(Frm_Main.Operation_Day).ToString("yyyyMMdd") & DateTime.Now.ToString("HHmmssfff")
 
         dir = "C:\Backoffice\Expenses_Report\Exp_" & buffer & ".pdf"
 
