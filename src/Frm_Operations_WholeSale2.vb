@@ -63,13 +63,13 @@ Public Class Frm_Operations_WholeSale2
         Check_Weight()
     End Sub
     ''' <summary>
-    ''' Maps the chosen purity to a fine-gold factor in thousandths. Choosing 995 also resets the
-    ''' conversion rate to 995, whichever of sales or returns is checked.
+    ''' Maps the chosen purity to a fine-gold factor in thousandths. Choosing 995 also takes the
+    ''' conversion rate from Check_Conversion_Rate, so returns keep 1000.
     ''' </summary>
     Sub Check_Gold_Factor()
         If CB_Stock_Type.Text = "995" Then
             T_Gold_Factor.Text = "995"
-            T_Conversion_Rate.Text = "995"
+            Check_Conversion_Rate()
         ElseIf CB_Stock_Type.Text = "18K" Then
             T_Gold_Factor.Text = "750"
         ElseIf CB_Stock_Type.Text = "14K" Then
