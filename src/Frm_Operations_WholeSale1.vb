@@ -89,7 +89,7 @@ Public Class Frm_Operations_WholeSale1
     End Sub
     ''' <summary>
     ''' Recomputes the 995 weight and the line labour from the current inputs. Non-numeric text
-    ''' makes CDbl throw; the empty Catch then leaves the fields holding their last values.
+    ''' makes CDbl throw; the Catch then clears the 995 weight and the line labour.
     ''' </summary>
     Sub Check_Weight()
         Try
@@ -120,6 +120,8 @@ Public Class Frm_Operations_WholeSale1
 
             End If
         Catch
+            T_Weight_995.Clear()
+            T_Total_Labor.Clear()
         End Try
     End Sub
 
@@ -217,6 +219,10 @@ Public Class Frm_Operations_WholeSale1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If C_ID = "" Or T_Total_Operation_Labor.Text = "" Or T_Total_Operation_Gold.Text = "" Then
+            Cls_Other_Functions.LocalizedMsgBox("Client Selection and at least one entry are mandatory", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
         Select Case Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to save ?" _
                                                     , MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm !")
             Case MsgBoxResult.Yes
@@ -400,7 +406,6 @@ Public Class Frm_Operations_WholeSale1
             "
             cmd = New SqlCommand(sql, con)
 
-            con.Open()
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
@@ -431,6 +436,7 @@ Public Class Frm_Operations_WholeSale1
             cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
             cmd.Parameters.Add("@Transaction_Type", SqlDbType.NVarChar).Value = Transaction_Type
             cmd.Parameters.Add("@Gold_Factor", SqlDbType.NVarChar).Value = T_Gold_Factor.Text
+            con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
             Load_Details()
@@ -474,10 +480,10 @@ Public Class Frm_Operations_WholeSale1
         adp.Fill(ds7)
         con.Close()
         ' The totals on screen come from the database rather than the grid, so they always follow
-        ' the stored signed values.
+        ' the stored signed values. With no live items the sums are NULL and the totals are left empty.
         If ds7.Rows.Count > 0 Then
-            T_Total_Operation_Gold.Text = ds7.Rows(0).ItemArray(0)
-            T_Total_Operation_Labor.Text = ds7.Rows(0).ItemArray(1)
+            T_Total_Operation_Gold.Text = ds7.Rows(0).ItemArray(0).ToString
+            T_Total_Operation_Labor.Text = ds7.Rows(0).ItemArray(1).ToString
         End If
     End Sub
 
@@ -513,5 +519,10 @@ Public Class Frm_Operations_WholeSale1
                 e.Cancel = True
             End If
         End If
+    End Sub
+
+    Private Sub Frm_Operations_WholeSale1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Timer_Scale.Stop()
+        If comPort1 IsNot Nothing Then comPort1.Close()
     End Sub
 End Class
