@@ -259,6 +259,11 @@ Public Class Frm_Popup_Import_Stock
             ElseIf Receiver = "Inventory Maintenance Details" And (Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text = "1" Or Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text = "" Or Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text = "0") Then
                 Deduct_Gems_Inventory()
             ElseIf Receiver = "Inventory Maintenance Details" Then
+                Dim Rounds As Integer = CInt(Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text)
+                If (Certificate_flag <> "1" AndAlso CDbl(T_QTY.Text) * Rounds > CDbl(Stones_QTY)) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) * Rounds > CDbl(Carat)) Then
+                    LocalizedMsgBox("QTY NOT AVAILABLE")
+                    Exit Sub
+                End If
                 Dim line_q As Integer = 0
                 Do
                     Deduct_Gems_Inventory()
