@@ -226,9 +226,12 @@ Public Class Frm_Operations_WholeSale1
         Select Case Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to save ?" _
                                                     , MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm !")
             Case MsgBoxResult.Yes
+                con.Open()
+                Dim tr As SqlTransaction = con.BeginTransaction()
+                Try
                 sql = "Insert into WholeSale_Main (Warehouse,Operation_Day,Operation_Day_Order_ID,Shift_ID,Counter,Entry_Date,Value_Date,C_ID,Total_Labor,Total_Weight,Delete_Flag,Modified_By) Values ( @Warehouse,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Counter,@Entry_Date,@Value_Date,@C_ID,@Total_Labor
     ,@Total_Weight,'0',@Modified_By)      ; SELECT SCOPE_IDENTITY()"
-                cmd = New SqlCommand(sql, con)
+                cmd = New SqlCommand(sql, con, tr)
                 cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
                 cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
                 cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
@@ -241,29 +244,23 @@ Public Class Frm_Operations_WholeSale1
                 cmd.Parameters.Add("@Total_Weight", SqlDbType.NVarChar).Value = T_Total_Operation_Gold.Text
                 ' User names are stored upper-case, in the same form used by the delete handlers.
                 cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
-                con.Open()
                 ' SCOPE_IDENTITY returns the new WholeSale_Main ID. It links the details and the
                 ' statement line, and it selects the receipt to print.
                 WS_ID = cmd.ExecuteScalar()
-                con.Close()
 
                 sql = "Update WholeSale_Details set WS_ID=@WS_ID where entry_date =@Entry_Date "
-                cmd = New SqlCommand(sql, con)
+                cmd = New SqlCommand(sql, con, tr)
                 cmd.Parameters.Add("@WS_ID", SqlDbType.NVarChar).Value = WS_ID
                 cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
-                con.Open()
                 cmd.ExecuteNonQuery()
-                con.Close()
 
-                sql = "Select Account_balance,Account_balance_Gold from clients where id=@C_ID"
-                cmd = New SqlCommand(sql, con)
+                sql = "Select Account_balance,Account_balance_Gold from clients with (updlock) where id=@C_ID"
+                cmd = New SqlCommand(sql, con, tr)
                 cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
                 adp = New SqlDataAdapter(cmd)
                 Dim ds7 As New DataTable
-                con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
                 adp.Fill(ds7)
-                con.Close()
                 DG_Temp.DataSource = ds7
                 ' Column 0 is Account_balance and column 1 is Account_balance_Gold, matching the
                 ' SELECT order above.
@@ -278,7 +275,7 @@ Public Class Frm_Operations_WholeSale1
             C_ID,R_ID,Priority,Debit_Grams,Credit_Grams,balance_before_Grams,balance_after_Grams) values (@Warehouse,@Entry_date,@Debit,'0',@balance_before,
          @balance_after,'Whole Sale Operation',
          @C_ID,@R_ID,'3',@Debit_Grams,'0',@balance_before_Grams,@balance_after_Grams)"
-                cmd = New SqlCommand(sql, con)
+                cmd = New SqlCommand(sql, con, tr)
                 cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
                 cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = DTP_Entry_Date.Text
                 ' The whole net amount is booked as a debit, with credit fixed at '0'. A return
@@ -291,20 +288,23 @@ Public Class Frm_Operations_WholeSale1
                 cmd.Parameters.Add("@Debit_Grams", SqlDbType.NVarChar).Value = T_Total_Operation_Gold.Text
                 cmd.Parameters.Add("@balance_before_Grams", SqlDbType.NVarChar).Value = Balance_Before_Gold
                 cmd.Parameters.Add("@balance_after_Grams", SqlDbType.NVarChar).Value = Balance_after_Gold
-                con.Open()
                 cmd.ExecuteNonQuery()
-                con.Close()
 
 
                 sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,account_balance =@account_balance,account_balance_Gold =@account_balance_Gold  where id= @C_ID"
-                cmd = New SqlCommand(sql, con)
+                cmd = New SqlCommand(sql, con, tr)
                 cmd.Parameters.Add("@Last_Transaction_Date", SqlDbType.NVarChar).Value = CStr(Now)
                 cmd.Parameters.Add("@account_balance", SqlDbType.NVarChar).Value = Balance_After
                 cmd.Parameters.Add("@account_balance_Gold", SqlDbType.NVarChar).Value = Balance_after_Gold
                 cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
-                con.Open()
                 cmd.ExecuteNonQuery()
+                tr.Commit()
                 con.Close()
+                Catch
+                    tr.Rollback()
+                    con.Close()
+                    Throw
+                End Try
                 ' This must be set before Me.Close. Otherwise FormClosing would ask to confirm and
                 ' soft-delete the rows that were just saved.
                 Save_Flag = 1

@@ -285,8 +285,7 @@ Public Class Frm_Operations_WholeSale2
     End Sub
 
     ''' <summary>
-    ''' Saves the deal. Each statement opens and commits on its own connection use, so a failure
-    ''' part-way leaves the earlier rows written.
+    ''' Saves the deal in one transaction, so a failure part-way writes nothing.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim msg, style, title, response
@@ -295,20 +294,25 @@ Public Class Frm_Operations_WholeSale2
         title = "Confirm !"    ' Define title.
         response = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
         If response = vbYes Then    ' User chose Yes.
-            sql = "Select Account_balance,Account_balance_Gold from clients where id=@C_ID"
-            cmd = New SqlCommand(sql, con)
+            con.Open()
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            Try
+            sql = "Select Account_balance,Account_balance_Gold from clients with (updlock) where id=@C_ID"
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = If(C_ID, "")
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
-            con.Open()
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
-            con.Close()
             If dt.Rows.Count = 0 Then
+                tr.Rollback()
+                con.Close()
                 Cls_Other_Functions.LocalizedMsgBox("Client Selection is mandatory", vbInformation, "")
                 Exit Sub
             End If
             If T_Total_Operation_Labor.Text = "" Or T_Total_Operation_Gold.Text = "" Then
+                tr.Rollback()
+                con.Close()
                 Cls_Other_Functions.LocalizedMsgBox("No items added", vbInformation, "")
                 Exit Sub
             End If
@@ -330,7 +334,7 @@ Public Class Frm_Operations_WholeSale2
     @Warehouse, @Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Counter,@Entry_Date,@Value_Date,@C_ID,@Total_Labor
     ,@Total_Weight,'0',@Modified_By)      ; SELECT SCOPE_IDENTITY()"
 
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Balance_Before
             cmd.Parameters.Add("@Balance_Before_Gold", SqlDbType.NVarChar).Value = Balance_Before_Gold
             cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = Balance_After
@@ -346,19 +350,15 @@ Public Class Frm_Operations_WholeSale2
             cmd.Parameters.Add("@Total_Labor", SqlDbType.NVarChar).Value = T_Total_Operation_Labor.Text
             cmd.Parameters.Add("@Total_Weight", SqlDbType.NVarChar).Value = T_Total_Operation_Gold.Text
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
-            con.Open()
             WS_ID = cmd.ExecuteScalar
-            con.Close()
 
             ' Items were inserted with WS_ID "0". They are matched to this deal by the session's
             ' Entry_Date string, so that string must stay unchanged from load until save.
             sql = "Update WholeSale_Details set WS_ID=@WS_ID where entry_date =@Entry_Date "
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@WS_ID", SqlDbType.NVarChar).Value = WS_ID
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' The statement row records the labour total as money debit and the fine gold as gram
             ' debit. Both credits are fixed at '0'.
@@ -367,7 +367,7 @@ Public Class Frm_Operations_WholeSale2
          @balance_after,'Whole Sale Operation',
          @C_ID,@R_ID,'3',@Debit_Grams,'0',@balance_before_Grams,@balance_after_Grams)"
 
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
             cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = DTP_Entry_Date.Text
             cmd.Parameters.Add("@Debit", SqlDbType.NVarChar).Value = T_Total_Operation_Labor.Text
@@ -378,21 +378,24 @@ Public Class Frm_Operations_WholeSale2
             cmd.Parameters.Add("@Debit_Grams", SqlDbType.NVarChar).Value = T_Total_Operation_Gold.Text
             cmd.Parameters.Add("@balance_before_Grams", SqlDbType.NVarChar).Value = Balance_Before_Gold
             cmd.Parameters.Add("@balance_after_Grams", SqlDbType.NVarChar).Value = Balance_after_Gold
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' The client balances are overwritten with the values computed here from the balances
             ' read at the start of this save.
             sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,account_balance =@account_balance,account_balance_Gold =@account_balance_Gold  where id= @C_ID"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Last_Transaction_Date", SqlDbType.NVarChar).Value = CStr(Now())
             cmd.Parameters.Add("@account_balance", SqlDbType.NVarChar).Value = Balance_After
             cmd.Parameters.Add("@account_balance_Gold", SqlDbType.NVarChar).Value = Balance_after_Gold
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
-            con.Open()
             cmd.ExecuteNonQuery()
+            tr.Commit()
             con.Close()
+            Catch
+                tr.Rollback()
+                con.Close()
+                Throw
+            End Try
 
             ' This must be set before Me.Close so that FormClosing neither prompts nor
             ' soft-deletes the saved items.

@@ -488,8 +488,8 @@ Public Class Frm_Operations_WholeSale3
 
     ''' <summary>
     ''' Save order: read the stored balances, insert the header, link the details, write the
-    ''' statement, then update the client. Each command runs and commits on its own, so if one
-    ''' throws, those before it stay written.
+    ''' statement, then update the client, all in one transaction, so if one throws, nothing is
+    ''' written.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim Msg, Style, Title, Response
@@ -498,15 +498,16 @@ Public Class Frm_Operations_WholeSale3
         Title = "Confirm !"    ' Define title.
         Response = Cls_Other_Functions.LocalizedMsgBox(Msg, Style, Title)
         If Response = vbYes Then    ' User chose Yes.
-            sql = "Select Account_balance,Account_balance_Gold, Account_Balance_Silver,Mobile from clients where id=@C_ID"
-            cmd = New SqlCommand(sql, con)
+            con.Open()
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            Try
+            sql = "Select Account_balance,Account_balance_Gold, Account_Balance_Silver,Mobile from clients with (updlock) where id=@C_ID"
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
-            con.Open()
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
-            con.Close()
             DG_Temp.DataSource = dt
             ' Columns 0 to 2 are money, gold and silver in the order of the Select above. Mobile
             ' is read by name further down.
@@ -525,7 +526,7 @@ Public Class Frm_Operations_WholeSale3
     @Balance_Before, @Balance_Before_Gold, @Balance_After, @Balance_After_Gold,
     @Warehouse, @Operation_Day, @Operation_Day_Order_ID, @Shift_ID, @Counter, @Entry_Date, @Value_Date, @C_ID, @Total_Labor
     ,@Total_Weight,'0',@Modified_By,@Balance_Before_Silver,@Balance_After_Silver)      ; SELECT SCOPE_IDENTITY()"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Balance_Before", SqlDbType.NVarChar).Value = Balance_Before
             cmd.Parameters.Add("@Balance_Before_Gold", SqlDbType.NVarChar).Value = Balance_Before_Gold
             cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = Balance_After
@@ -543,18 +544,14 @@ Public Class Frm_Operations_WholeSale3
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@Balance_Before_Silver", SqlDbType.NVarChar).Value = Balance_Before_Silver
             cmd.Parameters.Add("@Balance_After_Silver", SqlDbType.NVarChar).Value = Balance_After_Silver
-            con.Open()
             ' SCOPE_IDENTITY returns the new header id. It becomes WS_ID and the statement's R_ID.
             WS_ID = cmd.ExecuteScalar()
-            con.Close()
             ' Links every detail row carrying this form's Entry_Date, whatever its delete flag.
             sql = "Update WholeSale_Details set WS_ID=@WS_ID where entry_date =@Entry_Date "
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@WS_ID", SqlDbType.NVarChar).Value = WS_ID
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
             ' Credit columns are fixed at '0'. The sign of the totals carries the direction in the
             ' debit columns.
             sql = " Insert Into Client_Statement ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,
@@ -562,7 +559,7 @@ Public Class Frm_Operations_WholeSale3
          @balance_after,'Whole Sale Operation',
          @C_ID,@R_ID,'3',@Debit_Grams,'0',@balance_before_Grams,@balance_after_Grams,
         @DR_Silver,'0',@Balance_Before_Silver,@Balance_After_Silver)"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
             cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = DTP_Entry_Date.Text
             cmd.Parameters.Add("@Debit", SqlDbType.NVarChar).Value = T_Total_Operation_Labor.Text
@@ -576,21 +573,24 @@ Public Class Frm_Operations_WholeSale3
             cmd.Parameters.Add("@DR_Silver", SqlDbType.NVarChar).Value = T_Total_Operation_Silver.Text
             cmd.Parameters.Add("@Balance_Before_Silver", SqlDbType.NVarChar).Value = Balance_Before_Silver
             cmd.Parameters.Add("@Balance_After_Silver", SqlDbType.NVarChar).Value = Balance_After_Silver
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
             ' The balances written here are the ones just computed from the figures read at the
             ' start of the save.
             sql = "Update Clients set Last_Transaction_Date=@Last_Transaction_Date,account_balance =@account_balance,account_balance_Gold =@account_balance_Gold,Account_Balance_Silver =@Account_Balance_Silver  where id= @C_ID"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.Add("@Last_Transaction_Date", SqlDbType.NVarChar).Value = CStr(Now())
             cmd.Parameters.Add("@account_balance", SqlDbType.NVarChar).Value = Balance_After
             cmd.Parameters.Add("@account_balance_Gold", SqlDbType.NVarChar).Value = Balance_After_Gold
             cmd.Parameters.Add("@Account_Balance_Silver", SqlDbType.NVarChar).Value = Balance_After_Silver
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID
-            con.Open()
             cmd.ExecuteNonQuery()
+            tr.Commit()
             con.Close()
+            Catch
+                tr.Rollback()
+                con.Close()
+                Throw
+            End Try
             If CB_Send_SMS.Checked Then
                 Mobile = DG_Temp("Mobile", 0).Value.ToString
                 Send_SMS()
