@@ -493,6 +493,10 @@ Public Class Frm_Operations_WholeSale3
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim Msg, Style, Title, Response
+        If C_ID = "" Or T_Total_Operation_Labor.Text = "" Or T_Total_Operation_Gold.Text = "" Then
+            Cls_Other_Functions.LocalizedMsgBox("Client Selection and at least one entry are mandatory", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
         Msg = "Are you sure you want to save ?" ' Define message.
         Style = vbYesNo + vbCritical + vbDefaultButton2    ' Define buttons.
         Title = "Confirm !"    ' Define title.
@@ -515,8 +519,7 @@ Public Class Frm_Operations_WholeSale3
             Balance_Before_Gold = DG_Temp(1, 0).Value.ToString
             Balance_Before_Silver = DG_Temp(2, 0).Value.ToString
             ' Detail rows of returns and payments are already stored negative, so adding the
-            ' operation totals nets them. If no line was ever added, the totals are blank and CDbl
-            ' throws here before anything is written.
+            ' operation totals nets them.
             Balance_After = CDbl(Balance_Before) + CDbl(T_Total_Operation_Labor.Text)
             Balance_After_Gold = CDbl(Balance_Before_Gold) + CDbl(T_Total_Operation_Gold.Text)
             Balance_After_Silver = CDbl(Balance_Before_Silver) + CDbl(T_Total_Operation_Silver.Text)
