@@ -358,6 +358,7 @@ Public Class Frm_Operations_WholeSale1
     End Sub
 
     Private Sub DG_Details_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Details.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
         ' This fires for a click on any cell's content, not just the Delete button. The row
         ' removed is the selected row, and its ID is read from column 1.
         Select Case Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the Stock Entry ?" _
@@ -367,7 +368,7 @@ Public Class Frm_Operations_WholeSale1
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@delete_user", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
                 cmd.Parameters.Add("@delete_date", SqlDbType.NVarChar).Value = CStr(Now)
-                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Details(1, DG_Details.SelectedRows(0).Index).Value.ToString
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Details(1, e.RowIndex).Value.ToString
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()

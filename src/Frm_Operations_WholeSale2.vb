@@ -531,10 +531,10 @@ Public Class Frm_Operations_WholeSale2
     End Sub
 
     ''' <summary>
-    ''' Soft-deletes the selected item after confirmation. This handler runs on a content click in
-    ''' any column, not only the delete button.
+    ''' Soft-deletes the clicked item after confirmation. Only the delete button column acts.
     ''' </summary>
     Private Sub DG_Details_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Details.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
         Dim msg, style, title, response
         msg = "Are you sure you want to Delete the Stock Entry ?"
         style = MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo
@@ -546,7 +546,7 @@ Public Class Frm_Operations_WholeSale2
             cmd.Parameters.Add("@delete_user", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@delete_date", SqlDbType.NVarChar).Value = CStr(Now())
             ' Column 0 is the designer's delete button, so the bound ID lands in column 1.
-            cmd.Parameters.Add("@id", SqlDbType.NVarChar).Value = DG_Details.Item(1, DG_Details.SelectedRows(0).Index).Value.ToString
+            cmd.Parameters.Add("@id", SqlDbType.NVarChar).Value = DG_Details.Item(1, e.RowIndex).Value.ToString
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()

@@ -757,9 +757,10 @@ Public Class Frm_Operations_WholeSale3
     End Sub
 
     ''' <summary>
-    ''' Soft-deletes the selected line and reloads the grid and totals.
+    ''' Soft-deletes the clicked line and reloads the grid and totals.
     ''' </summary>
     Private Sub DG_Details_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
 
         Dim Msg, Style, Title, Response
         Msg = "Are you sure you want to Delete the Stock Entry ?" ' Define message.
@@ -775,7 +776,7 @@ Public Class Frm_Operations_WholeSale3
             cmd.Parameters.Add("@delete_date", SqlDbType.NVarChar).Value = CStr(Now())
             ' Column 0 is the designer's Delete button column, so the bound ID lands at index 1.
             ' The row comes from the full-row selection, not from the clicked cell.
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
+            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, e.RowIndex).Value.ToString
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()

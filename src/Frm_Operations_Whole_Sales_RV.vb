@@ -443,6 +443,7 @@ Public Class Frm_Operations_Whole_Sales_RV
     ''' and the totals.
     ''' </summary>
     Private Sub DG_Details_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Details.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
         Dim mes, tit As Object
         Dim Style As Object
         mes = "Are you sure you want to Delete the Stock Entry ?"
@@ -455,7 +456,7 @@ Public Class Frm_Operations_Whole_Sales_RV
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Delete_User", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@Delete_Date", SqlDbType.NVarChar).Value = CStr(Now)
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Details.Item(1, DG_Details.SelectedRows(0).Index).Value.ToString
+            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG_Details.Item(1, e.RowIndex).Value.ToString
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
