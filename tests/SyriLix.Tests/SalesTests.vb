@@ -1405,6 +1405,21 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J33: a return on Wholesale converts at 1000 whatever stock type is picked after it: 10 g of 18K is 7.50 g of 995.</summary>
+    <Fact>
+    Public Sub Wholesale_return_converts_at_1000()
+        Login()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim ws As Frm_Operations_WholeSale3 = Forms.Frm_Operations_WholeSale3
+            NoErrors(Sub() ws.Show())
+            ws.RB_Return.Checked = True
+            Choose(ws.CB_Stock_Type, "18K")
+            ws.T_Weight.Text = "10"
+            Assert.Equal(7.5D, CDec(ws.T_Weight_995.Text))
+            ws.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J33: a wholesale sale for the client on a wholesale form (WholeSale3, or the Al Obvezo main window's WholeSale1, whose
     ''' controls are named alike), a line of each given weight (18K, 5 a gram), saved. Its print is closed: the dynamic layout
