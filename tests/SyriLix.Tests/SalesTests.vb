@@ -1520,6 +1520,28 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>J33 Wholesale receipt voucher: a line of 20 added and then deleted leaves nothing to save, and the client's balance stays.</summary>
+    <Fact>
+    Public Sub Wholesale_receipt_voucher_posts_nothing_once_its_line_is_deleted()
+        Login()
+        Dim client As String = Unique("WS RV DEL CLIENT")
+        Dim clientId As String = NewClient(client, "100")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            NoErrors(Sub() Click(Forms.Frm_Main.B_WHOLESALES_RV))
+            Dim rv As Frm_Operations_Whole_Sales_RV = Application.OpenForms.OfType(Of Frm_Operations_Whole_Sales_RV).Single()
+            rv.BP_utton2.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(client)
+            rv.T_Labor.Text = "20"
+            NoErrors(Sub() rv.B_Add.PerformClick())
+            NoErrors(Sub() Raise(rv, "DG_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+            NoErrors(Sub() rv.Button1.PerformClick())
+            Assert.Equal(100D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", clientId)))
+            rv.Close()
+            ClosePrints()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
     ''' added (under 200, so Aramex charges 4 delivery: total 154), then one of 60 (from 200 on, delivery is free: 210), and
