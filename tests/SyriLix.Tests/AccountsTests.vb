@@ -311,4 +311,24 @@ Public Class AccountsTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>J11 contacts: a contact's delete button deletes that contact, not the row selected before.</summary>
+    <Fact>
+    Public Sub J11_contact_deleted_from_its_own_row()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim digits As String = (Now.Ticks Mod 1000000).ToString("000000")
+            For Each prefix As String In {"71", "72"}
+                Scalar("insert into Other_Contacts (Mobile, Delete_Flag) values (@p0, '0')", prefix & digits)
+            Next
+            Dim contacts As Frm_Other_Contacts = MainWindow.Opened(Sub() main.ManageOtherContactsToolStripMenuItem.PerformClick()).OfType(Of Frm_Other_Contacts).Single()
+            Dim row As Func(Of String, Integer) = Function(m) contacts.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) "" & r.Cells("Mobile").Value = m).Index
+            contacts.DG.ClearSelection()
+            contacts.DG.Rows(row("71" & digits)).Selected = True
+            Raise(contacts, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row("72" & digits)))
+            Assert.Equal({"0", "1"}, {"71", "72"}.Select(Function(p) Scalar("select Delete_Flag from Other_Contacts where Mobile=@p0", p & digits).ToString.Trim))
+            contacts.Dispose()
+            main.Hide()
+        End Using
+    End Sub
 End Class
