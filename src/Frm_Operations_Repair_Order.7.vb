@@ -473,27 +473,6 @@ Partial Public Class Frm_Operations_Repair_Order
             con2.Open()
             cmd2.ExecuteNonQuery()
             con2.Close()
-
-            'send notification
-            'call the Function
-            Send_Notification()
-
-            'Change the SateLITE
-            Post_Status = "1"
-            P_RED_GREEN.BackColor = Color.ForestGreen
-
-            sql = " Update  Tracking_Details Set
-               Post_Status='1'
-                    Where Order_Number=@Order_Number 
-            and Shop_Name= @Shop_Name "
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
-            cmd.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-
-            Call Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
         Else
             'INSERT the  ONline DATA
             sql = " insert into   Tracking_Details (Shop_Name, Order_Number, Start_Date, Expected_End_Date,
@@ -537,29 +516,28 @@ Partial Public Class Frm_Operations_Repair_Order
             con2.Open()
             cmd2.ExecuteNonQuery()
             con2.Close()
+        End If
 
-            'Change the SateLITE
-            Post_Status = "1"
-            P_RED_GREEN.BackColor = Color.ForestGreen
+        'send notification
+        'call the Function
+        Send_Notification()
 
-            sql = " Update  Tracking_Details Set
+        'Change the SateLITE
+        Post_Status = "1"
+        P_RED_GREEN.BackColor = Color.ForestGreen
+
+        sql = " Update  Tracking_Details Set
                Post_Status='1'
                     Where Order_Number=@Order_Number 
             and Shop_Name= @Shop_Name "
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
-            cmd.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
+        cmd.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
 
-            'send notification
-            'call the Function
-            Send_Notification()
-
-            Call Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
-
-        End If
+        Call Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
 
     End Sub
 

@@ -74,23 +74,6 @@ Partial Public Class Frm_Operations_Setting_Order
             con2.Open()
             cmd2.ExecuteNonQuery()
             con2.Close()
-
-            Send_Notification()
-
-            Post_Status = "1"
-            P_RED_GREEN.BackColor = Color.ForestGreen
-            ' This marks the row as posted over con. It is written in both branches.
-            sql = " Update  Tracking_Details Set
-               Post_Status='1'
-                    Where Order_Number=@Order_Number 
-            and Shop_Name= @Shop_Name "
-            cmd = New SqlClient.SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Order_Number", S_PID & "")
-            cmd.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name & "")
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
         Else
             sql = " insert into   Tracking_Details (Shop_Name, Order_Number, Start_Date, Expected_End_Date,
                     Order_Description, Status1, 
@@ -131,22 +114,24 @@ Partial Public Class Frm_Operations_Setting_Order
             con2.Open()
             cmd2.ExecuteNonQuery()
             con2.Close()
+        End If
 
-            Post_Status = "1"
-            P_RED_GREEN.BackColor = Color.ForestGreen
-            Send_Notification()
-            sql = " Update  Tracking_Details Set
+        Send_Notification()
+
+        Post_Status = "1"
+        P_RED_GREEN.BackColor = Color.ForestGreen
+        ' This marks the row as posted over con, after either branch.
+        sql = " Update  Tracking_Details Set
                Post_Status='1'
                     Where Order_Number=@Order_Number 
             and Shop_Name= @Shop_Name "
-            cmd = New SqlClient.SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Order_Number", S_PID & "")
-            cmd.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name & "")
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
-        End If
+        cmd = New SqlClient.SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Order_Number", S_PID & "")
+        cmd.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name & "")
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
+        Cls_Other_Functions.LocalizedMsgBox("Posted Successfully")
 
 
     End Sub
