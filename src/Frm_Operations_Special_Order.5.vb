@@ -57,24 +57,12 @@ Partial Public Class Frm_Operations_Special_Order
             cmd.Parameters.AddWithValue("@DownPayment", T_Down_Payment.Text)
             cmd.Parameters.AddWithValue("@DownPayment_Type", If(DownPayment_Type, ""))
             con.Open()
+            ' P_ID is the order id later used by the order delete.
             P_ID = cmd.ExecuteScalar().ToString
             con.Close()
             ' Cleared after the insert so a later order without a down payment does not carry this
             ' type.
             DownPayment_Type = ""
-            'Get product ID
-            sql = "Select id from Special_Order where id=@ID"
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@ID", If(P_ID, ""))
-            adp = New SqlDataAdapter(cmd)
-            Dim dta As DataTable = New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dta)
-            con.Close()
-            DG_Temp.DataSource = dta
-            ' P_ID is the order id later used by the order delete.
-            P_ID = DG_Temp.Item(0, 0).Value.ToString
             ' File_Name was set to Empty.bmp above when blank, so this always runs.
             If File_Name <> "" Then
                 Create_Image_Special_Order()
