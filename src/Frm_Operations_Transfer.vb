@@ -126,7 +126,6 @@ Public Class Frm_Operations_Transfer
         cmd.ExecuteNonQuery()
         con.Close()
         ' Stock is reduced relative to its current value.
-        Qty_New = CInt(Qty_New) - CInt(T_Qty.Text)
         sql = "Update inventory set Qty = Qty - @Qty where id = @ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Qty", CInt(T_Qty.Text))
