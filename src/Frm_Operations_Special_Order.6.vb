@@ -123,16 +123,9 @@ Partial Public Class Frm_Operations_Special_Order
             Dim response_delete = Cls_Other_Functions.LocalizedMsgBox(msg_delete, style_delete, title_delete)
 
             If response_delete = MsgBoxResult.Yes Then
-                ' The amounts to reverse are read from the stored row, not from the boxes, and a
-                ' blank stored amount counts as "0".
-                sql = " select CS_Supp_USD,CS_Supp_Gold from Special_Order_Details where id=@id"
-                cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@id", PD_ID)
-                adp = New SqlDataAdapter(cmd)
-                Dim DS_stored As New DataTable
-                adp.Fill(DS_stored)
-                T_CS_Supplier_USD.Text = DS_stored.Rows(0)(0).ToString
-                T_CS_Supplier_Gold.Text = DS_stored.Rows(0)(1).ToString
+                ' The line's amounts as opened are reversed, not edits typed since.
+                T_CS_Supplier_Gold.Text = Supplier_Gold_Before
+                T_CS_Supplier_USD.Text = Supplier_USD_Before
                 If T_CS_Supplier_Gold.Text = "" Then T_CS_Supplier_Gold.Text = "0"
                 If T_CS_Supplier_USD.Text = "" Then T_CS_Supplier_USD.Text = "0"
                 ' The row is flagged rather than removed. It is stamped with the login name in
