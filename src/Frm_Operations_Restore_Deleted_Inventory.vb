@@ -115,7 +115,7 @@ Public Class Frm_Operations_Restore_Deleted_Inventory
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
 
-        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
+        If e.RowIndex < 0 OrElse DG.Rows(e.RowIndex).IsNewRow OrElse e.ColumnIndex <> 0 Then Exit Sub
         DG.ClearSelection()
         DG.Rows(e.RowIndex).Selected = True
 

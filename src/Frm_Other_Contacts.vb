@@ -45,7 +45,7 @@ Public Class Frm_Other_Contacts
     End Sub
 
     Private Sub DG_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellContentClick
-        If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
+        If e.RowIndex < 0 OrElse DG.Rows(e.RowIndex).IsNewRow OrElse e.ColumnIndex <> 0 Then Exit Sub
         Try
             Select Case LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", vbYesNo + vbDefaultButton2 + vbCritical, "Confirm Delete !")
                 Case MsgBoxResult.Yes
