@@ -253,7 +253,6 @@ Public Class Frm_Operations_Scheduled_Messages
                     con.Open()
                     transaction = con.BeginTransaction
                 End If
-                Transaction_Failed = "0"
                 Dim x As Integer = 0
                 Do
                     Dim ID As String = DG.Item("ID", x).Value.ToString
@@ -292,7 +291,6 @@ Public Class Frm_Operations_Scheduled_Messages
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
-                Transaction_Failed = "1"
                 Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
             Finally
                 If con.State = ConnectionState.Open Then
@@ -300,11 +298,10 @@ Public Class Frm_Operations_Scheduled_Messages
                 End If
             End Try
 
-            If Transaction_Failed = "0" Then
-                B_Load_Details_Click(Nothing, Nothing)
-                B_Cancel_Message.Visible = False
-                B_Send_Message.Visible = False
-            End If
+            ' Reloaded after a failure too, so rows already sent and committed are not sent again.
+            B_Load_Details_Click(Nothing, Nothing)
+            B_Cancel_Message.Visible = False
+            B_Send_Message.Visible = False
         End If
 
     End Sub
