@@ -493,7 +493,7 @@ Public Class Frm_Operations_WholeSale3
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim Msg, Style, Title, Response
-        If C_ID = "" Or T_Total_Operation_Labor.Text = "" Or T_Total_Operation_Gold.Text = "" Then
+        If C_ID = "" Or dt_Details.Rows.Count = 0 Then
             Cls_Other_Functions.LocalizedMsgBox("Client Selection and at least one entry are mandatory", MsgBoxStyle.Information, "")
             Exit Sub
         End If
