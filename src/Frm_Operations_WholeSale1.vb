@@ -359,8 +359,7 @@ Public Class Frm_Operations_WholeSale1
 
     Private Sub DG_Details_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Details.CellContentClick
         If e.RowIndex < 0 OrElse e.ColumnIndex <> 0 Then Exit Sub
-        ' This fires for a click on any cell's content, not just the Delete button. The row
-        ' removed is the selected row, and its ID is read from column 1.
+        ' Only the Delete button (column 0) acts, on its own row, and its ID is read from column 1.
         Select Case Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the Stock Entry ?" _
                                                    , MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Delete !")
             Case MsgBoxResult.Yes

@@ -775,7 +775,6 @@ Public Class Frm_Operations_WholeSale3
             cmd.Parameters.Add("@delete_user", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Parameters.Add("@delete_date", SqlDbType.NVarChar).Value = CStr(Now())
             ' Column 0 is the designer's Delete button column, so the bound ID lands at index 1.
-            ' The row comes from the full-row selection, not from the clicked cell.
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, e.RowIndex).Value.ToString
             con.Open()
             cmd.ExecuteNonQuery()
