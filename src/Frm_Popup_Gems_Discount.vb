@@ -35,7 +35,7 @@ Public Class Frm_Popup_Gems_Discount
     End Sub
     Private Sub B_Select_Click(sender As Object, e As EventArgs) Handles B_Select.Click
 
-        If T_New_Price.Text = "" Then
+        If T_New_Price.Text = "" OrElse Not IsNumeric(T_New_Price.Text) Then
 
             Cls_Other_Functions.LocalizedMsgBox("New Price is mandatory")
             Exit Sub
