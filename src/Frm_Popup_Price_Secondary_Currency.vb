@@ -49,7 +49,7 @@ Partial Public Class Frm_Popup_Price_Secondary_Currency
     End Sub
 
     Private Sub T_Secondary_Price_TextChanged(sender As Object, e As EventArgs) Handles T_Secondary_Price.TextChanged
-        ' Emptying the box leaves the last converted price in place.
+        ' Emptying the box, or text that is not a number, leaves the last converted price in place.
         If T_Secondary_Price.Text <> "" AndAlso IsNumeric(T_Secondary_Price.Text) Then
             If Frm_Main.Currency_Control = "Multiply" Then
 
