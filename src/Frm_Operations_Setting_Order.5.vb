@@ -64,21 +64,6 @@ Partial Public Class Frm_Operations_Setting_Order
             con.Close()
         End Try
 
-        ' The row just inserted is found again by the id returned from the insert, and that id
-        ' is the one used.
-        sql = "Select id from Setting_order_items where id=@ID"
-        cmd = New SqlClient.SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@ID", If(Order_Item_ID, ""))
-        adp = New SqlClient.SqlDataAdapter(cmd)
-        Dim dt = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
-        DG_TEMP.DataSource = dt
-
-        Order_Item_ID = DG_TEMP(0, 0).Value.ToString()
-
         ' The scan handler drops the first five characters of an item code, so the "10000" prefix
         ' must stay five characters long. For item 42 the label text is "*1000042*".
         Z_Order_Item_ID = "*10000" + Order_Item_ID + "*"
