@@ -333,6 +333,9 @@ Partial Public Class Frm_Main
                     Dim Stock_Type_Value = Stock_Type.Replace("K", "")
                     Cost_Price = Gold_Labor_Cost_Price_Gram + (Gold_Buying_18K_Real * CInt(Stock_Type_Value) / 18)
                     Buying_Price_Gram = (Gold_Buying_18K_Real * CInt(Stock_Type_Value) / 18)
+                Else
+                    Cost_Price = "0"
+                    Buying_Price_Gram = "0"
                 End If
             Else
                 If Stock_Type = "18K" Then

@@ -207,6 +207,9 @@ Partial Public Class Frm_Operations_Consignment_Order
                 Dim S As String = Stock_Type.Replace("K", "")
                 Cost_Price = CDbl(Gold_Labor_Cost_Price_Gram) + (CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(S)) / 18
                 Buying_Price_Gram = (CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(S)) / 18
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
         Else
             ' This branch has no catch, so with no row selected it throws. Column 37 holds the

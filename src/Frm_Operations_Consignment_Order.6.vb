@@ -134,6 +134,9 @@ Partial Public Class Frm_Operations_Consignment_Order
                 buying_Price = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (Frm_Main.Gold_Buying_18K_Real * (CInt(buying_Price)) / 18)
                 Buying_Price_Gram = (Frm_Main.Gold_Buying_18K_Real * (CInt(buying_Price)) / 18)
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
         Else
             ' All three values come from the same column 37.

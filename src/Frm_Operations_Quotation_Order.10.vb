@@ -219,6 +219,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Cost_Price = Gold_Labor_Cost_Price_Gram + Frm_Main.Gold_Buying_18K_Real * CInt(gs) / 18
                 Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(gs) / 18
 
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
 
         Else ' if fixed cost price>0

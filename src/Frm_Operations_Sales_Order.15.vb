@@ -193,6 +193,9 @@ Partial Public Class Frm_Operations_Sales_Order
                 Dim Karat As String = Stock_Type.Replace("K", "")
                 Cost_Price = Gold_Labor_Cost_Price_Gram + (Frm_Main.Gold_Buying_18K_Real * CInt(Karat) / 18)
                 Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(Karat) / 18
+            Else
+                Cost_Price = "0"
+                Buying_Price_Gram = "0"
             End If
         Else
             Dim Pure_Gold_Percentage As String = DG_Main.Item(37, DG_Main.SelectedRows(0).Index).Value.ToString().Trim()
