@@ -144,7 +144,7 @@ Partial Public Class Frm_Operations_Sales_Order
                                 ' supplies the rate. The net-profit test reads each row's own
                                 ' flag, cost and money price.
                                 If DG_Details.Item("Tax_On_Net_Profit", i).Value.ToString.Trim = "1" Then
-                                    VAT_Amount = VAT_Percentage * 0.01 * (DG_Details.Item("Money_Selling_Price", i).Value.ToString - DG_Details.Item("Cost_Price", i).Value.ToString.Trim)
+                                    VAT_Amount = If(CB_Stop_Sales_TAX.Checked, "0", DG_Details.Item("VAT_Percentage", i).Value.ToString) * 0.01 * (DG_Details.Item("Money_Selling_Price", i).Value.ToString - DG_Details.Item("Cost_Price", i).Value.ToString.Trim)
                                 Else
                                     If Frm_Main.Sales_VAT_Calculations = "1" Then
                                         VAT_Amount = DG_Details.Item("VAT_Percentage", i).Value.ToString * 0.01 * DG_Details.Item("Money_Selling_Price", i).Value.ToString
