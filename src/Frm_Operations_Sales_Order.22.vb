@@ -196,7 +196,7 @@ Partial Public Class Frm_Operations_Sales_Order
         where ID=@ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Description", T_Description.Text)
-            ' Throws when no row is selected, and the Catch turns that into the reselect message.
+            ' Throws when no row or the blank last row is selected; the Catch turns that into the reselect message.
             cmd.Parameters.AddWithValue("@ID", DG_Details.Item("ID", DG_Details.SelectedRows.Item(0).Index).Value.ToString)
             con.Open()
             cmd.ExecuteNonQuery()
@@ -205,7 +205,7 @@ Partial Public Class Frm_Operations_Sales_Order
             P_Description.Visible = False
             B_BILL_ITEM.Visible = False
             Load_Order_Items()
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As Exception When TypeOf ex Is ArgumentOutOfRangeException OrElse TypeOf ex Is NullReferenceException
             Cls_Other_Functions.LocalizedMsgBox("Select The Item to update again!")
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.Message)
