@@ -37,7 +37,7 @@ Partial Public Class Frm_Main
                 ' shows the scale as not connected.
                 comPort1.BaudRate = BaudRate
                 comPort1.DataBits = DataBits
-                ' Any text other than the four names, empty text included, selects Mark parity.
+                ' Any text other than the four names selects Mark parity.
                 If Parity = "None" Then
                     comPort1.Parity = System.IO.Ports.Parity.None
                 ElseIf Parity = "Even" Then

@@ -667,7 +667,7 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             ElseIf Frm_Main.Parity = "Space" Then
                 comPort1.Parity = IO.Ports.Parity.Space
             Else
-                ' Any unrecognised parity value, including empty, becomes Mark. Unrecognised
+                ' Any unrecognised parity value becomes Mark. Unrecognised
                 ' stop-bit or handshake values leave the port's current setting.
                 comPort1.Parity = IO.Ports.Parity.Mark
             End If
