@@ -175,9 +175,6 @@ Partial Public Class Frm_Operations_Sales_Order
                 cmd.ExecuteNonQuery()
                 con.Close()
                 J = J + 1
-                If DG_Details.Item("QTY", I).Value.ToString = J Then
-                    Exit Do
-                End If
 
             Loop
 
