@@ -259,9 +259,8 @@ Public Class Frm_Print_Inventory
             ' row, and row_num % 4 picks the slot, with remainder 0 going to slot 4. For example,
             ' items 5 to 8 give group 1, where 5 % 4 = 1 fills slot 1 and 8 % 4 = 0 fills slot 4.
             ' MAX keeps the single non-null value per slot, so a last row with fewer than four
-            ' items leaves its trailing slots null. The stone text in sql runs per item as a
-            ' correlated subquery joined into one Stone_Details value, and Logo_Small is grouped
-            ' so it can stay in the select list.
+            ' items leaves its trailing slots null. The stone text built in sql is not used here,
+            ' and Logo_Small is grouped so it can stay in the select list.
             dtSch.SelectCommand.CommandText = "
 SELECT
   Logo_Small,	
@@ -288,7 +287,6 @@ FROM (
     [Description],
     [Image_DB],
      [External_Ref_Number],
-    (" & sql & " FOR XML PATH(''), TYPE).value('.', 'nvarchar(max)') AS [Stone_Details],
     ROW_NUMBER() OVER(ORDER BY ID) AS row_num
   FROM 
     [Z_Inventory],[Display]
