@@ -157,23 +157,18 @@ Public Class Frm_Print_Expenses_Dynamic
 
         e = 0
 
-        Try
-            ' The count is checked before each send, so no addresses means no sends. A failed send
-            ' shows its message and the loop goes on to the next address.
-            Do While e < dt.Rows.Count
+        ' The count is checked before each send, so no addresses means no sends. A failed send
+        ' shows its message and the loop goes on to the next address.
+        Do While e < dt.Rows.Count
 
-                Try
-                    Call C_Send_Email.Fn_Send_Email("1", BODY, "", dir, dt.Rows(e).ItemArray(0).ToString)
-                Catch ex As Exception
-                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
-                End Try
+            Try
+                Call C_Send_Email.Fn_Send_Email("1", BODY, "", dir, dt.Rows(e).ItemArray(0).ToString)
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
 
-                e += 1
-            Loop
-
-        Catch ex As Exception
-            Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
-        End Try
+            e += 1
+        Loop
 
         ' The form closes once mailing ends, whether or not any mail was sent.
         Me.Close()
