@@ -10,7 +10,8 @@ Public Class Frm_Print_Daily_Summary
     Private objXrpFilter As New CR_End_Day_Summary
     ''' <summary>
     ''' Loading also exports and mails the report and then closes the form, so opening it is enough
-    ''' to send the daily summary.
+    ''' to send the daily summary. If the export fails, nothing is mailed and the form stays open
+    ''' showing the report.
     ''' </summary>
     Private Sub Frm_Print_Daily_Summary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
