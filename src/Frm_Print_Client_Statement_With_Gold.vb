@@ -25,6 +25,9 @@ Public Class Frm_Print_Client_Statement_With_Gold
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
         Try
             Export_PDF()
+            If Not File.Exists(file_name_dir) Then
+                Exit Sub
+            End If
 
             Dim subject As String
             subject = Frm_Main.Business_Name & " - Statement Of Account"
