@@ -121,6 +121,5 @@ Public Class Frm_Print_Cash_Dashboard
         CrystalReportViewer1.ReportSource = Nothing
         objXrpFilter.Close()
         objXrpFilter.Dispose()
-        objXrpFilter = New ReportDocument
     End Sub
 End Class
