@@ -209,7 +209,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             PB_Gallery2.BackgroundImage = Image.FromFile(Directory2)
             PB_Gallery2.BackgroundImageLayout = ImageLayout.Zoom
 
-            originalImage = Load_Image_Copy(Directory)
+            originalImage = Load_Image_Copy(Directory2)
             cropRect = Rectangle.Empty
             isCropMode = False
             PB_Gallery2.Refresh()
