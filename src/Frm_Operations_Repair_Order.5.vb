@@ -2,7 +2,6 @@ Imports System.Data.SqlClient
 Partial Public Class Frm_Operations_Repair_Order
     Inherits System.Windows.Forms.Form
 
-    Private Repair_Saved As Boolean
 
 
 
@@ -241,8 +240,7 @@ Partial Public Class Frm_Operations_Repair_Order
             Save_Repair()
         End If
     End Sub
-    Sub Save_Repair()
-        Repair_Saved = False
+    Function Save_Repair() As Boolean
         Dim msg, style, response, title
         msg = "Are you sure you want to Update the Product Entry ?"    ' Define message.
         style = vbYesNo + vbCritical + vbDefaultButton2    ' Define buttons.
@@ -255,23 +253,23 @@ Partial Public Class Frm_Operations_Repair_Order
             ' A row count of 1, not 0, is treated as "no product details".
             If DG_Product_Details.RowCount = 1 Then
                 Cls_Other_Functions.LocalizedMsgBox("Product Details are Mandatory", MsgBoxStyle.Information, "")
-                Exit Sub
+                Return False
             ElseIf T_Ref_Number.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Ref Number Is Mandatory", MsgBoxStyle.Information, "")
-                Exit Sub
+                Return False
             ElseIf T_Cost_Price_Diamonds.Text = "" And T_Cost_Price_Labor.Text = "" And T_Cost_Price_Stones.Text = "" And T_Additional_Cost.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Cost Price Is Mandatory", MsgBoxStyle.Information, "")
-                Exit Sub
+                Return False
             ElseIf CB_Product_Status.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Product Status Is Mandatory", MsgBoxStyle.Information, "")
-                Exit Sub
+                Return False
             End If
 
             Update_Product()
-            Repair_Saved = True
+            Return True
 
         End If
-    End Sub
+    End Function
 
     Private Sub Button8_Click(sender As Object, e As EventArgs)
 
@@ -417,8 +415,7 @@ Repeat:
             ' push flag returns to its earlier value and the form stays open.
             Dim Old_Push_To_Sales = Push_To_Sales
             Push_To_Sales = "1"
-            Save_Repair()
-            If Repair_Saved Then
+            If Save_Repair() Then
                 Me.Close()
             Else
                 Push_To_Sales = Old_Push_To_Sales
