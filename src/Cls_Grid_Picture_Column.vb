@@ -18,6 +18,15 @@ Public Class Cls_Grid_Picture_Column
     End Sub
 
     ''' <summary>
+    ''' Disposes the images in the grid's second column; the new row's placeholder is a shared image, so it is never disposed.
+    ''' </summary>
+    Public Shared Sub Dispose_Images(grid As DataGridView)
+        For Each r As DataGridViewRow In grid.Rows
+            If Not r.IsNewRow AndAlso r.Cells.Count > 1 AndAlso TypeOf r.Cells(1).Value Is Image Then CType(r.Cells(1).Value, Image).Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Windows makes a column per field of the bound table, in field order, after the designer's columns: the picture
     ''' field's column follows the column of the field before it (or precedes that of the field after it).
     ''' </summary>

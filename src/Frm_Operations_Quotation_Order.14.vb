@@ -59,7 +59,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
-        Dispose_Grid_Images()
+        Cls_Grid_Picture_Column.Dispose_Images(DG_Main)
         DG_Main.DataSource = dt
         DG_Main.Rows(0).Selected = False
         Dim i As Integer = 0

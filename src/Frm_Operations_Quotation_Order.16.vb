@@ -115,13 +115,6 @@ Partial Public Class Frm_Operations_Quotation_Order
 
     End Sub
 
-    ' The new row's placeholder is a shared image, so it is never disposed.
-    Private Sub Dispose_Grid_Images()
-        For Each r As DataGridViewRow In DG_Main.Rows
-            If Not r.IsNewRow AndAlso r.Cells.Count > 1 AndAlso TypeOf r.Cells(1).Value Is Image Then CType(r.Cells(1).Value, Image).Dispose()
-        Next
-    End Sub
-
     Private Sub RB_Gold_Finished_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Jewelry_Inventory.CheckedChanged
         RB_Check()
     End Sub
@@ -294,7 +287,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(tb)
         con.Close()
-        Dispose_Grid_Images()
+        Cls_Grid_Picture_Column.Dispose_Images(DG_Main)
         DG_Main.DataSource = tb
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
 

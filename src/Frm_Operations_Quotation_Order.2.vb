@@ -170,7 +170,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             Finally
                 con.Close()
             End Try
-            Dispose_Grid_Images()
+            Cls_Grid_Picture_Column.Dispose_Images(DG_Main)
             DG_Main.DataSource = dt
             If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
             ds_Gems.Clear()

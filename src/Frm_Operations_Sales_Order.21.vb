@@ -271,9 +271,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
             con.Close()
         End Try
 
-        For Each R As DataGridViewRow In DG_Main.Rows
-            If Not R.IsNewRow AndAlso R.Cells.Count > 1 AndAlso TypeOf R.Cells(1).Value Is Image Then CType(R.Cells(1).Value, Image).Dispose()
-        Next
+        Cls_Grid_Picture_Column.Dispose_Images(DG_Main)
 
         DG_Main.DataSource = DT
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG_Main, "Image_DB")
