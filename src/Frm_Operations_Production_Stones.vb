@@ -669,26 +669,20 @@ Public Class Frm_Operations_Production_Stones
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
-
-                ' Locking the panels keeps the saved row matching what was deducted from stock.
-                P_Import.Enabled = False
-                BP_Import.Enabled = False
-                BP_Import.Visible = False
-                P_CS.Enabled = False
-                ' "1" blocks closing until saved and skips the supplier credit on save.
-                Import_Flag = "1"
             End If
         Catch
             con.Close()
-            If Stock_Deducted Then
-                P_Import.Enabled = False
-                BP_Import.Enabled = False
-                BP_Import.Visible = False
-                P_CS.Enabled = False
-                Import_Flag = "1"
-                Cls_Other_Functions.LocalizedMsgBox("Stock for " & BARCODE & " has been deducted but the import did not complete. Save the order to record it.")
-            End If
+            If Stock_Deducted Then Cls_Other_Functions.LocalizedMsgBox("Stock for " & BARCODE & " has been deducted but the import did not complete. Save the order to record it.")
         End Try
+        If Stock_Deducted Then
+            ' Locking the panels keeps the saved row matching what was deducted from stock.
+            P_Import.Enabled = False
+            BP_Import.Enabled = False
+            BP_Import.Visible = False
+            P_CS.Enabled = False
+            ' "1" blocks closing until saved and skips the supplier credit on save.
+            Import_Flag = "1"
+        End If
 
 
     End Sub
