@@ -143,23 +143,10 @@ Approximate_Weight=@Approximate_Weight, Import_Flag=@Import_Flag, Import_Barcode
                     ' Import_Carat_Flag still holds the trimmed value read from this row's grid
                     ' cell.
                     If S_ID <> "" And Import_Carat_Flag <> "1" Then
-                        If Frm_Main.Link_Supplier_Client = "1" Then
-                            sql = "Select C_ID from Suppliers where ID=@S_ID"
-                            cmd = New SqlCommand(sql, con)
-                            cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID
-                            adp = New SqlDataAdapter(cmd)
-                            Dim Supplier_Table As New DataTable
-                            cmd.Transaction = transaction
-                            adp.SelectCommand.ExecuteNonQuery()
-                            adp.Fill(Supplier_Table)
-                            Supplier_C_ID_Stones = Supplier_Table.Rows(0)("C_ID").ToString.Trim
-                            ' B_Add_Click charges a linked client only when Supplier_C_ID_Stones
-                            ' is set, which the supplier look-up does not do, so the charge and
-                            ' its reversal are on the supplier's own account.
-                            Supplier_C_ID_Stones = "0"
-                        Else
-                            Supplier_C_ID_Stones = "0"
-                        End If
+                        ' B_Add_Click charges a linked client only when Supplier_C_ID_Stones
+                        ' is set, which the supplier look-up does not do, so the charge and
+                        ' its reversal are on the supplier's own account.
+                        Supplier_C_ID_Stones = "0"
 
                         ' A supplier mapped to a client ID other than "0" has the reversal posted
                         ' to the Clients balance and the Client_Statement. Otherwise it goes to
