@@ -288,6 +288,7 @@ ORDER BY NEWID()"
                 ' T_Entry_Date_Time.Text as Entry_Date, and the two are compared as text. Column 7
                 ' holds Entry_Date.
                 If DG_Pending_Orders.Item(7, x).Value.ToString = T_Entry_Date_Time.Text Then
+                    Dim Row_Total As String = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
                     sql = "insert into Z_Polish_Pending_Order (C_ID,Client,Entry_Date,Description,Price,Qty,Total_Price,Remarks) values (@C_ID,@Client,@Entry_Date,@Description,@Price,@Qty,@Total_Price,@Remarks)"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = T_C_ID.Text
@@ -298,7 +299,7 @@ ORDER BY NEWID()"
                     ' Column 6 is Pending_Qty, so the ticket shows what is still pending, not the
                     ' original Qty.
                     cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = Row_Total
                     cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
                     con.Open()
                     cmd.ExecuteNonQuery()
@@ -313,7 +314,7 @@ ORDER BY NEWID()"
                     cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(2, x).Value.ToString
                     cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(3, x).Value.ToString
                     cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
+                    cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = Row_Total
                     cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
                     cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
                     con.Open()
@@ -321,6 +322,7 @@ ORDER BY NEWID()"
                     con.Close()
                 End If
             Else
+                Dim Row_Total As String = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
                 sql = "insert into Z_Polish_Pending_Order (C_ID,Client,Entry_Date,
                     Description,Price,Qty,Total_Price,Remarks) values (@C_ID,@Client,@Entry_Date,
                     @Description,@Price,@Qty,@Total_Price,@Remarks)"
@@ -331,7 +333,7 @@ ORDER BY NEWID()"
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(2, x).Value.ToString
                 cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(3, x).Value.ToString
                 cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
+                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = Row_Total
                 cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
 
                 Dim MemoryStream9 As New MemoryStream
@@ -366,7 +368,7 @@ ORDER BY NEWID()"
                 cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(2, x).Value.ToString
                 cmd.Parameters.Add("@Price", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(3, x).Value.ToString
                 cmd.Parameters.Add("@Qty", SqlDbType.NVarChar).Value = DG_Pending_Orders.Item(6, x).Value.ToString
-                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = (CDbl(DG_Pending_Orders.Item(3, x).Value.ToString) * CInt(DG_Pending_Orders.Item(6, x).Value.ToString)).ToString
+                cmd.Parameters.Add("@Total_Price", SqlDbType.NVarChar).Value = Row_Total
                 cmd.Parameters.Add("@Remarks", SqlDbType.NVarChar).Value = T_Remarks.Text
                 cmd.Parameters.Add("@Employee", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
                 con.Open()
