@@ -93,7 +93,7 @@ Public Class Frm_Operations_Polish_Discount
         ' Clicking the blank placeholder row does nothing.
         If DG.SelectedRows(0).Index = DG.RowCount - 1 Then Exit Sub
         Dim pp As String = DG.Item(6, DG.SelectedRows(0).Index).Value.ToString.Trim
-        If DG.Item(6, DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
+        If pp = "1" Then
             Cls_Other_Functions.LocalizedMsgBox("Client Already got a discount on this Order", MsgBoxStyle.Information, "")
             Exit Sub
         End If
