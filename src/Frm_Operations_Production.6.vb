@@ -9,9 +9,10 @@ Partial Public Class Frm_Operations_Production
             LocalizedMsgBox("Gold Weight is mandatory")
             Exit Sub
         End If
+        Dim Not_Imported As Boolean = (Imported_Barcode = "" Or Imported_Barcode = "0")
         ' A supplier is required only when the cost is charged to one and the item is not imported
         ' stock.
-        If S_ID = "" And CB_G_Add_Cost.Checked = True And (Imported_Barcode = "" Or Imported_Barcode = "0") Then
+        If S_ID = "" And CB_G_Add_Cost.Checked = True And Not_Imported Then
             LocalizedMsgBox("Supplier is mandatory")
             Exit Sub
         End If
@@ -39,7 +40,7 @@ Partial Public Class Frm_Operations_Production
             Transaction_Failed = "0"
 
             'update supplier account , and insert statement 
-            If (Imported_Barcode = "" Or Imported_Barcode = "0") And CB_G_Add_Cost.Checked Then
+            If Not_Imported And CB_G_Add_Cost.Checked Then
 
                 ' get supplier old balance
                 sql = "Select Account_Balance,Account_Balance_Gold from suppliers where ID=@ID"
@@ -187,7 +188,7 @@ Weight, Stock_Type, Labor_Gram, Labor_Fixed, Loss, Gold_Flag, Imported_Barcode,N
 
             ' Add_Cost_Supplier is "1" only for a charged, non-imported line. Delete_Gold_Item
             ' reverses the supplier balance only for rows with this flag.
-            If CB_G_Add_Cost.Checked = True And (Imported_Barcode = "0" Or Imported_Barcode = "") Then
+            If CB_G_Add_Cost.Checked = True And Not_Imported Then
                 cmd.Parameters.Add("@Add_Cost_Supplier", SqlDbType.NVarChar).Value = "1"
                 cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID
             Else
