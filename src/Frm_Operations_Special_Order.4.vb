@@ -518,10 +518,10 @@ Partial Public Class Frm_Operations_Special_Order
             Do
                 If DG_Products(12, i).Value.ToString = "Empty.bmp" Then
                     ' Each picture is copied into memory, so the files are not kept open by the grid.
-                    DG_Products.Rows(i).Cells(1).Value = Load_Image_Unlocked(Store_Directory + "Empty.bmp")
+                    DG_Products.Rows(i).Cells(1).Value = Cls_Other_Functions.Load_Image_Copy(Store_Directory + "Empty.bmp")
                 Else
                     Try
-                        DG_Products.Rows(i).Cells(1).Value = Load_Image_Unlocked(Store_Directory + DG_Products(2, i).Value.ToString + "\" + DG_Products(12, i).Value.ToString)
+                        DG_Products.Rows(i).Cells(1).Value = Cls_Other_Functions.Load_Image_Copy(Store_Directory + DG_Products(2, i).Value.ToString + "\" + DG_Products(12, i).Value.ToString)
                     Catch
                     End Try
                 End If
@@ -540,12 +540,6 @@ Partial Public Class Frm_Operations_Special_Order
         DG_Products.Columns(5).Width = 120
         DG_Products.Columns(6).Width = 200
     End Sub
-
-    Private Function Load_Image_Unlocked(path As String) As Image
-        Using img As Image = Image.FromFile(path)
-            Return New Bitmap(img)
-        End Using
-    End Function
 
     Private Sub P_Details_Paint(sender As Object, e As PaintEventArgs) Handles P_Details.Paint
 
