@@ -247,28 +247,22 @@ Public Class Frm_Popup_Import_Stock
                 Deduct_Gems_Inventory()
             ElseIf Receiver = "Diamond PO-1" Or Receiver = "Diamond PO-2" Or Receiver = "Diamond PO-3" Or Receiver = "Diamond PO Details" Then
                 Dim Rounds As Integer = CInt(Frm_Operations_PO_Diamond_Item.T_Qty.Text)
-                If (Certificate_flag <> "1" AndAlso CDbl(T_QTY.Text) * Rounds > CDbl(Stones_QTY)) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) * Rounds > CDbl(Carat)) Then
-                    LocalizedMsgBox("QTY NOT AVAILABLE")
-                    Exit Sub
-                End If
+                If Not Gems_Available(Rounds, Certificate_flag) Then Exit Sub
                 Dim line_q As Integer = 0
                 Do
                     Deduct_Gems_Inventory()
                     line_q = line_q + 1
-                Loop Until line_q = CInt(Frm_Operations_PO_Diamond_Item.T_Qty.Text)
+                Loop Until line_q = Rounds
             ElseIf Receiver = "Inventory Maintenance Details" And (Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text = "1" Or Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text = "" Or Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text = "0") Then
                 Deduct_Gems_Inventory()
             ElseIf Receiver = "Inventory Maintenance Details" Then
                 Dim Rounds As Integer = CInt(Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text)
-                If (Certificate_flag <> "1" AndAlso CDbl(T_QTY.Text) * Rounds > CDbl(Stones_QTY)) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) * Rounds > CDbl(Carat)) Then
-                    LocalizedMsgBox("QTY NOT AVAILABLE")
-                    Exit Sub
-                End If
+                If Not Gems_Available(Rounds, Certificate_flag) Then Exit Sub
                 Dim line_q As Integer = 0
                 Do
                     Deduct_Gems_Inventory()
                     line_q = line_q + 1
-                Loop Until line_q = CInt(Frm_Operations_Inventory_Maintenance_Production.T_QTY.Text)
+                Loop Until line_q = Rounds
             Else
                 Deduct_Gems_Inventory()
             End If
@@ -558,6 +552,16 @@ Public Class Frm_Popup_Import_Stock
         End Try
 
     End Sub
+    ''' <summary>
+    ''' Shows "QTY NOT AVAILABLE" and returns False when Rounds deductions would take more stones or carats than are in stock.
+    ''' </summary>
+    Private Function Gems_Available(Rounds As Integer, Certificate_flag As String) As Boolean
+        If (Certificate_flag <> "1" AndAlso CDbl(T_QTY.Text) * Rounds > CDbl(Stones_QTY)) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) * Rounds > CDbl(Carat)) Then
+            LocalizedMsgBox("QTY NOT AVAILABLE")
+            Return False
+        End If
+        Return True
+    End Function
     ''' <summary>
     ''' Subtracts one round of T_QTY or T_Weight from Stones_Inventory and writes a Gems_Audit_Log
     ''' row with the balances left.
