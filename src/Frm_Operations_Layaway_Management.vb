@@ -171,18 +171,6 @@ Public Class Frm_Operations_Layaway_Management
         End Try
         dg.DataSource = Ds
 
-        cmd = New SqlCommand(sql, con)
-        adp = New SqlDataAdapter(cmd)
-        Dim DT As New DataTable
-        Try
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DT)
-        Finally
-            con.Close()
-        End Try
-        dg.DataSource = DT
-
     End Sub
 
     Private Sub RB_QTY_Greater_Zero_CheckedChanged(sender As Object, e As EventArgs) Handles RB_QTY_Greater_Zero.CheckedChanged
