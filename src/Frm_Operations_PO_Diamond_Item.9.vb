@@ -88,6 +88,54 @@ Where S.ID = ID.S_ID And ID.delete_Flag ='0' and  Inv_ST_MID =@Inv_ST_MID AND se
         SS = 0
 
 
+        ' The picture is built once for all rows, and the same bytes go into both image
+        ' columns. If there is no gallery image or anything else throws, a 100x100 white
+        ' JPEG is stored instead, so the image columns always receive a picture.
+        Dim ms0 As New MemoryStream()
+        Try
+            Dim originalImage As New Bitmap(PB_Gallery1.BackgroundImage)
+
+            Dim resizedImage As Image
+            ' "1" selects the compressing resize. Trim lets a padded setting value still
+            ' match.
+            If Frm_Main.Compress_Images.Trim() <> "1" Then
+                resizedImage = Cls_Other_Functions.ResizeAndPadImage(originalImage, 1)
+            Else
+                resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
+            End If
+            resizedImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+            resizedImage.Dispose()
+            originalImage.Dispose()
+        Catch
+            Dim placeholderImage As New Bitmap(100, 100)
+            Using g As Graphics = Graphics.FromImage(placeholderImage)
+                g.Clear(Color.White) ' or any default color you want for the placeholder
+            End Using
+            placeholderImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
+            placeholderImage.Dispose()
+        End Try
+
+        Dim ms As New MemoryStream()
+        Try
+            Dim qrGenerator As New QRCoder.QRCodeGenerator()
+            ' ECC level Q lets a QR code be read with roughly a quarter of it damaged.
+            ' GetGraphic(20) draws 20 pixels per module, including the quiet zone. For
+            ' example, a 21-module code plus 4 modules of quiet zone on each side gives 29
+            ' × 20 = 580 px square. Any failure here falls back to the white placeholder.
+            Dim qrData As QRCoder.QRCodeData = qrGenerator.CreateQrCode(T_External_URL.Text, QRCoder.QRCodeGenerator.ECCLevel.Q)
+            Dim qrCode As New QRCoder.QRCode(qrData)
+            Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
+            qrCodeImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+            qrCodeImage.Dispose()
+        Catch
+            Dim placeholderImage As New Bitmap(100, 100)
+            Using g As Graphics = Graphics.FromImage(placeholderImage)
+                g.Clear(Color.White) ' or any default color you want for the placeholder
+            End Using
+            placeholderImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+            placeholderImage.Dispose()
+        End Try
+
         ' With no component rows the Else branch still writes one row, so the sheet prints the
         ' item header. Do...Loop Until always runs at least once, which this Count > 0 guard makes
         ' valid.
@@ -112,54 +160,6 @@ Values
 @Service_Type, @Service_Unit_Cost, @Service_Qty, @Service_Cost, @Service_Notes,@Service_Selling_Carat,@Service_Selling_Price,@Gold995,@OverallSelling)
 
 "
-
-                ' The picture is rebuilt on every pass, and the same bytes go into both image
-                ' columns. If there is no gallery image or anything else throws, a 100x100 white
-                ' JPEG is stored instead, so the image columns always receive a picture.
-                Dim ms0 As New MemoryStream()
-                Try
-                    Dim originalImage As New Bitmap(PB_Gallery1.BackgroundImage)
-
-                    Dim resizedImage As Image
-                    ' "1" selects the compressing resize. Trim lets a padded setting value still
-                    ' match.
-                    If Frm_Main.Compress_Images.Trim() <> "1" Then
-                        resizedImage = Cls_Other_Functions.ResizeAndPadImage(originalImage, 1)
-                    Else
-                        resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
-                    End If
-                    resizedImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
-                    resizedImage.Dispose()
-                    originalImage.Dispose()
-                Catch
-                    Dim placeholderImage As New Bitmap(100, 100)
-                    Using g As Graphics = Graphics.FromImage(placeholderImage)
-                        g.Clear(Color.White) ' or any default color you want for the placeholder
-                    End Using
-                    placeholderImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
-                    placeholderImage.Dispose()
-                End Try
-
-                Dim ms As New MemoryStream()
-                Try
-                    Dim qrGenerator As New QRCoder.QRCodeGenerator()
-                    ' ECC level Q lets a QR code be read with roughly a quarter of it damaged.
-                    ' GetGraphic(20) draws 20 pixels per module, including the quiet zone. For
-                    ' example, a 21-module code plus 4 modules of quiet zone on each side gives 29
-                    ' × 20 = 580 px square. Any failure here falls back to the white placeholder.
-                    Dim qrData As QRCoder.QRCodeData = qrGenerator.CreateQrCode(T_External_URL.Text, QRCoder.QRCodeGenerator.ECCLevel.Q)
-                    Dim qrCode As New QRCoder.QRCode(qrData)
-                    Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
-                    qrCodeImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-                    qrCodeImage.Dispose()
-                Catch
-                    Dim placeholderImage As New Bitmap(100, 100)
-                    Using g As Graphics = Graphics.FromImage(placeholderImage)
-                        g.Clear(Color.White) ' or any default color you want for the placeholder
-                    End Using
-                    placeholderImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-                    placeholderImage.Dispose()
-                End Try
 
                 Con.Open()
                 Try
@@ -280,47 +280,6 @@ Values
 @Service_Type, @Service_Unit_Cost, @Service_Qty, @Service_Cost, @Service_Notes,@Service_Selling_Carat,@Service_Selling_Price,@Gold995,@OverallSelling)
 
 "
-
-            ' Same image fallback as the loop branch: a white 100x100 JPEG whenever loading or
-            ' resizing throws.
-            Dim ms0 As New MemoryStream()
-            Try
-                Dim originalImage As New Bitmap(PB_Gallery1.BackgroundImage)
-
-                Dim resizedImage As Image
-                If Frm_Main.Compress_Images.Trim() <> "1" Then
-                    resizedImage = Cls_Other_Functions.ResizeAndPadImage(originalImage, 1)
-                Else
-                    resizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(originalImage, 1, 500)
-                End If
-                resizedImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
-                resizedImage.Dispose()
-                originalImage.Dispose()
-            Catch
-                Dim placeholderImage As New Bitmap(100, 100)
-                Using g As Graphics = Graphics.FromImage(placeholderImage)
-                    g.Clear(Color.White) ' or any default color you want for the placeholder
-                End Using
-                placeholderImage.Save(ms0, Drawing.Imaging.ImageFormat.Jpeg)
-                placeholderImage.Dispose()
-            End Try
-
-            Dim ms As New MemoryStream()
-            Try
-                Dim qrGenerator As New QRCoder.QRCodeGenerator()
-                Dim qrData As QRCoder.QRCodeData = qrGenerator.CreateQrCode(T_External_URL.Text, QRCoder.QRCodeGenerator.ECCLevel.Q)
-                Dim qrCode As New QRCoder.QRCode(qrData)
-                Dim qrCodeImage As Bitmap = qrCode.GetGraphic(20)
-                qrCodeImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-                qrCodeImage.Dispose()
-            Catch
-                Dim placeholderImage As New Bitmap(100, 100)
-                Using g As Graphics = Graphics.FromImage(placeholderImage)
-                    g.Clear(Color.White) ' or any default color you want for the placeholder
-                End Using
-                placeholderImage.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-                placeholderImage.Dispose()
-            End Try
 
             Con.Open()
             Try
