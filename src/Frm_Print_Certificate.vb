@@ -531,6 +531,7 @@ Public Class Frm_Print_Certificate
         'Export the report as PDF
         Try
             Dim Final_Rept_Opts As ExportOptions
+            Dim Lanrira_Rpt As ReportDocument = Nothing
 
             'the PDF will be saved to this file-physical path
             Dim pdfDiskOpts As DiskFileDestinationOptions =
@@ -560,18 +561,19 @@ Public Class Frm_Print_Certificate
                 Try
                     If Frm_Login.T_USER.Text.ToUpper = "SELLEDOR" And Print_On_Card.Trim <> "1" Then
 
-                        Final_Rept_Opts = objXrpFilter_Lanrira.ExportOptions
+                        Lanrira_Rpt = objXrpFilter_Lanrira
 
                     Else
 
-                        Final_Rept_Opts = objXrpFilter_Lanrira2.ExportOptions
+                        Lanrira_Rpt = objXrpFilter_Lanrira2
 
                     End If
 
                 Catch
-                    Final_Rept_Opts = objXrpFilter_Lanrira.ExportOptions
+                    Lanrira_Rpt = objXrpFilter_Lanrira
 
                 End Try
+                Final_Rept_Opts = Lanrira_Rpt.ExportOptions
 
             ElseIf Print_On_Card = "1" Then
                 Final_Rept_Opts = objXrpFilter_card.ExportOptions
@@ -916,26 +918,8 @@ Public Class Frm_Print_Certificate
                 objXrpFilter_prestige.Export()
 
             ElseIf Frm_Main.Business_Name = "Lanrira Jewellery" Then
-                ' This keeps the same user check and Catch fallback as Load. It is reached for
-                ' both card and non-card mode.
-                Dim Lanrira_Exporting As Boolean = False
-                Try
-                    If Frm_Login.T_USER.Text.ToUpper = "SELLEDOR" And Print_On_Card.Trim <> "1" Then
-
-                        Lanrira_Exporting = True
-                        objXrpFilter_Lanrira.Export()
-
-                    Else
-
-                        Lanrira_Exporting = True
-                        objXrpFilter_Lanrira2.Export()
-
-                    End If
-
-                Catch When Not Lanrira_Exporting
-                    objXrpFilter_Lanrira.Export()
-
-                End Try
+                ' It is reached for both card and non-card mode.
+                Lanrira_Rpt.Export()
 
             ElseIf Frm_Main.Business_Name = "Telnolio" Then
 
