@@ -105,24 +105,16 @@ Public Class Frm_Print_Expenses
         Finally
             con.Close()
         End Try
-        ' The hidden grid holds the address list, and the loop reads its first column.
-        DG_TEMP.DataSource = adp_table
 
-        Dim i As Integer = 0
-        Dim addresses As Integer = 0
         ' A failure for one address is shown to the user and sending continues with the next.
-        Do While i < DG_TEMP.RowCount
-            If Not DG_TEMP.Rows(i).IsNewRow Then
-                addresses = addresses + 1
-                Try
-                    C_Send_Email.Fn_Send_Email("1", Subject, "", invoice_name, DG_TEMP(0, i).Value.ToString())
-                Catch ex As Exception
-                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString())
-                End Try
-            End If
-            i = i + 1
-        Loop
-        If addresses = 0 Then
+        For Each r As DataRow In adp_table.Rows
+            Try
+                C_Send_Email.Fn_Send_Email("1", Subject, "", invoice_name, r(0).ToString())
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString())
+            End Try
+        Next
+        If adp_table.Rows.Count = 0 Then
             Cls_Other_Functions.LocalizedMsgBox("No email address found.")
         End If
         ' Closing here ends the form, so callers get no result back from sending.
