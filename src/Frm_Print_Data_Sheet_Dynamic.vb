@@ -18,7 +18,6 @@ Public Class Frm_Print_Data_Sheet_Dynamic
     Dim sql As String
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
-    Dim pdf_exported As Boolean
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -31,8 +30,7 @@ Public Class Frm_Print_Data_Sheet_Dynamic
         Exit Sub
     End Sub
 
-    Sub Export_To_PDF()
-        pdf_exported = False
+    Function Export_To_PDF() As Boolean
         file_name_dir = Frm_Main.Invoice_Directory
 
         If Not System.IO.Directory.Exists(file_name_dir) Then
@@ -59,19 +57,18 @@ Public Class Frm_Print_Data_Sheet_Dynamic
             End With
             'Export the report
             objXrpFilter.Export()
-            pdf_exported = True
+            Return True
         Catch ex As Exception
-            ' Export errors are only shown, not rethrown; Button2 checks pdf_exported before
+            ' Export errors are only shown, not rethrown; Button2 checks the returned False before
             ' sending the email.
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
-        Exit Sub
-    End Sub
+        Return False
+    End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Export must come first, since it sets the file_name_dir that is attached.
-        Export_To_PDF()
-        If Not pdf_exported Then Exit Sub
+        If Not Export_To_PDF() Then Exit Sub
         Send_Email()
     End Sub
     Sub Send_Email()
