@@ -56,9 +56,6 @@ Public Class Frm_Print_Daily_Transaction_Date_Range
             PrinterSettings.PrinterName = Frm_Main.Printer_Orders_2
 
             oRpt.PrintToPrinter(PrinterSettings, PageSettings, False)
-            oRpt.Close()
-            oRpt.Dispose()
-            oRpt = Nothing
 
             Me.Close()
 
@@ -66,6 +63,7 @@ Public Class Frm_Print_Daily_Transaction_Date_Range
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+        Finally
             If oRpt IsNot Nothing Then
                 oRpt.Close()
                 oRpt.Dispose()
