@@ -414,6 +414,20 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>Opens the Sales Return of the invoice that sold the barcode (invoice look-up by barcode, first row clicked).</summary>
+    Private Shared Function OpenReturn(barcode As String) As Frm_Operations_Return
+        Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
+        lk.receiver = "RETURN"
+        lk.Show()
+        Dialogs.Pump()
+        lk.T_Barcode.Text = barcode
+        lk.B_Search.PerformClick()
+        lk.DG.ClearSelection()
+        lk.DG.Rows(0).Selected = True
+        NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
+        Return Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+    End Function
+
     ''' <summary>
     ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
@@ -432,16 +446,7 @@ Public Class SalesTests
             Dim price As Decimal = CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", barcode))
             Dim price2 As Decimal = CDec(Scalar("select Final_Price from Order_Details where Barcode=@p0", second))
             d.Shown.Clear()
-            Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
-            lk.receiver = "RETURN"
-            lk.Show()
-            Dialogs.Pump()
-            lk.T_Barcode.Text = barcode
-            lk.B_Search.PerformClick()
-            lk.DG.ClearSelection()
-            lk.DG.Rows(0).Selected = True
-            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
-            Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+            Dim ret As Frm_Operations_Return = OpenReturn(barcode)
             ret.T_Item_Qty.Text = "2"
             Dim pick As Action(Of String) = Sub(b) ret.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = b).Selected = True
             pick(barcode)
@@ -504,16 +509,7 @@ Public Class SalesTests
         Using d As New Dialogs
             Dim barcode As String = Intake(d, "1")
             SellForCash(d, client, barcode, False)
-            Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
-            lk.receiver = "RETURN"
-            lk.Show()
-            Dialogs.Pump()
-            lk.T_Barcode.Text = barcode
-            lk.B_Search.PerformClick()
-            lk.DG.ClearSelection()
-            lk.DG.Rows(0).Selected = True
-            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
-            Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+            Dim ret As Frm_Operations_Return = OpenReturn(barcode)
             ret.T_Item_Qty.Text = "1"
             d.Answer = DialogResult.No
             ret.DG_Buffer.ClearSelection()
@@ -561,16 +557,7 @@ Public Class SalesTests
             AddItems(so.T_S_Barcode, so.B_Search, so.DG_Main, Sub() so.DG_Main_CellContentClick(Nothing, Nothing), barcode)
             NoErrors(Sub() so.B_Credit_Order.PerformClick())
             ClosePrints()
-            Dim lk As Frm_lookUp_Invoice = Forms.Frm_lookUp_Invoice
-            lk.receiver = "RETURN"
-            lk.Show()
-            Dialogs.Pump()
-            lk.T_Barcode.Text = barcode
-            lk.B_Search.PerformClick()
-            lk.DG.ClearSelection()
-            lk.DG.Rows(0).Selected = True
-            NoErrors(Sub() lk.DG_CellContentClick(Nothing, Nothing))
-            Dim ret As Frm_Operations_Return = Application.OpenForms.OfType(Of Frm_Operations_Return).Single()
+            Dim ret As Frm_Operations_Return = OpenReturn(barcode)
             ret.T_Carat.Text = "2"
             ret.T_Qty.Text = "1"
             d.Answer = DialogResult.No
