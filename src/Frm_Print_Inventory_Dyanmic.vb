@@ -175,9 +175,9 @@ FROM (
                         End If
                     Else
                         If Frm_Main.Barcode_Print_Cut_Prefix = "1" Then
-                            SQLQUERY = SQLQUERY & "SELECT Temp.Cut + ' '  + RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
+                            SQLQUERY = SQLQUERY & "SELECT CHAR(13) + CHAR(10) + Temp.Cut + ' '  + RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
                         Else
-                            SQLQUERY = SQLQUERY & "SELECT RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
+                            SQLQUERY = SQLQUERY & "SELECT CHAR(13) + CHAR(10) + RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
                         End If
 
                         If Frm_Main.Diamond_PO_Stones_Tag_Show_Specs = "1" Then
@@ -238,9 +238,9 @@ FROM (
                     Order by Temp.carat Desc "
                     Else
                         If Frm_Main.Barcode_Print_Cut_Prefix = "1" Then
-                            SQLQUERY = SQLQUERY & "SELECT Temp.Cut + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
+                            SQLQUERY = SQLQUERY & "SELECT CHAR(13) + CHAR(10) + Temp.Cut + ' ' + RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
                         Else
-                            SQLQUERY = SQLQUERY & "SELECT RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
+                            SQLQUERY = SQLQUERY & "SELECT CHAR(13) + CHAR(10) + RTRIM(cast(Temp.Carat as char)) + ' ' + @Tag_Display  "
                         End If
 
                         If Frm_Main.Diamond_PO_Stones_Tag_Show_Stones = "1" Then
