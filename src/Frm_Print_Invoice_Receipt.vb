@@ -60,6 +60,7 @@ Public Class Frm_Print_Invoice_Receipt
                     .DestinationOptions = DiskFileDestinationOptions
                     .FormatOptions = FormatOptions
                 End With
+                objXrpFilter_BRALETO.SetDataSource(objDataView)
                 objXrpFilter_BRALETO.Export()
 
             ElseIf Frm_Main.Invoice_Layout = "Template1" Then
@@ -71,6 +72,7 @@ Public Class Frm_Print_Invoice_Receipt
                     .DestinationOptions = DiskFileDestinationOptions
                     .FormatOptions = FormatOptions
                 End With
+                objXrpFilter_Temp1.SetDataSource(objDataView)
                 objXrpFilter_Temp1.Export()
 
             ElseIf Frm_Main.Invoice_Layout = "Template2" Then
@@ -82,6 +84,7 @@ Public Class Frm_Print_Invoice_Receipt
                     .DestinationOptions = DiskFileDestinationOptions
                     .FormatOptions = FormatOptions
                 End With
+                objXrpFilter_Temp2.SetDataSource(objDataView)
                 objXrpFilter_Temp2.Export()
 
             ElseIf Frm_Main.Invoice_Layout = "Template3" Then
@@ -93,6 +96,7 @@ Public Class Frm_Print_Invoice_Receipt
                     .DestinationOptions = DiskFileDestinationOptions
                     .FormatOptions = FormatOptions
                 End With
+                objXrpFilter_Temp3.SetDataSource(objDataView)
                 objXrpFilter_Temp3.Export()
 
             ElseIf Frm_Main.Invoice_Layout = "A4" Then
@@ -104,6 +108,7 @@ Public Class Frm_Print_Invoice_Receipt
                     .DestinationOptions = DiskFileDestinationOptions
                     .FormatOptions = FormatOptions
                 End With
+                objXrpFilter1.SetDataSource(objDataView)
                 objXrpFilter1.Export()
             Else
                 ReportExportOptions = objXrpFilter.ExportOptions
@@ -119,6 +124,7 @@ Public Class Frm_Print_Invoice_Receipt
 
         Catch ex As Exception
             LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Dim subject As String = Frm_Main.Soft_Name & " - Purchase Details"
@@ -195,6 +201,13 @@ Public Class Frm_Print_Invoice_Receipt
 
         Me.Close()
 
+    End Sub
+
+    Private Sub Frm_Print_Invoice_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        For Each rpt As ReportDocument In New ReportDocument() {objXrpFilter, objXrpFilter_Temp1, objXrpFilter_Temp2, objXrpFilter_Temp3, objXrpFilter1, objXrpFilter_BRALETO}
+            rpt.Close()
+            rpt.Dispose()
+        Next
     End Sub
 
 End Class
