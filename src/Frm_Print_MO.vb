@@ -43,6 +43,7 @@ Public Class Frm_Print_MO
         objDataView = New DataView(ds.Tables("Repairs_DS"))
         objXrpFilter.SetDataSource(objDataView)
         Dim objReport As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Try
 
         ' Only "Repair Order" uses the repair layouts; any other Category uses the special
         ' layouts. In each case, receiver "Order Print" picks the order variant.
@@ -72,8 +73,10 @@ Public Class Frm_Print_MO
         pset.PrinterName = Frm_Main.Printer_Cashier
         ' Printing goes straight to Frm_Main.Printer_Cashier, with no dialog.
         objReport.PrintToPrinter(pset, pgset, False)
-        objReport.Close()
-        objReport.Dispose()
+        Finally
+            objReport.Close()
+            objReport.Dispose()
+        End Try
         ' Closing from Load ends the form before it is displayed.
         Me.Close()
 
