@@ -48,4 +48,11 @@ Public Class Frm_Print_Manufacturing_Giving_Slip
 
     End Sub
 
+    Private Sub Frm_Print_Manufacturing_Giving_Slip_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        If objXrpFilter IsNot Nothing Then
+            objXrpFilter.Close()
+            objXrpFilter.Dispose()
+        End If
+    End Sub
+
 End Class
