@@ -60,7 +60,9 @@ Public Class Frm_Print_Mini_Client_Statement
             ' Closing from Load ends the form before it is displayed.
             Me.Close()
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Me.Close()
             objXrpFilter.Close()
             objXrpFilter.Dispose()
         End Try
