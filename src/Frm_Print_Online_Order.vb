@@ -59,6 +59,11 @@ Where Online_Order_Main.C_ID = Clients.ID and
         CrystalReportViewer1.RefreshReport()
     End Sub
 
+    Private Sub Frm_Print_Online_Order_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     ''' <summary>
     ''' The folder opens even when the export fails, since Export_PDF shows the error and returns
     ''' normally.
@@ -85,16 +90,23 @@ Where Online_Order_Main.C_ID = Clients.ID and
         cmd.Parameters.AddWithValue("@O_ID", If(O_ID, ""))
         adp = New SqlDataAdapter(cmd)
         Dim dp As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dp)
-        con.Close()
-        ' With no matching row this throws before the Try, so nothing is exported. Name here is
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dp)
+        Finally
+            con.Close()
+        End Try
+        ' With no matching row nothing is exported. Name here is
         ' the form's own Name property.
+        If dp.Rows.Count = 0 Then
+            LocalizedMsgBox("No data to export.")
+            Exit Sub
+        End If
         Name = dp.Rows(0).Item("Name").ToString()
         ' The file is named after the client, so every order of the same client gets the same file
         ' name.
-        file_name_dir += Name & ".pdf"
+        file_name_dir += String.Join("_", Name.Split(System.IO.Path.GetInvalidFileNameChars())) & ".pdf"
         Try
             Dim CrExportOptions As ExportOptions
             Dim CrDiskFileDestinationOptions As New DiskFileDestinationOptions()
