@@ -9,7 +9,6 @@ Imports System.Drawing.Printing
 ''' </summary>
 Public Class Frm_Print_Other_Accounts
     Dim objDataView As DataView
-    Dim objXrpFilter As New CR_Suppliers
     Dim con As SqlConnection
     Public receiver As String
     Private Sub Frm_Print_Other_Accounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -32,10 +31,10 @@ Public Class Frm_Print_Other_Accounts
         sqlCom.Fill(ds, "Z_Clients")
 
         objDataView = New DataView(ds.Tables("Z_Clients"))
-        objXrpFilter.SetDataSource(objDataView)
-        ' Replaces the CR_Other_Accounts1 source set in the designer, so the viewer shows the
-        ' CR_Suppliers report.
-        CrystalReportViewer1.ReportSource = objXrpFilter
+        CR_Other_Accounts1.SetDataSource(objDataView)
+        ' Uses the CR_Other_Accounts1 source set in the designer, so the viewer shows the
+        ' other accounts report.
+        CrystalReportViewer1.ReportSource = CR_Other_Accounts1
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
