@@ -114,4 +114,9 @@ FROM    Suppliers , Purchase_Order INNER JOIN
         CrystalReportViewer1.RefreshReport()
 
     End Sub
+
+    Private Sub Frm_Print_PO_Diamonds_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
