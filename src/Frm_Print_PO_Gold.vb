@@ -55,6 +55,11 @@ FROM    Suppliers, Purchase_Order INNER JOIN
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+    Private Sub Frm_Print_PO_Gold_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
     Private Sub B_Export_PDF_Click(sender As Object, e As EventArgs) Handles B_Export_PDF.Click
         Export_To_PDF()
 
