@@ -57,4 +57,10 @@ Purchase_Order.Supplier_Invoice,
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_PO_Gold_Summary_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
