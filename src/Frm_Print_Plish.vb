@@ -86,5 +86,11 @@ Public Class Frm_Print_Plish
         Process.Start(Frm_Main.Invoice_Directory)
     End Sub
 
+    Private Sub Frm_Print_Plish_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 
 End Class
