@@ -74,6 +74,7 @@ Public Class Frm_Print_Polish_Report
             objXrpFilter.Export()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
         'Send Email         
         Dim mailSubject As String = Frm_Main.Business_Name & " - Service Details"
