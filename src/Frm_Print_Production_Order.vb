@@ -48,7 +48,7 @@ Public Class Frm_Print_Production_Order
                                 PO.Ref_Number,
                                 PO.Description,
                                 PO.Total_Selling, 
-                          Type, 'Ct:'+convert(nvarchar(50),Carat) + ' '+ Cut + '' + Clarity+' '+Color, 
+                          Type, 'Ct:'+convert(nvarchar(50),Carat) + ' '+ Cut + ' ' + Clarity+' '+Color, 
                             '#St:'+convert(nvarchar(40),Stones_Qty),
                              Total_Selling_Price,D.Logo_Small,PO.Total_Money,PO.Total_Gold_995,D.Line3,PO.Final_Weight,PO.Image_File_Directory,PO.Image_DB
                             From Production_Details PD, Production_Order PO,Clients C ,Display D
