@@ -136,4 +136,10 @@ Public Class Frm_Print_Production_Order_Dynamic
         CrystalReportViewer1.RefreshReport()
 
     End Sub
+
+    Private Sub Frm_Print_Production_Order_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
