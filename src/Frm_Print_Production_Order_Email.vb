@@ -151,6 +151,7 @@ Public Class Frm_Print_Production_Order_Email
             Report_Doc.Export()
         Catch ex As Exception
             LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Email_Subject = Frm_Main.Soft_Name + " - Production Details"
@@ -172,6 +173,13 @@ Best Regards,
         Call C_Send_Email.Fn_Send_Email("1", Email_Subject, Email_Body, file_name_dir, Email)
 
 
+    End Sub
+
+    Private Sub Frm_Print_Production_Order_Email_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+        objXrpFilter_DB.Close()
+        objXrpFilter_DB.Dispose()
     End Sub
 
 End Class
