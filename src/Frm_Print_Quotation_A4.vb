@@ -71,6 +71,7 @@ Public Class Frm_Print_Quotation_A4
 
     Private Sub B_Email_Click(sender As System.Object, e As System.EventArgs) Handles B_Email.Click
         Export_Invoice()
+        If Not File.Exists(file_name_dir) Then Return
         Dim subject As String = Frm_Main.Soft_Name & " - Quotation Details"
         Dim body As String = "Dear Client,
 
@@ -133,8 +134,8 @@ Best Regards,
                 objXrpFilter.Export()
             End If
         Catch ex As Exception
-            ' Errors are shown and not rethrown, so callers still go on to open the folder or send
-            ' the e-mail.
+            ' Errors are shown and not rethrown, so callers still go on to open the folder; the
+            ' e-mail is sent only if the PDF file exists.
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
 
