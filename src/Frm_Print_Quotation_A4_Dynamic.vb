@@ -94,4 +94,9 @@ Public Class Frm_Print_Quotation_A4_Dynamic
         CrystalReportViewer1.RefreshReport()
     End Sub
 
+    Private Sub Frm_Print_Quotation_A4_Dynamic_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 End Class
