@@ -123,9 +123,10 @@ Public Class Frm_Print_RV_A4
     End Sub
 
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
-        ' Export_RV sets file_name_dir to the new PDF path. The email below attaches whatever path
-        ' it set, even when the export reported an error.
+        ' Export_RV sets file_name_dir to the new PDF path, or to Nothing when the export reported
+        ' an error, in which case no email is sent.
         Export_RV()
+        If file_name_dir Is Nothing Then Exit Sub
         Try
             Dim subject As String = Frm_Main.Soft_Name & " - Receipt Voucher"
             Dim body As String = "Dear Client," & vbCrLf & vbCrLf &
@@ -143,7 +144,8 @@ Public Class Frm_Print_RV_A4
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Export_RV()
-        ' Opens the invoice folder in the shell. This also runs when the export failed.
+        ' Opens the invoice folder in the shell, only when the export succeeded.
+        If file_name_dir Is Nothing Then Exit Sub
         Process.Start(Frm_Main.Invoice_Directory)
 
     End Sub
@@ -242,8 +244,9 @@ Public Class Frm_Print_RV_A4
 
         Catch ess As Exception
 
-            ' Errors are shown with full exception text and swallowed, so callers carry on after a
-            ' failed export.
+            ' Errors are shown with full exception text and file_name_dir is cleared, so callers
+            ' can tell the export failed.
+            file_name_dir = Nothing
             Cls_Other_Functions.LocalizedMsgBox(ess.ToString)
         End Try
     End Sub
