@@ -74,6 +74,11 @@ Public Class Frm_Print_RV_A4_Dynamic
         CrystalReportViewer1.RefreshReport()
     End Sub
 
+    Private Sub Frm_Print_RV_A4_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Export_RV()
         ' Export_RV handles its own errors, so the folder opens even when no file was written.
@@ -86,6 +91,7 @@ Public Class Frm_Print_RV_A4_Dynamic
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
         ' Must run first: it sets file_name_dir, the attachment path used below.
         Export_RV()
+        If Not File.Exists(file_name_dir) Then Exit Sub
 
         Try
             Dim emailsubject = Frm_Main.Soft_Name & " - Receipt Voucher"
@@ -134,6 +140,7 @@ Best Regards,
             objXrpFilter.Export()
 
         Catch ex As Exception
+            file_name_dir = Nothing
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
     End Sub
