@@ -68,8 +68,6 @@ Public Class Frm_Print_Repair
         ' one file name.
         file_name_dir += "JobOrder_" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
         objXrpFilter.ExportToDisk(ExportFormatType.PortableDocFormat, file_name_dir)
-        ' Opens the invoice folder, not the new file.
-        Process.Start(Frm_Main.Invoice_Directory)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -88,11 +86,21 @@ Best Regards,
 
        Powered by BrimeLia www.vendorsite.example +15550100"
         ' file_name_dir is set only by Export_Report, so the attachment is the last PDF exported
-        ' from this form. Email must be set by the caller.
+        ' from this form, or a new one if none was exported yet. Email must be set by the caller.
+        If String.IsNullOrEmpty(file_name_dir) Then
+            Export_Report()
+        End If
         C_Send_Email.Fn_Send_Email("1", Subject, Body, file_name_dir, Email)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Export_Report()
+        ' Opens the invoice folder, not the new file.
+        Process.Start(Frm_Main.Invoice_Directory)
+    End Sub
+
+    Private Sub Frm_Print_Repair_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
     End Sub
 End Class
