@@ -72,4 +72,8 @@ Public Class Frm_Print_SO
         End Try
     End Sub
 
+    Private Sub Frm_Print_SO_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
