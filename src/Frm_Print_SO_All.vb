@@ -66,4 +66,8 @@ Public Class Frm_Print_SO_All
 
     End Sub
 
+    Private Sub Frm_Print_SO_All_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
