@@ -63,4 +63,10 @@ Public Class Frm_Print_SO_D
         End Try
 
     End Sub
+
+    Private Sub Frm_Print_SO_D_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
