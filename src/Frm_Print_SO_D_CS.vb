@@ -62,4 +62,9 @@ Public Class Frm_Print_SO_D_CS
 
         End Try
     End Sub
+
+    Private Sub Frm_Print_SO_D_CS_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
