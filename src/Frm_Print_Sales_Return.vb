@@ -56,6 +56,12 @@ Public Class Frm_Print_Sales_Return
         CrystalReportViewer1.RefreshReport()
     End Sub
 
+    Private Sub Frm_Print_Sales_Return_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         ' The folder opens even if the export failed, because Export_Return shows its own errors.
         Export_Return()
