@@ -87,5 +87,10 @@ Public Class Frm_Print_Supplier_PV_A4_Dynamic
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
     End Sub
+    Private Sub Frm_Print_Supplier_PV_A4_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 
 End Class
