@@ -52,5 +52,11 @@ Public Class Frm_Print_Supplier_Statement
 
     End Sub
 
+    Private Sub Frm_Print_Supplier_Statement_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 
 End Class
