@@ -113,4 +113,10 @@ Public Class Frm_Print_Torrinia_Summary
         Process.Start(ConfigurationManager.AppSettings.Get("Export_Invoice"))
     End Sub
 
+    Private Sub Frm_Print_Torrinia_Summary_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 End Class
