@@ -206,8 +206,12 @@ I.G_Stock_Type,I.T_Overall_Cost,I.T_Total_Diamonds_Stones,I.G_Labor_Cost_Fixed
         Dim tableQTY As New DataTable()
         ' ExecuteNonQuery needs an open connection, whereas Fill would open one by itself.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tableQTY)
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tableQTY)
+        Finally
+            con.Close()
+        End Try
         Dim Total_Qty As String
         ' With no matching rows the SUM still returns one row, but with NULLs. Assigning DBNull to
         ' a String throws, so the catch turns it into "0".
