@@ -96,4 +96,13 @@ and WholeSale_Main.ID=@WS_ID and WholeSale_Details.Delete_Flag='0'
         CrystalReportViewer1.RefreshReport()
 
     End Sub
+
+    Private Sub Frm_Print_WholeSale_Transaction_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+        objXrpFilter_Velsario_Quadarix.Close()
+        objXrpFilter_Velsario_Quadarix.Dispose()
+        objXrpFilter_Detailed_Report.Close()
+        objXrpFilter_Detailed_Report.Dispose()
+    End Sub
 End Class
