@@ -315,6 +315,12 @@ Public Class Frm_Print_WholeSale_Transaction_Dynamic
 
     End Sub
 
+    Private Sub Frm_Print_WholeSale_Transaction_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         Call Export_PDF()
