@@ -21,21 +21,24 @@ Public Class Frm_Production_Dashboard_Loss_Details
         End If
 
         cmd = New SqlCommand(sql, con)
-        ' Short date text plus a time suffix spans whole days: midnight on From through 11:59:59
+        ' The picker dates with a time of day span whole days: midnight on From through 11:59:59
         ' PM on To.
-        cmd.Parameters.AddWithValue("@FromDate", Me.DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@ToDate", Me.DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@FromDate", Me.DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", Me.DTP_TO.Value.Date.AddSeconds(86399))
         ' Added even when no loss type is chosen; the query text then never refers to it.
         cmd.Parameters.AddWithValue("@LossType", Me.CB_Loss_Type.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         Me.DG.DataSource = dt
-        Me.DG.Columns(1).DefaultCellStyle.Format = "N2"
+        Me.DG.Columns(6).DefaultCellStyle.Format = "N2"
     End Sub
 
     Private Sub Frm_Production_Dashboard_Loss_Details_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -51,9 +54,12 @@ Public Class Frm_Production_Dashboard_Loss_Details
         adp = New SqlDataAdapter(cmd)
         Dim T4 = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(T4)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(T4)
+        Finally
+            con.Close()
+        End Try
 
         Try
             Dim i As Integer = 0
