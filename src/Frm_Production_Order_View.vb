@@ -301,9 +301,6 @@ Public Class Frm_Production_Order_View
         CB_Product.Text = DG_Temp.Item(Row_Count + 1, 0).Value.ToString
         Row_Count = Row_Count + 1
         T_Description.Text = DG_Temp.Item(Row_Count + 1, 0).Value.ToString
-        ' The product box ends up showing Description, replacing the Product value set just
-        ' before.
-        CB_Product.Text = T_Description.Text
         Row_Count = Row_Count + 1
         File_Name = DG_Temp.Item(Row_Count + 1, 0).Value.ToString
         Row_Count = Row_Count + 1
