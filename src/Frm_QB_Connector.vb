@@ -4,6 +4,9 @@ Public Class Frm_QB_Connector
 
     Private Sub B_CLR_Click(sender As Object, e As EventArgs) Handles B_CLR.Click
         ' The Uri constructor throws on empty or relative text.
-        WebBrowser1.Navigate(New Uri(T_URL.Text))
+        Dim target As Uri = Nothing
+        If Uri.TryCreate(T_URL.Text, UriKind.Absolute, target) Then
+            WebBrowser1.Navigate(target)
+        End If
     End Sub
 End Class
