@@ -18,7 +18,7 @@ Public Class Frm_Report_Repair_Order_Tracking
                 Supplier_USD as [Supplier_" + Frm_Main.Main_Currency_Label + "],Supplier_Gold,Start_Date,
                 Finish_Date from Product_Details P, Suppliers S 
                 where s.id=p.S_ID and p.S_ID='" + S_ID + "' 
-                and Start_Date between '" + DTP_From.Text + " 00:00:00 AM' and '" + DTP_TO.Text + " 11:59:59 PM'  
+                and Start_Date between '" + DTP_From.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) + "T00:00:00' and '" + DTP_TO.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) + "T23:59:59'  
                 and p.delete_Flag='0' "
         If CB_Status.Text <> "" Then
             sql = sql + " and status='" + CB_Status.Text.Replace("'", "''") + "'"
@@ -29,17 +29,20 @@ Public Class Frm_Report_Repair_Order_Tracking
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim tbl As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tbl)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tbl)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tbl
         DG.Rows(0).Selected = False
         Dim i As Integer
         Try
             i = 0
             Do
-                If DG(7, i).Value.ToString > 0 Then
+                If Not IsDBNull(DG(7, i).Value) AndAlso DG(7, i).Value.ToString > 0 Then
                     DG.Rows(i).DefaultCellStyle.BackColor = Color.Red
                     DG.Rows(i).DefaultCellStyle.ForeColor = Color.White
                 End If
