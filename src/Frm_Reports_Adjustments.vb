@@ -34,16 +34,19 @@ Public Class Frm_Reports_Adjustments
         Union All Select  A_ID, Entry_Date, Adjustment_Type, s.Account, Debit, Credit, Reason, Modified_By, Last_Modified from Adjustments A, Setup_Accounts S where S.id=Ref_Id And ref='Bank Account' and entry_date between @Date_From and @Date_To
         Union All Select  A_ID, Entry_Date, Adjustment_Type,OA.Name, Debit, Credit, Reason, Modified_By, Last_Modified from Adjustments A, Other_Accounts OA where OA.id=A.Ref_Id and ref='Others' and entry_date between @Date_From and @Date_To"
         cmd = New SqlCommand(sql, con)
-        ' The time suffixes make BETWEEN cover the whole of both the first and the last chosen
+        ' The start and end times make BETWEEN cover the whole of both the first and the last chosen
         ' day.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
     End Sub
 
@@ -58,7 +61,7 @@ Public Class Frm_Reports_Adjustments
             Dim n As Int16 = 0
             ' Column 3 (Name) is not copied. The loop stops at Rows.Count - 1 to leave out the
             ' grid's blank new-row line.
-            Do
+            Do While n < DG.Rows.Count - 1
                 sql = "insert into Z_Adjustment ( A_ID, Entry_Date, Type, Debit, Credit, Reason,Date_From,Date_To) " &
               "values (@A_ID, @Entry_Date, @Type, @Debit, @Credit, @Reason, @Date_From, @Date_To)"
                 cmd = New SqlCommand(sql, con)
@@ -74,10 +77,14 @@ Public Class Frm_Reports_Adjustments
                 cmd.ExecuteNonQuery()
                 con.Close()
                 n = n + 1
-            Loop Until n = DG.Rows.Count - 1
-        Catch
+            Loop
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+            Exit Sub
+        Finally
+            con.Close()
         End Try
-        ' This runs even when the copy fails, because the Catch is empty.
+        ' This runs only when the copy succeeds.
         Frm_Print_Adjustments.Show()
     End Sub
 
