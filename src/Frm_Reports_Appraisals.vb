@@ -22,9 +22,12 @@ and AM.Entry_Date between @From and @To
         adp = New SqlDataAdapter(cmd)
         Dim dta As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dta)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dta)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dta
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after Price): add it empty.
         Cls_Grid_Picture_Column.Add(DG, "Image_DB")
@@ -57,6 +60,7 @@ and AM.Entry_Date between @From and @To
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         Try
+            If e.ColumnIndex <> 0 Then Exit Sub
             If (System.Windows.Forms.Application.OpenForms().OfType(Of Frm_Operations_Appraisal).Any) Then
                 Cls_Other_Functions.LocalizedMsgBox("Please Close the Appraisal / Valuation form first", MsgBoxStyle.Information, "")
                 Exit Sub
