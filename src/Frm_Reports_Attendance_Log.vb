@@ -92,10 +92,13 @@ Public Class Frm_Reports_Attendance_Log
             ' value.
             U_ID = ds_user_details.Rows(0).ItemArray(0)
             Try
-                PB_Gallery1.BackgroundImage = Image.FromFile(ds_user_details.Rows(0).ItemArray(1))
+                Dim Old_Image As Image = PB_Gallery1.BackgroundImage
+                PB_Gallery1.BackgroundImage = Nothing
+                If Old_Image IsNot Nothing Then Old_Image.Dispose()
+                PB_Gallery1.BackgroundImage = Load_Image_Copy(ds_user_details.Rows(0).ItemArray(1))
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             Catch
-                PB_Gallery1.BackgroundImage = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                PB_Gallery1.BackgroundImage = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             End Try
 
@@ -182,20 +185,23 @@ Public Class Frm_Reports_Attendance_Log
         cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = DTP_OPERATION_DAY.Text
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call Load_Grid()
 
     End Sub
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         ' Deleting is limited to the Admin profile, the same profile that sees P_Admin.
-        If Frm_Main.User_Profile = "Admin" Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 AndAlso Frm_Main.User_Profile = "Admin" Then
             If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to delete selected row ?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical, "Confirm !") = MsgBoxResult.Yes Then
 
                 sql = "Delete Attendance_Log where ID=@ID "
                 cmd = New SqlCommand(sql, con)
-                ' Column 1 is the hidden ID of the selected full row.
-                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString()
+                ' Column 1 is the hidden ID of the clicked row.
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, e.RowIndex).Value.ToString()
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
@@ -211,25 +217,36 @@ Public Class Frm_Reports_Attendance_Log
     ''' </summary>
     Private Sub B_Import_Click(sender As Object, e As EventArgs) Handles B_Import.Click
         Dim path As String = T_Directory.Text
-        Dim sr As New StreamReader(path)
+        Dim sr As StreamReader = Nothing
         Dim dt As New DataTable
-        ' The first line is the header. Later code looks up the columns "Name", "Date", "Start
-        ' time" and "End time". Fields are split on every comma, and each line needs at least six
-        ' fields.
-        Dim row As String() = sr.ReadLine.Split(","c)
+        Try
+            sr = New StreamReader(path)
+            ' The first line is the header. Later code looks up the columns "Name", "Date", "Start
+            ' time" and "End time". Fields are split on every comma, and each line needs at least six
+            ' fields.
+            Dim row As String() = sr.ReadLine.Split(","c)
 
-        'add the columns
-        dt.Columns.AddRange(New DataColumn() {New DataColumn(row(0)), New DataColumn(row(1)), New DataColumn(row(2)), New DataColumn(row(3)), New DataColumn(row(4)), New DataColumn(row(5))})
-        'read the data
-        Do While sr.EndOfStream = False
-            row = sr.ReadLine.Split(","c)
-            Dim dr As DataRow = dt.NewRow
-            dr.ItemArray = {row(0), row(1), row(2), row(3), row(4), row(5)}
-            dt.Rows.Add(dr)
-        Loop
+            'add the columns
+            dt.Columns.AddRange(New DataColumn() {New DataColumn(row(0)), New DataColumn(row(1)), New DataColumn(row(2)), New DataColumn(row(3)), New DataColumn(row(4)), New DataColumn(row(5))})
+            'read the data
+            Do While sr.EndOfStream = False
+                row = sr.ReadLine.Split(","c)
+                If row.Length = 1 AndAlso row(0).Trim() = "" Then Continue Do
+                Dim dr As DataRow = dt.NewRow
+                dr.ItemArray = {row(0), row(1), row(2), row(3), row(4), row(5)}
+                dt.Rows.Add(dr)
+            Loop
+        Catch ex As Exception
+            Call Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
+            Exit Sub
+        Finally
+            If sr IsNot Nothing Then sr.Close()
+        End Try
 
+        Dim Selected_U_ID As String = U_ID
         Try
             ' SQL Connection is established, and transaction is begun
+            transaction = Nothing
             If con.State = ConnectionState.Closed Then
                 con.Open()
                 transaction = con.BeginTransaction()
@@ -309,9 +326,10 @@ Public Class Frm_Reports_Attendance_Log
 
                 con.Close()
             End If
+            U_ID = Selected_U_ID
         End Try
-        ' The grid reloads only after a successful commit. It shows the last imported row's user,
-        ' because the import overwrote U_ID.
+        ' The grid reloads only after a successful commit. It shows the user chosen in the list,
+        ' because U_ID is restored after the import.
         If Transaction_Failed = "0" Then
             Call Load_Grid()
         End If
