@@ -90,6 +90,10 @@ Public Class Frm_Reports_Bank_Account_History
             ' The first matching ID is used; if none matches, A_ID becomes empty and the account
             ' filter is dropped.
             A_ID = DG_Drop.Item(0, 0).Value.ToString
+        Catch ex As Exception When TypeOf ex Is SqlException OrElse TypeOf ex Is InvalidOperationException
+            If con.State <> ConnectionState.Closed Then con.Close()
+            A_ID = ""
+            MsgBox(ex.Message)
         Catch
             A_ID = ""
         End Try
@@ -117,10 +121,13 @@ Public Class Frm_Reports_Bank_Account_History
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
