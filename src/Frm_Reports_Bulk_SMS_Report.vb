@@ -41,9 +41,12 @@ Public Class Frm_Reports_Bulk_SMS_Report
         adp = New SqlDataAdapter(cmd)
         Dim ds As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = ds
         ' Column 1 is Bulk_ID.
         DG.Columns(1).Visible = False
@@ -85,15 +88,24 @@ Public Class Frm_Reports_Bulk_SMS_Report
         DG.Columns(1).Visible = False
 
         'refresh all visible 
+        Dim failed As Integer = 0
         Try
             Dim i As Integer = 0
             Do
                 ' Numbers starting with "961" use the local status call. All others use the
                 ' international one.
                 If ds.Rows(i)("Mobile_Number").ToString.StartsWith("961") Then
-                    Cls_Send_SMS_Broadnet.Fn_Bulk_SMS_Refresh_Delivery_Status_API(ds.Rows(i)("Response_Code").ToString, ds.Rows(i)("ID").ToString)
+                    Try
+                        Cls_Send_SMS_Broadnet.Fn_Bulk_SMS_Refresh_Delivery_Status_API(ds.Rows(i)("Response_Code").ToString, ds.Rows(i)("ID").ToString)
+                    Catch ex As Exception
+                        failed += 1
+                    End Try
                 Else
-                    Cls_Send_SMS_Broadnet.Fn_Bulk_SMS_Refresh_Delivery_Status_API_International(ds.Rows(i)("Response_Code").ToString, ds.Rows(i)("ID").ToString)
+                    Try
+                        Cls_Send_SMS_Broadnet.Fn_Bulk_SMS_Refresh_Delivery_Status_API_International(ds.Rows(i)("Response_Code").ToString, ds.Rows(i)("ID").ToString)
+                    Catch ex As Exception
+                        failed += 1
+                    End Try
 
                 End If
                 i = i + 1
@@ -104,6 +116,9 @@ Public Class Frm_Reports_Bulk_SMS_Report
         Catch
 
         End Try
+        If failed > 0 Then
+            Cls_Other_Functions.LocalizedMsgBox(failed & " delivery status refresh request(s) failed.")
+        End If
         ds.Clear()
         ' Reloads the grid and the delivered count so they show the refreshed statuses.
         B_Search_Click(Nothing, Nothing)
