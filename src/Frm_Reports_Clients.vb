@@ -256,7 +256,7 @@ Public Class Frm_Reports_Clients
 
         Try
             Dim test1 As String = ""
-            Dim fs3 As StreamWriter = File.AppendText(sDay)
+            Using fs3 As StreamWriter = File.AppendText(sDay)
             If (System.IO.File.Exists(sDay)) Then
 
                 ' Rows are written unquoted in header order, with CLIENT ID under Company and
@@ -266,7 +266,7 @@ Public Class Frm_Reports_Clients
 
                 Dim cnt As String = DG.RowCount - 1
                 Dim x As Integer = 0
-                Do
+                Do While x < DG.RowCount - 1
                     fs3.Write(DG.Item("NAME", x).Value.ToString() & ",")
                     fs3.Write(DG.Item("CLIENT ID", x).Value.ToString() & ",")
                     fs3.Write("" & ",")
@@ -288,12 +288,16 @@ Public Class Frm_Reports_Clients
 
                     fs3.Write(Environment.NewLine)
                     x = x + 1
-                Loop Until x = DG.RowCount - 1
+                Loop
             End If
-            fs3.Close()
+            End Using
             Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
-            Process.Start(Frm_Main.Export_CSV_Directory)
-        Catch
+            Try
+                Process.Start(Frm_Main.Export_CSV_Directory)
+            Catch
+            End Try
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -367,7 +371,7 @@ delete_flag='0' and email like '%@%'  "
         Dim sMyEmailSubject As String = T_EMAIL_SUBJECT.Text
         Dim sMyEmailBody As String = T_EMAIL_BODY.Text
         Dim x As Int16 = 0
-        Do
+        Do While x < DG_Temp1.Rows.Count - 1
             ' DG_Temp1 holds the distinct addresses, and the loop bound skips its blank entry row.
             ' An empty T_Directory sends without an attachment.
             Email = DG_Temp1.Item(0, x).Value.ToString().Trim()
@@ -378,7 +382,7 @@ delete_flag='0' and email like '%@%'  "
             End If
 
             x = x + 1
-        Loop Until x = DG_Temp1.Rows.Count - 1
+        Loop
         Cls_Other_Functions.LocalizedMsgBox("Email Sending in progress...Please wait until page is closed", MsgBoxStyle.Information, "")
         T_EMAIL_BODY.Clear()
         CB_SEND_EMAIL.Checked = False
@@ -397,6 +401,10 @@ delete_flag='0' and email like '%@%'  "
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        If DG.SelectedRows.Count = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Client Row must be selected")
+            Return
+        End If
         If DG("mobile", DG.SelectedRows(0).Index).Value.ToString() <> "" And T_SMS_Body.Text <> "" Then
             Dim sMobile As String
             sMobile = DG("mobile", DG.SelectedRows(0).Index).Value.ToString()
@@ -405,12 +413,12 @@ delete_flag='0' and email like '%@%'  "
             If sMobile.StartsWith("03") And sMobile.Length = 8 Then
                 sMobile = "961" + sMobile.Substring(1, 7)
 
-                Dim sClientNb As String = "https://api.whatsapp.com/send?phone=" & sMobile & "&text=" & T_SMS_Body.Text
+                Dim sClientNb As String = "https://api.whatsapp.com/send?phone=" & sMobile & "&text=" & Uri.EscapeDataString(T_SMS_Body.Text)
                 System.Diagnostics.Process.Start(sClientNb)
 
             ElseIf sMobile.Length = 8 Then
                 sMobile = "961" & sMobile
-                Dim sClientNb As String = "https://api.whatsapp.com/send?phone=" & sMobile & "&text=" & T_SMS_Body.Text
+                Dim sClientNb As String = "https://api.whatsapp.com/send?phone=" & sMobile & "&text=" & Uri.EscapeDataString(T_SMS_Body.Text)
                 System.Diagnostics.Process.Start(sClientNb)
             End If
 
@@ -418,6 +426,10 @@ delete_flag='0' and email like '%@%'  "
     End Sub
 
     Private Sub B_Client_360_Click(sender As Object, e As EventArgs) Handles B_Client_360.Click
+        If DG.SelectedRows.Count = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Client Row must be selected")
+            Return
+        End If
         Frm_Customer_360.C_ID = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString()
         Frm_Customer_360.Show()
     End Sub
@@ -531,9 +543,9 @@ GROUP BY
         tot = dt1.Rows(0).Item("Total Amount Spent").ToString()
 
         'Retrieving total bar bought and returned for inventory type pieces and package
-        sql = "Select ( Select sum(QTY) from order_details where C_ID =@C_ID and delete_flag=0 and inventory_type<>'Service' and inventory_type<>'Stones')
+        sql = "Select ( Select ISNULL(sum(QTY),0) from order_details where C_ID =@C_ID and delete_flag=0 and inventory_type<>'Service' and inventory_type<>'Stones')
             -
-                          ( Select sum(ord.QTY) from order_return_details ord, order_details od where C_ID =@C_ID and ord.delete_flag=0 and 
+                          ( Select ISNULL(sum(ord.QTY),0) from order_return_details ord, order_details od where C_ID =@C_ID and ord.delete_flag=0 and 
                             od.delete_flag=0 and od.inventory_type<>'Service' and od.inventory_type<>'Stones'
                             and ord.OD_ID = od.ID 
                     ) AS [Total QTY Bought] "
@@ -548,6 +560,10 @@ GROUP BY
         ' Net pieces are quantities bought minus quantities returned, leaving out Service and
         ' Stones lines.
         avg = dt2.Rows(0).Item("Total QTY Bought").ToString()
+        If avg = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("No items to suggest")
+            Return
+        End If
         ' The band is the average price per net piece bought, plus or minus 10%. For example,
         ' 12,000 spent over 4 pieces gives 3,000, so items priced 2,700 to 3,300 are suggested.
         Dim minTotal As String = (tot / avg) - ((tot / avg) * 0.1)
@@ -919,7 +935,7 @@ Values (@Client_ID,@Name,@account_balance,@Account_Balance_Gold,@mobile,@email,
             Bulk_ID = CInt(Bulk_ID) + 1
         End If
 
-        Do
+        Do While Count < DG.RowCount - 1
             ' An 8-character number starting with 03 loses its leading 0 and gains the 961 prefix,
             ' e.g. 03123456 becomes 9613123456. Any other 8-character number is prefixed whole,
             ' e.g. 71123456 becomes 96171123456. Other lengths are sent unchanged.
@@ -957,7 +973,7 @@ Values (@Client_ID,@Name,@account_balance,@Account_Balance_Gold,@mobile,@email,
 
             SMS_Body = T_SMS_Body.Text
             Count += 1
-        Loop Until Count = DG.RowCount - 1
+        Loop
         Cls_Other_Functions.LocalizedMsgBox("SMS Sending in Progress...Press Ok and Wait", MsgBoxStyle.Information, "")
         Me.Close()
         T_SMS_Body.Clear()
