@@ -158,7 +158,7 @@ delete_flag='0' and email like '%@%'  "
             sql &= " And (name Like @LookUp  or Mobile like  @LookUp)  "
         End If
         If CB_Anniversary_Type.Text <> "" Then
-            sql &= " And (CA.Type Like @Type)  "
+            sql &= " And ID In (select CA.C_ID from Client_Anniversary_List CA where CA.Type Like @Type)  "
         End If
         cmd = New SqlCommand(sql, con)
         If T_LookUp.Text <> "" Then cmd.Parameters.AddWithValue("@LookUp", "%" & T_LookUp.Text & "%")
@@ -215,12 +215,12 @@ delete_flag='0' and email like '%@%'  "
             ' long opens nothing.
             If MOB_Number.StartsWith("03") And MOB_Number.Length = 8 Then
                 MOB_Number = "961" & MOB_Number.Substring(1, 7)
-                Dim url As String = "https://api.whatsapp.com/send?phone=" & MOB_Number & "&text=" & T_SMS_Body.Text
+                Dim url As String = "https://api.whatsapp.com/send?phone=" & MOB_Number & "&text=" & Uri.EscapeDataString(T_SMS_Body.Text)
                 System.Diagnostics.Process.Start(url)
 
             ElseIf MOB_Number.Length = 8 Then
                 MOB_Number = "961" & MOB_Number
-                Dim url As String = "https://api.whatsapp.com/send?phone=" & MOB_Number & "&text=" & T_SMS_Body.Text
+                Dim url As String = "https://api.whatsapp.com/send?phone=" & MOB_Number & "&text=" & Uri.EscapeDataString(T_SMS_Body.Text)
                 System.Diagnostics.Process.Start(url)
 
             End If
@@ -229,6 +229,10 @@ delete_flag='0' and email like '%@%'  "
 
     Private Sub B_Client_360_Click(sender As Object, e As EventArgs) Handles B_Client_360.Click
         ' Open Client 360 Form
+        If DG.SelectedRows.Count = 0 Then
+            Call Cls_Other_Functions.LocalizedMsgBox("Client Row must be selected")
+            Exit Sub
+        End If
         Frm_Customer_360.C_ID = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
         Frm_Customer_360.Show()
     End Sub
@@ -262,10 +266,16 @@ delete_flag='0' and email like '%@%'  "
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim FromMD As String = Format(CDate(DTP_FROM.Text), "MMdd")
+        Dim ToMD As String = Format(CDate(DTP_TO.Text), "MMdd")
         sql = "Select C.ID, C.Name, C.Mobile, CA.Date, CA.Type, C.account_balance, C.Account_Balance_Gold, C.Instagram
                From Clients C, Client_Anniversary_List CA 
-               Where C.ID = CA.C_ID 
-               And FORMAT(CA.Date, 'MMdd') Between '" & Format(CDate(DTP_FROM.Text), "MMdd") & "' And '" & Format(CDate(DTP_TO.Text), "MMdd") & "'"
+               Where C.ID = CA.C_ID "
+        If String.CompareOrdinal(FromMD, ToMD) <= 0 Then
+            sql &= " And FORMAT(CA.Date, 'MMdd') Between '" & FromMD & "' And '" & ToMD & "'"
+        Else
+            sql &= " And (FORMAT(CA.Date, 'MMdd') >= '" & FromMD & "' Or FORMAT(CA.Date, 'MMdd') <= '" & ToMD & "')"
+        End If
         If T_LookUp.Text <> "" Then
             sql &= " And (C.Name Like @LookUp  or C.Mobile like  @LookUp)  "
         End If
@@ -277,10 +287,13 @@ delete_flag='0' and email like '%@%'  "
         If CB_Anniversary_Type.Text <> "" Then cmd.Parameters.AddWithValue("@Type", "%" & CB_Anniversary_Type.Text & "%")
         adp = New SqlDataAdapter(cmd)
         Dim dt2 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt2
 
 
