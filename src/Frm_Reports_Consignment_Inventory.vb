@@ -7,6 +7,7 @@ Public Class Frm_Reports_Consignment_Inventory
     Dim con As SqlConnection
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
+    Dim Print_Failed As Boolean
     Public Receiver As String
     ''' <summary>
     ''' Empty or Nothing means all clients.
@@ -97,6 +98,8 @@ Public Class Frm_Reports_Consignment_Inventory
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(DT)
         con.Close()
+        B_Print_Image_Catalog.Visible = False
+        B_Print_Report.Visible = False
         DG.DataSource = DT
         ' With no results this finds the grid's blank new row, so it does not throw.
         DG.Rows(0).Selected = False
@@ -137,8 +140,16 @@ Public Class Frm_Reports_Consignment_Inventory
         adp.Fill(DS_RESULT)
         con.Close()
 
-        TOTAL_QTY = DS_RESULT.Rows(0).ItemArray(0)
-        TOTAL_AMOUNT = DS_RESULT.Rows(0).ItemArray(1)
+        TOTAL_QTY = "0"
+        TOTAL_AMOUNT = "0"
+        Try
+            TOTAL_QTY = DS_RESULT.Rows(0).ItemArray(0)
+        Catch
+        End Try
+        Try
+            TOTAL_AMOUNT = DS_RESULT.Rows(0).ItemArray(1)
+        Catch
+        End Try
         ' This query has no Union, so Rows(1) never exists and both additions end in the empty
         ' Catch.
         Try
@@ -154,6 +165,7 @@ Public Class Frm_Reports_Consignment_Inventory
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles B_Print_Image_Catalog.Click
         Print_Report()
+        If Print_Failed Then Exit Sub
         Frm_Print_Consignment_Inventory.receiver = "Images4"
 
         Frm_Print_Consignment_Inventory.Show()
@@ -163,12 +175,14 @@ Public Class Frm_Reports_Consignment_Inventory
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles B_Print_Report.Click
         Print_Report()
+        If Print_Failed Then Exit Sub
 
 
         Frm_Print_Consignment_Inventory.Show()
     End Sub
 
     Sub Print_Report()
+        Print_Failed = False
         Try
 
             ' Every print empties Z_Inventory first. A failed delete is ignored, so its old rows
@@ -248,12 +262,17 @@ Public Class Frm_Reports_Consignment_Inventory
                 i = i + 1
             Loop Until i = DG.Rows.Count - 1
 
-        Catch
+        Catch ex As Exception
             ' Any failure ends the whole export, and rows already inserted stay in Z_Inventory.
             Try
                 con.Close()
             Catch
             End Try
+            ' With no data rows the loop always stops on the blank new row, which is expected.
+            If DG.Rows.Count > 1 Then
+                Print_Failed = True
+                MsgBox(ex.Message)
+            End If
         End Try
 
     End Sub
@@ -507,9 +526,12 @@ o.Employee,Od.Invoice_text,I.Image_DB
         cmd.CommandTimeout = 460
         Dim DT As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
         DG.Rows(0).Selected = False
         ' Columns 0 to 2 are ID, Item_Type and Inventory_Type by select order; they stay in the
@@ -534,6 +556,10 @@ o.Employee,Od.Invoice_text,I.Image_DB
 
         If C_ID <> "" Then
             sql = sql & " and C.ID=@C_ID "
+        End If
+
+        If CB_Location.Text <> "" Then
+            sql = sql & "  And i.Location =@Location "
         End If
 
         If CB_QTY.Checked = True Then
