@@ -39,6 +39,7 @@ Partial Class Frm_Reports_Detailed_Cash_Report
         Me.RB_ALL_TRANSACTIONS = New System.Windows.Forms.RadioButton()
         Me.RB_CANCELLED_TRANSACTIONS = New System.Windows.Forms.RadioButton()
         Me.RB_REMAINING = New System.Windows.Forms.RadioButton()
+        Me.P_Transactions = New System.Windows.Forms.Panel()
         Me.DG_Details = New System.Windows.Forms.DataGridView()
         Me.B_Search = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -211,7 +212,7 @@ Partial Class Frm_Reports_Detailed_Cash_Report
         Me.RB_ALL_TRANSACTIONS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.RB_ALL_TRANSACTIONS.Font = New System.Drawing.Font("Gotham Bold", 8.2!)
         Me.RB_ALL_TRANSACTIONS.ForeColor = System.Drawing.Color.White
-        Me.RB_ALL_TRANSACTIONS.Location = New System.Drawing.Point(707, 73)
+        Me.RB_ALL_TRANSACTIONS.Location = New System.Drawing.Point(0, 54)
         Me.RB_ALL_TRANSACTIONS.Margin = New System.Windows.Forms.Padding(185, 148, 185, 148)
         Me.RB_ALL_TRANSACTIONS.Name = "RB_ALL_TRANSACTIONS"
         Me.RB_ALL_TRANSACTIONS.Size = New System.Drawing.Size(254, 41)
@@ -225,7 +226,7 @@ Partial Class Frm_Reports_Detailed_Cash_Report
         Me.RB_CANCELLED_TRANSACTIONS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.RB_CANCELLED_TRANSACTIONS.Font = New System.Drawing.Font("Gotham Bold", 8.2!)
         Me.RB_CANCELLED_TRANSACTIONS.ForeColor = System.Drawing.Color.White
-        Me.RB_CANCELLED_TRANSACTIONS.Location = New System.Drawing.Point(707, 19)
+        Me.RB_CANCELLED_TRANSACTIONS.Location = New System.Drawing.Point(0, 0)
         Me.RB_CANCELLED_TRANSACTIONS.Margin = New System.Windows.Forms.Padding(185, 148, 185, 148)
         Me.RB_CANCELLED_TRANSACTIONS.Name = "RB_CANCELLED_TRANSACTIONS"
         Me.RB_CANCELLED_TRANSACTIONS.Size = New System.Drawing.Size(254, 45)
@@ -240,7 +241,7 @@ Partial Class Frm_Reports_Detailed_Cash_Report
         Me.RB_REMAINING.Checked = True
         Me.RB_REMAINING.Font = New System.Drawing.Font("Gotham Bold", 8.2!)
         Me.RB_REMAINING.ForeColor = System.Drawing.Color.White
-        Me.RB_REMAINING.Location = New System.Drawing.Point(707, 119)
+        Me.RB_REMAINING.Location = New System.Drawing.Point(0, 100)
         Me.RB_REMAINING.Margin = New System.Windows.Forms.Padding(185, 148, 185, 148)
         Me.RB_REMAINING.Name = "RB_REMAINING"
         Me.RB_REMAINING.Size = New System.Drawing.Size(254, 56)
@@ -411,10 +412,14 @@ Partial Class Frm_Reports_Detailed_Cash_Report
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(1638, 1029)
-        Me.Controls.Add(Me.RB_REMAINING)
-        Me.Controls.Add(Me.RB_ALL_TRANSACTIONS)
+        Me.P_Transactions.Controls.Add(Me.RB_REMAINING)
+        Me.P_Transactions.Controls.Add(Me.RB_ALL_TRANSACTIONS)
+        Me.P_Transactions.Controls.Add(Me.RB_CANCELLED_TRANSACTIONS)
+        Me.P_Transactions.Location = New System.Drawing.Point(707, 19)
+        Me.P_Transactions.Name = "P_Transactions"
+        Me.P_Transactions.Size = New System.Drawing.Size(254, 156)
+        Me.Controls.Add(Me.P_Transactions)
         Me.Controls.Add(Me.RB_All)
-        Me.Controls.Add(Me.RB_CANCELLED_TRANSACTIONS)
         Me.Controls.Add(Me.RB_PV)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.RB_RV)
@@ -463,6 +468,7 @@ Partial Class Frm_Reports_Detailed_Cash_Report
     Friend WithEvents RB_ALL_TRANSACTIONS As System.Windows.Forms.RadioButton
     Friend WithEvents RB_CANCELLED_TRANSACTIONS As System.Windows.Forms.RadioButton
     Friend WithEvents RB_REMAINING As System.Windows.Forms.RadioButton
+    Friend WithEvents P_Transactions As System.Windows.Forms.Panel
     Friend WithEvents DG_Details As System.Windows.Forms.DataGridView
     Friend WithEvents B_Search As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
