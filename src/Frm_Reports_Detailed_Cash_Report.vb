@@ -208,10 +208,13 @@ Public Class Frm_Reports_Detailed_Cash_Report
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = dt
         ' Columns are addressed by position, which follows the SELECT order: 4 and 5 amounts, 6
         ' Rate, 7 Total_Amount, 8 Payment_Type. Reordering the SELECT shifts every index here and
@@ -393,7 +396,7 @@ Public Class Frm_Reports_Detailed_Cash_Report
         If Frm_Main.Secondary_Currency_Label = "-" Then
             DG_Details.Columns(4).Visible = False
             DG_Details.Columns(6).Visible = False
-            DG_Details.Columns(7).Visible = False
+            DG_Details.Columns(5).Visible = False
         End If
         T_Total.Text = "0"
         T_TOTAL_GOLD.Text = "0"
