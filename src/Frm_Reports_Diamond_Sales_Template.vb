@@ -55,9 +55,12 @@ Public Class Frm_Reports_Diamond_Sales_Template
         cmd.Parameters.AddWithValue("@Client", "%" & T_CLient.Text & "%")
         adp = New SqlDataAdapter(cmd)
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds1)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds1)
+        Finally
+            con.Close()
+        End Try
 
         ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
         DG.DataSource = New DataView(ds1)
