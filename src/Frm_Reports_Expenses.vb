@@ -83,7 +83,7 @@ Public Class Frm_Reports_Expenses
             sql_Values.Clear()
             sql_Values("@Operation_Day") = Frm_Main.Operation_Day
             sql_Values("@Operation_Day_Order_ID") = Frm_Main.Operation_Day_Order_ID
-            sql = " select E_ID as [EXPENSE#],Value_Date, Amount_USd, Expense_Type, E.Remarks,S.Name
+            sql = " select E_ID as [EXPENSE#],Value_Date, Amount_USd, Amount_LBP, Rate, Total, Expense_Type, E.Remarks,S.Name
             from Expenses E,  Other_Accounts S where e.S_ID=S.ID and operation_Day=@Operation_Day" &
                     " and  operation_Day_order_ID=@Operation_Day_Order_ID and e.delete_flag ='0'"
             load_grid()
@@ -180,9 +180,12 @@ Public Class Frm_Reports_Expenses
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
     End Sub
@@ -252,7 +255,8 @@ Public Class Frm_Reports_Expenses
                 End If
 
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -264,12 +268,11 @@ Public Class Frm_Reports_Expenses
 
         Dim Bill_Date As String = Now
         Dim CurrentTime As String
-        CurrentTime = Now
-        Dim feedback As String = CType(CurrentTime, Date).ToString("ddMMyyyyhhmmss")
+        Dim feedback As String = Now.ToString("ddMMyyyyHHmmssfff")
         CurrentTime = feedback
 
         ' The path is joined by plain concatenation, so Export_CSV_Directory must end with a path
-        ' separator. The ddMMyyyyhhmmss stamp gives each export its own file name.
+        ' separator. The ddMMyyyyHHmmssfff stamp gives each export its own file name.
         Dim fileName2 As String = (csv_Main_Dir & "Purchase_" & CurrentTime & ".csv")
         Try
             ' Any same-named file is removed so AppendText below starts a fresh file.
@@ -278,6 +281,7 @@ Public Class Frm_Reports_Expenses
         End Try
         Dim Supplier_name As String = ""
         Dim W As IO.StreamWriter = IO.File.AppendText(fileName2)
+        Try
         If System.IO.File.Exists(fileName2) Then
             W.Write("BillNo,Supplier,BillDate,DueDate,Terms,Location,Memo,Account,LineDescription,LineAmount")
             W.Write(Environment.NewLine)
@@ -290,23 +294,35 @@ Public Class Frm_Reports_Expenses
                 ' and Total to LineAmount. Terms and Account stay empty. Of the queries here, only
                 ' the B_Load_Click result has all these columns.
                 W.Write(DG.Item("EXPENSE#", i).Value.ToString & ",")
-                W.Write(DG.Item("Name", i).Value.ToString & ",")
+                W.Write(Csv_Field(DG.Item("Name", i).Value.ToString) & ",")
                 W.Write(DG.Item("Value_Date", i).Value.ToString & ",")
                 W.Write(DG.Item("Value_Date", i).Value.ToString & ",")
                 W.Write("" & ",")
-                W.Write(DG.Item("Warehouse", i).Value.ToString & ",")
-                W.Write(DG.Item("Remarks", i).Value.ToString & ",")
+                W.Write(Csv_Field(DG.Item("Warehouse", i).Value.ToString) & ",")
+                W.Write(Csv_Field(DG.Item("Remarks", i).Value.ToString) & ",")
                 W.Write("" & ",")
-                W.Write(DG.Item("Expense_Type", i).Value.ToString & ",")
+                W.Write(Csv_Field(DG.Item("Expense_Type", i).Value.ToString) & ",")
                 W.Write(DG.Item("Total", i).Value.ToString)
                 W.Write(Environment.NewLine)
                 i = i + 1
             Loop Until i = DG.RowCount - 1
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
         W.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
+
+    Private Function Csv_Field(value As String) As String
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         '=========================================================
