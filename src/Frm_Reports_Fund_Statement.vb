@@ -107,13 +107,13 @@ Balance_Before, Balance_After,Notes,Remarks,Employee from Fund_Statement where e
             DG.DataSource = DT
 
             ' A row count of 1 means only the placeholder row, so no entries matched and the
-            ' brought-forward box keeps its previous text.
+            ' brought-forward box is cleared.
             If DG.RowCount = 1 Then
-
+                T_Brought_Forward.Text = ""
             Else
-                ' Column 6 follows the select order, so this is the Credit of the earliest row by
-                ' id.
-                T_Brought_Forward.Text = DG.Item(6, 0).Value.ToString()
+                ' Column 7 follows the select order, so this is the Balance_Before of the earliest
+                ' row by id.
+                T_Brought_Forward.Text = DG.Item(7, 0).Value.ToString()
 
             End If
 
