@@ -64,15 +64,18 @@ and I.Qty >0
         cmd.CommandTimeout = 360 'I put here because I have a lot of data
         Dim T As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(T)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(T)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = T
 
 
         DG.Columns(6).DefaultCellStyle.Format = "N2"
-        DG.Columns(2).DefaultCellStyle.Format = "N2"
-        DG.Columns(5).DefaultCellStyle.Format = "N2"
+        DG.Columns(3).DefaultCellStyle.Format = "N2"
+        DG.Columns(7).DefaultCellStyle.Format = "N2"
     End Sub
     Private Sub B_Load_To_Export_Odoo_Click(sender As Object, e As EventArgs) Handles B_Load_To_Export_Odoo.Click
         Clear_Fields()
@@ -86,7 +89,7 @@ and I.Qty >0
                   where S.Id = G.S_ID And  C.ID = G.CT_ID And g.delete_flag='0' "
 
         If T_S_REF_NUMBER.Text <> "" Then
-            sql &= " and Barcode='" & T_S_REF_NUMBER.Text & "' "
+            sql &= " and Barcode='" & T_S_REF_NUMBER.Text.Replace("'", "''") & "' "
         End If
         If CB_Certificate.Checked Then
             sql &= " and Certificate_Flag = '1' "
@@ -95,10 +98,10 @@ and I.Qty >0
             sql &= " and CT_ID='" & CT_ID & "' "
         End If
         If CB_Group.Text <> "" Then
-            sql &= " and Item_Group= '" & CB_Group.Text & "' "
+            sql &= " and Item_Group= '" & CB_Group.Text.Replace("'", "''") & "' "
         End If
         If T_Description.Text <> "" Then
-            sql &= " and Description like '%" & T_Description.Text & "%'"
+            sql &= " and Description like '%" & T_Description.Text.Replace("'", "''") & "%'"
         End If
         If CB_ALL_DATES.Checked = False Then
             sql &= " and G.entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'"
@@ -110,44 +113,44 @@ and I.Qty >0
             sql &= " and S_ID = '" & S_ID & "' "
         End If
         If CB_Warehouse.Text <> "" Then
-            sql &= " and warehouse='" & CB_Warehouse.Text & "' "
+            sql &= " and warehouse='" & CB_Warehouse.Text.Replace("'", "''") & "' "
         End If
         If CB_Collection.Text <> "" Then
-            sql &= " and Collection='" & CB_Collection.Text & "' "
+            sql &= " and Collection='" & CB_Collection.Text.Replace("'", "''") & "' "
         End If
         If CB_Origin.Text <> "" Then
-            sql &= " and Origin='" & CB_Origin.Text & "' "
+            sql &= " and Origin='" & CB_Origin.Text.Replace("'", "''") & "' "
         End If
         If CB_Stone_Treatment.Text <> "" Then
-            sql &= " and Stone_Treatment='" & CB_Stone_Treatment.Text & "' "
+            sql &= " and Stone_Treatment='" & CB_Stone_Treatment.Text.Replace("'", "''") & "' "
         End If
         If CB_Clarity.Text <> "" Then
-            sql &= " and Clarity='" & CB_Clarity.Text & "' "
+            sql &= " and Clarity='" & CB_Clarity.Text.Replace("'", "''") & "' "
         End If
         If CB_COLOR.Text <> "" Then
-            sql &= " and Color='" & CB_COLOR.Text & "' "
+            sql &= " and Color='" & CB_COLOR.Text.Replace("'", "''") & "' "
         End If
         If CB_Load_Filetered_Barcodes.Checked Then
             Call Filter_My_Barcodes()
             sql &= MyBarcodeFilter
         End If
         If CB_CUT.Text <> "" Then
-            sql &= " and Cut='" & CB_CUT.Text & "' "
+            sql &= " and Cut='" & CB_CUT.Text.Replace("'", "''") & "' "
         End If
         If CB_STONE_NAME.Text <> "" Then
-            sql &= " and Stone_Type='" & CB_STONE_NAME.Text & "' "
+            sql &= " and Stone_Type='" & CB_STONE_NAME.Text.Replace("'", "''") & "' "
         End If
         'quantity 
         If RB_QTY_Greater_Zero.Checked Then
             sql &= " and (( Carat > 0 and Sell_Stone_Per_Piece <> '1' ) or ( Stones_Qty > 0 and Sell_Stone_Per_Piece = '1' )  )"
         ElseIf RB_QTY_Less_1.Checked And T_NUM.Text <> "" Then
-            sql &= " and ( (Carat < '" & T_NUM.Text & "' and Sell_Stone_Per_Piece <> '1' ) or (Stones_Qty < '" & T_NUM.Text & "' and Sell_Stone_Per_Piece = '1' ) ) "
+            sql &= " and ( (Carat < '" & T_NUM.Text.Replace("'", "''") & "' and Sell_Stone_Per_Piece <> '1' ) or (Stones_Qty < '" & T_NUM.Text.Replace("'", "''") & "' and Sell_Stone_Per_Piece = '1' ) ) "
         ElseIf RB_Carat_Between.Checked Then
             If T_Range_Min.Text = "" Or T_Range_Max.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Min and Max Range are Mandatory!")
                 Exit Sub
             End If
-            sql &= " and ( Carat between  '" & T_Range_Min.Text & "' and '" & T_Range_Max.Text & "' ) "
+            sql &= " and ( Carat between  '" & T_Range_Min.Text.Replace("'", "''") & "' and '" & T_Range_Max.Text.Replace("'", "''") & "' ) "
         End If
         ''''Add Order By As its queries is taken from knowledge gain
 
@@ -163,10 +166,10 @@ CASE
     WHEN SUBSTRING(Cut, 1,5 ) = 'Round' THEN 0
     ELSE 1
    END,Cut asc,Carat desc,Color asc,Clarity asc,Certificate_Type asc,Dimension_Length asc"
-        ElseIf CB_Order_By.Text = "" Then
+        ElseIf CB_Order_By.Text = "" OrElse CB_Order_By.FindStringExact(CB_Order_By.Text) < 0 Then
             sql &= " Order by Cut, Carat asc"
         Else
-            sql &= " " & CB_Order_By.Text
+            sql &= " " & CB_Order_By.GetItemText(CB_Order_By.Items(CB_Order_By.FindStringExact(CB_Order_By.Text)))
         End If
 
         Print_Sql = sql
@@ -175,9 +178,12 @@ CASE
         cmd.CommandTimeout = 360 'I put here because I have a lot of data
         Dim T As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(T)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(T)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = T
 
 
@@ -212,6 +218,7 @@ CASE
         End Try
         Dim Txt As String = ""
         Dim SW As IO.StreamWriter = File.AppendText(SaveFiDLG_FILE_NAME)
+        Try
         If File.Exists(SaveFiDLG_FILE_NAME) Then
             SW.Write("Entry Date,Item Code,Description,Carat,Carat Price USD,Carat Price LBP,Total Balance USD, Total Balance LBP")
             SW.Write(Environment.NewLine)
@@ -220,7 +227,7 @@ CASE
             Do While i < DG.RowCount - 1
                 SW.Write(DG("Entry_Date", i).Value.ToString & ",")
                 SW.Write(DG("Barcode", i).Value.ToString & ",")
-                SW.Write(DG("Description", i).Value.ToString & ",")
+                SW.Write("""" & DG("Description", i).Value.ToString.Replace("""", """""") & """,")
                 SW.Write(DG("Carat", i).Value.ToString & ",")
                 SW.Write(DG("Carat Price USD", i).Value.ToString & ",")
                 SW.Write(DG("Carat Price LBP", i).Value.ToString & ",")
@@ -230,7 +237,9 @@ CASE
                 i += 1
             Loop
         End If
-        SW.Close()
+        Finally
+            SW.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
 
         Process.Start(Frm_Main.Export_CSV_Directory)
