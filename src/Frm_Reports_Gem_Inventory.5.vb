@@ -134,9 +134,12 @@ CASE
 
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If Frm_Main.Images_Location = "DB" Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
         ' Columns 0 to 2 are the image name, the image data or folder, and G.ID, placed by the
@@ -159,9 +162,11 @@ CASE
         T_Total_Estimate_Selling.Text = "0"
         Dim Stones_Dir As String = ConfigurationManager.AppSettings.Get("Stones_Directory")
         Dim Full_Dir As String
+        Dim Skipped_Rows As Boolean = False
         Try
-            ' Any exception ends the loop, and the totals keep whatever was summed up to that row.
-            For i As Integer = 0 To DG.Rows.Count
+            ' A row whose values fail conversion is skipped, and the user is told once the loop ends.
+            For i As Integer = 0 To DG.Rows.Count - 1
+                Try
                 If Frm_Main.Images_Location = "Local" Then
                     Full_Dir = Stones_Dir & DG(2, i).Value.ToString
                 End If
@@ -206,14 +211,19 @@ CASE
 
                 End If
 
+                Catch
+                    If Not DG.Rows(i).IsNewRow Then Skipped_Rows = True
+                End Try
             Next
         Catch : End Try
+        If Skipped_Rows Then Call LocalizedMsgBox("Some rows could not be added to the totals.")
         T_Total_Stones_Cost_Price.Text = Format(T_Total_Stones_Cost_Price.Text, "Standard")
         T_Total_Estimate_Selling.Text = Format(T_Total_Estimate_Selling.Text, "Standard")
 
     End Sub
 
     Public Sub Filter_My_Barcodes()
+        MyBarcodeFilter = ""
         Try
             Dim _conn As String = ","
             Dim _char As String = "'"
@@ -226,7 +236,7 @@ CASE
             ' _all looks like 'A','B', at this point; dropping the first character and the last
             ' two leaves A','B, and the wrapper below restores the outer quotes, giving ('A','B').
             ' With no barcodes Substring throws, the Catch swallows it and MyBarcodeFilter keeps
-            ' its previous value.
+            ' its empty value.
             _all = _all.Substring(1, _all.Length - 3)
 
             MyBarcodeFilter = " and Barcode in ( '" & _all & "') "
