@@ -41,10 +41,13 @@ Public Class Frm_Reports_Gold_Dismantling_Loss
         End If
         adp = New SqlDataAdapter(cmd)
         Dim DTable As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DTable)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DTable)
+        Finally
+            con.Close()
+        End Try
         DG1.DataSource = DTable
 
 
@@ -55,10 +58,12 @@ Public Class Frm_Reports_Gold_Dismantling_Loss
         Try
             Dim index As Integer = 0
             Do
-                ' A DBNull or missing cell makes CDbl throw, and the empty Catch then stops the
-                ' summing, keeping the totals reached so far. With no rows, both stay "0".
-                T_Total_Weight.Text = CStr(CDbl(T_Total_Weight.Text) + CDbl(DG1.Item("Weight", index).Value.ToString))
-                T_Total_Money.Text = CStr(CDbl(T_Total_Money.Text) + CDbl(DG1.Item("Money_Price", index).Value.ToString))
+                ' A DBNull or missing cell is skipped, so the summing goes on past it. With no rows,
+                ' both stay "0".
+                Dim weightText As String = Convert.ToString(DG1.Item("Weight", index).Value)
+                Dim moneyText As String = Convert.ToString(DG1.Item("Money_Price", index).Value)
+                If weightText <> "" Then T_Total_Weight.Text = CStr(CDbl(T_Total_Weight.Text) + CDbl(weightText))
+                If moneyText <> "" Then T_Total_Money.Text = CStr(CDbl(T_Total_Money.Text) + CDbl(moneyText))
                 index = index + 1
             Loop Until index = DG1.Rows.Count
         Catch
