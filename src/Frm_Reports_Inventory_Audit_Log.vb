@@ -155,10 +155,13 @@ Public Class Frm_Reports_Inventory_Audit_Log
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable
         dt = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If CB_With_Images.Checked Then
             ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
@@ -243,10 +246,13 @@ Sum(CASE WHEN ISNUMERIC(Selling_Price)=1 THEN CAST(Selling_Price AS NUMERIC(18,2
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable
         dt = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
     End Sub
 End Class
