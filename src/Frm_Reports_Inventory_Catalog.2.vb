@@ -27,6 +27,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
@@ -65,6 +66,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
             CT_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
