@@ -29,7 +29,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
         If T_EXCHANGE_RATE.Text = "" Then T_EXCHANGE_RATE.Text = "1"
 
         Dim I As Short = 0
-        Do
+        Do While I < DG.Rows.Count - 1
 
             ' In both catalog modes, rows with no stored image are left out unless printing empty
             ' images is ticked.
@@ -203,7 +203,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
             End If
 
             I += 1
-        Loop Until I = DG.Rows.Count - 1
+        Loop
 
 
     End Sub
@@ -251,11 +251,14 @@ Partial Public Class Frm_Reports_Inventory_Catalog
         ' If the user selected an image
         If result = DialogResult.OK Then
             ' Display the selected image in the PictureBox
-            PB_Gallery1.BackgroundImage = Image.FromFile(openFileDialog.FileName)
+            Dim oldImage As Image = PB_Gallery1.BackgroundImage
+            PB_Gallery1.BackgroundImage = Load_Image_Copy(openFileDialog.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             ' Store the uploaded image path in a variable
             uploadedImagePath = openFileDialog.FileName
         End If
+        openFileDialog.Dispose()
 
     End Sub
 
