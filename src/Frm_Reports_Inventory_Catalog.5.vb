@@ -47,7 +47,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
 
     Private Sub B_Import_From_List_Click(sender As Object, e As EventArgs) Handles B_Import_From_List.Click
 
-        If CB_List.Text <> "" Then
+        If CB_List.Text <> "" AndAlso CB_List.SelectedItem IsNot Nothing Then
             ' Deleted list rows are excluded, and the newest rows come first.
             sql = "Select ID,Barcode,External_Ref_Number
         FROM Setup_List_Details Where Delete_Flag='0' and L_ID=@L_ID
@@ -58,10 +58,13 @@ Partial Public Class Frm_Reports_Inventory_Catalog
             cmd.Parameters.AddWithValue("@L_ID", CB_List.SelectedItem("ID").ToString)
             adp = New SqlDataAdapter(cmd)
             Dim dtt As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtt)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dtt)
+            Finally
+                con.Close()
+            End Try
             Dim n As Integer = 0
 
             ' The Do loop runs its body before testing, so this check stops an empty list from
