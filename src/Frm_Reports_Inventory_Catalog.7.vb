@@ -123,6 +123,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
             ' The id comes from the first row of the bound result.
             CT_ID = DG_TEMP.Rows(0).Cells(0).Value.ToString
         Catch
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
@@ -144,6 +145,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
             DG_TEMP.DataSource = dt
             S_ID = DG_TEMP.Rows(0).Cells(0).Value.ToString
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
