@@ -47,10 +47,13 @@ Public Class Frm_Reports_Inventory_Diamonds_Filter_By_Ounce
         ' Timeout in seconds, so 360 allows six minutes.
         cmd.CommandTimeout = 360
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         DG.Rows(0).Selected = False
     End Sub
