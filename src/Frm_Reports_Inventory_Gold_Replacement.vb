@@ -157,10 +157,13 @@ From Purchase_Order_Details POD,  Purchase_Order po where
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         ' "Source" and "Equiv Weight" come from the aliases in the first SELECT of the union;
         ' renaming them there breaks these lines.
