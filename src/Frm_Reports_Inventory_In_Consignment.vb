@@ -86,9 +86,12 @@ WHERE od.Status = 'Pending'
         cmd.CommandTimeout = 360
         Dim t As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(t)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(t)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = t
 
         If DG.Rows.Count > 0 Then
