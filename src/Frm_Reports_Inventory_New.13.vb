@@ -20,10 +20,15 @@ Partial Public Class Frm_Reports_Inventory_New
             adp.Fill(dt)
             con.Close()
             DG_TEMP.DataSource = dt
-            ' Throws when no row matches, which sends control to the Catch that clears the choice.
+            ' When no row matches, the choice is left empty and the typed text is kept.
             ' With duplicate names, the first row wins.
-            S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            If dt.Rows.Count > 0 Then
+                S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            Else
+                S_ID = ""
+            End If
         Catch ex As Exception
+            con.Close()
             ' Clearing Text raises TextChanged again, repeating the lookup for an empty name.
             CB_Supplier.Text = ""
             S_ID = ""
@@ -43,8 +48,13 @@ Partial Public Class Frm_Reports_Inventory_New
             adp.Fill(dt)
             con.Close()
             DG_TEMP.DataSource = dt
-            CT_ID = DG_TEMP.Item(0, 0).Value.ToString
+            If dt.Rows.Count > 0 Then
+                CT_ID = DG_TEMP.Item(0, 0).Value.ToString
+            Else
+                CT_ID = ""
+            End If
         Catch ex As Exception
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
