@@ -370,7 +370,9 @@ Partial Public Class Frm_Reports_Inventory_New
 
         Next
 
-        ID_List = ID_List.Substring(1, ID_List.Length - 3)
+        If ID_List <> "" Then
+            ID_List = ID_List.Substring(1, ID_List.Length - 3)
+        End If
 
         If CB_Exclude_Filetered_Suppliers.Checked = True Then
 
@@ -415,12 +417,13 @@ Partial Public Class Frm_Reports_Inventory_New
         cmd.CommandTimeout = 360
 
         Dim DT_Items As DataTable = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_Items)
-
-
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_Items)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = DT_Items
         ' Columns 23 to 25 are labour, stones and total cost, as summed below. The indexes follow
@@ -452,10 +455,10 @@ Partial Public Class Frm_Reports_Inventory_New
 
                         ' In Local mode column 1 holds a file path and the picture goes into
                         ' column 0. Any load failure falls back to the Empty.jpg placeholder.
-                        DG.Rows.Item(i).Cells(0).Value = System.Drawing.Bitmap.FromFile(DG.Item(1, i).Value.ToString())
+                        DG.Rows.Item(i).Cells(0).Value = Load_Image_Copy(DG.Item(1, i).Value.ToString())
 
                     Catch ex As Exception
-                        DG.Rows.Item(i).Cells(0).Value = System.Drawing.Bitmap.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                        DG.Rows.Item(i).Cells(0).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                     End Try
 
                 End If
