@@ -272,9 +272,12 @@ Partial Public Class Frm_Reports_Inventory_New
         cmd.CommandTimeout = 360
         Dim dtt0 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtt0)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtt0)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dtt0
         ' Column 0 is the Item_Type label from the union, which stays hidden in the grid.
         DG.Columns(0).Visible = False
@@ -285,17 +288,20 @@ Partial Public Class Frm_Reports_Inventory_New
         DG.Sort(DG.Columns("Barcode"), ListSortDirection.Ascending)
         Try
             ' The print table is emptied before it is refilled, so it only holds this run's rows.
-            ' Any error here is ignored and the inserts still run.
+            ' An error here is reported and the inserts are not run.
             sql = " delete Z_Inventory"
             cmd = New SqlCommand(sql, con)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+            Exit Sub
         End Try
         ' i is Int16, so the copy only works for fewer than 32,767 rows.
         Dim i As Int16 = 0
-        Do
+        Do While i < DG.Rows.Count - 1
             sql = "insert into Z_Inventory (  Barcode, Barcode1,Category,Description,
                             Inventory_Type,Item_Type, Qty,
                 Equivalent_18K,Equivalent_952,Total_Labor,Total_Stones,Total_Cost,Selling_Price, 
@@ -332,10 +338,13 @@ Partial Public Class Frm_Reports_Inventory_New
             cmd.Parameters.Add("@Equivalent_Platinum", SqlDbType.NVarChar).Value = T_Equivalent_995.Text.Replace(",", "")
             ' The connection is opened and closed once per inserted row.
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             i += 1
-        Loop Until i = DG.Rows.Count - 1
+        Loop
         ' receiver is set before Show so the print form knows which report to build.
         Frm_Print_Inventory_Dyanmic.receiver = "Gold Report"
         Frm_Print_Inventory_Dyanmic.Show()
