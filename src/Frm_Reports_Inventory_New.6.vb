@@ -332,12 +332,15 @@ Partial Public Class Frm_Reports_Inventory_New
         ' Seconds. The default is 30, and the three-branch union over Inventory can run longer.
         cmd.CommandTimeout = 360
         Dim dtv As DataTable = New DataTable()
-        ' The connection is opened and closed here explicitly. An exception between Open and Close
-        ' leaves it open.
+        ' The connection is opened and closed here explicitly. It is closed even when the query
+        ' fails.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtv)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtv)
+        Finally
+            con.Close()
+        End Try
         ' The first column is the branch label, kept in the data but hidden in the grid.
         DG.DataSource = dtv
         DG.Columns(0).Visible = False
@@ -462,6 +465,9 @@ Partial Public Class Frm_Reports_Inventory_New
     ''' cell 2. Nothing prevents the same supplier from being added twice.
     ''' </summary>
     Private Sub B_Add_Multiple_Suppliers_Click(sender As Object, e As EventArgs) Handles BP_Add_Multiple_Suppliers.Click
+        If CB_Supplier_Filter.SelectedItem Is Nothing Then
+            Exit Sub
+        End If
         Dim X As New DataGridViewRow
         X.CreateCells(DG_Inventory_Suppliers)
         X.Cells(1).Value = CB_Supplier_Filter.SelectedItem("ID")
