@@ -18,9 +18,9 @@ Partial Public Class Frm_Reports_Inventory_New
         svtime = Now
         'to date format
         endtime = Now
-        ' Day, month, year, then 12-hour hour, minutes and seconds, with no AM/PM marker, so the
+        ' Day, month, year, then 24-hour hour, minutes and seconds, so the
         ' stamp is 14 digits.
-        endtime = CDate(endtime).ToString("ddMMyyyyhhmmss")
+        endtime = CDate(endtime).ToString("ddMMyyyyHHmmss")
 
         ' The directory setting is joined without a separator, so it must end with one.
         Dim path As String = Frm_Main.Export_CSV_Directory & "Inventory_" & endtime & ".csv"
@@ -28,16 +28,16 @@ Partial Public Class Frm_Reports_Inventory_New
         Try
             ' AppendText adds to an existing file, so an old file with this name is removed first.
             ' Any error here is ignored.
-            File.Delete(path)
+            System.IO.File.Delete(path)
 
         Catch
         End Try
-        ' Any error below is swallowed, so the success message and folder only appear when every
+        ' Any error below is reported, so the success message and folder only appear when every
         ' row was written.
+        Dim file As System.IO.StreamWriter = Nothing
         Try
             Dim colname As String = ""
             'file location to path above
-            Dim file As System.IO.StreamWriter
             file = System.IO.File.AppendText(path)
 
             If System.IO.File.Exists(path) = True Then
@@ -49,9 +49,9 @@ Partial Public Class Frm_Reports_Inventory_New
                 Dim rows As String
                 rows = CInt(DG.RowCount) - 1
                 Dim F1 As Integer = 0
-                ' The check runs after each row, so rows 0 to RowCount-2 are written and the last
+                ' The check runs before each row, so rows 0 to RowCount-2 are written and the last
                 ' grid row is never exported.
-                Do
+                Do While F1 < CInt(DG.RowCount) - 1
                     ' Values are written unquoted, so a comma inside a cell shifts the columns
                     ' after it.
                     file.Write(DG.Item("Category", F1).Value.ToString & ",")
@@ -64,7 +64,7 @@ Partial Public Class Frm_Reports_Inventory_New
                     '"Tax on Sales,"
                     file.Write("" & ",")
 
-                    file.Write(DG.Item("Total Cost", F1).Value.ToString & ",")
+                    file.Write("" & ",")
                     '"Income Account,"
                     file.Write("" & ",")
                     file.Write(DG.Item("Description", F1).Value.ToString & ",")
@@ -90,14 +90,16 @@ Partial Public Class Frm_Reports_Inventory_New
                     file.Write(Environment.NewLine)
 
                     F1 = F1 + 1
-                Loop Until F1 = CInt(DG.RowCount) - 1
+                Loop
 
             End If
             file.Close()
 
             Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
             Process.Start(Frm_Main.Export_CSV_Directory)
-        Catch
+        Catch ex As Exception
+            If file IsNot Nothing Then file.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
     End Sub
 End Class
