@@ -1200,7 +1200,7 @@ Partial Class Frm_Reports_Inventory_New
         '
         Me.CB_Inventory_Type.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_Inventory_Type.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Inventory_Type.ForeColor = System.Drawing.Color.White
+        Me.CB_Inventory_Type.ForeColor = System.Drawing.Color.Black
         Me.CB_Inventory_Type.FormattingEnabled = True
         Me.CB_Inventory_Type.Items.AddRange(New Object() {"Diamond PO", "Gold PO", "Purchase Order", "Production"})
         Me.CB_Inventory_Type.Location = New System.Drawing.Point(393, 160)
