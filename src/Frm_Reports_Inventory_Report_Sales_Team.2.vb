@@ -20,10 +20,13 @@ Partial Public Class Frm_Reports_Inventory_Report_Sales_Team
         adp = New SqlClient.SqlDataAdapter(cmd)
 
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_TEMP.DataSource = dt
         Try
