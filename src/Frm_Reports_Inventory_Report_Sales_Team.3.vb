@@ -352,11 +352,14 @@ Partial Public Class Frm_Reports_Inventory_Report_Sales_Team
         ' Fill would open and close a closed connection on its own. Because con is opened here, it
         ' stays open until the explicit Close below.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        ' Fill produces one DataTable whose columns follow the first SELECT's list. An empty
-        ' result still binds with headers and no rows.
-        adp.Fill(data)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            ' Fill produces one DataTable whose columns follow the first SELECT's list. An empty
+            ' result still binds with headers and no rows.
+            adp.Fill(data)
+        Finally
+            con.Close()
+        End Try
         ' Rebinding replaces the previous result and regenerates DG's columns from the new table.
         DG.DataSource = data
         ' Hidden by position: index 0 is Image_File_Directory and index 1 is Entry_Date.
