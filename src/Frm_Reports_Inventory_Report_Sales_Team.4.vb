@@ -45,7 +45,9 @@ Partial Public Class Frm_Reports_Inventory_Report_Sales_Team
             ' throws and the Catch clears the choice.
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
 
-        Catch
+        Catch ex As Exception
+            If con.State <> ConnectionState.Closed Then con.Close()
+            If TypeOf ex Is SqlException Then MessageBox.Show(ex.Message)
             ' Any failure, including no match, leaves both the combo text and S_ID empty.
             Me.CB_Supplier.Text = ""
             S_ID = ""
