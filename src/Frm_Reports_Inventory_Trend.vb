@@ -29,7 +29,7 @@ Public Class Frm_Reports_Inventory_Trend
          FROM     Inventory_Snapshot
             Where Entry_Date between @From and @To 
         Group By DATENAME(yyyy, Entry_Date) + DATENAME(mm, Entry_Date)
-Order By DATENAME(yyyy, Entry_Date) + DATENAME(mm, Entry_Date) asc
+Order By MIN(Entry_Date) asc
 "
 
         ' Depends on the form's Load handler having created con.
@@ -41,9 +41,12 @@ Order By DATENAME(yyyy, Entry_Date) + DATENAME(mm, Entry_Date) asc
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
 
         Chart_Gold.Series.Add("Gold")
@@ -113,7 +116,7 @@ Order By DATENAME(yyyy, Entry_Date)  asc
          FROM     Inventory_Snapshot
             Where Entry_Date between @From and @To 
         Group By DATENAME(yyyy, Entry_Date) + DATENAME(ww, Entry_Date)
-Order By DATENAME(yyyy, Entry_Date) + DATENAME(ww, Entry_Date) asc
+Order By MIN(Entry_Date) asc
 "
 
         cmd = New SqlCommand(sql, con)
@@ -155,9 +158,12 @@ Order By DATENAME(yyyy, Entry_Date) + DATENAME(ww, Entry_Date) asc
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
 
