@@ -79,9 +79,12 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
                 adp = New SqlClient.SqlDataAdapter(cmd)
                 Dim DT_Sold As New DataTable
                 con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DT_Sold)
-                con.Close()
+                Try
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(DT_Sold)
+                Finally
+                    con.Close()
+                End Try
                 DG_Details.DataSource = DT_Sold
             Else
                 B_View_Details_Click(Nothing, Nothing)
@@ -164,9 +167,12 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim DT_Sold As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_Sold)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_Sold)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT_Sold
         If RB_Repair_Orders.Checked = True Then
             DG.RowTemplate.Height = Frm_Main.Row_Template_Height
@@ -181,13 +187,13 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
                 Dim i As Integer
                 i = 0
                 ' Sums run from row 0 up to Rows.Count - 2, since the last grid row is the blank
-                ' new-row line. Any bad or empty cell ends the loop and the totals keep what was
-                ' summed so far.
+                ' new-row line. An empty cell counts as zero; any other bad cell ends the loop and
+                ' the totals keep what was summed so far.
                 Do
                     ' Column 0 is the Select button, so query fields sit one index to the right:
                     ' 16 is Total_Selling_Price and 15 is Total_Cost_Price.
-                    T_Total_USD.Text = CStr(CDbl(T_Total_USD.Text) + CDbl(DG.Item(16, i).Value.ToString))
-                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CDbl(DG.Item(15, i).Value.ToString))
+                    T_Total_USD.Text = CStr(CDbl(T_Total_USD.Text) + CellAmount(DG.Item(16, i).Value))
+                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CellAmount(DG.Item(15, i).Value))
                     i = i + 1
                 Loop Until i = DG.Rows.Count - 1
             Catch
@@ -202,8 +208,8 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
                 i = 0
                 Do
                     ' In the production layout, 11 is Total_Selling and 9 is Total_Cost.
-                    T_Total_USD.Text = CStr(CDbl(T_Total_USD.Text) + CDbl(DG.Item(11, i).Value.ToString))
-                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CDbl(DG.Item(9, i).Value.ToString))
+                    T_Total_USD.Text = CStr(CDbl(T_Total_USD.Text) + CellAmount(DG.Item(11, i).Value))
+                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CellAmount(DG.Item(9, i).Value))
                     i = i + 1
                 Loop Until i = DG.Rows.Count - 1
             Catch
@@ -217,13 +223,18 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
+
+    Private Function CellAmount(v As Object) As Double
+        If v Is Nothing OrElse IsDBNull(v) Then Return 0
+        Return CDbl(v.ToString)
+    End Function
     Private Sub B_View_Details_Click(sender As Object, e As EventArgs) Handles B_View_Details.Click
         Dim B As String
         B = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
 
 
         Frm_Production_Order_View.PO_ID = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-        Frm_Production_Order_View.T_Ref_Number.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+        Frm_Production_Order_View.T_Ref_Number.Text = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString
         Frm_Production_Order_View.Show()
     End Sub
 
