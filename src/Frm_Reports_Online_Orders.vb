@@ -24,10 +24,10 @@ Public Class Frm_Reports_Online_Orders
     ''' query text references only the ones it uses.
     ''' </summary>
     Private Sub Add_Filter_Parameters()
-        ' The dates go in as text built from the short-date pickers, so the server parses them,
+        ' The dates go in as date values taken from the pickers,
         ' and the range runs from the start of From to 11:59:59 PM on To.
-        cmd.Parameters.AddWithValue("@From", Me.DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", Me.DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", Me.DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", Me.DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         cmd.Parameters.AddWithValue("@Client", Me.T_Client.Text)
         cmd.Parameters.AddWithValue("@Order_ID", Me.T_Order_Number.Text)
         cmd.Parameters.AddWithValue("@Status", Me.CB_Status.Text)
@@ -80,9 +80,12 @@ Public Class Frm_Reports_Online_Orders
         Me.DG.DataSource = Nothing
         Me.DG.Rows.Clear()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         Me.DG.DataSource = dt
         ' These names must match the query's column aliases, or the lookup throws.
         Me.DG.Columns.Item("C_ID").Visible = False
@@ -137,9 +140,12 @@ Public Class Frm_Reports_Online_Orders
         Me.DG.DataSource = Nothing
         Me.DG.Rows.Clear()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         Me.DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
         Cls_Grid_Picture_Column.Add(Me.DG, "Image_DB")
@@ -158,7 +164,8 @@ Public Class Frm_Reports_Online_Orders
         sql = ";WITH CTE AS (
     SELECT 
         OD.Barcode, 
-        MIN(OD.ID) AS MinID
+        MIN(OD.ID) AS MinID,
+        COUNT(*) AS Cnt
     FROM 
         Online_Order_Details OD
         JOIN Online_Order_Main O ON OD.O_ID = O.ID
@@ -197,7 +204,7 @@ Public Class Frm_Reports_Online_Orders
 SELECT 
     CONVERT(VARBINARY(MAX), OD.Image_DB) AS Image, 
     OD.Barcode, 
-    COUNT(*) AS [Total Count]
+    SUM(CTE.Cnt) AS [Total Count]
 FROM 
     CTE
     JOIN Online_Order_Details OD ON CTE.MinID = OD.ID
@@ -215,9 +222,12 @@ GROUP BY
         Me.DG.DataSource = Nothing
         Me.DG.Rows.Clear()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         Me.DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column first): add it empty.
         Cls_Grid_Picture_Column.Add(Me.DG, "Image")
