@@ -68,9 +68,12 @@ Public Class Frm_Reports_Other_Accounts
         adp = New SqlDataAdapter(cmd)
         Dim tbl As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tbl)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tbl)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tbl
 
         With DG
@@ -154,8 +157,11 @@ Public Class Frm_Reports_Other_Accounts
             cmd.Parameters.AddWithValue("@total", DG.Item(7, i).Value.ToString)
             cmd.Parameters.AddWithValue("@Total_Gold", T_Total.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             i += 1
         Loop Until i = DG.Rows.Count - 1
         Frm_Print_Other_Accounts.Show()
