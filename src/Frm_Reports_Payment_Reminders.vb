@@ -88,6 +88,7 @@ Public Class Frm_Reports_Payment_Reminders
                 con.Close()
             End If
         Catch
+            con.Close()
         End Try
         ' The grid reloads whether the update succeeded, failed or was declined.
         Call Load_Grid()
@@ -111,6 +112,7 @@ Public Class Frm_Reports_Payment_Reminders
                 con.Close()
             End If
         Catch
+            con.Close()
         End Try
         Call Load_Grid()
     End Sub
@@ -160,7 +162,7 @@ Public Class Frm_Reports_Payment_Reminders
         Else
             Bulk_ID = CInt(Bulk_ID) + 1
         End If
-        Do
+        Do While Count < DG.RowCount - 1
 
             ' Counting the button column as 0, column 4 is Name, 5 Mobile, and 6 and 7 the money
             ' and gold balances.
@@ -201,7 +203,7 @@ Public Class Frm_Reports_Payment_Reminders
             SMS_Body = T_SMS_Body.Text
             Count += 1
 
-        Loop Until Count = DG.RowCount - 1
+        Loop
         Cls_Other_Functions.LocalizedMsgBox("SMS Sending in Progress...Press Ok and Wait", MsgBoxStyle.Information, "")
         Me.Close()
         T_SMS_Body.Clear()
