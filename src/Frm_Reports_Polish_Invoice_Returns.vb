@@ -35,10 +35,13 @@ and C.ID=o.C_ID    and (od.Delete_flag <>1 or od.Delete_Flag is null)   order by
 
         Dim DTBLITEMS As DataTable
         DTBLITEMS = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DTBLITEMS)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DTBLITEMS)
+        Finally
+            con.Close()
+        End Try
 
 
         DG1.DataSource = DTBLITEMS
@@ -50,9 +53,10 @@ and C.ID=o.C_ID    and (od.Delete_flag <>1 or od.Delete_Flag is null)   order by
             Dim i As Integer = 0
             Do
                 ' Index 7 is the AFTER DISCOUNT column, so reordering the SELECT list changes what
-                ' is summed. The first empty or non-numeric cell ends the loop, leaving the sum so
-                ' far.
-                T_Total.Text = CDbl(T_Total.Text) + CDbl(DG1.Item(7, i).Value.ToString)
+                ' is summed. Empty or non-numeric cells are skipped and summing goes on.
+                If IsNumeric(DG1.Item(7, i).Value) Then
+                    T_Total.Text = CDbl(T_Total.Text) + CDbl(DG1.Item(7, i).Value.ToString)
+                End If
                 i += 1
             Loop Until i = DG1.Rows.Count
         Catch ex As Exception
