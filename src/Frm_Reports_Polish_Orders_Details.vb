@@ -25,7 +25,8 @@ Public Class Frm_Reports_Polish_Orders_Details
         command.Parameters.AddWithValue("@E_ID", If(E_ID, ""))
         command.Parameters.AddWithValue("@Client", "%" & T_Client_Filter.Text & "%")
         command.Parameters.AddWithValue("@Item", "%" & T_Filter.Text & "%")
-        command.Parameters.AddWithValue("@Invoice", T_Invoice_ID.Text)
+        Dim invoiceNumber As Long
+        command.Parameters.AddWithValue("@Invoice", If(Long.TryParse(T_Invoice_ID.Text, invoiceNumber), CObj(T_Invoice_ID.Text), DBNull.Value))
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -189,6 +190,7 @@ and (od.delete_flag<>'1' or od.delete_Flag is null) and od.R_ID=O.R_ID  "
 
 
     Private Sub B_Sales_Per_Employee_Click(sender As Object, e As EventArgs) Handles B_Sales_Per_Employee.Click
+        Print = 2
 
         ' This load has no returns half. Orders without an employee are summed under one NULL
         ' employee row.
@@ -289,6 +291,7 @@ and od.delete_flag='0' "
     ''' Returns are negated as in the grouped item load, so a client with returns shows as two rows.
     ''' </summary>
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
+        Print = 2
 
         sql = " select C.Name,sum(od.qty) as [QTY],
             sum(Od.TOTAL_PRICE) AS [TOTAL PRICE], 
@@ -554,7 +557,7 @@ and (od.delete_flag<>'1' or od.delete_Flag is null) and od.R_ID=O.R_ID  "
         con.Close()
 
         ' Print holds the layout of the last load that set it: 1 for the detail loads, 2 for the
-        ' grouped load. The per-client and per-employee loads leave it unchanged. With 0, nothing
+        ' grouped, per-client and per-employee loads. With 0, nothing
         ' is inserted but the report still opens.
         If Print = 1 Then
             Dim x As Short
