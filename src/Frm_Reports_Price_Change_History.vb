@@ -51,9 +51,12 @@ Public Class Frm_Reports_Price_Change_History
         Dim dt = New DataTable
 
         con.Open()
-        Me.adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            Me.adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
     End Sub
