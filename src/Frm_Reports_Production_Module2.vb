@@ -90,9 +90,12 @@ Public Class Frm_Reports_Production_Module2
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Employee_Details.DataSource = dt
 
         ' Indexes 5 and 4 are OUT and IN in the select order above, so reordering the select moves
@@ -170,7 +173,9 @@ From Production_Transactions PT, Suppliers S
         If T_Barcode.Text <> "" Then
             sql += " and PT.Barcode=@Barcode "
         End If
-
+        If CB_Employee.Text <> "" Then
+            sql += " and PT.Employee=@Employee "
+        End If
         If T_Description.Text <> "" Then
             sql += " and PT.Description like '%' + @Description + '%' "
         End If
@@ -184,15 +189,19 @@ From Production_Transactions PT, Suppliers S
         sql += " Group By S.Name  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
+        cmd.Parameters.AddWithValue("@Employee", CB_Employee.Text)
         cmd.Parameters.AddWithValue("@Description", T_Description.Text)
         cmd.Parameters.AddWithValue("@Reference_Number", T_Ref_Number.Text)
         cmd.Parameters.AddWithValue("@Name", T_NAME.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_Employee_Details.DataSource = dt
         DG_Employee_Details.Columns(5).DefaultCellStyle.Format = "N2"
