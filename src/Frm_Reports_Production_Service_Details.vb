@@ -97,10 +97,10 @@ Public Class Frm_Reports_Production_Service_Details
     ''' </summary>
     Private Sub AddFilterParameters()
         ' The range runs from the start of the From day to the last second of the To day. The
-        ' dates go as text, so the picker's short date format must be one SQL Server reads in the
-        ' same field order.
-        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Text & " 11:59:59 PM")
+        ' dates go as date values, so the picker's display format and the server's date order do
+        ' not matter.
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         ' In VB an unset S_ID compares equal to "", so no supplier clause is added; the fallback
         ' only keeps this parameter from being null.
         cmd.Parameters.AddWithValue("@S_ID", If(S_ID, ""))
@@ -218,9 +218,12 @@ Public Class Frm_Reports_Production_Service_Details
         adp = New SqlDataAdapter(cmd)
         Dim DHj As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DHj)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DHj)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DHj
 
 
@@ -235,6 +238,9 @@ Public Class Frm_Reports_Production_Service_Details
         T_Total_Weight_Difference.Text = "0"
         T_Total_Weight.Text = "0"
         T_Total_Loss_Difference.Text = "0"
+
+        T_TOTAL_JOBS_IN_HOURS.Text = "0"
+        T_TOTAL_JOB_MINUTES.Text = "0"
 
         ' This guard is needed. Do runs its body before testing, so with zero rows the counter
         ' would move past 0 and never equal Rows.Count.
@@ -500,9 +506,12 @@ pd.Entry_Date,Pd.Modified_By,
         adp = New SqlDataAdapter(cmd)
         Dim DH As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DH)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DH)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DH
 
 
@@ -516,8 +525,9 @@ pd.Entry_Date,Pd.Modified_By,
         T_Total_Weight_Difference.Text = "0"
         T_Total_Weight.Text = "0"
         T_Total_Loss_Difference.Text = "0"
-        ' Hours and minutes are not reset above, so when no rows match they keep the previous
-        ' load's values.
+        T_TOTAL_JOBS_IN_HOURS.Text = "0"
+        T_TOTAL_JOB_MINUTES.Text = "0"
+        ' Hours and minutes are reset with the other totals, so when no rows match they show 0.
         If DH.Rows.Count > 0 Then
             Dim DGCounter As Integer = 0
             Do
@@ -574,15 +584,20 @@ pd.Entry_Date,Pd.Modified_By,
 
             Try
 
-                ' Sums Weight_After of metal rows only and always filters on PD.Entry_date,
-                ' whichever date option is checked. SUM returns one row even when nothing matches,
+                ' Sums Weight_After of metal rows only and filters on the date the checked option
+                ' selects. SUM returns one row even when nothing matches,
                 ' and its NULL shows as an empty box rather than 0.
                 sql = " Select 
 Sum(Weight_After)
             From Production_Details PD, Production_Order PO ,  Suppliers S
                               where PO.Ref_Number=PD.PO_ID and  S.ID=PD.S_ID
                                 and PD.delete_Flag ='0' and PO.Delete_Flag='0'
-                              and ( type= 'Gold/Silver/Platinum'  )  and PD.Entry_date between @FromDate and @ToDate "
+                              and ( type= 'Gold/Silver/Platinum'  )  "
+                If RB_ENTRY_DATE.Checked = True Then
+                    sql &= "    and PD.Entry_date between @FromDate and @ToDate "
+                Else
+                    sql &= "    and PO.LAST_MODIFIED between @FromDate and @ToDate "
+                End If
 
                 If S_ID <> "" Then
                     sql &= " and S.ID=@S_ID "
@@ -633,14 +648,18 @@ Sum(Weight_After)
 
             Try
 
-                ' Covers every Type and always filters on PD.Entry_date. SUM skips jobs with no
+                ' Covers every Type and filters on the checked date option. SUM skips jobs with no
                 ' Finish_Date, and the integer division truncates: 150 minutes gives 2 hours.
                 sql = " Select 
 sum(datediff(mi, PD.Entry_Date, PD.Finish_Date)), sum(datediff(mi, PD.Entry_Date, PD.Finish_Date)) / 60
             From Production_Details PD, Production_Order PO ,  Suppliers S
                               where PO.Ref_Number=PD.PO_ID and  S.ID=PD.S_ID
-                                and PD.delete_Flag ='0' and PO.Delete_Flag='0'
-                             and PD.Entry_date between @FromDate and @ToDate "
+                                and PD.delete_Flag ='0' and PO.Delete_Flag='0' "
+                If RB_ENTRY_DATE.Checked = True Then
+                    sql &= "    and PD.Entry_date between @FromDate and @ToDate "
+                Else
+                    sql &= "    and PO.LAST_MODIFIED between @FromDate and @ToDate "
+                End If
 
                 If S_ID <> "" Then
                     sql &= " and S.ID=@S_ID "
@@ -717,6 +736,10 @@ sum(datediff(mi, PD.Entry_Date, PD.Finish_Date)), sum(datediff(mi, PD.Entry_Date
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(DH)
             con.Close()
+            If DH.Rows.Count = 0 Then
+                S_ID = ""
+                Return
+            End If
             DG_Temp.DataSource = DH
             S_ID = DG_Temp.Item(0, 0).Value.ToString
 
