@@ -37,24 +37,36 @@ Public Class Frm_Reports_Purchases_Supplier_Details
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        Con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            Con.Close()
+        End Try
         DG.DataSource = dt
         sql = "Select Sum(Total_Labor),Sum(Total_Weight)
             From Suppliers C, Supplier_Purchase_Main W
             where C.ID = w.S_ID and w.Delete_Flag='0'       
             and Entry_Date  between @From and @To 
 "
+        If T_Client.Text <> "" Then
+            sql += " and( C.Name like '%' + @Client + '%' or C.Mobile like '%' + @Client + '%' )"
+        End If
         cmd = New sqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
         cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        If T_Client.Text <> "" Then
+            cmd.Parameters.AddWithValue("@Client", T_Client.Text)
+        End If
         adp = New SqlDataAdapter(cmd)
         Dim dt2 = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        Con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            Con.Close()
+        End Try
         Try
             ' A SUM with no GROUP BY always returns one row; with no matches both sums are NULL
             ' and show as empty text.
@@ -86,6 +98,8 @@ Public Class Frm_Reports_Purchases_Supplier_Details
             Con.Close()
             DG_Details.DataSource = dt
         Catch
+        Finally
+            con.Close()
         End Try
 
     End Sub
