@@ -63,11 +63,14 @@ Public Class Frm_Reports_Reconciliation_Report
         ' The connection is opened here, so Fill leaves it open; the Close after Fill is what
         ' releases it.
         con.Open()
-        ' The timeout is in seconds, so six minutes. It is set before the command runs.
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            ' The timeout is in seconds, so six minutes. It is set before the command runs.
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Binding selects the first row by default, and clearing it leaves no row highlighted.
         If DG.Rows.Count > 0 Then DG.Rows(0).Selected = False
@@ -196,7 +199,7 @@ and Entry_Date between  @From and @To
            Rate,(Amount_Lbp*Rate + Amount_USD) *(-1),
            Payment_Type,Cheque_Number, Bank,Cash_Date,sd.id,Sd.Warehouse,Sd.Modified_By 
            from Expense_Payment_Details SD,Other_Accounts S where Cancel_flag is null and sd.delete_Flag='0' and SD.S_ID= S.ID and value_date between  @From and @To 
-    and 1 > (Select Count(*) from Fund_Statement where Action='Expense PV'
+    and 1 > (Select Count(*) from Fund_Statement where (Action='Expense PV' or Action ='Expense Payment')
                 and Notes =Receipt_Number)
             and payment_type <>'Cheque' and (Amount_Lbp/Rate + Amount_USD ) <>0
             "
@@ -211,10 +214,13 @@ and Entry_Date between  @From and @To
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Column positions follow the select list: 4 is the secondary amount, 5 the main amount, 6
         ' Rate and 7 the total. Reordering the select shifts these indexes. With the label "-",
@@ -448,7 +454,7 @@ and Entry_Date between  @From and @To
            Rate,(Amount_Lbp*Rate + Amount_USD) *(-1),
            Payment_Type,Cheque_Number, Bank,Cash_Date,sd.id,Sd.Warehouse,Sd.Modified_By 
            from Expense_Payment_Details SD,Other_Accounts S where Cancel_flag is null and sd.delete_Flag='0' and SD.S_ID= S.ID and value_date between  @From and @To 
-    and 1 > (Select Count(*) from Fund_Statement where Action='Expense PV'
+    and 1 > (Select Count(*) from Fund_Statement where (Action='Expense PV' or Action ='Expense Payment')
                 and Notes =Receipt_Number)
             and payment_type <>'Cheque' and (Amount_Lbp/Rate + Amount_USD ) <>0
             "
