@@ -333,7 +333,7 @@ Partial Class Frm_Reports_Repairs_Services_Details
         '
         Me.CB_EMPLOYEE.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_EMPLOYEE.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_EMPLOYEE.ForeColor = System.Drawing.Color.White
+        Me.CB_EMPLOYEE.ForeColor = System.Drawing.Color.Black
         Me.CB_EMPLOYEE.FormattingEnabled = True
         Me.CB_EMPLOYEE.Location = New System.Drawing.Point(916, 65)
         Me.CB_EMPLOYEE.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
