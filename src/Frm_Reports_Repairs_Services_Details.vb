@@ -150,6 +150,7 @@ order by Temp.Service_Type asc "
         Catch
             ' Text that matches no active supplier name empties the box and S_ID. The report then
             ' runs with no supplier filter.
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
@@ -179,10 +180,13 @@ order by Temp.Service_Type asc "
         End If
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
         ' Uses the same filters as the grid query, so the totals match the listed rows. Revenue is
@@ -207,17 +211,19 @@ order by Temp.Service_Type asc "
         End If
         adp = New SqlDataAdapter(cmd)
         Dim dt1 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt1)
-        con.Close()
         Try
-            ' With no matching rows the sums are NULL, the assignment throws and is swallowed, and
-            ' the boxes keep their earlier values.
-            T_Total_Cost.Text = dt1.Rows(0).ItemArray(0)
-            T_Total_Selling.Text = dt1.Rows(0).ItemArray(1)
-            T_Total_Revenue.Text = dt1.Rows(0).ItemArray(2)
-            T_Total_Loss.Text = dt1.Rows(0).ItemArray(3)
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt1)
+        Finally
+            con.Close()
+        End Try
+        Try
+            ' With no matching rows the sums are NULL and the boxes are shown empty.
+            T_Total_Cost.Text = dt1.Rows(0).ItemArray(0).ToString
+            T_Total_Selling.Text = dt1.Rows(0).ItemArray(1).ToString
+            T_Total_Revenue.Text = dt1.Rows(0).ItemArray(2).ToString
+            T_Total_Loss.Text = dt1.Rows(0).ItemArray(3).ToString
         Catch
 
         End Try
@@ -242,7 +248,6 @@ order by Temp.Service_Type asc "
             DG_Temp.DataSource = dt1
             S_ID = DG_Temp.Item(0, 0).Value.ToString
         Catch
-            CB_Supplier.Text = ""
             S_ID = ""
         End Try
     End Sub
