@@ -72,14 +72,14 @@ Partial Public Class Frm_Reports_Sales
 
             sql = sql & " Group by  O.Source  "
             ' Each return subquery negates its money columns so the outer SUM nets returns against
-            ' sales for each source. The sum(ord.Qty) column is not negated. The query uses UNION
+            ' sales for each source. This subquery negates sum(ord.Qty) as well. The query uses UNION
             ' ALL rather than UNION so that a sales row and a return row with identical values are
             ' not merged into one.
-            sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)," & vbCrLf &
+            sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                 "            Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                 "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1) ,Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                "Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(od.Final_Price/11) *(-1) as [GST], sum(od.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
-                "Sum((od.Final_Price)  - (od.Final_Price/11) - (od.Final_Price*0.006) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
+                "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(ord.Final_Price/11) *(-1) as [GST], sum(ord.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
+                "Sum((ord.Final_Price)  - (ord.Final_Price/11) - (ord.Final_Price*0.006) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
                 "          from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S" & vbCrLf &
                 "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                 "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -180,7 +180,7 @@ Partial Public Class Frm_Reports_Sales
                 sql = sql & MyCategoryFilter
 
             End If
-            If CB_Group.Text <> "" Then sql = sql & " and I.Item_Group= @ItemGroup "
+            If CB_Group.Text <> "" Then sql = sql & " and od.Stock_ID in (select I.ID from Inventory I where I.Item_Group= @ItemGroup) "
 
             sql = sql & " Group by  O.Source "
             sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)," & vbCrLf &
@@ -209,7 +209,7 @@ Partial Public Class Frm_Reports_Sales
                 sql = sql & MyCategoryFilter
 
             End If
-            If CB_Group.Text <> "" Then sql = sql & " and I.Item_Group= @ItemGroup "
+            If CB_Group.Text <> "" Then sql = sql & " and od.Stock_ID in (select I.ID from Inventory I where I.Item_Group= @ItemGroup) "
 
             sql = sql & " Group by  O.Source "
 
@@ -448,11 +448,11 @@ Partial Public Class Frm_Reports_Sales
                 ' In this branch, returns are grouped by Orr.Source while sales are grouped by
                 ' O.Source. A return is therefore counted under the source recorded on the return,
                 ' and the outer GROUP BY merges the two.
-                sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)," & vbCrLf &
+                sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                     "            Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                     "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1) ,Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                    "Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
-                    "Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
+                    "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
+                    "Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
                     "          from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S" & vbCrLf &
                     "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                     "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -540,7 +540,7 @@ Partial Public Class Frm_Reports_Sales
                         "Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END) as [Total_Cost]," & vbCrLf &
                         "Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)) as [Total_Revenue] " & vbCrLf &
                         "            from Order_Main O, Order_Details OD,Clients C " & vbCrLf &
-                        "            where  C.ID=O.C_ID and  OD.Entry_Date=O.O_Date   " & vbCrLf &
+                        "            where  C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   " & vbCrLf &
                         "            and OD.Inventory_Type = 'SERVICE' and O.I_ID<> '0'  " & vbCrLf &
                         "            and Od.Entry_Date between @DateFrom and @DateTo" & vbCrLf &
                         "            and od.delete_Flag='0'  and OD.Description not like '%VISA%' "
@@ -556,7 +556,7 @@ Partial Public Class Frm_Reports_Sales
                         sql = sql & MyCategoryFilter
 
                     End If
-                    If CB_Group.Text <> "" Then sql = sql & " and I.Item_Group= @ItemGroup "
+                    If CB_Group.Text <> "" Then sql = sql & " and od.Stock_ID in (select I.ID from Inventory I where I.Item_Group= @ItemGroup) "
 
                     sql = sql & " Group by  O.Source "
                     sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)," & vbCrLf &
@@ -578,7 +578,7 @@ Partial Public Class Frm_Reports_Sales
                     If CB_Exclude_Open_Orders.Checked = True Then sql = sql & " and O.I_ID <>'0' "
 
                     If CB_Warehouse.Text <> "" Then sql = sql & "  And od.warehouse=@Warehouse"
-                    If CB_Group.Text <> "" Then sql = sql & " and I.Item_Group= @ItemGroup "
+                    If CB_Group.Text <> "" Then sql = sql & " and od.Stock_ID in (select I.ID from Inventory I where I.Item_Group= @ItemGroup) "
                     If CB_Exclude_Filetered_Categories.Checked Then
 
                         Filter_My_Categories()
@@ -619,9 +619,12 @@ Partial Public Class Frm_Reports_Sales
         ' The connection is opened explicitly and closed after Fill. Fill leaves a connection open
         ' if it was already open when it was called.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
 
         ' Clears the highlight that the grid places on the first row after binding. The count
