@@ -53,9 +53,12 @@ sum(I.T_Other7) as   '" & Frm_Main.Diamond_PO_Other7.ToUpper & "'
         cmd.CommandTimeout = 360
         Dim tbl As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tbl)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tbl)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tbl
         ' An aggregate with no GROUP BY always yields one row, so the grid holds exactly two rows
         ' here and Rows(0) exists.
@@ -242,9 +245,12 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
         cmd.CommandTimeout = 360
         Dim tbl As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tbl)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tbl)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tbl
         ' The filters can leave no rows, so the first row is only touched when one exists.
         If DG.Rows.Count > 0 Then
@@ -272,7 +278,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
         Clear_Fields()
         ' The outer query nets sales against returns per barcode and description. For example, 3
         ' sold and 1 returned in the range gives a SOLD QTY of 2.
-        sql = "select Temp.Barcode, Temp.Description, sum(Temp.SOLD_QTY) as [SOLD QTY], sum(Temp.STOCK_QTY) as [STOCK QTY] 
+        sql = "select Temp.Barcode, Temp.Description, sum(Temp.SOLD_QTY) as [SOLD QTY], max(Temp.STOCK_QTY) as [STOCK QTY] 
         from (
         "
         sql &= "select I.Barcode,od.Description,Sum(od.Qty) as[SOLD_QTY], I.Qty as [STOCK_QTY]
@@ -309,9 +315,12 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
         cmd.CommandTimeout = 360
         Dim tbl As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tbl)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tbl)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tbl
         If DG.Rows.Count > 0 Then
             DG.Rows(0).Selected = False
