@@ -7,10 +7,10 @@ Partial Public Class Frm_Reports_Sales
     ''' ignores parameters the text does not use. One method therefore serves every query shape.
     ''' </summary>
     Private Sub Add_Filter_Parameters()
-        ' The picker text gets a time of day so BETWEEN covers both whole days. A From and To of
-        ' the same date spans that single day. The string has to parse as a date on the server.
-        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Text + " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Text + " 11:59:59 PM")
+        ' The picker date gets a time of day so BETWEEN covers both whole days. A From and To of
+        ' the same date spans that single day. The value is sent as a date, not as text.
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)
         cmd.Parameters.AddWithValue("@InvoiceNumber", T_Invoice_Number.Text)
         cmd.Parameters.AddWithValue("@Model", T_Model.Text)
@@ -177,9 +177,12 @@ Group by Temp.Stone_Type
 
         ' Because the connection is opened here, Fill leaves it open. The Close below is required.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Column 3 is Total_Carat here. N2 shows 1.256 as 1.26.
         DG.Columns(3).DefaultCellStyle.Format = "N2"
@@ -331,11 +334,16 @@ Prefix3 as [Prefix3], (CASE WHEN isnumeric(CS_Carat) <> 0 THEN CAST(CS_Carat AS 
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
-        DG.Columns(3).DefaultCellStyle.Format = "N2"
+        DG.Columns("Carat1").DefaultCellStyle.Format = "N2"
+        DG.Columns("Carat2").DefaultCellStyle.Format = "N2"
+        DG.Columns("Carat3").DefaultCellStyle.Format = "N2"
         DG.Rows(0).Selected = False
 
     End Sub
