@@ -117,6 +117,9 @@ Prefix3 as [Prefix3], (CASE WHEN isnumeric(CS_Carat) <> 0 THEN CAST(CS_Carat AS 
             ' In the returns half the invoice box matches the return number.
             sql = sql & " and ord.Return_Number = @Invoice_Number "
         End If
+        If CB_Exclude_Open_Orders.Checked = True Then
+            sql = sql & " and O.I_ID <>'0' "
+        End If
         If CB_S_Category.Text <> "" Then
             sql = sql & " and od.CT_ID=@CT_ID "
         End If
@@ -179,13 +182,18 @@ Prefix3 as [Prefix3], (CASE WHEN isnumeric(CS_Carat) <> 0 THEN CAST(CS_Carat AS 
         cmd.CommandTimeout = 360
         DT = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
-        ' The index follows the select's column order, so reordering the columns changes which
-        ' column gets this format.
-        DG.Columns.Item(3).DefaultCellStyle.Format = "N2"
+        ' The columns are looked up by the names given in the select, so renaming a column there
+        ' changes which column gets this format.
+        DG.Columns.Item("Carat1").DefaultCellStyle.Format = "N2"
+        DG.Columns.Item("Carat2").DefaultCellStyle.Format = "N2"
+        DG.Columns.Item("Carat3").DefaultCellStyle.Format = "N2"
         DG.Rows(0).Selected = False
 
     End Sub
