@@ -182,10 +182,13 @@ Partial Public Class Frm_Reports_Sales
         adp = New SqlDataAdapter(cmd)
         cmd.CommandTimeout = 360
         Dim dt As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         Me.DG.DataSource = dt
         Me.DG.Rows(0).Selected = False
@@ -255,7 +258,7 @@ Partial Public Class Frm_Reports_Sales
   
        from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I where  I.ID= od.Stock_ID 
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
-       and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='Stones'
+       and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='Stones' and orr.Invoice_number=O.I_ID and ord.Entry_Date=orr.Entry_Date
        and Orr.Entry_Date between @From_Date and @To_Date
        and od.delete_Flag='0'  "
         If Me.T_Barcode_Filter.Text <> "" Then
@@ -298,10 +301,13 @@ Partial Public Class Frm_Reports_Sales
 
         cmd.CommandTimeout = 360
         Dim dt As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         Me.DG.DataSource = dt
         Me.DG.Rows(0).Selected = False
