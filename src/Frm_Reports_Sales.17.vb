@@ -30,14 +30,14 @@ Partial Public Class Frm_Reports_Sales
         (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END ) / (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc)  as [Cost] ,
         Weight_Diamond_A,Weight_OS,Stock_Type,od.Inventory_Type,od.Invoice_Text,
         od.Weight_Silver,od.Weight_Platinum,
-         case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End as [Weight 18K],
+         case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/750) when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End as [Weight 18K],
         o.Counter,o.Employee,I.Collection,od.Vat_Percentage,od.Vat_Amount,I.Model
           "
         Else
             ' In both branches Item_Discount is a percentage: Price 100, qty_R 2 and discount 10
             ' give 200 - 20 = 180 for Final Price After Return, before conversion. Equiv Weight is
             ' Weight_Gold × the stock type's value ÷ Main_Gold_Fund_Type, for example 10 × 450 ÷
-            ' 750 = 6; most Weight 18K branches divide by 750 instead. Unlisted stock types give
+            ' 750 = 6; Weight 18K divides by 750 instead. Unlisted stock types give
             ' '0'. The Frm_Main values are pasted into the SQL text, so they must render as plain
             ' numbers. Cost for item_type 'Piece' is Cost_price × Qty (50 × 3 = 150); other types
             ' use Cost_price unchanged.
@@ -51,7 +51,7 @@ Partial Public Class Frm_Reports_Sales
         case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End as [Equiv Weight],
         (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END ) * (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Cost] ,
         Weight_Diamond_A,Weight_OS,Stock_Type,od.Inventory_Type,od.Invoice_Text,od.Weight_Silver,od.Weight_Platinum,
-         case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End as [Weight 18K],
+         case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/750) when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End as [Weight 18K],
         o.Counter,o.Employee,I.Collection,od.Vat_Percentage,od.Vat_Amount,I.Model
           "
         End If
@@ -146,12 +146,12 @@ Partial Public Class Frm_Reports_Sales
         If CB_S_Category.Text <> "" Then sql &= " and od.CT_ID=@CT_ID "
         If CB_Supplier.Text <> "" Then sql &= " and od.S_ID=@S_ID "
         If CB_Exclude_Open_Orders.Checked = True Then sql &= " and O.I_ID <>'0' "
-        If CB_Location.Text <> "" Then sql &= " and I.Location= @Location "
-        If CB_Item_Type.Text <> "" Then sql &= " And i.G_Item_Type=@Item_Type "
-        If CB_Stock_Type.Text <> "" Then sql &= " And i.G_Stock_Type=@Stock_Type "
-        If CB_Origin.Text <> "" Then sql &= " And i.Origin=@Origin "
+        If CB_Location.Text <> "" Then sql &= " and  1=0 "
+        If CB_Item_Type.Text <> "" Then sql &= " and  1=0 "
+        If CB_Stock_Type.Text <> "" Then sql &= " and  1=0 "
+        If CB_Origin.Text <> "" Then sql &= " and  1=0 "
         If CB_PRICE_RANGE.Text <> "" Then sql &= " And od.Final_Price BETWEEN @Price_From and @Price_To "
-        If T_External_Ref_Number.Text <> "" Then sql &= " and I.External_Ref_Number like '%' + @External_Ref_Number + '%' "
+        If T_External_Ref_Number.Text <> "" Then sql &= " and  1=0 "
         If T_SALES_SOURCE.Text <> "" Then sql &= " and o.Source=@Source "
         ' Service rows carry an empty Collection and Model, so any Collection or Model filter
         ' drops every service row through the always-false 1=0.
@@ -180,7 +180,7 @@ Partial Public Class Frm_Reports_Sales
         Else
             sql &= " UNION ALL select  Od.Barcode,C.Name,ord.Return_Number,Orr.Entry_Date as [Date],
             o.O_ID as [Order#],'SERVICE' as [Category],
-       'Returned- '+ od.Description,ord.Price*(-1)*(Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Price] , ord.qty*(-1),ord.qty*(-1), ord.Price*(-1)* ord.qty, 
+       'Returned- '+ od.Description,ord.Price*(-1)*(Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Price] , ord.qty*(-1),ord.qty*(-1), ord.Price*(-1)*(Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc)* ord.qty, 
         ord.Item_Discount,
        ord.Final_Price*(-1)* (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Final_Price],ord.Final_Price*(-1)* (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Final_Price], '0' as [Equiv Weight] ,
        ord.total_Cost*(-1) * (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Total_Cost],Weight_Diamond_A,Weight_OS,od.Stock_Type,od.Inventory_Type,od.Invoice_Text,
@@ -210,10 +210,10 @@ Partial Public Class Frm_Reports_Sales
         If T_Barcode_Filter.Text <> "" Then sql &= " and od.barcode = @Barcode "
         If T_Invoice_Number.Text <> "" Then sql &= " and ord.Return_Number = @Invoice_Number "
         If CB_PRICE_RANGE.Text <> "" Then sql &= " And od.Final_Price BETWEEN @Price_From and @Price_To "
-        If T_External_Ref_Number.Text <> "" Then sql &= " and I.External_Ref_Number like '%' + @External_Ref_Number + '%' "
-        If CB_Item_Type.Text <> "" Then sql &= " And i.G_Item_Type=@Item_Type "
-        If CB_Origin.Text <> "" Then sql &= " And i.Origin=@Origin "
-        If CB_Stock_Type.Text <> "" Then sql &= " And i.G_Stock_Type=@Stock_Type "
+        If T_External_Ref_Number.Text <> "" Then sql &= " and  1=0 "
+        If CB_Item_Type.Text <> "" Then sql &= " and  1=0 "
+        If CB_Origin.Text <> "" Then sql &= " and  1=0 "
+        If CB_Stock_Type.Text <> "" Then sql &= " and  1=0 "
         If T_Description_Filter.Text <> "" Then sql &= " and  od.description Like '%' + @Description + '%' "
         If CB_Exclude_Open_Orders.Checked = True Then sql &= " and O.I_ID <>'0' "
         If T_SALES_SOURCE.Text <> "" Then sql &= " and o.Source=@Source "
@@ -233,7 +233,7 @@ Partial Public Class Frm_Reports_Sales
 ,ord.Final_Price*(-1)/ (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Final_Price]
 , (case od.Stock_Type 
             when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) as [Equiv Weight] ,
-       ord.total_Cost*(-1),Weight_Diamond_A,Weight_OS,od.Stock_Type,od.Inventory_Type,od.Invoice_Text,
+       ord.total_Cost*(-1) / (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc),Weight_Diamond_A,Weight_OS,od.Stock_Type,od.Inventory_Type,od.Invoice_Text,
         od.Weight_Silver,od.Weight_Platinum,
          (case od.Stock_Type 
             when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/750) when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End ) *(-1) as [Weight18k] ,
@@ -249,7 +249,7 @@ Partial Public Class Frm_Reports_Sales
 ,ord.Final_Price*(-1)* (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Final_Price]
 , (case od.Stock_Type 
             when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) as [Equiv Weight] ,
-       ord.total_Cost*(-1),Weight_Diamond_A,Weight_OS,od.Stock_Type,od.Inventory_Type,od.Invoice_Text,
+       ord.total_Cost*(-1) * (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc),Weight_Diamond_A,Weight_OS,od.Stock_Type,od.Inventory_Type,od.Invoice_Text,
         od.Weight_Silver,od.Weight_Platinum,
          (case od.Stock_Type 
             when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/750) when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End ) *(-1) as [Weight18k] ,
@@ -295,15 +295,15 @@ Partial Public Class Frm_Reports_Sales
         If Frm_Main.Currency_Control = "Multiply" Then
             ' For stone sales the weights are 0, and Cost is the converted Cost_price without the
             ' Piece × Qty rule.
-            sql &= " Union ALl select  Od.Barcode,C.Name,o.I_ID as [Inv/Ret#],O.O_Date as [Date],o.O_ID as [Order#],I.Category,od.Description,Price* (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Price]
+            sql &= " Union ALl select  Od.Barcode,C.Name,o.I_ID as [Inv/Ret#],O.O_Date as [Date],o.O_ID as [Order#],I.Category,od.Description,Price/ (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Price]
 ,
-        od.Qty,od.qty_R, od.Total_Price * (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Total_Price], od.Item_Discount, od.Final_Price * (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Final_Price]
+        od.Qty,od.qty_R, od.Total_Price / (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Total_Price], od.Item_Discount, od.Final_Price / (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Final_Price]
 ,
-        ((Price* (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc)
-  * qty_R) - (Price* (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc)
+        ((Price/ (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc)
+  * qty_R) - (Price/ (Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc)
 *Qty_R)*0.01*(item_discount)) As [Final Price After Return],
        0,
-        od.cost_price*(Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Cost_Price]
+        od.cost_price/(Select top 1 Exchange_Rates.LBP_Rate_Sell from  Exchange_Rates where O.O_Date >= Exchange_Rates.Last_Modified order by Exchange_Rates.Last_Modified desc) as [Cost_Price]
  ,
         Weight_Diamond_A,Weight_OS,Stock_Type,od.Inventory_Type,od.Invoice_Text,od.Weight_Silver,od.Weight_Platinum,'0',
                 o.Counter,o.Employee,'',od.Vat_Percentage,od.Vat_Amount,''
@@ -401,7 +401,7 @@ Partial Public Class Frm_Reports_Sales
         If T_External_Ref_Number.Text <> "" Then sql &= " and I.External_Ref_Number like '%' + @External_Ref_Number + '%' "
         If T_SALES_SOURCE.Text <> "" Then sql &= " and o.Source=@Source "
         If T_REMARKS.Text <> "" Then sql &= " and o.Remarks like  '%' + @Remarks + '%' "
-        If T_Invoice_Number.Text <> "" Then sql &= " and ord.Return_Number = '0' "
+        If T_Invoice_Number.Text <> "" Then sql &= " and ord.Return_Number = @Invoice_Number "
         If CB_Exclude_Open_Orders.Checked = True Then sql &= " and O.I_ID <>'0' "
         If CB_Warehouse.Text <> "" Then sql &= " and ord.Warehouse=@Warehouse "
         If CB_PRICE_RANGE.Text <> "" Then sql &= " And od.Final_Price BETWEEN @Price_From and @Price_To "
@@ -446,9 +446,12 @@ Partial Public Class Frm_Reports_Sales
         cmd.CommandTimeout = 360
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Mono's grid makes no column for a byte() field (Windows makes an image column at 30, after Warehouse): add it empty.
         If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
@@ -480,17 +483,20 @@ Partial Public Class Frm_Reports_Sales
             T_TOTAL_SALES_AFTER_RETURNS.Text = 0
             i = 0
             ' With two or more rows the loop stops when i reaches Rows.Count - 1, so the last grid
-            ' row is not read. Any exception in the loop, such as a NULL Cost that CInt cannot
-            ' convert, ends it silently. The totals then cover only the rows read so far.
+            ' row is not read. A NULL or empty Cost or VAT counts as 0; any other exception in a
+            ' row skips the rest of that row silently, and the loop goes on with the next.
             Do
+                Try
+                Dim Cost As Double = If(DG.Item(15, i).Value.ToString = "", 0, CDbl(DG.Item(15, i).Value.ToString))
+                Dim Vat As Double = If(DG.Item(28, i).Value.ToString = "", 0, CDbl(DG.Item(28, i).Value.ToString))
                 ' Red marks rows where Qty differs from qty_R.
                 If Not DG.Item(8, i).Value.ToString = DG.Item(9, i).Value.ToString Then
                     Me.DG.Rows(i).DefaultCellStyle.BackColor = Color.Red
                     DG.Rows(i).DefaultCellStyle.ForeColor = Color.White
                 End If
                 ' Return rows carry a negative Cost, and this yellow overrides any red set just
-                ' above. CInt rounds the cost; only its sign matters here.
-                If CInt(DG.Item(15, i).Value.ToString) < 0 Then
+                ' above. Only the cost's sign matters here.
+                If Cost < 0 Then
                     Me.DG.Rows(i).DefaultCellStyle.BackColor = Color.Yellow
                     DG.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -500,10 +506,10 @@ Partial Public Class Frm_Reports_Sales
                 ' because their values are negative.
                 T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG.Item(8, i).Value.ToString())
                 T_Total_Sales.Text = CDbl(T_Total_Sales.Text) + CDbl(DG.Item(12, i).Value.ToString())
-                T_Total_Costs.Text = CDbl(T_Total_Costs.Text) + CDbl(DG.Item(15, i).Value.ToString())
+                T_Total_Costs.Text = CDbl(T_Total_Costs.Text) + Cost
                 T_TOTAL_SALES_AFTER_RETURNS.Text = CDbl(T_TOTAL_SALES_AFTER_RETURNS.Text) + CDbl(DG.Item(12, i).Value.ToString())
                 ' Column 28 is the VAT amount, which is negative on return rows.
-                T_Total_Tax.Text = CDbl(T_Total_Tax.Text) + CDbl(DG.Item(28, i).Value.ToString())
+                T_Total_Tax.Text = CDbl(T_Total_Tax.Text) + Vat
                 Try
                     ' Metal totals are weight × Qty. For rows with Qty of 0 or less the product is
                     ' negated again, so a return row with Equiv Weight -5 and Qty -1 gives -5 × -1
@@ -520,6 +526,7 @@ Partial Public Class Frm_Reports_Sales
                         T_TOTAL_PLATINUM.Text += DG.Item(22, i).Value.ToString * DG.Item(8, i).Value.ToString * -1
 
                     End If
+                Catch : End Try
                 Catch : End Try
                 i += 1
             Loop Until i = DG.Rows.Count - 1
