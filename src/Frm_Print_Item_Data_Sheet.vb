@@ -18,6 +18,7 @@ Public Class Frm_Print_Item_Data_Sheet
     Dim adp As SqlDataAdapter
 
     Private file_name_dir As String
+    Private export_ok As Boolean
 
     Private Sub Frm_Print_Item_Data_Sheet_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
@@ -60,8 +61,11 @@ Public Class Frm_Print_Item_Data_Sheet
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Export_To_PDF()
-        ' The PDF is exported first so that Send_Email attaches the file just written.
-        Send_Email()
+        ' The PDF is exported first so that Send_Email attaches the file just written; a failed
+        ' export sends nothing.
+        If export_ok Then
+            Send_Email()
+        End If
 
     End Sub
 
@@ -103,6 +107,7 @@ Public Class Frm_Print_Item_Data_Sheet
     End Sub
 
     Sub Export_To_PDF()
+        export_ok = False
         file_name_dir = Frm_Main.Invoice_Directory
         If Not System.IO.Directory.Exists(file_name_dir) Then
             System.IO.Directory.CreateDirectory(file_name_dir)
@@ -129,12 +134,17 @@ Public Class Frm_Print_Item_Data_Sheet
             End With
 
             objXrpFilter.Export()
-
+            export_ok = True
 
         Catch ex As Exception
             Call Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
 
+    End Sub
+
+    Private Sub Frm_Print_Item_Data_Sheet_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
     End Sub
 
 End Class
