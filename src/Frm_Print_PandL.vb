@@ -5,7 +5,6 @@ Imports System.Configuration
 Imports System.IO
 
 Public Class Frm_Print_PandL
-    Dim objDataView As DataView
     Dim objXrpFilter As New ReportDocument
     Dim con As SqlConnection
     ''' <summary>
@@ -229,7 +228,6 @@ Public Class Frm_Print_PandL
             Double.TryParse(Str_Expense_Accounts_Pending_Balances, Expense_Accounts_Pending_Balances)
         End If
         objXrpFilter.Database.Tables("PandL").SetDataSource(dataTable)
-        objXrpFilter.SetDataSource(objDataView)
         CrystalReportViewer1.ReportSource = objXrpFilter
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
