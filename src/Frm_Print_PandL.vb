@@ -250,9 +250,9 @@ Public Class Frm_Print_PandL
                 con.Close()
             End Try
             Dim i As Integer = 0
-            ' With no recipients no mail is sent. A failed send is reported and the remaining
-            ' recipients are still tried.
-            Do While i < dta.Rows.Count
+            ' With no recipients, or when the export wrote no file, no mail is sent. A failed send
+            ' is reported and the remaining recipients are still tried.
+            Do While i < dta.Rows.Count AndAlso File.Exists(file_name_dir)
                 Try
                     ' file_name_dir holds the full PDF path only after Export_To_PDF has run, so
                     ' the export must come before this loop.
