@@ -968,12 +968,12 @@ Public Class Frm_Print_Certificate
     End Sub
     ''' <summary>
     ''' Exports first, because that sets file_name_dir, and then emails that file. Export_To_PDF
-    ''' handles its own errors and returns normally, so the send is attempted even if no file was
-    ''' written.
+    ''' handles its own errors and returns normally, so nothing is sent if no file was written.
     ''' </summary>
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
 
         Export_To_PDF()
+        If Not File.Exists(file_name_dir) Then Exit Sub
 
         Try
             Dim sbj As String = Frm_Main.Soft_Name + " - Item Certification"

@@ -52,6 +52,7 @@ Public Class Frm_Print_Client_PV_A4
         ' Export_RV sets file_name_dir, which is the attachment sent below, so it has to run
         ' first.
         Export_RV()
+        If Not IO.File.Exists(file_name_dir) Then Exit Sub
 
         Try
             Dim subject As String

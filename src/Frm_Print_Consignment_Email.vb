@@ -37,7 +37,8 @@ Public Class Frm_Print_Consignment_Email
     ''' The order of checks must match the chains in Load, so the report exported is the one that
     ''' received data. Business names are tested before Invoice_Layout, so a named business always
     ''' gets its own report whatever its layout. Errors are shown in a message box and not rethrown,
-    ''' so callers carry on after a failed export.
+    ''' so the folder button carries on after a failed export; the email button sends only if the
+    ''' file exists.
     ''' </summary>
     Public Sub Export_Order()
         If Frm_Main.Business_Name = "Artemis Luxury" Then
@@ -137,6 +138,7 @@ Public Class Frm_Print_Consignment_Email
     ''' </summary>
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
         Export_Order()
+        If Not File.Exists(file_name_dir) Then Exit Sub
         Try
             Dim subject As String = Frm_Main.Soft_Name & " - Consignment Details"
             Dim body As String = "Dear Client," & vbNewLine & vbNewLine & "Attached you may find your Consignment details in PDF format." & vbNewLine & vbNewLine & "Best Regards," & vbNewLine & vbNewLine & Frm_Main.Business_Name & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & "       Powered by BrimeLia www.brimelia.example +15550100000"

@@ -144,6 +144,7 @@ Public Class Frm_Print_Gift_Voucher
 
         ' The export runs first so that file_name_dir names the new PDF to attach.
         Call Export_File()
+        If Not IO.File.Exists(file_name_dir) Then Exit Sub
 
         Try
 

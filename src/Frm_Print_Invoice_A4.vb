@@ -120,6 +120,7 @@ Public Class Frm_Print_Invoice_A4
     ''' </summary>
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
         Export_Invoice()
+        If Not IO.File.Exists(file_name_dir) Then Exit Sub
         Dim Title As String = Frm_Main.Soft_Name & " - Purchase Details"
         Dim DETAILS As String = "Dear Client," + vbNewLine + vbNewLine +
             "Attached you may find your purchase details in PDF format." + vbNewLine + vbNewLine +
@@ -152,8 +153,8 @@ Public Class Frm_Print_Invoice_A4
         ' Two exports of one invoice within the same second produce the same name.
         file_name_dir &= "INV" + InvoiceID + "_" + Now.ToString("yyyyMMddHHmmss") & ".pdf"
         ' Export errors are caught and only shown in a message box. The method still returns
-        ' normally, so both button handlers carry on after a failed export. file_name_dir then
-        ' holds the path that was meant to be written.
+        ' normally, so the folder button carries on after a failed export; the email button sends
+        ' only if the file at file_name_dir exists.
         Try
             ' Export() with no arguments takes its settings from the report's own ExportOptions
             ' object. That is why destination and format are set on that object here and not
