@@ -213,6 +213,40 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J37: a repair order's PRINT A4 mailed with EMAIL ORDER before any EXPORT TO PDF exports the order itself and
+    ''' mails it to the client.
+    ''' </summary>
+    <Fact>
+    Public Sub J37_repair_order_emailed_before_exporting_mails_a_new_pdf()
+        Login()
+        Dim client As String = Unique("RO MAIL CLIENT")
+        Dim cid As String = NewClient(client, "0")
+        Dim address As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@client.example"
+        Table("update Clients set Email=@p1 where ID=@p0", cid, address)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
+            ro.Show()
+            Dialogs.Pump()
+            Click(ro.B_New)
+            Click(ro.BP_Load_Client)
+            PickInLookUp(client)
+            Choose(ro.CB_Category, "Repair Order")
+            ro.CB_Warehouse.Text = "MAIN"
+            ro.CB_Product_Name.Text = "Ring"
+            Click(ro.B_Create_Product)
+            Click(ro.Button3)
+            Dim a4 As Frm_Print_Repair = Application.OpenForms.OfType(Of Frm_Print_Repair).Single()
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "ro-mail-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+            Forms.Frm_Main.Invoice_Directory = dir
+            Click(a4.Button2)
+            a4.Close()
+            ro.Close()
+            Assert.Equal(1, CInt(Scalar("select count(*) from Email_Logging where Email_To=@p0", address)))
+            Assert.Single(Directory.GetFiles(dir, "JobOrder_*.pdf"))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J37: a repair order with two lines of one supplier, deleted, reverses each line under its own product and description.
     ''' </summary>
     <Fact>
