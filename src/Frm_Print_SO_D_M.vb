@@ -63,4 +63,9 @@ Public Class Frm_Print_SO_D_M
             cr.Dispose()
         End Try
     End Sub
+
+    Private Sub Frm_Print_SO_D_M_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
