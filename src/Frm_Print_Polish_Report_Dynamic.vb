@@ -33,4 +33,9 @@ Public Class Frm_Print_Polish_Report_Dynamic
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_Polish_Report_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
