@@ -407,7 +407,6 @@ Partial Public Class Frm_Operations_Production_Order
         CB_Product.Text = DG_Temp.Item(i + 1, 0).Value.ToString
         i = i + 1
         T_Description.Text = DG_Temp.Item(i + 1, 0).Value.ToString
-        CB_Product.Text = T_Description.Text
         i = i + 1
         File_Name = DG_Temp.Item(i + 1, 0).Value.ToString
         i = i + 1
