@@ -129,10 +129,10 @@ Public Class Frm_Reports_Attendance_Log
                  " and status='Check Out' and U_ID =@U_ID "
             sql = sql & "order by operation_day, id"
             cmd = New SqlCommand(sql, con)
-            ' The picker text gets end-of-day times appended so that shifts on the To date fall
-            ' inside BETWEEN.
-            cmd.Parameters.Add("@From_Date", SqlDbType.NVarChar).Value = DTP_From.Text & " 00:00:00 AM"
-            cmd.Parameters.Add("@To_Date", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+            ' The To date gets its end-of-day time so that shifts on the To date fall inside
+            ' BETWEEN.
+            cmd.Parameters.Add("@From_Date", SqlDbType.DateTime).Value = DTP_From.Value.Date
+            cmd.Parameters.Add("@To_Date", SqlDbType.DateTime).Value = DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59))
             cmd.Parameters.Add("@U_ID", SqlDbType.NVarChar).Value = U_ID
             adp = New SqlDataAdapter(cmd)
             Dim ds_temp As New DataTable
@@ -345,8 +345,8 @@ Public Class Frm_Reports_Attendance_Log
               " and status='Check Out' and u_id=u.id "
         sql = sql & "order by operation_day, a.id"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.Add("@From_Date", SqlDbType.NVarChar).Value = DTP_From.Text & " 00:00:00 AM"
-        cmd.Parameters.Add("@To_Date", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+        cmd.Parameters.Add("@From_Date", SqlDbType.DateTime).Value = DTP_From.Value.Date
+        cmd.Parameters.Add("@To_Date", SqlDbType.DateTime).Value = DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59))
         adp = New SqlDataAdapter(cmd)
         Dim ds_temp As New DataTable
         con.Open()

@@ -106,8 +106,8 @@ Public Class Frm_Reports_Bank_Account_History
         ' Each day is taken whole, from midnight of From to 11:59:59 PM of To.
         sql = "SELECT B.ID, SA.Account, B.Entry_Date, B.Debit, B.Credit, B.Balance_Before,
             B.Balance_After, B.Reference, B.R_ID,B.Warehouse,B.Remarks,B.Name,B.Employee FROM Bank_History B, Setup_Accounts SA where  B.A_ID = SA.ID  
-             and b.entry_date between '" & DTP_From.Text & " 00:00:00 AM' 
-             and '" & DTP_TO.Text & " 11:59:59 PM'
+             and b.entry_date between '" & DTP_From.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "T00:00:00' 
+             and '" & DTP_TO.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "T23:59:59'
            "
         If CB_Warehouse.Text <> "" Then
             sql &= " And Warehouse='" & CB_Warehouse.Text.Replace("'", "''") & "' "

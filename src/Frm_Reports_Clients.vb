@@ -126,9 +126,9 @@ Public Class Frm_Reports_Clients
         command.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
         command.Parameters.Add("@Group", SqlDbType.NVarChar).Value = CB_Group.Text
         command.Parameters.Add("@Ring_Size", SqlDbType.NVarChar).Value = "%" & T_Ring_Size.Text & "%"
-        command.Parameters.Add("@Last_Transaction", SqlDbType.NVarChar).Value = DTP_Last_Transaction.Text
-        command.Parameters.Add("@From", SqlDbType.NVarChar).Value = DTP_FROM.Text & " 00:00:00 AM"
-        command.Parameters.Add("@To", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+        command.Parameters.Add("@Last_Transaction", SqlDbType.DateTime).Value = DTP_Last_Transaction.Value.Date
+        command.Parameters.Add("@From", SqlDbType.DateTime).Value = DTP_FROM.Value.Date
+        command.Parameters.Add("@To", SqlDbType.DateTime).Value = DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59))
     End Sub
 
     Sub load_grid()
@@ -628,8 +628,8 @@ GROUP BY
         cmd = New SqlCommand(sql, con)
         ' @Date_Start is the DTP_TO day at midnight and the query steps it back two years. Picking
         ' day D therefore covers D minus two years through D 23:59:59.
-        cmd.Parameters.Add("@Date_Start", SqlDbType.NVarChar).Value = DTP_TO.Text & " 0:00:00 "
-        cmd.Parameters.Add("@Date_End", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+        cmd.Parameters.Add("@Date_Start", SqlDbType.DateTime).Value = DTP_TO.Value.Date
+        cmd.Parameters.Add("@Date_End", SqlDbType.DateTime).Value = DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59))
         cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString()
         adp = New SqlDataAdapter(cmd)
         dsCOL.Clear()

@@ -33,14 +33,13 @@ Public Class Frm_Reports_Consignment_Inventory
     Public TOTAL_AMOUNT As String
 
     ''' <summary>
-    ''' The pickers' short-date text is sent as a string with the day's first and last second
-    ''' appended, so both whole days are included; SQL Server must be able to parse that text. All
-    ''' six parameters are added every time, so any filter clause can be appended without adding its
+    ''' The pickers' dates are sent with the day's first and last second, so both whole days are
+    ''' included. All six parameters are added every time, so any filter clause can be appended without adding its
     ''' own.
     ''' </summary>
     Private Sub Add_Filter_Parameters()
-        cmd.Parameters.Add("@Date_From", SqlDbType.NVarChar).Value = DTP_From.Text & " 00:00:00 AM"
-        cmd.Parameters.Add("@Date_To", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+        cmd.Parameters.Add("@Date_From", SqlDbType.DateTime).Value = DTP_From.Value.Date
+        cmd.Parameters.Add("@Date_To", SqlDbType.DateTime).Value = DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59))
         ' Nothing becomes "" so the parameter always carries a value.
         cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = If(C_ID, "")
         cmd.Parameters.Add("@Location", SqlDbType.NVarChar).Value = CB_Location.Text

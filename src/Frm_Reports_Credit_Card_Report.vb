@@ -61,10 +61,10 @@ Public Class Frm_Reports_Credit_Card_Report
         End If
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
         ' The end bound is 11:59:59 PM, so payments made during the last selected day are
         ' included.
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' This is added every time but is only read when the warehouse clause was appended.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)
