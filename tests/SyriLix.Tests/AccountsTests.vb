@@ -238,6 +238,27 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
+    ''' J12 anniversaries report over the new year (From in December, To in January): a client's anniversary of early
+    ''' January is listed.
+    ''' </summary>
+    <Fact>
+    Public Sub J12_anniversaries_report_over_the_new_year_lists_a_january_anniversary()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim name As String = "T1 Anniv " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Session.Table("insert into Client_Anniversary_List (C_ID, Date, Type, Delete_Flag) values (@p0, @p1, 'WEDDING', '0')", Session.NewClient(name, "0"), New Date(2015, 1, 3))
+            Dim report As Frm_Reports_Clients_Anniversary = MainWindow.Opened(Sub() main.ClientsAnniversariesToolStripMenuItem.PerformClick()).OfType(Of Frm_Reports_Clients_Anniversary).Single()
+            report.DTP_FROM.Value = New Date(Today.Year, 12, 20)
+            report.DTP_TO.Value = New Date(Today.Year + 1, 1, 10)
+            report.T_LookUp.Text = name
+            Session.Click(report.Button2)
+            Assert.Equal(name, report.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow).Cells("Name").Value.ToString)
+            report.Dispose()
+            main.Hide()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J11 expense accounts and contacts: an account is saved once (name, mobile, MOF) and updated from its profile; the
     ''' accounts list prints it with its MOF; a
     ''' contact number must have 8 digits and is kept once; the contacts import keeps 8-digit numbers (a 7-digit one
