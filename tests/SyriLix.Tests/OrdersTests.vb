@@ -719,6 +719,27 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41: a production order found again by its description opens with the product it was saved with, and its Update
+    ''' Product keeps that product (not the description).
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_order_opened_again_keeps_its_product()
+        Login()
+        Dim client As String = Unique("PROD5 CLIENT"), job As String = Unique("BANGLE")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, job)
+            Assert.Equal("Ring", Scalar("select Product from Production_Order where Description=@p0", job).ToString)
+            po.T_Description_Filter.Text = job
+            Click(po.B_Search)
+            Assert.Equal("Ring", po.CB_Product.Text)
+            Click(po.B_Create_Product)
+            Assert.Equal("Ring", Scalar("select Product from Production_Order where Description=@p0", job).ToString)
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41 rule: a gold line of a supplier (10 g of 18K at 2 a gram plus 5 fixed labour) charges the supplier 25 and
     ''' 7.54 g; the line deleted on the order, or taken back to be edited, gives both back.
     ''' </summary>
