@@ -215,6 +215,30 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' J12: the clients report's Suggest Items for a client who bought and never returned anything opens the catalog
+    ''' without an error.
+    ''' </summary>
+    <Fact>
+    Public Sub J12_suggest_items_for_a_client_without_returns_opens_the_catalog()
+        Login()
+        Using d As New Dialogs
+            Dim client As String = Unique("SUGGEST CLIENT")
+            NewClient(client, "0")
+            SellForCash(d, client, IntakeGoldItem(d, "3", "10"), False)
+            Dim report As New Frm_Reports_Clients
+            Assert.Empty(OpenForm(report))
+            report.T_LookUp.Text = client
+            Click(report.Button2)
+            report.DG.ClearSelection()
+            report.DG.Rows(0).Selected = True
+            Click(report.B_Suggest_Items)
+            Assert.True(Forms.Frm_Reports_Inventory_Catalog.Visible)
+            Forms.Frm_Reports_Inventory_Catalog.Close()
+            report.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
