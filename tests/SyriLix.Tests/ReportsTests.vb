@@ -1043,4 +1043,23 @@ Public Class ReportsTests
             form.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Reports > Consignment Inventory: LOAD GEMS CONSIGNMENTS with no gem consignment matching the barcode lists nothing
+    ''' and totals 0, without an error.
+    ''' </summary>
+    <Fact>
+    Public Sub Consignment_gems_report_with_no_match_totals_zero()
+        Login()
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "MI_Reports_Inventory_Consignment_Inventory_Click")
+            Dialogs.Pump()
+            Dim report As Frm_Reports_Consignment_Inventory = Forms.Frm_Reports_Consignment_Inventory
+            report.T_Barcode_Filter.Text = Unique("NO GEM")
+            Click(report.Button5)
+            Assert.Empty(Rows(report.DG))
+            Assert.Equal({"0", "0"}, {report.TOTAL_QTY, report.TOTAL_AMOUNT})
+            report.Close()
+        End Using
+    End Sub
 End Class
