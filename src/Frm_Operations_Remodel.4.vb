@@ -490,7 +490,7 @@ Partial Public Class Frm_Operations_Remodel
             Dim Whatsapp_Phone_Number As String
             ' This opens the WhatsApp send page through the default URL handler, with the number
             ' and text filled in.
-            Whatsapp_Phone_Number = "https://api.whatsapp.com/send?phone=" & Mobile & "&text=" & SMS_BODY
+            Whatsapp_Phone_Number = "https://api.whatsapp.com/send?phone=" & Mobile & "&text=" & Uri.EscapeDataString(SMS_BODY)
 
 
             System.Diagnostics.Process.Start(Whatsapp_Phone_Number)
