@@ -378,10 +378,13 @@ Public Class Frm_Reports_Detailed_Cash_Report
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = dt
 
         dataTableForCashReportPrint.Clear()
@@ -483,10 +486,13 @@ Public Class Frm_Reports_Detailed_Cash_Report
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = dt
         If Frm_Main.Secondary_Currency_Label = "-" Then
             DG_Details.Columns(4).Visible = False
