@@ -260,6 +260,7 @@ CASE
             DG_TEMP.DataSource = T
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
