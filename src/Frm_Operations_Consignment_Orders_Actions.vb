@@ -43,9 +43,7 @@ Public Class Frm_Operations_Consignment_Orders_Actions
         End If
 
         Dim myDate, myFileName As String
-        myDate = Now
-        myDate = Now
-        myDate = CDate(myDate).ToString("ddMMyyyyhhmmss")
+        myDate = Now.ToString("ddMMyyyyHHmmssfff")
         Dim FILE_NAME As String = Directory & "Consignment_" + myDate + ".csv"
         Try
             File.Delete(FILE_NAME)

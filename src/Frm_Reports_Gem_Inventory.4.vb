@@ -209,8 +209,7 @@ CASE
         Dim CurrentDate As String
         Dim CurrentDateTime As String = Now()
 
-        CurrentDate = Now()
-        CurrentDate = CDate(CurrentDate).ToString("ddMMyyyyhhmmss")
+        CurrentDate = Now.ToString("ddMMyyyyHHmmssfff")
         Dim SaveFiDLG_FILE_NAME As String = Export_Path & "Stock_Gems_Odoo_" & CurrentDate & ".csv"
         Try
             IO.File.Delete(SaveFiDLG_FILE_NAME)

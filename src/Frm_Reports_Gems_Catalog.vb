@@ -920,10 +920,9 @@ CASE
         Dim MyTime As String
 
         MyTime = CStr(Now())
-        NewTime = CStr(Now)
-        ' hh is the hour on a 12-hour clock. The stamp has no separators, so each second gives a
-        ' new name.
-        NewTime = CDate(NewTime).ToString("ddMMyyyyhhmmss")
+        ' HH is the hour on a 24-hour clock and fff the milliseconds, so each export gets a new
+        ' name.
+        NewTime = Now.ToString("ddMMyyyyHHmmssfff")
 
         ' The folder setting is joined directly to the file name, so it must end with a path
         ' separator.

@@ -60,9 +60,7 @@ Partial Public Class Frm_Reports_Sales
         '----add the time to the file name
         Dim now1 As String = Now
         Dim date_after_replacing As String = Now
-        ' Now is turned into text and parsed back with the current culture. "hh" is a 12-hour
-        ' clock, so 14:05:09 gives the time part 020509.
-        date_after_replacing = CDate(date_after_replacing).ToString("ddMMyyyyhhmmss")
+        date_after_replacing = Now.ToString("ddMMyyyyHHmmssfff")
         ' The directory is joined without a separator, so Export_CSV_Directory must end with one.
         Dim ExportFile As String = ExportDirectory + "Sold_Jewelry_" + date_after_replacing + ".csv"
 

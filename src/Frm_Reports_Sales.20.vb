@@ -353,7 +353,7 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
         dt_export = Now
         dt_export = Now
         ' The time stamp in the name keeps exports of different times in separate files.
-        dt_export = CDate(dt_export).ToString("ddMMyyyyhhmmss")
+        dt_export = Now.ToString("ddMMyyyyHHmmssfff")
         ' The directory is joined without a separator, so Export_CSV_Directory must end with one.
         file_name = dir & ("Sales_Odoo_" & dt_export & ".csv")
 

@@ -28,9 +28,7 @@ Partial Public Class Frm_Reports_Sales
 
 
         Flag = Now
-        ' Flag goes through a string and back, so only whole seconds survive. Two exports in the
-        ' same second share a file name.
-        Flag = CDate(Flag).ToString("ddMMyyyyhhmmss")
+        Flag = Now.ToString("ddMMyyyyHHmmssfff")
 
 
         Dim Path As String

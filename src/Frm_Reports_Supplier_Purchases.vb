@@ -145,7 +145,7 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
 
         Dim strdate As String = Now
         strdate = Now
-        strdate = CDate(strdate).ToString("ddMMyyyyhhmmss")
+        strdate = Now.ToString("ddMMyyyyHHmmssfff")
 
         ' The folder path is joined without a separator, so it must already end with one.
         Dim exportFile As String = exportFolder & "Supplier_Purchase_" & strdate & ".csv"

@@ -154,9 +154,7 @@ Public Class Frm_Reports_Suppliers
         Dim DateTime As String
         Dim curDate As String = Now ' Store date and time values 
         DateTime = Now
-        ' Because hh is a 12-hour clock, 03:05:09 and 15:05:09 on the same day both give
-        ' ...030509, and the older file is deleted below.
-        DateTime = CDate(DateTime).ToString("ddMMyyyyhhmmss")
+        DateTime = Now.ToString("ddMMyyyyHHmmssfff")
         ' The directory setting must end with a path separator, because it is joined without one.
         Dim file_name As String = exportPath & "Suppliers_" & DateTime & ".csv"
         Try
