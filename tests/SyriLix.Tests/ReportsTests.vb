@@ -157,6 +157,33 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' Issue 54: the gems inventory's Load Report of all quantities totals the stones after a per-piece stone listed first
+    ''' with no stone count; that stone is left out of the totals and the user is told.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_gems_inventory_totals_go_on_past_a_stone_without_a_count()
+        Login()
+        Dim description As String = Unique("TOTALS DIAMOND")
+        Dim supplier As String = NewSupplier(Unique("GEM SUPP"))
+        Dim category As String = NewCategory(Unique("DIAM"), "DT" & Guid.NewGuid().ToString("N").Substring(0, 4).ToUpper)
+        Dim insert As String = "insert into Stones_Inventory (S_ID, Entry_Date, Barcode, Carat, Cut, Clarity, Color, Ct_Id, Description, Stone_Type, Stones_Qty, Qty, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Certificate_Flag, Delete_Flag, Warehouse, Sell_Stone_Per_Piece, Secondary_Currency_Flag) values (@p0, @p1, @p2, @p3, @p4, 'VS1', 'G', @p5, @p6, 'Diamond', @p7, 1, 900, 1500, '0', '0', 'MAIN', @p8, '0')"
+        Table(insert, supplier, Now, "SX" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper, 0.5D, "AAA", category, description, DBNull.Value, "1")
+        Table(insert, supplier, Now, "SX" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper, 1.25D, "oval", category, description, 1, "0")
+        Using d As New Dialogs
+            Dim gems As Frm_Reports_Gem_Inventory = Forms.Frm_Reports_Gem_Inventory
+            gems.Show()
+            Dialogs.Pump()
+            gems.T_Description.Text = description
+            gems.RB_Qty_All.PerformClick()
+            WithPicturesInDatabase(Sub() Click(gems.Button2))
+            Assert.Equal(2, Rows(gems.DG).Count())
+            Assert.Equal({1.25D, 1125D, 1875D}, {CDec(gems.T_Total_Carats.Text), CDec(gems.T_Total_Stones_Cost_Price.Text), CDec(gems.T_Total_Estimate_Selling.Text)})
+            Assert.Equal({"Some rows could not be added to the totals."}, d.Shown.ToArray())
+            gems.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J25: the gems catalog's Load Report Based On Rapnet, and its Load Report with the pictures kept in the database,
     ''' list a loose stone with its barcode shown and its stone ID hidden.
     ''' </summary>
