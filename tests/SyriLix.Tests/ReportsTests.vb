@@ -1089,4 +1089,33 @@ Public Class ReportsTests
             report.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Issue 54: the fund statement brings forward the opening balance (Balance_Before) of the earliest listed line, not
+    ''' its credit; a later load that lists no lines clears it.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_fund_statement_brings_forward_the_opening_balance()
+        Login()
+        Dim source As String = Unique("FUND SRC")
+        Dim insert As String = "insert into Fund_Statement (Entry_Date, Name, Source, Action, Account, Debit, Credit, Balance_Before, Balance_After, Notes, Remarks, Employee) values (@p0, 'SAFE', @p1, @p2, 'CHEQUES', @p3, @p4, @p5, @p6, '', '', 'ADMIN')"
+        Table(insert, Now, source, "Cheque Out", "0", "30", 100D, 70D)
+        Table(insert, Now, source, "Cheque In", "10", "0", 70D, 80D)
+        Using d As New Dialogs
+            Dim rep As Frm_Reports_Fund_Statement = Forms.Frm_Reports_Fund_Statement
+            rep.Show()
+            Dialogs.Pump()
+            rep.CB_Account.Text = "CHEQUES"
+            rep.CB_Source.Text = source
+            Click(rep.B_Load)
+            Assert.Equal(2, Rows(rep.DG).Count())
+            Assert.Equal(100D, CDec(rep.T_Brought_Forward.Text))
+            rep.CB_Source.Text = Unique("FUND NONE")
+            Click(rep.B_Load)
+            Assert.Empty(Rows(rep.DG))
+            Assert.Equal("", rep.T_Brought_Forward.Text)
+            rep.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
 End Class
