@@ -1118,4 +1118,27 @@ Public Class ReportsTests
             Assert.Empty(d.Shown)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Issue 54: on the detailed cash report, picking a transaction status after Payables keeps Payables picked, so the
+    ''' search lists the payments only.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_detailed_cash_report_keeps_payables_with_a_status()
+        Login()
+        Using d As New Dialogs
+            Dim rep As Frm_Reports_Detailed_Cash_Report = Forms.Frm_Reports_Detailed_Cash_Report
+            rep.Show()
+            Dialogs.Pump()
+            rep.RB_PV.PerformClick()
+            rep.RB_CANCELLED_TRANSACTIONS.PerformClick()
+            Assert.True(rep.RB_PV.Checked)
+            Assert.True(rep.RB_CANCELLED_TRANSACTIONS.Checked)
+            Click(rep.B_Search)
+            Assert.False(rep.DG_Details.Columns.Contains("BANK ACCOUNT"))
+            Assert.DoesNotContain(Rows(rep.DG_Details), Function(r) r.Cells("RV/PV").Value.ToString = "RV")
+            rep.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
 End Class
