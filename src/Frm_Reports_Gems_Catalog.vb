@@ -938,6 +938,7 @@ CASE
 
         ' AppendText creates the file if it is missing, so the header is written into a new file.
         Dim objWriter As StreamWriter = File.AppendText(MyFilePath)
+        Try
         If File.Exists(MyFilePath) Then
             objWriter.Write("Entry Date,Item Code,Description,Carat,Carat Price USD,Carat Price LBP,Total Balance USD, Total Balance LBP")
             objWriter.Write(Environment.NewLine)
@@ -948,11 +949,10 @@ CASE
             ' DG does not allow user-added rows, so RowCount holds only data rows.
             Do While I < DG.RowCount
                 ' Columns are read by the names produced by the export load query, so the grid
-                ' must hold that result before exporting. Values are written as they stand,
-                ' without quoting.
+                ' must hold that result before exporting. Only the description is quoted.
                 objWriter.Write(DG.Item("Entry_Date", I).Value.ToString & ",")
                 objWriter.Write(DG.Item("Barcode", I).Value.ToString & ",")
-                objWriter.Write(DG.Item("Description", I).Value.ToString & ",")
+                objWriter.Write("""" & DG.Item("Description", I).Value.ToString.Replace("""", """""") & """,")
                 ' The carat text is written as the grid shows it.
                 objWriter.Write(DG.Item("Carat", I).Value.ToString & ",")
                 objWriter.Write(DG.Item("Carat Price USD", I).Value.ToString & ",")
@@ -964,7 +964,9 @@ CASE
 
             Loop
         End If
-        objWriter.Close()
+        Finally
+            objWriter.Close()
+        End Try
         ' Opens the export folder in the shell after writing.
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         Process.Start(Frm_Main.Export_CSV_Directory)
