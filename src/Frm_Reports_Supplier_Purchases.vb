@@ -157,6 +157,7 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
         Dim sb As String = ""
         Dim objwriter As StreamWriter
         objwriter = File.AppendText(exportFile)
+        Try
         If File.Exists(exportFile) Then
             ' The header order must match the ten writes per row below. DueDate repeats the bill
             ' date, and Terms and Location stay empty.
@@ -166,12 +167,12 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
             Dim na As Integer = 0
             Do
                 objwriter.Write(DG.Item("Purchase#", na).Value.ToString & ",")
-                objwriter.Write(DG.Item("Name", na).Value.ToString & ",")
+                objwriter.Write(Csv_Field(DG.Item("Name", na).Value.ToString) & ",")
                 objwriter.Write(DG.Item("Value_Date", na).Value.ToString & ",")
                 objwriter.Write(DG.Item("Value_Date", na).Value.ToString & ",")
                 objwriter.Write("" & ",")
                 objwriter.Write("" & ",")
-                objwriter.Write(DG.Item("Remarks", na).Value.ToString & ",")
+                objwriter.Write(Csv_Field(DG.Item("Remarks", na).Value.ToString) & ",")
                 objwriter.Write(DG.Item("Gold_Amount", na).Value.ToString & ",")
                 objwriter.Write(DG.Item("Total", na).Value.ToString & ",")
                 objwriter.Write(DG.Item(("Amount " & Frm_Main.Main_Currency_Label) & "", na).Value.ToString)
@@ -181,8 +182,20 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
             Loop Until na = DG.RowCount - 1
 
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
         objwriter.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
+
+    Private Function Csv_Field(value As String) As String
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 End Class
