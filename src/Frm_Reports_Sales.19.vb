@@ -81,8 +81,8 @@ Partial Public Class Frm_Reports_Sales
 
             If (IO.File.Exists(ExportFile)) Then
                 ' There are 13 header columns, and each row writes 13 fields, leaving Terms, Memo
-                ' and ItemRate empty. Values are written without quotes, so a field holding a
-                ' comma or a line break changes the column count for that row.
+                ' and ItemRate empty. The customer, item and description are quoted when they hold
+                ' a comma, a quote or a line break.
                 file.Write("InvoiceNo,Customer,InvoiceDate,DueDate,Terms,Location,Memo,Item(Product/Service),ItemDescription,ItemQuantity,ItemRate,ItemAmount,Service Date")
                 file.Write(Environment.NewLine)
                 Dim TotalR As String = DG.RowCount - 1
@@ -90,7 +90,7 @@ Partial Public Class Frm_Reports_Sales
                 ' The last grid row is never exported.
                 Do While i < DG.RowCount - 1
                     file.Write(DG.Item("Inv/Ret#", i).Value.ToString + ",")
-                    file.Write(DG.Item("Name", i).Value.ToString + ",")
+                    file.Write(Csv_Field(DG.Item("Name", i).Value.ToString) + ",")
                     ' The sale date fills InvoiceDate, DueDate and Service Date.
                     file.Write(DG.Item("Date", i).Value.ToString + ",")
                     file.Write(DG.Item("Date", i).Value.ToString + ",")
@@ -98,8 +98,8 @@ Partial Public Class Frm_Reports_Sales
                     file.Write(DG.Item("Warehouse", i).Value.ToString + ",")
                     file.Write(",")
                     ' The Item field is the category followed by a space and the description.
-                    file.Write(DG.Item("Category", i).Value.ToString + " " + DG.Item("Description", i).Value.ToString + ",")
-                    file.Write(DG.Item("Description", i).Value.ToString + ",")
+                    file.Write(Csv_Field(DG.Item("Category", i).Value.ToString + " " + DG.Item("Description", i).Value.ToString) + ",")
+                    file.Write(Csv_Field(DG.Item("Description", i).Value.ToString) + ",")
                     file.Write(DG.Item("Qty", i).Value.ToString + ",")
                     file.Write(",") 'Rate
                     file.Write(DG.Item("Final_Price", i).Value.ToString + ",")

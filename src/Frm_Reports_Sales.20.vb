@@ -379,7 +379,7 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
                 ' keep the order of the header above.
                 sw.Write(DG.Item(0, count).Value.ToString() + ",") 'Date
                 sw.Write(DG.Item(1, count).Value.ToString() + ",") 'Invoice_NUmber
-                sw.Write(DG.Item(2, count).Value.ToString() + ",") 'Customer
+                sw.Write(Csv_Field(DG.Item(2, count).Value.ToString()) + ",") 'Customer
 
                 sw.Write(DG.Item(3, count).Value.ToString() + ",") 'Grand_Total_USD
                 sw.Write(DG.Item(4, count).Value.ToString() + ",") 'Grand_Total_LBP
@@ -390,7 +390,7 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
                 sw.Write(DG.Item(7, count).Value.ToString() + ",") 'VAT_Sales_Amount_LBP
 
                 sw.Write(DG.Item(8, count).Value.ToString() + ",") 'Barcode
-                sw.Write(DG.Item(9, count).Value.ToString()) 'description
+                sw.Write(Csv_Field(DG.Item(9, count).Value.ToString())) 'description
                 sw.Write(Environment.NewLine)
                 count = count + 1
             Loop Until count = DG.RowCount - 1

@@ -65,21 +65,21 @@ Partial Public Class Frm_Reports_Sales
                 index = 0
                 Do
 
-                    ' Positions 0 to 9 must follow the header order. Values are written as they
-                    ' are, without quotes.
+                    ' Positions 0 to 9 must follow the header order. The client and the
+                    ' description are quoted when they hold a comma, a quote or a line break.
                     objWriterx.Write(DG(0, index).Value.ToString() & ",")
 
 
                     objWriterx.Write(DG(1, index).Value.ToString() & ",")
 
 
-                    objWriterx.Write(DG(2, index).Value.ToString() & ",")
+                    objWriterx.Write(Csv_Field(DG(2, index).Value.ToString()) & ",")
 
 
                     objWriterx.Write(DG(3, index).Value.ToString() & ",")
 
 
-                    objWriterx.Write(DG(4, index).Value.ToString() & ",")
+                    objWriterx.Write(Csv_Field(DG(4, index).Value.ToString()) & ",")
 
 
                     objWriterx.Write(DG(5, index).Value.ToString() & ",")
@@ -121,7 +121,7 @@ Partial Public Class Frm_Reports_Sales
 
                     objWriterx.Write(DG("Barcode", index).Value.ToString() & ",")
 
-                    objWriterx.Write(DG("Name", index).Value.ToString() & ",")
+                    objWriterx.Write(Csv_Field(DG("Name", index).Value.ToString()) & ",")
 
 
                     objWriterx.Write(DG("Date", index).Value.ToString() & ",")
@@ -130,10 +130,10 @@ Partial Public Class Frm_Reports_Sales
                     objWriterx.Write(DG("Inv/Ret#", index).Value.ToString() & ",")
 
 
-                    objWriterx.Write(DG("Category", index).Value.ToString() & ",")
+                    objWriterx.Write(Csv_Field(DG("Category", index).Value.ToString()) & ",")
 
 
-                    objWriterx.Write(DG("Description", index).Value.ToString() & ",")
+                    objWriterx.Write(Csv_Field(DG("Description", index).Value.ToString()) & ",")
 
                     objWriterx.Write(DG("Cost", index).Value.ToString() & ",")
 
@@ -193,6 +193,13 @@ Partial Public Class Frm_Reports_Sales
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
+
+    Private Function Csv_Field(value As String) As String
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 
     ''' <summary>
     ''' Lists invoices and returns for the date range, optionally for one warehouse, and sums sales
