@@ -63,9 +63,9 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                 Do
                     str.Write(DG.Item(6, i).Value.ToString + ",")
                     str.Write(DG.Item(7, i).Value.ToString + ",")
-                    str.Write(DG.Item(5, i).Value.ToString + ",")
+                    str.Write(Csv_Field(DG.Item(5, i).Value.ToString) + ",")
                     str.Write(DG.Item(4, i).Value.ToString + ",")
-                    str.Write(DG.Item(9, i).Value.ToString + ",")
+                    str.Write(Csv_Field(DG.Item(9, i).Value.ToString) + ",")
                     str.Write(DG.Item(12, i).Value.ToString + ",")
                     str.Write(DG.Item(16, i).Value.ToString)
                     str.Write(Environment.NewLine)
@@ -80,6 +80,13 @@ Public Class Frm_Operations_Consignment_Orders_Actions
 
         End Try
     End Sub
+
+    Private Function Csv_Field(value As String) As String
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles B_Sell_All.Click
         If DG.RowCount = 1 Then

@@ -171,9 +171,9 @@ Public Class Frm_Reports_Suppliers
             Dim i = 0
             ' RowCount - 1 leaves out the blank new row.
             Do While i < DG.RowCount - 1
-                ' Values are not quoted, so a comma in a name or email shifts the columns.
-                sw.Write(DG("NAME", i).Value.ToString & ",")
-                sw.Write(DG("email", i).Value.ToString & ",")
+                ' The name and email are quoted when they hold a comma, a quote or a line break.
+                sw.Write(Csv_Field(DG("NAME", i).Value.ToString) & ",")
+                sw.Write(Csv_Field(DG("email", i).Value.ToString) & ",")
                 sw.Write(",")
                 sw.Write(DG("mobile", i).Value.ToString & ",")
                 sw.Write(",")
@@ -196,4 +196,11 @@ Public Class Frm_Reports_Suppliers
         LocalizedMsgBox("Export Successfully Done.")
         Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
+
+    Private Function Csv_Field(value As String) As String
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 End Class
