@@ -536,6 +536,7 @@ Partial Public Class Frm_Reports_Inventory_New
             ' no supplier filter is applied.
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try

@@ -318,6 +318,7 @@ Partial Public Class Frm_Reports_Inventory_New
             CT_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
