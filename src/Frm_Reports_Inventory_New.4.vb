@@ -446,11 +446,11 @@ Partial Public Class Frm_Reports_Inventory_New
                     ' Column 0 shows the image and column 1 holds Image_File_Directory. Every
                     ' query column sits one index to the right, so 10 is QTY and 11 is Cost Price.
                     ' Reordering the select list changes which values are summed.
-                    DG.Rows(k).Cells(0).Value = Image.FromFile(DG.Item(1, k).Value.ToString)
+                    DG.Rows(k).Cells(0).Value = Load_Image_Copy(DG.Item(1, k).Value.ToString)
                 Catch
                     ' An unreadable or missing file shows a placeholder image. If the placeholder
                     ' also fails, the outer Catch ends the loop for all remaining rows.
-                    DG.Rows(k).Cells(0).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                    DG.Rows(k).Cells(0).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                 End Try
 
                 If DG.Item(11, k).Value.ToString <> "" Then
