@@ -137,7 +137,7 @@ Partial Public Class Frm_Reports_Inventory_New
         Serial = Now
         ' The name changes every second, so it only repeats for a matching stamp. Deleting first
         ' then lets AppendText start from an empty file.
-        Serial = CDate(Serial).ToString("ddMMyyyyhhmmss")
+        Serial = CDate(Serial).ToString("ddMMyyyyHHmmss")
         Dim Rep_SaveAsCSVFileName As String = CSV_Files_Directory + "Stock_Odoo_" + Serial + ".csv"
 
         Try
@@ -149,6 +149,7 @@ Partial Public Class Frm_Reports_Inventory_New
         Dim sw As StreamWriter = File.AppendText(Rep_SaveAsCSVFileName)
 
         ' AppendText has just created the file, so this holds once the writer is open.
+        Try
         If File.Exists(Rep_SaveAsCSVFileName) Then
             'create the heading
             sw.Write("Entry Date," + "Item Code,Description,Qty,Unit_Price_USD,Unit_Price_LBP,Total_Balance_USD, Total_Balance_LBP")
@@ -156,10 +157,10 @@ Partial Public Class Frm_Reports_Inventory_New
             Dim Style1 As String
             Style1 = CStr(DG.RowCount - 1)
             Dim G_C As Integer = 0
-            Do
+            Do While G_C < DG.RowCount - 1
                 sw.Write(DG.Item("Entry_Date", G_C).Value.ToString + ",")
                 sw.Write(DG.Item("Barcode", G_C).Value.ToString + ",")
-                sw.Write(DG.Item("Description", G_C).Value.ToString + ",")
+                sw.Write("""" + DG.Item("Description", G_C).Value.ToString.Replace("""", """""") + """,")
                 sw.Write(DG.Item("Qty", G_C).Value.ToString + ",")
                 sw.Write(DG.Item("Unit Price USD", G_C).Value.ToString + ",")
                 sw.Write(DG.Item("Unit Price LBP", G_C).Value.ToString + ",")
@@ -169,9 +170,11 @@ Partial Public Class Frm_Reports_Inventory_New
                 sw.Write(DG.Item("Total Balance LBP", G_C).Value.ToString)
                 sw.Write(Environment.NewLine)
                 G_C = G_C + 1
-            Loop Until G_C = DG.RowCount - 1
+            Loop
         End If
-        sw.Close()
+        Finally
+            sw.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         ' Opens the export folder in the shell so the new file can be picked up.
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
@@ -188,7 +191,7 @@ Partial Public Class Frm_Reports_Inventory_New
         Dim str1, Serial As String
         str1 = Now
         Serial = Now
-        Serial = CDate(Serial).ToString("ddMMyyyyhhmmss")
+        Serial = CDate(Serial).ToString("ddMMyyyyHHmmss")
         Dim Rep_SaveAsCSVFileName As String = CSV_Files_Directory + "Inventory_" + Serial + ".csv"
 
         Try
@@ -196,11 +199,12 @@ Partial Public Class Frm_Reports_Inventory_New
         Catch ex As Exception
         End Try
 
-        ' Any failure while writing ends the export without the success message.
+        ' Any failure while writing ends the export with its message instead of the success message.
+        Dim sw As StreamWriter = Nothing
         Try
 
             Dim delimiter As String = ""
-            Dim sw As StreamWriter = File.AppendText(Rep_SaveAsCSVFileName)
+            sw = File.AppendText(Rep_SaveAsCSVFileName)
 
             If File.Exists(Rep_SaveAsCSVFileName) Then
                 'create the heading
@@ -209,19 +213,20 @@ Partial Public Class Frm_Reports_Inventory_New
                 Dim Style1 As String
                 Style1 = CStr(DG.RowCount - 1)
                 Dim G_C As Integer = 0
-                Do
+                Do While G_C < DG.RowCount - 1
                     sw.Write(DG.Item("Barcode", G_C).Value.ToString + ",")
                     sw.Write(DG.Item("G_Weight_Gold", G_C).Value.ToString)
                     sw.Write(Environment.NewLine)
                     G_C = G_C + 1
-                Loop Until G_C = DG.RowCount - 1
+                Loop
             End If
             sw.Close()
             Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
             System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
 
         Catch ex As Exception
-
+            If sw IsNot Nothing Then sw.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
     End Sub
 End Class
