@@ -418,9 +418,12 @@ Partial Public Class Frm_Reports_Inventory_New
         cmd.CommandTimeout = 360
         Dim dtv As DataTable = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtv)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtv)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dtv
         ' Mono's grid makes no column for a byte() field (Windows makes an image column after the designer's Column1): add it empty.
         Cls_Grid_Picture_Column.Add(DG, "Image_DB")
