@@ -119,6 +119,31 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J25: the inventory report's Export QuickBooks writes a listed piece's total cost under Purchase Cost and leaves
+    ''' Price / Rate Includes Tax empty.
+    ''' </summary>
+    <Fact>
+    Public Sub J25_inventory_report_quickbooks_export_writes_the_cost_under_purchase_cost()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "3", "10")
+            d.Shown.Clear()
+            Dim rep As Frm_Reports_Inventory_New = Forms.Frm_Reports_Inventory_New
+            rep.Show()
+            Dialogs.Pump()
+            rep.T_S_REF_NUMBER.Text = barcode
+            Click(rep.B_Load_Inv_Report)
+            Dim cost As String = rep.DG.Item("Total Cost", 0).Value.ToString
+            Assert.NotEqual("", cost)
+            ClickExport(rep.B_Export2)
+            Assert.Equal("Export Successfully Done.", d.Shown.First())
+            rep.Close()
+            Dim fields As String() = Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Inventory_*.csv").SelectMany(Function(f) File.ReadAllLines(f)).Single(Function(l) l.Contains("," & barcode & ",")).Split(","c)
+            Assert.Equal({"", cost}, {fields(6), fields(9)})
+        End Using
+    End Sub
+
     ''' <summary>J25: the gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
     <Fact>
     Public Sub J25_gems_inventory_lists_produced_stones()
