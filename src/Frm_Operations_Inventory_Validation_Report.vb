@@ -707,8 +707,7 @@ Public Class Frm_Operations_Inventory_Validation_Report
 
     ''' <summary>
     ''' Runs on every text change, so S_ID stays set only while the text is exactly a supplier name.
-    ''' Any other text is cleared along with S_ID. Clearing raises this handler once more, which
-    ''' finds no match and stops there because the text is already empty.
+    ''' Any other text is kept with S_ID empty, so it can be typed.
     ''' </summary>
     Private Sub CB_Supplier_TextChanged(sender As Object, e As EventArgs) Handles CB_Supplier.TextChanged
         Try
@@ -722,8 +721,13 @@ Public Class Frm_Operations_Inventory_Validation_Report
             adp.Fill(dt_S_ID_temp)
             con.Close()
             DG_TEMP.DataSource = dt_S_ID_temp
-            S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            If dt_S_ID_temp.Rows.Count > 0 Then
+                S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            Else
+                S_ID = ""
+            End If
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try

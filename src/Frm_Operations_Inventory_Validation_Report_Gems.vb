@@ -313,9 +313,13 @@ Public Class Frm_Operations_Inventory_Validation_Report_Gems
             adp.Fill(Cat)
             con.Close()
             DG_TEMP.DataSource = Cat
-            ' This runs on every keystroke. Text that is not an exact live supplier name is wiped
-            ' straight away, and S_ID is emptied with it.
-            S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            ' This runs on every keystroke. Text that is not an exact live supplier name is kept,
+            ' and S_ID is emptied.
+            If Cat.Rows.Count > 0 Then
+                S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            Else
+                S_ID = ""
+            End If
 
         Catch ex As Exception
             con.Close()

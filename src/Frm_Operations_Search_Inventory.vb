@@ -866,7 +866,7 @@ Public Class Frm_Operations_Search_Inventory
     End Function
 
     ''' <summary>
-    ''' Same rule for categories: only an exact active category name keeps its text and sets CT_ID.
+    ''' Same rule for categories: only an exact active category name sets CT_ID; other text is kept.
     ''' </summary>
     Private Sub CB_S_Category_TextChanged(sender As Object, e As EventArgs) Handles CB_S_Category.TextChanged
         Try
@@ -882,10 +882,15 @@ Public Class Frm_Operations_Search_Inventory
             adp.Fill(dt)
             con.Close()
             DG_TEMP.DataSource = dt
-            CT_ID = DG_TEMP(0, 0).Value.ToString
+            If dt.Rows.Count > 0 Then
+                CT_ID = DG_TEMP(0, 0).Value.ToString
+            Else
+                CT_ID = ""
+            End If
 
 
         Catch ex As Exception
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
@@ -893,8 +898,7 @@ Public Class Frm_Operations_Search_Inventory
 
     ''' <summary>
     ''' This runs on every text change, so any text that is not an exact active supplier name,
-    ''' including a partly typed one, is cleared at once. Clearing fires this handler again with "",
-    ''' which also finds nothing and ends with S_ID empty.
+    ''' including a partly typed one, is kept with S_ID empty.
     ''' </summary>
     Private Sub CB_Supplier_TextChanged(sender As Object, e As EventArgs) Handles CB_Supplier.TextChanged
         Try
@@ -910,9 +914,14 @@ Public Class Frm_Operations_Search_Inventory
             adp.Fill(dt)
             con.Close()
             DG_TEMP.DataSource = dt
-            S_ID = DG_TEMP(0, 0).Value.ToString
+            If dt.Rows.Count > 0 Then
+                S_ID = DG_TEMP(0, 0).Value.ToString
+            Else
+                S_ID = ""
+            End If
 
         Catch ex As Exception
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
