@@ -94,10 +94,13 @@ order by O.id desc
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If DG.Rows.Count > 0 Then DG.Rows(0).Selected = False
     End Sub
@@ -261,10 +264,13 @@ and Entry_Date between  @From and @To
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If DG.Rows.Count > 0 Then DG.Rows(0).Selected = False
     End Sub
@@ -469,10 +475,13 @@ and Entry_Date between  @From and @To
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If Frm_Main.Secondary_Currency_Label = "-" Then
             DG.Columns(4).Visible = False
