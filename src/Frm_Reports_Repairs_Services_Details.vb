@@ -248,6 +248,7 @@ order by Temp.Service_Type asc "
             DG_Temp.DataSource = dt1
             S_ID = DG_Temp.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             S_ID = ""
         End Try
     End Sub
