@@ -130,11 +130,11 @@ Partial Public Class Frm_Reports_Sales
             If CB_Group.Text <> "" Then sql = sql & " and I.Item_Group= @ItemGroup "
 
             sql = sql & " Group by O.Source  "
-            sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)," & vbCrLf &
+            sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                 "                Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                 "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1),Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                "            Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(od.Final_Price/11) *(-1) as [GST], sum(od.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
-                "Sum((od.Final_Price)  - (od.Final_Price/11) - (od.Final_Price*0.006) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]           from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S" & vbCrLf &
+                "            Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(ord.Final_Price/11) *(-1) as [GST], sum(ord.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
+                "Sum((ord.Final_Price)  - (ord.Final_Price/11) - (ord.Final_Price*0.006) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]           from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S" & vbCrLf &
                 "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                 "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'Stones'" & vbCrLf &
                 "             and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date " & vbCrLf &
@@ -183,12 +183,12 @@ Partial Public Class Frm_Reports_Sales
             If CB_Group.Text <> "" Then sql = sql & " and od.Stock_ID in (select I.ID from Inventory I where I.Item_Group= @ItemGroup) "
 
             sql = sql & " Group by  O.Source "
-            sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)," & vbCrLf &
+            sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                 "            Sum(Od.Price * ord.qty) *(-1)," & vbCrLf &
                 "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1)," & vbCrLf &
                 "Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                "Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(od.Final_Price/11) *(-1) as [GST], sum(od.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
-                "Sum((od.Final_Price)  - (od.Final_Price/11) - (od.Final_Price*0.006) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
+                "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(ord.Final_Price/11) *(-1) as [GST], sum(ord.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
+                "Sum((ord.Final_Price)  - (ord.Final_Price/11) - (ord.Final_Price*0.006) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
                 "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr" & vbCrLf &
                 "        where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                 "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'SERVICE'" & vbCrLf &
@@ -253,7 +253,7 @@ Partial Public Class Frm_Reports_Sales
                 End If
 
                 sql = sql & " Group by  O.Source  "
-                sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty), Sum(ord.Final_Price)*(-1)," & vbCrLf &
+                sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)," & vbCrLf &
                     "            '0'   " & vbCrLf &
                     "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr" & vbCrLf &
                     "        where ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
@@ -322,11 +322,11 @@ Partial Public Class Frm_Reports_Sales
                 End If
 
                 sql = sql & " Group by  O.Source  "
-                sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)," & vbCrLf &
+                sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                     "            Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                     "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1) ,Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                    "Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
-                    "Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
+                    "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
+                    "Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
                     "          from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S" & vbCrLf &
                     "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                     "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -383,7 +383,7 @@ Partial Public Class Frm_Reports_Sales
                 End If
 
                 sql = sql & " Group by  O.Source  "
-                sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty), Sum(ord.Final_Price)*(-1)" & vbCrLf &
+                sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)" & vbCrLf &
                     "           " & vbCrLf &
                     "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S" & vbCrLf &
                     "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
@@ -503,11 +503,11 @@ Partial Public Class Frm_Reports_Sales
 
                 sql = sql & " Group by O.Source  "
 
-                sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)," & vbCrLf &
+                sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                     "                Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                     "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1),Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                    "            Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
-                    "Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue] " & vbCrLf &
+                    "            Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
+                    "Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue] " & vbCrLf &
                     "from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S" & vbCrLf &
                     "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                     "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'Stones'" & vbCrLf &
@@ -559,12 +559,12 @@ Partial Public Class Frm_Reports_Sales
                     If CB_Group.Text <> "" Then sql = sql & " and od.Stock_ID in (select I.ID from Inventory I where I.Item_Group= @ItemGroup) "
 
                     sql = sql & " Group by  O.Source "
-                    sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)," & vbCrLf &
+                    sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)*(-1)," & vbCrLf &
                    "            Sum(Od.Price * ord.qty) *(-1)," & vbCrLf &
                    "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1)," & vbCrLf &
                     "Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                    "Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
-                    "Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
+                    "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
+                    "Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]" & vbCrLf &
                      "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr" & vbCrLf &
                      "        where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                      "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'SERVICE'" & vbCrLf &
