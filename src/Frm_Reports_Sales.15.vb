@@ -27,7 +27,7 @@ Partial Public Class Frm_Reports_Sales
             End If
             ' Returns are filtered on the return's own Entry_Date, not the sale date. A return
             ' made inside the range is subtracted even when the sale fell outside it.
-            sql += "  UNION ALL Select 'Service' as [Service],sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql += "  UNION ALL Select 'Service' as [Service],sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -62,11 +62,11 @@ and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Te
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
             sql = sql & " Group by I.Collection"
-            ' The return rows negate sales and weight, so the outer SUM nets them against sales
+            ' The return rows negate quantity, sales and weight, so the outer SUM nets them against sales
             ' for the same Collection. Their columns have no aliases and take their names from the
             ' first SELECT, which is what the outer query references as Temp.Total_QTY and the
             ' others.
-            sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
+            sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
@@ -93,7 +93,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             End If
             sql = sql & " Group by I.Collection "
 
-            sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty), Sum(ord.Final_Price)*(-1)
+            sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
@@ -121,7 +121,7 @@ and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Te
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
             sql = sql & " Group by I.Collection"
-            sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
+            sql = sql & " UNION ALL select  I.Collection,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
@@ -144,7 +144,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
             sql = sql & " Group by I.Collection "
-            sql += " UNION ALL select  I.Collection,Sum(ord.Qty), 
+            sql += " UNION ALL select  I.Collection,Sum(ord.Qty)*(-1), 
 Sum(ord.Final_Price)*(-1),'0'
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
@@ -174,7 +174,7 @@ and od.delete_Flag='0'    "
                 If CB_Warehouse.Text <> "" Then
                     sql += "  And od.warehouse=@Warehouse"
                 End If
-                sql += "  UNION ALL Select 'Service' as [Service],sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+                sql += "  UNION ALL Select 'Service' as [Service],sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
