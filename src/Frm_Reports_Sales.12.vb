@@ -63,8 +63,6 @@ where  I.ID= od.Stock_ID and C.ID=O.C_ID and ISD.Inv_ST_MID=I.Inv_ST_MID and ISD
         If T_Model.Text <> "" Then
             sql += " and I.Model like '%' + @Model + '%' "
         End If
-        ' This filter is appended only to the sales branch. Returns are kept whatever their
-        ' order's invoice number.
         If CB_Exclude_Open_Orders.Checked = True Then
             sql += " and O.I_ID <>'0' "
         End If
@@ -126,6 +124,9 @@ SUM(CASE WHEN isnumeric(isd.Carat) <> 0 THEN CAST(isd.Carat AS float) ELSE 0 END
         If T_Invoice_Number.Text <> "" Then
             ' In the returns branch, the invoice box matches the return number.
             sql += " and ord.Return_Number = @InvoiceNumber "
+        End If
+        If CB_Exclude_Open_Orders.Checked = True Then
+            sql += " and O.I_ID <>'0' "
         End If
         If CB_S_Category.Text <> "" Then
             sql += " and od.CT_ID=@CT_ID "
@@ -291,6 +292,9 @@ Prefix3 as [Prefix3], (CASE WHEN isnumeric(CS_Carat) <> 0 THEN CAST(CS_Carat AS 
         End If
         If T_Invoice_Number.Text <> "" Then
             sql += " and ord.Return_Number = @InvoiceNumber "
+        End If
+        If CB_Exclude_Open_Orders.Checked = True Then
+            sql += " and O.I_ID <>'0' "
         End If
         If CB_S_Category.Text <> "" Then
             sql += " and od.CT_ID=@CT_ID "
