@@ -168,10 +168,10 @@ order by Temp.Service_Type asc "
             sql = sql & " and Type_Service =@Type_Service "
         End If
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        ' The server converts this string, so the picker's short-date format must read the same
-        ' way there. The time suffix makes the last day count up to its final second.
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        ' The dates are sent as dates, not as text. The end time makes the last day count up to
+        ' its final second.
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         If S_ID <> "" Then
             cmd.Parameters.AddWithValue("@S_ID", S_ID)
         End If
@@ -201,8 +201,8 @@ order by Temp.Service_Type asc "
             sql = sql & " and Type_Service =@Type_Service "
         End If
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         If S_ID <> "" Then
             cmd.Parameters.AddWithValue("@S_ID", S_ID)
         End If

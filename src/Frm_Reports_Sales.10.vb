@@ -600,10 +600,10 @@ Partial Public Class Frm_Reports_Sales
         End If
 
         cmd = New SqlCommand(sql, con)
-        ' Both dates are sent as text and converted by the server. Appending the start and end
-        ' times makes the BETWEEN cover the whole of the last day up to 11:59:59 PM.
-        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Text & " 11:59:59 PM")
+        ' Both dates are sent as dates, not as text. The end time makes the BETWEEN cover the
+        ' whole of the last day up to 11:59:59 PM.
+        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' All five parameters are always added, even when the matching clause was not appended.
         ' This keeps every conditional clause that refers to them valid.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)

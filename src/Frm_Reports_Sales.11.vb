@@ -20,7 +20,7 @@ sum(I.T_Other6) as   '" & Frm_Main.Diamond_PO_Other6.ToUpper & "',
 sum(I.T_Other7) as   '" & Frm_Main.Diamond_PO_Other7.ToUpper & "'
              from Order_Main O, Order_Details OD,Clients C, Inventory I where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type in ( 'Diamond PO','Gold PO')
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
 
@@ -43,12 +43,14 @@ sum(I.T_Other7) as   '" & Frm_Main.Diamond_PO_Other7.ToUpper & "'
                     where  I.ID= od.Stock_ID 
                and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
                and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type in ( 'Diamond PO','Gold PO')
-               and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+               and Orr.Entry_Date between @Date_From and @Date_To
             and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
                and od.delete_Flag='0'  "
 
 
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         cmd.CommandTimeout = 360
         Dim tbl As New DataTable
@@ -83,7 +85,7 @@ sum(I.T_Other7) as   '" & Frm_Main.Diamond_PO_Other7.ToUpper & "'
         Else '0' End as [Weight 18K]
 from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S
 where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and Od.Inventory_Type <> 'Stones'
-and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0' "
+and Od.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0' "
         ' Every optional filter here is repeated on the returns half below. Both lists must change
         ' together, or returns stop matching the sales they offset.
         If T_Barcode_Filter.Text <> "" Then
@@ -160,7 +162,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'    "
+and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
 
         If T_Barcode_Filter.Text <> "" Then
             sql &= " and od.barcode = @Barcode "
@@ -221,6 +223,8 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
         End If
 
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' All parameters are added every time. Ones whose filter text was not appended are simply
         ' not referenced by the query.
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)
@@ -284,7 +288,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
         sql &= "select I.Barcode,od.Description,Sum(od.Qty) as[SOLD_QTY], I.Qty as [STOCK_QTY]
 from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S
 where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and Od.Inventory_Type <> 'Stones'
-and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0' "
+and Od.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0' "
         ' Only the warehouse filter applies to this comparison. The other filter fields are
         ' ignored.
         If CB_Warehouse.Text <> "" Then
@@ -300,7 +304,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'    "
+and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
         If CB_Warehouse.Text <> "" Then
             sql &= " and od.warehouse=@Warehouse"
         End If
@@ -310,6 +314,8 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
         group by Temp.Barcode, Temp.Description "
 
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)
         cmd.CommandTimeout = 360

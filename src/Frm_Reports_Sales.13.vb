@@ -156,8 +156,8 @@ Prefix3 as [Prefix3], (CASE WHEN isnumeric(CS_Carat) <> 0 THEN CAST(CS_Carat AS 
         cmd = New SqlCommand(sql, con)
         ' BETWEEN is inclusive, so the range runs from the start of the From day to the last
         ' second of the To day.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' Every parameter is always added; SQL Server ignores those the built text does not
         ' reference.
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)

@@ -11,14 +11,13 @@ Partial Public Class Frm_Reports_Sales
 
         If RB_Services.Checked = True Then
             ' Each day bound is widened to the whole day, from 00:00:00 AM on the From date to
-            ' 11:59:59 PM on the To date. DTP.Text must be in a format SQL Server can parse as a
-            ' date.
+            ' 11:59:59 PM on the To date.
             sql = " select  'Service' as [Service],Sum(od.Qty) as [Total],Sum(od.Final_Price) as [Total Sales],
                 '0' as [Equiv Weight]  
                 from Order_Main O, Order_Details OD,Clients C 
             where    C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
             and OD.Inventory_Type= 'SERVICE'
-            and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+            and Od.Entry_Date between @Date_From and @Date_To
             and od.delete_Flag='0'  "
             ' The warehouse condition has to be appended to each SELECT before its Group by or
             ' UNION ALL, because a WHERE clause covers only its own member of the union.
@@ -34,7 +33,7 @@ Partial Public Class Frm_Reports_Sales
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   
 and OD.Inventory_Type= 'Service'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-        and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'  "
+        and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then
                 sql += "  And od.warehouse=@Warehouse"
             End If
@@ -56,7 +55,7 @@ and OD.Inventory_Type= 'Service'
 Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] 
 from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S
 where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and Od.Inventory_Type <> 'Stones'
-and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0' "
+and Od.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0' "
             If CB_Warehouse.Text <> "" Then
 
                 sql = sql & " and od.warehouse=@Warehouse"
@@ -71,7 +70,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'    "
+and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
@@ -86,7 +85,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             sql = sql & "select I.Collection,Sum(od.Qty) as[Total_QTY],Sum(od.Final_Price) as [Total_Sales]
             from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S 
             where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and Od.Inventory_Type='Stones'
-        and O.O_ID = OD.O_ID  and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+        and O.O_ID = OD.O_ID  and Od.Entry_Date between @Date_From and @Date_To 
             and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
@@ -98,7 +97,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+and Orr.Entry_Date between @Date_From and @Date_To 
 and od.delete_Flag='0'    "
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
@@ -115,7 +114,7 @@ and od.delete_Flag='0'    "
 Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] 
 from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S
 where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and Od.Inventory_Type <> 'Stones'
-and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0' "
+and Od.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0' "
             If CB_Warehouse.Text <> "" Then
 
                 sql = sql & " and od.warehouse=@Warehouse"
@@ -126,7 +125,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'    "
+and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
             End If
@@ -138,7 +137,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             sql = sql & " union all select I.Collection,Sum(od.Qty) as[Total QTY],Sum(od.Final_Price) as [Total Sales],'0'
             from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S 
             where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and Od.Inventory_Type='Stones'
-        and O.O_ID = OD.O_ID  and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+        and O.O_ID = OD.O_ID  and Od.Entry_Date between @Date_From and @Date_To 
             and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
@@ -150,7 +149,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+and Orr.Entry_Date between @Date_From and @Date_To 
 and od.delete_Flag='0'    "
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and od.warehouse=@Warehouse"
@@ -169,7 +168,7 @@ and od.delete_Flag='0'    "
             from Order_Main O, Order_Details OD,Clients C 
             where    C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
             and OD.Inventory_Type= 'SERVICE'
-            and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+            and Od.Entry_Date between @Date_From and @Date_To
             and od.delete_Flag='0'  "
                 If CB_Warehouse.Text <> "" Then
                     sql += "  And od.warehouse=@Warehouse"
@@ -181,7 +180,7 @@ and od.delete_Flag='0'    "
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   
 and OD.Inventory_Type= 'Service'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-        and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'  "
+        and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'  "
                 If CB_Warehouse.Text <> "" Then
                     sql += "  And od.warehouse=@Warehouse"
                 End If
@@ -189,6 +188,8 @@ and OD.Inventory_Type= 'Service'
         End If
 
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' The parameter is always added. When no branch references @Warehouse, SQL Server ignores
         ' it.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)

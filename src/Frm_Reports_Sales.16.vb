@@ -158,11 +158,10 @@ Partial Public Class Frm_Reports_Sales
         ' Every parameter is added even when its filter is off, so any placeholder appended above
         ' always has a value.
         cmd = New SqlCommand(sql, con)
-        ' The picker text is combined with a time and converted by SQL Server, so it must be in a
-        ' date format the server reads. The end time of 11:59:59 PM takes in the whole last day,
-        ' because BETWEEN includes both ends.
-        cmd.Parameters.AddWithValue("@From_Date", Me.DTP_From.Text + " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", Me.DTP_TO.Text + " 11:59:59 PM")
+        ' The picker dates are sent as dates, not as text. The end time of 11:59:59 PM takes in
+        ' the whole last day, because BETWEEN includes both ends.
+        cmd.Parameters.AddWithValue("@From_Date", Me.DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", Me.DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Barcode", Me.T_Barcode_Filter.Text)
         cmd.Parameters.AddWithValue("@Invoice_Number", Me.T_Invoice_Number.Text)
         cmd.Parameters.AddWithValue("@Model", Me.T_Model.Text)
@@ -286,8 +285,8 @@ Partial Public Class Frm_Reports_Sales
             sql += " and ord.Warehouse=@Warehouse "
         End If
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From_Date", Me.DTP_From.Text + " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", Me.DTP_TO.Text + " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From_Date", Me.DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", Me.DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Barcode", Me.T_Barcode_Filter.Text)
         cmd.Parameters.AddWithValue("@Stock_Type", Me.CB_Stock_Type.Text)
         cmd.Parameters.AddWithValue("@CT_ID", If(Me.CT_ID, ""))

@@ -406,11 +406,10 @@ Partial Public Class Frm_Reports_Sales
         If CB_Warehouse.Text <> "" Then sql &= " and ord.Warehouse=@Warehouse "
         If CB_PRICE_RANGE.Text <> "" Then sql &= " And od.Final_Price BETWEEN @Price_From and @Price_To "
         cmd = New SqlCommand(sql, con)
-        ' The dates are sent as the pickers' text with a time appended, so SQL Server must be able
-        ' to parse that format. BETWEEN includes both ends, from midnight on the From day to
-        ' 23:59:59 on the To day.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' The pickers' dates are sent as dates, not as text. BETWEEN includes both ends, from
+        ' midnight on the From day to 23:59:59 on the To day.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)
         ' A Nothing value would leave the parameter unsent and make the query fail wherever the
         ' filter references it, so missing IDs are sent as "".
