@@ -876,6 +876,69 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>The sold piece returned whole (return header and line as Sales Return saves them, the piece back in stock), in a group of its own.</summary>
+    Private Shared Function ReturnSold(barcode As String) As String
+        Dim group As String = Unique("GRP")
+        Table("update Inventory set Item_Group=@p1, Qty=1 where Barcode=@p0", barcode, group)
+        Dim sold As DataRow = Table("select od.ID, o.I_ID, o.Source, o.C_ID, od.Price, od.Final_Price from Order_Details od, Order_Main o where od.O_ID=o.O_ID and od.Entry_Date=o.O_Date and od.Barcode=@p0", barcode).Rows(0)
+        Dim number As Long = CLng(Scalar("select isnull(max(Return_Number), 0) + 1 from Order_Return"))
+        Dim at As Date = Now.Date.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds))
+        Table("insert into Order_Return (Warehouse, Return_Number, Invoice_Number, Entry_Date, C_ID, Source) values ('MAIN', @p0, @p1, @p2, @p3, @p4)", number, sold("I_ID").ToString, at, sold("C_ID"), sold("Source"))
+        Table("insert into Order_Return_Details (Warehouse, Return_Number, Invoice_Number, Entry_Date, Price, Qty, Total_Price, Final_Price, OD_ID, Delete_Flag) values ('MAIN', @p0, @p1, @p2, @p3, 1, @p3, @p4, @p5, '0')", number, sold("I_ID").ToString, at, sold("Price"), sold("Final_Price"), sold("ID"))
+        Return group
+    End Function
+
+    ''' <summary>
+    ''' Issue 54: Load Sales Per Source (all products, the piece's group chosen) nets a piece sold and returned the same day:
+    ''' its quantity total is 0 (the return's quantity was added, giving 2) and its sales total 0.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_sales_per_source_nets_a_returned_piece_out_of_the_quantity()
+        Login()
+        Dim client As String = Unique("SRC CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "4")
+            SellForCash(d, client, barcode, False)
+            Dim group As String = ReturnSold(barcode)
+            Dim rep As New Frm_Reports_Sales
+            rep.Show()
+            Dialogs.Pump()
+            rep.DTP_From.Value = Today
+            rep.DTP_TO.Value = Today
+            rep.CB_Group.Text = group
+            Click(rep.Button8)
+            Dim row As DataGridViewRow = Rows(rep.DG).Single()
+            Assert.Equal({0D, 0D}, {CDec(row.Cells("Total_Qty").Value), CDec(row.Cells("Total_Sales").Value)})
+            rep.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Issue 54: Load Jewelry Sales Remaining Stock lists a piece sold and returned the same day once, with its stock
+    ''' quantity as it is (1, not the 2 of the sales and returns rows summed) and nothing sold.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_sales_remaining_stock_shows_a_returned_piece_stock_once()
+        Login()
+        Dim client As String = Unique("STK CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "4")
+            SellForCash(d, client, barcode, False)
+            ReturnSold(barcode)
+            Dim rep As New Frm_Reports_Sales
+            rep.Show()
+            Dialogs.Pump()
+            rep.DTP_From.Value = Today
+            rep.DTP_TO.Value = Today
+            Click(rep.Button10)
+            Dim row As DataGridViewRow = Rows(rep.DG).Single(Function(r) r.Cells("Barcode").Value.ToString = barcode)
+            Assert.Equal({0D, 1D}, {CDec(row.Cells("SOLD QTY").Value), CDec(row.Cells("STOCK QTY").Value)})
+            rep.Close()
+        End Using
+    End Sub
+
     ''' <summary>Send SMS > Single Client: the typed text to one number, from the first sender ID.</summary>
     Private Shared Sub SendSingleSms(main As Frm_Bulk_SMS_Main, mobile As String, body As String)
         Raise(main, "Button2_Click")
