@@ -1229,4 +1229,34 @@ Public Class ReportsTests
             Assert.Empty(d.Shown)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Issue 54: Reconciliation Report, vouchers not posted to the fund, in Multiply mode: an expense voucher is listed until
+    ''' the fund has its 'Expense Payment' line (as Expense Payment posts it), then no longer.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_reconciliation_leaves_out_expense_vouchers_posted_as_expense_payment()
+        Login()
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("EXP ACC")).ToString
+        Dim receipt As Long = CLng(Scalar("select isnull(max(Receipt_Number), 0) + 1 from Expense_Payment_Details"))
+        Table("insert into Expense_Payment_Details (Receipt_Number, Entry_Date, Value_Date, Amount_USD, Amount_LBP, Rate, Total_Amount, Payment_Type, S_ID, Delete_Flag, Warehouse) values (@p0, @p1, @p1, 10, 0, 1, 10, 'Cash', @p2, '0', 'MAIN')", receipt, Now, acc)
+        Dim control As String = Forms.Frm_Main.Currency_Control
+        Using d As New Dialogs
+            Dim rec As New Frm_Reports_Reconciliation_Report
+            Assert.Empty(OpenForm(rec))
+            rec.DTP_From.Value = Today
+            rec.DTP_TO.Value = Today
+            Forms.Frm_Main.Currency_Control = "Multiply"
+            Try
+                Click(rec.Button2)
+                Assert.Contains(Rows(rec.DG), Function(r) r.Cells("Receipt_Number").Value.ToString = receipt.ToString)
+                Table("insert into Fund_Statement (Name, Entry_Date, Debit, Credit, Source, Action, Account, Notes, Priority) values ('EXP', @p1, '0', '10', 'Safe', 'Expense Payment', 'MONEY', @p0, '3')", receipt.ToString, Now)
+                Click(rec.Button2)
+                Assert.DoesNotContain(Rows(rec.DG), Function(r) r.Cells("Receipt_Number").Value.ToString = receipt.ToString)
+            Finally
+                Forms.Frm_Main.Currency_Control = control
+                rec.Close()
+            End Try
+        End Using
+    End Sub
 End Class
