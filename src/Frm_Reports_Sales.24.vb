@@ -31,7 +31,7 @@ Partial Public Class Frm_Reports_Sales
             'Where Im filtering by O_date it means That The datetime considered and catched is the one of the creation of the Sale, even if this SaleOrder was edited
             sql &= " Group by   Od.Description  "
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
-            sql &= "  UNION ALL Select Od.Description,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select Od.Description,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -81,7 +81,7 @@ and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Te
 
 
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
-            sql &= " UNION ALL select  od.Description,Sum(ord.Qty), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
+            sql &= " UNION ALL select  od.Description,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
@@ -129,7 +129,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             sql &= " Group by od.Description "
 
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
-            sql &= " UNION ALL select  od.Description,Sum(ord.Qty), Sum(ord.Final_Price)*(-1)
+            sql &= " UNION ALL select  od.Description,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
@@ -174,7 +174,7 @@ and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Te
             sql &= " Group by od.Description"
 
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
-            sql &= " UNION ALL select  od.Description,Sum(ord.Qty), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
+            sql &= " UNION ALL select  od.Description,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),Sum (case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) 
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
@@ -212,7 +212,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             sql &= " Group by od.Description "
 
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
-            sql &= " UNION ALL select  od.Description,Sum(ord.Qty), 
+            sql &= " UNION ALL select  od.Description,Sum(ord.Qty)*(-1), 
 Sum(ord.Final_Price)*(-1),'0'
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
@@ -250,7 +250,7 @@ and od.delete_Flag='0'    "
             'Where Im filtering by O_date it means That The datetime considered and catched is the one of the creation of the Sale, even if this SaleOrder was edited
             sql &= " Group by   Od.Description  "
             'Here, Because We have the return, and because it returns QTY, I need to count The total qty for each article,then parse it with the total qty of Sales(Which are recorded With +) inside the previous query, When invoking it on the grid.
-            sql &= "  UNION ALL Select Od.Description,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select Od.Description,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID

@@ -65,7 +65,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
             End If
 
             sql &= " Group by  S.Name  "
-            sql &= "  UNION ALL Select  S.Name,sum(ord.Qty), Sum(ord.Final_Price)*(-1), sum(ord.total_Cost)*(-1)
+            sql &= "  UNION ALL Select  S.Name,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1), sum(ord.total_Cost)*(-1)
            
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -94,7 +94,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
             End If
 
             sql &= " Group by  S.Name  "
-            sql &= "  UNION ALL Select  S.Name,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  S.Name,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   ,
              sum( ord.total_Cost)*(-1)
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S
@@ -120,7 +120,7 @@ from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S
             End If
 
             sql &= " Group by  S.Name  "
-            sql &= "  UNION ALL Select  S.Name,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  S.Name,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   ,
              sum(ord.total_Cost)*(-1) 
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S

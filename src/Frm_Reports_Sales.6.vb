@@ -44,7 +44,7 @@ Partial Public Class Frm_Reports_Sales
 
 
 
-            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -122,9 +122,9 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
             ' -- Adding Return Details Records to the table Grid View
 
 
-            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1) ,
-           SUM(ISNULL(G.Commission_Rate*0.01*od.Final_Price, 0)) *(-1)  as [Comission_Rate]
+           SUM(ISNULL(G.Commission_Rate*0.01*ord.Final_Price, 0)) *(-1)  as [Comission_Rate]
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , 
             Suppliers S , Inventory I  Left Join Setup_Item_Group G On G.Item_Group = I.Item_Group 
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -205,8 +205,8 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
             ' -- Adding Return Details Records to the table Grid View
 
 
-            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty), Sum(ord.Final_Price)*(-1), 
-            SUM(ISNULL(G.Commission_Rate*0.01*od.Final_Price, 0)) *(-1)  as [Comission_Rate]           
+            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1), 
+            SUM(ISNULL(G.Commission_Rate*0.01*ord.Final_Price, 0)) *(-1)  as [Comission_Rate]           
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Suppliers S ,
                 Stones_Inventory I Left Join Setup_Item_Group G On G.Item_Group=I.Item_Group
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -293,12 +293,12 @@ Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.q
             ' -- Adding Return Details Records to the table Grid View
 
 
-            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty),
+            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1),
             Sum(Ord.Price * ord.qty) *(-1),
                Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1) ,Sum(ord.Final_Price)*(-1),
-Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost],
-Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue],
-SUM(ISNULL(G.Commission_Rate*0.01*od.Final_Price, 0)) *(-1)  as [Comission_Rate]
+Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],
+Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue],
+SUM(ISNULL(G.Commission_Rate*0.01*ord.Final_Price, 0)) *(-1)  as [Comission_Rate]
           from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Suppliers S, Inventory I  Left jOin  Setup_Item_Group G on G.Item_Group=I.Item_Group
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type<> 'Stones' 
@@ -365,12 +365,12 @@ Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.q
 
             sql += " Group by O.Employee  "
 
-            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty),
+            sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1),
                 Sum(Ord.Price * ord.qty) *(-1),
                Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1),Sum(ord.Final_Price)*(-1),
-            Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost],
-Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue]  ,
-   SUM(ISNULL(G.Commission_Rate*0.01*od.Final_Price, 0)) *(-1)  as [Comission_Rate] from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr 
+            Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],
+Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue]  ,
+   SUM(ISNULL(G.Commission_Rate*0.01*ord.Final_Price, 0)) *(-1)  as [Comission_Rate] from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr 
           , Suppliers S  , Stones_Inventory I Left Join  Setup_Item_Group G On G.Item_Group=I.Item_Group
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'Stones'
@@ -432,12 +432,12 @@ Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.q
 
 
                 sql += " Group by  O.Employee "
-                sql += "  UNION ALL Select  O.Employee,sum(ord.Qty),
+                sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1),
             Sum(Od.Price * ord.qty) *(-1),
                Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1),
 Sum(ord.Final_Price)*(-1),
-Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END)*(-1) as [Total_Cost],
-Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END))*(-1) as [Total_Revenue],
+Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],
+Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END))*(-1) as [Total_Revenue],
 '0' from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'SERVICE'

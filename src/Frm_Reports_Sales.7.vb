@@ -33,7 +33,7 @@ select  C.Country,Sum(od.Qty) as [Total],Sum(od.Final_Price) as [Total_Sales],
             ' Returns are filtered on the return's own Entry_Date, not the sale date. A return
             ' inside the range is deducted even when its sale falls outside it. The ord.OD_ID =
             ' od.ID join ties each returned line to its sale line.
-            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -73,7 +73,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
 
             ' The returned weight is taken from the sale line's Weight_Gold and Stock_Type and
             ' negated.
-            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -106,7 +106,7 @@ select  C.Country,Sum(od.Qty) as [Total],Sum(od.Final_Price) as [Total_Sales]
 
             sql &= " Group by  C.Country "
 
-            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty), Sum(ord.Final_Price)*(-1)
+            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)
            
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -138,7 +138,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
 
             sql &= " Group by  C.Country "
 
-            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -166,7 +166,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
 
             sql &= " Group by  C.Country "
 
-            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S
         where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -193,7 +193,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
 
             sql &= " Group by  C.Country "
 
-            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty), Sum(ord.Final_Price)*(-1),
+            sql &= "  UNION ALL Select  C.Country,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
             '0'   
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr
         where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
