@@ -12,7 +12,7 @@ Partial Public Class Frm_Reports_Sales
             "        od.Qty, od.Final_Price," & vbCrLf &
             "           case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END as [Cost] ," & vbCrLf &
             "        od.Final_Price - (case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END) as [Revenue]," & vbCrLf &
-            "           case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End as [Weight 18K] " & vbCrLf &
+            "           case od.Stock_Type when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/750) when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/750) when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/750) when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/750) when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/750) when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/750) Else '0' End as [Weight 18K] " & vbCrLf &
             "           ,Od.Gold_Ounce,(I.G_Labor_Cost_Fixed +  I.G_Labor_Cost_Price * i. G_Weight_Gold) as [Total_Labor]" & vbCrLf &
              "                  "
         ' The image column must be added to both branches or neither, or the UNION ALL column
