@@ -122,7 +122,7 @@ and Orr.Entry_Date between @DateFrom and @DateTo and od.delete_Flag='0'    "
             If CB_Warehouse.Text <> "" Then sql += " and od.warehouse=@Warehouse"
             sql += " Group by I.Category "
             sql += " UNION ALL select  I.Category,Sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1)
-from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
+from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
@@ -166,7 +166,7 @@ and Orr.Entry_Date between @DateFrom and @DateTo and od.delete_Flag='0'    "
             sql += " Group by I.Category,od.CT_ID "
             sql += " UNION ALL select  I.Category,Sum(ord.Qty)*(-1),(Select Sum(Qty) from inventory where delete_Flag='0' and CT_ID=OD.CT_ID)  as[Remaining Stock QTY], 
 Sum(ord.Final_Price)*(-1),'0'
-from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S 
+from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S 
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
