@@ -126,7 +126,7 @@ Public Class Frm_Print_Sales_Details
         End If
 
         Dim d As String
-        d = Today.ToString("yyyyMMddHHmmss")
+        d = Now.ToString("yyyyMMddHHmmss")
 
         file_name_dir = "C:\Backoffice\Sales_Report\Detailed_Sales_" & d & ".pdf"
 
