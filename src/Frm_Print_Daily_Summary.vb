@@ -44,9 +44,7 @@ Public Class Frm_Print_Daily_Summary
     Sub Send_Email()
         Dim destinationDir As String = "C:\Backoffice\End_Day_Summary_Report\"
         If Not System.IO.Directory.Exists(destinationDir) Then System.IO.Directory.CreateDirectory(destinationDir)
-        ' Today has no time of day, so the name always ends in "000000" and every export on the
-        ' same day uses the same file name.
-        Dim file_name_date As String = Today.ToString("yyyyMMddHHmmss")
+        Dim file_name_date As String = Now.ToString("yyyyMMddHHmmss")
         destinationDir = "C:\Backoffice\End_Day_Summary_Report\END_DAY_" & file_name_date & ".pdf"
         Try
             Dim CrDiskFileDestinationOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions()

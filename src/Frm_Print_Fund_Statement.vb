@@ -41,9 +41,7 @@ Public Class Frm_Print_Fund_Statement
     Sub Send_Email()
         Dim destinationDir As String = "C:\Backoffice\Funds_Report\"
         If Not System.IO.Directory.Exists(destinationDir) Then System.IO.Directory.CreateDirectory(destinationDir)
-        ' Today has no time of day, so the name always ends in "000000" and every export on the
-        ' same day uses the same file name.
-        Dim file_name_date As String = Today.ToString("yyyyMMddHHmmss")
+        Dim file_name_date As String = Now.ToString("yyyyMMddHHmmss")
         destinationDir = "C:\Backoffice\Funds_Report\Funds_Statement_" & file_name_date & ".pdf"
         Try
             Dim CrDiskFileDestinationOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions()

@@ -622,6 +622,7 @@ Public Class ReportsTests
             Table("insert into email_library (Email, Mobile) values (@p0, '96170999888')", manager)
             Table("update VELTENIX_App_Config set End_Day_SMS='1'")
             main.Load_VELTENIX_App_Config()
+            Dim before As String = Now.ToString("yyyyMMddHHmmss")
             Try
                 Click(eod.B_END_DAY)
             Finally
@@ -630,7 +631,7 @@ Public Class ReportsTests
             End Try
             Assert.Contains("Mail Sent", d.Shown)
             Assert.Contains("End Of DAY Successfully Done!", d.Shown)
-            Assert.True(File.Exists("C:/Backoffice/End_Day_Summary_Report/END_DAY_" & Today.ToString("yyyyMMddHHmmss") & ".pdf"), String.Join("|", d.Shown))
+            Assert.True(Directory.GetFiles("C:/Backoffice/End_Day_Summary_Report", "END_DAY_*.pdf").Any(Function(f) String.CompareOrdinal(Path.GetFileNameWithoutExtension(f).Substring(8), before) >= 0), String.Join("|", d.Shown))
             Assert.Contains(File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")), Function(l) l.Contains(vbTab & "96170999888" & vbTab) AndAlso l.Contains("Operation Day: " & CDate(day).ToString("dd-MM-yyyy")))
             Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("End of Day Report"))
             Assert.Contains(Directory.GetFiles(fixture.MailFolder, "*.eml").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains(manager) AndAlso t.Contains("Detailed Sales Report"))
