@@ -306,4 +306,12 @@ Public Class Frm_Print_Sales_Details
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
         Send_Email()
     End Sub
+
+    Private Sub Frm_Print_Sales_Details_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        For Each r As ReportDocument In {objXrpFilter, objXrpFilter2, objXrpFilter_Cost, objXrpFilter_Images, objXrpFilter_Images_No_Revenue, objXrpFilter_Client_Images}
+            r.Close()
+            r.Dispose()
+        Next
+    End Sub
 End Class

@@ -70,4 +70,9 @@ Public Class Frm_Print_Setting_Invoice
 
     End Sub
 
+    Private Sub Frm_Print_Setting_Invoice_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -61,4 +61,9 @@ Public Class Frm_Print_Setting_Orders
         End Try
     End Sub
 
+    Private Sub Frm_Print_Setting_Orders_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -60,4 +60,9 @@ Public Class Frm_Print_Setting_Return
         End Try
     End Sub
 
+    Private Sub Frm_Print_Setting_Return_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -53,4 +53,9 @@ Public Class Frm_Print_Supplier_PV_Receipt
         End Try
     End Sub
 
+    Private Sub Frm_Print_Supplier_PV_Receipt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -59,4 +59,9 @@ Public Class Frm_Print_Supplier_Purchase
 
     End Sub
 
+    Private Sub Frm_Print_Supplier_Purchase_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

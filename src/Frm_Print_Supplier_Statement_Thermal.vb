@@ -90,4 +90,10 @@ Public Class Frm_Print_Supplier_Statement_Thermal
 
 
     End Sub
+
+    Private Sub Frm_Print_Supplier_Statement_Thermal_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

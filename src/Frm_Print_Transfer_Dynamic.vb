@@ -268,4 +268,10 @@ I.G_Stock_Type,I.T_Overall_Cost,I.T_Total_Diamonds_Stones,I.G_Labor_Cost_Fixed
         file_name_dir += ("TRANSFER" + TO_ID + "_" + (Now.ToString("yyyyMMddHHmmss") + ".pdf"))
         objXrpFilter.ExportToDisk(ExportFormatType.PortableDocFormat, file_name_dir)
     End Sub
+
+    Private Sub Frm_Print_Transfer_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
