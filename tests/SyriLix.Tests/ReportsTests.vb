@@ -753,6 +753,31 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' Issue 54: the plain layout's sales report, e-mailed twice on the same day as End Of Day opens it, leaves two PDFs in
+    ''' C:\Backoffice\Sales_Report\; the second export no longer takes the first one's name and overwrites it.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_sales_report_mailed_twice_the_same_day_keeps_both_pdfs()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main, layouts As String = main.Dynamic_Print_Layouts
+        Dim before As Integer = Directory.GetFiles("C:/Backoffice/Sales_Report", "Detailed_Sales_*.pdf").Length
+        Using d As New Dialogs
+            Try
+                main.Dynamic_Print_Layouts = "0"
+                For run As Integer = 1 To 2
+                    If run = 2 Then Threading.Thread.Sleep(1100)
+                    Forms.Frm_Reports_Sales.Receiver = "Email Report"
+                    Record.Exception(Sub() Forms.Frm_Reports_Sales.Show())
+                    For Each f As Form In Application.OpenForms.OfType(Of Frm_Print_Sales_Details).ToList() : f.Close() : Next
+                Next
+            Finally
+                main.Dynamic_Print_Layouts = layouts
+            End Try
+            Assert.Equal(before + 2, Directory.GetFiles("C:/Backoffice/Sales_Report", "Detailed_Sales_*.pdf").Length)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J53: the payroll of a month lists each salaried employee; the employee's entry, saved, is paid as a payroll
     ''' expense to the employee's expense account and marked finished.
     ''' </summary>
