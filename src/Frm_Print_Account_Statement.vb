@@ -77,4 +77,10 @@ Public Class Frm_Print_Account_Statement
             ' This runs after the Try, so the folder opens even when the export failed.
             Process.Start("C:\Backoffice\Reports\")
     End Sub
+
+    Private Sub Frm_Print_Account_Statement_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

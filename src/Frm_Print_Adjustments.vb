@@ -27,4 +27,10 @@ Public Class Frm_Print_Adjustments
         CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_Adjustments_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -26,4 +26,10 @@ Public Class Frm_Print_Bank_Acount_History
         Me.CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_Bank_Acount_History_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -105,4 +105,10 @@ Public Class Frm_Print_Client_Statement_A4
 
 
     End Sub
+
+    Private Sub Frm_Print_Client_Statement_A4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -125,4 +125,9 @@ GROUP BY
         End Try
     End Sub
 
+    Private Sub Frm_Print_Consignment_Inventory_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -62,4 +62,11 @@ Public Class Frm_Print_Gems_Inventory_Catalog
         CrystalReportViewer1.RefreshReport()
     End Sub
 
+    Private Sub Frm_Print_Gems_Inventory_Catalog_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        For Each rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument In New CrystalDecisions.CrystalReports.Engine.ReportDocument() {objXrpFilter, objXrpFilter_DB, objXrpFilter_Listing}
+            rpt.Close()
+            rpt.Dispose()
+        Next
+    End Sub
 End Class

@@ -81,4 +81,10 @@ Public Class Frm_Print_Gold_Purchase_Details
         Me.CrystalReportViewer1.Refresh()
         CrystalReportViewer1.RefreshReport()
     End Sub
+
+    Private Sub Frm_Print_Gold_Purchase_Details_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

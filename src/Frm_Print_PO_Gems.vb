@@ -109,4 +109,10 @@ FROM    Suppliers, Purchase_Order INNER JOIN
         End Try
 
     End Sub
+
+    Private Sub Frm_Print_PO_Gems_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

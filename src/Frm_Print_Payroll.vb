@@ -61,4 +61,9 @@ FROM   Users AS U INNER JOIN
     End Sub
 
 
+    Private Sub Frm_Print_Payroll_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

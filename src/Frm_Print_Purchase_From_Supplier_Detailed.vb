@@ -69,4 +69,10 @@ Public Class Frm_Print_Purchase_From_Supplier_Detailed
 
 
     End Sub
+
+    Private Sub Frm_Print_Purchase_From_Supplier_Detailed_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -74,4 +74,9 @@ Public Class Frm_Print_RV_Receipt
     End Sub
 
 
+    Private Sub Frm_Print_RV_Receipt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

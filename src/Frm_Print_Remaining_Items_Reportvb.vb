@@ -82,4 +82,10 @@ Public Class Frm_Print_Remaining_Items_Reportvb
         Export_Report()
 
     End Sub
+
+    Private Sub Frm_Print_Remaining_Items_Reportvb_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -102,4 +102,9 @@ Public Class Frm_Print_Sales_Dynamic
         objXrpFilter.ExportToDisk(ExportFormatType.PortableDocFormat, file_name_dir)
     End Sub
 
+    Private Sub Frm_Print_Sales_Dynamic_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

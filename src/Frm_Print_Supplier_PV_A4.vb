@@ -84,4 +84,11 @@ Public Class Frm_Print_Supplier_PV_A4
 
     End Sub
 
+    Private Sub Frm_Print_Supplier_PV_A4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        For Each rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument In New CrystalDecisions.CrystalReports.Engine.ReportDocument() {objXrpFilter, objXrpFilter_EGP, objXrpFilter_AED, objXrpFilter_CAD, objXrpFilter_AUD, objXrpFilter_R, objXrpFilter_QR, objXrpFilter_ZK}
+            rpt.Close()
+            rpt.Dispose()
+        Next
+    End Sub
 End Class

@@ -38,4 +38,10 @@ Public Class Frm_Print_Supplier_Purchases
     Private Sub CR_Supplier_Purchases1_InitReport(sender As Object, e As EventArgs) Handles CR_Supplier_Purchases1.InitReport
 
     End Sub
+
+    Private Sub Frm_Print_Supplier_Purchases_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

@@ -84,4 +84,10 @@ and WholeSale_Main.ID=@WS_ID and WholeSale_Details.Delete_Flag='0'
         CrystalReportViewer1.RefreshReport()
 
     End Sub
+
+    Private Sub Frm_Print_Supplier_WholeSale_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

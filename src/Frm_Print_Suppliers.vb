@@ -34,4 +34,9 @@ Public Class Frm_Print_Suppliers
 
     End Sub
 
+    Private Sub Frm_Print_Suppliers_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
