@@ -42,4 +42,10 @@ Public Class Frm_Print_Test
         CrystalReportViewer1.RefreshReport()
 
     End Sub
+
+    Private Sub Frm_Print_Test_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class

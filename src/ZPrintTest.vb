@@ -41,4 +41,10 @@ Public Class ZPrintTest
 
 
     End Sub
+
+    Private Sub ZPrintTest_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
