@@ -466,4 +466,29 @@ Public Class ShopTests
             report.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J34: the online orders report by barcode counts every line of a barcode: an order with two lines of the same barcode
+    ''' shows it with a Total Count of 2 (it showed 1, the count of the one line that gives the picture).
+    ''' </summary>
+    <Fact>
+    Public Sub J34_online_orders_report_counts_every_line_of_a_barcode()
+        Login()
+        Using d As New Dialogs
+            Dim client As String = Unique("WEB COUNT")
+            Dim order As String = Scalar("insert into Online_Order_Main (C_ID, Entry_Date, Status, Total, Source, Delivery_Company, Payment_method, Delete_Flag) values (@p0, @p1, 'New', 300, 'Website', 'Aramex', 'COD', '0'); select scope_identity()", NewClient(client, "0"), Now).ToString
+            Dim barcode As String = "TWICE" & order
+            For Each price As Integer In {150, 150}
+                Scalar("insert into Online_Order_Details (O_ID, Entry_Date, Barcode, Item_Type, Price, Delete_Flag) values (@p0, @p1, @p2, 'New', @p3, '0')", order, Now, barcode, price)
+            Next
+            Dim report As Frm_Reports_Online_Orders = Forms.Frm_Reports_Online_Orders
+            report.Show()
+            Dialogs.Pump()
+            report.T_Client.Text = client
+            NoErrors(Sub() Click(report.Button1))
+            Dim row As DataGridViewRow = report.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow)
+            Assert.Equal({barcode, "2"}, {row.Cells("Barcode").Value.ToString, row.Cells("Total Count").Value.ToString})
+            report.Close()
+        End Using
+    End Sub
 End Class
