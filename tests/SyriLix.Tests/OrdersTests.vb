@@ -740,6 +740,28 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41 rule: Reports > Production Report totals every order in its range: an order saved with no cost and one with no
+    ''' selling price (100 selling; 40 cost) total 100 sold, 40 cost and 60 revenue (the empty cost or price ended the sums).
+    ''' </summary>
+    <Fact>
+    Public Sub J41_production_report_totals_orders_with_no_cost_or_price()
+        Login()
+        Dim client As String = Unique("PRODTOT CLIENT")
+        Dim cid As String = NewClient(client, "0")
+        For Each prices As Object() In {New Object() {DBNull.Value, 100}, New Object() {40, DBNull.Value}}
+            Table("insert into Production_Order (Entry_Date, Last_Modified, C_ID, Qty, Description, Status, Total_Cost, Total_Selling, Delete_Flag) values (@p0, @p0, @p1, 1, @p2, 'Finished - Sell', @p3, @p4, '0')", Now, cid, Unique("PRODTOT RING"), prices(0), prices(1))
+        Next
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "ProductionReportToolStripMenuItem_Click")
+            Dim report As Frm_Reports_Maintenance_Sepcial_Orders = Application.OpenForms.OfType(Of Frm_Reports_Maintenance_Sepcial_Orders).Single()
+            report.T_Name_Mobile.Text = client
+            NoErrors(Sub() Click(report.B_Load))
+            Assert.Equal({100.0, 40.0, 60.0}, {CDbl(report.T_Total_USD.Text), CDbl(report.T_Total_Cost.Text), CDbl(report.T_Total_Revenue.Text)})
+            report.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41 rule: a gold line of a supplier (10 g of 18K at 2 a gram plus 5 fixed labour) charges the supplier 25 and
     ''' 7.54 g; the line deleted on the order, or taken back to be edited, gives both back.
     ''' </summary>
