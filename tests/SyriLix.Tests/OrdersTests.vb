@@ -1028,6 +1028,36 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' J41 rule: Reports > Production Module2's LOAD GROUPING keeps to the EMPLOYEE picked, as the list does: a supplier's
+    ''' 10 g in by one employee and 4 g out by another show a Total Diff of 10.00 for the first (it showed 6.00, both).
+    ''' </summary>
+    <Fact>
+    Public Sub Production_module2_grouping_keeps_to_the_picked_employee()
+        Login()
+        Dim supplier As String = Unique("MOD2G SUPP"), employee As String = Unique("MOD2G EMP"), other As String = Unique("MOD2G EMP"), item As String = Unique("MOD2G CASTING")
+        Dim sid As String = NewSupplier(supplier)
+        For Each move As Object() In {New Object() {10, 0, employee}, New Object() {0, 4, other}}
+            Table("insert into Setup_Employee (Employee, Delete_Flag) values (@p2, '0'); insert into Production_Transactions (S_ID, Entry_Date, Description, [In], Out, Delete_Flag, Employee) values (@p0, @p1, @p5, @p3, @p4, '0', @p2)", sid, Now, move(2), move(0), move(1), item)
+        Next
+        Dim kept As String = Forms.Frm_Main.Default_Production_Module
+        Using d As New Dialogs
+            Forms.Frm_Main.Default_Production_Module = "Module2"
+            Try
+                Raise(Forms.Frm_Main, "ProductionReportToolStripMenuItem_Click")
+                Dialogs.Pump()
+                Dim report As Frm_Reports_Production_Module2 = Forms.Frm_Reports_Production_Module2
+                Choose(report.CB_Employee, employee)
+                report.T_NAME.Text = supplier
+                NoErrors(Sub() Click(report.Button3))
+                Assert.Equal("10.00", report.DG_Employee_Details.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow).Cells("Total Diff").FormattedValue.ToString)
+                report.Close()
+            Finally
+                Forms.Frm_Main.Default_Production_Module = kept
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' J41 dashboard (Production Order > Dashboard): a manufacturer found by name takes 10 g of 18K in and gives 9 g out;
     ''' both lines are listed with the totals in and out and the total per description.
     ''' </summary>
