@@ -1285,4 +1285,26 @@ Public Class ReportsTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J55: Payment Reminders' bulk SMS goes to the reminders listed: with none listed for the days picked, Send sends
+    ''' nothing and says that sending is in progress (it read the empty new-row line and threw).
+    ''' </summary>
+    <Fact>
+    Public Sub J55_payment_reminders_bulk_sms_with_no_reminder_listed_sends_nothing()
+        Login()
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "PaymentRemindersProcessingToolStripMenuItem_Click")
+            Dialogs.Pump()
+            Dim form As Frm_Reports_Payment_Reminders = Forms.Frm_Reports_Payment_Reminders
+            form.DTP_From.Value = New Date(2001, 1, 1)
+            form.DTP_TO.Value = New Date(2001, 1, 2)
+            NoErrors(Sub() Click(form.B_Visa))
+            form.T_SMS_Body.Text = "Your payment is due"
+            form.CB_Sender_ID.Text = "SYRILIX"
+            NoErrors(Sub() Click(form.Button4))
+            Assert.Equal("SMS Sending in Progress...Press Ok and Wait", d.Shown.Last())
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
 End Class
