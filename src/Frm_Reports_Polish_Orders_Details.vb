@@ -450,8 +450,11 @@ and (od.delete_flag<>'1' or od.delete_Flag is null) and od.R_ID=O.R_ID  "
         Try
             Dim x As Integer = 0
             Do
-                ' Columns 7 and 9 are AFTER DISCOUNT and VAT_AMOUNT.
-                T_Total.Text = CDbl(T_Total.Text) + CDbl(DG1.Item(7, x).Value.ToString)
+                ' Columns 7 and 9 are AFTER DISCOUNT and VAT_AMOUNT. An empty AFTER DISCOUNT (a
+                ' return with no discount) is skipped and summing goes on.
+                If IsNumeric(DG1.Item(7, x).Value) Then
+                    T_Total.Text = CDbl(T_Total.Text) + CDbl(DG1.Item(7, x).Value.ToString)
+                End If
                 T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG1.Item("QTY", x).Value.ToString)
                 T_Total_VAT.Text = CDbl(T_Total_VAT.Text) + CDbl(DG1.Item(9, x).Value.ToString)
 
