@@ -32,7 +32,7 @@ Public Class Frm_Operations_Inventory_Export_Items
     ''' <summary>
     ''' Resolves the chosen supplier name to S_ID through DG_TEMP. A name with no exact match among
     ''' non-deleted suppliers ends in the Catch, which clears both the box and S_ID. TextChanged
-    ''' runs the same lookup, so a partly typed name is cleared too.
+    ''' runs the same lookup, but a partly typed name is kept there with S_ID empty.
     ''' </summary>
     Private Sub CB_Supplier_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Supplier.SelectedIndexChanged
         Try
@@ -1075,8 +1075,13 @@ Public Class Frm_Operations_Inventory_Export_Items
             con.Close()
             DG_TEMP.DataSource = dt
 
-            S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            If dt.Rows.Count > 0 Then
+                S_ID = DG_TEMP.Item(0, 0).Value.ToString
+            Else
+                S_ID = ""
+            End If
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
