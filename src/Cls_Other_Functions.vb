@@ -393,6 +393,16 @@ Public Class Cls_Other_Functions
     End Function
 
     ''' <summary>
+    ''' A CSV field: quoted, with its quotes doubled, when it holds a comma, a quote or a line break.
+    ''' </summary>
+    Public Shared Function Csv_Field(value As String) As String
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
+
+    ''' <summary>
     ''' The result is always square because the longer side sets both sides; e.g. 300 x 500 gives
     ''' 500 x 500 with the image at x = 100.
     ''' </summary>

@@ -81,13 +81,6 @@ Public Class Frm_Operations_Consignment_Orders_Actions
         End Try
     End Sub
 
-    Private Function Csv_Field(value As String) As String
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
-            Return """" & value.Replace("""", """""") & """"
-        End If
-        Return value
-    End Function
-
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles B_Sell_All.Click
         If DG.RowCount = 1 Then
             Exit Sub

@@ -317,13 +317,6 @@ Public Class Frm_Reports_Expenses
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
 
-    Private Function Csv_Field(value As String) As String
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
-            Return """" & value.Replace("""", """""") & """"
-        End If
-        Return value
-    End Function
-
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         '=========================================================
         sql_Values.Clear()

@@ -194,13 +194,6 @@ Partial Public Class Frm_Reports_Sales
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
 
-    Private Function Csv_Field(value As String) As String
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
-            Return """" & value.Replace("""", """""") & """"
-        End If
-        Return value
-    End Function
-
     ''' <summary>
     ''' Lists invoices and returns for the date range, optionally for one warehouse, and sums sales
     ''' and tax.

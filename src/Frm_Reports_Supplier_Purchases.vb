@@ -191,11 +191,4 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
-
-    Private Function Csv_Field(value As String) As String
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
-            Return """" & value.Replace("""", """""") & """"
-        End If
-        Return value
-    End Function
 End Class

@@ -196,11 +196,4 @@ Public Class Frm_Reports_Suppliers
         LocalizedMsgBox("Export Successfully Done.")
         Process.Start(Frm_Main.Export_CSV_Directory)
     End Sub
-
-    Private Function Csv_Field(value As String) As String
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
-            Return """" & value.Replace("""", """""") & """"
-        End If
-        Return value
-    End Function
 End Class
