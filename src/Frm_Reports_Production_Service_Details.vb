@@ -158,7 +158,7 @@ Public Class Frm_Reports_Production_Service_Details
         ' Finish_Date is NULL.
         sql = "Select
     pd.Entry_Date, Pd.Modified_By,PO.Line1 as [Barcode],
-                                                      Type, 'Ct:'+convert(nvarchar(50),Carat) + ' '+ Cut + '' + Clarity+' '+Color as [Specs], 
+                                                      Type, 'Ct:'+convert(nvarchar(50),Carat) + ' '+ Cut + ' ' + Clarity+' '+Color as [Specs], 
                             Convert(nvarchar(40), Stones_Qty) as [Stone_QTY],
                              Total_Selling_Price, Weight_Before, Weight_After, Carat, C.Name, PO.Expected_Delivery_Date, Loss, Loss_Selling, (Loss_Selling - Loss) * Weight * 0.01 as [Loss_Weight_Revenue]
                         ,Pd.Finish_Date,datediff(mi, Pd.Entry_Date, Pd.Finish_Date) as [Working_Minutes] 
@@ -389,7 +389,7 @@ S.Name,
                                 PO.Ref_Number,
                                 PO.Description,
                                 PD.Total_Cost_Price,PD.Total_Selling_Price, 
-                          Type, 'Ct:'+convert(nvarchar(50),Carat) + ' '+ Cut + '' + Clarity+' '+Color, 
+                          Type, 'Ct:'+convert(nvarchar(50),Carat) + ' '+ Cut + ' ' + Clarity+' '+Color, 
                             convert(nvarchar(40),Stones_Qty),
                              Total_Selling_Price,Weight_Before,Weight_After,Carat,C.Name,PO.Expected_Delivery_Date,Loss,Loss_Selling,(Loss_Selling-Loss)*Weight*0.01 as [Loss_Weight_Revenue]
                         ,Pd.Finish_Date,datediff(mi, Pd.Entry_Date, Pd.Finish_Date) as [Working_Minutes],'0','0','0','0','0','0',PO.Line1 
