@@ -965,6 +965,38 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Issue 54: Load Sales in the secondary currency counts a sold piece whose cost was never entered (NULL Cost): its
+    ''' quantity and sales enter the totals and its cost counts as 0 (the row was left out of every total).
+    ''' </summary>
+    <Fact>
+    Public Sub Issue54_sales_secondary_totals_count_a_sale_with_no_cost()
+        Login()
+        Dim client As String = Unique("NOCOST CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "4")
+            SellForCash(d, client, barcode, False)
+            Table("update Order_Details set Cost_Price=NULL where Barcode=@p0", barcode)
+            Table("update Exchange_Rates set Last_Modified=@p0 where ID=1", Today.AddDays(-1)) ' a dated rate, as the rates form saves one
+            Dim rep As New Frm_Reports_Sales
+            Try
+                rep.Show()
+                Dialogs.Pump()
+                rep.T_Barcode_Filter.Text = barcode
+                rep.DTP_From.Value = Today
+                rep.DTP_TO.Value = Today
+                Raise(rep, "B_Secondary_Click")
+                Dim row As DataGridViewRow = Rows(rep.DG).Single()
+                Assert.True(IsDBNull(row.Cells(15).Value))
+                Assert.Equal({1D, Math.Round(CDec(row.Cells(12).Value), 2), 0D}, {CDec(rep.T_Total_Qty.Text), CDec(rep.T_Total_Sales.Text), CDec(rep.T_Total_Costs.Text)})
+            Finally
+                rep.Close()
+                Table("update Exchange_Rates set Last_Modified=NULL where ID=1") ' the other tests price with the seed's undated rate
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>Send SMS > Single Client: the typed text to one number, from the first sender ID.</summary>
     Private Shared Sub SendSingleSms(main As Frm_Bulk_SMS_Main, mobile As String, body As String)
         Raise(main, "Button2_Click")
