@@ -246,10 +246,9 @@ and OD.Inventory_Type= 'Service'
         End If
         cmd = New SqlCommand(sql, con)
         ' BETWEEN is inclusive, so these bounds span from the start of the From day to the end of
-        ' the To day. The date strings are converted by SQL Server according to the session's date
-        ' format.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' the To day. The dates are sent as dates, not as text.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' This parameter is always added, but the SQL uses it only when a warehouse filter was
         ' appended above.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)

@@ -567,11 +567,10 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
         command.Parameters.AddWithValue("@Collection", CB_Collection.Text)
         command.Parameters.AddWithValue("@Location", CB_Location.Text)
         command.Parameters.AddWithValue("@Model", T_Model.Text)
-        ' The suffixes make BETWEEN run from the start of the From day to the last whole second of
-        ' the To day. The values are sent as strings, and SQL Server converts them to dates using
-        ' the session's date format.
-        command.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        command.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' The times make BETWEEN run from the start of the From day to the last whole second of
+        ' the To day. The values are sent as dates, not as text.
+        command.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        command.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' @CT_ID and @S_ID are added only when their combo box has text, which is the same
         ' condition that puts them into the SQL. The two checks must stay in step, or a query
         ' refers to an undeclared parameter.

@@ -241,11 +241,10 @@ from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Setup_Price_
 
 
         cmd = New SqlCommand(sql, con)
-        ' The dates go to the server as text made from the pickers' display format plus a time, so
-        ' that format must be one SQL Server can parse. With BETWEEN, the range covers the whole
-        ' of both the start day and the end day.
-        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Text & " 11:59:59 PM")
+        ' The dates go to the server as dates, not as text. With BETWEEN, the range covers the
+        ' whole of both the start day and the end day.
+        cmd.Parameters.AddWithValue("@FromDate", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@ToDate", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)
         ' This allows 360 seconds per execution.

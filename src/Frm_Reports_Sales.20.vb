@@ -194,9 +194,8 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
         ' the query does not use does not cause an error.
         cmd = New SqlCommand(sql, con)
         ' The bounds cover whole days, from midnight of the first day to 11:59:59 PM of the last.
-        ' The picker text must be a date format the server can parse.
-        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         cmd.Parameters.AddWithValue("@Description", T_Description_Filter.Text)
         cmd.Parameters.AddWithValue("@ItemType", CB_Item_Type.Text)
@@ -323,8 +322,8 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
 
         DG.DataSource = Nothing
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)
         cmd.CommandTimeout = 360

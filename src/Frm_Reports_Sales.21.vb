@@ -209,9 +209,9 @@ and OD.Inventory_Type= 'Service'
         cmd.CommandTimeout = 360
         ' BETWEEN is inclusive on both ends, so the start is pinned to midnight and the end to one
         ' second before the next midnight. For example, 1st to 3rd covers 1st 00:00:00 through 3rd
-        ' 23:59:59, three whole days. The date text must be in a format the server can parse.
-        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Text & " 11:59:59 PM")
+        ' 23:59:59, three whole days.
+        cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' @Warehouse is always supplied. When no warehouse is chosen, the filter clause is not
         ' appended and the query simply does not reference it.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)

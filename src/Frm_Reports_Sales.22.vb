@@ -216,11 +216,10 @@ Partial Public Class Frm_Reports_Sales
         ' days can take up to 360 seconds before it times out.
         cmd.CommandTimeout = 360
         adp.SelectCommand.CommandTimeout = 360
-        ' Dates are sent as text and converted by SQL Server. The picker's display format must be
-        ' one the server parses. The range runs from the start of the From day to 11:59:59 PM on
-        ' the To day.
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
+        ' Dates are sent as dates, not as text. The range runs from the start of the From day to
+        ' 11:59:59 PM on the To day.
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)
         cmd.Parameters.AddWithValue("@Source", T_SALES_SOURCE.Text)
         cmd.Parameters.AddWithValue("@CT_ID", If(CT_ID, ""))

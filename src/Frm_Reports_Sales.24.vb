@@ -20,7 +20,7 @@ Partial Public Class Frm_Reports_Sales
             from Order_Main O, Order_Details OD,Clients C 
             where    C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
             and OD.Inventory_Type= 'SERVICE'
-            and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+            and Od.Entry_Date between @Date_From and @Date_To
             and od.delete_Flag='0'  "
             ' Each branch has its own WHERE, so the warehouse clause is repeated in every branch
             ' before its Group by. Filtering only one side would net filtered sales against
@@ -38,7 +38,7 @@ Partial Public Class Frm_Reports_Sales
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   
 and OD.Inventory_Type= 'Service'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-        and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'  "
+        and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'  "
             ' Returns are picked by the return's own Entry_Date only, so a return dated inside the
             ' range is subtracted even when its original sale falls outside it.
             If CB_Warehouse.Text <> "" Then
@@ -62,7 +62,7 @@ and OD.Inventory_Type= 'Service'
 Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] 
 from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S
 where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and Od.Inventory_Type <> 'Stones'
-and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0' "
+and Od.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0' "
             'Where Im filtering by O_date it means That The datetime considered and catched is the one of the creation of the Sale, even if this SaleOrder was edited
             If CB_Warehouse.Text <> "" Then
                 sql &= " and od.warehouse=@Warehouse"
@@ -86,7 +86,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'    "
+and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
 
             ' The return select just appended negates both price and converted weight, so returned
             ' gold is subtracted in the outer sums.
@@ -107,13 +107,12 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             sql = " select Temp.Description, sum(Temp.Total_QTY) as [Total QTY], sum(Temp.Total_Sales) as [Total Sales]
             from (
             "
-            ' The date bounds are built from the pickers' Text, running from 00:00:00 AM on the
-            ' first day to 11:59:59 PM on the last, and BETWEEN includes both ends. SQL Server has
-            ' to parse the picker's display format.
+            ' The date bounds are the pickers' dates, running from 00:00:00 AM on the first day
+            ' to 11:59:59 PM on the last, and BETWEEN includes both ends.
             sql &= "select od.Description,Sum(od.Qty) as[Total_QTY],Sum(od.Final_Price) as [Total_Sales]
             from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S 
             where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and Od.Inventory_Type='Stones'
-        and O.O_ID = OD.O_ID  and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+        and O.O_ID = OD.O_ID  and Od.Entry_Date between @Date_From and @Date_To 
             and od.delete_Flag='0'  "
 
             If CB_Warehouse.Text <> "" Then
@@ -134,7 +133,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+and Orr.Entry_Date between @Date_From and @Date_To 
 and od.delete_Flag='0'    "
 
             If CB_Warehouse.Text <> "" Then
@@ -160,7 +159,7 @@ and od.delete_Flag='0'    "
 Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] 
 from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S
 where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and Od.Inventory_Type <> 'Stones'
-and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0' "
+and Od.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0' "
             'Where Im filtering by O_date it means That The datetime considered and catched is the one of the creation of the Sale, even if this SaleOrder was edited
             If CB_Warehouse.Text <> "" Then
                 sql &= " and od.warehouse=@Warehouse"
@@ -179,7 +178,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID 
 and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <>'Stones'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'    "
+and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'    "
             If CB_Warehouse.Text <> "" Then
                 sql &= " and od.warehouse=@Warehouse"
             End If
@@ -197,7 +196,7 @@ and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.T
             sql &= " union all select od.Description,Sum(od.Qty) as[Total QTY],Sum(od.Final_Price) as [Total Sales],'0'
             from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S 
             where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and Od.Inventory_Type='Stones'
-        and O.O_ID = OD.O_ID  and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+        and O.O_ID = OD.O_ID  and Od.Entry_Date between @Date_From and @Date_To 
             and od.delete_Flag='0'  "
 
             If CB_Warehouse.Text <> "" Then
@@ -218,7 +217,7 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
 where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number  and Od.Inventory_Type='Stones'
 and C.ID=O.C_ID and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' 
+and Orr.Entry_Date between @Date_From and @Date_To 
 and od.delete_Flag='0'    "
 
             If CB_Warehouse.Text <> "" Then
@@ -238,7 +237,7 @@ and od.delete_Flag='0'    "
             from Order_Main O, Order_Details OD,Clients C 
             where    C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
             and OD.Inventory_Type= 'SERVICE'
-            and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+            and Od.Entry_Date between @Date_From and @Date_To
             and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then
                 sql &= "  And od.warehouse=@Warehouse"
@@ -257,7 +256,7 @@ and od.delete_Flag='0'    "
         and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   
 and OD.Inventory_Type= 'Service'
  and orr.Invoice_number=O.I_ID  and ord.Entry_Date=orr.Entry_Date  and  OD.Entry_Date=O.O_Date 
-        and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' and od.delete_Flag='0'  "
+        and Orr.Entry_Date between @Date_From and @Date_To and od.delete_Flag='0'  "
             If CB_Warehouse.Text <> "" Then
                 sql &= "  And od.warehouse=@Warehouse"
             End If
@@ -274,6 +273,8 @@ and OD.Inventory_Type= 'Service'
 
         ' The connection is opened only for this query and closed after Fill.
         cmd = New SqlClient.SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' The parameter is always added. When the warehouse box is empty, no clause references it
         ' and it has no effect.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)

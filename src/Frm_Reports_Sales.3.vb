@@ -56,7 +56,7 @@ Partial Public Class Frm_Reports_Sales
 
             from Order_Main O, Order_Details OD,Clients C where   C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Service'
-        and Od.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
             ' Service lines have no barcode, external reference, category, collection or model. If
             ' any of those filters is set, "1=2" makes this part return no rows instead of
@@ -110,7 +110,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             From Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr  where   
         ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type = 'Service'
-       and Orr.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
 
             If T_Barcode_Filter.Text <> "" Or T_External_Ref_Number.Text <> "" Or CB_S_Category.Text <> "" Or CB_Collection.Text <> "" Or T_Model.Text <> "" Then sql += "and 1=2"
@@ -245,7 +245,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             od.Fixed_Ounce_Price, od.Gold_Value_Delta,O.Payment_Type
             from Order_Main O, Order_Details OD,Clients C, Inventory I where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type <>'Stones'
-        and Od.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If T_Invoice_Number.Text <> "" Then sql += " and o.I_ID = @Invoice_Number "
@@ -296,7 +296,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
                     where  I.ID= od.Stock_ID and orr.Invoice_number=O.I_ID   and ord.Entry_Date=orr.Entry_Date 
                and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
                and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones'
-               and Orr.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'
+               and Orr.Entry_Date between @Date_From and @Date_To
                and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -416,7 +416,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             From Order_Main O, Order_Details OD,Clients C, Stones_Inventory I
           where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Stones'
-        and Od.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -451,7 +451,7 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
         from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I where  I.ID= od.Stock_ID 
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='Stones'
-       and Orr.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -574,7 +574,7 @@ CASE
 END AS [Mixed_Payment_Credit_Card]
             from Order_Main O, Order_Details OD,Clients C, Inventory I where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type <>'Stones'
-        and Od.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             ' This part filters the inventory record's stock type, while the other parts filter
@@ -640,7 +640,7 @@ END AS [Mixed_Payment_Credit_Card]
                 od.Fixed_Ounce_Price, od.Gold_Value_Delta,O.Payment_Type,'0','0'
             from Order_Main O, Order_Details OD,Clients C where   C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Service'
-        and Od.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
                 If T_Barcode_Filter.Text <> "" Or T_External_Ref_Number.Text <> "" Or CB_S_Category.Text <> "" Or CB_Collection.Text <> "" Or T_Model.Text <> "" Then sql += "and 1=2"
                 If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -686,7 +686,7 @@ END AS [Mixed_Payment_Credit_Card]
         ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID and orr.Invoice_number=O.I_ID   and ord.Entry_Date=orr.Entry_Date 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
             and od.Inventory_Type = 'Service'
-       and Orr.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
                 If T_Barcode_Filter.Text <> "" Or T_External_Ref_Number.Text <> "" Or CB_S_Category.Text <> "" Or CB_Collection.Text <> "" Or T_Model.Text <> "" Then sql += "and 1=2"
                 If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -722,7 +722,7 @@ END AS [Mixed_Payment_Credit_Card]
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
             and od.Inventory_Type <>'Stones' and orr.Invoice_number=O.I_ID 
                 and ord.Entry_Date=orr.Entry_Date 
-       and Orr.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -792,7 +792,7 @@ END AS [Mixed_Payment_Credit_Card]
                 from Order_Main O, Order_Details OD,Clients C, Stones_Inventory I
           where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Stones'
-        and Od.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -830,7 +830,7 @@ END AS [Mixed_Payment_Credit_Card]
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID 
         and od.Inventory_Type ='Stones'  
                 and ord.Entry_Date=orr.Entry_Date 
-       and Orr.Entry_Date between @Date_From + ' 00:00:00 AM' and @Date_To + ' 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then sql += " and od.barcode = @Barcode "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
@@ -957,11 +957,9 @@ END AS [Mixed_Payment_Credit_Card]
     End Sub
 
     Private Sub Add_Sales_Parameters(command As SqlCommand)
-        ' The dates go in as text and are joined with ' 00:00:00 AM' / ' 11:59:59 PM' inside the
-        ' query. The DateTimePicker's Text format must be one SQL Server can convert under the
-        ' connection's language settings.
-        command.Parameters.AddWithValue("@Date_From", DTP_From.Text)
-        command.Parameters.AddWithValue("@Date_To", DTP_TO.Text)
+        ' The dates are sent as dates, not as text: From at 00:00:00, To at 23:59:59.
+        command.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        command.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         If T_Barcode_Filter.Text <> "" Then command.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)
         If T_External_Ref_Number.Text <> "" Then command.Parameters.AddWithValue("@External_Ref_Number", T_External_Ref_Number.Text)
         If T_Description_Filter.Text <> "" Then command.Parameters.AddWithValue("@Description", T_Description_Filter.Text)

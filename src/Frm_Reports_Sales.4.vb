@@ -222,8 +222,8 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
 
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.Add("@Date_From", SqlDbType.NVarChar).Value = DTP_From.Text & " 00:00:00 AM"
-        cmd.Parameters.Add("@Date_To", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
         adp = New SqlDataAdapter(cmd)
 
@@ -312,8 +312,8 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
 
                     cmd = New SqlCommand(sql, con)
                     con.Open()
-                    cmd.Parameters.Add("@Date_From", SqlDbType.NVarChar).Value = DTP_From.Text
-                    cmd.Parameters.Add("@Date_To", SqlDbType.NVarChar).Value = DTP_TO.Text
+                    cmd.Parameters.Add("@Date_From", SqlDbType.DateTime).Value = DTP_From.Value.Date
+                    cmd.Parameters.Add("@Date_To", SqlDbType.DateTime).Value = DTP_TO.Value.Date
 
                     ' Totals are copied from the text boxes into every row, so each row carries
                     ' the same summary values.
@@ -379,8 +379,8 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
                                            @Final_Price,@Type)"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@Total_Sales", SqlDbType.NVarChar).Value = T_Total_Sales.Text
-                    cmd.Parameters.Add("@Date_From", SqlDbType.NVarChar).Value = DTP_From.Text
-                    cmd.Parameters.Add("@Date_To", SqlDbType.NVarChar).Value = DTP_TO.Text
+                    cmd.Parameters.Add("@Date_From", SqlDbType.DateTime).Value = DTP_From.Value.Date
+                    cmd.Parameters.Add("@Date_To", SqlDbType.DateTime).Value = DTP_TO.Value.Date
                     cmd.Parameters.Add("@I_ID", SqlDbType.NVarChar).Value = DG("Invoice/Return#", index).Value.ToString()
                     cmd.Parameters.Add("@Date", SqlDbType.NVarChar).Value = DG("Date", index).Value.ToString()
                     cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = DG("Final_Price", index).Value.ToString()
@@ -563,11 +563,10 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
         ' Unbinding first drops the previous load's columns before the new table is bound.
         DG.DataSource = Nothing
         cmd = New SqlCommand(sql, con)
-        ' Dates are sent as text with whole-day times appended, so the range runs from midnight on
-        ' the first day to 11:59:59 PM on the last. The server converts the text, so the picker
-        ' text must be in a format its date settings can read.
-        cmd.Parameters.Add("@Date_From", SqlDbType.NVarChar).Value = DTP_From.Text & " 00:00:00 AM"
-        cmd.Parameters.Add("@Date_To", SqlDbType.NVarChar).Value = DTP_TO.Text & " 11:59:59 PM"
+        ' Dates are sent as dates with whole-day times, so the range runs from midnight on the
+        ' first day to 11:59:59 PM on the last.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
         adp = New SqlDataAdapter(cmd)
         cmd.CommandTimeout = 360

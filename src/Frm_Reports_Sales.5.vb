@@ -137,10 +137,10 @@ from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S
 
 
         cmd = New SqlCommand(sql, con)
-        ' The dates are sent as strings with a time added, so BETWEEN covers the whole of the last
-        ' day. SQL Server converts the text.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' The dates are sent as dates with a time added, so BETWEEN covers the whole of the last
+        ' day.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' @Warehouse is always added; SQL Server accepts a parameter that the text never uses.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)

@@ -473,11 +473,10 @@ Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord
         ' Allows up to 360 seconds, since the all-goods query runs six or eight grouped joins.
         cmd.CommandTimeout() = 360
         cmd.CommandTimeout() = 360
-        ' Dates are sent as text with a time appended, so the range covers the whole To day
-        ' through 23:59:59. The server parses the string, so the picker's text format must be one
-        ' SQL Server accepts.
-        cmd.Parameters.AddWithValue("@Date_From", Me.DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", Me.DTP_TO.Text & " 11:59:59 PM")
+        ' Dates are sent as dates with a time added, so the range covers the whole To day
+        ' through 23:59:59.
+        cmd.Parameters.AddWithValue("@Date_From", Me.DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", Me.DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' Both parameters are added every time; the query text only refers to them when the
         ' matching combo box is not empty.
         cmd.Parameters.AddWithValue("@Warehouse", Me.CB_Warehouse.Text)

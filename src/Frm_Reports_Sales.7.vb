@@ -211,11 +211,10 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
 
 
         cmd = New SqlCommand(sql, con)
-        ' The date texts are sent as strings with a time appended, so SQL Server must be able to
-        ' parse the picker's display format. The range runs from the start of the first day to
-        ' 11:59:59 PM on the last, inclusive.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text & " 11:59:59 PM")
+        ' The dates are sent as dates, not as text. The range runs from the start of the first day
+        ' to 11:59:59 PM on the last, inclusive.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' This parameter is always added. When no warehouse condition is appended the query does
         ' not reference it, and SQL Server accepts the unused parameter.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)

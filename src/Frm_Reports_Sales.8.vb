@@ -218,10 +218,9 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
         End If
 
         cmd = New SqlCommand(sql, con)
-        ' Dates go as text with times appended so BETWEEN covers both picked days in full. The
-        ' server has to be able to parse the picker's display format.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        ' Dates go as dates with times added so BETWEEN covers both picked days in full.
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' @Warehouse is always supplied; when the filter is off the SQL does not reference it.
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)

@@ -45,12 +45,11 @@ Partial Public Class Frm_Reports_Sales
             ' so a line entered on another day than its order is left out. Rows flagged
             ' deleted are skipped. Stones are excluded here because they join Stones_Inventory
             ' in their own branch; without this they could be counted twice. The range runs
-            ' from the start of DTP_From's day to 11:59:59 PM on DTP_TO's day. The DTP text is
-            ' pasted as is, so it must be a date SQL Server parses.
+            ' from the start of DTP_From's day to 11:59:59 PM on DTP_TO's day.
             sql = sql & "   
         from Order_Main O, Order_Details OD,Clients C, Inventory I where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type <>'Stones'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
             ' Each optional filter is ANDed onto the WHERE of the branch being built at that
@@ -172,7 +171,7 @@ Partial Public Class Frm_Reports_Sales
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones'
              and ord.Entry_Date=orr.Entry_Date 
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
             If T_Barcode_Filter.Text <> "" Then
                 sql = sql & " and od.barcode = @Barcode "
@@ -282,7 +281,7 @@ Partial Public Class Frm_Reports_Sales
             
         from Order_Main O, Order_Details OD,Clients C where   C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type ='SERVICE'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
             If T_Description_Filter.Text <> "" Then
@@ -342,7 +341,7 @@ Partial Public Class Frm_Reports_Sales
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='SERVICE'
         and ord.OD_ID=od.ID 
       and ord.Entry_Date=orr.Entry_Date 
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
 
             If T_Invoice_Number.Text <> "" Then
@@ -402,7 +401,7 @@ Partial Public Class Frm_Reports_Sales
         from Order_Main O, Order_Details OD,Clients C, Stones_Inventory I
           where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Stones'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
             If T_Barcode_Filter.Text <> "" Then
@@ -475,7 +474,7 @@ Partial Public Class Frm_Reports_Sales
        from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I where  I.ID= od.Stock_ID 
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='Stones'
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
       and ord.Entry_Date=orr.Entry_Date 
        and od.delete_Flag='0'  "
 
@@ -586,7 +585,7 @@ od.Final_Price- od.Cost_price*od.qty as [Revenue] ,
                 sql = sql & "                 
         from Order_Main O, Order_Details OD,Clients C where   C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type ='SERVICE'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
                 If T_Description_Filter.Text <> "" Then
@@ -636,7 +635,7 @@ od.Final_Price- od.Cost_price*od.qty as [Revenue] ,
 from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr 
         where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='SERVICE'
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
                 If T_Invoice_Number.Text <> "" Then
                     sql = sql & " and ord.Return_Number = @Invoice_Number "
@@ -696,7 +695,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 sql = sql & " 
              from Order_Main O, Order_Details OD,Clients C, Inventory I where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type <>'Stones'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
                 If T_Barcode_Filter.Text <> "" Then
@@ -789,7 +788,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                     where  I.ID= od.Stock_ID and ord.OD_ID=od.ID       and ord.Entry_Date=orr.Entry_Date 
                and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
                and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones'
-               and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+               and Orr.Entry_Date between @Date_From and @Date_To
                and od.delete_Flag='0'  "
                 If T_Barcode_Filter.Text <> "" Then
                     sql = sql & " and od.barcode = @Barcode "
@@ -886,7 +885,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
         from Order_Main O, Order_Details OD,Clients C, Stones_Inventory I
           where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Stones'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
 
@@ -936,7 +935,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
        from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I where  I.ID= od.Stock_ID 
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='Stones'
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
                 If T_Barcode_Filter.Text <> "" Then
                     sql = sql & " and od.barcode = @Barcode "
@@ -1015,7 +1014,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 sql = sql & "   
         from Order_Main O, Order_Details OD,Clients C, Inventory I where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type <>'Stones'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
 
@@ -1095,7 +1094,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones'
              and ord.Entry_Date=orr.Entry_Date 
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
                 ' These filters test the original sale line and its Inventory row, so a return
                 ' is kept or dropped on the same grounds as its sale.
@@ -1189,7 +1188,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
             
         from Order_Main O, Order_Details OD,Clients C where   C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type ='SERVICE'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
                     If T_Description_Filter.Text <> "" Then
@@ -1238,7 +1237,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
             and od.Inventory_Type ='SERVICE'
         and ord.OD_ID=od.ID 
       and ord.Entry_Date=orr.Entry_Date 
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
 
                     If T_Invoice_Number.Text <> "" Then
@@ -1284,7 +1283,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
         from Order_Main O, Order_Details OD,Clients C, Stones_Inventory I
           where  I.ID= od.Stock_ID and C.ID=O.C_ID 
         and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID and od.Inventory_Type = 'Stones'
-        and Od.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'  
+        and Od.Entry_Date between @Date_From and @Date_To  
         and od.delete_Flag='0'  "
 
                 If T_Barcode_Filter.Text <> "" Then
@@ -1342,7 +1341,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
        from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I where  I.ID= od.Stock_ID 
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='Stones'
-       and Orr.Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'
+       and Orr.Entry_Date between @Date_From and @Date_To
       and ord.Entry_Date=orr.Entry_Date 
        and od.delete_Flag='0'  "
 
@@ -1476,10 +1475,12 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
     ''' <summary>
     ''' Adds every filter parameter on each call, whether or not its clause was appended. One
     ''' named parameter can be referenced from several UNION ALL branches and binds the same
-    ''' value in all of them. Each value is a String, so AddWithValue sends it as nvarchar,
-    ''' including the values compared with id columns.
+    ''' value in all of them. Each value but the two dates is a String, so AddWithValue sends it
+    ''' as nvarchar, including the values compared with id columns.
     ''' </summary>
     Private Sub Add_Sales_Report_Parameters(ByVal Report_Command As SqlClient.SqlCommand)
+        Report_Command.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        Report_Command.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         Report_Command.Parameters.AddWithValue("@Barcode", T_Barcode_Filter.Text)
         Report_Command.Parameters.AddWithValue("@Item_Type", CB_Item_Type.Text)
         Report_Command.Parameters.AddWithValue("@Origin", CB_Origin.Text)
