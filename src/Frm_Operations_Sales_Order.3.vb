@@ -43,11 +43,9 @@ Partial Public Class Frm_Operations_Sales_Order
                 comPort1.Parity = Parity.Odd
             ElseIf Frm_Main.Parity = "Space" Then
                 comPort1.Parity = Parity.Space
-            ElseIf Frm_Main.Parity = "Mark" Then
-                comPort1.Parity = Parity.Mark
             Else
-                ' Any text not matched above, including an empty setting, selects no parity.
-                comPort1.Parity = Parity.None
+                ' Mark: Frm_Main loads an empty or unknown setting as None.
+                comPort1.Parity = Parity.Mark
             End If
 
             ' An unmatched stop bits or handshake value leaves the port's current setting
