@@ -7,7 +7,6 @@ Public Class Frm_Reports_Consignment_Inventory
     Dim con As SqlConnection
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
-    Dim Print_Failed As Boolean
     Public Receiver As String
     ''' <summary>
     ''' Empty or Nothing means all clients.
@@ -163,8 +162,7 @@ Public Class Frm_Reports_Consignment_Inventory
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles B_Print_Image_Catalog.Click
-        Print_Report()
-        If Print_Failed Then Exit Sub
+        If Not Print_Report() Then Exit Sub
         Frm_Print_Consignment_Inventory.receiver = "Images4"
 
         Frm_Print_Consignment_Inventory.Show()
@@ -173,15 +171,13 @@ Public Class Frm_Reports_Consignment_Inventory
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles B_Print_Report.Click
-        Print_Report()
-        If Print_Failed Then Exit Sub
+        If Not Print_Report() Then Exit Sub
 
 
         Frm_Print_Consignment_Inventory.Show()
     End Sub
 
-    Sub Print_Report()
-        Print_Failed = False
+    Function Print_Report() As Boolean
         Try
 
             ' Every print empties Z_Inventory first. A failed delete is ignored, so its old rows
@@ -269,12 +265,12 @@ Public Class Frm_Reports_Consignment_Inventory
             End Try
             ' With no data rows the loop always stops on the blank new row, which is expected.
             If DG.Rows.Count > 1 Then
-                Print_Failed = True
                 MsgBox(ex.Message)
+                Return False
             End If
         End Try
-
-    End Sub
+        Return True
+    End Function
 
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
