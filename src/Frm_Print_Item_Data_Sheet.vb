@@ -18,7 +18,6 @@ Public Class Frm_Print_Item_Data_Sheet
     Dim adp As SqlDataAdapter
 
     Private file_name_dir As String
-    Private export_ok As Boolean
 
     Private Sub Frm_Print_Item_Data_Sheet_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
@@ -60,10 +59,9 @@ Public Class Frm_Print_Item_Data_Sheet
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Export_To_PDF()
         ' The PDF is exported first so that Send_Email attaches the file just written; a failed
         ' export sends nothing.
-        If export_ok Then
+        If Export_To_PDF() Then
             Send_Email()
         End If
 
@@ -106,8 +104,7 @@ Public Class Frm_Print_Item_Data_Sheet
 
     End Sub
 
-    Sub Export_To_PDF()
-        export_ok = False
+    Function Export_To_PDF() As Boolean
         file_name_dir = Frm_Main.Invoice_Directory
         If Not System.IO.Directory.Exists(file_name_dir) Then
             System.IO.Directory.CreateDirectory(file_name_dir)
@@ -134,13 +131,13 @@ Public Class Frm_Print_Item_Data_Sheet
             End With
 
             objXrpFilter.Export()
-            export_ok = True
+            Return True
 
         Catch ex As Exception
             Call Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
-
-    End Sub
+        Return False
+    End Function
 
     Private Sub Frm_Print_Item_Data_Sheet_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
         objXrpFilter.Close()
