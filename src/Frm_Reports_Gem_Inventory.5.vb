@@ -163,7 +163,6 @@ CASE
         Dim Stones_Dir As String = ConfigurationManager.AppSettings.Get("Stones_Directory")
         Dim Full_Dir As String
         Dim Skipped_Rows As Boolean = False
-        Try
             ' A row whose values fail conversion is skipped, and the user is told once the loop ends.
             For i As Integer = 0 To DG.Rows.Count - 1
                 Try
@@ -215,7 +214,6 @@ CASE
                     If Not DG.Rows(i).IsNewRow Then Skipped_Rows = True
                 End Try
             Next
-        Catch : End Try
         If Skipped_Rows Then Call LocalizedMsgBox("Some rows could not be added to the totals.")
         T_Total_Stones_Cost_Price.Text = Format(T_Total_Stones_Cost_Price.Text, "Standard")
         T_Total_Estimate_Selling.Text = Format(T_Total_Estimate_Selling.Text, "Standard")
