@@ -88,11 +88,11 @@ Partial Public Class Frm_Operations_Special_Order
                 Try
                 If DG_Products.Item(12, i).Value.ToString = "Empty.bmp" Then
 
-                    DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Store_Directory & "Empty.bmp")
+                    DG_Products.Rows(i).Cells(1).Value = Cls_Other_Functions.Load_Image_Copy(Store_Directory & "Empty.bmp")
 
                 Else
 
-                    DG_Products.Rows(i).Cells(1).Value = Image.FromFile(Store_Directory & DG_Products.Item(2, i).Value.ToString & "\" & DG_Products.Item(12, i).Value.ToString)
+                    DG_Products.Rows(i).Cells(1).Value = Cls_Other_Functions.Load_Image_Copy(Store_Directory & DG_Products.Item(2, i).Value.ToString & "\" & DG_Products.Item(12, i).Value.ToString)
 
                 End If
                 Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is OutOfMemoryException OrElse TypeOf ex Is UnauthorizedAccessException
