@@ -225,10 +225,7 @@ Public Class Frm_Popup_Import_Stock
                 ' The count box must hold a number here. Empty or non-numeric text makes CDbl raise,
                 ' and the outer Catch ends the import with nothing deducted. An empty weight is not
                 ' compared. The comparison covers one deduction round only.
-                If CDbl(T_QTY.Text) > CDbl(Stones_QTY) Or (T_Weight.Text <> "" AndAlso CDbl(T_Weight.Text) > CDbl(Carat)) Then
-                    LocalizedMsgBox("QTY NOT AVAILABLE")
-                    Exit Sub
-                End If
+                If Not Gems_Available(1, Certificate_flag) Then Exit Sub
             Else
                 If CDbl(T_Weight.Text) > CDbl(Carat) Then
                     LocalizedMsgBox("QTY NOT AVAILABLE")
