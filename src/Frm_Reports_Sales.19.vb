@@ -59,7 +59,7 @@ Partial Public Class Frm_Reports_Sales
 
         '----add the time to the file name
         Dim now1 As String = Now
-        Dim date_after_replacing As String = Now
+        Dim date_after_replacing As String
         date_after_replacing = Now.ToString("ddMMyyyyHHmmssfff")
         ' The directory is joined without a separator, so Export_CSV_Directory must end with one.
         Dim ExportFile As String = ExportDirectory + "Sold_Jewelry_" + date_after_replacing + ".csv"

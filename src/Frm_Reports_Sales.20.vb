@@ -349,8 +349,6 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
         If Not Directory.Exists(dir) Then Directory.CreateDirectory(dir)
         Dim dt_export As String
         Dim file_name As String
-        dt_export = Now
-        dt_export = Now
         ' The time stamp in the name keeps exports of different times in separate files.
         dt_export = Now.ToString("ddMMyyyyHHmmssfff")
         ' The directory is joined without a separator, so Export_CSV_Directory must end with one.

@@ -27,7 +27,6 @@ Partial Public Class Frm_Reports_Sales
         Dim Time_Now As String = Now
 
 
-        Flag = Now
         Flag = Now.ToString("ddMMyyyyHHmmssfff")
 
 

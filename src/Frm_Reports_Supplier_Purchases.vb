@@ -143,8 +143,7 @@ from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID
             System.IO.Directory.CreateDirectory(exportFolder)
         End If
 
-        Dim strdate As String = Now
-        strdate = Now
+        Dim strdate As String
         strdate = Now.ToString("ddMMyyyyHHmmssfff")
 
         ' The folder path is joined without a separator, so it must already end with one.

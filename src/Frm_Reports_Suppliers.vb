@@ -153,7 +153,6 @@ Public Class Frm_Reports_Suppliers
         End If
         Dim DateTime As String
         Dim curDate As String = Now ' Store date and time values 
-        DateTime = Now
         DateTime = Now.ToString("ddMMyyyyHHmmssfff")
         ' The directory setting must end with a path separator, because it is joined without one.
         Dim file_name As String = exportPath & "Suppliers_" & DateTime & ".csv"
