@@ -55,14 +55,13 @@ Public Class Frm_Print_Mini_Client_Statement
             pset.PrinterName = Frm_Main.Printer_Cashier
             ' No print dialog is shown; the output goes to Frm_Main.Printer_Cashier.
             objXrpFilter.PrintToPrinter(pset, pgset, False)
-            objXrpFilter.Close()
-            objXrpFilter.Dispose()
             ' Closing from Load ends the form before it is displayed.
             Me.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
             Me.Close()
+        Finally
             objXrpFilter.Close()
             objXrpFilter.Dispose()
         End Try

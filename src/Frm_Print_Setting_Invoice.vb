@@ -49,8 +49,6 @@ Public Class Frm_Print_Setting_Invoice
             printerSettings.PrinterName = Frm_Main.Printer_Cashier
             ' The False argument turns collation off.
             report.PrintToPrinter(printerSettings, pageSettings, False)
-            report.Close()
-            report.Dispose()
 
             CrystalReportViewer1.ReportSource = Nothing
 
@@ -58,13 +56,14 @@ Public Class Frm_Print_Setting_Invoice
             Me.Close()
 
         Catch
-            report.Close()
-            report.Dispose()
             ' Any failure while loading, binding or printing falls back to on-screen display.
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
 
+        Finally
+            report.Close()
+            report.Dispose()
         End Try
       
 

@@ -47,17 +47,16 @@ Public Class Frm_Print_Setting_Invoice_No_Discount
             objPrinterSetting.PrinterName = Frm_Main.Printer_Cashier
 
             objReportDoc.PrintToPrinter(objPrinterSetting, objPageSetting, False)
-            objReportDoc.Close()
-            objReportDoc.Dispose()
             CrystalReportViewer1.ReportSource = Nothing
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
-            objReportDoc.Close()
-            objReportDoc.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+        Finally
+            objReportDoc.Close()
+            objReportDoc.Dispose()
         End Try
     End Sub
 

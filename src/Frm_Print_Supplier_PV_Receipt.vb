@@ -38,18 +38,17 @@ Public Class Frm_Print_Supplier_PV_Receipt
             Dim stngs As New System.Drawing.Printing.PageSettings
             ps.PrinterName = Frm_Main.Printer_Cashier
             cryRpt.PrintToPrinter(ps, stngs, False)
-            cryRpt.Close()
-            cryRpt.Dispose()
 
             Me.Close()
         Catch
-            cryRpt.Close()
-            cryRpt.Dispose()
             ' Any failure while loading or printing keeps the form open and shows the preloaded
             ' report on screen instead.
             Me.CrystalReportViewer1.ReportSource = objXrpFilter
             Me.CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
+        Finally
+            cryRpt.Close()
+            cryRpt.Dispose()
         End Try
     End Sub
 

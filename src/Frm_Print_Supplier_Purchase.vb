@@ -43,18 +43,16 @@ Public Class Frm_Print_Supplier_Purchase
             ' Supply the Page and Printer properties from above
             cr.PrintToPrinter(printerSetting, pageSetting, False)
 
-            cr.Close()
-            cr.Dispose()
-
             ' Closing during Load means a successful print never shows the form.
             Me.Close()
 
         Catch ex As Exception
-            cr.Close()
-            cr.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+        Finally
+            cr.Close()
+            cr.Dispose()
         End Try
 
     End Sub

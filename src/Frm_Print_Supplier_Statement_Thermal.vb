@@ -74,18 +74,17 @@ Public Class Frm_Print_Supplier_Statement_Thermal
             ' shown in the viewer instead.
             pSetting.PrinterName = Frm_Main.Printer_Cashier
             R.PrintToPrinter(pSetting, pageSettings, False)
-            R.Close()
-            R.Dispose()
             ' The form closes only after a successful print, so the viewer is never seen on that
             ' path.
             Me.Close()
 
         Catch ex As Exception 'CRYSTAL REPORT 
-            R.Close()
-            R.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+        Finally
+            R.Close()
+            R.Dispose()
         End Try
 
 
