@@ -238,30 +238,33 @@ Public Class Frm_Print_PandL
             Export_To_PDF()
 
             Dim Subject As String = Frm_Main.Business_Name & " - P And L Report"
-            sql = "Select Email from email_library "
-            cmd = New SqlCommand(sql, con)
-            adp = New SqlDataAdapter(cmd)
-            Dim dta As New DataTable
-            con.Open()
-            Try
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(dta)
-            Finally
-                con.Close()
-            End Try
-            Dim i As Integer = 0
-            ' With no recipients, or when the export wrote no file, no mail is sent. A failed send
-            ' is reported and the remaining recipients are still tried.
-            Do While i < dta.Rows.Count AndAlso File.Exists(file_name_dir)
+            ' When the export wrote no file, no mail is sent and the recipients are not read.
+            If File.Exists(file_name_dir) Then
+                sql = "Select Email from email_library "
+                cmd = New SqlCommand(sql, con)
+                adp = New SqlDataAdapter(cmd)
+                Dim dta As New DataTable
+                con.Open()
                 Try
-                    ' file_name_dir holds the full PDF path only after Export_To_PDF has run, so
-                    ' the export must come before this loop.
-                    Fn_Send_Email("1", Subject, "", file_name_dir, dta.Rows(i).ItemArray(0).ToString)
-                Catch ex As Exception
-                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(dta)
+                Finally
+                    con.Close()
                 End Try
-                i += 1
-            Loop
+                Dim i As Integer = 0
+                ' With no recipients no mail is sent. A failed send is reported and the remaining
+                ' recipients are still tried.
+                Do While i < dta.Rows.Count
+                    Try
+                        ' file_name_dir holds the full PDF path only after Export_To_PDF has run, so
+                        ' the export must come before this loop.
+                        Fn_Send_Email("1", Subject, "", file_name_dir, dta.Rows(i).ItemArray(0).ToString)
+                    Catch ex As Exception
+                        Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                    End Try
+                    i += 1
+                Loop
+            End If
 
             Frm_Dashboard.Close()
             Me.Close()
