@@ -80,9 +80,12 @@ Partial Public Class Frm_Reports_Sales
         ' The connection is opened by hand, so Fill leaves it open. The Close after it is needed
         ' because opening an already open SqlConnection throws.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl1)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl1)
+        Finally
+            con.Close()
+        End Try
         ' DG_Drop is reused as a staging grid for every list. Each new DataSource replaces the
         ' previous table, so each list must be read before the next query.
         DG_Drop.DataSource = dtbl1
@@ -114,9 +117,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl
 
         Try
@@ -141,9 +147,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl6 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl6)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl6)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl6
 
         Try
@@ -168,9 +177,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl5 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl5)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl5)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl5
 
         Try
@@ -195,9 +207,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl7 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl7)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl7)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl7
 
         Try
@@ -223,9 +238,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl8 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl8)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl8)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl8
 
         Try
@@ -276,9 +294,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl_Collection As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl_Collection)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl_Collection)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl_Collection
 
         Try
@@ -305,9 +326,12 @@ Partial Public Class Frm_Reports_Sales
 
         Dim dtbl_supp As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl_supp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl_supp)
+        Finally
+            con.Close()
+        End Try
         DG_Drop.DataSource = dtbl_supp
 
         Try
@@ -383,9 +407,12 @@ Partial Public Class Frm_Reports_Sales
         adp = New SqlDataAdapter(cmd)
         Dim dtbl_1 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtbl_1)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtbl_1)
+        Finally
+            con.Close()
+        End Try
         CB_Category_Filter.DataSource = dtbl_1
         CB_Category_Filter.DisplayMember = dtbl_1.Columns("Category").ToString
         CB_Category_Filter.ValueMember = dtbl_1.Columns("ID").ToString
@@ -403,9 +430,12 @@ Partial Public Class Frm_Reports_Sales
         adp = New SqlDataAdapter(cmd)
         Dim Dtbl_2 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Dtbl_2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Dtbl_2)
+        Finally
+            con.Close()
+        End Try
         CB_PRICE_RANGE.DataSource = Dtbl_2
         CB_PRICE_RANGE.DisplayMember = Dtbl_2.Columns("Range").ToString
         CB_PRICE_RANGE.ValueMember = Dtbl_2.Columns("ID").ToString
@@ -423,9 +453,12 @@ Partial Public Class Frm_Reports_Sales
 
         cmd.CommandTimeout = 360
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dsEX)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dsEX)
+        Finally
+            con.Close()
+        End Try
 
         ' The exclude grid is bound only when exclusion rows exist, so with none it keeps its
         ' previous contents.
