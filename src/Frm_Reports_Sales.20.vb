@@ -79,7 +79,7 @@ Partial Public Class Frm_Reports_Sales
         ' join keeps items that match no range, with a null Range.
         sql = sql & " union all select P.Range,i.Category,0 as Sold_Qty,SUM(I.qty) as Stock_Qty 
             from inventory i left join Setup_Price_Range P on i.T_Total_Selling between p.From_Value and p.To_Value
-            and I.Delete_Flag='0'
+            where I.Delete_Flag='0'
             and (Barcode in (Select Barcode from order_Details where delete_Flag='0' 
                     and  Entry_Date between @DateFrom and @DateTo)
          or  Barcode in (Select Barcode from Inventory where ID in (Select Stock_ID from order_Return_Details where delete_Flag='0' 
@@ -219,11 +219,13 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
         ' 360 seconds, set before the command runs, since this union can run long.
         cmd.CommandTimeout = 360
         Dim dt_1 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_1)
-
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_1)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt_1
 
@@ -329,10 +331,13 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
         cmd.CommandTimeout = 360
         cmd.CommandTimeout = 360
         dt_1 = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_1)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_1)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt_1
         ' Only VAT_Amount is formatted, to two decimals; the other amount columns show as
         ' returned.
@@ -364,35 +369,38 @@ and od.Final_Price BETWEEN P.from_value  and  P.to_value and i.delete_flag='0'
         starter = ""
 
         Dim sw As StreamWriter = File.AppendText(file_name)
-        If File.Exists(file_name) Then
-            sw.Write("Date,Invoice Number,Customer Name,Amount_USD,Amount_LBP,VAT_Sales_Account,VAT_Sales_Amount_USD,VAT_Sales_Amount_LBP,Item_Code,Item_Description")
-            sw.Write(Environment.NewLine)
-            Dim max_records As String
-            max_records = (DG.RowCount - 1)
-            Dim count As Integer = 0
-            ' Rows 0 to RowCount-2 are written; the grid's last row is left out.
-            Do
-                ' Cells 0 to 9 are written in grid column order, so the query's select list must
-                ' keep the order of the header above.
-                sw.Write(DG.Item(0, count).Value.ToString() + ",") 'Date
-                sw.Write(DG.Item(1, count).Value.ToString() + ",") 'Invoice_NUmber
-                sw.Write(Csv_Field(DG.Item(2, count).Value.ToString()) + ",") 'Customer
-
-                sw.Write(DG.Item(3, count).Value.ToString() + ",") 'Grand_Total_USD
-                sw.Write(DG.Item(4, count).Value.ToString() + ",") 'Grand_Total_LBP
-
-                sw.Write(DG.Item(5, count).Value.ToString() + ",") 'VAT_Sales_Account
-
-                sw.Write(DG.Item(6, count).Value.ToString() + ",") 'VAT_Sales_Amount_USD
-                sw.Write(DG.Item(7, count).Value.ToString() + ",") 'VAT_Sales_Amount_LBP
-
-                sw.Write(DG.Item(8, count).Value.ToString() + ",") 'Barcode
-                sw.Write(Csv_Field(DG.Item(9, count).Value.ToString())) 'description
+        Try
+            If File.Exists(file_name) Then
+                sw.Write("Date,Invoice Number,Customer Name,Amount_USD,Amount_LBP,VAT_Sales_Account,VAT_Sales_Amount_USD,VAT_Sales_Amount_LBP,Item_Code,Item_Description")
                 sw.Write(Environment.NewLine)
-                count = count + 1
-            Loop Until count = DG.RowCount - 1
-        End If
-        sw.Close()
+                Dim max_records As String
+                max_records = (DG.RowCount - 1)
+                Dim count As Integer = 0
+                ' Rows 0 to RowCount-2 are written; the grid's last row is left out.
+                Do While count < DG.RowCount - 1
+                    ' Cells 0 to 9 are written in grid column order, so the query's select list must
+                    ' keep the order of the header above.
+                    sw.Write(DG.Item(0, count).Value.ToString() + ",") 'Date
+                    sw.Write(DG.Item(1, count).Value.ToString() + ",") 'Invoice_NUmber
+                    sw.Write(Csv_Field(DG.Item(2, count).Value.ToString()) + ",") 'Customer
+
+                    sw.Write(DG.Item(3, count).Value.ToString() + ",") 'Grand_Total_USD
+                    sw.Write(DG.Item(4, count).Value.ToString() + ",") 'Grand_Total_LBP
+
+                    sw.Write(DG.Item(5, count).Value.ToString() + ",") 'VAT_Sales_Account
+
+                    sw.Write(DG.Item(6, count).Value.ToString() + ",") 'VAT_Sales_Amount_USD
+                    sw.Write(DG.Item(7, count).Value.ToString() + ",") 'VAT_Sales_Amount_LBP
+
+                    sw.Write(DG.Item(8, count).Value.ToString() + ",") 'Barcode
+                    sw.Write(Csv_Field(DG.Item(9, count).Value.ToString())) 'description
+                    sw.Write(Environment.NewLine)
+                    count = count + 1
+                Loop
+            End If
+        Finally
+            sw.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
 
         System.Diagnostics.Process.Start(Frm_Main.Export_CSV_Directory)
