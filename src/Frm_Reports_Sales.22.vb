@@ -238,10 +238,15 @@ Partial Public Class Frm_Reports_Sales
         Dim g As New DataTable
         ' The connection opens just for this call and closes afterwards. con must already be
         ' constructed with a connection string.
-        con.Open() : adp.SelectCommand.ExecuteNonQuery() : adp.Fill(g) : con.Close()
+        con.Open()
+        Try
+            adp.SelectCommand.ExecuteNonQuery() : adp.Fill(g)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = g
         DG.Rows(0).Selected = False
-        If CB_With_Images.Checked Then
+        If CB_With_Images.Checked AndAlso DG.Columns.Contains("Image_DB") Then
             DG.Columns("Image_DB").Width = 150
             DG.RowTemplate.Height = 110
             CType(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
