@@ -223,9 +223,12 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
         cmd.CommandTimeout = 360
         Dim dtc As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtc)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtc)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dtc
         ' At least one result row must exist here, because Rows(0) is indexed without a check.
         DG.Rows(0).Selected = False
