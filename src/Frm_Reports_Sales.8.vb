@@ -231,9 +231,12 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
         Dt2 = New DataTable
         ' Fill leaves an already open connection open, so it is closed explicitly afterwards.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Dt2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Dt2)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = Dt2
         DG.Rows(0).Selected = False
         ' This report computes none of the total boxes, so they are emptied to leave no figures
