@@ -294,10 +294,10 @@ Partial Public Class Frm_Reports_Sales
                 sql = sql & " and o.Remarks like  '%' + @Remarks + '%' "
             End If
             If CB_Item_Type.Text <> "" Then
-                sql = sql & " And i.G_Item_Type=@Item_Type "
+                sql = sql & " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.G_Item_Type=@Item_Type) "
             End If
             If CB_Origin.Text <> "" Then
-                sql = sql & " And i.Origin=@Origin "
+                sql = sql & " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.Origin=@Origin) "
             End If
             If CB_Stock_Type.Text <> "" Then
                 sql = sql & " And od.Stock_Type=@Stock_Type "
@@ -357,13 +357,13 @@ Partial Public Class Frm_Reports_Sales
                 sql = sql & " and O.I_ID <>'0' "
             End If
             If CB_Item_Type.Text <> "" Then
-                sql = sql & " And i.G_Item_Type=@Item_Type "
+                sql = sql & " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.G_Item_Type=@Item_Type) "
             End If
             If CB_Stock_Type.Text <> "" Then
                 sql = sql & " And od.Stock_Type=@Stock_Type "
             End If
             If CB_Origin.Text <> "" Then
-                sql = sql & " And i.Origin=@Origin "
+                sql = sql & " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.Origin=@Origin) "
             End If
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and ord.Warehouse=@Warehouse "
@@ -496,7 +496,7 @@ Partial Public Class Frm_Reports_Sales
                 sql = sql & " and  od.description Like '%' + @Description + '%' "
             End If
             If T_Invoice_Number.Text <> "" Then
-                sql = sql & " and ord.Return_Number = '0' "
+                sql = sql & " and ord.Return_Number = @Invoice_Number "
             End If
             If CB_Warehouse.Text <> "" Then
                 sql = sql & " and ord.Warehouse=@Warehouse "
@@ -540,10 +540,13 @@ Partial Public Class Frm_Reports_Sales
             cmd.CommandTimeout = 360
             cmd.CommandTimeout = 360
             Dim T9 As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(T9)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(T9)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = T9
             ' Sets the image column width and the template height for any rows the grid
             ' creates later. Rows already bound keep the height they took from the template
@@ -1366,7 +1369,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                     sql = sql & " and  od.description Like '%' + @Description + '%' "
                 End If
                 If T_Invoice_Number.Text <> "" Then
-                    sql = sql & " and ord.Return_Number = '0' "
+                    sql = sql & " and ord.Return_Number = @Invoice_Number "
                 End If
 
                 If T_SALES_SOURCE.Text <> "" Then
@@ -1414,7 +1417,7 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
 
         ' Binding a varbinary column makes the grid generate an image column, which this cast
         ' relies on. Stretch fits each picture to the 150 by 110 cell.
-        If CB_With_Images.Checked = True Then
+        If CB_With_Images.Checked = True AndAlso DG.Columns.Contains("Image_DB") Then
             DG.Columns("Image_DB").Width = 150
             DG.RowTemplate.Height = 110
             DirectCast(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
@@ -1445,9 +1448,9 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 ' must therefore stay unformatted until the loop has finished.
                 T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG.Item("Qty", i).Value.ToString)
                 T_Total_Sales.Text = CDbl(T_Total_Sales.Text) + CDbl(DG.Item("Final_Price", i).Value.ToString)
-                T_Total_Revenue.Text = CDbl(T_Total_Revenue.Text) + CDbl(DG.Item("Revenue", i).Value.ToString)
-                T_Total_Gold.Text = CDbl(T_Total_Gold.Text) + CDbl(DG.Item("Weight 18K", i).Value.ToString)
-                T_Total_Costs.Text = CDbl(T_Total_Costs.Text) + CDbl(DG.Item("Cost", i).Value.ToString)
+                T_Total_Revenue.Text = CDbl(T_Total_Revenue.Text) + CDbl(DG.Item(If(DG.Columns.Contains("Revenue"), "Revenue", "Total_Revenue"), i).Value.ToString)
+                If DG.Columns.Contains("Weight 18K") Then T_Total_Gold.Text = CDbl(T_Total_Gold.Text) + CDbl(DG.Item("Weight 18K", i).Value.ToString)
+                T_Total_Costs.Text = CDbl(T_Total_Costs.Text) + CDbl(DG.Item(If(DG.Columns.Contains("Cost"), "Cost", "cost_price"), i).Value.ToString)
                 ' Return rows already subtract through their negative prices, so the running
                 ' sales total is already net of returns and is copied as is.
                 T_TOTAL_SALES_AFTER_RETURNS.Text = T_Total_Sales.Text
