@@ -111,9 +111,12 @@ Public Class Frm_Reports_Sales_Client_Supplier
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Removes the selection that binding places on the first row.
         DG.Rows(0).Selected = False
