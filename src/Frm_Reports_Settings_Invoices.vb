@@ -38,9 +38,12 @@ Public Class Frm_Reports_Settings_Invoices
         Dim dt As DataTable
         dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Invoice.DataSource = dt
         DG_Invoice.Rows.Item(0).Selected = False
 
@@ -73,9 +76,12 @@ Public Class Frm_Reports_Settings_Invoices
             dt = New DataTable
             con.Open()
 
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Invoice_Details.DataSource = dt
             DG_Invoice_Details.Rows.Item(0).Selected = False
 
