@@ -38,23 +38,26 @@ Public Class Frm_Reports_Settings_Orders
         ' An empty employee box drops the employee filter. @Employee is still added but goes
         ' unused.
         If CB_D_Employee.Text = "" Then
-            sql = "Select O_ID as [Order#],C.Name,o.ID as [Order Item#],Description,Employee,Weight_Before,Weight_After,Weight_CT,Loss,Charge as [Setting_Price],Stone_Price, Total_Price,o.qty_used as [#Stones],Entry_Date_Time as [Date] from Setting_order_items O, Clients C where status='Completed' and C.Name like '%' + @Client + '%' and C.ID=O.C_ID and o.delete_flag='0' and O.Entry_Date_Time Between  @From and @To order by o.id asc"
+            sql = "Select O_ID as [Order#],C.Name,o.ID as [Order Item#],Description,Employee,Weight_Before,Weight_After,Weight_CT,Loss,Charge as [Setting_Price],Stone_Price, Total_Price,o.qty_used as [#Stones],Entry_Date_Time as [Date] from Setting_order_items O, Clients C where status='Completed' and C.Name like '%' + @Client + '%' and C.ID=O.C_ID and o.delete_flag='0' and O.Entry_Date_Time >= @From and O.Entry_Date_Time < @To order by o.id asc"
         Else
-            sql = "Select O_ID as [Order#],C.Name,o.ID as [Order Item#],Description,Employee,Weight_Before,Weight_After,Weight_CT,Loss,Charge as [Setting_Price],Stone_Price, Total_Price,o.qty_used as [#Stones],Entry_Date_Time as [Date] from Setting_order_items O, Clients C where status='Completed' and C.Name like '%' + @Client + '%' and Employee=@Employee and C.ID=O.C_ID and o.delete_flag='0' and O.Entry_Date_Time Between  @From and @To order by o.id asc"
+            sql = "Select O_ID as [Order#],C.Name,o.ID as [Order Item#],Description,Employee,Weight_Before,Weight_After,Weight_CT,Loss,Charge as [Setting_Price],Stone_Price, Total_Price,o.qty_used as [#Stones],Entry_Date_Time as [Date] from Setting_order_items O, Clients C where status='Completed' and C.Name like '%' + @Client + '%' and Employee=@Employee and C.ID=O.C_ID and o.delete_flag='0' and O.Entry_Date_Time >= @From and O.Entry_Date_Time < @To order by o.id asc"
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Client", T_Search_Client.Text)
         cmd.Parameters.AddWithValue("@Employee", CB_D_Employee.Text)
-        ' Both ends of BETWEEN are inclusive, so the range covers whole days from the start of
-        ' From to 23:59:59 on To.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        ' The range covers whole days, from the start of From up to, but not including, the
+        ' start of the day after To.
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1))
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Order_Items.DataSource = dt
         DG_Order_Items.Rows(0).Selected = False
         T_Total_Charges.Text = "0"
