@@ -56,9 +56,19 @@ Public Class Frm_Reports_Special_Orders
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
+        For Each r As DataGridViewRow In DG.Rows
+            Dim old As Image = TryCast(r.Cells(1).Value, Image)
+            If old IsNot Nothing AndAlso Not r.IsNewRow Then
+                r.Cells(1).Value = Nothing
+                old.Dispose()
+            End If
+        Next
         DG.DataSource = dt
         ' Hides the order ID (2) and the image file name (16); both are still read below.
         DG.Columns(2).Visible = False
@@ -95,12 +105,14 @@ Public Class Frm_Reports_Special_Orders
         T_T_BD_Stones.Text = "0"
         T_T_BD_Setting.Text = "0"
         T_T_BD_Total.Text = "0"
+        T_Total_Gold.Text = "0"
+        T_Total_USD.Text = "0"
+        T_Total_USD_Only.Text = "0"
         Dim i As Integer = 0
         Dim w As Integer = 16
         Dim DirectoryLocation As String = ConfigurationManager.AppSettings.Get("Special_Order_Directory")
         ' The grid keeps a blank new-row at the end, so more than one row means at least one order
-        ' was found. The loop stops before that blank row. With no orders, the category totals
-        ' show "0", but the three summary totals keep the previous search's values.
+        ' was found. The loop stops before that blank row. With no orders, all totals show "0".
         If DG.RowCount > 1 Then
             Do
                 ' Grid columns 0 and 1 are the designer's Select button and Image columns, so each
@@ -242,8 +254,11 @@ Public Class Frm_Reports_Special_Orders
             Next
         End If
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
 
         ' Retail invoices skip the breakdown choice below. B_Back_Click has already forced USD
