@@ -52,9 +52,12 @@ Public Class Frm_Reports_Torrinia_Summary
         adp = New SqlDataAdapter(cmd)
         Dim temp As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(temp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(temp)
+        Finally
+            con.Close()
+        End Try
         DG_Loss_Details.DataSource = temp
         ' Column 1 is Loss_Amount because of the column order in the select above.
         DG_Loss_Details.Columns(1).DefaultCellStyle.Format = "N2"
