@@ -33,19 +33,21 @@ Public Class Frm_Reports_Torrinia_Summary2
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Each result box is cleared first. A query that matches no rows leaves its box empty
         ' rather than showing the previous run's value.
+        If con.State <> ConnectionState.Closed Then con.Close()
         T_Wara2_Ezez.Clear()
         ' Every weight is scaled by 995/750 before summing, e.g. a Loss_Value of 7.5 becomes 7.5 *
         ' 995 / 750 = 9.95. The range runs from the start of the From day to 23:59:59 on the To
-        ' day. The dates are pasted in as picker text, so SQL Server parses them with its own date
-        ' settings.
+        ' day. The dates are passed as date parameters, so no date text is parsed by SQL Server.
         sql = " Select Sum(Loss_Value *995/750) From Production_Transactions
-                Where Entry_Date between '" & DTP_From.Text & " 00:00:00 AM'
-                            And '" & DTP_To.Text & " 11:59:59 PM' and Delete_Flag='0' 
+                Where Entry_Date between @From
+                            And @To and Delete_Flag='0' 
                 and Loss_Type Like '%' + @Filter + '%'"
         cmd = New SqlCommand(sql, con)
         ' The filter is wrapped in % on both sides. An empty filter matches every Loss_Type, and %
         ' or _ typed into the box act as LIKE wildcards.
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Hoover.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt As New DataTable
         ' Opened and closed per query so the shared connection is never left open between
@@ -69,11 +71,13 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%'  and delete_Flag='0' )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Sedeker.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt2 As New DataTable
         con.Open()
@@ -91,12 +95,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750) 
             From Production_Transactions
                 Where 1=1 and Out=0
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Setting.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt3 As New DataTable
         con.Open()
@@ -112,12 +118,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750) 
             From Production_Transactions
                 Where 1=1 and Out=0
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Polish_Box.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt4 As New DataTable
         con.Open()
@@ -135,12 +143,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750) 
             From Production_Transactions
                 Where 1=1 and Out=0
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Enamel_Box.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt5 As New DataTable
         con.Open()
@@ -158,12 +168,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750) 
             From Production_Transactions
                 Where 1=1 and Out=0
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Polish_Emay.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt11 As New DataTable
         con.Open()
@@ -181,12 +193,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Laser_Box.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt6 As New DataTable
         con.Open()
@@ -202,12 +216,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Management.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt7 As New DataTable
         con.Open()
@@ -223,12 +239,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Electro_Polish.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt8 As New DataTable
         con.Open()
@@ -244,12 +262,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Electro_New.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt9 As New DataTable
         con.Open()
@@ -265,12 +285,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Bombing.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt10 As New DataTable
         con.Open()
@@ -285,12 +307,14 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%' 
                     and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Casting.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt12 As New DataTable
         con.Open()
@@ -311,11 +335,13 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%'  and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Polish_Box.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt14 As New DataTable
         con.Open()
@@ -336,13 +362,15 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%'  and delete_Flag='0'  )"
         cmd = New SqlCommand(sql, con)
         ' The net balance comes from the Enamel Box filter, while the subtraction below uses the
         ' Polish Enamel Box total filled by the Polish Emay filter.
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Enamel_Box.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt15 As New DataTable
         con.Open()
@@ -360,11 +388,13 @@ Public Class Frm_Reports_Torrinia_Summary2
         sql = " Select Sum([IN] *995/750 - OUT *995/750 ) 
             From Production_Transactions
                 Where 1=1
-                and Delete_Flag='0' and Entry_Date between '" & DTP_From.Text & " 00:00:00 AM ' 
-                    And '" & DTP_To.Text & " 11:59:59 PM' 
+                and Delete_Flag='0' and Entry_Date between @From 
+                    And @To 
                     and S_ID in (Select ID from Suppliers where name like '%' + @Filter + '%'  and delete_Flag='0' )"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Filter_Setting.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt16 As New DataTable
         con.Open()
@@ -381,11 +411,13 @@ Public Class Frm_Reports_Torrinia_Summary2
         ' Same loss query as the first section, but Loss_Type is matched against the Loss Sedeker
         ' filter. The result goes to the Sedeker box in the Khayas group.
         sql = " Select Sum(Loss_Value *995/750) From Production_Transactions
-                Where Entry_Date between '" & DTP_From.Text & " 00:00:00 AM'
-                            And '" & DTP_To.Text & " 11:59:59 PM' and Delete_Flag='0' 
+                Where Entry_Date between @From
+                            And @To and Delete_Flag='0' 
                 and Loss_Type Like '%' + @Filter + '%'"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Filter", T_Loss_Sedeker.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Dt13 As New DataTable
         con.Open()
