@@ -383,7 +383,7 @@ Partial Class Frm_Reports_Transfer_Logs
         Me.CB_STATUS.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.CB_STATUS.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_STATUS.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_STATUS.ForeColor = System.Drawing.Color.White
+        Me.CB_STATUS.ForeColor = System.Drawing.Color.Black
         Me.CB_STATUS.FormattingEnabled = True
         Me.CB_STATUS.Items.AddRange(New Object() {"APPROVAL REQUIRED", "RECEIVED NO APPROVAL", "RECEIVED WITH APPROVAL"})
         Me.CB_STATUS.Location = New System.Drawing.Point(1066, 46)
