@@ -86,10 +86,10 @@ Public Class Frm_Reports_Transfer_Logs
         End If
 
         If CB_ALL_DATES.Checked = False Then
-            ' The dates go to SQL Server as text in the pickers' short format, so the server's
-            ' date settings must read that format. Appending 00:00:00 AM and 11:59:59 PM makes
+            ' The dates go to SQL Server as ISO 8601 text (yyyy-MM-ddThh:mm:ss), which the server reads
+            ' the same way under any date setting. T00:00:00 and T23:59:59 make
             ' both end days count in full.
-            sql = sql & "  and entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' "
+            sql = sql & "  and entry_date between '" & DTP_From.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00' and '" & DTP_TO.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59' "
         End If
 
         ' Code 999 (PRODUCTION REVOKE) cannot be picked here. RECEIVED NO APPROVAL filters only on
@@ -118,15 +118,19 @@ Public Class Frm_Reports_Transfer_Logs
         ' Holds the exact SQL of the last search.
         SQLREPORT = sql
 
-        ' Clear removes rows only. Columns from an earlier search of the other type stay in the
-        ' table and show up empty.
+        ' Clear removes the rows and Columns.Clear the columns, so a search of the other type
+        ' starts from an empty schema.
         ds.Clear()
+        ds.Columns.Clear()
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
 
         ' A view of its own each time: Mono's grid does not follow a bound table that is cleared and refilled.
         DG.DataSource = New DataView(ds)
@@ -167,6 +171,9 @@ Public Class Frm_Reports_Transfer_Logs
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If DG.SelectedRows.Count = 0 Then
+            Exit Sub
+        End If
         If Frm_Main.Dynamic_Print_Layouts = "1" Then
             If CR_TEMPLATE2.Checked Then
                 Frm_Print_Transfer_Dynamic.receiver = "Template2"
@@ -174,7 +181,7 @@ Public Class Frm_Reports_Transfer_Logs
                 Frm_Print_Transfer_Dynamic.receiver = "Template3"
             End If
             Frm_Print_Transfer_Dynamic.Order_By = CB_Order_By.Text
-            ' Needs a selected row, or SelectedRows(0) throws. P_PRINT only appears after a grid
+            ' Needs a selected row; without one nothing is printed. P_PRINT only appears after a grid
             ' cell click or a Print All check.
             Frm_Print_Transfer_Dynamic.TO_ID = DG.Item("REF#", DG.SelectedRows(0).Index).Value.ToString()
             Frm_Print_Transfer_Dynamic.Show()
