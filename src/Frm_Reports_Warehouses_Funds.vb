@@ -121,11 +121,10 @@ Public Class Frm_Reports_Warehouses_Funds
             sql = sql & " order by id asc"
         End If
         cmd = New SqlCommand(sql, con)
-        ' The picker text plus these time suffixes widens the range to whole days, so BETWEEN
-        ' includes every entry on both end dates. The result depends on the short date format of
-        ' the current culture.
-        cmd.Parameters.AddWithValue("@date_from", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@date_to", DTP_TO.Text & " 11:59:59 PM")
+        ' The picker dates plus these times widen the range to whole days, so BETWEEN
+        ' includes every entry on both end dates.
+        cmd.Parameters.AddWithValue("@date_from", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@date_to", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' Unused parameters are still sent. @account applies only to the other accounts, and
         ' @employee only when an employee is chosen.
         cmd.Parameters.AddWithValue("@account", CB_Account.Text)
@@ -134,19 +133,23 @@ Public Class Frm_Reports_Warehouses_Funds
         adp = New SqlDataAdapter(cmd)
         Dim dtt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dtt
 
         DG.Columns("Source").Visible = False
         ' A row count of 1 is only the blank new row, meaning nothing matched. In that case the
-        ' brought-forward box keeps whatever it showed before.
+        ' brought-forward box is cleared.
         If DG.RowCount = 1 Then
+            Me.T_Brought_Forward.Clear()
         Else
-            ' Column index 6 is the seventh selected column, Credit, read from the first listed
+            ' Column index 7 is the eighth selected column, Balance_Before, read from the first listed
             ' entry.
-            Me.T_Brought_Forward.Text = DG.Item(6, 0).Value.ToString
+            Me.T_Brought_Forward.Text = DG.Item(7, 0).Value.ToString
         End If
 
     End Sub
@@ -173,9 +176,8 @@ Public Class Frm_Reports_Warehouses_Funds
         cmd.ExecuteNonQuery()
         con.Close()
 
-        ' This is an Int16 counter, so more than 32,767 rows overflows. As when loading, the blank
-        ' new row is skipped.
-        Dim i As Int16 = 0
+        ' As when loading, the blank new row is skipped.
+        Dim i As Integer = 0
         Do While i < DG.Rows.Count - 1
             sql = "insert into Z_Statement_DETAILS (Entry_Date,Source,Designation,Debit,Credit,balance_after,Notes) values (@entry_date,@source,@designation,@debit,@credit,@balance_after,@notes)"
             cmd = New SqlCommand(sql, con)
