@@ -35,7 +35,7 @@ Public Class Frm_Setup_Alloy
                 Exit Sub
             End If
 
-            sql = " select count(ID) FROM Setup_Alloy where Name=@Name "
+            sql = " select count(ID) FROM Setup_Alloy where Name=@Name and Delete_Flag='0' "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Name", T_Name.Text)
             adp = New SqlDataAdapter(cmd)
@@ -48,8 +48,8 @@ Public Class Frm_Setup_Alloy
             Dim xx As String
             ' The count comes back as one cell, read from row 0, column 0 of the hidden DG1 grid.
             xx = DG1.Item(0, 0).Value.ToString()
-            ' A count of 1 means this name is already stored, so nothing is inserted.
-            If xx = "1" Then
+            ' A nonzero count means this name is already stored among the listed entries, so nothing is inserted.
+            If xx <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Type of Alloy Already Exists!", MsgBoxStyle.Information)
                 Exit Sub
             End If
@@ -66,6 +66,8 @@ Public Class Frm_Setup_Alloy
 
             load_grid()
         Catch ex As Exception
+            If con.State <> ConnectionState.Closed Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -96,6 +98,7 @@ Public Class Frm_Setup_Alloy
                 con.Close()
             End If
         Catch ex As Exception
+            If con.State <> ConnectionState.Closed Then con.Close()
 
         End Try
 
@@ -127,6 +130,8 @@ Public Class Frm_Setup_Alloy
                 con.Close()
             End If
         Catch ex As Exception
+            If con.State <> ConnectionState.Closed Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         load_grid()
