@@ -110,7 +110,7 @@ Public Class Frm_Setup_Appraisal_Details
 
         Try
 
-            If CB_Category.Text = "" Then
+            If CB_Category.Text = "" OrElse CT_ID = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Category is mandatory", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
@@ -130,7 +130,7 @@ Public Class Frm_Setup_Appraisal_Details
             con.Close()
             DG1.DataSource = DT
             Dim row_count As String = DG1.Item(0, 0).Value.ToString
-            If row_count = "1" Then
+            If CInt(row_count) > 0 Then
                 Cls_Other_Functions.LocalizedMsgBox("Template for this category already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
@@ -202,7 +202,9 @@ Public Class Frm_Setup_Appraisal_Details
             con.Close()
             ' Setting the text fires TextChanged, which looks CT_ID up again by name among
             ' categories not marked deleted. Rows(0) throws if no category has this ID.
+            Dim row_CT_ID As String = CT_ID
             CB_Category.Text = dt.Rows(0).Item("Category")
+            CT_ID = row_CT_ID
 
         End If
 
@@ -231,6 +233,7 @@ Public Class Frm_Setup_Appraisal_Details
 
             End If
         Catch
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
         ' Runs even after No or a failed update, clearing the inputs. The buttons stay hidden
         ' until another row is picked.
@@ -255,6 +258,7 @@ Public Class Frm_Setup_Appraisal_Details
 
             End If
         Catch
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
