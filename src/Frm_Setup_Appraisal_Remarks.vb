@@ -35,10 +35,10 @@ Public Class Frm_Setup_Appraisal_Remarks
                 con.Close()
 
                 DG1.DataSource = DT
-                ' The hidden DG1 only serves to read the single count cell. A count of "1" means
+                ' The hidden DG1 only serves to read the single count cell. A count above "0" means
                 ' the remark is already stored.
                 Dim EXIST As String = DG1.Item(0, 0).Value.ToString
-                If EXIST = "1" Then
+                If EXIST <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Appraisal_Remarks Already Exists!", vbInformation, "")
                 Else
 
@@ -57,7 +57,9 @@ Public Class Frm_Setup_Appraisal_Remarks
                 End If
             End If
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -88,7 +90,9 @@ Public Class Frm_Setup_Appraisal_Remarks
                 con.Close()
             End If
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         ' Runs even when the user answers No or the command fails, so the grid reloads and the box
         ' clears either way.
@@ -108,7 +112,9 @@ Public Class Frm_Setup_Appraisal_Remarks
                 con.Close()
             End If
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -120,10 +126,15 @@ Public Class Frm_Setup_Appraisal_Remarks
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = DT
 
