@@ -54,7 +54,10 @@ Public Class Frm_Setup_Banks
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
             load_grid()
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -65,17 +68,20 @@ Public Class Frm_Setup_Banks
             Dim Result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Bank Entry ?", 276, "Confirm Update !")
             If Result = MsgBoxResult.Yes Then
                 ' The row is matched by bank name, so every row holding the old name is renamed.
-                sql = "Update Setup_Bank set Bank=@NewBank where Bank= @OldBank"
+                sql = "Update Setup_Bank set Bank=@NewBank where Bank= @OldBank and not exists (select 1 from Setup_Bank where Bank=@NewBank and Bank<>@OldBank)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@NewBank", T_Bank.Text)
                 ' Column 0 is the designer's "Select Item" button column, so the bound BANK column
                 ' is index 1.
                 cmd.Parameters.AddWithValue("@OldBank", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
                 con.Open()
-                cmd.ExecuteNonQuery()
+                If cmd.ExecuteNonQuery() = 0 Then Cls_Other_Functions.LocalizedMsgBox("Bank Already Exists!", MsgBoxStyle.Information, "")
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
         ' These lines run whether the user confirms, cancels or the query fails, so the text box
         ' is cleared and the buttons are hidden each time.
@@ -95,7 +101,10 @@ Public Class Frm_Setup_Banks
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
