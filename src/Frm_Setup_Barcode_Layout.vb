@@ -32,8 +32,8 @@ FROM     Barcode_Template"
         Try
 
 
-            ' Only the first row is read. If the table is empty, Rows(0) throws, the empty Catch
-            ' swallows it, and every box stays blank. A NULL column shows as an empty string.
+            ' Only the first row is read. If the table is empty, Rows(0) throws, the Catch
+            ' shows the error, and the remaining boxes stay blank. A NULL column shows as an empty string.
             T_Tag_Width.Text = Dt.Rows(0).Item("Tag_Width").ToString
             T_Tag_Height.Text = Dt.Rows(0).Item("Tag_Height").ToString
             T_Tag_Gap.Text = Dt.Rows(0).Item("Tag_Gap").ToString
@@ -59,8 +59,8 @@ FROM     Barcode_Template"
             T_Barcode_Y.Text = Dt.Rows(0).Item("Barcode_Y").ToString
             T_QRcode_X.Text = Dt.Rows(0).Item("QRCode_X").ToString
             T_QRcode_Y.Text = Dt.Rows(0).Item("QRCode_Y").ToString
-        Catch
-
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -81,9 +81,9 @@ QRCode_X = @QRCode_X, QRCode_Y= @QRCode_Y
             "
         ' Reuses the connection created in Load, so Load must have run before Save can be clicked.
         cmd = New SqlCommand(sql, con)
-        ' Every value is sent as the raw textbox text, and SQL Server converts it to the column
-        ' type. Text that does not convert makes ExecuteNonQuery throw, and the success message is
-        ' not shown.
+        ' Every value is sent as the raw textbox text into nvarchar(50) columns, so it is stored as
+        ' typed; more than 50 characters makes ExecuteNonQuery throw, and the success message is not
+        ' shown.
         cmd.Parameters.AddWithValue("@Tag_Width", T_Tag_Width.Text)
         cmd.Parameters.AddWithValue("@Tag_Height", T_Tag_Height.Text)
         cmd.Parameters.AddWithValue("@Tag_Gap", T_Tag_Gap.Text)
@@ -110,8 +110,11 @@ QRCode_X = @QRCode_X, QRCode_Y= @QRCode_Y
         cmd.Parameters.AddWithValue("@QRCode_X", T_QRcode_X.Text)
         cmd.Parameters.AddWithValue("@QRCode_Y", T_QRcode_Y.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Template Successfully Saved", MsgBoxStyle.Information, "")
     End Sub
 End Class
