@@ -50,7 +50,7 @@ Public Class Frm_Setup_Brand
             Dim result As String
 
             result = DG1(0, 0).Value.ToString
-            If (result = "1") Then
+            If (CInt(result) > 0) Then
                 Cls_Other_Functions.LocalizedMsgBox("Brand Already Exists!", MsgBoxStyle.Information, "")
             Else
                 ' A new row always starts with Delete_Flag '0' so it shows in the list.
@@ -63,8 +63,9 @@ Public Class Frm_Setup_Brand
                 Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
                 load_grid()
             End If
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Sub load_grid()
@@ -123,8 +124,9 @@ Public Class Frm_Setup_Brand
                     con.Close()
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
         load_grid()
@@ -147,29 +149,11 @@ Public Class Frm_Setup_Brand
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
-        If T_Brand.Text <> DG.Item("Brand", DG.SelectedRows(0).Index).Value.ToString() Then
-            sql = "Update Inventory set Brand=@NewBrand
-            where Brand= @OldBrand"
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@NewBrand", T_Brand.Text)
-            cmd.Parameters.AddWithValue("@OldBrand", DG.Item("Brand", DG.SelectedRows(0).Index).Value.ToString())
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-
-            sql = "Update Stones_Inventory set Brand=@NewBrand
-                   where Brand= @OldBrand"
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@NewBrand", T_Brand.Text)
-            cmd.Parameters.AddWithValue("@OldBrand", DG.Item("Brand", DG.SelectedRows(0).Index).Value.ToString())
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-        End If
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
