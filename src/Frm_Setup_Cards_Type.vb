@@ -69,7 +69,7 @@ Public Class Frm_Setup_Cards_Type
         Try
             If T_Card_Type.Text = "" Then LocalizedMsgBox("Card Type is Mandatory", vbInformation) : Exit Sub
             If T_Rate.Text = "" Then LocalizedMsgBox("Card Rate is Mandatory", vbInformation) : Exit Sub
-            If A_ID = "" Then LocalizedMsgBox("Account is Mandatory", vbInformation) : Exit Sub
+            If A_ID = "" OrElse CB_Account.Text = "" Then LocalizedMsgBox("Account is Mandatory", vbInformation) : Exit Sub
             ' Only live rows are counted, so a deleted type's name can be added again.
             sql = " select count(Card_Type)FROM Setup_Cards_Type where Card_Type=@Card_Type and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -83,7 +83,7 @@ Public Class Frm_Setup_Cards_Type
             ' The hidden DG1 grid is used only to read the single count value.
             DG1.DataSource = dt1
             Dim count As String = DG1(0, 0).Value.ToString
-            If (count = "1") Then
+            If (count <> "0") Then
                 LocalizedMsgBox("Card Type Already Exists!", vbInformation)
             Else
                 sql = "insert into Setup_Cards_Type (Card_Type,Rate,A_ID,Delete_Flag) values (@Card_Type,@Rate,@A_ID,'0')"
@@ -101,7 +101,9 @@ Public Class Frm_Setup_Cards_Type
                 T_Rate.Clear()
                 CB_Account.Text = ""
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -119,6 +121,14 @@ Public Class Frm_Setup_Cards_Type
                 ElseIf A_ID = "" Then
                     LocalizedMsgBox("Account is Mandatory", vbInformation)
                 Else
+                    sql = " select count(Card_Type)FROM Setup_Cards_Type where Card_Type=@Card_Type and delete_flag='0' and ID<>@ID "
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Card_Type", T_Card_Type.Text)
+                    cmd.Parameters.AddWithValue("@ID", DG(1, DG.SelectedRows(0).Index).Value.ToString)
+                    con.Open()
+                    Dim count As String = cmd.ExecuteScalar().ToString
+                    con.Close()
+                    If (count <> "0") Then LocalizedMsgBox("Card Type Already Exists!", vbInformation) : Exit Sub
                     sql = "Update Setup_Cards_Type set Card_Type=@Card_Type ,rate =@Rate,A_ID=@A_ID where ID= @ID"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Card_Type", T_Card_Type.Text)
@@ -131,8 +141,8 @@ Public Class Frm_Setup_Cards_Type
                     con.Close()
                 End If
 
-                ' Runs whenever the user confirms, including after a mandatory-field message, so
-                ' the fields are cleared either way.
+                ' Runs whenever the user confirms, also after a mandatory-field message (not after
+                ' "Already Exists"), so the fields are cleared either way.
                 load_grid()
                 T_Card_Type.Clear()
                 T_Rate.Clear()
@@ -142,7 +152,9 @@ Public Class Frm_Setup_Cards_Type
                 B_Update.Visible = False
 
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -163,7 +175,9 @@ Public Class Frm_Setup_Cards_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical)
         End Try
         ' Runs even when the user answers No or the delete throws, so the form always resets.
         load_grid()
