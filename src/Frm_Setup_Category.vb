@@ -96,7 +96,7 @@ Public Class Frm_Setup_Category
                 ' The hidden grid DG1 is used only to read the single count value.
                 DG1.DataSource = dt_1
                 Dim count As String = DG1(0, 0).Value.ToString
-                If count = "1" Then
+                If count <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Category Already Exists!", 64, "")
                 Else
                     ' Delete_Flag starts at '0' so the new row shows up in load_grid.
@@ -110,14 +110,18 @@ Public Class Frm_Setup_Category
                     cmd.Parameters.AddWithValue("@Prefix", T_Pre_Fix.Text.ToUpper)
                     cmd.Parameters.AddWithValue("@Other_Stock", Other_Stock)
                     cmd.Parameters.AddWithValue("@VAT", T_VAT.Text)
-                    con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        con.Open()
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
                     Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", 64, "")
                     Call load_grid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -172,7 +176,9 @@ Public Class Frm_Setup_Category
                 B_Update.Visible = False
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -198,7 +204,9 @@ Public Class Frm_Setup_Category
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         ' The grid reloads whether the delete was confirmed, declined or failed.
         Call load_grid()
