@@ -42,7 +42,7 @@ Public Class Frm_Setup_Category_Exclude_List
     End Sub
 
     Private Sub B_Add_Click(sender As Object, e As EventArgs) Handles B_Add.Click
-        If CB_Category_Filter.Text = "" Then
+        If CB_Category_Filter.Text = "" OrElse CB_Category_Filter.SelectedItem Is Nothing Then
             LocalizedMsgBox("Category can not be Empty", vbInformation, "")
         Else
             sql = "insert into Setup_Category_Exclude_List (CT_ID) values (@CT_ID)"
@@ -51,8 +51,11 @@ Public Class Frm_Setup_Category_Exclude_List
             ' stored as CT_ID.
             cmd.Parameters.AddWithValue("@CT_ID", CB_Category_Filter.SelectedItem("ID").ToString())
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
             load_grid()
         End If
@@ -101,12 +104,15 @@ Public Class Frm_Setup_Category_Exclude_List
                 ' clicked row the selected one.
                 cmd.Parameters.AddWithValue("@ID", DG_Setup_Category_Exclude_List.Item("ID", DG_Setup_Category_Exclude_List.SelectedRows(0).Index).Value.ToString())
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             End If
 
         Catch ex As Exception
-
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
         ' The grid reloads whether the delete was confirmed, declined or failed.
