@@ -56,8 +56,10 @@ Public Class Frm_Setup_Collection
 
             load_grid()
 
-        Catch
-
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -80,14 +82,14 @@ Public Class Frm_Setup_Collection
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
 
-        ' Set inside the Try so the inventory renames below run only after the user answers Yes.
+        ' Set inside the Try so the inventory renames below run only after the user answers Yes
+        ' and the collection update succeeds.
         Dim confirmed As Boolean = False
 
         Try
             If LocalizedMsgBox("Are you sure you want to Update the Collection Entry ?", vbYesNo + vbCritical + vbDefaultButton2,
             "Confirm Update !") = vbYes Then
 
-                confirmed = True
                 sql = "Update Setup_Collection set Collection=@NewCollection where Collection= @OldCollection"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@NewCollection", T_Collection.Text)
@@ -96,10 +98,13 @@ Public Class Frm_Setup_Collection
                 cmd.Parameters.AddWithValue("@OldCollection", DG(1, DG.SelectedRows(0).Index).Value.ToString())
                 con.Open()
                 cmd.ExecuteNonQuery()
+                confirmed = True
                 con.Close()
             End If
         Catch
 
+        Finally
+            con.Close()
         End Try
 
 
@@ -151,8 +156,10 @@ Public Class Frm_Setup_Collection
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
 
         load_grid()
