@@ -30,7 +30,7 @@ Public Class Frm_Setup_Color
                 Dim chk As String
                 ' The hidden DG1 grid holds one cell: the count of rows already using this color.
                 chk = DG1(0, 0).Value.ToString()
-                If chk = "1" Then
+                If chk <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Color Already Exists!", MsgBoxStyle.Information, "")
                 Else
                     sql = "insert into Setup_Color (Item_Color) values (@Color)"
@@ -43,7 +43,10 @@ Public Class Frm_Setup_Color
                     load_grid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            If con.State <> ConnectionState.Closed Then con.Close()
         End Try
     End Sub
     Private Sub Frm_Setup_Color_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -78,16 +81,33 @@ Public Class Frm_Setup_Color
 
                 ' Rows are matched by color name, not ID, so every row with the old name is
                 ' renamed.
-                sql = "Update Setup_Color set Item_Color=@NewColor where Item_Color= @OldColor"
-                cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@NewColor", T_Color.Text)
-                cmd.Parameters.AddWithValue("@OldColor", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                If T_Color.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Color can not be Empty", MsgBoxStyle.Information, "")
+                Else
+                    cmd = New SqlCommand("select count(ID) FROM Setup_Color where Item_Color=@NewColor and Item_Color<>@OldColor", con)
+                    cmd.Parameters.AddWithValue("@NewColor", T_Color.Text)
+                    cmd.Parameters.AddWithValue("@OldColor", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                    con.Open()
+                    Dim dupCount As Integer = CInt(cmd.ExecuteScalar())
+                    con.Close()
+                    If dupCount > 0 Then
+                        Cls_Other_Functions.LocalizedMsgBox("Color Already Exists!", MsgBoxStyle.Information, "")
+                    Else
+                        sql = "Update Setup_Color set Item_Color=@NewColor where Item_Color= @OldColor"
+                        cmd = New SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@NewColor", T_Color.Text)
+                        cmd.Parameters.AddWithValue("@OldColor", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                        con.Open()
+                        cmd.ExecuteNonQuery()
+                        con.Close()
+                    End If
+                End If
 
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            If con.State <> ConnectionState.Closed Then con.Close()
         End Try
         ' This runs even when the user answers No or the update fails, clearing T_Color and hiding
         ' both buttons.
@@ -115,7 +135,10 @@ Public Class Frm_Setup_Color
                 con.Close()
 
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            If con.State <> ConnectionState.Closed Then con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
