@@ -210,7 +210,7 @@ Partial Class Frm_Setup_Configure_Printers
         '
         Me.CB_CAMERA.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_CAMERA.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CB_CAMERA.ForeColor = System.Drawing.Color.White
+        Me.CB_CAMERA.ForeColor = System.Drawing.Color.Black
         Me.CB_CAMERA.FormattingEnabled = True
         Me.CB_CAMERA.Location = New System.Drawing.Point(34, 235)
         Me.CB_CAMERA.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
