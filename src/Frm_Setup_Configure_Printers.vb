@@ -66,9 +66,12 @@ Public Class Frm_Setup_Configure_Printers
         adp = New SqlDataAdapter(cmd)
         Dim t2 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(t2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(t2)
+        Finally
+            con.Close()
+        End Try
         DG_DROP.DataSource = t2
 
         Try
@@ -143,8 +146,11 @@ Public Class Frm_Setup_Configure_Printers
             cmd.Parameters.AddWithValue("@Handshake", CB_HandShake.Text)
             cmd.Parameters.AddWithValue("@counter", CStr(Frm_Main.Counter))
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' The new choices are copied into the running forms, so they take effect without
             ' reloading from the database.
