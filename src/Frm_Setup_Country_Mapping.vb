@@ -58,7 +58,7 @@ Public Class Frm_Setup_Country_Mapping
                 ' The count is read back through the hidden grid DG1, so DG1 must be bound to the
                 ' result before cell 0,0 is read.
                 Dim Pre_Count As String = DG1.Item(0, 0).Value.ToString()
-                If Pre_Count = "1" Then
+                If Pre_Count <> "0" Then
                     LocalizedMsgBox("Country Already Exists!", vbInformation, "")
                 Else
                     sql = "insert into Setup_Country_Map (Country,VAT,Delete_Flag) values (@Country,@VAT,'0')"
@@ -75,7 +75,10 @@ Public Class Frm_Setup_Country_Mapping
                     T_VAT.Clear()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -98,17 +101,18 @@ Public Class Frm_Setup_Country_Mapping
                     con.Open()
                     cmd.ExecuteNonQuery()
                     con.Close()
+                    ' The reload and the clearing of the fields run only after a successful update.
+                    load_grid()
+                    T_Country.Clear()
+                    T_VAT.Clear()
+                    T_Country.Focus()
+                    B_Delete.Visible = False
+                    B_Update.Visible = False
                 End If
-                ' This reload and the clearing of the fields also run when a check above fails, so
-                ' the typed values are lost.
-                load_grid()
-                T_Country.Clear()
-                T_VAT.Clear()
-                T_Country.Focus()
-                B_Delete.Visible = False
-                B_Update.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
     End Sub
 
@@ -172,10 +176,12 @@ Public Class Frm_Setup_Country_Mapping
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
+            Exit Sub
         End Try
-        ' Runs even when the user answers No or the update fails.
+        ' Runs even when the user answers No.
         load_grid()
         T_Country.Clear()
         T_VAT.Clear()
