@@ -28,8 +28,8 @@ Public Class Frm_Setup_Diamond_Clarity
             ' The count comes back through the hidden DG1 grid, read from its first cell.
             vSupplier = DG1(0, 0).Value.ToString
 
-            ' Only a count of exactly 1 is treated as a duplicate.
-            If vSupplier = "1" Then
+            ' Any count other than 0 is treated as a duplicate.
+            If vSupplier <> "0" Then
                 Call Cls_Other_Functions.LocalizedMsgBox("Clarity Already Exists!", vbInformation, "")
                 Exit Sub
             End If
@@ -48,6 +48,9 @@ Public Class Frm_Setup_Diamond_Clarity
 
 
         Catch
+            Call Cls_Other_Functions.LocalizedMsgBox("Entry could not be Saved", vbCritical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -68,8 +71,22 @@ Public Class Frm_Setup_Diamond_Clarity
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         Try
+            If T_Clarity.Text = "" Then
+                Call Cls_Other_Functions.LocalizedMsgBox("Clarity can not be Empty", vbInformation, "")
+                Exit Sub
+            End If
             Dim result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Clarity Entry ?", vbCritical + vbYesNo + vbDefaultButton2, "Confirm Update !")
             If result = MsgBoxResult.Yes Then
+                cmd = New SqlClient.SqlCommand(" select count(ID)FROM Setup_Diamond_Clarity where Diamond_Clarity=@NewClarity and Diamond_Clarity<>@OldClarity ", con)
+                cmd.Parameters.AddWithValue("@NewClarity", T_Clarity.Text)
+                cmd.Parameters.AddWithValue("@OldClarity", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim vCount As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If vCount > 0 Then
+                    Call Cls_Other_Functions.LocalizedMsgBox("Clarity Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
                 ' Rows are matched by grade text, not ID, so every row holding the old text is
                 ' renamed.
                 sql = "Update Setup_Diamond_Clarity set Diamond_Clarity=@NewClarity where Diamond_Clarity= @OldClarity"
@@ -81,9 +98,12 @@ Public Class Frm_Setup_Diamond_Clarity
                 con.Close()
             End If
         Catch
+            Call Cls_Other_Functions.LocalizedMsgBox("Clarity could not be Updated", vbCritical, "")
+        Finally
+            con.Close()
         End Try
-        ' This runs even after "No" or an error. It clears the text box, and the buttons are
-        ' hidden until a row is picked again.
+        ' Unless a check above refused the name, this runs even after "No" or an error. It clears
+        ' the text box, and the buttons are hidden until a row is picked again.
         Call load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -101,6 +121,8 @@ Public Class Frm_Setup_Diamond_Clarity
                 con.Close()
             End If
         Catch
+        Finally
+            con.Close()
         End Try
         Call load_grid()
         B_Delete.Visible = False
