@@ -44,7 +44,9 @@ Public Class Frm_Setup_Diamond_Color
                 LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
                 load_grid()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
     End Sub
@@ -64,6 +66,21 @@ Public Class Frm_Setup_Diamond_Color
         Try
             Dim m = LocalizedMsgBox("Are you sure you want to Update the Color Entry ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm Update !")
             If m = vbYes Then
+                If T_Color.Text = "" Then
+                    LocalizedMsgBox("Color can not be Empty", vbInformation, "")
+                    Exit Sub
+                End If
+                sql = " select count(ID) FROM Setup_Diamond_Color where Diamond_Color=@NewColor and Diamond_Color<>@OldColor "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@NewColor", T_Color.Text)
+                cmd.Parameters.AddWithValue("@OldColor", DG(1, DG.SelectedRows(0).Index).Value.ToString())
+                con.Open()
+                Dim n = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If n > 0 Then
+                    LocalizedMsgBox("Color Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
 
                 ' Rows are matched by colour text, not ID, so every row holding the old name is
                 ' renamed.
@@ -76,11 +93,13 @@ Public Class Frm_Setup_Diamond_Color
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
-        ' This runs whether the update succeeded, failed or was declined, so the grid reloads and
-        ' both buttons hide every time.
+        ' Unless the new name is rejected above, this runs whether the update succeeded, failed or
+        ' was declined, so the grid reloads and both buttons hide.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -97,8 +116,9 @@ Public Class Frm_Setup_Diamond_Color
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
         load_grid()
