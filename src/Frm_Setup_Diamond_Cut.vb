@@ -22,10 +22,10 @@ Public Class Frm_Setup_Diamond_Cut
             con.Close()
             DG1.DataSource = DT1
             ' The count comes back through the hidden grid DG1 and is read from its first cell.
-            ' Only a count of exactly "1" stops the insert.
+            ' Any count other than "0" stops the insert.
             Dim Bank As String = DG1.Item(0, 0).Value.ToString
 
-            If Bank = "1" Then
+            If Bank <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Cut Already Exists!", vbInformation, "")
                 Return
             End If
@@ -41,7 +41,10 @@ Public Class Frm_Setup_Diamond_Cut
 
             load_grid()
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -78,7 +81,10 @@ Public Class Frm_Setup_Diamond_Cut
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         ' This runs whether the user confirmed or not. It reloads the grid, clears both fields and
         ' hides the edit buttons.
@@ -102,7 +108,10 @@ Public Class Frm_Setup_Diamond_Cut
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
