@@ -8,7 +8,7 @@ Partial Public Class Frm_Setup_Exchange_Rates
 Private Sub T_Gold_Ounce_Price_TextChanged(sender As Object, e As EventArgs) Handles T_Gold_Ounce_Price.TextChanged
         ' An emptied box skips the update, leaving the last computed prices in place rather than
         ' clearing them.
-        If T_Gold_Ounce_Price.Text <> "" Then
+        If T_Gold_Ounce_Price.Text <> "" AndAlso IsNumeric(T_Gold_Ounce_Price.Text) Then
 
             Dim Converter As String = Frm_Main.Gold_OZ
 
