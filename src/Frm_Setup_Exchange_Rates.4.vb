@@ -103,15 +103,20 @@ Modified_By,Silver_925_Buying,Silver_925_Selling,Silver_Ounce,Platinum_Ounce,Pla
                     cmd.Parameters.AddWithValue("@Platinum_Buying", T_Platinum_Buying_Price.Text)
                     cmd.Parameters.AddWithValue("@Platinum_Selling", T_Platinum_Selling_Price.Text)
                     con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
                     ' These two steps run only after the insert returns. If opening or executing
                     ' throws, the catch ends the handler and the form stays open.
                     Me.Close()
                     Frm_Main.Load_Gold_Rates()
                 End If
             End If
-        Catch : End Try
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        End Try
 
     End Sub
 
