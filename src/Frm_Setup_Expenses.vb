@@ -71,7 +71,7 @@ Public Class Frm_Setup_Expenses
             DG1.DataSource = dt3
             ' The count is read back from cell (0,0) of the hidden DG1 grid.
             Dim Check1 As String = DG1.Item(0, 0).Value.ToString()
-            If Check1 = "1" Then
+            If Check1 <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!", vbInformation, "")
                 Exit Sub
             End If
@@ -86,7 +86,10 @@ Public Class Frm_Setup_Expenses
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
             load_grid()
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -115,7 +118,10 @@ Public Class Frm_Setup_Expenses
             Else
             End If
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         ' This runs even when the update is cancelled or fails, and it clears both text boxes. The
         ' buttons stay hidden until a row is picked again.
@@ -142,7 +148,10 @@ Public Class Frm_Setup_Expenses
             End If
 
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
 
         load_grid()
