@@ -18,11 +18,12 @@ Public Class Cls_Grid_Picture_Column
     End Sub
 
     ''' <summary>
-    ''' Disposes the images in the grid's second column; the new row's placeholder is a shared image, so it is never disposed.
+    ''' Disposes the images in the grid's given column (the second by default); the new row's placeholder is a shared image,
+    ''' so it is never disposed.
     ''' </summary>
-    Public Shared Sub Dispose_Images(grid As DataGridView)
+    Public Shared Sub Dispose_Images(grid As DataGridView, Optional col As Integer = 1)
         For Each r As DataGridViewRow In grid.Rows
-            If Not r.IsNewRow AndAlso r.Cells.Count > 1 AndAlso TypeOf r.Cells(1).Value Is Image Then CType(r.Cells(1).Value, Image).Dispose()
+            If Not r.IsNewRow AndAlso r.Cells.Count > col AndAlso TypeOf r.Cells(col).Value Is Image Then CType(r.Cells(col).Value, Image).Dispose()
         Next
     End Sub
 

@@ -78,6 +78,7 @@ Public Class Frm_Setup_Fast_Sales
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_add)
             con.Close()
+            Cls_Grid_Picture_Column.Dispose_Images(DG1, 0)
             DG1.DataSource = dt_add
             DG1.Columns.Item(0).Width = 200
             DG1.Columns.Item(1).Visible = False
@@ -114,6 +115,7 @@ Public Class Frm_Setup_Fast_Sales
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_add)
             con.Close()
+            Cls_Grid_Picture_Column.Dispose_Images(DG2, 0)
             DG2.DataSource = dt_add
             DG2.Columns.Item(0).Width = 200
             DG2.Columns.Item(1).Visible = False
@@ -146,6 +148,7 @@ Public Class Frm_Setup_Fast_Sales
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_add)
             con.Close()
+            Cls_Grid_Picture_Column.Dispose_Images(DG3, 0)
             DG3.DataSource = dt_add
             DG3.Columns.Item(0).Width = 200
             DG3.Columns.Item(1).Visible = False
@@ -174,6 +177,7 @@ Public Class Frm_Setup_Fast_Sales
         Try
             ' Each search inserts a new image column at index 5. Removing the old one first stops
             ' them piling up. On the first search there is none, and the error is ignored.
+            Cls_Grid_Picture_Column.Dispose_Images(DG, 5)
             DG.Columns.RemoveAt(5)
         Catch
 
@@ -241,12 +245,6 @@ Public Class Frm_Setup_Fast_Sales
         ' The slot's row key is (type − 1) × 10 + tile position, so each tab owns its own block of
         ' ten row numbers. Type 3, third tile: 3 × 10 + 3 − 10 = 23.
         T_ROW.Text = CInt(T_Header.Text) * 10 + MYRow - 10
-
-        If Frm_Main.Business_Name = "Sample Salon" Then
-            ' For this business name the row key is the tile position alone, 1 to 6, with no tab
-            ' offset.
-            T_ROW.Text = DG1.CurrentCell.RowIndex + 1
-        End If
 
         ' A blank description means an empty slot. Only Save is offered, and any earlier id is
         ' cleared, so an item must then be picked from the search grid.
@@ -402,6 +400,7 @@ Public Class Frm_Setup_Fast_Sales
         Me.Close()
     End Sub
 
+
     Private Sub CB_Description_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CB_Description.KeyPress
         ' Blocks the single-quote character in the search box.
         If Asc(e.KeyChar) = 39 Then
@@ -427,10 +426,6 @@ Public Class Frm_Setup_Fast_Sales
         MYRow = DG2.CurrentCell.RowIndex + 1
 
         T_ROW.Text = CInt(T_Header.Text) * 10 + MYRow - 10
-
-        If Frm_Main.Business_Name = "Sample Salon" Then
-            T_ROW.Text = DG2.CurrentCell.RowIndex + 1
-        End If
 
         If T_Description.Text.Trim = "" Then
             B_Save.Visible = True
@@ -470,10 +465,6 @@ Public Class Frm_Setup_Fast_Sales
         MYRow = DG3.CurrentCell.RowIndex + 1
 
         T_ROW.Text = CInt(T_Header.Text) * 10 + MYRow - 10
-
-        If Frm_Main.Business_Name = "Sample Salon" Then
-            T_ROW.Text = DG3.CurrentCell.RowIndex + 1
-        End If
 
         If T_Description.Text.Trim = "" Then
             B_Save.Visible = True
