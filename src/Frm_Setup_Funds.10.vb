@@ -22,6 +22,19 @@ Partial Public Class Frm_Setup_Funds
             Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
 
         Else
+            'Confirm the warehouse matches an active record before any row is written
+            sql = "Select ID from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Warehouse", CB_warehouse_Banks.Text)
+            adp = New SqlDataAdapter(cmd)
+            Dim DtWH As New DataTable
+            con.Open()
+            adp.Fill(DtWH)
+            con.Close()
+            If DtWH.Rows.Count = 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
+                Exit Sub
+            End If
             'Get A_ID and A_Balance from setup_account table
             sql = " Select ID,Balance from Setup_accounts where account =@Account and delete_flag ='0'  "
             cmd = New SqlCommand(sql, con)
@@ -154,8 +167,8 @@ Partial Public Class Frm_Setup_Funds
                     adp.SelectCommand.ExecuteNonQuery()
                     adp.Fill(DT2)
                     con.Close()
-                    ' Row 0 is the first warehouse with a matching name. If none matches, this
-                    ' throws after the bank, funds and fund statement rows are already written.
+                    ' Row 0 is the first warehouse with a matching name. A match was confirmed
+                    ' before any row was written, so Row 0 exists here.
                     WH_ID = DT2.Rows(0).ItemArray(0)
                     WH_Account_USD_Before = DT2.Rows(0).ItemArray(1)
                     WH_Account_Cheques_Before = DT2.Rows(0).ItemArray(2)
