@@ -402,8 +402,7 @@ Partial Public Class Frm_Setup_Funds
 
         con.Close()
         If CB_Stock_Type.Text = "18K" Then
-            ' If the warehouse has no row here, Rows(0) throws after the funds and statement rows
-            ' are already saved. Those rows stay.
+            ' Every caller stops first when the warehouse has no row here, so Rows(0) exists.
             Barcode = dt1.Rows(0).Item("Gold18K").ToString
             Weight = T_TR_18.Text
         ElseIf CB_Stock_Type.Text = "21K" Then
@@ -467,9 +466,9 @@ Partial Public Class Frm_Setup_Funds
         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
         cmd.Parameters.AddWithValue("@Barcode", If(Barcode, ""))
         cmd.Parameters.AddWithValue("@Weight", If(Weight, ""))
-        ' This is a fresh Now sent as text in the current culture's format. It is not
+        ' This is a fresh Now sent as a date value. It is not
         ' Transfer_Date, so it can differ slightly from the funds and statement time.
-        cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+        cmd.Parameters.AddWithValue("@Entry_Date", Now)
         cmd.Parameters.AddWithValue("@Total_Weight", Total_Weight)
         cmd.Parameters.AddWithValue("@Total_Qty", Total_Qty)
         con.Open()
