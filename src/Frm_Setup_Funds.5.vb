@@ -125,9 +125,12 @@ Partial Public Class Frm_Setup_Funds
         cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
         ' Each statement opens and closes the connection on its own with no shared transaction. An
         ' exception after this point leaves the snapshot written without its ledger rows.
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' Two ledger rows are written. The first credits the 18K account with the grams removed;
         ' the second debits the main-gold account with the converted amount. With a fund type set,
@@ -407,8 +410,8 @@ balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Ent
         If RB_WF_Main.Checked = True Then
 
             ' An amount larger than the main balance is refused, while an equal amount brings it
-            ' to zero. A negative amount passes this test, and subtracting it raises the balance.
-            If CDbl(WF_Balance_Main_Before) < CDbl(T_WF_Updated_Amount.Text) Then
+            ' to zero. A negative amount is refused as well.
+            If CDbl(WF_Balance_Main_Before) < CDbl(T_WF_Updated_Amount.Text) Or CDbl(T_WF_Updated_Amount.Text) < 0 Then
                 Cls_Other_Functions.LocalizedMsgBox("Amount doesn't exist in existing balance")
                 Exit Sub
             End If
@@ -431,8 +434,8 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
             cmd.Parameters.AddWithValue("@Remarks", T_WF_Remarks.Text)
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@WH_ID", WF_ID)
-            ' The entry date is sent as text, formatted by the current culture.
-            cmd.Parameters.AddWithValue("@Entry_date", CStr(Now()))
+            ' The entry date is sent as a date value.
+            cmd.Parameters.AddWithValue("@Entry_date", Now())
             cmd.Parameters.AddWithValue("@Credit", T_WF_Updated_Amount.Text)
             cmd.Parameters.AddWithValue("@Balance_Before", WF_Balance_Main_Before)
             cmd.Parameters.AddWithValue("@Balance_After", WF_Balance_Main_After)
