@@ -28,18 +28,21 @@ Partial Public Class Frm_Setup_Funds
             ' The amount text converts implicitly, so a balance of 1000 minus 250 stores 750.
             A_Balance = A_Balance - T_CA_Transfer_Amount.Text
 
+            con.Open()
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            Try
             sql = "Update Setup_Accounts set balance= @Balance where id= @ID"
             cmd = New SqlCommand(sql, con)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("@Balance", A_Balance)
             cmd.Parameters.AddWithValue("@ID", A_ID)
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' The outgoing side is recorded as a credit with a zero debit, and the same account id
             ' fills S_ID, R_ID and A_ID.
             sql = " Insert Into Bank_History ( Name,Employee,warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) values ('',@Employee,'','',@Entry_Date,'0',@Credit,@Balance_Before,@Balance_After,@Reference,@A_ID,@A_ID,@A_ID,@Notes)"
             cmd = New SqlCommand(sql, con)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@Entry_Date", Transfer_Date)
             cmd.Parameters.AddWithValue("@Credit", T_CA_Transfer_Amount.Text)
@@ -48,9 +51,7 @@ Partial Public Class Frm_Setup_Funds
             cmd.Parameters.AddWithValue("@Reference", "Transfer to Bank " & CB_Bank2.Text)
             cmd.Parameters.AddWithValue("@A_ID", A_ID)
             cmd.Parameters.AddWithValue("@Notes", T_CA_Transfer_Notes.Text)
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
 
             ' The destination is looked up only after the source row has been updated. If both
             ' boxes name the same account, this read sees the debited balance, so the net balance
@@ -58,12 +59,11 @@ Partial Public Class Frm_Setup_Funds
             sql = " Select ID,Balance from Setup_accounts where account =@Account and delete_flag ='0'  "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Account", CB_Bank2.Text)
+            cmd.Transaction = tr
             adp = New SqlDataAdapter(cmd)
             Dim dt2 As DataTable = New DataTable()
-            con.Open()
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt2)
-            con.Close()
 
             DG_Temp.DataSource = dt2
             A_ID = DG_Temp.Item(0, 0).Value.ToString
@@ -75,15 +75,15 @@ Partial Public Class Frm_Setup_Funds
 
             sql = "Update Setup_Accounts set balance= @Balance where id= @ID"
             cmd = New SqlCommand(sql, con)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("@Balance", A_Balance)
             cmd.Parameters.AddWithValue("@ID", A_ID)
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
             ' The receiving side is recorded as a debit with a zero credit, and its reference
             ' names the source account.
             sql = " Insert Into Bank_History ( Name,Employee,warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) values ('',@Employee,'','',@Entry_Date,@Debit,'0',@Balance_Before,@Balance_After,@Reference,@A_ID,@A_ID,@A_ID,@Notes)"
             cmd = New SqlCommand(sql, con)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@Entry_Date", Transfer_Date)
             cmd.Parameters.AddWithValue("@Debit", T_CA_Transfer_Amount.Text)
@@ -92,9 +92,14 @@ Partial Public Class Frm_Setup_Funds
             cmd.Parameters.AddWithValue("@Reference", "Transfer From Bank " & CB_Account.Text)
             cmd.Parameters.AddWithValue("@A_ID", A_ID)
             cmd.Parameters.AddWithValue("@Notes", T_CA_Transfer_Notes.Text)
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
+            tr.Commit()
+            Catch
+                tr.Rollback()
+                Throw
+            Finally
+                con.Close()
+            End Try
 
             ' The shared account fields are cleared so a later handler does not pick up this
             ' transfer's values.
@@ -322,9 +327,8 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
             cmd.Parameters.AddWithValue("@Remarks", T_WF_Remarks.Text)
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@WH_ID", WF_ID)
-            ' The entry date is passed as text in the current culture's format, while the gold
-            ' transfers pass a DateTime.
-            cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+            ' The entry date is passed as a DateTime.
+            cmd.Parameters.AddWithValue("@Entry_Date", Now)
             ' The adjustment is always booked as a debit with a zero credit, whatever its sign.
             cmd.Parameters.AddWithValue("@Debit", T_WF_Updated_Amount.Text)
             cmd.Parameters.AddWithValue("@Balance_Before", WF_Balance_Main_Before)
@@ -347,7 +351,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
             cmd.Parameters.AddWithValue("@Remarks", T_WF_Remarks.Text)
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@WH_ID", WF_ID)
-            cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+            cmd.Parameters.AddWithValue("@Entry_Date", Now)
             cmd.Parameters.AddWithValue("@Debit", T_WF_Updated_Amount.Text)
             cmd.Parameters.AddWithValue("@Balance_Before", WF_Balance_Secondary_Before)
             cmd.Parameters.AddWithValue("@Balance_After", WF_Balance_Secondary_After)
