@@ -211,10 +211,13 @@ Partial Public Class Frm_Setup_Funds
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse_From.Text)
         adp = New SqlDataAdapter(cmd)
         Dim i3 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(i3)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(i3)
+        Finally
+            con.Close()
+        End Try
         ' Before and After start equal so that the UPDATE, which writes all three account columns,
         ' puts back the two accounts this transfer does not touch.
         WH_ID = i3.Rows(0).ItemArray(0)
