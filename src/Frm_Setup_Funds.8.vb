@@ -81,12 +81,14 @@ Partial Public Class Frm_Setup_Funds
                     cmd.Parameters.AddWithValue("@Cashier_Cheques", T_Cashier_Cheque_Balance.Text)
                     cmd.Parameters.AddWithValue("@Last_modified", Transfer_Date)
                     cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                    ' Every insert opens and closes the connection on its own with no shared
-                    ' transaction, so each row is committed separately. If a later insert fails,
-                    ' the funds row and any earlier statement row stay in the database.
+                    ' Every insert runs on one open connection inside one shared transaction, so
+                    ' the funds row and the statement rows are committed together. If a later
+                    ' insert fails, none of them stay in the database.
                     con.Open()
+                    Dim tran As SqlTransaction = con.BeginTransaction()
+                    Try
+                    cmd.Transaction = tran
                     cmd.ExecuteNonQuery()
-                    con.Close()
 
                     ' Each direction writes two Fund_Statement rows with the same amount, date and
                     ' notes. Priority 1 credits the side the amount leaves, and Priority 2 debits
@@ -107,9 +109,8 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Cashier_Usd)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Cashier_Balance_USD.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
                         sql = " Insert Into Fund_Statement (Employee,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Safe','Transfer Cashier to Safe',N'MONEY',@Notes,'2')"
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
@@ -119,9 +120,8 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Safe_USD)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Safe_Usd_Balance.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
 
                     ElseIf RB_Safe_Cashier_USD.Checked = True Then
                         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Safe','Transfer Safe to Cashier',N'MONEY',@Notes,'1')"
@@ -133,9 +133,8 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Safe_USD)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Safe_Usd_Balance.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
 
                         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Cashier','Transfer Safe to Cashier',N'MONEY',@Notes,'2')"
                         cmd = New SqlCommand(sql, con)
@@ -146,22 +145,21 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Cashier_Usd)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Cashier_Balance_USD.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
 
                     ElseIf RB_Cashier_Safe_Cheque.Checked = True Then
-                        sql = " Insert Into Fund_Statement ( Employee,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Cashier','Transfer Cashier to Safe',N'CHEQUES',@Notes,'1')"
+                        sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Cashier','Transfer Cashier to Safe',N'CHEQUES',@Notes,'1')"
                         cmd = New SqlCommand(sql, con)
                         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
+                        cmd.Parameters.AddWithValue("@Name", Frm_Login.T_USER.Text.ToUpper)
                         cmd.Parameters.AddWithValue("@Entry_date", Transfer_Date)
                         cmd.Parameters.AddWithValue("@Amount", T_Transfer_Amount.Text)
                         cmd.Parameters.AddWithValue("@Balance_Before", Cashier_Cheques)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Cashier_Cheque_Balance.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
 
                         sql = " Insert Into Fund_Statement ( Employee,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Safe','Transfer Cashier to Safe',N'CHEQUES',@Notes,'2')"
                         cmd = New SqlCommand(sql, con)
@@ -172,9 +170,8 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Safe_Cheques)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Safe_Cheque_Balance.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
 
                     ElseIf RB_Safe_Cashier_Cheque.Checked = True Then
                         sql = " Insert Into Fund_Statement (Employee,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Safe','Transfer Safe to Cashier',N'CHEQUES',@Notes,'1')"
@@ -186,9 +183,8 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Safe_Cheques)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Safe_Cheque_Balance.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
 
                         sql = " Insert Into Fund_Statement (Employee,Name, Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Employee,@Name,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Cashier','Transfer Safe to Cashier',N'CHEQUES',@Notes,'2')"
                         cmd = New SqlCommand(sql, con)
@@ -199,10 +195,16 @@ Partial Public Class Frm_Setup_Funds
                         cmd.Parameters.AddWithValue("@Balance_Before", Cashier_Cheques)
                         cmd.Parameters.AddWithValue("@Balance_After", T_Cashier_Cheque_Balance.Text)
                         cmd.Parameters.AddWithValue("@Notes", T_Notes_Transfer.Text)
-                        con.Open()
+                        cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
-                        con.Close()
                     End If
+                    tran.Commit()
+                    Catch
+                        tran.Rollback()
+                        Throw
+                    Finally
+                        con.Close()
+                    End Try
                     Cls_Other_Functions.LocalizedMsgBox("Amount Successfully transferred", MsgBoxStyle.Information, "")
                     T_Transfer_Amount.Clear()
                     T_Notes_Transfer.Clear()
