@@ -127,9 +127,12 @@ Partial Public Class Frm_Setup_Funds
                     cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
                     ' Each write opens and closes the connection on its own. The funds row is
                     ' already stored before the statement insert below runs.
-                    con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        con.Open()
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
 
 
                     Dim Gold_Balance_After As String = ""
@@ -295,9 +298,9 @@ Partial Public Class Frm_Setup_Funds
                     LocalizedMsgBox("Adjustment Note is mandatory", MsgBoxStyle.Information, "")
                 Else
 
-                    ' Only rows with delete_Flag '0' are considered. Rows(0) below assumes the
-                    ' name matched at least one such row. With none, an exception is raised before
-                    ' any balance is changed.
+                    ' Only rows with delete_Flag '0' are considered. Rows(0) below needs the
+                    ' name to match at least one such row. With none, the adjustment stops with a
+                    ' message before any balance is changed.
                     sql = "Select ID, Account_USD,Account_Cheques from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' "
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Warehouse", CB_warehouse.Text)
@@ -307,6 +310,10 @@ Partial Public Class Frm_Setup_Funds
                     adp.SelectCommand.ExecuteNonQuery()
                     adp.Fill(dt)
                     con.Close()
+                    If dt.Rows.Count = 0 Then
+                        LocalizedMsgBox("Warehouse / Branch is mandatory", MsgBoxStyle.Information, "")
+                        Exit Sub
+                    End If
                     WH_ID = dt.Rows(0).ItemArray(0)
                     WH_Account_USD_Before = dt.Rows(0).ItemArray(1)
                     WH_Account_Cheques_Before = dt.Rows(0).ItemArray(2)
