@@ -52,7 +52,7 @@ Public Class Frm_Setup_Group
         DG1.DataSource = Data
         ' DG1 is hidden and only carries the one-cell count from the query above.
         Dim ccard As String = DG1(0, 0).Value.ToString
-        If ccard = "1" Then
+        If ccard <> "0" Then
             Cls_Other_Functions.LocalizedMsgBox("Group Already Exists!", MsgBoxStyle.Information, "")
         Else
             sql = "insert into Setup_Group (Groups,Discount,Delete_Flag) values (@Groups,@Discount,'0')"
@@ -68,7 +68,7 @@ Public Class Frm_Setup_Group
     End Sub
 
     ''' <summary>
-    ''' With no row selected, SelectedRows(0) throws and the empty Catch swallows it, so the grid
+    ''' With no row selected, SelectedRows(0) throws and the Catch reports it, so the grid
     ''' still reloads.
     ''' </summary>
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
@@ -91,7 +91,9 @@ Public Class Frm_Setup_Group
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         ' Reloading clears both text boxes, and the buttons are hidden so an edit needs a fresh
         ' row click.
@@ -120,8 +122,9 @@ Public Class Frm_Setup_Group
                 con.Close()
 
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -151,9 +154,9 @@ Public Class Frm_Setup_Group
         ' Backspace (code 8) is always let through so digits can be removed.
         If e.KeyChar = ChrW(8) Then Exit Sub
         If Char.IsNumber(e.KeyChar) Then
-            ' Only digits get in, and the text plus the new digit must stay at or below 100: "10"
+            ' Only digits get in, and the text with the new digit in place must stay at or below 100: "10"
             ' then "0" gives 100 and is accepted, "10" then "1" gives 101 and is refused.
-            If CDbl(T_Discount.Text & e.KeyChar.ToString) <= 100 Then
+            If CDbl(T_Discount.Text.Remove(T_Discount.SelectionStart, T_Discount.SelectionLength).Insert(T_Discount.SelectionStart, e.KeyChar.ToString)) <= 100 Then
                 e.Handled = False
             Else
                 e.Handled = True
