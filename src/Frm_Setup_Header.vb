@@ -32,10 +32,11 @@ Public Class Frm_Setup_Header
     ''' replaced by the stored value, including edits in boxes other than the one just saved.
     ''' </summary>
     Public Sub load_grid()
-        sql = "Select col1,col2,col3,col4,col5, Col6, Col7 from RT_HEADER "
+        sql = "Select col1,col2,col3,col4,col5, Col6, Col7 from RT_HEADER order by row"
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
+        con.Close()
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         ' Fill leaves the connection open because it was already open before the call, so the
