@@ -52,12 +52,13 @@ Public Class Frm_Setup_Header_Repairs
 
 
         ' There is no WHERE clause, so every row of the table comes back.
-        sql = "Select col1,col2,col3,col4,col5, Col6, Col7 from RT_HEADER_REPAIRS "
+        sql = "Select col1,col2,col3,col4,col5, Col6, Col7 from RT_HEADER_REPAIRS order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
 
 
         Dim dt As New DataTable()
+        If con.State <> System.Data.ConnectionState.Closed Then con.Close()
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
 
