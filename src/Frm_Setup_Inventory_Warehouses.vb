@@ -81,7 +81,7 @@ Public Class Frm_Setup_Inventory_Warehouses
         ' The single count cell is read through the hidden DG1 grid.
         DG1.DataSource = dt
         Dim counter As String = DG1.Item(0, 0).Value.ToString
-        If (counter = "1") Then
+        If (counter <> "0") Then
             LocalizedMsgBox("Warehouse Already Exists!", MsgBoxStyle.Information, "")
             Exit Sub
         Else
@@ -131,6 +131,17 @@ Delete_Flag,Account_Secondary,Default_Rate,Currency_Label) values (@Warehouse,'0
                 Dim Default_Rate As String = "1"
                 If (T_Default_Rate.Text <> "") Then
                     Default_Rate = T_Default_Rate.Text
+                End If
+                sql = " select count(ID) FROM Setup_warehouses where Warehouse=@Warehouse and Delete_Flag='0' and ID<>@ID "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Warehouse", T_Warehouse.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim duplicates As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If (duplicates > 0) Then
+                    LocalizedMsgBox("Warehouse Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
                 End If
                 ' The warehouse row is saved first. The fund statement entries below are written
                 ' only afterwards, one per changed balance.
@@ -224,6 +235,8 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
                 End If
             End If
         Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
         ' Must run before load_grid. The old name is read from the selected DG row, which still
@@ -334,7 +347,8 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
                 con.Close()
             End If
         Catch ex As Exception
-
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -387,7 +401,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
                 con.Close()
             End If
         Catch ex As Exception
-
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
