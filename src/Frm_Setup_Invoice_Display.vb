@@ -26,9 +26,12 @@ Public Class Frm_Setup_Invoice_Display
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
 
         ' Only the first row is read; an empty Display table makes Rows(0) throw.
         T_Directory.Text = DT.Rows(0).ItemArray(0).ToString
@@ -38,10 +41,10 @@ Public Class Frm_Setup_Invoice_Display
     End Sub
 
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
+        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
             Exit Sub
         End If
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
 
         ' Only the path is saved, not the image, so the file must stay there.
         T_Directory.Text = OpenFileDialog1.FileName
@@ -58,8 +61,11 @@ Public Class Frm_Setup_Invoice_Display
         cmd.Parameters.AddWithValue("@Line2", T_Line2.Text)
         cmd.Parameters.AddWithValue("@Line3", T_Line3.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Me.Close()
 
     End Sub
