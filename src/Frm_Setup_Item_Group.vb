@@ -72,9 +72,12 @@ Public Class Frm_Setup_Item_Group
         cmd.Parameters.AddWithValue("@Margin_Profit", T_Margin_Profit.Text)
         cmd.Parameters.AddWithValue("@Commission_Rate", T_Commission.Text)
         cmd.Parameters.AddWithValue("@Loyalty_Sales_Ratio", T_Loyalty_Ratio.Text)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
         load_grid()
     End Sub
@@ -112,9 +115,12 @@ Public Class Frm_Setup_Item_Group
             cmd.Parameters.AddWithValue("@Commission_Rate", T_Commission.Text)
             cmd.Parameters.AddWithValue("@Loyalty_Sales_Ratio", T_Loyalty_Ratio.Text)
             cmd.Parameters.AddWithValue("@ID", DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' The grid still holds the old group name here because load_grid runs only after this
             ' block, so the comparison and the @Old_Group values read the name as it was before
             ' the save.
@@ -169,7 +175,10 @@ Public Class Frm_Setup_Item_Group
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
 
         load_grid()
