@@ -126,9 +126,12 @@ Public Class Frm_Setup_List_Management
         cmd.Parameters.AddWithValue("@L_ID", CB_List.SelectedItem("ID").ToString)
         cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
         cmd.Parameters.AddWithValue("@External_Ref_Number", T_External_Ref_Number.Text)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Load_List_Details()
     End Sub
     Sub Load_List_Details()
@@ -155,6 +158,8 @@ Public Class Frm_Setup_List_Management
             T_Barcode.Clear()
             T_External_Ref_Number.Clear()
         Catch
+        Finally
+            con.Close()
         End Try
     End Sub
 
