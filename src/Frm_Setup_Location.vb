@@ -51,7 +51,9 @@ Public Class Frm_Setup_Location
                     load_grid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
@@ -62,28 +64,48 @@ Public Class Frm_Setup_Location
         Dim Title = "Confirm Update !"
         Dim Response = Cls_Other_Functions.LocalizedMsgBox(Txt, Style, Title)
         If Response = MsgBoxResult.Yes Then
-            sql = "Update Setup_Location set Location=@Location where ID=@ID"
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Location", T_Location.Text)
-            ' Column 0 is the designer's button column, so the bound ID column lands at index 1
-            ' and Location at index 2.
-            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            ' The grid still holds the old name here because load_grid runs only afterwards.
-            ' Inventory rows are matched by name, not by ID, so this comparison must happen before
-            ' the refresh.
-            If T_Location.Text <> DG.Item("Location", DG.SelectedRows(0).Index).Value.ToString Then
-                sql = "Update Inventory set Location=@NewLocation
-            where Location=@OldLocation"
+            If T_Location.Text = "" Then
+                Call Cls_Other_Functions.LocalizedMsgBox("Location can not be Empty", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
+            Try
+                sql = "select count(ID) FROM Setup_Location where Location=@Location and delete_flag='0' and ID<>@ID"
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@NewLocation", T_Location.Text)
-                cmd.Parameters.AddWithValue("@OldLocation", DG.Item("Location", DG.SelectedRows(0).Index).Value.ToString())
+                cmd.Parameters.AddWithValue("@Location", T_Location.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                con.Open()
+                Dim count = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If count > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Location Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                sql = "Update Setup_Location set Location=@Location where ID=@ID"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Location", T_Location.Text)
+                ' Column 0 is the designer's button column, so the bound ID column lands at index 1
+                ' and Location at index 2.
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
-            End If
+                ' The grid still holds the old name here because load_grid runs only afterwards.
+                ' Inventory rows are matched by name, not by ID, so this comparison must happen before
+                ' the refresh.
+                If T_Location.Text <> DG.Item("Location", DG.SelectedRows(0).Index).Value.ToString Then
+                    sql = "Update Inventory set Location=@NewLocation
+            where Location=@OldLocation"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@NewLocation", T_Location.Text)
+                    cmd.Parameters.AddWithValue("@OldLocation", DG.Item("Location", DG.SelectedRows(0).Index).Value.ToString())
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                End If
+            Catch ex As Exception
+                If con.State = ConnectionState.Open Then con.Close()
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            End Try
         End If
         ' This runs on No as well, clearing the text box and hiding the buttons.
         load_grid()
@@ -108,7 +130,9 @@ Public Class Frm_Setup_Location
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
         load_grid()
