@@ -35,7 +35,7 @@ Public Class Frm_Setup_Loss_Type
             ' single result.
             DG1.DataSource = dt
             Dim ItemExists As String = DG1(0, 0).Value.ToString()
-            If ItemExists = "1" Then
+            If ItemExists <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Loss_Type Already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
@@ -50,7 +50,9 @@ Public Class Frm_Setup_Loss_Type
             load_grid()
 
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -91,6 +93,23 @@ Public Class Frm_Setup_Loss_Type
 
             If response = MsgBoxResult.Yes Then
 
+                If T_Loss_Type.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Loss_Type can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+
+                sql = " select count(ID)FROM Setup_Loss_Type where Loss_Type=@Loss_Type and Loss_Type<>@OldLoss_Type "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Loss_Type", T_Loss_Type.Text)
+                cmd.Parameters.AddWithValue("@OldLoss_Type", DG(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim ItemExists As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If ItemExists <> 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Loss_Type Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+
                 ' Rows are matched by their old name, so every row with that name is renamed.
                 sql = "Update Setup_Loss_Type set Loss_Type=@NewLoss_Type where Loss_Type=@OldLoss_Type"
                 cmd = New SqlCommand(sql, con)
@@ -102,16 +121,17 @@ Public Class Frm_Setup_Loss_Type
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
 
         End Try
 
         ' Load Loss_Type list
         load_grid()
 
-        ' Both buttons are hidden whether or not the user confirmed, so a row must be picked
-        ' again.
+        ' Both buttons are hidden whether or not the user confirmed, unless the new name was
+        ' rejected, so a row must be picked again.
         B_Delete.Visible = False
         B_Update.Visible = False
 
@@ -138,8 +158,9 @@ Public Class Frm_Setup_Loss_Type
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
 
         End Try
 
