@@ -44,7 +44,7 @@ Public Class Frm_Setup_Manufacturing_Workers
             ' The count comes back through the hidden DG1 grid; cell (0,0) holds it.
             t = DG1.Item(0, 0).Value.ToString
 
-            If t = "1" Then
+            If t <> "0" Then
                 LocalizedMsgBox("Worker Already Exists!", vbInformation, "")
                 Exit Sub
             End If
@@ -59,6 +59,8 @@ Public Class Frm_Setup_Manufacturing_Workers
             load_grid()
 
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
     End Sub
 
@@ -73,6 +75,22 @@ Public Class Frm_Setup_Manufacturing_Workers
             response = LocalizedMsgBox(CStr(msg), CType(CInt(style), MsgBoxStyle), CStr(title))
             If response = MsgBoxResult.Yes Then    ' User chose Yes.
 
+                If T_Worker.Text = "" Then
+                    LocalizedMsgBox("Worker can not be Empty", vbInformation, "")
+                    Exit Sub
+                End If
+                sql = "select count(ID) FROM Setup_Workers where Worker=@Worker and delete_Flag='0' and ID<>@ID"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Worker", T_Worker.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim n As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If n > 0 Then
+                    LocalizedMsgBox("Worker Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
+
                 sql = "Update Setup_Workers set Worker=@Worker where ID= @ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Worker", T_Worker.Text)
@@ -83,8 +101,11 @@ Public Class Frm_Setup_Manufacturing_Workers
             End If
 
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
-        ' This runs whether the user chose Yes or No and even after an error, so the grid reloads
+        ' This runs whether the user chose Yes or No and even after an error (but not when the name
+        ' check stops the update), so the grid reloads
         ' and both buttons hide.
         load_grid()
         B_Delete.Visible = False
@@ -115,6 +136,8 @@ Public Class Frm_Setup_Manufacturing_Workers
             End If
 
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
