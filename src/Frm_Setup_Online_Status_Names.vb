@@ -99,6 +99,8 @@ Public Class Frm_Setup_Online_Status_Names
             CB_Option.Text = ""
 
         Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
     End Sub
@@ -143,6 +145,8 @@ Public Class Frm_Setup_Online_Status_Names
                 B_Update.Visible = False
             End If
         Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
     End Sub
@@ -165,6 +169,8 @@ Public Class Frm_Setup_Online_Status_Names
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
 
         ' Runs whether the user chose Yes or No, or an error was caught, so the form is always
