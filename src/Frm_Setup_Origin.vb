@@ -49,7 +49,7 @@ Public Class Frm_Setup_Origin
                 ' The count is read back through the hidden DG1 grid, cell (0,0).
                 Dim txt = DG1.Item(0, 0).Value.ToString()
 
-                If txt = "1" Then
+                If txt <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Origin Already Exists!", MsgBoxStyle.Information, "")
                 Else
                     sql = "insert into Setup_Origin (Origin,Delete_Flag) values (@Origin,'0')"
@@ -65,7 +65,10 @@ Public Class Frm_Setup_Origin
 
             End If
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -91,7 +94,11 @@ Public Class Frm_Setup_Origin
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            confirmed = False
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
 
         ' This runs before load_grid on purpose. The grid still holds the old name, so the
@@ -135,7 +142,10 @@ Public Class Frm_Setup_Origin
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
         Call load_grid()
         B_Delete.Visible = False
