@@ -44,7 +44,7 @@ Public Class Frm_Setup_Other1
             DG1.DataSource = dt
             ' The count is read back through the hidden grid DG1, at cell (0, 0).
             Dim val As String = DG1.Item(0, 0).Value.ToString
-            If val = "1" Then
+            If val <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Value Already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
@@ -60,7 +60,8 @@ Public Class Frm_Setup_Other1
             load_grid()
 
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -69,6 +70,23 @@ Public Class Frm_Setup_Other1
         Dim res = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Entry ?", 276, "Confirm Update !")
 
         If res = MsgBoxResult.Yes Then
+            If T_Other1.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Value can not be Empty", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
+
+            sql = " select count(ID) FROM Setup_Other1 where Other1=@Other1 and delete_flag='0' and ID<>@ID "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Other1", T_Other1.Text)
+            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+            con.Open()
+            Dim cnt As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If cnt <> 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Value Already Exists!", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
+
             sql = "Update Setup_Other1 set Other1=@Other1 where ID= @ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Other1", T_Other1.Text)
@@ -117,7 +135,8 @@ Public Class Frm_Setup_Other1
                 con.Close()
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
 
