@@ -41,7 +41,7 @@ Public Class Frm_Setup_Other2
             ' The count comes back in the first cell of the hidden DG1 grid.
             Dim result As String = DG1.Item(0, 0).Value.ToString()
 
-            If result = "1" Then
+            If result <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Value Already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
@@ -57,13 +57,20 @@ Public Class Frm_Setup_Other2
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
 
             load_grid()
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
+        If T_Other2.Text = "" Then
+            Cls_Other_Functions.LocalizedMsgBox("Value can not be Empty", MsgBoxStyle.Information, "")
+            Exit Sub
+        End If
         Dim msgbox_result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Entry ?", 276, "Confirm Update !")
+        Try
         If (msgbox_result = vbYes) Then
 
             sql = "Update Setup_Other2 set Other2=@Other2 where ID=@ID"
@@ -87,6 +94,10 @@ Public Class Frm_Setup_Other2
                 con.Close()
             End If
         End If
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        End Try
 
 
         load_grid()
