@@ -56,6 +56,8 @@ Public Class Frm_Setup_Other3
                 End If
             End If
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
     End Sub
 
@@ -72,8 +74,11 @@ Public Class Frm_Setup_Other3
             cmd.Parameters.AddWithValue("@Other3", T_Other3.Text)
             cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
 
             ' The old value still sits in the selected row because the grid is not reloaded until
@@ -121,6 +126,8 @@ Public Class Frm_Setup_Other3
 
 
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
