@@ -51,7 +51,7 @@ Public Class Frm_Setup_Payroll_Type
             DG1.DataSource = dt
             ' DG1 is hidden and only holds the one-cell count result.
             Dim C As String = DG1.Item(0, 0).Value.ToString
-            If C = "1" Then
+            If CInt(C) > 0 Then
                 Cls_Other_Functions.LocalizedMsgBox("Type Already Exists!", vbInformation, "")
                 Exit Sub
             End If
@@ -64,12 +64,29 @@ Public Class Frm_Setup_Payroll_Type
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
             load_grid()
         Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
     End Sub
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         Try
             If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Type Entry ?", vbCritical + vbYesNo + vbDefaultButton2, "Confirm Update !") = vbYes Then
+                If T_Type.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Type can not be Empty", vbInformation, "")
+                    Exit Sub
+                End If
+                sql = " select count(ID)FROM Setup_Type where Type=@Type and Type<>@OldType "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Type", T_Type.Text)
+                cmd.Parameters.AddWithValue("@OldType", DG(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim N As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If N > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Type Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
                 ' Rows are matched by their Type text, so every row with the old name is renamed.
                 sql = "Update Setup_Type set Type=@Type where Type=@OldType"
                 cmd = New SqlCommand(sql, con)
@@ -81,10 +98,12 @@ Public Class Frm_Setup_Payroll_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
-        ' Runs even when the user answers No or the command fails. It clears the text box and
-        ' hides the buttons, so a row must be picked again.
+        ' Runs even when the user answers No or the command fails (not when a name check stops the
+        ' update). It clears the text box and hides the buttons, so a row must be picked again.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -101,7 +120,9 @@ Public Class Frm_Setup_Payroll_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
