@@ -77,7 +77,7 @@ Public Class Frm_Setup_Prefix
 
             Dim count As String = DG1(0, 0).Value.ToString()
 
-            If count = "1" Then
+            If count <> "0" Then
 
 
                 Cls_Other_Functions.LocalizedMsgBox("Prefix Already Exists!", MsgBoxStyle.Information, "")
@@ -97,7 +97,9 @@ Public Class Frm_Setup_Prefix
             load_grid()
 
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -110,6 +112,22 @@ Public Class Frm_Setup_Prefix
             i = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Prefix Entry ?", MsgBoxStyle.Critical + vbYesNo + MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If i = vbYes Then
 
+
+                If T_Prefix.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Prefix can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+
+                cmd = New SqlCommand("select count(ID) FROM Setup_Prefix where Prefix=@NewPrefix and Prefix<>@OldPrefix", con)
+                cmd.Parameters.AddWithValue("@NewPrefix", T_Prefix.Text)
+                cmd.Parameters.AddWithValue("@OldPrefix", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                con.Open()
+                Dim count As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If count > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Prefix Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
 
                 ' Renames every row holding the prefix shown in the selected row.
                 sql = "Update Setup_Prefix set Prefix=@NewPrefix where Prefix=@OldPrefix"
@@ -125,11 +143,13 @@ Public Class Frm_Setup_Prefix
 
             End If
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
 
-        ' Runs whether the update succeeded, failed or was declined; the buttons stay hidden until
-        ' a row is clicked again.
+        ' Runs whether the update succeeded, failed or was declined (not when a name check stops it);
+        ' the buttons stay hidden until a row is clicked again.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -155,7 +175,9 @@ Public Class Frm_Setup_Prefix
             End If
 
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
