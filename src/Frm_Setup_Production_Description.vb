@@ -29,7 +29,7 @@ Public Class Frm_Setup_Production_Description
                 DG1.DataSource = dt
                 ' The count comes back through the hidden DG1 grid, taken from its first cell.
                 Dim c As String = DG1.Item(0, 0).Value.ToString
-                If c = "1" Then
+                If c <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Description Already Exists!", MsgBoxStyle.Information, "")
                 Else
                     ' Checkbox states are saved as the strings "1" and "0", matching what the grid
@@ -66,7 +66,9 @@ Public Class Frm_Setup_Production_Description
                     load_grid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -128,7 +130,9 @@ Public Class Frm_Setup_Production_Description
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         ' This reload and button hiding also run after "No" or a failure, which discards the
         ' loaded selection.
@@ -153,7 +157,9 @@ Public Class Frm_Setup_Production_Description
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
