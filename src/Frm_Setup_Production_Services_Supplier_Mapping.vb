@@ -86,7 +86,7 @@ Public Class Frm_Setup_Production_Services_Supplier_Mapping
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt2)
         con.Close()
-        If dt2.Rows(0).ItemArray(0).ToString = "1" Then
+        If CInt(dt2.Rows(0).ItemArray(0)) > 0 Then
             Cls_Other_Functions.LocalizedMsgBox("Combination Already Exists!", MsgBoxStyle.Information, "")
             Exit Sub
         End If
@@ -232,7 +232,6 @@ Public Class Frm_Setup_Production_Services_Supplier_Mapping
             DG_TEMP.DataSource = dt
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
-            CB_Supplier.Text = ""
             S_ID = ""
         End Try
     End Sub
