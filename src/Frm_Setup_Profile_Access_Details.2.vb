@@ -15,10 +15,13 @@ Partial Public Class Frm_Setup_Profile_Access_Details
         sql = "Select Profile_Name,ID FROM Profiles "
         Dim cmd As New SqlClient.SqlCommand(sql, conn)
         adp = New SqlClient.SqlDataAdapter(cmd)
-        conn.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds_Profiles)
-        conn.Close()
+        Try
+            conn.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds_Profiles)
+        Finally
+            conn.Close()
+        End Try
         CB_Profile_Name.DataSource = ds_Profiles
         ' These names must match the column names in the query above, or the binding will fail.
         CB_Profile_Name.DisplayMember = ds_Profiles.Columns("Profile_Name").ToString
