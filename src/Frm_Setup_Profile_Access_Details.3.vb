@@ -53,7 +53,7 @@ where P_ID=@P_ID"
 
                 ' A toggle's Name must match its column name exactly, because the filter compares
                 ' it with the feature value that UNPIVOT produced from that column. If no row
-                ' matches, the toggle is left in whatever state the previous profile gave it.
+                ' matches, the toggle is shown unchecked.
                 Dim rt As DataRow() = features_from_DB.Select("feature='" & t.Name.ToString & "'")
 
                 For Each rw In rt
