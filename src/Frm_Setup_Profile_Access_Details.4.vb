@@ -207,42 +207,43 @@ Partial Public Class Frm_Setup_Profile_Access_Details
             Exit Sub
         End If
 
-        Dim conn As New SqlConnection()
-        ' Same rule as in updateold: the first appSettings entry must hold the connection string.
-        conn.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
+        Using conn As New SqlConnection()
+            ' Same rule as in updateold: the first appSettings entry must hold the connection string.
+            conn.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
 
-        ' Count(*) always returns exactly one row, so Rows(0) below exists even when no profile
-        ' has this name.
-        sql = "Select Count(*) FROM Profiles where Profile_Name = @Profile_Name "
-        Dim cmd As New SqlCommand(sql, conn)
-        cmd.Parameters.AddWithValue("@Profile_Name", CB_Profile_Name.Text)
+            ' Count(*) always returns exactly one row, so Rows(0) below exists even when no profile
+            ' has this name.
+            sql = "Select Count(*) FROM Profiles where Profile_Name = @Profile_Name "
+            Dim cmd As New SqlCommand(sql, conn)
+            cmd.Parameters.AddWithValue("@Profile_Name", CB_Profile_Name.Text)
 
-        adp = New SqlDataAdapter(cmd)
-        Dim dt As New DataTable
-        conn.Open() 'open connection
-        adp.SelectCommand.ExecuteNonQuery()
+            adp = New SqlDataAdapter(cmd)
+            Dim dt As New DataTable
+            conn.Open() 'open connection
+            adp.SelectCommand.ExecuteNonQuery()
 
-        adp.Fill(dt)
+            adp.Fill(dt)
 
-        conn.Close() 'close connection
+            conn.Close() 'close connection
 
-        ' Any count above zero means the name is already in Profiles, and the insert is skipped.
-        If dt.Rows(0).ItemArray(0) > 0 Then
-            Cls_Other_Functions.LocalizedMsgBox("Profile Already Exist")
-            Exit Sub
-        End If
-        ' Only the Profiles row is created here; no Profile_Access_details row is inserted. The
-        ' UPDATE in updateold changes switches only where a row with that P_ID already exists.
-        sql = "insert into Profiles (Profile_Name) values (@Profile_Name)"
-        cmd = New SqlCommand(sql, conn)
-        cmd.Parameters.AddWithValue("@Profile_Name", CB_Profile_Name.Text)
+            ' Any count above zero means the name is already in Profiles, and the insert is skipped.
+            If dt.Rows(0).ItemArray(0) > 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Profile Already Exist")
+                Exit Sub
+            End If
+            ' Only the Profiles row is created here; no Profile_Access_details row is inserted. The
+            ' UPDATE in updateold changes switches only where a row with that P_ID already exists.
+            sql = "insert into Profiles (Profile_Name) values (@Profile_Name)"
+            cmd = New SqlCommand(sql, conn)
+            cmd.Parameters.AddWithValue("@Profile_Name", CB_Profile_Name.Text)
 
-        conn.Open() 'open connection
-        cmd.ExecuteNonQuery()
+            conn.Open() 'open connection
+            cmd.ExecuteNonQuery()
 
-        conn.Close() 'close connection
+            conn.Close() 'close connection
 
-        Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
+            Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
+        End Using
 
         ' Reloads the combo so the new profile can be selected.
         loadprofilecombo()
