@@ -433,7 +433,7 @@ Sum((od.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*od.q
 
                 sql += " Group by  O.Employee "
                 sql += "  UNION ALL Select  O.Employee,sum(ord.Qty)*(-1),
-            Sum(Od.Price * ord.qty) *(-1),
+            Sum(Ord.Price * ord.qty) *(-1),
                Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1),
 Sum(ord.Final_Price)*(-1),
 Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],
@@ -483,9 +483,12 @@ Sum((ord.Final_Price) - (case when od.item_type ='Piece' then (od.Cost_price*ord
         cmd.Parameters.AddWithValue("@Item_Group", Me.CB_Group.Text)
         Dim Dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = Dt
         ' Clears the first-row selection that binding makes. If the grid shows no rows at all,
