@@ -259,9 +259,12 @@ and OD.Inventory_Type= 'Service'
         dt_Sales = New DataTable()
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt_Sales)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt_Sales)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt_Sales
         ' Assumes the result has at least one row.
         DG.Rows(0).Selected = False

@@ -103,9 +103,12 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
             cmd.CommandTimeout = 360
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             DG.Rows(0).Selected = False
             DG.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
@@ -216,9 +219,12 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
             cmd.CommandTimeout = 360
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             DG.Rows(0).Selected = False
             DG.Columns("Weight 18K").DefaultCellStyle.Format = "N2"
@@ -288,9 +294,12 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
             cmd.CommandTimeout = 360
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             DG.Rows(0).Selected = False
 
@@ -511,9 +520,12 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
             cmd.CommandTimeout = 360
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column at 12): add it empty.
             If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")

@@ -158,9 +158,12 @@ Partial Public Class Frm_Reports_Sales
 
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = DT
 

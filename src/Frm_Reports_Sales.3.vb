@@ -140,9 +140,12 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             con.Open()
             ' Fill leaves a connection it did not open still open, so the connection is closed
             ' explicitly after filling.
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the services fields): add it empty.
             If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image")
@@ -330,9 +333,12 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             Add_Sales_Parameters(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the gold fields): add it empty.
             If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
@@ -480,9 +486,12 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             Add_Sales_Parameters(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the stones fields): add it empty.
             If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
@@ -856,9 +865,12 @@ END AS [Mixed_Payment_Credit_Card]
             Add_Sales_Parameters(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             ' Mono's grid makes no column for a byte() field (Windows makes an image column after the model field): add it empty.
             If CB_With_Images.Checked Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")

@@ -229,9 +229,12 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
         cmd.CommandTimeout = 360
         Dim dt As DataTable = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
         ' A cell that fails to convert ends the summing without a message, and the totals reached
@@ -451,9 +454,12 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
             cmd.CommandTimeout = 360
             Dim dt4 As DataTable = New DataTable()
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt4)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt4)
+            Finally
+                con.Close()
+            End Try
             CT_ID = dt4.Rows(0)("ID").ToString.ToString
         Catch
             CT_ID = ""
@@ -572,9 +578,12 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
         cmd.CommandTimeout = 360
         Dim dt As DataTable = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Every query variant aliases a column as VAT_Amount, so this lookup by name depends on
         ' that alias.

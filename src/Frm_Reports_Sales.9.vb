@@ -670,10 +670,13 @@ from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Re
                 cmd.CommandTimeout = 360
                 cmd.CommandTimeout = 360
                 Dim T9 As New DataTable
-                con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(T9)
-                con.Close()
+                Try
+                    con.Open()
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(T9)
+                Finally
+                    con.Close()
+                End Try
                 DG.DataSource = T9
                 DG.Rows(0).Selected = False
                 ' N2 only rounds the display. The totals below read each cell's unrounded
@@ -869,10 +872,13 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 cmd.CommandTimeout = 360
                 cmd.CommandTimeout = 360
                 Dim T9 As New DataTable
-                con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(T9)
-                con.Close()
+                Try
+                    con.Open()
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(T9)
+                Finally
+                    con.Close()
+                End Try
                 DG.DataSource = T9
                 ' Mono's grid makes no column for a byte() field (Windows makes an image column at 13): add it empty.
                 If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
@@ -990,10 +996,13 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 cmd.CommandTimeout = 360
                 cmd.CommandTimeout = 360
                 Dim T9 As New DataTable
-                con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(T9)
-                con.Close()
+                Try
+                    con.Open()
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(T9)
+                Finally
+                    con.Close()
+                End Try
                 DG.DataSource = T9
                 DG.Rows(0).Selected = False
 
@@ -1397,10 +1406,13 @@ od.Final_Price - ( case when od.item_type ='Piece' then (od.Cost_price*od.qty) e
                 cmd.CommandTimeout = 360
                 cmd.CommandTimeout = 360
                 Dim T9 As New DataTable
-                con.Open()
-                adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(T9)
-                con.Close()
+                Try
+                    con.Open()
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(T9)
+                Finally
+                    con.Close()
+                End Try
                 DG.DataSource = T9
                 ' Mono's grid makes no column for a byte() field (Windows makes an image column at 13): add it empty.
                 If CB_With_Images.Checked = True Then Cls_Grid_Picture_Column.Add(DG, "Image_DB")
