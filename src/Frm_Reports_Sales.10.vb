@@ -184,7 +184,7 @@ Partial Public Class Frm_Reports_Sales
 
             sql = sql & " Group by  O.Source "
             sql = sql & "  UNION ALL Select  O.Source,sum(ord.Qty)*(-1)," & vbCrLf &
-                "            Sum(Od.Price * ord.qty) *(-1)," & vbCrLf &
+                "            Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                 "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1)," & vbCrLf &
                 "Sum(ord.Final_Price)*(-1)," & vbCrLf &
                 "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost],sum(ord.Final_Price/11) *(-1) as [GST], sum(ord.Final_Price*0.006)*(-1) as [EFTPOS]," & vbCrLf &
@@ -560,7 +560,7 @@ Partial Public Class Frm_Reports_Sales
 
                     sql = sql & " Group by  O.Source "
                     sql = sql & "  UNION ALL Select  Orr.Source,sum(ord.Qty)*(-1)," & vbCrLf &
-                   "            Sum(Od.Price * ord.qty) *(-1)," & vbCrLf &
+                   "            Sum(Ord.Price * ord.qty) *(-1)," & vbCrLf &
                    "               Sum(Ord.Price * ord.qty - ord.Final_Price) *(-1)," & vbCrLf &
                     "Sum(ord.Final_Price)*(-1)," & vbCrLf &
                     "Sum(case when od.item_type ='Piece' then (od.Cost_price*ord.qty) else od.cost_price END)*(-1) as [Total_Cost]," & vbCrLf &
