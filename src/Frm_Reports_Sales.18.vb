@@ -492,7 +492,7 @@ and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
 
             End If
             If T_Invoice_Number.Text <> "" Then
-                sql += " and ord.Return_Number = '0' "
+                sql += " and ord.Return_Number = @Return_Number "
 
             End If
 

@@ -854,7 +854,7 @@ END AS [Mixed_Payment_Credit_Card]
             If CB_Group.Text <> "" Then sql += " and I.Item_Group= @Group "
             If T_SALES_SOURCE.Text <> "" Then sql += " and orr.Source=@Source "
             If T_REMARKS.Text <> "" Then sql += " and o.Remarks like  '%' + @Remarks + '%' "
-            If T_Invoice_Number.Text <> "" Then sql += " and ord.Return_Number = '0' "
+            If T_Invoice_Number.Text <> "" Then sql += " and ord.Return_Number = @Invoice_Number "
             If CB_Exclude_Open_Orders.Checked = True Then sql += " and O.I_ID <>'0' "
             If CB_Warehouse.Text <> "" Then sql += " and ord.Warehouse=@Warehouse "
             If CB_PRICE_RANGE.Text <> "" Then sql += " And od.final_price BETWEEN @Price_From and @Price_To "
