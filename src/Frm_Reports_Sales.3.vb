@@ -63,9 +63,9 @@ Partial Public Class Frm_Reports_Sales
             ' silently ignoring the filter.
             If T_Barcode_Filter.Text <> "" Or T_External_Ref_Number.Text <> "" Or CB_S_Category.Text <> "" Or CB_Collection.Text <> "" Or T_Model.Text <> "" Then sql += "and 1=2"
             If T_Description_Filter.Text <> "" Then sql += " and  od.description Like N'%' + @Description + N'%' "
-            If CB_Item_Type.Text <> "" Then sql += " And i.G_Item_Type=@Item_Type "
+            If CB_Item_Type.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.G_Item_Type=@Item_Type) "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
-            If CB_Origin.Text <> "" Then sql += " And i.Origin=@Origin "
+            If CB_Origin.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.Origin=@Origin) "
             If CB_Warehouse.Text <> "" Then sql += " and od.Warehouse=@Warehouse "
             If T_SALES_SOURCE.Text <> "" Then sql += " and o.Source=@Source "
             If T_Employee.Text <> "" Then sql += " and o.Employee=@Employee "
@@ -114,9 +114,9 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
        and od.delete_Flag='0'  "
 
             If T_Barcode_Filter.Text <> "" Or T_External_Ref_Number.Text <> "" Or CB_S_Category.Text <> "" Or CB_Collection.Text <> "" Or T_Model.Text <> "" Then sql += "and 1=2"
-            If CB_Item_Type.Text <> "" Then sql += " And i.G_Item_Type=@Item_Type "
+            If CB_Item_Type.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.G_Item_Type=@Item_Type) "
             If CB_Stock_Type.Text <> "" Then sql += " And od.Stock_Type=@Stock_Type "
-            If CB_Origin.Text <> "" Then sql += " And i.Origin=@Origin "
+            If CB_Origin.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.Origin=@Origin) "
             ' Return rows filter on the return's own Source, while sale rows use the order's
             ' Source.
             If T_SALES_SOURCE.Text <> "" Then sql += " and orr.Source=@Source "
@@ -128,8 +128,8 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             If T_Description_Filter.Text <> "" Then sql += " and  od.description Like N'%' + @Description + N'%' "
             If CB_Warehouse.Text <> "" Then sql += " and ord.Warehouse=@Warehouse "
             If CB_Exclude_Open_Orders.Checked = True Then sql += " and O.I_ID <>'0' "
-            If CB_Item_Type.Text <> "" Then sql += " And i.G_Item_Type=@Item_Type "
-            If CB_Origin.Text <> "" Then sql += " And i.Origin=@Origin "
+            If CB_Item_Type.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.G_Item_Type=@Item_Type) "
+            If CB_Origin.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.Origin=@Origin) "
             If CB_PRICE_RANGE.Text <> "" Then sql += " And od.final_price BETWEEN @Price_From and @Price_To "
 
             cmd = New SqlCommand(sql, con)
