@@ -1339,4 +1339,46 @@ Public Class ReportsTests
             Assert.True(form.IsDisposed)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Issue 56: a 9K piece sold counts in Load Sales Per Supplier's equivalent weight with neither gold nor gems checked
+    ''' (it counted 0); with an item type filter, Load Sales Details with Services checked and Load Sales Details 2 in
+    ''' Lanrira's layout load (their services parts tested an inventory alias they lack and the query failed), the latter
+    ''' listing the piece of that type.
+    ''' </summary>
+    <Fact>
+    Public Sub Issue56_sales_report_weighs_9K_gold_and_loads_services_with_an_item_type()
+        Login()
+        Dim client As String = Unique("9K CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "4")
+            SellForCash(d, client, barcode, False)
+            Dim itemType As String = Unique("TYPE")
+            Table("update Inventory set G_Item_Type=@p1 where Barcode=@p0", barcode, itemType)
+            Table("update Order_Details set Stock_Type='9K' where Barcode=@p0", barcode)
+            Dim supplier As String = Scalar("select S.Name from Suppliers S, Inventory I where I.S_ID=S.ID and I.Barcode=@p0", barcode).ToString
+            Dim business As String = Forms.Frm_Main.Business_Name
+            Dim rep As New Frm_Reports_Sales
+            Try
+                rep.Show()
+                Dialogs.Pump()
+                rep.DTP_From.Value = Today
+                rep.DTP_TO.Value = Today
+                rep.RB_All.Checked = True
+                Click(rep.Button1)
+                Dim weight As Decimal = 4D * CDec(Forms.Frm_Main.Stock_Type_9K_Value) / CDec(Forms.Frm_Main.Main_Gold_Fund_Type)
+                Assert.Equal(Math.Round(weight, 2), Math.Round(CDec(Rows(rep.DG).Single(Function(r) r.Cells("Name").Value.ToString = supplier).Cells("Equiv Weight").Value), 2))
+                rep.CB_Item_Type.Text = itemType
+                rep.RB_Services.Checked = True
+                rep.B_Sales_Click(Nothing, Nothing)
+                Forms.Frm_Main.Business_Name = "Lanrira Jewellery"
+                Raise(rep, "Button7_Click")
+                Assert.Contains(Rows(rep.DG), Function(r) r.Cells("Barcode").Value.ToString = barcode)
+            Finally
+                Forms.Frm_Main.Business_Name = business
+                rep.Close()
+            End Try
+        End Using
+    End Sub
 End Class
