@@ -71,6 +71,7 @@ Partial Public Class Frm_Reports_Sales
             File.Delete(ExportFile)
         Catch : End Try
 
+        Dim exportWriter As System.IO.StreamWriter = Nothing
         Try
 
             Dim norow As String = ""
@@ -78,6 +79,7 @@ Partial Public Class Frm_Reports_Sales
             ' AppendText creates the file if it is missing, so the Exists check that follows is
             ' true once this line succeeds.
             file = IO.File.AppendText(ExportFile)
+            exportWriter = file
 
             If (IO.File.Exists(ExportFile)) Then
                 ' There are 13 header columns, and each row writes 13 fields, leaving Terms, Memo
@@ -112,8 +114,15 @@ Partial Public Class Frm_Reports_Sales
             file.Close()
 
             Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
-            Process.Start(Frm_Main.Export_CSV_Directory)
-        Catch : End Try
+            ' Failing to open the folder is no export error and stays silent.
+            Try
+                Process.Start(Frm_Main.Export_CSV_Directory)
+            Catch : End Try
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+        Finally
+            If exportWriter IsNot Nothing Then exportWriter.Close()
+        End Try
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
@@ -189,7 +198,7 @@ And od.Final_Price BETWEEN s.from_value  and  s.to_value "
             ' Equiv_Weight, Total_Cost for the outer sums to line up.
             sql = "Select Temp.Range,sum(temp.Total) as [Total], sum(temp.Total_Sales) as [Total_Sales],sum(temp.Total_Cost) as [Total_Cost],sum(temp.Equiv_Weight) as [Equiv_Weight] from(
 select  S.Range,Sum(od.Qty) as [Total],Sum(od.Final_Price) as [Total_Sales],
-Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] ,
+Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] ,
  Sum(case when od.item_type ='Piece' then (od.Cost_price*od.qty) else od.cost_price END ) as [Total_Cost]
             from Order_Main O, Order_Details OD,Clients C , Inventory I, Setup_Price_Range S
             where  I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
@@ -201,7 +210,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
             End If
             sql += " Group by  S.Range  "
             sql += "  UNION ALL Select  S.Range,sum(ord.Qty)*(-1), Sum(ord.Final_Price)*(-1),
-            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   ,
+            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '9K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_9K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) *(-1)   ,
              sum( ord.total_Cost)*(-1)
             from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Setup_Price_Range S
         where  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID
@@ -254,9 +263,12 @@ from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Setup_Price_
         Dim ds As DataTable = New DataTable
         ' con must already be created and closed before this point.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = ds
         ' Rows(0) requires the grid to have at least one row.
