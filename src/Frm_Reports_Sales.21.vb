@@ -42,13 +42,14 @@ and OD.Inventory_Type= 'Service'
 
             ' The gold branch counts 'Purchase Order' and 'Gold PO' lines. Apart from that filter,
             ' it matches the diamond branch.
-            sql = "select Temp.Category, sum(Temp.Total_Sold_QTY) as [Total Sold QTY], sum(Temp.Remaining_Stock_QTY) as [Remaining Stock QTY], 
+            sql = "select Temp.Category, sum(Temp.Total_Sold_QTY) as [Total Sold QTY], max(Temp.Remaining_Stock_QTY) as [Remaining Stock QTY], 
 sum(Temp.Total_Sales) as [Total Sales], Sum(temp.Equiv_Weight) as [Equiv Weight] 
             from (
             "
             ' The remaining-stock subquery is correlated on OD.CT_ID. SQL Server therefore
             ' requires CT_ID in the GROUP BY. Rows come out per category and CT_ID, and the outer
-            ' query sums them per category.
+            ' query sums them per category. Sales and returns rows both carry the category's
+            ' remaining stock, so that column is taken once (max), not summed.
             sql += "select I.Category,Sum(od.Qty) as [Total_Sold_QTY],(Select Sum(Qty) from inventory where delete_Flag='0' and CT_ID=OD.CT_ID) as [Remaining_Stock_QTY],
             Sum(od.Final_Price) as [Total_Sales],
 Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_18K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '14K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_14K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '21K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_21K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '22K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_22K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") when '24K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_24K_Value & "/" & Frm_Main.Main_Gold_Fund_Type & ") Else '0' End ) as [Equiv_Weight] 
@@ -81,7 +82,7 @@ and Orr.Entry_Date between @DateFrom and @DateTo and od.delete_Flag='0'    "
 
             ' The diamond branch has the same shape as the gold branch, limited to 'Diamond PO'
             ' lines.
-            sql = "select Temp.Category, sum(Temp.Total_Sold_QTY) as [Total Sold QTY], sum(Temp.Remaining_Stock_QTY) as [Remaining Stock QTY],
+            sql = "select Temp.Category, sum(Temp.Total_Sold_QTY) as [Total Sold QTY], max(Temp.Remaining_Stock_QTY) as [Remaining Stock QTY],
 sum(Temp.Total_Sales) as [Total Sales], Sum(temp.Equiv_Weight) as [Equiv Weight] 
             from(
             "
@@ -138,7 +139,7 @@ and od.delete_Flag='0'    "
             ' This branch serves both "all" and "all but services". It combines non-stone sales,
             ' non-stone returns, stone sales and stone returns. Stone rows carry '0' as equivalent
             ' weight.
-            sql = "select Temp.Category, sum(Temp.Total_QTY) as [Total QTY], sum(Temp.Remaining_Stock_QTY) as [Remaining Stock QTY], sum(Temp.Total_Sales) as [Total Sales], Sum(temp.Equiv_Weight) as [Equiv Weight]  
+            sql = "select Temp.Category, sum(Temp.Total_QTY) as [Total QTY], max(Temp.Remaining_Stock_QTY) as [Remaining Stock QTY], sum(Temp.Total_Sales) as [Total Sales], Sum(temp.Equiv_Weight) as [Equiv Weight]  
             from (
             "
             sql += "select I.Category,Sum(od.Qty) as[Total_QTY],(Select Sum(Qty) from inventory where delete_Flag='0' and CT_ID=OD.CT_ID)  as[Remaining_Stock_QTY],Sum(od.Final_Price) as [Total_Sales],
@@ -220,10 +221,12 @@ and OD.Inventory_Type= 'Service'
         ' The connection is opened explicitly, and Fill leaves an already-open connection open.
         ' The Close below is what releases it.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(shDTBL)
-
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(shDTBL)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = shDTBL
         ' This clears the default selection of the first row. It expects the grid to hold at least
         ' one row.
