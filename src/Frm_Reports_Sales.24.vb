@@ -283,9 +283,12 @@ and OD.Inventory_Type= 'Service'
         cmd.CommandTimeout = 360
         Dim dtb As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtb)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtb)
+        Finally
+            con.Close()
+        End Try
 
 
         DG.DataSource = dtb
@@ -331,6 +334,7 @@ and OD.Inventory_Type= 'Service'
             S_ID = DG_Drop.Item(0, 0).Value.ToString
         Catch 'Incase of the Item does not exist, It will raise a null Error
             ' Any failure, not only a missing name, resets both the box and S_ID.
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
