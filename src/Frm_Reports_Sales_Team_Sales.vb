@@ -140,9 +140,12 @@ and OD.Inventory_Type= 'Service'
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
         DG.Rows(0).Selected = False
@@ -511,7 +514,7 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
     ''' </summary>
     Private Sub DG_DoubleClick(sender As Object, e As EventArgs) Handles DG.DoubleClick
         Client_ID = ""
-        Client_ID = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
+        If DG.SelectedRows.Count > 0 AndAlso DG.Columns.Contains("ID") Then Client_ID = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
         If Client_ID = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Select the Row to proceed!")
             Exit Sub
