@@ -274,9 +274,12 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
         ' These names must match the outer SELECT aliases exactly, or the lookup fails.
@@ -430,9 +433,12 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
         ' Refers to the first branch's alias; later branches' aliases are ignored by the union.
