@@ -83,10 +83,10 @@ Partial Public Class Frm_Reports_Sales
         End If
         sql = sql & " Group by  OD.Stock_Type  "
 
-        ' Returns branch. Rows are picked by the return's Entry_Date, not the sale date. Qty and
-        ' Weight_Gold come from the original Order_Details row that the return line points to
-        ' through OD_ID.
-        sql = sql & " UNION ALL select  od.Stock_Type  ,Sum(od.Qty) as [Total],Sum(od.Weight_Gold) As [Total Weight]
+        ' Returns branch. Rows are picked by the return's Entry_Date, not the sale date. The
+        ' returned Qty and the Weight_Gold of the original Order_Details row that the return line
+        ' points to through OD_ID are negated, so the outer sums net returns against sales.
+        sql = sql & " UNION ALL select  od.Stock_Type  ,Sum(ord.Qty)*(-1) as [Total],Sum(od.Weight_Gold)*(-1) As [Total Weight]
           from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I where  I.ID= od.Stock_ID 
        and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
        and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones'
@@ -174,7 +174,7 @@ Partial Public Class Frm_Reports_Sales
                 sql = sql & " and o.I_ID = @Invoice_Number "
             End If
             sql = sql & " Group by  OD.Stock_Type  "
-            sql = sql & " UNION ALL select  od.Stock_Type  ,Sum(od.Qty) as [Total],Sum(od.Weight_Gold) As [Total Weight]
+            sql = sql & " UNION ALL select  od.Stock_Type  ,Sum(ord.Qty)*(-1) as [Total],Sum(od.Weight_Gold)*(-1) As [Total Weight]
             
              from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr 
         where  ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID and ord.OD_ID=od.ID 
