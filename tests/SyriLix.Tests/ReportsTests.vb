@@ -814,7 +814,8 @@ Public Class ReportsTests
     ''' <summary>
     ''' J54: the sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
     ''' sale; with pictures, Load Sales Details for all stock types and for gold, Load Sales and Load Sales Details 2
-    ''' list it too, Load Returns loads, Load Gold Sales totals it) and not outside it; in the default warehouse the grouped category loads count it
+    ''' list it too, Load Returns loads, Load Gold Sales totals it, Load Stock Type Group counts it under 18K: it threw
+    ''' on the missing picture column) and not outside it, where the Odoo export runs (it threw on the new row); in the default warehouse the grouped category loads count it
     ''' under its category, the grouped collection load under its collection, Load To Export lists it and Load Grouped
     ''' Items counts it under its description (all stock types; none under gems). Sales Archive lists the sale with its
     ''' client, by barcode in the day's range and by the client's name over all dates, and not in a later range.
@@ -858,11 +859,15 @@ Public Class ReportsTests
             Assert.NotEmpty(Rows(rep.DG))
             Raise(rep, "B_LOAD_RETURNS_Click")
             Assert.IsType(Of DataGridViewImageColumn)(rep.DG.Columns(12))
+            Click(rep.B_Stock_Type_Group)
+            Assert.Equal(1D, CDec(Rows(rep.DG).Single(Function(r) r.Cells("Stock_Type").Value.ToString = "18K").Cells("Total_QTY").Value))
             rep.CB_With_Images.Checked = False
             rep.DTP_From.Value = Today.AddDays(1)
             rep.DTP_TO.Value = Today.AddDays(2)
             rep.B_Sales_Click(Nothing, Nothing)
             Assert.Empty(Rows(rep.DG))
+            Click(rep.B_Load_To_Export_Odoo)
+            ClickExport(rep.B_Export_Odoo)
             rep.DTP_From.Value = Today
             rep.DTP_TO.Value = Today
             Dim category As String = Scalar("select Category from Inventory where Barcode=@p0", barcode).ToString
@@ -1379,6 +1384,55 @@ Public Class ReportsTests
                 Forms.Frm_Main.Business_Name = business
                 rep.Close()
             End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Issue 56: a piece sold and returned the same day, on the sales report: Load Sales by Category shows its category's
+    ''' remaining stock once (1, not the 2 of the sales and returns rows summed), Load Stock Type Group nets it to 0 (the
+    ''' return was added: 2), and the stock comparison of a later range, with no sale of its category, leaves the category
+    ''' out (the whole stock was counted whatever the range).
+    ''' </summary>
+    <Fact>
+    Public Sub Issue56_sales_reports_net_a_returned_piece()
+        Login()
+        Dim client As String = Unique("NET CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "4")
+            SellForCash(d, client, barcode, False)
+            ReturnSold(barcode)
+            Dim category As String = Scalar("select Category from Inventory where Barcode=@p0", barcode).ToString
+            Dim rep As New Frm_Reports_Sales
+            rep.Show()
+            Dialogs.Pump()
+            rep.DTP_From.Value = Today
+            rep.DTP_TO.Value = Today
+            Click(rep.Button19)
+            Dim row As DataGridViewRow = Rows(rep.DG).Single(Function(r) r.Cells("Category").Value.ToString = category)
+            Assert.Equal({0D, 1D}, {CDec(row.Cells("Total QTY").Value), CDec(row.Cells("Remaining Stock QTY").Value)})
+            rep.T_Barcode_Filter.Text = barcode
+            Click(rep.B_Stock_Type_Group)
+            Assert.Equal(0D, CDec(Rows(rep.DG).Single(Function(r) r.Cells("Stock_Type").Value.ToString = "18K").Cells("Total_QTY").Value))
+            rep.DTP_From.Value = Today.AddDays(1)
+            rep.DTP_TO.Value = Today.AddDays(2)
+            Click(rep.Button18)
+            Assert.DoesNotContain(Rows(rep.DG), Function(r) r.Cells("Category").Value.ToString = category)
+            rep.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Issue 56: on Team Sales, a double-click on the category summary (no client ID column, no row picked) asks for a row; it threw.</summary>
+    <Fact>
+    Public Sub Issue56_team_sales_double_click_on_the_summary_asks_for_a_row()
+        Login()
+        Using d As New Dialogs
+            Dim ts As New Frm_Reports_Sales_Team_Sales
+            Assert.Empty(OpenForm(ts))
+            Click(ts.Button1)
+            Raise(ts, "DG_DoubleClick")
+            Assert.Equal({"Select the Row to proceed!"}, d.Shown.ToArray())
+            ts.Close()
         End Using
     End Sub
 End Class
