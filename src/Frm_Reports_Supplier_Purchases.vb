@@ -41,9 +41,12 @@ Public Class Frm_Reports_Supplier_Purchases
         adp = New SqlDataAdapter(cmd)
         Dim ds As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = ds
 
         With DG
@@ -85,7 +88,7 @@ Public Class Frm_Reports_Supplier_Purchases
         con.Close()
 
         Dim A As Short = 0
-        Do
+        Do While A < DG.Rows.Count - 1
             sql = "insert into Z_Expenses (Supplier,E_ID, Date,Amount,
                             Gold_Amount,Remarks,
             Date_From,Date_To,
@@ -106,10 +109,13 @@ Public Class Frm_Reports_Supplier_Purchases
             cmd.Parameters.AddWithValue("@Total", T_Total_USD.Text)
             cmd.Parameters.AddWithValue("@Total_Grams", T_Total_Grams.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             A = A + 1
-        Loop Until A = DG.Rows.Count - 1
+        Loop
 
         Frm_Print_Supplier_Purchases.Show()
     End Sub
