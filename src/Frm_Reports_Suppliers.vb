@@ -56,9 +56,12 @@ Public Class Frm_Reports_Suppliers
         adp = New SqlDataAdapter(cmd)
         Dim Dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = Dt
         With DG
             .EditMode = DataGridViewEditMode.EditOnEnter
@@ -69,10 +72,10 @@ Public Class Frm_Reports_Suppliers
         Try
             Dim i As Integer = 0
             ' The trailing new row has no value, so its ToString throws and the empty Catch ends
-            ' the loop. A non-numeric or null balance also stops the totals there.
+            ' the loop. A non-numeric balance also stops the totals there; a null balance is skipped.
             Do
-                T_Total.Text = CDbl(T_Total.Text) + CDbl(DG.Item(2, i).Value.ToString)
-                T_Total_Gold.Text = CDbl(T_Total_Gold.Text) + CDbl(DG.Item(3, i).Value.ToString)
+                If Not IsDBNull(DG.Item(2, i).Value) Then T_Total.Text = CDbl(T_Total.Text) + CDbl(DG.Item(2, i).Value.ToString)
+                If Not IsDBNull(DG.Item(3, i).Value) Then T_Total_Gold.Text = CDbl(T_Total_Gold.Text) + CDbl(DG.Item(3, i).Value.ToString)
                 i = i + 1
             Loop Until i = DG.Rows.Count
         Catch
@@ -139,6 +142,8 @@ Public Class Frm_Reports_Suppliers
                 i = i + 1
             Loop Until i = DG.Rows.Count
         Catch
+        Finally
+            con.Close()
         End Try
         ' The report opens even if an insert failed.
         Frm_Print_Suppliers.Show()
@@ -170,7 +175,7 @@ Public Class Frm_Reports_Suppliers
             Dim i = 0
             ' RowCount - 1 leaves out the blank new row.
             Do While i < DG.RowCount - 1
-                ' The name and email are quoted when they hold a comma, a quote or a line break.
+                ' The name, email and date are quoted when they hold a comma, a quote or a line break.
                 sw.Write(Csv_Field(DG("NAME", i).Value.ToString) & ",")
                 sw.Write(Csv_Field(DG("email", i).Value.ToString) & ",")
                 sw.Write(",")
@@ -186,7 +191,7 @@ Public Class Frm_Reports_Suppliers
                 sw.Write(",")
                 sw.Write(",")
                 sw.Write(DG("Balance", i).Value.ToString & ",")
-                sw.Write(DG("Active_Date", i).Value.ToString & ",")
+                sw.Write(Csv_Field(DG("Active_Date", i).Value.ToString) & ",")
                 sw.Write(Environment.NewLine)
                 i = i + 1
             Loop
