@@ -28,11 +28,11 @@ Public Class Frm_Reports_Settings_Invoices
 
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click
 
-        sql = "Select I_ID as [Invoice#],C.Name,Entry_Date_Time,Subtotal, Discount, Total from Setting_Invoices I, Clients C where C.ID=I.C_ID and I.Entry_Date_Time Between @From and @To order by I.id asc"
+        sql = "Select I_ID as [Invoice#],C.Name,Entry_Date_Time,Subtotal, Discount, Total from Setting_Invoices I, Clients C where C.ID=I.C_ID and I.Entry_Date_Time >= @From and I.Entry_Date_Time < @To order by I.id asc"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        ' Ending at 11:59:59 PM makes Between include the whole last day.
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        ' Ending before the start of the next day includes the whole last day.
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1))
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As DataTable
