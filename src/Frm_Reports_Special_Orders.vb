@@ -46,10 +46,10 @@ Public Class Frm_Reports_Special_Orders
         End If
 
         cmd = New SqlCommand(sql, con)
-        ' Appending the start and end of day makes BETWEEN include both picked days whole. The
-        ' dates go as text in the picker's short format, which the server must be able to read.
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text + " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text + " 11:59:59 PM")
+        ' The start and end of day make BETWEEN include both picked days whole. The dates go as
+        ' dates, so no date text is parsed by the server.
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         If C_Id <> "" Then
             cmd.Parameters.AddWithValue("@C_Id", C_Id)
         End If
