@@ -103,8 +103,8 @@ Public Class Frm_Reports_Supplier_Purchases
             cmd.Parameters.AddWithValue("@Amount", DG.Item(6, A).Value.ToString)
             cmd.Parameters.AddWithValue("@Gold_Amount", DG.Item("Gold_Amount", A).Value.ToString)
             cmd.Parameters.AddWithValue("@Remarks", DG.Item("Remarks", A).Value.ToString)
-            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text)
-            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text)
+            cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date)
             ' Every staged row carries the same grand totals and date range.
             cmd.Parameters.AddWithValue("@Total", T_Total_USD.Text)
             cmd.Parameters.AddWithValue("@Total_Grams", T_Total_Grams.Text)
@@ -127,7 +127,7 @@ Public Class Frm_Reports_Supplier_Purchases
 Amount_USD as [Amount " & Frm_Main.Main_Currency_Label & "],
 Amount_LBP as [Amount Secondary],Gold_Amount,Rate, Total, E.Remarks ,S.Name as [Name], E.Modified_By
 from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID 
-        and value_date between '" & DTP_From.Text & "' and '" & DTP_TO.Text & "' and e.delete_flag='0'"
+        and value_date between '" & DTP_From.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00' and '" & DTP_TO.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00' and e.delete_flag='0'"
 
         If T_Supplier.Text <> "" Then
             sql &= " and S.Name like @Supplier "
