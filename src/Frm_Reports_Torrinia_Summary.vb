@@ -72,9 +72,12 @@ Public Class Frm_Reports_Torrinia_Summary
         adp = New SqlDataAdapter(cmd)
         Dim Temp2 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Temp2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Temp2)
+        Finally
+            con.Close()
+        End Try
         ' SUM over no matching rows returns NULL, CDbl then throws, and the box shows 0.
         Try
             T_Total_Loss_Amount.Text = Math.Round(CDbl(Temp2.Rows(0).ItemArray(0)), 2)
@@ -136,9 +139,12 @@ Public Class Frm_Reports_Torrinia_Summary
         adp = New SqlDataAdapter(cmd)
         Dim temp1 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(temp1)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(temp1)
+        Finally
+            con.Close()
+        End Try
         Try
             T_PO_Finished_Weight.Text = Math.Round(CDbl(temp1.Rows(0).ItemArray(0)), 2)
         Catch
