@@ -44,8 +44,8 @@ Public Class Frm_Reports_Torrinia_Summary
         ' Each loss is scaled by 995/750 before summing; for example, a Loss_Value of 7.5 becomes
         ' 9.95.
         sql = " Select Loss_Type,Sum(Loss_Value *995/750)   as [Loss_Amount] From Production_Transactions
-                Where Entry_Date between '" & DTP_From_Loss.Text & " 00:00:00 AM'
-                            and '" & DTP_To_Loss.Text & " 11:59:59 PM' and Delete_Flag='0'  and Loss_Type <>'' 
+                Where Entry_Date between '" & DTP_From_Loss.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00'
+                            and '" & DTP_To_Loss.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59' and Delete_Flag='0'  and Loss_Type <>'' 
                 Group by Loss_Type "
         Sql_Loss = sql
         cmd = New SqlCommand(sql, con)
@@ -64,8 +64,8 @@ Public Class Frm_Reports_Torrinia_Summary
 
         ' This total is filtered by DTP_From and DTP_TO, not the loss dates used by the grid.
         sql = " Select Sum(Loss_Value *995/750)     From Production_Transactions
-                Where Entry_Date between '" & DTP_From.Text & " 00:00:00 AM'
-                            and '" & DTP_TO.Text & " 11:59:59 PM' and Delete_Flag='0'  and Loss_Type <>'' 
+                Where Entry_Date between '" & DTP_From.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00'
+                            and '" & DTP_TO.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59' and Delete_Flag='0'  and Loss_Type <>'' 
                  "
 
         cmd = New SqlCommand(sql, con)
@@ -131,7 +131,7 @@ Public Class Frm_Reports_Torrinia_Summary
                           "
         ' Only finished orders are limited by date, through Last_Modified. Pending orders are
         ' counted regardless of date.
-        sql += "  and Last_Modified between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM' "
+        sql += "  and Last_Modified between '" & DTP_From.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00' and '" & DTP_TO.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T23:59:59' "
         sql += "   and Delete_Flag='0' )  "
         sql += "  and ( type= 'Gold/Silver/Platinum' or type= 'Gold/Silver' or Type='Gold' or Type='Silver' or Type='Platinum')
 "
