@@ -32,10 +32,10 @@ Public Class Frm_Print_Transfer_Dynamic
     ''' </summary>
     Private Sub Add_Filter_Parameters(ByVal command As SqlClient.SqlCommand)
         command.Parameters.AddWithValue("@TO_ID", If(TO_ID, ""))
-        ' The time suffixes widen the picked days to whole days. This relies on the picker's text
-        ' being a date SQL Server can parse.
-        command.Parameters.AddWithValue("@Date_From", Frm_Reports_Transfer_Logs.DTP_From.Text + " 00:00:00 AM")
-        command.Parameters.AddWithValue("@Date_To", Frm_Reports_Transfer_Logs.DTP_TO.Text + " 11:59:59 PM")
+        ' The start and end of day widen the picked days to whole days. They go as dates, so no
+        ' date text is parsed by SQL Server.
+        command.Parameters.AddWithValue("@Date_From", Frm_Reports_Transfer_Logs.DTP_From.Value.Date)
+        command.Parameters.AddWithValue("@Date_To", Frm_Reports_Transfer_Logs.DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         command.Parameters.AddWithValue("@Source", Frm_Reports_Transfer_Logs.CB_Warehouse_Source.Text)
         command.Parameters.AddWithValue("@Barcode", Frm_Reports_Transfer_Logs.T_Barcode.Text)
         command.Parameters.AddWithValue("@Target", Frm_Reports_Transfer_Logs.CB_Warehouse_Target.Text)
