@@ -94,9 +94,12 @@ Public Class Frm_Reports_Settings_Orders
             adp = New SqlDataAdapter(cmd)
             Dim dt As DataTable = New DataTable()
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Order_Item_Details.DataSource = dt
             DG_Order_Item_Details.Columns(0).Visible = False
             DG_Order_Item_Details.Rows(0).Selected = False
