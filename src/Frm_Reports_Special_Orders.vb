@@ -196,9 +196,12 @@ Public Class Frm_Reports_Special_Orders
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable()
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Details.DataSource = dt
             ' Hides the detail ID, supplier ID and delete flag. This grid has no designer columns,
             ' so its indexes match the SELECT list.
