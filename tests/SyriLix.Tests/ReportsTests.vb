@@ -485,7 +485,7 @@ Public Class ReportsTests
         Assert.Equal(300D, CDec(Scalar("select Balance_After_Dollar from Supplier_Statement where S_ID=@p0 and Remarks=@p1", id, note)))
     End Sub
 
-    ''' <summary>J47: the supplier purchases report lists a supplier's purchase of the day and exports it.</summary>
+    ''' <summary>J47: the supplier purchases report lists a supplier's purchase of the day and exports it; printed with none listed, it opens empty.</summary>
     <Fact>
     Public Sub J47_supplier_purchases_report_exports_the_purchase()
         Login()
@@ -503,6 +503,13 @@ Public Class ReportsTests
             Assert.Equal(note, Rows(rep.DG).Single().Cells("Remarks").Value.ToString)
             ClickExport(rep.B_Export2)
             Assert.Equal({"Export Successfully Done."}, d.Shown.ToArray())
+            ' Print after a search of days with no purchase opens the empty report (it read the blank new row and threw).
+            rep.DTP_From.Value = New Date(2002, 3, 4)
+            rep.DTP_TO.Value = New Date(2002, 3, 4)
+            Click(rep.B_Load)
+            Click(rep.Button1)
+            Assert.Equal(0, CInt(Scalar("select count(*) from Z_Expenses")))
+            Forms.Frm_Print_Supplier_Purchases.Close()
             rep.Close()
         End Using
         Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Supplier_Purchase_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & supplier & "," & Today.ToString("d")) AndAlso t.Contains(note))
