@@ -1442,4 +1442,30 @@ Public Class ReportsTests
             ts.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Warehouses Funds: the statement's brought-forward is the first entry's balance before (it showed its credit); a
+    ''' later load with no entries clears it (it kept the previous statement's).
+    ''' </summary>
+    <Fact>
+    Public Sub Warehouses_funds_statement_brings_forward_the_balance_before()
+        Login()
+        Using d As New Dialogs
+            Dim f As New Frm_Reports_Warehouses_Funds()
+            Assert.Empty(OpenForm(f))
+            Dim wh As Object = Scalar("select ID from Setup_Warehouses where Warehouse=@p0 and Delete_Flag='0'", f.CB_Warehouse.Text)
+            Table("insert into Warehouse_Fund_Statement (WH_ID, Name, Entry_Date, Debit, Credit, Balance_Before, Balance_After, Source, Action, Account) values (@p0, 'SAFE', @p1, '0', '30', 100, 70, 'Safe', 'Expense Payment', 'CHEQUES')", wh, New Date(2002, 3, 4, 10, 0, 0))
+            Choose(f.CB_Account, "CHEQUES")
+            f.DTP_From.Value = New Date(2002, 3, 4)
+            f.DTP_TO.Value = New Date(2002, 3, 4)
+            Click(f.B_Load)
+            Assert.Equal(100D, CDec(f.T_Brought_Forward.Text))
+            f.DTP_From.Value = New Date(2002, 3, 5)
+            f.DTP_TO.Value = New Date(2002, 3, 5)
+            Click(f.B_Load)
+            Assert.Equal("", f.T_Brought_Forward.Text)
+            Assert.Empty(d.Shown)
+            f.Close()
+        End Using
+    End Sub
 End Class
