@@ -1657,7 +1657,7 @@ Public Class OrdersTests
     ''' J40 rule: the pearl line's supplier charge moves the supplier's balance; saving a special order Finished charges
     ''' the client the order's total (USD and gold, the default, or USD Only: the USD-only total follows the lines) on a
     ''' statement line, and shows the invoice that fits its lines (pearl: the "other" layout) with the client; the special
-    ''' orders report lists it with its line totals.
+    ''' orders report lists it with its line totals, and a later search of days with no order shows no totals.
     ''' </summary>
     <Theory, InlineData(False), InlineData(True)>
     Public Sub J40_special_order_finished_charges_the_client_and_shows_the_invoice(usdOnly As Boolean)
@@ -1694,6 +1694,11 @@ Public Class OrdersTests
             Click(report.B_Search)
             Assert.Equal(ref, report.DG.Rows(0).Cells("Ref_Number").Value.ToString)
             Assert.Equal({300D, 300D}, {CDec(report.T_T_O_Pearl.Text), CDec(report.T_Total_USD.Text)})
+            ' A search of days with no order shows no totals (the summary totals kept the previous search's).
+            report.DTP_From.Value = New Date(2002, 3, 4)
+            report.DTP_TO.Value = New Date(2002, 3, 4)
+            Click(report.B_Search)
+            Assert.Equal({0D, 0D}, {CDec(report.T_Total_USD.Text), CDec(report.T_Total_USD_Only.Text)})
             report.Close()
         End Using
     End Sub
