@@ -31,7 +31,7 @@ Public Class Frm_Setup_Diamond_Color
             ' value.
             Dim v = (DG1(0, 0).Value.ToString())
 
-            If v = "1" Then
+            If v <> "0" Then
                 LocalizedMsgBox("Color Already Exists!", vbInformation, "")
                 Exit Sub
             Else
