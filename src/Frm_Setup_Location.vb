@@ -37,7 +37,7 @@ Public Class Frm_Setup_Location
                 ' The count query returns a single row, which is read back from the hidden DG1
                 ' grid.
                 Dim cell = DG1(0, 0).Value.ToString
-                If cell = "1" Then
+                If cell <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Location Already Exists!", MsgBoxStyle.Information, "")
                     Exit Sub
                 Else
