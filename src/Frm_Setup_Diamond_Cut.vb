@@ -70,6 +70,20 @@ Public Class Frm_Setup_Diamond_Cut
             Dim response As Object = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
 
             If response = MsgBoxResult.Yes Then
+                If T_Cut.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Cut can not be Empty", vbInformation, "")
+                    Return
+                End If
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Diamond_Cut where Cut=@Cut and Cut<>@OldCut ", con)
+                cmd.Parameters.AddWithValue("@Cut", T_Cut.Text)
+                cmd.Parameters.AddWithValue("@OldCut", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim Existing As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If Existing <> 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Cut Already Exists!", vbInformation, "")
+                    Return
+                End If
                 ' The row is matched by the cut name taken from the selected grid row, not by ID.
                 sql = "Update Setup_Diamond_Cut set Cut=@Cut,Prefix=@Prefix 
                 where Cut= @OldCut"
@@ -86,8 +100,8 @@ Public Class Frm_Setup_Diamond_Cut
         Finally
             con.Close()
         End Try
-        ' This runs whether the user confirmed or not. It reloads the grid, clears both fields and
-        ' hides the edit buttons.
+        ' Unless a check above refused the name, this runs whether the user confirmed or not. It
+        ' reloads the grid, clears both fields and hides the edit buttons.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
