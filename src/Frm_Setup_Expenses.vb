@@ -102,6 +102,20 @@ Public Class Frm_Setup_Expenses
             ' default).
             Res = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Expense Entry ?", 276, "Confirm Update !")
             If Res = MsgBoxResult.Yes Then
+                If T_Expense.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Expense type is mandatory", vbInformation, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Expense where Expense=@Expense and Expense<>@OldExpense ", con)
+                cmd.Parameters.AddWithValue("@Expense", T_Expense.Text)
+                cmd.Parameters.AddWithValue("@OldExpense", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim Check1 As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If Check1 <> 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
 
                 sql = "Update Setup_Expense set Expense=@Expense, 
                 Category=@Category 
@@ -123,8 +137,8 @@ Public Class Frm_Setup_Expenses
         Finally
             con.Close()
         End Try
-        ' This runs even when the update is cancelled or fails, and it clears both text boxes. The
-        ' buttons stay hidden until a row is picked again.
+        ' Unless a check above refused the name, this runs even when the update is cancelled or
+        ' fails, and it clears both text boxes. The buttons stay hidden until a row is picked again.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
