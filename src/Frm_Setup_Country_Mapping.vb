@@ -92,6 +92,16 @@ Public Class Frm_Setup_Country_Mapping
                 ElseIf T_VAT.Text = "" Then
                     LocalizedMsgBox("VAT % is Mandatory", vbInformation, "")
                 Else
+                    cmd = New SqlCommand(" select count(Country)FROM Setup_Country_Map where Country=@Country and delete_flag='0' and ID<>@ID ", con)
+                    cmd.Parameters.AddWithValue("@Country", T_Country.Text)
+                    cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                    con.Open()
+                    Dim Pre_Count As Integer = CInt(cmd.ExecuteScalar())
+                    con.Close()
+                    If Pre_Count <> 0 Then
+                        LocalizedMsgBox("Country Already Exists!", vbInformation, "")
+                        Exit Sub
+                    End If
                     sql = "Update Setup_Country_Map set Country=@Country ,VAT =@VAT
                      where ID= @ID"
                     cmd = New SqlCommand(sql, con)
