@@ -82,6 +82,13 @@ Public Class Frm_Setup_Group
             If s = MsgBoxResult.Yes Then
                 If T_Group.Text = "" Then Cls_Other_Functions.LocalizedMsgBox("Group can not be Empty", MsgBoxStyle.Information, "") : Exit Sub
                 If T_Discount.Text = "" Then Cls_Other_Functions.LocalizedMsgBox("Discount can not be Empty", MsgBoxStyle.Information, "") : Exit Sub
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Group where Groups=@Groups and delete_flag='0' and ID<>@ID", con)
+                cmd.Parameters.AddWithValue("@Groups", Me.T_Group.Text)
+                cmd.Parameters.AddWithValue("@ID", Me.DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim ccard As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If ccard <> 0 Then Cls_Other_Functions.LocalizedMsgBox("Group Already Exists!", MsgBoxStyle.Information, "") : Exit Sub
                 sql = "Update Setup_Group set Groups=@Groups,Discount=@Discount where ID=@ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Groups", Me.T_Group.Text)
