@@ -116,6 +116,10 @@ Delete_Flag,Account_Secondary,Default_Rate,Currency_Label) values (@Warehouse,'0
             Dim result As Object = LocalizedMsgBox(warning, buttons, header)
             If result = MsgBoxResult.Yes Then
                 confirmed = True
+                If (T_Warehouse.Text = "") Then
+                    LocalizedMsgBox("Warehouse is mandatory", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 If (T_BALANCE_CHEQUES.Text = "") Then
                     LocalizedMsgBox("Cheques Balance is Mandatory!")
                     Exit Sub
