@@ -43,7 +43,7 @@ Public Class Frm_Setup_Anniversary_Type
             DG1.DataSource = dt
             Dim xnumber As String = DG1(0, 0).Value.ToString
 
-            If xnumber = "1" Then
+            If xnumber <> "0" Then
                 Call Cls_Other_Functions.LocalizedMsgBox("Type Already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
