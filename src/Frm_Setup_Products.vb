@@ -47,8 +47,8 @@ Public Class Frm_Setup_Products
 
                 ' DG1 is a hidden grid used only to read the count, which sits in its first cell.
                 Dim num As String = DG1.Item(0, 0).Value.ToString
-                ' The insert is refused when exactly one row with this name already exists.
-                If num = "1" Then
+                ' The insert is refused when a row with this name already exists.
+                If num <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Product Already Exists!", vbInformation)
                 Else
                     sql = "insert into Setup_Products (Product,Loss_Percentage,Labor_Per_Gram,Alloy_Type,Alloy_Price_Per_Gram,Default_Purity) 
