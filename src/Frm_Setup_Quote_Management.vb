@@ -31,8 +31,8 @@ Public Class Frm_Setup_Quote_Management
             ' The hidden DG1 grid holds the one-cell count result, read back as text.
             Dim b = DG1(0, 0).Value.ToString
 
-            ' Only an exact count of one is treated as a duplicate.
-            If b = "1" Then
+            ' Any count other than zero is treated as a duplicate.
+            If b <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Quote Already Exists!", MsgBoxStyle.Information, "")
             Else
                 sql = "insert into Display_Quote (Quote) values (@Quote)"
