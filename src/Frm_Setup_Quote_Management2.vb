@@ -24,10 +24,10 @@ Public Class Frm_Setup_Quote_Management2
             adp.Fill(dt)
             con.Close()
             DG1.DataSource = dt
-            ' DG1 is a hidden grid holding the single count cell; a count of "1" means the quote
+            ' DG1 is a hidden grid holding the single count cell; a count other than "0" means the quote
             ' is already stored.
             Dim x = DG1(0, 0).Value.ToString()
-            If x = "1" Then
+            If x <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Quote Already Exists!",
                                                 MsgBoxStyle.Information, "")
                 Return
