@@ -37,8 +37,8 @@ Public Class Frm_Setup_Sales_Simulation_Stone_Prices
         Dim cod As String
         ' The count query returns a single cell, which is read back through the hidden grid DG1.
         cod = DG1.Item(0, 0).Value.ToString()
-        ' Only a count of exactly 1 stops the insert.
-        If cod = "1" Then
+        ' Any count other than 0 stops the insert.
+        If cod <> "0" Then
             Call Cls_Other_Functions.LocalizedMsgBox("Stone Name Already Exists!", MsgBoxStyle.Information, "")
             Exit Sub
         End If
