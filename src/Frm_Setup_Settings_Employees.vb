@@ -55,11 +55,11 @@ Public Class Frm_Setup_Settings_Employees
             ' Get count result from query
             Dim x As String
             ' The hidden DG1 grid carries the single count value, and a name that is already live
-            ' gives "1".
+            ' gives a count other than "0".
             x = DG1(0, 0).Value.ToString
 
             ' If employee already exists show error and exit
-            If x = "1" Then
+            If x <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Employee Already Exists!", MsgBoxStyle.Information, "") : Exit Sub
             End If
 
