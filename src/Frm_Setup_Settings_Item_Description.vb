@@ -35,10 +35,10 @@ Public Class Frm_Setup_Settings_Item_Description
             adp.Fill(dt)
             con.Close()
             DG1.DataSource = dt
-            ' The count comes back as a single cell in the hidden grid; a value of 1 means the
+            ' The count comes back as a single cell in the hidden grid; a value other than 0 means the
             ' text is already stored.
             Dim psw As String = DG1(0, 0).Value.ToString
-            If psw = "1" Then
+            If psw <> "0" Then
                 LocalizedMsgBox("Description Already Exists!", vbInformation, "")
                 Exit Sub
             End If
