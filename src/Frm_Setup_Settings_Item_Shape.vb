@@ -39,7 +39,7 @@ Public Class Frm_Setup_Settings_Item_Shape
                 ' The count query always returns exactly one row, so cell (0,0) of the hidden DG1
                 ' grid holds the number of matching shapes.
                 Dim s As String = DG1(0, 0).Value.ToString
-                If s = "1" Then
+                If s <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Shape Already Exists!", MsgBoxStyle.Information, "")
                     Exit Sub
                 Else
