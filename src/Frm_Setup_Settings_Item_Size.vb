@@ -61,7 +61,7 @@ Public Class Frm_Setup_Settings_Item_Size
                 Dim a As String
                 a = DG1.Item(0, 0).Value.ToString
 
-                If a = "1" Then
+                If a <> "0" Then
                     LocalizedMsgBox("Size Already Exists!", MsgBoxStyle.Information, "")
                     Exit Sub
                 End If
