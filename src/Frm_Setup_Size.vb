@@ -47,10 +47,10 @@ Public Class Frm_Setup_Size
                 adp.Fill(dt)
                 con.Close()
                 DG1.DataSource = dt
-                ' The count comes back as a one-cell table shown in the hidden DG1 grid; only the
-                ' text "1" is treated as an existing size.
+                ' The count comes back as a one-cell table shown in the hidden DG1 grid; any
+                ' text other than "0" is treated as an existing size.
                 Dim res = DG1.Item(0, 0).Value.ToString
-                If res = "1" Then
+                If res <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Size Already Exists!", MsgBoxStyle.Information, "")
                 Else
                     sql = "insert into Setup_Size (Item_Size) values (@Size)"
