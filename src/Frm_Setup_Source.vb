@@ -39,7 +39,7 @@ Public Class Frm_Setup_Source
                 ' The count query's result lands in hidden grid DG1, and cell 0,0 holds that
                 ' count.
                 Dim valuee As String = DG1(0, 0).Value.ToString()
-                If valuee = "1" Then
+                If valuee <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Source Already Exists!", vbInformation, "")
                     Exit Sub
                 End If
