@@ -52,7 +52,7 @@ Public Class Frm_Setup_Stone_Names
                 ' The count query returns one row with one column, so the result is bound to the
                 ' hidden DG1 and read from its first cell.
                 Dim count As String = DG1.Item(0, 0).Value.ToString()
-                If count = "1" Then
+                If count <> "0" Then
 
                     LocalizedMsgBox("Name Already Exists!", MsgBoxStyle.Information)
                 Else
