@@ -47,7 +47,7 @@ Public Class Frm_Setup_Torrinia_Order_Type
             ' The hidden DG1 grid only carries the one-cell COUNT result, which is compared as
             ' text.
             Dim rex As String = DG1.Item(0, 0).Value.ToString
-            If rex = "1" Then
+            If rex <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Type Already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
