@@ -57,9 +57,9 @@ Public Class Frm_Setup_Type_Service
             DG1.DataSource = dt2
             Dim variable1 As String
             ' The count is read back through the hidden DG1 grid's first cell. The insert runs
-            ' unless that text is exactly "1".
+            ' only when that text is "0".
             variable1 = DG1.Item(0, 0).Value.ToString()
-            If variable1 = "1" Then
+            If variable1 <> "0" Then
 
                 Cls_Other_Functions.LocalizedMsgBox("Type of Service Already Exists!", vbInformation)
 
