@@ -59,7 +59,7 @@ Public Class Frm_Setup_Type_Stone
                 Dim coun As String
                 coun = DG1(0, 0).Value.ToString()
 
-                If coun = "1" Then
+                If coun <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Type_Stone Already Exists!", MsgBoxStyle.Information, "")
                 Else
 
