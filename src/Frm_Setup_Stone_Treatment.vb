@@ -32,8 +32,8 @@ Public Class Frm_Setup_Stone_Treatment
                 ' DG1 is hidden and only holds the count so it can be read back.
                 DG1.DataSource = dt
                 Dim var As String = DG1.Rows(0).Cells(0).Value.ToString()
-                ' Only a count of exactly 1 blocks the insert.
-                If var = "1" Then
+                ' Any count other than 0 blocks the insert.
+                If var <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Treatment Already Exists!", MsgBoxStyle.Information, "")
                 Else
                     sql = "insert into Setup_Stone_Treatment (Stone_Treatment,Delete_Flag) values (@Stone_Treatment,'0')"
