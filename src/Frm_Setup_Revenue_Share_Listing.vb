@@ -35,7 +35,7 @@ Public Class Frm_Setup_Revenue_Share_Listing
             main_DG = DG.Item(1, 0).Value.ToString
             ' The count is not filtered on delete_flag, so a soft-deleted name still blocks adding
             ' it again.
-            If main_DG = "1" Then
+            If main_DG <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Name Already Exists!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
                 Exit Sub
             End If
