@@ -131,7 +131,7 @@ Public Class Frm_Setup_Service_Details
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(DT)
         con.Close()
-        If DT.Rows(0).ItemArray(0).ToString = "1" Then
+        If DT.Rows(0).ItemArray(0).ToString <> "0" Then
             LocalizedMsgBox("Description Already Exists!", vbInformation, " ")
             Exit Sub
         End If
