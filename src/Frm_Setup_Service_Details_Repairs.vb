@@ -168,7 +168,7 @@ Public Class Frm_Setup_Service_Details_Repairs
         con.Close()
         ' COUNT always returns exactly one row, so Rows(0) is present even when nothing matches.
         Count_Value = Temp_Table.Rows(0).ItemArray(0).ToString
-        If Count_Value = "1" Then
+        If Count_Value <> "0" Then
             Cls_Other_Functions.LocalizedMsgBox("Description Already Exists!", MsgBoxStyle.Information, " ")
             Exit Sub
         End If
