@@ -156,4 +156,31 @@ Public Class SetupTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J09 warehouses: Update refuses to rename a warehouse to another active warehouse's name (the rename was saved and
+    ''' carried into every table that stores warehouses by name, merging the two warehouses' records).
+    ''' </summary>
+    <Fact>
+    Public Sub J09_warehouse_not_renamed_to_another_warehouses_name()
+        Login()
+        Dim first As String = Unique("T1WH"), second As String = Unique("T1WH")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim wh As New Frm_Setup_Inventory_Warehouses()
+            Assert.Empty(OpenForm(wh))
+            For Each name As String In {first, second}
+                wh.T_Warehouse.Text = name
+                wh.B_Add.PerformClick()
+            Next
+            Dim row As Integer = wh.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells("Warehouse").Value, "").ToString = second).Index
+            wh.DG.Rows(row).Selected = True
+            StockSteps.Raise(wh, "DG_CellContentClick_1", New DataGridViewCellEventArgs(0, row))
+            wh.T_Warehouse.Text = first
+            wh.B_Update.PerformClick()
+            wh.Close()
+            Assert.Contains("Warehouse Already Exists!", d.Shown)
+        End Using
+        Assert.Equal(1, CInt(Scalar("select count(*) from Setup_Warehouses where Warehouse=@p0", second)))
+        Table("delete from Setup_Warehouses where Warehouse in (@p0, @p1)", first, second) ' the other tests list the seed's warehouses
+    End Sub
 End Class
