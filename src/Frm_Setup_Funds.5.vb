@@ -444,7 +444,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
             con.Close()
         Else
             ' Same balance test as the main branch, applied to the secondary balance.
-            If CDbl(WF_Balance_Secondary_Before) < CDbl(T_WF_Updated_Amount.Text) Then
+            If CDbl(WF_Balance_Secondary_Before) < CDbl(T_WF_Updated_Amount.Text) Or CDbl(T_WF_Updated_Amount.Text) < 0 Then
                 Cls_Other_Functions.LocalizedMsgBox("Amount doesn't exist in existing balance")
                 Exit Sub
             End If
@@ -463,7 +463,7 @@ Source,Action,Account,Notes,Priority) values (@Remarks,@Employee,@WH_ID,
             cmd.Parameters.AddWithValue("@Remarks", T_WF_Remarks.Text)
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
             cmd.Parameters.AddWithValue("@WH_ID", WF_ID)
-            cmd.Parameters.AddWithValue("@Entry_date", CStr(Now()))
+            cmd.Parameters.AddWithValue("@Entry_date", Now())
             cmd.Parameters.AddWithValue("@Credit", T_WF_Updated_Amount.Text)
             cmd.Parameters.AddWithValue("@Balance_Before", WF_Balance_Secondary_Before)
             cmd.Parameters.AddWithValue("@Balance_After", WF_Balance_Secondary_After)
