@@ -191,7 +191,7 @@ Partial Public Class Frm_Setup_Funds
                     cmd.Parameters.AddWithValue("@Name", CB_Account.Text)
                     ' This row takes a new Now() rather than Transfer_Date, so its time can differ
                     ' slightly from the other rows of the same transfer.
-                    cmd.Parameters.AddWithValue("@EntryDate", CStr(Now()))
+                    cmd.Parameters.AddWithValue("@EntryDate", Now())
                     cmd.Parameters.AddWithValue("@Credit", T_CA_Transfer_Amount.Text)
                     cmd.Parameters.AddWithValue("@BalanceBefore", WH_Account_Cheques_Before)
                     cmd.Parameters.AddWithValue("@BalanceAfter", WH_Account_Cheques_After)
@@ -310,7 +310,7 @@ Partial Public Class Frm_Setup_Funds
                     cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
                     cmd.Parameters.AddWithValue("@WH_ID", WH_ID)
                     cmd.Parameters.AddWithValue("@Name", CB_Account.Text)
-                    cmd.Parameters.AddWithValue("@EntryDate", CStr(Now()))
+                    cmd.Parameters.AddWithValue("@EntryDate", Now())
                     cmd.Parameters.AddWithValue("@Credit", T_CA_Transfer_Amount.Text)
                     ' Cash rows log the USD before and after values; the cheque path logs the
                     ' cheque values instead.
