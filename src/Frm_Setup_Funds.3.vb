@@ -246,8 +246,8 @@ Partial Public Class Frm_Setup_Funds
         A_Balance = A_Balance - T_CA_Transfer_Amount.Text
 
         ' One timestamp is shared by the bank history, funds and fund statement rows so they carry
-        ' the same time. The warehouse statement instead takes CStr(Now) when it is written, so
-        ' its time is later and is passed as text.
+        ' the same time. The warehouse statement instead takes Now when it is written, so its
+        ' time is later.
         Transfer_Date = Now
 
         ' If Source is neither "Cheque" nor "Cash", no balance or statement is written, yet the
@@ -382,7 +382,7 @@ Partial Public Class Frm_Setup_Funds
                 cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
                 cmd.Parameters.AddWithValue("@WH_ID", WH_ID)
                 cmd.Parameters.AddWithValue("@Name", CB_Account.Text)
-                cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+                cmd.Parameters.AddWithValue("@Entry_Date", Now)
                 cmd.Parameters.AddWithValue("@Debit", T_CA_Transfer_Amount.Text)
                 cmd.Parameters.AddWithValue("@Balance_Before", WH_Account_Cheques_Before)
                 cmd.Parameters.AddWithValue("@Balance_After", WH_Account_Cheques_After)
@@ -514,7 +514,7 @@ Partial Public Class Frm_Setup_Funds
                 cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
                 cmd.Parameters.AddWithValue("@WH_ID", WH_ID)
                 cmd.Parameters.AddWithValue("@Name", CB_Account.Text)
-                cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+                cmd.Parameters.AddWithValue("@Entry_Date", Now)
                 cmd.Parameters.AddWithValue("@Debit", T_CA_Transfer_Amount.Text)
                 cmd.Parameters.AddWithValue("@Balance_Before", WH_Account_USD_Before)
                 cmd.Parameters.AddWithValue("@Balance_After", WH_Account_USD_After)
