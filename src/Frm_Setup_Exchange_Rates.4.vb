@@ -92,9 +92,8 @@ Modified_By,Silver_925_Buying,Silver_925_Selling,Silver_Ounce,Platinum_Ounce,Pla
                     cmd.Parameters.AddWithValue("@Gold_Selling_14K", T_Selling_14K.Text)
                     cmd.Parameters.AddWithValue("@Gold_Selling_24K", T_Selling_24K.Text)
                     cmd.Parameters.AddWithValue("@Gold_Selling_22K", T_Selling_22K.Text)
-                    ' The timestamp is sent as a string formatted by the current culture, not as a
-                    ' date value.
-                    cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now()))
+                    ' The timestamp is sent as a date value.
+                    cmd.Parameters.AddWithValue("@Last_Modified", Now())
                     cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
                     cmd.Parameters.AddWithValue("@Silver_925_Buying", T_Silver_925_Buying.Text)
                     cmd.Parameters.AddWithValue("@Silver_925_Selling", T_Silver_925_Selling.Text)
