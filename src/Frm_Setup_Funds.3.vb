@@ -217,6 +217,19 @@ Partial Public Class Frm_Setup_Funds
             Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
             Exit Sub
         End If
+        'Confirm the warehouse matches an active record before any row is written
+        sql = "Select ID from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' "
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Warehouse", CB_warehouse_Banks.Text)
+        adp = New SqlDataAdapter(cmd)
+        Dim DtWH As New DataTable
+        con.Open()
+        adp.Fill(DtWH)
+        con.Close()
+        If DtWH.Rows.Count = 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
+            Exit Sub
+        End If
 
         'Bank
 
@@ -358,8 +371,7 @@ Partial Public Class Frm_Setup_Funds
                 adp.Fill(check)
                 con.Close()
 
-                ' If the warehouse is missing or flagged deleted, Rows(0) throws. By then the
-                ' bank, funds and fund statement rows are already written.
+                ' A match was confirmed before any row was written, so Row 0 exists here.
                 WH_ID = check.Rows(0).ItemArray(0)
                 WH_Account_USD_Before = check.Rows(0).ItemArray(1)
                 WH_Account_Cheques_Before = check.Rows(0).ItemArray(2)
