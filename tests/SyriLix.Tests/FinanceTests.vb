@@ -320,6 +320,9 @@ Public Class FinanceTests
             Assert.Equal(970D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", id1)))
             Assert.Equal(80D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", id2)))
             Assert.Equal(2, CInt(Scalar("select count(*) from Bank_History where A_ID in (@p0, @p1)", id1, id2)))
+            funds.CB_Bank2.Text = Unique("NO BANK") ' no such account: the source's debit is rolled back
+            Assert.ThrowsAny(Of Exception)(Sub() Click(funds.Button24))
+            Assert.Equal(970D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", id1)))
             Click(funds.Button7)
             d.Shown.Clear()
             Click(funds.B_Warehouse_Fund_Adjustment)
