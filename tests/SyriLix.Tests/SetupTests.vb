@@ -102,6 +102,9 @@ Public Class SetupTests
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim rates As Frm_Setup_Exchange_Rates = MainWindow.Opened(Sub() main.DailyRatesToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Exchange_Rates).Single()
+            Dim ounce As String = rates.T_Gold_Ounce_Price.Text
+            rates.T_Gold_Ounce_Price.Text = "." ' a price begun with its decimal point (threw in TextChanged)
+            rates.T_Gold_Ounce_Price.Text = ounce
             rates.T_Platinum_Ounce_Price.Text = "1000"
             rates.T_Platinum_Buying_Price.Text = "30.5"
             rates.T_Platinum_Selling_Price.Text = "35.5"
