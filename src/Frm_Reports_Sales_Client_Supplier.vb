@@ -24,7 +24,7 @@ Public Class Frm_Reports_Sales_Client_Supplier
             ' so 10 g of 18K gives 10 × 750 / 995 ≈ 7.54 and 10 g of 24K gives about 10.05. Any
             ' other Stock_Type adds 0.
             sql = "Select  'Sales' as [Type],C.Name as [Client],S.Name as [Supplier],Sum(od.Qty) As [Total],Sum(od.Final_Price) As [Total Sales]," & vbCrLf &
-                "Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*750/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) as [Weight995]  " & vbCrLf &
+                "Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*750/995) when '9K' then (od.Weight_Gold*375/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) as [Weight995]  " & vbCrLf &
                 "            from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S" & vbCrLf &
                 "            where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  " & vbCrLf &
                 "            and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -38,7 +38,7 @@ Public Class Frm_Reports_Sales_Client_Supplier
             ' supplier gives the net figure. UNION ALL keeps both rows even when their values are
             ' identical.
             sql = sql & "  UNION ALL Select  'Return',C.Name,S.Name,sum(ord.Qty), Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                "            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*750/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) *(-1)   " & vbCrLf &
+                "            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*750/995) when '9K' then (od.Weight_Gold*375/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) *(-1)   " & vbCrLf &
                 "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S" & vbCrLf &
                 "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                 "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -68,7 +68,7 @@ Public Class Frm_Reports_Sales_Client_Supplier
 
         Else
             sql = "select  'Sales' as [Type],C.Name as [Client],S.Name as [Supplier],Sum(od.Qty) as [Total],Sum(od.Final_Price) as [Total Sales]," & vbCrLf &
-                "Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*750/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) as [Weight995]  " & vbCrLf &
+                "Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*750/995) when '9K' then (od.Weight_Gold*375/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) as [Weight995]  " & vbCrLf &
                 "            from Order_Main O, Order_Details OD,Clients C , Inventory I, Suppliers S" & vbCrLf &
                 "            where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  " & vbCrLf &
                 "            and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -77,7 +77,7 @@ Public Class Frm_Reports_Sales_Client_Supplier
             If CB_Warehouse.Text <> "" Then sql = sql & "  And od.warehouse=@Warehouse"
             sql = sql & " Group by  C.Name,S.Name  "
             sql = sql & "  UNION ALL Select  'Return',C.Name,S.Name,sum(ord.Qty), Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                "            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*750/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) *(-1)   " & vbCrLf &
+                "            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*750/995) when '9K' then (od.Weight_Gold*375/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) *(-1)   " & vbCrLf &
                 "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Inventory I , Suppliers S" & vbCrLf &
                 "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                 "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type<> 'Stones'" & vbCrLf &
@@ -88,7 +88,7 @@ Public Class Frm_Reports_Sales_Client_Supplier
             ' The stone SELECTs here keep the Weight995 column because every part of a UNION must
             ' return the same number of columns. Column names come from the first SELECT.
             sql = sql & "union all select 'Sales', C.Name,S.Name,Sum(od.Qty) as [Total],Sum(od.Final_Price) as [Total Sales]," & vbCrLf &
-                "Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*750/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) as [Weight995]  " & vbCrLf &
+                "Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*750/995) when '9K' then (od.Weight_Gold*375/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) as [Weight995]  " & vbCrLf &
                 "            from Order_Main O, Order_Details OD,Clients C , Stones_Inventory I, Suppliers S" & vbCrLf &
                 "            where I.S_ID=S.ID and I.ID= od.Stock_ID and   C.ID=O.C_ID and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  " & vbCrLf &
                 "            and OD.Inventory_Type= 'Stones'" & vbCrLf &
@@ -97,7 +97,7 @@ Public Class Frm_Reports_Sales_Client_Supplier
             If CB_Warehouse.Text <> "" Then sql = sql & "  And od.warehouse=@Warehouse"
             sql = sql & " Group by  C.Name,S.Name  "
             sql = sql & "  UNION ALL Select  'Return',C.Name,S.Name,sum(ord.Qty), Sum(ord.Final_Price)*(-1)," & vbCrLf &
-                "            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*750/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) *(-1)   " & vbCrLf &
+                "            Sum (Case od.Stock_Type When '18K' then (od.Weight_Gold*750/995) when '9K' then (od.Weight_Gold*375/995) when '14K' then (od.Weight_Gold*585/995) when '21K' then (od.Weight_Gold*875/995) when '22K' then (od.Weight_Gold*916/995) when '24K' then (od.Weight_Gold*999.99/995) Else '0' End ) *(-1)   " & vbCrLf &
                 "            from Order_Main O, Order_Details OD,ORder_return_details ord,Clients C, Order_Return Orr , Stones_Inventory I , Suppliers S" & vbCrLf &
                 "        where I.S_ID=S.ID and  I.ID= od.Stock_ID and ord.delete_Flag='0' and  orr.return_number =ord.return_number and C.ID=O.C_ID" & vbCrLf &
                 "        and ord.OD_ID=od.ID and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID    and OD.Inventory_Type= 'Stones'" & vbCrLf &
