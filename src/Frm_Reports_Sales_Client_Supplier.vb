@@ -136,9 +136,12 @@ Public Class Frm_Reports_Sales_Client_Supplier
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' DG_Drop is a hidden grid that only holds the supplier names while they are copied into
         ' CB_Supplier.
         DG_Drop.DataSource = dt

@@ -533,9 +533,12 @@ Sum(case od.Stock_Type when '18K' then (od.Weight_Gold*" & Frm_Main.Stock_Type_1
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         ' CType to String fails if the balance column is NULL.
         Dim Balance As String = CType(dt.Rows(0).ItemArray(0), String)
