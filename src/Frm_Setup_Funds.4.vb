@@ -234,9 +234,9 @@ Partial Public Class Frm_Setup_Funds
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID1
-            ' Production entries take a fresh CStr(Now) instead of Transfer_Date. Their time can
-            ' differ slightly from the other rows and is stored as culture-formatted text.
-            cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(Now)
+            ' Production entries take a fresh Now instead of Transfer_Date. Their time can differ
+            ' slightly from the other rows.
+            cmd.Parameters.Add("@Entry_date", SqlDbType.DateTime).Value = Now
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_TF_Transfer_Notes.Text
             cmd.Parameters.Add("@Amount", SqlDbType.NVarChar).Value = T_TF_Transfer_Amount.Text
             con.Open()
@@ -408,7 +408,7 @@ Partial Public Class Frm_Setup_Funds
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID1
-            cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(Now)
+            cmd.Parameters.Add("@Entry_date", SqlDbType.DateTime).Value = Now
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_TF_Transfer_Notes.Text
             cmd.Parameters.Add("@Amount", SqlDbType.NVarChar).Value = T_TF_Transfer_Amount.Text
             con.Open()
@@ -509,7 +509,7 @@ Partial Public Class Frm_Setup_Funds
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID1
-            cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(Now)
+            cmd.Parameters.Add("@Entry_date", SqlDbType.DateTime).Value = Now
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_TF_Transfer_Notes.Text
             cmd.Parameters.Add("@Amount", SqlDbType.NVarChar).Value = T_TF_Transfer_Amount.Text
             con.Open()
@@ -572,7 +572,7 @@ Partial Public Class Frm_Setup_Funds
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID2
-            cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(Now)
+            cmd.Parameters.Add("@Entry_date", SqlDbType.DateTime).Value = Now
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = T_TF_Transfer_Notes.Text
             cmd.Parameters.Add("@Amount", SqlDbType.NVarChar).Value = T_TF_Transfer_Amount.Text
             con.Open()
