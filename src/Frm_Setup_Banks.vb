@@ -41,7 +41,7 @@ Public Class Frm_Setup_Banks
             ' The count comes back as one row with one column, read from the hidden grid DG1.
             Dim i As String = DG1(0, 0).Value.ToString
 
-            If i = "1" Then
+            If i <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Bank Already Exists!", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
