@@ -39,9 +39,9 @@ Public Class Frm_Setup_Collection
 
             code_value = DG1.Item(0, 0).Value.ToString()
 
-            ' The count lands in the first cell of the hidden DG1. A count of 1 means the name is
-            ' already stored.
-            If code_value = "1" Then
+            ' The count lands in the first cell of the hidden DG1. A count above 0 means the name
+            ' is already stored.
+            If code_value <> "0" Then
                 LocalizedMsgBox("Collection Already Exists!", MsgBoxStyle.Information, "")
                 Return
             End If
