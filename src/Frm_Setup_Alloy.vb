@@ -85,6 +85,16 @@ Public Class Frm_Setup_Alloy
                     Cls_Other_Functions.LocalizedMsgBox("Price is mandatory", MsgBoxStyle.Information)
                     Exit Sub
                 End If
+                cmd = New SqlCommand(" select count(ID) FROM Setup_Alloy where Name=@Name and Delete_Flag='0' and ID<>@ID ", con)
+                cmd.Parameters.AddWithValue("@Name", T_Name.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item("ID", DG.SelectedRows.Item(0).Index).Value.ToString())
+                con.Open()
+                Dim xx As String = cmd.ExecuteScalar().ToString()
+                con.Close()
+                If xx <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Type of Alloy Already Exists!", MsgBoxStyle.Information)
+                    Exit Sub
+                End If
                 sql = "Update Setup_Alloy set Price=@Price,Name=@Name 
                         where ID= @ID"
                 cmd = New SqlCommand(sql, con)
