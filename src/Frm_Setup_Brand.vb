@@ -91,6 +91,20 @@ Public Class Frm_Setup_Brand
             Dim msg = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Location Entry ?",
                                       MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If msg = vbYes Then
+                If T_Brand.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Brand can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Brand where  Brand=@Brand and delete_flag='0' and ID<>@ID ", con)
+                cmd.Parameters.AddWithValue("@Brand", T_Brand.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                con.Open()
+                Dim result As String = cmd.ExecuteScalar().ToString
+                con.Close()
+                If (CInt(result) > 0) Then
+                    Cls_Other_Functions.LocalizedMsgBox("Brand Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
 
                 ' The grid is not reloaded until the end, so the selected row still holds the old
                 ' name. The stock renames below rely on reading it from there.
