@@ -135,6 +135,16 @@ Public Class Frm_Setup_Category
             ElseIf T_VAT.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("VAT is mandatory", 64, "")
             Else
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Category where Category=@Category and delete_Flag='0' and id<>@id ", con)
+                cmd.Parameters.AddWithValue("@Category", T_Category.Text.ToString)
+                cmd.Parameters.AddWithValue("@id", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim count As String = cmd.ExecuteScalar().ToString
+                con.Close()
+                If count <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Category Already Exists!", 64, "")
+                    Exit Sub
+                End If
                 Dim y As Object = "Are you sure you want to Update the Category Entry ?"
                 ' The sum is the MsgBox flags for Yes/No, question icon and second button as
                 ' default, so Enter answers No.
