@@ -89,6 +89,20 @@ Public Class Frm_Setup_Collection
         Try
             If LocalizedMsgBox("Are you sure you want to Update the Collection Entry ?", vbYesNo + vbCritical + vbDefaultButton2,
             "Confirm Update !") = vbYes Then
+                If T_Collection.Text = "" Then
+                    LocalizedMsgBox("Collection can not be Empty", MsgBoxStyle.Information, "")
+                    Return
+                End If
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Collection where Collection=@NewCollection and Collection<>@OldCollection ", con)
+                cmd.Parameters.AddWithValue("@NewCollection", T_Collection.Text)
+                cmd.Parameters.AddWithValue("@OldCollection", DG(1, DG.SelectedRows(0).Index).Value.ToString())
+                con.Open()
+                Dim code_value As String = cmd.ExecuteScalar().ToString()
+                con.Close()
+                If code_value <> "0" Then
+                    LocalizedMsgBox("Collection Already Exists!", MsgBoxStyle.Information, "")
+                    Return
+                End If
 
                 sql = "Update Setup_Collection set Collection=@NewCollection where Collection= @OldCollection"
                 cmd = New SqlCommand(sql, con)
