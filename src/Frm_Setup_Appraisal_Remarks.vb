@@ -79,6 +79,20 @@ Public Class Frm_Setup_Appraisal_Remarks
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         Try
             If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Appraisal_Remarks Entry ?", 276, "Confirm Update !") = MsgBoxResult.Yes Then
+                If T_Remarks.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Appraisal_Remarks can not be Empty", vbInformation, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(ID) FROM Setup_Appraisal_Remarks where Appraisal_Remarks=@NewRemarks and Appraisal_Remarks<>@OldRemarks ", con)
+                cmd.Parameters.AddWithValue("@NewRemarks", T_Remarks.Text)
+                cmd.Parameters.AddWithValue("@OldRemarks", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim EXIST As String = cmd.ExecuteScalar().ToString
+                con.Close()
+                If EXIST <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Appraisal_Remarks Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
                 sql = "Update Setup_Appraisal_Remarks set Appraisal_Remarks=@NewRemarks where Appraisal_Remarks= @OldRemarks"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@NewRemarks", T_Remarks.Text)
@@ -94,8 +108,8 @@ Public Class Frm_Setup_Appraisal_Remarks
         Finally
             con.Close()
         End Try
-        ' Runs even when the user answers No or the command fails, so the grid reloads and the box
-        ' clears either way.
+        ' Runs even when the user answers No or the command fails (not when a name check stops the
+        ' update), so the grid reloads and the box clears either way.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
