@@ -67,6 +67,10 @@ Public Class Frm_Setup_Banks
             ' answer.
             Dim Result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Bank Entry ?", 276, "Confirm Update !")
             If Result = MsgBoxResult.Yes Then
+                If T_Bank.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Bank can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 ' The row is matched by bank name, so every row holding the old name is renamed.
                 sql = "Update Setup_Bank set Bank=@NewBank where Bank= @OldBank and not exists (select 1 from Setup_Bank where Bank=@NewBank and Bank<>@OldBank)"
                 cmd = New SqlCommand(sql, con)
@@ -83,8 +87,8 @@ Public Class Frm_Setup_Banks
         Finally
             con.Close()
         End Try
-        ' These lines run whether the user confirms, cancels or the query fails, so the text box
-        ' is cleared and the buttons are hidden each time.
+        ' These lines run whether the user confirms, cancels or the query fails (not after an
+        ' empty name), so the text box is cleared and the buttons are hidden.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
