@@ -217,6 +217,21 @@ Public Class Frm_Setup_Appraisal_Details
             ' DefaultButton2 makes No the default answer.
             Dim dialog = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If dialog = MsgBoxResult.Yes Then
+                If CB_Category.Text = "" OrElse CT_ID = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Category is mandatory", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                sql = " select count(ID) FROM Setup_Appraisal_Details_Templates where CT_ID=@CT_ID and ID<>@ID "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.Add("@CT_ID", SqlDbType.NVarChar).Value = CT_ID
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString()
+                con.Open()
+                Dim row_count As String = cmd.ExecuteScalar().ToString
+                con.Close()
+                If CInt(row_count) > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Template for this category already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
 
                 sql = "Update Setup_Appraisal_Details_Templates set 
                 Appraisal_Details =@Appraisal_Details,CT_ID=@CT_ID               
