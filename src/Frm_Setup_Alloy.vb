@@ -109,7 +109,7 @@ Public Class Frm_Setup_Alloy
             End If
         Catch ex As Exception
             If con.State <> ConnectionState.Closed Then con.Close()
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         ' This runs outside the Try, so the grid reloads, the boxes clear and both buttons hide
