@@ -115,8 +115,8 @@ Public Class Frm_Setup_Collection
                 confirmed = True
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         Finally
             con.Close()
         End Try
