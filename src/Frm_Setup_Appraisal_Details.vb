@@ -150,7 +150,9 @@ Public Class Frm_Setup_Appraisal_Details
             load_grid()
 
 
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -247,11 +249,12 @@ Public Class Frm_Setup_Appraisal_Details
                 con.Close()
 
             End If
-        Catch
+        Catch ex As Exception
             If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
-        ' Runs even after No or a failed update, clearing the inputs. The buttons stay hidden
-        ' until another row is picked.
+        ' Runs even after No or a failed update (not when a check above stops it), clearing the
+        ' inputs. The buttons stay hidden until another row is picked.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -272,8 +275,9 @@ Public Class Frm_Setup_Appraisal_Details
                 con.Close()
 
             End If
-        Catch
+        Catch ex As Exception
             If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
