@@ -31,7 +31,8 @@ Public Class SetupTests
 
     ''' <summary>
     ''' J09 brand (Inventory Attributes>Brand): an added brand is offered by stock maintenance; renamed, the stock
-    ''' items that carry it are renamed with it; deleted, it leaves that list and the setup grid.
+    ''' items that carry it are renamed with it; deleted (its box edited first), it leaves that list and the setup grid,
+    ''' and its stock items keep their brand.
     ''' </summary>
     <Fact>
     Public Sub J09_brand_renamed_on_its_stock_and_deleted_from_the_stock_lists()
@@ -62,7 +63,9 @@ Public Class SetupTests
             brand.B_Update.PerformClick()
             Assert.Equal(name & "N", Session.Scalar("select Brand from Inventory where Barcode=@p0", name))
             pick(name & "N")
+            brand.T_Brand.Text = name & "X" ' edited, then deleted: a delete renamed the stock to the box's text
             brand.B_Delete.PerformClick()
+            Assert.Equal(name & "N", Session.Scalar("select Brand from Inventory where Barcode=@p0", name))
             Assert.DoesNotContain(brand.DG.Rows.Cast(Of DataGridViewRow), Function(r) If(r.Cells("Brand").Value, "").ToString.StartsWith(name))
             Assert.DoesNotContain(name & "N", stockBrands())
             Session.Table("delete from Inventory where Barcode=@p0", name)
