@@ -189,4 +189,35 @@ Public Class SetupTests
         Assert.Equal(1, CInt(Scalar("select count(*) from Setup_Warehouses where Warehouse=@p0", second)))
         Table("delete from Setup_Warehouses where Warehouse in (@p0, @p1)", first, second) ' the other tests list the seed's warehouses
     End Sub
+
+    ''' <summary>
+    ''' J09 card types (Setup > Card Types): an add that fails (a rate of only ".") shows its error and the next add is
+    ''' saved (the connection was left open, so every later save failed unseen); a second card type added with no account
+    ''' picked is refused (it took the first one's account), and saved once the same account is picked again.
+    ''' </summary>
+    <Fact>
+    Public Sub J09_card_type_is_saved_with_the_account_picked_for_it()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim account As String = Session.Unique("CARD ACCOUNT"), first As String = Session.Unique("CARD"), second As String = Session.Unique("CARD")
+            Dim id As Object = Session.Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", account)
+            Dim cards As Frm_Setup_Cards_Type = MainWindow.Opened(Sub() main.CardTypesToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Cards_Type).Single()
+            Dim add As Action(Of String, String) = Sub(name, rate)
+                                                       cards.T_Card_Type.Text = name
+                                                       cards.T_Rate.Text = rate
+                                                       cards.Button1.PerformClick()
+                                                   End Sub
+            StockSteps.Choose(cards.CB_Account, account)
+            add(first, ".")
+            Assert.Contains(d.Shown, Function(m) m.Contains("converting"))
+            add(first, "2")
+            add(second, "3")
+            Assert.Equal("Account is mandatory", d.Shown.Last)
+            StockSteps.Choose(cards.CB_Account, account)
+            add(second, "3")
+            Assert.Equal(2, CInt(Session.Scalar("select count(*) from Setup_Cards_Type where Card_Type in (@p0, @p1) and A_ID=@p2", first, second, id)))
+            cards.Dispose()
+            main.Hide()
+        End Using
+    End Sub
 End Class
