@@ -75,7 +75,7 @@ Public Class Frm_Setup_Online_Status_Names
             DG1.DataSource = dt15
             ' The count comes back through the hidden DG1 grid, read from its first cell.
             Dim tt15 As String = DG1(0, 0).Value.ToString
-            If tt15 = "1" Then
+            If tt15 <> "0" Then
                 LocalizedMsgBox("Status Already Exists for this Option_Name!", vbInformation, "")
                 Exit Sub
             End If

@@ -41,7 +41,7 @@ Public Class Frm_Setup_Other3
                 ' The count is read back through the hidden DG1 grid's first cell.
                 res = DG1(0, 0).Value.ToString
 
-                If res = "1" Then
+                If res <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Value Already Exists!", vbInformation, "")
                 Else
 
