@@ -121,6 +121,17 @@ Public Class Frm_Setup_Online_Status_Names
                 Else
                     ' If a field is empty, only the message shows. The grid still reloads and the
                     ' inputs are cleared below.
+                    cmd = New SqlCommand(" select count(Status) FROM Setup_Online_Status where Status=@Status and Option_Name=@Option_Name and delete_flag='0' and ID<>@ID ", con)
+                    cmd.Parameters.AddWithValue("@Status", T_Status.Text)
+                    cmd.Parameters.AddWithValue("@Option_Name", CB_Option.Text)
+                    cmd.Parameters.AddWithValue("@ID", DG.Rows(DG.SelectedRows(0).Index).Cells(1).Value.ToString)
+                    con.Open()
+                    Dim n As Integer = CInt(cmd.ExecuteScalar())
+                    con.Close()
+                    If n > 0 Then
+                        LocalizedMsgBox("Status Already Exists for this Option_Name!", vbInformation, "")
+                        Exit Sub
+                    End If
                     sql = "Update Setup_Online_Status
                 set Status=@Status ,Status_Position =@Status_Position,
                     Option_Name=@Option_Name where ID= @ID"

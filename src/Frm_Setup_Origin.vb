@@ -82,6 +82,20 @@ Public Class Frm_Setup_Origin
             title = "Confirm Update !"    ' Define title.
             Response = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
             If Response = vbYes Then    ' User chose Yes.
+                If T_ORIGIN.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Origin can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(ID) FROM Setup_Origin where Origin=@Origin and delete_flag='0' and ID<>@ID ", con)
+                cmd.Parameters.AddWithValue("@Origin", T_ORIGIN.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+                con.Open()
+                Dim n As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If n > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Origin Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 confirmed = True
                 sql = "Update Setup_Origin set Origin=@Origin where ID= @ID"
                 cmd = New SqlCommand(sql, con)

@@ -73,6 +73,16 @@ Public Class Frm_Setup_Other2
         Try
         If (msgbox_result = vbYes) Then
 
+            cmd = New SqlCommand(" select count(ID) FROM Setup_Other2 where Other2=@Other2 and delete_flag='0' and ID<>@ID ", con)
+            cmd.Parameters.AddWithValue("@Other2", T_Other2.Text)
+            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+            con.Open()
+            Dim n As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If n > 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Value Already Exists!", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
             sql = "Update Setup_Other2 set Other2=@Other2 where ID=@ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Other2", T_Other2.Text)

@@ -68,6 +68,20 @@ Public Class Frm_Setup_Other3
         Dim title = "Confirm Update !"
         Dim response = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
         If response = vbYes Then
+            If T_Other3.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Value can not be Empty", vbInformation, "")
+                Exit Sub
+            End If
+            cmd = New SqlCommand(" select count(ID) FROM Setup_Other3 where Other3=@Other3 and delete_flag='0' and ID<>@ID ", con)
+            cmd.Parameters.AddWithValue("@Other3", T_Other3.Text)
+            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+            con.Open()
+            Dim n As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If n > 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Value Already Exists!", vbInformation, "")
+                Exit Sub
+            End If
 
             sql = "Update Setup_Other3 set Other3=@Other3 where ID= @ID"
             cmd = New SqlCommand(sql, con)

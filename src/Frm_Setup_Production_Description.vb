@@ -93,6 +93,20 @@ Public Class Frm_Setup_Production_Description
             ' Display message.
             response = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
             If response = vbYes Then    ' User chose Yes.
+                If T_Description.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Description can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(ID) FROM Setup_Prod_Description where Description=@Description and ID<>@ID ", con)
+                cmd.Parameters.AddWithValue("@Description", T_Description.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index()).Value.ToString)
+                con.Open()
+                Dim n As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If n > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Description Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 Dim st As String = "0"
                 If CB_STONES.Checked = True Then
                     st = "1"
@@ -134,8 +148,8 @@ Public Class Frm_Setup_Production_Description
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
-        ' This reload and button hiding also run after "No" or a failure, which discards the
-        ' loaded selection.
+        ' This reload and button hiding also run after "No" or a failure (not when a name check stops
+        ' the update), which discards the loaded selection.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
