@@ -66,7 +66,8 @@ Public Class Frm_Setup_Other1
     End Sub
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
-        ' Nothing is written unless the answer is Yes, but the grid is reloaded either way.
+        ' Nothing is written unless the answer is Yes, but the grid is reloaded either way (not when a
+        ' name check stops the update).
         Dim res = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Entry ?", 276, "Confirm Update !")
 
         If res = MsgBoxResult.Yes Then
@@ -92,8 +93,11 @@ Public Class Frm_Setup_Other1
             cmd.Parameters.AddWithValue("@Other1", T_Other1.Text)
             cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
 
             ' This runs before load_grid, so column 2 still holds the old name, and stock items
