@@ -220,4 +220,33 @@ Public Class SetupTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Manufacturing > Workers (the operations look a worker up by name): a name two active rows already share is not
+    ''' added a third time, and a worker is not renamed onto another active worker's name.
+    ''' </summary>
+    <Fact>
+    Public Sub Worker_not_added_or_renamed_onto_an_active_name()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim workers As Frm_Setup_Manufacturing_Workers = MainWindow.Opened(Sub() main.WorkersToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Manufacturing_Workers).Single()
+            Dim name As String = Session.Unique("T1WK")
+            Dim count As Func(Of String, Integer) = Function(n) CInt(Session.Scalar("select count(*) from Setup_Workers where Worker=@p0 and Delete_Flag='0'", n))
+            Session.Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0')", name)
+            workers.T_Worker.Text = name
+            workers.Button1.PerformClick()
+            Assert.Equal(2, count(name))
+            workers.T_Worker.Text = name & "B"
+            workers.Button1.PerformClick()
+            Dim row As Integer = workers.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells("Worker").Value, "").ToString = name & "B").Index
+            workers.DG.ClearSelection()
+            workers.DG.Rows(row).Selected = True
+            StockSteps.Raise(workers, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row))
+            workers.T_Worker.Text = name
+            workers.B_Update.PerformClick()
+            Assert.Equal({2, 1}, {count(name), count(name & "B")})
+            workers.Dispose()
+            main.Hide()
+        End Using
+    End Sub
 End Class
