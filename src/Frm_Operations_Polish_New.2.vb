@@ -184,7 +184,7 @@ Partial Public Class Frm_Operations_Polish_New
     End Sub
 
     Public Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable

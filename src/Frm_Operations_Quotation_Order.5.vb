@@ -243,7 +243,7 @@ Partial Public Class Frm_Operations_Quotation_Order
 
 
     Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
 
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)

@@ -222,7 +222,7 @@ Partial Public Class Frm_Operations_Sales_Order
     ''' The eighth column is hidden.
     ''' </summary>
     Public Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable

@@ -21,7 +21,7 @@ Public Class Frm_Setup_Fast_Sales
         DG_FAST_HEADER_CellClick(Nothing, Nothing)
     End Sub
     Sub load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt_add As New DataTable

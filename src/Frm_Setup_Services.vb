@@ -55,7 +55,7 @@ Public Class Frm_Setup_Services
         Load_Grid()
     End Sub
     Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable()
