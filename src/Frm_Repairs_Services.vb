@@ -37,7 +37,7 @@ Public Class Frm_Repairs_Services
 
         ' Column 7 of the header table is hidden, and columns 0 to 6 are shown as the seven tabs
         ' per row.
-        sql = " SELECT * FROM RT_HEADER_Repairs RT "
+        sql = " SELECT * FROM RT_HEADER_Repairs RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable

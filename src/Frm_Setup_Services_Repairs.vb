@@ -64,7 +64,7 @@ Public Class Frm_Setup_Services_Repairs
     Sub Load_Grid_H()
 
 
-        sql = " SELECT * FROM RT_HEADER_Repairs RT "
+        sql = " SELECT * FROM RT_HEADER_Repairs RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
