@@ -96,9 +96,9 @@ Public Class Frm_Setup_Repairs_Services_Supplier_Mapping
         adp.Fill(table_Temp)
         con.Close()
 
-        ' A count of 1 means this service type already has an active link. Soft-deleted links are
+        ' A count above 0 means this service type already has an active link. Soft-deleted links are
         ' not counted, so a removed link does not block re-adding it.
-        If table_Temp.Rows(0).ItemArray(0).ToString = "1" Then
+        If CInt(table_Temp.Rows(0).ItemArray(0)) > 0 Then
             LocalizedMsgBox("Combination Already Exists!", MsgBoxStyle.Information, "")
             Exit Sub
         End If
@@ -252,9 +252,8 @@ Public Class Frm_Setup_Repairs_Services_Supplier_Mapping
     End Sub
 
     ''' <summary>
-    ''' Runs on every text change, so any text that is not an exact active supplier name is wiped
-    ''' along with S_ID. That clearing fires this handler once more with empty text, which changes
-    ''' nothing.
+    ''' Runs on every text change, so any text that is not an exact active supplier name clears
+    ''' S_ID and leaves the typed text as it is.
     ''' </summary>
     Private Sub CB_Supplier_TextChanged(sender As Object, e As EventArgs) Handles CB_Supplier.TextChanged
         Try
@@ -271,7 +270,6 @@ Public Class Frm_Setup_Repairs_Services_Supplier_Mapping
             DG_TEMP.DataSource = table_Temp2
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
-            CB_Supplier.Text = ""
             S_ID = ""
         End Try
     End Sub
