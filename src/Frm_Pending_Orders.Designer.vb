@@ -430,7 +430,7 @@ Partial Class Frm_Pending_Orders
         Me.CB_STATUS.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.CB_STATUS.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_STATUS.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.2!)
-        Me.CB_STATUS.ForeColor = System.Drawing.Color.White
+        Me.CB_STATUS.ForeColor = System.Drawing.Color.Black
         Me.CB_STATUS.FormattingEnabled = True
         Me.CB_STATUS.Items.AddRange(New Object() {"Pending", "Delivered"})
         Me.CB_STATUS.Location = New System.Drawing.Point(28, 137)

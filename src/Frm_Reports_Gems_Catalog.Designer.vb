@@ -176,7 +176,7 @@ Partial Class Frm_Reports_Gems_Catalog
         '
         Me.CB_STONE_NAME.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_STONE_NAME.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_STONE_NAME.ForeColor = System.Drawing.Color.White
+        Me.CB_STONE_NAME.ForeColor = System.Drawing.Color.Black
         Me.CB_STONE_NAME.FormattingEnabled = True
         Me.CB_STONE_NAME.Location = New System.Drawing.Point(26, 167)
         Me.CB_STONE_NAME.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -199,7 +199,7 @@ Partial Class Frm_Reports_Gems_Catalog
         '
         Me.CB_CUT.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_CUT.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_CUT.ForeColor = System.Drawing.Color.White
+        Me.CB_CUT.ForeColor = System.Drawing.Color.Black
         Me.CB_CUT.FormattingEnabled = True
         Me.CB_CUT.Items.AddRange(New Object() {"Rough", "Asscher", "Asshcer Sq.Emerald", "Baguette", "Briolette", "Bullets", "Calf", "Cushion (All)", "Cushion Brilliant", "Cushion Modified", "Emerald", "European Cut", "Fancy Cut", "Flanders", "Half Moon", "Heart", "Hexagonal", "Kite", "Lozenge", "Marquise", "Mixed", "Octagonal", "Old Miner", "Other", "Oval", "Pear", "Pentagonal", "Princess", "Radiant", "Rectangular", "Rose", "Round", "Round Brilliant", "Sheild", "Square", "Square Radiant", "Star", "Tapered Baguette", "Tapered Bullet", "Trapezoid", "Triangular", "Trilliant"})
         Me.CB_CUT.Location = New System.Drawing.Point(990, 167)
@@ -223,7 +223,7 @@ Partial Class Frm_Reports_Gems_Catalog
         '
         Me.CB_COLOR.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CB_COLOR.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_COLOR.ForeColor = System.Drawing.Color.White
+        Me.CB_COLOR.ForeColor = System.Drawing.Color.Black
         Me.CB_COLOR.FormattingEnabled = True
         Me.CB_COLOR.Location = New System.Drawing.Point(725, 167)
         Me.CB_COLOR.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
