@@ -460,8 +460,8 @@ Partial Public Class Frm_Accounts_Client_New
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         Try
             ' Cancelling the dialog leaves FileName empty. The image load then throws, and the
             ' exception is swallowed.

@@ -464,10 +464,10 @@ Partial Public Class Frm_Accounts_Client_New
             Exit Sub
         End If
 
+        OpenFileDialog1.Filter = "Files (*.*) |*.*"
         If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             OpenFileDialog1.FileName = ""
         End If
-        OpenFileDialog1.Filter = "Files (*.*) |*.*"
 
 
         Directory_Attachment = OpenFileDialog1.FileName

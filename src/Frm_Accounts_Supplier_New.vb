@@ -432,10 +432,10 @@ Public Class Frm_Accounts_Supplier_New
             Exit Sub
         End If
 
+        OpenFileDialog1.Filter = "Files (*.*) |*.*"
         If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Exit Sub
         End If
-        OpenFileDialog1.Filter = "Files (*.*) |*.*"
         Directory_Attachment = OpenFileDialog1.FileName
         File_Attachment = OpenFileDialog1.SafeFileName
 

@@ -141,8 +141,8 @@ Public Class Frm_Bulk_Email
     End Sub
 
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         ' If the dialog is cancelled, the earlier file name stays.
         T_Directory.Text = OpenFileDialog1.FileName
     End Sub

@@ -49,8 +49,8 @@ Public Class Frm_Import_Clients_CSV
     End Function
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
 
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         ' T_Directory keeps the full path that Import_Clients_CSV opens. T_File_Name keeps only
         ' the name.
         T_Directory.Text = OpenFileDialog1.FileName

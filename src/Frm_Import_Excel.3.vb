@@ -428,10 +428,8 @@ GROUP BY LEFT(barcode, PATINDEX('%[0-9]%', barcode) - 1);"
         Return Generator.Next(Min, Max)
     End Function
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
-        OpenFileDialog1.ShowDialog()
-        ' The filter is set after the dialog has closed, so it applies from the next time it
-        ' opens.
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         T_Directory.Text = OpenFileDialog1.FileName
         T_File_Name.Text = OpenFileDialog1.SafeFileName
     End Sub

@@ -13,8 +13,8 @@ Public Class Frm_Import_External_Data_Prices
 
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
 
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         T_Directory.Text = OpenFileDialog1.FileName
         T_File_Name.Text = OpenFileDialog1.SafeFileName

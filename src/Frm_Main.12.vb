@@ -491,10 +491,10 @@ Partial Public Class Frm_Main
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
 
+        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         ' If the dialog is cancelled, FileName is empty, Image.FromFile throws, and the Catch
         ' keeps the current picture.
         OpenFileDialog1.ShowDialog()
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
 
             ' Get the file path

@@ -142,8 +142,8 @@ order by ID asc
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Try
             PB_Gallery1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
             Directory = OpenFileDialog1.FileName
@@ -325,8 +325,8 @@ order by ID asc
             LocalizedMsgBox("Description is mandatory")
             Exit Sub
         End If
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Files (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         Directory_Attachment = OpenFileDialog1.FileName
         File_Attachment = OpenFileDialog1.SafeFileName
         If Directory_Attachment = "" Then

@@ -1292,10 +1292,10 @@ Values(@Details,@Carat, @Cut, @Clarity, @Color, @Stones, @Stone_Type,
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
 
 
+        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         ' Cancelling leaves FileName empty, FromFile throws, and the Catch keeps the picture
         ' already shown.
         OpenFileDialog1.ShowDialog()
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName

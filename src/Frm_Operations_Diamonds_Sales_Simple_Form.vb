@@ -285,10 +285,8 @@ Public Class Frm_Operations_Diamonds_Sales_Simple_Form
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ' The filter is assigned after the dialog has already been shown, so it only applies from
-        ' the next opening.
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             ' Directory and File_Name are overwritten before the image is read. An unreadable
             ' pick therefore still replaces them.

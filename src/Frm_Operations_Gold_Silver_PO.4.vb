@@ -419,10 +419,10 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        'this method allows showing of an open file dialog window
-        OpenFileDialog1.ShowDialog()
         ' Sets the extension that accepting
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        'this method allows showing of an open file dialog window
+        OpenFileDialog1.ShowDialog()
 
         ' If the dialog is cancelled, FileName is empty and FromFile throws. The catch then leaves
         ' the previous picture and path unchanged.

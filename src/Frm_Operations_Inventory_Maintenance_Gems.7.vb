@@ -373,12 +373,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
 
     End Sub
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
+        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         ' A cancelled dialog leaves the current picture and path fields as they were.
         If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Exit Sub
         End If
-        ' The filter is set after the dialog has shown, so it applies from the next time it opens.
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
 
         Try
             Directory = OpenFileDialog1.FileName

@@ -442,11 +442,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
 
+        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         ' A cancelled dialog leaves the current image and path fields as they were.
         If OpenFileDialog1.ShowDialog() <> Winforms.DialogResult.OK Then
             Exit Sub
         End If
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
 
             Directory = OpenFileDialog1.FileName

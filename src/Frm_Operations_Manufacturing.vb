@@ -168,8 +168,8 @@ Public Class Frm_Operations_Manufacturing
     End Sub
 
     Private Sub B_Upload_Click(sender As Object, e As EventArgs) Handles B_Upload.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
             ' On cancel, FileName is empty, FromFile throws and the Catch keeps the old picture.

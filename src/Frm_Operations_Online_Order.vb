@@ -31,8 +31,8 @@ Public Class Frm_Operations_Online_Order
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BP_utton2.Click
 
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
             ' If the dialog is cancelled, FileName is empty, FromFile throws, and the catch keeps

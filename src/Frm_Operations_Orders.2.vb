@@ -11,8 +11,8 @@ Partial Public Class Frm_Operations_Orders
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BP_utton2.Click
 
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         ' A cancelled dialog leaves FileName empty. Image.FromFile then throws, the catch swallows
         ' it, and the previous picture stays. Image.FromFile keeps the chosen file open while the
         ' image is in use.

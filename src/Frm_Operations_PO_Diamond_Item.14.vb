@@ -22,8 +22,8 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
 
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         Try
             ' If the dialog is cancelled, FileName is empty and FromFile throws. The empty Catch
             ' then leaves the current picture and path in place.
@@ -338,8 +338,8 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
     End Sub
 
     Private Sub B_Upload_Image2_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image2.Click
-        OpenFileDialog2.ShowDialog()
         OpenFileDialog2.Filter = "Image (*.*) |*.*"
+        OpenFileDialog2.ShowDialog()
         Try
             Directory2 = OpenFileDialog2.FileName
             File_Name2 = OpenFileDialog2.SafeFileName

@@ -88,8 +88,8 @@ Partial Public Class Frm_Operations_PO_Gems
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         ' Any load failure, such as a file that is not an image, is swallowed and the current
         ' picture stays.
         Try

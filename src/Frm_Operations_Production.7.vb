@@ -124,8 +124,8 @@ Partial Public Class Frm_Operations_Production
     End Sub
 
     Private Sub BP_Upload_Tec_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Tec_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
 
@@ -153,8 +153,8 @@ Partial Public Class Frm_Operations_Production
     End Sub
 
     Private Sub BP_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
 

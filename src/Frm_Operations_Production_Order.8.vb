@@ -333,8 +333,8 @@ line:
     ''' Directory and File_Name are already updated by then.
     ''' </summary>
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         Try
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName

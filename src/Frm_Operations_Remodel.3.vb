@@ -14,10 +14,8 @@ Partial Public Class Frm_Operations_Remodel
     ''' it, and the current picture stays.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BP_Import.Click
-        OpenFileDialog1.ShowDialog()
-
-        ' The filter is set after the dialog has shown, so it applies from the next opening.
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
 

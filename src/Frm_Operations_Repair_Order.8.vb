@@ -371,9 +371,8 @@ Partial Public Class Frm_Operations_Repair_Order
         End If
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BP_Browse.Click
-        ' Filter is set after the dialog has shown, so it applies only from the next opening.
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         Try
 
 

@@ -484,8 +484,8 @@ Public Class Frm_Operations_Search_Inventory
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
 
         Try
             Directory = OpenFileDialog1.FileName

@@ -364,8 +364,8 @@ Public Class Frm_Reports_Attendance_Log
     End Sub
 
     Private Sub B_CSV_Click(sender As Object, e As EventArgs) Handles B_CSV.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         T_Directory.Text = OpenFileDialog1.FileName
     End Sub
 End Class

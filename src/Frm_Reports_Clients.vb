@@ -682,10 +682,10 @@ GROUP BY
     End Sub
     Private OpenFileDialog1 As New OpenFileDialog()
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
+        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         ' FileName keeps its previous value when the dialog is cancelled. An empty path means
         ' emails go without an attachment.
         OpenFileDialog1.ShowDialog()
-        OpenFileDialog1.Filter = "Image (*.*) |*.*"
         T_Directory.Text = OpenFileDialog1.FileName
 
     End Sub

@@ -238,10 +238,8 @@ delete_flag='0' and email like '%@%'  "
     End Sub
 
     Private Sub B_Browse_Click(sender As Object, e As EventArgs) Handles B_Browse.Click
-        OpenFileDialog1.ShowDialog()
-        ' The filter is set after the dialog has closed, so it applies only from the second time
-        ' the dialog opens.
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        OpenFileDialog1.ShowDialog()
         T_Directory.Text = OpenFileDialog1.FileName
     End Sub
     Private Sub T_LookUp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_LookUp.KeyPress
