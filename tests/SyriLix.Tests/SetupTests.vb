@@ -249,4 +249,36 @@ Public Class SetupTests
             main.Hide()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J09 production services supplier mapping: a supplier's name typed letter by letter stays in its box and maps the
+    ''' service type; a type already holding two active links (Update can make them) is refused like one holding one.
+    ''' </summary>
+    <Fact>
+    Public Sub J09_production_service_mapped_to_a_typed_supplier_once()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim supplier As String = Session.Unique("T1SUP")
+            Dim id As String = StockSteps.NewSupplier(supplier)
+            Dim type As String = Session.Unique("T1SRV")
+            Dim map As Frm_Setup_Production_Services_Supplier_Mapping = MainWindow.Opened(Sub() main.ProductionServicesSupplierMappingToolStripMenuItem1.PerformClick()).OfType(Of Frm_Setup_Production_Services_Supplier_Mapping).Single()
+            Dim add As Action = Sub()
+                                    map.CB_Type_Of_Service.Text = type
+                                    For Each c As Char In supplier
+                                        map.CB_Supplier.Text &= c
+                                    Next
+                                    Assert.Equal(supplier, map.CB_Supplier.Text)
+                                    map.Button1.PerformClick()
+                                End Sub
+            add()
+            Assert.Contains("Entry successfully Saved", d.Shown)
+            Assert.Equal(CDec(id), CDec(Session.Scalar("select S_ID from Setup_Production_Services_Mapping where Service_Type=@p0 and Delete_Flag='0'", type)))
+            Session.Table("insert into Setup_Production_Services_Mapping (Service_Type, S_ID, Delete_Flag) values (@p0, @p1, '0')", type, id)
+            add()
+            Assert.Contains("Combination Already Exists!", d.Shown)
+            Assert.Equal(2, CInt(Session.Scalar("select count(*) from Setup_Production_Services_Mapping where Service_Type=@p0 and Delete_Flag='0'", type)))
+            map.Dispose()
+            main.Hide()
+        End Using
+    End Sub
 End Class
