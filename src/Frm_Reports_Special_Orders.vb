@@ -62,13 +62,7 @@ Public Class Frm_Reports_Special_Orders
         Finally
             con.Close()
         End Try
-        For Each r As DataGridViewRow In DG.Rows
-            Dim old As Image = TryCast(r.Cells(1).Value, Image)
-            If old IsNot Nothing AndAlso Not r.IsNewRow Then
-                r.Cells(1).Value = Nothing
-                old.Dispose()
-            End If
-        Next
+        Cls_Grid_Picture_Column.Dispose_Images(DG)
         DG.DataSource = dt
         ' Hides the order ID (2) and the image file name (16); both are still read below.
         DG.Columns(2).Visible = False
