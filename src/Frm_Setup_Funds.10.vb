@@ -23,15 +23,7 @@ Partial Public Class Frm_Setup_Funds
 
         Else
             'Confirm the warehouse matches an active record before any row is written
-            sql = "Select ID from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' "
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Warehouse", CB_warehouse_Banks.Text)
-            adp = New SqlDataAdapter(cmd)
-            Dim DtWH As New DataTable
-            con.Open()
-            adp.Fill(DtWH)
-            con.Close()
-            If DtWH.Rows.Count = 0 Then
+            If Not Warehouse_Is_Active(CB_warehouse_Banks.Text) Then
                 Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
                 Exit Sub
             End If
@@ -395,5 +387,15 @@ Partial Public Class Frm_Setup_Funds
             S_ID2 = ""
         End Try
     End Sub
+
+    ' True when the name is an active warehouse; the transfers check it before any row is written.
+    Private Function Warehouse_Is_Active(Warehouse As String) As Boolean
+        Dim check As New SqlCommand("Select count(*) from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' ", con)
+        check.Parameters.AddWithValue("@Warehouse", Warehouse)
+        con.Open()
+        Dim Found As Integer = check.ExecuteScalar()
+        con.Close()
+        Return Found > 0
+    End Function
 
 End Class

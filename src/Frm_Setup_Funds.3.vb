@@ -218,15 +218,7 @@ Partial Public Class Frm_Setup_Funds
             Exit Sub
         End If
         'Confirm the warehouse matches an active record before any row is written
-        sql = "Select ID from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' "
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Warehouse", CB_warehouse_Banks.Text)
-        adp = New SqlDataAdapter(cmd)
-        Dim DtWH As New DataTable
-        con.Open()
-        adp.Fill(DtWH)
-        con.Close()
-        If DtWH.Rows.Count = 0 Then
+        If Not Warehouse_Is_Active(CB_warehouse_Banks.Text) Then
             Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
             Exit Sub
         End If

@@ -205,14 +205,8 @@ Partial Public Class Frm_Setup_Funds
             Exit Sub
         End If
         ' Both names must match an active warehouse before anything is written.
-        sql = "Select count(*) from Setup_Warehouses where Warehouse=@Warehouse and delete_Flag='0' "
         For Each Warehouse As String In {CB_Warehouse_From.Text, CB_Warehouse_To.Text}
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Warehouse", Warehouse)
-            con.Open()
-            Dim Found As Integer = cmd.ExecuteScalar()
-            con.Close()
-            If Found = 0 Then
+            If Not Warehouse_Is_Active(Warehouse) Then
                 Cls_Other_Functions.LocalizedMsgBox("Warehouse / Branch is mandatory", MsgBoxStyle.Information, "")
                 Exit Sub
             End If
