@@ -246,11 +246,6 @@ Partial Public Class Frm_Reports_Sales
         End Try
         DG.DataSource = g
         DG.Rows(0).Selected = False
-        If CB_With_Images.Checked AndAlso DG.Columns.Contains("Image_DB") Then
-            DG.Columns("Image_DB").Width = 150
-            DG.RowTemplate.Height = 110
-            CType(DG.Columns("Image_DB"), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
-        End If
 
         ' When cost prices are turned off in the main form, the details panel stays hidden after
         ' every run.
