@@ -42,7 +42,10 @@ Public Class Frm_Setup_Quote_Management2
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved",
                             MsgBoxStyle.Information, "")
             load_grid()
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -78,7 +81,9 @@ Public Class Frm_Setup_Quote_Management2
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         ' This runs even after No or an error; it clears the box, and hiding the buttons requires
         ' a fresh pick before the next change.
@@ -103,7 +108,9 @@ Public Class Frm_Setup_Quote_Management2
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -115,10 +122,13 @@ Public Class Frm_Setup_Quote_Management2
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         T_Quote.Clear()
         T_Quote.Focus()
