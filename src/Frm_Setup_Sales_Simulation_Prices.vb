@@ -89,6 +89,7 @@ FROM     Setup_Sales_Simulation_Prices"
         If T_Gold_Platinum.Text = "" Then T_Gold_Platinum.Text = "0"
         If T_Labor_Hours.Text = "" Then T_Labor_Hours.Text = "0"
         If T_CAD.Text = "" Then T_CAD.Text = "0"
+        If T_Gold_Gram.Text = "" Then T_Gold_Gram.Text = "0"
 
         ' No WHERE clause, so every row in Setup_Sales_Simulation_Prices is overwritten with these
         ' values, while Load_Grid only ever shows the first row.
@@ -140,8 +141,11 @@ FROM     Setup_Sales_Simulation_Prices"
         cmd.Parameters.Add("@Platinum_Price", SqlDbType.VarChar).Value = T_Gold_Platinum.Text
         cmd.Parameters.Add("@Gram_Price", SqlDbType.VarChar).Value = T_Gold_Gram.Text
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         LocalizedMsgBox("Updated Successfully")
 
