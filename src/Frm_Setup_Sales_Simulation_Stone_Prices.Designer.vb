@@ -521,7 +521,7 @@ Partial Class Frm_Setup_Sales_Simulation_Stone_Prices
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(95, 20)
         Me.Label18.TabIndex = 198
-        Me.Label18.Text = "0.30-39ct"
+        Me.Label18.Text = "0.30-0.39ct"
         '
         'Label19
         '
