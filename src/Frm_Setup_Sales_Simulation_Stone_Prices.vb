@@ -68,8 +68,11 @@ Public Class Frm_Setup_Sales_Simulation_Stone_Prices
         cmd.Parameters.Add("@Range12", SqlDbType.VarChar).Value = T_Range12.Text
         cmd.Parameters.Add("@Range13", SqlDbType.VarChar).Value = T_Range13.Text
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
         load_grid()
     End Sub
@@ -94,6 +97,22 @@ Public Class Frm_Setup_Sales_Simulation_Stone_Prices
         title = "Confirm Update !"    ' Define title.
         response = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
         If response = vbYes Then    ' User chose Yes.
+            If T_Stone_Name.Text = "" Then
+                Call Cls_Other_Functions.LocalizedMsgBox("Stone Name can not be Empty", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
+            sql = " select count(ID) FROM Stone_Ranging_Prices
+                where Stone_Name=@Stone_Name and ID<>@ID "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.Add("@Stone_Name", SqlDbType.NVarChar).Value = T_Stone_Name.Text
+            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
+            con.Open()
+            Dim cnt As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If cnt <> 0 Then
+                Call Cls_Other_Functions.LocalizedMsgBox("Stone Name Already Exists!", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
             sql = "Update Stone_Ranging_Prices set Stone_Name=@Stone_Name,Range1=@Range1
                                         ,Range2=@Range2
                                         ,Range3=@Range3
@@ -127,11 +146,14 @@ Public Class Frm_Setup_Sales_Simulation_Stone_Prices
             ' not removed, so the lookup by name still works.
             cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
-        ' Runs for both Yes and No, so answering No also clears the fields and returns the form to
-        ' add mode.
+        ' Runs for both Yes and No (not when a name check stops the update), so answering No also
+        ' clears the fields and returns the form to add mode.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -149,8 +171,11 @@ Public Class Frm_Setup_Sales_Simulation_Stone_Prices
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             End If
         Catch ex As Exception
         End Try
