@@ -82,6 +82,8 @@ Public Class Frm_Setup_Service_Details
                 Close()
             End If
         Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbExclamation, " ")
         End Try
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -167,11 +169,17 @@ Public Class Frm_Setup_Service_Details
             cmd.Parameters.AddWithValue("@fore_color", Fore & "")
             cmd.Parameters.AddWithValue("@back_color", Back & "")
             cmd.Parameters.AddWithValue("@vat_percentage", T_VAT_Percentage.Text)
-            con.Open()
-            ' SCOPE_IDENTITY returns the ID of the row just inserted, so the new record's ID is
-            ' what gets written into the grid cell below.
-            Service_ID = cmd.ExecuteScalar
-            con.Close()
+            Try
+                con.Open()
+                ' SCOPE_IDENTITY returns the ID of the row just inserted, so the new record's ID is
+                ' what gets written into the grid cell below.
+                Service_ID = cmd.ExecuteScalar
+            Catch ex As Exception
+                LocalizedMsgBox(ex.Message, vbExclamation, " ")
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
 
         Else
             Image_Flag = "1"
@@ -189,9 +197,15 @@ Public Class Frm_Setup_Service_Details
             cmd.Parameters.AddWithValue("@fore_color", Fore & "")
             cmd.Parameters.AddWithValue("@back_color", Back & "")
             cmd.Parameters.AddWithValue("@id", Service_ID)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                LocalizedMsgBox(ex.Message, vbExclamation, " ")
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
         End If
         ' Column "1" to "6" picks the matching C1 to C6 field of the fast-sales row.
         If Frm_Setup_Services.Column = "1" Then
@@ -231,7 +245,7 @@ Public Class Frm_Setup_Service_Details
         End If
     End Sub
     Private Sub CB_Link_To_Stock_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Link_To_Stock.CheckedChanged
-        If CB_Link_To_Stock.Visible = True Then
+        If CB_Link_To_Stock.Checked = True Then
             P_Stock.Visible = True
             Link_Stock_Flag = "1"
         Else
@@ -357,6 +371,8 @@ Public Class Frm_Setup_Service_Details
             If DG.Item(4, 0).Value.ToString.Trim = "1" Then
                 CB_Link_To_Stock.Checked = True
                 T_Barcode.Text = DG.Item(5, 0).Value.ToString.Trim
+                ' The stored barcode was imported when the link was saved.
+                Imported_Stock = "1"
                 P_Stock.Visible = True
             Else
                 CB_Link_To_Stock.Checked = False
