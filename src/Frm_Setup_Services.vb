@@ -41,7 +41,7 @@ Public Class Frm_Setup_Services
         ' Uses the first appSettings entry, so its position in the config file matters.
         con.ConnectionString = (ConfigurationManager.AppSettings.[Get](0))
         Load_Grid_H()
-        ' DG_Menu's width set here is replaced by Load_Grid, which runs next and sets it to 1350.
+        ' DG_Menu's width is set again by Load_Grid, which runs next and keeps it at 770 on this screen size.
         If Frm_Main.Screen_Resolution = "1024x768" Then
             DG_FAST_HEADER.Width = 750
             DG_Menu.Width = 770
@@ -195,11 +195,12 @@ Public Class Frm_Setup_Services
         DG_Menu.Columns(17).Visible = False
 
         ' Clears the cell the grid selects after binding, so no button looks chosen.
-        DG_Menu.SelectedCells(0).Selected = False
+        If DG_Menu.SelectedCells.Count > 0 Then
+            DG_Menu.SelectedCells(0).Selected = False
+        End If
         Dim x As Int16 = 0
-        ' Expects at least ten rows for the category; with fewer, Rows(x) throws, and nothing here
-        ' catches it.
-        Do
+        ' Styles up to ten rows for the category, stopping early when fewer rows were returned.
+        Do While x < 10 AndAlso x < dt.Rows.Count
             DG_Menu.Rows(x).Height = Frm_Main.Row_Template_Height
             If Col1 = "Text" Then
                 ' Reads the colours from the hidden columns, which keep their values after being
@@ -250,8 +251,12 @@ Public Class Frm_Setup_Services
                 CType(DG_Menu.Columns(5), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
             End If
             x = x + 1
-        Loop Until x = 10
-        DG_Menu.Width = "1350"
+        Loop
+        If Frm_Main.Screen_Resolution = "1024x768" Then
+            DG_Menu.Width = "770"
+        Else
+            DG_Menu.Width = "1350"
+        End If
         DG_Menu.Height = "240"
     End Sub
 
