@@ -145,12 +145,13 @@ Public Class Frm_Setup_Services_Repairs
 
         ' The result has six description columns (0-5) followed by fore/back colour pairs. Column
         ' k's colours sit at 6+2k and 7+2k. The joins are inner joins, so a row whose c1..c6 id
-        ' has no match in setup_description_Repairs is dropped.
+        ' has no match in setup_description_Repairs is dropped. The stored row number comes last,
+        ' at column 18.
         sql = " SELECT SD1.Description,SD2.Description,SD3.Description,SD4.Description,
         SD5.Description,SD6.Description,
         sd1.fore_Color,Sd1.Back_color,sd2.fore_Color,Sd2.Back_color,sd3.fore_Color,Sd3.Back_color,
         sd4.fore_Color,
-        Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,sd6.fore_Color,Sd6.Back_color
+        Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,sd6.fore_Color,Sd6.Back_color,DA.row
        
         FROM DA_FAST_SALES_Repairs DA, setup_description_Repairs SD1, setup_description_Repairs SD2,
         setup_description_Repairs SD3, 
@@ -162,10 +163,13 @@ Public Class Frm_Setup_Services_Repairs
         cmd.Parameters.AddWithValue("@type", CStr(T))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Menu.DataSource = dt
 
         If ConfigurationManager.AppSettings.Get("Grid Cell Font") <> "" Then
@@ -227,9 +231,9 @@ Public Class Frm_Setup_Services_Repairs
         DG_Menu.Columns(15).Visible = False
         DG_Menu.Columns(16).Visible = False
         DG_Menu.Columns(17).Visible = False
-        ' This needs at least one selected cell. An empty result leaves none, and the line then
-        ' throws.
-        DG_Menu.SelectedCells(0).Selected = False
+        DG_Menu.Columns(18).Visible = False
+        ' An empty result leaves no selected cell, so there is then nothing to deselect.
+        If DG_Menu.SelectedCells.Count > 0 Then DG_Menu.SelectedCells(0).Selected = False
         Dim X As Int16
         Try
             ' Only the first ten rows are styled. With fewer rows, or a failing colour lookup, the
@@ -295,10 +299,9 @@ Public Class Frm_Setup_Services_Repairs
 
         Column = DG_Menu.CurrentCell.ColumnIndex + 1
 
-        ' Maps the clicked cell to its row number in da_fast_sales_Repairs. Each category owns ten
-        ' rows, so category T covers rows (T-1)*10+1 to T*10. For example, T = 10 and the third
-        ' grid row (index 2) give 3 + 90 = 93.
-        Row = DG_Menu.CurrentCell.RowIndex + 1 + ((CInt(Header) + (7 * (CInt(Header_Row) - 1))) * 10 - 10)
+        ' Takes the clicked cell's row number in da_fast_sales_Repairs from the hidden row column,
+        ' so rows dropped by the joins do not shift it.
+        Row = Convert.ToString(DG_Menu.Item(18, DG_Menu.CurrentCell.RowIndex).Value)
 
         ' Any failure in this block, including dt.Rows(0) on an empty result, falls to the Catch.
         ' The Catch opens the editor with an empty Service_ID.
@@ -333,6 +336,7 @@ Public Class Frm_Setup_Services_Repairs
             Frm_Setup_Service_Details_Repairs.Service_ID = Service_ID.Trim
             Frm_Setup_Service_Details_Repairs.Show()
         Catch
+            con.Close()
             Service_ID = ""
             Frm_Setup_Service_Details_Repairs.Service_ID = ""
             Frm_Setup_Service_Details_Repairs.Show()
