@@ -73,13 +73,33 @@ Public Class Frm_Setup_Settings_Employees
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
             load_grid()
 
-            ' Catch any errors and ignore them
-        Catch : End Try
+            ' Report any errors and always close the connection
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         ' Try block for executing Update Employee operation
         Try
+
+            ' If employee name is empty show error
+            If T_Employee.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Employee can not be Empty", MsgBoxStyle.Information, "") : Exit Sub
+            End If
+
+            ' Check if another live employee already has this name
+            cmd = New SqlCommand(" select count(ID)FROM Setup_Employee where Employee=@Employee and delete_flag='0' and ID<>@ID ", con)
+            cmd.Parameters.AddWithValue("@Employee", T_Employee.Text)
+            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString())
+            con.Open()
+            Dim n As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If n > 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Employee Already Exists!", MsgBoxStyle.Information, "") : Exit Sub
+            End If
 
             ' Confirm update operation with user
             If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Employee Entry ?", 276, "Confirm Update !") = vbYes Then
@@ -94,8 +114,12 @@ Public Class Frm_Setup_Settings_Employees
                 con.Close()
             End If
 
-            ' Catch any errors and ignore them
-        Catch : End Try
+            ' Report any errors and always close the connection
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
+        End Try
 
         ' Reload grid with updated data
         load_grid()
@@ -125,8 +149,12 @@ Public Class Frm_Setup_Settings_Employees
                 con.Close()
             End If
 
-            ' Catch any errors and ignore them
-        Catch : End Try
+            ' Report any errors and always close the connection
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
+        End Try
 
         ' Reload grid with updated data
         load_grid()
