@@ -50,8 +50,9 @@ Public Class Frm_Setup_Settings_Item_Description
             con.Close()
             LocalizedMsgBox("Entry successfully Saved", vbInformation, "")
             load_grid()
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
     End Sub
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
@@ -61,6 +62,20 @@ Public Class Frm_Setup_Settings_Item_Description
             Dim ttl = "Confirm Update !"
             Dim MyVar = LocalizedMsgBox(msg, des, ttl)
             If MyVar = vbYes Then
+                If T_Description.Text = "" Then
+                    LocalizedMsgBox("Description can not be Empty", vbInformation, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand("select count(ID) FROM Setup_Setting_Description where Description=@Description and Description<>@OldDescription", con)
+                cmd.Parameters.AddWithValue("@Description", T_Description.Text)
+                cmd.Parameters.AddWithValue("@OldDescription", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim found As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If found > 0 Then
+                    LocalizedMsgBox("Description Already Exists!", vbInformation, "")
+                    Exit Sub
+                End If
                 ' Rows are matched by their old text, not by ID, so every row holding that text is
                 ' renamed.
                 sql = "Update Setup_Setting_Description set Description=@Description where Description=@OldDescription"
@@ -73,11 +88,13 @@ Public Class Frm_Setup_Settings_Item_Description
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
         ' The grid reloads and the buttons hide whether the user confirmed, declined or the
-        ' command failed, returning the form to add mode.
+        ' command failed (not when the empty or duplicate check stops the update), returning
+        ' the form to add mode.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -96,8 +113,9 @@ Public Class Frm_Setup_Settings_Item_Description
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, vbCritical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
