@@ -78,7 +78,9 @@ Public Class Frm_Setup_Settings_Item_Size
                 Call load_grid()
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -104,7 +106,9 @@ Public Class Frm_Setup_Settings_Item_Size
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
         ' Runs whether the user confirmed or not, so the grid and text box are reset and the edit
@@ -133,7 +137,9 @@ Public Class Frm_Setup_Settings_Item_Size
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         Call load_grid()
         B_Delete.Visible = False
