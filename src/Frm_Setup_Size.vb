@@ -24,9 +24,12 @@ Public Class Frm_Setup_Size
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         T_Size.Clear()
         T_Size.Focus()
@@ -63,7 +66,10 @@ Public Class Frm_Setup_Size
                     load_grid()
                 End If 'add successfully  
             End If
-        Catch 'catch error
+        Catch ex As Exception 'catch error
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -73,16 +79,29 @@ Public Class Frm_Setup_Size
         Try
             ' DefaultButton2 makes No the default, so pressing Enter does not confirm.
             R = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Size Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Update !") 'ask for confirm
-            If R = MsgBoxResult.Yes Then
-                sql = "Update Setup_Size set Item_Size=@NewSize where Item_Size= @OldSize"
+            If R = MsgBoxResult.Yes AndAlso T_Size.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Size can not be Empty", MsgBoxStyle.Information, "")
+            ElseIf R = MsgBoxResult.Yes Then
+                sql = "select count(ID) FROM Setup_Size where Item_Size=@NewSize and Item_Size<>@OldSize"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@NewSize", T_Size.Text)
                 cmd.Parameters.AddWithValue("@OldSize", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
+                If CInt(cmd.ExecuteScalar()) > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Size Already Exists!", MsgBoxStyle.Information, "")
+                Else
+                    sql = "Update Setup_Size set Item_Size=@NewSize where Item_Size= @OldSize"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@NewSize", T_Size.Text)
+                    cmd.Parameters.AddWithValue("@OldSize", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    cmd.ExecuteNonQuery()
+                End If
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
         ' Reloads whether the user confirmed or not. The size box is cleared, and both buttons
         ' stay hidden until a row is picked again.
@@ -103,7 +122,10 @@ Public Class Frm_Setup_Size
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
