@@ -55,12 +55,30 @@ Public Class Frm_Setup_Source
             End If
 
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         Try
+
+            If T_Source.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Source can not be Empty", vbInformation, "")
+                Exit Sub
+            End If
+            cmd = New SqlCommand("select count(ID) FROM Setup_Source where Source=@NewSource and Source<>@OldSource", con)
+            cmd.Parameters.AddWithValue("@NewSource", T_Source.Text)
+            cmd.Parameters.AddWithValue("@OldSource", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+            con.Open()
+            Dim found As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If found > 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Source Already Exists!", vbInformation, "")
+                Exit Sub
+            End If
 
             Dim msg As Object = "Are you sure you want to Update the Source Entry ?"
             ' 36 combines vbYesNo and vbQuestion, which gives the Yes answer tested below.
@@ -82,10 +100,14 @@ Public Class Frm_Setup_Source
             End If
 
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         ' The grid is reloaded and both buttons hidden whether the user confirmed, declined or the
-        ' command failed, so a stale selection cannot be reused.
+        ' command failed (not when the empty or duplicate check stops the update), so a stale
+        ' selection cannot be reused.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -109,7 +131,10 @@ Public Class Frm_Setup_Source
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical, "")
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
