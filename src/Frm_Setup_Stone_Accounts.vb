@@ -59,6 +59,7 @@ Public Class Frm_Setup_Stone_Accounts
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -79,6 +80,8 @@ Public Class Frm_Setup_Stone_Accounts
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -113,6 +116,8 @@ Public Class Frm_Setup_Stone_Accounts
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
             load_grid()
         Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 End Class
