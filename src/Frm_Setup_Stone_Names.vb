@@ -70,7 +70,9 @@ Public Class Frm_Setup_Stone_Names
             End If
 
         Catch ex As Exception
-
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
@@ -84,6 +86,17 @@ Public Class Frm_Setup_Stone_Names
             Response = LocalizedMsgBox(Msg, Style, Title)
             If Response = vbYes Then    ' User chose Yes.
 
+                sql = " select count(ID)FROM Setup_Stone_Names where Name=@Name and Name<>@OldName "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Name", T_Name.Text)
+                cmd.Parameters.AddWithValue("@OldName", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim count As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If count > 0 Then
+                    LocalizedMsgBox("Name Already Exists!", MsgBoxStyle.Information)
+                    Exit Sub
+                End If
                 sql = "Update Setup_Stone_Names set Name=@Name
                 , Abbreviation =@Abbreviation 
                 where Name= @OldName"
@@ -100,9 +113,12 @@ Public Class Frm_Setup_Stone_Names
             Else
             End If
         Catch ex As Exception
-
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
-        ' The grid reloads and the buttons hide even after No, which clears both text boxes.
+        ' The grid reloads and the buttons hide even after No, which clears both text boxes; a
+        ' taken name leaves them as typed.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -127,7 +143,9 @@ Public Class Frm_Setup_Stone_Names
 
             End If
         Catch ex As Exception
-
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
