@@ -74,7 +74,9 @@ Public Class Frm_Setup_Type_Stone
                     load_grid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -99,7 +101,10 @@ Public Class Frm_Setup_Type_Stone
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch : End Try
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        End Try
         ' The grid reloads and both buttons are hidden even when the user answers No, so a row
         ' must be picked again.
         load_grid()
@@ -122,7 +127,10 @@ Public Class Frm_Setup_Type_Stone
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch : End Try
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        End Try
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
