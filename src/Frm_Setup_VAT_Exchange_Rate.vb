@@ -82,8 +82,11 @@ Public Class Frm_Setup_VAT_Exchange_Rate
             cmd.Parameters.AddWithValue("@To", DTP_Date_To.Text)
             cmd.Parameters.AddWithValue("@Rate", T_Rate.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
             Call Load_Grid()
