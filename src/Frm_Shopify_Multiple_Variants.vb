@@ -43,8 +43,9 @@ Public Class Frm_Shopify_Multiple_Variants
                 Load_Grid()
                 T_Variant_ID.Clear()
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
         Load_Grid()
         B_Delete.Visible = False
@@ -69,7 +70,9 @@ Public Class Frm_Shopify_Multiple_Variants
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
         Load_Grid()
         B_Delete.Visible = False
@@ -119,15 +122,21 @@ Public Class Frm_Shopify_Multiple_Variants
                 values (@Stock_ID,@Barcode,@Product_ID,@Variant_ID,@Delete_Flag) 
                 "
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.Add("@Stock_ID", SqlDbType.NVarChar).Value = Me.Stock_ID
-        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = Me.Barcode
+        cmd.Parameters.Add("@Stock_ID", SqlDbType.NVarChar).Value = If(Me.Stock_ID, "")
+        cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = If(Me.Barcode, "")
         cmd.Parameters.Add("@Product_ID", SqlDbType.NVarChar).Value = T_PRODUCT_ID.Text
         cmd.Parameters.Add("@Variant_ID", SqlDbType.NVarChar).Value = T_Variant_ID.Text
         ' New rows get '0' so Load_Grid shows them.
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message)
+            Exit Sub
+        Finally
+            con.Close()
+        End Try
         Me.Load_Grid()
         T_Variant_ID.Clear()
     End Sub
