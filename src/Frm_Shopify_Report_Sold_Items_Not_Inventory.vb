@@ -24,16 +24,19 @@ Public Class Frm_Shopify_Report_Sold_Items_Not_Inventory
                 "
 
         cmd = New SqlCommand(sql, con)
-        ' The picker text plus a time is parsed by the database, so it depends on the short date
+        ' The picker dates are passed as typed date values, so they do not depend on the short date
         ' format. The range runs from the start of the first day to 11:59:59 PM on the last.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim table As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(table)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(table)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = table
     End Sub
 
