@@ -59,9 +59,12 @@ Public Class Frm_Shopify_Set_Items_Mapping
         cmd.Parameters.Add("@Item_Variant_ID", SqlDbType.NVarChar).Value = T_Item_Variant_ID.Text
         ' Rows are never removed; Delete_Flag '0' marks a live row, and the grid only shows those.
         cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Load_Grid()
         ' The set fields stay filled so more items can be added to the same set one after another.
         T_Item_Variant_ID.Clear()
@@ -133,7 +136,9 @@ Public Class Frm_Shopify_Set_Items_Mapping
                 T_Item_Product_ID.Clear()
                 T_Item_Product_ID.Focus()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
         ' The grid reloads and the buttons hide whether or not the user confirmed, so a row must
         ' be picked again first.
@@ -160,7 +165,9 @@ Public Class Frm_Shopify_Set_Items_Mapping
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
         Load_Grid()
         B_Delete.Visible = False
