@@ -78,14 +78,18 @@ Public Class Frm_Statistics_Sales
                     cmd.Parameters.AddWithValue("@Month", DG_Temp.Item(1, i).Value.ToString)
 
                     con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
                     i = i + 1
                 Loop Until i = DG_Temp.RowCount - 1
 
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
         End Try
 
         Dim cr As CR_Stats_Sales = New CR_Stats_Sales
@@ -110,15 +114,15 @@ Public Class Frm_Statistics_Sales
     ''' TOP 10 applies to each side of the UNION ALL separately, so up to 20 rows can come back.
     ''' </summary>
     Sub Top_10_Clients()
-        sql = "select top 10 round(sum(total),2) ,  C.Name  from Order_Main SC, Clients C" & _
+        sql = "select * from (select top 10 round(sum(total),2) 'Total',  C.Name  from Order_Main SC, Clients C" & _
               " where sc.C_ID=C.ID and  sc.O_Date between @From and @To" & _
-              " group by C.Name " & _
+              " group by C.Name order by sum(total) desc) S" & _
               " Union All " & _
-              " select top 10 round(sum(Total),2)*(-1),  C.Name" & _
+              " select * from (select top 10 round(sum(Total),2)*(-1) 'Total',  C.Name" & _
               " from Order_Return orr , Clients C " & _
               " where  orr.C_ID=C.ID and " & _
               " orr.Entry_Date between @From and @To" & _
-              " group by C.Name "
+              " group by C.Name order by sum(Total) desc) R"
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
@@ -237,8 +241,10 @@ Public Class Frm_Statistics_Sales
                 Loop Until i = DG_Temp.RowCount - 1
 
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MessageBox.Show(ex.Message)
+            Return
         End Try
 
         Dim cr As CR_Stats_Polish = New CR_Stats_Polish
