@@ -35,8 +35,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' opens it for its single statement and closes it straight after, leaving it closed for
         ' the next handler.
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Result comes from the branch above, giving text such as "Send_SMS_Auto Enabled !".
         Cls_Other_Functions.LocalizedMsgBox("Send_SMS_Auto " & Result & " !")
 
