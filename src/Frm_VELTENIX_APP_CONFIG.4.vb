@@ -225,8 +225,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMTP_Port.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMTP_PORT = T_SMTP_Port.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
