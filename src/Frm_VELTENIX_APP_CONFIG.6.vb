@@ -686,11 +686,14 @@ Partial Class Frm_VELTENIX_APP_CONFIG
         Dim dt_warehouse As New DataTable
         ' The connection is opened before the adapter runs and closed right after the fill.
         ' Nothing else in this method uses it.
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        ' The DataTable gets one column, Warehouse, and one row per active warehouse.
-        adp.Fill(dt_warehouse)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            ' The DataTable gets one column, Warehouse, and one row per active warehouse.
+            adp.Fill(dt_warehouse)
+        Finally
+            con.Close()
+        End Try
         Dim jg As Integer
         Try
             jg = 0
