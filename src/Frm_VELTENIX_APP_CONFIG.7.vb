@@ -142,8 +142,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' empty string rather than NULL.
         cmd.Parameters.AddWithValue("@Row_Template_Height", T_Row_Template_Height.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Frm_Main receives the raw text exactly as typed, the same value that was just saved.
         Frm_Main.Row_Template_Height = T_Row_Template_Height.Text
         Call LocalizedMsgBox("Updated Successfully!")
