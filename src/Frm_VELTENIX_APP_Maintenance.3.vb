@@ -56,27 +56,31 @@ ORDER BY HF_ID DESC "
 
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If T_Query.Text.StartsWith("Select") Then
-            sql = T_Query.Text
+        Try
+            If T_Query.Text.TrimStart().StartsWith("Select", StringComparison.OrdinalIgnoreCase) Then
+                sql = T_Query.Text
 
-            cmd = New SqlClient.SqlCommand(sql, con)
-            adp = New SqlClient.SqlDataAdapter(cmd)
-            Dim dt As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
-            DataGrid.DataSource = dt
-            Cls_Other_Functions.LocalizedMsgBox("Select Successfully Executed")
-        Else
-            sql = T_Query.Text
-            cmd = New SqlClient.SqlCommand(sql, con)
+                cmd = New SqlClient.SqlCommand(sql, con)
+                adp = New SqlClient.SqlDataAdapter(cmd)
+                Dim dt As New DataTable
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+                con.Close()
+                DataGrid.DataSource = dt
+                Cls_Other_Functions.LocalizedMsgBox("Select Successfully Executed")
+            Else
+                sql = T_Query.Text
+                cmd = New SqlClient.SqlCommand(sql, con)
 
-            con.Open()
-            cmd.ExecuteNonQuery()
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
+                Cls_Other_Functions.LocalizedMsgBox("Update/Delete Successfully Executed")
+            End If
+        Finally
             con.Close()
-            Cls_Other_Functions.LocalizedMsgBox("Update/Delete Successfully Executed")
-        End If
+        End Try
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         T_To.Text = Security1.encryptString(T_From.Text)
@@ -148,10 +152,13 @@ ORDER BY HF_ID DESC "
         requestStream.Close()
 
         'Get response
-        Dim streamReader As New System.IO.StreamReader(httpWebRequest2.GetResponse().GetResponseStream())
+        Using response As System.Net.WebResponse = httpWebRequest2.GetResponse()
+            Using streamReader As New System.IO.StreamReader(response.GetResponseStream())
 
 
-        Result = streamReader.ReadToEnd()
+                Result = streamReader.ReadToEnd()
+            End Using
+        End Using
         Load_Array()
     End Sub
     Public Sub Load_Array()
@@ -164,6 +171,7 @@ ORDER BY HF_ID DESC "
 
         'Create JArray from JObject
         Dim _jArray As JArray = CType(_jObject.SelectToken("response.body.price"), JArray)
+        If _jArray Is Nothing Then Exit Sub
 
         'Iterate through every items in the array
         For Each x In _jArray
@@ -223,7 +231,8 @@ ORDER BY HF_ID DESC "
     Private Sub B_Print_Barcod_Click(sender As Object, e As EventArgs) Handles B_Print_Barcod.Click
         Try
             Cls_Raw_Printer_Helper.SendFileToPrinter("Xprinter XP-360B", "C:\Testx.prn")
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
 
 
@@ -245,7 +254,7 @@ ORDER BY HF_ID DESC "
 
     Private Sub B_Create_PRN_File_Click(sender As Object, e As EventArgs) Handles B_Create_PRN_File.Click
         Dim file As System.IO.StreamWriter
-        file = My.Computer.FileSystem.OpenTextFileWriter("C:\Testx.prn", True)
+        file = My.Computer.FileSystem.OpenTextFileWriter("C:\Testx.prn", False)
 
         file.Write("<xpml><page quantity='0' pitch='25.4 mm'></xpml>SIZE 25.2 mm, 20.0 mm
 GAP 3.00 mm, 0 mm
@@ -348,7 +357,11 @@ ORDER BY HF_ID DESC "
                     CI = "C:\Backoffice\Empty.jpg"
                 End If
 
-                PictureBox1.BackgroundImage = System.Drawing.Bitmap.FromFile(CI)
+                Dim oldImg As Image = PictureBox1.BackgroundImage
+                Using srcImg As Image = System.Drawing.Bitmap.FromFile(CI)
+                    PictureBox1.BackgroundImage = New Bitmap(srcImg)
+                End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
                 PictureBox1.BackgroundImageLayout = ImageLayout.Zoom
 
 
@@ -361,13 +374,16 @@ ORDER BY HF_ID DESC "
                     If Frm_Main.Compress_Images.Trim <> "1" Then
                         Dim newImg As Image = Cls_Other_Functions.ResizeAndPadImage(btmp, 1)
                         newImg.Save(imgstream, Imaging.ImageFormat.Jpeg)
+                        newImg.Dispose()
                     Else
                         Dim newImg As Image = Cls_Other_Functions.ResizeAndPadImageWithCompression(btmp, 1, 500)
                         newImg.Save(imgstream, Imaging.ImageFormat.Jpeg)
+                        newImg.Dispose()
                     End If
                 Else
                     btmp.Save(imgstream, Imaging.ImageFormat.Jpeg)
                 End If
+                btmp.Dispose()
                 con.Open()
                 cmd = New SqlClient.SqlCommand(sql, con)
 
@@ -383,6 +399,7 @@ ORDER BY HF_ID DESC "
             Loop
             Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
         Catch
+            con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Completed " & x & " Out of " & ds.Rows.Count & " -  Last Inventory ID done " & ds.Rows.Item(x).ItemArray(0).ToString)
         End Try
 
