@@ -43,8 +43,8 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 Dim MS As System.IO.MemoryStream
                 Try
                     MS = New System.IO.MemoryStream(DirectCast(dt5.Rows(I)("Image_DB"), Byte()))
+                    If PB_Gallery1.BackgroundImage IsNot Nothing Then PB_Gallery1.BackgroundImage.Dispose()
                     PB_Gallery1.BackgroundImage = Image.FromStream(MS)
-                    MS.Dispose()
                 Catch
                     ' When the bytes are not a readable image, the background becomes Nothing.
                     ' bmOrig.Width below then throws, and the outer Catch skips this row with no
@@ -55,13 +55,14 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 File_Name = dt5.Rows(I)("Barcode")
 
                 ' Drawing onto a new Bitmap gives an image that no longer depends on the
-                ' MemoryStream disposed above. GDI+ needs the source stream of Image.FromStream to
-                ' stay open while that image is used or saved.
+                ' MemoryStream, which is disposed once drawing is done. GDI+ needs the source stream
+                ' of Image.FromStream to stay open while that image is used or saved.
                 Dim bmOrig As Image = PB_Gallery1.BackgroundImage
                 Dim bmNew As New Bitmap(bmOrig.Width, bmOrig.Height)
                 Dim g As Graphics = Graphics.FromImage(bmNew)
                 g.DrawImageUnscaled(bmOrig, Point.Empty)
                 g.Dispose()
+                MS.Dispose()
 
                 ' The file name is the barcode plus ".jpg", so a later row with the same barcode
                 ' overwrites the earlier file.
@@ -99,12 +100,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
 
         Dim File_Name As String
         Dim I As Integer = 0
-        Do
+        Do While I < dt5.Rows.Count
             sql = "Select Image_DB,Barcode From Inventory where ID = @ID "
             cmd = New SqlClient.SqlCommand(sql, con)
-            ' This row access sits outside any Try, and the body runs before the count is tested.
-            ' The handler therefore needs at least one matching row; with none, Rows(0) throws out
-            ' of the click handler.
+            ' This row access sits outside any Try. The count is tested before the body runs, so
+            ' with no matching row the loop is skipped.
             cmd.Parameters.AddWithValue("@ID", dt5.Rows(I)("ID").ToString)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dt4 As New DataTable
@@ -141,7 +141,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             File_Name = ""
             I = I + 1
 
-        Loop Until I = dt5.Rows.Count
+        Loop
 
         Cls_Other_Functions.LocalizedMsgBox("Job Done!")
 
@@ -170,9 +170,9 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         con.Close()
 
         Dim i As Integer = 0
-        ' As in Button48, the body runs before the count is tested, so at least one row must
-        ' match. Each row is updated on its own open and close of the connection.
-        Do
+        ' As in Button48, the count is tested before the body runs, so with no matching row the
+        ' loop is skipped. Each row is updated on its own open and close of the connection.
+        Do While i < dt.Rows.Count
             sql = " Update   Inventory
 set Image_DB2=cast(Image_DB as varbinary(max)) where ID = @ID "
             con.Open()
@@ -183,7 +183,7 @@ set Image_DB2=cast(Image_DB as varbinary(max)) where ID = @ID "
 
             i = i + 1
 
-        Loop Until i = dt.Rows.Count
+        Loop
 
         Cls_Other_Functions.LocalizedMsgBox("Job Done!")
 
