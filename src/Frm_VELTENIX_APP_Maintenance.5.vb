@@ -12,6 +12,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         ' The stored flag is the opposite of Checked as read here. False writes '1' and reports
         ' Enabled; True writes '0' and reports Disabled. If the comparison changes, both branches
         ' must change with it.
+        Dim New_Value As String
         If TG_Sales_Order_Auto_Add.Checked = False Then
             ' There is no WHERE clause, so every row of VELTENIX_App_Config gets the value. The table
             ' is handled as one shop-wide settings row.
@@ -19,11 +20,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             Result = "Enabled"
             ' In memory the flags are the strings "1" and "0", the same text as the quoted
             ' literals sent to the database.
-            Frm_Main.Sales_Order_Automatic_Add = "1"
+            New_Value = "1"
         Else
             sql = "Update VELTENIX_App_Config Set Sales_Order_Automatic_Add='0'"
             Result = "Disabled"
-            Frm_Main.Sales_Order_Automatic_Add = "0"
+            New_Value = "0"
         End If
         ' sql, cmd and Result are overwritten by every handler, so each handler assigns them
         ' before using them.
@@ -31,11 +32,15 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         ' Open is called without checking the state first. SqlConnection throws if the connection
         ' is already open, so con must be closed when this handler starts.
         con.Open()
-        ' If the update throws, Close, the Frm_Main assignment and the message are all skipped. If
-        ' VELTENIX_App_Config has no rows, nothing is written, but Frm_Main is still set and the
-        ' message still appears, because the row count is not checked.
-        cmd.ExecuteNonQuery()
-        con.Close()
+        ' If the update throws, the connection is still closed, but the Frm_Main assignment and the
+        ' message are skipped. If VELTENIX_App_Config has no rows, nothing is written, but Frm_Main
+        ' is still set and the message still appears, because the row count is not checked.
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
+        Frm_Main.Sales_Order_Automatic_Add = New_Value
         ' The message joins a label and Result. For example, "Sales_Order_Auto_Add" and "Enabled"
         ' give "Sales_Order_Auto_Add Enabled !". The label here differs from the column name
         ' Sales_Order_Automatic_Add.
