@@ -141,8 +141,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Image_X_Axis.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image_X_Axis = T_Main_Image_X_Axis.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -157,8 +160,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Image_Y_Axis.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image_Y_Axis = T_Main_Image_Y_Axis.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -173,8 +179,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Gold_Ounce_Selling_Uplift.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Gold_Ounce_Selling_Uplift = T_Gold_Ounce_Selling_Uplift.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
