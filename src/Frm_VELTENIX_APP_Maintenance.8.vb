@@ -27,8 +27,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         ' con is shared by every handler on this form and must be closed when a handler starts,
         ' because SqlConnection.Open throws on a connection that is already open.
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamonds_Inventory_Filter_By_Ounce " & Result & " !")
     End Sub
 
@@ -426,6 +429,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                         End If
                     Next
                 Loop
+                frm.Dispose()
             End If
         Next
 
@@ -457,21 +461,26 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         con.Close()
         Dim ID1 As String
         Dim i As Integer = 0
+        Dim failedRows As Integer = 0
         Do While i < DT.Rows.Count
 
             ' Image_DB is never NULL here, because DATALENGTH of NULL is NULL and fails the > 200
             ' test.
             ID1 = CStr(DT.Rows(i).ItemArray(0))
 
+            Dim oldImage As Image = PB_Gallery1.BackgroundImage
             Try
                 Dim MyByte1 As Byte() = DT.Rows(i)("Image_DB")
                 Dim M01 As New IO.MemoryStream(MyByte1)
-                PB_Gallery1.BackgroundImage = Image.FromStream(M01)
+                Using streamImage As Image = Image.FromStream(M01)
+                    PB_Gallery1.BackgroundImage = New Bitmap(streamImage)
+                End Using
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 M01.Dispose()
             Catch ex As Exception
                 PB_Gallery1.BackgroundImage = Nothing
             End Try
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             sql = " Update Inventory set
                             Image_DB=@Image_DB
@@ -481,7 +490,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             Try
 
                 ' The decoded photo reaches this line only through PB_Gallery1. When decoding
-                ' failed above, BackgroundImage is Nothing, New Bitmap throws, and the empty Catch
+                ' failed above, BackgroundImage is Nothing, New Bitmap throws, and the Catch
                 ' skips the update, so that row keeps its original bytes.
                 Dim bmp As Bitmap = New Bitmap(PB_Gallery1.BackgroundImage)
                 Dim newImage As Image = Cls_Other_Functions.ResizeAndPadImageWithCompression(bmp, 1, 500)
@@ -489,6 +498,8 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 ' Every rewritten image is stored as JPEG, whatever format the original bytes were
                 ' in.
                 newImage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+                newImage.Dispose()
+                bmp.Dispose()
 
                 con.Open()
                 cmd = New SqlCommand(sql, con)
@@ -497,13 +508,19 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 cmd.ExecuteNonQuery()
                 con.Close()
             Catch
+                If con.State = ConnectionState.Open Then con.Close()
+                failedRows += 1
             End Try
 
             ms.Flush()
             ms.Dispose()
             i += 1
         Loop
-        Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        If failedRows > 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Completed, rows not updated: " & failedRows)
+        Else
+            Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        End If
     End Sub
 
     ''' <summary>
@@ -527,7 +544,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         Dim messageList As New System.Text.StringBuilder()
 
         ' Regular expression pattern to match MsgBox text
-        Dim pattern As String = "MsgBox\(""([^""])""(?:,\s*vb.?,\s*""([^""])""|\s,""\s*([^""])""|\s$)?"
+        Dim pattern As String = "MsgBox\(""([^""]*)""(?:,\s*vb.?,\s*""([^""]*)""|\s,""\s*([^""]*)""|\s$)?"
 
         ' Process each file to find MsgBox text
         For Each vbFile As String In vbFiles
