@@ -19,6 +19,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         con.Close()
 
         Dim i As String
+        Dim failedRows As Integer = 0
 
         For index = 0 To dt.Rows.Count - 1
             ' The first column is the ID. It is kept as text and sent as NVarChar in the UPDATE.
@@ -27,7 +28,9 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             Try
                 Dim M As New MemoryStream(CType(dt.Rows(index)("Image_DB"), Byte()))
                 ' The picture box carries the decoded image to the re-encode step below.
-                PB_Gallery1.BackgroundImage = Image.FromStream(M)
+                Using Src As Image = Image.FromStream(M)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Src)
+                End Using
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 M.Dispose()
             Catch
@@ -59,13 +62,20 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 cmd.ExecuteNonQuery()
                 con.Close()
             Catch
+                failedRows += 1
+            Finally
+                con.Close()
             End Try
             'ByUsing Memory Stream 
 
             M2.Flush()
             M2.Dispose()
         Next
-        Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        If failedRows > 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Completed, rows not updated: " & failedRows)
+        Else
+            Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        End If
 
 
     End Sub
@@ -86,13 +96,22 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         con.Close()
 
         Dim i As String
+        Dim failedRows As Integer = 0
 
         For index = 0 To dt.Rows.Count - 1
             i = dt.Rows(index).ItemArray(0)
             'Convert Binary To Image
 
             Dim M As New MemoryStream(CType(dt.Rows(index)("Image2"), Byte()))
-            PB_Gallery1.BackgroundImage = Image.FromStream(M)
+            Dim OldImage As Image = PB_Gallery1.BackgroundImage
+            Try
+                Using Src As Image = Image.FromStream(M)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Src)
+                End Using
+            Catch
+                PB_Gallery1.BackgroundImage = Nothing
+            End Try
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
             M.Dispose()
 
@@ -102,21 +121,32 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                             Where ID=@ID  "
             'SQL Code For Inserting The Binary To Database 
             Dim M2 As New MemoryStream
-            Dim B As New Bitmap(PB_Gallery1.BackgroundImage)
-            Dim ResizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(B, 1, 200)
-            ResizedImage.Save(M2, Imaging.ImageFormat.Jpeg)
-            con.Open()
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = i
-            cmd.Parameters.Add("@Image2", SqlDbType.Image).Value = M2.ToArray()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                Using B As New Bitmap(PB_Gallery1.BackgroundImage)
+                    Dim ResizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(B, 1, 200)
+                    ResizedImage.Save(M2, Imaging.ImageFormat.Jpeg)
+                    ResizedImage.Dispose()
+                End Using
+                con.Open()
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = i
+                cmd.Parameters.Add("@Image2", SqlDbType.Image).Value = M2.ToArray()
+                cmd.ExecuteNonQuery()
+            Catch
+                failedRows += 1
+            Finally
+                con.Close()
+            End Try
             'ByUsing Memory Stream 
 
             M2.Flush()
             M2.Dispose()
         Next
-        Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        If failedRows > 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Completed, rows not updated: " & failedRows)
+        Else
+            Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        End If
 
     End Sub
 
@@ -136,6 +166,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         con.Close()
 
         Dim i As String
+        Dim failedRows As Integer = 0
 
         For index = 0 To dt.Rows.Count - 1
             i = dt.Rows(index).ItemArray(0)
@@ -167,13 +198,20 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 cmd.ExecuteNonQuery()
                 con.Close()
             Catch
+                failedRows += 1
+            Finally
+                con.Close()
             End Try
             'ByUsing Memory Stream 
 
             M2.Flush()
             M2.Dispose()
         Next
-        Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        If failedRows > 0 Then
+            Cls_Other_Functions.LocalizedMsgBox("Completed, rows not updated: " & failedRows)
+        Else
+            Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
+        End If
     End Sub
 
     Private Sub Button68_Click(sender As Object, e As EventArgs) Handles Button68.Click
