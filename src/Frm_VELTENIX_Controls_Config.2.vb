@@ -102,20 +102,20 @@ Partial Public Class Frm_VELTENIX_Controls_Config
     ''' '1' is stored.
     ''' </summary>
     Private Sub TG_Gold_Ounce_Click(sender As Object, e As EventArgs) Handles TG_Gold_Ounce.Click
+        Dim newValue As String
         If TG_Gold_Ounce.Checked = False Then
             ' The value is quoted as text to match the "1"/"0" strings held in Frm_Main. The
             ' column name is fixed in the statement, and only the record key is a parameter.
             sql = "Update VELTENIX_Controls_Config Set Gold_Ounce='1' where counter=@counter "
             Result = "Enabled"
-            ' The running setting changes before the database write. If Open or ExecuteNonQuery
-            ' throws, Frm_Main already holds the new value while the row keeps the old one. Close
-            ' is then never reached, so the connection stays open.
-            Frm_Main.Gold_Ounce_Control = "1"
+            ' The running setting changes only after the database write has updated a row, and
+            ' the connection is closed even when Open or ExecuteNonQuery throws.
+            newValue = "1"
 
         Else
             sql = "Update VELTENIX_Controls_Config Set Gold_Ounce='0' where counter=@counter "
             Result = "Disabled"
-            Frm_Main.Gold_Ounce_Control = "0"
+            newValue = "0"
 
         End If
 
@@ -124,20 +124,23 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         ' whatever they held from the previous one.
         cmd = New SqlCommand(sql, con)
         ' Appending "" passes Counter as a string and turns Nothing into an empty string. The row
-        ' count from ExecuteNonQuery is not read. If no row has this counter, nothing is stored,
-        ' yet the running setting has already changed and the message still reports the new state.
+        ' count from ExecuteNonQuery decides whether the running setting changes. If no row has
+        ' this counter, nothing is stored and the setting stays, though the message still reports the new state.
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            If cmd.ExecuteNonQuery() > 0 Then Frm_Main.Gold_Ounce_Control = newValue
+        Finally
+            con.Close()
+        End Try
         ' The text shows the setting and its new state, for example "Gold_Ounce_Control Enabled !"
         ' when the switch was off before the click.
         Call LocalizedMsgBox("Gold_Ounce_Control " & Result & " !")
     End Sub
 
     ''' <summary>
-    ''' This follows the same order as the gold ounce switch: the stored value is the inverse of
-    ''' Checked as read at the click, and the running setting changes before the write.
+    ''' Like the gold ounce switch, the stored value is the inverse of Checked as read at the click.
+    ''' Here the running setting changes before the write.
     ''' </summary>
     Private Sub TG_Price_Per_Gram_18K_Click(sender As Object, e As EventArgs) Handles TG_Price_Per_Gram_18K.Click
         If TG_Price_Per_Gram_18K.Checked = False Then
