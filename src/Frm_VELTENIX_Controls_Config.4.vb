@@ -37,10 +37,13 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         ' whatever type Frm_Main.Counter has.
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        ' Only the row whose counter matches is changed. If no such row exists, zero rows are
-        ' affected, nothing is inserted, and the message below still reports the change.
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            ' Only the row whose counter matches is changed. If no such row exists, zero rows are
+            ' affected, nothing is inserted, and the message below still reports the change.
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' The message starts with the Frm_Main flag name so the user can tell which setting
         ' changed. For example, Toggle16 with Checked False shows "Total_Cost_Control Enabled !".
@@ -70,8 +73,12 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+            cmd.Dispose()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Total_Stones_Control " & Result & " !")
 
@@ -453,8 +460,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("import_icon_Control " & Result & " !")
 
