@@ -158,6 +158,8 @@ FROM     RFID_Prefix_Suffix"
                         ' Prints the high and low bytes of the module version as two digits each.
                         ' Example: &H0102 gives "0102".
                         L_HardwareVersion.Text = String.Format("Hardware Version: {0}", String.Format("{0:D2}{1:D2}", (moduleVersion >> 8) And 255, moduleVersion And 255))
+                    Else
+                        Reader.VH_DisconnectScannerUsb(rfidReaderHandle)
                     End If
                 End If
             End If
@@ -169,7 +171,9 @@ FROM     RFID_Prefix_Suffix"
 
     Private Sub B_Disconnect_Click(sender As Object, e As EventArgs) Handles B_Disconnect.Click
         Try
-            If rfidReaderConnectionStatus Then
+            ' Disconnecting is refused while the read loop is still running, so reads must be
+            ' stopped first.
+            If rfidReaderConnectionStatus AndAlso Not rfidReaderBackgroundWorker.IsBusy Then
                 rfidReaderCommandResult = Reader.VH_DisconnectScannerUsb(rfidReaderHandle)
                 rfidReaderConnectionStatus = False
                 L_Status.Text = "DisConnected"
@@ -270,7 +274,8 @@ FROM     RFID_Prefix_Suffix"
                         Next
                         ' Four hex characters make one 16-bit word. Example: 24 characters give 12
                         ' bytes and 6 words.
-                        btWordLength = CShort(labelLength.Trim().Length \ 4)
+                        ' A partial last word is padded with zero.
+                        btWordLength = CShort((labelLength.Trim().Length + 3) \ 4)
                         rfidReaderCommandResult = Reader.EPC1G2_WriteEPC(rfidReaderHandle, CByte(btWordLength), bLabelID, nErrorCode, btWriteAddress)
                         If rfidReaderCommandResult.Equals(rfidReaderCommandSuccessResult) Then
                             MessageBox.Show("RFID write operation has been completed.", "Status", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
