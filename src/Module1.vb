@@ -12,20 +12,21 @@ Module Module1
     ''' </summary>
     Function runquery(ByVal nm As String, ByVal valuee As String)
         Try
-            Dim co As New SqlConnection
-            ' The connection string is the first appSettings entry, so its order in the config
-            ' matters.
-            co.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
-            If co.State = ConnectionState.Closed Then co.Open()
-            Dim cmm As New SqlCommand
-            cmm.CommandText = nm
+            Using co As New SqlConnection
+                ' The connection string is the first appSettings entry, so its order in the config
+                ' matters.
+                co.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
+                If co.State = ConnectionState.Closed Then co.Open()
+                Dim cmm As New SqlCommand
+                cmm.CommandText = nm
 
-            ' The command text may use only @value, always bound as a string.
-            cmm.Parameters.AddWithValue("@value", valuee)
-            cmm.Connection = co
-            cmm.ExecuteNonQuery()
-            co.Close()
-            Return "Done"
+                ' The command text may use only @value, always bound as a string.
+                cmm.Parameters.AddWithValue("@value", valuee)
+                cmm.Connection = co
+                cmm.ExecuteNonQuery()
+                co.Close()
+                Return "Done"
+            End Using
         Catch ex As Exception
             Return ex.ToString
         End Try
