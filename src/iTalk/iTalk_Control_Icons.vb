@@ -25,13 +25,16 @@ Namespace iTalk
                 .TextRenderingHint = TextRenderingHint.ClearTypeGridFit
                 ' A 29 px gray disc with a 25 px background-coloured disc inside leaves a 2 px
                 ' ring.
-                .FillEllipse(New SolidBrush(Color.Gray), New Rectangle(1, 1, 29, 29))
-                .FillEllipse(New SolidBrush(Color.FromArgb(246, 246, 246)), New Rectangle(3, 3, 25, 25))
+                Using ring As New SolidBrush(Color.Gray), inner As New SolidBrush(Color.FromArgb(246, 246, 246))
+                    .FillEllipse(ring, New Rectangle(1, 1, 29, 29))
+                    .FillEllipse(inner, New Rectangle(3, 3, 25, 25))
+                End Using
 
-                Dim fore As New SolidBrush(Color.Gray)
-                ' The negative Y offset lifts the large glyph so it sits inside the ring rather
-                ' than below it.
-                .DrawString("¡", New Font("Segoe UI", 25, FontStyle.Bold), fore, New Rectangle(4, -14, Width, 43), New StringFormat With {.Alignment = StringAlignment.Near, .LineAlignment = StringAlignment.Near})
+                Using fore As New SolidBrush(Color.Gray), glyphFont As New Font("Segoe UI", 25, FontStyle.Bold), sf As New StringFormat With {.Alignment = StringAlignment.Near, .LineAlignment = StringAlignment.Near}
+                    ' The negative Y offset lifts the large glyph so it sits inside the ring rather
+                    ' than below it.
+                    .DrawString("¡", glyphFont, fore, New Rectangle(4, -14, Width, 43), sf)
+                End Using
             End With
         End Sub
     End Class
@@ -53,11 +56,14 @@ Namespace iTalk
             With e.Graphics
                 .SmoothingMode = SmoothingMode.HighQuality
                 .TextRenderingHint = TextRenderingHint.ClearTypeGridFit
-                .FillEllipse(New SolidBrush(Color.Gray), New Rectangle(1, 1, 29, 29))
-                .FillEllipse(New SolidBrush(Color.FromArgb(246, 246, 246)), New Rectangle(3, 3, 25, 25))
+                Using ring As New SolidBrush(Color.Gray), inner As New SolidBrush(Color.FromArgb(246, 246, 246))
+                    .FillEllipse(ring, New Rectangle(1, 1, 29, 29))
+                    .FillEllipse(inner, New Rectangle(3, 3, 25, 25))
+                End Using
 
-                Dim fore As New SolidBrush(Color.Gray)
-                .DrawString("ü", New Font("Wingdings", 25, FontStyle.Bold), fore, New Rectangle(0, -3, Width, 43), New StringFormat With {.Alignment = StringAlignment.Near, .LineAlignment = StringAlignment.Near})
+                Using fore As New SolidBrush(Color.Gray), glyphFont As New Font("Wingdings", 25, FontStyle.Bold), sf As New StringFormat With {.Alignment = StringAlignment.Near, .LineAlignment = StringAlignment.Near}
+                    .DrawString("ü", glyphFont, fore, New Rectangle(0, -3, Width, 43), sf)
+                End Using
             End With
         End Sub
     End Class
