@@ -71,42 +71,58 @@ Namespace iTalk
 
                 ' The strip starts at x = -5 so no background shows at the left edge. It is
                 ' ItemSize.Height + 4 wide, reaching just past the divider line drawn next.
-                .FillRectangle(New SolidBrush(Color.FromArgb(54, 57, 64)), New Rectangle(-5, 0, ItemSize.Height + 4, Height))
+                Using StripBrush As New SolidBrush(Color.FromArgb(54, 57, 64))
+                    .FillRectangle(StripBrush, New Rectangle(-5, 0, ItemSize.Height + 4, Height))
+                End Using
 
 
-                .DrawLine(New Pen(Color.FromArgb(25, 26, 28)), ItemSize.Height - 1, 0, ItemSize.Height - 1, Height)
+                Using LinePen As New Pen(Color.FromArgb(25, 26, 28))
+                    .DrawLine(LinePen, ItemSize.Height - 1, 0, ItemSize.Height - 1, Height)
+                End Using
 
                 For i2 As Integer = 0 To TabCount - 1
                     If i2 = SelectedIndex Then
                         ' Each tab rect is widened by 3 and shortened by 8, then shifted up and
                         ' left by 2 px. This lines the highlight up with the dark strip.
                         Dim B3 As New Rectangle(New Point(GetTabRect(i2).Location.X - 2, GetTabRect(i2).Location.Y - 2), New Size(GetTabRect(i2).Width + 3, GetTabRect(i2).Height - 8))
-                        .FillRectangle(New SolidBrush(Color.FromArgb(35, 36, 38)), B3.X, B3.Y, B3.Width - 4, B3.Height + 3)
+                        Using SelBrush As New SolidBrush(Color.FromArgb(35, 36, 38))
+                            .FillRectangle(SelBrush, B3.X, B3.Y, B3.Width - 4, B3.Height + 3)
+                        End Using
                         Dim R2 As New Rectangle(New Point(GetTabRect(i2).X - 2, GetTabRect(i2).Location.Y - IIf(i2 = 0, 1, 1)), New Size(4, GetTabRect(i2).Height - 7))
 
                         ' A 4 px white accent bar marks the selected tab at its left edge.
-                        .FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 255)), R2)
+                        Using AccentBrush As New SolidBrush(Color.FromArgb(255, 255, 255))
+                            .FillRectangle(AccentBrush, R2)
+                        End Using
                         ' Text starts 40 px in, leaving room for the image drawn at +9 with width
                         ' 24.
-                        .DrawString(TabPages(i2).Text, New Font(Font.FontFamily, Font.Size, FontStyle.Bold), New SolidBrush(Color.FromArgb(254, 255, 255)), New Rectangle(B3.Left + 40, B3.Top + 12, B3.Width - 40, B3.Height), New StringFormat With {.Alignment = StringAlignment.Near})
+                        Using TabFont As New Font(Font.FontFamily, Font.Size, FontStyle.Bold), TextBrush As New SolidBrush(Color.FromArgb(254, 255, 255)), TabFormat As New StringFormat With {.Alignment = StringAlignment.Near}
+                            .DrawString(TabPages(i2).Text, TabFont, TextBrush, New Rectangle(B3.Left + 40, B3.Top + 12, B3.Width - 40, B3.Height), TabFormat)
+                        End Using
                         If ImageList IsNot Nothing Then
                             Select Case TabPages(i2).ImageIndex
                                 ' An ImageIndex of -1 means the tab has no image, so nothing is
                                 ' drawn.
                                 Case -1
                                 Case Else
-                                    .DrawImage(ImageList.Images(TabPages(i2).ImageIndex), B3.X + 9, B3.Y + 6, 24, 24)
+                                    Using TabImage As Image = ImageList.Images(TabPages(i2).ImageIndex)
+                                        .DrawImage(TabImage, B3.X + 9, B3.Y + 6, 24, 24)
+                                    End Using
                             End Select
                         End If
                     Else
                         Dim B5 As New Rectangle(New Point(GetTabRect(i2).Location.X - 2, GetTabRect(i2).Location.Y - 2), New Size(GetTabRect(i2).Width + 3, GetTabRect(i2).Height - 8))
-                        .DrawString(TabPages(i2).Text, New Font(Font.FontFamily, Font.Size, FontStyle.Bold), New SolidBrush(Color.FromArgb(159, 162, 167)), New Rectangle(B5.Left + 40, B5.Top + 12, B5.Width - 40, B5.Height), New StringFormat With {.Alignment = StringAlignment.Near})
+                        Using TabFont As New Font(Font.FontFamily, Font.Size, FontStyle.Bold), TextBrush As New SolidBrush(Color.FromArgb(159, 162, 167)), TabFormat As New StringFormat With {.Alignment = StringAlignment.Near}
+                            .DrawString(TabPages(i2).Text, TabFont, TextBrush, New Rectangle(B5.Left + 40, B5.Top + 12, B5.Width - 40, B5.Height), TabFormat)
+                        End Using
 
                         If ImageList IsNot Nothing Then
                             Select Case TabPages(i2).ImageIndex
                                 Case -1
                                 Case Else
-                                    .DrawImage(ImageList.Images(TabPages(i2).ImageIndex), B5.X + 9, B5.Y + 6, 24, 24)
+                                    Using TabImage As Image = ImageList.Images(TabPages(i2).ImageIndex)
+                                        .DrawImage(TabImage, B5.X + 9, B5.Y + 6, 24, 24)
+                                    End Using
                             End Select
                         End If
                     End If
@@ -115,7 +131,7 @@ Namespace iTalk
             e.Graphics.SmoothingMode = SmoothingMode.HighQuality
             e.Graphics.InterpolationMode = InterpolationMode.HighQualityBicubic
             e.Graphics.CompositingQuality = CompositingQuality.HighQuality
-            e.Graphics.DrawImage((B.Clone), 0, 0)
+            e.Graphics.DrawImage(B, 0, 0)
             G.Dispose()
             B.Dispose()
             G = Nothing
