@@ -45,8 +45,9 @@ Public Class Frm_Setup_Quote_Management
                 load_grid()
             End If
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -69,6 +70,20 @@ Public Class Frm_Setup_Quote_Management
         Try
             Dim messageBoxVB As Object = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Quote Entry ?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If messageBoxVB = MsgBoxResult.Yes Then
+                If T_Quote.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Quote can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(*) FROM Display_Quote where Quote=@NewQuote and Quote<>@OldQuote ", con)
+                cmd.Parameters.AddWithValue("@NewQuote", T_Quote.Text)
+                cmd.Parameters.AddWithValue("@OldQuote", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim existing As String = cmd.ExecuteScalar().ToString
+                con.Close()
+                If existing <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Quote Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 sql = "Update Display_Quote set Quote=@NewQuote where Quote=@OldQuote"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@NewQuote", T_Quote.Text)
@@ -81,12 +96,13 @@ Public Class Frm_Setup_Quote_Management
             Else
 
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
-        ' Runs even after No or a failure, which clears the text box and hides Update and Delete
-        ' until a row is picked again.
+        ' Runs even after No or a failure (not when a quote check stops the update), which clears
+        ' the text box and hides Update and Delete until a row is picked again.
         load_grid()
 
         B_Delete.Visible = False
@@ -108,8 +124,9 @@ Public Class Frm_Setup_Quote_Management
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
         load_grid()
