@@ -109,9 +109,15 @@ Public Class Frm_Setup_Repairs_Services_Supplier_Mapping
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Service_Type", CB_Type_Of_Service.Text)
         cmd.Parameters.AddWithValue("@S_ID", S_ID)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            Exit Sub
+        End Try
         LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
         load_grid()
     End Sub
@@ -148,7 +154,9 @@ Public Class Frm_Setup_Repairs_Services_Supplier_Mapping
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         ' Runs even after No or a failed update, so the inputs are always cleared and the buttons
         ' hidden until a row is picked again.
@@ -176,7 +184,9 @@ Public Class Frm_Setup_Repairs_Services_Supplier_Mapping
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
