@@ -70,6 +70,22 @@ Public Class Frm_Setup_Quote_Management2
             title = "Confirm Update !"    ' Define title.
             reply = Cls_Other_Functions.LocalizedMsgBox(msg, CType(stl, MsgBoxStyle), CStr(title))
             If reply = MsgBoxResult.Yes Then
+                If T_Quote.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Quote can not be Empty",
+                               MsgBoxStyle.Information, "")
+                    Return
+                End If
+                cmd = New SqlCommand(" select count(*) FROM Display_Quote2 where Quote=@Quote and Quote<>@OldQuote ", con)
+                cmd.Parameters.AddWithValue("@Quote", T_Quote.Text)
+                cmd.Parameters.AddWithValue("@OldQuote", DG(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim x = cmd.ExecuteScalar().ToString()
+                con.Close()
+                If x <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Quote Already Exists!",
+                                                MsgBoxStyle.Information, "")
+                    Return
+                End If
                 sql = "Update Display_Quote2 set Quote=@Quote where" _
                     & " Quote= @OldQuote"
                 cmd = New SqlCommand(sql, con)
@@ -85,8 +101,8 @@ Public Class Frm_Setup_Quote_Management2
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
-        ' This runs even after No or an error; it clears the box, and hiding the buttons requires
-        ' a fresh pick before the next change.
+        ' This runs even after No or an error (not when a quote check stops the update); it clears
+        ' the box, and hiding the buttons requires a fresh pick before the next change.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
