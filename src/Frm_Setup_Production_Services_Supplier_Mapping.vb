@@ -95,9 +95,15 @@ Public Class Frm_Setup_Production_Services_Supplier_Mapping
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Service_Type", CB_Type_Of_Service.Text)
         cmd.Parameters.AddWithValue("@S_ID", S_ID)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            Exit Sub
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
         load_grid()
     End Sub
@@ -123,7 +129,9 @@ Public Class Frm_Setup_Production_Services_Supplier_Mapping
                     con.Close()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         ' Update and Delete stay hidden until a row is picked again, since both act on the
@@ -147,7 +155,9 @@ Public Class Frm_Setup_Production_Services_Supplier_Mapping
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
