@@ -90,9 +90,9 @@ Partial Friend Class RS_SwitchLanguage
         End Get
     End Property
     
-    Friend Shared ReadOnly Property _0_30_39CT() As String
+    Friend Shared ReadOnly Property _0_30_0_39CT() As String
         Get
-            Return ResourceManager.GetString("0.30-39CT", resourceCulture)
+            Return ResourceManager.GetString("0.30-0.39CT", resourceCulture)
         End Get
     End Property
     
