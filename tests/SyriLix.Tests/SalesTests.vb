@@ -1146,7 +1146,8 @@ Public Class SalesTests
     ''' <summary>
     ''' J31: Sales Simulation prices a piece from the rates set in its setup forms (gold grams x rate, labour hours x rate,
     ''' stones x carats x the price of the stone's carat range, less the discount) and saves it for the client; without a
-    ''' client no simulation starts, without a total none is saved.
+    ''' client no simulation starts, without a total none is saved. A cleared rate is saved as 0; a stone is not renamed to
+    ''' an empty name.
     ''' </summary>
     <Fact>
     Public Sub Sales_simulation_prices_and_saves_a_piece()
@@ -1158,6 +1159,7 @@ Public Class SalesTests
             NoErrors(Sub() setup.Show())
             setup.T_Gold_14YG.Text = "60"
             setup.T_Labor_Hours.Text = "25"
+            setup.T_Gold_Gram.Text = "" ' saved as 0 like the other boxes
             setup.B_SAVE.PerformClick()
             setup.Close()
             Assert.Equal({"Updated Successfully"}, d.Shown)
@@ -1171,8 +1173,17 @@ Public Class SalesTests
                 stones.Controls.Find("T_Range" & r, True).Single().Text = If(r = 2, "500", "900")
             Next
             stones.Button1.PerformClick()
-            stones.Close()
             Assert.Equal({"Entry successfully Saved"}, d.Shown)
+            Dim line As Integer = stones.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells("Stone_Name").Value, "").ToString = stone).Index
+            stones.DG.ClearSelection()
+            stones.DG.Rows(line).Selected = True
+            Raise(stones, "DG_CellContentClick_1", New DataGridViewCellEventArgs(0, line))
+            stones.T_Stone_Name.Text = ""
+            d.Answer = DialogResult.Yes
+            stones.B_Update.PerformClick()
+            d.Answer = DialogResult.OK
+            stones.Close()
+            Assert.Equal("Stone Name can not be Empty", d.Shown.Last)
             d.Shown.Clear()
 
             Dim sim As Frm_Operations_Sales_Simulation = Forms.Frm_Operations_Sales_Simulation
