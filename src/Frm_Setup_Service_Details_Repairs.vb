@@ -77,7 +77,9 @@ Public Class Frm_Setup_Service_Details_Repairs
                 Frm_Setup_Services_Repairs.Load_Grid()
                 Me.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, " ")
         End Try
     End Sub
     ''' <summary>
