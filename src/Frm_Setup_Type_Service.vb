@@ -78,7 +78,9 @@ Public Class Frm_Setup_Type_Service
 
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical)
         End Try
 
     End Sub
@@ -102,6 +104,17 @@ Public Class Frm_Setup_Type_Service
                     Exit Sub
                 End If
 
+                sql = " select count(ID)FROM Setup_Type_Service where Type_Service=@Type_Service and Type_Service<>@Old_Type_Service "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Type_Service", T_Type_Of_Service.Text)
+                cmd.Parameters.AddWithValue("@Old_Type_Service", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim Existing As String = cmd.ExecuteScalar().ToString
+                con.Close()
+                If Existing <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Type of Service Already Exists!", vbInformation)
+                    Exit Sub
+                End If
 
                 sql = "Update Setup_Type_Service set Price=@Price,Type_Service=@Type_Service where Type_Service=@Old_Type_Service"
                 cmd = New SqlCommand(sql, con)
@@ -117,10 +130,11 @@ Public Class Frm_Setup_Type_Service
             End If
 
         Catch
+            con.Close()
         End Try
 
-        ' This runs after a No answer or an exception as well, so the boxes are cleared and the
-        ' edit buttons hidden in every case.
+        ' This runs after a No answer or an exception as well (not when the rename check stops the
+        ' update), so the boxes are cleared and the edit buttons hidden.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -142,7 +156,9 @@ Public Class Frm_Setup_Type_Service
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical)
         End Try
         load_grid()
         B_Delete.Visible = False
