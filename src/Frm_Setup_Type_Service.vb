@@ -129,8 +129,9 @@ Public Class Frm_Setup_Type_Service
 
             End If
 
-        Catch
+        Catch ex As Exception
             con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical)
         End Try
 
         ' This runs after a No answer or an exception as well (not when the rename check stops the
