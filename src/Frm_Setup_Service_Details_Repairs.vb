@@ -197,11 +197,17 @@ Public Class Frm_Setup_Service_Details_Repairs
             cmd.Parameters.AddWithValue("@Fore_Color", If(Fore, ""))
             cmd.Parameters.AddWithValue("@Back_Color", If(Back, ""))
             cmd.Parameters.AddWithValue("@Vat_Percentage", T_VAT_Percentage.Text)
-            con.Open()
-            ' SCOPE_IDENTITY returns the identity created in this batch. Keeping it in Service_ID
-            ' lets the grid update below write the new ID into the button cell.
-            Service_ID = cmd.ExecuteScalar()
-            con.Close()
+            Try
+                con.Open()
+                ' SCOPE_IDENTITY returns the identity created in this batch. Keeping it in Service_ID
+                ' lets the grid update below write the new ID into the button cell.
+                Service_ID = cmd.ExecuteScalar()
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, " ")
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
         Else
             Image_Flag = "1"
             sql = "Update Setup_Description_Repairs 
@@ -218,9 +224,15 @@ Public Class Frm_Setup_Service_Details_Repairs
             cmd.Parameters.AddWithValue("@Fore_Color", If(Fore, ""))
             cmd.Parameters.AddWithValue("@Back_Color", If(Back, ""))
             cmd.Parameters.AddWithValue("@ID", Service_ID)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, " ")
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
         End If
         ' Column "1" to "6" picks field C1 to C6. type = Header + 7 * (Header_Row - 1), e.g.
         ' Header 3 on Header_Row 2 gives 3 + 14 = 17. Row comes from the caller as is.
