@@ -126,12 +126,12 @@ Public Class Frm_Setup_Services
         SearchItem = (CInt(Header) + 7 * (CInt(Header_Row) - 1))
         ' Columns 0-5 are the six button captions; columns 6-17 are fore/back colour pairs, column
         ' n using 6 + 2n and 7 + 2n. The joins drop any row whose six ids do not all match
-        ' setup_description.
+        ' setup_description. The stored row number comes last, at column 18.
         sql = " SELECT SD1.Description,SD2.Description,SD3.Description,SD4.Description,
         SD5.Description,SD6.Description,
         sd1.fore_Color,Sd1.Back_color,sd2.fore_Color,Sd2.Back_color,sd3.fore_Color,Sd3.Back_color,
         sd4.fore_Color,
-        Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,sd6.fore_Color,Sd6.Back_color
+        Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,sd6.fore_Color,Sd6.Back_color,DA.row
        
         FROM DA_FAST_SALES DA, setup_description SD1, setup_description SD2, setup_description SD3, 
         setup_description SD4, setup_description SD5, setup_description SD6
@@ -193,6 +193,7 @@ Public Class Frm_Setup_Services
         DG_Menu.Columns(15).Visible = False
         DG_Menu.Columns(16).Visible = False
         DG_Menu.Columns(17).Visible = False
+        DG_Menu.Columns(18).Visible = False
 
         ' Clears the cell the grid selects after binding, so no button looks chosen.
         If DG_Menu.SelectedCells.Count > 0 Then
@@ -264,9 +265,9 @@ Public Class Frm_Setup_Services
         If DG_Menu.CurrentCell.RowIndex + 1 = 11 Then Exit Sub
         ' Column and Row are strings; Column holds the 1-based grid column compared below.
         Column = DG_Menu.CurrentCell.ColumnIndex + 1
-        ' Each category type owns ten consecutive row numbers in DA_FAST_SALES. Example: the third
-        ' button row of type 10 gives 3 + (10 × 10 − 10) = 93.
-        Row = DG_Menu.CurrentCell.RowIndex + 1 + ((CInt(Header) + 7 * (CInt(Header_Row) - 1)) * 10 - 10)
+        ' Takes the clicked row's number in DA_FAST_SALES from the hidden row column, so rows
+        ' dropped by the joins do not shift it.
+        Row = Convert.ToString(DG_Menu.Item(18, DG_Menu.CurrentCell.RowIndex).Value)
         ' When no stored row matches, dt.Rows(0) throws and the catch opens the details screen
         ' with an empty Service_ID, so an unassigned cell still opens the details screen.
         Try
