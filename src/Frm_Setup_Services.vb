@@ -141,10 +141,13 @@ Public Class Frm_Setup_Services
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable()
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Menu.DataSource = dt
 
         ' Swapping at the same index keeps the caption and colour column positions unchanged.
@@ -301,6 +304,7 @@ Public Class Frm_Setup_Services
             Frm_Setup_Service_Details.Show()
 
         Catch
+            con.Close()
             Service_ID = ""
             Frm_Setup_Service_Details.Service_ID = ""
             Frm_Setup_Service_Details.Show()
