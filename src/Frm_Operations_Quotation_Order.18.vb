@@ -194,17 +194,17 @@ Partial Public Class Frm_Operations_Quotation_Order
         Col6 = "Text"
 
 
-        ' Inner joins drop any menu row whose c1 to c6 id has no setup_description match. Such a
-        ' row then never appears on the page.
+        ' Left joins keep a menu row whose c1 to c6 id has no setup_description match, with an
+        ' empty button, so the grid rows stay in line with the stored row numbers the click uses.
         sql = " SELECT SD1.Description,SD2.Description,SD3.Description,SD4.Description,
         SD5.Description,SD6.Description,
         sd1.fore_Color,Sd1.Back_color,sd2.fore_Color,Sd2.Back_color,sd3.fore_Color,Sd3.Back_color,
         sd4.fore_Color,
         Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,sd6.fore_Color,Sd6.Back_color
-        FROM DA_FAST_SALES DA, setup_description SD1, setup_description SD2, setup_description SD3, 
-        setup_description SD4, setup_description SD5, setup_description SD6
-        where type='" & Row & "' and sd1.id=c1 and sd2.id=c2 and sd3.id=c3 
-        and sd4.id=c4 and sd5.id=c5 and sd6.id=c6  order by row asc "
+        FROM DA_FAST_SALES DA LEFT JOIN setup_description SD1 ON sd1.id=c1 LEFT JOIN setup_description SD2 ON sd2.id=c2
+        LEFT JOIN setup_description SD3 ON sd3.id=c3 LEFT JOIN setup_description SD4 ON sd4.id=c4
+        LEFT JOIN setup_description SD5 ON sd5.id=c5 LEFT JOIN setup_description SD6 ON sd6.id=c6
+        where type='" & Row & "' order by row asc "
 
 
         cmd = New SqlCommand(sql, con)

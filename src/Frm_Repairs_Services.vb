@@ -80,16 +80,17 @@ Public Class Frm_Repairs_Services
         ' For example, column 3 of tab row 2 gives type 3 + 7 × 1 = 10.
         Dim Selected_Type As Integer = CInt(T_Header.Text) + 7 * (CInt(T_Header_Row.Text) - 1)
         ' Columns 0 to 5 are the six tile captions. Columns 6 to 17 hold fore and back colour
-        ' pairs, so tile n uses columns 2n + 6 and 2n + 7.
+        ' pairs, so tile n uses columns 2n + 6 and 2n + 7. Left joins keep a row whose id has no
+        ' description (an empty tile), so the rows stay in line with the stored row numbers.
         sql = " SELECT SD1.Description,SD2.Description,SD3.Description,
                 SD4.Description,SD5.Description,SD6.Description,
                 sd1.fore_Color,Sd1.Back_color,sd2.fore_Color,Sd2.Back_color,
 sd3.fore_Color,Sd3.Back_color,sd4.fore_Color,Sd4.Back_color,sd5.fore_Color,Sd5.Back_color,
 sd6.fore_Color,Sd6.Back_color  
-FROM DA_FAST_SALES_Repairs DA, setup_description_Repairs SD1, setup_description_Repairs SD2, setup_description_Repairs SD3, 
-setup_description_Repairs SD4, setup_description_Repairs SD5, setup_description_Repairs SD6
-where type=@Type and sd1.id=c1 and sd2.id=c2 and sd3.id=c3 and sd4.id=c4 
-and sd5.id=c5 and sd6.id=c6 " &
+FROM DA_FAST_SALES_Repairs DA LEFT JOIN setup_description_Repairs SD1 ON sd1.id=c1 LEFT JOIN setup_description_Repairs SD2 ON sd2.id=c2
+LEFT JOIN setup_description_Repairs SD3 ON sd3.id=c3 LEFT JOIN setup_description_Repairs SD4 ON sd4.id=c4
+LEFT JOIN setup_description_Repairs SD5 ON sd5.id=c5 LEFT JOIN setup_description_Repairs SD6 ON sd6.id=c6
+where type=@Type " &
 " order by row asc "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Type", CStr(Selected_Type))
