@@ -3,7 +3,8 @@
 Public Class SweepTests
     ''' <summary>
     ''' J38 setup: a tab caption saved in Setup Headers (row 1 of RT_HEADER, upper-cased) heads the services grid of
-    ''' Service Management, which lists the ten button rows of the tab.
+    ''' Service Management, which lists the ten button rows of the tab; a tab with a button on no service lists the other
+    ''' rows, and each opens and saves its own service (issue 58).
     ''' </summary>
     <Fact>
     Public Sub J38_service_tab_caption_saved_and_its_button_rows_listed()
@@ -21,6 +22,33 @@ Public Class SweepTests
             Assert.Equal(caption.ToUpper, services.DG_FAST_HEADER.Item(4, 0).Value.ToString)
             Assert.Equal(10, services.DG_Menu.Rows.Count)
             services.Close()
+            ' A tab whose first button points at no service lists nine rows; the first listed row opens its own
+            ' stock-linked service, which a price of only a dot does not save, a new price saves with its link and an
+            ' untick saves unlinked.
+            Dim linked As String = Scalar("insert into Setup_Description (Description, Cost_Price, Selling_Price, Delete_Flag, Link_Stock, Barcode, Fore_Color, Back_Color, VAT_Percentage, Dynamic_Pricing) values (@p0, 0, 0, '0', '1', @p0, '255,0,0,0', '255,255,255,255', 0, '0'); select scope_identity()", caption).ToString
+            Table("update da_fast_sales set C1='-1' where Type='14' and Row=131; update da_fast_sales set C1=@p0 where Type='14' and Row=132", linked)
+            Dim menu As Frm_Setup_Services = Forms.Frm_Setup_Services
+            Assert.Empty(OpenForm(menu))
+            menu.DG_FAST_HEADER.CurrentCell = menu.DG_FAST_HEADER(6, 1)
+            NoErrors(Sub() Raise(menu, "DG_FAST_HEADER_CellClick", New DataGridViewCellEventArgs(6, 1)))
+            Assert.Equal(9, menu.DG_Menu.Rows.Count)
+            menu.DG_Menu.CurrentCell = menu.DG_Menu(0, 0)
+            NoErrors(Sub() Raise(menu, "DG_Menu_CellDoubleClick", New DataGridViewCellEventArgs(0, 0)))
+            Dim details As Frm_Setup_Service_Details = Forms.Frm_Setup_Service_Details
+            Assert.Equal(caption, details.T_Description.Text)
+            details.T_Selling_Price.Text = "."
+            NoErrors(Sub() details.Button3.PerformClick())
+            details.T_Selling_Price.Text = "15"
+            NoErrors(Sub() details.Button3.PerformClick())
+            Assert.Equal({"15", "1", linked, "-1"}, {CDec(Scalar("select Selling_Price from Setup_Description where ID=@p0", linked)).ToString("0"), Scalar("select Link_Stock from Setup_Description where ID=@p0", linked).ToString.Trim, Scalar("select C1 from da_fast_sales where Type='14' and Row=132").ToString, Scalar("select C1 from da_fast_sales where Type='14' and Row=131").ToString})
+            menu.DG_Menu.CurrentCell = menu.DG_Menu(0, 0)
+            NoErrors(Sub() Raise(menu, "DG_Menu_CellDoubleClick", New DataGridViewCellEventArgs(0, 0)))
+            details = Forms.Frm_Setup_Service_Details
+            details.CB_Link_To_Stock.Checked = False
+            NoErrors(Sub() details.Button3.PerformClick())
+            Assert.Equal("0", Scalar("select Link_Stock from Setup_Description where ID=@p0", linked).ToString.Trim)
+            Table("update da_fast_sales set C1='0' where Type='14' and Row in (131, 132)")
+            menu.Close()
         End Using
     End Sub
 
