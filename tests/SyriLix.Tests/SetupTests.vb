@@ -74,6 +74,36 @@ Public Class SetupTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Setup Type of Service (issue 58): renaming a type onto another type's name is refused; an update with a price of
+    ''' only a minus shows its error and the next update saves.
+    ''' </summary>
+    <Fact>
+    Public Sub J09_type_of_service_rename_onto_another_refused_and_a_failed_update_leaves_the_form_working()
+        Login()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim a As String = Unique("T2TS"), b As String = Unique("T2TS")
+            Table("insert into Setup_Type_Service (Type_Service, Price) values (@p0, 5); insert into Setup_Type_Service (Type_Service, Price) values (@p1, 6)", a, b)
+            Dim f As Frm_Setup_Type_Service = Forms.Frm_Setup_Type_Service
+            Assert.Empty(OpenForm(f))
+            Dim update As Action(Of String, String) = Sub(name, price)
+                                                          Dim row As Integer = f.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells(1).Value, "").ToString = a).Index
+                                                          f.DG.ClearSelection()
+                                                          f.DG.Rows(row).Selected = True
+                                                          Raise(f, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row))
+                                                          f.T_Type_Of_Service.Text = name
+                                                          f.T_Price_LBP.Text = price
+                                                          NoErrors(Sub() Click(f.B_Update))
+                                                      End Sub
+            update(b, "7")
+            Assert.Contains("Type of Service Already Exists!", d.Shown)
+            update(a, "-")
+            update(a, "8")
+            Assert.Equal({"1", "8"}, {Scalar("select count(*) from Setup_Type_Service where Type_Service=@p0", b).ToString, CDec(Scalar("select Price from Setup_Type_Service where Type_Service=@p0", a)).ToString("0")})
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub J10_tax_exchange_rate_is_saved_and_an_overlapping_one_refused()
         Using d As New Dialogs
