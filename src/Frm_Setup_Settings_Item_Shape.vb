@@ -53,8 +53,9 @@ Public Class Frm_Setup_Settings_Item_Shape
                     load_grid()
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -62,6 +63,21 @@ Public Class Frm_Setup_Settings_Item_Shape
         Try
             Dim res = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Shape Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If res = MsgBoxResult.Yes Then
+                If T_Shape.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Shape can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                sql = "select count(ID) FROM Setup_Setting_Shape where Shape=@NewShape and Shape<>@OldShape"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@NewShape", T_Shape.Text)
+                cmd.Parameters.AddWithValue("@OldShape", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim n As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If n > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Shape Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 ' Rows are matched by shape text, not ID, so every row with the old name is
                 ' renamed.
                 sql = "Update Setup_Setting_Shape set Shape=@NewShape where Shape=@OldShape"
@@ -74,10 +90,12 @@ Public Class Frm_Setup_Settings_Item_Shape
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
-        ' This reload runs whether the user confirmed, cancelled or the command failed. It also
-        ' empties T_Shape.
+        ' This reload runs whether the user confirmed, cancelled or the command failed (not when
+        ' the empty or duplicate check stops the update). It also empties T_Shape.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -94,7 +112,9 @@ Public Class Frm_Setup_Settings_Item_Shape
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
