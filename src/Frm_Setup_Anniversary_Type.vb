@@ -57,7 +57,9 @@ Public Class Frm_Setup_Anniversary_Type
             Call Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
             Call load_grid()
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -76,7 +78,9 @@ Public Class Frm_Setup_Anniversary_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         ' Runs even when the user answers No, which clears the text box and hides the buttons
         ' until a row is picked again.
@@ -100,7 +104,9 @@ Public Class Frm_Setup_Anniversary_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         Call load_grid()
         B_Delete.Visible = False

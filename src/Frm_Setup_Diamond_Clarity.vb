@@ -121,6 +121,7 @@ Public Class Frm_Setup_Diamond_Clarity
                 con.Close()
             End If
         Catch
+            Call Cls_Other_Functions.LocalizedMsgBox("Clarity could not be Deleted", vbCritical, "")
         Finally
             con.Close()
         End Try

@@ -28,7 +28,9 @@ Public Class Frm_Setup_Price_Range
                 Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
                 Call load_grid()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -78,9 +80,14 @@ Public Class Frm_Setup_Price_Range
             ' A row must be selected here; the Update and Delete buttons only become visible after
             ' a grid row is clicked.
             cmd.Parameters.AddWithValue("@Id", DG.Item("Id", DG.SelectedRows(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
+            Catch ex As Exception
+                con.Close()
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            End Try
         End If
         ' The grid is reloaded even when the update is declined, which also clears the input
         ' boxes.
@@ -100,7 +107,9 @@ Public Class Frm_Setup_Price_Range
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
