@@ -70,6 +70,20 @@ Public Class Frm_Setup_Anniversary_Type
             ' answer.
             X = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Color Entry ?", 276, "Confirm Update !")
             If X = vbYes Then
+                If T_Type.Text = "" Then
+                    Call Cls_Other_Functions.LocalizedMsgBox("Type can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand("select count(ID) FROM Setup_Anniversary_Type where Type=@Type and delete_flag=0 and Type<>@OldType", con)
+                cmd.Parameters.AddWithValue("@Type", T_Type.Text)
+                cmd.Parameters.AddWithValue("@OldType", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim found As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If found > 0 Then
+                    Call Cls_Other_Functions.LocalizedMsgBox("Type Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 sql = "Update Setup_Anniversary_Type set Type=@Type where Type= @OldType"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Type", T_Type.Text)
@@ -82,8 +96,8 @@ Public Class Frm_Setup_Anniversary_Type
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
-        ' Runs even when the user answers No, which clears the text box and hides the buttons
-        ' until a row is picked again.
+        ' Runs even when the user answers No (not when the empty or duplicate check stops the
+        ' update), which clears the text box and hides the buttons until a row is picked again.
         Call load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False

@@ -96,6 +96,20 @@ Public Class Frm_Setup_Settings_Item_Size
             q = LocalizedMsgBox(x, y, z)
 
             If q = vbYes Then
+                If T_Size.Text = "" Then
+                    LocalizedMsgBox("Size can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand("select count(ID) FROM Setup_Setting_Size where Item_Size=@New_Size and Item_Size<>@Old_Size", con)
+                cmd.Parameters.AddWithValue("@New_Size", T_Size.Text)
+                cmd.Parameters.AddWithValue("@Old_Size", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim found As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If found > 0 Then
+                    LocalizedMsgBox("Size Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
                 ' Matches on the size text, not ID, so every row with that text is changed.
                 sql = "Update Setup_Setting_Size set Item_Size=@New_Size where Item_Size=@Old_Size"
                 cmd = New SqlCommand(sql, con)
@@ -111,8 +125,8 @@ Public Class Frm_Setup_Settings_Item_Size
             LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
-        ' Runs whether the user confirmed or not, so the grid and text box are reset and the edit
-        ' buttons hidden either way.
+        ' Runs whether the user confirmed or not (not when the empty or duplicate check stops the
+        ' update), so the grid and text box are reset and the edit buttons hidden either way.
         Call load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
