@@ -221,6 +221,44 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
+    ''' J09 setup lists (Source, Size, Inventory Settings' Size, Shape and Description, Employees): Update refuses to rename
+    ''' an entry onto another entry's name (the rename was saved; entries matched by name were then renamed and deleted together).
+    ''' </summary>
+    <Fact>
+    Public Sub J09_list_entry_not_renamed_onto_another_entrys_name()
+        Login()
+        Dim lists As (f As Form, box As String, table As String, column As String)() = {
+            (New Frm_Setup_Source(), "T_Source", "Setup_Source", "Source"), (New Frm_Setup_Size(), "T_Size", "Setup_Size", "Item_Size"),
+            (New Frm_Setup_Settings_Item_Size(), "T_Size", "Setup_Setting_Size", "Item_Size"),
+            (New Frm_Setup_Settings_Item_Shape(), "T_Shape", "Setup_Setting_Shape", "Shape"),
+            (New Frm_Setup_Settings_Item_Description(), "T_Description", "Setup_Setting_Description", "Description"),
+            (New Frm_Setup_Settings_Employees(), "T_Employee", "Setup_Employee", "Employee")}
+        Dim kept As New List(Of Integer)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            For Each l In lists
+                Dim first As String = Unique("T1L"), second As String = Unique("T1L")
+                Dim find As Func(Of String, Control) = Function(name) l.f.Controls.Find(name, True)(0)
+                Dim dg As DataGridView = CType(find("DG"), DataGridView)
+                Assert.Empty(OpenForm(l.f))
+                For Each name As String In {first, second}
+                    find(l.box).Text = name
+                    CType(find("Button1"), Button).PerformClick()
+                Next
+                Dim row As Integer = dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) If(c.Value, "").ToString = second)).Index
+                dg.ClearSelection()
+                dg.Rows(row).Selected = True
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dg, {New DataGridViewCellEventArgs(0, row)})
+                find(l.box).Text = first
+                CType(find("B_Update"), Button).PerformClick()
+                l.f.Close()
+                kept.Add(CInt(Scalar($"select count(*) from {l.table} where {l.column}=@p0", second)))
+                Table($"delete from {l.table} where {l.column} in (@p0, @p1)", first, second)
+            Next
+        End Using
+        Assert.Equal({1, 1, 1, 1, 1, 1}, kept)
+    End Sub
+
+    ''' <summary>
     ''' J09 card types (Setup > Card Types): an add that fails (a rate of only ".") shows its error and the next add is
     ''' saved (the connection was left open, so every later save failed unseen); a second card type added with no account
     ''' picked is refused (it took the first one's account), and saved once the same account is picked again.
