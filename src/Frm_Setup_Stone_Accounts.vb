@@ -43,8 +43,8 @@ Public Class Frm_Setup_Stone_Accounts
     End Sub
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
-        ' Any failure, including having no selected row, is swallowed; the grid still reloads and
-        ' the buttons hide, so a fresh selection is needed.
+        ' After any failure, including having no selected row, the grid still reloads and the
+        ' buttons hide, so a fresh selection is needed.
         Try
 
             If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Account Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Confirm Update !") = vbYes Then
@@ -60,6 +60,7 @@ Public Class Frm_Setup_Stone_Accounts
             End If
         Catch ex As Exception
             con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False
