@@ -47,36 +47,59 @@ Public Class Frm_Setup_Stone_Treatment
                 End If
             End If
 
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         Dim question As Object = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Entry ?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirm Update !")
         If question = vbYes Then
-            sql = "Update Setup_Stone_Treatment set Stone_Treatment=@Stone_Treatment where ID= @ID"
-            cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Stone_Treatment", T_Stone_Treatment.Text)
-            ' Grid column 0 is the button column, so 1 is ID and 2 is Stone_Treatment. Adding or
-            ' reordering columns shifts these indexes here and elsewhere.
-            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-
-            ' The old name is read from the grid, which still shows the value from before the
-            ' update above. load_grid runs only after this block, so reloading earlier would lose
-            ' the old name. This second update renames every row with the old name, deleted rows
-            ' included.
-            If Not T_Stone_Treatment.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString Then
-                sql = "Update Setup_Stone_Treatment set Stone_Treatment=@Stone_Treatment
-            where Stone_Treatment= @Old_Stone_Treatment"
+            Try
+                If T_Stone_Treatment.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Value can not be Empty", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                sql = " select count(ID) FROM Setup_Stone_Treatment where Stone_Treatment=@Stone_Treatment and delete_flag='0' and ID<>@ID "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Stone_Treatment", T_Stone_Treatment.Text)
-                cmd.Parameters.AddWithValue("@Old_Stone_Treatment", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim count As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If count > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Treatment Already Exists!", MsgBoxStyle.Information, "")
+                    Exit Sub
+                End If
+                sql = "Update Setup_Stone_Treatment set Stone_Treatment=@Stone_Treatment where ID= @ID"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Stone_Treatment", T_Stone_Treatment.Text)
+                ' Grid column 0 is the button column, so 1 is ID and 2 is Stone_Treatment. Adding or
+                ' reordering columns shifts these indexes here and elsewhere.
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
-            End If
+
+                ' The old name is read from the grid, which still shows the value from before the
+                ' update above. load_grid runs only after this block, so reloading earlier would lose
+                ' the old name. This second update renames every row with the old name, deleted rows
+                ' included.
+                If Not T_Stone_Treatment.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString Then
+                    sql = "Update Setup_Stone_Treatment set Stone_Treatment=@Stone_Treatment
+            where Stone_Treatment= @Old_Stone_Treatment"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Stone_Treatment", T_Stone_Treatment.Text)
+                    cmd.Parameters.AddWithValue("@Old_Stone_Treatment", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                End If
+            Catch ex As Exception
+                con.Close()
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            End Try
         End If
         Call load_grid()
         B_Delete.Visible = False
@@ -100,6 +123,8 @@ Public Class Frm_Setup_Stone_Treatment
             End If
 
         Catch
+        Finally
+            con.Close()
         End Try
         Call load_grid()
         B_Delete.Visible = False
