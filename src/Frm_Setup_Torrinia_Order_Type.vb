@@ -59,10 +59,27 @@ Public Class Frm_Setup_Torrinia_Order_Type
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information, "")
             load_grid()
-        Catch : End Try
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
+        End Try
     End Sub
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
         Try
+            If T_Type.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Type can not be Empty", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
+            cmd = New SqlCommand("select count(ID) FROM Setup_Order_Type where Type_Name=@Type_Name and Type_Name<>@Old_Type_Name", con)
+            cmd.Parameters.AddWithValue("@Type_Name", T_Type.Text)
+            cmd.Parameters.AddWithValue("@Old_Type_Name", DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString)
+            con.Open()
+            Dim taken As Integer = CInt(cmd.ExecuteScalar())
+            con.Close()
+            If taken > 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Type Already Exists!", MsgBoxStyle.Information, "")
+                Exit Sub
+            End If
             Dim messageBoxVB_c As Object = "Are you sure you want to Update the Type Entry ?"
             ' 276 is YesNo (4) plus Critical (16) plus DefaultButton2 (256), so No is the default
             ' button.
@@ -82,11 +99,13 @@ Public Class Frm_Setup_Torrinia_Order_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
-        ' This runs even when the user answers No, clearing the box and hiding the buttons until a
-        ' row is picked again.
+        ' Unless the name was refused above, this runs even when the user answers No, clearing the
+        ' box and hiding the buttons until a row is picked again.
         load_grid()
         B_Delete.Visible = False : B_Update.Visible = False
     End Sub
@@ -104,7 +123,9 @@ Public Class Frm_Setup_Torrinia_Order_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False : B_Update.Visible = False
