@@ -90,6 +90,16 @@ Public Class Frm_Setup_Products
             ElseIf T_Alloy_Price_Per_Gram.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Alloy price per gram is mandatory", vbInformation)
             Else
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Products where Product=@Product and Product<>@Old_Product ", con)
+                cmd.Parameters.AddWithValue("@Product", T_Products.Text)
+                cmd.Parameters.AddWithValue("@Old_Product", DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString)
+                con.Open()
+                Dim taken As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If taken > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Product Already Exists!", vbInformation)
+                    Exit Sub
+                End If
                 ' Rows are matched by name, so every row with the old name receives the new
                 ' values.
                 sql = "Update Setup_Products set Product=@Product,Loss_Percentage=@Loss_Percentage,
@@ -111,7 +121,7 @@ Public Class Frm_Setup_Products
             End If
         End If
         ' This runs even when the user answers No, so the inputs are cleared and the row must be
-        ' picked again.
+        ' picked again; a name another product holds leaves them as typed.
         load_grid()
         ' Update and Delete read the selected row, so they stay hidden until a row is clicked
         ' again.

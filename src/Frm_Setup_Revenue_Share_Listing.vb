@@ -154,6 +154,20 @@ Public Class Frm_Setup_Revenue_Share_Listing
             rslt = Cls_Other_Functions.LocalizedMsgBox(ms, ic, t)
 
             If rslt = MsgBoxResult.Yes Then
+                If T_Name.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Name can not be Empty", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
+                    Exit Sub
+                End If
+                cmd = New SqlCommand(" select count(ID)FROM Setup_Revenue_Share_Listing where Name=@Name and Name<>@OldName ", con)
+                cmd.Parameters.AddWithValue("@Name", T_Name.Text)
+                cmd.Parameters.AddWithValue("@OldName", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                con.Open()
+                Dim taken As Integer = CInt(cmd.ExecuteScalar())
+                con.Close()
+                If taken > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Name Already Exists!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
+                    Exit Sub
+                End If
                 sql = "Update Setup_Revenue_Share_Listing set Name=@Name
                 , Percentage =@Percentage 
                 where Name= @OldName"
