@@ -114,6 +114,8 @@ Public Class SetupTests
             Dim before As Integer = CInt(Session.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'"))
             vat.DTP_Date_From.Value = Today.AddYears(5)
             vat.DTP_Date_To.Value = Today.AddYears(5)
+            vat.T_Rate.Text = "89 500" ' not a number: the insert fails, and left the connection open for the next save
+            Assert.ThrowsAny(Of Exception)(Sub() vat.B_Load.PerformClick())
             vat.T_Rate.Text = "89500"
             vat.B_Load.PerformClick()
             Assert.Equal(before + 1, CInt(Session.Scalar("select count(*) from Setup_VAT_Exchange_Rate where Delete_Flag='0'")))
@@ -221,7 +223,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J09 setup lists (Source, Size, Inventory Settings' Size, Shape and Description, Employees): Update refuses to rename
+    ''' J09 setup lists (Source, Size, Inventory Settings' Size, Shape and Description, Employees, Stone Names): Update refuses to rename
     ''' an entry onto another entry's name (the rename was saved; entries matched by name were then renamed and deleted together).
     ''' </summary>
     <Fact>
@@ -232,7 +234,8 @@ Public Class SetupTests
             (New Frm_Setup_Settings_Item_Size(), "T_Size", "Setup_Setting_Size", "Item_Size"),
             (New Frm_Setup_Settings_Item_Shape(), "T_Shape", "Setup_Setting_Shape", "Shape"),
             (New Frm_Setup_Settings_Item_Description(), "T_Description", "Setup_Setting_Description", "Description"),
-            (New Frm_Setup_Settings_Employees(), "T_Employee", "Setup_Employee", "Employee")}
+            (New Frm_Setup_Settings_Employees(), "T_Employee", "Setup_Employee", "Employee"),
+            (New Frm_Setup_Stone_Names(), "T_Name", "Setup_Stone_Names", "Name")}
         Dim kept As New List(Of Integer)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             For Each l In lists
@@ -255,7 +258,7 @@ Public Class SetupTests
                 Table($"delete from {l.table} where {l.column} in (@p0, @p1)", first, second)
             Next
         End Using
-        Assert.Equal({1, 1, 1, 1, 1, 1}, kept)
+        Assert.Equal({1, 1, 1, 1, 1, 1, 1}, kept)
     End Sub
 
     ''' <summary>
