@@ -198,7 +198,8 @@ Public Class Frm_lookUp_Invoice
             If Asc(e.KeyChar) = 13 Then
                 B_Search_Click(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
     End Sub
 
