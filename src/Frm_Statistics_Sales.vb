@@ -39,8 +39,8 @@ Public Class Frm_Statistics_Sales
         cmd = New SqlCommand(sql, con)
         ' Both ends are inclusive with BETWEEN; the 11:59:59 PM time keeps the whole last day in
         ' range.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim t2 As New DataTable
 
@@ -125,8 +125,8 @@ Public Class Frm_Statistics_Sales
               " group by C.Name order by sum(Total) desc) R"
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim t2 As New DataTable
 
@@ -198,8 +198,8 @@ Public Class Frm_Statistics_Sales
 
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim t2 As New DataTable
 
