@@ -88,6 +88,7 @@ Public Class Frm_Statistics_Sales
 
             End If
         Catch ex As Exception
+            con.Close()
             MessageBox.Show(ex.Message)
             Return
         End Try
@@ -277,6 +278,7 @@ Public Class Frm_Statistics_Sales
         Try
             Call Top_10_Clients()
         Catch
+            con.Close()
         End Try
 
         Call Polish_Stats()
