@@ -491,4 +491,31 @@ Public Class ShopTests
             report.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' J36: Sold Items Not In Inventory lists a shop sale logged on the picked day on a day-first client (05/12/2026 for
+    ''' 5 Dec): the range went as the pickers' text, which the database read month first (12 May).
+    ''' </summary>
+    <Fact>
+    Public Sub J36_sold_items_not_in_inventory_listed_on_a_day_first_client()
+        Login()
+        Using d As New Dialogs
+            Dim product As String = Unique("NOINV")
+            Scalar("insert into Shopify_Sold_Not_Inventory (Remarks, Entry_Date, Product_ID, Variant_ID, Qty_Sold, Description, C_ID) values ('Item Not Found', @p0, @p1, '1', 1, 'Ring', @p2)", New Date(2026, 12, 5, 14, 0, 0), product, NewClient(Unique("NOINV CLIENT"), "0"))
+            Dim report As Frm_Shopify_Report_Sold_Items_Not_Inventory = Forms.Frm_Shopify_Report_Sold_Items_Not_Inventory
+            report.Show()
+            Dialogs.Pump()
+            report.DTP_From.Value = New Date(2026, 12, 5)
+            report.DTP_TO.Value = New Date(2026, 12, 5)
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                NoErrors(Sub() Click(report.B_Load))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            Assert.Single(report.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells("Product_ID").Value.ToString = product))
+            report.Close()
+        End Using
+    End Sub
 End Class
