@@ -130,8 +130,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Prod_S_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Production_Order_Default_S_ID = T_Prod_S_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -142,8 +145,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Repair_S_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Repair_Order_Default_S_ID = T_Repair_S_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -154,8 +160,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Settings_S_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Setting_Order_Default_S_ID = T_Settings_S_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -696,8 +705,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Update_Migrated_Inventory_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Migration_Inventory_ID  Updated Successfully!")
     End Sub
 
