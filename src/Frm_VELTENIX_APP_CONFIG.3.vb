@@ -699,9 +699,6 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
     ''' </summary>
     Private Sub Button55_Click(sender As Object, e As EventArgs) Handles B_Update_Migrated_Inventory_ID.Click
         sql = "Update VELTENIX_App_Config Set Migration_Inventory_ID= @Value "
-        ' Frm_Main is set before the write. If the update throws, the window already holds the new
-        ' ID while the table keeps the old one.
-        Frm_Main.Migration_Inventory_ID = T_Update_Migrated_Inventory_ID.Text
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Update_Migrated_Inventory_ID.Text)
         con.Open()
@@ -710,6 +707,8 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         Finally
             con.Close()
         End Try
+        ' Frm_Main is set after the write, so an ID the table refuses leaves the window unchanged.
+        Frm_Main.Migration_Inventory_ID = T_Update_Migrated_Inventory_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Migration_Inventory_ID  Updated Successfully!")
     End Sub
 
