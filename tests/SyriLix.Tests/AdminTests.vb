@@ -489,6 +489,10 @@ Public Class AdminTests
                     Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                     Dim c = Function(name As String) form.Controls.Find(name, True).Single()
                     Dim boxes = fields.Take(If(item Is main.MaintenanceToolStripMenuItem, 4, 2)).ToArray()
+                    If item Is main.ConfigurationToolStripMenuItem Then ' a default S_ID the numeric column refuses leaves the saves below working
+                        c("T_Prod_S_ID").Text = "P1"
+                        Assert.ThrowsAny(Of Exception)(Sub() Session.Click(c("B_Prod_S_ID")))
+                    End If
                     For Each box In boxes
                         c(box.Item1).Text = dir & box.Item3
                         Session.Click(c(box.Item2))
