@@ -433,7 +433,11 @@ ORDER BY HF_ID DESC "
                     CI = "C:\Backoffice\Empty.jpg"
                 End If
 
-                PictureBox1.BackgroundImage = System.Drawing.Bitmap.FromFile(CI)
+                Dim oldImg As Image = PictureBox1.BackgroundImage
+                Using srcImg As Image = System.Drawing.Bitmap.FromFile(CI)
+                    PictureBox1.BackgroundImage = New Bitmap(srcImg)
+                End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
                 PictureBox1.BackgroundImageLayout = ImageLayout.Zoom
 
 
@@ -446,13 +450,16 @@ ORDER BY HF_ID DESC "
                     If Frm_Main.Compress_Images.Trim <> "1" Then
                         Dim newImg As Image = Cls_Other_Functions.ResizeAndPadImage(btmp, 1)
                         newImg.Save(imgstream, Imaging.ImageFormat.Jpeg)
+                        newImg.Dispose()
                     Else
                         Dim newImg As Image = Cls_Other_Functions.ResizeAndPadImageWithCompression(btmp, 1, 500)
                         newImg.Save(imgstream, Imaging.ImageFormat.Jpeg)
+                        newImg.Dispose()
                     End If
                 Else
                     btmp.Save(imgstream, Imaging.ImageFormat.Jpeg)
                 End If
+                btmp.Dispose()
                 con.Open()
                 cmd = New SqlClient.SqlCommand(sql, con)
 
@@ -468,6 +475,7 @@ ORDER BY HF_ID DESC "
             Loop
             Cls_Other_Functions.LocalizedMsgBox("Completed Successfully")
         Catch
+            con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Completed " & x & " Out of " & ds.Rows.Count & " -  Last Inventory ID done " & ds.Rows.Item(x).ItemArray(0).ToString)
         End Try
     End Sub
