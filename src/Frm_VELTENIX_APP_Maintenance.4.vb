@@ -118,8 +118,8 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 Dim MS As System.IO.MemoryStream
                 Try
                     MS = New System.IO.MemoryStream(DirectCast(dt4.Rows(0)("Image_DB"), Byte()))
+                    If PB_Gallery1.BackgroundImage IsNot Nothing Then PB_Gallery1.BackgroundImage.Dispose()
                     PB_Gallery1.BackgroundImage = Image.FromStream(MS)
-                    MS.Dispose()
                 Catch
                     PB_Gallery1.BackgroundImage = Nothing
                 End Try
@@ -131,6 +131,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 Dim g As Graphics = Graphics.FromImage(bmNew)
                 g.DrawImageUnscaled(bmOrig, Point.Empty)
                 g.Dispose()
+                MS.Dispose()
 
                 bmNew.Save(T_DownLoad_Location.Text & "\" + File_Name & ".jpg", ImageFormat.Jpeg)
                 bmNew.Dispose()
