@@ -173,7 +173,9 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             'Convert Binary To Image
             Try
                 Dim M As New MemoryStream(CType(dt.Rows(index)("Image_DB"), Byte()))
-                PB_Gallery1.BackgroundImage = Image.FromStream(M)
+                Using Src As Image = Image.FromStream(M)
+                    PB_Gallery1.BackgroundImage = New Bitmap(Src)
+                End Using
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
                 M.Dispose()
             Catch
