@@ -25,6 +25,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             ' The first column is the ID. It is kept as text and sent as NVarChar in the UPDATE.
             i = dt.Rows(index).ItemArray(0)
             'Convert Binary To Image
+            Dim OldImage As Image = PB_Gallery1.BackgroundImage
             Try
                 Dim M As New MemoryStream(CType(dt.Rows(index)("Image_DB"), Byte()))
                 ' The picture box carries the decoded image to the re-encode step below.
@@ -39,6 +40,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 PB_Gallery1.BackgroundImage = Nothing
 
             End Try
+            If OldImage IsNot Nothing Then OldImage.Dispose()
 
             sql = " Update Inventory set
                             Image_DB=@Image_DB
@@ -53,6 +55,8 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
                 Dim ResizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(B, 1, 500)
                 ' The result is always stored as JPEG, whatever format the row held before.
                 ResizedImage.Save(M2, Imaging.ImageFormat.Jpeg)
+                ResizedImage.Dispose()
+                B.Dispose()
                 con.Open()
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = i
@@ -171,6 +175,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         For index = 0 To dt.Rows.Count - 1
             i = dt.Rows(index).ItemArray(0)
             'Convert Binary To Image
+            Dim OldImage As Image = PB_Gallery1.BackgroundImage
             Try
                 Dim M As New MemoryStream(CType(dt.Rows(index)("Image_DB"), Byte()))
                 Using Src As Image = Image.FromStream(M)
@@ -181,6 +186,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
             Catch
                 PB_Gallery1.BackgroundImage = Nothing
             End Try
+            If OldImage IsNot Nothing Then OldImage.Dispose()
 
             sql = " Update Inventory set
                             Image_DB=@Image_DB
@@ -192,6 +198,8 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
 
                 Dim ResizedImage = Cls_Other_Functions.ResizeAndPadImageWithCompression(B, 1, 200)
                 ResizedImage.Save(M2, Imaging.ImageFormat.Jpeg)
+                ResizedImage.Dispose()
+                B.Dispose()
                 con.Open()
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = i
