@@ -677,8 +677,11 @@ ORDER BY HF_ID DESC "
             cmd.Parameters.AddWithValue("@Labor_Increase", T_Secondary_Currency_PO_Labor_Increase.Text)
 
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Secondary_Currency_PO_Labor_Increase Set to " & T_Secondary_Currency_PO_Labor_Increase.Text & "  !")
         End If
 

@@ -552,8 +552,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Prod_S_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Production_Order_Default_S_ID = T_Prod_S_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -568,8 +571,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Repair_S_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Repair_Order_Default_S_ID = T_Repair_S_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -580,8 +586,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Settings_S_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Setting_Order_Default_S_ID = T_Settings_S_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub

@@ -297,8 +297,11 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         ' input.
         cmd.Parameters.AddWithValue("@Value", T_Update_Migrated_Inventory_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Migration_Inventory_ID  Updated Successfully!")
     End Sub
 
