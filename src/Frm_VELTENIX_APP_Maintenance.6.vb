@@ -287,11 +287,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     End Sub
 
     Private Sub Button55_Click(sender As Object, e As EventArgs) Handles B_Update_Migrated_Inventory_ID.Click
-        ' In this handler Frm_Main.Migration_Inventory_ID is assigned before the command runs. A
-        ' write that throws therefore leaves the main window already holding the new text, which
-        ' is the reverse of the order used by the other Save handlers.
         sql = "Update VELTENIX_App_Config Set Migration_Inventory_ID= @Value "
-        Frm_Main.Migration_Inventory_ID = T_Update_Migrated_Inventory_ID.Text
         cmd = New SqlCommand(sql, con)
         ' The same text is bound to @Value and assigned to Frm_Main, so both receive identical
         ' input.
@@ -302,6 +298,7 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         Finally
             con.Close()
         End Try
+        Frm_Main.Migration_Inventory_ID = T_Update_Migrated_Inventory_ID.Text
         Cls_Other_Functions.LocalizedMsgBox("Migration_Inventory_ID  Updated Successfully!")
     End Sub
 
