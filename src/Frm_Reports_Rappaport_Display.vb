@@ -66,8 +66,11 @@ Public Class Frm_Reports_Rappaport_Display
         stream.Close()
         ' GetResponse blocks the UI thread until the reply arrives, and an HTTP error status
         ' throws a WebException.
-        Dim reader As New IO.StreamReader(request.GetResponse().GetResponseStream())
-        Result = reader.ReadToEnd
+        Using response As Net.WebResponse = request.GetResponse()
+            Using reader As New IO.StreamReader(response.GetResponseStream())
+                Result = reader.ReadToEnd
+            End Using
+        End Using
         Load_Array()
     End Sub
 
@@ -93,8 +96,11 @@ Public Class Frm_Reports_Rappaport_Display
         Dim bytes As Byte() = System.Text.Encoding.ASCII.GetBytes(posting)
         stream.Write(bytes, 0, bytes.Length)
         stream.Close()
-        Dim reader As New IO.StreamReader(request.GetResponse().GetResponseStream())
-        Result = reader.ReadToEnd
+        Using response As Net.WebResponse = request.GetResponse()
+            Using reader As New IO.StreamReader(response.GetResponseStream())
+                Result = reader.ReadToEnd
+            End Using
+        End Using
         Load_Array()
     End Sub
 
