@@ -24,9 +24,10 @@ Public Class Frm_Reports_Rappaport_Display
     Public Sub Load_Array()
         Dim results As String = Result
         Dim jsonObject As JObject = JObject.Parse(results)
-        ' A reply with no response.body.price leaves prices as Nothing, and the For Each below
-        ' then throws.
+        ' A reply with no response.body.price (an error reply) leaves prices as Nothing and lists
+        ' nothing.
         Dim prices As JArray = CType(jsonObject.SelectToken("response.body.price"), JArray)
+        If prices Is Nothing Then Exit Sub
         For Each price As JToken In prices
             Dim shapeName As String = price("shape").ToString()
             Dim low_size As String = price("low_size").ToString()
