@@ -363,6 +363,20 @@ Public Class AdminTests
             qb.B_CLR.PerformClick()
             Dialogs.Pump(300)
             qb.Dispose()
+            ' A statement the database refuses leaves the toolbox working; a select typed in lower case shows its rows.
+            toolbox.T_Query.Text = " select User_Name from Users"
+            Session.Click(toolbox.Button1)
+            toolbox.T_Query.Text = "update No_Such_Table set X=1"
+            Assert.ThrowsAny(Of Exception)(Sub() Session.Click(toolbox.Button1))
+            toolbox.T_Query.Text = "select User_Name from Users"
+            Session.Click(toolbox.Button1)
+            Assert.Equal({"Select Successfully Executed", "Select Successfully Executed"}, d.Shown.Where(Function(s) s.StartsWith("Select")))
+            ' Copy Images run again with nothing left to copy ends as the first run does.
+            Dim copied As String() = Session.Table("select ID from Inventory where Delete_Flag='0' and Image_DB is not null and Image_DB2 is null").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray()
+            Session.Click(toolbox.Button50)
+            Session.Click(toolbox.Button50)
+            If copied.Length > 0 Then Session.Table("update Inventory set Image_DB2=NULL where ID in (" & String.Join(",", copied) & ")")
+            Assert.Equal({"Job Done!", "Job Done!"}, d.Shown.Where(Function(s) s = "Job Done!"))
             toolbox.Dispose()
             main.Hide()
         End Using
@@ -489,10 +503,8 @@ Public Class AdminTests
                     Dim form As Form = MainWindow.Opened(Sub() item.PerformClick(), 500).Single()
                     Dim c = Function(name As String) form.Controls.Find(name, True).Single()
                     Dim boxes = fields.Take(If(item Is main.MaintenanceToolStripMenuItem, 4, 2)).ToArray()
-                    If item Is main.ConfigurationToolStripMenuItem Then ' a default S_ID the numeric column refuses leaves the saves below working
-                        c("T_Prod_S_ID").Text = "P1"
-                        Assert.ThrowsAny(Of Exception)(Sub() Session.Click(c("B_Prod_S_ID")))
-                    End If
+                    c("T_Prod_S_ID").Text = "P1" ' a default S_ID the numeric column refuses leaves the saves below working
+                    Assert.ThrowsAny(Of Exception)(Sub() Session.Click(c("B_Prod_S_ID")))
                     For Each box In boxes
                         c(box.Item1).Text = dir & box.Item3
                         Session.Click(c(box.Item2))
