@@ -79,8 +79,10 @@ Namespace iTalk
                 .SmoothingMode = SmoothingMode.HighQuality
                 .TextRenderingHint = TextRenderingHint.ClearTypeGridFit
                 ' A pressed button is drawn one shade darker.
-                .FillRectangle(New SolidBrush(If(Pressed, ControlPaint.Dark(BackColor, 0.1F), BackColor)), R)
-                .DrawRectangle(New Pen(ControlPaint.Dark(BackColor, 0.2F)), R)
+                Using FillBrush As New SolidBrush(If(Pressed, ControlPaint.Dark(BackColor, 0.1F), BackColor)), BorderPen As New Pen(ControlPaint.Dark(BackColor, 0.2F))
+                    .FillRectangle(FillBrush, R)
+                    .DrawRectangle(BorderPen, R)
+                End Using
 
                 Dim textRect As New Rectangle(6, 0, Width - 12, Height)
                 If _Image IsNot Nothing Then
@@ -111,7 +113,9 @@ Namespace iTalk
                     End If
                 End If
 
-                .DrawString(Text, Font, New SolidBrush(ForeColor), textRect, New StringFormat With {.Alignment = _TextAlignment, .LineAlignment = StringAlignment.Center})
+                Using TextBrush As New SolidBrush(ForeColor), TextFormat As New StringFormat With {.Alignment = _TextAlignment, .LineAlignment = StringAlignment.Center}
+                    .DrawString(Text, Font, TextBrush, textRect, TextFormat)
+                End Using
             End With
         End Sub
     End Class

@@ -33,11 +33,13 @@ Namespace iTalk
             With e.Graphics
                 .SmoothingMode = SmoothingMode.HighQuality
                 .TextRenderingHint = TextRenderingHint.ClearTypeGridFit
-                .FillRectangle(New SolidBrush(Color.FromArgb(246, 246, 246)), body)
-                .FillRectangle(New SolidBrush(Color.FromArgb(231, 231, 231)), header)
-                .DrawLine(New Pen(Color.FromArgb(180, 180, 180)), 0, header.Bottom, Width - 1, header.Bottom)
-                .DrawRectangle(New Pen(Color.FromArgb(180, 180, 180)), body)
-                .DrawString(Text, Font, New SolidBrush(Color.FromArgb(76, 76, 76)), New Rectangle(8, 0, Width - 16, header.Height), New StringFormat With {.Alignment = StringAlignment.Near, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter})
+                Using BodyBrush As New SolidBrush(Color.FromArgb(246, 246, 246)), HeaderBrush As New SolidBrush(Color.FromArgb(231, 231, 231)), BorderPen As New Pen(Color.FromArgb(180, 180, 180)), TextBrush As New SolidBrush(Color.FromArgb(76, 76, 76)), TextFormat As New StringFormat With {.Alignment = StringAlignment.Near, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter}
+                    .FillRectangle(BodyBrush, body)
+                    .FillRectangle(HeaderBrush, header)
+                    .DrawLine(BorderPen, 0, header.Bottom, Width - 1, header.Bottom)
+                    .DrawRectangle(BorderPen, body)
+                    .DrawString(Text, Font, TextBrush, New Rectangle(8, 0, Width - 16, header.Height), TextFormat)
+                End Using
             End With
         End Sub
     End Class
