@@ -10,18 +10,17 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
     Private Sub TG_Diamonds_Inventory_Filter_By_Ounce_Click(sender As Object, e As EventArgs) Handles TG_Diamonds_Inventory_Filter_By_Ounce.Click
         ' Checked is read as it stands when the handler runs. False stores '1' (Enabled) and True
         ' stores '0' (Disabled). The same rule holds for every toggle below.
+        Dim New_Value As String
         If TG_Diamonds_Inventory_Filter_By_Ounce.Checked = False Then
             ' The UPDATE has no WHERE clause, so the value goes to every row of VELTENIX_App_Config.
             ' The same holds for every save on this form.
             sql = "Update VELTENIX_App_Config Set Diamonds_Inventory_Filter_By_Ounce='1'"
             Result = "Enabled"
-            ' Frm_Main's copy is set before the database write, so it keeps the new value even if
-            ' ExecuteNonQuery throws. Every toggle handler uses this order.
-            My.Forms.Frm_Main.Diamonds_Inventory_Filter_By_Ounce = "1"
+            New_Value = "1"
         Else
             sql = "Update VELTENIX_App_Config Set Diamonds_Inventory_Filter_By_Ounce='0'"
             Result = "Disabled"
-            My.Forms.Frm_Main.Diamonds_Inventory_Filter_By_Ounce = "0"
+            New_Value = "0"
         End If
         cmd = New SqlCommand(sql, con)
         ' con is shared by every handler on this form and must be closed when a handler starts,
@@ -32,6 +31,8 @@ Partial Public Class Frm_VELTENIX_APP_Maintenance
         Finally
             con.Close()
         End Try
+        ' Frm_Main's copy is set only after the write succeeds.
+        My.Forms.Frm_Main.Diamonds_Inventory_Filter_By_Ounce = New_Value
         Cls_Other_Functions.LocalizedMsgBox("Diamonds_Inventory_Filter_By_Ounce " & Result & " !")
     End Sub
 
