@@ -1478,7 +1478,7 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
 
 
                 cmd = New SqlClient.SqlCommand(sql, con)
-                cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CStr(Now)
+                cmd.Parameters.Add("@Entry_Date", SqlDbType.DateTime).Value = Now
                 cmd.Parameters.Add("@Product_ID", SqlDbType.NVarChar).Value = Product_id
                 cmd.Parameters.Add("@Variant_ID", SqlDbType.NVarChar).Value = Variant_ID
                 cmd.Parameters.Add("@Qty_Sold", SqlDbType.NVarChar).Value = Qty_Sold

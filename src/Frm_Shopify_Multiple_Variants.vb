@@ -63,8 +63,7 @@ Public Class Frm_Shopify_Multiple_Variants
                 where id= @ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@Delete_user", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper()
-                ' The date is stored as text, so its format follows the current culture.
-                cmd.Parameters.Add("@Delete_date", SqlDbType.NVarChar).Value = CStr(Now)
+                cmd.Parameters.Add("@Delete_date", SqlDbType.DateTime).Value = Now
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString
                 con.Open()
                 cmd.ExecuteNonQuery()

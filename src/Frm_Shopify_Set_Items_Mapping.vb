@@ -158,8 +158,7 @@ Public Class Frm_Shopify_Set_Items_Mapping
 
                 cmd = New SqlClient.SqlCommand(sql, con)
                 cmd.Parameters.Add("@Delete_user", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
-                ' The date is stored as text in the machine's current date format.
-                cmd.Parameters.Add("@Delete_date", SqlDbType.NVarChar).Value = CStr(Now())
+                cmd.Parameters.Add("@Delete_date", SqlDbType.DateTime).Value = Now
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
                 con.Open()
                 cmd.ExecuteNonQuery()
