@@ -519,6 +519,8 @@ a:
                             rfidReaderConnectionStatus = True
                             L_Status.Text = "RFID Scanner Connected"
 
+                        Else
+                            Reader.VH_DisconnectScannerUsb(rfidReaderHandle)
                         End If
                     End If
                 End If
