@@ -358,9 +358,7 @@ ORDER BY HF_ID DESC "
                 End If
 
                 Dim oldImg As Image = PictureBox1.BackgroundImage
-                Using srcImg As Image = System.Drawing.Bitmap.FromFile(CI)
-                    PictureBox1.BackgroundImage = New Bitmap(srcImg)
-                End Using
+                PictureBox1.BackgroundImage = Cls_Other_Functions.Load_Image_Copy(CI)
                 If oldImg IsNot Nothing Then oldImg.Dispose()
                 PictureBox1.BackgroundImageLayout = ImageLayout.Zoom
 
@@ -434,9 +432,7 @@ ORDER BY HF_ID DESC "
                 End If
 
                 Dim oldImg As Image = PictureBox1.BackgroundImage
-                Using srcImg As Image = System.Drawing.Bitmap.FromFile(CI)
-                    PictureBox1.BackgroundImage = New Bitmap(srcImg)
-                End Using
+                PictureBox1.BackgroundImage = Cls_Other_Functions.Load_Image_Copy(CI)
                 If oldImg IsNot Nothing Then oldImg.Dispose()
                 PictureBox1.BackgroundImageLayout = ImageLayout.Zoom
 
