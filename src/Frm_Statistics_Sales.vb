@@ -78,11 +78,8 @@ Public Class Frm_Statistics_Sales
                     cmd.Parameters.AddWithValue("@Month", DG_Temp.Item(1, i).Value.ToString)
 
                     con.Open()
-                    Try
-                        cmd.ExecuteNonQuery()
-                    Finally
-                        con.Close()
-                    End Try
+                    cmd.ExecuteNonQuery()
+                    con.Close()
                     i = i + 1
                 Loop Until i = DG_Temp.RowCount - 1
 
