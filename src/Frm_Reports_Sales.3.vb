@@ -128,8 +128,6 @@ ord.Fixed_Ounce_Price, ord.Gold_Value_Delta,O.Payment_Type
             If T_Description_Filter.Text <> "" Then sql += " and  od.description Like N'%' + @Description + N'%' "
             If CB_Warehouse.Text <> "" Then sql += " and ord.Warehouse=@Warehouse "
             If CB_Exclude_Open_Orders.Checked = True Then sql += " and O.I_ID <>'0' "
-            If CB_Item_Type.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.G_Item_Type=@Item_Type) "
-            If CB_Origin.Text <> "" Then sql += " And exists (select 1 from Inventory i where i.ID= od.Stock_ID and i.Origin=@Origin) "
             If CB_PRICE_RANGE.Text <> "" Then sql += " And od.final_price BETWEEN @Price_From and @Price_To "
 
             cmd = New SqlCommand(sql, con)
