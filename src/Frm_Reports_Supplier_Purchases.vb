@@ -127,7 +127,9 @@ Public Class Frm_Reports_Supplier_Purchases
 Amount_USD as [Amount " & Frm_Main.Main_Currency_Label & "],
 Amount_LBP as [Amount Secondary],Gold_Amount,Rate, Total, E.Remarks ,S.Name as [Name], E.Modified_By
 from  Supplier_Purchases E, Suppliers S where   e.S_ID=S.ID 
-        and value_date between '" & DTP_From.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00' and '" & DTP_TO.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00' and e.delete_flag='0'"
+        and value_date between @Date_From and @Date_To and e.delete_flag='0'"
+        sqlParams("@Date_From") = DTP_From.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00"
+        sqlParams("@Date_To") = DTP_TO.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & "T00:00:00"
 
         If T_Supplier.Text <> "" Then
             sql &= " and S.Name like @Supplier "
