@@ -24,7 +24,7 @@ Partial Class Frm_Main
     Friend WithEvents PortogueseToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AppraisalDetailsTemplateToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EmployeeWorkLoggingToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ReToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RevenueShareListingToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PriceChangeHistoryToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents GoldFixingToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents L_Scheduled_Messages As Label

@@ -34,9 +34,9 @@ Partial Class Frm_Main
         Me.StonesCutToolStripMenuItem.Name = "StonesCutToolStripMenuItem"
         Me.StonesCutToolStripMenuItem.Size = New System.Drawing.Size(384, 30)
         Me.StonesCutToolStripMenuItem.Text = "Stones Cut"
-        Me.SDSDSToolStripMenuItem.Name = "SDSDSToolStripMenuItem"
-        Me.SDSDSToolStripMenuItem.Size = New System.Drawing.Size(384, 30)
-        Me.SDSDSToolStripMenuItem.Text = "Stones Treatment"
+        Me.StonesTreatmentToolStripMenuItem.Name = "StonesTreatmentToolStripMenuItem"
+        Me.StonesTreatmentToolStripMenuItem.Size = New System.Drawing.Size(384, 30)
+        Me.StonesTreatmentToolStripMenuItem.Text = "Stones Treatment"
         Me.ToolStripSeparator45.Name = "ToolStripSeparator45"
         Me.ToolStripSeparator45.Size = New System.Drawing.Size(381, 6)
         Me.MI_Setup_Inventory_Attributes_Stock_Type_Defaults.Name = "MI_Setup_Inventory_Attributes_Stock_Type_Defaults"
@@ -143,9 +143,9 @@ Partial Class Frm_Main
         Me.InvoiceDisplayFieldsToolStripMenuItem.Name = "InvoiceDisplayFieldsToolStripMenuItem"
         Me.InvoiceDisplayFieldsToolStripMenuItem.Size = New System.Drawing.Size(458, 30)
         Me.InvoiceDisplayFieldsToolStripMenuItem.Text = "Invoice Display Fields"
-        Me.ReToolStripMenuItem.Name = "ReToolStripMenuItem"
-        Me.ReToolStripMenuItem.Size = New System.Drawing.Size(458, 30)
-        Me.ReToolStripMenuItem.Text = "Revenue Share Listing"
+        Me.RevenueShareListingToolStripMenuItem.Name = "RevenueShareListingToolStripMenuItem"
+        Me.RevenueShareListingToolStripMenuItem.Size = New System.Drawing.Size(458, 30)
+        Me.RevenueShareListingToolStripMenuItem.Text = "Revenue Share Listing"
         Me.EmailManagementToolStripMenuItem.Name = "EmailManagementToolStripMenuItem"
         Me.EmailManagementToolStripMenuItem.Size = New System.Drawing.Size(458, 30)
         Me.EmailManagementToolStripMenuItem.Text = "Email Management"

@@ -7,7 +7,7 @@ Partial Public Class Frm_Main
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub SDSDSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SDSDSToolStripMenuItem.Click
+    Private Sub StonesTreatmentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StonesTreatmentToolStripMenuItem.Click
         Frm_Setup_Stone_Treatment.Show()
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class Frm_Main
         Frm_Reports_Price_Change_History.Show()
     End Sub
 
-    Private Sub ReToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReToolStripMenuItem.Click
+    Private Sub RevenueShareListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RevenueShareListingToolStripMenuItem.Click
         Frm_Setup_Revenue_Share_Listing.Show()
     End Sub
 

@@ -64,7 +64,7 @@ Partial Class Frm_Main
         Me.StonesColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StonesClarityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StonesCutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SDSDSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StonesTreatmentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator45 = New System.Windows.Forms.ToolStripSeparator()
         Me.MI_Setup_Inventory_Attributes_Stock_Type_Defaults = New System.Windows.Forms.ToolStripMenuItem()
         Me.AppraisalValuationRemarksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -101,7 +101,7 @@ Partial Class Frm_Main
         Me.ClientCountryMappingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SetupClientGroupsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InvoiceDisplayFieldsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RevenueShareListingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmailManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator32 = New System.Windows.Forms.ToolStripSeparator()
         Me.MI_Setup_Polish = New System.Windows.Forms.ToolStripMenuItem()
@@ -795,7 +795,7 @@ Partial Class Frm_Main
         '
         'MI_Setup
         '
-        Me.MI_Setup.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DailyRatesToolStripMenuItem, Me.MI_SETUP_Tax_Exchange_Rate, Me.MI_Setup_Funds, Me.ToolStripSeparator11, Me.ToolStripMenuItem1, Me.DiamondStonesPrefixToolStripMenuItem, Me.ToolStripSeparator13, Me.StoneNameToolStripMenuItem, Me.ProductsToolStripMenuItem, Me.TypeOfServiceToolStripMenuItem, Me.ProductionLossTypeToolStripMenuItem, Me.ExpenseTypeToolStripMenuItem, Me.ToolStripMenuItem3, Me.MI_Services, Me.ToolStripSeparator14, Me.BanksToolStripMenuItem, Me.CardTypesToolStripMenuItem, Me.ToolStripSeparator22, Me.PrintersSetupToolStripMenuItem, Me.ClientCountryMappingToolStripMenuItem, Me.SetupClientGroupsToolStripMenuItem, Me.InvoiceDisplayFieldsToolStripMenuItem, Me.ReToolStripMenuItem, Me.EmailManagementToolStripMenuItem, Me.ToolStripSeparator32, Me.MI_Setup_Polish, Me.MI_Setup_Settings, Me.ManufacturingToolStripMenuItem, Me.ToolStripSeparator41, Me.MI_Setup_Payroll_Type, Me.OnlineStatusMapToolStripMenuItem, Me.MI_SETUP_QUOTE, Me.MI_Setup_Sales_Simulation})
+        Me.MI_Setup.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DailyRatesToolStripMenuItem, Me.MI_SETUP_Tax_Exchange_Rate, Me.MI_Setup_Funds, Me.ToolStripSeparator11, Me.ToolStripMenuItem1, Me.DiamondStonesPrefixToolStripMenuItem, Me.ToolStripSeparator13, Me.StoneNameToolStripMenuItem, Me.ProductsToolStripMenuItem, Me.TypeOfServiceToolStripMenuItem, Me.ProductionLossTypeToolStripMenuItem, Me.ExpenseTypeToolStripMenuItem, Me.ToolStripMenuItem3, Me.MI_Services, Me.ToolStripSeparator14, Me.BanksToolStripMenuItem, Me.CardTypesToolStripMenuItem, Me.ToolStripSeparator22, Me.PrintersSetupToolStripMenuItem, Me.ClientCountryMappingToolStripMenuItem, Me.SetupClientGroupsToolStripMenuItem, Me.InvoiceDisplayFieldsToolStripMenuItem, Me.RevenueShareListingToolStripMenuItem, Me.EmailManagementToolStripMenuItem, Me.ToolStripSeparator32, Me.MI_Setup_Polish, Me.MI_Setup_Settings, Me.ManufacturingToolStripMenuItem, Me.ToolStripSeparator41, Me.MI_Setup_Payroll_Type, Me.OnlineStatusMapToolStripMenuItem, Me.MI_SETUP_QUOTE, Me.MI_Setup_Sales_Simulation})
         Me.MI_Setup.Image = CType(resources.GetObject("MI_Setup.Image"), System.Drawing.Image)
         Me.MI_Setup.Name = "MI_Setup"
         Me.MI_Setup.Size = New System.Drawing.Size(101, 30)
@@ -826,7 +826,7 @@ Partial Class Frm_Main
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CategoryToolStripMenuItem, Me.ColorToolStripMenuItem, Me.SizeToolStripMenuItem, Me.CollectionToolStripMenuItem, Me.CountryOriginToolStripMenuItem, Me.BrandToolStripMenuItem, Me.LocationToolStripMenuItem, Me.ItemGroupToolStripMenuItem, Me.PriceRangesToolStripMenuItem, Me.CategoryExcludeListToolStripMenuItem, Me.ToolStripSeparator46, Me.DiamondsStonesPrefixToolStripMenuItem, Me.StonesColorToolStripMenuItem, Me.StonesClarityToolStripMenuItem, Me.StonesCutToolStripMenuItem, Me.SDSDSToolStripMenuItem, Me.ToolStripSeparator45, Me.MI_Setup_Inventory_Attributes_Stock_Type_Defaults, Me.AppraisalValuationRemarksToolStripMenuItem, Me.AppraisalDetailsTemplateToolStripMenuItem, Me.ItemListManagementToolStripMenuItem, Me.MI_Setup_Other1, Me.MI_Setup_Other2, Me.MI_Setup_Other3})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CategoryToolStripMenuItem, Me.ColorToolStripMenuItem, Me.SizeToolStripMenuItem, Me.CollectionToolStripMenuItem, Me.CountryOriginToolStripMenuItem, Me.BrandToolStripMenuItem, Me.LocationToolStripMenuItem, Me.ItemGroupToolStripMenuItem, Me.PriceRangesToolStripMenuItem, Me.CategoryExcludeListToolStripMenuItem, Me.ToolStripSeparator46, Me.DiamondsStonesPrefixToolStripMenuItem, Me.StonesColorToolStripMenuItem, Me.StonesClarityToolStripMenuItem, Me.StonesCutToolStripMenuItem, Me.StonesTreatmentToolStripMenuItem, Me.ToolStripSeparator45, Me.MI_Setup_Inventory_Attributes_Stock_Type_Defaults, Me.AppraisalValuationRemarksToolStripMenuItem, Me.AppraisalDetailsTemplateToolStripMenuItem, Me.ItemListManagementToolStripMenuItem, Me.MI_Setup_Other1, Me.MI_Setup_Other2, Me.MI_Setup_Other3})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(458, 30)
         Me.ToolStripMenuItem1.Text = "Inventory Attributes"

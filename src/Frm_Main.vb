@@ -16,7 +16,7 @@ Partial Public Class Frm_Main
     Friend WithEvents GoldDismantlongLossReportToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents L_New_Orders As Label
     Friend WithEvents ClientsWishlistToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents SDSDSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StonesTreatmentToolStripMenuItem As ToolStripMenuItem
 
     ''' <summary>
     ''' Writes one key under a section of the Windows profile (win.ini). It returns nonzero on
