@@ -477,10 +477,6 @@ Friend Class Engine
         Return d
     End Function
 
-    Private Shared Function Fn(f As Func(Of Object(), Object)) As Func(Of Object(), Object)
-        Return f
-    End Function
-
     Private Shared Function Arg(a As Object(), i As Integer) As Object
         If a Is Nothing OrElse i >= a.Length OrElse a(i) Is Nothing Then Return DBNull.Value
         Return a(i)
