@@ -52,7 +52,7 @@ Public Class Frm_New_User
         Return bytIV
     End Function
 
-    Private Sub temp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_New_User_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         ApplyHoverTranslations(Me)
