@@ -264,11 +264,11 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
         ' An empty License table makes Rows(0) throw; the catch leaves the list empty and keeps
         ' the current counter as the text.
         Try
-            Dim iz As Int16 = 0
+            Dim Counter_Index As Int16 = 0
             Do
-                CB_COUNTER.Items.Add(dt1.Rows(iz).ItemArray(0))
-                iz = iz + 1
-            Loop Until iz = dt1.Rows.Count
+                CB_COUNTER.Items.Add(dt1.Rows(Counter_Index).ItemArray(0))
+                Counter_Index = Counter_Index + 1
+            Loop Until Counter_Index = dt1.Rows.Count
         Catch ex As Exception
 
         End Try

@@ -166,7 +166,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_table1)
             con.Close()
-            Dim Sss As String = dt_table1.Rows.Count
+            Dim Matching_Rows As String = dt_table1.Rows.Count
             ' An empty result makes Rows(0) throw. The catch then leaves Service_ID empty, so the
             ' click does nothing.
             Service_ID = dt_table1.Rows(0).ItemArray(0).ToString.Trim

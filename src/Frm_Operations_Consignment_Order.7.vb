@@ -162,10 +162,10 @@ Partial Public Class Frm_Operations_Consignment_Order
                                         Buying_Price_Gram = Frm_Main.Platinum_Selling
                                     Else   ''''' Based on Entering in Bijouterie
                                         If Stock_Type.Contains("K") = True Then
-                                            Dim wy As String
-                                            wy = Stock_Type.Replace("K", "")
-                                            Cost_Price = Gold_Labor_Cost_Price_Gram + Frm_Main.Gold_Buying_18K_Real * CInt(wy) / 18  '''' Calculation of Buying Price of the bijou based on 18 Buying Price VS Buying Price of the Carrot of the bijou to Enter 
-                                            Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(wy) / 18  '''' Calculation of Buying Price of the bijou based on 18 Buying Price VS Buying Price of the Carrot of the bijou to Enter 
+                                            Dim Karat As String
+                                            Karat = Stock_Type.Replace("K", "")
+                                            Cost_Price = Gold_Labor_Cost_Price_Gram + Frm_Main.Gold_Buying_18K_Real * CInt(Karat) / 18  '''' Calculation of Buying Price of the bijou based on 18 Buying Price VS Buying Price of the Carrot of the bijou to Enter 
+                                            Buying_Price_Gram = Frm_Main.Gold_Buying_18K_Real * CInt(Karat) / 18  '''' Calculation of Buying Price of the bijou based on 18 Buying Price VS Buying Price of the Carrot of the bijou to Enter 
                                         End If
                                     End If
                                 End If

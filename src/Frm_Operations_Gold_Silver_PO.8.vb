@@ -157,10 +157,10 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Gold_Selling_24K)
             Selling_Price_Gram = Frm_Main.Gold_Selling_24K
         ElseIf CB_Stock_Type.Text.Contains("K") Then
-            Dim KK As String = CB_Stock_Type.Text.Replace("K", "")
+            Dim Karat As String = CB_Stock_Type.Text.Replace("K", "")
             ' Any other karat is scaled from the 18K rate. With an 18K rate of 90, "10K" gives
             ' 90 * 10 / 18 = 50 per gram. Selling_Price_Gram still holds the 18K rate.
-            Price = T_Labor_Selling_Price_USD.Text + (Frm_Main.Gold_Selling_18K * CInt(KK) / 18)
+            Price = T_Labor_Selling_Price_USD.Text + (Frm_Main.Gold_Selling_18K * CInt(Karat) / 18)
             Selling_Price_Gram = Frm_Main.Gold_Selling_18K
         ElseIf CB_Stock_Type.Text = "Silver" Then
             Price = CDbl(T_Labor_Selling_Price_USD.Text) + CDbl(Frm_Main.Silver_925_Selling)

@@ -202,13 +202,13 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
                 T_P_Total_Cost.Text = T_P_Overall_Cost.Text + (Equivalent_18K * Gold_Buying_18K_Real) + ((Equivalent_Silver * Frm_Main.Silver_925_Buying) + (Equivalent_Platinum * Frm_Main.Platinum_Buying))
                 If T_P_Margin_Profit.Text = "" Then T_P_Margin_Profit.Text = "0"
                 If CB_Fixed_Selling_Price.Checked = False Then
-                    Dim eg As String = T_P_Overall_Selling.Text + (Equivalent_18K * Gold_Buying_18K_Real) + ((Equivalent_Silver * Frm_Main.Silver_925_Buying) + (Equivalent_Platinum * Frm_Main.Platinum_Buying))
+                    Dim Selling_Base As String = T_P_Overall_Selling.Text + (Equivalent_18K * Gold_Buying_18K_Real) + ((Equivalent_Silver * Frm_Main.Silver_925_Buying) + (Equivalent_Platinum * Frm_Main.Platinum_Buying))
                     If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
-                        T_P_Selling_Price.Text = eg * T_P_Margin_Profit.Text
+                        T_P_Selling_Price.Text = Selling_Base * T_P_Margin_Profit.Text
                     ElseIf Frm_Main.Conf_Margin_Profit = "Percentage" Then
-                        ' The margin is taken on cost but added to the selling base. With eg 120,
+                        ' The margin is taken on cost but added to the selling base. With Selling_Base 120,
                         ' a cost of 100 and 20%, the result is 120 + 20 = 140.
-                        T_P_Selling_Price.Text = eg + (T_P_Total_Cost.Text * 0.01 * T_P_Margin_Profit.Text)
+                        T_P_Selling_Price.Text = Selling_Base + (T_P_Total_Cost.Text * 0.01 * T_P_Margin_Profit.Text)
                     End If
                     T_P_Selling_Price.Text = Math.Round(CDbl(T_P_Selling_Price.Text), 2)
                 End If

@@ -278,7 +278,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' Both prices are read after any recalculation above, so they carry the rounded
             ' values.
             Dim bn As String = T_P_Selling_Price.Text
-            Dim bnws As String = T_P_Selling_Price_WS.Text
+            Dim Selling_Price_WS As String = T_P_Selling_Price_WS.Text
 
             ' This reads CB_Secondary_Currency, a different checkbox from the per-row
             ' CB_Prices_Secondary_Currency. When Currency_Control is "Multiply", the price is
@@ -287,10 +287,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             If CB_Secondary_Currency.Checked = True Then
                 If Frm_Main.Currency_Control = "Multiply" Then
                     bn = CDbl(bn) / CDbl(T_EXCHANGE_RATE.Text)
-                    bnws = CDbl(bnws) / CDbl(T_EXCHANGE_RATE.Text)
+                    Selling_Price_WS = CDbl(Selling_Price_WS) / CDbl(T_EXCHANGE_RATE.Text)
                 Else
                     bn = CDbl(bn) * CDbl(T_EXCHANGE_RATE.Text)
-                    bnws = CDbl(bnws) * CDbl(T_EXCHANGE_RATE.Text)
+                    Selling_Price_WS = CDbl(Selling_Price_WS) * CDbl(T_EXCHANGE_RATE.Text)
                 End If
             End If
 
@@ -762,7 +762,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Origin", CB_Origin.Text)
-            cmd.Parameters.AddWithValue("@WS_Price", bnws & "")
+            cmd.Parameters.AddWithValue("@WS_Price", Selling_Price_WS & "")
             cmd.Parameters.AddWithValue("@Overallcost", T_P_Overall_Cost.Text)
             cmd.Parameters.AddWithValue("@OverallSelling", T_P_Overall_Selling.Text)
             cmd.Parameters.AddWithValue("@Gold_Ounce", T_Gold_Ounce.Text)

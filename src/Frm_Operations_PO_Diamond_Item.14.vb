@@ -119,20 +119,20 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             Overall_Selling_Value = T_P_Total_Cost.Text
         End If
         If CB_Fixed_Cost_Price.Checked = False Then
-            Dim agel As String
+            Dim Metals_Selling_Value As String
             If CB_Prices_Secondary_Currency.Checked = True Then
                 If Frm_Main.Currency_Control = "Multiply" Then
-                    agel = CDbl(T_P_Equivalent_Gold_18K.Text) * (CDbl(Gold_Selling_18K) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(T_P_Equivalent_Silver_952.Text) * (CDbl(Frm_Main.Silver_925_Selling) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(T_P_Equivalent_Platinum.Text) * (CDbl(Frm_Main.Platinum_Selling) / CDbl(Frm_Main.LBP_RATE_Buy))
+                    Metals_Selling_Value = CDbl(T_P_Equivalent_Gold_18K.Text) * (CDbl(Gold_Selling_18K) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(T_P_Equivalent_Silver_952.Text) * (CDbl(Frm_Main.Silver_925_Selling) / CDbl(Frm_Main.LBP_RATE_Buy)) + CDbl(T_P_Equivalent_Platinum.Text) * (CDbl(Frm_Main.Platinum_Selling) / CDbl(Frm_Main.LBP_RATE_Buy))
 
 
                 Else
-                    agel = CDbl(T_P_Equivalent_Gold_18K.Text) * CDbl(Frm_Main.LBP_RATE_Buy) * CDbl(Gold_Selling_18K) + CDbl(T_P_Equivalent_Silver_952.Text) * CDbl(Frm_Main.Silver_925_Selling) * CDbl(Frm_Main.LBP_RATE_Buy) + CDbl(T_P_Equivalent_Platinum.Text) * CDbl(Frm_Main.Platinum_Selling) * CDbl(Frm_Main.LBP_RATE_Buy)
+                    Metals_Selling_Value = CDbl(T_P_Equivalent_Gold_18K.Text) * CDbl(Frm_Main.LBP_RATE_Buy) * CDbl(Gold_Selling_18K) + CDbl(T_P_Equivalent_Silver_952.Text) * CDbl(Frm_Main.Silver_925_Selling) * CDbl(Frm_Main.LBP_RATE_Buy) + CDbl(T_P_Equivalent_Platinum.Text) * CDbl(Frm_Main.Platinum_Selling) * CDbl(Frm_Main.LBP_RATE_Buy)
 
 
                 End If
 
             Else
-                agel = CDbl(T_P_Equivalent_Gold_18K.Text) * CDbl(Gold_Selling_18K) + CDbl(T_P_Equivalent_Silver_952.Text) * CDbl(Frm_Main.Silver_925_Selling) + CDbl(T_P_Equivalent_Platinum.Text) * CDbl(Frm_Main.Platinum_Selling)
+                Metals_Selling_Value = CDbl(T_P_Equivalent_Gold_18K.Text) * CDbl(Gold_Selling_18K) + CDbl(T_P_Equivalent_Silver_952.Text) * CDbl(Frm_Main.Silver_925_Selling) + CDbl(T_P_Equivalent_Platinum.Text) * CDbl(Frm_Main.Platinum_Selling)
 
             End If
 
@@ -140,13 +140,13 @@ Partial Public Class Frm_Operations_PO_Diamond_Item
             ' margin leaves the current selling price untouched.
             If Frm_Main.Conf_Margin_Profit = "Multiplier" Then
                 If T_P_Margin_Profit.Text <> "" And T_P_Margin_Profit.Text <> "0" Then
-                    T_P_Selling_Price.Text = ((CDbl(Overall_Selling) + CDbl(agel))) * CDbl(T_P_Margin_Profit.Text)
+                    T_P_Selling_Price.Text = ((CDbl(Overall_Selling) + CDbl(Metals_Selling_Value))) * CDbl(T_P_Margin_Profit.Text)
                 End If
             Else
 
 
                 If T_P_Margin_Profit.Text <> "" And T_P_Margin_Profit.Text <> "0" Then
-                    T_P_Selling_Price.Text = CDbl(Overall_Selling) + CDbl(agel) + (CDbl(Overall_Selling) + CDbl(agel)) * 0.01 * CDbl(T_P_Margin_Profit.Text)
+                    T_P_Selling_Price.Text = CDbl(Overall_Selling) + CDbl(Metals_Selling_Value) + (CDbl(Overall_Selling) + CDbl(Metals_Selling_Value)) * 0.01 * CDbl(T_P_Margin_Profit.Text)
                 End If
 
 

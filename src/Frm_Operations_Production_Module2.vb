@@ -1548,12 +1548,12 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By,Employee)
         adp.Fill(dt_R)
         con.Close()
         Try
-            Dim ax As Integer = 0
+            Dim Employee_Index As Integer = 0
             ' An empty employee table throws on Rows(0), and the catch leaves CB_Employee empty.
             Do
-                CB_Employee.Items.Add(dt_R.Rows(ax)("Employee").ToString)
-                ax = ax + 1
-            Loop Until (ax = dt_R.Rows.Count())
+                CB_Employee.Items.Add(dt_R.Rows(Employee_Index)("Employee").ToString)
+                Employee_Index = Employee_Index + 1
+            Loop Until (Employee_Index = dt_R.Rows.Count())
 
         Catch
         End Try

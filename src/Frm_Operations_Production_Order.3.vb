@@ -277,12 +277,12 @@ Partial Public Class Frm_Operations_Production_Order
                 cmd = New SqlClient.SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@ID", DG_Product_Details.Item(29, DG_Product_Details.SelectedRows.Item(0).Index).Value.ToString)
                 adp = New SqlClient.SqlDataAdapter(cmd)
-                Dim dj As New DataTable
+                Dim dt_Supplier As New DataTable
                 con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(dj)
+                adp.Fill(dt_Supplier)
                 con.Close()
-                DG_Temp.DataSource = dj
+                DG_Temp.DataSource = dt_Supplier
                 Frm_Operations_Production_Stones.T_Supplier_Name.Text = DG_Temp.Item(0, 0).Value.ToString
 
 
@@ -318,12 +318,12 @@ Partial Public Class Frm_Operations_Production_Order
                 cmd = New SqlClient.SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@ID", DG_Product_Details.Item(10, DG_Product_Details.SelectedRows.Item(0).Index).Value.ToString)
                 adp = New SqlClient.SqlDataAdapter(cmd)
-                Dim dk As New DataTable
+                Dim dt_Supplier As New DataTable
                 con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(dk)
+                adp.Fill(dt_Supplier)
                 con.Close()
-                DG_Temp.DataSource = dk
+                DG_Temp.DataSource = dt_Supplier
                 Frm_Operations_Production_Others.T_Supplier.Text = DG_Temp.Item(0, 0).Value.ToString
 
                 Frm_Operations_Production_Others.CB_Status.Text = DG_Product_Details.Item(12, DG_Product_Details.SelectedRows.Item(0).Index).Value.ToString

@@ -138,12 +138,12 @@ Partial Public Class Frm_Operations_Production_Order
                             End If
 
                         ElseIf Frm_Main.SLA_Type = "Days After Entry Date" Then
-                            Dim stsd As Date
+                            Dim Received_Date As Date
                             ' The date is parsed from its display string. A value that will not
                             ' parse skips the colouring through the Catch and leaves the row
                             ' uncoloured.
-                            stsd = DG_Products.Item("Received_Date", SR).Value.ToString
-                            If Today >= stsd.AddDays(CInt(Frm_Main.Production_SLA)) Then
+                            Received_Date = DG_Products.Item("Received_Date", SR).Value.ToString
+                            If Today >= Received_Date.AddDays(CInt(Frm_Main.Production_SLA)) Then
                                 cd = "1"
                             Else
                                 cd = "0"

@@ -103,10 +103,10 @@ Partial Public Class Frm_Operations_Quotation_Order
         ElseIf Stock_Type.Contains("K") Then
             ' Any other karat, such as "10K", is scaled from the 18K rate. CInt throws if anything
             ' but digits is left after removing "K".
-            Dim gs = Stock_Type.Replace("K", "")
+            Dim Karat = Stock_Type.Replace("K", "")
 
             ' For example, an 18K rate of 180 gives 10K = 180 × 10 / 18 = 100 per gram.
-            Selling_Price_Gram = Frm_Main.Gold_Selling_18K * CInt(gs) / 18
+            Selling_Price_Gram = Frm_Main.Gold_Selling_18K * CInt(Karat) / 18
             If Wholesaler.Trim = "1" Or Frm_Main.Sales_Gold_Set_Labor_Per_Gram_All.Trim = "1" Then
                 Calculated_Labor_Selling_Price = T_SELLING_PRICE_PER_GRAM.Text
             Else
@@ -114,7 +114,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             End If
             ' Karat / 23.88 gives about 995 fineness at 24K (24 / 23.88 ≈ 1.005). For example, 10
             ' g of 10K gives ≈ 4.19 g.
-            Weight_995 = CDbl(Weight_995) + CDbl(Gold_Weight) * CInt(gs) / 23.88
+            Weight_995 = CDbl(Weight_995) + CDbl(Gold_Weight) * CInt(Karat) / 23.88
 
         End If
         ' In this mode the textbox holds labour per gram only, so the stock's own selling rate is
@@ -213,11 +213,11 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Buying_Price_Gram = Frm_Main.Platinum_Buying
 
             ElseIf Stock_Type.Contains("K") Then
-                Dim gs = Stock_Type.Replace("K", "")
+                Dim Karat = Stock_Type.Replace("K", "")
 
 
-                Cost_Price = Gold_Labor_Cost_Price_Gram + Frm_Main.Gold_Buying_18K_Real * CInt(gs) / 18
-                Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(gs) / 18
+                Cost_Price = Gold_Labor_Cost_Price_Gram + Frm_Main.Gold_Buying_18K_Real * CInt(Karat) / 18
+                Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(Karat) / 18
 
             Else
                 Cost_Price = "0"
@@ -262,13 +262,13 @@ Partial Public Class Frm_Operations_Quotation_Order
 
 
             ElseIf Stock_Type.Contains("K") Then
-                Dim gs = Stock_Type.Replace("K", "")
+                Dim Karat = Stock_Type.Replace("K", "")
 
 
                 ' 0.032 × karat / 23.88 matches the 32 / 1000 scale with karat-based fineness. For
                 ' example, 1000 at 10K adds ≈ 13.4.
-                Cost_Price = Gold_Labor_Cost_Price_Gram + Past_Gold_Labor_Cost * 0.032 * CInt(gs) / 23.88
-                Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(gs) / 18
+                Cost_Price = Gold_Labor_Cost_Price_Gram + Past_Gold_Labor_Cost * 0.032 * CInt(Karat) / 23.88
+                Buying_Price_Gram = CDbl(Frm_Main.Gold_Buying_18K_Real) * CInt(Karat) / 18
 
             Else
                 Cost_Price = "0"

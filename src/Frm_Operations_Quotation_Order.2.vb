@@ -180,11 +180,11 @@ Partial Public Class Frm_Operations_Quotation_Order
             ' row.
             If DG_Main.RowCount <> 1 Then
                 DG_Main.Rows(0).Selected = False
-                Dim xxx As Integer
+                Dim Column_Index As Integer
                 Do
-                    DG_Main.Columns(xxx).Visible = True
-                    xxx = xxx + 1
-                Loop Until xxx = DG_Main.Columns.Count - 1
+                    DG_Main.Columns(Column_Index).Visible = True
+                    Column_Index = Column_Index + 1
+                Loop Until Column_Index = DG_Main.Columns.Count - 1
                 If Frm_Main.Images_Location = "DB" Then
                     DG_Main.Columns(1).Visible = False
                     CType(DG_Main.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch

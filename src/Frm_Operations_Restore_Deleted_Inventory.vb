@@ -87,16 +87,16 @@ Public Class Frm_Operations_Restore_Deleted_Inventory
         cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
         cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
         adp = New SqlDataAdapter(cmd)
-        Dim dttt2 As New DataTable
+        Dim dt_Deleted_Inventory As New DataTable
         con.Open()
         Try
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dttt2)
+            adp.Fill(dt_Deleted_Inventory)
         Finally
             con.Close()
         End Try
 
-        DG.DataSource = dttt2
+        DG.DataSource = dt_Deleted_Inventory
         ' The designer's Restore button column is index 0, so bound columns start at 1: ID at 1,
         ' Inventory at 2, Barcode at 3, Warehouse at 9.
         DG.Columns(1).Visible = False

@@ -156,14 +156,14 @@ Partial Public Class Frm_Operations_Sales_Order
                         cmd = New SqlClient.SqlCommand(sql, con)
                         cmd.Parameters.AddWithValue("@CT_ID", To_Sql_Text(CT_ID))
                         Adp = New SqlClient.SqlDataAdapter(cmd)
-                        Dim Gu As New DataTable
+                        Dim dt_Category_Tax As New DataTable
                         cmd.Transaction = transaction
                         Adp.SelectCommand.ExecuteNonQuery()
-                        Adp.Fill(Gu)
+                        Adp.Fill(dt_Category_Tax)
                         ' With no matching category, Rows(0) throws and the Catch sets VAT to
                         ' zero, leaving Tax_On_Net_Profit unchanged.
-                        VAT_Percentage = Gu.Rows(0)("VAT")
-                        Tax_On_Net_Profit = Gu.Rows(0)("Tax_On_Net_Profit").trim
+                        VAT_Percentage = dt_Category_Tax.Rows(0)("VAT")
+                        Tax_On_Net_Profit = dt_Category_Tax.Rows(0)("Tax_On_Net_Profit").trim
 
                     Catch ex As Exception
                         VAT_Percentage = "0"
@@ -176,13 +176,13 @@ Partial Public Class Frm_Operations_Sales_Order
                     sql = "Select VAT, Tax_On_Net_Profit from Setup_Category SC Where Category='Repairs' and Delete_Flag='0' "
                     cmd = New SqlClient.SqlCommand(sql, con)
                     Adp = New SqlClient.SqlDataAdapter(cmd)
-                    Dim Gv As New DataTable
+                    Dim dt_Repairs_Tax As New DataTable
                     cmd.Transaction = transaction
                     Adp.SelectCommand.ExecuteNonQuery()
-                    Adp.Fill(Gv)
-                    If Gv.Rows.Count > 0 Then
-                        VAT_Percentage = Gv.Rows(0)("VAT")
-                        Tax_On_Net_Profit = Gv.Rows(0)("Tax_On_Net_Profit").trim
+                    Adp.Fill(dt_Repairs_Tax)
+                    If dt_Repairs_Tax.Rows.Count > 0 Then
+                        VAT_Percentage = dt_Repairs_Tax.Rows(0)("VAT")
+                        Tax_On_Net_Profit = dt_Repairs_Tax.Rows(0)("Tax_On_Net_Profit").trim
                     Else
                         VAT_Percentage = "0"
                         Tax_On_Net_Profit = "0"

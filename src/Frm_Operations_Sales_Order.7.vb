@@ -83,16 +83,16 @@ Partial Public Class Frm_Operations_Sales_Order
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = If(Stock_Id, "")
                     adp = New SqlDataAdapter(cmd)
-                    Dim dtff As New DataTable
+                    Dim dt_Stone As New DataTable
                     cmd.Transaction = transaction
                     adp.SelectCommand.ExecuteNonQuery()
-                    adp.Fill(dtff)
+                    adp.Fill(dt_Stone)
                     ' Rows(0) throws when no Stones_Inventory row matches Stock_Id. The Catch then
                     ' rolls back the soft delete as well.
-                    NoStones_Flag = dtff.Rows(0).ItemArray(0).ToString().Trim
-                    Barcode = dtff.Rows(0).ItemArray(1).ToString().Trim
-                    Sell_Stone_Per_Piece = dtff.Rows(0).ItemArray(2).ToString().Trim
-                    Parcel = dtff.Rows(0).ItemArray(3).ToString().Trim
+                    NoStones_Flag = dt_Stone.Rows(0).ItemArray(0).ToString().Trim
+                    Barcode = dt_Stone.Rows(0).ItemArray(1).ToString().Trim
+                    Sell_Stone_Per_Piece = dt_Stone.Rows(0).ItemArray(2).ToString().Trim
+                    Parcel = dt_Stone.Rows(0).ItemArray(3).ToString().Trim
                     ' NoStones_Flag "1" with a per-piece parcel returns both carats and count,
                     ' per-piece alone returns only the count, and anything else returns only
                     ' carats.
@@ -227,13 +227,13 @@ Partial Public Class Frm_Operations_Sales_Order
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.Add("@ID", SqlDbType.VarChar).Value = If(Stock_Id, "")
                     adp = New SqlDataAdapter(cmd)
-                    Dim dtvg As New DataTable
+                    Dim dt_Stock As New DataTable
                     cmd.Transaction = transaction
                     adp.SelectCommand.ExecuteNonQuery()
-                    adp.Fill(dtvg)
-                    Stock_Qty_Now = dtvg.Rows(0).ItemArray(0)
-                    Bulk_Weight = dtvg.Rows(0).ItemArray(1)
-                    Warehouse = dtvg.Rows(0).ItemArray(2)
+                    adp.Fill(dt_Stock)
+                    Stock_Qty_Now = dt_Stock.Rows(0).ItemArray(0)
+                    Bulk_Weight = dt_Stock.Rows(0).ItemArray(1)
+                    Warehouse = dt_Stock.Rows(0).ItemArray(2)
 
                 Catch
                 End Try
@@ -281,7 +281,7 @@ Partial Public Class Frm_Operations_Sales_Order
                             If DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString <> "" Then
                                 ' CInt rounds a fractional stock quantity to a whole number and
                                 ' throws when Stock_Qty_Now is empty or not numeric.
-                                Dim rrt = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString, CInt(Stock_Qty_Now))
+                                Dim Variant_Updated = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString, CInt(Stock_Qty_Now))
 
                             ElseIf DG_Details.Item("Shopify_Product_ID", DG_Details.SelectedRows(0).Index).Value.ToString <> "" Then
                                 Cls_Other_Functions.UpdateProductQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Product_ID", DG_Details.SelectedRows(0).Index).Value.ToString, "", CInt(Stock_Qty_Now))

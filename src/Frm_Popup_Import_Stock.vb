@@ -637,16 +637,16 @@ Public Class Frm_Popup_Import_Stock
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
             adp = New SqlDataAdapter(cmd)
-            Dim dtjh As New DataTable
+            Dim dt_Remaining As New DataTable
             con.Open()
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtjh)
+            adp.Fill(dt_Remaining)
             con.Close()
             ' These balances are read after the UPDATE, so the log and the message show what is
             ' left. The UPDATE touches every non-deleted row with this barcode, while the balances
             ' come from the first row returned.
-            Dim Remaing_Carat As String = dtjh.Rows(0).Item("Carat")
-            Dim Remaing_Stones As String = dtjh.Rows(0).Item("Stones_Qty")
+            Dim Remaing_Carat As String = dt_Remaining.Rows(0).Item("Carat")
+            Dim Remaing_Stones As String = dt_Remaining.Rows(0).Item("Stones_Qty")
 
             sql = " Insert into Gems_Audit_Log (Warehouse,Description,Barcode,Entry_Date,Modified_By,Action,CT,Stones,CT_Balance,Stones_Balance) 
             Values (@Warehouse,@Description,@Barcode,@Entry_Date,@Modified_By,@Action,@CT,@Stones,@CT_Balance,@Stones_Balance) 
@@ -686,7 +686,7 @@ Public Class Frm_Popup_Import_Stock
             End If
             cmd.Parameters.Add("@CT_Balance", SqlDbType.VarChar).Value = Remaing_Carat
             cmd.Parameters.Add("@Stones_Balance", SqlDbType.VarChar).Value = Remaing_Stones
-            cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = dtjh.Rows(0).Item("Warehouse")
+            cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = dt_Remaining.Rows(0).Item("Warehouse")
             cmd.ExecuteNonQuery()
             con.Close()
             ' Shown after every deduction, so a repeated import shows one message per round.
@@ -722,13 +722,13 @@ Public Class Frm_Popup_Import_Stock
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
             adp = New SqlDataAdapter(cmd)
-            Dim dtjm As New DataTable
+            Dim dt_Remaining As New DataTable
             con.Open()
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtjm)
+            adp.Fill(dt_Remaining)
             con.Close()
-            Dim Remaing_Carat As String = dtjm.Rows(0).Item("Carat")
-            Dim Remaing_Stones As String = dtjm.Rows(0).Item("Stones_Qty")
+            Dim Remaing_Carat As String = dt_Remaining.Rows(0).Item("Carat")
+            Dim Remaing_Stones As String = dt_Remaining.Rows(0).Item("Stones_Qty")
 
             sql = " Insert into Gems_Audit_Log (Warehouse,Description,Barcode,Entry_Date,Modified_By,Action,CT,Stones,CT_Balance,Stones_Balance) 
             Values (@Warehouse,@Description,@Barcode,@Entry_Date,@Modified_By,@Action,@CT,@Stones,@CT_Balance,@Stones_Balance) 
@@ -762,7 +762,7 @@ Public Class Frm_Popup_Import_Stock
             cmd.Parameters.Add("@Stones", SqlDbType.VarChar).Value = T_QTY.Text
             cmd.Parameters.Add("@CT_Balance", SqlDbType.VarChar).Value = Remaing_Carat
             cmd.Parameters.Add("@Stones_Balance", SqlDbType.VarChar).Value = Remaing_Stones
-            cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = dtjm.Rows(0).Item("Warehouse")
+            cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = dt_Remaining.Rows(0).Item("Warehouse")
             cmd.ExecuteNonQuery()
             con.Close()
             LocalizedMsgBox("Remaining Carats for " & T_Barcode.Text & " is " & Remaing_Carat & "(ct)")

@@ -21,16 +21,16 @@ Public Class Frm_Print_Cash_Report
 
 
         'totals
-        Dim abc As String = Frm_Reports_Detailed_Cash_Report.totalCash
-        Dim xyz As String = Frm_Reports_Detailed_Cash_Report.totalGold
-        Dim pqr As String = Frm_Reports_Detailed_Cash_Report.totalOther
+        Dim cashTotal As String = Frm_Reports_Detailed_Cash_Report.totalCash
+        Dim goldTotal As String = Frm_Reports_Detailed_Cash_Report.totalGold
+        Dim otherTotal As String = Frm_Reports_Detailed_Cash_Report.totalOther
 
         Dim totalCashReportDataTable As New DataTable()
         totalCashReportDataTable.Columns.Add("totalCash", GetType(String))
         totalCashReportDataTable.Columns.Add("totalGold", GetType(String))
         totalCashReportDataTable.Columns.Add("totalOther", GetType(String))
         ' The totals go in as one row of strings, exactly as the report form holds them.
-        totalCashReportDataTable.Rows.Add(abc, xyz, pqr)
+        totalCashReportDataTable.Rows.Add(cashTotal, goldTotal, otherTotal)
 
         objXrpFilter.Database.Tables("DataTableHavingTotalValuesOfCashReport").SetDataSource(totalCashReportDataTable)
 

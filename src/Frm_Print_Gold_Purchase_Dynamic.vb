@@ -70,21 +70,21 @@ and GP.ID=GPD.GP_ID  and GPD.Delete_Flag='0' and GPD.Entry_Date=@Entry_Date and 
         Dim Sqle As New SqlCommand(str_total_weight, con)
         Sqle.Parameters.AddWithValue("@Entry_Date", If(Entry_Date, ""))
         Sqle.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
-        Dim dthv As New SqlDataAdapter(Sqle)
-        Dim dtht As New DataTable
+        Dim adp_Totals As New SqlDataAdapter(Sqle)
+        Dim dt_Totals As New DataTable
 
         con.Open()
-        dthv.SelectCommand.ExecuteNonQuery()
-        dthv.Fill(dtht)
+        adp_Totals.SelectCommand.ExecuteNonQuery()
+        adp_Totals.Fill(dt_Totals)
         con.Close()
         Try
 
-            If dtht.Rows.Count > 0 Then
+            If dt_Totals.Rows.Count > 0 Then
                 ' A SUM with no GROUP BY always returns one row, but its values are DBNull when no
                 ' rows match. Converting DBNull to String throws, and the Catch then sets both
                 ' totals to "0".
-                totalGoldWeight = dtht.Rows(0).ItemArray(1)
-                totalGoldBuyingPrice = dtht.Rows(0).ItemArray(0)
+                totalGoldWeight = dt_Totals.Rows(0).ItemArray(1)
+                totalGoldBuyingPrice = dt_Totals.Rows(0).ItemArray(0)
 
             Else
 

@@ -32,12 +32,12 @@ Public Class Frm_Reports_Production_Service_Details
 
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
-        Dim DhDh As New DataTable
+        Dim dt_Suppliers As New DataTable
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DhDh)
+        adp.Fill(dt_Suppliers)
         con.Close()
-        DG_DROP.DataSource = DhDh
+        DG_DROP.DataSource = dt_Suppliers
 
         Try
             Dim Counter As Integer
@@ -216,15 +216,15 @@ Public Class Frm_Reports_Production_Service_Details
         cmd = New SqlCommand(sql, con)
         AddFilterParameters()
         adp = New SqlDataAdapter(cmd)
-        Dim DHj As New DataTable
+        Dim dt_Details As New DataTable
         con.Open()
         Try
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DHj)
+            adp.Fill(dt_Details)
         Finally
             con.Close()
         End Try
-        DG.DataSource = DHj
+        DG.DataSource = dt_Details
 
 
         'the total calculation
@@ -244,38 +244,38 @@ Public Class Frm_Reports_Production_Service_Details
 
         ' This guard is needed. Do runs its body before testing, so with zero rows the counter
         ' would move past 0 and never equal Rows.Count.
-        If DHj.Rows.Count > 0 Then
+        If dt_Details.Rows.Count > 0 Then
             Dim DGCounter As Integer = 0
             Do
 
                 Try
                     ' Each total has its own Try, so a DBNull or absent column drops only that
                     ' value from that total while the other totals still count the row.
-                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CDbl(DHj.Rows.Item(DGCounter).Item("Cost Price")))
+                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Cost Price")))
                 Catch
 
                 End Try
 
                 Try
-                    T_TOTAL_LABOR_COST.Text = CStr(CDbl(T_TOTAL_LABOR_COST.Text) + CDbl(DHj.Rows.Item(DGCounter).Item("Total_Labor_Cost")))
+                    T_TOTAL_LABOR_COST.Text = CStr(CDbl(T_TOTAL_LABOR_COST.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Total_Labor_Cost")))
                 Catch
 
                 End Try
 
                 Try
-                    T_TOTAL_LABOR_SELLING.Text = CStr(CDbl(T_TOTAL_LABOR_SELLING.Text) + CDbl(DHj.Rows.Item(DGCounter).Item("Total_Labor_Selling")))
+                    T_TOTAL_LABOR_SELLING.Text = CStr(CDbl(T_TOTAL_LABOR_SELLING.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Total_Labor_Selling")))
                 Catch
 
                 End Try
 
                 Try
-                    T_Total_Selling.Text = CStr(CDbl(T_Total_Selling.Text) + CDbl(DHj.Rows.Item(DGCounter).Item("Selling Price")))
+                    T_Total_Selling.Text = CStr(CDbl(T_Total_Selling.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Selling Price")))
                 Catch
 
                 End Try
 
                 Try
-                    T_Total_Carat.Text = CStr(CDbl(T_Total_Carat.Text) + CDbl(DHj.Rows.Item(DGCounter).Item("Carat")))
+                    T_Total_Carat.Text = CStr(CDbl(T_Total_Carat.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Carat")))
                 Catch
 
                 End Try
@@ -285,25 +285,25 @@ Public Class Frm_Reports_Production_Service_Details
                 Try
                     ' Adds Weight_Before - Weight_After per row, e.g. 12.40 - 12.15 adds 0.25;
                     ' B_Load rounds the sum to 2 places only after the loop.
-                    T_Total_Weight_Difference.Text = CStr(CDbl(T_Total_Weight_Difference.Text) + (CDbl(DHj.Rows(DGCounter).Item("Weight_Before")) - CDbl(DHj.Rows(DGCounter).Item("Weight_After"))))
+                    T_Total_Weight_Difference.Text = CStr(CDbl(T_Total_Weight_Difference.Text) + (CDbl(dt_Details.Rows(DGCounter).Item("Weight_Before")) - CDbl(dt_Details.Rows(DGCounter).Item("Weight_After"))))
                 Catch
 
                 End Try
 
                 Try
-                    T_Total_Stones.Text = CStr(CDbl(T_Total_Stones.Text) + CDbl(DHj.Rows.Item(DGCounter).Item("#Stones")))
+                    T_Total_Stones.Text = CStr(CDbl(T_Total_Stones.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("#Stones")))
                 Catch
 
                 End Try
                 Try
-                    T_Total_Loss_Difference.Text = CStr(CDbl(T_Total_Loss_Difference.Text) + CDbl(DHj.Rows(DGCounter).Item("Loss_Weight_Revenue")))
+                    T_Total_Loss_Difference.Text = CStr(CDbl(T_Total_Loss_Difference.Text) + CDbl(dt_Details.Rows(DGCounter).Item("Loss_Weight_Revenue")))
                 Catch
 
                 End Try
 
 
                 DGCounter = DGCounter + 1
-            Loop Until DGCounter = DHj.Rows.Count
+            Loop Until DGCounter = dt_Details.Rows.Count
         End If
     End Sub
 

@@ -74,8 +74,8 @@ Public Class Frm_Setup_Online_Status_Names
             con.Close()
             DG1.DataSource = dt15
             ' The count comes back through the hidden DG1 grid, read from its first cell.
-            Dim tt15 As String = DG1(0, 0).Value.ToString
-            If tt15 <> "0" Then
+            Dim Existing_Count As String = DG1(0, 0).Value.ToString
+            If Existing_Count <> "0" Then
                 LocalizedMsgBox("Status Already Exists for this Option_Name!", vbInformation, "")
                 Exit Sub
             End If
@@ -108,9 +108,9 @@ Public Class Frm_Setup_Online_Status_Names
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
 
         Try
-            Dim Aa As Object
-            Aa = LocalizedMsgBox("Are you sure you want to Update the Selected Entry ?", vbCritical + vbYesNo + vbDefaultButton2, "Confirm Update !")
-            If Aa = MsgBoxResult.Yes Then
+            Dim Answer As Object
+            Answer = LocalizedMsgBox("Are you sure you want to Update the Selected Entry ?", vbCritical + vbYesNo + vbDefaultButton2, "Confirm Update !")
+            If Answer = MsgBoxResult.Yes Then
 
                 If T_Status.Text = "" Then
                     LocalizedMsgBox("Status is Mandatory", vbInformation, "")
@@ -165,8 +165,8 @@ Public Class Frm_Setup_Online_Status_Names
     Private Sub B_Delete_Click(sender As Object, e As EventArgs) Handles B_Delete.Click
         Try
 
-            Dim Aa As Object = LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", vbCritical + vbYesNo + vbDefaultButton2, "Confirm Delete !")
-            If Aa = MsgBoxResult.Yes Then
+            Dim Answer As Object = LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", vbCritical + vbYesNo + vbDefaultButton2, "Confirm Delete !")
+            If Answer = MsgBoxResult.Yes Then
                 ' A soft delete keeps the row. Because the duplicate check ignores flagged rows,
                 ' the same name can be added again under that option.
                 sql = " Update Setup_Online_Status set delete_flag='1',delete_date=@delete_date,delete_user =@delete_user  where ID= @ID"

@@ -694,18 +694,18 @@ Partial Class Frm_VELTENIX_APP_CONFIG
         Finally
             con.Close()
         End Try
-        Dim jg As Integer
+        Dim Warehouse_Index As Integer
         Try
-            jg = 0
+            Warehouse_Index = 0
             ' This loop tests its exit only after the first pass, so a query that returns no rows
             ' throws when Rows(0) is read. The empty Catch absorbs that throw, and the list then
             ' stays empty.
             Do
                 ' ItemArray(0) is the Warehouse column. ToString turns a database NULL into an
                 ' empty entry, not an error.
-                CB_Return_Default_Warehouse.Items.Add(dt_warehouse.Rows(jg).ItemArray(0).ToString)
-                jg += 1
-            Loop Until jg = dt_warehouse.Rows.Count
+                CB_Return_Default_Warehouse.Items.Add(dt_warehouse.Rows(Warehouse_Index).ItemArray(0).ToString)
+                Warehouse_Index += 1
+            Loop Until Warehouse_Index = dt_warehouse.Rows.Count
         Catch ex As Exception
 
         End Try
