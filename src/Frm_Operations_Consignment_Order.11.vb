@@ -100,7 +100,7 @@ Partial Public Class Frm_Operations_Consignment_Order
         cmd.Parameters.AddWithValue("@Entry_Date", If(Entry_date, String.Empty))
         cmd.Parameters.AddWithValue("@Sales_Counter", If(Sales_Counter, String.Empty))
         ' This uses the main form's counter, not this form's Counter field.
-        cmd.Parameters.AddWithValue("@Counter", If(CStr(Frm_Main.Counter), String.Empty))
+        cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, String.Empty))
         cmd.Parameters.AddWithValue("@O_ID", If(O_ID, String.Empty))
         cmd.Parameters.AddWithValue("@Operation_Day", If(Operation_Day, String.Empty))
         cmd.Parameters.AddWithValue("@Operation_Day_Order_ID", If(Operation_Day_Order_ID, String.Empty))

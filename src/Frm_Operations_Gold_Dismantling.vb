@@ -387,9 +387,9 @@ Public Class Frm_Operations_Gold_Dismantling
             Inventory_Type = dsItem.Rows(0).Item("Inventory_Type").ToString
             Item_Type = dsItem.Rows(0).Item("G_Item_Type").ToString
             Me.T_QTY.Text = dsItem.Rows(0).Item("QTY").ToString
-            Labor_Cost_Gram = CType(dsItem.Rows(0).Item("G_Labor_Cost_Price").ToString, String)
-            Labor_Cost_Fixed = CType(dsItem.Rows(0).Item("G_Labor_Cost_Fixed").ToString, String)
-            Overall_Cost = CType(dsItem.Rows(0).Item("T_Overall_Cost").ToString, String)
+            Labor_Cost_Gram = dsItem.Rows(0).Item("G_Labor_Cost_Price").ToString
+            Labor_Cost_Fixed = dsItem.Rows(0).Item("G_Labor_Cost_Fixed").ToString
+            Overall_Cost = dsItem.Rows(0).Item("T_Overall_Cost").ToString
             If Inventory_Type = "Purchase Order" Then
                 ' The string fields are converted to numbers here. Example: 12 per gram × 5.2 g +
                 ' 30 fixed = 92.4. Any other inventory type leaves Labor_Cost_Total as

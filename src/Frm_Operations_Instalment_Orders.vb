@@ -190,7 +190,7 @@ Public Class Frm_Operations_Instalment_Orders
                 cmd.Parameters.AddWithValue("@Amount", T_Amount.Text)
                 cmd.Parameters.AddWithValue("@Status", CB_Status.Text)
                 cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper)
-                cmd.Parameters.AddWithValue("@Counter", CStr(Frm_Main.Counter))
+                cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
                 Try
                     con.Open()
                     cmd.ExecuteNonQuery()
@@ -202,7 +202,7 @@ Public Class Frm_Operations_Instalment_Orders
                 sql = "Select id from Instalments where entry_date=@Entry_Date and Counter=@Counter"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
-                cmd.Parameters.AddWithValue("@Counter", CStr(Frm_Main.Counter))
+                cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
                 adp = New SqlDataAdapter(cmd)
                 Dim dt2 As New DataTable
                 con.Open()

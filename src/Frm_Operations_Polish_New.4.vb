@@ -136,7 +136,7 @@ Partial Public Class Frm_Operations_Polish_New
     Private Sub T_Discount_KeyPress(sender As Object, e As KeyPressEventArgs)
         If e.KeyChar <> ChrW(Keys.Back) Then
             If Char.IsNumber(e.KeyChar) Then
-                If CType(CType(T_Discount.Text & e.KeyChar.ToString, String), Double) <= 100 Then
+                If CType(T_Discount.Text & e.KeyChar.ToString, Double) <= 100 Then
                 Else
                     e.Handled = True
                 End If

@@ -388,7 +388,7 @@ Reference,S_ID,R_ID,Priority,Remarks) values (@Entry_Date,@Debit_Dollar,'0',@Bal
                 Dim old_Qty As String = (dtinventory.Rows(0)("QTY"))
                 Dim old_weight As String = (dtinventory.Rows(0)("G_Weight_Gold"))
                 Dim new_Qty As String = CInt(old_Qty) + CInt("1")
-                Dim new_weight As String = CDbl(CDbl(old_weight) + CDbl(New_Weight_G))
+                Dim new_weight As String = CDbl(old_weight) + CDbl(New_Weight_G)
 
 
                 sql = " Update Inventory set  QTY=@QTY,G_Weight_Gold=@G_Weight_Gold 

@@ -48,7 +48,7 @@ Partial Public Class Frm_Operations_Production_Dashboard
             values 
          (@Operation_Day,@S_ID,@Entry_date,@Description,'0',@Out,'0')"
             cmd = New SqlCommand(sql, con)
-            cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = CStr(Frm_Main.Operation_Day)
+            cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID
             cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(Now())
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = CB_Description.Text
@@ -433,7 +433,7 @@ Partial Public Class Frm_Operations_Production_Dashboard
             values 
          (@Operation_Day,@S_ID,@Entry_date,@Description,@In,'0','0')"
             cmd = New SqlCommand(sql, con)
-            cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = CStr(Frm_Main.Operation_Day)
+            cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
             cmd.Parameters.Add("@S_ID", SqlDbType.NVarChar).Value = S_ID1
             cmd.Parameters.Add("@Entry_date", SqlDbType.NVarChar).Value = CStr(Now())
             cmd.Parameters.Add("@Description", SqlDbType.NVarChar).Value = CB_Description.Text

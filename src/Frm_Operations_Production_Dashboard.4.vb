@@ -108,7 +108,7 @@ Partial Public Class Frm_Operations_Production_Dashboard
         con.Open() : cmd.ExecuteNonQuery() : con.Close()
         sql = " Insert Into Production_Transactions (Operation_Day,S_ID,Entry_date,Description,[In],Out,Delete_Flag) values (@Operation_Day,@S_ID,@Entry_date,@Description,@In,@Out,'0')"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Operation_Day", CStr(Frm_Main.Operation_Day))
+        cmd.Parameters.AddWithValue("@Operation_Day", Frm_Main.Operation_Day)
         cmd.Parameters.AddWithValue("@S_ID", S_ID)
         cmd.Parameters.AddWithValue("@Entry_date", CStr(Now()))
         cmd.Parameters.AddWithValue("@Description", CB_Description.Text)

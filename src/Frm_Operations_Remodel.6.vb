@@ -169,7 +169,7 @@ Partial Public Class Frm_Operations_Remodel
             Exit Sub
         End If
         ' The appraisal check only applies when valuation is ticked.
-        If CB_Valuation.Checked = CStr("True") And Application.OpenForms().OfType(Of Frm_Operations_Appraisal).Any _
+        If CB_Valuation.Checked = "True" And Application.OpenForms().OfType(Of Frm_Operations_Appraisal).Any _
             And Frm_Operations_Appraisal.C_ID <> Client_Id Then
             Cls_Other_Functions.LocalizedMsgBox("Please Close the Appraisal Order first", MsgBoxStyle.Information)
             Exit Sub

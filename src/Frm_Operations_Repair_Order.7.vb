@@ -412,7 +412,7 @@ Partial Public Class Frm_Operations_Repair_Order
         ' dt holds this order's local Tracking_Details row, read through con.
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
-        cmd.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
+        cmd.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
@@ -435,7 +435,7 @@ Partial Public Class Frm_Operations_Repair_Order
         ' insert.
         cmd2 = New SqlCommand(sql, con2)
         cmd2.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
-        cmd2.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
+        cmd2.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name)
         adp2 = New SqlDataAdapter(cmd2)
         Dim dt2 As New DataTable
         con2.Open()
@@ -469,7 +469,7 @@ Partial Public Class Frm_Operations_Repair_Order
             cmd2.Parameters.AddWithValue("@Status4_Flag", dt.Rows(0).Item("Status4_Flag").ToString)
             cmd2.Parameters.AddWithValue("@Status5_Flag", dt.Rows(0).Item("Status5_Flag").ToString)
             cmd2.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
-            cmd2.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
+            cmd2.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name)
             con2.Open()
             cmd2.ExecuteNonQuery()
             con2.Close()
@@ -532,7 +532,7 @@ Partial Public Class Frm_Operations_Repair_Order
             and Shop_Name= @Shop_Name "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Order_Number", T_Ref_Number.Text)
-        cmd.Parameters.AddWithValue("@Shop_Name", CStr(Frm_Main.Business_Name))
+        cmd.Parameters.AddWithValue("@Shop_Name", Frm_Main.Business_Name)
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()

@@ -37,7 +37,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 S_Type = Stock_Type.Replace("K", "")
                 ' Strips "K" to get the karat. For example, 10 g at "18K" gives 10 * 18 / 23.88 ≈
                 ' 7.54.
-                Weight_995 = (CDbl(T_DP_Gold.Text) * CInt(S_Type) / CDbl(23.88))
+                Weight_995 = (CDbl(T_DP_Gold.Text) * CInt(S_Type) / 23.88)
             Catch ex As Exception
                 Weight_995 = "0"
             End Try

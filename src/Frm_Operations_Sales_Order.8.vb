@@ -152,7 +152,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 cmd.Parameters.AddWithValue("@Shift_ID", If(Shift_ID, ""))
                 ' Frm_Main.Counter is still the order's counter here; it is reset from config only
                 ' after this block.
-                cmd.Parameters.AddWithValue("@Counter", If(CStr(Frm_Main.Counter), ""))
+                cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
@@ -168,7 +168,7 @@ Partial Public Class Frm_Operations_Sales_Order
                 cmd.Parameters.AddWithValue("@Operation_Day", If(Operation_Day, ""))
                 cmd.Parameters.AddWithValue("@Operation_Day_Order_Id", If(Operation_Day_Order_ID, ""))
                 cmd.Parameters.AddWithValue("@Shift_ID", If(Shift_ID, ""))
-                cmd.Parameters.AddWithValue("@Counter", If(CStr(Frm_Main.Counter), ""))
+                cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()

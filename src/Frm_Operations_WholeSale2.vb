@@ -340,10 +340,10 @@ Public Class Frm_Operations_WholeSale2
             cmd.Parameters.Add("@Balance_After", SqlDbType.NVarChar).Value = Balance_After
             cmd.Parameters.Add("@Balance_After_Gold", SqlDbType.NVarChar).Value = Balance_after_Gold
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
-            cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = CStr(Frm_Main.Operation_Day)
-            cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = CStr(Frm_Main.Operation_Day_Order_ID)
-            cmd.Parameters.Add("@Shift_ID", SqlDbType.NVarChar).Value = CStr(Frm_Main.Shift_Id)
-            cmd.Parameters.Add("@Counter", SqlDbType.NVarChar).Value = CStr(Frm_Main.Counter)
+            cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day
+            cmd.Parameters.Add("@Operation_Day_Order_ID", SqlDbType.NVarChar).Value = Frm_Main.Operation_Day_Order_ID
+            cmd.Parameters.Add("@Shift_ID", SqlDbType.NVarChar).Value = Frm_Main.Shift_Id
+            cmd.Parameters.Add("@Counter", SqlDbType.NVarChar).Value = Frm_Main.Counter
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
             cmd.Parameters.Add("@Value_Date", SqlDbType.NVarChar).Value = DTP_Entry_Date.Text
             cmd.Parameters.Add("@C_ID", SqlDbType.NVarChar).Value = C_ID

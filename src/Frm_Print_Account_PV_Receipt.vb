@@ -24,7 +24,7 @@ Public Class Frm_Print_Account_PV_Receipt
                         Z_Receipt_Manager Z,Z_Receipt_Details_Manager ZZ
                     Where Z.Counter=@Counter and ZZ.Counter=@Counter 
                     "
-        COM_RV.SelectCommand.Parameters.AddWithValue("@Counter", CStr(Frm_Main.Counter))
+        COM_RV.SelectCommand.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         Dim DS_RV_DATA As New DataSet2
         COM_RV.Fill(DS_RV_DATA, "PV_Cashier_DT")
         objDataView = New DataView(DS_RV_DATA.Tables("PV_Cashier_DT"))

@@ -22,7 +22,7 @@ Public Class Frm_Print_Client_PV_A4
         COM_RV.SelectCommand.Connection = con
         COM_RV.SelectCommand.CommandText = "select * from Z_Receipt_Manager Z ,Z_Receipt_Details_Manager ZZ 
                 where Z.Counter=@Counter and ZZ.Counter=@Counter "
-        COM_RV.SelectCommand.Parameters.AddWithValue("@Counter", CStr(Frm_Main.Counter))
+        COM_RV.SelectCommand.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         Dim DS_RV_DATA As New DataSet3
         COM_RV.Fill(DS_RV_DATA, "PV_Cashier_DT")
         objDataView = New DataView(DS_RV_DATA.Tables("PV_Cashier_DT"))

@@ -160,7 +160,7 @@ Public Class Frm_Print_Invoice_Receipt
             Where Z.Counter=@Counter and ZZ.Counter =@Counter 
             "
         ' An unset Counter is passed as an empty string.
-        odapt.SelectCommand.Parameters.AddWithValue("@Counter", If(CStr(Frm_Main.Counter), ""))
+        odapt.SelectCommand.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
 
         Dim cReport As CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim dsreport As New DataSet3

@@ -69,7 +69,7 @@ Public Class Frm_Print_Quotation_A4_Dynamic
         SQLADAPTER.SelectCommand.CommandText = "select * from Z_Invoice_Details ZZ, Z_Invoice Z ,Logo,Display 
             Where Z.Counter=@Counter and ZZ.Counter =@Counter 
             "
-        SQLADAPTER.SelectCommand.Parameters.AddWithValue("@Counter", If(CStr(Frm_Main.Counter), ""))
+        SQLADAPTER.SelectCommand.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
 
 
         Dim ds As New DataSet3

@@ -47,11 +47,11 @@ Partial Public Class Frm_Reports_Inventory_New
                 file.Write("Product/Service Name,Sales Description,SKU,Type,Sales Price / Rate,Tax on Sales,Price / Rate Includes Tax,Income Account,Purchase Description,Purchase Cost, Tax on Purchases,Purchase Cost Includes Tax,Expense Account,Quantity on Hand,Reorder Point,Inventory Asset Account,Quantity as-of Date")
                 file.Write(Environment.NewLine)
                 Dim rows As String
-                rows = CInt(DG.RowCount) - 1
+                rows = DG.RowCount - 1
                 Dim F1 As Integer = 0
                 ' The check runs before each row, so rows 0 to RowCount-2 are written and the last
                 ' grid row is never exported.
-                Do While F1 < CInt(DG.RowCount) - 1
+                Do While F1 < DG.RowCount - 1
                     ' Values are written unquoted, so a comma inside a cell shifts the columns
                     ' after it.
                     file.Write(DG.Item("Category", F1).Value.ToString & ",")

@@ -460,7 +460,7 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
             Finally
                 con.Close()
             End Try
-            CT_ID = dt4.Rows(0)("ID").ToString.ToString
+            CT_ID = dt4.Rows(0)("ID").ToString
         Catch
             CT_ID = ""
         End Try

@@ -62,7 +62,7 @@ Public Class Frm_Setup_Configure_Printers
         FROM Setup_Printers where counter = @counter "
         cmd = New SqlCommand(sql, con)
         ' The counter is passed as text in both the select and the update.
-        cmd.Parameters.AddWithValue("@counter", CStr(Frm_Main.Counter))
+        cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         adp = New SqlDataAdapter(cmd)
         Dim t2 As New DataTable
         con.Open()
@@ -144,7 +144,7 @@ Public Class Frm_Setup_Configure_Printers
             cmd.Parameters.AddWithValue("@Parity", CB_Parity.Text)
             cmd.Parameters.AddWithValue("@StopBits", CB_StopBit.Text)
             cmd.Parameters.AddWithValue("@Handshake", CB_HandShake.Text)
-            cmd.Parameters.AddWithValue("@counter", CStr(Frm_Main.Counter))
+            cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
             con.Open()
             Try
                 cmd.ExecuteNonQuery()

@@ -1526,9 +1526,9 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
 
         ' The discount percent is the drop from the list price as a share of it. A list total of
         ' 120 and a new price of 90 give (120 - 90) / 1.2 = 25.
-        Price_New = CDbl(Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2))
+        Price_New = Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2)
 
-        Frm_Operations_Sales_Order.T_Item_Discount.Text = CDbl(Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2))
+        Frm_Operations_Sales_Order.T_Item_Discount.Text = Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2)
         ' A list price of zero gives NaN for a new price of zero and negative infinity for a
         ' positive one. Both are reset to a zero discount.
         If Frm_Operations_Sales_Order.T_Item_Discount.Text = "NaN" Then

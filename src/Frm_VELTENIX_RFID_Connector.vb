@@ -10,7 +10,7 @@ Public Class Frm_VELTENIX_RFID_Connector
     ''' Keep this a boxed Integer: Integer.Equals(Object) is True only when the boxed value is also
     ''' an Integer, so any other numeric type here would make every success check fail.
     ''' </summary>
-    Private rfidReaderCommandSuccessResult As Object = CInt(0)
+    Private rfidReaderCommandSuccessResult As Object = 0
     Private rfidReaderConnectionStatus As Boolean
     Private Sub Frm_VELTENIX_RFID_Connector_Load(sender As Object, e As EventArgs) Handles Me.Load
 
