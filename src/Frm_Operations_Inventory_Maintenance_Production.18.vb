@@ -277,7 +277,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
             ' Both prices are read after any recalculation above, so they carry the rounded
             ' values.
-            Dim bn As String = T_P_Selling_Price.Text
+            Dim Selling_Price As String = T_P_Selling_Price.Text
             Dim Selling_Price_WS As String = T_P_Selling_Price_WS.Text
 
             ' This reads CB_Secondary_Currency, a different checkbox from the per-row
@@ -286,10 +286,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             ' 1,500,000). The result is not rounded.
             If CB_Secondary_Currency.Checked = True Then
                 If Frm_Main.Currency_Control = "Multiply" Then
-                    bn = CDbl(bn) / CDbl(T_EXCHANGE_RATE.Text)
+                    Selling_Price = CDbl(Selling_Price) / CDbl(T_EXCHANGE_RATE.Text)
                     Selling_Price_WS = CDbl(Selling_Price_WS) / CDbl(T_EXCHANGE_RATE.Text)
                 Else
-                    bn = CDbl(bn) * CDbl(T_EXCHANGE_RATE.Text)
+                    Selling_Price = CDbl(Selling_Price) * CDbl(T_EXCHANGE_RATE.Text)
                     Selling_Price_WS = CDbl(Selling_Price_WS) * CDbl(T_EXCHANGE_RATE.Text)
                 End If
             End If
@@ -779,7 +779,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             cmd.Parameters.AddWithValue("@External_URL", T_External_URL.Text)
             cmd.Parameters.AddWithValue("@Description", T_Description.Text)
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
-            cmd.Parameters.AddWithValue("@Price", bn & "")
+            cmd.Parameters.AddWithValue("@Price", Selling_Price & "")
             cmd.Parameters.AddWithValue("@Weight_Gold", GoldW & "")
             cmd.Parameters.AddWithValue("@Line1", Line1 & "")
             cmd.Parameters.AddWithValue("@Line2", Line2 & "")

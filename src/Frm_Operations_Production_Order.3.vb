@@ -239,12 +239,12 @@ Partial Public Class Frm_Operations_Production_Order
                 cmd = New SqlClient.SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@ID", DG_Product_Details.Item(19, DG_Product_Details.SelectedRows.Item(0).Index).Value.ToString)
                 adp = New SqlClient.SqlDataAdapter(cmd)
-                Dim dh As New DataTable
+                Dim dt_Supplier As New DataTable
                 con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(dh)
+                adp.Fill(dt_Supplier)
                 con.Close()
-                DG_Temp.DataSource = dh
+                DG_Temp.DataSource = dt_Supplier
                 ' Reads the first result row, so the supplier ID must match an existing supplier.
                 Frm_Operations_Production_Gold.T_Supplier_Name.Text = DG_Temp.Item(0, 0).Value.ToString
                 Frm_Operations_Production_Gold.Prod_Loss_Benefit = DG_Temp.Item(1, 0).Value.ToString.Trim
