@@ -385,7 +385,7 @@ Friend Class TdsSession
             Dim isNull = v Is Nothing OrElse TypeOf v Is DBNull
             Select Case c.Type
                 Case ColType.Int4
-                    If isNull Then B(0) Else B(4) : U32(CLng(CInt(v)))
+                    If isNull Then B(0) Else B(4) : U32(CInt(v))
                 Case ColType.Int8
                     If isNull Then B(0) Else B(8) : U64(CLng(v))
                 Case ColType.Bit
