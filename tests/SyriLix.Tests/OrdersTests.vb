@@ -255,6 +255,7 @@ Public Class OrdersTests
         Dim client As String = Unique("RO3 CLIENT"), supplier As String = Unique("RO3 SUPP")
         Dim cid As String = NewClient(client, "0"), sid As String = NewSupplier(supplier)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Operations_Repair_Order = Nothing ' a fresh form: the one an earlier repair order test used keeps that order's values in its boxes
             Dim ro As Frm_Operations_Repair_Order = Forms.Frm_Operations_Repair_Order
             ro.Show()
             Dialogs.Pump()
