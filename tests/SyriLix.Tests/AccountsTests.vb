@@ -20,7 +20,7 @@ Public Class AccountsTests
     End Function
 
     <Fact>
-    Public Sub J11_Issue4_Issue8_client_saved_then_listed_and_chosen_in_the_look_up()
+    Public Sub client_saved_then_listed_and_chosen_in_the_look_up()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Client " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -60,7 +60,7 @@ Public Class AccountsTests
 
     ''' <summary>J11: a client updated from its profile keeps its silver balance (every update wrote 0 over it).</summary>
     <Fact>
-    Public Sub J11_client_updated_keeps_its_silver_balance()
+    Public Sub client_updated_keeps_its_silver_balance()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Silver " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -80,7 +80,7 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub J11_Issue4_supplier_saved_then_read_back_through_the_look_up()
+    Public Sub supplier_saved_then_read_back_through_the_look_up()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Supplier " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -110,7 +110,7 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub J12_Issue6_Customer_360_lists_and_the_devices_report_none()
+    Public Sub Customer_360_lists_and_the_devices_report_none()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 C360 " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -165,7 +165,7 @@ Public Class AccountsTests
     ''' the same item twice on one wishlist is still refused.
     ''' </summary>
     <Fact>
-    Public Sub J12_wishlist_takes_an_item_another_client_wishes_for()
+    Public Sub wishlist_takes_an_item_another_client_wishes_for()
         Session.Login()
         Dim barcode As String = "W" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper
         Session.Table("insert into Inventory (Barcode, Description, Qty, Delete_Flag) values (@p0, 'WISHED RING', 1, '0')", barcode)
@@ -190,7 +190,7 @@ Public Class AccountsTests
     ''' pick and the rename once read the hidden ID column instead of the type).
     ''' </summary>
     <Fact>
-    Public Sub J12_anniversary_type_added_picked_and_renamed()
+    Public Sub anniversary_type_added_picked_and_renamed()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim types As Frm_Setup_Anniversary_Type = MainWindow.Opened(Sub() main.ToolStripMenuItem3.PerformClick()).OfType(Of Frm_Setup_Anniversary_Type).Single()
@@ -216,7 +216,7 @@ Public Class AccountsTests
     ''' client's name and type; its Instagram button names the client whose address is not saved.
     ''' </summary>
     <Fact>
-    Public Sub J12_anniversaries_report_lists_the_client_and_names_a_missing_instagram()
+    Public Sub anniversaries_report_lists_the_client_and_names_a_missing_instagram()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Anniv " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -242,7 +242,7 @@ Public Class AccountsTests
     ''' January is listed.
     ''' </summary>
     <Fact>
-    Public Sub J12_anniversaries_report_over_the_new_year_lists_a_january_anniversary()
+    Public Sub anniversaries_report_over_the_new_year_lists_a_january_anniversary()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Anniv " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -266,7 +266,7 @@ Public Class AccountsTests
     ''' as 0, a birthday flagged).
     ''' </summary>
     <Fact>
-    Public Sub J11_expense_account_contacts_and_imports()
+    Public Sub expense_account_contacts_and_imports()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1 Account " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -335,7 +335,7 @@ Public Class AccountsTests
 
     ''' <summary>J11 contacts: a contact's delete button deletes that contact, not the row selected before.</summary>
     <Fact>
-    Public Sub J11_contact_deleted_from_its_own_row()
+    Public Sub contact_deleted_from_its_own_row()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim digits As String = (Now.Ticks Mod 1000000).ToString("000000")

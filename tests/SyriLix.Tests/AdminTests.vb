@@ -49,7 +49,7 @@ End Class
 Public Class AdminTests
 
     <Fact>
-    Public Sub J01_login_takes_the_right_password_only()
+    Public Sub login_takes_the_right_password_only()
         Using d As New Dialogs
             Assert.Null(MainWindow.Login("ADMIN", "wrong"))
             Assert.True(Session.Forms.Frm_Login.L_Invalid.Visible)
@@ -69,7 +69,7 @@ Public Class AdminTests
     ''' a production order is found by its P number.
     ''' </summary>
     <Fact>
-    Public Sub J02_home_panel_checks_an_items_price_and_delivers_a_repair_order()
+    Public Sub home_panel_checks_an_items_price_and_delivers_a_repair_order()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main
         Dim order As String
@@ -104,7 +104,7 @@ Public Class AdminTests
     ''' Messages (which the counter opens) no longer is; Pending SMS keeps the failed SMS count.
     ''' </summary>
     <Fact>
-    Public Sub J02_Issue20_home_panel_counts_the_message_a_sale_schedules()
+    Public Sub home_panel_counts_the_message_a_sale_schedules()
         Login()
         Dim client As String = Unique("SCHEDULE CLIENT"), scheduled As String = Forms.Frm_Main.Schedule_Sales_Message
         NewClient(client, "0")
@@ -142,7 +142,7 @@ Public Class AdminTests
 
     ''' <summary>J02: after login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
     <Fact>
-    Public Sub J02_login_shows_the_configured_main_window_variant()
+    Public Sub login_shows_the_configured_main_window_variant()
         Using d As New Dialogs
             Try
                 For Each c In {("Template_Lite", "Admin", GetType(Frm_Main_Template_Lite)), ("Al Obvezo", "Admin", GetType(Frm_Main_Al_Obvezo)), ("Default", "Stock", GetType(Frm_Main_Stock_Only))}
@@ -162,7 +162,7 @@ Public Class AdminTests
         End Using
     End Sub
     <Fact>
-    Public Sub J03_new_user_and_user_maintenance_save_and_list()
+    Public Sub new_user_and_user_maintenance_save_and_list()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1U" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
@@ -192,7 +192,7 @@ Public Class AdminTests
 
     ''' <summary>User Details > Update of a user with no picture stores the gallery's placeholder path, as the new user's save does (it stored the users' folder).</summary>
     <Fact>
-    Public Sub J03_user_updated_without_a_picture_stores_the_placeholder_path()
+    Public Sub user_updated_without_a_picture_stores_the_placeholder_path()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1P" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
@@ -213,7 +213,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Issue9_change_password_takes_at_the_next_login_and_About_opens()
+    Public Sub change_password_takes_at_the_next_login_and_About_opens()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim about As About = MainWindow.Opened(Sub() main.AboutToolStripMenuItem.PerformClick()).OfType(Of About).Single()
@@ -246,7 +246,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub J04_Issue10_admin_switch_is_saved_and_shown_again_after_login()
+    Public Sub admin_switch_is_saved_and_shown_again_after_login()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
@@ -272,7 +272,7 @@ Public Class AdminTests
     ''' on its gold weight (100 on 10 g: 24.12) and stores the new ounce price; a sold line stays as it was.
     ''' </summary>
     <Fact>
-    Public Sub J04_Issue20_align_pending_consignment_prices_logs_and_moves_each_pending_line()
+    Public Sub align_pending_consignment_prices_logs_and_moves_each_pending_line()
         Dim warehouse As String = Unique("T20WH"), barcode As String = Unique("T20C")
         Session.Table("insert into Consignment_Details (Status, Barcode, Warehouse, Gold_Ounce, Weight_Gold, Cost_Price, Price, Qty, Total_Price, Item_Discount, Final_Price, Delete_Flag, Entry_Date) values ('Pending', @p0, @p1, 2000, 10, 500, 800, 1, 800, 0, 800, '0', @p2), ('Sold', @p0, @p1, 2000, 10, 500, 800, 1, 800, 0, 800, '0', @p2)", barcode, warehouse, Now)
         Using d As New Dialogs
@@ -299,7 +299,7 @@ Public Class AdminTests
     ''' warehouse is neither logged nor moved.
     ''' </summary>
     <Fact>
-    Public Sub J04_Issue44_align_prices_log_only_the_warehouse_picked()
+    Public Sub align_prices_log_only_the_warehouse_picked()
         Dim warehouse As String = Unique("T44WH"), other As String = Unique("T44WO"), barcode As String = Unique("T44A"), elsewhere As String = Unique("T44B")
         For Each item In {(barcode, warehouse), (elsewhere, other)}
             Session.Table("insert into Inventory (Barcode, Warehouse, Inventory_Type, Delete_Flag, Fixed_Selling_Price, Fixed_Cost_Price, Secondary_Currency_Flag, T_Equivalent_Gold_18K, Gold_Ounce, T_Total_Cost, T_Total_Cost_before_Margin, T_Total_Selling, T_Total_Selling_WS, Entry_Date) values (@p0, @p1, 'Gold PO', '0', '1', '1', '0', 10, 2000, 500, 500, 800, 800, @p2)", item.Item1, item.Item2, Now)
@@ -333,7 +333,7 @@ Public Class AdminTests
     ''' and when Apply is clicked with only a name typed.
     ''' </summary>
     <Fact>
-    Public Sub J04_Issue44_layout_customization_asks_for_a_template_when_none_is_picked()
+    Public Sub layout_customization_asks_for_a_template_when_none_is_picked()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim layout As Frm_Admin_Layout_Customization = MainWindow.Opened(Sub() Session.Forms.Frm_Admin_Layout_Customization.Show(), 500).OfType(Of Frm_Admin_Layout_Customization).Single()
@@ -347,7 +347,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub J05_J06_support_toolbox_only_for_SUPPORT_and_its_QuickBooks_connector()
+    Public Sub support_toolbox_only_for_SUPPORT_and_its_QuickBooks_connector()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Assert.False(main.MI_Maintenance.Available)
@@ -383,7 +383,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub J07_print_note_stores_the_note_for_its_report()
+    Public Sub print_note_stores_the_note_for_its_report()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim note As Frm_Operations_Print_Note = MainWindow.Opened(Sub() main.PrintNoteToolStripMenuItem.PerformClick()).OfType(Of Frm_Operations_Print_Note).Single()
@@ -399,7 +399,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub J08_Issue11_a_French_user_sees_menus_buttons_and_messages_in_French()
+    Public Sub a_French_user_sees_menus_buttons_and_messages_in_French()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim name As String = "T1FR" & Guid.NewGuid().ToString("N").Substring(0, 4).ToUpper
@@ -443,7 +443,7 @@ Public Class AdminTests
         "MI_New_Inv_Gems"} ' the gem shape pictures (VELTENIX_Config.Gem_Shapes folder) are not there: /work/helpers/db-issues.md
 
     <Fact>
-    Public Sub Issue9_every_main_menu_item_opens_its_form()
+    Public Sub every_main_menu_item_opens_its_form()
         Using d As New Dialogs With {.Answer = DialogResult.No}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim faults As New List(Of String)
@@ -485,7 +485,7 @@ Public Class AdminTests
     ''' it saved.
     ''' </summary>
     <Fact>
-    Public Sub J04_J05_directories_and_sms_template_saved_are_shown_again_and_leave_the_switches()
+    Public Sub directories_and_sms_template_saved_are_shown_again_and_leave_the_switches()
         Dim flags As Object() = {Session.Scalar("select Export_CSV from VELTENIX_App_Config"), Session.Scalar("select Special_Order from VELTENIX_App_Config")}
         Dim sms As Object = Session.Scalar("select Send_SMS_Sales_Template from VELTENIX_App_Config")
         ' Box, button and License column; both forms have the first two, the toolbox the last two of its 11 alike buttons.
@@ -536,7 +536,7 @@ Public Class AdminTests
     ''' next login (they are saved where Frm_Main reads them and shown from it), and off again once flipped back.
     ''' </summary>
     <Fact>
-    Public Sub J04_J05_switches_flipped_are_shown_again_after_login()
+    Public Sub switches_flipped_are_shown_again_after_login()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             If CInt(Session.Scalar("select count(*) from Users where User_Name='SUPPORT'")) = 0 Then MainWindow.NewUser(main, "SUPPORT", "support", "Admin")
@@ -566,7 +566,7 @@ Public Class AdminTests
     ''' positions and the typed lines (sending it on needs a label printer, which this machine has not).
     ''' </summary>
     <Fact>
-    Public Sub J20_print_on_tag_writes_the_prn_file_of_the_saved_layout()
+    Public Sub print_on_tag_writes_the_prn_file_of_the_saved_layout()
         Dim route As Object = Session.Scalar("select Barcode_Print_From from VELTENIX_App_Config")
         Dim boxes As String() = {"T_Tag_Width", "T_Tag_Height", "T_Tag_Gap", "T_L1_X", "T_L1_Y", "T_L1_Size", "T_L2_X", "T_L2_Y", "T_L2_Size", "T_L3_X", "T_L3_Y", "T_L3_Size", "T_L4_X", "T_L4_Y", "T_L4_Size", "T_L5_X", "T_L5_Y", "T_L5_Size", "T_L6_X", "T_L6_Y", "T_L6_Size", "T_Barcode_X", "T_Barcode_Y", "T_QRcode_X", "T_QRcode_Y"}
         Using d As New Dialogs
@@ -636,7 +636,7 @@ Public Class AdminTests
     ''' gone when it leaves, and None shows none.
     ''' </summary>
     <Fact>
-    Public Sub J08_language_switch_and_back_and_hover_translation()
+    Public Sub language_switch_and_back_and_hover_translation()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             main.SpanishToolStripMenuItem.PerformClick()

@@ -139,7 +139,7 @@ Public Class OrdersTests
     ''' balance moved), and the order saved Finished with its selling total. Its PRINT A4's EMAIL ORDER mails the client.
     ''' </summary>
     <Fact>
-    Public Sub J37_repair_order_saved_for_a_client_and_finished()
+    Public Sub repair_order_saved_for_a_client_and_finished()
         Login()
         Dim client As String = Unique("RO CLIENT"), supplier As String = Unique("RO SUPP")
         Dim cid As String = NewClient(client, "0")
@@ -217,7 +217,7 @@ Public Class OrdersTests
     ''' mails it to the client.
     ''' </summary>
     <Fact>
-    Public Sub J37_repair_order_emailed_before_exporting_mails_a_new_pdf()
+    Public Sub repair_order_emailed_before_exporting_mails_a_new_pdf()
         Login()
         Dim client As String = Unique("RO MAIL CLIENT")
         Dim cid As String = NewClient(client, "0")
@@ -250,7 +250,7 @@ Public Class OrdersTests
     ''' J37: a repair order with two lines of one supplier, deleted, reverses each line under its own product and description.
     ''' </summary>
     <Fact>
-    Public Sub J37_repair_order_deleted_reverses_each_line_under_its_own_product()
+    Public Sub repair_order_deleted_reverses_each_line_under_its_own_product()
         Login()
         Dim client As String = Unique("RO3 CLIENT"), supplier As String = Unique("RO3 SUPP")
         Dim cid As String = NewClient(client, "0"), sid As String = NewSupplier(supplier)
@@ -290,7 +290,7 @@ Public Class OrdersTests
     ''' Pending Orders lists it as finished, not delivered.
     ''' </summary>
     <Fact>
-    Public Sub J38_polish_order_saved_and_billed()
+    Public Sub polish_order_saved_and_billed()
         Login()
         Dim client As String = Unique("POLISH CLIENT"), service As String = Unique("POLISH")
         Dim cid As String = NewClient(client, "100")
@@ -336,7 +336,7 @@ Public Class OrdersTests
     ''' the second item is pending. Reprint Setting Order opens the invoice on the details page, shown.
     ''' </summary>
     <Fact>
-    Public Sub J39_setting_order_created_items_added_completed_and_invoiced()
+    Public Sub setting_order_created_items_added_completed_and_invoiced()
         Login()
         Dim client As String = Unique("SET CLIENT")
         Dim cid As String = NewClient(client, "50")
@@ -391,7 +391,7 @@ Public Class OrdersTests
 
     ''' <summary>J39: the first stone a supplier provides for a setting order's item is stored with its weight in grams (2.5 ct gives 0.5 g).</summary>
     <Fact>
-    Public Sub J39_setting_order_provided_stone_is_stored_with_its_grams()
+    Public Sub setting_order_provided_stone_is_stored_with_its_grams()
         Login()
         Dim client As String = Unique("SET3 CLIENT"), supplier As String = Unique("SET3 SUPPLIER")
         NewClient(client, "0")
@@ -428,7 +428,7 @@ Public Class OrdersTests
     ''' shows the details page, and Back the list page.
     ''' </summary>
     <Fact>
-    Public Sub J39_setting_order_page_closed_before_the_client_is_picked()
+    Public Sub setting_order_page_closed_before_the_client_is_picked()
         Login()
         Dim client As String = Unique("SET2 CLIENT"), item As String = Unique("BANGLE")
         Dim cid As String = NewClient(client, "0")
@@ -528,7 +528,7 @@ Public Class OrdersTests
     ''' the list page.
     ''' </summary>
     <Fact>
-    Public Sub J40_special_order_created_line_added_saved_and_reloaded()
+    Public Sub special_order_created_line_added_saved_and_reloaded()
         Login()
         Dim client As String = Unique("SO CLIENT"), supplier As String = Unique("SO SUPP")
         NewClient(client, "0")
@@ -579,7 +579,7 @@ Public Class OrdersTests
     ''' default), the order's gold total and the client's gold balance and statement line carry those grams.
     ''' </summary>
     <Fact>
-    Public Sub J40_special_order_gold_line_charges_the_client_its_24k_grams()
+    Public Sub special_order_gold_line_charges_the_client_its_24k_grams()
         Login()
         Dim client As String = Unique("SO3 CLIENT"), supplier As String = Unique("SO3 SUPP")
         Dim cid As String = NewClient(client, "0")
@@ -610,7 +610,7 @@ Public Class OrdersTests
     ''' revoked, it is pending again, uncharged, and reopens. The order's page shows when it is created and reopened.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_order_created_line_added_and_sold()
+    Public Sub production_order_created_line_added_and_sold()
         Login()
         Dim client As String = Unique("PROD CLIENT"), supplier As String = Unique("PROD SUPP")
         Dim cid As String = NewClient(client, "0")
@@ -682,7 +682,7 @@ Public Class OrdersTests
     ''' Opened from Reports > Production Report, its view counts the gold line in EQUIV GOLD and FINAL COST (issue 38).
     ''' </summary>
     <Fact>
-    Public Sub J41_production_order_without_a_picture_finished_to_stock()
+    Public Sub production_order_without_a_picture_finished_to_stock()
         Login()
         Dim client As String = Unique("PROD2 CLIENT"), supplier As String = Unique("PROD2 SUPP"), job As String = Unique("SIGNET")
         Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 5).ToUpper
@@ -724,7 +724,7 @@ Public Class OrdersTests
     ''' Product keeps that product (not the description).
     ''' </summary>
     <Fact>
-    Public Sub J41_production_order_opened_again_keeps_its_product()
+    Public Sub production_order_opened_again_keeps_its_product()
         Login()
         Dim client As String = Unique("PROD5 CLIENT"), job As String = Unique("BANGLE")
         NewClient(client, "0")
@@ -745,7 +745,7 @@ Public Class OrdersTests
     ''' selling price (100 selling; 40 cost) total 100 sold, 40 cost and 60 revenue (the empty cost or price ended the sums).
     ''' </summary>
     <Fact>
-    Public Sub J41_production_report_totals_orders_with_no_cost_or_price()
+    Public Sub production_report_totals_orders_with_no_cost_or_price()
         Login()
         Dim client As String = Unique("PRODTOT CLIENT")
         Dim cid As String = NewClient(client, "0")
@@ -767,7 +767,7 @@ Public Class OrdersTests
     ''' 7.54 g; the line deleted on the order, or taken back to be edited, gives both back.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_gold_line_deleted_or_edited_gives_the_supplier_charge_back()
+    Public Sub production_gold_line_deleted_or_edited_gives_the_supplier_charge_back()
         Login()
         Dim client As String = Unique("PROD4 CLIENT"), supplier As String = Unique("PROD4 SUPP")
         NewClient(client, "0")
@@ -794,7 +794,7 @@ Public Class OrdersTests
     ''' edited, opens with its certificate ticked, and saved again keeps it.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_stone_line_edited_keeps_its_certificate()
+    Public Sub production_stone_line_edited_keeps_its_certificate()
         Login()
         Dim client As String = Unique("PROD5 CLIENT"), supplier As String = Unique("PROD5 SUPP")
         NewClient(client, "0")
@@ -835,7 +835,7 @@ Public Class OrdersTests
     ''' barcode can be corrected and the import tried again.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_stone_import_of_an_unknown_barcode_can_be_retried()
+    Public Sub production_stone_import_of_an_unknown_barcode_can_be_retried()
         Login()
         Dim client As String = Unique("PROD6 CLIENT")
         NewClient(client, "0")
@@ -861,7 +861,7 @@ Public Class OrdersTests
     ''' takes its charge back. BACK returns to the first page, whose NEW opens the order's page again.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_module3_stone_line_added_and_gold_line_deleted()
+    Public Sub production_module3_stone_line_added_and_gold_line_deleted()
         Login()
         Dim kept As String = Forms.Frm_Main.Default_Production_Module
         Dim client As String = Unique("PROD3 CLIENT"), supplier As String = Unique("PROD3 SUPP")
@@ -932,7 +932,7 @@ Public Class OrdersTests
     ''' statement.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_module3_gold_line_deleted_gives_the_fund_grams_back()
+    Public Sub production_module3_gold_line_deleted_gives_the_fund_grams_back()
         Login()
         Dim kept As String() = {Forms.Frm_Main.Default_Production_Module, Forms.Frm_Main.Main_Gold_Fund_Type}
         Dim client As String = Unique("PROD3G CLIENT"), supplier As String = Unique("PROD3G SUPP")
@@ -1063,7 +1063,7 @@ Public Class OrdersTests
     ''' both lines are listed with the totals in and out and the total per description.
     ''' </summary>
     <Fact>
-    Public Sub J41_production_dashboard_lists_a_manufacturers_gold_in_and_out()
+    Public Sub production_dashboard_lists_a_manufacturers_gold_in_and_out()
         Login()
         Dim supplier As String = Unique("DASH SUPP"), item As String = Unique("DASH GOLD")
         NewSupplier(supplier)
@@ -1100,7 +1100,7 @@ Public Class OrdersTests
     ''' today.
     ''' </summary>
     <Fact>
-    Public Sub J42_manufacturing_order_giving_and_work_logging()
+    Public Sub manufacturing_order_giving_and_work_logging()
         Login()
         Dim worker As String = Unique("WORKER"), item As String = Unique("GOLD WIRE"), employee As String = Unique("EMP")
         Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Employee (Employee, Delete_Flag) values (@p1, '0')", worker, employee)
@@ -1190,7 +1190,7 @@ Public Class OrdersTests
 
     ''' <summary>J42 rule: a manufacturing order's only line (a gems line of cost 40) deleted leaves its totals at 0 (they kept 40).</summary>
     <Fact>
-    Public Sub J42_manufacturing_order_totals_are_zero_after_its_only_line_is_deleted()
+    Public Sub manufacturing_order_totals_are_zero_after_its_only_line_is_deleted()
         Login()
         Dim client As String = Unique("MO2 CLIENT")
         Table("insert into product (Client_ID, Ref_Number, Description, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'MO', @p1, 'Pending', 'Manufacturing Order', '0', 'MAIN', @p2)", NewClient(client, "0"), Unique("RING ORDER"), Now)
@@ -1216,7 +1216,7 @@ Public Class OrdersTests
     ''' order), and a stone is given without a stock type, its weight as its derived weight ('Derived Weight is mandatory').
     ''' </summary>
     <Fact>
-    Public Sub J42_manufacturing_order_started_once_and_a_stone_given_without_stock_type()
+    Public Sub manufacturing_order_started_once_and_a_stone_given_without_stock_type()
         Login()
         Dim worker As String = Unique("WORKER"), item As String = Unique("RUBY")
         Table("insert into Setup_Workers (Worker, Delete_Flag) values (@p0, '0'); insert into Setup_Manufacturing_Items (Description, Type, Weight, Delete_Flag) values (@p1, 'Precious Stones', 0.5, '0')", worker, item)
@@ -1253,7 +1253,7 @@ Public Class OrdersTests
     ''' in the dynamic layout and, printed again with the Admin Portal's Dynamic Print Layouts off, in the fixed one.
     ''' </summary>
     <Fact>
-    Public Sub J43_appraisal_saved_and_certificate_printed()
+    Public Sub appraisal_saved_and_certificate_printed()
         Login()
         Dim client As String = Unique("APPR CLIENT")
         Dim cid As String = NewClient(client, "0")
@@ -1321,7 +1321,7 @@ Public Class OrdersTests
     ''' no certificate is shown (it was printed, though nothing was saved).
     ''' </summary>
     <Fact>
-    Public Sub J43_appraisal_without_details_is_not_printed()
+    Public Sub appraisal_without_details_is_not_printed()
         Login()
         Dim client As String = Unique("APPR2 CLIENT")
         NewClient(client, "0")
@@ -1347,7 +1347,7 @@ Public Class OrdersTests
     ''' the weight (new Funds row, fund statement line); Gold Fixing lists it as pending and fixes its ounce price.
     ''' </summary>
     <Fact>
-    Public Sub J50_gold_purchase_saved_and_balances_moved()
+    Public Sub gold_purchase_saved_and_balances_moved()
         Login()
         Dim client As String = Unique("GP CLIENT")
         Dim cid As String = NewClient(client, "0")
@@ -1387,7 +1387,7 @@ Public Class OrdersTests
 
     ''' <summary>J50: the gold purchase slip for a time with no purchase on this counter (a reprint of another counter's) opens its preview with empty totals.</summary>
     <Fact>
-    Public Sub J50_gold_purchase_slip_without_lines_on_this_counter_opens()
+    Public Sub gold_purchase_slip_without_lines_on_this_counter_opens()
         Login()
         Dim slip As Frm_Print_Gold_Purchase = Forms.Frm_Print_Gold_Purchase
         slip.Entry_Date = Now.AddYears(-20).ToString
@@ -1404,7 +1404,7 @@ Public Class OrdersTests
     ''' its page.
     ''' </summary>
     <Fact>
-    Public Sub J37_repair_order_refuses_no_client_and_finishing_with_a_pending_line()
+    Public Sub repair_order_refuses_no_client_and_finishing_with_a_pending_line()
         Login()
         Dim client As String = Unique("RO2 CLIENT"), supplier As String = Unique("RO2 SUPP")
         Dim cid As String = NewClient(client, "0")
@@ -1456,7 +1456,7 @@ Public Class OrdersTests
     ''' with its client and job description.
     ''' </summary>
     <Fact>
-    Public Sub J37_remodel_order_found_by_client_and_opened()
+    Public Sub remodel_order_found_by_client_and_opened()
         Login()
         Dim client As String = Unique("REMODEL CLIENT"), job As String = Unique("RESET STONE")
         Table("insert into product (Client_ID, Ref_Number, Description, Qty, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'RM', @p1, 1, 'Pending', 'Remodel Order', '0', 'MAIN', @p2)", NewClient(client, "0"), job, Now)
@@ -1477,7 +1477,7 @@ Public Class OrdersTests
     ''' J37 remodels: deleting the one line of a remodel order sets its totals back to 0.
     ''' </summary>
     <Fact>
-    Public Sub J37_remodel_totals_back_to_0_when_its_last_line_is_deleted()
+    Public Sub remodel_totals_back_to_0_when_its_last_line_is_deleted()
         Login()
         Dim client As String = Unique("REMODEL3 CLIENT")
         Dim pid As Object = Scalar("insert into product (Client_ID, Ref_Number, Description, Qty, Status, Type, Delete_Flag, Warehouse, Entry_Date) values (@p0, 'RM', 'resize', 1, 'Pending', 'Remodel Order', '0', 'MAIN', @p1); select scope_identity()", NewClient(client, "0"), Now)
@@ -1502,7 +1502,7 @@ Public Class OrdersTests
     ''' it gives the carats back to stock.
     ''' </summary>
     <Fact>
-    Public Sub J37_remodel_stone_taken_from_stock_and_given_back()
+    Public Sub remodel_stone_taken_from_stock_and_given_back()
         Login()
         Dim client As String = Unique("REMODEL2 CLIENT"), barcode As String = Unique("RG").Replace(" ", "")
         Dim cid As String = NewClient(client, "0")
@@ -1544,7 +1544,7 @@ Public Class OrdersTests
     ''' that part and leaves the rest pending; the rest typed in full then takes the line off the pending list.
     ''' </summary>
     <Fact>
-    Public Sub J38_polish_line_finalised_in_part_and_not_beyond_its_pending_quantity()
+    Public Sub polish_line_finalised_in_part_and_not_beyond_its_pending_quantity()
         Login()
         Dim client As String = Unique("POLISH2 CLIENT"), service As String = Unique("POLISH2")
         Dim cid As String = NewClient(client, "0")
@@ -1575,7 +1575,7 @@ Public Class OrdersTests
     ''' nothing is stored and the client's balance stays.
     ''' </summary>
     <Fact>
-    Public Sub J50_gold_purchase_refuses_incomplete_lines_and_an_empty_purchase()
+    Public Sub gold_purchase_refuses_incomplete_lines_and_an_empty_purchase()
         Login()
         Dim client As String = Unique("GP2 CLIENT")
         Dim cid As String = NewClient(client, "25")
@@ -1608,7 +1608,7 @@ Public Class OrdersTests
     ''' the stock quantity, as a weight of two pieces adds two (the stock stayed when the weights were the same).
     ''' </summary>
     <Fact>
-    Public Sub J50_gold_purchase_of_one_stock_piece_adds_it_to_the_stock()
+    Public Sub gold_purchase_of_one_stock_piece_adds_it_to_the_stock()
         Login()
         Dim client As String = Unique("GP4 CLIENT")
         NewClient(client, "0")
@@ -1640,7 +1640,7 @@ Public Class OrdersTests
     ''' J50 with pictures kept in the database (Images_Location DB): a purchase line is listed with the purchase total.
     ''' </summary>
     <Fact>
-    Public Sub J50_gold_purchase_line_listed_with_pictures_in_the_database()
+    Public Sub gold_purchase_line_listed_with_pictures_in_the_database()
         Login()
         Dim client As String = Unique("GP3 CLIENT")
         NewClient(client, "0")
@@ -1661,7 +1661,7 @@ Public Class OrdersTests
     ''' orders report lists it with its line totals, and a later search of days with no order shows no totals.
     ''' </summary>
     <Theory, InlineData(False), InlineData(True)>
-    Public Sub J40_special_order_finished_charges_the_client_and_shows_the_invoice(usdOnly As Boolean)
+    Public Sub special_order_finished_charges_the_client_and_shows_the_invoice(usdOnly As Boolean)
         Login()
         Dim client As String = Unique("SO2 CLIENT"), supplier As String = Unique("SO2 SUPP")
         Dim cid As String = NewClient(client, "10")
@@ -1709,7 +1709,7 @@ Public Class OrdersTests
     ''' saved (issue 52: the typed amount was taken from the supplier's balance).
     ''' </summary>
     <Fact>
-    Public Sub J40_special_order_line_delete_reverses_the_stored_supplier_charge()
+    Public Sub special_order_line_delete_reverses_the_stored_supplier_charge()
         Login()
         Dim client As String = Unique("SO3 CLIENT"), supplier As String = Unique("SO3 SUPP")
         NewClient(client, "0")

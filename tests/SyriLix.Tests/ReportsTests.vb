@@ -73,7 +73,7 @@ Public Class ReportsTests
     ''' the listed line.
     ''' </summary>
     <Fact>
-    Public Sub J25_audit_log_with_pictures_lists_and_prints_the_intake()
+    Public Sub audit_log_with_pictures_lists_and_prints_the_intake()
         Login()
         Using d As New Dialogs
             Dim barcode As String = IntakeGoldItem(d, "2", "10")
@@ -100,7 +100,7 @@ Public Class ReportsTests
     ''' Export Odoo writes it.
     ''' </summary>
     <Fact>
-    Public Sub J25_inventory_report_exports_to_odoo_after_the_report()
+    Public Sub inventory_report_exports_to_odoo_after_the_report()
         Login()
         Using d As New Dialogs
             Dim barcode As String = IntakeGoldItem(d, "3", "10")
@@ -124,7 +124,7 @@ Public Class ReportsTests
     ''' Price / Rate Includes Tax empty.
     ''' </summary>
     <Fact>
-    Public Sub J25_inventory_report_quickbooks_export_writes_the_cost_under_purchase_cost()
+    Public Sub inventory_report_quickbooks_export_writes_the_cost_under_purchase_cost()
         Login()
         Using d As New Dialogs
             Dim barcode As String = IntakeGoldItem(d, "3", "10")
@@ -146,7 +146,7 @@ Public Class ReportsTests
 
     ''' <summary>J25: the gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
     <Fact>
-    Public Sub J25_gems_inventory_lists_produced_stones()
+    Public Sub gems_inventory_lists_produced_stones()
         Login()
         Dim gems As Frm_Reports_Gem_Inventory = Forms.Frm_Reports_Gem_Inventory
         gems.Show()
@@ -162,7 +162,7 @@ Public Class ReportsTests
     ''' loose stone with its barcode shown and total its carats and its cost (carats x cost per carat).
     ''' </summary>
     <Fact>
-    Public Sub J25_gems_inventory_other_stock_totals_a_loose_stone()
+    Public Sub gems_inventory_other_stock_totals_a_loose_stone()
         Login()
         Dim barcode As String = "ST" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
         Dim category As String = NewCategory(Unique("DIAM"), "D" & barcode)
@@ -186,7 +186,7 @@ Public Class ReportsTests
     ''' with no stone count; that stone is left out of the totals and the user is told.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_gems_inventory_totals_go_on_past_a_stone_without_a_count()
+    Public Sub gems_inventory_totals_go_on_past_a_stone_without_a_count()
         Login()
         Dim description As String = Unique("TOTALS DIAMOND")
         Dim supplier As String = NewSupplier(Unique("GEM SUPP"))
@@ -213,7 +213,7 @@ Public Class ReportsTests
     ''' list a loose stone with its barcode shown and its stone ID hidden.
     ''' </summary>
     <Fact>
-    Public Sub J25_gems_catalog_shows_the_stone_barcode()
+    Public Sub gems_catalog_shows_the_stone_barcode()
         Login()
         Dim barcode As String = "SC" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
         Table("insert into Stones_Inventory (S_ID, Entry_Date, Barcode, Carat, Cut, Clarity, Color, Ct_Id, Description, Stone_Type, Stones_Qty, Qty, Purchase_Price_Carat_After_Discount, Selling_Price_Carat_After_Discount, Certificate_Flag, Delete_Flag, Warehouse, Sell_Stone_Per_Piece, Secondary_Currency_Flag) values (@p0, @p1, @p2, 0.75, 'pear', 'SI1', 'H', @p3, 'CATALOG DIAMOND', 'Diamond', 1, 1, 800, 1200, '0', '0', 'MAIN', '0', '0')", NewSupplier(Unique("GEM SUPP")), Now, barcode, NewCategory(Unique("DIAM"), "D" & barcode))
@@ -234,7 +234,7 @@ Public Class ReportsTests
     ''' prices are not shown (Gen_Show_Cost_Price OFF) its Cost column is hidden.
     ''' </summary>
     <Fact>
-    Public Sub J12_Customer_360_sales_details_hide_the_cost_where_costs_are_not_shown()
+    Public Sub Customer_360_sales_details_hide_the_cost_where_costs_are_not_shown()
         Login()
         Using d As New Dialogs
             Dim client As String = Unique("C360 COST")
@@ -271,7 +271,7 @@ Public Class ReportsTests
     ''' without an error.
     ''' </summary>
     <Fact>
-    Public Sub J12_suggest_items_for_a_client_without_returns_opens_the_catalog()
+    Public Sub suggest_items_for_a_client_without_returns_opens_the_catalog()
         Login()
         Using d As New Dialogs
             Dim client As String = Unique("SUGGEST CLIENT")
@@ -295,7 +295,7 @@ Public Class ReportsTests
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
     <Fact>
-    Public Sub J45_client_payment_voucher_raises_the_balance_and_pays_from_the_cashier()
+    Public Sub client_payment_voucher_raises_the_balance_and_pays_from_the_cashier()
         Login()
         Dim name As String = Unique("PV CLIENT")
         Dim id As String = NewClient(name, "100")
@@ -331,7 +331,7 @@ Public Class ReportsTests
     ''' the statement line.
     ''' </summary>
     <Fact>
-    Public Sub J45_supplier_payment_voucher_lowers_the_supplier_balance()
+    Public Sub supplier_payment_voucher_lowers_the_supplier_balance()
         Login()
         Dim name As String = Unique("PV SUPP")
         Dim id As String = NewSupplier(name)
@@ -366,7 +366,7 @@ Public Class ReportsTests
     ''' of the date range in order with their running balance; hidden lines drop out when excluded.
     ''' </summary>
     <Fact>
-    Public Sub J46_client_statement_lists_movements_with_running_balance()
+    Public Sub client_statement_lists_movements_with_running_balance()
         Login()
         Dim id As String = NewClient(Unique("ST CLIENT"), "30")
         Dim add As String = "insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks, Hide) values (@p0, @p1, @p2, '1', @p3, @p4, @p5, @p6, '', @p7)"
@@ -393,7 +393,7 @@ Public Class ReportsTests
     ''' client's mobile and e-mail, its export writes the client's line with the address.
     ''' </summary>
     <Fact>
-    Public Sub J46_clients_report_prints_and_exports_the_client()
+    Public Sub clients_report_prints_and_exports_the_client()
         Login()
         Dim name As String = Unique("LIST CLIENT")
         Dim id As String = NewClient(name, "25")
@@ -424,7 +424,7 @@ Public Class ReportsTests
     ''' first bulk send (batch 1).
     ''' </summary>
     <Fact>
-    Public Sub J11_clients_report_sends_an_sms_to_the_listed_client()
+    Public Sub clients_report_sends_an_sms_to_the_listed_client()
         Login()
         ' A shop's first bulk send (no batch number stored yet) is batch 1: the stored numbers are set aside meanwhile.
         Dim batches As DataTable = Table("select ID, Bulk_ID from Bulk_SMS_Details where Bulk_ID is not null")
@@ -460,7 +460,7 @@ Public Class ReportsTests
 
     ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) needs an amount; saved, it raises the supplier's balance.</summary>
     <Fact>
-    Public Sub J47_purchase_from_supplier_raises_the_supplier_balance()
+    Public Sub purchase_from_supplier_raises_the_supplier_balance()
         Login()
         Dim supplier As String = Unique("PUR SUPP")
         Dim id As String = NewSupplier(supplier)
@@ -487,7 +487,7 @@ Public Class ReportsTests
 
     ''' <summary>J47: the supplier purchases report lists a supplier's purchase of the day and exports it; printed with none listed, it opens empty.</summary>
     <Fact>
-    Public Sub J47_supplier_purchases_report_exports_the_purchase()
+    Public Sub supplier_purchases_report_exports_the_purchase()
         Login()
         Dim supplier As String = Unique("EXP SUPP")
         Dim note As String = Unique("BILL")
@@ -517,7 +517,7 @@ Public Class ReportsTests
 
     ''' <summary>J48: the expenses report lists an expense of the day paid to an account and exports it.</summary>
     <Fact>
-    Public Sub J48_expenses_report_exports_the_expense()
+    Public Sub expenses_report_exports_the_expense()
         Login()
         Dim note As String = Unique("RENT")
         Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("LANDLORD")).ToString
@@ -542,7 +542,7 @@ Public Class ReportsTests
     ''' lowers the balance, writes the statement line and the adjustment row.
     ''' </summary>
     <Fact>
-    Public Sub J49_client_adjustment_lowers_the_balance()
+    Public Sub client_adjustment_lowers_the_balance()
         Login()
         Dim name As String = Unique("ADJ CLIENT")
         Dim id As String = NewClient(name, "100")
@@ -574,7 +574,7 @@ Public Class ReportsTests
     ''' and its statement line (both took the id that followed the highest when they opened, and saved the same one).
     ''' </summary>
     <Fact>
-    Public Sub J49_client_adjustments_opened_together_get_their_own_ids()
+    Public Sub client_adjustments_opened_together_get_their_own_ids()
         Login()
         Dim name As String = Unique("ADJ TWICE")
         Dim id As String = NewClient(name, "100")
@@ -610,7 +610,7 @@ Public Class ReportsTests
     ''' tests after it work in that day); the daily transactions form opens on it.
     ''' </summary>
     <Fact>
-    Public Sub J51_end_of_day_closes_the_day_and_start_day_opens_a_new_one()
+    Public Sub end_of_day_closes_the_day_and_start_day_opens_a_new_one()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main
         Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID
@@ -670,7 +670,7 @@ Public Class ReportsTests
     ''' Try catches it, so no summary SMS or mail goes out, and the day still ends (Start Day then opens the next).
     ''' </summary>
     <Fact>
-    Public Sub Issue3_end_of_day_summary_stops_at_a_failing_select_and_the_day_still_ends()
+    Public Sub end_of_day_summary_stops_at_a_failing_select_and_the_day_still_ends()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main
         Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID, rate As String = main.LBP_RATE_Buy
@@ -711,7 +711,7 @@ Public Class ReportsTests
     ''' day were closed and the cash lines written before the failure).
     ''' </summary>
     <Fact>
-    Public Sub Issue44_end_of_day_failing_on_a_null_funds_balance_leaves_the_day_open()
+    Public Sub end_of_day_failing_on_a_null_funds_balance_leaves_the_day_open()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main
         Dim day As String = main.Operation_Day, order As String = main.Operation_Day_Order_ID
@@ -740,7 +740,7 @@ Public Class ReportsTests
     ''' print's closing of it inside its Load disposes it, and its Show then throws (README, Under Mono).
     ''' </summary>
     <Fact>
-    Public Sub Issue38_end_of_day_sales_report_is_mailed_in_the_plain_layout()
+    Public Sub end_of_day_sales_report_is_mailed_in_the_plain_layout()
         Login()
         Dim manager As String = Guid.NewGuid().ToString("N").Substring(0, 10) & "@shop.example"
         Table("insert into email_library (Email, Mobile) values (@p0, '96170555444')", manager)
@@ -764,7 +764,7 @@ Public Class ReportsTests
     ''' C:\Backoffice\Sales_Report\; the second export no longer takes the first one's name and overwrites it.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_sales_report_mailed_twice_the_same_day_keeps_both_pdfs()
+    Public Sub sales_report_mailed_twice_the_same_day_keeps_both_pdfs()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main, layouts As String = main.Dynamic_Print_Layouts
         Dim before As Integer = Directory.GetFiles("C:/Backoffice/Sales_Report", "Detailed_Sales_*.pdf").Length
@@ -789,7 +789,7 @@ Public Class ReportsTests
     ''' expense to the employee's expense account and marked finished.
     ''' </summary>
     <Fact>
-    Public Sub J53_payroll_entry_is_paid_as_an_expense()
+    Public Sub payroll_entry_is_paid_as_an_expense()
         Login()
         Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("SALARY ACC")).ToString
         Dim first As String = Unique("EMP")
@@ -828,7 +828,7 @@ Public Class ReportsTests
     ''' client, by barcode in the day's range and by the client's name over all dates, and not in a later range.
     ''' </summary>
     <Fact>
-    Public Sub J54_sales_report_lists_a_sale_in_its_date_range()
+    Public Sub sales_report_lists_a_sale_in_its_date_range()
         Login()
         Dim client As String = Unique("REP CLIENT")
         NewClient(client, "0")
@@ -931,7 +931,7 @@ Public Class ReportsTests
     ''' its quantity total is 0 (the return's quantity was added, giving 2) and its sales total 0.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_sales_per_source_nets_a_returned_piece_out_of_the_quantity()
+    Public Sub sales_per_source_nets_a_returned_piece_out_of_the_quantity()
         Login()
         Dim client As String = Unique("SRC CLIENT")
         NewClient(client, "0")
@@ -957,7 +957,7 @@ Public Class ReportsTests
     ''' quantity as it is (1, not the 2 of the sales and returns rows summed) and nothing sold.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_sales_remaining_stock_shows_a_returned_piece_stock_once()
+    Public Sub sales_remaining_stock_shows_a_returned_piece_stock_once()
         Login()
         Dim client As String = Unique("STK CLIENT")
         NewClient(client, "0")
@@ -982,7 +982,7 @@ Public Class ReportsTests
     ''' quantity and sales enter the totals and its cost counts as 0 (the row was left out of every total).
     ''' </summary>
     <Fact>
-    Public Sub Issue54_sales_secondary_totals_count_a_sale_with_no_cost()
+    Public Sub sales_secondary_totals_count_a_sale_with_no_cost()
         Login()
         Dim client As String = Unique("NOCOST CLIENT")
         NewClient(client, "0")
@@ -1026,7 +1026,7 @@ Public Class ReportsTests
     ''' log holds it) and is recorded with the gateway's delivery status.
     ''' </summary>
     <Fact>
-    Public Sub J55_single_sms_reaches_the_gateway()
+    Public Sub single_sms_reaches_the_gateway()
         Login()
         Dim refused As String = Unique("No account")
         Dim text As String = Unique("Your order is ready")
@@ -1057,7 +1057,7 @@ Public Class ReportsTests
     ''' interface ("SMS Gateway Infobip") to the same stand-in.
     ''' </summary>
     <Fact>
-    Public Sub J55_J05_international_and_infobip_sms_reach_their_gateways()
+    Public Sub international_and_infobip_sms_reach_their_gateways()
         Login()
         Dim text As String = Unique("Your piece has arrived")
         Using d As New Dialogs
@@ -1087,7 +1087,7 @@ Public Class ReportsTests
     ''' (up to its 120 characters); a number too short to send is refused with a message, nothing is sent and the text stays.
     ''' </summary>
     <Fact>
-    Public Sub J55_single_sms_with_the_name_sends_the_whole_text()
+    Public Sub single_sms_with_the_name_sends_the_whole_text()
         Login()
         Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
         Forms.Frm_Main.Load_VELTENIX_App_Config()
@@ -1118,7 +1118,7 @@ Public Class ReportsTests
     ''' the same screen goes to the group's clients only, not to the test number again.
     ''' </summary>
     <Fact>
-    Public Sub J55_bulk_sms_after_a_test_sms_goes_to_the_group_only()
+    Public Sub bulk_sms_after_a_test_sms_goes_to_the_group_only()
         Login()
         Table("update VELTENIX_App_Config set User_Name='syrilix', Password='sms-pass'")
         Forms.Frm_Main.Load_VELTENIX_App_Config()
@@ -1151,7 +1151,7 @@ Public Class ReportsTests
     ''' it, shows the number in the Mobile_Number cell, not only the cell's background.
     ''' </summary>
     <Fact>
-    Public Sub J55_bulk_sms_report_rows_show_their_text()
+    Public Sub bulk_sms_report_rows_show_their_text()
         Login()
         Dim text As String = Unique("Report text")
         Table("insert into Bulk_SMS_Details (Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Status) values (@p0, 'SyriLix', '96170123456', @p1, 'Delivered')", Now, text)
@@ -1178,7 +1178,7 @@ Public Class ReportsTests
     ''' stand-in) and is logged as sent.
     ''' </summary>
     <Fact>
-    Public Sub J56_group_email_reaches_the_smtp_server()
+    Public Sub group_email_reaches_the_smtp_server()
         Login()
         Dim group As String = Unique("MAIL GROUP")
         Table("insert into Setup_Group (Groups, Delete_Flag) values (@p0, '0')", group)
@@ -1207,7 +1207,7 @@ Public Class ReportsTests
     ''' answers for the seed's account, and Refresh stores both shapes' prices in Gems_Rappaport, where the stones are priced.
     ''' </summary>
     <Fact>
-    Public Sub J57_rappaport_live_lists_the_price_sheets_and_refresh_stores_them()
+    Public Sub rappaport_live_lists_the_price_sheets_and_refresh_stores_them()
         Login()
         Using d As New Dialogs
             Forms.Frm_Main.ViewRappaportLiveToolStripMenuItem.PerformClick()
@@ -1253,7 +1253,7 @@ Public Class ReportsTests
     ''' its credit; a later load that lists no lines clears it.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_fund_statement_brings_forward_the_opening_balance()
+    Public Sub fund_statement_brings_forward_the_opening_balance()
         Login()
         Dim source As String = Unique("FUND SRC")
         Dim insert As String = "insert into Fund_Statement (Entry_Date, Name, Source, Action, Account, Debit, Credit, Balance_Before, Balance_After, Notes, Remarks, Employee) values (@p0, 'SAFE', @p1, @p2, 'CHEQUES', @p3, @p4, @p5, @p6, '', '', 'ADMIN')"
@@ -1282,7 +1282,7 @@ Public Class ReportsTests
     ''' search lists the payments only.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_detailed_cash_report_keeps_payables_with_a_status()
+    Public Sub detailed_cash_report_keeps_payables_with_a_status()
         Login()
         Using d As New Dialogs
             Dim rep As Frm_Reports_Detailed_Cash_Report = Forms.Frm_Reports_Detailed_Cash_Report
@@ -1305,7 +1305,7 @@ Public Class ReportsTests
     ''' the fund has its 'Expense Payment' line (as Expense Payment posts it), then no longer.
     ''' </summary>
     <Fact>
-    Public Sub Issue54_reconciliation_leaves_out_expense_vouchers_posted_as_expense_payment()
+    Public Sub reconciliation_leaves_out_expense_vouchers_posted_as_expense_payment()
         Login()
         Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag) values (@p0, '0', '0'); select scope_identity()", Unique("EXP ACC")).ToString
         Dim receipt As Long = CLng(Scalar("select isnull(max(Receipt_Number), 0) + 1 from Expense_Payment_Details"))
@@ -1335,7 +1335,7 @@ Public Class ReportsTests
     ''' nothing and says that sending is in progress (it read the empty new-row line and threw).
     ''' </summary>
     <Fact>
-    Public Sub J55_payment_reminders_bulk_sms_with_no_reminder_listed_sends_nothing()
+    Public Sub payment_reminders_bulk_sms_with_no_reminder_listed_sends_nothing()
         Login()
         Using d As New Dialogs
             Raise(Forms.Frm_Main, "PaymentRemindersProcessingToolStripMenuItem_Click")
@@ -1359,7 +1359,7 @@ Public Class ReportsTests
     ''' listing the piece of that type.
     ''' </summary>
     <Fact>
-    Public Sub Issue56_sales_report_weighs_9K_gold_and_loads_services_with_an_item_type()
+    Public Sub sales_report_weighs_9K_gold_and_loads_services_with_an_item_type()
         Login()
         Dim client As String = Unique("9K CLIENT")
         NewClient(client, "0")
@@ -1401,7 +1401,7 @@ Public Class ReportsTests
     ''' out (the whole stock was counted whatever the range).
     ''' </summary>
     <Fact>
-    Public Sub Issue56_sales_reports_net_a_returned_piece()
+    Public Sub sales_reports_net_a_returned_piece()
         Login()
         Dim client As String = Unique("NET CLIENT")
         NewClient(client, "0")
@@ -1431,7 +1431,7 @@ Public Class ReportsTests
 
     ''' <summary>Issue 56: on Team Sales, a double-click on the category summary (no client ID column, no row picked) asks for a row; it threw.</summary>
     <Fact>
-    Public Sub Issue56_team_sales_double_click_on_the_summary_asks_for_a_row()
+    Public Sub team_sales_double_click_on_the_summary_asks_for_a_row()
         Login()
         Using d As New Dialogs
             Dim ts As New Frm_Reports_Sales_Team_Sales

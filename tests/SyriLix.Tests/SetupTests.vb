@@ -3,7 +3,7 @@
 Public Class SetupTests
 
     <Fact>
-    Public Sub J09_category_is_added_once_and_listed()
+    Public Sub category_is_added_once_and_listed()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim category As Frm_Setup_Category = MainWindow.Opened(Sub() main.CategoryToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Category).Single()
@@ -35,7 +35,7 @@ Public Class SetupTests
     ''' and its stock items keep their brand.
     ''' </summary>
     <Fact>
-    Public Sub J09_brand_renamed_on_its_stock_and_deleted_from_the_stock_lists()
+    Public Sub brand_renamed_on_its_stock_and_deleted_from_the_stock_lists()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim brand As Frm_Setup_Brand = MainWindow.Opened(Sub() main.BrandToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Brand).Single()
@@ -79,7 +79,7 @@ Public Class SetupTests
     ''' only a minus shows its error and the next update saves.
     ''' </summary>
     <Fact>
-    Public Sub J09_type_of_service_rename_onto_another_refused_and_a_failed_update_leaves_the_form_working()
+    Public Sub type_of_service_rename_onto_another_refused_and_a_failed_update_leaves_the_form_working()
         Login()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim a As String = Unique("T2TS"), b As String = Unique("T2TS")
@@ -105,7 +105,7 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub J10_tax_exchange_rate_is_saved_and_an_overlapping_one_refused()
+    Public Sub tax_exchange_rate_is_saved_and_an_overlapping_one_refused()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim vat As Frm_Setup_VAT_Exchange_Rate = MainWindow.Opened(Sub() main.MI_SETUP_Tax_Exchange_Rate.PerformClick()).OfType(Of Frm_Setup_VAT_Exchange_Rate).Single()
@@ -133,7 +133,7 @@ Public Class SetupTests
     ''' the platinum buying and selling prices as saved (its load once put each into the other's box).
     ''' </summary>
     <Fact>
-    Public Sub J10_daily_rates_saved_and_shown_again_as_saved()
+    Public Sub daily_rates_saved_and_shown_again_as_saved()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim rates As Frm_Setup_Exchange_Rates = MainWindow.Opened(Sub() main.DailyRatesToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Exchange_Rates).Single()
@@ -167,7 +167,7 @@ Public Class SetupTests
     ''' switches load as saved.
     ''' </summary>
     <Fact>
-    Public Sub J03_profile_listed_created_and_its_switches_saved()
+    Public Sub profile_listed_created_and_its_switches_saved()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim profiles As Frm_Setup_Profile_Access_Details = MainWindow.Opened(Sub() main.ProfilesManagementToolStripMenuItem.PerformClick()).OfType(Of Frm_Setup_Profile_Access_Details).Single()
@@ -200,7 +200,7 @@ Public Class SetupTests
     ''' carried into every table that stores warehouses by name, merging the two warehouses' records).
     ''' </summary>
     <Fact>
-    Public Sub J09_warehouse_not_renamed_to_another_warehouses_name()
+    Public Sub warehouse_not_renamed_to_another_warehouses_name()
         Login()
         Dim first As String = Unique("T1WH"), second As String = Unique("T1WH")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
@@ -227,7 +227,7 @@ Public Class SetupTests
     ''' an entry onto another entry's name (the rename was saved; entries matched by name were then renamed and deleted together).
     ''' </summary>
     <Fact>
-    Public Sub J09_list_entry_not_renamed_onto_another_entrys_name()
+    Public Sub list_entry_not_renamed_onto_another_entrys_name()
         Login()
         Dim lists As (f As Form, box As String, table As String, column As String)() = {
             (New Frm_Setup_Source(), "T_Source", "Setup_Source", "Source"), (New Frm_Setup_Size(), "T_Size", "Setup_Size", "Item_Size"),
@@ -267,7 +267,7 @@ Public Class SetupTests
     ''' picked is refused (it took the first one's account), and saved once the same account is picked again.
     ''' </summary>
     <Fact>
-    Public Sub J09_card_type_is_saved_with_the_account_picked_for_it()
+    Public Sub card_type_is_saved_with_the_account_picked_for_it()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim account As String = Session.Unique("CARD ACCOUNT"), first As String = Session.Unique("CARD"), second As String = Session.Unique("CARD")
@@ -326,7 +326,7 @@ Public Class SetupTests
     ''' service type; a type already holding two active links (Update can make them) is refused like one holding one.
     ''' </summary>
     <Fact>
-    Public Sub J09_production_service_mapped_to_a_typed_supplier_once()
+    Public Sub production_service_mapped_to_a_typed_supplier_once()
         Using d As New Dialogs
             Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
             Dim supplier As String = Session.Unique("T1SUP")

@@ -42,7 +42,7 @@ Public Class ShopTests
     ''' the order), after which the list shows it Processed and importing it again adds nothing.
     ''' </summary>
     <Fact>
-    Public Sub J36_pushed_item_sold_on_the_shop_is_fetched_as_a_sale_once()
+    Public Sub pushed_item_sold_on_the_shop_is_fetched_as_a_sale_once()
         UseShop()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
@@ -107,7 +107,7 @@ Public Class ShopTests
     ''' the import reads: it threw and sold nothing).
     ''' </summary>
     <Fact>
-    Public Sub J36_order_of_an_additional_variant_is_sold_as_its_item()
+    Public Sub order_of_an_additional_variant_is_sold_as_its_item()
         UseShop()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
@@ -148,7 +148,7 @@ Public Class ShopTests
     ''' order's was left empty), named by its order id; the sales viewer shows it with its line.
     ''' </summary>
     <Fact>
-    Public Sub J36_woocommerce_order_is_fetched_as_a_sale()
+    Public Sub woocommerce_order_is_fetched_as_a_sale()
         UseShop("WOOCOMMERCE", "https://" & Shop)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
@@ -202,7 +202,7 @@ Public Class ShopTests
     ''' (the pushes once sent the listed "/id", which the shop does not know).
     ''' </summary>
     <Fact>
-    Public Sub J36_listing_maps_an_item_by_sku_and_pushes_its_price()
+    Public Sub listing_maps_an_item_by_sku_and_pushes_its_price()
         UseShop()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
@@ -236,7 +236,7 @@ Public Class ShopTests
 
     ''' <summary>J36 with the shop's quantity kept in step: a piece sold in Sales New whose item knows only its shop product (no variant id) sets that product's quantity to the stock left (the empty variant id was sent and nothing was set).</summary>
     <Fact>
-    Public Sub J36_piece_sold_by_product_id_sets_the_shops_quantity()
+    Public Sub piece_sold_by_product_id_sets_the_shops_quantity()
         UseShop()
         Dim client As String = Unique("SHOP QTY")
         NewClient(client, "0")
@@ -270,7 +270,7 @@ Public Class ShopTests
     ''' changed details, and moves it to OnGoing and then Finished, each list showing it under its new status.
     ''' </summary>
     <Fact>
-    Public Sub J35_portal_order_listed_updated_and_finished()
+    Public Sub portal_order_listed_updated_and_finished()
         Login()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim client As String = Unique("B2B")
@@ -327,7 +327,7 @@ Public Class ShopTests
     ''' when the screen opens and after each move, the details page when an order is opened.
     ''' </summary>
     <Fact>
-    Public Sub J35_portal_orders_moved_to_production_with_their_picture_or_none()
+    Public Sub portal_orders_moved_to_production_with_their_picture_or_none()
         Login()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim clientId As String = NewClient(Unique("B2B"), "0")
@@ -369,7 +369,7 @@ Public Class ShopTests
     ''' of 150 and 30 are added (total 190, saved on the order); opened again from the online orders list it shows that charge.
     ''' </summary>
     <Fact>
-    Public Sub J34_dhl_order_keeps_its_typed_charge()
+    Public Sub dhl_order_keeps_its_typed_charge()
         Login()
         Dim client As String = Unique("DHL CLIENT")
         NewClient(client, "0")
@@ -410,7 +410,7 @@ Public Class ShopTests
     ''' updated with that charge and a total of 162 (each keystroke added the charge to the total; the update left the charge).
     ''' </summary>
     <Fact>
-    Public Sub J34_retyped_charge_is_counted_once_and_saved()
+    Public Sub retyped_charge_is_counted_once_and_saved()
         Login()
         Using d As New Dialogs
             Dim order As String = Scalar("insert into Online_Order_Main (C_ID, Entry_Date, Status, Total, Delivery_Charge, Source, Delivery_Company, Payment_method, Delete_Flag) values (@p0, @p1, 'New', 160, 10, 'Website', 'DHL', 'COD', '0'); select scope_identity()", NewClient(Unique("DHL RETYPE"), "0"), Now).ToString
@@ -438,7 +438,7 @@ Public Class ShopTests
     ''' the client's name typed in "Client Name or Mobile" (the name was looked for in Clients.Client_Name, which nothing fills).
     ''' </summary>
     <Fact>
-    Public Sub J34_online_orders_found_by_the_clients_name()
+    Public Sub online_orders_found_by_the_clients_name()
         Login()
         Using d As New Dialogs
             Dim client As String = Unique("WEB NAME")
@@ -472,7 +472,7 @@ Public Class ShopTests
     ''' shows it with a Total Count of 2 (it showed 1, the count of the one line that gives the picture).
     ''' </summary>
     <Fact>
-    Public Sub J34_online_orders_report_counts_every_line_of_a_barcode()
+    Public Sub online_orders_report_counts_every_line_of_a_barcode()
         Login()
         Using d As New Dialogs
             Dim client As String = Unique("WEB COUNT")
@@ -497,7 +497,7 @@ Public Class ShopTests
     ''' 5 Dec): the range went as the pickers' text, which the database read month first (12 May).
     ''' </summary>
     <Fact>
-    Public Sub J36_sold_items_not_in_inventory_listed_on_a_day_first_client()
+    Public Sub sold_items_not_in_inventory_listed_on_a_day_first_client()
         Login()
         Using d As New Dialogs
             Dim product As String = Unique("NOINV")

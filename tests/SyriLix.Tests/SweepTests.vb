@@ -7,7 +7,7 @@ Public Class SweepTests
     ''' rows, and each opens and saves its own service (issue 58).
     ''' </summary>
     <Fact>
-    Public Sub J38_service_tab_caption_saved_and_its_button_rows_listed()
+    Public Sub service_tab_caption_saved_and_its_button_rows_listed()
         Login()
         Dim caption As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
@@ -58,7 +58,7 @@ Public Class SweepTests
     ''' Catalog runs.
     ''' </summary>
     <Fact>
-    Public Sub J25_produced_items_then_inventory_report_and_catalog_load()
+    Public Sub produced_items_then_inventory_report_and_catalog_load()
         Login()
         Using d As New Dialogs
             Dim barcode As String = Intake(d, "2.5")
