@@ -1,4 +1,4 @@
-''' <summary>J11-J12: clients and suppliers saved by their forms and picked back through the look-up, expense accounts, contacts and the CSV imports; Customer 360 (its lists) and its devices.</summary>
+''' <summary>Clients and suppliers saved by their forms and picked back through the look-up, expense accounts, contacts and the CSV imports; Customer 360 (its lists) and its devices.</summary>
 <Collection("Program")>
 Public Class AccountsTests
 
@@ -58,7 +58,7 @@ Public Class AccountsTests
         End Using
     End Sub
 
-    ''' <summary>J11: a client updated from its profile keeps its silver balance (every update wrote 0 over it).</summary>
+    ''' <summary>A client updated from its profile keeps its silver balance (every update wrote 0 over it).</summary>
     <Fact>
     Public Sub client_updated_keeps_its_silver_balance()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
@@ -161,7 +161,7 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J12 wishlist: an item on one client's wishlist can be put on another client's too (any client's entry refused it);
+    ''' Wishlist: an item on one client's wishlist can be put on another client's too (any client's entry refused it);
     ''' the same item twice on one wishlist is still refused.
     ''' </summary>
     <Fact>
@@ -186,7 +186,7 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J12 anniversary types: a type added is picked from the list back into its box and renamed by Update (the
+    ''' Anniversary types: a type added is picked from the list back into its box and renamed by Update (the
     ''' pick and the rename once read the hidden ID column instead of the type).
     ''' </summary>
     <Fact>
@@ -212,7 +212,7 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J12 anniversaries report (Clients Anniversaries menu): a client's anniversary of the day is listed with the
+    ''' Anniversaries report (Clients Anniversaries menu): a client's anniversary of the day is listed with the
     ''' client's name and type; its Instagram button names the client whose address is not saved.
     ''' </summary>
     <Fact>
@@ -238,7 +238,7 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J12 anniversaries report over the new year (From in December, To in January): a client's anniversary of early
+    ''' Anniversaries report over the new year (From in December, To in January): a client's anniversary of early
     ''' January is listed.
     ''' </summary>
     <Fact>
@@ -259,7 +259,7 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' J11 expense accounts and contacts: an account is saved once (name, mobile, MOF) and updated from its profile; the
+    ''' Expense accounts and contacts: an account is saved once (name, mobile, MOF) and updated from its profile; the
     ''' accounts list prints it with its MOF; a
     ''' contact number must have 8 digits and is kept once; the contacts import keeps 8-digit numbers (a 7-digit one
     ''' starting with 3 gains its leading 0, separators dropped); the clients import saves each line (a blank balance
@@ -333,7 +333,7 @@ Public Class AccountsTests
         End Using
     End Sub
 
-    ''' <summary>J11 contacts: a contact's delete button deletes that contact, not the row selected before.</summary>
+    ''' <summary>Contacts: a contact's delete button deletes that contact, not the row selected before.</summary>
     <Fact>
     Public Sub contact_deleted_from_its_own_row()
         Using d As New Dialogs With {.Answer = DialogResult.Yes}

@@ -44,7 +44,7 @@ Friend NotInheritable Class MainWindow
     End Sub
 End Class
 
-''' <summary>J01-J08: login, main window and menus, users, admin configuration, support toolbox, tools/help, UI language.</summary>
+''' <summary>Login, main window and menus, users, admin configuration, support toolbox, tools/help, UI language.</summary>
 <Collection("Program")>
 Public Class AdminTests
 
@@ -63,7 +63,7 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' J02: the home panel's item check shows a gold piece's price (its labour and the day's gram price were two strings
+    ''' The home panel's item check shows a gold piece's price (its labour and the day's gram price were two strings
     ''' joined, "10.00" and "48.22", so the check failed; the margin setting was not seeded) and judges a price under cost;
     ''' the repair order check finds an order by its number and saves its delivery (its panel open to a pending order);
     ''' a production order is found by its P number.
@@ -99,7 +99,7 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' J02: the home panel's Scheduled MSG counter counts the messages still to send: the SMS and WhatsApp messages that
+    ''' The home panel's Scheduled MSG counter counts the messages still to send: the SMS and WhatsApp messages that
     ''' Sales New schedules for a sale are counted (their inserts set no status), and the SMS then sent from Scheduled
     ''' Messages (which the counter opens) no longer is; Pending SMS keeps the failed SMS count.
     ''' </summary>
@@ -140,7 +140,7 @@ Public Class AdminTests
         Assert.Equal("Scheduled MSG: " & (counted - 1), Forms.Frm_Main.L_Scheduled_Messages.Text)
     End Sub
 
-    ''' <summary>J02: after login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
+    ''' <summary>After login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
     <Fact>
     Public Sub login_shows_the_configured_main_window_variant()
         Using d As New Dialogs
@@ -267,7 +267,7 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' J04: the Admin Portal's Align Pending Consignment Cost and Selling Prices logs each pending consignment line of the
+    ''' The Admin Portal's Align Pending Consignment Cost and Selling Prices logs each pending consignment line of the
     ''' warehouse picked in Consignment_Bulk_Price_Update_Log, then moves its cost and selling prices by the ounce difference
     ''' on its gold weight (100 on 10 g: 24.12) and stores the new ounce price; a sold line stays as it was.
     ''' </summary>
@@ -294,7 +294,7 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' J04: the Admin Portal's Align Sellings (an empty ounce box asks for a value) and Align Cost and Selling, with a
+    ''' The Admin Portal's Align Sellings (an empty ounce box asks for a value) and Align Cost and Selling, with a
     ''' warehouse picked, log and move only that warehouse's Gold PO items (100 on 10 g: 24.12); an item of another
     ''' warehouse is neither logged nor moved.
     ''' </summary>
@@ -329,7 +329,7 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' J04: Admin Layout Customization asks for a template when Delete is clicked right after it opens (none picked)
+    ''' Admin Layout Customization asks for a template when Delete is clicked right after it opens (none picked)
     ''' and when Apply is clicked with only a name typed.
     ''' </summary>
     <Fact>
@@ -440,7 +440,7 @@ Public Class AdminTests
         "MI_Start_Day", "GemsInventoryValidationResetToolStripMenuItem", "SwitchArabicToolStripMenuItem", "SwitchToSubtitleTranslationToolStripMenuItem",
         "OrderManagementToolStripMenuItem", "ReceivablesPayablesReportToolStripMenuItem", "ToolStripConsignment",
         "InventoryTrendToolStripMenuItem", ' Mono's DataVisualization Chart throws NotImplementedException in that form's constructor
-        "MI_New_Inv_Gems"} ' the gem shape pictures (VELTENIX_Config.Gem_Shapes folder) are not there: /work/helpers/db-issues.md
+        "MI_New_Inv_Gems"} ' the gem shape pictures (VELTENIX_Config.Gem_Shapes folder) are not there
 
     <Fact>
     Public Sub every_main_menu_item_opens_its_form()
@@ -479,7 +479,7 @@ Public Class AdminTests
         Next
     End Function
     ''' <summary>
-    ''' J04/J05: the export and special-order directories saved in the configuration form and in the support toolbox, and the
+    ''' The export and special-order directories saved in the configuration form and in the support toolbox, and the
     ''' toolbox's label template and order directories, are saved in License, where Frm_Main reads them at login, and
     ''' leave the Export CSV and Special Order switches as they were; the toolbox shows again the sales SMS template mode
     ''' it saved.
@@ -532,7 +532,7 @@ Public Class AdminTests
         End Using
     End Sub
     ''' <summary>
-    ''' J04/J05: switches flipped in the configuration form, the support toolbox and the Admin Portal are on again after the
+    ''' Switches flipped in the configuration form, the support toolbox and the Admin Portal are on again after the
     ''' next login (they are saved where Frm_Main reads them and shown from it), and off again once flipped back.
     ''' </summary>
     <Fact>
@@ -561,7 +561,7 @@ Public Class AdminTests
         End Using
     End Sub
     ''' <summary>
-    ''' J20: the tag layout saved in Help > Barcode Layout is shown again on reopen; with the configuration's barcode print
+    ''' The tag layout saved in Help > Barcode Layout is shown again on reopen; with the configuration's barcode print
     ''' route "VELTENIX", Tools > Print on Tag writes a TSPL .prn file in C:\PRN_FILES holding the layout's sizes and
     ''' positions and the typed lines (sending it on needs a label printer, which this machine has not).
     ''' </summary>
@@ -631,7 +631,7 @@ Public Class AdminTests
         End Using
     End Sub
     ''' <summary>
-    ''' J08: Help > Switch Language to Spanish and back to English turns the menus back and the forms opened after it
+    ''' Help > Switch Language to Spanish and back to English turns the menus back and the forms opened after it
     ''' show English; Switch to Subtitle Translation > French shows a button's French text while the mouse is over it,
     ''' gone when it leaves, and None shows none.
     ''' </summary>

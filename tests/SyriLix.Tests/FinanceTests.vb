@@ -77,12 +77,12 @@ Friend Module Session
     End Function
 End Module
 
-''' <summary>J44-J49, J51-J53: vouchers, statements, purchases, expenses, adjustments, funds and payroll.</summary>
+''' <summary>Vouchers, statements, purchases, expenses, adjustments, funds and payroll.</summary>
 <Collection("Program")>
 Public Class FinanceTests
 
     ''' <summary>
-    ''' J44 + issues 8, 5, 3: a cash receipt voucher saved and printed A4 lowers the client's balance,
+    ''' A cash receipt voucher saved and printed A4 lowers the client's balance,
     ''' takes its number from SCOPE_IDENTITY, writes the amount in words, and the print form shows and
     ''' exports the voucher's rows; a gift voucher with the fixed layouts opens the gift voucher's print.
     ''' </summary>
@@ -146,7 +146,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J48 + issues 3, 9: an expense saved through its form posts to the expense account and is listed by the
+    ''' An expense saved through its form posts to the expense account and is listed by the
     ''' expenses report over a date range (dates the program wrote as text); a save whose account update fails
     ''' (rate 0 gives an infinite amount in the UPDATE text) rolls back the expense row; the deleted-expense and
     ''' cheque report forms open and list.
@@ -209,7 +209,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J48: Save &amp; New clears the account, so a next entry saved without picking one is refused rather than posted to the
+    ''' Save &amp; New clears the account, so a next entry saved without picking one is refused rather than posted to the
     ''' previous account; a save with the rate box emptied fails with a message and shows the save buttons again.
     ''' </summary>
     <Fact>
@@ -244,7 +244,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J52 + issues 8, 10: Setup Funds opens on its summary with the fund balances of the newest Funds row; a
+    ''' Setup Funds opens on its summary with the fund balances of the newest Funds row; a
     ''' transfer from the safe to the cashier saves a new Funds row and the two statement lines, and the summary
     ''' shows the new balances.
     ''' </summary>
@@ -273,7 +273,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J52: a safe cheque adjustment (Safe Balance Adjustments, DR cheques) on a freshly opened Setup Funds saves the new
+    ''' A safe cheque adjustment (Safe Balance Adjustments, DR cheques) on a freshly opened Setup Funds saves the new
     ''' funds row and its statement line with the cheque balance before and after (the balance before was read from a
     ''' field only a transfer fills, so the line failed to save).
     ''' </summary>
@@ -294,7 +294,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J52: Setup Funds' Transfer From Bank To Bank moves the amount between the two picked bank accounts with a history
+    ''' Setup Funds' Transfer From Bank To Bank moves the amount between the two picked bank accounts with a history
     ''' line each; Warehouse Funds Adjustments opens its page listing the warehouses, where Add and Deduct ask for a
     ''' warehouse first; a warehouse row clicked (its balance columns were named other than the click reads them), Add
     ''' and Deduct change its balance with a history line each; Back returns to the summary (none of these buttons was
@@ -365,7 +365,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J52: Setup Funds' Funds Transfers, 18K gold from a supplier back into the safe: the safe's 18K balance gains the
+    ''' Setup Funds' Funds Transfers, 18K gold from a supplier back into the safe: the safe's 18K balance gains the
     ''' 18K weight its statement line records (it gained the weight's 995 equivalent), the supplier the 995 equivalent.
     ''' </summary>
     <Fact>
@@ -394,7 +394,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J52: Setup Funds' Gold Stock Update page shows the safe's gold balances (its boxes were never filled, so every
+    ''' Setup Funds' Gold Stock Update page shows the safe's gold balances (its boxes were never filled, so every
     ''' transfer there threw on the empty stock amount): 18K gold moved to 995 leaves the safe's 18K lower by the weight
     ''' and its 995 higher, a weight above the balance is refused, and 18K moved to a warehouse's stock adds the weight and
     ''' a piece to the warehouse's 18K gold item (Gold_Account_Barcodes).
@@ -434,7 +434,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J44: a receipt voucher paid by card: the card line adds (its bank balance was two strings joined, "0.00" and
+    ''' A receipt voucher paid by card: the card line adds (its bank balance was two strings joined, "0.00" and
     ''' "29.4", so the line failed), and the saved voucher lowers the client's balance and banks the amount less the
     ''' card's rate in the card's account, with its history line.
     ''' </summary>
@@ -461,7 +461,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J45: a supplier payment voucher (menu, supplier picked in the look-up) paid from a bank account takes each line
+    ''' A supplier payment voucher (menu, supplier picked in the look-up) paid from a bank account takes each line
     ''' off the bank as it is added; a line deleted before saving gives its own amount back to the bank (it gave back the
     ''' amount of the last line added).
     ''' </summary>
@@ -472,7 +472,7 @@ Public Class FinanceTests
         Dim id As String = NewSupplier(name)
         Table("update Suppliers set Account_Balance='300' where ID=@p0", id)
         Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
-        ' A purchase saved with Settle Payment (J47) leaves its supplier voucher open; the menu refuses a second one.
+        ' A purchase saved with Settle Payment leaves its supplier voucher open; the menu refuses a second one.
         For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Supplier_Payment).ToList() : f.Close() : Next
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Forms.Frm_Main.NewPaymentVoucherToolStripMenuItem.PerformClick()
@@ -502,7 +502,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J49: a Bank Account adjustment (menu New Account Adjustment): its look-up (Frm_Lookup_Bank_Account) lists the bank accounts on SEARCH, the
+    ''' A Bank Account adjustment (menu New Account Adjustment): its look-up (Frm_Lookup_Bank_Account) lists the bank accounts on SEARCH, the
     ''' picked one is credited (lowered) by the amount with its bank history line and the adjustment row.
     ''' </summary>
     <Fact>
@@ -536,7 +536,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J49: Revoke Invoice finds an invoice of the day by its number; the confirmation shows the invoice's total after tax
+    ''' Revoke Invoice finds an invoice of the day by its number; the confirmation shows the invoice's total after tax
     ''' (it showed the gold total, a column off), and the revoke cancels the order and credits the client's balance.
     ''' </summary>
     <Fact>
@@ -567,7 +567,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J53: on an employee's payroll entry an added earning and deduction are listed and counted in the net, a listed line
+    ''' On an employee's payroll entry an added earning and deduction are listed and counted in the net, a listed line
     ''' deleted drops out; the saved entry, retrieved again, is listed as finished and its revoke takes the net back off
     ''' the expense account and deletes the expense (both grids listed nothing once their table was refilled, Mono).
     ''' </summary>
@@ -623,7 +623,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J53: hours worked beyond the month's quota (170 of 160, from the attendance log) are paid at the overtime rate to an
+    ''' Hours worked beyond the month's quota (170 of 160, from the attendance log) are paid at the overtime rate to an
     ''' employee eligible for overtime and not to one who is not (the form paid them the other way round).
     ''' </summary>
     <Fact>
@@ -659,7 +659,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J53: an employee with no phone number opens on the payroll (the NULL phone threw and no payroll form opened).
+    ''' An employee with no phone number opens on the payroll (the NULL phone threw and no payroll form opened).
     ''' </summary>
     <Fact>
     Public Sub Payroll_opens_for_an_employee_without_a_phone_number()
@@ -688,7 +688,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J46: a supplier's statement (menu look-up) after money adjustments of 200 credit and 50 debit: Search totals the debits,
+    ''' A supplier's statement (menu look-up) after money adjustments of 200 credit and 50 debit: Search totals the debits,
     ''' the credits and their balance (the balance stayed 0, though the 18K search and the A4 print's header show it).
     ''' </summary>
     <Fact>
@@ -711,7 +711,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J46 + issue 50: Move Amount Supplier To Supplier refuses an amount of only a period, then moves 100.5 and 2.25 g from
+    ''' Move Amount Supplier To Supplier refuses an amount of only a period, then moves 100.5 and 2.25 g from
     ''' one supplier to the other, with a statement line on each side.
     ''' </summary>
     <Fact>
@@ -736,7 +736,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J46: the client's 995 and silver statements printed A4 stage every line for the print, a gold-only line (no money
+    ''' The client's 995 and silver statements printed A4 stage every line for the print, a gold-only line (no money
     ''' balance) and a money line of 1,000 and more as the grid shows them (formatted text, as the print's table types them)
     ''' (the silver statement staged nothing). The silver statement, open, refuses a second client picked from the look-up (the
     ''' look-up checked the 995 statement, so the silver one took the second client over the first's lines).
@@ -784,7 +784,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J46: a double click on a sale's INVOICE row of the client's 995 and Silver statements opens the invoice in the sales form
+    ''' A double click on a sale's INVOICE row of the client's 995 and Silver statements opens the invoice in the sales form
     ''' with its line (the found invoice was not selected in the invoice look-up, so opening it threw).
     ''' </summary>
     <Fact>
@@ -815,7 +815,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J52: Setup Revenue Share Listing keeps a name once: a second Add of the same name is refused (the count was read from
+    ''' Setup Revenue Share Listing keeps a name once: a second Add of the same name is refused (the count was read from
     ''' the grid's button column, so the name was saved twice and the total percentage counted it twice).
     ''' </summary>
     <Fact>
@@ -838,7 +838,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J48: an expense saved with Settle Payment opens the account's payment voucher; its A4 print carries the account's mobile
+    ''' An expense saved with Settle Payment opens the account's payment voucher; its A4 print carries the account's mobile
     ''' and address (the voucher was handed the phone as mobile and the mobile as address, two columns off).
     ''' </summary>
     <Fact>
@@ -869,7 +869,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J45 + J49: a client payment voucher of two bank-account lines, revoked line by line in Adjustments RV / PV: the
+    ''' A client payment voucher of two bank-account lines, revoked line by line in Adjustments RV / PV: the
     ''' client's balance and the bank account come back, and each "Return PV" statement line carries the voucher's number
     ''' (a cheque or bank line's was bound to the line's own ID, as the cash lines' is not).
     ''' </summary>
@@ -897,7 +897,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J45 + J49: a client payment voucher paid by cheque from the cashier, revoked in Adjustments RV / PV: the cashier's
+    ''' A client payment voucher paid by cheque from the cashier, revoked in Adjustments RV / PV: the cashier's
     ''' cheque fund gets the amount back on a "Client Return PV" line, as a cash line's revoke names it (a cheque line's
     ''' was named "Client Return RV", as if a receipt voucher had been revoked).
     ''' </summary>
@@ -924,7 +924,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J44 + J49: a receipt voucher paid by cheque, revoked in Adjustments RV / PV: the client's balance comes back and the
+    ''' A receipt voucher paid by cheque, revoked in Adjustments RV / PV: the client's balance comes back and the
     ''' branch's cheque fund's "Cancel Client RV" line credits the amount it takes off (it was written as a debit, unlike
     ''' the cash line beside it and the cashier's cheque line).
     ''' </summary>
@@ -981,7 +981,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J47: a purchase saved with Settle Payment opens the supplier's payment voucher; its A4 print carries the supplier's
+    ''' A purchase saved with Settle Payment opens the supplier's payment voucher; its A4 print carries the supplier's
     ''' mobile and address (the voucher was handed the phone as mobile and the mobile as address, one column off).
     ''' </summary>
     <Fact>
@@ -1011,7 +1011,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J47: a purchase with Settle Payment ticked and no amount is refused ("Amount is mandatory") by Save and New, Save and
+    ''' A purchase with Settle Payment ticked and no amount is refused ("Amount is mandatory") by Save and New, Save and
     ''' Print and Save, and stays open with no supplier payment voucher (the refused save went on as a saved one: each
     ''' opened the voucher and Save closed the purchase).
     ''' </summary>
@@ -1035,7 +1035,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J47 detailed: Purchase From Supplier Detailed with its only item deleted (its NULL totals threw) is refused by Save
+    ''' Purchase From Supplier Detailed with its only item deleted (its NULL totals threw) is refused by Save
     ''' ("Supplier and at least one item are mandatory"); no purchase is stored (the main row was, then the save threw).
     ''' </summary>
     <Fact>
@@ -1062,7 +1062,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J44 + J45: a voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
+    ''' A voucher printed A4 writes its whole amount in words, its cheque and bank lines with its cash: a receipt
     ''' voucher of 100 cash and 50 by cheque, a client, a supplier and an expense payment voucher of 60 cash and 40 from a
     ''' bank account (the words were those of the cash alone).
     ''' </summary>
@@ -1127,7 +1127,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J44, clients keeping 995 balances: a receipt voucher 995 of 120 cash and 30 by cheque, saved with SEND SMS and
+    ''' Clients keeping 995 balances: a receipt voucher 995 of 120 cash and 30 by cheque, saved with SEND SMS and
     ''' printed A4, prints 150 (the SMS had added the cheque again: 180); reprinted from its Re-Print menu it writes 150 in
     ''' words (they left out the cheque), and the e-mail button of each print, new and reprinted, mails the client (no
     ''' address was handed to them).
@@ -1196,7 +1196,7 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
-    ''' J45 + J44: a client, a supplier and an expense payment voucher and a receipt voucher reprinted A4 through their Re-Print
+    ''' A client, a supplier and an expense payment voucher and a receipt voucher reprinted A4 through their Re-Print
     ''' menus' look-ups print the voucher's date as its entry date (the reprint handed the print no entry date, so it printed
     ''' 01/01/1900); the client payment voucher's print mails it to the client (it was handed no address).
     ''' </summary>

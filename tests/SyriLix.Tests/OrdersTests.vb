@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J37-J43, J50: repair, polish, setting, special, production and manufacturing orders, appraisals and gold purchase.
+''' Repair, polish, setting, special, production and manufacturing orders, appraisals and gold purchase.
 ''' Each test does its job through the forms its menu opens (behind the licence check, ADMIN logged in; clients,
 ''' suppliers and workers made with unique names) and checks the rows saved, the balances moved and what is shown.
 ''' </summary>
@@ -134,7 +134,7 @@ Public Class OrdersTests
     End Function
 
     ''' <summary>
-    ''' J37: [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
+    ''' [REPAIRS / CUSTOM ORDERS]: a repair order is created for a client from the look-up, a service line of a
     ''' supplier added (Pending), the line finished with its weight after and supplier charge (loss stored, supplier's
     ''' balance moved), and the order saved Finished with its selling total. Its PRINT A4's EMAIL ORDER mails the client.
     ''' </summary>
@@ -213,7 +213,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37: a repair order's PRINT A4 mailed with EMAIL ORDER before any EXPORT TO PDF exports the order itself and
+    ''' A repair order's PRINT A4 mailed with EMAIL ORDER before any EXPORT TO PDF exports the order itself and
     ''' mails it to the client.
     ''' </summary>
     <Fact>
@@ -247,7 +247,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37: a repair order with two lines of one supplier, deleted, reverses each line under its own product and description.
+    ''' A repair order with two lines of one supplier, deleted, reverses each line under its own product and description.
     ''' </summary>
     <Fact>
     Public Sub repair_order_deleted_reverses_each_line_under_its_own_product()
@@ -283,7 +283,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J38: a service set up in Polish > Setup Services at its price is mapped on a button in Setup Services Mapping;
+    ''' A service set up in Polish > Setup Services at its price is mapped on a button in Setup Services Mapping;
     ''' Polish > Polish Orders (named after the seed's service module) picks the client in the look-up; the service
     ''' picked on the fast grid becomes a pending line, the order is sent (ticket rows), the pending line is finalised
     ''' into the bill and the bill saved: the order row, the statement line and the client's balance carry its total;
@@ -330,7 +330,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J39: on Settings > Setting Order, NEW creates an open order for the client picked in the look-up and shows it;
+    ''' On Settings > Setting Order, NEW creates an open order for the client picked in the look-up and shows it;
     ''' two items are added (each tag goes to the print viewer); the first is completed with its charge, which puts it
     ''' on the invoice; the invoice is generated: invoice row, client statement and balance; the order stays open while
     ''' the second item is pending. Reprint Setting Order opens the invoice on the details page, shown.
@@ -389,7 +389,7 @@ Public Class OrdersTests
         End Using
     End Sub
 
-    ''' <summary>J39: the first stone a supplier provides for a setting order's item is stored with its weight in grams (2.5 ct gives 0.5 g).</summary>
+    ''' <summary>The first stone a supplier provides for a setting order's item is stored with its weight in grams (2.5 ct gives 0.5 g).</summary>
     <Fact>
     Public Sub setting_order_provided_stone_is_stored_with_its_grams()
         Login()
@@ -422,7 +422,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J39 rule: the Setting Order page closed while its NEW's client look-up is still open, the client picked there
+    ''' Rule: the Setting Order page closed while its NEW's client look-up is still open, the client picked there
     ''' gets the new order on the page shown again; the page closed and opened again from the menu loads without an
     ''' error and lists the order and the item descriptions; the order opened from the list, or by its scanned number,
     ''' shows the details page, and Back the list page.
@@ -469,7 +469,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J38 + J39: a polish return and a setting return saved three days ago, reprinted through Polish > Re-Print Return
+    ''' A polish return and a setting return saved three days ago, reprinted through Polish > Re-Print Return
     ''' Order and Settings > Reprint Order Return, print the date they were saved (the reprint handed the print no date).
     ''' </summary>
     <Fact>
@@ -502,7 +502,7 @@ Public Class OrdersTests
         Assert.Equal(saved, CDate(Scalar("select Entry_Date from Z_Setting_Invoice where R_ID=@p0", number)))
     End Sub
 
-    ''' <summary>J39 Reprint Order Return: a search on a mistyped number (a letter in it) fails, and the search on the right number then lists the return.</summary>
+    ''' <summary>Reprint Order Return: a search on a mistyped number (a letter in it) fails, and the search on the right number then lists the return.</summary>
     <Fact>
     Public Sub Setting_return_look_up_searches_again_after_a_failed_search()
         Login()
@@ -521,7 +521,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J40: a new special order for a client is created with a cash down payment, whose receipt shows the client, the
+    ''' A new special order for a client is created with a cash down payment, whose receipt shows the client, the
     ''' amount and the balance after it (its details page and the line's gold page shown); a gold line
     ''' of a supplier is added and its supplier charge saved, then corrected (the supplier's balance moves by the change
     ''' only); the order is saved and, opened again from the pending list, shows its client, line and cost; Back shows
@@ -575,7 +575,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J40 rule: a gold line of 5 g 18K (labour 10) is its 24K weight in grams; saved Finished (USD and gold, the
+    ''' Rule: a gold line of 5 g 18K (labour 10) is its 24K weight in grams; saved Finished (USD and gold, the
     ''' default), the order's gold total and the client's gold balance and statement line carry those grams.
     ''' </summary>
     <Fact>
@@ -604,7 +604,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41: [PRODUCTION] opens the production order (default module); a new order is created for a client, a polish
+    ''' [PRODUCTION] opens the production order (default module); a new order is created for a client, a polish
     ''' line of a supplier is added on its line form (the supplier is charged), and the order is saved "Finished - Sell":
     ''' status stored, the client charged the selling price, the production receipt shown (no printer here) with the line;
     ''' revoked, it is pending again, uncharged, and reopens. The order's page shows when it is created and reopened.
@@ -677,9 +677,9 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 to stock: an order saved without a picture, pictures kept as files (Images_Location not DB), with an 18K gold
+    ''' To stock: an order saved without a picture, pictures kept as files (Images_Location not DB), with an 18K gold
     ''' line of a supplier, saved "Finished - Stock" in a category: the stock item is made with its category and barcode.
-    ''' Opened from Reports > Production Report, its view counts the gold line in EQUIV GOLD and FINAL COST (issue 38).
+    ''' Opened from Reports > Production Report, its view counts the gold line in EQUIV GOLD and FINAL COST.
     ''' </summary>
     <Fact>
     Public Sub production_order_without_a_picture_finished_to_stock()
@@ -720,7 +720,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41: a production order found again by its description opens with the product it was saved with, and its Update
+    ''' A production order found again by its description opens with the product it was saved with, and its Update
     ''' Product keeps that product (not the description).
     ''' </summary>
     <Fact>
@@ -741,7 +741,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 rule: Reports > Production Report totals every order in its range: an order saved with no cost and one with no
+    ''' Rule: Reports > Production Report totals every order in its range: an order saved with no cost and one with no
     ''' selling price (100 selling; 40 cost) total 100 sold, 40 cost and 60 revenue (the empty cost or price ended the sums).
     ''' </summary>
     <Fact>
@@ -763,7 +763,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 rule: a gold line of a supplier (10 g of 18K at 2 a gram plus 5 fixed labour) charges the supplier 25 and
+    ''' Rule: a gold line of a supplier (10 g of 18K at 2 a gram plus 5 fixed labour) charges the supplier 25 and
     ''' 7.54 g; the line deleted on the order, or taken back to be edited, gives both back.
     ''' </summary>
     <Fact>
@@ -790,7 +790,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), taken back to be
+    ''' Rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), taken back to be
     ''' edited, opens with its certificate ticked, and saved again keeps it.
     ''' </summary>
     <Fact>
@@ -831,7 +831,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 rule: a stone import by a barcode that is not in stock says so and leaves IMPORT on the stone line's page, so the
+    ''' Rule: a stone import by a barcode that is not in stock says so and leaves IMPORT on the stone line's page, so the
     ''' barcode can be corrected and the import tried again.
     ''' </summary>
     <Fact>
@@ -855,7 +855,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 on Production Module3 (Frm_Operations_Production): NEW opens the order's page, and the order is made for the
+    ''' On Production Module3 (Frm_Operations_Production): NEW opens the order's page, and the order is made for the
     ''' client picked in its look-up. A stone line (0.5 ct, 100), an 18K gold line (20 fixed labour) and a service (30), each
     ''' of the supplier picked in its own look-up, charge that supplier and are listed with its name; the gold line deleted
     ''' takes its charge back. BACK returns to the first page, whose NEW opens the order's page again.
@@ -927,7 +927,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 on Production Module3 with the main gold fund at 999: an 18K gold line of 10 g charged to its supplier adds
+    ''' On Production Module3 with the main gold fund at 999: an 18K gold line of 10 g charged to its supplier adds
     ''' 7500 / 999 = 7.51 g to the supplier's gold, and the line deleted takes the same grams back, as a debit on the
     ''' statement.
     ''' </summary>
@@ -973,7 +973,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 on Production Module2 (Frm_Operations_Production_Module2), Prod Module2 Convert 995 on: a manufacturer found
+    ''' On Production Module2 (Frm_Operations_Production_Module2), Prod Module2 Convert 995 on: a manufacturer found
     ''' by name takes 10.00 g of 18K casting in and gives 9.80 g of 22K casting out, both by description (no barcode) with
     ''' the EMPLOYEE picked. Each is listed on the form (DIFF 0.20, an exact decimal as on SQL Server) and in the supplier
     ''' statement converted by the TYPE picked (7.54 and 9.03 g, balance 1.49), and Reports > Production Module2 finds
@@ -1029,7 +1029,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 rule: Reports > Production Module2's LOAD GROUPING keeps to the EMPLOYEE picked, as the list does: a supplier's
+    ''' Rule: Reports > Production Module2's LOAD GROUPING keeps to the EMPLOYEE picked, as the list does: a supplier's
     ''' 10 g in by one employee and 4 g out by another show a Total Diff of 10.00 for the first (it showed 6.00, both).
     ''' </summary>
     <Fact>
@@ -1059,7 +1059,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J41 dashboard (Production Order > Dashboard): a manufacturer found by name takes 10 g of 18K in and gives 9 g out;
+    ''' Dashboard (Production Order > Dashboard): a manufacturer found by name takes 10 g of 18K in and gives 9 g out;
     ''' both lines are listed with the totals in and out and the total per description.
     ''' </summary>
     <Fact>
@@ -1093,7 +1093,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J42: a gold item is added in Manufacturing Setup (gold ticked, so no carats). Operations > Manufacturing Orders:
+    ''' A gold item is added in Manufacturing Setup (gold ticked, so no carats). Operations > Manufacturing Orders:
     ''' a new order is started (its page shows); the item is given to a worker on the giving form (line added, slip saved
     ''' and shown); BACK shows the list again, where the order, found again by Search, opens on its page and lists the
     ''' giving under the worker. Employee Work Logging saves an employee's weighed work with its picture and lists it for
@@ -1188,7 +1188,7 @@ Public Class OrdersTests
         End Using
     End Sub
 
-    ''' <summary>J42 rule: a manufacturing order's only line (a gems line of cost 40) deleted leaves its totals at 0 (they kept 40).</summary>
+    ''' <summary>Rule: a manufacturing order's only line (a gems line of cost 40) deleted leaves its totals at 0 (they kept 40).</summary>
     <Fact>
     Public Sub manufacturing_order_totals_are_zero_after_its_only_line_is_deleted()
         Login()
@@ -1212,7 +1212,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J42: a started manufacturing order can't be started again (Start Order stayed, a second click stored a second
+    ''' A started manufacturing order can't be started again (Start Order stayed, a second click stored a second
     ''' order), and a stone is given without a stock type, its weight as its derived weight ('Derived Weight is mandatory').
     ''' </summary>
     <Fact>
@@ -1246,7 +1246,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J43: Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
+    ''' Operations > Appraisal / Valuation: an appraisal for a client is created with two stone lines; Save and Print
     ''' stores it (valuation line on the client's statement), fills the certificate and shows it in the viewer, and
     ''' the certificate exports to a PDF holding the appraisal; Send by Email mails it to the appraisal's client, named by
     ''' the appraisal's number (the recipient was the sales order's client, none here, and the files were named "Cert_"),
@@ -1317,7 +1317,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J43 rule: Save and Print of a created appraisal whose details were emptied is refused (details are mandatory), and
+    ''' Rule: Save and Print of a created appraisal whose details were emptied is refused (details are mandatory), and
     ''' no certificate is shown (it was printed, though nothing was saved).
     ''' </summary>
     <Fact>
@@ -1342,7 +1342,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J50: [GOLD PURCHASE]: 10 g of 18K bought from a client (line added, purchase saved): the purchase and its line
+    ''' [GOLD PURCHASE]: 10 g of 18K bought from a client (line added, purchase saved): the purchase and its line
     ''' are stored, the client's account is credited the total on a statement line, and the safe's 18K gold rises by
     ''' the weight (new Funds row, fund statement line); Gold Fixing lists it as pending and fixes its ounce price.
     ''' </summary>
@@ -1385,7 +1385,7 @@ Public Class OrdersTests
         End Using
     End Sub
 
-    ''' <summary>J50: the gold purchase slip for a time with no purchase on this counter (a reprint of another counter's) opens its preview with empty totals.</summary>
+    ''' <summary>The gold purchase slip for a time with no purchase on this counter (a reprint of another counter's) opens its preview with empty totals.</summary>
     <Fact>
     Public Sub gold_purchase_slip_without_lines_on_this_counter_opens()
         Login()
@@ -1397,7 +1397,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37 rules: an order can't be created without a client (nothing stored); a service picked on the repairs services
+    ''' Rules: an order can't be created without a client (nothing stored); a service picked on the repairs services
     ''' menu (double-click on TYPE OF SERVICE) fills the line with its price and shows its supplier on the line, not in
     ''' the order list's supplier filter; an order with a pending line can't be saved Finished (refused, status stays
     ''' Pending) and the list shows again; it is found by the client's name with pictures in the database and opens on
@@ -1452,7 +1452,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37 remodels: [REMODELS] searched by a client's name opens the client's one pending remodel order on its page,
+    ''' Remodels: [REMODELS] searched by a client's name opens the client's one pending remodel order on its page,
     ''' with its client and job description.
     ''' </summary>
     <Fact>
@@ -1474,7 +1474,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37 remodels: deleting the one line of a remodel order sets its totals back to 0.
+    ''' Remodels: deleting the one line of a remodel order sets its totals back to 0.
     ''' </summary>
     <Fact>
     Public Sub remodel_totals_back_to_0_when_its_last_line_is_deleted()
@@ -1497,7 +1497,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J37 remodels: a stone taken from stock (0.5 ct of a 2 ct ruby parcel at 100 a carat) on a new remodel order fills
+    ''' Remodels: a stone taken from stock (0.5 ct of a 2 ct ruby parcel at 100 a carat) on a new remodel order fills
     ''' the order's gems line and is logged for the remodel; the line is stored as imported from its barcode, and deleted
     ''' it gives the carats back to stock.
     ''' </summary>
@@ -1540,7 +1540,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J38 rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
+    ''' Rules: finalising more than the pending quantity of a polish line is refused; finalising part of it bills
     ''' that part and leaves the rest pending; the rest typed in full then takes the line off the pending list.
     ''' </summary>
     <Fact>
@@ -1571,7 +1571,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J50 rules: a line needs a client, a silver line needs a barcode, and a purchase with no line is not saved;
+    ''' Rules: a line needs a client, a silver line needs a barcode, and a purchase with no line is not saved;
     ''' nothing is stored and the client's balance stays.
     ''' </summary>
     <Fact>
@@ -1604,7 +1604,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J50 rule: a line bought onto a stock piece (its barcode) whose weight is the piece's own weight adds one piece to
+    ''' Rule: a line bought onto a stock piece (its barcode) whose weight is the piece's own weight adds one piece to
     ''' the stock quantity, as a weight of two pieces adds two (the stock stayed when the weights were the same).
     ''' </summary>
     <Fact>
@@ -1637,7 +1637,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J50 with pictures kept in the database (Images_Location DB): a purchase line is listed with the purchase total.
+    ''' With pictures kept in the database (Images_Location DB): a purchase line is listed with the purchase total.
     ''' </summary>
     <Fact>
     Public Sub gold_purchase_line_listed_with_pictures_in_the_database()
@@ -1655,7 +1655,7 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J40 rule: the pearl line's supplier charge moves the supplier's balance; saving a special order Finished charges
+    ''' Rule: the pearl line's supplier charge moves the supplier's balance; saving a special order Finished charges
     ''' the client the order's total (USD and gold, the default, or USD Only: the USD-only total follows the lines) on a
     ''' statement line, and shows the invoice that fits its lines (pearl: the "other" layout) with the client; the special
     ''' orders report lists it with its line totals, and a later search of days with no order shows no totals.
@@ -1705,8 +1705,8 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' J40 rule: deleting a colour-stone line takes back its stored supplier charge, not an amount typed in its box and not
-    ''' saved (issue 52: the typed amount was taken from the supplier's balance).
+    ''' Rule: deleting a colour-stone line takes back its stored supplier charge, not an amount typed in its box and not
+    ''' saved (the typed amount was taken from the supplier's balance).
     ''' </summary>
     <Fact>
     Public Sub special_order_line_delete_reverses_the_stored_supplier_charge()

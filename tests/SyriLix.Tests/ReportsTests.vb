@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J45-J47, J49, J51, J53-J57 and issue 9: vouchers, statements, purchases, adjustments, day management, payroll,
+''' Vouchers, statements, purchases, adjustments, day management, payroll,
 ''' sales reports, SMS, e-mail and Rappaport forms, and the dashboard behind the P&amp;L and cash prints.
 ''' </summary>
 <Collection("Program")>
@@ -30,7 +30,7 @@ Public Class ReportsTests
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow)
     End Function
 
-    ''' <summary>Issue 9: the dashboard's cash total is the day's cash receipts; its P&amp;L print lists its figures.</summary>
+    ''' <summary>The dashboard's cash total is the day's cash receipts; its P&amp;L print lists its figures.</summary>
     <Fact>
     Public Sub Dashboard_totals_todays_cash_and_prints_PandL()
         Login()
@@ -50,7 +50,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ''' <summary>Issue 52: the dashboard's cash report print opens with its totals (its payment grid has no blank new row).</summary>
+    ''' <summary>The dashboard's cash report print opens with its totals (its payment grid has no blank new row).</summary>
     <Fact>
     Public Sub Dashboard_prints_the_cash_report()
         Login()
@@ -69,7 +69,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J25: the inventory audit log with pictures lists a piece's intake line with its picture column; its print takes
+    ''' The inventory audit log with pictures lists a piece's intake line with its picture column; its print takes
     ''' the listed line.
     ''' </summary>
     <Fact>
@@ -96,7 +96,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J25: on the inventory report, Load To Export Odoo after Load Inventory Report lists a piece with its unit price, and
+    ''' On the inventory report, Load To Export Odoo after Load Inventory Report lists a piece with its unit price, and
     ''' Export Odoo writes it.
     ''' </summary>
     <Fact>
@@ -120,7 +120,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J25: the inventory report's Export QuickBooks writes a listed piece's total cost under Purchase Cost and leaves
+    ''' The inventory report's Export QuickBooks writes a listed piece's total cost under Purchase Cost and leaves
     ''' Price / Rate Includes Tax empty.
     ''' </summary>
     <Fact>
@@ -144,7 +144,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ''' <summary>J25: the gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
+    ''' <summary>The gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
     <Fact>
     Public Sub gems_inventory_lists_produced_stones()
         Login()
@@ -158,7 +158,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J25: the gems inventory's Load Other Stock, and its Load Report with the pictures kept in the database, list a
+    ''' The gems inventory's Load Other Stock, and its Load Report with the pictures kept in the database, list a
     ''' loose stone with its barcode shown and total its carats and its cost (carats x cost per carat).
     ''' </summary>
     <Fact>
@@ -182,7 +182,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: the gems inventory's Load Report of all quantities totals the stones after a per-piece stone listed first
+    ''' The gems inventory's Load Report of all quantities totals the stones after a per-piece stone listed first
     ''' with no stone count; that stone is left out of the totals and the user is told.
     ''' </summary>
     <Fact>
@@ -209,7 +209,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J25: the gems catalog's Load Report Based On Rapnet, and its Load Report with the pictures kept in the database,
+    ''' The gems catalog's Load Report Based On Rapnet, and its Load Report with the pictures kept in the database,
     ''' list a loose stone with its barcode shown and its stone ID hidden.
     ''' </summary>
     <Fact>
@@ -230,7 +230,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J12 Customer 360 opened from the clients report (Client 360): Sales Details lists the client's sale; where cost
+    ''' Customer 360 opened from the clients report (Client 360): Sales Details lists the client's sale; where cost
     ''' prices are not shown (Gen_Show_Cost_Price OFF) its Cost column is hidden.
     ''' </summary>
     <Fact>
@@ -267,7 +267,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J12: the clients report's Suggest Items for a client who bought and never returned anything opens the catalog
+    ''' The clients report's Suggest Items for a client who bought and never returned anything opens the catalog
     ''' without an error.
     ''' </summary>
     <Fact>
@@ -291,7 +291,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J45: a cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
+    ''' A cash payment voucher from the cashier to a client: a line without an amount is refused; the saved
     ''' voucher raises the client's balance, writes the statement line and takes the amount out of the cashier.
     ''' </summary>
     <Fact>
@@ -326,7 +326,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J45: a cash payment voucher from the cashier to a supplier (opened for the supplier as the purchase form's
+    ''' A cash payment voucher from the cashier to a supplier (opened for the supplier as the purchase form's
     ''' Settle Payment opens it): a line without an amount is refused; saved, it lowers the supplier's balance and writes
     ''' the statement line.
     ''' </summary>
@@ -362,7 +362,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J46: the client statement (opened for a client as the clients report opens it) lists the client's movements
+    ''' The client statement (opened for a client as the clients report opens it) lists the client's movements
     ''' of the date range in order with their running balance; hidden lines drop out when excluded.
     ''' </summary>
     <Fact>
@@ -389,7 +389,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J46: the clients report (the list the client statement is opened from) finds a client by name; its print takes the
+    ''' The clients report (the list the client statement is opened from) finds a client by name; its print takes the
     ''' client's mobile and e-mail, its export writes the client's line with the address.
     ''' </summary>
     <Fact>
@@ -419,7 +419,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J11: the clients report's WhatsApp button opens the chat link of the selected client's number; its Send SMS sends
+    ''' The clients report's WhatsApp button opens the chat link of the selected client's number; its Send SMS sends
     ''' the typed text to the listed client's number through the SMS gateway (stand-in: its log holds it), as the shop's
     ''' first bulk send (batch 1).
     ''' </summary>
@@ -458,7 +458,7 @@ Public Class ReportsTests
         Assert.Contains(vbTab & "961" & mobile & vbTab, File.ReadAllLines(Path.Combine(fixture.WorkFolder, "sms.log")).Single(Function(l) l.EndsWith(text)))
     End Sub
 
-    ''' <summary>J47: a purchase from a supplier (picked in the look-up the form opens) needs an amount; saved, it raises the supplier's balance.</summary>
+    ''' <summary>A purchase from a supplier (picked in the look-up the form opens) needs an amount; saved, it raises the supplier's balance.</summary>
     <Fact>
     Public Sub purchase_from_supplier_raises_the_supplier_balance()
         Login()
@@ -485,7 +485,7 @@ Public Class ReportsTests
         Assert.Equal(300D, CDec(Scalar("select Balance_After_Dollar from Supplier_Statement where S_ID=@p0 and Remarks=@p1", id, note)))
     End Sub
 
-    ''' <summary>J47: the supplier purchases report lists a supplier's purchase of the day and exports it; printed with none listed, it opens empty.</summary>
+    ''' <summary>The supplier purchases report lists a supplier's purchase of the day and exports it; printed with none listed, it opens empty.</summary>
     <Fact>
     Public Sub supplier_purchases_report_exports_the_purchase()
         Login()
@@ -515,7 +515,7 @@ Public Class ReportsTests
         Assert.Contains(Directory.GetFiles(Forms.Frm_Main.Export_CSV_Directory, "Supplier_Purchase_*.csv").Select(Function(f) File.ReadAllText(f)), Function(t) t.Contains("," & supplier & "," & Today.ToString("d")) AndAlso t.Contains(note))
     End Sub
 
-    ''' <summary>J48: the expenses report lists an expense of the day paid to an account and exports it.</summary>
+    ''' <summary>The expenses report lists an expense of the day paid to an account and exports it.</summary>
     <Fact>
     Public Sub expenses_report_exports_the_expense()
         Login()
@@ -538,7 +538,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J49: a money credit adjustment of a client picked in the look-up: without a reason it is refused; saved, it
+    ''' A money credit adjustment of a client picked in the look-up: without a reason it is refused; saved, it
     ''' lowers the balance, writes the statement line and the adjustment row.
     ''' </summary>
     <Fact>
@@ -570,7 +570,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J49: two client adjustments opened before either is saved each get their own adjustment id, on the adjustment row
+    ''' Two client adjustments opened before either is saved each get their own adjustment id, on the adjustment row
     ''' and its statement line (both took the id that followed the highest when they opened, and saved the same one).
     ''' </summary>
     <Fact>
@@ -603,9 +603,9 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J51: End Of Day from the main window's day menu is refused while a sales order of the day is open; with the
+    ''' End Of Day from the main window's day menu is refused while a sales order of the day is open; with the
     ''' order closed it closes the day, records its summary, exports it (END_DAY_&lt;date&gt;.pdf in
-    ''' C:\Backoffice\End_Day_Summary_Report\, issue 26) and, with the summary SMS switched on, sends the summary by SMS
+    ''' C:\Backoffice\End_Day_Summary_Report\) and, with the summary SMS switched on, sends the summary by SMS
     ''' (gateway stand-in) and e-mail (SMTP stand-in) to the report list; Start Day then opens today as a new day (the
     ''' tests after it work in that day); the daily transactions form opens on it.
     ''' </summary>
@@ -665,7 +665,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 3 + J51: End Of Day with the buying rate at 0 and an expense in the secondary currency: the summary's
+    ''' End Of Day with the buying rate at 0 and an expense in the secondary currency: the summary's
     ''' expense total (sum(Amount_LBP)/@LBP_Rate) fails in SQL (divide by zero, SqlException); Send_End_Day_Report's
     ''' Try catches it, so no summary SMS or mail goes out, and the day still ends (Start Day then opens the next).
     ''' </summary>
@@ -706,7 +706,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J51 + issue 44: End Of Day on a newest funds row whose cashier cheques balance is NULL fails while moving the funds
+    ''' End Of Day on a newest funds row whose cashier cheques balance is NULL fails while moving the funds
     ''' to the safe; nothing of it is kept: the day stays open and no fund statement line is written (the shift and the
     ''' day were closed and the cash lines written before the failure).
     ''' </summary>
@@ -735,7 +735,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 38 + J51: End Of Day's sales report (End_Day_Sales_Report on) with Dynamic Print Layouts off: the sales report,
+    ''' End Of Day's sales report (End_Day_Sales_Report on) with Dynamic Print Layouts off: the sales report,
     ''' opened as End Of Day opens it, mails the plain layout's report to the report list and closes. Under Mono the
     ''' print's closing of it inside its Load disposes it, and its Show then throws (README, Under Mono).
     ''' </summary>
@@ -760,7 +760,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: the plain layout's sales report, e-mailed twice on the same day as End Of Day opens it, leaves two PDFs in
+    ''' The plain layout's sales report, e-mailed twice on the same day as End Of Day opens it, leaves two PDFs in
     ''' C:\Backoffice\Sales_Report\; the second export no longer takes the first one's name and overwrites it.
     ''' </summary>
     <Fact>
@@ -785,7 +785,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J53: the payroll of a month lists each salaried employee; the employee's entry, saved, is paid as a payroll
+    ''' The payroll of a month lists each salaried employee; the employee's entry, saved, is paid as a payroll
     ''' expense to the employee's expense account and marked finished.
     ''' </summary>
     <Fact>
@@ -819,7 +819,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J54: the sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
+    ''' The sales report lists a piece sold through Sales New in its date range (its QuickBooks export writes the
     ''' sale; with pictures, Load Sales Details for all stock types and for gold, Load Sales and Load Sales Details 2
     ''' list it too, Load Returns loads, Load Gold Sales totals it, Load Stock Type Group counts it under 18K: it threw
     ''' on the missing picture column) and not outside it, where the Odoo export runs (it threw on the new row); in the default warehouse the grouped category loads count it
@@ -927,7 +927,7 @@ Public Class ReportsTests
     End Function
 
     ''' <summary>
-    ''' Issue 54: Load Sales Per Source (all products, the piece's group chosen) nets a piece sold and returned the same day:
+    ''' Load Sales Per Source (all products, the piece's group chosen) nets a piece sold and returned the same day:
     ''' its quantity total is 0 (the return's quantity was added, giving 2) and its sales total 0.
     ''' </summary>
     <Fact>
@@ -953,7 +953,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: Load Jewelry Sales Remaining Stock lists a piece sold and returned the same day once, with its stock
+    ''' Load Jewelry Sales Remaining Stock lists a piece sold and returned the same day once, with its stock
     ''' quantity as it is (1, not the 2 of the sales and returns rows summed) and nothing sold.
     ''' </summary>
     <Fact>
@@ -978,7 +978,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: Load Sales in the secondary currency counts a sold piece whose cost was never entered (NULL Cost): its
+    ''' Load Sales in the secondary currency counts a sold piece whose cost was never entered (NULL Cost): its
     ''' quantity and sales enter the totals and its cost counts as 0 (the row was left out of every total).
     ''' </summary>
     <Fact>
@@ -1021,7 +1021,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55: an SMS to one client's number from Send SMS > Single Client: without a gateway account the gateway refuses it
+    ''' An SMS to one client's number from Send SMS > Single Client: without a gateway account the gateway refuses it
     ''' and it is recorded as not delivered and pending; with the account configured it reaches the SMS gateway (its
     ''' log holds it) and is recorded with the gateway's delivery status.
     ''' </summary>
@@ -1051,7 +1051,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55 + issue 25: an SMS to a number outside Lebanon (Send SMS > Single Client) goes through the international
+    ''' An SMS to a number outside Lebanon (Send SMS > Single Client) goes through the international
     ''' gateway (App.config "SMS Gateway International"; stand-in: its log holds it) and is recorded with the status that
     ''' gateway reports, which the SMS report's refresh reads again; the support toolbox's test SMS goes through infobip's
     ''' interface ("SMS Gateway Infobip") to the same stand-in.
@@ -1083,7 +1083,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55 + issue 44: Send SMS > Single Client with the client's name option sends "Dear name, " and the whole text typed
+    ''' Send SMS > Single Client with the client's name option sends "Dear name, " and the whole text typed
     ''' (up to its 120 characters); a number too short to send is refused with a message, nothing is sent and the text stays.
     ''' </summary>
     <Fact>
@@ -1114,7 +1114,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55 + issue 44: Send SMS > Bulk SMS sends its test message to the test number only, and the bulk sent after it on
+    ''' Send SMS > Bulk SMS sends its test message to the test number only, and the bulk sent after it on
     ''' the same screen goes to the group's clients only, not to the test number again.
     ''' </summary>
     <Fact>
@@ -1147,7 +1147,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55: SMS &amp; Emails > Bulk SMS Report lists a message with its text on screen: its row, drawn as the grid draws
+    ''' SMS &amp; Emails > Bulk SMS Report lists a message with its text on screen: its row, drawn as the grid draws
     ''' it, shows the number in the Mobile_Number cell, not only the cell's background.
     ''' </summary>
     <Fact>
@@ -1174,7 +1174,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J56: an e-mail sent from Send Email to the clients of a group goes through the configured SMTP server (the
+    ''' An e-mail sent from Send Email to the clients of a group goes through the configured SMTP server (the
     ''' stand-in) and is logged as sent.
     ''' </summary>
     <Fact>
@@ -1203,7 +1203,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J57: Reports > View Rappaport Live lists the round, then the pear price sheet that the Rappaport service (its stand-in)
+    ''' Reports > View Rappaport Live lists the round, then the pear price sheet that the Rappaport service (its stand-in)
     ''' answers for the seed's account, and Refresh stores both shapes' prices in Gems_Rappaport, where the stones are priced.
     ''' </summary>
     <Fact>
@@ -1249,7 +1249,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: the fund statement brings forward the opening balance (Balance_Before) of the earliest listed line, not
+    ''' The fund statement brings forward the opening balance (Balance_Before) of the earliest listed line, not
     ''' its credit; a later load that lists no lines clears it.
     ''' </summary>
     <Fact>
@@ -1278,7 +1278,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: on the detailed cash report, picking a transaction status after Payables keeps Payables picked, so the
+    ''' On the detailed cash report, picking a transaction status after Payables keeps Payables picked, so the
     ''' search lists the payments only.
     ''' </summary>
     <Fact>
@@ -1301,7 +1301,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 54: Reconciliation Report, vouchers not posted to the fund, in Multiply mode: an expense voucher is listed until
+    ''' Reconciliation Report, vouchers not posted to the fund, in Multiply mode: an expense voucher is listed until
     ''' the fund has its 'Expense Payment' line (as Expense Payment posts it), then no longer.
     ''' </summary>
     <Fact>
@@ -1331,7 +1331,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' J55: Payment Reminders' bulk SMS goes to the reminders listed: with none listed for the days picked, Send sends
+    ''' Payment Reminders' bulk SMS goes to the reminders listed: with none listed for the days picked, Send sends
     ''' nothing and says that sending is in progress (it read the empty new-row line and threw).
     ''' </summary>
     <Fact>
@@ -1353,7 +1353,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 56: a 9K piece sold counts in Load Sales Per Supplier's equivalent weight with neither gold nor gems checked
+    ''' A 9K piece sold counts in Load Sales Per Supplier's equivalent weight with neither gold nor gems checked
     ''' (it counted 0); with an item type filter, Load Sales Details with Services checked and Load Sales Details 2 in
     ''' Lanrira's layout load (their services parts tested an inventory alias they lack and the query failed), the latter
     ''' listing the piece of that type.
@@ -1395,7 +1395,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Issue 56: a piece sold and returned the same day, on the sales report: Load Sales by Category shows its category's
+    ''' A piece sold and returned the same day, on the sales report: Load Sales by Category shows its category's
     ''' remaining stock once (1, not the 2 of the sales and returns rows summed), Load Stock Type Group nets it to 0 (the
     ''' return was added: 2), and the stock comparison of a later range, with no sale of its category, leaves the category
     ''' out (the whole stock was counted whatever the range).
@@ -1429,7 +1429,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ''' <summary>Issue 56: on Team Sales, a double-click on the category summary (no client ID column, no row picked) asks for a row; it threw.</summary>
+    ''' <summary>On Team Sales, a double-click on the category summary (no client ID column, no row picked) asks for a row; it threw.</summary>
     <Fact>
     Public Sub team_sales_double_click_on_the_summary_asks_for_a_row()
         Login()

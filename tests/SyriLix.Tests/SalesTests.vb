@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Shared steps of the sales tests: a sale through Sales New (the return job starts from it), a stock intake, error capture.</summary>
+''' <summary>Shared steps of the sales tests: a sale through Sales New (the return tests start from it), a stock intake, error capture.</summary>
 Friend Module SalesSteps
     ''' <summary>Sells the items to the client for cash through Sales New (client from the look-up, barcode search, line click, Cash).</summary>
     Public Sub SellForCash(d As Dialogs, client As String, barcode As String, printA4 As Boolean, ParamArray more As String())
@@ -97,14 +97,14 @@ Friend Module SalesSteps
     End Function
 End Module
 
-''' <summary>J26-J36: sales orders and invoices, returns, quotations, consignment, layaway, simulation, wholesale, online orders.</summary>
+''' <summary>Sales orders and invoices, returns, quotations, consignment, layaway, simulation, wholesale, online orders.</summary>
 <Collection("Program")>
 Public Class SalesTests
 
     ''' <summary>
-    ''' J26 + issues 5, 7: two gold pieces sold for cash through Sales New (total their sum); the invoice print shows and exports
+    ''' Two gold pieces sold for cash through Sales New (total their sum); the invoice print shows and exports
     ''' its rows. With Dynamic Print Layouts off and no Invoice_Layout (the seed), PRINT A4's preview shows the default report's
-    ''' rows (issue 38: it was blank).
+    ''' rows (it was blank).
     ''' </summary>
     <Fact>
     Public Sub Sales_order_cash_invoice_prints_and_exports()
@@ -145,7 +145,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J26 with a piece whose loss was left empty (stock taken in without one): Sales New takes it at the price of the same piece with no loss (issue 48: the empty loss threw and the line was not added), and sells it for cash.</summary>
+    ''' <summary>With a piece whose loss was left empty (stock taken in without one): Sales New takes it at the price of the same piece with no loss (the empty loss threw and the line was not added), and sells it for cash.</summary>
     <Fact>
     Public Sub Sales_order_takes_a_piece_without_loss()
         Login()
@@ -162,7 +162,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J26 with a fixed-price piece whose silver equivalent was left empty: Sales New takes it at its fixed price (the empty silver threw and the line was not added), and sells it for cash.</summary>
+    ''' <summary>With a fixed-price piece whose silver equivalent was left empty: Sales New takes it at its fixed price (the empty silver threw and the line was not added), and sells it for cash.</summary>
     <Fact>
     Public Sub Sales_order_takes_a_fixed_price_piece_without_silver()
         Login()
@@ -178,7 +178,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J26: an order settled by MIXED PAYMENT, half cash and half by card in its popup: the invoice is saved, the client owes
+    ''' An order settled by MIXED PAYMENT, half cash and half by card in its popup: the invoice is saved, the client owes
     ''' nothing, and the receipt voucher the popup fills banks the card half less the card's rate.
     ''' </summary>
     <Fact>
@@ -219,7 +219,7 @@ Public Class SalesTests
         Return "S" & tag
     End Function
 
-    ''' <summary>J26: a stone from the gems stock (2 ct at 500 a carat) sold on credit through Sales New: the invoice holds its line of 1000.</summary>
+    ''' <summary>A stone from the gems stock (2 ct at 500 a carat) sold on credit through Sales New: the invoice holds its line of 1000.</summary>
     <Fact>
     Public Sub Sales_order_sells_a_stone()
         Login()
@@ -245,7 +245,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J26, J28: bulk gold sold by weight: in Sales New and in New Quotation, just opened (the Proceed button still shows
+    ''' Bulk gold sold by weight: in Sales New and in New Quotation, just opened (the Proceed button still shows
     ''' its designer caption), 5 g of a 20 g bulk item weighed in and proceeded make a line of 5 g; the sale takes the 5 g
     ''' out of the stock, the quotation leaves it.
     ''' </summary>
@@ -287,7 +287,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J26 Print Certificate: a line of a sale picked, with its price included and appraised at 999, stages the line's
+    ''' Print Certificate: a line of a sale picked, with its price included and appraised at 999, stages the line's
     ''' certificate (its barcode, the client and the price statement) and opens the certificate print.
     ''' </summary>
     <Fact>
@@ -318,7 +318,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J26 with the charges split: a piece set with stones (0.5, 0.2 and 0.1 ct) sold on credit prints each stone weight in its place.</summary>
+    ''' <summary>With the charges split: a piece set with stones (0.5, 0.2 and 0.1 ct) sold on credit prints each stone weight in its place.</summary>
     <Fact>
     Public Sub Sales_order_with_split_charges_prints_the_stone_weights()
         Login()
@@ -341,7 +341,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J29 with the charges split: a consignment closed with PRINT A4 prints the split layout (issue 38: it printed the plain one).</summary>
+    ''' <summary>With the charges split: a consignment closed with PRINT A4 prints the split layout (it printed the plain one).</summary>
     <Fact>
     Public Sub Consignment_with_split_charges_prints_the_split_layout()
         Login()
@@ -362,7 +362,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J26 Bill Item (setting Bill_Item 1): of a held order reopened from Open Orders, one line billed on its own moves to a
+    ''' Bill Item (setting Bill_Item 1): of a held order reopened from Open Orders, one line billed on its own moves to a
     ''' new order numbered after the day's last one, so the order held after it keeps only its own line; all three are then closed.
     ''' </summary>
     <Fact>
@@ -429,7 +429,7 @@ Public Class SalesTests
     End Function
 
     ''' <summary>
-    ''' J27: Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
+    ''' Sales Return of two pieces of an invoice (Sales Order > Sales Return, invoice look-up by barcode): more than was
     ''' sold is refused; one piece returned puts the stock back and writes the return line, then the other; Save numbers the
     ''' return, credits the client the total rounded to whole units, prints the return with its lines and, with Refund
     ''' ticked, opens the client's payment voucher for the balance left.
@@ -497,7 +497,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J27: a returned piece's line cancelled (CANCEL RETURN) on a shop that syncs its web stock but has no web shop
+    ''' A returned piece's line cancelled (CANCEL RETURN) on a shop that syncs its web stock but has no web shop
     ''' settings: the cancellation is kept, the piece leaves stock again and the return line is deleted.
     ''' </summary>
     <Fact>
@@ -536,7 +536,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J27: a stone sold through Sales New (2 ct, 1 stone) returned whole: the return line records the one stone returned,
+    ''' A stone sold through Sales New (2 ct, 1 stone) returned whole: the return line records the one stone returned,
     ''' not the stones left in stock; the return is then cancelled.
     ''' </summary>
     <Fact>
@@ -574,7 +574,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J28: New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
+    ''' New Quotation for a client with two items in stock (an empty one can't be closed), closed (saved): the quotation is
     ''' numbered, both lines written (one piece's loss left empty) and its total their sum, the stock untouched, its A4
     ''' print shows the lines, and
     ''' Re-Print Quotation lists it by an item's barcode (after a search that found none).
@@ -646,7 +646,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J28: a new quotation, closed, writes its client statement line under the number it was just given, not 0.</summary>
+    ''' <summary>A new quotation, closed, writes its client statement line under the number it was just given, not 0.</summary>
     <Fact>
     Public Sub Quotation_statement_line_carries_its_new_number()
         Login()
@@ -663,7 +663,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J28 Quotation > Open Orders: a new quotation with an item, closed unsaved, is kept for its client and listed; a click
+    ''' Quotation > Open Orders: a new quotation with an item, closed unsaved, is kept for its client and listed; a click
     ''' reopens it with its line, and closing it then numbers it.
     ''' </summary>
     <Fact>
@@ -689,7 +689,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J28: a quoted line discounted to a price under its cost is marked red (IndianRed), as Sales New marks it; at its list price it is not.</summary>
+    ''' <summary>A quoted line discounted to a price under its cost is marked red (IndianRed), as Sales New marks it; at its list price it is not.</summary>
     <Fact>
     Public Sub Quotation_line_discounted_under_cost_is_marked()
         Login()
@@ -713,7 +713,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J28 Quotation Actions: a quotation of a piece taken twice, sold from the quotations list, goes onto Sales New at the
+    ''' Quotation Actions: a quotation of a piece taken twice, sold from the quotations list, goes onto Sales New at the
     ''' quoted line total (Final_Price, already qty times the unit price) with no discount added, without the line of another
     ''' quotation of the same date, and is sold for cash.
     ''' </summary>
@@ -731,7 +731,7 @@ Public Class SalesTests
             Dim qo As Frm_Operations_Quotation_Order = NewQuotation(client, barcode)
             NoErrors(Sub() qo.B_Credit_Order.PerformClick())
             ClosePrints()
-            ' The other quotation is given the same date: its line stays off this sale (issue 46).
+            ' The other quotation is given the same date: its line stays off this sale.
             Dim day As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", barcode)
             Dim otherDay As Object = Scalar("select Entry_Date from Quotation_Details where Barcode=@p0", other)
             Scalar("update Quotation_Main set O_Date=@p0 where O_Date=@p1", day, otherDay)
@@ -762,7 +762,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J28 with allowed discounts enforced (and the discount button enabled): a quoted piece allowed 5 % is refused 10 %; once an admin approves in the
+    ''' With allowed discounts enforced (and the discount button enabled): a quoted piece allowed 5 % is refused 10 %; once an admin approves in the
     ''' approval popup the quotation opened, the 10 % is taken.
     ''' </summary>
     <Fact>
@@ -807,7 +807,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J28: a stone on a new quotation (2 ct at 500 a carat), double-clicked for the gems discount and priced at 400 a carat:
+    ''' A stone on a new quotation (2 ct at 500 a carat), double-clicked for the gems discount and priced at 400 a carat:
     ''' the quotation's own line takes the new total (800), and no sales order is touched.
     ''' </summary>
     <Fact>
@@ -858,7 +858,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J26, J28, J29 with pictures kept in the database: Sales New, New Quotation and New Consignment each find a gold piece
+    ''' With pictures kept in the database: Sales New, New Quotation and New Consignment each find a gold piece
     ''' and a stone by barcode and take both lines, and are closed with them.
     ''' </summary>
     <Fact>
@@ -903,7 +903,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J29: New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
+    ''' New Consignment (memo) order for a client (an empty one can't be closed) with two items: closing it saves both lines
     ''' as pending with their sum as its total, takes the items out of stock, and Re-Print Consignment lists the order by an
     ''' item's barcode and opens it with both lines and its total. With SMS sent automatically the order opens with Send SMS ticked.
     ''' </summary>
@@ -984,7 +984,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J29 with a piece whose loss was left empty (stock taken in without one): the consignment takes it at the price of the same piece with no loss (issue 48: the empty loss threw and the line was not added).</summary>
+    ''' <summary>With a piece whose loss was left empty (stock taken in without one): the consignment takes it at the price of the same piece with no loss (the empty loss threw and the line was not added).</summary>
     <Fact>
     Public Sub Consignment_takes_a_piece_without_loss()
         Login()
@@ -1002,7 +1002,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J26, J29 with invoices that may span warehouses (setting Invoice_Contain_Multiple_Warehouses): Re-Print Invoice and
+    ''' With invoices that may span warehouses (setting Invoice_Contain_Multiple_Warehouses): Re-Print Invoice and
     ''' Re-Print Consignment, which then load the lines of every counter, open the invoice and the memo with their line.
     ''' </summary>
     <Fact>
@@ -1065,7 +1065,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J29 Consignment Orders Actions: the client's pending memo lines are listed; one returned goes back to stock and leaves
+    ''' Consignment Orders Actions: the client's pending memo lines are listed; one returned goes back to stock and leaves
     ''' the list, the other sold opens Sales New for the client with that piece and is marked sold.
     ''' </summary>
     <Fact>
@@ -1111,7 +1111,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J30: Layaway Management lists the clients with an open balance (filtered by name; "&lt; 0" lists those in credit) and a
+    ''' Layaway Management lists the clients with an open balance (filtered by name; "&lt; 0" lists those in credit) and a
     ''' click on an owing client opens a receipt voucher for that client and balance.
     ''' </summary>
     <Fact>
@@ -1144,7 +1144,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J31: Sales Simulation prices a piece from the rates set in its setup forms (gold grams x rate, labour hours x rate,
+    ''' Sales Simulation prices a piece from the rates set in its setup forms (gold grams x rate, labour hours x rate,
     ''' stones x carats x the price of the stone's carat range, less the discount) and saves it for the client; without a
     ''' client no simulation starts, without a total none is saved. A cleared rate is saved as 0; a stone is not renamed to
     ''' an empty name.
@@ -1226,7 +1226,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J32: Create New Diamond (diamond sales sheet): a sold sheet needs the client; saved, its row is written and the A4
+    ''' Create New Diamond (diamond sales sheet): a sold sheet needs the client; saved, its row is written and the A4
     ''' sheet shows it; the same barcode a second time is refused; the sheets report finds it among the sold ones by barcode
     ''' (after a search that found none) and opens it, and a new price is updated.
     ''' </summary>
@@ -1306,7 +1306,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J32: a diamond sales sheet opened for update refuses a barcode that another sheet already has, as a new sheet's save
+    ''' A diamond sales sheet opened for update refuses a barcode that another sheet already has, as a new sheet's save
     ''' does (the update stored the duplicate).
     ''' </summary>
     <Fact>
@@ -1330,7 +1330,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J33: Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
+    ''' Wholesale (client mandatory): a sale of 10 g 18K at 5 a gram (7.54 g of 995, 50 in labour) and a payment of 20
     ''' (entered negative), both listed, saved: the transaction holds both lines and its totals, and the client's money and gold balances
     ''' move by them (30, 7.54), with a statement line. Client Statement opens the client's 995 statement when 995
     ''' balances are kept, its silver statement when silver balances are.
@@ -1403,7 +1403,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J33: a return on Wholesale converts at 1000 whatever stock type is picked after it: 10 g of 18K is 7.50 g of 995.</summary>
+    ''' <summary>A return on Wholesale converts at 1000 whatever stock type is picked after it: 10 g of 18K is 7.50 g of 995.</summary>
     <Fact>
     Public Sub Wholesale_return_converts_at_1000()
         Login()
@@ -1419,7 +1419,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J33: a wholesale sale for the client on a wholesale form (WholeSale3, or the Al Obvezo main window's WholeSale1, whose
+    ''' A wholesale sale for the client on a wholesale form (WholeSale3, or the Al Obvezo main window's WholeSale1, whose
     ''' controls are named alike), a line of each given weight (18K, 5 a gram), saved. Its print is closed: the dynamic layout
     ''' of WholeSale1's hands it on to the plain one and closes in its Load, which leaves it among Mono's open forms.
     ''' </summary>
@@ -1443,7 +1443,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J33 WholeSale Transactions > Reprint: the client's two transactions, one made on Wholesale and one on the Al Obvezo main
+    ''' WholeSale Transactions > Reprint: the client's two transactions, one made on Wholesale and one on the Al Obvezo main
     ''' window's WHOLESALE (WholeSale1, whose header kept no warehouse, so the report, filtered to the default warehouse, left it
     ''' out), are listed; each one picked shows its own lines and labour total and reprints; Report All Transactions totals both
     ''' in labour and in grams of 995 (each transaction once, not once a line) and its Print shows their lines (the dynamic
@@ -1494,7 +1494,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J33 Wholesale receipt voucher (from the main window): 20 received from the client is saved, lowers the client's money
+    ''' Wholesale receipt voucher (from the main window): 20 received from the client is saved, lowers the client's money
     ''' balance and prints with its line (the dynamic layout hands the voucher on to the plain one).
     ''' </summary>
     <Fact>
@@ -1518,7 +1518,7 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>J33 Wholesale receipt voucher: a line of 20 added and then deleted leaves nothing to save, and the client's balance stays.</summary>
+    ''' <summary>Wholesale receipt voucher: a line of 20 added and then deleted leaves nothing to save, and the client's balance stays.</summary>
     <Fact>
     Public Sub Wholesale_receipt_voucher_posts_nothing_once_its_line_is_deleted()
         Login()
@@ -1541,7 +1541,7 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
-    ''' J34: Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
+    ''' Online Orders > New Order for a client (delivery company mandatory): the order is created, a new item of 150 is
     ''' added (under 200, so Aramex charges 4 delivery: total 154), then one of 60 (from 200 on, delivery is free: 210), and
     ''' the online orders list shows the order with that total; opened from the list, the second item's price lowered to 20 brings
     ''' the delivery charge back (total 174).

@@ -1,4 +1,4 @@
-''' <summary>J09-J10: setup master data (inventory attributes) and exchange / tax rates through their forms.</summary>
+''' <summary>Setup master data (inventory attributes) and exchange / tax rates through their forms.</summary>
 <Collection("Program")>
 Public Class SetupTests
 
@@ -30,7 +30,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J09 brand (Inventory Attributes>Brand): an added brand is offered by stock maintenance; renamed, the stock
+    ''' Brand (Inventory Attributes>Brand): an added brand is offered by stock maintenance; renamed, the stock
     ''' items that carry it are renamed with it; deleted (its box edited first), it leaves that list and the setup grid,
     ''' and its stock items keep their brand.
     ''' </summary>
@@ -75,7 +75,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' Setup Type of Service (issue 58): renaming a type onto another type's name is refused; an update with a price of
+    ''' Setup Type of Service: renaming a type onto another type's name is refused; an update with a price of
     ''' only a minus shows its error and the next update saves.
     ''' </summary>
     <Fact>
@@ -129,7 +129,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J10 daily rates: Update saves a new Exchange_Rates row from the boxes and closes; opened again, the form shows
+    ''' Daily rates: Update saves a new Exchange_Rates row from the boxes and closes; opened again, the form shows
     ''' the platinum buying and selling prices as saved (its load once put each into the other's box).
     ''' </summary>
     <Fact>
@@ -161,9 +161,9 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J03 profiles (Setup>Profiles Management): the form lists the profiles when it is shown; a new profile is created
+    ''' Profiles (Setup>Profiles Management): the form lists the profiles when it is shown; a new profile is created
     ''' by name, chosen, given a switch and saved; Save again, with the list loaded again and no profile chosen, asks for
-    ''' one (issue 26: Mono's combo still showed "Admin", and Save threw at SelectedItem("ID")); chosen again, its
+    ''' one (Mono's combo still showed "Admin", and Save threw at SelectedItem("ID")); chosen again, its
     ''' switches load as saved.
     ''' </summary>
     <Fact>
@@ -196,7 +196,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J09 warehouses: Update refuses to rename a warehouse to another active warehouse's name (the rename was saved and
+    ''' Warehouses: Update refuses to rename a warehouse to another active warehouse's name (the rename was saved and
     ''' carried into every table that stores warehouses by name, merging the two warehouses' records).
     ''' </summary>
     <Fact>
@@ -223,7 +223,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J09 setup lists (Source, Size, Inventory Settings' Size, Shape and Description, Employees, Stone Names): Update refuses to rename
+    ''' Setup lists (Source, Size, Inventory Settings' Size, Shape and Description, Employees, Stone Names): Update refuses to rename
     ''' an entry onto another entry's name (the rename was saved; entries matched by name were then renamed and deleted together).
     ''' </summary>
     <Fact>
@@ -262,7 +262,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J09 card types (Setup > Card Types): an add that fails (a rate of only ".") shows its error and the next add is
+    ''' Card types (Setup > Card Types): an add that fails (a rate of only ".") shows its error and the next add is
     ''' saved (the connection was left open, so every later save failed unseen); a second card type added with no account
     ''' picked is refused (it took the first one's account), and saved once the same account is picked again.
     ''' </summary>
@@ -322,7 +322,7 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' J09 production services supplier mapping: a supplier's name typed letter by letter stays in its box and maps the
+    ''' Production services supplier mapping: a supplier's name typed letter by letter stays in its box and maps the
     ''' service type; a type already holding two active links (Update can make them) is refused like one holding one.
     ''' </summary>
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Net
 Imports Newtonsoft.Json.Linq
 
-''' <summary>J34: the online orders lists; J35: the wholesale portal's orders; J36: the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
+''' <summary>The online orders lists; the wholesale portal's orders; the Shopify sync against the web shop stand-in the fixture starts on 127.0.0.1:15443.</summary>
 <Collection("Program")>
 Public Class ShopTests
     Private Const Shop As String = "127.0.0.1:15443"
@@ -37,7 +37,7 @@ Public Class ShopTests
     End Function
 
     ''' <summary>
-    ''' J36: an item pushed from stock becomes a product of the shop, with its ids kept on the item; an order a customer
+    ''' An item pushed from stock becomes a product of the shop, with its ids kept on the item; an order a customer
     ''' places for it is listed by Fetch Orders, pushed to the online orders, and imported and closed as a sale of that item (a new client, the shop's order id on
     ''' the order), after which the list shows it Processed and importing it again adds nothing.
     ''' </summary>
@@ -102,7 +102,7 @@ Public Class ShopTests
         End Using
     End Sub
     ''' <summary>
-    ''' J36: an order for a second variant of an item's product, made the item's by Diamonds Maintenance's ADD MULTIPLE
+    ''' An order for a second variant of an item's product, made the item's by Diamonds Maintenance's ADD MULTIPLE
     ''' VARIANTS, is imported as a sale of that item at the variant's price (the variants' look-up gave no warehouse, which
     ''' the import reads: it threw and sold nothing).
     ''' </summary>
@@ -143,8 +143,8 @@ Public Class ShopTests
         End Using
     End Sub
     ''' <summary>
-    ''' J36 on WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
-    ''' line (through the product's variations) and imported as a closed sale of that item in its warehouse (issue 41: the
+    ''' On WooCommerce: an order for a product variation that an item is mapped to is listed by Fetch Orders with its
+    ''' line (through the product's variations) and imported as a closed sale of that item in its warehouse (the
     ''' order's was left empty), named by its order id; the sales viewer shows it with its line.
     ''' </summary>
     <Fact>
@@ -197,7 +197,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J36 product listing: a shop product's SKU maps it onto the item with that barcode (Update ID by SKU); the item's
+    ''' Product listing: a shop product's SKU maps it onto the item with that barcode (Update ID by SKU); the item's
     ''' fixed selling price is listed beside the shop's price and pushed to the shop's variant, then to the whole product
     ''' (the pushes once sent the listed "/id", which the shop does not know).
     ''' </summary>
@@ -234,7 +234,7 @@ Public Class ShopTests
         End Using
     End Sub
 
-    ''' <summary>J36 with the shop's quantity kept in step: a piece sold in Sales New whose item knows only its shop product (no variant id) sets that product's quantity to the stock left (the empty variant id was sent and nothing was set).</summary>
+    ''' <summary>With the shop's quantity kept in step: a piece sold in Sales New whose item knows only its shop product (no variant id) sets that product's quantity to the stock left (the empty variant id was sent and nothing was set).</summary>
     <Fact>
     Public Sub piece_sold_by_product_id_sets_the_shops_quantity()
         UseShop()
@@ -265,7 +265,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J35: a wholesale client given online access (a portal user) places an order on the portal (second database, here
+    ''' A wholesale client given online access (a portal user) places an order on the portal (second database, here
     ''' the same one); the wholesale orders screen lists it under New by the user's name, opens it with its lines, saves
     ''' changed details, and moves it to OnGoing and then Finished, each list showing it under its new status.
     ''' </summary>
@@ -321,7 +321,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J35 Move To Production: a portal order with its picture (kept as base64 text) opens with the picture and becomes a
+    ''' Move To Production: a portal order with its picture (kept as base64 text) opens with the picture and becomes a
     ''' pending production order of its client (the picture, the order's details in its description); the order is OnGoing.
     ''' An order without a picture, opened next, shows none and becomes a production order without one. The list page shows
     ''' when the screen opens and after each move, the details page when an order is opened.
@@ -365,7 +365,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J34: an online order delivered by DHL takes the charge typed for it (asked for when blank), 10, and keeps it as two items
+    ''' An online order delivered by DHL takes the charge typed for it (asked for when blank), 10, and keeps it as two items
     ''' of 150 and 30 are added (total 190, saved on the order); opened again from the online orders list it shows that charge.
     ''' </summary>
     <Fact>
@@ -406,7 +406,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J34 + issue 50: an open DHL order (an item of 150, charge 10, total 160) whose charge is retyped as 12, key by key, is
+    ''' An open DHL order (an item of 150, charge 10, total 160) whose charge is retyped as 12, key by key, is
     ''' updated with that charge and a total of 162 (each keystroke added the charge to the total; the update left the charge).
     ''' </summary>
     <Fact>
@@ -434,7 +434,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J34: the online orders list and the online orders report (orders, their lines, their items) find a client's order by
+    ''' The online orders list and the online orders report (orders, their lines, their items) find a client's order by
     ''' the client's name typed in "Client Name or Mobile" (the name was looked for in Clients.Client_Name, which nothing fills).
     ''' </summary>
     <Fact>
@@ -468,7 +468,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J34: the online orders report by barcode counts every line of a barcode: an order with two lines of the same barcode
+    ''' The online orders report by barcode counts every line of a barcode: an order with two lines of the same barcode
     ''' shows it with a Total Count of 2 (it showed 1, the count of the one line that gives the picture).
     ''' </summary>
     <Fact>
@@ -493,7 +493,7 @@ Public Class ShopTests
     End Sub
 
     ''' <summary>
-    ''' J36: Sold Items Not In Inventory lists a shop sale logged on the picked day on a day-first client (05/12/2026 for
+    ''' Sold Items Not In Inventory lists a shop sale logged on the picked day on a day-first client (05/12/2026 for
     ''' 5 Dec): the range went as the pickers' text, which the database read month first (12 May).
     ''' </summary>
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Configuration
 
-''' <summary>J01: the start path. The licence check stays in force: on the fresh database it refuses.</summary>
+''' <summary>The start path. The licence check stays in force: on the fresh database it refuses.</summary>
 <Collection("Program")>
 Public Class StartTests
 

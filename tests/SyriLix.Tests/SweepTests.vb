@@ -2,9 +2,9 @@
 <Collection("Program")>
 Public Class SweepTests
     ''' <summary>
-    ''' J38 setup: a tab caption saved in Setup Headers (row 1 of RT_HEADER, upper-cased) heads the services grid of
+    ''' Setup: a tab caption saved in Setup Headers (row 1 of RT_HEADER, upper-cased) heads the services grid of
     ''' Service Management, which lists the ten button rows of the tab; a tab with a button on no service lists the other
-    ''' rows, and each opens and saves its own service (issue 58).
+    ''' rows, and each opens and saves its own service.
     ''' </summary>
     <Fact>
     Public Sub service_tab_caption_saved_and_its_button_rows_listed()
@@ -53,7 +53,7 @@ Public Class SweepTests
     End Sub
 
     ''' <summary>
-    ''' J25: Load Produced Items lists with its picture column after the designer's image column (Mono's grid makes none
+    ''' Load Produced Items lists with its picture column after the designer's image column (Mono's grid makes none
     ''' for the byte() field); the next Load Inventory Report has the columns where the report reads them by index; Load
     ''' Catalog runs.
     ''' </summary>
