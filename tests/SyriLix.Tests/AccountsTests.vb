@@ -197,7 +197,7 @@ Public Class AccountsTests
             Dim name As String = "T1A" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper
             types.T_Type.Text = name
             types.B_Add.PerformClick()
-            Dim row As Integer = types.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(If(r.Cells(2).Value, "").ToString) = name).Index
+            Dim row As Integer = types.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells(2).Value, "").ToString = name).Index
             types.DG.ClearSelection()
             types.DG.Rows(row).Selected = True
             GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(types.DG, {New DataGridViewCellEventArgs(0, row)})

@@ -17,7 +17,7 @@ Public Class SetupTests
             category.Button1.PerformClick()
             Assert.Contains("Entry successfully Saved", d.Shown)
             Assert.Equal("RG", CStr(Session.Scalar("select Prefix from Setup_Category where Category=@p0", name)).Trim)
-            Assert.Contains(category.DG.Rows.Cast(Of DataGridViewRow), Function(r) CStr(If(r.Cells(2).Value, "").ToString) = name)
+            Assert.Contains(category.DG.Rows.Cast(Of DataGridViewRow), Function(r) If(r.Cells(2).Value, "").ToString = name)
             category.T_Category.Text = name
             category.T_Pre_Fix.Text = "rg"
             category.T_VAT.Text = "11"
