@@ -695,8 +695,7 @@ Public Class FinanceTests
     Public Sub Supplier_statement_search_totals_the_money_balance()
         Login()
         Dim name As String = Unique("ST SUPP")
-        Dim id As String = NewSupplier(name)
-        Table("insert into Supplier_Statement (Entry_Date, Debit_Dollar, Credit_Dollar, Balance_Before_Dollar, Balance_After_Dollar, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Reference, S_ID, R_ID) values (@p1, 0, 200, 0, 200, 0, 0, 0, 0, 'Adjustment', @p0, 1), (@p1, 50, 0, 200, 150, 0, 0, 0, 0, 'Adjustment', @p0, 2)", id, Now)
+        Table("insert into Supplier_Statement (Entry_Date, Debit_Dollar, Credit_Dollar, Balance_Before_Dollar, Balance_After_Dollar, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Reference, S_ID, R_ID) values (@p1, 0, 200, 0, 200, 0, 0, 0, 0, 'Adjustment', @p0, 1), (@p1, 50, 0, 200, 150, 0, 0, 0, 0, 'Adjustment', @p0, 2)", NewSupplier(name), Now)
         Using d As New Dialogs
             Forms.Frm_LookUp.Receiver = "Supplier Statement"
             Forms.Frm_LookUp.Show()

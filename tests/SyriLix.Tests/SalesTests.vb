@@ -129,8 +129,7 @@ Public Class SalesTests
             Dim dir As String = Path.Combine(Path.GetTempPath(), "t2-inv-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
             Forms.Frm_Main.Invoice_Directory = dir
             print.Export_Invoice()
-            Dim pdf As String = Directory.GetFiles(dir, "INV*.pdf").Single()
-            Assert.Contains(client, File.ReadAllText(pdf))
+            Assert.Contains(client, File.ReadAllText(Directory.GetFiles(dir, "INV*.pdf").Single()))
             print.Close()
             Dim third As String = Intake(d, "2"), layouts As String = Forms.Frm_Main.Dynamic_Print_Layouts
             Forms.Frm_Main.Dynamic_Print_Layouts = "0"
@@ -1453,8 +1452,7 @@ Public Class SalesTests
     Public Sub Wholesale_transactions_report_reprints_each_transaction()
         Login()
         Dim client As String = Unique("WS REPRINT CLIENT")
-        Dim clientId As String = NewClient(client, "0")
-        Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", clientId)
+        Scalar("update Clients set Account_Balance_Silver=0 where ID=@p0", NewClient(client, "0"))
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             WholesaleSale(Forms.Frm_Operations_WholeSale3, client, "10")
             Click(Forms.Frm_Main_Al_Obvezo.B_WholeSale)
