@@ -76,14 +76,14 @@ Public Class AdminTests
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             main.T_S_REF_NUMBER.Text = Intake(d, "5")
             d.Shown.Clear()
-            Raise(main, "T_S_REF_NUMBER_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Raise(main, "T_S_REF_NUMBER_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
             Assert.Equal("291.10", main.T_Selling_Price.Text)
             main.T_Check_Selling_Price.Text = "1"
             Assert.Equal("Price Not Accepted - Under Cost", main.L_PRICE_VALIDITY.Text)
             Raise(main, "B_CLR_Click")
             order = Scalar("insert into Product (Client_ID, Status, Type, Total_Selling_Price, Delivery_Status, Delete_Flag) values (@p0, 'Finished', 'Repair', 40, 'Pending', '0'); select scope_identity()", NewClient(Unique("HOME CLIENT"), "0")).ToString
             main.T_O_Number.Text = "R" & order
-            Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
             Assert.Equal("Delivery Status: Pending", main.L_O_Delivery_Status.Text)
             Assert.True(main.P_O_Delivery.Enabled)
             main.T_O_D_Delivered_To.Text = "SELF"
@@ -91,7 +91,7 @@ Public Class AdminTests
             Assert.Empty(d.Shown)
             Dim client As String = Unique("PRODUCTION CLIENT")
             main.T_O_Number.Text = "P" & Scalar("insert into Production_Order (C_ID, Status, T_Total_Selling, Delivery_Status, Delete_Flag) values (@p0, 'New', 75, 'Pending', '0'); select scope_identity()", NewClient(client, "0")).ToString
-            Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
             Assert.Empty(d.Shown)
             Assert.Equal("Client: " & client, main.L_O_Client.Text)
         End Using

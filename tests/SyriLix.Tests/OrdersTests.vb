@@ -461,7 +461,7 @@ Public Class OrdersTests
             Click(so.B_Back)
             Assert.True(so.TP_Main.Visible)
             so.T_Barcode_Order_Number.Text = "20000" & oid
-            Raise(so, "T_Barcode_Order_Number_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Raise(so, "T_Barcode_Order_Number_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
             Assert.True(so.TP_Details.Visible)
             so.Close()
             Assert.Empty(d.Shown)
