@@ -14,7 +14,7 @@ Partial Class Frm_Main
     Friend WithEvents OrderManagementToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ConsignmentActionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DiamondStonesPrefixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesSourceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MI_Operations_Inventory_Validation As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InventoryValidationResetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -60,9 +60,9 @@ Partial Class Frm_Main
         Me.MI_Setup_Other3.Name = "MI_Setup_Other3"
         Me.MI_Setup_Other3.Size = New System.Drawing.Size(384, 30)
         Me.MI_Setup_Other3.Text = "Other3"
-        Me.DiamondStonesPrefixToolStripMenuItem.Name = "DiamondStonesPrefixToolStripMenuItem"
-        Me.DiamondStonesPrefixToolStripMenuItem.Size = New System.Drawing.Size(458, 30)
-        Me.DiamondStonesPrefixToolStripMenuItem.Text = "Sales Source"
+        Me.SalesSourceToolStripMenuItem.Name = "SalesSourceToolStripMenuItem"
+        Me.SalesSourceToolStripMenuItem.Size = New System.Drawing.Size(458, 30)
+        Me.SalesSourceToolStripMenuItem.Text = "Sales Source"
         Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
         Me.ToolStripSeparator13.Size = New System.Drawing.Size(455, 6)
         Me.StoneNameToolStripMenuItem.Name = "StoneNameToolStripMenuItem"

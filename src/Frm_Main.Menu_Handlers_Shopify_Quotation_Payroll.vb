@@ -141,7 +141,7 @@ Partial Public Class Frm_Main
     Private Sub AppraisalValuationsReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AppraisalValuationsReportToolStripMenuItem.Click
         Frm_Reports_Appraisals.Show()
     End Sub
-    Private Sub DiamondStonesPrefixToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DiamondStonesPrefixToolStripMenuItem.Click
+    Private Sub SalesSourceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalesSourceToolStripMenuItem.Click
         Frm_Setup_Source.Show()
     End Sub
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles T_Description.TextChanged

@@ -73,7 +73,7 @@ Partial Class Frm_Main
         Me.MI_Setup_Other1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MI_Setup_Other2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MI_Setup_Other3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DiamondStonesPrefixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesSourceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
         Me.StoneNameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProductsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -795,7 +795,7 @@ Partial Class Frm_Main
         '
         'MI_Setup
         '
-        Me.MI_Setup.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DailyRatesToolStripMenuItem, Me.MI_SETUP_Tax_Exchange_Rate, Me.MI_Setup_Funds, Me.ToolStripSeparator11, Me.ToolStripMenuItem1, Me.DiamondStonesPrefixToolStripMenuItem, Me.ToolStripSeparator13, Me.StoneNameToolStripMenuItem, Me.ProductsToolStripMenuItem, Me.TypeOfServiceToolStripMenuItem, Me.ProductionLossTypeToolStripMenuItem, Me.ExpenseTypeToolStripMenuItem, Me.ToolStripMenuItem3, Me.MI_Services, Me.ToolStripSeparator14, Me.BanksToolStripMenuItem, Me.CardTypesToolStripMenuItem, Me.ToolStripSeparator22, Me.PrintersSetupToolStripMenuItem, Me.ClientCountryMappingToolStripMenuItem, Me.SetupClientGroupsToolStripMenuItem, Me.InvoiceDisplayFieldsToolStripMenuItem, Me.RevenueShareListingToolStripMenuItem, Me.EmailManagementToolStripMenuItem, Me.ToolStripSeparator32, Me.MI_Setup_Polish, Me.MI_Setup_Settings, Me.ManufacturingToolStripMenuItem, Me.ToolStripSeparator41, Me.MI_Setup_Payroll_Type, Me.OnlineStatusMapToolStripMenuItem, Me.MI_SETUP_QUOTE, Me.MI_Setup_Sales_Simulation})
+        Me.MI_Setup.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DailyRatesToolStripMenuItem, Me.MI_SETUP_Tax_Exchange_Rate, Me.MI_Setup_Funds, Me.ToolStripSeparator11, Me.ToolStripMenuItem1, Me.SalesSourceToolStripMenuItem, Me.ToolStripSeparator13, Me.StoneNameToolStripMenuItem, Me.ProductsToolStripMenuItem, Me.TypeOfServiceToolStripMenuItem, Me.ProductionLossTypeToolStripMenuItem, Me.ExpenseTypeToolStripMenuItem, Me.ToolStripMenuItem3, Me.MI_Services, Me.ToolStripSeparator14, Me.BanksToolStripMenuItem, Me.CardTypesToolStripMenuItem, Me.ToolStripSeparator22, Me.PrintersSetupToolStripMenuItem, Me.ClientCountryMappingToolStripMenuItem, Me.SetupClientGroupsToolStripMenuItem, Me.InvoiceDisplayFieldsToolStripMenuItem, Me.RevenueShareListingToolStripMenuItem, Me.EmailManagementToolStripMenuItem, Me.ToolStripSeparator32, Me.MI_Setup_Polish, Me.MI_Setup_Settings, Me.ManufacturingToolStripMenuItem, Me.ToolStripSeparator41, Me.MI_Setup_Payroll_Type, Me.OnlineStatusMapToolStripMenuItem, Me.MI_SETUP_QUOTE, Me.MI_Setup_Sales_Simulation})
         Me.MI_Setup.Image = CType(resources.GetObject("MI_Setup.Image"), System.Drawing.Image)
         Me.MI_Setup.Name = "MI_Setup"
         Me.MI_Setup.Size = New System.Drawing.Size(101, 30)
