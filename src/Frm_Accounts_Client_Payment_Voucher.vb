@@ -1282,7 +1282,7 @@ Total_USD,  C_ID, Name, MOF, Invoice_txt, Phone, Address, Balance_USD,Remarks,Em
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Check_Manager_Access()
         End If
     End Sub

@@ -1742,7 +1742,7 @@ Amount_LBP as [Amount Secondary],Rate,Total_Amount,Payment_Type,Bank,Cheque_Numb
             e.Handled = False
         End If
         ' Enter (13) submits the code.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             Check_Manager_Access()
             Exit Sub

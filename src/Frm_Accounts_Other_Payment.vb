@@ -1052,7 +1052,7 @@ values ('') ; SELECT SCOPE_IDENTITY()"
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Check_Manager_Access()
         End If
     End Sub

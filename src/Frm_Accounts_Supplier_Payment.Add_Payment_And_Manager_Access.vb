@@ -375,7 +375,7 @@ Partial Public Class Frm_Accounts_Supplier_Payment
         End If
 
         ' Enter submits the typed code for checking.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Check_Manager_Access()
         End If
     End Sub

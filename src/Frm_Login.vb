@@ -279,7 +279,7 @@ Public Class Frm_Login
     Private Sub t_password_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_password.KeyPress
         ' Blocks the single quote and treats Enter as pressing OK.
         If Asc(e.KeyChar) = 39 Then e.Handled = True Else e.Handled = False
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_OK_Click(Nothing, Nothing)
         End If
     End Sub
@@ -383,7 +383,7 @@ Public Class Frm_Login
     Private Sub CB_USER_NAME_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_USER.KeyPress
         ' Every key except Enter is swallowed, so a user name can only be picked from the list,
         ' not typed.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             Me.B_OK_Click(Nothing, Nothing)
 
@@ -398,7 +398,7 @@ Public Class Frm_Login
 
     Private Sub T_Code_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Code.KeyPress
         If Asc(e.KeyChar) = 39 Then e.Handled = True Else e.Handled = False
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_OK_Click(Nothing, Nothing)
         End If
     End Sub

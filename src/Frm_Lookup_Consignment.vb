@@ -71,7 +71,7 @@ Public Class Frm_Lookup_Consignment
                 End If
             End If
             ' Enter was already swallowed above but still starts the search.
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
 
                 B_Search_Click(Nothing, Nothing)
 
@@ -149,7 +149,7 @@ Public Class Frm_Lookup_Consignment
         End If
 
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             B_Search_Click(Nothing, Nothing)
 
@@ -168,7 +168,7 @@ Public Class Frm_Lookup_Consignment
         End If
 
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             B_Search_Click(Nothing, Nothing)
 

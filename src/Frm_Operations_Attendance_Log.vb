@@ -440,6 +440,6 @@ Public Class Frm_Operations_Attendance_Log
             e.Handled = False
         End If
         ' Enter submits the typed code.
-        If Asc(e.KeyChar) = 13 Then Check_User()
+        If Asc(e.KeyChar) = Keys.Enter Then Check_User()
     End Sub
 End Class

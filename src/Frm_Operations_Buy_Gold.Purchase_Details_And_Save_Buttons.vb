@@ -563,7 +563,7 @@ G_Weight_Gold,Entry_Date, Source,Weight_Gold,Stock_Qty) values (  @Warehouse,@Em
     End Sub
 
     Private Sub T_Barcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Barcode.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' ds2 holds the most recent inventory lookup. Enter reports a missing barcode only
             ' when that lookup returned no rows.
             If ds2.Rows.Count = 0 Then

@@ -137,7 +137,7 @@ Public Class Frm_Operations_Clients_Wishlist
             e.Handled = False
         End If
         ' Enter adds the barcode, the same as clicking Add.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Add_Click(Nothing, Nothing)
         End If
     End Sub

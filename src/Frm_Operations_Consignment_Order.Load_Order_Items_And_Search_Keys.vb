@@ -376,7 +376,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             e.Handled = False
         End If
         ' Enter runs the search with no sender or event args, so that handler must not use them.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

@@ -714,7 +714,7 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Search_Item()
         End If
 

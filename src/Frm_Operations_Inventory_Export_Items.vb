@@ -374,7 +374,7 @@ Public Class Frm_Operations_Inventory_Export_Items
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             BP_Add_Multiple_Barcode_Click(Nothing, Nothing)
             T_Catalog_Barcode.Clear()
             T_Catalog_External.Clear()
@@ -387,7 +387,7 @@ Public Class Frm_Operations_Inventory_Export_Items
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             BP_Add_Multiple_Barcode_Click(Nothing, Nothing)
             T_Catalog_Barcode.Clear()
             T_Catalog_External.Clear()

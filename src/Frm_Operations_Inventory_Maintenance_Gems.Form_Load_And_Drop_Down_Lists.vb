@@ -357,7 +357,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gems
         End If
         ' Enter runs the search as if the search button were pressed. Nothing is passed as sender
         ' and args.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

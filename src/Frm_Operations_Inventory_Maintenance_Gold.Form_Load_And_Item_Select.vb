@@ -252,7 +252,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
             e.Handled = False
         End If
         ' Enter (13) runs the search directly, passing Nothing for both arguments.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

@@ -66,7 +66,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Add_Multiple_Barcode_Click(Nothing, Nothing)
         End If
     End Sub
@@ -80,7 +80,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Add_Multiple_Barcode_Click(Nothing, Nothing)
         End If
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
 
     Private Sub T_S_External_Ref_Number_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T_S_External_Ref_Number.KeyPress
         ' Enter runs the same search as the search button.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

@@ -19,7 +19,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
     End Sub
 
     Private Sub T_S_Barcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_S_Barcode.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             ' Enter in the search box runs the same search as the button.
             B_Search_Click(Nothing, Nothing)

@@ -503,7 +503,7 @@ Partial Public Class Frm_Operations_Orders
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Remodel_Click(Nothing, Nothing)
         End If
     End Sub
@@ -514,7 +514,7 @@ Partial Public Class Frm_Operations_Orders
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Remodel_Click(Nothing, Nothing)
         End If
     End Sub
@@ -525,7 +525,7 @@ Partial Public Class Frm_Operations_Orders
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Remodel_Click(Nothing, Nothing)
         End If
     End Sub

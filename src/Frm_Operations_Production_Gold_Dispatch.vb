@@ -570,7 +570,7 @@ Public Class Frm_Operations_Production_Gold_Dispatch
 
 
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
 

@@ -578,7 +578,7 @@ Partial Public Class Frm_Operations_Production_Order
         End If
 
         ' Enter runs the same search as the button, with Nothing for sender and e.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

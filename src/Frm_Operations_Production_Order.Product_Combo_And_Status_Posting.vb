@@ -18,7 +18,7 @@ Partial Public Class Frm_Operations_Production_Order
         Else
             e.Handled = False
         End If
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub
@@ -28,7 +28,7 @@ Partial Public Class Frm_Operations_Production_Order
         Else
             e.Handled = False
         End If
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

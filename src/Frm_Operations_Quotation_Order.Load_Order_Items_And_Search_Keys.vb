@@ -296,7 +296,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

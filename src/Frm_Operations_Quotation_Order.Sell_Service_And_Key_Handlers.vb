@@ -82,7 +82,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub
@@ -93,13 +93,13 @@ Partial Public Class Frm_Operations_Quotation_Order
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub
 
     Private Sub T_SELLING_PRICE_PER_GRAM_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_SELLING_PRICE_PER_GRAM.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Proceed_Click(Nothing, Nothing)
         End If
     End Sub

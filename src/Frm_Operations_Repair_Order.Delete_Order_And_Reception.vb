@@ -289,7 +289,7 @@ Partial Public Class Frm_Operations_Repair_Order
             e.Handled = False
         End If
         ' Enter (13) starts the search, so a scanner that ends with Enter needs no button.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub
@@ -300,7 +300,7 @@ Partial Public Class Frm_Operations_Repair_Order
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Receive_Item_By_Reference_Number()
         End If
     End Sub
@@ -427,7 +427,7 @@ Partial Public Class Frm_Operations_Repair_Order
             e.Handled = False
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Receive_Item_By_Serial_Number()
         End If
 
@@ -443,7 +443,7 @@ Partial Public Class Frm_Operations_Repair_Order
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Receive_Item_By_Barcode()
         End If
     End Sub
@@ -455,7 +455,7 @@ Partial Public Class Frm_Operations_Repair_Order
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

@@ -786,7 +786,7 @@ from Production_Order where id =@ID and delete_flag='0'"
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
 
@@ -803,7 +803,7 @@ from Production_Order where id =@ID and delete_flag='0'"
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
 
@@ -820,7 +820,7 @@ from Production_Order where id =@ID and delete_flag='0'"
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
 

@@ -335,7 +335,7 @@ Cont:
                     e.Handled = True
                 End If
             End If
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 B_Search_Click(Nothing, Nothing)
             End If
         Catch : End Try
@@ -353,7 +353,7 @@ Cont:
             Else
                 e.Handled = False
             End If
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 B_Search_Click(Nothing, Nothing)
             End If
         Catch : End Try

@@ -54,7 +54,7 @@ Partial Public Class Frm_Operations_Sales_Order
         End If
 
         ' Enter runs the search, passing Nothing for sender and args.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

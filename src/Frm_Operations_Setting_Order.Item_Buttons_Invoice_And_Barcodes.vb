@@ -418,7 +418,7 @@ Partial Public Class Frm_Operations_Setting_Order
     End Sub
 
     Private Sub T_Barcode_Scan_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Barcode_Scan.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' Errors during the lookup are swallowed, and the scanned text then stays in the box.
             Try
                 ' Item codes start with "10000", and the rest is the item ID compared with column
@@ -479,7 +479,7 @@ Partial Public Class Frm_Operations_Setting_Order
     End Sub
 
     Private Sub T_Barcode_Order_Number_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Barcode_Order_Number.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' Order codes start with "20000". Only orders with Status 'Open' are loaded, so a
             ' closed order's code finds no row.
             If T_Barcode_Order_Number.Text.StartsWith("20000") Then

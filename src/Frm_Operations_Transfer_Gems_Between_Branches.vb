@@ -751,7 +751,7 @@ Transferred_by,TO_ID,Source, Target, Barcode, Description, Entry_Date, Carat, St
 
 
         ' Enter runs the search.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
 

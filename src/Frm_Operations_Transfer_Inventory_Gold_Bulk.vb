@@ -341,7 +341,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Search_Source_Barcode()
         End If
     End Sub
@@ -443,7 +443,7 @@ Public Class Frm_Operations_Transfer_Inventory_Gold_Bulk
             e.Handled = False
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Search_Target_Barcode()
         End If
     End Sub

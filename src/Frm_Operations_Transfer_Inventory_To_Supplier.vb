@@ -385,7 +385,7 @@ Public Class Frm_Operations_Transfer_Inventory_To_Supplier
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Retrieve_Click(Nothing, Nothing)
         End If
     End Sub

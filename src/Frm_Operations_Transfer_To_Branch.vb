@@ -590,7 +590,7 @@ Public Class Frm_Operations_Transfer_To_Branch
         End If
         ' Checked separately from the apostrophe test, so Enter is handled whatever that test
         ' decided.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             sql = "Select ID,Qty,G_Weight_Gold,Description,G_Item_Type,Inventory_Type from Inventory where delete_Flag='0' and Barcode=@Barcode and warehouse=@Warehouse "
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)

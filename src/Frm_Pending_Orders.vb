@@ -175,7 +175,7 @@ Public Class Frm_Pending_Orders
 
     Private Sub T_ORDER_NUMBER_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_ORDER_NUMBER.KeyPress
         ' Enter in the order number box runs the search.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub

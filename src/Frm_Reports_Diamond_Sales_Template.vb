@@ -106,7 +106,7 @@ Public Class Frm_Reports_Diamond_Sales_Template
 
         End If
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Call B_Load_Click(Nothing, Nothing)
         End If
     End Sub

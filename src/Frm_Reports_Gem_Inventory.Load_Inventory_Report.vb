@@ -245,7 +245,7 @@ CASE
 
     Private Sub T_Catalog_Barcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Catalog_Barcode.KeyPress
         ' Enter (13) adds the typed barcode and clears the box for the next scan.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Call B_Add_Multiple_Barcode_Click(Nothing, Nothing)
             T_Catalog_Barcode.Clear()
             T_Catalog_Barcode.Focus()

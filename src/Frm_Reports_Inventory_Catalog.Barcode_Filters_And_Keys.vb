@@ -166,7 +166,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
 
 
         ' Enter adds the typed pair as a grid row, then clears both boxes for the next scan.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Add_Multiple_Barcode_Click(Nothing, Nothing)
             T_Catalog_Barcode.Clear()
             T_Catalog_External.Clear()
@@ -183,7 +183,7 @@ Partial Public Class Frm_Reports_Inventory_Catalog
 
 
         ' Same as the barcode box, except focus goes back to this box.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Add_Multiple_Barcode_Click(Nothing, Nothing)
             T_Catalog_Barcode.Clear()
             T_Catalog_External.Clear()

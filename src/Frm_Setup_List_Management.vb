@@ -195,7 +195,7 @@ Public Class Frm_Setup_List_Management
         End If
         ' Enter (13) submits, so a scanner that ends each scan with a carriage return adds one
         ' item per scan. The boxes are cleared even when validation refuses the add.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             BP_Add_Click(Nothing, Nothing)
             T_Barcode.Clear()
             T_External_Ref_Number.Clear()
@@ -214,7 +214,7 @@ Public Class Frm_Setup_List_Management
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             BP_Add_Click(Nothing, Nothing)
             T_Barcode.Clear()
             T_External_Ref_Number.Clear()

@@ -195,7 +195,7 @@ Public Class Frm_lookUp_Invoice
                     e.Handled = True
                 End If
             End If
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 B_Search_Click(Nothing, Nothing)
             End If
         Catch ex As Exception
@@ -400,7 +400,7 @@ and S.Delete_Flag='0' and S.I_ID<>'0' "
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub
@@ -415,7 +415,7 @@ and S.Delete_Flag='0' and S.I_ID<>'0' "
         Else
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             B_Search_Click(Nothing, Nothing)
         End If
     End Sub
