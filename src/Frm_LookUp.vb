@@ -423,7 +423,6 @@ Partial Public Class Frm_LookUp
                     ' rows are in the same order as ds. Sorting a DataTable-bound grid reorders
                     ' its view, not ds.Rows, so this read would then return another account's
                     ' Default_Currency.
-                    Dim Selected_Default_Currency As String = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString()
                     Frm_Operations_PO_Gems.Default_Currency = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString()
                     Me.Close()
                 ElseIf Receiver = "Client Details" Then
@@ -440,7 +439,6 @@ Partial Public Class Frm_LookUp
                     Frm_Operations_Gold_Silver_PO.S_ID = DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Gold_Silver_PO.T_Supplier_Name.Text = DG.Item(2, DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Gold_Silver_PO.C_ID = DG.Item("C_ID", DG.SelectedRows.Item(0).Index).Value.ToString
-                    Dim Selected_C_ID As String = DG.Item("C_ID", DG.SelectedRows.Item(0).Index).Value.ToString
                     Frm_Operations_Gold_Silver_PO.Default_Currency = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString()
                     Me.Close()
                 ElseIf Receiver = "Supplier WholeSale" Then
@@ -1122,7 +1120,6 @@ Partial Public Class Frm_LookUp
                     Frm_Operations_Purchase_From_Supplier.Secondary_Currency = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString().Trim()
                     Frm_Operations_Purchase_From_Supplier.C_ID = ds.Rows(DG.SelectedRows.Item(0).Index)("C_ID").ToString().Trim()
 
-                    Dim Selected_Default_Currency As String = ds.Rows(DG.SelectedRows.Item(0).Index)("Default_Currency").ToString().Trim()
                     ' The value is trimmed, so "Secondary " also matches. For such suppliers the
                     ' USD amount is forced to "0" and locked. Any other value leaves the box as it
                     ' was.

@@ -278,7 +278,6 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
         Try
             ' The last grid row is the empty placeholder; clicking it opens nothing.
             If DG_Open_Orders.SelectedRows(0).Index <> DG_Open_Orders.RowCount - 1 Then
-                Dim sr As String = Frm_Main.Counter
                 ' Orders can be opened only from their own counter; the comparison ignores case.
                 If DG_Open_Orders.Item(10, DG_Open_Orders.SelectedRows(0).Index).Value.ToString().ToUpper() <> Frm_Main.Counter.ToUpper() Then
                     Cls_Other_Functions.LocalizedMsgBox("Need to open the order from " & DG_Open_Orders.Item(10, DG_Open_Orders.SelectedRows(0).Index).Value.ToString())

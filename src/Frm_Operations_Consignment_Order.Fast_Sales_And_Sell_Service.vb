@@ -98,7 +98,6 @@ Partial Public Class Frm_Operations_Consignment_Order
                     DG_Menu.Item(2, x).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(10, x).Value.ToString)
                     DG_Menu.Item(2, x).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(11, x).Value.ToString)
                 Else
-                    Dim test As String = DG_Menu.Item(23, x).Value.ToString.Trim()
                     DG_Menu.Rows(x).Cells(2).Value = Image.FromFile(DG_Menu.Item(23, x).Value.ToString.Trim())
                     CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
@@ -166,7 +165,6 @@ Partial Public Class Frm_Operations_Consignment_Order
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt_table1)
             con.Close()
-            Dim Matching_Rows As String = dt_table1.Rows.Count
             ' An empty result makes Rows(0) throw. The catch then leaves Service_ID empty, so the
             ' click does nothing.
             Service_ID = dt_table1.Rows(0).ItemArray(0).ToString.Trim

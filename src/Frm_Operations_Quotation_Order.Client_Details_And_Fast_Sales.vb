@@ -265,7 +265,6 @@ Partial Public Class Frm_Operations_Quotation_Order
                     DG_Menu.Item(2, I).Style.ForeColor = Get_Color(DG_Menu.Item(10, I).Value.ToString)
                     DG_Menu.Item(2, I).Style.BackColor = Get_Color(DG_Menu.Item(11, I).Value.ToString)
                 Else
-                    Dim x As String = DG_Menu.Item(23, I).Value.ToString.Trim
                     DG_Menu.Rows(I).Cells(2).Value = Image.FromFile(DG_Menu.Item(23, I).Value.ToString.Trim)
                     CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If

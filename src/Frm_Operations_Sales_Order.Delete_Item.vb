@@ -281,7 +281,7 @@ Partial Public Class Frm_Operations_Sales_Order
                             If DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString <> "" Then
                                 ' CInt rounds a fractional stock quantity to a whole number and
                                 ' throws when Stock_Qty_Now is empty or not numeric.
-                                Dim Variant_Updated = Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString, CInt(Stock_Qty_Now))
+                                Cls_Other_Functions.UpdateVariantQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Variant_ID", DG_Details.SelectedRows(0).Index).Value.ToString, CInt(Stock_Qty_Now))
 
                             ElseIf DG_Details.Item("Shopify_Product_ID", DG_Details.SelectedRows(0).Index).Value.ToString <> "" Then
                                 Cls_Other_Functions.UpdateProductQuantity(Frm_Main.Website_Integration_URL, Frm_Main.Website_Integration_key, Frm_Main.Website_Integration_Secret, DG_Details.Item("Shopify_Product_ID", DG_Details.SelectedRows(0).Index).Value.ToString, "", CInt(Stock_Qty_Now))

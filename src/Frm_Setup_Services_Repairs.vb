@@ -260,7 +260,6 @@ Public Class Frm_Setup_Services_Repairs
                     DG_Menu.Item(2, X).Style.ForeColor = Get_Color(DG_Menu.Item(10, X).Value.ToString)
                     DG_Menu.Item(2, X).Style.BackColor = Get_Color(DG_Menu.Item(11, X).Value.ToString)
                 Else
-                    Dim Image_Path As String = DG_Menu.Item(23, X).Value.ToString.Trim
                     DG_Menu.Rows(X).Cells(2).Value = Image.FromFile(DG_Menu.Item(23, X).Value.ToString.Trim)
                     CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
