@@ -73,17 +73,17 @@ Partial Public Class Frm_Operations_Production_Order
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@PO_ID", T_PO_Number.Text)
         adp = New SqlClient.SqlDataAdapter(cmd)
-        Dim sa As New DataTable
+        Dim dt_Stock_Type As New DataTable
         Try
             con.Open()
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(sa)
+            adp.Fill(dt_Stock_Type)
         Finally
             con.Close()
         End Try
         ' Rows(0) is read unchecked, so the order needs at least one metal row. This gives e.g.
         ' "Wt:12.5 " followed by the stock type.
-        T_Line3.Text = "Wt:" + T_Total_18K.Text + " " + sa.Rows(0).ItemArray(0)
+        T_Line3.Text = "Wt:" + T_Total_18K.Text + " " + dt_Stock_Type.Rows(0).ItemArray(0)
     End Sub
 
     Private Sub CB_Split_Charges_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Split_Charges.CheckedChanged

@@ -129,9 +129,9 @@ Partial Public Class Frm_Operations_Production_Order
                         ' Turns the row red once today is within Production_SLA days of the
                         ' expected delivery. Example: SLA 3, due on the 10th, red from the 7th on.
                         If Frm_Main.SLA_Type = "Days Before Expiry Date" Then
-                            Dim sd As Date
-                            sd = DG_Products.Item("Expected_Delivery_Date", SR).Value.ToString
-                            If Today >= sd.AddDays(-1 * CInt(Frm_Main.Production_SLA)) Then
+                            Dim Expected_Delivery_Date As Date
+                            Expected_Delivery_Date = DG_Products.Item("Expected_Delivery_Date", SR).Value.ToString
+                            If Today >= Expected_Delivery_Date.AddDays(-1 * CInt(Frm_Main.Production_SLA)) Then
                                 cd = "1"
                             Else
                                 cd = "0"

@@ -191,22 +191,22 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Else
                     Try
                         DG_Main.Columns(2).Visible = False
-                        Dim xx As Integer
+                        Dim Row_Index As Integer
                         Do
                             Try
                                 ' Rows marked "Empty.jpg" get the shared gallery placeholder;
                                 ' other rows load the path held in column 3.
-                                If DG_Main.Item(2, xx).Value.ToString = "Empty.jpg" Then
-                                    DG_Main.Rows(xx).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
+                                If DG_Main.Item(2, Row_Index).Value.ToString = "Empty.jpg" Then
+                                    DG_Main.Rows(Row_Index).Cells(1).Value = Load_Image_Copy("C:\Backoffice\Gallery\Empty.jpg")
                                 Else
-                                    DG_Main.Rows(xx).Cells(1).Value = Load_Image_Copy(DG_Main.Item(3, xx).Value.ToString)
+                                    DG_Main.Rows(Row_Index).Cells(1).Value = Load_Image_Copy(DG_Main.Item(3, Row_Index).Value.ToString)
                                 End If
                             Catch
                             End Try
 
-                            DG_Main.Rows(xx).Height = 90
-                            xx = xx + 1
-                        Loop Until xx = DG_Main.Rows.Count - 1
+                            DG_Main.Rows(Row_Index).Height = 90
+                            Row_Index = Row_Index + 1
+                        Loop Until Row_Index = DG_Main.Rows.Count - 1
                     Catch
                     End Try
 

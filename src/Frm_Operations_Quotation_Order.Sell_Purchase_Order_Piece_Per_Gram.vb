@@ -308,12 +308,12 @@ Partial Public Class Frm_Operations_Quotation_Order
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Stock_Id", "" & Stock_Id)
         adp = New SqlClient.SqlDataAdapter(cmd)
-        Dim dsa As New DataTable
+        Dim dt_Supplier As New DataTable
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dsa)
+        adp.Fill(dt_Supplier)
         con.Close()
-        DG_Temp.DataSource = dsa
+        DG_Temp.DataSource = dt_Supplier
         S_ID = DG_Temp.Item(0, 0).Value.ToString
         ' Must stay after the price and cost steps, because Gold_Weight is zeroed here for Silver
         ' and Platinum. Afterwards at most one of the three weights is non-zero.

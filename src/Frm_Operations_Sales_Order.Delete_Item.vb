@@ -10,13 +10,13 @@ Partial Public Class Frm_Operations_Sales_Order
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Delete_Item.Click
 
-        Dim mg As Object
-        Dim mt As Object
-        Dim mb As Object
-        mb = "Are you sure you want to Delete the Selected Entry ?"
-        mt = 276
-        mg = "Confirm Delete !"
-        Dim result As Object = Cls_Other_Functions.LocalizedMsgBox(mb, mt, mg)
+        Dim Title As Object
+        Dim Style As Object
+        Dim Msg As Object
+        Msg = "Are you sure you want to Delete the Selected Entry ?"
+        Style = 276
+        Title = "Confirm Delete !"
+        Dim result As Object = Cls_Other_Functions.LocalizedMsgBox(Msg, Style, Title)
 
         If result = MsgBoxResult.Yes Then
 

@@ -126,19 +126,19 @@ Partial Public Class Frm_Operations_Sales_Order
                     cmd = New SqlClient.SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Country", To_Sql_Text(Country))
                     Adp = New SqlClient.SqlDataAdapter(cmd)
-                    Dim Gr As New DataTable
+                    Dim dt_Country_Tax As New DataTable
                     ' SqlClient rejects a command on a connection with a pending local transaction
                     ' unless its Transaction is set, so every command here sets it before
                     ' executing.
                     cmd.Transaction = transaction
                     Adp.SelectCommand.ExecuteNonQuery()
-                    Adp.Fill(Gr)
+                    Adp.Fill(dt_Country_Tax)
 
                     ' An unknown country means zero tax, as does any lookup error.
-                    If Gr.Rows.Count = 0 Then
+                    If dt_Country_Tax.Rows.Count = 0 Then
                         VAT_Percentage = "0"
                     Else
-                        VAT_Percentage = Gr.Rows(0)("VAT")
+                        VAT_Percentage = dt_Country_Tax.Rows(0)("VAT")
                     End If
 
                 Catch ex As Exception
@@ -387,13 +387,13 @@ Partial Public Class Frm_Operations_Sales_Order
                 cmd = New SqlClient.SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Stock_ID", To_Sql_Text(Stock_Id))
                 Adp = New SqlClient.SqlDataAdapter(cmd)
-                Dim PG As New DataTable
+                Dim dt_Stock As New DataTable
                 cmd.Transaction = transaction
                 Adp.SelectCommand.ExecuteNonQuery()
-                Adp.Fill(PG)
-                Bulk_Weight = PG.Rows(0).ItemArray(0).ToString()
-                Bulk_Qty = PG.Rows(0).ItemArray(1).ToString()
-                Warehouse = PG.Rows(0).ItemArray(2).ToString()
+                Adp.Fill(dt_Stock)
+                Bulk_Weight = dt_Stock.Rows(0).ItemArray(0).ToString()
+                Bulk_Qty = dt_Stock.Rows(0).ItemArray(1).ToString()
+                Warehouse = dt_Stock.Rows(0).ItemArray(2).ToString()
 
                 sql = "Insert into inventory_Audit_log (G_Weight_Gold,warehouse,Employee,Barcode, Description, Qty, Entry_Date, Source,Client,Weight_Gold,Stock_Qty) values (  @G_Weight_Gold,@Warehouse,@Employee,@Barcode,@Description,@Qty,@Entry_Date,
              'Sales Order',@Client,@Weight_Gold,@Stock_Qty)"

@@ -60,14 +60,14 @@ Public Class Frm_Reports_Production_Service_Details
 
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
-        Dim DH As New DataTable
+        Dim dt_Service_Types As New DataTable
         con.Open()
         adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DH)
+        adp.Fill(dt_Service_Types)
         con.Close()
         ' DG_Temp is reused by the supplier lookup, so after a supplier is chosen it no longer
         ' holds the service types.
-        DG_Temp.DataSource = DH
+        DG_Temp.DataSource = dt_Service_Types
 
         Try
             Dim Counter As Integer
@@ -122,12 +122,12 @@ Public Class Frm_Reports_Production_Service_Details
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Name", CB_Supplier.Text)
             adp = New SqlDataAdapter(cmd)
-            Dim DH As New DataTable
+            Dim dt_Supplier As New DataTable
             con.Open()
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DH)
+            adp.Fill(dt_Supplier)
             con.Close()
-            DG_Temp.DataSource = DH
+            DG_Temp.DataSource = dt_Supplier
             S_ID = DG_Temp.Item(0, 0).Value.ToString
 
 
@@ -504,15 +504,15 @@ pd.Entry_Date,Pd.Modified_By,
         cmd = New SqlCommand(sql, con)
         AddFilterParameters()
         adp = New SqlDataAdapter(cmd)
-        Dim DH As New DataTable
+        Dim dt_Details As New DataTable
         con.Open()
         Try
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DH)
+            adp.Fill(dt_Details)
         Finally
             con.Close()
         End Try
-        DG.DataSource = DH
+        DG.DataSource = dt_Details
 
 
         T_TOTAL_LABOR_COST.Text = "0"
@@ -528,59 +528,59 @@ pd.Entry_Date,Pd.Modified_By,
         T_TOTAL_JOBS_IN_HOURS.Text = "0"
         T_TOTAL_JOB_MINUTES.Text = "0"
         ' Hours and minutes are reset with the other totals, so when no rows match they show 0.
-        If DH.Rows.Count > 0 Then
+        If dt_Details.Rows.Count > 0 Then
             Dim DGCounter As Integer = 0
             Do
 
                 Try
-                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CDbl(DH.Rows.Item(DGCounter).Item("Cost Price")))
+                    T_Total_Cost.Text = CStr(CDbl(T_Total_Cost.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Cost Price")))
                 Catch
 
                 End Try
 
                 Try
-                    T_TOTAL_LABOR_COST.Text = CStr(CDbl(T_TOTAL_LABOR_COST.Text) + CDbl(DH.Rows.Item(DGCounter).Item("Total_Labor_Cost")))
+                    T_TOTAL_LABOR_COST.Text = CStr(CDbl(T_TOTAL_LABOR_COST.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Total_Labor_Cost")))
                 Catch
 
                 End Try
 
                 Try
-                    T_TOTAL_LABOR_SELLING.Text = CStr(CDbl(T_TOTAL_LABOR_SELLING.Text) + CDbl(DH.Rows.Item(DGCounter).Item("Total_Labor_Selling")))
+                    T_TOTAL_LABOR_SELLING.Text = CStr(CDbl(T_TOTAL_LABOR_SELLING.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Total_Labor_Selling")))
                 Catch
 
                 End Try
 
                 Try
-                    T_Total_Selling.Text = CStr(CDbl(T_Total_Selling.Text) + CDbl(DH.Rows.Item(DGCounter).Item("Selling Price")))
+                    T_Total_Selling.Text = CStr(CDbl(T_Total_Selling.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Selling Price")))
                 Catch
 
                 End Try
 
                 Try
-                    T_Total_Carat.Text = CStr(CDbl(T_Total_Carat.Text) + CDbl(DH.Rows.Item(DGCounter).Item("Carat")))
+                    T_Total_Carat.Text = CStr(CDbl(T_Total_Carat.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Carat")))
                 Catch
 
                 End Try
 
 
                 Try
-                    T_Total_Weight_Difference.Text = CStr(CDbl(T_Total_Weight_Difference.Text) + (CDbl(DH.Rows(DGCounter).Item("Weight_Before")) - CDbl(DH.Rows(DGCounter).Item("Weight_After"))))
+                    T_Total_Weight_Difference.Text = CStr(CDbl(T_Total_Weight_Difference.Text) + (CDbl(dt_Details.Rows(DGCounter).Item("Weight_Before")) - CDbl(dt_Details.Rows(DGCounter).Item("Weight_After"))))
                 Catch
 
                 End Try
 
                 Try
-                    T_Total_Stones.Text = CStr(CDbl(T_Total_Stones.Text) + CDbl(DH.Rows.Item(DGCounter).Item("#Stones")))
+                    T_Total_Stones.Text = CStr(CDbl(T_Total_Stones.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("#Stones")))
                 Catch
 
                 End Try
                 Try
-                    T_Total_Loss_Difference.Text = CStr(CDbl(T_Total_Loss_Difference.Text) + CDbl(DH.Rows.Item(DGCounter).Item("Loss_Weight_Revenue")))
+                    T_Total_Loss_Difference.Text = CStr(CDbl(T_Total_Loss_Difference.Text) + CDbl(dt_Details.Rows.Item(DGCounter).Item("Loss_Weight_Revenue")))
                 Catch
 
                 End Try
                 DGCounter = DGCounter + 1
-            Loop Until DGCounter = DH.Rows.Count
+            Loop Until DGCounter = dt_Details.Rows.Count
 
             Try
 
@@ -634,12 +634,12 @@ Sum(Weight_After)
                 cmd = New SqlCommand(sql, con)
                 AddFilterParameters()
                 adp = New SqlDataAdapter(cmd)
-                Dim DH1 As New DataTable
+                Dim dt_Total_Weight As New DataTable
                 con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DH1)
+                adp.Fill(dt_Total_Weight)
                 con.Close()
-                T_Total_Weight.Text = DH1.Rows(0).ItemArray(0).ToString
+                T_Total_Weight.Text = dt_Total_Weight.Rows(0).ItemArray(0).ToString
 
 
             Catch
@@ -693,13 +693,13 @@ sum(datediff(mi, PD.Entry_Date, PD.Finish_Date)), sum(datediff(mi, PD.Entry_Date
                 cmd = New SqlCommand(sql, con)
                 AddFilterParameters()
                 adp = New SqlDataAdapter(cmd)
-                Dim DH2 As New DataTable
+                Dim dt_Job_Time As New DataTable
                 con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
-                adp.Fill(DH2)
+                adp.Fill(dt_Job_Time)
                 con.Close()
-                T_TOTAL_JOBS_IN_HOURS.Text = DH2.Rows(0).ItemArray(1).ToString
-                T_TOTAL_JOB_MINUTES.Text = DH2.Rows(0).ItemArray(0).ToString
+                T_TOTAL_JOBS_IN_HOURS.Text = dt_Job_Time.Rows(0).ItemArray(1).ToString
+                T_TOTAL_JOB_MINUTES.Text = dt_Job_Time.Rows(0).ItemArray(0).ToString
 
 
             Catch
@@ -731,16 +731,16 @@ sum(datediff(mi, PD.Entry_Date, PD.Finish_Date)), sum(datediff(mi, PD.Entry_Date
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Name", CB_Supplier.Text)
             adp = New SqlDataAdapter(cmd)
-            Dim DH As New DataTable
+            Dim dt_Supplier As New DataTable
             con.Open()
             adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DH)
+            adp.Fill(dt_Supplier)
             con.Close()
-            If DH.Rows.Count = 0 Then
+            If dt_Supplier.Rows.Count = 0 Then
                 S_ID = ""
                 Return
             End If
-            DG_Temp.DataSource = DH
+            DG_Temp.DataSource = dt_Supplier
             S_ID = DG_Temp.Item(0, 0).Value.ToString
 
 
