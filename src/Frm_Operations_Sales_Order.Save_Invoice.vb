@@ -128,7 +128,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
             ' An I_ID of 0 means the order has no invoice number yet. A non-zero I_ID is kept as
             ' it is, so saving again never renumbers the invoice.
-            If I_ID = CDbl(0) Then
+            If I_ID = 0 Then
                 ' The new invoice number is the current highest I_ID plus one, taken inside this
                 ' transaction. For example, a highest I_ID of 4512 gives 4513.
                 sql = " Update Order_Main set  O_Date=@O_Date, I_ID = (Select MAX (I_ID) from Order_Main WITH (UPDLOCK, HOLDLOCK) ) +1                  
