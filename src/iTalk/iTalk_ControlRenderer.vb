@@ -42,17 +42,15 @@ Namespace iTalk
         End Sub
 
         Protected Overrides Sub OnRenderSeparator(e As ToolStripSeparatorRenderEventArgs)
-            If e.Vertical Then
-                Dim x As Integer = e.Item.Width \ 2
-                Using LinePen As New Pen(Color.FromArgb(200, 200, 200))
+            Using LinePen As New Pen(Color.FromArgb(200, 200, 200))
+                If e.Vertical Then
+                    Dim x As Integer = e.Item.Width \ 2
                     e.Graphics.DrawLine(LinePen, x, 4, x, e.Item.Height - 4)
-                End Using
-            Else
-                Dim y As Integer = e.Item.Height \ 2
-                Using LinePen As New Pen(Color.FromArgb(200, 200, 200))
+                Else
+                    Dim y As Integer = e.Item.Height \ 2
                     e.Graphics.DrawLine(LinePen, 4, y, e.Item.Width - 4, y)
-                End Using
-            End If
+                End If
+            End Using
         End Sub
     End Class
 End Namespace
