@@ -41,10 +41,8 @@ Public Class Frm_Setup_Services
         ' Uses the first appSettings entry, so its position in the config file matters.
         con.ConnectionString = (ConfigurationManager.AppSettings.[Get](0))
         Load_Grid_H()
-        ' DG_Menu's width is set again by Load_Grid, which runs next and keeps it at 770 on this screen size.
         If Frm_Main.Screen_Resolution = "1024x768" Then
             DG_FAST_HEADER.Width = 750
-            DG_Menu.Width = 770
         End If
         ' Starts on type 1, matching the header cell (0, 0) highlighted below.
         Header = 1
