@@ -1424,7 +1424,7 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
         con.Close()
 
         Dim Price As Double
-        Dim Price_Current, Discount, Price_New As String
+        Dim Discount As String
         If DT.Rows.Count = 0 Then
 
 
@@ -1521,12 +1521,10 @@ Values (@Description,@O_ID, @Entry_Date,@Barcode,@Item_Type, @Note,
         Frm_Operations_Sales_Order.T_New_Price.Text = Product_Price
 
         Price = CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)
-        Price_Current = Frm_Operations_Sales_Order.Total_Price
         Price = Math.Round(Price, 2)
 
         ' The discount percent is the drop from the list price as a share of it. A list total of
         ' 120 and a new price of 90 give (120 - 90) / 1.2 = 25.
-        Price_New = Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2)
 
         Frm_Operations_Sales_Order.T_Item_Discount.Text = Math.Round((CDbl(Frm_Operations_Sales_Order.Total_Price) - CDbl(Frm_Operations_Sales_Order.T_New_Price.Text)) / (0.01 * CDbl(Frm_Operations_Sales_Order.Total_Price)), 2)
         ' A list price of zero gives NaN for a new price of zero and negative infinity for a
