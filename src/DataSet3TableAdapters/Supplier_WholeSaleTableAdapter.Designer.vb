@@ -187,17 +187,19 @@ Namespace DataSet3TableAdapters
                 "in.Balance_Before, WholeSale_Main.Balance_Before_Gold,  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WholeSale_Main.Ba"& _ 
                 "lance_After, WholeSale_Main.Balance_After_Gold"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"from WholeSale_Details ,WholeSal"& _ 
                 "e_Main ,Suppliers  ,Display "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            Where Suppliers.ID=WholeSale_Main.C_ID a"& _ 
-                "nd WholeSale_Details.WS_ID=WholeSale_Main.ID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"and WholeSale_Main.ID='"" + WS_ID + ""' a"& _ 
+                "nd WholeSale_Details.WS_ID=WholeSale_Main.ID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"and WholeSale_Main.ID=@WS_ID a"& _ 
                 "nd WholeSale_Details.Delete_Flag='0'"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            "
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@WS_ID", Global.System.Data.SqlDbType.[Decimal], 9, Global.System.Data.ParameterDirection.Input, 18, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As DataSet3.Supplier_WholeSaleDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As DataSet3.Supplier_WholeSaleDataTable, ByVal WS_ID As Decimal) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(WS_ID,Decimal)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
@@ -209,8 +211,9 @@ Namespace DataSet3TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As DataSet3.Supplier_WholeSaleDataTable
+        Public Overloads Overridable Function GetData(ByVal WS_ID As Decimal) As DataSet3.Supplier_WholeSaleDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(WS_ID,Decimal)
             Dim dataTable As DataSet3.Supplier_WholeSaleDataTable = New DataSet3.Supplier_WholeSaleDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
