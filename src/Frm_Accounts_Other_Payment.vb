@@ -240,7 +240,7 @@ Public Class Frm_Accounts_Other_Payment
             cmd.Transaction = transaction
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
-            T_Account_USD.Text = dt.Rows(0).ItemArray(0)
+            Balance_Before = dt.Rows(0).ItemArray(0)
 
             sql = "Insert into Expense_Payment_Ref_Number (Dummy_Field)
 values ('') ; SELECT SCOPE_IDENTITY()"

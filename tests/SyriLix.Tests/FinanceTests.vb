@@ -868,6 +868,38 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' The account's payment voucher saved after the account's balance changed while it was open (another entry of 60):
+    ''' the voucher takes its 40 off the balance read at the save, 100 - 40 = 60, and its statement line shows that balance
+    ''' before (it took it off the balance of its opening, 40 - 40 = 0, and lost the other entry).
+    ''' </summary>
+    <Fact>
+    Public Sub Expense_payment_voucher_takes_its_amount_off_the_balance_at_its_save()
+        Login()
+        Dim name As String = Unique("SETTLE LATE")
+        Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency) values (@p0, '0', '0', 'USD'); select scope_identity()", name).ToString
+        Using d As New Dialogs
+            Forms.Frm_Main.NewExpensesEntryToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(name)
+            Dim ex As Frm_Operations_Expenses_New = Application.OpenForms.OfType(Of Frm_Operations_Expenses_New).Single()
+            ex.CB_Expense_Type.Text = "Payroll"
+            ex.T_AMOUNT_USD.Text = "40"
+            ex.CB_Settle_Payment.Checked = True
+            Click(ex.B_Save)
+            Dim pv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
+            pv.CB_Print_Receipt.Checked = False
+            pv.CB_Print_A4.Checked = False
+            pv.RB_Cash.Checked = True
+            pv.T_AMOUNT_usd.Text = "40"
+            Click(pv.B_Add)
+            Table("update Other_Accounts set Account_Balance='100' where ID=@p0", acc)
+            Click(pv.B_Save_Close)
+        End Using
+        Assert.Equal(60D, CDec(Scalar("select Account_Balance from Other_Accounts where ID=@p0", acc)))
+        Assert.Equal({100D, 60D}, Table("select Balance_Before, Balance_After from Other_Account_Statement where S_ID=@p0 and Reference='Payment Voucher'", acc).Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
+    End Sub
+
+    ''' <summary>
     ''' A client payment voucher of two bank-account lines, revoked line by line in Adjustments RV / PV: the
     ''' client's balance and the bank account come back, and each "Return PV" statement line carries the voucher's number
     ''' (a cheque or bank line's was bound to the line's own ID, as the cash lines' is not).
