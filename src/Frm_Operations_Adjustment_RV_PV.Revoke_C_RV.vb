@@ -262,10 +262,10 @@ Cashier_Usd,Safe_Cheques,Cashier_Cheques,Safe_Gold_22K,Safe_Secondary  from Fund
                 Balance_Before = DG_Drop(0, 0).Value.ToString
                 '2.UPDATE CLIENT BALANCE ACCORDING TO VOUCHER
                 Balance_After = CDbl(Balance_Before) + CDbl(Old_Amount_Cash)
-                sql = " Insert Into Client_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (N'" & Now & "',N'" & Old_Amount_Cash & "','0','" & Balance_Before & "','" & Balance_After & "','Return RV',@Client_ID,@Old_ID,'3')"
+                sql = " Insert Into Client_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (N'" & Now & "',N'" & Old_Amount_Cash & "','0','" & Balance_Before & "','" & Balance_After & "','Return RV',@Client_ID,@Ref_NO,'3')"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Client_ID", Old_Client_ID)
-                cmd.Parameters.AddWithValue("@Old_ID", Old_ID)
+                cmd.Parameters.AddWithValue("@Ref_NO", Old_Ref_NO)
                 cmd.Transaction = Transaction
                 cmd.ExecuteNonQuery()
                 sql = "Update Clients set Last_Transaction_Date='" & Now & "',account_balance = '" & Balance_After & "'  where id= @Client_ID"

@@ -982,6 +982,30 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' A receipt voucher paid by cheque, revoked in Adjustments RV / PV: its "Return RV" client statement line carries the
+    ''' voucher's number, as the cash and card lines' revoke does (it carried the line's own ID, so it named another voucher).
+    ''' </summary>
+    <Fact>
+    Public Sub Receipt_voucher_by_cheque_revoked_names_the_voucher()
+        Login()
+        Dim name As String = Unique("RV CHQ REF"), bank As String = Unique("RVC BANK")
+        Dim id As String = NewClient(name, "1000")
+        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim rv As Frm_Accounts_Client_Receipt_Voucher = OpenReceiptVoucher(id, name)
+            rv.RB_Cheque.Checked = True
+            rv.T_AMOUNT_usd.Text = "30"
+            rv.T_ChequeNum.Text = "500600"
+            Choose(rv.CB_Bank, bank)
+            Click(rv.B_Add)
+            Click(rv.B_Save_Close)
+            RevokeVouchers(Function(f) f.RB_C_RV, name, 1)
+        End Using
+        Dim voucher As String = Scalar("select Receipt_Number from Client_Payment_Details where C_ID=@p0", id).ToString
+        Assert.Equal(voucher, Scalar("select R_ID from Client_Statement where C_ID=@p0 and Reference='Return RV'", id).ToString)
+    End Sub
+
+    ''' <summary>
     ''' Adjustments RV / PV, Invoice Returns: revoking the return of 2 stones of 0.5 ct takes them back out of the stone
     ''' stock, 10 ct / 20 stones become 9 ct / 18 (the subtractions were reversed: -9 ct, -18 stones).
     ''' </summary>
