@@ -13,7 +13,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "INSERT INTO Inventory_Bulk_Price_Update_Log "
         sql &= "SELECT ID, Barcode, @Entry_Date, NULL, T_Total_Cost, T_Total_Selling, G_Weight_Gold as T_Equivalent_Gold_18K, "
         sql &= "@T_Silver_Ounce - Silver_Ounce AS Ounce_Difference, "
-        sql &= "((@T_Silver_Ounce - Silver_Ounce)  ) * G_Weight_Gold, @User, Silver_Ounce "
+        sql &= "((@T_Silver_Ounce - Silver_Ounce) / 31.1 ) * G_Weight_Gold, @User, Silver_Ounce "
         sql &= "FROM Inventory "
         sql &= "WHERE (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0 and G_Stock_Type='Silver'"
 
@@ -71,11 +71,11 @@ Partial Public Class Frm_Admin_Tool_Control
             silver_Ounce ='" & T_Silver_Ounce.Text & "',  "
                 If String.IsNullOrEmpty(Ceil_Value) Then
 
-                    sql &= " T_Total_Selling = T_Total_Selling + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 )*G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce) )*G_Weight_Gold) * (T_Profit_Percentage /100))  ,
-             T_Total_Selling_WS =  T_Total_Selling_WS + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 )*G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce) )*G_Weight_Gold) * (T_Profit_Percentage_WS /100))  , "
+                    sql &= " T_Total_Selling = T_Total_Selling + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 )*G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage /100))  ,
+             T_Total_Selling_WS =  T_Total_Selling_WS + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 )*G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS /100))  , "
                 Else
-                    sql &= "  T_Total_Selling = CEILING((T_Total_Selling + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 ) * G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce)  ) * G_Weight_Gold) * (T_Profit_Percentage / 100))) / " & Ceil_Value & ") * " & Ceil_Value & ",
-            T_Total_Selling_WS = CEILING((T_Total_Selling_WS + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 ) * G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce)  ) * G_Weight_Gold) * (T_Profit_Percentage_WS / 100))) / " & Ceil_Value & ") * " & Ceil_Value & ",
+                    sql &= "  T_Total_Selling = CEILING((T_Total_Selling + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 ) * G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage / 100))) / " & Ceil_Value & ") * " & Ceil_Value & ",
+            T_Total_Selling_WS = CEILING((T_Total_Selling_WS + (((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 ) * G_Weight_Gold) + ((((" & T_Silver_Ounce.Text & " - silver_Ounce) / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage_WS / 100))) / " & Ceil_Value & ") * " & Ceil_Value & ",
                         "
 
                 End If
@@ -108,7 +108,7 @@ Partial Public Class Frm_Admin_Tool_Control
                 sql &=
                     " T_Total_Cost = T_Total_Cost + (((" & T_Silver_Ounce.Text & " - Silver_Ounce) / 31.1)*G_Weight_Gold),
             T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + (((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ 31.1 )*G_Weight_Gold)  
-     Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0
+     Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0 and G_Stock_Type='Silver'
           and  Secondary_Currency_Flag ='0'  "
                 If Not CB_Include_Non_Fixed_Cost_Items.Checked() Then
                     sql &= "AND (Fixed_Selling_Price = '1') "
@@ -169,7 +169,7 @@ Partial Public Class Frm_Admin_Tool_Control
 
 
             End If
-            sql &= "Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0
+            sql &= "Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0 and G_Stock_Type='Silver'
              and  Secondary_Currency_Flag ='1' "
             If Not CB_Include_Non_Fixed_Cost_Items.Checked() Then
                 sql &= "AND (Fixed_Selling_Price = '1') "
@@ -189,15 +189,15 @@ Partial Public Class Frm_Admin_Tool_Control
              T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold)
                 "
                     Else
-                        sql &= " T_Total_Selling = T_Total_Selling + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") )*G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") )*G_Weight_Gold) * (T_Profit_Percentage /100))  ,
-             T_Total_Selling_WS =  T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") )*G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS /100))  ,
+                        sql &= " T_Total_Selling = T_Total_Selling + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage /100))  ,
+             T_Total_Selling_WS =  T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS /100))  ,
             T_Total_Cost = T_Total_Cost + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold),
                 T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold)
                 "
                     End If
                 Else
                     If Frm_Main.Currency_Control = "Multiply" Then
-                        sql &= " T_Total_Selling = CEILING((T_Total_Selling + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ")  ) * G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage / 100))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
+                        sql &= " T_Total_Selling = CEILING((T_Total_Selling + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage / 100))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
              T_Total_Selling_WS = CEILING((T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage_WS / 100))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
              T_Total_Cost = T_Total_Cost + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold),
             T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold)
@@ -213,7 +213,7 @@ Partial Public Class Frm_Admin_Tool_Control
                 End If
 
 
-                sql &= "Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0
+                sql &= "Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and G_Weight_Gold<>0 and G_Stock_Type='Silver'
              and  Secondary_Currency_Flag ='1'   "
                 If Not CB_Include_Non_Fixed_Cost_Items.Checked() Then
                     sql &= "AND (Fixed_Selling_Price = '1') "
@@ -223,31 +223,31 @@ Partial Public Class Frm_Admin_Tool_Control
 
                 If String.IsNullOrEmpty(Ceil_Value) Then
                     If Frm_Main.Currency_Control = "Multiply" Then
-                        sql &= "  Silver_Ounce ='" & T_Silver_Ounce.Text & "', T_Total_Selling = T_Total_Selling  + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage ))  ,
-             T_Total_Selling_WS =  T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS ))  ,
-            T_Total_Cost = T_Total_Cost + (((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold),
-            T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + (((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold)
+                        sql &= "  Silver_Ounce ='" & T_Silver_Ounce.Text & "', T_Total_Selling = T_Total_Selling  + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage ))  ,
+             T_Total_Selling_WS =  T_Total_Selling_WS + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS ))  ,
+            T_Total_Cost = T_Total_Cost + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold),
+            T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)/ " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold)
         
                 "
                     Else
-                        sql &= "  Silver_Ounce ='" & T_Silver_Ounce.Text & "', T_Total_Selling = T_Total_Selling  + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage ))  ,
-             T_Total_Selling_WS =  T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS ))  ,
-            T_Total_Cost = T_Total_Cost + (((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold),
-            T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + (((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold)
+                        sql &= "  Silver_Ounce ='" & T_Silver_Ounce.Text & "', T_Total_Selling = T_Total_Selling  + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage ))  ,
+             T_Total_Selling_WS =  T_Total_Selling_WS + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold) * (T_Profit_Percentage_WS ))  ,
+            T_Total_Cost = T_Total_Cost + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold),
+            T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce)* " & Frm_Main.LBP_RATE_SELL & ") / 31.1 )*G_Weight_Gold)
                 "
                     End If
                 Else
                     If Frm_Main.Currency_Control = "Multiply" Then
                         sql &= "  Silver_Ounce = '" & T_Silver_Ounce.Text & "', 
-            T_Total_Selling = CEILING((T_Total_Selling + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
-            T_Total_Selling_WS = CEILING((T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ")  / 31.1) * G_Weight_Gold) * (T_Profit_Percentage_WS))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
+            T_Total_Selling = CEILING((T_Total_Selling + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
+            T_Total_Selling_WS = CEILING((T_Total_Selling_WS + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ")  / 31.1) * G_Weight_Gold) * (T_Profit_Percentage_WS))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
             T_Total_Cost = T_Total_Cost + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold),
               T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) / " & Frm_Main.LBP_RATE_SELL & ") / 31.1  ) * G_Weight_Gold)  
                 "
                     Else
                         sql &= "  Silver_Ounce = '" & T_Silver_Ounce.Text & "', 
-            T_Total_Selling = CEILING((T_Total_Selling + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) * " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
-            T_Total_Selling_WS = CEILING((T_Total_Selling_WS + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) * " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage_WS))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
+            T_Total_Selling = CEILING((T_Total_Selling + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) * " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
+            T_Total_Selling_WS = CEILING((T_Total_Selling_WS + (((((" & T_Silver_Ounce.Text & " - Silver_Ounce) * " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold) * (T_Profit_Percentage_WS))) / " & CB_Ceil.SelectedItem.ToString() & ") * " & CB_Ceil.SelectedItem.ToString() & ",
             T_Total_Cost = T_Total_Cost + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) * " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold),
                 T_Total_Cost_before_Margin = T_Total_Cost_before_Margin + ((((" & T_Silver_Ounce.Text & " - Silver_Ounce) * " & Frm_Main.LBP_RATE_SELL & ") / 31.1 ) * G_Weight_Gold)
 

@@ -329,6 +329,49 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
+    ''' Align Silver Cost and Selling with the margin applied (no rounding) moves a silver piece by the ounce difference
+    ''' (10 on 31.1 g: 10) and logs that; its selling prices move by that plus the margin on it (the seed's percentage,
+    ''' 20 %: 12), or, as a multiplier on a secondary-currency piece (rate 1), by that times the multiplier (2: 20).
+    ''' A gold piece of the warehouse keeps its prices.
+    ''' </summary>
+    <Fact>
+    Public Sub align_silver_with_a_margin_moves_only_silver_pieces()
+        Dim warehouse As String = Unique("T62WH"), percent As String = Unique("T62P"), multiplier As String = Unique("T62M"), gold As String = Unique("T62G")
+        Dim add = Sub(code As String, stock As String, secondary As String, margin As Integer) Session.Table("insert into Inventory (Barcode, Warehouse, Inventory_Type, Delete_Flag, Fixed_Selling_Price, G_Stock_Type, G_Weight_Gold, Silver_Ounce, Secondary_Currency_Flag, T_Profit_Percentage, T_Profit_Percentage_WS, T_Total_Cost, T_Total_Cost_before_Margin, T_Total_Selling, T_Total_Selling_WS, Entry_Date) values (@p0, @p1, 'Gold PO', '0', '1', @p2, 31.1, 20, @p3, @p4, @p4, 100, 100, 200, 200, @p5)", code, warehouse, stock, secondary, margin, Now)
+        add(percent, "Silver", "0", 20)
+        add(gold, "Gold", "0", 20)
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            Dim saved = (main.Conf_Margin_Profit, main.Currency_Control, main.LBP_RATE_SELL)
+            admin.CB_Apply_Margin_Profit.Checked = True
+            admin.CB_ALL_DATES.Checked = True
+            admin.CB_Warehouse.Text = warehouse
+            admin.T_Silver_Ounce.Text = "30"
+            Session.Click(admin.B_Align_Silver_Cost_Selling)
+            main.Conf_Margin_Profit = "Multiplier"
+            main.Currency_Control = "Multiply"
+            main.LBP_RATE_SELL = "1"
+            add(multiplier, "Silver", "1", 2)
+            Try
+                Session.Click(admin.B_Align_Silver_Cost_Selling)
+            Finally
+                main.Conf_Margin_Profit = saved.Item1
+                main.Currency_Control = saved.Item2
+                main.LBP_RATE_SELL = saved.Item3
+                admin.Dispose()
+                main.Hide()
+            End Try
+            Assert.Equal({"Prices Updated Successfully ", "Prices Updated Successfully "}, d.Shown)
+        End Using
+        Dim prices = Function(code As String) Session.Table("select Silver_Ounce, T_Total_Cost, T_Total_Cost_before_Margin, T_Total_Selling, T_Total_Selling_WS from Inventory where Barcode=@p0", code).Rows(0).ItemArray.Select(Function(v) Math.Round(CDec(v), 2))
+        Assert.Equal({30D, 110D, 110D, 212D, 212D}, prices(percent))
+        Assert.Equal({30D, 110D, 110D, 220D, 220D}, prices(multiplier))
+        Assert.Equal({20D, 100D, 100D, 200D, 200D}, prices(gold))
+        Assert.Equal(10D, Math.Round(CDec(Session.Scalar("select Amount_Difference from Inventory_Bulk_Price_Update_Log where Barcode=@p0", percent)), 2))
+    End Sub
+
+    ''' <summary>
     ''' Admin Layout Customization asks for a template when Delete is clicked right after it opens (none picked)
     ''' and when Apply is clicked with only a name typed.
     ''' </summary>
