@@ -102,6 +102,7 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
 
                 ' Only '0' rows are sent. Numbers starting 961 take the local route, others longer
                 ' than 8 characters the international one, and shorter ones are skipped.
+                Result = ""
                 If DG.Item(7, i).Value.ToString = "0" Then
                     If Mobile.StartsWith("961") Then 'publishing SMS through Broadnet SMS API
                         Result = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile, message_Body, Frm_Main.Sender_ID)
@@ -109,15 +110,17 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
                         Result = Cls_Send_SMS_Broadnet.FnSendSMSType_International(Bulk_ID, Mobile, message_Body, Frm_Main.Sender_ID)
                     End If
                 End If
-                ' Every row is marked '1', including 'R0' and skipped rows, whatever Result holds.
-                sql = " update Bulk_SMS_Failure set status ='1',Reprocess_By=@Reprocess_By,Reprocess_Date=@Reprocess_Date where Id= @Id"
-                cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Reprocess_By", Frm_Login.T_USER.Text.ToUpper)
-                cmd.Parameters.AddWithValue("@Reprocess_Date", Entry_Date)
-                cmd.Parameters.AddWithValue("@Id", DG.Item(1, i).Value.ToString)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                ' Only a row sent here is marked '1'; 'R0' and skipped rows stay pending.
+                If Result = "1" Then
+                    sql = " update Bulk_SMS_Failure set status ='1',Reprocess_By=@Reprocess_By,Reprocess_Date=@Reprocess_Date where Id= @Id"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Reprocess_By", Frm_Login.T_USER.Text.ToUpper)
+                    cmd.Parameters.AddWithValue("@Reprocess_Date", Entry_Date)
+                    cmd.Parameters.AddWithValue("@Id", DG.Item(1, i).Value.ToString)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                End If
                 i += 1
             Loop Until i = DG.RowCount - 1
 

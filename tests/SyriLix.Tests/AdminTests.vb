@@ -140,6 +140,25 @@ Public Class AdminTests
         Assert.Equal("Scheduled MSG: " & (counted - 1), Forms.Frm_Main.L_Scheduled_Messages.Text)
     End Sub
 
+    ''' <summary>
+    ''' Reprocess Pending SMS (Pending SMS's double-click) sends the pending ('0') SMS of a Lebanese number and marks it
+    ''' reprocessed; an SMS it does not send (one the gateway refused, 'R0', or a number too short for either route)
+    ''' stays pending.
+    ''' </summary>
+    <Fact>
+    Public Sub reprocess_pending_sms_marks_only_the_sms_it_sent()
+        Login()
+        Dim body As String = Unique("Pending SMS")
+        Dim ids As String() = {("96170123456", "0"), ("96170123457", "R0"), ("1234", "0")}.Select(Function(r) Scalar("insert into Bulk_SMS_Failure (Entry_Date, Bulk_ID, Mobile, Body, Sender_ID, Status) values (@p0, 1, @p1, @p2, 'SYRILIX', @p3); select scope_identity()", Now, r.Item1, body, r.Item2).ToString).ToArray()
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim rp As Frm_Bulk_SMS_Reprocess_Pending = MainWindow.Opened(Sub() Raise(Forms.Frm_Main, "L_Pending_SMS_DoubleClick")).OfType(Of Frm_Bulk_SMS_Reprocess_Pending).Single()
+            Click(rp.B_Load_Details)
+            Click(rp.Button2)
+            rp.Close()
+        End Using
+        Assert.Equal({"1", "R0", "0"}, ids.Select(Function(id) Scalar("select Status from Bulk_SMS_Failure where ID=@p0", id).ToString.Trim))
+    End Sub
+
     ''' <summary>After login the configured main screen (Template_Lite, Al Obvezo), else a Stock user's profile, picks the main window shown.</summary>
     <Fact>
     Public Sub login_shows_the_configured_main_window_variant()
