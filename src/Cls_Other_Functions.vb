@@ -359,11 +359,15 @@ Public Class Cls_Other_Functions
                 ms.SetLength(0) ' Important: Reset stream before re-saving
             Loop
 
+            ' The bitmap is read back from the last JPEG bytes saved, the ones kept under the limit.
+            ' Image.FromStream needs its stream open while the image lives, so it gets its own copy.
+            resizedSquareBitmap.Dispose()
+            resizedSquareBitmap = Image.FromStream(New System.IO.MemoryStream(ms.ToArray()))
             ms.Dispose()
             ms.Flush()
         End Using
 
-        ' Return directly the resized bitmap object (not from stream)
+        ' Return the bitmap decoded from the compressed JPEG bytes
         Return resizedSquareBitmap
     End Function
 
