@@ -66,8 +66,8 @@ Partial Public Class Frm_LOGO
         Try
             con.Open()
             ' No primary key or unique constraint is declared, so the explicit IDs inserted below
-            ' are not checked for uniqueness. Running those inserts again adds more rows with the
-            ' same ID instead of failing.
+            ' are not checked for uniqueness. Each insert therefore runs only while its ID is not
+            ' there yet, and a second run adds no row with the same ID.
             Dim cb As New SqlCommand("
             
         CREATE TABLE [dbo].[Profiles](
@@ -155,9 +155,12 @@ Partial Public Class Frm_LOGO
             ' may have it ON. It is switched OFF in the same batch so the Profile_Access_Details
             ' inserts can turn it on for their own table.
             Dim cb As New SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[Profiles] WHERE [ID] = 1)
+BEGIN
       SET IDENTITY_INSERT [dbo].[Profiles] ON 
      INSERT [dbo].[Profiles] ([ID], [Profile_Name]) VALUES (CAST(1 AS Numeric(18, 0)), N'Admin')
      SET IDENTITY_INSERT [dbo].[Profiles] OFF 
+END
                 ", con)
             cb.ExecuteNonQuery()
             con.Close()
@@ -171,9 +174,12 @@ Partial Public Class Frm_LOGO
         Try
             con.Open()
             Dim cb As New SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[Profiles] WHERE [ID] = 2)
+BEGIN
       SET IDENTITY_INSERT [dbo].[Profiles] ON 
    INSERT [dbo].[Profiles] ([ID], [Profile_Name]) VALUES (CAST(2 AS Numeric(18, 0)), N'Stock')
      SET IDENTITY_INSERT [dbo].[Profiles] OFF 
+END
                 ", con)
             cb.ExecuteNonQuery()
             con.Close()
@@ -188,9 +194,12 @@ Partial Public Class Frm_LOGO
         Try
             con.Open()
             Dim cb As New SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[Profiles] WHERE [ID] = 3)
+BEGIN
       SET IDENTITY_INSERT [dbo].[Profiles] ON 
    INSERT [dbo].[Profiles] ([ID], [Profile_Name]) VALUES (CAST(3 AS Numeric(18, 0)), N'Sales')
      SET IDENTITY_INSERT [dbo].[Profiles] OFF 
+END
                 ", con)
             cb.ExecuteNonQuery()
             con.Close()
@@ -206,9 +215,12 @@ Partial Public Class Frm_LOGO
             con.Open()
             ' Admin profile, P_ID 1: every right is ON.
             Dim cb As New SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[Profile_Access_Details] WHERE [ID] = 1)
+BEGIN
    SET IDENTITY_INSERT [dbo].[Profile_Access_Details] ON 
 INSERT [dbo].[Profile_Access_Details] ([ID], [P_ID], [Tools], [Tools_Inventory_Reception], [Tools_Inventory_Report], [Tools_Inventory_Reprint], [Tools_Exchange_Rates], [Setup], [ACCT_Bank_Accounts], [ACCT_Warehouses], [Daily_Management], [Operations], [Op_Inventory_Management], [Op_Inventory_Transfer], [Op_Inventory_Reception], [OP_Sales], [OP_Exceed_Allowed_Discount], [OP_Consignment], [Op_Consignment_Actions], [Op_Expenses], [Op_Clients], [OP_Clients_PV], [Op_Supplier], [OP_Adjustments], [OP_Inventory_Validation], [OP_Payroll], [OP_Repair_Price_Update], [Op_Quotation], [Gen_User_Maintenance], [Gen_Update_Warehouse], [Gen_Adjustment_Flag], [Gen_Show_Cost_Price], [Gen_Bulk_Features], [Gen_Software_Update], [Gen_SMS], [Reports], [Rep_Clients], [Rep_Suppliers], [Rep_Expenses], [Rep_Funds], [Rep_Inventory], [Rep_Inventory_Audit_Log], [Rep_Management_Reports], [Rep_Dashboard], [Rep_Date_Range_Access]) VALUES (CAST(1 AS Numeric(18, 0)), CAST(1 AS Numeric(18, 0)), N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ')
 SET IDENTITY_INSERT [dbo].[Profile_Access_Details] OFF
+END
                 ", con)
             cb.ExecuteNonQuery()
             con.Close()
@@ -224,9 +236,12 @@ SET IDENTITY_INSERT [dbo].[Profile_Access_Details] OFF
             con.Open()
             ' Stock profile, P_ID 2: every right is ON, the same as Admin.
             Dim cb As New SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[Profile_Access_Details] WHERE [ID] = 2)
+BEGIN
    SET IDENTITY_INSERT [dbo].[Profile_Access_Details] ON 
 INSERT [dbo].[Profile_Access_Details] ([ID], [P_ID], [Tools], [Tools_Inventory_Reception], [Tools_Inventory_Report], [Tools_Inventory_Reprint], [Tools_Exchange_Rates], [Setup], [ACCT_Bank_Accounts], [ACCT_Warehouses], [Daily_Management], [Operations], [Op_Inventory_Management], [Op_Inventory_Transfer], [Op_Inventory_Reception], [OP_Sales], [OP_Exceed_Allowed_Discount], [OP_Consignment], [Op_Consignment_Actions], [Op_Expenses], [Op_Clients], [OP_Clients_PV], [Op_Supplier], [OP_Adjustments], [OP_Inventory_Validation], [OP_Payroll], [OP_Repair_Price_Update], [Op_Quotation], [Gen_User_Maintenance], [Gen_Update_Warehouse], [Gen_Adjustment_Flag], [Gen_Show_Cost_Price], [Gen_Bulk_Features], [Gen_Software_Update], [Gen_SMS], [Reports], [Rep_Clients], [Rep_Suppliers], [Rep_Expenses], [Rep_Funds], [Rep_Inventory], [Rep_Inventory_Audit_Log], [Rep_Management_Reports], [Rep_Dashboard], [Rep_Date_Range_Access]) VALUES (CAST(2 AS Numeric(18, 0)), CAST(2 AS Numeric(18, 0)), N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ')
 SET IDENTITY_INSERT [dbo].[Profile_Access_Details] OFF
+END
                 ", con)
             cb.ExecuteNonQuery()
             con.Close()
@@ -245,9 +260,12 @@ SET IDENTITY_INSERT [dbo].[Profile_Access_Details] OFF
             ' rights for a profile have to be found by P_ID, not by ID. For example, the 6th to
             ' 8th values (Setup, ACCT_Bank_Accounts, ACCT_Warehouses) are OFF for Sales.
             Dim cb As New SqlCommand("
+IF NOT EXISTS (SELECT 1 FROM [dbo].[Profile_Access_Details] WHERE [ID] = 4)
+BEGIN
    SET IDENTITY_INSERT [dbo].[Profile_Access_Details] ON 
 INSERT [dbo].[Profile_Access_Details] ([ID], [P_ID], [Tools], [Tools_Inventory_Reception], [Tools_Inventory_Report], [Tools_Inventory_Reprint], [Tools_Exchange_Rates], [Setup], [ACCT_Bank_Accounts], [ACCT_Warehouses], [Daily_Management], [Operations], [Op_Inventory_Management], [Op_Inventory_Transfer], [Op_Inventory_Reception], [OP_Sales], [OP_Exceed_Allowed_Discount], [OP_Consignment], [Op_Consignment_Actions], [Op_Expenses], [Op_Clients], [OP_Clients_PV], [Op_Supplier], [OP_Adjustments], [OP_Inventory_Validation], [OP_Payroll], [OP_Repair_Price_Update], [Op_Quotation], [Gen_User_Maintenance], [Gen_Update_Warehouse], [Gen_Adjustment_Flag], [Gen_Show_Cost_Price], [Gen_Bulk_Features], [Gen_Software_Update], [Gen_SMS], [Reports], [Rep_Clients], [Rep_Suppliers], [Rep_Expenses], [Rep_Funds], [Rep_Inventory], [Rep_Inventory_Audit_Log], [Rep_Management_Reports], [Rep_Dashboard], [Rep_Date_Range_Access]) VALUES (CAST(4 AS Numeric(18, 0)), CAST(3 AS Numeric(18, 0)), N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'OFF       ', N'OFF       ', N'OFF       ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'OFF       ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'OFF       ', N'ON        ', N'OFF       ', N'OFF       ', N'OFF       ', N'OFF       ', N'OFF       ', N'OFF       ', N'OFF       ', N'OFF       ', N'ON        ', N'OFF       ', N'OFF       ', N'ON        ', N'ON        ', N'ON        ', N'OFF       ', N'ON        ', N'ON        ', N'ON        ', N'ON        ', N'ON        ')
 SET IDENTITY_INSERT [dbo].[Profile_Access_Details] OFF
+END
                 ", con)
             cb.ExecuteNonQuery()
             con.Close()
