@@ -191,9 +191,12 @@ Partial Public Class Frm_LOGO
             ' ALTERs so every listed column exists even on an older table. Image_DB is left out of
             ' the list and stays NULL.
             Dim com As New SqlCommand("
+            IF NOT EXISTS (SELECT 1 FROM [dbo].[Setup_Description] WHERE [ID] = 0)
+            BEGIN
             SET IDENTITY_INSERT [dbo].[Setup_Description] ON 
             INSERT [dbo].[Setup_Description] ([ID], [Description], [Selling_Price], [Delete_Flag], [Delete_User], [Delete_date], [Fore_Color], [Back_Color], [Cost_Price], [Link_Stock], [Barcode], [VAT_Percentage]) VALUES (CAST(0 AS Numeric(18, 0)), N' ', CAST(0.00 AS Numeric(18, 2)), N'1         ', NULL, NULL, N'255,0,0,0', N'255,255,255,255', CAST(0.00 AS Numeric(18, 2)), N'0         ', N'0', CAST(0.00 AS Numeric(18, 2)))
             SET IDENTITY_INSERT [dbo].[Setup_Description] OFF
+            END
 ", con)
             com.ExecuteNonQuery()
             con.Close()

@@ -423,9 +423,12 @@ SET IDENTITY_INSERT Expense_Payment_Ref_Number ON
             con.Open()
             Dim cmd As New SqlClient.SqlCommand _
                     ("
+        IF NOT EXISTS (SELECT 1 FROM [dbo].[VELTENIX_CONFIG] WHERE [ID] = 1)
+        BEGIN
         SET IDENTITY_INSERT [dbo].[VELTENIX_CONFIG] ON 
 INSERT [dbo].[VELTENIX_CONFIG] ([ID], [Simplified_Inventory_View],  [Simplified_Client_View], [Access_Gold_Inventory], [Access_Gems_Inventory], [Access_Diamond_Inventory], [Access_Gold_Predefined_Price_Inventory]) VALUES (CAST(1 AS Numeric(18, 0)), N'0         ', N'1         ', N'1         ', N'1         ', N'1         ', N'1         ')
 SET IDENTITY_INSERT [dbo].[VELTENIX_CONFIG] OFF
+END
 
 ", con)
             cmd.ExecuteNonQuery()
