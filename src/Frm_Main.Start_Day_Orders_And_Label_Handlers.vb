@@ -111,12 +111,11 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
             con.Close()
 
             ' Soft-deletes uninvoiced orders (I_ID '0') that are still live and stamps them 'START
-            ' DAY'. Both conditions must differ, so an order is kept when either its operation_day
-            ' or its Operation_Day_Order_ID matches the new values. This runs after the new ID is
-            ' computed because it filters on it.
+            ' DAY'. Only an order of the new day with the new Operation_Day_Order_ID is kept. This
+            ' runs after the new ID is computed because it filters on it.
             sql = " Update Order_Main Set O_Status='1', Modified_By='START DAY',Delete_Flag='1',
                 Delete_By='START DAY',Delete_Date=@Delete_Date  where I_ID ='0' and Delete_Flag='0'
-            and operation_day <> @Operation_Day and Operation_Day_Order_ID <> @Order_ID "
+            and not (operation_day = @Operation_Day and Operation_Day_Order_ID = @Order_ID) "
 
 
             cmd = New SqlCommand(sql, con)

@@ -180,6 +180,33 @@ Public Class AdminTests
             MainWindow.Login("ADMIN", "admin").Hide()
         End Using
     End Sub
+    ''' <summary>Start Day soft-deletes an earlier day's uninvoiced order also when it carries the new day's order ID (both had to differ, so it stayed live).</summary>
+    <Fact>
+    Public Sub start_day_drops_an_earlier_days_open_order_with_the_new_order_id()
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim closed As Object = Session.Scalar("select max(order_ID) from Operation_Day where Status='1' and Operation_Day=@p0", Today)
+            Dim newId As Integer = If(IsDBNull(closed), 0, CInt(closed)) + 1
+            Dim open As Integer = CInt(Session.Scalar("select count(*) from Operation_Day where Status='0' and Operation_Day=@p0 and order_id=@p1", Today, newId))
+            Dim stale As String = Session.Scalar("insert into Order_Main (C_ID, O_Date, O_Status, Total, Operation_Day, Operation_Day_Order_ID, Shift_ID, I_ID, Delete_Flag) values (0, @p0, '0', 10, @p1, @p2, '1', 0, '0'); select scope_identity()", CStr(Now), Today.AddDays(-3), newId).ToString
+            Try
+                main.DAY_FLAG = 0
+                main.MI_Start_Day.PerformClick()
+                Dialogs.Pump()
+                Assert.Contains("Start DAY Successfully Done!", d.Shown)
+                Assert.Equal("1", Session.Scalar("select Delete_Flag from Order_Main where ID=@p0", stale).ToString.Trim)
+            Finally
+                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Setup_Exchange_Rates OrElse TypeOf x Is Frm_Setup_Funds).ToList()
+                    f.Close()
+                Next
+                Session.Table("delete from Operation_Day where Status='0' and Operation_Day=@p0 and order_id=@p1", Today, newId)
+                For i As Integer = 1 To open
+                    Session.Table("insert into Operation_Day (Operation_Day, Status, order_id) values (@p0, '0', @p1)", Today, newId)
+                Next
+                MainWindow.Login("ADMIN", "admin").Hide()
+            End Try
+        End Using
+    End Sub
     <Fact>
     Public Sub new_user_and_user_maintenance_save_and_list()
         Using d As New Dialogs
