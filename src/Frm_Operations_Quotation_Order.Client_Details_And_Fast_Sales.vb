@@ -96,10 +96,10 @@ Partial Public Class Frm_Operations_Quotation_Order
         'Fingerprint
         Dim thumbClientId As String = ""
         ' Invoke is synchronous, so sql and thumbClientId are both assigned before the command
-        ' below is built. The fingerprint is looked up by the first cell of DG_Temp, not by C_ID.
+        ' below is built. The fingerprint is looked up by C_ID, the client the details are for.
         Me.Invoke(New FunctionCall(Sub()
                                        sql = "select ThumbImp from Clients where id = @ID ;"
-                                       thumbClientId = DG_Temp.Item(0, 0).Value.ToString
+                                       thumbClientId = C_ID
                                    End Sub))
 
         cmd = New SqlCommand(sql, con)

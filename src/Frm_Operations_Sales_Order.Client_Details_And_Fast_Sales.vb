@@ -94,7 +94,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
             Me.Invoke(New FunctionCall(Sub() sql = "select ThumbImp from Clients where id =@ID ;"))
             cmd = New SqlClient.SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@ID", DG_Temp(0, 0).Value.ToString)
+            cmd.Parameters.AddWithValue("@ID", C_ID)
             con.Open()
             Dim dataReader = cmd.ExecuteReader
 

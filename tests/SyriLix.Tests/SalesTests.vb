@@ -983,25 +983,30 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>Double-clicking the client's name on a consignment order opens the client's details with that client's fingerprint (it was read for the id left in the order's temporary grid).</summary>
+    ''' <summary>Double-clicking the client's name on a consignment, sales or quotation order opens the client's details with that client's fingerprint (it was read for the id left in the order's temporary grid).</summary>
     <Fact>
-    Public Sub Consignment_client_details_carry_the_clients_fingerprint()
+    Public Sub Order_client_details_carry_the_clients_fingerprint()
         Login()
         Dim client As String = Unique("THUMB CLIENT")
         Table("update Clients set ThumbImp=@p0 where ID=@p1", New Byte() {7, 7, 7}, NewClient(client, "0"))
+        Dim check As Action(Of Form) = Sub(order)
+                                           Try
+                                               Forms.Frm_Accounts_Client_New.Template = Nothing
+                                               Raise(order, "T_Client_Name_DoubleClick")
+                                               Assert.NotNull(Forms.Frm_Accounts_Client_New.Template)
+                                           Finally
+                                               Forms.Frm_Accounts_Client_New.Dispose()
+                                               order.Close()
+                                           End Try
+                                       End Sub
         Using d As New Dialogs
             Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
             co.Receiver = "New Order"
             co.Show()
             PickInLookUp(client)
-            Try
-                Forms.Frm_Accounts_Client_New.Template = Nothing
-                Raise(co, "T_Client_Name_DoubleClick")
-                Assert.NotNull(Forms.Frm_Accounts_Client_New.Template)
-            Finally
-                Forms.Frm_Accounts_Client_New.Dispose()
-                co.Close()
-            End Try
+            check(co)
+            check(NewSale(client))
+            check(NewQuotation(client))
         End Using
     End Sub
 
