@@ -109,17 +109,17 @@ Partial Public Class Frm_Customer_360
     End Sub
 
     Private Sub B_Scroll_Down_Click(sender As Object, e As EventArgs) Handles BP_Scroll_Down.Click
-        ' The outer Try absorbs the out-of-range index at the first or last row. Row_Position then
-        ' keeps the value it had already moved to.
+        ' The outer Try absorbs the out-of-range index past the first or last row. The next row is
+        ' selected first, so the selection and Row_Position stay where they were.
         Try
             ' The inner Try lets the selection still move when the grid cannot scroll any further.
             Try
                 DG.FirstDisplayedScrollingRowIndex += 1
             Catch
             End Try
+            DG.Rows(Row_Position + 1).Selected = True
             DG.Rows(Row_Position).Selected = False
             Row_Position += 1
-            DG.Rows(Row_Position).Selected = True
             ' The handler reads only the selected row and ignores its arguments, so the scroll
             ' buttons can call it with Nothing.
             DG_CellContentClick(Nothing, Nothing)
@@ -201,9 +201,9 @@ Partial Public Class Frm_Customer_360
                 DG.FirstDisplayedScrollingRowIndex -= 1
             Catch
             End Try
+            DG.Rows(Row_Position - 1).Selected = True
             DG.Rows(Row_Position).Selected = False
             Row_Position -= 1
-            DG.Rows(Row_Position).Selected = True
             DG_CellContentClick(Nothing, Nothing)
         Catch
         End Try

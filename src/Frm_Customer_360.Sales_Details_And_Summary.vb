@@ -68,7 +68,7 @@ Partial Public Class Frm_Customer_360
         End If
         ' Gold weights are negated like the amounts, so summed weights net out returned pieces.
         sql = sql & " UNION ALL select  Od.Barcode,C.Name,ord.Return_Number,Orr.Entry_Date as [Date],o.O_ID as [Order#],I.Category,
-       'Returned- '+ od.Description,ord.Price*(-1) , ord.qty*(-1),ord.qty*(-1), ord.Price*(-1)* ord.qty, od.Unit_Price*(-1)* ord.qty, ord.Item_Discount,
+       'Returned- '+ od.Description,ord.Price*(-1) , od.Unit_Price*(-1), ord.qty*(-1),ord.qty*(-1), ord.Price*(-1)* ord.qty, ord.Item_Discount,
        ord.Final_Price*(-1),ord.Final_Price*(-1),Appraisal_Price, (case od.Stock_Type 
             when '9K' then (od.Weight_Gold*" & My.Forms.Frm_Main.Stock_Type_9K_Value & "/995) when '18K' then (od.Weight_Gold*" & My.Forms.Frm_Main.Stock_Type_18K_Value & "/995) when '14K' then (od.Weight_Gold*" & My.Forms.Frm_Main.Stock_Type_14K_Value & "/995) when '21K' then (od.Weight_Gold*" & My.Forms.Frm_Main.Stock_Type_21K_Value & "/995) when '22K' then (od.Weight_Gold*" & My.Forms.Frm_Main.Stock_Type_22K_Value & "/995) when '24K' then (od.Weight_Gold*" & My.Forms.Frm_Main.Stock_Type_24K_Value & "/995) Else '0' End ) *(-1) as [Weight995] ,
        ord.total_Cost*(-1),Weight_Diamond_A,Weight_OS,od.Stock_Type,od.Inventory_Type,od.Invoice_Text,

@@ -161,6 +161,42 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
+    ''' Customer 360's Sales Details of a piece sold and returned: the return's line shows its unit price, quantity and
+    ''' total in their own columns (they sat one column off); scroll-down pressed past the last line, then scroll-up,
+    ''' selects the line before the last (the position ran past the end and scroll-up threw there for good).
+    ''' </summary>
+    <Fact>
+    Public Sub Customer_360_sales_details_list_a_return_in_its_columns_and_scroll_back()
+        Session.Login()
+        Dim client As String = Session.Unique("C360 RET")
+        Session.NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "2")
+            SellForCash(d, client, barcode, False)
+            Dim sold As DataRow = Session.Table("select od.ID, o.I_ID, o.C_ID, od.Price, od.Unit_Price, od.Final_Price from Order_Details od, Order_Main o where od.O_ID=o.O_ID and od.Entry_Date=o.O_Date and od.Barcode=@p0", barcode).Rows(0)
+            Dim number As Long = CLng(Session.Scalar("select isnull(max(Return_Number), 0) + 1 from Order_Return"))
+            Dim at As Date = Now.Date.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds))
+            Session.Table("insert into Order_Return (Warehouse, Return_Number, Invoice_Number, Entry_Date, C_ID) values ('MAIN', @p0, @p1, @p2, @p3); insert into Order_Return_Details (Warehouse, Return_Number, Invoice_Number, Entry_Date, Price, Qty, Total_Price, Final_Price, OD_ID, Delete_Flag) values ('MAIN', @p0, @p1, @p2, @p4, 1, @p4, @p5, @p6, '0')", number, sold("I_ID").ToString, at, sold("C_ID"), sold("Price"), sold("Final_Price"), sold("ID"))
+            Dim c360 As Frm_Customer_360 = Session.Forms.Frm_Customer_360
+            c360.C_ID = sold("C_ID").ToString
+            c360.Show()
+            Session.Click(c360.B_SALES_DETAILS)
+            Dim last As Integer = c360.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow) - 1
+            Assert.StartsWith("Returned- ", c360.DG.Item("Description", last).Value.ToString)
+            Assert.Equal({-CDec(sold("Unit_Price")), -1D, -CDec(sold("Price"))}, {"Unit_Price", "Qty", "Total_Price"}.Select(Function(c) CDec(c360.DG.Item(c, last).Value)))
+            c360.DG.ClearSelection()
+            c360.DG.Rows(last).Selected = True
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c360.DG, {New DataGridViewCellEventArgs(1, last)})
+            For i As Integer = 1 To 3
+                Session.Click(c360.BP_Scroll_Down)
+            Next
+            Session.Click(c360.BP_Scroll_Up)
+            Assert.Equal({c360.DG.RowCount - 2}, c360.DG.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index))
+            c360.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Wishlist: an item on one client's wishlist can be put on another client's too (any client's entry refused it);
     ''' the same item twice on one wishlist is still refused.
     ''' </summary>
