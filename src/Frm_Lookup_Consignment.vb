@@ -101,7 +101,7 @@ Public Class Frm_Lookup_Consignment
                      " from Clients c, Consignment_Main S where  C.ID = S.C_ID and I_ID=@I_ID and Name like '%' + @Client + '%'  and S.Delete_Flag='0' "
         ElseIf T_Barcode.Text <> "" Then
             sql = " select I_ID as [CONSIGNMENT#],O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Total,Email,S.Counter" +
-                     " from Clients c, Consignment_Main S,Consignment_Details OD where  od.Entry_Date= O_Date and od.Barcode =@Barcode and   C.ID = S.C_ID  and Name like '%' + @Client + '%'  and S.Delete_Flag='0' "
+                     " from Clients c, Consignment_Main S,Consignment_Details OD where  od.Entry_Date= O_Date and od.O_ID = S.O_ID and od.Barcode =@Barcode and   C.ID = S.C_ID  and Name like '%' + @Client + '%'  and S.Delete_Flag='0' "
 
         Else
             sql = " select I_ID as [CONSIGNMENT#],O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Total,Email,Counter" +

@@ -1010,6 +1010,27 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>Re-Print Consignment by a barcode lists only the consignment that holds it, not another one opened in the same second (its lines were matched by time alone).</summary>
+    <Fact>
+    Public Sub Consignment_look_up_by_barcode_lists_only_its_consignment()
+        Login()
+        Dim client As String = Unique("MEMO TWIN")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Consign(client, barcode)
+            ' Another counter's consignment opened in the same second, with the next order number.
+            Table("insert into Consignment_Main (O_ID, O_Date, I_ID, C_ID, Total, Delete_Flag, Counter) select O_ID + 1, O_Date, I_ID + 1, C_ID, 0, '0', 'C2' from Consignment_Main where O_Date=(select Entry_Date from Consignment_Details where Barcode=@p0)", barcode)
+            Dim lk As Frm_Lookup_Consignment = Forms.Frm_Lookup_Consignment
+            lk.receiver = "Report"
+            lk.Show()
+            lk.T_Barcode.Text = barcode
+            NoErrors(Sub() lk.B_Search_Click(Nothing, Nothing))
+            Assert.Single(lk.DG.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
+            lk.Close()
+        End Using
+    End Sub
+
     ''' <summary>With a piece whose loss was left empty (stock taken in without one): the consignment takes it at the price of the same piece with no loss (the empty loss threw and the line was not added).</summary>
     <Fact>
     Public Sub Consignment_takes_a_piece_without_loss()
