@@ -846,26 +846,32 @@ Public Class FinanceTests
         Dim name As String = Unique("SETTLE ACC")
         Table("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency, Phone, Mobile, Email, Address) values (@p0, '0', '0', 'USD', '01222333', '70444555', 'a@x.example', 'HAMRA STREET')", name)
         Using d As New Dialogs
-            Forms.Frm_Main.NewExpensesEntryToolStripMenuItem.PerformClick()
-            Dialogs.Pump()
-            PickInLookUp(name)
-            Dim ex As Frm_Operations_Expenses_New = Application.OpenForms.OfType(Of Frm_Operations_Expenses_New).Single()
-            ex.CB_Expense_Type.Text = "Payroll"
-            ex.T_AMOUNT_USD.Text = "40"
-            ex.CB_Settle_Payment.Checked = True
-            Click(ex.B_Save)
-            Dim pv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
-            pv.CB_Print_Receipt.Checked = False
-            pv.CB_Print_A4.Checked = True
-            pv.RB_Cash.Checked = True
-            pv.T_AMOUNT_usd.Text = "40"
-            Click(pv.B_Add)
+            Dim pv As Frm_Accounts_Other_Payment = SettledExpenseVoucher(name, True)
             Click(pv.B_Save_Close)
             For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is Frm_Print_Account_PV_A4_Dynamic OrElse TypeOf x Is Frm_Print_Account_PV_A4).ToList() : f.Close() : Next
         End Using
         Dim printed As DataRow = Table("select Phone, Address from Z_Receipt_Manager where Name=@p0", name).Rows(0)
         Assert.Equal({"70444555", "HAMRA STREET"}, {printed("Phone").ToString, printed("Address").ToString})
     End Sub
+
+    ''' <summary>A Payroll expense of 40 for the account, saved with Settle Payment: its payment voucher, paid 40 in cash and added.</summary>
+    Private Function SettledExpenseVoucher(name As String, printA4 As Boolean) As Frm_Accounts_Other_Payment
+        Forms.Frm_Main.NewExpensesEntryToolStripMenuItem.PerformClick()
+        Dialogs.Pump()
+        PickInLookUp(name)
+        Dim ex As Frm_Operations_Expenses_New = Application.OpenForms.OfType(Of Frm_Operations_Expenses_New).Single()
+        ex.CB_Expense_Type.Text = "Payroll"
+        ex.T_AMOUNT_USD.Text = "40"
+        ex.CB_Settle_Payment.Checked = True
+        Click(ex.B_Save)
+        Dim pv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
+        pv.CB_Print_Receipt.Checked = False
+        pv.CB_Print_A4.Checked = printA4
+        pv.RB_Cash.Checked = True
+        pv.T_AMOUNT_usd.Text = "40"
+        Click(pv.B_Add)
+        Return pv
+    End Function
 
     ''' <summary>
     ''' The account's payment voucher saved after the account's balance changed while it was open (another entry of 60):
@@ -878,20 +884,7 @@ Public Class FinanceTests
         Dim name As String = Unique("SETTLE LATE")
         Dim acc As String = Scalar("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency) values (@p0, '0', '0', 'USD'); select scope_identity()", name).ToString
         Using d As New Dialogs
-            Forms.Frm_Main.NewExpensesEntryToolStripMenuItem.PerformClick()
-            Dialogs.Pump()
-            PickInLookUp(name)
-            Dim ex As Frm_Operations_Expenses_New = Application.OpenForms.OfType(Of Frm_Operations_Expenses_New).Single()
-            ex.CB_Expense_Type.Text = "Payroll"
-            ex.T_AMOUNT_USD.Text = "40"
-            ex.CB_Settle_Payment.Checked = True
-            Click(ex.B_Save)
-            Dim pv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
-            pv.CB_Print_Receipt.Checked = False
-            pv.CB_Print_A4.Checked = False
-            pv.RB_Cash.Checked = True
-            pv.T_AMOUNT_usd.Text = "40"
-            Click(pv.B_Add)
+            Dim pv As Frm_Accounts_Other_Payment = SettledExpenseVoucher(name, False)
             Table("update Other_Accounts set Account_Balance='100' where ID=@p0", acc)
             Click(pv.B_Save_Close)
         End Using
