@@ -950,7 +950,8 @@ Public Class FinanceTests
     ''' <summary>
     ''' A receipt voucher paid by cheque, revoked in Adjustments RV / PV: the client's balance comes back and the
     ''' branch's cheque fund's "Cancel Client RV" line credits the amount it takes off (it was written as a debit, unlike
-    ''' the cash line beside it and the cashier's cheque line).
+    ''' the cash line beside it and the cashier's cheque line). Its "Return RV" client statement line carries the voucher's
+    ''' number, as the cash and card lines' revoke does (it carried the line's own ID, so it named another voucher).
     ''' </summary>
     <Fact>
     Public Sub Receipt_voucher_by_cheque_revoked_credits_the_branch_cheques()
@@ -972,28 +973,6 @@ Public Class FinanceTests
         Assert.Equal(1000D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
         Dim line As DataRow = Table("select Debit, Credit, Balance_Before, Balance_After from Warehouse_Fund_Statement where Name=@p0 and Action='Cancel Client RV'", name).Rows.Cast(Of DataRow).Single()
         Assert.Equal({0D, 50D, CDec(line("Balance_Before")) - 50D}, {CDec(line("Debit")), CDec(line("Credit")), CDec(line("Balance_After"))})
-    End Sub
-
-    ''' <summary>
-    ''' A receipt voucher paid by cheque, revoked in Adjustments RV / PV: its "Return RV" client statement line carries the
-    ''' voucher's number, as the cash and card lines' revoke does (it carried the line's own ID, so it named another voucher).
-    ''' </summary>
-    <Fact>
-    Public Sub Receipt_voucher_by_cheque_revoked_names_the_voucher()
-        Login()
-        Dim name As String = Unique("RV CHQ REF"), bank As String = Unique("RVC BANK")
-        Dim id As String = NewClient(name, "1000")
-        Table("insert into Setup_Bank (Bank) values (@p0)", bank)
-        Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim rv As Frm_Accounts_Client_Receipt_Voucher = OpenReceiptVoucher(id, name)
-            rv.RB_Cheque.Checked = True
-            rv.T_AMOUNT_usd.Text = "30"
-            rv.T_ChequeNum.Text = "500600"
-            Choose(rv.CB_Bank, bank)
-            Click(rv.B_Add)
-            Click(rv.B_Save_Close)
-            RevokeVouchers(Function(f) f.RB_C_RV, name, 1)
-        End Using
         Dim voucher As String = Scalar("select Receipt_Number from Client_Payment_Details where C_ID=@p0", id).ToString
         Assert.Equal(voucher, Scalar("select R_ID from Client_Statement where C_ID=@p0 and Reference='Return RV'", id).ToString)
     End Sub
