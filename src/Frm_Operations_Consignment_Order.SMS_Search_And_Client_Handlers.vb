@@ -559,7 +559,7 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
             ' Invoke runs synchronously on the UI thread, so Thumb_ID and sql are set before the
             ' command below is built.
             Me.Invoke(New FunctionCall(Sub()
-                                           Thumb_ID = CStr(C_ID)
+                                           Thumb_ID = C_ID
                                            sql = "select ThumbImp from Clients where id =@Thumb_ID ;"
 
                                        End Sub))
