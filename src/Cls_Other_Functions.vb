@@ -359,7 +359,7 @@ Public Class Cls_Other_Functions
                 ms.SetLength(0) ' Important: Reset stream before re-saving
             Loop
 
-            ' The bitmap is read back from the last JPEG bytes saved, the ones kept under the limit.
+            ' The bitmap is read back from the last JPEG bytes saved: under the limit, or at quality 10.
             ' Image.FromStream needs its stream open while the image lives, so it gets its own copy.
             resizedSquareBitmap.Dispose()
             resizedSquareBitmap = Image.FromStream(New System.IO.MemoryStream(ms.ToArray()))
