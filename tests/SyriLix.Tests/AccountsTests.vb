@@ -6,7 +6,7 @@ Public Class AccountsTests
     Private Shared Sub Pick(lookup As Frm_LookUp, row As Integer)
         lookup.DG.ClearSelection()
         lookup.DG.Rows(row).Selected = True
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lookup.DG, {New DataGridViewCellEventArgs(2, row)})
+        ClickCellContent(lookup.DG, 2, row)
     End Sub
 
     ''' <summary>The look-up lists what T_LookUp holds once Enter is pressed (the key is joined to B_Search_Click).</summary>
@@ -186,7 +186,7 @@ Public Class AccountsTests
             Assert.Equal({-CDec(sold("Unit_Price")), -1D, -CDec(sold("Price"))}, {"Unit_Price", "Qty", "Total_Price"}.Select(Function(c) CDec(c360.DG.Item(c, last).Value)))
             c360.DG.ClearSelection()
             c360.DG.Rows(last).Selected = True
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c360.DG, {New DataGridViewCellEventArgs(1, last)})
+            ClickCellContent(c360.DG, 1, last)
             For i As Integer = 1 To 3
                 Session.Click(c360.BP_Scroll_Down)
             Next
@@ -236,7 +236,7 @@ Public Class AccountsTests
             Dim row As Integer = types.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells(2).Value, "").ToString = name).Index
             types.DG.ClearSelection()
             types.DG.Rows(row).Selected = True
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(types.DG, {New DataGridViewCellEventArgs(0, row)})
+            ClickCellContent(types.DG, 0, row)
             Assert.Equal(name, types.T_Type.Text)
             types.T_Type.Text = name & " RENAMED"
             types.B_Update.PerformClick()

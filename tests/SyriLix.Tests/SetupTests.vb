@@ -250,7 +250,7 @@ Public Class SetupTests
                 Dim row As Integer = dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) If(c.Value, "").ToString = second)).Index
                 dg.ClearSelection()
                 dg.Rows(row).Selected = True
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dg, {New DataGridViewCellEventArgs(0, row)})
+                ClickCellContent(dg, 0, row)
                 find(l.box).Text = first
                 CType(find("B_Update"), Button).PerformClick()
                 l.f.Close()

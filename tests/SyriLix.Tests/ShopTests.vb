@@ -31,7 +31,7 @@ Public Class ShopTests
     Private Shared Function Pick(fetch As Frm_Shopfiy_Fetch_Orders, orderId As String) As DataGridViewRow
         Dim row As DataGridViewRow = fetch.DG_Main.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value?.ToString = orderId)
         row.Selected = True
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(fetch.DG_Main, {New DataGridViewCellEventArgs(0, row.Index)})
+        ClickCellContent(fetch.DG_Main, 0, row.Index)
         Dialogs.Pump()
         Return row
     End Function
@@ -190,7 +190,7 @@ Public Class ShopTests
             Dim listed As DataGridViewRow = viewer.DG_Main.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value?.ToString = order("id").ToString)
             listed.Selected = True
             viewer.DG_Main.CurrentCell = listed.Cells(0)
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(viewer.DG_Main, {New DataGridViewCellEventArgs(0, listed.Index)})
+            ClickCellContent(viewer.DG_Main, 0, listed.Index)
             Assert.Equal("18K", viewer.DG_Details.Rows(0).Cells("variant").Value)
             viewer.Close()
         End Using
@@ -261,7 +261,7 @@ Public Class ShopTests
         Dim row As DataGridViewRow = orders.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Order#").Value?.ToString = orderId)
         orders.DG.ClearSelection()
         row.Selected = True
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(orders.DG, {New DataGridViewCellEventArgs(0, row.Index)})
+        ClickCellContent(orders.DG, 0, row.Index)
     End Sub
 
     ''' <summary>
