@@ -180,6 +180,7 @@ Public Class AdminTests
             MainWindow.Login("ADMIN", "admin").Hide()
         End Using
     End Sub
+
     ''' <summary>Start Day soft-deletes an earlier day's uninvoiced order also when it carries the new day's order ID (both had to differ, so it stayed live).</summary>
     <Fact>
     Public Sub start_day_drops_an_earlier_days_open_order_with_the_new_order_id()
@@ -207,6 +208,7 @@ Public Class AdminTests
             End Try
         End Using
     End Sub
+
     <Fact>
     Public Sub new_user_and_user_maintenance_save_and_list()
         Using d As New Dialogs
@@ -382,7 +384,7 @@ Public Class AdminTests
     ''' </summary>
     <Fact>
     Public Sub align_silver_with_a_margin_moves_only_silver_pieces()
-        Dim warehouse As String = Unique("T62WH"), percent As String = Unique("T62P"), multiplier As String = Unique("T62M"), gold As String = Unique("T62G")
+        Dim warehouse As String = Unique("SLVWH"), percent As String = Unique("SLVP"), multiplier As String = Unique("SLVM"), gold As String = Unique("GLDP")
         Dim add = Sub(code As String, stock As String, secondary As String, margin As Integer) Session.Table("insert into Inventory (Barcode, Warehouse, Inventory_Type, Delete_Flag, Fixed_Selling_Price, G_Stock_Type, G_Weight_Gold, Silver_Ounce, Secondary_Currency_Flag, T_Profit_Percentage, T_Profit_Percentage_WS, T_Total_Cost, T_Total_Cost_before_Margin, T_Total_Selling, T_Total_Selling_WS, Entry_Date) values (@p0, @p1, 'Gold PO', '0', '1', @p2, 31.1, 20, @p3, @p4, @p4, 100, 100, 200, 200, @p5)", code, warehouse, stock, secondary, margin, Now)
         add(percent, "Silver", "0", 20)
         add(gold, "Gold", "0", 20)
