@@ -286,9 +286,9 @@ Public Class Frm_Operations_Production_Module2
 
             Balance_Before = dt.Rows(0)("Account_Balance")
             Dim Balance_Before_G As String = dt.Rows(0)("Account_Balance_Gold")
-            ' The source account's gold balance rises by the converted amount and the target's
-            ' falls by the same amount. The dollar balance is written back unchanged.
-            Dim Balance_Gold_After As String = CDbl(Balance_Before_G) + CDbl(Converted_Amount)
+            ' The source account's gold balance falls by the converted amount (its debit row) and
+            ' the target's rises by it (its credit row). The dollar balance is written back unchanged.
+            Dim Balance_Gold_After As String = CDbl(Balance_Before_G) - CDbl(Converted_Amount)
             Dim Balance_Dollar_After As String = Balance_Before
 
             ' Check and set values
@@ -324,7 +324,7 @@ Public Class Frm_Operations_Production_Module2
             adp.Fill(dt2)
             Balance_Before = dt2.Rows(0)("Account_Balance")
             Balance_Before_G = dt2.Rows(0)("Account_Balance_Gold")
-            Balance_Gold_After = CDbl(Balance_Before_G) - CDbl(Converted_Amount)
+            Balance_Gold_After = CDbl(Balance_Before_G) + CDbl(Converted_Amount)
             Balance_Dollar_After = Balance_Before
 
             ' This is the same exponent check as in Trigger_Changes, so 1E-05 style residues are

@@ -1059,6 +1059,43 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: Production Module2's TRANSFER of 5 g of 24K (no conversion) from one manufacturer to another takes the
+    ''' grams off the first, whose statement row debits them, and adds them to the second, whose row credits them
+    ''' (the first rose to 5 and the second fell to -5).
+    ''' </summary>
+    <Fact>
+    Public Sub Production_module2_transfer_moves_the_grams_from_the_first_manufacturer_to_the_second()
+        Login()
+        Dim fromName As String = Unique("MOD2T FROM"), toName As String = Unique("MOD2T TO")
+        Dim source As String = NewSupplier(fromName), target As String = NewSupplier(toName)
+        Table("update Suppliers set Manufacturer='1' where ID in (@p0, @p1)", source, target)
+        Dim kept As String() = {Forms.Frm_Main.Default_Production_Module, Forms.Frm_Main.Prod_Module2_Convert_995}
+        Using d As New Dialogs
+            Forms.Frm_Main.Default_Production_Module = "Module2"
+            Forms.Frm_Main.Prod_Module2_Convert_995 = "0"
+            Try
+                Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+                Dialogs.Pump()
+                Dim m2 As Frm_Operations_Production_Module2 = Forms.Frm_Operations_Production_Module2
+                m2.CB_FROM_SUPPLIER.SelectedIndex = m2.CB_FROM_SUPPLIER.FindStringExact(fromName)
+                m2.CB_TO_SUPPPLIER.SelectedIndex = m2.CB_TO_SUPPPLIER.FindStringExact(toName)
+                Choose(m2.CB_Transfer_Type, "24K")
+                m2.T_Transfer_Gold.Text = "5"
+                NoErrors(Sub() Click(m2.B_Transfer))
+                m2.Close()
+            Finally
+                Forms.Frm_Main.Default_Production_Module = kept(0)
+                Forms.Frm_Main.Prod_Module2_Convert_995 = kept(1)
+            End Try
+            Assert.Empty(d.Shown)
+        End Using
+        Dim grams As Func(Of String, Decimal) = Function(sid) CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", sid))
+        Assert.Equal({-5D, 5D}, {grams(source), grams(target)})
+        Assert.Equal(5D, CDec(Scalar("select Debit_Grams from Supplier_Statement where S_ID=@p0 and Reference='Transfer From'", source)))
+        Assert.Equal(5D, CDec(Scalar("select Credit_Grams from Supplier_Statement where S_ID=@p0 and Reference like 'Transfer To%'", target)))
+    End Sub
+
+    ''' <summary>
     ''' Dashboard (Production Order > Dashboard): a manufacturer found by name takes 10 g of 18K in and gives 9 g out;
     ''' both lines are listed with the totals in and out and the total per description.
     ''' </summary>
