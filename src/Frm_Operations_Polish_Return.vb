@@ -54,7 +54,7 @@ Public Class Frm_Operations_Polish_Return
 
             ' On an empty table MAX returns NULL, which reaches the text box as "", so numbering
             ' then starts at 1.
-            sql = " select max(R_ID)  from Polish_Order_Return "
+            sql = " select max(cast(R_ID as int))  from Polish_Order_Return "
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
             Dim TABLE As New DataTable
@@ -97,6 +97,16 @@ Public Class Frm_Operations_Polish_Return
                 If DG_DROP(0, 0).Value.ToString() = "" Then
 
                     sql = " delete Polish_Order_Return where R_ID=@R_ID"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+
+                    ' Its lines' quantities go back to the invoice lines they were taken from (same
+                    ' invoice, description and price), so that they can be returned again.
+                    sql = " update Polish_Order_Details set qty_r = qty_r + (select sum(R.Qty) from Polish_Order_Return_Details R where R.R_ID=@R_ID and R.O_ID=Polish_Order_Details.O_ID and R.Description=Polish_Order_Details.Description and R.Price=Polish_Order_Details.Price)
+                        where ID in (select min(D.ID) from Polish_Order_Details D, Polish_Order_Return_Details R where R.R_ID=@R_ID and D.O_ID=R.O_ID and D.Description=R.Description and D.Price=R.Price group by R.ID)"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
                     con.Open()

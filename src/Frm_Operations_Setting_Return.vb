@@ -32,6 +32,17 @@ Public Class Frm_Operations_Setting_Return
                 ' Otherwise the half-built return is removed on close.
                 If save = 0 Then
                     Try
+                        ' Its lines' quantities go back to the invoice lines they were taken from
+                        ' (same invoice, description and total price), so that they can be
+                        ' returned again.
+                        sql = " update Setting_Invoice_Details set qty_r = qty_r + (select sum(R.Qty) from Setting_Order_Return_Details R where R.R_ID=@R_ID and R.O_ID=Setting_Invoice_Details.I_ID and R.Description=Setting_Invoice_Details.Description and R.Price=Setting_Invoice_Details.Total_Price)
+                        where ID in (select min(D.ID) from Setting_Invoice_Details D, Setting_Order_Return_Details R where R.R_ID=@R_ID and D.I_ID=R.O_ID and D.Description=R.Description and D.Total_Price=R.Price and D.qty_r=0 group by R.ID)"
+                        cmd = New SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
+                        con.Open()
+                        cmd.ExecuteNonQuery()
+                        con.Close()
+
                         ' Details are deleted before the header, so no detail row outlives its
                         ' header. Errors are swallowed so the close goes ahead.
                         sql = " Delete Setting_Order_Return_Details where R_ID = @R_ID"
@@ -73,7 +84,7 @@ Public Class Frm_Operations_Setting_Return
         If Receiver <> "PRINT" Then
             T_Entry_Date.Text = Now
 
-            sql = " select max(R_ID)  from Setting_Order_Return "
+            sql = " select max(cast(R_ID as int))  from Setting_Order_Return "
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
             Dim ds As New DataTable
@@ -113,6 +124,16 @@ Public Class Frm_Operations_Setting_Return
                 If DG_DROP(0, 0).Value.ToString = "" Then
 
                     sql = " delete Setting_Order_Return where R_ID=@R_ID"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+
+                    ' Its lines' quantities go back to the invoice lines they were taken from, as
+                    ' on closing without saving.
+                    sql = " update Setting_Invoice_Details set qty_r = qty_r + (select sum(R.Qty) from Setting_Order_Return_Details R where R.R_ID=@R_ID and R.O_ID=Setting_Invoice_Details.I_ID and R.Description=Setting_Invoice_Details.Description and R.Price=Setting_Invoice_Details.Total_Price)
+                        where ID in (select min(D.ID) from Setting_Invoice_Details D, Setting_Order_Return_Details R where R.R_ID=@R_ID and D.I_ID=R.O_ID and D.Description=R.Description and D.Total_Price=R.Price and D.qty_r=0 group by R.ID)"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
                     con.Open()

@@ -521,6 +521,97 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: Polish > Order Return numbers a new return after the highest saved number taken as a number (with 9 and a
+    ''' higher one saved it took 10); a return left unsaved with 1 of the invoice line's 2 pieces (the program ended with
+    ''' it open) is removed when the next return opens, and that piece can be returned again: the line has 2 returnable
+    ''' (it stayed at 1).
+    ''' </summary>
+    <Fact>
+    Public Sub Polish_return_left_unsaved_gives_its_pieces_back_at_the_next_return()
+        Login()
+        Dim cid As String = NewClient(Unique("POLISH RETURN CLIENT"), "0")
+        Dim invoice As String = CStr(900000 + New Random().Next(99999))
+        Dim top As Integer = 1000000000 + New Random().Next(1000000)
+        Table("insert into Polish_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Total) values ('9', 0, @p0, @p1, 10); insert into Polish_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Total) values (@p2, 0, @p0, @p1, 10)", Today, cid, CStr(top))
+        Table("insert into Polish_Orders (O_ID, Entry_Date, C_ID, Subtotal, Discount, Total, Total_VAT, Total_TTC) values (@p0, @p1, @p2, '20', '', 20, 0, 20); insert into Polish_Order_Details (O_ID, C_ID, Entry_Date, Description, Price, Qty, Qty_R, Total_Price, Vat_Percentage, VAT_Amount, Total_TTC) values (@p0, @p2, @p1, 'RING POLISH', 10, 2, 2, 20, 0, 0, 20)", invoice, Today, cid)
+        Dim returnable As Func(Of Decimal) = Function() CDec(Scalar("select Qty_R from Polish_Order_Details where O_ID=@p0", invoice))
+        Dim open As Func(Of Frm_Operations_Polish_Return) =
+            Function()
+                Forms.Frm_Main.OrderReturnToolStripMenuItem.PerformClick()
+                Dialogs.Pump()
+                Dim lk As Frm_lookUp_Invoice = Application.OpenForms.OfType(Of Frm_lookUp_Invoice).Single()
+                lk.CB_ALL_DATES.Checked = True
+                lk.T_Invoice_Number.Text = invoice
+                Click(lk.B_Search)
+                lk.DG.Rows(0).Selected = True
+                Raise(lk, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Dialogs.Pump()
+                Return Application.OpenForms.OfType(Of Frm_Operations_Polish_Return).Single()
+            End Function
+        Using d As New Dialogs With {.Answer = DialogResult.No}
+            Dim pr As Frm_Operations_Polish_Return = open()
+            Assert.Equal(CStr(top + 1), pr.T_Return_Number.Text)
+            pr.T_Item_Qty.Text = "1"
+            pr.DG_Buffer.Rows(0).Selected = True
+            Raise(pr, "DG_Buffer_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Assert.Equal(1D, returnable())
+            pr.Dispose()
+            pr = open()
+            Assert.Equal(CStr(top + 1), pr.T_Return_Number.Text)
+            Assert.Equal(2D, returnable())
+            Assert.Equal(0, CInt(Scalar("select count(*) from Polish_Order_Return_Details where R_ID=@p0", CStr(top + 1))))
+            d.Answer = DialogResult.Yes
+            pr.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Rule: Settings > Order Return numbers a new return after the highest saved number taken as a number; a return of
+    ''' an invoice line's 2 pieces closed without saving gives them back to the line, as does one left unsaved (the
+    ''' program ended with it open) when the next return opens: the line is listed again with 2 (it stayed at 0, off
+    ''' the list).
+    ''' </summary>
+    <Fact>
+    Public Sub Setting_return_not_saved_gives_its_pieces_back()
+        Login()
+        Dim cid As String = NewClient(Unique("SET RETURN CLIENT"), "0")
+        Dim invoice As String = CStr(900000 + New Random().Next(99999))
+        Dim top As Integer = 1000000000 + New Random().Next(1000000)
+        Table("insert into Setting_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Total) values ('9', 0, @p0, @p1, 10); insert into Setting_Order_Return (R_ID, O_ID, Entry_Date, C_ID, Total) values (@p2, 0, @p0, @p1, 10)", Today, cid, CStr(top))
+        Table("insert into Setting_Invoices (I_ID, Entry_Date, C_ID, Subtotal, Discount, Total) values (@p0, @p1, @p2, '50', '', 50); insert into Setting_Invoice_Details (I_ID, O_ID, Entry_Date, C_ID, Description, Qty, Qty_R, Charge, Stone_Price, Total_Price, Status, Delete_Flag) values (@p0, 0, @p1, @p2, 'RING', 2, 2, '25', 0, 50, 'Billed', '0')", invoice, Today, cid)
+        Dim returnable As Func(Of Decimal) = Function() CDec(Scalar("select Qty_R from Setting_Invoice_Details where I_ID=@p0", invoice))
+        Dim open As Func(Of Frm_Operations_Setting_Return) =
+            Function()
+                Forms.Frm_Main.OrderReturnToolStripMenuItem1.PerformClick()
+                Dialogs.Pump()
+                Dim lk As Frm_LookUp_Setting = Application.OpenForms.OfType(Of Frm_LookUp_Setting).Single()
+                lk.T_Invoice_Number.Text = invoice
+                Click(lk.B_Search)
+                lk.DG.Rows(0).Selected = True
+                Raise(lk, "DG_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Dialogs.Pump()
+                Dim sr As Frm_Operations_Setting_Return = Application.OpenForms.OfType(Of Frm_Operations_Setting_Return).Single()
+                Assert.Equal(CStr(top + 1), sr.T_Return_Number.Text)
+                Assert.Equal(2D, CDec(sr.DG_Buffer.Rows(0).Cells("Qty_R").Value))
+                sr.DG_Buffer.Rows(0).Selected = True
+                Raise(sr, "DG_Buffer_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Assert.Equal(0D, returnable())
+                Return sr
+            End Function
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            open().Close()
+            Assert.Equal(2D, returnable())
+            d.Answer = DialogResult.No
+            open().Dispose()
+            d.Answer = DialogResult.Yes
+            Dim again As Frm_Operations_Setting_Return = open()
+            Assert.Equal(1, CInt(Scalar("select count(*) from Setting_Order_Return_Details where R_ID=@p0", CStr(top + 1))))
+            again.Close()
+            Assert.Equal(2D, returnable())
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A new special order for a client is created with a cash down payment, whose receipt shows the client, the
     ''' amount and the balance after it (its details page and the line's gold page shown); a gold line
     ''' of a supplier is added and its supplier charge saved, then corrected (the supplier's balance moves by the change
