@@ -295,7 +295,7 @@ Partial Public Class Frm_Operations_Production_Order
             DG_Temp.DataSource = dt
             Frm_Operations_Production_Stones.T_Supplier_Name.Text = DG_Temp(0, 0).Value.ToString()
 
-            If DG_Product_Details.Item(29, DG_Product_Details.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
+            If DG_Product_Details.Item(20, DG_Product_Details.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
                 Frm_Operations_Production_Stones.CB_Certificate.Checked = True
             Else
                 Frm_Operations_Production_Stones.CB_Certificate.Checked = False

@@ -881,11 +881,11 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
-    ''' Rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), taken back to be
-    ''' edited, opens with its certificate ticked, and saved again keeps it.
+    ''' Rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), viewed, or taken back
+    ''' to be edited, opens with its certificate ticked, and saved again keeps it.
     ''' </summary>
     <Fact>
-    Public Sub production_stone_line_edited_keeps_its_certificate()
+    Public Sub production_stone_line_viewed_or_edited_keeps_its_certificate()
         Login()
         Dim client As String = Unique("PROD5 CLIENT"), supplier As String = Unique("PROD5 SUPP")
         NewClient(client, "0")
@@ -910,6 +910,11 @@ Public Class OrdersTests
             po.RB_Stones.Checked = True
             Click(po.B_Load)
             po.DG_Product_Details.Rows(0).Selected = True
+            Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Click(po.B_View)
+            stone = Forms.Frm_Operations_Production_Stones
+            Assert.True(stone.CB_Certificate.Checked)
+            stone.Close()
             Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
             Click(po.B_Delete_Update)
             stone = Forms.Frm_Operations_Production_Stones
