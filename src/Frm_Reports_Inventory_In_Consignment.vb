@@ -39,7 +39,7 @@ Public Class Frm_Reports_Inventory_In_Consignment
        COALESCE(Non_Diamond_Weight, 0) As Non_Diamond_Weight,o.Counter, o.Employee
 
 From Consignment_Main O
-Join Consignment_Details OD ON OD.Entry_Date = O.O_Date
+Join Consignment_Details OD ON OD.Entry_Date = O.O_Date and OD.O_ID = O.O_ID
 Join Clients C ON C.ID = O.C_ID
 Left Join(
     --Subquery to get Diamond_Weight And Non_Diamond_Weight

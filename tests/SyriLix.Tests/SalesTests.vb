@@ -1031,6 +1031,38 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Inventory In Consignment lists a client's consigned piece once, and not under another client whose consignment
+    ''' was opened in the same second (the lines were matched to every consignment of their time, so it was listed under both).
+    ''' </summary>
+    <Fact>
+    Public Sub Inventory_in_consignment_lists_a_piece_under_its_own_consignment_only()
+        Login()
+        Dim client As String = Unique("MEMO INV"), other As String = Unique("MEMO INV TWIN")
+        Dim clientId As String = NewClient(client, "0"), otherId As String = NewClient(other, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Consign(client, barcode)
+            ' Another client's consignment opened in the same second, with the next order number.
+            Table("insert into Consignment_Main (O_ID, O_Date, I_ID, C_ID, Total, Delete_Flag, Counter) select O_ID + 1, O_Date, I_ID + 1, @p1, 0, '0', 'C2' from Consignment_Main where O_Date=(select Entry_Date from Consignment_Details where Barcode=@p0)", barcode, otherId)
+            Dim rep As New Frm_Reports_Inventory_In_Consignment
+            Try
+                Assert.Empty(OpenForm(rep))
+                rep.DTP_From.Value = Today
+                rep.DTP_TO.Value = Today
+                Dim listed = Function(id As String)
+                                 rep.C_ID = id
+                                 NoErrors(Sub() rep.B_Load.PerformClick())
+                                 Return rep.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow AndAlso r.Cells("Barcode").Value.ToString = barcode)
+                             End Function
+                Assert.Equal(1, listed(clientId))
+                Assert.Equal(0, listed(otherId))
+            Finally
+                rep.Close()
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>With a piece whose loss was left empty (stock taken in without one): the consignment takes it at the price of the same piece with no loss (the empty loss threw and the line was not added).</summary>
     <Fact>
     Public Sub Consignment_takes_a_piece_without_loss()
