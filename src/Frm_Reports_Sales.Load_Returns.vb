@@ -42,8 +42,8 @@ JOIN ORder_return_details ord ON ord.OD_ID=od.ID
 JOIN Order_Return orr On  orr.return_number =ord.return_number
 JOIN Clients C1 ON C1.ID=o.C_ID
 JOIN Clients C2 On orr.C_ID=C2.ID
-Join Inventory i on I.ID= od.Stock_ID 
-        where  I.ID= od.Stock_ID         and ord.delete_Flag='0' and  orr.return_number =ord.return_number  
+Left Join Inventory i on I.ID= od.Stock_ID 
+        where  ord.delete_Flag='0' and  orr.return_number =ord.return_number  
 and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='SERVICE'         
 and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
        and Orr.Entry_Date between @Date_From and @Date_To
@@ -328,7 +328,7 @@ Join Inventory i on I.ID= od.Stock_ID
 
 
 where I.ID= od.Stock_ID         and ord.delete_Flag='0' and  orr.return_number =ord.return_number  
-and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones'          
+and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type <>'Stones' and od.Inventory_Type <>'SERVICE'          
 and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID  
        and Orr.Entry_Date between @Date_From and @Date_To
        and od.delete_Flag='0'  "
@@ -424,8 +424,8 @@ JOIN ORder_return_details ord ON ord.OD_ID=od.ID
 JOIN Order_Return orr On  orr.return_number =ord.return_number
 JOIN Clients C1 ON C1.ID=o.C_ID
 JOIN Clients C2 On orr.C_ID=C2.ID
-Join Inventory i on I.ID= od.Stock_ID 
-        where  I.ID= od.Stock_ID         and ord.delete_Flag='0' and  orr.return_number =ord.return_number  
+Left Join Inventory i on I.ID= od.Stock_ID 
+        where  ord.delete_Flag='0' and  orr.return_number =ord.return_number  
 and ord.Delete_Flag='0' and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.Inventory_Type ='SERVICE'         
 and ord.Entry_Date=orr.Entry_Date      and ord.OD_ID=od.ID
        and Orr.Entry_Date between @Date_From and @Date_To

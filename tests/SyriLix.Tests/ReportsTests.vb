@@ -1429,6 +1429,39 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A service line sold (no stock row: Stock_ID 0, as Sell_Service writes it) and returned: Load Returns lists the
+    ''' return once, with Services and with all products checked (it was left out of both, which required a stock row).
+    ''' </summary>
+    <Fact>
+    Public Sub sales_returns_list_a_returned_service_once()
+        Login()
+        Dim client As String = Unique("SRV RET CLIENT")
+        NewClient(client, "0")
+        Using d As New Dialogs
+            Dim barcode As String = Intake(d, "4")
+            SellForCash(d, client, barcode, False)
+            Table("update Order_Details set Inventory_Type='Service', Item_Type='Service', Stock_Type='Service', Stock_ID=0 where Barcode=@p0", barcode)
+            ReturnSold(barcode)
+            Dim rep As New Frm_Reports_Sales
+            Try
+                rep.Show()
+                Dialogs.Pump()
+                rep.DTP_From.Value = Today
+                rep.DTP_TO.Value = Today
+                Dim listed = Function(pick As RadioButton)
+                                 pick.Checked = True
+                                 NoErrors(Sub() Raise(rep, "B_LOAD_RETURNS_Click"))
+                                 Return Rows(rep.DG).Count(Function(r) r.Cells("Barcode").Value.ToString = barcode)
+                             End Function
+                Assert.Equal(1, listed(rep.RB_Services))
+                Assert.Equal(1, listed(rep.RB_All))
+            Finally
+                rep.Close()
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>On Team Sales, a double-click on the category summary (no client ID column, no row picked) asks for a row; it threw.</summary>
     <Fact>
     Public Sub team_sales_double_click_on_the_summary_asks_for_a_row()
