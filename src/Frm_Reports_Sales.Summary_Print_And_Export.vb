@@ -376,7 +376,7 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
                     con.Close()
 
                 ElseIf Receiver = "Sales Summary" Then
-                    sql = "insert into Z_Sales_Report (Total_Sales, Date_From,Date_To,I_ID,Date,Final_Price,Type) values (@Total_Sales,@Date_From,@Date_To, ,@I_ID,
+                    sql = "insert into Z_Sales_Report (Total_Sales, Date_From,Date_To,I_ID,Date,Final_Price,Type) values (@Total_Sales,@Date_From,@Date_To,@I_ID,
                                            @Date,
                                            @Final_Price,@Type)"
                     cmd = New SqlCommand(sql, con)
@@ -385,8 +385,8 @@ from  Clients C, Order_Return Orr  where   C.ID=ORR.C_ID   and Orr.Entry_Date be
                     cmd.Parameters.Add("@Date_To", SqlDbType.DateTime).Value = DTP_TO.Value.Date
                     cmd.Parameters.Add("@I_ID", SqlDbType.NVarChar).Value = DG("Invoice/Return#", index).Value.ToString()
                     cmd.Parameters.Add("@Date", SqlDbType.NVarChar).Value = DG("Date", index).Value.ToString()
-                    cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = DG("Final_Price", index).Value.ToString()
-                    cmd.Parameters.Add("@Type", SqlDbType.NVarChar).Value = DG("Type", index).Value.ToString()
+                    cmd.Parameters.Add("@Final_Price", SqlDbType.NVarChar).Value = DG("Total", index).Value.ToString()
+                    cmd.Parameters.Add("@Type", SqlDbType.NVarChar).Value = DG("INV/RETURN", index).Value.ToString()
 
 
                     con.Open()
