@@ -73,7 +73,7 @@ Public Class Frm_Operations_Gems_Dispatch
         ' No employee is preselected, so the employee buttons refuse to run until one is chosen.
         CB_Employee.SelectedIndex = -1
     End Sub
-    Sub Return_Item()
+    Sub Return_Item(Optional transaction As SqlTransaction = Nothing)
         ' OldCarat and StonesQty stay empty until Search_Item finds a lot, and are emptied again
         ' after every move, so each move needs a fresh lookup.
         If OldCarat = "" Or StonesQty = "" Then
@@ -118,14 +118,16 @@ Public Class Frm_Operations_Gems_Dispatch
         cmd.Parameters.Add("@Stones_Qty", SqlDbType.NVarChar).Value = Stones_Balance
         cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = Barcode
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
-        ' The stock update is saved on its own before the audit insert; no transaction joins them.
-        con.Open()
+        ' With no transaction given, the stock update is saved on its own before the audit insert.
+        ' The employee buttons pass their transaction, so both join the ledger step's commit.
+        If transaction Is Nothing Then con.Open()
+        cmd.Transaction = transaction
         cmd.ExecuteNonQuery()
-        con.Close()
+        If transaction Is Nothing Then con.Close()
         sql = " Insert into Gems_Audit_Log (Remarks,Warehouse,Description,Barcode,Entry_Date,Modified_By,Action,CT,Stones,CT_Balance,Stones_Balance) 
             Values (@Remarks,@Warehouse,@Description,@Barcode,@Entry_Date,@Modified_By,@Action,@CT,@Stones,@CT_Balance,@Stones_Balance) 
             "
-        con.Open()
+        If transaction Is Nothing Then con.Open()
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Now().ToString
         cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
@@ -138,8 +140,9 @@ Public Class Frm_Operations_Gems_Dispatch
         cmd.Parameters.Add("@Stones_Balance", SqlDbType.VarChar).Value = Stones_Balance
         cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = CB_Warehouse.Text
         cmd.Parameters.Add("@Remarks", SqlDbType.VarChar).Value = T_NOTES.Text
+        cmd.Transaction = transaction
         cmd.ExecuteNonQuery()
-        con.Close()
+        If transaction Is Nothing Then con.Close()
         ' The carat field is not cleared here. The employee return path reads it afterwards in
         ' Trigger_Changes, and B_Deduct_Qty_Click clears it itself.
         Moved_Qty = T_Qty.Text
@@ -155,7 +158,7 @@ Public Class Frm_Operations_Gems_Dispatch
 
     End Sub
 
-    Sub Send_Item()
+    Sub Send_Item(Optional transaction As SqlTransaction = Nothing)
         If OldCarat = "" Or StonesQty = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Barcode Not Selected!")
             Exit Sub
@@ -212,13 +215,14 @@ Public Class Frm_Operations_Gems_Dispatch
         cmd.Parameters.Add("@Stones_Qty", SqlDbType.NVarChar).Value = Stones_Balance
         cmd.Parameters.Add("@Barcode", SqlDbType.NVarChar).Value = Barcode
         cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
-        con.Open()
+        If transaction Is Nothing Then con.Open()
+        cmd.Transaction = transaction
         cmd.ExecuteNonQuery()
-        con.Close()
+        If transaction Is Nothing Then con.Close()
         sql = " Insert into Gems_Audit_Log (Remarks,Warehouse,Description,Barcode,Entry_Date,Modified_By,Action,CT,Stones,CT_Balance,Stones_Balance) 
             Values (@Remarks,@Warehouse,@Description,@Barcode,@Entry_Date,@Modified_By,@Action,@CT,@Stones,@CT_Balance,@Stones_Balance) 
             "
-        con.Open()
+        If transaction Is Nothing Then con.Open()
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Now().ToString
         cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
@@ -231,8 +235,9 @@ Public Class Frm_Operations_Gems_Dispatch
         cmd.Parameters.Add("@Stones_Balance", SqlDbType.VarChar).Value = Stones_Balance
         cmd.Parameters.Add("@Warehouse", SqlDbType.VarChar).Value = CB_Warehouse.Text
         cmd.Parameters.Add("@Remarks", SqlDbType.VarChar).Value = T_NOTES.Text
+        cmd.Transaction = transaction
         cmd.ExecuteNonQuery()
-        con.Close()
+        If transaction Is Nothing Then con.Close()
         ' As in Return_Item, the carat field stays filled for Trigger_Changes.
         Moved_Qty = T_Qty.Text
         Moved_Carat = T_Modified_Carat_Weight.Text
@@ -341,19 +346,19 @@ Public Class Frm_Operations_Gems_Dispatch
         T_NAME.Text = CB_Employee.Text
         ' Return_Item repeats the checks above and returns no result. The handler's checks must
         ' stay at least as strict, or the ledger part would run after a skipped stock update.
-        ' Return_Item saves stock and the audit row outside the transaction opened below, so a
-        ' later rollback does not undo them.
-        Return_Item()
+        ' Return_Item saves stock and the audit row on the transaction opened here, so a later
+        ' rollback undoes them with the supplier changes.
+        Dim transaction As SqlTransaction = Nothing
+        con.Open()
+        transaction = con.BeginTransaction()
+        Return_Item(transaction)
         ' Returning from an employee lowers his gold balance and raises stock; the send handler
         ' sets the opposite pair.
         Supplier_Change = "Deduct"
         Stock_Change = "Add"
-        Dim transaction As SqlTransaction = Nothing
-        con.Open()
-        transaction = con.BeginTransaction()
         Dim commitSuccess As Boolean = Trigger_Changes(transaction)
-        ' On failure only the supplier changes made on this transaction are undone, and the
-        ' connection is closed before leaving.
+        ' On failure the stock, audit and supplier changes made on this transaction are undone,
+        ' and the connection is closed before leaving.
         If Not commitSuccess Then
             Cls_Other_Functions.LocalizedMsgBox("Error and transaction not completed. Need to repeat again!")
             If transaction IsNot Nothing Then
@@ -393,7 +398,8 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
             cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
-            ' One commit covers the supplier balance, the statement row and this production row.
+            ' One commit covers the stock, the audit row, the supplier balance, the statement row
+            ' and this production row.
             transaction.Commit()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox("Error and transaction not completed. Need to repeat again!")
@@ -453,15 +459,15 @@ Qty,Carat,Reference_Number,Notes,Barcode,Stock_Type,Modified_By)
         End If
 
 
-        ' Same split as the return path: Send_Item writes stock and the audit log on its own, then
-        ' the gold side runs in the transaction below.
-        Send_Item()
-        ' Sending raises the employee's gold balance and lowers stock.
-        Supplier_Change = "Add"
-        Stock_Change = "Deduct"
+        ' As in the return path, Send_Item writes stock and the audit log on the transaction
+        ' opened here, and the gold side runs in the same transaction.
         Dim transaction As SqlTransaction = Nothing
         con.Open()
         transaction = con.BeginTransaction()
+        Send_Item(transaction)
+        ' Sending raises the employee's gold balance and lowers stock.
+        Supplier_Change = "Add"
+        Stock_Change = "Deduct"
         Dim commitSuccess As Boolean = Trigger_Changes(transaction)
         If Not commitSuccess Then
             Cls_Other_Functions.LocalizedMsgBox("Error and transaction not completed. Need to repeat again!")
