@@ -263,7 +263,8 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
 
     ''' <summary>
     ''' Runs on every text change, including each keystroke, and fills margin and discount from the
-    ''' group's non-deleted setup row. A name with no such row makes Rows(0) fail.
+    ''' group's non-deleted setup row. A name with no such row, such as a partly typed one, leaves
+    ''' both fields as they are.
     ''' </summary>
     Private Sub CB_Group_TextChanged(sender As Object, e As EventArgs) Handles CB_Group.TextChanged
         If CB_Group.Text <> "" Then
@@ -276,9 +277,11 @@ Partial Public Class Frm_Operations_Gold_Silver_PO
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt3)
             con.Close()
-            T_Margin_Profit_Percentage.Text = dt3.Rows(0)("Margin_Profit").ToString
+            If dt3.Rows.Count > 0 Then
+                T_Margin_Profit_Percentage.Text = dt3.Rows(0)("Margin_Profit").ToString
 
-            T_Default_Discount.Text = dt3.Rows(0)("Allowed_Discount").ToString
+                T_Default_Discount.Text = dt3.Rows(0)("Allowed_Discount").ToString
+            End If
         End If
 
 
