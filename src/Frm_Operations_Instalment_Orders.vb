@@ -400,8 +400,8 @@ Public Class Frm_Operations_Instalment_Orders
     End Sub
 
     ''' <summary>
-    ''' Takes a cash payment. It fills the client receipt voucher, adds the cash to Paid_Amount and
-    ''' refreshes both labels.
+    ''' Takes a cash payment. It fills the client receipt voucher, adds the cash to Paid_Amount once
+    ''' the voucher is saved and refreshes both labels.
     ''' </summary>
     Private Sub B_Cash_Click(sender As Object, e As EventArgs) Handles B_Cash.Click
         Dim Account_Balance As String
@@ -422,17 +422,22 @@ Public Class Frm_Operations_Instalment_Orders
                 con.Close()
                 DG_Temp.DataSource = dt3
                 Account_Balance = DG_Temp.Item(0, 0).Value.ToString
-                Frm_Accounts_Client_Receipt_Voucher.T_C_ID.Text = C_ID
-                Frm_Accounts_Client_Receipt_Voucher.T_Client_NAME.Text = T_Client_Name.Text
-                Frm_Accounts_Client_Receipt_Voucher.Balance_Before = Account_Balance
-                Frm_Accounts_Client_Receipt_Voucher.T_Account_USD.Text = Account_Balance
-                Frm_Accounts_Client_Receipt_Voucher.T_AMOUNT_usd.Text = T_Cash.Text
-                Frm_Accounts_Client_Receipt_Voucher.T_Remarks.Text = T_O_D_Notes.Text
-                Frm_Accounts_Client_Receipt_Voucher.Mobile = Mobile
-                Frm_Accounts_Client_Receipt_Voucher.RECEIVER = "NEW"
-                Frm_Accounts_Client_Receipt_Voucher.Cash_Receiver = "True"
-                Frm_Accounts_Client_Receipt_Voucher.CASH_Receiver_Type = "CASH"
-                Frm_Accounts_Client_Receipt_Voucher.Show()
+                Dim Voucher As New Frm_Accounts_Client_Receipt_Voucher
+                Voucher.T_C_ID.Text = C_ID
+                Voucher.T_Client_NAME.Text = T_Client_Name.Text
+                Voucher.Balance_Before = Account_Balance
+                Voucher.T_Account_USD.Text = Account_Balance
+                Voucher.T_AMOUNT_usd.Text = T_Cash.Text
+                Voucher.T_Remarks.Text = T_O_D_Notes.Text
+                Voucher.Mobile = Mobile
+                Voucher.RECEIVER = "NEW"
+                Voucher.Cash_Receiver = "True"
+                Voucher.CASH_Receiver_Type = "CASH"
+                ' The voucher is modal, so the balance below is read after it closes. It takes a
+                ' receipt number only when it saves, and only then is the paid amount raised.
+                Voucher.ShowDialog()
+                Dim Receipt_Saved As Boolean = Voucher.T_Receipt_Number.Text <> ""
+                Voucher.Dispose()
                 sql = "Select Account_Balance from clients where id =@C_ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@C_ID", If(C_ID, ""))
@@ -446,15 +451,17 @@ Public Class Frm_Operations_Instalment_Orders
                 Account_Balance = DG_Temp.Item(0, 0).Value.ToString
                 ' Paid_Amount is increased in SQL and then read back, so the label shows the
                 ' stored total.
-                sql = " Update Instalments set Paid_Amount = Paid_Amount +@Cash, Last_Modified=@Date,Last_Modified_by=@User where ID=@I_ID"
-                cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Cash", CDbl(T_Cash.Text))
-                cmd.Parameters.AddWithValue("@Date", CStr(Now()))
-                cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper)
-                cmd.Parameters.AddWithValue("@I_ID", If(I_ID, ""))
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                If Receipt_Saved Then
+                    sql = " Update Instalments set Paid_Amount = Paid_Amount +@Cash, Last_Modified=@Date,Last_Modified_by=@User where ID=@I_ID"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Cash", CDbl(T_Cash.Text))
+                    cmd.Parameters.AddWithValue("@Date", CStr(Now()))
+                    cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper)
+                    cmd.Parameters.AddWithValue("@I_ID", If(I_ID, ""))
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                End If
                 sql = "Select Paid_Amount from Instalments where id =@I_ID"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@I_ID", If(I_ID, ""))

@@ -1584,6 +1584,74 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Instalments: cash taken on an order (opened by a search on its client) opens the receipt voucher. With no exchange
+    ''' rate set the voucher cannot save itself: closed unsaved it leaves the order's paid amount as it was; saved there by
+    ''' the user, or saving itself once the rates are back, it raises the paid amount, and the balance shown is the client's
+    ''' after the receipt.
+    ''' </summary>
+    <Fact>
+    Public Sub instalment_cash_is_counted_only_once_its_receipt_is_saved()
+        Login()
+        Dim client As String = Unique("INSTALMENT CLIENT")
+        Dim cid As String = NewClient(client, "100")
+        Dim iid As Object = Scalar("insert into Instalments (Entry_Date, Ref, Ref_Number, C_ID, Product, Description, Amount, Paid_Amount, Status, Delete_Flag, Delivery_Status) values (@p0, 1, 'IO1', @p1, 'RING', 'ring', 300, 0, 'Pending', '0', 'Pending'); select scope_identity()", Now, cid)
+        Dim paid As Func(Of Decimal) = Function() CDec(Scalar("select Paid_Amount from Instalments where ID=@p0", iid))
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim rates = (main.LBP_RATE_SELL, main.LBP_RATE_Buy)
+        ' What the user does in the voucher once it shows, after its two messages that the rate is missing.
+        Dim inVoucher As Action(Of Frm_Accounts_Client_Receipt_Voucher) = Nothing
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}, user As New Timer With {.Interval = 300, .Enabled = True}
+            AddHandler user.Tick,
+                Sub()
+                    Dim rv As Frm_Accounts_Client_Receipt_Voucher = Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher).FirstOrDefault(Function(f) f.Visible)
+                    If rv Is Nothing OrElse inVoucher Is Nothing OrElse d.Shown.Where(Function(m) m = "Exchange rate is mandatory").Count < 2 OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible) Then Return
+                    Dim act As Action(Of Frm_Accounts_Client_Receipt_Voucher) = inVoucher
+                    inVoucher = Nothing
+                    act(rv)
+                End Sub
+            ' As the client look-up opens the page.
+            Dim io As Frm_Operations_Instalment_Orders = Forms.Frm_Operations_Instalment_Orders
+            io.C_ID = cid
+            io.T_Client_Name.Text = client
+            Assert.Empty(OpenForm(io))
+            io.T_Name_Mobile.Text = client
+            Click(io.Button5)
+            main.LBP_RATE_SELL = ""
+            main.LBP_RATE_Buy = ""
+            Try
+                inVoucher = Sub(rv) rv.Close()
+                d.Shown.Clear()
+                io.T_Cash.Text = "40"
+                Click(io.B_Cash)
+                Dialogs.Pump(800)
+                Assert.Equal({"Are you sure you want to Cash the Amount ?", "Exchange rate is mandatory", "Exchange rate is mandatory"}, d.Shown)
+                Assert.Equal(0D, paid())
+                inVoucher = Sub(rv)
+                                rv.T_Exchange_Rate.Text = "1"
+                                rv.B_Saveandprint_Click(Nothing, Nothing)
+                            End Sub
+                d.Shown.Clear()
+                io.T_Cash.Text = "40"
+                Click(io.B_Cash)
+                Dialogs.Pump(800)
+            Finally
+                main.LBP_RATE_SELL = rates.Item1
+                main.LBP_RATE_Buy = rates.Item2
+            End Try
+            Assert.Equal(40D, paid())
+            Assert.Equal(60D, CDec(io.L_Account_Balance.Text.Replace("Account Balance : $", "")))
+            io.T_Cash.Text = "10"
+            Click(io.B_Cash)
+            Dialogs.Pump(800)
+            Assert.Equal(50D, paid())
+            Assert.Equal(50D, CDec(io.L_Account_Balance.Text.Replace("Account Balance : $", "")))
+            Assert.Empty(Application.OpenForms.OfType(Of Frm_Accounts_Client_Receipt_Voucher))
+            ClosePrints()
+            io.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Remodels: [REMODELS] searched by a client's name opens the client's one pending remodel order on its page,
     ''' with its client and job description.
     ''' </summary>
