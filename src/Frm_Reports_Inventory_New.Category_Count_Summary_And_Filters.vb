@@ -169,6 +169,9 @@ Partial Public Class Frm_Reports_Inventory_New
             End If
         End If
 
+        If T_S_SIZE.Text <> "" Then
+            sql &= " And G_Size=@Size "
+        End If
         If T_Model.Text <> "" Then
             sql &= "  And Model like '%' + @Model + '%' "
         End If

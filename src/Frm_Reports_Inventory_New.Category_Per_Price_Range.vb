@@ -432,6 +432,9 @@ Partial Public Class Frm_Reports_Inventory_New
         If T_S_REF_NUMBER.Text <> "" Then
             sql &= "  And Barcode = @Barcode "
         End If
+        If T_S_SIZE.Text <> "" Then
+            sql &= " And G_Size=@Size "
+        End If
         If CB_Inventory_Type.Text <> "" Then
             sql &= " And Inventory_Type=@Inventory_Type "
         End If

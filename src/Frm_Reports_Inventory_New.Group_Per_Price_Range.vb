@@ -294,6 +294,7 @@ Partial Public Class Frm_Reports_Inventory_New
             If CB_COLOR.Text <> "" Then Sql += " And G_Color=@Color "
             If CB_Origin.Text <> "" Then Sql += " And  Origin=@Origin "
             If T_S_REF_NUMBER.Text <> "" Then Sql += "  And Barcode = @Barcode "
+            If T_S_SIZE.Text <> "" Then Sql += " And G_Size=@Size "
             If CB_Group.Text <> "" Then Sql += " and Item_Group= @Group "
 
             If RB_Inventory_Type_All.Checked = True Then

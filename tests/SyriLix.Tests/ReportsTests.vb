@@ -180,6 +180,26 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>The inventory report's category summary with a size counts only the Gold PO pieces of that size.</summary>
+    <Fact>
+    Public Sub inventory_category_summary_counts_gold_po_pieces_of_the_size_asked_for()
+        Login()
+        Using d As New Dialogs
+            Dim barcodes As String() = {IntakeGoldItem(d, "2", "10"), IntakeGoldItem(d, "3", "10")}
+            d.Shown.Clear()
+            Dim category As String = Scalar("select Category from Inventory where Barcode=@p0", barcodes(0)).ToString
+            Table("update Inventory set Inventory_Type='Gold PO', Category=@p0, G_Loss=0, G_Size=case Barcode when @p1 then '7' else '9' end where Barcode in (@p1, @p2)", category, barcodes(0), barcodes(1))
+            Dim f As New Frm_Reports_Inventory_New()
+            Assert.Empty(OpenForm(f))
+            f.T_S_SIZE.Text = "7"
+            f.Button7.PerformClick()
+            Dim row As DataGridViewRow = Rows(f.DG).Single(Function(r) r.Cells("Category").Value.ToString = category)
+            Assert.Equal({1D, 2D}, {CDec(row.Cells("TotalCount").Value), CDec(row.Cells("TotalWeight").Value)})
+            f.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
     ''' <summary>The gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
     <Fact>
     Public Sub gems_inventory_lists_produced_stones()
