@@ -10,7 +10,7 @@ Partial Public Class Frm_Reports_Inventory_New
 
         Dim td As Date = Today
 
-        sql = " select    Entry_Date,Barcode, Category, Description,Inventory_Type,G_Item_Type,Qty,ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0
+        sql = " select    Entry_Date,Barcode, Category, Description,Inventory_Type,G_Item_Type,Qty,ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0
  and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty],
         G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat as [Carat Part1], OD_Carat as [Carat Part2],
         CS_Carat as [Carat Part3],Gold_Ounce,Silver_Ounce,Fixed_Selling_Price,T_Equivalent_Gold_18K*Qty as [Equivalent 18K],
@@ -213,7 +213,7 @@ Partial Public Class Frm_Reports_Inventory_New
         End If
 
 
-        sql = sql & " Union All" & " select    Entry_Date,Barcode, Category, Description,Inventory_Type,G_Item_Type,Qty,ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0
+        sql = sql & " Union All" & " select    Entry_Date,Barcode, Category, Description,Inventory_Type,G_Item_Type,Qty,ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0
  and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty],
         G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat as [Carat Part1], OD_Carat as [Carat Part2],
         CS_Carat as [Carat Part3],Gold_Ounce,Silver_Ounce,Fixed_Selling_Price,
@@ -412,7 +412,7 @@ Partial Public Class Frm_Reports_Inventory_New
 
 
         sql = sql & "Union All" & " Select  Entry_Date,Barcode, Category, Description,Inventory_Type,
-                  G_Item_Type,Qty,ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0
+                  G_Item_Type,Qty,ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0
  and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty],
             G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,'','','',
                     Gold_Ounce,Silver_Ounce,Fixed_Selling_Price, "
@@ -667,7 +667,7 @@ BETWEEN '" & Sql_Text(T_Cost_Min.Text) & "' and '" & Sql_Text(T_Cost_Max.Text) &
         End If
 
         sql = sql & "Union All" & " Select  Entry_Date, Barcode, Category, Description, Inventory_Type, G_Item_Type, Qty,
-            ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0
+            ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0
  and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty],
     G_Stock_Type, G_Weight_Gold, G_Loss, G_Stock_Type2, G_Weight_Gold2, G_Loss2,'','','',Gold_Ounce,Silver_Ounce,Fixed_Selling_Price,
 "

@@ -200,6 +200,37 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Load Inventory Report counts a piece's pending consignment line once, under its own order, when another
+    ''' consignment order bears the same date.
+    ''' </summary>
+    <Fact>
+    Public Sub inventory_report_counts_a_consignment_line_under_its_own_order_only()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "2", "10")
+            d.Shown.Clear()
+            Dim at As New DateTime(2001, 2, 3, 4, 5, 6)
+            Dim order As Decimal = CDec(Scalar("select isnull(max(O_ID), 0) + 1 from Consignment_Main"))
+            For Each o As Decimal In {order, order + 1}
+                Table("insert into Consignment_Main (O_ID, O_Date, O_Status, Delete_Flag) values (@p0, @p1, '1', '0')", o, at)
+            Next
+            Table("insert into Consignment_Details (O_ID, Entry_Date, Stock_ID, Barcode, Qty, Status, Delete_Flag) values (@p0, @p1, (select ID from Inventory where Barcode=@p2), @p2, 1, 'Pending', '0')", order, at, barcode)
+            Try
+                Dim f As New Frm_Reports_Inventory_New()
+                Assert.Empty(OpenForm(f))
+                f.T_S_REF_NUMBER.Text = barcode
+                f.B_Load_Inv_Report.PerformClick()
+                Assert.Equal(1D, CDec(f.DG.Item("Cons_Qty", 0).Value))
+                f.Close()
+            Finally
+                Table("delete from Consignment_Details where O_ID=@p0 and Barcode=@p1", order, barcode)
+                Table("delete from Consignment_Main where O_ID in (@p0, @p1) and O_Date=@p2", order, order + 1, at)
+            End Try
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
     ''' <summary>The gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
     <Fact>
     Public Sub gems_inventory_lists_produced_stones()
