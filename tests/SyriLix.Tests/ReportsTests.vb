@@ -231,6 +231,27 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>The inventory report's Load To Export Odoo lists a primary-currency piece under Primary and not under Secondary.</summary>
+    <Fact>
+    Public Sub inventory_report_odoo_list_keeps_a_piece_to_its_currency()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "3", "10")
+            d.Shown.Clear()
+            Dim f As New Frm_Reports_Inventory_New()
+            Assert.Empty(OpenForm(f))
+            f.T_S_REF_NUMBER.Text = barcode
+            f.RB_Curr_Prim.Checked = True
+            f.B_Load_To_Export_Odoo.PerformClick()
+            Assert.Equal({barcode}, Rows(f.DG).Select(Function(r) r.Cells("Barcode").Value.ToString).ToArray())
+            f.RB_Curr_Sec.Checked = True
+            f.B_Load_To_Export_Odoo.PerformClick()
+            Assert.Empty(Rows(f.DG))
+            f.Close()
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
     ''' <summary>The gems inventory's Produced Items Stones lists the stones by type and name with their carat total.</summary>
     <Fact>
     Public Sub gems_inventory_lists_produced_stones()
