@@ -131,11 +131,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         End If
 
                         If CB_Stock_Type.Text = "Silver" Then
-                            Balance_After_USD = CStr(CDbl(Balance_Before_USD) - CDbl(Amount) * CDbl(Frm_Main.Silver_925_Buying))
+                            Balance_After_USD = CStr(CDbl(Balance_Before_USD) - CDbl(Amount))
                             sql = "Update Suppliers set account_balance_Gold= @Balance_Gold,account_balance= @Balance_USD where id= @S_ID"
                             cmd = New SqlCommand(sql, con)
                             cmd.Transaction = transaction
-                            cmd.Parameters.AddWithValue("@Balance_Gold", Balance_After_Gold)
+                            cmd.Parameters.AddWithValue("@Balance_Gold", Balance_Before_Gold)
                             cmd.Parameters.AddWithValue("@Balance_USD", Balance_After_USD)
                             cmd.Parameters.AddWithValue("@S_ID", S_ID)
                             cmd.ExecuteNonQuery()
@@ -146,18 +146,18 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                             cmd.Parameters.AddWithValue("@Debit_Dollar", Amount)
                             cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD)
-                            cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_Before_USD)
+                            cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD)
                             cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold)
-                            cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold)
+                            cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold)
                             cmd.Parameters.AddWithValue("@S_ID", S_ID)
                             cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
                             cmd.ExecuteNonQuery()
                         ElseIf CB_Stock_Type.Text = "Platinum" Then
-                            Balance_After_USD = CStr(CDbl(Balance_Before_USD) - CDbl(Amount) * CDbl(Frm_Main.Platinum_Buying))
+                            Balance_After_USD = CStr(CDbl(Balance_Before_USD) - CDbl(Amount))
                             sql = "Update Suppliers set account_balance_Gold= @Balance_Gold,account_balance= @Balance_USD where id= @S_ID"
                             cmd = New SqlCommand(sql, con)
                             cmd.Transaction = transaction
-                            cmd.Parameters.AddWithValue("@Balance_Gold", Balance_After_Gold)
+                            cmd.Parameters.AddWithValue("@Balance_Gold", Balance_Before_Gold)
                             cmd.Parameters.AddWithValue("@Balance_USD", Balance_After_USD)
                             cmd.Parameters.AddWithValue("@S_ID", S_ID)
                             cmd.ExecuteNonQuery()
@@ -168,9 +168,9 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                             cmd.Parameters.AddWithValue("@Debit_Dollar", Amount)
                             cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD)
-                            cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_Before_USD)
+                            cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD)
                             cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold)
-                            cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold)
+                            cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold)
                             cmd.Parameters.AddWithValue("@S_ID", S_ID)
                             cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
                             cmd.ExecuteNonQuery()
@@ -249,9 +249,11 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         ' Debit stays "0" for this adjustment row, while the statement row records
                         ' the same amount as Debit_Dollar.
                         Credit = Amount
-                        ' Only the dollar balance moves, e.g. 500 − 75 = 425. The gram columns of
-                        ' the statement row are both written with the balance before.
-                        Balance_After_USD = CStr(CDbl(Balance_Before_USD) - CDbl(Amount))
+                        ' Only the dollar balance moves, e.g. 500 − 75 = 425, from where the silver or
+                        ' platinum posting above left it. The gram columns of the statement row are
+                        ' both written with the balance before.
+                        Dim Labor_Before_USD As String = If(CB_Stock_Type.Text = "Silver" OrElse CB_Stock_Type.Text = "Platinum", Balance_After_USD, Balance_Before_USD)
+                        Balance_After_USD = CStr(CDbl(Labor_Before_USD) - CDbl(Amount))
                         sql = "Update Suppliers set account_balance= @Balance_USD where id= @S_ID"
                         cmd = New SqlCommand(sql, con)
                         cmd.Transaction = transaction
@@ -264,7 +266,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         cmd.Transaction = transaction
                         cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                         cmd.Parameters.AddWithValue("@Debit_Dollar", Amount)
-                        cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD)
+                        cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Labor_Before_USD)
                         cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD)
                         cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold)
                         cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold)
