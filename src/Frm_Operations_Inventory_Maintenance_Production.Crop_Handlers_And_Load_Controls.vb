@@ -111,8 +111,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
     End Sub
 
     ''' <summary>
-    ''' An empty group text skips the lookup. Any other text must match an active item group,
-    ''' because Rows(0) assumes at least one row and there is no Try around it.
+    ''' An empty group text skips the lookup. Text that matches no active item group, such as a
+    ''' name part way through typing, changes nothing.
     ''' </summary>
     Private Sub CB_Group_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Group.TextChanged
         If CB_Group.Text <> "" Then
@@ -125,6 +125,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Production
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(DT2)
             con.Close()
+            If DT2.Rows.Count = 0 Then Exit Sub
             ' The group's one margin value is copied into both the retail and the wholesale margin
             ' fields.
             T_P_Margin_Profit.Text = DT2.Rows(0)("Margin_Profit").ToString
