@@ -144,9 +144,10 @@ Public Class Frm_Operations_Transfer_Reception
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
 
 
-        ' Count is used as an index into ds. That holds only while the grid row order matches the
-        ' table order, which is why sorting is disabled in Load.
-        Count = DG.SelectedRows(0).Index
+        ' Count is used as an index into ds, so it is taken from the picked row's own table row:
+        ' the columns the search binds can be sorted by their headers, and then the grid row
+        ' order no longer matches the table order.
+        Count = ds.Rows.IndexOf(CType(DG.SelectedRows(0).DataBoundItem, DataRowView).Row)
         Fill_Variables()
 
 
@@ -485,8 +486,8 @@ Public Class Frm_Operations_Transfer_Reception
         End If
         'Disable sorting
         For Each column As DataGridViewColumn In DG.Columns
-            ' Keeps grid row indexes equal to ds row indexes, which Fill_Variables and the
-            ' receive-all loop rely on.
+            ' Only the designer's columns are here at Load. The columns the search binds keep
+            ' their header sorting, and the picked row is found in ds by its table row.
             column.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
     End Sub
