@@ -613,7 +613,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                         Dim Gold_Adj_Old As String
                         Dim Gold_Adj_New As String
                         Dim Balance_After_Gold_Temp_1 As String
-                        Dim Balance_After_USD_Temp_1 As String
+                        Dim Balance_After_USD_Temp_1 As String = Balance_Before_USD
 
                         Gold_Adj_Old = "0"
                         Gold_Adj_New = "0"
@@ -694,9 +694,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 Gold_Adj_New = Balance_After_Gold_Temp_1
                                 If CB_Stock_Type.Text = "Silver" OrElse CB_Stock_Type.Text = "Platinum" Then
                                     Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
+                                    Balance_After_USD_Temp_1 = Balance_After_USD
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
-                                    cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
+                                    cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@Account_Balance", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@ID", S_ID & "")
                                     cmd.Transaction = transaction
@@ -709,7 +710,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
+                                    cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
                                     cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
                                     cmd.Transaction = transaction
@@ -748,9 +749,10 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 Gold_Adj_Old = Balance_After_Gold_Temp_1
                                 If CB_Stock_Type.Text = "Silver" OrElse CB_Stock_Type.Text = "Platinum" Then
                                     Balance_After_USD = CDbl(Balance_Before_USD) - CDbl(Balance_After_Gold_Temp_1)
+                                    Balance_After_USD_Temp_1 = Balance_After_USD
                                     sql = "Update Suppliers set account_balance_Gold= @Account_Balance_Gold,account_balance= @Account_Balance where id= @ID"
                                     cmd = New SqlCommand(sql, con)
-                                    cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_After_Gold & "")
+                                    cmd.Parameters.AddWithValue("@Account_Balance_Gold", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@Account_Balance", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@ID", S_ID & "")
                                     cmd.Transaction = transaction
@@ -764,7 +766,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                     cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                     cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
-                                    cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_After_Gold & "")
+                                    cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold & "")
                                     cmd.Parameters.AddWithValue("@S_ID", S_ID & "")
                                     cmd.Parameters.AddWithValue("@R_ID", "AdID:" & A_ID & "-PO:" & PO_ID & "-" & T_Barcode.Text)
                                     cmd.Transaction = transaction
@@ -862,7 +864,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                             ' cash changes.
                             If CDbl(Balance_After_Gold_Temp_1) > 0 Then
                                 Gold_Adj_New = Balance_After_Gold_Temp_1
-                                Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
+                                Balance_After_USD = CDbl(Balance_After_USD_Temp_1) + CDbl(Balance_After_Gold_Temp_1)
                                 sql = "Update Suppliers set account_balance= @Account_Balance where id= @ID"
                                 cmd = New SqlCommand(sql, con)
                                 cmd.Parameters.AddWithValue("@Account_Balance", Balance_After_USD & "")
@@ -874,7 +876,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 cmd = New SqlCommand(sql, con)
                                 cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                                 cmd.Parameters.AddWithValue("@Credit_Dollar", Balance_After_Gold_Temp_1 & "")
-                                cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
+                                cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_After_USD_Temp_1 & "")
                                 cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                 cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
                                 cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold & "")
@@ -888,7 +890,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 ' Here the delta keeps its negative sign. It lowers the balance,
                                 ' and Debit_Dollar and the adjustment Debit record it as negative,
                                 ' for example −40.
-                                Balance_After_USD = CDbl(Balance_Before_USD) + CDbl(Balance_After_Gold_Temp_1)
+                                Balance_After_USD = CDbl(Balance_After_USD_Temp_1) + CDbl(Balance_After_Gold_Temp_1)
                                 Gold_Adj_Old = Balance_After_Gold_Temp_1
 
                                 sql = "Update Suppliers set account_balance= @Account_Balance where id= @ID"
@@ -903,7 +905,7 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
                                 cmd = New SqlCommand(sql, con)
                                 cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                                 cmd.Parameters.AddWithValue("@Debit_Dollar", Balance_After_Gold_Temp_1 & "")
-                                cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_Before_USD & "")
+                                cmd.Parameters.AddWithValue("@Balance_Before_Dollar", Balance_After_USD_Temp_1 & "")
                                 cmd.Parameters.AddWithValue("@Balance_After_Dollar", Balance_After_USD & "")
                                 cmd.Parameters.AddWithValue("@Balance_Before_Grams", Balance_Before_Gold & "")
                                 cmd.Parameters.AddWithValue("@Balance_After_Grams", Balance_Before_Gold & "")
