@@ -40,19 +40,20 @@ Public Class Frm_Lookup_Consignement_Orders
         'Prevention
         sql = "
 Update Consignment_Main 
-Set C_ID = (Select top 1 C_ID from Consignment_Details where Consignment_Details.Entry_Date=Consignment_Main.O_Date and Consignment_Details.Delete_Flag='0'
+Set C_ID = (Select top 1 C_ID from Consignment_Details where Consignment_Details.Entry_Date=Consignment_Main.O_Date and Consignment_Details.O_ID=Consignment_Main.O_ID and Consignment_Details.Delete_Flag='0'
 			and Consignment_Details.Operation_Day=Consignment_Main.Operation_Day 
 			and Consignment_Details.Operation_Day_Order_ID=Consignment_Main.Operation_Day_Order_ID and Consignment_Details.Counter=Consignment_Main.Counter
 			),Delete_Flag='0'
 Where O_Status ='0' and (I_ID is null or I_ID=0)
             and ( total ='0.00' or total='0')
-			and 0<(select count(*) from Consignment_Details od where od.Entry_Date=Consignment_Main.O_Date and od.Delete_Flag='0'
+			and 0<(select count(*) from Consignment_Details od where od.Entry_Date=Consignment_Main.O_Date and od.O_ID=Consignment_Main.O_ID and od.Delete_Flag='0'
 			and Consignment_Main.Operation_Day=od.Operation_Day and Consignment_Main.Operation_Day_Order_ID=od.Operation_Day_Order_ID 
 			and Od.Counter=Consignment_Main.Counter
 			)
                 "
         ' Re-links open zero-total orders that have no invoice to the client of a live detail line
-        ' with the same date, operation day, order ID and counter, and clears their delete flag.
+        ' with the same date, order number, operation day, order ID and counter, and clears their
+        ' delete flag.
         ' Orders with no such detail line are left as they are.
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)

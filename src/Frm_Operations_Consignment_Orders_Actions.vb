@@ -476,7 +476,7 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                 ,Stock_Type,Weight_Silver,Weight_Diamond_A,Weight_Diamond_B,Weight_OS,o.Counter,
                 o.Employee,OD.Stock_ID,O.C_ID , od.Money_Selling_Price,C.Wholesaler,od.Warehouse,I.Shopify_Product_ID,I.Shopify_Variant_ID
                 from Consignment_Main O, Consignment_Details od,Clients C,Inventory I where I.ID=OD.Stock_ID and od.Status='Pending' 
-            and  C.ID=O.C_ID  and  OD.Entry_Date=O.O_Date   and Od.Inventory_Type <> 'Stones'
+            and  C.ID=O.C_ID  and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID   and Od.Inventory_Type <> 'Stones'
                        and od.delete_Flag='0' and o.I_ID <>'0'  "
         If C_ID <> "" Then
             sql = sql & " and C.ID='" & C_ID & "' "
@@ -515,7 +515,7 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                 ,Stock_Type,Weight_Silver,Weight_Diamond_A,Weight_Diamond_B,Weight_OS,o.Counter,
                 o.Employee,OD.Stock_ID,O.C_ID , od.Money_Selling_Price,C.Wholesaler,od.Warehouse,'',''
                 from Consignment_Main O, Consignment_Details od,Clients C where  od.Status='Pending' and Od.Inventory_Type= 'Stones'
-            and  C.ID=O.C_ID  and  OD.Entry_Date=O.O_Date  
+            and  C.ID=O.C_ID  and  OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  
                        and od.delete_Flag='0' and o.I_ID <>'0'  "
         If C_ID <> "" Then
             sql = sql & " and C.ID='" & C_ID & "' "

@@ -150,14 +150,14 @@ Public Class Frm_Operations_Layaway_Management
                 Sum((od.Price  * od.qty_R) - (od.Price*od.Qty_R)*0.01*(od.item_discount)) As [Total Selling Price]
                 from Consignment_Main O, Consignment_Details OD,Clients C,Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type <>'Stones'
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type <>'Stones'
             Group by C.Name  "
         '
         sql = sql + " Union All select 'Stones' as [Type], C.Name, '0',         
         Sum((od.Price  * od.qty_R) - (od.Price*od.Qty_R)*0.01*(od.item_discount)) 
         From Consignment_Main O, Consignment_Details OD,Clients C,Stones_Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type ='Stones'
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type ='Stones'
             Group by C.Name  "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)

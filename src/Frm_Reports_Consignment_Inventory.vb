@@ -59,7 +59,7 @@ Public Class Frm_Reports_Consignment_Inventory
            od.Cost_price*od.qty  as [Cost]
                 from Consignment_Main O, Consignment_Details OD,Clients C,Stones_Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
 
         If CB_ALL_DATES.Checked = False Then
             sql = sql & " and Od.Entry_Date between @Date_From and @Date_To "
@@ -107,7 +107,7 @@ Public Class Frm_Reports_Consignment_Inventory
        Sum(((od.Price  * od.qty_R) - (od.Price*od.Qty_R)*0.01*(od.item_discount)))
                 from Consignment_Main O, Consignment_Details OD,Clients C,Stones_Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
 
         If CB_ALL_DATES.Checked = False Then
             sql = sql & " and Od.Entry_Date between @Date_From and @Date_To "
@@ -282,7 +282,7 @@ Public Class Frm_Reports_Consignment_Inventory
           Od.Invoice_text,I.Image_DB   
                 from Consignment_Main O, Consignment_Details OD,Clients C,Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' "
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' "
 
         If CB_ALL_DATES.Checked = False Then
             sql = sql & " and Od.Entry_Date between @Date_From and @Date_To "
@@ -425,7 +425,7 @@ od.Weight_Diamond_A as [Total_Stone_Weight],COALESCE(Diamond_Weight, 0) AS Diamo
               COALESCE(Non_Diamond_Weight, 0) AS Non_Diamond_Weight,o.Counter,
 o.Employee,Od.Invoice_text,I.Image_DB   
                FROM Consignment_Main O
-       JOIN Consignment_Details OD ON OD.Entry_Date = O.O_Date
+       JOIN Consignment_Details OD ON OD.Entry_Date = O.O_Date and OD.O_ID = O.O_ID
        JOIN Clients C ON C.ID = O.C_ID
        JOIN Inventory I ON I.ID = OD.Stock_ID
 
@@ -494,7 +494,7 @@ od.Weight_Diamond_A,'0','0',o.Counter,
 o.Employee,Od.Invoice_text,I.Image_DB   
                 from Consignment_Main O, Consignment_Details OD,Clients C,Stones_Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
         If CB_ALL_DATES.Checked = False Then
             sql = sql & " and Od.Entry_Date between @Date_From and @Date_To "
         End If
@@ -543,7 +543,7 @@ o.Employee,Od.Invoice_text,I.Image_DB
                Sum( ((od.Price  * od.qty_R) - (od.Price*od.Qty_R)*0.01*(od.item_discount)) )
                          from Consignment_Main O, Consignment_Details OD,Clients C,Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type <>'Stones' "
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type <>'Stones' "
 
         If CB_ALL_DATES.Checked = False Then
             sql = sql & " and Od.Entry_Date between @Date_From and @Date_To "
@@ -574,7 +574,7 @@ o.Employee,Od.Invoice_text,I.Image_DB
        Sum(((od.Price  * od.qty_R) - (od.Price*od.Qty_R)*0.01*(od.item_discount)))
                 from Consignment_Main O, Consignment_Details OD,Clients C,Stones_Inventory I 
         where od.Status='Pending' and  C.ID=O.C_ID and  I.ID=OD.Stock_ID and
-        OD.Entry_Date=O.O_Date  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
+        OD.Entry_Date=O.O_Date and O.O_ID = OD.O_ID  and od.delete_Flag='0' and od.Inventory_Type ='Stones' "
 
         If CB_ALL_DATES.Checked = False Then
             sql = sql & " and Od.Entry_Date between @Date_From and @Date_To "

@@ -30,10 +30,10 @@ Partial Public Class Frm_Reports_Inventory_Catalog
                 If Frm_Main.DIAMOND_ITEMS_STONE_DETAILS_FLAG = "1" Then
                     ' Cons_Qty is the quantity out on consignment: detail rows with Status
                     ' 'Pending' whose main record has O_Status '1'. Details are matched to the
-                    ' main record on O_date = Entry_Date and to this item on Stock_ID. ISNULL
-                    ' turns "no such rows" into 0.
+                    ' main record on O_date = Entry_Date and O_ID, and to this item on Stock_ID.
+                    ' ISNULL turns "no such rows" into 0.
                     sql = sql & " Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                        " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                        " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                         " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                         "G_Stock_Type,G_Weight_Gold," & vbCrLf &
                         "G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat as [Carat Part1], OD_Carat as [Carat Part2], CS_Carat as [Carat Part3],Gold_Ounce,Silver_Ounce,Fixed_Selling_Price" &
@@ -68,7 +68,7 @@ G_Tagged_Weight_Gold,Remarks,MD_Carat
                     ' lines into one string, and STUFF(..., 1, 1, '') drops the first char(10).
                     ' FOR XML also entity-encodes characters such as & and <.
                     sql = sql & "Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                        " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                        " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                         " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                         "G_Stock_Type,G_Weight_Gold," & vbCrLf &
                         "G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat as [Carat Part1], OD_Carat as [Carat Part2], " & vbCrLf &
@@ -231,7 +231,7 @@ union all Select  'Size:' + I4.G_Size From Inventory I4 Where I4.ID = I.ID  and 
                     sql = sql & " Union ALL "
                     sql = sql & " select    Image_DB, "
                     sql = sql & " Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                        "  ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                        "  ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                         " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                         "G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat, OD_Carat, CS_Carat,Gold_Ounce,Silver_Ounce,Fixed_Selling_Price" &
                       ",T_Equivalent_Gold_18K  As [Equivalent 18K],T_Equivalent_Silver_952  As [Equivalent Silver],T_Total_Labor  As [Total Labor],T_Total_Diamonds_Stones  As [Total Diamonds/Stones],T_Total_Cost   As [Total Cost],T_Profit_Percentage,T_Total_Selling   As [Total_Selling], " & vbCrLf &
@@ -348,7 +348,7 @@ union all Select  'Size:' + I4.G_Size From Inventory I4 Where I4.ID = I.ID  and 
 
                     sql = sql & " select   Image_DB, "
                     sql = sql & " Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                    " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                    " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                     " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                     "G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat, OD_Carat, CS_Carat,Gold_Ounce,Silver_Ounce,Fixed_Selling_Price" &
                   ",T_Equivalent_Gold_18K  as [Equivalent 18K],T_Equivalent_Silver_952  as [Equivalent Silver],T_Total_Labor  as [Total Labor],T_Total_Diamonds_Stones  as [Total Diamonds/Stones],T_Total_Cost   as [Total Cost],T_Profit_Percentage,T_Total_Selling   as [Total_Selling]," & vbCrLf &
@@ -462,7 +462,7 @@ union all Select  'Size:' + I4.G_Size From Inventory I4 Where I4.ID = I.ID  and 
                     sql = sql & "Union All "
                     sql = sql & " select   Image_DB, "
                     sql = sql & "Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                       " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                       " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                        " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                        "G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,MD_Carat, OD_Carat, CS_Carat,Gold_Ounce,Silver_Ounce,Fixed_Selling_Price" &
                      ",T_Equivalent_Gold_18K  as [Equivalent 18K],T_Equivalent_Silver_952  as [Equivalent Silver],T_Total_Labor  as [Total Labor],T_Total_Diamonds_Stones  as [Total Diamonds/Stones],T_Total_Cost   as [Total Cost],T_Profit_Percentage,T_Total_Selling   as [Total_Selling], " & vbCrLf &
@@ -578,7 +578,7 @@ union all Select  'Size:' + I4.G_Size From Inventory I4 Where I4.ID = I.ID  and 
                 sql = sql & "Union All "
                 sql = sql & " select   Image_DB, "
                 sql = sql & " Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                 " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                 " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                  " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                  "G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,'','','',Gold_Ounce,Silver_Ounce,Fixed_Selling_Price, 
         (case G_Stock_Type when  '18k' then G_Weight_Gold  when '9K' then G_Weight_Gold *375/750 when '14K' then G_Weight_Gold *585/750  when '21K' then G_Weight_Gold *875/750 when '22K' then G_Weight_Gold *916/750 when '24K' then G_Weight_Gold *999.99/750 Else 0 END ), 
@@ -742,7 +742,7 @@ union all Select  'Size:' + I4.G_Size From Inventory I4 Where I4.ID = I.ID  and 
                 sql = sql & "Union All "
                 sql = sql & " select   Image_DB, "
                 sql = sql & " Entry_Date,Barcode, External_Ref_Number,Category,Description,Inventory_Type,G_Item_Type,Qty," & vbCrLf &
-                " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
+                " ISNULL((select sum(dd.qty) from Consignment_Details dd, Consignment_Main dm where dm.O_date=dd.Entry_Date and dd.O_ID=dm.O_ID and dd.Delete_Flag=0 and dm.Delete_Flag=0" & vbCrLf &
                 " and dd.Stock_ID=I.id and dd.Status='Pending' and dm.O_Status='1'),0)as [Cons_Qty]," & vbCrLf &
                 "G_Stock_Type,G_Weight_Gold,G_Loss,G_Stock_Type2,G_Weight_Gold2,G_Loss2,'','','',Gold_Ounce,Silver_Ounce,Fixed_Selling_Price, " &
                 "(case G_Stock_Type when  '18k' then G_Weight_Gold" & _

@@ -1357,6 +1357,40 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
+    ''' Reports > Consignment Inventory, Load: a client's pending consigned piece is listed, and counted in the total
+    ''' quantity, once, under its own consignment, when another client's consignment bears the same date.
+    ''' </summary>
+    <Fact>
+    Public Sub Consignment_inventory_lists_a_piece_under_its_own_consignment_only()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "2", "10")
+            d.Shown.Clear()
+            Dim clients As String() = {Unique("MEMO OWN"), Unique("MEMO TWIN")}
+            Dim at As New DateTime(2001, 2, 3, 4, 5, 6)
+            Dim order As Decimal = CDec(Scalar("select isnull(max(O_ID), 0) + 1 from Consignment_Main"))
+            For i As Integer = 0 To 1
+                Table("insert into Consignment_Main (O_ID, O_Date, I_ID, C_ID, O_Status, Delete_Flag) values (@p0, @p1, @p0, @p2, '1', '0')", order + i, at, NewClient(clients(i), "0"))
+            Next
+            Table("insert into Consignment_Details (O_ID, Entry_Date, Stock_ID, Barcode, Inventory_Type, Item_Type, Price, Qty, Qty_R, Item_Discount, Cost_Price, Status, Delete_Flag) values (@p0, @p1, (select ID from Inventory where Barcode=@p2), @p2, 'Purchase Order', 'Piece', 100, 1, 1, 0, 50, 'Pending', '0')", order, at, barcode)
+            Try
+                Raise(Forms.Frm_Main, "MI_Reports_Inventory_Consignment_Inventory_Click")
+                Dialogs.Pump()
+                Dim report As Frm_Reports_Consignment_Inventory = Forms.Frm_Reports_Consignment_Inventory
+                report.T_Barcode_Filter.Text = barcode
+                Click(report.B_Load)
+                Assert.Equal({clients(0)}, Rows(report.DG).Select(Function(r) r.Cells("Name").Value.ToString).ToArray())
+                Assert.Equal(1D, CDec(report.TOTAL_QTY))
+                report.Close()
+            Finally
+                Table("delete from Consignment_Details where O_ID=@p0 and Barcode=@p1", order, barcode)
+                Table("delete from Consignment_Main where O_ID in (@p0, @p1) and O_Date=@p2", order, order + 1, at)
+            End Try
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The fund statement brings forward the opening balance (Balance_Before) of the earliest listed line, not
     ''' its credit; a later load that lists no lines clears it.
     ''' </summary>
