@@ -32,16 +32,8 @@ Public Class Frm_Operations_Setting_Return
                 ' Otherwise the half-built return is removed on close.
                 If save = 0 Then
                     Try
-                        ' Its lines' quantities go back to the invoice lines they were taken from
-                        ' (same invoice, description and total price), so that they can be
-                        ' returned again.
-                        sql = " update Setting_Invoice_Details set qty_r = qty_r + (select sum(R.Qty) from Setting_Order_Return_Details R where R.R_ID=@R_ID and R.O_ID=Setting_Invoice_Details.I_ID and R.Description=Setting_Invoice_Details.Description and R.Price=Setting_Invoice_Details.Total_Price)
-                        where ID in (select min(D.ID) from Setting_Invoice_Details D, Setting_Order_Return_Details R where R.R_ID=@R_ID and D.I_ID=R.O_ID and D.Description=R.Description and D.Total_Price=R.Price and D.qty_r=0 group by R.ID)"
-                        cmd = New SqlCommand(sql, con)
-                        cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
-                        con.Open()
-                        cmd.ExecuteNonQuery()
-                        con.Close()
+                        ' Its lines' quantities go back to the invoice lines first.
+                        Give_Back_Return_Qty()
 
                         ' Details are deleted before the header, so no detail row outlives its
                         ' header. Errors are swallowed so the close goes ahead.
@@ -130,15 +122,9 @@ Public Class Frm_Operations_Setting_Return
                     cmd.ExecuteNonQuery()
                     con.Close()
 
-                    ' Its lines' quantities go back to the invoice lines they were taken from, as
-                    ' on closing without saving.
-                    sql = " update Setting_Invoice_Details set qty_r = qty_r + (select sum(R.Qty) from Setting_Order_Return_Details R where R.R_ID=@R_ID and R.O_ID=Setting_Invoice_Details.I_ID and R.Description=Setting_Invoice_Details.Description and R.Price=Setting_Invoice_Details.Total_Price)
-                        where ID in (select min(D.ID) from Setting_Invoice_Details D, Setting_Order_Return_Details R where R.R_ID=@R_ID and D.I_ID=R.O_ID and D.Description=R.Description and D.Total_Price=R.Price and D.qty_r=0 group by R.ID)"
-                    cmd = New SqlCommand(sql, con)
-                    cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
-                    con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    ' Its lines' quantities go back to the invoice lines, as on closing without
+                    ' saving.
+                    Give_Back_Return_Qty()
 
                     sql = " delete Setting_Order_Return_Details where R_ID=@R_ID"
                     cmd = New SqlCommand(sql, con)
@@ -181,6 +167,21 @@ Public Class Frm_Operations_Setting_Return
             load_Order_Return_Details()
 
         End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Gives the quantities of return T_Return_Number's lines back to the invoice lines they were
+    ''' taken from (same invoice, description and total price), so that they can be returned again.
+    ''' </summary>
+    Sub Give_Back_Return_Qty()
+        sql = " update Setting_Invoice_Details set qty_r = qty_r + (select sum(R.Qty) from Setting_Order_Return_Details R where R.R_ID=@R_ID and R.O_ID=Setting_Invoice_Details.I_ID and R.Description=Setting_Invoice_Details.Description and R.Price=Setting_Invoice_Details.Total_Price)
+            where ID in (select min(D.ID) from Setting_Invoice_Details D, Setting_Order_Return_Details R where R.R_ID=@R_ID and D.I_ID=R.O_ID and D.Description=R.Description and D.Total_Price=R.Price and D.qty_r=0 group by R.ID)"
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@R_ID", T_Return_Number.Text)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
     End Sub
 
 
