@@ -459,6 +459,8 @@ Partial Public Class Frm_Main
             If Not Gold_Labor_Selling_Price_Fixed = "0" Then
                 T_Selling_Price.Text += " + FxdPrc:" & Gold_Labor_Selling_Price_Fixed
             End If
+            ' The query above reads no cost, so the cost box shows 0, not the previous item's cost.
+            Cost_Price = "0"
         End If
 
         If Inventory_Type = "Diamond PO" Or Inventory_Type = "Gold PO" Then

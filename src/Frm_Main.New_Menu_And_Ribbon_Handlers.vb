@@ -58,6 +58,9 @@ Partial Public Class Frm_Main
             Try
                 Dim tbl As DataTable
                 Dim Order_Key As String = ""
+                ' Only the instalment branches set it, so an earlier instalment's value must not
+                ' send a later order's delivery to Instalments.
+                Identifier = ""
 
 
                 ' The two-letter prefixes must be tested before the one-letter ones, because "RO5"

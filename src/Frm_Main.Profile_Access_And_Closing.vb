@@ -32,6 +32,7 @@ Partial Public Class Frm_Main
 
                 Cls_Other_Functions.LocalizedMsgBox("Profile not configured; Contact You admin")
                 Frm_Login.Close()
+                Exit Sub
             End If
             If Repairs = "1" Then
                 B_Repair_Orders.Enabled = True

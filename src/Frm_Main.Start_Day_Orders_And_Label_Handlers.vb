@@ -259,8 +259,10 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
         con.Close()
 
         ' The photo is saved in its own Try after the delivery update has already been committed.
-        ' A failed image therefore leaves the delivery recorded without Image2.
+        ' A failed image therefore leaves the delivery recorded without Image2. It goes to the
+        ' Product row just delivered; Instalments has no Image2, so an instalment keeps none.
         Try
+            If Identifier = "Instalment" Then Exit Try
             sql = " Update Product set
                             Image2=@Image2
                             Where ID=@ID  "
@@ -279,7 +281,7 @@ Where O_Status ='0' and (I_ID is null or I_ID=0)
             con.Open()
             cmd = New SqlCommand(sql, con)
 
-            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = Temp_ID
+            cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = If(Record_ID, "")
             cmd.Parameters.Add("@Image2", SqlDbType.Image).Value = Mst.ToArray()
 
             cmd.ExecuteNonQuery()

@@ -94,7 +94,7 @@ Partial Public Class Frm_Operations_Special_Order
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-            ' Any error inside the loop ends it with no message. Rows already handled keep their
+            ' Any error inside the loop ends it with its message. Rows already handled keep their
             ' statement line and new balance, and the order stays flagged deleted by the update
             ' above.
             Try
@@ -103,8 +103,9 @@ Partial Public Class Frm_Operations_Special_Order
                 'Bring all product details
                 Dim I As Integer = 0
                 ' Rows 0 to RowCount - 2 are processed. The last grid row is the empty new row, as
-                ' B_Add1_Click also assumes when it treats RowCount - 2 as the last entry.
-                Do
+                ' B_Add1_Click also assumes when it treats RowCount - 2 as the last entry. An order
+                ' with no entries has only that row, so nothing is reversed.
+                Do Until I = DG_Product_Details.RowCount - 1
                     PD_ID = DG_Product_Details.Item(1, I).Value.ToString
                     S_ID = DG_Product_Details.Item(3, I).Value.ToString
                     ' Sum of the four gram columns of this detail row, e.g. 2 + 0 + 1.5 + 0 = 3.5
@@ -155,8 +156,10 @@ Partial Public Class Frm_Operations_Special_Order
                     cmd.ExecuteNonQuery()
                     con.Close()
                     I = I + 1
-                Loop Until I = DG_Product_Details.RowCount - 1
-            Catch
+                Loop
+            Catch ex As Exception
+                con.Close()
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
             End Try
         End If
         ' Runs whether or not the delete was confirmed, so the form always returns to the pending

@@ -99,6 +99,69 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
+    ''' The home panel's item check of a bulk gold item after a piece: the bulk item's cost box shows 0 (its query reads
+    ''' no cost), not the piece's cost.
+    ''' </summary>
+    <Fact>
+    Public Sub home_panel_check_of_a_bulk_item_does_not_show_the_previous_items_cost()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim bulk As String = Unique("BULK")
+        Table("insert into Inventory (Inventory_Type, G_Item_Type, Barcode, Description, Warehouse, Qty, Delete_Flag, G_Stock_Type, G_Weight_Gold, G_Loss, G_Labor_Selling_Fixed, G_Labor_Selling_Price, G_Margin_Profit, Secondary_Currency_Flag) values ('Purchase Order', 'Bulk', @p0, 'bulk chain', 'MAIN', 1, '0', '18K', 20, 0, 0, 5, 0, '0')", bulk)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            main.T_S_REF_NUMBER.Text = Intake(d, "5")
+            Raise(main, "T_S_REF_NUMBER_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+            Assert.NotEqual(0D, CDec(main.T_Cost_Price.Text))
+            Raise(main, "B_CLR_Click")
+            main.T_S_REF_NUMBER.Text = bulk
+            Raise(main, "T_S_REF_NUMBER_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+            Assert.Contains("/g", main.T_Selling_Price.Text)
+            Assert.Equal("0", main.T_Cost_Price.Text)
+            Raise(main, "B_CLR_Click")
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The home panel's order check delivers an instalment, then a repair order of the same ID, each with a photo: the
+    ''' instalment's delivery leaves that product's photo alone (Instalments keeps none), and the repair order's delivery
+    ''' is recorded on its product with its photo (the instalment's lookup was kept, so it went to Instalments).
+    ''' </summary>
+    <Fact>
+    Public Sub home_panel_delivers_an_instalment_then_a_repair_order_each_on_its_own_record()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim cid As String = NewClient(Unique("DELIVERY CLIENT"), "0")
+        Dim pid As Integer = 0, iid As Integer = 0
+        While pid = 0 OrElse pid <> iid
+            If pid <= iid Then
+                pid = CInt(Scalar("insert into Product (Client_ID, Status, Type, Total_Selling_Price, Delivery_Status, Delete_Flag) values (@p0, 'Finished', 'Repair', 40, 'Pending', '1'); select scope_identity()", cid))
+            Else
+                iid = CInt(Scalar("insert into Instalments (Entry_Date, Ref, Ref_Number, C_ID, Product, Description, Amount, Paid_Amount, Status, Delete_Flag, Delivery_Status) values (@p0, 1, 'IO1', @p1, 'RING', 'ring', 300, 0, 'Pending', '1', 'Pending'); select scope_identity()", Now, cid))
+            End If
+        End While
+        Table("update Product set Delete_Flag='0' where ID=@p0", pid)
+        Table("update Instalments set Delete_Flag='0' where ID=@p0", iid)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            For Each number As String In {"I" & iid, "R" & pid}
+                main.T_O_Number.Text = number
+                Raise(main, "T_O_Number_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+                Assert.Equal("Delivery Status: Pending", main.L_O_Delivery_Status.Text)
+                main.PB_Image2.BackgroundImage = New Drawing.Bitmap(40, 30)
+                main.T_O_D_Delivered_To.Text = "SELF"
+                Raise(main, "Button4_Click_1")
+                If number.StartsWith("I") Then
+                    Assert.Equal("Finished", Scalar("select Delivery_Status from Instalments where ID=@p0", iid).ToString)
+                    Assert.True(IsDBNull(Scalar("select Image2 from Product where ID=@p0", pid)))
+                End If
+            Next
+            Assert.Empty(d.Shown)
+        End Using
+        Dim delivered As DataRow = Table("select Delivery_Status, Delivered_To, Image2 from Product where ID=@p0", pid).Rows(0)
+        Assert.Equal({"Finished", "SELF"}, {delivered("Delivery_Status").ToString, delivered("Delivered_To").ToString})
+        Assert.False(IsDBNull(delivered("Image2")))
+    End Sub
+
+    ''' <summary>
     ''' The home panel's Scheduled MSG counter counts the messages still to send: the SMS and WhatsApp messages that
     ''' Sales New schedules for a sale are counted (their inserts set no status), and the SMS then sent from Scheduled
     ''' Messages (which the counter opens) no longer is; Pending SMS keeps the failed SMS count.
@@ -177,6 +240,22 @@ Public Class AdminTests
             Finally
                 Table("update VELTENIX_App_Config set Default_Main_Screen='Default'")
             End Try
+            MainWindow.Login("ADMIN", "admin").Hide()
+        End Using
+    End Sub
+
+    ''' <summary>A user with no profile is told so once and stopped there (the login went on with an empty profile and its second message).</summary>
+    <Fact>
+    Public Sub login_with_no_profile_stops_at_its_message()
+        Dim user As String = Unique("NOPROFILE")
+        Table("insert into Users (User_Name, Password, Warehouse, Delete_Flag, Access_Right, Layout_Template_ID, Default_Language) select @p0, Password, Warehouse, '0', Access_Right, Layout_Template_ID, Default_Language from Users where User_Name='ADMIN'", user)
+        Using d As New Dialogs
+            MainWindow.Login(user, "admin")
+            Assert.Equal({"Profile not configured; Contact You admin"}, d.Shown)
+            For Each f As Frm_Main In Application.OpenForms.OfType(Of Frm_Main).ToList()
+                f.Hide()
+                f.Dispose()
+            Next
             MainWindow.Login("ADMIN", "admin").Hide()
         End Using
     End Sub
