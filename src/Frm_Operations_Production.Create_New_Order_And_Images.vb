@@ -195,16 +195,6 @@ Partial Public Class Frm_Operations_Production
                 Exit Sub
             End If
 
-            ' The file is copied into the order folder only when a real picture was chosen and
-            ' images are not kept in the database. Otherwise the placeholder name and default
-            ' gallery path are used.
-            If File_Name <> "" And File_Name <> "Empty.jpg" And Frm_Main.Images_Location <> "DB" Then
-                Create_Image()
-            Else
-                File_Name = "Empty.jpg"
-                PO_Directory = "C:\Backoffice\Gallery\"
-            End If
-
             ' Entry_Date is a String, so Now is sent as text in the current culture's format.
             Entry_Date = Now
 
@@ -234,11 +224,21 @@ Partial Public Class Frm_Operations_Production
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@PO_ID", If(PO_ID, ""))
             con.Open()
-            ' The reference number is replaced by a fresh identity from Production_PO_Number, so
-            ' the folder made by Create_Image above is named after the number shown before this
-            ' line.
+            ' The reference number is replaced by a fresh identity from Production_PO_Number, the
+            ' number the order is saved with.
             T_PO_Number.Text = cmd.ExecuteScalar
             con.Close()
+
+            ' The file is copied into the order folder only when a real picture was chosen and
+            ' images are not kept in the database. Otherwise the placeholder name and default
+            ' gallery path are used. It runs after the number above, so the folder is named
+            ' after it.
+            If File_Name <> "" And File_Name <> "Empty.jpg" And Frm_Main.Images_Location <> "DB" Then
+                Create_Image()
+            Else
+                File_Name = "Empty.jpg"
+                PO_Directory = "C:\Backoffice\Gallery\"
+            End If
 
 
             ' Every save sets Status back to 'Pending', on create and on update alike.

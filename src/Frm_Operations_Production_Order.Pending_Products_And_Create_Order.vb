@@ -386,15 +386,6 @@ Partial Public Class Frm_Operations_Production_Order
                 Exit Sub
             End If
 
-            ' In DB mode, or with no picture chosen, the placeholder name and gallery folder are
-            ' stored instead of a file.
-            If File_Name <> "" And File_Name <> "Empty.jpg" And Frm_Main.Images_Location <> "DB" Then
-                Create_Image()
-            Else
-                File_Name = "Empty.jpg"
-                PO_Directory = "C:\Backoffice\Gallery\"
-            End If
-
             Entry_Date = Now
 
             ' A minimal row is inserted first to get its identity. The image save and the final
@@ -421,6 +412,15 @@ values (@PO_ID) ; SELECT SCOPE_IDENTITY()"
             con.Open()
             T_PO_Number.Text = cmd.ExecuteScalar
             con.Close()
+            ' In DB mode, or with no picture chosen, the placeholder name and gallery folder are
+            ' stored instead of a file. It runs after the number above, so the picture's folder is
+            ' named after the number the order is saved with.
+            If File_Name <> "" And File_Name <> "Empty.jpg" And Frm_Main.Images_Location <> "DB" Then
+                Create_Image()
+            Else
+                File_Name = "Empty.jpg"
+                PO_Directory = "C:\Backoffice\Gallery\"
+            End If
             ' Completes the new row with its client, product, reference, picture and Pending
             ' status.
             sql = "Update Production_Order Set  Collection=@Collection, C_ID=@C_ID, Qty=@Qty , Product=@Product, Ref_Number=@Ref_Number, Description=@Description, Image_File_Name=@Image_File_Name, Image_File_Directory=@Image_File_Directory, Status='Pending' where id =@ID "

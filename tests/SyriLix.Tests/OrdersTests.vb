@@ -881,6 +881,50 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: with multiple-quantity handling on, an order of quantity 0 whose gold line (10 g of 18K at 2 a gram plus 5
+    ''' fixed, charged once: 25 and 7.54 g) is taken back to be edited gives the charge back once, and the edit ends (it
+    ''' edited without end; the test's thread is stopped after 30 seconds).
+    ''' </summary>
+    <Fact>
+    Public Sub production_gold_line_of_an_order_of_quantity_0_edited_ends()
+        Login()
+        Dim client As String = Unique("PROD7 CLIENT"), supplier As String = Unique("PROD7 SUPP")
+        NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Dim balance As Func(Of Decimal()) = Function() Table("select Account_Balance, Account_Balance_Gold from Suppliers where ID=@p0", sid).Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray()
+        Dim kept As String = Forms.Frm_Main.Production_Multiple_QTY_Handling
+        Dim testThread As Threading.Thread = Threading.Thread.CurrentThread
+        Dim timedOut As Boolean = False
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.Production_Multiple_QTY_Handling = "1"
+            Try
+                Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, Unique("TIEPIN"))
+                po.T_QTY.Text = "0"
+                AddGoldLine(po, supplier, "10", "2", "5")
+                Assert.Equal({25D, 7.54D}, balance())
+                po.DG_Product_Details.Rows(0).Selected = True
+                Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+                Using guard As New Threading.Timer(Sub(s)
+                                                       timedOut = True
+                                                       testThread.Abort()
+                                                   End Sub, Nothing, 30000, Threading.Timeout.Infinite)
+                    Try
+                        Click(po.B_Delete_Update)
+                    Catch ex As Exception When timedOut
+                        If testThread.ThreadState.HasFlag(Threading.ThreadState.AbortRequested) Then Threading.Thread.ResetAbort()
+                    End Try
+                End Using
+                Assert.False(timedOut, "The edit of the gold line did not end within 30 seconds.")
+                Assert.Equal({0D, 0D}, balance())
+                Forms.Frm_Operations_Production_Gold.Close()
+                po.Close()
+            Finally
+                Forms.Frm_Main.Production_Multiple_QTY_Handling = kept
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), viewed, or taken back
     ''' to be edited, opens with its certificate ticked, and saved again keeps it.
     ''' </summary>
@@ -946,6 +990,59 @@ Public Class OrdersTests
             Assert.Contains("Item doesn't exist", d.Shown)
             Assert.True(stone.BP_Import.Visible)
             stone.Close()
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Rule: a new production order's picture, pictures kept as files, is put in the folder named after the number the
+    ''' order is saved with (it went to the folder of the number shown before the save): on Production Module3, a
+    ''' picture uploaded; on the Production Order module, a picture captured, after the online integration drew a number.
+    ''' </summary>
+    <Fact>
+    Public Sub production_order_picture_goes_to_the_folder_of_its_saved_number()
+        Login()
+        Dim client As String = Unique("PRODPIC CLIENT"), job As String = Unique("CUFFLINK")
+        Dim cid As String = NewClient(client, "0")
+        Assert.NotEqual("DB", Forms.Frm_Main.Images_Location)
+        Dim kept As String = Forms.Frm_Main.Default_Production_Module
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.Default_Production_Module = "Module3"
+            Try
+                Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+            Finally
+                Forms.Frm_Main.Default_Production_Module = kept
+            End Try
+            Dialogs.Pump()
+            Dim pr As Frm_Operations_Production = Forms.Frm_Operations_Production
+            Click(pr.B_New)
+            Click(pr.BP_Load_Client)
+            PickInLookUp(client)
+            pr.T_Description.Text = Unique("BROOCH")
+            ' Upload Image as its file dialog hands the picked file over: its path and its name.
+            pr.Directory = "C:/Backoffice/Gallery/Empty.jpg"
+            pr.File_Name = "Brooch.jpg"
+            pr.PB_Gallery1.BackgroundImage = Drawing.Image.FromFile(pr.Directory)
+            NoErrors(Sub() Click(pr.B_Create_Order))
+            Dim saved As String = CStr(Scalar("select PO_Number from Production where C_ID=@p0", cid))
+            Assert.Equal(Forms.Frm_Main.Production_Order_Directory & saved & "\", pr.PO_Directory)
+            Assert.True(Directory.Exists(pr.PO_Directory))
+            pr.Close()
+            Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+            Dialogs.Pump()
+            Dim po As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+            Click(po.B_New)
+            ' The online integration draws its order numbers from the same table, so the number shown is not the one drawn.
+            Table("insert into Production_Ref_Number (Dummy_Field) values ('')")
+            Click(po.BP_Load_Client)
+            PickInLookUp(client)
+            po.CB_Product.Text = "Ring"
+            po.T_Description.Text = job
+            NoErrors(Sub() Click(po.BP_Capture_Image))
+            CaptureFrame()
+            NoErrors(Sub() Click(po.B_Create_Product))
+            Dim order As DataRow = Table("select Ref_Number, Image_File_Directory from Production_Order where Description=@p0", job).Rows(0)
+            Assert.Equal(Forms.Frm_Main.Production_Order_Directory & order("Ref_Number").ToString & "\" & po.File_Name, order("Image_File_Directory").ToString)
             po.Close()
         End Using
     End Sub
