@@ -250,13 +250,16 @@ Public Class AdminTests
         Dim user As String = Unique("NOPROFILE")
         Table("insert into Users (User_Name, Password, Warehouse, Delete_Flag, Access_Right, Layout_Template_ID, Default_Language) select @p0, Password, Warehouse, '0', Access_Right, Layout_Template_ID, Default_Language from Users where User_Name='ADMIN'", user)
         Using d As New Dialogs
-            MainWindow.Login(user, "admin")
-            Assert.Equal({"Profile not configured; Contact You admin"}, d.Shown)
-            For Each f As Frm_Main In Application.OpenForms.OfType(Of Frm_Main).ToList()
-                f.Hide()
-                f.Dispose()
-            Next
-            MainWindow.Login("ADMIN", "admin").Hide()
+            Try
+                MainWindow.Login(user, "admin")
+                Assert.Equal({"Profile not configured; Contact You admin"}, d.Shown)
+            Finally
+                For Each f As Frm_Main In Application.OpenForms.OfType(Of Frm_Main).ToList()
+                    f.Hide()
+                    f.Dispose()
+                Next
+                MainWindow.Login("ADMIN", "admin").Hide()
+            End Try
         End Using
     End Sub
 
