@@ -69,7 +69,8 @@ Public Class Frm_Setup_Products
                 End If
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -116,8 +117,11 @@ Public Class Frm_Setup_Products
                 ' product still matches its stored row.
                 cmd.Parameters.AddWithValue("@Old_Product", DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             End If
         End If
         ' This runs even when the user answers No, so the inputs are cleared and the row must be

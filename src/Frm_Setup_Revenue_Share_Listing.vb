@@ -49,7 +49,9 @@ Public Class Frm_Setup_Revenue_Share_Listing
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Entry successfully Saved", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "")
             load_grid()
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Sub load_grid()
@@ -123,6 +125,7 @@ Public Class Frm_Setup_Revenue_Share_Listing
             End If
 
         Catch
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
         ' This runs even on No or on a failed update, so the fields are cleared and the buttons
@@ -182,7 +185,9 @@ Public Class Frm_Setup_Revenue_Share_Listing
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
         load_grid()
         B_Delete.Visible = False

@@ -837,6 +837,40 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' Setup Revenue Share Listing, a percentage typed as 10%: the add and the update show the database's error and the
+    ''' form keeps working, the next add saves (the failed add left the connection open, so every later click failed with
+    ''' no message, and the update's grid reload threw).
+    ''' </summary>
+    <Fact>
+    Public Sub Revenue_share_listing_shows_a_refused_percentage_and_keeps_working()
+        Login()
+        Dim name As String = Unique("SHARE"), other As String = Unique("SHARE")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim rs As Frm_Setup_Revenue_Share_Listing = Forms.Frm_Setup_Revenue_Share_Listing
+            rs.Show()
+            Dialogs.Pump()
+            For Each percentage As String In {"10%", "10"}
+                rs.T_Name.Text = name
+                rs.T_Percentage.Text = percentage
+                Click(rs.B_Add)
+            Next
+            Dim row As DataGridViewRow = rs.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value.ToString = name)
+            rs.DG.ClearSelection()
+            row.Selected = True
+            rs.T_Name.Text = name
+            rs.T_Percentage.Text = "12%"
+            Click(rs.B_Update)
+            rs.T_Name.Text = other
+            rs.T_Percentage.Text = "5"
+            Click(rs.B_Add)
+            rs.Close()
+            Dim refused As String = "Error converting data type nvarchar to numeric."
+            Assert.Equal({refused, "Entry successfully Saved", "Are you sure you want to Update the Name Entry ?", refused, "Entry successfully Saved"}, d.Shown.Select(Function(m) m.Split(CChar(vbLf))(0)).ToArray()) ' the error's first line
+        End Using
+        Assert.Equal({10D, 5D}, Table("select Percentage from Setup_Revenue_Share_Listing where Name in (@p0, @p1) order by Percentage desc", name, other).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+    End Sub
+
+    ''' <summary>
     ''' An expense saved with Settle Payment opens the account's payment voucher; its A4 print carries the account's mobile
     ''' and address (the voucher was handed the phone as mobile and the mobile as address, two columns off).
     ''' </summary>

@@ -104,6 +104,44 @@ Public Class SetupTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Setup Products, a loss typed as 2%: the add shows the database's error and the next add saves; an update with it
+    ''' fails and the next update saves (the failed add dropped its error and left the connection open, so the next
+    ''' add failed too with no message; the failed update left it open for every later click).
+    ''' </summary>
+    <Fact>
+    Public Sub product_with_a_refused_loss_shows_its_error_and_the_form_keeps_working()
+        Login()
+        Dim name As String = Unique("T2PR")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim f As Frm_Setup_Products = Forms.Frm_Setup_Products
+            Assert.Empty(OpenForm(f))
+            Dim fill As Action(Of String) = Sub(loss)
+                                                f.T_Products.Text = name
+                                                f.T_Loss_Percentage.Text = loss
+                                                f.T_Labor_Per_Gram.Text = "3"
+                                                f.T_Alloy_Price_Per_Gram.Text = "1"
+                                            End Sub
+            For Each loss As String In {"2%", "2"}
+                fill(loss)
+                Click(f.Button1)
+            Next
+            Assert.Equal({"Error converting data type nvarchar to numeric.", "Entry successfully Saved"}, d.Shown.Select(Function(m) m.Split(CChar(vbLf))(0)).ToArray()) ' the error's first line
+            For Each loss As String In {"4%", "4"}
+                Dim row As Integer = f.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) If(r.Cells(1).Value, "").ToString = name).Index
+                f.DG.ClearSelection()
+                f.DG.Rows(row).Selected = True
+                fill(loss)
+                Try
+                    Click(f.B_Update) ' the refused update's error is not caught by the form
+                Catch ex As Reflection.TargetInvocationException When loss = "4%"
+                End Try
+            Next
+            f.Close()
+        End Using
+        Assert.Equal(4D, CDec(Scalar("select Loss_Percentage from Setup_Products where Product=@p0", name)))
+    End Sub
+
     <Fact>
     Public Sub tax_exchange_rate_is_saved_and_an_overlapping_one_refused()
         Using d As New Dialogs
