@@ -71,7 +71,7 @@ Public Class Frm_Accounts_Client_Statement_995
 
         ' The Z tables are rewritten before the print form opens. This button stays hidden until
         ' BP_Refresh shows it again.
-        Print_Statement()
+        If Not Print_Statement() Then Exit Sub
 
         If CB_Settle_Payment.Checked = True Then
             Frm_Print_Client_Statement_With_Gold.Email = Email
@@ -89,7 +89,7 @@ Public Class Frm_Accounts_Client_Statement_995
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles B_Print_Receipt.Click
         B_Print_Receipt.Visible = False
 
-        Print_Statement()
+        If Not Print_Statement() Then Exit Sub
 
         If CB_Settle_Payment.Checked = True Then
             Frm_Print_Mini_Client_Statement.receiver = "Gold"
@@ -102,9 +102,10 @@ Public Class Frm_Accounts_Client_Statement_995
 
     ''' <summary>
     ''' Both Z tables are emptied completely, not only this client's rows, and then rebuilt from the
-    ''' current grid. That grid can be either the plain view or the 18K view.
+    ''' current grid. That grid can be either the plain view or the 18K view. A failure is shown and
+    ''' returns False, so the callers open no print.
     ''' </summary>
-    Public Sub Print_Statement()
+    Public Function Print_Statement() As Boolean
         Try
             sql = " Truncate table Z_Statement "
             cmd = New SqlCommand(sql, con)
@@ -133,9 +134,9 @@ Public Class Frm_Accounts_Client_Statement_995
             con.Close()
 
             ' Stopping at Rows.Count - 1 leaves out the grid's last row. Index is a Short, so
-            ' above 32,767 rows it overflows and the empty Catch ends the copy.
+            ' above 32,767 rows it overflows and the copy fails.
             Dim index As Short = 0
-            Do
+            Do While index < DG.Rows.Count - 1
                 Dim m As String = DG(4, index).Value.ToString
                 Dim n As String = DG(5, index).Value.ToString
                 ' A zero debit or credit is cleared before formatting, so it doesn't print as an
@@ -167,13 +168,15 @@ Public Class Frm_Accounts_Client_Statement_995
                 con.Close()
 
                 index += 1
-            Loop Until index = DG.Rows.Count - 1
+            Loop
+            Return True
         Catch ex As Exception
-
+            LocalizedMsgBox(ex.Message)
+            Return False
         Finally
             con.Close()
         End Try
-    End Sub
+    End Function
 
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click
 

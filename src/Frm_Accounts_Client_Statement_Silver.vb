@@ -60,7 +60,7 @@ Public Class Frm_Accounts_Client_Statement_Silver
         ' The print buttons stay hidden after use until BP_Refresh shows them again.
         B_Print_A4.Visible = False
 
-        Print_Statement()
+        If Not Print_Statement() Then Exit Sub
 
         ' CB_Settle_Payment starts checked, so the money-and-gold layout is the default.
         If CB_Settle_Payment.Checked Then
@@ -79,7 +79,7 @@ Public Class Frm_Accounts_Client_Statement_Silver
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles B_Print_Receipt.Click
         B_Print_Receipt.Visible = False
-        Print_Statement()
+        If Not Print_Statement() Then Exit Sub
 
 
         If CB_Settle_Payment.Checked Then
@@ -95,9 +95,10 @@ Public Class Frm_Accounts_Client_Statement_Silver
     ''' <summary>
     ''' Stages this statement for the prints, as the client statement does: both staging tables are
     ''' emptied, then take the header and a line per grid row (the new-row line left out) with its
-    ''' money and gold columns; they have no silver columns.
+    ''' money and gold columns; they have no silver columns. A failure is shown and the function
+    ''' returns False, so the callers open no print.
     ''' </summary>
-    Sub Print_Statement()
+    Function Print_Statement() As Boolean
         Try
             For Each z As String In {"Z_Statement", "Z_Statement_DETAILS"}
                 cmd = New SqlCommand(" Truncate table " & z, con)
@@ -138,9 +139,13 @@ Public Class Frm_Accounts_Client_Statement_Silver
                 cmd.ExecuteNonQuery()
                 con.Close()
             Next
-        Catch
+            Return True
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click
 
@@ -253,10 +258,10 @@ Public Class Frm_Accounts_Client_Statement_Silver
             Do
                 ' The designer button column stays at index 0 and the bound columns follow it, so
                 ' 4 is DEBIT and 5 is CREDIT. With no rows, the first read throws and the empty
-                ' Catch leaves all totals at 0. Any value that fails CDbl also ends the loop, and
-                ' the totals then cover only the rows before it.
-                T_Total_Debit.Text += CDbl(DG.Item(4, i).Value.ToString)
-                T_Total_Credit.Text += CDbl(DG.Item(5, i).Value.ToString)
+                ' Catch leaves all totals at 0. A blank cell counts as zero; any other value that
+                ' fails CDbl ends the loop, and the totals then cover only the rows before it.
+                T_Total_Debit.Text += If(DG.Item(4, i).Value.ToString.Trim = "", 0.0, CDbl(DG.Item(4, i).Value.ToString))
+                T_Total_Credit.Text += If(DG.Item(5, i).Value.ToString.Trim = "", 0.0, CDbl(DG.Item(5, i).Value.ToString))
                 DG.Rows(i).DefaultCellStyle.BackColor = Color.White
                 DG.Rows(i).Height = 29
                 DG.Rows(i).DefaultCellStyle.ForeColor = Color.Black

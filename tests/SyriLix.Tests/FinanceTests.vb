@@ -783,6 +783,31 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' The client's silver statement in its 18K view totals the money lines that follow a gold-only line (no debit or
+    ''' credit): the blank counts as zero (the loop stopped at the blank, so the totals left out the lines after it).
+    ''' </summary>
+    <Fact>
+    Public Sub Silver_statement_18K_view_totals_the_lines_after_a_gold_only_line()
+        Login()
+        Dim name As String = Unique("ST18K")
+        Dim id As String = NewClient(name, "1100")
+        Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit_Grams, Credit_Grams, Balance_Before_Grams, Balance_After_Grams, Remarks) values (@p0, @p1, 'Gold', '1', 5, 0, 0, 5, '')", id, Now)
+        Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks) values (@p0, @p1, 'Sale', '2', 1500, 0, 0, 1500, '')", id, Now)
+        Table("insert into Client_Statement (C_ID, Entry_Date, Reference, R_ID, Debit, Credit, Balance_Before, Balance_After, Remarks) values (@p0, @p1, 'Receipt', '3', 0, 400, 1500, 1100, '')", id, Now)
+        Using d As New Dialogs
+            Dim st As Frm_Accounts_Client_Statement_Silver = Forms.Frm_Accounts_Client_Statement_Silver
+            st.T_Client_ID.Text = id
+            st.T_NAME.Text = name
+            st.Show()
+            Dialogs.Pump()
+            Click(st.Button3)
+            Dim totals As String() = {st.T_Total_Debit.Text, st.T_Total_Credit.Text, st.T_Total_Balance.Text}
+            st.Close()
+            Assert.Equal({"1,500.00", "400.00", "1,100.00"}, totals)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A double click on a sale's INVOICE row of the client's 995 and Silver statements opens the invoice in the sales form
     ''' with its line (the found invoice was not selected in the invoice look-up, so opening it threw).
     ''' </summary>
