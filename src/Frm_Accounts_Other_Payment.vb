@@ -723,6 +723,44 @@ values ('') ; SELECT SCOPE_IDENTITY()"
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
 
+                    ' A bank account line took its Total_Amount (column 5) off the account when it was
+                    ' added, so its delete gives it back, with a history line.
+                    Dim Line_A_ID As String = DG_PMT.Item(10, DG_PMT.SelectedRows(0).Index).Value.ToString
+                    If Line_A_ID <> "0" And Line_A_ID <> "" Then
+                        sql = " Select Balance from Setup_accounts where ID =@A_ID"
+                        cmd = New SqlClient.SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@A_ID", Line_A_ID)
+                        adp = New SqlClient.SqlDataAdapter(cmd)
+                        Dim dt = New DataTable
+                        cmd.Transaction = transaction
+                        adp.SelectCommand.ExecuteNonQuery()
+                        adp.Fill(dt)
+                        DG_TEMP.DataSource = dt
+                        A_Balance_Before = DG_TEMP.Item(0, 0).Value.ToString
+                        A_Balance_After = CDbl(A_Balance_Before) + CDbl(DG_PMT.Item(5, DG_PMT.SelectedRows(0).Index).Value)
+                        sql = " Insert Into Bank_History ( Name,Employee,warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID) values (@Name,@Employee,@Warehouse,@Remarks,@Entry_Date,@Debit,'0',@Balance_Before,@Balance_After,'Delete Expense PV',@S_ID,@R_ID,@A_ID)"
+                        cmd = New SqlClient.SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@Name", T_NAME.Text)
+                        cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
+                        cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+                        cmd.Parameters.AddWithValue("@Remarks", T_Remarks.Text)
+                        cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+                        cmd.Parameters.AddWithValue("@Debit", DG_PMT.Item(5, DG_PMT.SelectedRows(0).Index).Value.ToString)
+                        cmd.Parameters.AddWithValue("@Balance_Before", A_Balance_Before)
+                        cmd.Parameters.AddWithValue("@Balance_After", A_Balance_After)
+                        cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
+                        cmd.Parameters.AddWithValue("@R_ID", T_Receipt_Number.Text)
+                        cmd.Parameters.AddWithValue("@A_ID", Line_A_ID)
+                        cmd.Transaction = transaction
+                        cmd.ExecuteNonQuery()
+                        sql = " Update Setup_accounts set Balance = @Balance where ID =@A_ID"
+                        cmd = New SqlClient.SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@Balance", A_Balance_After)
+                        cmd.Parameters.AddWithValue("@A_ID", Line_A_ID)
+                        cmd.Transaction = transaction
+                        cmd.ExecuteNonQuery()
+                    End If
+
                     transaction.Commit()
 
                 Catch ex As Exception

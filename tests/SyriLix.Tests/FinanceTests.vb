@@ -952,6 +952,40 @@ Public Class FinanceTests
     End Sub
 
     ''' <summary>
+    ''' The account's payment voucher (menu Expense Payment New PV) paid by a bank account takes the line off the bank as it
+    ''' is added; the line deleted before saving gives its amount back to the bank, with a 'Delete Expense PV' history line
+    ''' (the bank kept the deduction of the deleted line).
+    ''' </summary>
+    <Fact>
+    Public Sub Expense_payment_line_deleted_gives_its_amount_back_to_the_bank()
+        Login()
+        Dim name As String = Unique("EPVB ACC"), bank As String = Unique("EPVB BANK")
+        Table("insert into Other_Accounts (Name, Account_Balance, Delete_Flag, Default_Currency) values (@p0, '300', '0', 'USD')", name)
+        Dim account As String = Scalar("insert into Setup_Accounts (Account, Balance, Delete_Flag) values (@p0, '1000', '0'); select scope_identity()", bank).ToString
+        For Each f As Form In Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).ToList() : f.Close() : Next
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.ExpensePaymentNewPVToolStripMenuItem.PerformClick()
+            Dialogs.Pump()
+            PickInLookUp(name)
+            Dim pv As Frm_Accounts_Other_Payment = Application.OpenForms.OfType(Of Frm_Accounts_Other_Payment).Single()
+            pv.RB_Bank_Account.Checked = True
+            Choose(pv.CB_Account, bank)
+            pv.T_AMOUNT_usd.Text = "40"
+            Click(pv.B_Add)
+            Assert.Equal(960D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+            Dim line As DataGridViewRow = pv.DG_PMT.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow)
+            pv.DG_PMT.ClearSelection()
+            line.Selected = True
+            Raise(pv, "DG_PMT_CellContentClick", New DataGridViewCellEventArgs(0, line.Index))
+            Dialogs.Pump()
+            pv.Close()
+            Assert.Equal({"Are you sure you want to Delete the Payment Entry ?"}, d.Shown.ToArray())
+        End Using
+        Assert.Equal(1000D, CDec(Scalar("select Balance from Setup_Accounts where ID=@p0", account)))
+        Assert.Equal(40D, CDec(Scalar("select Debit from Bank_History where A_ID=@p0 and Reference='Delete Expense PV'", account)))
+    End Sub
+
+    ''' <summary>
     ''' A client payment voucher of two bank-account lines, revoked line by line in Adjustments RV / PV: the
     ''' client's balance and the bank account come back, and each "Return PV" statement line carries the voucher's number
     ''' (a cheque or bank line's was bound to the line's own ID, as the cash lines' is not).
