@@ -12,7 +12,7 @@ Partial Public Class Frm_Admin_Tool_Control
     Private Sub Button1_Click(sender As Object, e As EventArgs)
 
         sql = "Update VELTENIX_Config Set Gold_Purchase_Auto_Checked_Receipt='0'  "
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Gold_Purchase_Auto_Checked_Receipt Set to OFF ! " & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -77,7 +77,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Sales_SMS_Template= @Value "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SALES_SMS_TEMPLATE.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Frm_Main.Sales_SMS_Template = T_SALES_SMS_TEMPLATE.Text
         Cls_Other_Functions.LocalizedMsgBox("Sales SMS Template Updated Successfully !")
 
@@ -124,7 +124,7 @@ Partial Public Class Frm_Admin_Tool_Control
             ' not referenced in the statement text.
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             ' x is the number of rows updated, and 0 when no row matched the filters.
-            con.Open() : x = cmd.ExecuteNonQuery() : con.Close()
+            con.Open() : Try : x = cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
             Cls_Other_Functions.LocalizedMsgBox("Diamond Inventory Cost Price Increased by " + T_Diamond_Cost_Price.Text + "% For " & x & " Items !!")
         End If
     End Sub
@@ -155,7 +155,7 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-            con.Open() : x = cmd.ExecuteNonQuery() : con.Close()
+            con.Open() : Try : x = cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
             Cls_Other_Functions.LocalizedMsgBox("Diamond Inventory Cost Price Decreased by " + T_Diamond_Cost_Price.Text + "% For " & x & " Items !!")
         End If
     End Sub
@@ -185,7 +185,7 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-            con.Open() : x = cmd.ExecuteNonQuery() : con.Close()
+            con.Open() : Try : x = cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
             Cls_Other_Functions.LocalizedMsgBox("Diamond Inventory Selling Price Increased by " + T_Diamond_Selling_Price.Text + "% For " & x & " Items !!")
         End If
     End Sub
@@ -214,7 +214,7 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
             cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
-            con.Open() : x = cmd.ExecuteNonQuery() : con.Close()
+            con.Open() : Try : x = cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
             Cls_Other_Functions.LocalizedMsgBox("Diamond Inventory Selling Price Decreased by " + T_Diamond_Selling_Price.Text + "% For " & x & " Items !!")
         End If
     End Sub
@@ -234,7 +234,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "OFF"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Replace Sales Description By Category Updated to " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -259,7 +259,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Customer 360 Degree Feature " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Show Diamond PO Weight B " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Show Detailed Search on Main Screen " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class Frm_Admin_Tool_Control
             sql = "Update VELTENIX_Config Set Gold_Purchase_Auto_Checked_Receipt='0'  "
             x = "Disabled"
         End If
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Auto Print Receipt at Gold Purchase " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class Frm_Admin_Tool_Control
             sql = "Update VELTENIX_Config Set Secondary_Currency_PO_Auto_Check='0'  "
             x = "Disabled"
         End If
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Secondary Currency PO Auto Check " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -363,7 +363,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Automatic Skip Calculcations Auto Check " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -385,7 +385,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Report with Images Auto Check " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -407,7 +407,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Gold Purchase Automatic Transfer To Stock " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -430,7 +430,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Sell Stone By Piece  " + x + " !" & vbNewLine & "Restart the App to take effect")
     End Sub
 
@@ -465,7 +465,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set SLA_Type= @Value "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", CB_SLA_TYPE.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         ' Copying the value into Frm_Main makes this session use the new type straight away. Other
         ' running instances still read the old value until they restart.
         Frm_Main.SLA_Type = CB_SLA_TYPE.Text
@@ -483,7 +483,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Repairs_SLA= @Value "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SLA_Repairs.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Frm_Main.Repairs_SLA = T_SLA_Repairs.Text
         Cls_Other_Functions.LocalizedMsgBox("Repairs SLA Updated Successfully !, Restart All your applications to take effect")
     End Sub
@@ -498,7 +498,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Production_SLA= @Value "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SLA_Production.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Frm_Main.Production_SLA = T_SLA_Production.Text
         Cls_Other_Functions.LocalizedMsgBox("Production SLA Updated Successfully !, Restart All your applications to take effect")
 
@@ -522,7 +522,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Secondary Currency Warehouse Funds Feature has been " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -539,7 +539,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Sales_Price_Gram_Purity=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Sales_Price_Gram_Purity.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Frm_Main.Sales_Price_Gram_Purity = T_Sales_Price_Gram_Purity.Text
         Cls_Other_Functions.LocalizedMsgBox("Override Sales Price Per Gram Purity Value has been Updated !" & vbNewLine & "Restart the App to take effect")
     End Sub
@@ -562,7 +562,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Compress Images Feature has been " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -585,7 +585,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Mobile Mandatory has been " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -608,7 +608,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Invoice Extra Layout has been " + x + " !" & vbNewLine & "Restart the App to take effect")
 
 
@@ -633,7 +633,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Order Gold Weight Validation With Balance has been " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -656,7 +656,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamond PO Virtual Cost has been " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -679,7 +679,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Override Selling Price Per Gram at sales time  " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -702,7 +702,7 @@ Partial Public Class Frm_Admin_Tool_Control
             x = "Disabled"
         End If
 
-        cmd = New SqlCommand(sql, con) : con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        cmd = New SqlCommand(sql, con) : con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Show Weight Gold On Sales Invoice  " + x + " !" & vbNewLine & "Restart the App to take effect")
 
     End Sub
@@ -715,7 +715,7 @@ Partial Public Class Frm_Admin_Tool_Control
         sql = "Update VELTENIX_Config Set Default_Production_Description=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", CB_DEFAULT_PRODUCTION_DESCRIPTION.Text)
-        con.Open() : cmd.ExecuteNonQuery() : con.Close()
+        con.Open() : Try : cmd.ExecuteNonQuery() : Finally : con.Close() : End Try
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully !")
     End Sub
 

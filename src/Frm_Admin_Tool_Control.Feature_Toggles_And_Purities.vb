@@ -28,8 +28,11 @@ Partial Public Class Frm_Admin_Tool_Control
         ' when this runs, because SqlConnection.Open throws on a connection that is already open.
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Show Color and Size with Sales Desciption is set to  " + msg + " !")
     End Sub
 
@@ -55,8 +58,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Group Stones Label By Type on Certificate and Invoice is set to  " + msg + " !")
     End Sub
 
@@ -83,8 +89,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Gems Purchase Price Per Carat Only has been  " + msg + " !" + vbNewLine + "Restart the App to take effect")
     End Sub
 
@@ -103,8 +112,11 @@ Partial Public Class Frm_Admin_Tool_Control
             ' column's type happens in SQL Server. Text it cannot convert fails there, not here.
             cmd.Parameters.AddWithValue("@Value", T_Client_RV_995_Purity_Downlift_Value.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Frm_Main.Production_SLA = T_SLA_Production.Text
             Cls_Other_Functions.LocalizedMsgBox("Client RV Purity Downlift Value !, Restart All your applications to take effect")
         End If
@@ -134,8 +146,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Dynamic Print Layouts has been  " + msg + " !" + vbNewLine + "Restart the App to take effect")
     End Sub
 
@@ -160,8 +175,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Group Stones Label By Type on Certificate and Invoice is set to  " + msg + " !")
     End Sub
 
@@ -188,8 +206,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("TAX Control At Sales Order is set to  " + msg + " !")
     End Sub
 
@@ -214,8 +235,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Production IN / OUT Auto Print Slip is set to  " + msg + " !")
     End Sub
 
@@ -241,8 +265,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Transfer Branch Auto Add is set to  " + msg + " !")
     End Sub
 
@@ -268,8 +295,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Production IN / OUT Auto Print Slip is set to  " + msg + " !")
     End Sub
 
@@ -295,8 +325,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Gold Set Labor Per Gram is  " + msg + " !")
     End Sub
 
@@ -322,8 +355,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Group Sales By Description is " + msg + " !")
     End Sub
 
@@ -349,8 +385,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Gold Set Labor Per Gram is  " + msg + " !")
     End Sub
 
@@ -378,8 +417,11 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd.Parameters.AddWithValue("@Purity22K", T_Gold_Purchase_Purity_22K.Text)
             cmd.Parameters.AddWithValue("@Purity24K", T_Gold_Purchase_Purity_24K.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Gold Purchase Cost Purity Updated Successfully !")
             ' Frm_Main is updated only after the write and the message box return, so a failed
             ' write leaves the running values unchanged.
@@ -412,8 +454,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamond PO Details Cost Control is  " + msg + " !")
     End Sub
 
@@ -440,8 +485,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamond PO Details Cost Control Defaul is  " + msg + " !")
     End Sub
 
@@ -467,8 +515,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Group Stones By Stone Name is set to  " + msg + " !")
     End Sub
 
@@ -493,8 +544,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Sell Certified Stones Rap Net Price is set to  " + msg + " !")
     End Sub
 
@@ -519,8 +573,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Weight Before Production Loss Control is " + msg + " !")
     End Sub
 
@@ -545,8 +602,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("LAYAWAY MANAGEMENT Control is " + msg + " !")
     End Sub
 
@@ -572,8 +632,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamond PO Details Cost Control is  " + msg + " !")
     End Sub
 
@@ -598,8 +661,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Discount on Total Invoice is  " + msg + " !")
     End Sub
 
@@ -625,8 +691,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Push Items to Website Feature is  " + msg + " !")
     End Sub
 
@@ -652,8 +721,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Skip Sales Margin Profit Money Selling Price Feature is  " + msg + " !")
     End Sub
 
@@ -678,8 +750,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Diamond PO Stone Details Auto Add Feature is  " + msg + " !")
     End Sub
 
@@ -705,8 +780,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Apply Grouping On Apprisal Feature is  " + msg + " !")
     End Sub
 
@@ -719,8 +797,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Template", T_Bday_SMS_Template.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Birthday Template Updated Successfully !")
         ' The running copy changes only after the write succeeds and the message box closes.
         Frm_Main.Bday_SMS_Template = T_Bday_SMS_Template.Text
@@ -736,8 +817,11 @@ Partial Public Class Frm_Admin_Tool_Control
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Margin_Profit_Default.Text)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Diamond PO Margin Profit Default been Updated !" + vbNewLine + "Restart the App to take effect")
             ' Frm_Main is set only after a successful write, even though the message asks for a
             ' restart.

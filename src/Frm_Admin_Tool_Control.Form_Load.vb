@@ -455,9 +455,12 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd.CommandTimeout = 360
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' The Do loop reads a row before testing the count. With no active warehouses, Rows(0)
         ' throws and the empty Catch ends the loop, so the list stays empty. The same Catch stops
         ' the list at the first failing row, so later warehouses are not added.

@@ -99,8 +99,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", Value)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         CallByName(Frm_Main, s(2), CallType.Let, Value)
         Cls_Other_Functions.LocalizedMsgBox(s(1).Replace("_", " ") & If(Value = "1", " Enabled !", " Disabled !"))
     End Sub
@@ -126,8 +129,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", Box.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         CallByName(Frm_Main, Column, CallType.Let, Box.Text)
         Cls_Other_Functions.LocalizedMsgBox(Column.Replace("_", " ") & " Updated !")
     End Sub

@@ -31,8 +31,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("End Day Summary Control is " + Result + " !")
     End Sub
 
@@ -58,8 +61,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("End Day Sales Report Control is " + Result + " !")
     End Sub
 
@@ -71,8 +77,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Order_By", T_Barcode_Print_Stone_Details_Order_By.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Frm_Main.Barcode_Print_Stone_Details_Order_By = T_Barcode_Print_Stone_Details_Order_By.Text
 
@@ -99,8 +108,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("End Day Date References Control is " + Result + " !")
     End Sub
 
@@ -113,8 +125,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Template", T_Repair_Order_SMS_Template.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Repair Order SMS Template Updated Successfully !")
         Frm_Main.Repair_Order_SMS_Template = T_Repair_Order_SMS_Template.Text
     End Sub
@@ -126,8 +141,11 @@ Partial Public Class Frm_Admin_Tool_Control
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Template", T_Special_Order_SMS_Template.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Special Order SMS Template Updated Successfully !")
         Frm_Main.Special_Order_SMS_Template = T_Special_Order_SMS_Template.Text
     End Sub
@@ -151,8 +169,11 @@ Partial Public Class Frm_Admin_Tool_Control
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("LookUp Suppliers Show Balances Control is " + Result + " !")
     End Sub
 
@@ -171,8 +192,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Unlike most toggles, this one tells the user to restart, so updating Frm_Main alone does
         ' not change the behaviour already shown.
         Cls_Other_Functions.LocalizedMsgBox("Warehouse Funds View Feature has been " + Result + " !" +
@@ -197,8 +221,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Link Supplier To Client Account Control is " + Result + " !")
     End Sub
 
@@ -222,8 +249,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Whole Sale Receipt Vouhcer Feature is  " + Result + " !")
     End Sub
 
@@ -253,8 +283,11 @@ Partial Public Class Frm_Admin_Tool_Control
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Gems Maintenance Automatic Rapnet Feature is  " + Result + " !")
     End Sub
 
@@ -473,11 +506,14 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim Tb_Invoice = New DataTable
         con.Open()
-        ' The timeout is 360 seconds. It is set before either execution, so it applies to both.
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Tb_Invoice)
-        con.Close()
+        Try
+            ' The timeout is 360 seconds. It is set before either execution, so it applies to both.
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Tb_Invoice)
+        Finally
+            con.Close()
+        End Try
 
         Dim Barcode As String
         Dim i As Integer = 0
@@ -547,8 +583,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Barcode Print Cut Prefix Control is " + Result + " !")
     End Sub
 
@@ -574,8 +613,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Source Mandatory is  " + Result + " !")
     End Sub
 
@@ -625,8 +667,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Gems PO Disable Discount " + Result + " !")
     End Sub
 
@@ -662,8 +707,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' A restart is requested here too; the stored flag and Frm_Main change immediately.
         Cls_Other_Functions.LocalizedMsgBox("Inventory Add Keep Stock_Type " + Result + " !" &
                         vbCrLf & "Restart the App to take effect")
@@ -682,8 +730,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Sales Popups " + Result + " !")
     End Sub
 
@@ -700,8 +751,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully " + Result + " !")
     End Sub
 
@@ -718,8 +772,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Unique External " + Result + " !")
     End Sub
 
@@ -740,8 +797,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Show_Gold_Details_Data_Sheet " + Result + " !")
     End Sub
 
@@ -757,10 +817,13 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim Tb_Invoice = New DataTable
         con.Open()
-        cmd.CommandTimeout = 360
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Tb_Invoice)
-        con.Close()
+        Try
+            cmd.CommandTimeout = 360
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Tb_Invoice)
+        Finally
+            con.Close()
+        End Try
 
         Dim Barcode As String
         Dim i As Integer = 0
@@ -804,8 +867,11 @@ Where (Inventory_Type IN ('Diamond PO', 'Gold PO')) AND (Delete_Flag = '0') and 
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Gold_Ounce_Uplift", T_Gold_Ounce_Uplift.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Gold_Ounce_Uplift = T_Gold_Ounce_Uplift.Text
 
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")

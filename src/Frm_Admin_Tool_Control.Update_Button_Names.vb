@@ -39,8 +39,11 @@ Gems_Inventory_B5= @Gems_Inventory_B5, Invoice_Print_B1= @Invoice_Print_B1,
         cmd.Parameters.AddWithValue("@Invoice_Print_B2", T_Invoice_Print_B2.Text)
         cmd.Parameters.AddWithValue("@Invoice_Print_B3", T_Invoice_Print_B3.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
 
         ' These Frm_Main copies are set only after ExecuteNonQuery returns, so a failed write
@@ -86,8 +89,11 @@ Gems_Inventory_B5= @Gems_Inventory_B5, Invoice_Print_B1= @Invoice_Print_B1,
         ' Like the caption save, this has no WHERE and changes every config row.
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("End Day Dashboard Control is " & msg & " !")
     End Sub
 End Class

@@ -12,8 +12,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' If Open or ExecuteNonQuery throws, nothing after it runs: Frm_Main keeps its old value
         ' and no success message is shown.
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The running window is updated only after the write has returned, so it is never ahead of
         ' the table.
         Frm_Main.Polish_Label = T_Polish_Label.Text
@@ -33,8 +36,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' ExecuteNonQuery throw.
         cmd.Parameters.AddWithValue("@Value", T_Mult.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The text box content is passed straight to Frm_Main, so both copies get exactly what was
         ' typed.
         Frm_Main.Gold_Purchase_Labor_Multiplier = T_Mult.Text
@@ -47,8 +53,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Add.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Gold_Purchase_Labor_Additional = T_Add.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -64,8 +73,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Margin_Profit.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         'Add the margin to the APP CONFIG 06-20-2018
         sql = "Update VELTENIX_App_Config 
@@ -75,8 +87,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Margin_Profit.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' In the running window this value lives in Conf_Margin_Profit, not in a field named
         ' Margin_Profit.
@@ -90,8 +105,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Cost_Stones.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Default_Cost_Price_Stone = T_Cost_Stones.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -102,8 +120,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Default_Stock_Type_PO_Gold.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Default_Stock_Type_PO_Gold = T_Default_Stock_Type_PO_Gold.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -114,8 +135,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Exchange_Days.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Exchange_Days = T_Exchange_Days.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -179,8 +203,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Highlight.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Repair_Order_Highlight_Repairs_Days = T_Highlight.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -191,8 +218,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Repair_Receipt_Copies.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Repair_Receipt_Copies = T_Repair_Receipt_Copies.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -203,8 +233,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Invoice_Layout.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Invoice_Layout = T_Invoice_Layout.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -215,8 +248,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Screen_Resolution.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Screen_Resolution = T_Screen_Resolution.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -230,8 +266,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Default_Main_Screen.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Default_Main_Screen = T_Default_Main_Screen.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -245,8 +284,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Inv_Report_Print_Template.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Inventory_Report_Print_Template = T_Inv_Report_Print_Template.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -260,8 +302,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Export_CSV.Text & " ")
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Export_CSV_Directory = T_Export_CSV.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -279,8 +324,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_User_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.User_Directory = T_User_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -293,8 +341,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Special_Order_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Special_Order_Directory = T_Special_Order_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -310,8 +361,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Settings_Image_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Settings_Image_Directory = T_Settings_Image_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -324,8 +378,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Sync_Directory.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Sync_Directory = T_Sync_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -339,8 +396,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Client_Image_Directory.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Client_Image_Directory = T_Client_Image_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -355,8 +415,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Manufacturing_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Manufacturing_Order_Directory = T_Manufacturing_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -372,8 +435,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Single_Tag.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Single_Tag = T_Single_Tag.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -389,8 +455,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Source_DB.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Source_DB_Name = T_Source_DB.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -401,8 +470,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Target_DB.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Target_DB_Name = T_Target_DB.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -417,8 +489,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Prefix_Gold.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Prefix_Gold = T_Prefix_Gold.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -429,8 +504,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Prefix_Diamond.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Prefix_Diamond = T_Prefix_Diamond.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -441,8 +519,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Prefix_Production.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Prefix_Production = T_Prefix_Production.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -457,8 +538,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMS1_Name.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMS1_Name = T_SMS1_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -469,8 +553,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMS2_Name.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMS2_Name = T_SMS2_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -481,8 +568,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMS3_Name.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMS3_Name = T_SMS3_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -497,8 +587,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMS1.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMS1 = T_SMS1.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -510,8 +603,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMS2.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMS2 = T_SMS2.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -523,8 +619,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMS3.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMS3 = T_SMS3.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -538,8 +637,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Polish_SMS.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Polish_SMS_Body = T_Polish_SMS.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -549,8 +651,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Settings_SMS.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Settings_SMS_Body = T_Settings_SMS.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -564,8 +669,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Client_Report.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Client_Report_SMS_Template = T_Client_Report.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -581,8 +689,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Main_Image.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image = T_Main_Image.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -599,8 +710,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Main_Image_Width.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image_Width = T_Main_Image_Width.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -615,8 +729,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Main_Image_Height.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image_Height = T_Main_Image_Height.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -632,8 +749,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Name.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Business_Name = T_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -657,8 +777,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The message shows the column name Gold_Purchase_Sales followed by the state.
         Cls_Other_Functions.LocalizedMsgBox("Gold_Purchase_Sales " & Result & " !")
     End Sub
@@ -684,8 +807,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Manufacturing_Model " & Result & " !")
     End Sub
 
@@ -733,8 +859,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' command means none are left over from before.
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Migrated " & Result & " !")
     End Sub
 
@@ -765,8 +894,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' new state while the table keeps the old one.
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Import_Warehouse_Stock_From_Cloud " & Result & " !")
     End Sub
 
@@ -790,8 +922,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' As with the import toggle, Frm_Main is already updated before this write runs.
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export_Warehouse_Stock_To_Cloud " & Result & " !")
     End Sub
 
@@ -813,8 +948,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' Without this parameter the query cannot run, because the SQL text references @Counter.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Polish_Module " & Result & " !")
     End Sub
     Private Sub TG_Sales_Client_Supplier_Load(sender As Object, e As EventArgs) Handles TG_Sales_Client_Supplier.Load
@@ -838,8 +976,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New System.Data.SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Settings_Module " & Result & " !")
     End Sub
 

@@ -29,8 +29,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' from an earlier handler.
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Future_Payments_Reminder " & Result & " !")
 
     End Sub
@@ -52,8 +55,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Override_Exchange_Rate " & Result & " !")
     End Sub
 
@@ -78,8 +84,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Inventory_Add_Deduct_Maintenance " & Result & " !")
     End Sub
 
@@ -99,8 +108,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Single_Product " & Result & " !")
     End Sub
 
@@ -120,8 +132,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Certificate_No_Layout " & Result & " !")
     End Sub
 
@@ -144,8 +159,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Supplier_Default_Currency " & Result & " !")
     End Sub
 
@@ -172,8 +190,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' decides whether the text is accepted.
         cmd.Parameters.AddWithValue("@Value", T_Gem_Shapes.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Gem_Shapes = T_Gem_Shapes.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -184,8 +205,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Rappaprt_User_Name.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Rappaport_User_Name = T_Rappaprt_User_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -196,8 +220,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Rappaprt_Password.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Rappaport_Password = T_Rappaprt_Password.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -208,8 +235,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_SMTP_Server.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.SMTP_SERVER = T_SMTP_Server.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -245,8 +275,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Secondary_Currency_Label.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Building a new cmd discards the first command's @Value, so the parameter has to be added
         ' again for this statement.
         sql = "Update VELTENIX_Config 
@@ -254,8 +287,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Secondary_Currency_Label.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Secondary_Currency_Label = T_Secondary_Currency_Label.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -270,15 +306,21 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Currency_Label.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         sql = "Update VELTENIX_Config 
             Set Main_Currency_Label=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Currency_Label.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Currency_Label = T_Main_Currency_Label.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -293,15 +335,21 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Currency_Control.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         sql = "Update VELTENIX_Config 
             Set Currency_Control=@Value  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Currency_Control.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Currency_Control = T_Currency_Control.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -312,8 +360,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_VAT_Type.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.VAT_Type = T_VAT_Type.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -324,8 +375,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Email_User.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Email_User = T_Email_User.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -336,8 +390,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Email_Password.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Email_Password = T_Email_Password.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -348,8 +405,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Invoice_Directory.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Invoice_Directory = T_Invoice_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -360,8 +420,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Supplier_Image_Directory.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Supplier_Image_Directory = T_Supplier_Image_Directory.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -372,8 +435,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Sales_Order_Inventory_Default.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Sales_Order_Inventory_Default = T_Sales_Order_Inventory_Default.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -384,8 +450,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Application_Location.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Application_Location = T_Application_Location.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -396,8 +465,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Service_Management_Module_Name.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Service_Management_Module_Name = T_Service_Management_Module_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -408,8 +480,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Default_Client_Country.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Default_Client_Country = T_Default_Client_Country.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -422,8 +497,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Images_Location.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Images_Location = T_Images_Location.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -435,8 +513,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Label_Repairs.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Label_Repairs = T_Barcode_Label_Repairs.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -448,8 +529,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Gold_Fund_Type.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Gold_Fund_Type = T_Main_Gold_Fund_Type.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -460,8 +544,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Print_Mode.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Print_Mode = T_Barcode_Print_Mode.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -472,8 +559,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Print_From.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Print_From = T_Barcode_Print_From.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -484,8 +574,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Print_External_Location.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Print_External_Location = T_Print_External_Location.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -496,8 +589,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Default_Sales_Source.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Default_Sales_Source = T_Default_Sales_Source.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -512,8 +608,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Image_X_Axis.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image_X_Axis = T_Main_Image_X_Axis.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -528,8 +627,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Main_Image_Y_Axis.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Main_Image_Y_Axis = T_Main_Image_Y_Axis.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -540,8 +642,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other1.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other1 = T_Diamond_PO_Other1.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -551,8 +656,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other2.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other2 = T_Diamond_PO_Other2.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -562,8 +670,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other3.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other3 = T_Diamond_PO_Other3.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -573,8 +684,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other4.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other4 = T_Diamond_PO_Other4.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -584,8 +698,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other5.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other5 = T_Diamond_PO_Other5.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -595,8 +712,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other6.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other6 = T_Diamond_PO_Other6.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -606,8 +726,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Other7.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Other7 = T_Diamond_PO_Other7.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -626,8 +749,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' string rather than a parameter with no value, which SqlClient rejects at execution.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Gold_Tag_Display = T_Diamond_PO_Gold_Tag_Display.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -639,8 +765,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Stones_Tag_Display.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Stones_Tag_Display = T_Diamond_PO_Stones_Tag_Display.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -652,8 +781,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Stones_Tag_Prefix.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Diamond_PO_Stones_Tag_Prefix = T_Diamond_PO_Stones_Tag_Prefix.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -664,8 +796,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Diamond_PO_Ct_Tag_Prefix.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' VB names are case-insensitive, so Diamond_PO_CT_Tag_Prefix here is the same Frm_Main
         ' member as any Ct spelling elsewhere.
         Frm_Main.Diamond_PO_CT_Tag_Prefix = T_Diamond_PO_Ct_Tag_Prefix.Text
@@ -695,8 +830,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The message text uses Client_Voucher_Extra_Copy, while the column and the Frm_Main field
         ' are Client_Vouchers_Extra_Copy. Search for both spellings when tracing this setting.
         Cls_Other_Functions.LocalizedMsgBox("Client_Voucher_Extra_Copy " & Result & " !")
@@ -720,8 +858,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Payroll_Module " & Result & " !")
     End Sub
 
@@ -742,8 +883,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Repair_SMS_Automatic " & Result & " !")
 
     End Sub

@@ -27,8 +27,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The message is built from the column name and Result, for example "Quote_Management
         ' Enabled !".
         Call LocalizedMsgBox("Quote_Management" + " " + Result + " " + "!")
@@ -50,8 +53,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Allow_Zero_Gold_Prduction" + " " + Result + " " + "!")
     End Sub
 
@@ -71,8 +77,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Sales_Clients_Supplier" + " " + Result + " " + "!")
     End Sub
 
@@ -92,8 +101,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' This feature is stored in two tables. The same Checked test is repeated so VELTENIX_Config
         ' gets the same "1" or "0" as VELTENIX_App_Config. Frm_Main is updated only once, above.
         If TG_Secondary_Currency_Feature.Checked = False Then
@@ -103,8 +115,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Secondary_Currency_Feature" + " " + Result + " " + "!")
 
     End Sub
@@ -125,8 +140,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Split_Charges" + " " + Result + " " + "!")
     End Sub
 
@@ -214,8 +232,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' string and never null.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Diamond_PO_Stones_Tag_Show_Prefix" + " " + Result + " " + "!")
     End Sub
 
@@ -232,8 +253,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Print_Invoice_A4" + " " + Result + " " + "!")
     End Sub
 
@@ -243,8 +267,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Other_Stock_Cost_Label", T_Other_Stock_Cost_Label.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Other_Stock_Cost_Label = T_Other_Stock_Cost_Label.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -262,8 +289,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Menu_Ready_Made_Gold_Label", T_Menu_Ready_Made_Gold_Label.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Menu_Ready_Made_Gold_Label = T_Menu_Ready_Made_Gold_Label.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -274,8 +304,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Menu_Ready_Made_Gold_Predefined", T_Menu_Ready_Made_Gold_Predefined.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Menu_Ready_Made_Gold_Predefined = T_Menu_Ready_Made_Gold_Predefined.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -286,8 +319,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Menu_Ready_Made_Diamond", T_Menu_Ready_Made_Diamond.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Menu_Ready_Made_Diamond = T_Menu_Ready_Made_Diamond.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -309,8 +345,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Print_Double_Invoice" + " " + Result + " " + "!")
     End Sub
 
@@ -322,8 +361,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Return_Default_Warehouse", CB_Return_Default_Warehouse.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Frm_Main is updated only after the License row has been written.
         Frm_Main.Return_Default_Warehouse = CB_Return_Default_Warehouse.Text
         Call LocalizedMsgBox("Return Default Warehouse Updated Successfully")
@@ -341,8 +383,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Sales_VAT_Calculations" + " " + Result + " " + "!")
     End Sub
 
@@ -358,8 +403,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Retrieve_Rappaport_Price_Automatically" + " " + Result + " " + "!")
     End Sub
 
@@ -379,8 +427,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Quotation" + " " + Result + " " + "!")
     End Sub
 
@@ -406,8 +457,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Auto_Download_Images" + " " + Result + " " + "!")
     End Sub
 
@@ -424,8 +478,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Unlike the earlier toggles, this one shows a generic message that does not say whether
         ' the feature was enabled or disabled.
         Call LocalizedMsgBox("Updated Successfully!")
@@ -445,8 +502,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -463,8 +523,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -486,8 +549,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", Value)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         CallByName(Frm_Main, Column, CallType.Let, Value)
         Cls_Other_Functions.LocalizedMsgBox(Column & " " & Result & " !")
     End Sub
@@ -506,8 +572,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -529,8 +598,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -546,8 +618,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -557,8 +632,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Other1", T_Other1.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Other1 = T_Other1.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -569,8 +647,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Other2", T_Other2.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Other2 = T_Other2.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -581,8 +662,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Other3", T_Other3.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Other3 = T_Other3.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -593,8 +677,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Other4", T_Other4.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Other4 = T_Other4.Text
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -613,8 +700,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 
@@ -630,8 +720,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Updated Successfully!")
     End Sub
 End Class

@@ -64,8 +64,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Send_Email_Auto " & Result & " !")
 
     End Sub
@@ -91,8 +94,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Barcode_Exchange " & Result & " !")
 
     End Sub
@@ -113,8 +119,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The message label "Client 995" contains a space, but the column is Client995. Only the
         ' UPDATE text decides which column changes.
         Cls_Other_Functions.LocalizedMsgBox("Client 995 " & Result & " !")
@@ -138,8 +147,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Existing_Barcode_Button " & Result & " !")
 
     End Sub
@@ -160,8 +172,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Print_Certificate " & Result & " !")
     End Sub
 
@@ -183,8 +198,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("End_Day_SMS " & Result & " !")
 
     End Sub
@@ -213,8 +231,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' always carries a string rather than Nothing.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Print_Receipt_Voucher " & Result & " !")
 
     End Sub
@@ -235,8 +256,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Repair_Service_Enabled " & Result & " !")
 
     End Sub
@@ -256,8 +280,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Repair_Serial_Mandatory " & Result & " !")
 
     End Sub
@@ -281,8 +308,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Print_Payment_Voucher " & Result & " !")
 
     End Sub
@@ -304,8 +334,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Print_Old_Tags " & Result & " !")
     End Sub
     Private Sub TG_Fixed_Cost_Load(sender As Object, e As EventArgs) Handles TG_Fixed_Cost.Load
@@ -324,8 +357,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Client_PV " & Result & " !")
     End Sub
     Private Sub TG_Fixed_Selling_Load(sender As Object, e As EventArgs) Handles TG_Fixed_Selling.Load
@@ -345,8 +381,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Discount_Sales_Enabled " & Result & " !")
 
     End Sub
@@ -366,8 +405,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Order_Return_Lookup_Keep_Visible " & Result & " !")
 
     End Sub
@@ -387,8 +429,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Print_All_Items_In_The_Grid " & Result & " !")
     End Sub
     Private Sub TG_Repairs_Load(sender As Object, e As EventArgs) Handles TG_Repairs.Load
@@ -407,8 +452,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The message label Sales_Order_Auto_Add differs from the column name
         ' Sales_Order_Automatic_Add.
         Cls_Other_Functions.LocalizedMsgBox("Sales_Order_Auto_Add " & Result & " !")
@@ -429,8 +477,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Simplify_Cash_RV_PV_Screens " & Result & " !")
     End Sub
     Private Sub TG_Gold_Purchase_Load(sender As Object, e As EventArgs) Handles TG_Gold_Purchase.Load
@@ -449,8 +500,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Fixed_Cost_Default " & Result & " !")
     End Sub
 
@@ -474,8 +528,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Fixed_Selling_Default " & Result & " !")
     End Sub
 
@@ -496,8 +553,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Export_CSV " & Result & " !")
     End Sub
 
@@ -518,8 +578,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Consignment " & Result & " !")
     End Sub
@@ -541,8 +604,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Repairs " & Result & " !")
     End Sub
 
@@ -568,8 +634,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' @Counter always has a string value.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Production " & Result & " !")
     End Sub
 
@@ -587,8 +656,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Gold_Purchase " & Result & " !")
 
     End Sub
@@ -607,8 +679,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Special_Order " & Result & " !")
 
     End Sub
@@ -628,8 +703,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Dashboard " & Result & " !")
 
     End Sub
@@ -653,8 +731,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
 
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Wholesale_Transactions " & Result & " !")
 
     End Sub
@@ -674,8 +755,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Server", T_Server.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Frm_Main.Server is assigned only after the first ExecuteNonQuery returns. If that call
         ' throws, the session keeps its previous value.
         Frm_Main.Server = T_Server.Text
@@ -683,8 +767,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Server", T_Server.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
 
@@ -703,8 +790,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Instance", T_Instance.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Instance = T_Instance.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
 
@@ -722,8 +812,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Default_Warehouse", T_Default_Warehouse.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Default_Warehouse = T_Default_Warehouse.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
 
@@ -740,8 +833,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Sender_ID", T_Sender_ID.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The session value changes only once the database write has returned without an
         ' exception.
         Frm_Main.Sender_ID = T_Sender_ID.Text
@@ -756,8 +852,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@User_Name", T_User_Name.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.User_Name = T_User_Name.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
 
@@ -770,8 +869,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Password", T_Password.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Password = T_Password.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
 
@@ -787,8 +889,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Send_SMS_Sales_Template", T_SMS_Sales.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Send_SMS_Sales_Template = T_SMS_Sales.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
 
@@ -806,8 +911,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Crystal_Report_Directory", T_Crystal_Reports.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Code that reads Crystal_Report_Directory from Frm_Main picks up the new path straight
         ' away, without a restart.
         Frm_Main.Crystal_Report_Directory = T_Crystal_Reports.Text
@@ -827,8 +935,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Barcode_Label_Return", T_Return.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Label_Return = T_Return.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -845,8 +956,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Polish_Image_Directory", T_Polish_Image.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Polish_Image_Directory = T_Polish_Image.Text
         Cls_Other_Functions.LocalizedMsgBox("Updated Successfully!")
     End Sub

@@ -30,8 +30,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' handler do not carry into this one.
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Result is set in the same branch as the SQL, so the message always names the value just
         ' written, for example "Skip_Bill Enabled !".
         LocalizedMsgBox("Skip_Bill " & Result & " !")
@@ -58,8 +61,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' show the new state.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Print_Invoice " & Result & " !")
     End Sub
 
@@ -79,8 +85,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("PO_Cost_To_Supplier " & Result & " !")
     End Sub
 
@@ -104,8 +113,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Repairs_Automatic_Supp_Gold_Calc " & Result & " !")
     End Sub
 
@@ -127,8 +139,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Production_Multiple_Qty_Handling " & Result & " !")
     End Sub
 
@@ -152,8 +167,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Repair_Tag_Print_Automatic " & Result & " !")
     End Sub
 
@@ -175,8 +193,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Inventory_PO_Secondary_Currency " & Result & " !")
 
     End Sub
@@ -194,8 +215,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Print_External " & Result & " !")
     End Sub
 
@@ -224,8 +248,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Bill_Repairs " & Result & " !")
     End Sub
 
@@ -239,8 +266,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' empty string, and the assignment below clears the running value too.
         cmd.Parameters.AddWithValue("@Value", T_SMS_Body_Production_Order.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' Frm_Main is assigned only after ExecuteNonQuery returns, so a write that throws leaves
         ' the running value unchanged. This is the reverse of the order used by the toggle
         ' handlers.
@@ -270,8 +300,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Invoice_Contain_Multiple_Warehouses " & Result & " !")
     End Sub
 
@@ -292,8 +325,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Load_Grid_After_Inventory_Maintenance " & Result & " !")
     End Sub
 
@@ -325,8 +361,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         ' branches.
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Diamond_PO_Stones_Tag_Show_Specs " & Result & " !")
     End Sub
 
@@ -354,8 +393,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Diamond_PO_Stones_Tag_Show_Stones " & Result & " !")
     End Sub
 
@@ -382,8 +424,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Diamond_PO_Gold_Tag_Prefix_Display " & Result & " !")
     End Sub
 
@@ -408,8 +453,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Service Module " & Result & " !")
     End Sub
 
@@ -430,8 +478,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Diamonds_Inventory_Filter_By_Ounce " & Result & " !")
     End Sub
 
@@ -453,8 +504,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("RV_PV_Approval " & Result & " !")
     End Sub
 
@@ -471,8 +525,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Label.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' This is set only after the write returns, so a failed write leaves the running label
         ' unchanged.
         Frm_Main.Barcode_Label = T_Barcode_Label.Text
@@ -490,8 +547,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Label_Stone.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Label_Stone = T_Barcode_Label_Stone.Text
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -506,8 +566,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Label_Diamond.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Label_Diamond = T_Barcode_Label_Diamond.Text
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -523,8 +586,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Label_Diamond2.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Label_Diamond2 = T_Barcode_Label_Diamond2.Text
         LocalizedMsgBox("Updated Successfully!")
 
@@ -541,8 +607,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Barcode_Label_Production.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Barcode_Label_Production = T_Barcode_Label_Production.Text
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -558,8 +627,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Production_Order_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Production_Order_Directory = T_Production_Order_Directory.Text
         LocalizedMsgBox("Updated Successfully!")
 
@@ -575,8 +647,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_PO_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.PO_Directory = T_PO_Directory.Text
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -591,8 +666,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Stones_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Stones_Directory = T_Stones_Directory.Text
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -607,8 +685,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Monture_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Monture_Directory = T_Monture_Directory.Text
         LocalizedMsgBox("Updated Successfully!")
     End Sub
@@ -623,8 +704,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Stock_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Stock_Directory = T_Stock_Directory.Text
         LocalizedMsgBox("Updated Successfully!")
 
@@ -649,8 +733,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Inventory_Validation " & Result & " !")
     End Sub
 
@@ -672,8 +759,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Daily_Summary_Transactions " & Result & " !")
     End Sub
 
@@ -687,8 +777,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_LDF.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The LDF column maps to Frm_Main.Config_LDF. The field name carries a Config_ prefix that
         ' the column lacks.
         Frm_Main.Config_LDF = T_LDF.Text
@@ -701,8 +794,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Source.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The Source column maps to Frm_Main.Config_Source.
         Frm_Main.Config_Source = T_Source.Text
         LocalizedMsgBox("Updated Successfully!")
@@ -714,8 +810,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_USB_Drive.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' USB_Drive keeps the same name in the column and in Frm_Main, with no Config_ prefix.
         Frm_Main.USB_Drive = T_USB_Drive.Text
         LocalizedMsgBox("Updated Successfully!")
@@ -727,8 +826,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_MDF.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The MDF column maps to Frm_Main.Config_MDF.
         Frm_Main.Config_MDF = T_MDF.Text
         LocalizedMsgBox("Updated Successfully!")
@@ -740,8 +842,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Value", T_Google_Drive.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The value is stored as typed, with no check that the path exists. Google_Drive keeps the
         ' same name in the column and in Frm_Main.
         Frm_Main.Google_Drive = T_Google_Drive.Text
@@ -764,8 +869,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         cmd.Parameters.AddWithValue("@Value", T_Repair_Order_Directory.Text)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' This is set only after the write returns, so a failed write leaves the running folder
         ' unchanged.
         Frm_Main.Repair_Order_Directory = T_Repair_Order_Directory.Text
@@ -793,8 +901,11 @@ Partial Public Class Frm_VELTENIX_APP_CONFIG
         End If
         cmd = New SqlClient.SqlCommand(sql, con)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         LocalizedMsgBox("Inventory_Warehouses " & Result & " !")
     End Sub
 

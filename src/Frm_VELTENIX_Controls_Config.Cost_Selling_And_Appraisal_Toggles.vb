@@ -32,14 +32,17 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         ' parameter type from the runtime type of Frm_Main.Counter.
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         ' SqlConnection.Open throws if con is already open, so every handler must leave it closed.
-        ' If ExecuteNonQuery throws, the Close below is not reached and the exception leaves this
+        ' If ExecuteNonQuery throws, the Finally below still closes it and the exception leaves this
         ' handler before any message is shown.
         con.Open()
-        ' The affected-row count goes into i and is never checked. If no row exists for this
-        ' counter, nothing is stored, but the live value has already changed and the message still
-        ' reports the change.
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            ' The affected-row count goes into i and is never checked. If no row exists for this
+            ' counter, nothing is stored, but the live value has already changed and the message still
+            ' reports the change.
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         ' The message is the Frm_Main member name followed by Enabled or Disabled, for example
         ' "Labor_Gram_A_Selling_Control Enabled !".
         Cls_Other_Functions.LocalizedMsgBox("Labor_Gram_A_Selling_Control " + Result + " !")
@@ -64,8 +67,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("External_Reference_Control " + Result + " !")
     End Sub
 
@@ -85,8 +91,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("External_URL_Control " + Result + " !")
     End Sub
 
@@ -107,8 +116,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Remarks_Control " + Result + " !")
     End Sub
 
@@ -128,8 +140,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Tagged_Weight_A_Control " + Result + " !")
     End Sub
 
@@ -149,8 +164,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Tagged_Weight_B_Control " + Result + " !")
     End Sub
 
@@ -171,8 +189,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Equivalent_Gold_18K_Control " + Result + " !")
     End Sub
 
@@ -194,8 +215,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Equivalent_Silver_952_Control " + Result + " !")
     End Sub
 
@@ -216,8 +240,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Equivalent_Platinum_Control " + Result + " !")
     End Sub
 
@@ -238,8 +265,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Cost_Raw_Material_Control " + Result + " !")
     End Sub
 
@@ -259,8 +289,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Stones_Control " + Result + " !")
     End Sub
 
@@ -280,8 +313,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Polish_Control " + Result + " !")
     End Sub
 
@@ -301,8 +337,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Settings_Control " + Result + " !")
     End Sub
 
@@ -323,8 +362,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Overall_Cost_Control " + Result + " !")
     End Sub
 
@@ -345,8 +387,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Labor_Control " + Result + " !")
     End Sub
 
@@ -367,8 +412,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other1_Control " + Result + " !")
     End Sub
 
@@ -388,8 +436,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other2_Control " + Result + " !")
     End Sub
 
@@ -409,8 +460,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other3_Control " + Result + " !")
     End Sub
 
@@ -430,8 +484,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other4_Control " + Result + " !")
     End Sub
 
@@ -451,8 +508,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other5_Control " + Result + " !")
     End Sub
 
@@ -472,8 +532,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other6_Control " + Result + " !")
     End Sub
 
@@ -493,8 +556,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Other7_Control " + Result + " !")
     End Sub
 
@@ -515,8 +581,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Shopify_Icon_Control " + Result + " !")
     End Sub
 
@@ -536,8 +605,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Image1_Control " + Result + " !")
     End Sub
 
@@ -557,8 +629,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Technical_Image_Control " + Result + " !")
     End Sub
 
@@ -580,8 +655,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Margin_Percentage_Inc_Control " + Result + " !")
     End Sub
 #End Region
@@ -604,8 +682,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Default_Disc_Control " + Result + " !")
     End Sub
 
@@ -627,8 +708,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Appraisal_Valuation_Details_Control " + Result + " !")
     End Sub
 
@@ -648,8 +732,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Purpose_For_Valuation_Remarks_Control " + Result + " !")
     End Sub
 
@@ -669,8 +756,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Total_Carats_Control " + Result + " !")
     End Sub
 
@@ -691,8 +781,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Stones_Selling_Control " + Result + " !")
     End Sub
 
@@ -712,8 +805,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Labor_Selling_Control " + Result + " !")
     End Sub
 
@@ -734,8 +830,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter)
         con.Open()
-        Dim i As Integer = cmd.ExecuteNonQuery
-        con.Close()
+        Try
+            Dim i As Integer = cmd.ExecuteNonQuery
+        Finally
+            con.Close()
+        End Try
         Cls_Other_Functions.LocalizedMsgBox("Overall_Selling_Control " + Result + " !")
     End Sub
 

@@ -154,13 +154,14 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         End If
 
 
-        ' If the connection is still open from an earlier failed click, Open throws here before
-        ' any update is sent.
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Price_Per_Gram_18K_Control " & Result & " !")
     End Sub
 
@@ -179,8 +180,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Ref_Number_Control " & Result & " !")
     End Sub
 
@@ -199,8 +203,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Category_Control " & Result & " !")
     End Sub
 
@@ -219,8 +226,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Qty_Control " & Result & " !")
     End Sub
 
@@ -239,8 +249,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Description_Control " & Result & " !")
     End Sub
 
@@ -259,8 +272,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Color_Control " & Result & " !")
     End Sub
 
@@ -279,8 +295,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Size_Control " & Result & " !")
     End Sub
 
@@ -299,8 +318,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Collection_Control " & Result & " !")
     End Sub
 
@@ -319,8 +341,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Location_Control " & Result & " !")
     End Sub
 
@@ -339,8 +364,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Item_Group_Control " & Result & " !")
     End Sub
 
@@ -359,8 +387,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Origin_Control " & Result & " !")
     End Sub
 
@@ -379,8 +410,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Brand_Control " & Result & " !")
     End Sub
 
@@ -403,8 +437,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("TG_Loss_Percentage_A_Control " & Result & " !")
     End Sub
 
@@ -425,8 +462,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Labor_Gram_A_Cost_Control " & Result & " !")
     End Sub
 

@@ -106,8 +106,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Total_Services_Control " & Result & " !")
 
@@ -135,8 +138,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("T_Selling_Control " & Result & " !")
 
@@ -164,8 +170,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Total_Qty_Control " & Result & " !")
 
@@ -193,8 +202,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Fixed_Cost_Price_Control " & Result & " !")
 
@@ -222,8 +234,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Fixed_Selling_Price_Control " & Result & " !")
 
@@ -251,8 +266,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Stone_Other_Details_Control " & Result & " !")
 
@@ -280,8 +298,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Gold_Control " & Result & " !")
 
@@ -309,8 +330,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Hide_Weight_Gold_On_Label_Control " & Result & " !")
 
@@ -338,8 +362,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Hide_Price_On_Label_Control " & Result & " !")
 
@@ -367,8 +394,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Label_Template2_Control " & Result & " !")
 
@@ -396,8 +426,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Print_Data_Sheet_Control " & Result & " !")
 
@@ -428,8 +461,11 @@ Partial Public Class Frm_VELTENIX_Controls_Config
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("stock_type_Control " & Result & " !")
 

@@ -397,6 +397,33 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
+    ''' An ounce uplift that the Admin Portal's numeric column refuses fails; typed again as a number, it is saved
+    ''' (the failed update closed the form's connection again instead of leaving it open for the next save to fail at).
+    ''' </summary>
+    <Fact>
+    Public Sub admin_setting_refused_leaves_the_next_save_working()
+        Dim uplift As Object = Session.Scalar("select Gold_Ounce_Uplift from VELTENIX_App_Config")
+        Using d As New Dialogs
+            Dim main As Frm_Main = MainWindow.Login("ADMIN", "admin")
+            Dim saved As String = main.Gold_Ounce_Uplift
+            Dim admin As Frm_Admin_Tool_Control = MainWindow.Opened(Sub() main.MI_Admin_Portal.PerformClick(), 500).OfType(Of Frm_Admin_Tool_Control).Single()
+            Try
+                admin.T_Gold_Ounce_Uplift.Text = "5 USD"
+                Assert.ThrowsAny(Of Exception)(Sub() Session.Click(admin.B_Gold_Ounce_Uplift))
+                admin.T_Gold_Ounce_Uplift.Text = "5"
+                Session.Click(admin.B_Gold_Ounce_Uplift)
+                Assert.Equal(5D, CDec(Session.Scalar("select Gold_Ounce_Uplift from VELTENIX_App_Config")))
+                Assert.Contains("Updated Successfully!", d.Shown)
+            Finally
+                Session.Table("update VELTENIX_App_Config set Gold_Ounce_Uplift=@p0", uplift)
+                main.Gold_Ounce_Uplift = saved
+                admin.Dispose()
+                main.Hide()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The Admin Portal's Align Pending Consignment Cost and Selling Prices logs each pending consignment line of the
     ''' warehouse picked in Consignment_Bulk_Price_Update_Log, then moves its cost and selling prices by the ounce difference
     ''' on its gold weight (100 on 10 g: 24.12) and stores the new ounce price; a sold line stays as it was.
