@@ -326,7 +326,8 @@ Public Class Frm_Operations_Supplier_WholeSale
     End Sub
     ''' <summary>
     ''' Only runs when the main form already shows the scale as connected. Any failure while opening
-    ''' or configuring the port marks it as not connected, and the timer is not started.
+    ''' or configuring the port marks it as not connected, closes a port that opened, and the timer
+    ''' is not started.
     ''' </summary>
     Sub Check_Scale_Connectivity()
 
@@ -374,6 +375,7 @@ Public Class Frm_Operations_Supplier_WholeSale
             Frm_Main.L_Connection.Visible = True
             Timer_Scale.Start()
         Catch
+            If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then comPort1.Close()
             Frm_Main.L_Connection.Text = "Balance Not-Connected"
             Frm_Main.L_Connection.Visible = True
         End Try
@@ -584,6 +586,10 @@ Delete_Flag,Transaction_Type,Gold_Factor,Loss,Carat, Unit_Price)
         End If
 
 
+    End Sub
+
+    Private Sub Frm_Operations_Supplier_WholeSale_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If comPort1 IsNot Nothing AndAlso comPort1.IsOpen Then comPort1.Close()
     End Sub
 
 
