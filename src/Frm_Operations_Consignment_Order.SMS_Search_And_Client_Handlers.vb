@@ -264,10 +264,10 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
 
         If Frm_Main.Gen_Show_Cost_Price = "OFF" Then
 
-            DG_Main.Columns(16).Visible = False
             DG_Main.Columns(17).Visible = False
-            DG_Main.Columns(25).Visible = False
+            DG_Main.Columns(18).Visible = False
             DG_Main.Columns(26).Visible = False
+            DG_Main.Columns(27).Visible = False
         End If
 
     End Sub

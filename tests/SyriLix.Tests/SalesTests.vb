@@ -1080,6 +1080,32 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ''' <summary>With cost prices not shown (Gen_Show_Cost_Price OFF): New Consignment's item search hides the labour cost and total cost columns and shows the carat and stones columns (it hid the column before each).</summary>
+    <Fact>
+    Public Sub Consignment_search_without_cost_display_hides_the_cost_columns()
+        Login()
+        Dim client As String = Unique("MEMO NO COST")
+        NewClient(client, "0")
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim barcode As String = Intake(d, "2")
+            Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
+            co.Receiver = "New Order"
+            co.Show()
+            PickInLookUp(client)
+            Dim kept As String = Forms.Frm_Main.Gen_Show_Cost_Price
+            Forms.Frm_Main.Gen_Show_Cost_Price = "OFF"
+            Try
+                co.T_S_Barcode.Text = barcode
+                NoErrors(Sub() co.B_Search.PerformClick())
+            Finally
+                Forms.Frm_Main.Gen_Show_Cost_Price = kept
+            End Try
+            Dim hidden As String() = co.DG_Main.Columns.Cast(Of DataGridViewColumn).Where(Function(c) Not c.Visible AndAlso c.DataPropertyName <> "").Select(Function(c) c.DataPropertyName).ToArray()
+            Assert.Equal({"G_Labor_Cost_Fixed", "G_Labor_Cost_Price", "T_Overall_Cost", "T_Total_Cost"}, hidden.Where(Function(n) n.Contains("Cost") OrElse n.Contains("Carat") OrElse n.Contains("Stones")))
+            co.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' With invoices that may span warehouses (setting Invoice_Contain_Multiple_Warehouses): Re-Print Invoice and
     ''' Re-Print Consignment, which then load the lines of every counter, open the invoice and the memo with their line.
