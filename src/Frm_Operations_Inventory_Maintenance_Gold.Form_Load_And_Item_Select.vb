@@ -529,7 +529,8 @@ Partial Public Class Frm_Operations_Inventory_Maintenance_Gold
             If Frm_Main.Images_Location = "DB" Then
                 Try
                     Dim ms As New MemoryStream(CType(DG.Item(2, DG.SelectedRows(0).Index).Value, Byte()))
-                    PB_Gallery1.BackgroundImage = Image.FromStream(ms)
+                    ' A copy: the image read from the stream needs it open, and it is disposed below.
+                    PB_Gallery1.BackgroundImage = New Bitmap(Image.FromStream(ms))
                     PB_Gallery1.BackgroundImageLayout = ImageLayout.Zoom
 
                     'Zoom ********************************
