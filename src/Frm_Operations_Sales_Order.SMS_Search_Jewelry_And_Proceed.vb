@@ -191,7 +191,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
     End Sub
     ''' <summary>
-    ''' Later code addresses result columns by position (1 to 4, 7, 16, 17, 25 and 26), so the
+    ''' Later code addresses result columns by position (1 to 4, 7, 17, 18, 26 and 27), so the
     ''' select list order has to stay the same.
     ''' </summary>
     Sub Search_Jewelry_Inventory()
@@ -334,10 +334,10 @@ Barcode in (select distinct Barcode from Inventory_Barcode_Exclude where delete_
         ' Hides the cost columns from users when cost display is switched off.
         If Frm_Main.Gen_Show_Cost_Price = "OFF" Then
 
-            DG_Main.Columns.Item(16).Visible = False
             DG_Main.Columns.Item(17).Visible = False
-            DG_Main.Columns.Item(25).Visible = False
+            DG_Main.Columns.Item(18).Visible = False
             DG_Main.Columns.Item(26).Visible = False
+            DG_Main.Columns.Item(27).Visible = False
 
         End If
 

@@ -1080,29 +1080,39 @@ Public Class SalesTests
         End Using
     End Sub
 
-    ''' <summary>With cost prices not shown (Gen_Show_Cost_Price OFF): New Consignment's item search hides the labour cost and total cost columns and shows the carat and stones columns (it hid the column before each).</summary>
+    ''' <summary>With cost prices not shown (Gen_Show_Cost_Price OFF): the item search of New Consignment and of Sales New hides the labour cost and total cost columns and shows the carat and stones columns (each hid the column before each).</summary>
     <Fact>
-    Public Sub Consignment_search_without_cost_display_hides_the_cost_columns()
+    Public Sub Item_search_without_cost_display_hides_the_cost_columns()
         Login()
         Dim client As String = Unique("MEMO NO COST")
         NewClient(client, "0")
         Using d As New Dialogs With {.Answer = DialogResult.Yes}
             Dim barcode As String = Intake(d, "2")
+            Dim hiddenAfterSearch = Function(box As TextBox, search As Button, grid As DataGridView) As String()
+                                        Dim kept As String = Forms.Frm_Main.Gen_Show_Cost_Price
+                                        Forms.Frm_Main.Gen_Show_Cost_Price = "OFF"
+                                        Try
+                                            box.Text = barcode
+                                            NoErrors(Sub() search.PerformClick())
+                                        Finally
+                                            Forms.Frm_Main.Gen_Show_Cost_Price = kept
+                                        End Try
+                                        Return grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) Not c.Visible AndAlso c.DataPropertyName <> "").Select(Function(c) c.DataPropertyName).Where(Function(n) n.Contains("Cost") OrElse n.Contains("Carat") OrElse n.Contains("Stones")).ToArray()
+                                    End Function
+            Dim costs As String() = {"G_Labor_Cost_Fixed", "G_Labor_Cost_Price", "T_Overall_Cost", "T_Total_Cost"}
             Dim co As Frm_Operations_Consignment_Order = Forms.Frm_Operations_Consignment_Order
             co.Receiver = "New Order"
             co.Show()
             PickInLookUp(client)
-            Dim kept As String = Forms.Frm_Main.Gen_Show_Cost_Price
-            Forms.Frm_Main.Gen_Show_Cost_Price = "OFF"
-            Try
-                co.T_S_Barcode.Text = barcode
-                NoErrors(Sub() co.B_Search.PerformClick())
-            Finally
-                Forms.Frm_Main.Gen_Show_Cost_Price = kept
-            End Try
-            Dim hidden As String() = co.DG_Main.Columns.Cast(Of DataGridViewColumn).Where(Function(c) Not c.Visible AndAlso c.DataPropertyName <> "").Select(Function(c) c.DataPropertyName).ToArray()
-            Assert.Equal({"G_Labor_Cost_Fixed", "G_Labor_Cost_Price", "T_Overall_Cost", "T_Total_Cost"}, hidden.Where(Function(n) n.Contains("Cost") OrElse n.Contains("Carat") OrElse n.Contains("Stones")))
+            Assert.Equal(costs, hiddenAfterSearch(co.T_S_Barcode, co.B_Search, co.DG_Main))
             co.Close()
+            Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+            so.Receiver = "New Order"
+            so.Show()
+            so.BP_Load_Client.PerformClick()
+            PickInLookUp(client)
+            Assert.Equal(costs, hiddenAfterSearch(so.T_S_Barcode, so.B_Search, so.DG_Main))
+            so.Close()
         End Using
     End Sub
 
