@@ -140,6 +140,7 @@ Public Class SetupTests
             f.Close()
         End Using
         Assert.Equal(4D, CDec(Scalar("select Loss_Percentage from Setup_Products where Product=@p0", name)))
+        Table("delete from Setup_Products where Product=@p0", name) ' the wholesale forms take the loss of the first product by name
     End Sub
 
     <Fact>
