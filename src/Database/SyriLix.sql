@@ -2135,6 +2135,7 @@ CREATE TABLE [dbo].[Production_Order_Audit] (
 )
 GO
 CREATE TABLE [dbo].[Production_PO_Number] (
+    [ID] numeric(18,0) IDENTITY(1,1) NOT NULL,
     [Dummy_Field] char(10) NULL
 )
 GO
