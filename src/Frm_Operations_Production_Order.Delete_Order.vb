@@ -141,7 +141,7 @@ Partial Public Class Frm_Operations_Production_Order
                 Supplier_Balance_Before_Gold = DG_Temp.Item(1, 0).Value.ToString
 
                 ' Grams are debited only for stock that is not silver or platinum. For silver and
-                ' platinum the gold balance is carried over unchanged.
+                ' platinum the gold balance is carried over unchanged and 0 grams are recorded.
                 If Stock_Type <> "Silver" And Stock_Type <> "Platinum" Then
                     ' When the supplier's Production_Loss_Benefit is "1", the weight after 18K is
                     ' used. Otherwise the raw Weight is used.
@@ -169,6 +169,7 @@ Partial Public Class Frm_Operations_Production_Order
                     End If
                     Supplier_Balance_After_Gold = Supplier_Balance_Before_Gold - Supplier_Gold
                 Else
+                    Supplier_Gold = "0"
                     Supplier_Balance_After_Gold = Supplier_Balance_Before_Gold
                 End If
 

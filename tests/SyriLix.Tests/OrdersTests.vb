@@ -925,6 +925,45 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: a silver line deleted on the order after a gold line of the same order was deleted (10 g of 18K, 7.54 g
+    ''' given back) debits no grams on the supplier's statement, as its gold balance does not move (the statement row
+    ''' took the gold line's 7.54 g).
+    ''' </summary>
+    <Fact>
+    Public Sub production_silver_line_deleted_after_a_gold_line_debits_no_grams()
+        Login()
+        Dim client As String = Unique("PROD8 CLIENT"), supplier As String = Unique("PROD8 SUPP")
+        NewClient(client, "0")
+        Dim sid As String = NewSupplier(supplier)
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, Unique("CUFFLINK"))
+            AddGoldLine(po, supplier, "10", "2", "5")
+            po.DG_Product_Details.Rows(0).Selected = True
+            Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Click(po.B_Delete)
+            Assert.Equal(7.54D, CDec(Scalar("select Debit_Grams from Supplier_Statement where S_ID=@p0 and Reference='Delete PO' order by ID desc", sid)))
+            Choose(po.CB_Product_Detail_Type, "Gold/Silver/Platinum")
+            Click(po.B_Add)
+            Dim silver As Frm_Operations_Production_Gold = Forms.Frm_Operations_Production_Gold
+            Click(silver.BP_Load_Supplier_Gold)
+            PickInLookUp(supplier)
+            Choose(silver.CB_Stock_Type, "Silver")
+            silver.T_Weight.Text = "10"
+            silver.T_Labor_Cost_Price_Usd.Text = "2"
+            silver.T_Labor_Cost_Price_Usd_Fixed.Text = "5"
+            Click(silver.B_Save)
+            po.DG_Product_Details.Rows(0).Selected = True
+            Raise(po, "DG_Product_Details_CellContentClick", New DataGridViewCellEventArgs(0, 0))
+            Click(po.B_Delete)
+            Dim row As DataRow = Table("select Debit_Grams, Balance_Before_Grams, Balance_After_Grams from Supplier_Statement where S_ID=@p0 and Reference='Delete PO' order by ID desc", sid).Rows(0)
+            Assert.Equal({0D, 0D, 0D}, row.ItemArray.Select(Function(x) CDec(x)).ToArray())
+            Assert.Equal(0D, CDec(Scalar("select Account_Balance_Gold from Suppliers where ID=@p0", sid)))
+            Assert.DoesNotContain("Operation Failed.", d.Shown)
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), viewed, or taken back
     ''' to be edited, opens with its certificate ticked, and saved again keeps it.
     ''' </summary>
