@@ -456,9 +456,9 @@ Partial Public Class Frm_Operations_Production_Order
         cmd.ExecuteNonQuery()
         con.Close()
         Dim Current_Row = 0
-        ' The body runs at least once, and the loop stops before the last grid row, which is never
-        ' copied.
-        Do
+        ' The loop stops before the last grid row, the empty row for a new entry, which is never
+        ' copied. With no orders listed nothing is copied.
+        Do Until Current_Row = DG_Products.RowCount - 1
             sql = "insert into  Z_MO (Ref_Number,Entry_Date, Delivery_Date, Name, Description)
                     Values (@Ref_Number,@Entry_Date, @Delivery_Date, @Name, @Description
                     )"
@@ -476,7 +476,7 @@ Partial Public Class Frm_Operations_Production_Order
             con.Close()
 
             Current_Row = Current_Row + 1
-        Loop Until Current_Row = DG_Products.RowCount - 1
+        Loop
 
         Frm_Print_Production_Open_Orders.Show()
 

@@ -964,6 +964,38 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: PRINT of the pending orders (shown for the business "cydevan") copies the orders the list shows into the
+    ''' open-orders report: a search that finds no order prints an empty report (it threw), one that finds a single
+    ''' order prints that order.
+    ''' </summary>
+    <Fact>
+    Public Sub production_pending_orders_printed_as_listed()
+        Login()
+        Dim client As String = Unique("PROD9 CLIENT"), job As String = Unique("LOCKET")
+        NewClient(client, "0")
+        Dim kept As String = Forms.Frm_Main.Business_Name
+        Using d As New Dialogs With {.Answer = DialogResult.Yes}
+            Forms.Frm_Main.Business_Name = "cydevan"
+            Try
+                Dim po As Frm_Operations_Production_Order = NewProductionOrder(client, job)
+                po.T_Name_Mobile.Text = Unique("NOBODY")
+                Click(po.B_Search)
+                NoErrors(Sub() Click(po.B_PRINT))
+                Assert.Equal(0, CInt(Scalar("select count(*) from Z_MO")))
+                Application.OpenForms.OfType(Of Frm_Print_Production_Open_Orders).Single().Close()
+                po.T_Name_Mobile.Text = client
+                Click(po.B_Search)
+                NoErrors(Sub() Click(po.B_PRINT))
+                Assert.Equal({job}, Table("select Description from Z_MO").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+                Application.OpenForms.OfType(Of Frm_Print_Production_Open_Orders).Single().Close()
+                po.Close()
+            Finally
+                Forms.Frm_Main.Business_Name = kept
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Rule: a white diamond line with a GIA certificate (0.5 ct at 1000 a carat, of a supplier), viewed, or taken back
     ''' to be edited, opens with its certificate ticked, and saved again keeps it.
     ''' </summary>
