@@ -195,7 +195,8 @@ Public Class Frm_Pending_Orders
             If Img IsNot Nothing Then
                 Using Ms As New MemoryStream(Img)
                     Dim Bm As New Bitmap(Ms)
-                    PB_Image.Image = Bm
+                    ' A copy: the bitmap read from the stream needs it open, and it is disposed below.
+                    PB_Image.Image = New Bitmap(Bm)
                     PB_Image.SizeMode = PictureBoxSizeMode.StretchImage
                 End Using
             Else
@@ -255,10 +256,10 @@ Public Class Frm_Pending_Orders
         cmd.ExecuteNonQuery()
         con.Close()
         Dim Ms As New MemoryStream
-        ' Only BackgroundImage is written back. The picture loaded from the row into Image is not
-        ' saved again.
-        If PB_Image.BackgroundImage IsNot Nothing Then
-            Dim shapshot As New Bitmap(PB_Image.BackgroundImage)
+        ' The picture shown is written back: the one captured for this order, or the one loaded
+        ' from its row (a row without one clears it, so no earlier photo reaches another order).
+        If PB_Image.Image IsNot Nothing Then
+            Dim shapshot As New Bitmap(PB_Image.Image)
             Dim NewImg As Image
             ' Any value other than "1" takes the path without compression.
             If Not Frm_Main.Compress_Images = "1" Then

@@ -330,6 +330,44 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: on Pending Orders, a photo captured for a finished order is saved with it at UPDATE, and the next order
+    ''' updated keeps its own (no) picture (the photo was saved with neither).
+    ''' </summary>
+    <Fact>
+    Public Sub Pending_orders_saves_a_captured_photo_with_its_order_only()
+        Login()
+        Dim client As String = Unique("PENDING PHOTO CLIENT")
+        Dim cid As String = NewClient(client, "0")
+        Dim first As Integer = 700000 + New Random().Next(99999)
+        For Each oid As Integer In {first, first + 1}
+            Table("insert into Polish_Orders (O_ID, Entry_Date, C_ID, Subtotal, Discount, Total, Total_VAT, Total_TTC, Delivery_Status) values (@p0, @p1, @p2, '20', '', 20, 0, 20, 'Pending')", CStr(oid), Today, cid)
+        Next
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "B_Polish_Pending_Orders_Click")
+            Dialogs.Pump()
+            Dim pending As Frm_Pending_Orders = Forms.Frm_Pending_Orders
+            pending.RB_FINISHED_NOT_DELIVERED.Checked = True
+            pending.T_Name_Mobile.Text = client
+            NoErrors(Sub() pending.B_Search.PerformClick())
+            For Each row As Integer In {0, 1}
+                pending.DG.ClearSelection()
+                pending.DG.Rows(row).Selected = True
+                Raise(pending, "DG_CellContentClick", New DataGridViewCellEventArgs(1, row))
+                If row = 0 Then
+                    Click(pending.BP__Capture_Image)
+                    CaptureFrame()
+                End If
+                NoErrors(Sub() Click(pending.B_Update))
+            Next
+            pending.Close()
+            Assert.Empty(d.Shown)
+        End Using
+        Dim picture As Func(Of Integer, Object) = Function(oid) Scalar("select Image_DB from Polish_Orders where O_ID=@p0", CStr(oid))
+        Assert.IsType(Of Byte())(picture(first))
+        Assert.Equal(DBNull.Value, picture(first + 1))
+    End Sub
+
+    ''' <summary>
     ''' On Settings > Setting Order, NEW creates an open order for the client picked in the look-up and shows it;
     ''' two items are added (each tag goes to the print viewer); the first is completed with its charge, which puts it
     ''' on the invoice; the invoice is generated: invoice row, client statement and balance; the order stays open while
