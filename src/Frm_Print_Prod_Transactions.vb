@@ -24,8 +24,8 @@ Public Class Frm_Print_Prod_Transactions
         Dim DA2 As New SqlDataAdapter
         DA.SelectCommand = New SqlCommand
         DA.SelectCommand.Connection = con
-        ' "Production Module2" gets the stored values unscaled; otherwise the dashboard's karat
-        ' must be one of those below, or Fill runs with no query.
+        ' "Production Module2" gets the stored values unscaled, and so does a dashboard karat not
+        ' listed below (Silver, Platinum or none); the listed karats scale them.
         If receiver = "Production Module2" Then
             DA.SelectCommand.CommandText = "select * from 
             Production_Transactions PT, Suppliers S where S.ID=PT.S_ID and PT.ID=@ID  "
@@ -57,6 +57,9 @@ Public Class Frm_Print_Prod_Transactions
             DA.SelectCommand.CommandText = "select Entry_Date, Description, [In]*995/375 as [In], Out*995/375 as [Out], 
             Last_Modified, Modified_By, Loss_Type, Loss_Value*995/375  as [Loss_Value]
                ,S.* from Production_Transactions PT, Suppliers S where S.ID=PT.S_ID and PT.ID=@ID  "
+        Else
+            DA.SelectCommand.CommandText = "select * from 
+            Production_Transactions PT, Suppliers S where S.ID=PT.S_ID and PT.ID=@ID  "
         End If
         ' A missing ID is sent as an empty string, which matches no row.
         DA.SelectCommand.Parameters.AddWithValue("@ID", If(ID, String.Empty))

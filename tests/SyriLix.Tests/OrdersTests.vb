@@ -1432,6 +1432,42 @@ Public Class OrdersTests
     End Sub
 
     ''' <summary>
+    ''' Rule: the Dashboard's PRINT of a manufacturer's line, with the karat box on Silver (a karat the slip does not
+    ''' scale), opens the slip on the line's stored values (its load threw on a query never set).
+    ''' </summary>
+    <Fact>
+    Public Sub production_dashboard_prints_a_line_with_the_karat_box_on_silver()
+        Login()
+        Dim supplier As String = Unique("DASHP SUPP"), item As String = Unique("DASHP GOLD")
+        NewSupplier(supplier)
+        Table("insert into Setup_Prod_Description (Description, Barcode, Gems_Inventory, Finished_Goods, Out_As_Piece) values (@p0, '', '0', '0', '0')", item)
+        Using d As New Dialogs
+            Raise(Forms.Frm_Main, "B_Production_Orders_Click_1")
+            Dialogs.Pump()
+            Dim po As Frm_Operations_Production_Order = Forms.Frm_Operations_Production_Order
+            Click(po.Button2)
+            Dim dash As Frm_Operations_Production_Dashboard = Forms.Frm_Operations_Production_Dashboard
+            dash.T_Employee_Filter.Text = supplier
+            dash.DG_Employees.Rows(0).Selected = True
+            NoErrors(Sub() Raise(dash, "DG_EMPLOYEES_CellContentClick", New DataGridViewCellEventArgs(0, 0)))
+            dash.CB_Description.Text = item
+            Choose(dash.CB_Stock_Type, "18K")
+            dash.T_Gold_Amount.Text = "10"
+            NoErrors(Sub() Click(dash.B_IN))
+            dash.DG_Employee_Details.Rows(0).Selected = True
+            Raise(dash, "DG_Employee_Details_CellContentClick", New DataGridViewCellEventArgs(1, 0))
+            Choose(dash.CB_S_Stock_Type, "Silver")
+            NoErrors(Sub() Click(dash.B_Print))
+            Dim slip As Frm_Print_Prod_Transactions = Application.OpenForms.OfType(Of Frm_Print_Prod_Transactions).Single()
+            Assert.True(Shows(slip.CrystalReportViewer1, item))
+            slip.Close()
+            Assert.Empty(d.Shown)
+            dash.Close()
+            po.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A gold item is added in Manufacturing Setup (gold ticked, so no carats). Operations > Manufacturing Orders:
     ''' a new order is started (its page shows); the item is given to a worker on the giving form (line added, slip saved
     ''' and shown); BACK shows the list again, where the order, found again by Search, opens on its page and lists the
