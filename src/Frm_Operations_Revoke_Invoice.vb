@@ -155,12 +155,12 @@ and O.Operation_Day = @Operation_Day "
 
 
                 Try
-                    ' The transaction is only begun when the connection was closed. Every path
-                    ' below closes it again in Finally.
+                    ' The connection is opened when closed (a failed search leaves it open), and the
+                    ' transaction is begun either way. Every path below closes it again in Finally.
                     If con.State = ConnectionState.Closed Then
                         con.Open()
-                        transaction = con.BeginTransaction()
                     End If
+                    transaction = con.BeginTransaction()
 
                     Transaction_Failed = "0"
 
