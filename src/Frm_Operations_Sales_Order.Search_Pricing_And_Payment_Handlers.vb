@@ -11,7 +11,7 @@ Partial Public Class Frm_Operations_Sales_Order
 
     'ROUTINES AND SUBS FROM INVENTORY UNIT
     Private Sub T_Price_Secondary_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles T_Price_Secondary.TextChanged
-        If T_Price_Secondary.Text <> "" Then
+        If IsNumeric(T_Price_Secondary.Text) Then
             Dim Rate As String = Frm_Main.LBP_RATE_SELL
             ' Currency_Control decides the direction of conversion. With a rate of 1500, Multiply
             ' turns 10 into 15000, and anything else turns 15000 into 10.

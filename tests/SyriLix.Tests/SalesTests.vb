@@ -177,6 +177,38 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>
+    ''' Sales New's secondary-currency price typed from its first character: a lone minus sign or decimal point leaves the
+    ''' new price as it is (each threw in the box's TextChanged), and ".5" at a rate of 1500 (Multiply) makes it 750.
+    ''' </summary>
+    <Fact>
+    Public Sub Sales_order_secondary_price_is_typed_from_its_first_character()
+        Login()
+        Dim main As Frm_Main = Forms.Frm_Main
+        Dim control As String = main.Currency_Control, rate As String = main.LBP_RATE_SELL
+        main.Currency_Control = "Multiply"
+        Try
+            Using d As New Dialogs
+                Dim so As Frm_Operations_Sales_Order = Forms.Frm_Operations_Sales_Order
+                so.Receiver = "New Order"
+                so.Show()
+                Dialogs.Pump()
+                main.LBP_RATE_SELL = "1500" ' the form's Load reads the rates
+                so.T_New_Price.Text = "20"
+                For Each typed As String In {"-", "", "."}
+                    NoErrors(Sub() so.T_Price_Secondary.Text = typed)
+                    Assert.Equal("20", so.T_New_Price.Text)
+                Next
+                so.T_Price_Secondary.Text = ".5"
+                Assert.Equal(750D, CDec(so.T_New_Price.Text))
+                so.Close()
+            End Using
+        Finally
+            main.Currency_Control = control
+            main.LBP_RATE_SELL = rate
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' An order settled by MIXED PAYMENT, half cash and half by card in its popup: the invoice is saved, the client owes
     ''' nothing, and the receipt voucher the popup fills banks the card half less the card's rate.
     ''' </summary>
