@@ -367,8 +367,7 @@ Public Class Frm_Operations_Transfer_Reception
                 con.Close()
             End If
             Cls_Other_Functions.LocalizedMsgBox("Transfer reception operations has failed. Please try again.")
-            ' Flags the failure for the receive-all loop. Nothing in this form sets it back to
-            ' "0".
+            ' Flags the failure for the receive-all loop, which sets it back to "0" when it starts.
             Failed_Transaction = "1"
 
         Finally
@@ -394,6 +393,7 @@ Public Class Frm_Operations_Transfer_Reception
         If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to receive all items ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm !") = vbYes Then
             B_Receive_All.Visible = False
             Count = 0
+            Failed_Transaction = "0"
             Do
                 ' Once any receipt fails, Failed_Transaction is "1", no further item in this run
                 ' is received, and the form closes instead.
@@ -406,6 +406,7 @@ Public Class Frm_Operations_Transfer_Reception
                     Catch
                     End Try
                     Me.Close()
+                    Exit Do
                 End If
                 Count += 1
             Loop Until Count = DG.Rows.Count - 1
