@@ -401,9 +401,10 @@ Partial Public Class Frm_Reports_Inventory_New
         DG.DataSource = ds
         DG.Columns(0).Visible = False
 
-        ' Rows with an empty MD_Carat are left out so the cast to numeric does not fail on them.
-        ' Each carat value is rounded to two decimals before summing, so 0.125 counts as 0.13.
-        sql = " Select sum(Qty) ,sum(G_Weight_Gold) , SUM(CAST(MD_Carat AS numeric(18, 2)) + CAST(OD_Carat AS numeric(18, 2)) + CAST(CS_Carat AS numeric(18, 2)) ) From Inventory I Where delete_flag='0' and MD_Carat <>''
+        ' Rows with an empty MD_Carat add no carats, so the cast to numeric does not fail on them;
+        ' their pieces and gold still count. Each carat value is rounded to two decimals before
+        ' summing, so 0.125 counts as 0.13.
+        sql = " Select sum(Qty) ,sum(G_Weight_Gold) , SUM(case when MD_Carat <>'' then CAST(MD_Carat AS numeric(18, 2)) + CAST(OD_Carat AS numeric(18, 2)) + CAST(CS_Carat AS numeric(18, 2)) end) From Inventory I Where delete_flag='0'
                      "
         If CB_Warehouse.Text <> "" Then
             sql &= " And warehouse=@Warehouse "
