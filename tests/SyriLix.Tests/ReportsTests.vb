@@ -180,6 +180,40 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The same for a secondary-currency bulk item, which the category per price range bands by its unit price.
+    ''' </summary>
+    <Fact>
+    Public Sub inventory_report_bands_a_secondary_currency_bulk_item_by_its_converted_price()
+        Login()
+        Using d As New Dialogs
+            Dim barcode As String = IntakeGoldItem(d, "1", "10")
+            d.Shown.Clear()
+            Table("update Inventory set G_Item_Type='Bulk', Secondary_Currency_Flag='1', G_Labor_Selling_Fixed=0, G_Loss=0, G_Margin_Profit=10 where Barcode=@p0", barcode)
+            ' As for the piece: 1100 to 1199 with 10 % on the converted labour, under 1100 with it on the labour of 10.
+            Dim bands As String() = {Unique("BAND"), Unique("BAND")}
+            Table("insert into Setup_Price_Range (From_Value, To_Value, [Range]) values (1100, 1299, @p0)", bands(0))
+            Table("insert into Setup_Price_Range (From_Value, To_Value, [Range]) values (1000, 1099.99, @p0)", bands(1))
+            Dim main As Frm_Main = Forms.Frm_Main
+            Dim kept As String() = {main.Currency_Control, main.LBP_RATE_SELL}
+            main.Currency_Control = "Multiply"
+            main.LBP_RATE_SELL = "100"
+            Try
+                Dim f As New Frm_Reports_Inventory_New()
+                Assert.Empty(OpenForm(f))
+                f.T_S_REF_NUMBER.Text = barcode
+                f.Button9.PerformClick()
+                Assert.Equal({bands(0)}, Rows(f.DG).Select(Function(r) r.Cells("Range").Value.ToString).Where(Function(b) bands.Contains(b)).ToArray())
+                f.Close()
+            Finally
+                main.Currency_Control = kept(0)
+                main.LBP_RATE_SELL = kept(1)
+                Table("delete from Setup_Price_Range where [Range] in (@p0, @p1)", bands(0), bands(1))
+            End Try
+            Assert.Empty(d.Shown)
+        End Using
+    End Sub
+
     ''' <summary>The inventory report's category summary with a size counts only the Gold PO pieces of that size.</summary>
     <Fact>
     Public Sub inventory_category_summary_counts_gold_po_pieces_of_the_size_asked_for()
