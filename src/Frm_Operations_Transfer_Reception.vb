@@ -394,7 +394,7 @@ Public Class Frm_Operations_Transfer_Reception
             B_Receive_All.Visible = False
             Count = 0
             Failed_Transaction = "0"
-            Do
+            Do Until Count = DG.Rows.Count - 1
                 ' Once any receipt fails, Failed_Transaction is "1", no further item in this run
                 ' is received, and the form closes instead.
                 If Failed_Transaction = "0" Then
@@ -409,7 +409,7 @@ Public Class Frm_Operations_Transfer_Reception
                     Exit Do
                 End If
                 Count += 1
-            Loop Until Count = DG.Rows.Count - 1
+            Loop
             If Failed_Transaction = "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("All Items Successfull Received")
             End If
