@@ -538,42 +538,12 @@ Public Class FinanceTests
     ''' <summary>
     ''' Revoke Invoice finds an invoice of the day by its number; the confirmation shows the invoice's total after tax
     ''' (it showed the gold total, a column off), and the revoke cancels the order and credits the client's balance.
+    ''' A search that fails before it (a number pasted with a letter throws and leaves the form's connection open) does
+    ''' not keep the revoke from running in its transaction and being reported done (no transaction was begun on the
+    ''' open connection, each step was saved as it ran, and the commit on nothing reported "Operation Failed.").
     ''' </summary>
     <Fact>
     Public Sub Revoke_invoice_confirms_its_total_and_credits_the_client()
-        Login()
-        Dim main As Frm_Main = Forms.Frm_Main
-        Dim id As String = NewClient(Unique("REVOKE CLIENT"), "500")
-        Dim invoice As String = CStr(900000 + New Random().Next(99999)), sold As String = CStr(Now)
-        Table("insert into Order_Main (C_ID, O_Date, O_Status, Total, Total_After_Tax, Split_Flag, Total_Money, Total_Gold_995, Operation_Day, Operation_Day_Order_ID, Shift_ID, I_ID, Delete_Flag) values (@p0, @p1, '1', 200, 200, '0', 0, 0, @p2, @p3, @p4, @p5, '0')", id, sold, main.Operation_Day, main.Operation_Day_Order_ID, main.Shift_Id, invoice)
-        Table("insert into Order_Details (Entry_Date, Barcode, Warehouse, Delete_Flag, Final_Price, Qty) values (@p0, @p1, 'MAIN', '0', 200, 1)", sold, Unique("REVOKED"))
-        Using d As New Dialogs With {.Answer = DialogResult.Yes}
-            Dim revoke As New Frm_Operations_Revoke_Invoice
-            revoke.Show()
-            Dialogs.Pump()
-            revoke.T_Invoice_Number.Text = invoice
-            Click(revoke.B_Search)
-            Dim row As DataGridViewRow = revoke.DG.Rows.Cast(Of DataGridViewRow).Single(Function(r) Not r.IsNewRow)
-            revoke.DG.ClearSelection()
-            row.Selected = True
-            Raise(revoke, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
-            Dialogs.Pump()
-            Assert.EndsWith("Total Amount: 200.00", d.Shown.First())
-            revoke.Close()
-            Application.OpenForms.OfType(Of Frm_LookUp_Orders).Single().Close()
-        End Using
-        Assert.Equal(300D, CDec(Scalar("select Account_Balance from Clients where ID=@p0", id)))
-        Assert.Equal("0", Scalar("select O_Status from Order_Main where I_ID=@p0", invoice).ToString.Trim)
-    End Sub
-
-    ''' <summary>
-    ''' An invoice found, then a search that fails (an invoice number pasted with a letter: the search throws and leaves
-    ''' the form's connection open), then Revoke on the invoice still listed: the revoke runs in its transaction and is
-    ''' reported done (on the open connection no transaction was begun, each step was saved as it ran, and the commit
-    ''' on nothing reported "Operation Failed." over a revoked invoice).
-    ''' </summary>
-    <Fact>
-    Public Sub Revoke_invoice_after_a_failed_search_is_revoked_and_reported_done()
         Login()
         Dim main As Frm_Main = Forms.Frm_Main
         Dim id As String = NewClient(Unique("REVOKE CLIENT"), "500")
@@ -593,6 +563,7 @@ Public Class FinanceTests
             row.Selected = True
             Raise(revoke, "DG_CellContentClick", New DataGridViewCellEventArgs(0, row.Index))
             Dialogs.Pump()
+            Assert.EndsWith("Total Amount: 200.00", d.Shown.First())
             Assert.Equal("Invoice revoked successfully", d.Shown.Last())
             revoke.Close()
             Application.OpenForms.OfType(Of Frm_LookUp_Orders).Single().Close()
